@@ -87,16 +87,16 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-        ' These three steps together decide the supplier text. If the element holds text, that
-        ' text wins. If the element is present but empty, the field ends empty, because the second
-        ' read overwrites the fallback. If the element is absent, the fallback appears only when
+        ' These steps together decide the supplier text. If the element holds text, that
+        ' text wins. If the element is present but empty, the fallback is applied again after the
+        ' second read. If the element is absent, the fallback appears only when
         ' the editor was already empty; otherwise its previous text stays.
         Try
             SupplierTextEdit.Text = root.Element(CallerVerifier.GetString2(-1144377328)).Value
         Catch ex As Exception
         End Try
-        ' This runs between two reads of the same element, so the fallback survives only when both
-        ' reads throw.
+        ' This runs between two reads of the same element; the check is repeated after the
+        ' second read.
         If SupplierTextEdit.Text = String.Empty Then SupplierTextEdit.Text = CallerVerifier.GetString2(-1142273518)
         ' This reads the same element as the first read. A present but empty value therefore
         ' replaces the fallback just set.
@@ -104,6 +104,7 @@ Partial Public NotInheritable Class SettingsForm2
             SupplierTextEdit.Text = root.Element(CallerVerifier.GetString2(-1144377328)).Value
         Catch ex As Exception
         End Try
+        If SupplierTextEdit.Text = String.Empty Then SupplierTextEdit.Text = CallerVerifier.GetString2(-1142273518)
         Try
             ' Text fields take the element text as it stands. A present but empty element clears
             ' the field; only an absent element leaves it alone. The same holds for every .Text
@@ -1838,11 +1839,13 @@ Partial Public NotInheritable Class SettingsForm2
         End Try
 
 
-        ' Spin9 opens a Try that covers every remaining field. If its element is missing or not an
-        ' integer, control jumps to the outer Catch. The splash form is closed, the error is
-        ' shown, and no field from Lookup2 to ProviderTextEdit is loaded.
+        ' An outer Try covers every remaining field. If the Spin9 element is missing or not an
+        ' integer, Spin9 keeps its value and the fields from Lookup2 to ProviderTextEdit still load.
         Try
-            Spin9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066184)).Value)
+            Try
+                Spin9.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1143066184)).Value)
+            Catch ex As Exception
+            End Try
             Try
                 ' Lookup2 is the only field whose Catch supplies a fallback. Absent or non-integer
                 ' text sets it to 1 instead of keeping its previous value, so "abc" gives 1. It
@@ -1862,7 +1865,7 @@ Partial Public NotInheritable Class SettingsForm2
 
             Try
                 ' Everything from here to ProviderTextEdit sits inside the outer Try. These fields
-                ' load only when Spin9 did.
+                ' load whether or not Spin9 did.
                 OptionTextEdit43.EditValue = Integer.Parse(root.Element(CallerVerifier.GetString2(-1144010998)).Value)
             Catch ex As Exception
             End Try
@@ -1947,7 +1950,7 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
         Catch ex As Exception
-            ' This runs when Spin9 fails or when a statement without its own Try throws. All
+            ' This runs when a statement without its own Try throws. All
             ' fields before Spin9 are already set by then and stay set. False again means no
             ' exception is thrown if no splash form is open.
             SplashScreenManager.CloseForm(False)
