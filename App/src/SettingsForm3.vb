@@ -43,13 +43,16 @@ Public NotInheritable Class SettingsForm3
             End If
 
             Dim myDrSetting As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, "SELECT * FROM Setting WHERE Ayar_Kodu BETWEEN 100 AND 999 ORDER BY Ayar_Kodu ASC", True)
-            If myDrSetting.HasRows Then
-                myDrSetting.Read()
-                HiddenCheck.Checked = myDrSetting.Item("_REMEMBER_GIRIS")
-                FirstCheck.Checked = myDrSetting.Item("_CHECKIN_WITH_WINDOWS")
-                ValueEdit.Text = myDrSetting.Item("_DEVELOPER_PASSWORD")
-            End If
-            myDrSetting.Close()
+            Try
+                If myDrSetting.HasRows Then
+                    myDrSetting.Read()
+                    HiddenCheck.Checked = myDrSetting.Item("_REMEMBER_GIRIS")
+                    FirstCheck.Checked = myDrSetting.Item("_CHECKIN_WITH_WINDOWS")
+                    ValueEdit.Text = myDrSetting.Item("_DEVELOPER_PASSWORD")
+                End If
+            Finally
+                myDrSetting.Close()
+            End Try
             myDrSetting = Nothing
 
         Catch ex As Exception
