@@ -47,7 +47,6 @@ Public NotInheritable Class SettingsForm4
             GridHelper.BindLookUpFromFile(DatabaseLookUp, CStr(DatabaseLookUp.Tag), "ID", "PrinterName", String.Empty, False, 12)
             ServerLookUp.Tag = "Systems.xml"
             GridHelper.BindLookUpFromFile(ServerLookUp, CStr(ServerLookUp.Tag), "ID", "SystemName", String.Empty, False, 12)
-            UnMarkAll(True)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Ошибка"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -76,15 +75,15 @@ Public NotInheritable Class SettingsForm4
             Me.Text = String.Format("{0} - {1}", TranslationModule.Translate("Настройки"), Dir)
             ' The five numeric elements are required. A missing or non-integer one throws and ends
             ' the load, so the controls set before it keep their new values and the ones after it
-            ' keep their old ones.
+            ' keep their old ones. An empty one, saved from an empty field, loads as empty.
             Dim Root As XElement = XDocument.Load(Dir).Root
-            ' SaveesN writes EditValue.ToString, so "60" is saved and read back as the Integer 60.
+            ' SaveesN writes the EditValue as text, so "60" is saved and read back as the Integer 60.
             ' The editor mask allows one to three digits, 0 to 999.
-            DayText.EditValue = Integer.Parse(Root.Element("DayText").Value)
-            HourText.EditValue = Integer.Parse(Root.Element("HourText").Value)
-            SecondText.EditValue = Integer.Parse(Root.Element("SecondText").Value)
-            MinuteText.EditValue = Integer.Parse(Root.Element("MinuteText").Value)
-            WidthText.EditValue = Integer.Parse(Root.Element("WidthText").Value)
+            DayText.EditValue = AppHelper.ParseIntOrNull(Root.Element("DayText").Value)
+            HourText.EditValue = AppHelper.ParseIntOrNull(Root.Element("HourText").Value)
+            SecondText.EditValue = AppHelper.ParseIntOrNull(Root.Element("SecondText").Value)
+            MinuteText.EditValue = AppHelper.ParseIntOrNull(Root.Element("MinuteText").Value)
+            WidthText.EditValue = AppHelper.ParseIntOrNull(Root.Element("WidthText").Value)
             Try
                 ' This is the only optional entry whose failure is shown to the user. The others
                 ' below fail silently and keep the control's current value.
@@ -172,31 +171,31 @@ Public NotInheritable Class SettingsForm4
                 textWriter.WriteStartElement("Settings")
                 Try
                     textWriter.WriteStartElement("DayText")
-                    textWriter.WriteString(DayText.EditValue.ToString)
+                    textWriter.WriteString(Convert.ToString(DayText.EditValue))
                     textWriter.WriteEndElement()
                 Catch
                 End Try
                 Try
                     textWriter.WriteStartElement("HourText")
-                    textWriter.WriteString(HourText.EditValue.ToString)
+                    textWriter.WriteString(Convert.ToString(HourText.EditValue))
                     textWriter.WriteEndElement()
                 Catch
                 End Try
                 Try
                     textWriter.WriteStartElement("SecondText")
-                    textWriter.WriteString(SecondText.EditValue.ToString)
+                    textWriter.WriteString(Convert.ToString(SecondText.EditValue))
                     textWriter.WriteEndElement()
                 Catch
                 End Try
                 Try
                     textWriter.WriteStartElement("MinuteText")
-                    textWriter.WriteString(MinuteText.EditValue.ToString)
+                    textWriter.WriteString(Convert.ToString(MinuteText.EditValue))
                     textWriter.WriteEndElement()
                 Catch
                 End Try
                 Try
                     textWriter.WriteStartElement("WidthText")
-                    textWriter.WriteString(WidthText.EditValue.ToString)
+                    textWriter.WriteString(Convert.ToString(WidthText.EditValue))
                     textWriter.WriteEndElement()
                 Catch
                 End Try
