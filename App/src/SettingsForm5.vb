@@ -55,6 +55,8 @@ Public NotInheritable Class SettingsForm5
                     ' is saved.
                     GridView.CloseEditor()
                     If GridView.UpdateCurrentRow() Then UpdateDataTable(False) Else e.Cancel = True
+                    ' A failed save keeps the form open, so the pending edits are not lost.
+                    If GridHelper.HasPendingChangesOrDeletions(GridView, vDeletedIdList) Then e.Cancel = True
                 ElseIf (vCurrAnswer = DialogResult.Cancel) Then
                     e.Cancel = True
                 End If

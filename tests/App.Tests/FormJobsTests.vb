@@ -342,4 +342,24 @@ Public Class FormJobsTests
             Threading.Thread.CurrentThread.CurrentCulture = savedCulture
         End Try
     End Sub
+
+    <Fact>
+    Public Sub SettingsForm5ClosesWhenYesSavesItsEditedRow()
+        Run("CREATE TABLE Contacts (Id INTEGER, Reg TEXT)", "INSERT INTO Contacts VALUES (1, 'A-1')")
+        Using form As New SettingsForm5("Contacts")
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is made of hidden strings, so the test gives the grid its row.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("Reg", GetType(String))
+            rows.Rows.Add(1, "A-1")
+            rows.AcceptChanges()
+            form.Grid.DataSource = rows
+            Application.DoEvents()
+            rows.Rows(0)("Reg") = "A-2"
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.True(form.IsDisposed)
+        End Using
+    End Sub
 End Class
