@@ -285,7 +285,7 @@ Partial Public NotInheritable Class SettingsForm6
                 Dim hashbonitMutam1Adwanced As String = GridHelper.JoinAllRowValues(GridLayout05, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144028248))
                 DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144834339), hashbonitMutam1Adwanced, RegistryValueKind.String)
             End If
-            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144834307), OptionCheck08.Checked, RegistryValueKind.DWord)
+            DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1144834307), OptionCheck10.Checked, RegistryValueKind.DWord)
 
 
             GridLayout03.CloseEditor()
