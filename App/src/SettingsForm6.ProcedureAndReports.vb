@@ -56,7 +56,7 @@ Partial Public NotInheritable Class SettingsForm6
             ' The command below runs on this shared connection, so it must be open before
             ' ExecuteNonQuery.
             DataAccess.ReopenConnection(DataAccess.CommandConnection)
-            Dim lvCmd As New SqlCommand(CallerVerifier.GetString2(-1141924103), DataAccess.CommandConnection)
+            Using lvCmd As New SqlCommand(CallerVerifier.GetString2(-1141924103), DataAccess.CommandConnection)
             lvCmd.CommandType = CommandType.StoredProcedure
             ' The input is declared as varchar of size 7, so SqlClient sends at most 7 characters
             ' of noTrans.
@@ -91,6 +91,7 @@ Partial Public NotInheritable Class SettingsForm6
             If iProses.Length > 0 Then
                 GridHelper.ShowErrorAlert(iProses, 5000)
             End If
+            End Using
         Catch ex As System.Exception
             ' Failures from the connection, decryption or procedure all end here with their raw
             ' message text.
