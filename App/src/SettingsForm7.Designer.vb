@@ -395,7 +395,7 @@ Partial Class SettingsForm7
         Me.CountEdit.Properties.Appearance.Options.UseTextOptions = True
         Me.CountEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.CountEdit.Properties.Mask.EditMask = "\d{1,4}"
-        Me.CountEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.CountEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.CountEdit.Size = New System.Drawing.Size(40, 20)
         Me.CountEdit.TabIndex = 299
         '
