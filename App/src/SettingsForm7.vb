@@ -68,6 +68,7 @@ Public NotInheritable Class SettingsForm7
             If (KeySetting.Fields Is Nothing) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Không tìm thấy cấu hình thiết bị"), TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
 
             vTabNameSetting = "@LC1Setting"
@@ -200,7 +201,8 @@ Public NotInheritable Class SettingsForm7
             Load_item()
             ' The window title is a fixed prefix followed by the loaded NameEdit text.
             Me.Text = CallerVerifier.GetString2(-1143349135) & NameEdit.Text
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 #End Region
@@ -236,7 +238,8 @@ Public NotInheritable Class SettingsForm7
                 DataAccess2.BindGridFromCode(_gridControl, vDisplayName)
                 GridHelper.FocusRowByValue(_gridView, CStr(IDValue), associated_column_name)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
