@@ -49,26 +49,26 @@ Public NotInheritable Class SettingsForm9
         Try
 
             Dim gondermek_icin As List(Of String) = New List(Of String)
-            ' A field is sent only when the value loaded at form open was non-empty. A field that
-            ' loaded empty is left out of the batch even if text was typed into it.
-            If ftpSunucuStr.Length > 0 Then
+            ' A field is sent when the value loaded at form open was non-empty or when text was
+            ' typed into its box.
+            If ftpSunucuStr.Length > 0 OrElse FirstPasswordBox.Text.Length > 0 Then
                 ftpSunucuStr = FirstPasswordBox.Text
                 ' Encrypted with LicenseManager.CipherKey, the same key ftpSunucuAyarlariniGoster
                 ' decrypts with, so saved values read back in that method.
                 ftpSunucuStr = LicenseManager.EncryptText(ftpSunucuStr, LicenseManager.CipherKey)
                 gondermek_icin.Add("FtpSunucu" & ": " & ftpSunucuStr & Aciklama_ayrac)
             End If
-            If ftpKullaniciStr.Length > 0 Then
+            If ftpKullaniciStr.Length > 0 OrElse SecondPasswordBox.Text.Length > 0 Then
                 ftpKullaniciStr = SecondPasswordBox.Text
                 ftpKullaniciStr = LicenseManager.EncryptText(ftpKullaniciStr, LicenseManager.CipherKey)
                 gondermek_icin.Add("FtpKullanici" & ": " & ftpKullaniciStr & Aciklama_ayrac)
             End If
-            If ftpSunucuSifreStr.Length > 0 Then
+            If ftpSunucuSifreStr.Length > 0 OrElse ThirdPasswordBox.Text.Length > 0 Then
                 ftpSunucuSifreStr = ThirdPasswordBox.Text
                 ftpSunucuSifreStr = LicenseManager.EncryptText(ftpSunucuSifreStr, LicenseManager.CipherKey)
                 gondermek_icin.Add("FtpSifre" & ": " & ftpSunucuSifreStr & Aciklama_ayrac)
             End If
-            If ftpSunucuPortStr.Length > 0 Then
+            If ftpSunucuPortStr.Length > 0 OrElse FourthPasswordBox.Text.Length > 0 Then
                 ftpSunucuPortStr = FourthPasswordBox.Text
                 ftpSunucuPortStr = LicenseManager.EncryptText(ftpSunucuPortStr, LicenseManager.CipherKey)
                 gondermek_icin.Add("FtpPort" & ": " & ftpSunucuPortStr & Aciklama_ayrac)
@@ -86,7 +86,7 @@ Public NotInheritable Class SettingsForm9
             ' All four reads finish before any decrypt. An exception anywhere in this Try leaves
             ' all four boxes unfilled. If it happens before these assignments, the fields stay
             ' Nothing and the Length checks in AyarlariKaydet throw into their own Catch.
-            ftpSunucuStr = DataAccess2.ExecuteStringQuery("FtpServer", MainMenuHelper.DatabaseName, DataAccess2.DefaultSetting, True)
+            ftpSunucuStr = DataAccess2.ExecuteStringQuery("FtpSunucu", MainMenuHelper.DatabaseName, DataAccess2.DefaultSetting, True)
             ftpKullaniciStr = DataAccess2.ExecuteStringQuery("FtpKullanici", MainMenuHelper.DatabaseName, DataAccess2.DefaultSetting, True)
             ftpSunucuSifreStr = DataAccess2.ExecuteStringQuery("FtpSifre", MainMenuHelper.DatabaseName, DataAccess2.DefaultSetting, True)
             ftpSunucuPortStr = DataAccess2.ExecuteStringQuery("FtpPort", MainMenuHelper.DatabaseName, DataAccess2.DefaultSetting, True)
