@@ -109,11 +109,13 @@ Public NotInheritable Class SettingsGridForm
 
             ' Color.FromName does not throw on an unknown name. It returns a color whose ARGB
             ' value is 0.
-            If sColor.Length > 0 And sColor <> CallerVerifier.GetString2(-1144261142) Then
+            If Not String.IsNullOrEmpty(sColor) AndAlso sColor <> CallerVerifier.GetString2(-1144261142) Then
                 MainGridView.Appearance.Row.ForeColor = Color.FromName(sColor)
             End If
 
-            If bIsBold = True Then
+            If iMinWidthComp <= 0 Then
+                ' No font size was read from the settings file, so the row font stays as it is.
+            ElseIf bIsBold = True Then
                 ' The row font size is taken from iMinWidthComp, one of the values read from the
                 ' settings file.
                 MainGridView.Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), iMinWidthComp, FontStyle.Bold)
