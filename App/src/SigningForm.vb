@@ -30,6 +30,7 @@ Public NotInheritable Class SigningForm
             If DataAccess.IsDirty Then
                 Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, selectQuery, True)
 
+                Try
                 If reader.HasRows Then
                     reader.Read()
                     MarkEdit.Text = CStr(reader("by_selected_title"))
@@ -41,12 +42,15 @@ Public NotInheritable Class SigningForm
                     AuthCodeEdit.Text = CStr(reader("authentication_code"))
                     StatusLookup.EditValue = Convert.ToInt32(reader("doc_status"))
                 End If
+                Finally
                 reader.Close()
+                End Try
                 reader = Nothing
             Else
 
                 Dim oleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, selectQuery, True)
 
+                Try
                 If oleReader.HasRows Then
                     oleReader.Read()
                     MarkEdit.Text = CStr(oleReader("by_selected_title"))
@@ -58,7 +62,9 @@ Public NotInheritable Class SigningForm
                     AuthCodeEdit.Text = CStr(oleReader("authentication_code"))
                     StatusLookup.EditValue = Convert.ToInt32(oleReader("doc_status"))
                 End If
+                Finally
                 oleReader.Close()
+                End Try
                 oleReader = Nothing
             End If
 
@@ -119,7 +125,10 @@ Public NotInheritable Class SigningForm
             End If
 
             If Not InvoiceModels.EnsureTokenValid(False) Then
-                If Not InvoiceModels.EnsureTokenValid(True) Then GridHelper.ShowTimedAlert("Πρόβλημα στη σύνδεση στον AADE", 10000)
+                If Not InvoiceModels.EnsureTokenValid(True) Then
+                    GridHelper.ShowTimedAlert("Πρόβλημα στη σύνδεση στον AADE", 10000)
+                    Return
+                End If
             End If
 
             Dim result As InvoiceModels.ProcessResult = New InvoiceModels.ProcessResult()
@@ -198,7 +207,10 @@ Public NotInheritable Class SigningForm
             End If
 
             If Not InvoiceModels.EnsureTokenValid(False) Then
-                If Not InvoiceModels.EnsureTokenValid(True) Then GridHelper.ShowTimedAlert("Πρόβλημα στη σύνδεση στον AADE", 10000)
+                If Not InvoiceModels.EnsureTokenValid(True) Then
+                    GridHelper.ShowTimedAlert("Πρόβλημα στη σύνδεση στον AADE", 10000)
+                    Return
+                End If
             End If
 
             Dim result As InvoiceModels.ProcessResult = New InvoiceModels.ProcessResult()
@@ -261,7 +273,10 @@ Public NotInheritable Class SigningForm
             End If
 
             If Not InvoiceModels.EnsureTokenValid(False) Then
-                If Not InvoiceModels.EnsureTokenValid(True) Then GridHelper.ShowTimedAlert("Πρόβλημα στη σύνδεση στον AADE", 10000)
+                If Not InvoiceModels.EnsureTokenValid(True) Then
+                    GridHelper.ShowTimedAlert("Πρόβλημα στη σύνδεση στον AADE", 10000)
+                    Return
+                End If
             End If
             Dim response = New InvoiceModels.ApiResponse3()
             InvoiceModels.SendProcessRequest(String.Empty, UidEdit.Text, OutputMemo)
@@ -294,7 +309,7 @@ Public NotInheritable Class SigningForm
                 Dim matches As MatchCollection = Regex.Matches(html, "<a[^>]+href=""(.*?)""")
 
                 For Each match As System.Text.RegularExpressions.Match In matches
-                    urls.Add(match.Value)
+                    urls.Add(match.Groups(1).Value)
                 Next
             End Using
         Catch ex As Exception

@@ -362,4 +362,13 @@ Public Class FormJobsTests
             Assert.True(form.IsDisposed)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SigningFormListsTheLinksOfAPageAsPlainAddresses()
+        Dim page = _path & ".html"
+        File.WriteAllText(page, "<p><a class=""doc"" href=""https://example.test/a.pdf"">A</a> <a href=""/b"">B</a></p>")
+        Using form As New SigningForm()
+            Assert.Equal({"https://example.test/a.pdf", "/b"}, form.DownloadMatches(New Uri(page).AbsoluteUri).ToArray())
+        End Using
+    End Sub
 End Class
