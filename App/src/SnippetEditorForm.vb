@@ -94,7 +94,7 @@ Public Class SnippetEditorForm
             ' IsDirty selects the SqlClient reader or the OleDb reader for the same query. Any
             ' error is swallowed and leaves the list empty.
             If DataAccess.IsDirty Then
-                Dim dr As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, SQL, True)
+                Using dr As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, SQL, True)
                 If dr.HasRows Then
                     Do While dr.Read
                         mf.Items.Add(dr("PrinterName"))
@@ -103,8 +103,9 @@ Public Class SnippetEditorForm
                     XtraMessageBox.Show(TranslationModule.Translate("1170"), TranslationModule.Translate("505"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
                 dr.Close()
+                End Using
             Else
-                Dim dr As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, SQL, True)
+                Using dr As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, SQL, True)
                 If dr.HasRows Then
                     Do While dr.Read
                         mf.Items.Add(dr("PrinterName"))
@@ -113,6 +114,7 @@ Public Class SnippetEditorForm
                     XtraMessageBox.Show(TranslationModule.Translate("1170"), TranslationModule.Translate("505"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
                 dr.Close()
+                End Using
             End If
         Catch
         End Try
@@ -249,11 +251,12 @@ Public Class SnippetEditorForm
                     ContentMemo.Text = String.Empty
                     Exit Sub
                 End If
-                Dim oku As New StreamReader(OpenDialog.FileName)
+                Using oku As New StreamReader(OpenDialog.FileName)
                 ' Any file type, including .htm, is loaded into the plain body ContentMemo.
                 ContentMemo.Text = oku.ReadToEnd
                 ContentMemo_Validated(Nothing, Nothing)
                 oku.Close()
+                End Using
             End If
         Catch
         End Try
