@@ -132,6 +132,7 @@ Public NotInheritable Class SoapDataClient
         Catch ex As Exception
             ' Every failure ends here with a message box, so Fetch returns Nothing and callers
             ' must test for it.
+            nds = Nothing
             MessageBox.Show(ex.Message, CallerVerifier.GetString2(-1143475363), MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1)
         End Try
         Return nds
