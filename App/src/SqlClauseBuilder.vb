@@ -343,7 +343,7 @@ Public NotInheritable Class SqlClauseBuilder
                 Str += row(columnName) & separator
             Next
             If Str.Length > 0 Then
-                Str = Str.Remove(Len(Str) - 1, 1)
+                Str = Str.Remove(Len(Str) - Len(separator), Len(separator))
                 Return Str
 
             Else
