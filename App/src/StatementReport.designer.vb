@@ -233,8 +233,7 @@ Public NotInheritable Class StatementReport
         '
         Me.StartDateLabel.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.StartDateLabel.CanGrow = False
-        Me.StartDateLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Me.StartDateParameter, "Text", """Periode: "" + FormatString('{0:dd/MM/yyyy}', ?DATE_FROM) + ""-"" + FormatString('{0:dd/MM/yy" & _
-            "yy}', ?DATE_UNTIL)")})
+        Me.StartDateLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Me.StartDateParameter, "Text", "{0:dd/MM/yyyy}")})
         Me.StartDateLabel.Dpi = 254.0!
         Me.StartDateLabel.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.StartDateLabel.LocationFloat = New DevExpress.Utils.PointFloat(126.0159!, 15.875!)
@@ -268,8 +267,7 @@ Public NotInheritable Class StatementReport
         '
         Me.EndDateLabel.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.EndDateLabel.CanGrow = False
-        Me.EndDateLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Me.EndDateParameter, "Text", """Periode: "" + FormatString('{0:dd/MM/yyyy}', ?DATE_FROM) + ""-"" + FormatString('{0:dd/MM/yy" & _
-            "yy}', ?DATE_UNTIL)")})
+        Me.EndDateLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Me.EndDateParameter, "Text", "{0:dd/MM/yyyy}")})
         Me.EndDateLabel.Dpi = 254.0!
         Me.EndDateLabel.Font = New System.Drawing.Font("Tahoma", 10.0!)
         Me.EndDateLabel.LocationFloat = New DevExpress.Utils.PointFloat(448.9243!, 15.875!)
@@ -346,7 +344,7 @@ Public NotInheritable Class StatementReport
         Me.CompanyNameLabel.StylePriority.UseFont = False
         Me.CompanyNameLabel.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:n0}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.CompanyNameLabel.Summary = XrSummary2
         Me.CompanyNameLabel.Text = "CompanyNameLabel"
         Me.CompanyNameLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -365,7 +363,7 @@ Public NotInheritable Class StatementReport
         Me.DateLabel.StylePriority.UseFont = False
         Me.DateLabel.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:n0}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.DateLabel.Summary = XrSummary3
         Me.DateLabel.Text = "DateLabel"
         Me.DateLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -384,7 +382,7 @@ Public NotInheritable Class StatementReport
         Me.PrintedDateLabel.StylePriority.UseFont = False
         Me.PrintedDateLabel.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n0}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PrintedDateLabel.Summary = XrSummary4
         Me.PrintedDateLabel.Text = "PrintedDateLabel"
         Me.PrintedDateLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
