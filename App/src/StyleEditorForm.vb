@@ -46,7 +46,11 @@ Public NotInheritable Class StyleEditorForm
             ' The Tag must be built before the next line, which passes it to the binder.
             ImageLocationLookUp.Tag = "ValueMember=bbh,DisplayMember=bbh,Values=" & TranslationModule.Translate("Çoxtünlü") & ":|" & TranslationModule.Translate("Qara") & ":|" & TranslationModule.Translate("Enli qaraçək") & ":|" & TranslationModule.Translate("Yarımqara") & ":|" & TranslationModule.Translate("Enli yarımqaraçək") & ":|" & TranslationModule.Translate("Dizaynetti çoxtünlü") & ":|" & TranslationModule.Translate("Dizaynetti qara") & ":|" & TranslationModule.Translate("Dizaynetti enli qaraçək") & ":|" & TranslationModule.Translate("Dizaynetti yarımqara") & ":"
             GridHelper.BindLookUpFromFile(ImageLocationLookUp, ImageLocationLookUp.Tag, "ValueMember", "DisplayMember", String.Empty, False, 12)
-            ImageLocationLookUp.EditValue = 4
+            If imageLocationTarget Is Nothing OrElse AppHelper.IsNullOrEmptyValue(imageLocationTarget.EditValue) Then
+                ImageLocationLookUp.EditValue = 4
+            Else
+                ImageLocationLookUp.EditValue = imageLocationTarget.EditValue
+            End If
 
             ' Called explicitly because a value equal to an editor's current value raises no
             ' change event.
@@ -78,22 +82,26 @@ Public NotInheritable Class StyleEditorForm
             PreviewButton.Appearance.TextOptions.WordWrap = DevExpress.Utils.WordWrap.Wrap
             ' Transparent means "leave as is", so picking it does not clear a colour set earlier.
             If Not ForeColorEdit.Color.Name = "Transparent" Then
-                PreviewButton.Appearance.ForeColor = Color.FromName(ForeColorEdit.Color.Name)
+                PreviewButton.Appearance.ForeColor = ForeColorEdit.Color
             End If
             If Not BackColor2Edit.Color.Name = "Transparent" Then
                 ' HotFlat is never reset, even if both back colours go back to Transparent.
                 PreviewButton.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
-                PreviewButton.Appearance.BackColor = Color.FromName(BackColor2Edit.Color.Name)
+                PreviewButton.Appearance.BackColor = BackColor2Edit.Color
             End If
             If Not BackColorEdit.Color.Name = "Transparent" Then
                 PreviewButton.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
-                PreviewButton.Appearance.BackColor2 = Color.FromName(BackColorEdit.Color.Name)
+                PreviewButton.Appearance.BackColor2 = BackColorEdit.Color
             End If
             ' The image changes only for an existing file, so clearing the path keeps the last
             ' image. No handler watches ImageFileEdit, so a typed path shows only on the next
             ' refresh.
             If ImageFileEdit.Text.Length > 0 And IO.File.Exists(ImageFileEdit.Text) Then
-                PreviewButton.Image = Image.FromFile(ImageFileEdit.Text)
+                Dim oldImage As Image = PreviewButton.Image
+                Using loadedImage As Image = Image.FromFile(ImageFileEdit.Text)
+                    PreviewButton.Image = New Bitmap(loadedImage)
+                End Using
+                If oldImage IsNot Nothing Then oldImage.Dispose()
                 PreviewButton.ImageLocation = ImageLocationLookUp.EditValue
             End If
 

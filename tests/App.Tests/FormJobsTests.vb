@@ -371,4 +371,17 @@ Public Class FormJobsTests
             Assert.Equal({"https://example.test/a.pdf", "/b"}, form.DownloadMatches(New Uri(page).AbsoluteUri).ToArray())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub StyleEditorFormOkKeepsTheImageLocationOfItsCaller()
+        ' The caller's editors, as OptionsForm4 passes them; its image location is 2.
+        Dim imageLocation As New DevExpress.XtraEditors.LookUpEdit With {.EditValue = 2}
+        Using form As New StyleEditorForm(New DevExpress.XtraEditors.TextEdit With {.EditValue = 80}, New DevExpress.XtraEditors.TextEdit With {.EditValue = 60},
+                                          New DevExpress.XtraEditors.SpinEdit With {.EditValue = 10}, New DevExpress.XtraEditors.ColorEdit, New DevExpress.XtraEditors.ColorEdit,
+                                          New DevExpress.XtraEditors.ColorEdit, New DevExpress.XtraEditors.CheckEdit, imageLocation)
+            AnsweringMessageBoxes(Sub() Open(form))
+            form.OkButton.PerformClick()
+            Assert.Equal(2, imageLocation.EditValue)
+        End Using
+    End Sub
 End Class
