@@ -44,6 +44,9 @@ Public NotInheritable Class SummaryGridForm
 
     Private Sub AddGroupSummary()
         Try
+            For Each existing As GridGroupSummaryItem In DataView.GroupSummary
+                If existing.FieldName = "suaz_bes" AndAlso existing.SummaryType = SummaryItemType.Count Then Return
+            Next
             Dim stat As New GridGroupSummaryItem
             stat.FieldName = "suaz_bes"
             stat.SummaryType = SummaryItemType.Count
@@ -55,10 +58,10 @@ Public NotInheritable Class SummaryGridForm
 
     Public Sub LoadData()
         Try
-            aktuze_gruppe_select = "SELECT * FROM eintragcustom WHERE allgnAblage = '" & TranslationModule.Translate("Einstellungen") & "' AND allgbezeichnung = '" & CStr(RecordId) & "'" & TranslationModule.Translate("") & "" & CStr(RecordId) & ""
+            aktuze_gruppe_select = "SELECT * FROM eintragcustom WHERE allgnAblage = '" & TranslationModule.Translate("Einstellungen") & "' AND allgbezeichnung = '" & CStr(RecordId) & "'"
 
             ' The result must contain every column named below. Any exception ends LoadData at
-            ' that line and the empty Catch hides it.
+            ' that line and is shown as an alert.
             DataGrid.DataSource = DataAccess2.FillDataTable(aktuze_gruppe_select, "t1")
 
             DataView.Columns("Kopie").Visible = False
@@ -78,7 +81,7 @@ Public NotInheritable Class SummaryGridForm
                 AddGroupSummary()
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
     End Sub
 
