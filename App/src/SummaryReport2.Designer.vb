@@ -508,7 +508,7 @@ Partial Class SummaryReport2
         Me.PageNumberLabel.SizeF = New System.Drawing.SizeF(301.6238!, 39.89915!)
         Me.PageNumberLabel.StylePriority.UseTextAlignment = False
         Me.PageNumberLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.PageNumberLabel.TextFormatString = "{0:dd\/MM\/yyyy}"
+        Me.PageNumberLabel.TextFormatString = "{0} / {1}"
         '
         'PeriodField
         '
