@@ -350,7 +350,7 @@ Partial Class SummaryReport3
         Me.Row2Cell4.StylePriority.UseTextAlignment = False
         Me.Row2Cell4.Text = "XrTableCell5"
         Me.Row2Cell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        Me.Row2Cell4.TextFormatString = "{0:dd-MM-yyyy}"
+        Me.Row2Cell4.TextFormatString = "{0:n}"
         Me.Row2Cell4.Weight = 0.3374824183768206R
         '
         'Row3Cell1
@@ -578,7 +578,7 @@ Partial Class SummaryReport3
         Me.FooterCell2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[Tgl_Jurnal]")})
         Me.FooterCell2.Name = "XrTableCell8"
         Me.FooterCell2.StylePriority.UseTextAlignment = False
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterCell2.Summary = XrSummary2
         Me.FooterCell2.Text = "XrTableCell8"
         Me.FooterCell2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -592,7 +592,7 @@ Partial Class SummaryReport3
         Me.FooterCell3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[No Akun]")})
         Me.FooterCell3.Name = "XrTableCell39"
         Me.FooterCell3.StylePriority.UseTextAlignment = False
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterCell3.Summary = XrSummary3
         Me.FooterCell3.Text = "XrTableCell39"
         Me.FooterCell3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -606,7 +606,7 @@ Partial Class SummaryReport3
         Me.FooterCell4.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[Nama Akun]")})
         Me.FooterCell4.Name = "XrTableCell41"
         Me.FooterCell4.StylePriority.UseTextAlignment = False
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterCell4.Summary = XrSummary4
         Me.FooterCell4.Text = "XrTableCell41"
         Me.FooterCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -632,7 +632,7 @@ Partial Class SummaryReport3
         Me.FooterRow2Cell2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[No Ref]")})
         Me.FooterRow2Cell2.Name = "XrTableCell43"
         Me.FooterRow2Cell2.StylePriority.UseTextAlignment = False
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterRow2Cell2.Summary = XrSummary5
         Me.FooterRow2Cell2.Text = "XrTableCell43"
         Me.FooterRow2Cell2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -646,7 +646,7 @@ Partial Class SummaryReport3
         Me.FooterRow2Cell3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[Keterangan]")})
         Me.FooterRow2Cell3.Name = "XrTableCell44"
         Me.FooterRow2Cell3.StylePriority.UseTextAlignment = False
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterRow2Cell3.Summary = XrSummary6
         Me.FooterRow2Cell3.Text = "XrTableCell44"
         Me.FooterRow2Cell3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -660,7 +660,7 @@ Partial Class SummaryReport3
         Me.FooterRow2Cell4.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[V Debet]")})
         Me.FooterRow2Cell4.Name = "XrTableCell45"
         Me.FooterRow2Cell4.StylePriority.UseTextAlignment = False
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterRow2Cell4.Summary = XrSummary7
         Me.FooterRow2Cell4.Text = "XrTableCell45"
         Me.FooterRow2Cell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -686,7 +686,7 @@ Partial Class SummaryReport3
         Me.FooterRow3Cell2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[Kredit]")})
         Me.FooterRow3Cell2.Name = "XrTableCell47"
         Me.FooterRow3Cell2.StylePriority.UseTextAlignment = False
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterRow3Cell2.Summary = XrSummary8
         Me.FooterRow3Cell2.Text = "XrTableCell47"
         Me.FooterRow3Cell2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -700,7 +700,7 @@ Partial Class SummaryReport3
         Me.FooterRow3Cell3.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "")})
         Me.FooterRow3Cell3.Name = "XrTableCell50"
         Me.FooterRow3Cell3.StylePriority.UseTextAlignment = False
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterRow3Cell3.Summary = XrSummary9
         Me.FooterRow3Cell3.Text = "XrTableCell50"
         Me.FooterRow3Cell3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -714,7 +714,7 @@ Partial Class SummaryReport3
         Me.FooterRow3Cell4.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "")})
         Me.FooterRow3Cell4.Name = "XrTableCell51"
         Me.FooterRow3Cell4.StylePriority.UseTextAlignment = False
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterRow3Cell4.Summary = XrSummary10
         Me.FooterRow3Cell4.Text = "XrTableCell51"
         Me.FooterRow3Cell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
