@@ -79,7 +79,11 @@ ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
                     MainGridView.CloseEditor()
                     '
                     '   Zapis tylko jeżeli bieżący wiersz jest poprawny
-                    If MainGridView.UpdateCurrentRow Then Form_formClosing_save(False)
+                    If MainGridView.UpdateCurrentRow Then
+                        Form_formClosing_save(False)
+                        ' A failed save leaves the changes pending, so the form stays open.
+                        If GridHelper.HasPendingChangesOrDeletions(MainGridView, mlKeyValues) Then e.Cancel = True
+                    End If
                     '
                 ElseIf msgAns = DialogResult.Cancel Then
                     '
@@ -128,8 +132,9 @@ ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
             If mblLoginSettingution.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Nie udało się wczytać ustawień widoku."), _
                 TranslationModule.Translate("Błąd"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                ' Close does not leave this method, so the steps below still run in this call.
+                ' Close does not leave this method, so Return stops the steps below in this call.
                 Me.Close()
+                Return
 
             End If
 

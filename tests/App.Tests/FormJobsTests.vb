@@ -384,4 +384,28 @@ Public Class FormJobsTests
             Assert.Equal(2, imageLocation.EditValue)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub TaxClassFormStaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the tax class that is in use.
+        Run("CREATE TABLE tax_class (tax_class_id INTEGER, tax_class_1 TEXT, tax_class_title TEXT)",
+            "CREATE TRIGGER tax_class_in_use BEFORE UPDATE ON tax_class BEGIN SELECT RAISE(ABORT, 'in use'); END",
+            "INSERT INTO tax_class VALUES (1, 'A', 'Standard')")
+        Using form As New TaxClassForm()
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is joined with hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("tax_class_id", GetType(Integer))
+            rows.Columns.Add("tax_class_1", GetType(String))
+            rows.Columns.Add("tax_class_title", GetType(String))
+            rows.Rows.Add(1, "A", "Standard")
+            rows.AcceptChanges()
+            form.MainGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, "Usuń").PerformClick())
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+        End Using
+    End Sub
 End Class
