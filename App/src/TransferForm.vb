@@ -85,6 +85,7 @@ Public Class TransferForm
             Call RefreshButton_Click(Nothing, Nothing)
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error:" & ex.Message.ToString, 10000)
+            Me.Close()
         Finally
             TranslationModule.TranslateForm(Me, Nothing, Nothing)
         End Try
@@ -158,9 +159,9 @@ Public Class TransferForm
 
             Dim repositoryItemTime_Edit As New DevExpress.XtraEditors.Repository.RepositoryItemTimeEdit
             repositoryItemTime_Edit.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-            repositoryItemTime_Edit.EditFormat.FormatString = "dd/MM/yyyy hh:mm:ss"
+            repositoryItemTime_Edit.EditFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
             repositoryItemTime_Edit.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-            repositoryItemTime_Edit.DisplayFormat.FormatString = "dd/MM/yyyy hh:mm:ss"
+            repositoryItemTime_Edit.DisplayFormat.FormatString = "dd/MM/yyyy HH:mm:ss"
             Me.FileView.Columns("LastUpdate").ColumnEdit = repositoryItemTime_Edit
 
             LogList.Items.Insert(0, "Kết thúc load dữ liệu")
@@ -178,7 +179,7 @@ Public Class TransferForm
                 LogList.Items.Insert(0, "Start get thông tin")
                 sFTP.Open(WinScpTransfer.BuildSessionOptions(WinScpTransfer.DefaultSettings))
 
-                strFileDisplayName = WinScpTransfer.DefaultSettings.RemoteDirectory & "\" & WinScpTransfer.DefaultSettings.StatusFlag
+                strFileDisplayName = AppHelper.CombineUrlSegments(WinScpTransfer.DefaultSettings.RemoteDirectory, WinScpTransfer.DefaultSettings.StatusFlag)
 
                 Dim DirectoryInfo As RemoteDirectoryInfo = Nothing
                 Try
@@ -200,7 +201,7 @@ Public Class TransferForm
                     If (System.IO.Path.GetFileNameWithoutExtension(FileView.GetRowCellDisplayText(nRow, "RecipeName")) = System.IO.Path.GetFileNameWithoutExtension(fileExcel)) Then
                         FileView.BeginDataUpdate()
                         Dim fileInfo = My.Computer.FileSystem.GetFileInfo(fileExcel)
-                        FileView.SetRowCellValue(nRow, FileView.Columns("LastUpdate"), fileInfo.LastAccessTime)
+                        FileView.SetRowCellValue(nRow, FileView.Columns("LastUpdate"), fileInfo.LastWriteTime)
                         FileView.SetRowCellValue(nRow, FileView.Columns("KB"), fileInfo.Length / 1024)
                         FileView.SetRowCellValue(nRow, FileView.Columns("Symbol"), "Yes")
                         FileView.EndDataUpdate()
