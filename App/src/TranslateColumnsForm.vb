@@ -498,7 +498,7 @@ Public NotInheritable Class TranslateColumnsForm
 
             ' Source and destination must differ. The values are read from the ColumnComboBox
             ' column and written into the CopyColumnComboBox column.
-            If CopyColumnComboBox.EditValue = ColumnComboBox.EditValue Then
+            If CopyColumnComboBox.Text = "" OrElse CopyColumnComboBox.EditValue = ColumnComboBox.EditValue Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("İşlem yapılacak sütünü seçmeyi unutmayın."), CopyColumnComboBox.EditValue, ColumnComboBox.EditValue), TranslationModule.Translate("Hata"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End If
