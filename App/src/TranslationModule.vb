@@ -100,6 +100,7 @@ Module TranslationModule
 
             If TranslationTable Is Nothing Then
                 XtraMessageBox.Show(" A '" & LanguageFilePath & "' nyelvi fájl Languages tábláját nem sikerült beolvasni! ", "Nyelvi hiba", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
             End If
 
             Try
@@ -454,7 +455,7 @@ Module TranslationModule
                     imageMark = GetImageMark(term)
                     If imageMark.Length > 0 Then term = term.Replace(imageMark, String.Empty).Trim
                 End If
-                If Not Equals(term.Length, 0) Then currentBarItem.Caption = Translate(term) & IIf(imageMark.Length > 0, "[Ábra:" & imageMark, String.Empty)
+                If Not Equals(term.Length, 0) Then currentBarItem.Caption = Translate(term) & IIf(imageMark.Length > 0, imageMark, String.Empty)
                 TranslateToolTip(currentBarItem.SuperTip)
             Next currentBarItem
 
@@ -530,7 +531,7 @@ Module TranslationModule
             ' A mark at the very start of the caption (index 0) is not treated as a mark, and any
             ' failure returns an empty string.
             If I > 0 Then
-                Dim markValue As String = caption.Substring(I + 1, caption.Length - I - 2)
+                Dim markValue As String = caption.Substring(I + 6, caption.Length - I - 7)
                 If IsNumeric(markValue) Then
                     Return "[Ábra:" & markValue & "]"
                 Else
@@ -775,11 +776,11 @@ Module TranslationModule
                                     End If
                                 End If
                             Next
-                            toolTipItem.Contents = translatedText.Substring(0, translatedText.Length - 1)
+                            If translatedText.Length > 0 Then toolTipItem.Contents.Text = translatedText.Substring(0, translatedText.Length - Environment.NewLine.Length)
                         End If
                     Else
                         itemText = FilterTerm(itemText)
-                        If itemText.Length > 0 Then toolTipItem.Contents = Translate(itemText)
+                        If itemText.Length > 0 Then toolTipItem.Contents.Text = Translate(itemText)
                     End If
                 End If
             Next
