@@ -98,13 +98,13 @@ Public NotInheritable Class TreeRecordForm
     Private Sub VUpdateFocusedLabel()
         Try
             Dim VFocusedNodeTmp As DevExpress.XtraTreeList.Nodes.TreeListNode = CategoryTree.FocusedNode
-            DataAccess.ControlTypeName = "select label from tbl_2application where Id_tree=" & VFocusedNodeTmp.GetValue("Id_tree") & " "
+            DataAccess.ControlTypeName = "select version from tbl_2application where Id_tree=" & VFocusedNodeTmp.GetValue("Id_tree") & " "
             Dim VFocusedNodeTmp2 As Integer = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
             Dim tmpOn As String
             tmpOn = VFocusedNodeTmp.GetValue("label")
-            Dim Pos1 As Integer = tmpOn.LastIndexOf("-")
+            Dim Pos1 As Integer = tmpOn.LastIndexOf(" الاصدار الفعلي ")
             If Pos1 > -1 Then
-                tmpOn = tmpOn.Substring(0, Pos1 - 1) & " الاصدار الفعلي " & VFocusedNodeTmp2.ToString & " "
+                tmpOn = tmpOn.Substring(0, Pos1) & " الاصدار الفعلي " & VFocusedNodeTmp2.ToString & " "
                 VFocusedNodeTmp.SetValue("label", tmpOn)
             Else
                 GridHelper.ShowTimedAlert("يرجى تحديث البيانات", 10000)
@@ -379,7 +379,7 @@ Public NotInheritable Class TreeRecordForm
                     DevExpress.XtraEditors.XtraMessageBox.Show("لا يمكن تغير بيانات القسم " & VFocusedNodeTmp.GetValue("label") & " لأنها تحتوى على برامج فرعية ", "تنبيه")
                     Exit Sub
                 Else
-                    DataAccess.ControlTypeName = "select * from tbl_2application where Id_tree=" & VFocusedNodeTmp.GetValue("Id_tree") & " "
+                    DataAccess.ControlTypeName = "select count(*) from tbl_2application where Main=" & VFocusedNodeTmp.GetValue("Id_tree") & " "
                     Dim VduUnit As Integer = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
                     If VduUnit > 0 Then
                         DevExpress.XtraEditors.XtraMessageBox.Show("لا يمكن تغير بيانات القسم " & VFocusedNodeTmp.GetValue("label") & "و  لأنه تابع لــ " & VduUnit.ToString & " برامج ", "تنبيه")
