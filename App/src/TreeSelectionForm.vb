@@ -68,12 +68,12 @@ Public NotInheritable Class TreeSelectionForm
     End Sub
 
     Private Sub InitializeNewCategories(ByVal treelistcategory As TreeList)
+        Dim dr As SqlClient.SqlDataReader = Nothing, dr_holder As SqlClient.SqlDataReader = Nothing
+        Dim dr_act As OleDbDataReader = Nothing, dr_holder_act As OleDbDataReader = Nothing
         Try
             treelistcategory.BeginUnboundLoad()
             ' With RootValue 0, nodes appended with a Nothing parent become top-level.
             treelistcategory.RootValue = 0
-            Dim dr, dr_holder As SqlClient.SqlDataReader
-            Dim dr_act, dr_holder_act As OleDbDataReader
             Dim id_node As TreeListNode
             Dim parent_node As TreeListNode = Nothing
             Dim db As String = "WebShop"
@@ -158,9 +158,14 @@ Public NotInheritable Class TreeSelectionForm
                 End If
                 dr_act.Close()
             End If
-            treelistcategory.EndUnboundLoad()
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Laden in cat ophalen mislukt: " & ex.Message.ToString(), 10000)
+        Finally
+            If dr_holder IsNot Nothing AndAlso Not dr_holder.IsClosed Then dr_holder.Close()
+            If dr IsNot Nothing AndAlso Not dr.IsClosed Then dr.Close()
+            If dr_holder_act IsNot Nothing AndAlso Not dr_holder_act.IsClosed Then dr_holder_act.Close()
+            If dr_act IsNot Nothing AndAlso Not dr_act.IsClosed Then dr_act.Close()
+            treelistcategory.EndUnboundLoad()
         End Try
     End Sub
 
@@ -188,7 +193,7 @@ Public NotInheritable Class TreeSelectionForm
             Dim objvarient_column As TreeListColumn = Me.DataTree.Columns("Arrival_Category_Name")
             ' Checking a child applies the same state to its siblings whose Arrival_Category_Name
             ' matches. Empty names are not propagated.
-            If e.Node.GetValue(objvarient_column) <> String.Empty Then _
+            If Not IsDBNull(e.Node.GetValue(objvarient_column)) AndAlso e.Node.GetValue(objvarient_column) <> String.Empty Then _
                 CheckAllvarientChildNodes(e.Node.ParentNode, e.Node.CheckState, CStr(e.Node.GetValue(objvarient_column)))
             NodeCheckingChangesTwoWay(e.Node.ParentNode)
         End If
@@ -198,7 +203,7 @@ Public NotInheritable Class TreeSelectionForm
 
     Private Sub CheckAllvarientChildNodes(ByVal node As TreeListNode, ByVal state As CheckState, value As String)
         For I As Integer = 0 To node.Nodes.Count - 1
-            If node.Nodes(I).GetValue("Arrival_Category_Name") = value Then
+            If Not IsDBNull(node.Nodes(I).GetValue("Arrival_Category_Name")) AndAlso node.Nodes(I).GetValue("Arrival_Category_Name") = value Then
                 node.Nodes(I).CheckState = state
             End If
         Next
@@ -346,12 +351,13 @@ Public NotInheritable Class TreeSelectionForm
                 End If
             Next
         Catch
+            Throw
         End Try
     End Sub
 
     Private Sub getMappedCategoriesChild(ByVal rootnode As TreeListNode)
         Try
-            Dim col As TreeListColumn = DataTree.Columns.ColumnByName("Category_ID")
+            Dim col As TreeListColumn = DataTree.Columns.ColumnByName("category")
             For i As Integer = 0 To rootnode.Nodes.Count - 1
                 If rootnode.Nodes(i).CheckState = CheckState.Checked Then
                     ' This is assigned once per checked child and overwritten each time, so
@@ -365,6 +371,7 @@ Public NotInheritable Class TreeSelectionForm
                 End If
             Next
         Catch
+            Throw
         End Try
     End Sub
 
