@@ -54,7 +54,7 @@ Public Class TreeSelectionForm2
                 sgarr = DataAccess.ControlTypeName.Split(",")
             Else
                 If combo IsNot Nothing Then
-                    sgarr = combo.EditValue.ToString.Replace("'", String.Empty).Split(",")
+                    sgarr = Convert.ToString(combo.EditValue).Replace("'", String.Empty).Split(",")
                 End If
                 ' When both combo and txt are given, the text box values win.
                 If txt IsNot Nothing Then
@@ -64,8 +64,9 @@ Public Class TreeSelectionForm2
             parentNode = TreeView.Nodes.Item(0)
             For j = 0 To sgarr.Length - 1
                 ' Codes are looked up as node keys (coa_id). A code with no matching node yields
-                ' Nothing, the exception ends the loop, and the remaining codes stay unchecked.
-                parentNode.Nodes.Item(sgarr(j)).Checked = True
+                ' Nothing and is skipped, so the remaining codes are still checked.
+                Dim codeNode As TreeNode = parentNode.Nodes.Item(sgarr(j).Trim())
+                If codeNode IsNot Nothing Then codeNode.Checked = True
             Next
             CheckedCountBox.Text = sgarr.Length.ToString
             ' Setting Checked in code raises AfterCheck with an Unknown action, which the handler
@@ -89,7 +90,8 @@ Public Class TreeSelectionForm2
             parentNode = TreeView.Nodes.Add(0, "كل عناصر الجدول")
             If ria.HasRows Then
                 While ria.Read
-                    parentNode.Nodes.Add(ria("coa_id").ToString, ria("arab_Name_Bas").ToString, 0)
+                    Dim nn As TreeNode = parentNode.Nodes.Add(ria("coa_id").ToString, ria("arab_Name_Bas").ToString, 0)
+                    nn.Tag = ria("coa_id").ToString
                 End While
             End If
             ria.Close()
@@ -150,8 +152,8 @@ Public Class TreeSelectionForm2
 
             ' This relies on setTxt having kept the count box current.
             If CheckedCountBox.Text <> "0" Then
-                g = " Where " + st + " in (" + g.Substring(0, g.Length - 1) + ")"
-                memo.Text = i.Substring(0, i.Length - 1)
+                g = " Where " + st + " in (" + g.Substring(0, g.Length - 3) + ")"
+                memo.Text = i.Substring(0, i.Length - 3)
             End If
             ' When nothing is checked, the IN list holds only an empty string.
             If g = String.Empty Then
@@ -175,7 +177,7 @@ Public Class TreeSelectionForm2
                 End If
             Next
             If i.Length > 0 Then
-                i = i.Substring(0, i.Length - 1)
+                i = i.Substring(0, i.Length - 3)
             End If
             Return i
         Catch
