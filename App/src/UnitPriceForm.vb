@@ -21,7 +21,7 @@ Public NotInheritable Class UnitPriceForm
                 StarLeftLabel.Text = ServiceRegistry.GetSlot08().GridView1.GetRowCellValue(IlkSatir, "ana2")
                 ' Apostrophes in the ID are doubled before it is put inside the quoted SQL
                 ' argument.
-                DivisorSpin.EditValue = DataAccess2.ExecuteScalarDecimal("SELECT U_stokyeristima('" & DataAccess.BuildQualifiedPath("1", "0") & "','" & Replace(Convert.ToString(ServiceRegistry.GetSlot08().GridView1.GetRowCellValue(IlkSatir, "ID")), "'", "''"))
+                DivisorSpin.EditValue = DataAccess2.ExecuteScalarDecimal("SELECT U_stokyeristima('" & DataAccess.BuildQualifiedPath("1", "0") & "','" & Replace(Convert.ToString(ServiceRegistry.GetSlot08().GridView1.GetRowCellValue(IlkSatir, "ID")), "'", "''") & "')")
 
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Lütfen 1 Takım Satırı Seçiniz!"), TranslationModule.Translate("UYARI!"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
