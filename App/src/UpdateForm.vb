@@ -66,6 +66,7 @@ Public Class UpdateForm
             Else
                 ButtonInstall.Enabled = False
                 XtraMessageBox.Show(TranslationModule.Translate("No Internet Connection!"), TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Return
             End If
 
             If CheckServer = True Then
@@ -175,7 +176,7 @@ Public Class UpdateForm
             Dim Version_Current As String = CStr(LicenseManager.TrimVersionSuffix(AppHost.ProductInfo.Info.Version.ToString()))
             dateVersion = CStr(LicenseManager.TrimVersionSuffix(LabelLatestVersion.Text))
 
-            If dateVersion > Version_Current Then
+            If CompareVersionText(dateVersion, Version_Current) > 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Failed/Error!") & Environment.NewLine & TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 AppHost.AppHost.coqf().Show(AppHost.AppHost.cotd())
                 Me.Close()
@@ -186,6 +187,19 @@ Public Class UpdateForm
         End Try
 
     End Sub
+
+    Private Function CompareVersionText(ByVal a As String, ByVal b As String) As Integer
+        Dim pa As String() = a.Split("."c)
+        Dim pb As String() = b.Split("."c)
+        For i As Integer = 0 To Math.Max(pa.Length, pb.Length) - 1
+            Dim na As Integer = 0
+            Dim nb As Integer = 0
+            If i < pa.Length Then Integer.TryParse(pa(i), na)
+            If i < pb.Length Then Integer.TryParse(pb(i), nb)
+            If na <> nb Then Return na.CompareTo(nb)
+        Next
+        Return 0
+    End Function
 
     Private Sub ConfirmInstall()
 
@@ -373,7 +387,7 @@ Public Class UpdateForm
 
     Private Sub ButtonUpload_Click(sender As Object, e As EventArgs) Handles ButtonUpload.Click
         Try
-            Dim client As New FtpClient With {
+            Using client As New FtpClient With {
 .Host = "203.0.113.10",
 .Credentials = New NetworkCredential("ftp_user", "YOUR_FTP_PASSWORD")
 }
@@ -381,6 +395,7 @@ Public Class UpdateForm
             client.UploadFile("new.7z", "")
 
             client.Disconnect()
+            End Using
             XtraMessageBox.Show("Successfully Upload Updates via FTP")
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString())
@@ -390,7 +405,7 @@ Public Class UpdateForm
     Private Sub ButtonDownload_Click(sender As Object, e As EventArgs) Handles ButtonDownload.Click
         Try
 
-            Dim client As New FtpClient With {
+            Using client As New FtpClient With {
     .Host = "203.0.113.10",
     .Credentials = New NetworkCredential("ftp_user", "YOUR_FTP_PASSWORD")
 }
@@ -402,6 +417,7 @@ Public Class UpdateForm
             End If
 
             client.Disconnect()
+            End Using
             XtraMessageBox.Show("Successfully Upload Updates via FTP")
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString())
