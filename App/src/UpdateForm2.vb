@@ -46,6 +46,7 @@ Public NotInheritable Class UpdateForm2
             Else
                 Me.SimpleButton_Rozpocznij_Pobieranie.Enabled = False
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Brak polączenia z serwerem" & vbNewLine & "Sprawdź połączenie z internetem"), TranslationModule.Translate("Uwaga"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
             End If
 
             If Blokada_Dostepu_Pobierania = True Then
@@ -296,10 +297,13 @@ Public NotInheritable Class UpdateForm2
                                     Folder_Docelowy = MainMenuHelper.ServerAddress
                                 End If
                                 ArchiveService.ExtractZipWithLog(Sciezka_Aplikacji, Folder_Pobierania, CBool(dr(CallerVerifier.GetString2(-1144385551))), AppHelper.CombinePathSegments(Folder_Docelowy, CStr(dr(CallerVerifier.GetString2(-1144385599)))), Me.List_Log_Pobierania)
+                            Else
+                                Exit Sub
                             End If
                         Next
 
                     Catch es As Exception
+                        Throw
                     End Try
 
 
@@ -340,6 +344,7 @@ Public NotInheritable Class UpdateForm2
         Try
             If ServiceRegistry.GetSlot78() IsNot Nothing Then
                 Me.Close()
+                Exit Sub
             End If
 
             Me.Load_Formularz()
