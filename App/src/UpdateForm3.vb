@@ -38,7 +38,7 @@ Public Class UpdateForm3
     End Sub
 
     Private Sub lblConfigPathOK_Click(sender As Object, e As EventArgs) Handles OpenFolderButton.Click
-        Process.Start(IO.Path.GetDirectoryName(PathEdit.Text))
+        If PathEdit.Text.Length > 0 Then Process.Start(IO.Path.GetDirectoryName(PathEdit.Text))
     End Sub
 
     Private Sub lblConfigPathSave_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
@@ -51,7 +51,7 @@ Public Class UpdateForm3
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             End If
 
-            Dim sqlConns As SqlConnection = New SqlConnection(DataAccess.ConnectionString)
+            Using sqlConns As SqlConnection = New SqlConnection(DataAccess.ConnectionString)
             sqlConns.Open()
 
             Dim tableconf As String = DataAccess.ReadSecondaryValue()
@@ -63,6 +63,7 @@ Public Class UpdateForm3
             sqlcomm.Parameters.AddWithValue("@diskPath", PathEdit.Text)
             sqlcomm.Connection = sqlConns
             sqlcomm.ExecuteNonQuery()
+            End Using
             GridHelper.ShowWarningNotice("Backup berhasil")
 
         Catch ex As Exception
@@ -161,6 +162,9 @@ Public Class UpdateForm3
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Terjadi Kesalahan saat perintah database: " & ex.Message.ToString, 10000)
+            SplashScreenManager.CloseForm(False)
+            UpdateButton.Enabled = True
+            Return
         End Try
         LogList.Items.Insert(0, "Versi: 2022") 'Versi Update
         LogList.Items.Insert(0, "Versi Terbaru: ") 'Versi Update
@@ -197,7 +201,7 @@ Public Class UpdateForm3
 
                     Dim sec_1 = resData.ToString.IndexOf("[srv-end]")
                     Dim sec_2 = resData.ToString.IndexOf("[end]")
-                    str0 = resData.Substring((sec_1 + 2), sec_2 - sec_1 - 2)
+                    str0 = resData.Substring((sec_1 + "[srv-end]".Length), sec_2 - sec_1 - "[srv-end]".Length)
                     LogList.Items.Insert(0, "Api response: " & str0)
 
                 ElseIf resData.Contains("[srv]") Then
@@ -205,7 +209,7 @@ Public Class UpdateForm3
 
                     Dim sec_1 = resData.ToString.IndexOf("[srv]")
                     Dim sec_2 = resData.ToString.IndexOf("[/srv]")
-                    str0 = resData.Substring((sec_1 + 2), sec_2 - sec_1 - 2)
+                    str0 = resData.Substring((sec_1 + "[srv]".Length), sec_2 - sec_1 - "[srv]".Length)
 
                     LogList.Items.Insert(0, "Api response: " & str0)
 
@@ -251,6 +255,7 @@ Public Class UpdateForm3
                 End If
             Else
                 LogList.Items.Insert(0, "Error Server Issue")
+                response.Close()
 
             End If
 
@@ -270,7 +275,8 @@ Public Class UpdateForm3
         Dim pathAplikasi As String = "updater"
         Dim config As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=C:\TimeLess\Apps\" & pathAplikasi & "\db_update.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
 
-        Dim sqlConn As SqlConnection = New SqlConnection(config)
+        Try
+        Using sqlConn As SqlConnection = New SqlConnection(config)
         sqlConn.Open()
 
         Dim backupFolder As String = "C:\TimeLess\Backup"
@@ -294,7 +300,12 @@ Public Class UpdateForm3
             GridHelper.ShowErrorAlert("Aman", 5000)
         End If
 
-        SplashScreenManager.CloseForm(False)
+        End Using
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Informasi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            SplashScreenManager.CloseForm(False)
+        End Try
     End Sub
 
 
