@@ -40,6 +40,7 @@ Public NotInheritable Class UpdateManager
             If DataAccess2.ConnectionString <> CallerVerifier.GetString2(-1144026065) Then
                 DataAccess2.SharedConnection = DataAccess2.OpenConnection(DataAccess2.ExtraConnectionString)
                 AppHost.AppHost.AppHost.barConnectionStatus.Glyph = ImageResources.GetBitmap143()
+                AppHost.AppHost.AppHost.barConnectionStatus.Appearance.ForeColor = Color.Empty
                 AppHost.AppHost.AppHost.barConnectionStatus.Caption = DataAccess2.ExtraConnectionString
                 AppHost.AppHost.AppHost.barConnectionStatus.SuperTip = GridHelper.BuildSuperToolTip(TranslationModule.Translate(CallerVerifier.GetString2(-1144218070)), DataAccess2.ExtraConnectionString, String.Empty, False)
 
@@ -487,6 +488,7 @@ Public NotInheritable Class UpdateManager
                                     Dim rs1 As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ReadConnectionFromRegistry(rs(CallerVerifier.GetString2(-1144030224)), 10, String.Empty), dbf, False)
                                     If rs1.HasRows Then
                                         rs1.Read()
+                                        huy = String.Empty : ngay_ks_da_ghi = String.Empty : svr = String.Empty : version = String.Empty
                                         Try
                                             huy = rs1(CallerVerifier.GetString2(-1144342097))
                                             ngay_ks_da_ghi = rs1(CallerVerifier.GetString2(-1144504012))
@@ -535,12 +537,14 @@ Public NotInheritable Class UpdateManager
                     Dim rs As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnDatabase(dbf, verx, String.Empty)
                     If rs.HasRows Then
                         rs.Read()
+                        huy = String.Empty : ngay_ks_da_ghi = String.Empty : svr = String.Empty : version = String.Empty
                         Try
                             huy = rs(CallerVerifier.GetString2(-1144342097))
                             ngay_ks_da_ghi = rs(CallerVerifier.GetString2(-1144504012))
                             svr = rs(CallerVerifier.GetString2(-1144504057))
                             version = rs(CallerVerifier.GetString2(-1144166614))
-                        Catch
+                        Catch eerr
+                            GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143749219)) & eerr.Message.ToString, 10000)
                         End Try
                     Else
                         huy = String.Empty : ngay_ks_da_ghi = String.Empty : svr = String.Empty : version = String.Empty
