@@ -27,7 +27,7 @@ Public NotInheritable Class UpdateProgressForm
                 If FileDownloader.DownloadFile(_file._referenceOne, down_zippath, ProgressBar, StatusLabel, DetailLabel, True, False) Then
 
                     LogList.Items.Insert(0, "重新下载成功" & down_zippath)
-                    ZipFile.ExtractToDirectory(down_zippath, setp3)
+                    ExtractZipOverwrite(down_zippath, setp3)
                     LogList.Items.Insert(0, "解压成功!" & down_zippath)
 
                     Try
@@ -49,6 +49,24 @@ Public NotInheritable Class UpdateProgressForm
             StartButton.Enabled = True
             If _isload Then Me.Close()
         End Try
+    End Sub
+    Private Shared Sub ExtractZipOverwrite(zipPath As String, destDir As String)
+        Dim root As String = Path.GetFullPath(destDir)
+        If Not root.EndsWith(Path.DirectorySeparatorChar.ToString()) Then root &= Path.DirectorySeparatorChar
+        Using archive As ZipArchive = ZipFile.OpenRead(zipPath)
+            For Each entry As ZipArchiveEntry In archive.Entries
+                Dim target As String = Path.GetFullPath(Path.Combine(root, entry.FullName))
+                If Not target.StartsWith(root, StringComparison.OrdinalIgnoreCase) Then
+                    Throw New IOException(entry.FullName)
+                End If
+                If String.IsNullOrEmpty(entry.Name) Then
+                    Directory.CreateDirectory(target)
+                Else
+                    Directory.CreateDirectory(Path.GetDirectoryName(target))
+                    entry.ExtractToFile(target, True)
+                End If
+            Next
+        End Using
     End Sub
     Private Sub Form_one_key_upgrade_Load(sender As Object, e As EventArgs) Handles Me.Load
         StartButton_Click(Nothing, Nothing)
