@@ -15,7 +15,7 @@ Public NotInheritable Class ValueAggregator
             Dim total As Decimal = 0
             DataAccess.BaseUrl = "Select sum(Jumlah) from " & DataAccess.BuildQualifiedPath("penjualan", "pos") & " b  where b.TglPOS >= '" & fromDate & "' and DBPOS = " & dbPos & " and Fposku = " & fPos & "  and jenisharga In (0,4,6)" ' saldo
             total = DataAccess2.ExecuteScalarDecimal(DataAccess.BaseUrl)
-            DataAccess.BaseUrl = "Select sum(DBRemote) from " & DataAccess.BuildQualifiedPath("5penjualan", "pos") & " b  where b.TglPOS >= '" & fromDate & "' and DBRemote = " & dbPos & " and Fposku = " & fPos & "  and jenisharga In (0,4,6)" ' saldo
+            DataAccess.BaseUrl = "Select sum(Jumlah) from " & DataAccess.BuildQualifiedPath("5penjualan", "pos") & " b  where b.TglPOS >= '" & fromDate & "' and DBRemote = " & dbPos & " and Fposku = " & fPos & "  and jenisharga In (0,4,6)" ' saldo
             total = total + DataAccess2.ExecuteScalarDecimal(DataAccess.BaseUrl)
             SumPrimaryRange = total
         Catch
