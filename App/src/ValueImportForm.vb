@@ -258,7 +258,7 @@ Public Class ValueImportForm
                                     ' keys(j) is the entry paired by position with values(j).
                                     ' Blank values are skipped without shifting j, so that pairing
                                     ' holds.
-                                    readerCommand.CommandText = CallerVerifier.GetString2(-1143085094) & keys(j) & CallerVerifier.GetString2(-1144100262)
+                                    readerCommand.CommandText = CallerVerifier.GetString2(-1143085094) & AppHelper.EscapeQuotes(keys(j)) & CallerVerifier.GetString2(-1144100262)
                                     ' The previous value's reader is closed before readerCommand
                                     ' opens a new one.
                                     If reader IsNot Nothing Then reader.Close()
