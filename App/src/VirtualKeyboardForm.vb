@@ -97,7 +97,8 @@ Public NotInheritable Class VirtualKeyboardForm
     ''' </summary>
     Private Sub QwertyKeyboard(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Me.altOn = False
+            Me.altOn = Me.altRequested
+            GridHelper.ApplyButtonStyle(Me.symbolToggleKey, Me.altOn, "", "")
             GridHelper.ApplyButtonStyle(Me.latinToggleKey, Me.capsOn, "", "")
             GridHelper.ApplyButtonStyle(Me.shiftKey, Me.strictOn, "", "")
             ' Setting the text raises EditValueChanged, so a passed grid view is filtered by the
