@@ -114,13 +114,16 @@ Public NotInheritable Class WeighingScale
         Dim data As String
         Dim numBytes As Integer = comport.BytesToRead
         If (GetMode() = ScaleMode.Rs232 OrElse GetMode() = ScaleMode.Scale) Then
-            ' Parses only when exactly 17 bytes are waiting. Any other count leaves the bytes in
-            ' the buffer.
-            If (numBytes = &H11) Then
-                data = String.Empty
-                data = comport.ReadExisting
+            ' A reply is 17 bytes with no terminator. Pieces stay buffered until a whole reply is
+            ' waiting; with more waiting, whole replies are read one at a time in the order they
+            ' came, and the bytes of a reply still arriving stay for the next event.
+            Do While (numBytes >= &H11)
+                Dim frame(&H10) As Char
+                Dim count As Integer = comport.Read(frame, 0, &H11)
+                numBytes -= count
+                data = New String(frame, 0, count)
                 parsePortRawData(data)
-            End If
+            Loop
         End If
     End Sub
 
@@ -168,10 +171,10 @@ Public NotInheritable Class WeighingScale
     End Sub
 
     Public Sub SetControlText(ByVal value As String, ByVal textbox As Control)
-        ' Invoke blocks the serial thread until the UI thread has set the text.
+        ' BeginInvoke queues the text for the UI thread without blocking the serial thread.
         If textbox.InvokeRequired Then
             Dim handler As ControlTextHandler = New ControlTextHandler(AddressOf Me.SetControlText)
-            textbox.Invoke(handler, value, textbox)
+            textbox.BeginInvoke(handler, value, textbox)
         Else : textbox.Text = value : End If
     End Sub
 

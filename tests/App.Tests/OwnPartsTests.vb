@@ -66,4 +66,19 @@ Public Class OwnPartsTests
             Directory.Delete(folder, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ScaleShowsItsWeightWithoutWaitingForTheWindowsThread()
+        ' The scale's handler writes from the serial thread while the window's thread may be
+        ' waiting for that thread (closing the port): the write must not wait in turn.
+        Dim scale As New WeighingScale(CType(0, ScaleMode))
+        Using box As New System.Windows.Forms.TextBox()
+            box.CreateControl()
+            Dim serial As New System.Threading.Thread(Sub() scale.SetControlText("1250", box))
+            serial.Start()
+            Assert.True(serial.Join(5000))
+            System.Windows.Forms.Application.DoEvents()
+            Assert.Equal("1250", box.Text)
+        End Using
+    End Sub
 End Class
