@@ -122,6 +122,7 @@ Public NotInheritable Class WeightClassForm
 
                         ' provedu aktualizaci gridu
                         Me.SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.MainGridView, Me.deletedKeys) Then e.Cancel = True
 
 
                     Else
@@ -129,7 +130,7 @@ Public NotInheritable Class WeightClassForm
                     End If
 
                 ElseIf answer = DialogResult.Cancel Then
-                    ' Only Cancel keeps the form open. No closes it without saving.
+                    ' Cancel keeps the form open, as does a failed save after Yes. No closes it without saving.
                     e.Cancel = True
                 End If
             End If
@@ -174,6 +175,7 @@ Public NotInheritable Class WeightClassForm
                                 System.Windows.Forms.MessageBoxButtons.OK,
                                 System.Windows.Forms.MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
 
@@ -236,17 +238,20 @@ Public NotInheritable Class WeightClassForm
     ''' <remarks></remarks>
     Private Sub LoadData()
         Try
-            ' Finally closes the splash even if FillDataTable throws. The error is swallowed and
-            ' the grid keeps its previous DataSource.
+            ' Finally closes the splash on every path. A failed query (FillDataTable shows the
+            ' error and returns Nothing) keeps the previous DataSource and its pending deletions.
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
-            ' Deleted keys belong to the data being replaced, so they are cleared on every load.
+            ' Deleted keys belong to the data being replaced, so they are cleared on every successful load.
             ' Reloading therefore drops deletions that have not been saved.
+
+            Dim table As DataTable = DataAccess2.FillDataTable(Me.querySql, CallerVerifier.GetString2(-1144099859))
+            If table Is Nothing Then Exit Sub
+            Me.DataGrid.DataSource = table
             Me.deletedKeys.Clear()
 
-            Me.DataGrid.DataSource = DataAccess2.FillDataTable(Me.querySql, CallerVerifier.GetString2(-1144099859))
-
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -350,8 +355,8 @@ Public NotInheritable Class WeightClassForm
                 End If
             End If
 
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' odemknu tlačítko uložit
             Me.SaveItem.Enabled = True
@@ -457,7 +462,7 @@ Public NotInheritable Class WeightClassForm
             ' Copies only when the focused row has a key. Otherwise it shows an alert for 10000
             ' ms, which is 10 seconds. The target view gets one new row for each string from
             ' ReadStringList, so an empty list adds no rows.
-            If Not Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item(CallerVerifier.GetString2(-1144234482))) Is System.DBNull.Value Then
+            If Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item(CallerVerifier.GetString2(-1144234482))) IsNot Nothing AndAlso Not Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item(CallerVerifier.GetString2(-1144234482))) Is System.DBNull.Value Then
 
                 Dim targetView As DevExpress.XtraGrid.Views.Grid.GridView
                 targetView = ServiceRegistry.GetSlot55().RecordGridView
