@@ -147,7 +147,7 @@ Public NotInheritable Class WinScpTransfer
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
             Dim SessionOptions = New WinSCP.SessionOptions
             Using Session = New WinSCP.Session()
-                If myObject Is Nothing Then SessionOptions = BuildSessionOptions(DefaultSettings)
+                SessionOptions = BuildSessionOptions(If(myObject, DefaultSettings))
                 Session.Open(SessionOptions)
                 Dim PathFullTemp As String = AppHelper.CombinePathSegments(System.Windows.Forms.Application.StartupPath, "CheckUpload.txt")
                 ' This writes a small local probe file using code page 1253. Uploading it tests
@@ -182,6 +182,8 @@ Public NotInheritable Class WinScpTransfer
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
                 If SP Is Nothing Then
                     SessionOptions = BuildSessionOptions(DefaultSettings)
+                Else
+                    SessionOptions = BuildSessionOptions(SP)
                 End If
                 If progressControl IsNot Nothing Then
                     ' ProgressBar is shared, so the control passed by the most recent call
@@ -208,8 +210,8 @@ Public NotInheritable Class WinScpTransfer
                     Catch
                         If lstResults IsNot Nothing Then
                             lstResults.Items.Insert(0, "File: " + CurrentSourceFile + " could not be uploaded.")
-                            Return False
                         End If
+                        Return False
                     End Try
                     For Each transfer In results.Transfers
                         If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Upload success: " + transfer.FileName.ToString.Replace(PathAccept, String.Empty) + " - OK")
@@ -247,6 +249,8 @@ Public NotInheritable Class WinScpTransfer
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
                 If SP Is Nothing Then
                     SessionOptions = BuildSessionOptions(DefaultSettings)
+                Else
+                    SessionOptions = BuildSessionOptions(SP)
                 End If
                 If progressControl IsNot Nothing Then
                     ProgressBar = progressControl
@@ -275,8 +279,8 @@ Public NotInheritable Class WinScpTransfer
                     Catch ex As Exception
                         If lstResults IsNot Nothing Then
                             lstResults.Items.Insert(0, String.Format("Download error {0}: {1}", CurrentTargetFile, ex.Message.ToString))
-                            Return False
                         End If
+                        Return False
                     End Try
                     For Each transfer In results.Transfers
                         If lstResults IsNot Nothing Then lstResults.Items.Insert(0, String.Format("Downloaded {0}", transfer.FileName.ToString.Replace(PathAccept, String.Empty)))
@@ -301,6 +305,8 @@ Public NotInheritable Class WinScpTransfer
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
                 If myObject Is Nothing Then
                     SessionOptions = BuildSessionOptions(DefaultSettings)
+                Else
+                    SessionOptions = BuildSessionOptions(myObject)
                 End If
                 session.Open(SessionOptions)
                 CurrentTargetFile = AppHelper.CombineUrlSegments(PathAccept, filenames)
@@ -332,6 +338,8 @@ Public NotInheritable Class WinScpTransfer
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
                 If myObject Is Nothing Then
                     SessionOptions = BuildSessionOptions(DefaultSettings)
+                Else
+                    SessionOptions = BuildSessionOptions(myObject)
                 End If
                 session.Open(SessionOptions)
                 CurrentTargetFile = AppHelper.CombineUrlSegments(PathAccept, filenames)
@@ -341,8 +349,8 @@ Public NotInheritable Class WinScpTransfer
                 Catch
                     If lstResults IsNot Nothing Then
                         lstResults.Items.Insert(0, "File: " + filenames + " could not be deleted.")
-                        Return False
                     End If
+                    Return False
                 End Try
                 session.Dispose()
             End Using
@@ -361,6 +369,8 @@ Public NotInheritable Class WinScpTransfer
                 Dim SessionOptions = New WinSCP.SessionOptions
                 If mysession Is Nothing Then
                     SessionOptions = BuildSessionOptions(DefaultSettings)
+                Else
+                    SessionOptions = BuildSessionOptions(mysession)
                 End If
                 Session.Open(SessionOptions)
                 Try
