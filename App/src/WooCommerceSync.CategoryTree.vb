@@ -27,10 +27,10 @@ Partial Public NotInheritable Class WooCommerceSync
                 IdPath.Clear()
                 IdPath.Add(CInt(CurrentRow(CallerVerifier.GetString2(-1144428399))))
                 IdsToKeep.Clear()
-                ' Rows.Find needs a primary key on AttributeTable. If the row is absent, the read
-                ' below throws and the whole run ends in the Catch.
+                ' Rows.Find needs a primary key on AttributeTable. If the row is absent, the
+                ' category is treated as having no parent and is skipped below.
                 Dim ParentRow As DataRow = AttributeTable.Rows.Find(CurrentRow(CallerVerifier.GetString2(-1144428399)))
-                If ParentRow(CallerVerifier.GetString2(-1143203453)) > 0 Then
+                If ParentRow IsNot Nothing AndAlso ParentRow(CallerVerifier.GetString2(-1143203453)) > 0 Then
                     IdsToKeep.Add(getRowRemoteCat(CategoryTable, CStr(ParentRow(CallerVerifier.GetString2(-1143203453)))))
                     IsRoot = False
                     Dim CurrentParentId As Integer = CInt(ParentRow(CallerVerifier.GetString2(-1143203453)))
@@ -40,9 +40,9 @@ Partial Public NotInheritable Class WooCommerceSync
                         ParentRow = AttributeTable.Rows.Find(CurrentParentId)
                         If ParentRow IsNot Nothing Then
                             ' Ends the walk when an ancestor points back to the starting category
-                            ' or to the category visited just before it, so a cyclic parent chain
+                            ' or to any category already on the path, so a cyclic parent chain
                             ' cannot loop forever.
-                            If ParentRow(CallerVerifier.GetString2(-1144428399)) <> ChildId And ChildIndex <> ParentRow(CallerVerifier.GetString2(-1143203453)) Then
+                            If ParentRow(CallerVerifier.GetString2(-1144428399)) <> ChildId And ChildIndex <> ParentRow(CallerVerifier.GetString2(-1143203453)) And Not IdPath.Contains(CInt(ParentRow(CallerVerifier.GetString2(-1144428399)))) Then
                                 ChildIndex = CurrentParentId
                                 CurrentParentId = CInt(ParentRow(CallerVerifier.GetString2(-1143203453)))
                                 IdPath.Add(CInt(ParentRow(CallerVerifier.GetString2(-1144428399))))
@@ -109,9 +109,9 @@ Partial Public NotInheritable Class WooCommerceSync
                 ' rename was needed; 0 means no match or a failure.
                 If CurrentAttribute.slug = SourceAttribute.slug Then
                     If CurrentAttribute.name <> SourceAttribute.name Then
-                        ' The update uses SourceAttribute's id, so an empty id throws on .Value
+                        ' The update uses the matched attribute's id, so an empty id throws on .Value
                         ' and ends in the Catch with 0.
-                        CurrentAttribute = Await WcObject.Attribute.Update(SourceAttribute.id.Value, SourceAttribute, Nothing)
+                        CurrentAttribute = Await WcObject.Attribute.Update(CurrentAttribute.id.Value, SourceAttribute, Nothing)
                     End If
                     Return 1
                 End If
