@@ -116,7 +116,7 @@ Partial Public NotInheritable Class WooCommerceSync
             Next
             '
             If LineIndex > 0 Then
-                GridHelper.ShowStatusAlert(CallerVerifier.GetString2(-1143796040) + ProductTable.Rows.Count.ToString + CallerVerifier.GetString2(-1144941363), 5000)
+                GridHelper.ShowStatusAlert(CallerVerifier.GetString2(-1143796040) + LineIndex.ToString + CallerVerifier.GetString2(-1144941363), 5000)
             Else
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143796149) + ProductTable.Rows.Count.ToString + CallerVerifier.GetString2(-1144941363), 10000)
             End If
