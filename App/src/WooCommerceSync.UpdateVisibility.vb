@@ -130,7 +130,7 @@ Partial Public NotInheritable Class WooCommerceSync
 
             Description = "Select * from " & DataAccess.BuildQualifiedPath("sp_san_pham_attribute", CallerVerifier.GetString2(-1144099316)) & " order by id_product_att "
             Dim ImageTable As DataTable = DataAccess2.FillDataTable(Description, CallerVerifier.GetString2(-1143314294))
-            ImageTable.PrimaryKey = {ImageTable.Columns(CallerVerifier.GetString2(-1144428399))}
+            If ImageTable IsNot Nothing Then ImageTable.PrimaryKey = {ImageTable.Columns(CallerVerifier.GetString2(-1144428399))}
 
             If ImageTable Is Nothing Then
                 If IsUpdate Then
@@ -258,13 +258,13 @@ Partial Public NotInheritable Class WooCommerceSync
                 CurrentProduct.short_description = ProductRow("name")
                 CurrentProduct.description = ProductRow("website_content")
 
-                ' Format with "#,##0" rounds to a whole number and uses the current culture's
-                ' group separator. For example, 1234.6 becomes "1,235" under en-US.
-                Dimensions.width = Format(ProductRow("e_mothuoc_rong"), "#,##0")
-                Dimensions.height = Format(ProductRow("e_mothuoc_cao"), "#,##0")
-                Dimensions.length = Format(ProductRow("e_mothuoc_dai"), "#,##0")
+                ' Values are written with the invariant culture, without rounding and without a
+                ' group separator. For example, 1234.6 becomes "1234.6".
+                Dimensions.width = Convert.ToString(ProductRow("e_mothuoc_rong"), System.Globalization.CultureInfo.InvariantCulture)
+                Dimensions.height = Convert.ToString(ProductRow("e_mothuoc_cao"), System.Globalization.CultureInfo.InvariantCulture)
+                Dimensions.length = Convert.ToString(ProductRow("e_mothuoc_dai"), System.Globalization.CultureInfo.InvariantCulture)
                 CurrentProduct.dimensions = Dimensions
-                CurrentProduct.weight = Format(ProductRow("shipping_weight"), "#,##0")
+                CurrentProduct.weight = Convert.ToString(ProductRow("shipping_weight"), System.Globalization.CultureInfo.InvariantCulture)
                 'regular_price
                 CurrentProduct.regular_price = ProductRow("regular_price")
 
@@ -366,11 +366,11 @@ Partial Public NotInheritable Class WooCommerceSync
                 CurrentProduct.short_description = ProductRow("name")
                 CurrentProduct.description = ProductRow("website_content")
 
-                Dimensions.width = Format(ProductRow("e_mothuoc_rong"), "#,##0")
-                Dimensions.height = Format(ProductRow("e_mothuoc_cao"), "#,##0")
-                Dimensions.length = Format(ProductRow("e_mothuoc_dai"), "#,##0")
+                Dimensions.width = Convert.ToString(ProductRow("e_mothuoc_rong"), System.Globalization.CultureInfo.InvariantCulture)
+                Dimensions.height = Convert.ToString(ProductRow("e_mothuoc_cao"), System.Globalization.CultureInfo.InvariantCulture)
+                Dimensions.length = Convert.ToString(ProductRow("e_mothuoc_dai"), System.Globalization.CultureInfo.InvariantCulture)
                 CurrentProduct.dimensions = Dimensions
-                CurrentProduct.weight = Format(ProductRow("shipping_weight"), "#,##0")
+                CurrentProduct.weight = Convert.ToString(ProductRow("shipping_weight"), System.Globalization.CultureInfo.InvariantCulture)
                 'regular_price
                 CurrentProduct.regular_price = ProductRow("regular_price")
 
