@@ -32,10 +32,10 @@ Partial Public NotInheritable Class WooCommerceSync
 
             Dim categoryQuery As String = CallerVerifier.GetString2(-1143794249) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143203453), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143795436)
             Dim categoryTable As DataTable = DataAccess2.FillDataTable(categoryQuery, CallerVerifier.GetString2(-1143314294))
-            categoryTable.PrimaryKey = New DataColumn() {categoryTable.Columns(CallerVerifier.GetString2(-1144428399))}
             If categoryTable Is Nothing Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143794977), 10000) : Return False
             End If
+            categoryTable.PrimaryKey = New DataColumn() {categoryTable.Columns(CallerVerifier.GetString2(-1144428399))}
             DataAccess.AddBoolColumn(categoryTable, CallerVerifier.GetString2(-1144109796), False, -1, False)
 
             Dim categories As List(Of ProductCategory) = New List(Of ProductCategory)
