@@ -261,6 +261,7 @@ Partial Public NotInheritable Class WooCommerceSync
             ' and C (parent B), A gets 1, B gets 2 and C gets 3.
             For Each row As DataRow In dtb.Rows
                 count_tmp = 1
+                break_tmp = False
                 If row(rs.Parent) > 0 Then
 
                     Dim first_cat As Integer = row(rs.IdCatCol)
