@@ -43,10 +43,10 @@ Partial Public NotInheritable Class WooCommerceSync
                 If filePath.Length > 0 Then
                     If File.Exists(filePath) Then
                         fileName = Path.GetFileName(filePath)
-                        ' This checks against images, which is the list being filled, so a file
-                        ' name repeated in filePaths is added only once. When images is Nothing
-                        ' the check always answers False.
-                        If Not ImageAlreadyListed(images, fileName) Then
+                        ' This checks against imageList, which is the list being filled, so a file
+                        ' name repeated in filePaths is added only once, also when images is
+                        ' Nothing.
+                        If Not ImageAlreadyListed(imageList, fileName) Then
                             imageUrl = String.Empty
                             ' A zero setting means copy into the local web folder and build the
                             ' URL. Any other value means upload through RemoteSync.
@@ -64,6 +64,7 @@ Partial Public NotInheritable Class WooCommerceSync
                                 targetPath = AppHelper.CombinePathSegments(CStr(DataAccess.RegistryStore.GetValue(CallerVerifier.GetString2(-1143126789), String.Empty)), fileName)
                                 If filePath = targetPath Then
                                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143740188) & filePath & CallerVerifier.GetString2(-1143740231), 10000)
+                                    Continue For
                                 Else
                                     ' Overwrites an existing file of the same name in the web
                                     ' folder.
