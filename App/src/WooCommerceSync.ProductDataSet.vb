@@ -301,17 +301,17 @@ Partial Public NotInheritable Class WooCommerceSync
                         Dim real_harga_beli As Decimal = pricekonv / (1 + taxRate)
                         Dim real_harga_jual As Decimal = pricekonv
 
-                        drow("price_incl_tax_penjualan") = real_harga_beli
+                        drow("price_incl_tax_penjualan") = real_harga_jual
 
-                        drow("price_excl_tax_penjualan") = real_harga_jual
+                        drow("price_excl_tax_penjualan") = real_harga_beli
 
                     Else
                         Dim real_harga_beli As Decimal = pricekonv
 
                         Dim real_harga_jual As Decimal = pricekonv + (pricekonv * taxRate)
 
-                        drow("price_incl_tax_penjualan") = real_harga_beli
-                        drow("price_excl_tax_penjualan") = real_harga_jual
+                        drow("price_incl_tax_penjualan") = real_harga_jual
+                        drow("price_excl_tax_penjualan") = real_harga_beli
                     End If
                 End If
                 ' The same store and warehouse values go on every row of the call.
