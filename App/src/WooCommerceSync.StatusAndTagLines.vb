@@ -74,7 +74,7 @@ Partial Public NotInheritable Class WooCommerceSync
 			End If
 			Dim Sku As String = CallerVerifier.GetString2(-1143797690) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1145007570), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143797264) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1143797323) & Page.ToString() & CallerVerifier.GetString2(-1144051193)
 			Dim ProductsTable As DataTable = DataAccess2.FillDataTable(Sku, CallerVerifier.GetString2(-1143797353))
-			If ProductsTable Is Nothing Then
+			If ProductsTable Is Nothing OrElse ProductsTable.Rows.Count = 0 Then
 				GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143797408), 10000)
 				Return False
 			End If
@@ -147,7 +147,9 @@ Partial Public NotInheritable Class WooCommerceSync
 				If _existingTagLines IsNot Nothing Then
 					For _existingIndex As Integer = 0 To _existingTagLines.Count - 1
 						If _existingTagLines(_existingIndex).name = _tagNames(_index) Then
-							_resultTagLines.Add(_existingTagLines(_existingIndex))
+							If Not _resultTagLines.Contains(_existingTagLines(_existingIndex)) Then
+								_resultTagLines.Add(_existingTagLines(_existingIndex))
+							End If
 							_found = True
 							Exit For
 						End If
