@@ -55,8 +55,9 @@ Partial Public NotInheritable Class WooCommerceSync
             ''https://github.com/wooapi/woocommerce.net/wiki/Deleting-Records
 
             Dim _product = Await _wcObject.Product.Delete(CULng(_productId), force:=True)
-            Do While _product Is Nothing
-            Loop
+            If _product Is Nothing Then
+                Return False
+            End If
             Dim _productIdText As String = _product.id.Value
 
             Return True
@@ -116,13 +117,14 @@ Partial Public NotInheritable Class WooCommerceSync
             If _skipTableBuild = False Then
                 Dim _tableName As String = "kategori_produk"
                 _categoryTable = DataAccess2.FillDataTable(_tableName, "SELECT * FROM kategori_produk")
+                If _categoryTable Is Nothing Then
+                    If _gridView IsNot Nothing Then GridHelper.AddTimestampedLogRow(JudulTabGrosirProduk, _gridView, Nothing, String.Empty, False)
+                    Return False
+                End If
+
                 ' Rows.Find needs a primary key. Setting it on KeyProduct.col2 makes the slug
                 ' lookup below search that column.
                 _categoryTable.PrimaryKey = {_categoryTable.Columns(KeyProduct.col2)}
-
-                If _categoryTable Is Nothing Then
-                    If _gridView IsNot Nothing Then GridHelper.AddTimestampedLogRow(JudulTabGrosirProduk, _gridView, Nothing, String.Empty, False)
-                End If
 
                 DataAccess.AddIntColumn(_categoryTable, JudulTabGrosirProduk, -1, False, 0, False)
             End If
