@@ -159,7 +159,7 @@ Partial Public NotInheritable Class WooCommerceSync
             Dim Finished As Boolean = False
             Query.Add(CallerVerifier.GetString2(-1143794591), PageNumber.ToString)
             Do While Not Finished
-                PageItems = Await wcClient.Product.Variations.GetAll(182, Query)
+                PageItems = Await wcClient.Product.Variations.GetAll(Offset, Query)
                 If PageItems.Count > 0 Then
                     Results.AddRange(PageItems)
                     PageNumber += 1
