@@ -119,6 +119,7 @@ Partial Public NotInheritable Class WooCommerceSync
                 SkuTable = DataAccess2.FillDataTable(CallerVerifier.GetString2(-1143798198) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143798215), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143798262), CallerVerifier.GetString2(-1144031639))
                 If SkuTable Is Nothing Then
                     If Grid IsNot Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143798271), Grid, Nothing, String.Empty, False)
+                    Return False
                 Else
                     ' Rows.Find needs a primary key, so the SKU column is set as key before any
                     ' lookup; duplicate SKUs in the table would make this assignment fail.
