@@ -109,15 +109,15 @@ Public NotInheritable Class UpdaterForm
             ' BAJAMOS OTROS ARCHIVOS 
             Try
                 ' ZipLocal and CarpetaExtraccion are reused as scratch paths from here on. Each
-                ' companion block runs only when its source exists. Its target must also exist,
-                ' since DeleteFile throws on a missing file and the empty Catch then leaves both
-                ' files untouched. A failure in one block does not stop the others.
+                ' companion block runs only when its source exists. A missing target is not
+                ' deleted, and the copy then creates it. A failure in one block does not stop the
+                ' others.
                 ZipLocal = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247144611))
 
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247144598))
-                    My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
+                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
                     My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
@@ -131,7 +131,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145319))
-                    My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
+                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
                     My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
@@ -145,7 +145,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145266))
-                    My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
+                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
                     My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
@@ -159,7 +159,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145225))
-                    My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
+                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
                     My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
@@ -174,7 +174,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145453))
-                    My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
+                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
                     My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
@@ -188,7 +188,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145411))
-                    My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
+                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
                     My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
@@ -202,7 +202,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145373))
-                    My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
+                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
                     My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
@@ -217,7 +217,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145079))
-                    My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
+                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
                     My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
@@ -240,16 +240,17 @@ Public NotInheritable Class UpdaterForm
 
         End Try
         ' This runs after the Finally above, so the restart and exit are attempted even when the
-        ' swap failed. If Process.Start throws, the empty Catch skips btClosePrograma_Click and
-        ' the updater stays open.
+        ' swap failed. If Process.Start throws, the Catch logs the error, skips
+        ' btClosePrograma_Click and the updater stays open.
         Try
-            Process.Start(ArchivoEXE)
+            Process.Start(IO.Path.Combine(carpeta_instalacion, ArchivoEXE))
             LogList.Items.Insert(0, StringLookup.cp(247145051) & ArchivoEXE)
             LogList.Refresh()
 
             Call btClosePrograma_Click()
-        Catch
-
+        Catch startError As Exception
+            LogList.Items.Insert(0, startError.Message.ToString)
+            LogList.Refresh()
         End Try
     End Sub
     ''' <summary>
@@ -293,9 +294,11 @@ Public NotInheritable Class UpdaterForm
             For i = 0 To versions1.Length - 1
 
 
-                If versions2(i) > versions1(i) Then
+                If CInt(versions2(i)) > CInt(versions1(i)) Then
 
                     Return True
+                ElseIf CInt(versions2(i)) < CInt(versions1(i)) Then
+                    Return False
                 End If
             Next i
 
