@@ -57,8 +57,9 @@ Partial Public NotInheritable Class WooCommerceSync
             Dim categoryId As String
             category = Await wc.Category.Add(category)
 
-            Do
-            Loop Until category IsNot Nothing
+            If category Is Nothing Then
+                Return False
+            End If
 
             categoryId = CStr(category.id.Value)
             Return True
