@@ -270,10 +270,11 @@ Partial Public NotInheritable Class WooCommerceSync
                     Do
                         ' The walk ends when the parent is not in the table, for example parent 0
                         ' or a filtered-out category. It also ends when it returns to the starting
-                        ' row or two rows point at each other. Longer loops are not detected here.
+                        ' row or two rows point at each other, and a longer loop ends once the walk
+                        ' has taken more steps than dtb has rows.
                         drFather = dtb.Rows.Find(current_parent)
                         If Not drFather Is Nothing Then
-                            If drFather(rs.IdCatCol) <> first_cat And prev_cat <> drFather(rs.Parent) Then
+                            If drFather(rs.IdCatCol) <> first_cat And prev_cat <> drFather(rs.Parent) And count_tmp <= dtb.Rows.Count Then
                                 count_tmp += 1
                                 prev_cat = current_parent
                                 current_parent = drFather(rs.Parent)
