@@ -144,4 +144,22 @@ Public Class WooCommerceSyncTests
         Assert.Equal({"/wp-json/wc/v3/products/categories", "/wp-json/wc/v3/customers", "/wp-json/wc/v3/customers"}, _paths)
         Assert.Equal({"ck_test", "ck_customers", "ck_customers"}, _requests.Select(Function(query) query("oauth_consumer_key")))
     End Sub
+
+    <Fact>
+    Public Sub ProductImagesTakeAFileGivenTwiceOnce()
+        ' The image settings: the web folder's URL, mode 0 (copy into the web folder) and that folder.
+        Dim folder = IO.Path.Combine(IO.Path.GetTempPath(), "App.Tests.Images")
+        Dim picture = IO.Path.Combine(folder, "chair.jpg")
+        IO.Directory.CreateDirectory(folder)
+        IO.File.WriteAllBytes(picture, {1})
+        DataAccess.SettingsKey.SetValue("-1143126711", "http://shop.test/img")
+        DataAccess.SettingsKey.SetValue("-1143126852", 0)
+        DataAccess.SettingsKey.SetValue("-1143126789", IO.Path.Combine(folder, "web"))
+        Try
+            Dim images = WooCommerceSync.BuildProductImageList(Nothing, New List(Of String) From {picture, picture}, "A-1", Nothing)
+            Assert.Equal({"chair.jpg"}, images.Select(Function(image) image.alt))
+        Finally
+            IO.Directory.Delete(folder, True)
+        End Try
+    End Sub
 End Class
