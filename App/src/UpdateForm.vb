@@ -335,6 +335,7 @@ Public Class UpdateForm
             Dim checkDuplicateForms = ServiceRegistry.GetSlot78()
             If checkDuplicateForms IsNot Nothing Then
                 Me.Close()
+                Return
             End If
 
             LoadUpdateInfo()
