@@ -178,13 +178,13 @@ Public NotInheritable Class SftpTransferForm
                                             If Reads.Contains("<IsSuccess>") Then
                                                 Dim n1 As Integer = Reads.ToString.IndexOf("<IsSuccess>")
                                                 Dim n2 As Integer = Reads.ToString.IndexOf("</IsSuccess>")
-                                                IsSuccessAction = Reads.Substring(n1 + 2, n2 - n1 - 2)
+                                                IsSuccessAction = Reads.Substring(n1 + "<IsSuccess>".Length, n2 - n1 - "<IsSuccess>".Length)
                                                 LogList.Items.Insert(0, "Status Result>> " & IsSuccessAction)
                                                 Exit Sub
                                             ElseIf Reads.Contains("<Action_Error>") Then
                                                 Dim n1 As Integer = Reads.ToString.IndexOf("<Action_Error>")
                                                 Dim n2 As Integer = Reads.ToString.IndexOf("</Action_Error>")
-                                                IsSuccessAction = Reads.Substring(n1 + 2, n2 - n1 - 2)
+                                                IsSuccessAction = Reads.Substring(n1 + "<Action_Error>".Length, n2 - n1 - "<Action_Error>".Length)
                                                 Dim Syn_Complete As String = AppHelper.CombineUrlSegments(SuccessImportMessageSOLBETOR, IsSuccessAction)
                                                 Dim ZipTmp13 As String = AppHelper.CombinePathSegments(ZipFile, IsSuccessAction)
                                                 LogList.Items.Insert(0, (TranslationModule.Translate("Downloading ") & ZipTmp13))
@@ -209,6 +209,7 @@ Public NotInheritable Class SftpTransferForm
 
                                             End If
                                         Else
+                                            resp.Close()
                                             LogList.Items.Insert(0, "Unable to contact the web server")
                                         End If
                                     Catch Ex2 As Exception
@@ -218,14 +219,16 @@ Public NotInheritable Class SftpTransferForm
                                         SplashScreenManager.CloseForm(False)
                                     End Try
                                 Else
-                                    Dim S3 As New SqlClient.SqlConnection(DataAccess.ConnectionString)
-                                    S3.Open()
-                                    Dim CmdMCompany As New SqlClient.SqlCommand
-                                    CmdMCompany.CommandType = CommandType.Text
-                                    CmdMCompany.CommandText = "BACKUP DATABASE [" & LabelPathZip & "] TO DISK = N'" & PathZipSource & "' WITH INIT, NAME = N'" & LabelPathZip & "'"
-                                    CmdMCompany.Connection = S3
-                                    LogList.Items.Insert(0, ("Sql Command in Backup is :" & PathZipSource))
-                                    CmdMCompany.ExecuteNonQuery()
+                                    Using S3 As New SqlClient.SqlConnection(DataAccess.ConnectionString)
+                                        S3.Open()
+                                        Using CmdMCompany As New SqlClient.SqlCommand
+                                            CmdMCompany.CommandType = CommandType.Text
+                                            CmdMCompany.CommandText = "BACKUP DATABASE [" & LabelPathZip & "] TO DISK = N'" & PathZipSource & "' WITH INIT, NAME = N'" & LabelPathZip & "'"
+                                            CmdMCompany.Connection = S3
+                                            LogList.Items.Insert(0, ("Sql Command in Backup is :" & PathZipSource))
+                                            CmdMCompany.ExecuteNonQuery()
+                                        End Using
+                                    End Using
                                     LogList.Items.Insert(0, ("Result of Sql Command return for ftp:" & LabelPathZip & "View"))
                                     Try
                                         ZipFileExtensions.CreateEntryFromFile(zipArchive, PathZipSource, PathZipSource, CompressionLevel.Optimal)
@@ -537,7 +540,8 @@ Public NotInheritable Class SftpTransferForm
                 Try
                     Result9.Check()
                 Catch e0 As Exception
-                    GridHelper.ShowTimedAlert("Unable to upload compress file in directory " & PathZipFile & " from local file", 10000)
+                    GridHelper.ShowTimedAlert(TranslationModule.Translate("Download failed") & " " & PathZipFile & " " & e0.Message.ToString, 10000)
+                    Exit Sub
                 End Try
                 ' Print results
                 For Each download0 As TransferEventArgs In Result9.Transfers
