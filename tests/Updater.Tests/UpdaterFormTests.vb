@@ -28,4 +28,24 @@ Public Class UpdaterFormTests
             Directory.Delete(folder, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub FileSwapInstallsACompanionFileThatIsNotYetThere()
+        Dim folder = Path.Combine(Path.GetTempPath(), "updater-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Try
+            File.WriteAllText(Path.Combine(folder, "target.exe"), "old")
+            File.WriteAllText(Path.Combine(folder, StringLookup.cp(247144896)), "new")
+            File.WriteAllText(Path.Combine(folder, StringLookup.cp(247144611)), "companion")
+            Using form As New UpdaterForm()
+                SetField(form, "carpeta_instalacion", folder)
+                SetField(form, "ArchivoZIP", "target.exe")
+                SetField(form, "ArchivoEXE", "no-such-program")
+                GetType(UpdaterForm).GetMethod("btDownload_Click", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, Type.EmptyTypes, Nothing).Invoke(form, Nothing)
+            End Using
+            Assert.Equal("companion", File.ReadAllText(Path.Combine(folder, StringLookup.cp(247144598))))
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
 End Class
