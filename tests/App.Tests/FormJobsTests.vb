@@ -408,4 +408,43 @@ Public Class FormJobsTests
             Assert.False(form.IsDisposed)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub UpdateProgressFormUnpacksOverFilesAnEarlierUpdateLeft()
+        ' The temp folder still holds a file that an earlier update unpacked.
+        Dim folder = AppHelper.CombinePathSegments(Application.StartupPath, "kmesuptemp")
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "module.txt"), "old")
+        Dim zip As New MemoryStream()
+        Using archive As New Compression.ZipArchive(zip, Compression.ZipArchiveMode.Create, True)
+            Using writer As New StreamWriter(archive.CreateEntry("module.txt").Open())
+                writer.Write("new")
+            End Using
+        End Using
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim url = "http://127.0.0.1:" & CType(probe.LocalEndpoint, Net.IPEndPoint).Port & "/"
+        probe.Stop()
+        Using listener As New Net.HttpListener()
+            listener.Prefixes.Add(url)
+            listener.Start()
+            Threading.Tasks.Task.Run(Sub()
+                                         Dim context = listener.GetContext()
+                                         context.Response.ContentLength64 = zip.Length
+                                         context.Response.OutputStream.Write(zip.ToArray(), 0, CInt(zip.Length))
+                                         context.Response.Close()
+                                     End Sub)
+            PaymentGateway2.Entries = New List(Of PaymentGateway2.GridRow) From {New PaymentGateway2.GridRow With {._referenceOne = url & "u.zip", ._referenceTwo = "u.zip"}}
+            Try
+                Using form As New UpdateProgressForm(False)
+                    AnsweringMessageBoxes(Sub() Open(form))
+                End Using
+                Assert.Equal("new", File.ReadAllText(Path.Combine(folder, "module.txt")))
+            Finally
+                PaymentGateway2.Entries.Clear()
+                File.Delete(AppHelper.CombinePathSegments(folder, "u.zip"))
+                Directory.Delete(folder, True)
+            End Try
+        End Using
+    End Sub
 End Class
