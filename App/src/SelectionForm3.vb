@@ -326,6 +326,11 @@ Public NotInheritable Class SelectionForm3
     ''' </summary>
     Private Sub GridView_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridView.DoubleClick
         Try
+            ' Only a double-click on a data row returns; one on a column header, the filter row or
+            ' the tick box cell does nothing.
+            Dim hitInfo As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitInfo = GridView.CalcHitInfo(GridControl.PointToClient(Control.MousePosition))
+            If Not (hitInfo.InRow AndAlso GridView.IsDataRow(hitInfo.RowHandle)) Then Exit Sub
+            If hitInfo.Column IsNot Nothing AndAlso hitInfo.Column.FieldName = "Xác nhận" Then Exit Sub
             If IdentifierField IsNot Nothing Then
                 ' Set giá trị
                 IdentifierField.EditValue = GridView.GetRowCellValue(GridView.FocusedRowHandle, CallerVerifier.GetString2(-1144101327))
