@@ -113,8 +113,10 @@ CallerVerifier.GetString2(-1143174710)
         FilterItem.Visibility = CType(GridHelper.BoolToIndex(showFilterEditor), BarItemVisibility)
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelect), BarItemVisibility)
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelectMode), BarItemVisibility)
-        ' These two settings are overwritten at Load time, when the MultiSelect handlers copy the
-        ' bar items' Checked states, which the designer sets to True, into the view.
+        ' The bar items' Checked states are set to match these two settings, so the MultiSelect
+        ' handlers that copy them into the view at Load time keep the caller's choices.
+        MultiSelectItem.Checked = multiSelect
+        MultiSelectModeItem.Checked = rowSelect
         MainView.OptionsSelection.MultiSelect = multiSelect
         If rowSelect Then
             MainView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
