@@ -59,11 +59,13 @@ Public NotInheritable Class TableBrowserForm
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(multiSelectVisible), BarItemVisibility)
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(selectionModeVisible), BarItemVisibility)
         MainGridView.OptionsSelection.MultiSelect = multiselect
+        MultiSelectItem.Checked = multiselect
         If rowSelect Then
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
+        MultiSelectModeItem.Checked = rowSelect
 
         ' Load calls FooterItem_CheckedChanged again, so the view follows this value even if the
         ' event does not fire now.
@@ -94,6 +96,7 @@ Public NotInheritable Class TableBrowserForm
             Dim view As New GridView(DataGrid)
             ' The level names "Messages" and "Details" must match the relation names in the
             ' DataSet, or the detail levels show no rows.
+            DataGrid.LevelTree.Nodes.Clear()
             Dim levelNodeS As GridLevelNode = DataGrid.LevelTree.Nodes.Add("Messages", view)
             view.ViewCaption = TranslationModule.Translate("Tanıtım Adı:")
             ' Every table shown needs a "GridRowId" column. If it is missing, the lookup returns
@@ -138,9 +141,9 @@ Public NotInheritable Class TableBrowserForm
             FindPanelItem_CheckedChanged(Nothing, Nothing)
             GroupPanelItem_CheckedChanged(Nothing, Nothing)
             AutoFilterRowItem_CheckedChanged(Nothing, Nothing)
-            ' This runs after the constructor and applies MultiSelectModeItem.Checked, so it
-            ' replaces the mode chosen by rowSelect. The next line does the same to multiselect
-            ' with MultiSelectItem.Checked.
+            ' This runs after the constructor and applies MultiSelectModeItem.Checked, which the
+            ' constructor set from rowSelect. The next line does the same for multiselect with
+            ' MultiSelectItem.Checked.
             MultiSelectModeItem_CheckedChanged(Nothing, Nothing)
             MultiSelectItem_CheckedChanged(Nothing, Nothing)
             FooterItem_CheckedChanged(Nothing, Nothing)
