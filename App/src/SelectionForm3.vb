@@ -46,7 +46,9 @@ Public NotInheritable Class SelectionForm3
         Me.MultiSelectCheckItem.Visibility = CType(GridHelper.BoolToIndex(ShowMenuRefreshLayout), BarItemVisibility)
         Me.SelectionModeItem.Visibility = CType(GridHelper.BoolToIndex(ShowMenuFilterSort), BarItemVisibility)
         ' Load re-applies MultiSelect and MultiSelectMode from MultiSelectCheckItem and
-        ' SelectionModeItem. These constructor values therefore last only until the form loads.
+        ' SelectionModeItem, so the two items are set from these constructor values first.
+        Me.MultiSelectCheckItem.Checked = CheckMultiSelect
+        Me.SelectionModeItem.Checked = CheckMode_MultiSelectMode
         Me.GridView.OptionsSelection.MultiSelect = CheckMultiSelect
         If CheckMode_MultiSelectMode Then
             Me.GridView.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.RowSelect

@@ -50,7 +50,9 @@ Public NotInheritable Class SelectionForm5
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(sb6), BarItemVisibility)
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(sb7), BarItemVisibility)
         ' Load later reapplies MultiSelect from MultiSelectItem and MultiSelectMode from
-        ' MultiSelectModeItem, so grs and gn hold only until the form loads.
+        ' MultiSelectModeItem, so the two items are set from grs and gn first.
+        MultiSelectItem.Checked = grs
+        MultiSelectModeItem.Checked = gn
         MainGridView.OptionsSelection.MultiSelect = grs
         If gn Then
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect

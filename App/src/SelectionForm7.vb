@@ -41,7 +41,9 @@ Partial Public NotInheritable Class SelectionForm7
         MultiSelectToggleItem.Visibility = GridHelper.BoolToIndex(barraVK)
         MultiSelectModeItem.Visibility = GridHelper.BoolToIndex(barraVF)
 
-        ' These only hold until load, where the bar item handlers set both again.
+        ' Load sets both again from the bar items, so the items are set from these values first.
+        MultiSelectToggleItem.Checked = grdSeleccMultiple
+        MultiSelectModeItem.Checked = hereChecks
         Me.GridView.OptionsSelection.MultiSelect = grdSeleccMultiple
         If (hereChecks) Then
             Me.GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect

@@ -63,10 +63,12 @@ Public NotInheritable Class SelectionGridForm2
         FilterEditorItem.Visibility = CType(GridHelper.BoolToIndex(showFilterEditor), BarItemVisibility)
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelect), BarItemVisibility)
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelectMode), BarItemVisibility)
-        ' Replaced in Load by _MultiSelect_ItemClick.
+        ' Load reapplies these two from MultiSelectItem (_MultiSelect_ItemClick) and
+        ' MultiSelectModeItem (W_B_DevamEtme_ItemClick), so the items are set from them first.
+        MultiSelectItem.Checked = multiSelect
+        MultiSelectModeItem.Checked = rowSelectMode
         MainGridView.OptionsSelection.MultiSelect = multiSelect
 
-        ' Replaced in Load by W_B_DevamEtme_ItemClick.
         If rowSelectMode Then
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
