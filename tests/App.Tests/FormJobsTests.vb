@@ -447,4 +447,17 @@ Public Class FormJobsTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SelectionForm6SetsUpItsEditorsOnTheFirstRunBeforeAnyChoiceIsStored()
+        ' As CustomerForm opens it for two orders; no user group or filed choice is stored yet.
+        Dim orders As New DataSet
+        orders.Tables.Add("SO")
+        orders.Tables.Add("SOItem")
+        Using form As New SelectionForm6("1,2", orders)
+            AnsweringMessageBoxes(Sub() Open(form))
+            Assert.Equal(DBNull.Value, form.UserGroupLookUp.EditValue)
+            Assert.Equal(0, form.SaveAsLookUp.EditValue)
+        End Using
+    End Sub
 End Class
