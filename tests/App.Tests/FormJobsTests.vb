@@ -460,4 +460,27 @@ Public Class FormJobsTests
             Assert.Equal(0, form.SaveAsLookUp.EditValue)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SelectionForm3StaysOpenWhenItsColumnHeaderIsDoubleClicked()
+        Dim picked As New DevExpress.XtraEditors.SearchLookUpEdit()
+        Using form As New SelectionForm3(String.Empty, IdentifierFieldIn:=picked)
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is made of hidden strings, so the test gives the grid its row; the
+            ' key column's name is a hidden string too.
+            Dim rows As New DataTable
+            rows.Columns.Add("-1144101327", GetType(Integer))
+            rows.Rows.Add(12)
+            form.GridControl.DataSource = rows
+            Application.DoEvents()
+            ' A double-click with the mouse on the column's header.
+            Dim table = form.GridControl.Controls.OfType(Of DataGridView)().First()
+            Dim header = table.GetCellDisplayRectangle(0, -1, False)
+            Cursor.Position = table.PointToScreen(New Drawing.Point(header.X + header.Width \ 2, header.Y + header.Height \ 2))
+            GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(table, {EventArgs.Empty})
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+            Assert.Null(picked.EditValue)
+        End Using
+    End Sub
 End Class
