@@ -70,8 +70,8 @@ Public NotInheritable Class SalesReports
     End Sub
     Public Shared Function CalculateVariance(tipoSald As Integer, perivato As Boolean) As Decimal
 
-        Dim rDr As SqlClient.SqlDataReader
-        Dim rDrC As OleDb.OleDbDataReader
+        Dim rDr As SqlClient.SqlDataReader = Nothing
+        Dim rDrC As OleDb.OleDbDataReader = Nothing
         Dim svs As Decimal
         Dim sns As Decimal
         Try
@@ -111,6 +111,9 @@ Public NotInheritable Class SalesReports
 
         Catch
             CalculateVariance = 0
+        Finally
+            If rDr IsNot Nothing Then rDr.Close()
+            If rDrC IsNot Nothing Then rDrC.Close()
         End Try
     End Function
 
@@ -159,8 +162,10 @@ Public NotInheritable Class SalesReports
                 rDrC = Nothing
             End If
 
-            ivaSaldo = (totScorporo - totSaldo) / Math.Abs(totSaldo)
             ivaScorporo = (totScorporo - totSaldo)
+            If totSaldo <> 0 Then
+                ivaSaldo = (totScorporo - totSaldo) / Math.Abs(totSaldo)
+            End If
 
         Catch
         End Try
@@ -180,7 +185,7 @@ Public NotInheritable Class SalesReports
 
             If FormLauncher.PendingAmount <> 0 Then
                 'altro promiscuo
-                DataAccess.ControlTypeName = "select COUNT(NUMEROREGISTRO) from [vendete] WHERE  STRONCIARE=0 AND month(DATA)=" & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & " and Year(DATA)=" & idBil.ToString & ";"
+                DataAccess.ControlTypeName = "select COUNT(NUMEROREGISTRO) from [vendite] WHERE  STRONCIARE=0 AND month(DATA)=" & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & " and Year(DATA)=" & idBil.ToString & ";"
                 tot += DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
             End If
 
@@ -214,8 +219,8 @@ Public NotInheritable Class SalesReports
             lista = DataAccess2.ReadStringList(DataAccess.ControlTypeName)
             SendLinesWithProgress(lista, modalita, AreaStato, Msg)
 
-        Catch
-            'nn fa nulla
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Errore durante l'invio dei dati delle aziende. Dettaglio: " & ex.Message.ToString, 10000)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -353,8 +358,8 @@ Public NotInheritable Class SalesReports
 
             Dim sVsql As String = "UPDATE FATTUREACQUISTO SET TOTFATTURA=" & AppHelper.NormalizeDecimalPoint(CStr(tot)) & " WHERE ID=" & idfatt.ToString
             DataAccess2.ExecuteNonQueryWithProgress(sVsql, DataAccess2.ConnectionString, 0, 30)
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Errore durante l'aggiornamento del totale fattura. Dettaglio: " & ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -423,23 +428,23 @@ Public NotInheritable Class SalesReports
             ts = GetOpeningDate(idBil, dataDa, dataA)
             tselle = GetClosingDate(idBil, dataDa, dataA)
             tmax = #12/25/2999#
-            If tres IsNot DBNull.Value Then
-                If tmax < tres Then
+            If tres <> Date.MinValue Then
+                If tmax > tres Then
                     tmax = tres
                 End If
             End If
-            If tre IsNot DBNull.Value Then
-                If tmax < tre Then
+            If tre <> Date.MinValue Then
+                If tmax > tre Then
                     tmax = tre
                 End If
             End If
-            If ts IsNot DBNull.Value Then
-                If tmax < ts Then
+            If ts <> Date.MinValue Then
+                If tmax > ts Then
                     tmax = ts
                 End If
             End If
-            If tselle IsNot DBNull.Value Then
-                If tmax < tselle Then
+            If tselle <> Date.MinValue Then
+                If tmax > tselle Then
                     tmax = tselle
                 End If
             End If
@@ -554,23 +559,23 @@ Public NotInheritable Class SalesReports
             ts = GetCycleReviewDate(idBil, dataDa, dataA)
             tselle = GetCycleAuditDate(idBil, dataDa, dataA)
             tmax = #12/25/2999#
-            If tres IsNot DBNull.Value Then
-                If tmax < tres Then
+            If tres <> Date.MinValue Then
+                If tmax > tres Then
                     tmax = tres
                 End If
             End If
-            If tre IsNot DBNull.Value Then
-                If tmax < tre Then
+            If tre <> Date.MinValue Then
+                If tmax > tre Then
                     tmax = tre
                 End If
             End If
-            If ts IsNot DBNull.Value Then
-                If tmax < ts Then
+            If ts <> Date.MinValue Then
+                If tmax > ts Then
                     tmax = ts
                 End If
             End If
-            If tselle IsNot DBNull.Value Then
-                If tmax < tselle Then
+            If tselle <> Date.MinValue Then
+                If tmax > tselle Then
                     tmax = tselle
                 End If
             End If
@@ -667,7 +672,7 @@ Public NotInheritable Class SalesReports
             Dim tp2 As Object = DataAccess2.ExecuteScalarObject(DataAccess.ControlTypeName)
 
             If tp2 IsNot DBNull.Value Then
-                If tp2 > tp1 Then tp1 = tp2
+                If tp2 < tp1 Then tp1 = tp2
 
                 GetLatestDate = tp1
 
