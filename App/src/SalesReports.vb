@@ -119,14 +119,14 @@ Public NotInheritable Class SalesReports
 
     Public Shared Sub ComputeTotals(tipoSald As Integer, ByRef totScorporo As Decimal, ByRef totSaldo As Decimal, ByRef ivaScorporo As Decimal, ByRef ivaSaldo As Decimal, con As Boolean, datada As String, dataa As String, usato As String)
 
+        Dim rDr As SqlClient.SqlDataReader = Nothing
+        Dim rDrC As OleDb.OleDbDataReader = Nothing
         Try
 
             totSaldo = 0
             totScorporo = 0
             ivaSaldo = 0
             ivaScorporo = 0
-            Dim rDr As SqlClient.SqlDataReader
-            Dim rDrC As OleDb.OleDbDataReader
             Dim sVsql As String
             If con Then
                 If DataAccess.IsDirty Then
@@ -168,6 +168,9 @@ Public NotInheritable Class SalesReports
             End If
 
         Catch
+        Finally
+            If rDr IsNot Nothing Then rDr.Close()
+            If rDrC IsNot Nothing Then rDrC.Close()
         End Try
 
     End Sub
