@@ -441,7 +441,7 @@ Public NotInheritable Class DetailListReport
         Me.DetailCell1.Dpi = 254.0!
         Me.DetailCell1.Name = "XrTableCell1"
         Me.DetailCell1.StylePriority.UseTextAlignment = False
-        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
         Me.DetailCell1.Summary = XrSummary1
         Me.DetailCell1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter

@@ -101,7 +101,7 @@ Partial Class DetailReport2
         Me.RowNumberCell.Dpi = 254.0!
         Me.RowNumberCell.Name = "XrTableCell1"
         Me.RowNumberCell.StylePriority.UseTextAlignment = False
-        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
         Me.RowNumberCell.Summary = XrSummary1
         Me.RowNumberCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter

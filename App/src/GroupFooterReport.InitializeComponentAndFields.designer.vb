@@ -759,7 +759,7 @@ Partial Class GroupFooterReport
         Me.Cell13.Dpi = 254.0!
         Me.Cell13.Name = CallerVerifier.GetString2(-1144178182)
         Me.Cell13.StylePriority.UseTextAlignment = False
-        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.Cell13.Summary = XrSummary1
         Me.Cell13.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter

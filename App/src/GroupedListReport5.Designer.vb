@@ -91,7 +91,7 @@ Partial Class GroupedListReport5
         Me.RowNumberCell.Dpi = 254.0!
         Me.RowNumberCell.Name = "XrTableCell5"
         Me.RowNumberCell.StylePriority.UseTextAlignment = False
-        XrSummary4.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        XrSummary4.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
         Me.RowNumberCell.Summary = XrSummary4
         Me.RowNumberCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter

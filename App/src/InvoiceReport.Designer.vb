@@ -92,7 +92,7 @@ Partial Public NotInheritable Class InvoiceReport
         Me.RunningCountCell.Dpi = 254.0!
         Me.RunningCountCell.Name = "XrTableCell28"
         Me.RunningCountCell.StylePriority.UseTextAlignment = False
-        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        XrSummary1.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.RunningCountCell.Summary = XrSummary1
         Me.RunningCountCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
