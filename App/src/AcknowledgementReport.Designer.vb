@@ -288,7 +288,7 @@ Partial Class AcknowledgementReport
         XrSummary3.FormatString = "{0}"
         XrSummary3.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary3.IgnoreNullValues = True
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.AmountLabel.Summary = XrSummary3
         Me.AmountLabel.Text = "XrLabel2"
         Me.AmountLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -321,7 +321,7 @@ Partial Class AcknowledgementReport
         XrSummary4.FormatString = "{0}"
         XrSummary4.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary4.IgnoreNullValues = True
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TotalLabel.Summary = XrSummary4
         Me.TotalLabel.Text = "XrLabel22"
         Me.TotalLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -346,7 +346,7 @@ Partial Class AcknowledgementReport
         XrSummary5.FormatString = "{0}"
         XrSummary5.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary5.IgnoreNullValues = True
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ItemCountLabel.Summary = XrSummary5
         Me.ItemCountLabel.Text = "XrLabel9"
         Me.ItemCountLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -723,7 +723,7 @@ Partial Class AcknowledgementReport
         XrSummary8.FormatString = "{0}"
         XrSummary8.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary8.IgnoreNullValues = True
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.CodeLabel.Summary = XrSummary8
         Me.CodeLabel.Text = "xrpageType"
         Me.CodeLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -748,7 +748,7 @@ Partial Class AcknowledgementReport
         XrSummary7.FormatString = "{0}"
         XrSummary7.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary7.IgnoreNullValues = True
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.AmountLabelB.Summary = XrSummary7
         Me.AmountLabelB.Text = "xrpageTitle"
         Me.AmountLabelB.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -772,7 +772,7 @@ Partial Class AcknowledgementReport
         Me.AmountTotalLabel.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:dd-MMM-yyyy hh:mm:ss tt}"
         XrSummary6.IgnoreNullValues = True
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.AmountTotalLabel.Summary = XrSummary6
         Me.AmountTotalLabel.Text = "xrpageNumber"
         Me.AmountTotalLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight

@@ -234,7 +234,7 @@ Partial Class DetailReport2
         Me.ValueLabel.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = " {0}"
         XrSummary3.IgnoreNullValues = True
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ValueLabel.Summary = XrSummary3
         Me.ValueLabel.Text = "XrLabel10"
         Me.ValueLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -266,7 +266,7 @@ Partial Class DetailReport2
         Me.CountLabel.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = " {0}"
         XrSummary4.IgnoreNullValues = True
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.CountLabel.Summary = XrSummary4
         Me.CountLabel.Text = "XrLabel7"
         Me.CountLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -290,7 +290,7 @@ Partial Class DetailReport2
         Me.TotalLabel.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = " {0}"
         XrSummary5.IgnoreNullValues = True
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TotalLabel.Summary = XrSummary5
         Me.TotalLabel.Text = "XrLabel3"
         Me.TotalLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight

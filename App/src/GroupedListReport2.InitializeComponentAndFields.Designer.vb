@@ -550,7 +550,7 @@ Partial Public NotInheritable Class GroupedListReport2
         Me.ReportLabel7.StylePriority.UseBorders = False
         Me.ReportLabel7.StylePriority.UseFont = False
         Me.ReportLabel7.StylePriority.UseTextAlignment = False
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ReportLabel7.Summary = XrSummary2
         Me.ReportLabel7.Text = CallerVerifier.GetString2(-1144192887)
         Me.ReportLabel7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -571,7 +571,7 @@ Partial Public NotInheritable Class GroupedListReport2
         Me.ReportLabel8.StylePriority.UseBorders = False
         Me.ReportLabel8.StylePriority.UseFont = False
         Me.ReportLabel8.StylePriority.UseTextAlignment = False
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ReportLabel8.Summary = XrSummary3
         Me.ReportLabel8.Text = CallerVerifier.GetString2(-1144192871)
         Me.ReportLabel8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -592,7 +592,7 @@ Partial Public NotInheritable Class GroupedListReport2
         Me.ReportLabel9.StylePriority.UseBorders = False
         Me.ReportLabel9.StylePriority.UseFont = False
         Me.ReportLabel9.StylePriority.UseTextAlignment = False
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ReportLabel9.Summary = XrSummary4
         Me.ReportLabel9.Text = CallerVerifier.GetString2(-1144192919)
         Me.ReportLabel9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight

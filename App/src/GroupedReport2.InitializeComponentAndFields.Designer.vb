@@ -464,7 +464,7 @@ Partial Public NotInheritable Class GroupedReport2
         Me.lblPembuat.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:#0.000}"
         XrSummary3.IgnoreNullValues = True
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.lblPembuat.Summary = XrSummary3
         Me.lblPembuat.Text = "lblPembuat"
         Me.lblPembuat.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -486,7 +486,7 @@ Partial Public NotInheritable Class GroupedReport2
         Me.FirstLabel.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:#0.000}"
         XrSummary4.IgnoreNullValues = True
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FirstLabel.Summary = XrSummary4
         Me.FirstLabel.Text = "XrLabel2"
         Me.FirstLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -508,7 +508,7 @@ Partial Public NotInheritable Class GroupedReport2
         Me.SecondLabel.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:#0.000}"
         XrSummary5.IgnoreNullValues = True
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SecondLabel.Summary = XrSummary5
         Me.SecondLabel.Text = "XrLabel14"
         Me.SecondLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -538,7 +538,7 @@ Partial Public NotInheritable Class GroupedReport2
         Me.ThirdLabel.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:#0.000}"
         XrSummary6.IgnoreNullValues = True
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.ThirdLabel.Summary = XrSummary6
         Me.ThirdLabel.Text = "XrLabel3"
         Me.ThirdLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -560,7 +560,7 @@ Partial Public NotInheritable Class GroupedReport2
         Me.FourthLabel.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:#0.000}"
         XrSummary7.IgnoreNullValues = True
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FourthLabel.Summary = XrSummary7
         Me.FourthLabel.Text = "lblInOutKe"
         Me.FourthLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -582,7 +582,7 @@ Partial Public NotInheritable Class GroupedReport2
         Me.FifthLabel.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:#0.000}"
         XrSummary8.IgnoreNullValues = True
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FifthLabel.Summary = XrSummary8
         Me.FifthLabel.Text = "lblBagian"
         Me.FifthLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight

@@ -574,7 +574,7 @@ Partial Public NotInheritable Class GroupedTableReport2
         Me.GetLabel5.StylePriority.UseFont = False
         Me.GetLabel5.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:0.000}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.GetLabel5.Summary = XrSummary2
         Me.GetLabel5.Text = "xrNotes"
         Me.GetLabel5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -593,7 +593,7 @@ Partial Public NotInheritable Class GroupedTableReport2
         Me.GetLabel6.StylePriority.UseFont = False
         Me.GetLabel6.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:0.000}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.GetLabel6.Summary = XrSummary3
         Me.GetLabel6.Text = "xrReparto"
         Me.GetLabel6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -612,7 +612,7 @@ Partial Public NotInheritable Class GroupedTableReport2
         Me.GetLabel7.StylePriority.UseFont = False
         Me.GetLabel7.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:0.000}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.GetLabel7.Summary = XrSummary4
         Me.GetLabel7.Text = "xrLogic"
         Me.GetLabel7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight

@@ -189,7 +189,7 @@ Partial Public NotInheritable Class InvoiceReport
         Me.SummaryLabel.StylePriority.UseFont = False
         Me.SummaryLabel.StylePriority.UseTextAlignment = False
         XrSummary2.IgnoreNullValues = True
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel.Summary = XrSummary2
         Me.SummaryLabel.Text = "XrLabel3"
         Me.SummaryLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -211,7 +211,7 @@ Partial Public NotInheritable Class InvoiceReport
         Me.AmountLabel.StylePriority.UseFont = False
         Me.AmountLabel.StylePriority.UseTextAlignment = False
         XrSummary3.IgnoreNullValues = True
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.AmountLabel.Summary = XrSummary3
         Me.AmountLabel.Text = "XrLabel40"
         Me.AmountLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight

@@ -407,7 +407,7 @@ Public NotInheritable Class ListingReport13
         Me.SummaryLabel1.StylePriority.UseFont = False
         Me.SummaryLabel1.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:dd/MM/yyyy}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel1.Summary = XrSummary2
         Me.SummaryLabel1.Text = "Label11"
         Me.SummaryLabel1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -428,7 +428,7 @@ Public NotInheritable Class ListingReport13
         Me.SummaryLabel2.StylePriority.UseFont = False
         Me.SummaryLabel2.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:dd/MM/yyyy}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel2.Summary = XrSummary3
         Me.SummaryLabel2.Text = "XrLabel49"
         Me.SummaryLabel2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -449,7 +449,7 @@ Public NotInheritable Class ListingReport13
         Me.SummaryLabel3.StylePriority.UseFont = False
         Me.SummaryLabel3.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:dd/MM/yyyy}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel3.Summary = XrSummary4
         Me.SummaryLabel3.Text = "SummaryLabel3"
         Me.SummaryLabel3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -470,7 +470,7 @@ Public NotInheritable Class ListingReport13
         Me.SummaryLabel4.StylePriority.UseFont = False
         Me.SummaryLabel4.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:dd/MM/yyyy}"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel4.Summary = XrSummary5
         Me.SummaryLabel4.Text = "XrLabel38"
         Me.SummaryLabel4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -491,7 +491,7 @@ Public NotInheritable Class ListingReport13
         Me.SummaryLabel5.StylePriority.UseFont = False
         Me.SummaryLabel5.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:dd/MM/yyyy}"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel5.Summary = XrSummary6
         Me.SummaryLabel5.Text = "XrLabel45"
         Me.SummaryLabel5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -525,7 +525,7 @@ Public NotInheritable Class ListingReport13
         Me.TotalLabel1.StylePriority.UseFont = False
         Me.TotalLabel1.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:dd/MM/yyyy}"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TotalLabel1.Summary = XrSummary7
         Me.TotalLabel1.Text = "XrLabel48"
         Me.TotalLabel1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -546,7 +546,7 @@ Public NotInheritable Class ListingReport13
         Me.TotalLabel2.StylePriority.UseFont = False
         Me.TotalLabel2.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:dd/MM/yyyy}"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TotalLabel2.Summary = XrSummary8
         Me.TotalLabel2.Text = "XrLabel15"
         Me.TotalLabel2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -567,7 +567,7 @@ Public NotInheritable Class ListingReport13
         Me.TotalLabel3.StylePriority.UseFont = False
         Me.TotalLabel3.StylePriority.UseTextAlignment = False
         XrSummary9.FormatString = "{0:dd/MM/yyyy}"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TotalLabel3.Summary = XrSummary9
         Me.TotalLabel3.Text = "XrLabel37"
         Me.TotalLabel3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight

@@ -286,7 +286,7 @@ Partial NotInheritable Class ListingReport2
         Me.FooterNoteLabel.StylePriority.UseBorders = False
         Me.FooterNoteLabel.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:N2}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterNoteLabel.Summary = XrSummary2
         Me.FooterNoteLabel.Text = "XrLabel20"
         Me.FooterNoteLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -306,7 +306,7 @@ Partial NotInheritable Class ListingReport2
         Me.FooterTotalLabel.StylePriority.UseBorders = False
         Me.FooterTotalLabel.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:N2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.FooterTotalLabel.Summary = XrSummary3
         Me.FooterTotalLabel.Text = "XrLabel6"
         Me.FooterTotalLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
