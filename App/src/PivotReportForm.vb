@@ -196,9 +196,9 @@ Public NotInheritable Class PivotReportForm
             ElseIf GroupByCombo.EditValue = TranslationModule.Translate("Minggu") Then
                 PivotField2.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateWeekOfYear
             ElseIf GroupByCombo.EditValue = TranslationModule.Translate("Tanggal") Then
-                PivotField2.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateMonth
+                PivotField2.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateDay
             ElseIf GroupByCombo.EditValue = TranslationModule.Translate("Bulan") Then
-                PivotField2.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateQuarter
+                PivotField2.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateMonth
             ElseIf GroupByCombo.EditValue = TranslationModule.Translate("Tahun") Then
                 PivotField2.GroupInterval = DevExpress.XtraPivotGrid.PivotGroupInterval.DateYear
             End If
