@@ -483,4 +483,41 @@ Public Class FormJobsTests
             Assert.Null(picked.EditValue)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SalesSummaryReportFooterTotalsEveryPageOfRows()
+        Dim fatura As New DataTable("Fatura")
+        For Each column In {"Isim", "StokKodu", "StokAdi", "Miktar", "BirimFiyat", "ToplamTutar", "KdvTutar", "GenelToplam", "ToplamMt2"}
+            fatura.Columns.Add(column, If(column.StartsWith("Stok") OrElse column = "Isim", GetType(String), GetType(Decimal)))
+        Next
+        For i As Integer = 1 To 80
+            fatura.Rows.Add("C" & i, "S" & i, "Item", 0D, 0D, 0D, 0D, 1000D, 0D)
+        Next
+        Dim pdf = _path & ".pdf"
+        Using report As New SalesSummaryReport()
+            report.DataSource = fatura
+            report.ExportToPdf(pdf)
+        End Using
+        Dim reader = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text = reader.StandardOutput.ReadToEnd()
+        reader.WaitForExit()
+        Assert.True(text.Split(ControlChars.FormFeed).Length > 2, "the rows span more than one page")
+        Assert.Contains(String.Format("{0:N2}", 80000D), text)
+    End Sub
+
+    <Fact>
+    Public Sub SalesReportsBalanceCountsThePendingMonthsSalesToo()
+        Run("CREATE TABLE vendite (NUMEROREGISTRO INTEGER, STRONCIARE INTEGER, IDBILANCIOREV INTEGER, DATA DATETIME)",
+            "INSERT INTO vendite VALUES (1, 0, 2024, '2024-01-10 00:00:00')",
+            "INSERT INTO vendite VALUES (2, 0, 0, '2024-03-05 00:00:00')",
+            "INSERT INTO vendite VALUES (3, 0, 0, '2024-03-19 00:00:00')")
+        FormLauncher.PendingAmount = 3
+        Try
+            Dim count As Decimal
+            AnsweringMessageBoxes(Sub() count = SalesReports.GetBalanceRounded(2024))
+            Assert.Equal(3D, count)
+        Finally
+            FormLauncher.PendingAmount = 0
+        End Try
+    End Sub
 End Class
