@@ -227,7 +227,7 @@ namespace AlnoLin.IO
 			if(ctrlToSetText.InvokeRequired)
 			{
 				SetTextToControlCallback d = new SetTextToControlCallback(SetTextToControl);
-				ctrlToSetText.Invoke( d,new object[] { text, ctrlToSetText} );
+				ctrlToSetText.BeginInvoke( d,new object[] { text, ctrlToSetText} );
 			}
 			else
 			{
