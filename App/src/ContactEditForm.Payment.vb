@@ -128,6 +128,7 @@ Partial Public NotInheritable Class ContactEditForm
             If Not InvoiceModels.EnsureTokenValid(False) Then
                 If Not InvoiceModels.EnsureTokenValid(True) Then
                     XtraMessageBox.Show("CAN'T aquire Parochos Api Token", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return
                 End If
             End If
 
