@@ -130,7 +130,7 @@ Partial Public NotInheritable Class GridHelper
                 End If
             Next
             If text.Length > 0 Then
-                text = (CallerVerifier.GetString2(-1144074022)) + text.Remove(Len(text) - 1, 1) + (CallerVerifier.GetString2(-1144100262))
+                text = (CallerVerifier.GetString2(-1144074022)) + text.Remove(Len(text) - Len(separator), Len(separator)) + (CallerVerifier.GetString2(-1144100262))
                 Return text
             Else
                 Return String.Empty
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class GridHelper
                 result += values(i) & separator
             Next
             If result.Length > 0 Then
-                result = result.Remove(result.Length - 1, 1)
+                result = result.Remove(result.Length - separator.Length, separator.Length)
                 If wrap = True Then
                     result = String.Format(CallerVerifier.GetString2(-1144507439), result)
                 End If
@@ -202,7 +202,7 @@ Partial Public NotInheritable Class GridHelper
                 End If
             Next
             If text.Length > 0 Then
-                text = text.Remove(Len(text) - 1, 1)
+                text = text.Remove(Len(text) - Len(separator), Len(separator))
                 Return text
             Else
                 Return String.Empty
@@ -234,7 +234,7 @@ Partial Public NotInheritable Class GridHelper
                 End If
             Next
             If text.Length > 0 Then
-                text = text.Remove(Len(text) - 1, 1)
+                text = text.Remove(Len(text) - Len(separator), Len(separator))
                 Return text
             Else
                 Return String.Empty
@@ -255,7 +255,7 @@ Partial Public NotInheritable Class GridHelper
                 End If
             Next
             If result.Length > 0 Then
-                result = result.Remove(result.Length - 1, 1)
+                result = result.Remove(result.Length - separator.Length, separator.Length)
                 Return result
             Else
                 Return String.Empty
