@@ -40,12 +40,10 @@ Partial Public NotInheritable Class MainGridForm
                 Next
 
                 If result.Length > 0 Then
-                    ' Trailing separator removal deletes only one character, so it works as
-                    ' intended only for a one-character separator. Example: values 5 and 8 with
-                    ' "," give "5,8,", then "5,8", then the fixed prefix and suffix strings are
-                    ' wrapped around it. A longer separator would leave all but its last character
-                    ' at the end.
-                    result = CallerVerifier.GetString2(-1144074022) + result.Remove(Len(result) - 1, 1) + CallerVerifier.GetString2(-1144100262)
+                    ' The whole trailing separator is removed. Example: values 5 and 8 with ","
+                    ' give "5,8,", then "5,8", then the fixed prefix and suffix strings are
+                    ' wrapped around it.
+                    result = CallerVerifier.GetString2(-1144074022) + result.Remove(Len(result) - Len(separator), Len(separator)) + CallerVerifier.GetString2(-1144100262)
                     Return result
                 Else
                     Return String.Empty
@@ -82,9 +80,8 @@ Partial Public NotInheritable Class MainGridForm
                 Next
 
                 If result.Length > 0 Then
-                    ' Trims and wraps the same way as the other join. The one-character separator
-                    ' rule applies here too.
-                    result = CallerVerifier.GetString2(-1144074022) + result.Remove(Len(result) - 1, 1) + CallerVerifier.GetString2(-1144100262)
+                    ' Trims and wraps the same way as the other join.
+                    result = CallerVerifier.GetString2(-1144074022) + result.Remove(Len(result) - Len(separator), Len(separator)) + CallerVerifier.GetString2(-1144100262)
                     Return result
                 Else
                     Return String.Empty

@@ -437,11 +437,9 @@ Partial Public NotInheritable Class MainGridForm
             Next
 
             If sResult.Length > 0 Then
-                ' Remove drops exactly one character, the trailing separator, so only a
-                ' one-character separator is fully removed. With a one-character separator, values
-                ' 12 and 15 become "12", separator, "15" before the prefix and suffix are wrapped
-                ' around.
-                sResult = CallerVerifier.GetString2(-1144074022) & sResult.Remove(Len(sResult) - 1, 1) & CallerVerifier.GetString2(-1144100262)
+                ' Remove drops the whole trailing separator, so values 12 and 15 become "12",
+                ' separator, "15" before the prefix and suffix are wrapped around.
+                sResult = CallerVerifier.GetString2(-1144074022) & sResult.Remove(Len(sResult) - Len(separator), Len(separator)) & CallerVerifier.GetString2(-1144100262)
                 Return sResult
             End If
 
@@ -514,8 +512,8 @@ Partial Public NotInheritable Class MainGridForm
             Next
 
             If sResult.Length > 0 Then
-                ' Same single-character trim and wrapping as in JoinColumnValuesWithSuffix.
-                sResult = CallerVerifier.GetString2(-1144074022) & sResult.Remove(Len(sResult) - 1, 1) & CallerVerifier.GetString2(-1144100262)
+                ' Same trim and wrapping as in JoinColumnValuesWithSuffix.
+                sResult = CallerVerifier.GetString2(-1144074022) & sResult.Remove(Len(sResult) - Len(separator), Len(separator)) & CallerVerifier.GetString2(-1144100262)
                 Return sResult
             End If
 
@@ -557,7 +555,7 @@ Partial Public NotInheritable Class MainGridForm
             Next
 
             If sResult.Length > 0 Then
-                sResult = CallerVerifier.GetString2(-1144074022) & sResult.Remove(Len(sResult) - 1, 1) & CallerVerifier.GetString2(-1144100262)
+                sResult = CallerVerifier.GetString2(-1144074022) & sResult.Remove(Len(sResult) - Len(separator), Len(separator)) & CallerVerifier.GetString2(-1144100262)
                 Return sResult
             End If
 
