@@ -116,15 +116,15 @@ Public NotInheritable Class PickerForm
             GridHelper.ApplyColumnWidths(DataGrid, MainView, Me, layoutName, False, False)
             MainView.RowHeight = rowHeight
 
-            If rowColor.Length > 0 And Not rowColor = CallerVerifier.GetString2(-1144261142) Then
+            If Not String.IsNullOrEmpty(rowColor) AndAlso Not rowColor = CallerVerifier.GetString2(-1144261142) Then
                 ' Color.FromName expects a known color name. An unknown name yields a color with
                 ' all components zero.
                 MainView.Appearance.Row.ForeColor = Color.FromName(rowColor)
             End If
 
-            ' Font needs a positive size. A fontSize of zero or less throws here, the alert below
-            ' shows it, and ForceInitialize is skipped.
-            If boldFont = True Then
+            ' Font needs a positive size; with none read from the file the row font stays as it is.
+            If fontSize <= 0 Then
+            ElseIf boldFont = True Then
                 MainView.Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), CType(fontSize, Single), FontStyle.Bold)
             Else
                 MainView.Appearance.Row.Font = New Font(CallerVerifier.GetString2(-1144102588), CType(fontSize, Single))
