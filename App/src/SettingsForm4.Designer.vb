@@ -392,7 +392,7 @@ Partial Class SettingsForm4
         Me.WidthText.Properties.Appearance.Options.UseTextOptions = True
         Me.WidthText.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.WidthText.Properties.Mask.EditMask = "\d{1,3}"
-        Me.WidthText.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.WidthText.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.WidthText.Size = New System.Drawing.Size(44, 20)
         Me.WidthText.TabIndex = 122
         '
@@ -404,7 +404,7 @@ Partial Class SettingsForm4
         Me.MinuteText.Properties.Appearance.Options.UseTextOptions = True
         Me.MinuteText.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.MinuteText.Properties.Mask.EditMask = "\d{1,3}"
-        Me.MinuteText.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.MinuteText.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.MinuteText.Size = New System.Drawing.Size(44, 20)
         Me.MinuteText.TabIndex = 121
         '
@@ -425,7 +425,7 @@ Partial Class SettingsForm4
         Me.SecondText.Properties.Appearance.Options.UseTextOptions = True
         Me.SecondText.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.SecondText.Properties.Mask.EditMask = "\d{1,3}"
-        Me.SecondText.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.SecondText.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.SecondText.Size = New System.Drawing.Size(40, 20)
         Me.SecondText.TabIndex = 119
         '
@@ -446,7 +446,7 @@ Partial Class SettingsForm4
         Me.HourText.Properties.Appearance.Options.UseTextOptions = True
         Me.HourText.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.HourText.Properties.Mask.EditMask = "\d{1,3}"
-        Me.HourText.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.HourText.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.HourText.Size = New System.Drawing.Size(44, 20)
         Me.HourText.TabIndex = 117
         '
@@ -467,7 +467,7 @@ Partial Class SettingsForm4
         Me.DayText.Properties.Appearance.Options.UseTextOptions = True
         Me.DayText.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.DayText.Properties.Mask.EditMask = "\d{1,3}"
-        Me.DayText.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.DayText.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.DayText.Size = New System.Drawing.Size(40, 20)
         Me.DayText.TabIndex = 115
         '

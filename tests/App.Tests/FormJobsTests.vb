@@ -520,4 +520,17 @@ Public Class FormJobsTests
             FormLauncher.PendingAmount = 0
         End Try
     End Sub
+
+    <Fact>
+    Public Sub SettingsForm4LoadsTheFieldsAfterAnEmptyNumberInItsSettingsFile()
+        ' An emptied day field is saved as an empty element; the fields after it still load.
+        Dim settingsFile = _path & ".xml"
+        File.WriteAllText(settingsFile, "<Settings><DayText /><HourText>5</HourText><SecondText>0</SecondText><MinuteText>30</MinuteText><WidthText>120</WidthText><AutoSaveCheck>True</AutoSaveCheck></Settings>")
+        DataAccess.SettingsKey.SetValue("SettingsFile", settingsFile)
+        Using form As New SettingsForm4()
+            AnsweringMessageBoxes(Sub() Open(form))
+            Assert.Equal({"", "5", "30", "120"}, {form.DayText.Text, form.HourText.Text, form.MinuteText.Text, form.WidthText.Text})
+            Assert.True(form.AutoSaveCheck.Checked)
+        End Using
+    End Sub
 End Class
