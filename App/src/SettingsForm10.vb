@@ -87,12 +87,14 @@ Public NotInheritable Class SettingsForm10
         End Try
     End Sub
     Private Sub PathEdit_EditValueChanged(sender As Object, e As System.EventArgs) Handles PathEdit.EditValueChanged
+        Dim previousImage As Image = Me.Picture.Image
         Try
-            Dim previousImage As Image = Me.Picture.Image
             If File.Exists(Me.PathEdit.Text) Then Me.Picture.Image = Image.FromFile(Me.PathEdit.Text) Else Me.Picture.Image = Nothing
-            If previousImage IsNot Nothing Then previousImage.Dispose()
-        Catch
+        Catch ex As Exception
+            Me.Picture.Image = Nothing
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
+        If previousImage IsNot Nothing Then previousImage.Dispose()
     End Sub
 
     Private Sub CancelButton_Click(sender As Object, e As System.EventArgs) Handles CancelButton.Click
