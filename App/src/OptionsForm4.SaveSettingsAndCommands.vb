@@ -29,39 +29,39 @@ Partial Public NotInheritable Class OptionsForm4
                 '//Settings
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143059553))
-                    ' A Nothing EditValue makes .ToString() throw here, and the empty Catch
-                    ' swallows it.
-                    xmlwrite.WriteString(TextEdit6.EditValue.ToString())
+                    ' Convert.ToString gives an empty string for a Nothing EditValue, so the
+                    ' element is still closed.
+                    xmlwrite.WriteString(Convert.ToString(TextEdit6.EditValue))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143059602))
-                    xmlwrite.WriteString(TextEdit5.EditValue.ToString())
+                    xmlwrite.WriteString(Convert.ToString(TextEdit5.EditValue))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143059529))
-                    xmlwrite.WriteString(TextEdit2.EditValue.ToString())
+                    xmlwrite.WriteString(Convert.ToString(TextEdit2.EditValue))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1143059581))
-                    xmlwrite.WriteString(TextEdit.EditValue.ToString())
+                    xmlwrite.WriteString(Convert.ToString(TextEdit.EditValue))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986413))
-                    xmlwrite.WriteString(TextEdit4.EditValue.ToString())
+                    xmlwrite.WriteString(Convert.ToString(TextEdit4.EditValue))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
                 Try
                     xmlwrite.WriteStartElement(CallerVerifier.GetString2(-1142986457))
-                    xmlwrite.WriteString(TextEdit3.EditValue.ToString())
+                    xmlwrite.WriteString(Convert.ToString(TextEdit3.EditValue))
                     xmlwrite.WriteEndElement()
                 Catch
                 End Try
