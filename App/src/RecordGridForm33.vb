@@ -424,15 +424,7 @@ Public NotInheritable Class RecordGridForm33
     End Function
     Private Sub NewRecordButton_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles NewRecordButton.ItemClick
         Try
-            If isModified Then
-                Dim dr As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                If dr = DialogResult.Yes Then
-                    SaveButton_ItemClick(Nothing, Nothing)
-                    If isModified Then Exit Sub
-                ElseIf dr = DialogResult.Cancel Then
-                    Exit Sub
-                End If
-            End If
+            If Not ConfirmPendingChanges() Then Exit Sub
             isNewRecord = True
             recordId = 0
             RecordGridForm33_Load(Nothing, Nothing)
