@@ -97,7 +97,8 @@ Public Class RecordGridForm60
                     ' Nothing is saved then, and closing is cancelled, as it is when the save fails.
                     e.Cancel = True
                     If RecordsView.UpdateCurrentRow = True Then
-                        If GridHelper.SaveModifiedGridRows(Me, RecordsView, _tableName, _selectSource, _keyFieldName, _columnLists, _columnNames, _originalValues, _deletedKeys, Nothing, Nothing, False) Then e.Cancel = False
+                        SaveChanges(False)
+                        e.Cancel = GridHelper.HasPendingChangesOrDeletions(RecordsView, _deletedKeys)
                     End If
                 ElseIf YesNoCancel = DialogResult.Cancel Then
                     e.Cancel = True
