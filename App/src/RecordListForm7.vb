@@ -20,7 +20,6 @@ Public NotInheritable Class RecordListForm7
     Dim mfkHideColumnsName As New List(Of String)
     Dim mfkToHideColumnsName As New List(Of String)
     Dim mDelRows As New List(Of String)
-    Dim mAbilitaDelete As Boolean = True
     Dim RepositoryItemLookUpEdit1 As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
     Public FocusedRowId As Integer
 
@@ -38,7 +37,6 @@ Public NotInheritable Class RecordListForm7
         mWhereRef = whereRef
         If preCaricaRecord = True Then Me.FindItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else Me.FindItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         If abilitaNuovoRecord = True Then Me.AutoFilterItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else Me.AutoFilterItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-        mAbilitaDelete = abilitaDeleteRecord
         Me.DeleteItem.Enabled = abilitaDeleteRecord
         Me.DeleteMenuItem.Enabled = abilitaDeleteRecord
     End Sub
@@ -190,7 +188,7 @@ Public NotInheritable Class RecordListForm7
 
     ''' <summary> Pulsante Path: Elimina Record. </summary>
     Private Sub BarEliminaRecordSelezionato_Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
-        If Not mAbilitaDelete Then Exit Sub
+        If Not Me.DeleteItem.Enabled Then Exit Sub
         Try
             Dim s As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If s = DialogResult.Yes Then
@@ -270,7 +268,7 @@ Public NotInheritable Class RecordListForm7
     End Sub
     Private Sub mVista_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles GridControl.KeyDown
         ' Same confirmation and queueing as the toolbar delete command.
-        If e.KeyCode = System.Windows.Forms.Keys.Delete AndAlso mAbilitaDelete Then
+        If e.KeyCode = System.Windows.Forms.Keys.Delete AndAlso Me.DeleteItem.Enabled Then
             Dim s As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If s = DialogResult.Yes Then
                 GridHelper.CollectAndDeleteSelectedRows(GridView, mDelRows, mKey)
