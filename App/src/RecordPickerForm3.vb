@@ -394,14 +394,7 @@ Public NotInheritable Class RecordPickerForm3
     Private Function AddCommasToSelezione() As String
         Try
 
-            Dim _text = String.Empty
-            Dim g_selezionato = Me.RecordsView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144258481))
-            For i As Integer = 0 To Me.RecordsView.DataRowCount - 1
-                If Me.RecordsView.GetRowCellValue(i, g_selezionato) = True Then
-                    _text += Me.RecordsView.GetRowCellValue(i, CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144066343)
-                End If
-            Next
-            If _text.Length > 0 Then _text = _text.Substring(0, _text.Length - 1)
+            Dim _text = SelectedAll()
             CountSelected(-1, False)
             Return _text
         Catch ex As Exception
