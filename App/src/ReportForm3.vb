@@ -277,8 +277,6 @@ Public NotInheritable Class ReportForm3
                     Me.AddOwnedForm(gridForm)
                     gridForm.Show()
                 End If
-            Catch
-                Throw
             Finally
                 SplashScreenManager.CloseForm(False)
             End Try
