@@ -231,31 +231,27 @@ Public NotInheritable Class ReportFilterForm7
     End Function
 
     Private Function CreateSortScript() As String
-        Try
-            Dim secondField, thirdField, script As String
-            Dim firstField As String = String.Empty
-            secondField = String.Empty
-            thirdField = String.Empty
-            firstField = GetSortField(RegionCombo)
-            secondField = GetSortField(CategoryCombo)
-            thirdField = GetSortField(ChannelCombo)
-            If (secondField.Length > 0 Or thirdField.Length > 0) And firstField.Length = 0 Then
-                Throw New Exception(TranslationModule.Translate("Please select the sort fields in order."))
-            End If
-            If thirdField.Length > 0 And secondField.Length = 0 Then
-                Throw New Exception(TranslationModule.Translate("Please select the sort fields in order."))
-            End If
-            If firstField.Length > 0 Then
-                script = CStr(" ORDER BY " & firstField & IIf(ShowCategoriesCheck.Checked, " DESC", " ASC"))
-            Else
-                Return String.Empty
-            End If
-            If secondField.Length > 0 Then script = CStr(script + (", " & secondField & IIf(ShowTotalsCheck.Checked, " DESC", " ASC")))
-            If thirdField.Length > 0 Then script = CStr(script + (", " & thirdField & IIf(ShowRegionsCheck.Checked, " DESC", " ASC")))
-            Return script
-        Catch
-            Throw
-        End Try
+        Dim secondField, thirdField, script As String
+        Dim firstField As String = String.Empty
+        secondField = String.Empty
+        thirdField = String.Empty
+        firstField = GetSortField(RegionCombo)
+        secondField = GetSortField(CategoryCombo)
+        thirdField = GetSortField(ChannelCombo)
+        If (secondField.Length > 0 Or thirdField.Length > 0) And firstField.Length = 0 Then
+            Throw New Exception(TranslationModule.Translate("Please select the sort fields in order."))
+        End If
+        If thirdField.Length > 0 And secondField.Length = 0 Then
+            Throw New Exception(TranslationModule.Translate("Please select the sort fields in order."))
+        End If
+        If firstField.Length > 0 Then
+            script = CStr(" ORDER BY " & firstField & IIf(ShowCategoriesCheck.Checked, " DESC", " ASC"))
+        Else
+            Return String.Empty
+        End If
+        If secondField.Length > 0 Then script = CStr(script + (", " & secondField & IIf(ShowTotalsCheck.Checked, " DESC", " ASC")))
+        If thirdField.Length > 0 Then script = CStr(script + (", " & thirdField & IIf(ShowRegionsCheck.Checked, " DESC", " ASC")))
+        Return script
     End Function
 
     Private Function GetSortField(ByVal combo As DevExpress.XtraEditors.ComboBoxEdit) As String
