@@ -234,65 +234,57 @@ Public NotInheritable Class ReportFilterForm2
     End Function
 
     Private Function BuildProductFilter() As String
-        Try
-            Dim FirstValue As String = String.Empty
-            Dim SecondValue As String = String.Empty
-            Dim ThirdValue As String = String.Empty
-            FirstValue = CStr(FirstCombo.EditValue)
-            SecondValue = CStr(SecondCombo.EditValue)
-            ThirdValue = CStr(ThirdCombo.EditValue)
-            FirstValue = FirstValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
-            SecondValue = SecondValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
-            ThirdValue = ThirdValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
-            If (SecondValue.Length > 0 Or ThirdValue.Length > 0) And FirstValue.Length = 0 Then
-                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
-            End If
-            If ThirdValue.Length > 0 And SecondValue.Length = 0 Then
-                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
-            End If
-            Dim Filter As String
-            If FirstValue.Length > 0 Then
-                Filter = CallerVerifier.GetString2(-1144148638) & FirstValue & IIf(FirstCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-            Else
-                Return String.Empty
-            End If
-            If SecondValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & SecondValue & IIf(SecondCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-            If ThirdValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & ThirdValue & IIf(ThirdCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-            Return Filter
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim FirstValue As String = String.Empty
+        Dim SecondValue As String = String.Empty
+        Dim ThirdValue As String = String.Empty
+        FirstValue = CStr(FirstCombo.EditValue)
+        SecondValue = CStr(SecondCombo.EditValue)
+        ThirdValue = CStr(ThirdCombo.EditValue)
+        FirstValue = FirstValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
+        SecondValue = SecondValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
+        ThirdValue = ThirdValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
+        If (SecondValue.Length > 0 Or ThirdValue.Length > 0) And FirstValue.Length = 0 Then
+            Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
+        End If
+        If ThirdValue.Length > 0 And SecondValue.Length = 0 Then
+            Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
+        End If
+        Dim Filter As String
+        If FirstValue.Length > 0 Then
+            Filter = CallerVerifier.GetString2(-1144148638) & FirstValue & IIf(FirstCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
+        Else
+            Return String.Empty
+        End If
+        If SecondValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & SecondValue & IIf(SecondCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
+        If ThirdValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & ThirdValue & IIf(ThirdCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
+        Return Filter
     End Function
 
     Private Function BuildCloudProductFilter() As String
-        Try
-            Dim FirstValue As String = String.Empty
-            Dim SecondValue As String = String.Empty
-            Dim ThirdValue As String = String.Empty
-            FirstValue = CStr(FirstCombo.EditValue)
-            SecondValue = CStr(SecondCombo.EditValue)
-            ThirdValue = CStr(ThirdCombo.EditValue)
-            FirstValue = FirstValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
-            SecondValue = SecondValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
-            ThirdValue = ThirdValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
-            If (SecondValue.Length > 0 Or ThirdValue.Length > 0) And FirstValue.Length = 0 Then
-                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
-            End If
-            If ThirdValue.Length > 0 And SecondValue.Length = 0 Then
-                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
-            End If
-            Dim Filter As String
-            If FirstValue.Length > 0 Then
-                Filter = CallerVerifier.GetString2(-1144148638) & FirstValue & IIf(FirstCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-            Else
-                Return String.Empty
-            End If
-            If SecondValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & SecondValue & IIf(SecondCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-            If ThirdValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & ThirdValue & IIf(ThirdCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-            Return Filter
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim FirstValue As String = String.Empty
+        Dim SecondValue As String = String.Empty
+        Dim ThirdValue As String = String.Empty
+        FirstValue = CStr(FirstCombo.EditValue)
+        SecondValue = CStr(SecondCombo.EditValue)
+        ThirdValue = CStr(ThirdCombo.EditValue)
+        FirstValue = FirstValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
+        SecondValue = SecondValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
+        ThirdValue = ThirdValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
+        If (SecondValue.Length > 0 Or ThirdValue.Length > 0) And FirstValue.Length = 0 Then
+            Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
+        End If
+        If ThirdValue.Length > 0 And SecondValue.Length = 0 Then
+            Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
+        End If
+        Dim Filter As String
+        If FirstValue.Length > 0 Then
+            Filter = CallerVerifier.GetString2(-1144148638) & FirstValue & IIf(FirstCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
+        Else
+            Return String.Empty
+        End If
+        If SecondValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & SecondValue & IIf(SecondCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
+        If ThirdValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & ThirdValue & IIf(ThirdCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
+        Return Filter
     End Function
 
     Private Sub PageSelector_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PageSelector.EditValueChanged
