@@ -547,56 +547,52 @@ Public NotInheritable Class ReportFilterForm6
         Dim relation As DataRelation
         Dim parentColumns As DataColumn()
         Dim childColumns As DataColumn()
-        Try
+        ds = New DataSet
+        ds = New DataSet
+        If DataAccess.IsDirty Then
+            DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
+            sqlAdapter = New SqlDataAdapter(BuildCategoryQuery(), DataAccess.Connection)
+            BindQueryValues(sqlAdapter.SelectCommand)
             ds = New DataSet
+            sqlAdapter.Fill(ds, "workers")
+            sqlAdapter.SelectCommand.CommandText = BuildItemQuery()
+            BindQueryValues(sqlAdapter.SelectCommand)
+            sqlAdapter.Fill(ds, "orders")
+            sqlAdapter.SelectCommand.CommandText = BuildTotalsQuery()
+            BindQueryValues(sqlAdapter.SelectCommand)
+            sqlAdapter.Fill(ds, "DailyAttendance1")
+        Else
+            DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
+            oleAdapter = New OleDbDataAdapter(BuildCategoryQuery(), DataAccess2.ConnectionString)
+            BindQueryValues(oleAdapter.SelectCommand)
             ds = New DataSet
-            If DataAccess.IsDirty Then
-                DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
-                sqlAdapter = New SqlDataAdapter(BuildCategoryQuery(), DataAccess.Connection)
-                BindQueryValues(sqlAdapter.SelectCommand)
-                ds = New DataSet
-                sqlAdapter.Fill(ds, "workers")
-                sqlAdapter.SelectCommand.CommandText = BuildItemQuery()
-                BindQueryValues(sqlAdapter.SelectCommand)
-                sqlAdapter.Fill(ds, "orders")
-                sqlAdapter.SelectCommand.CommandText = BuildTotalsQuery()
-                BindQueryValues(sqlAdapter.SelectCommand)
-                sqlAdapter.Fill(ds, "DailyAttendance1")
-            Else
-                DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
-                oleAdapter = New OleDbDataAdapter(BuildCategoryQuery(), DataAccess2.ConnectionString)
-                BindQueryValues(oleAdapter.SelectCommand)
-                ds = New DataSet
-                oleAdapter.Fill(ds, "workers")
-                oleAdapter.SelectCommand.CommandText = BuildItemQuery()
-                BindQueryValues(oleAdapter.SelectCommand)
-                oleAdapter.Fill(ds, "orders")
-                oleAdapter.SelectCommand.CommandText = BuildTotalsQuery()
-                BindQueryValues(oleAdapter.SelectCommand)
-                oleAdapter.Fill(ds, "DailyAttendance1")
-            End If
-            ' Only the DefaultView is filtered; the table keeps every worker row. When the joined
-            ' string is empty, no filter is set and all loaded workers stay visible.
-            Dim filterValues As String = DataAccess2.JoinColumnValues(ds.Tables("orders"), "emp_id")
-            If filterValues.Length > 0 Then
-                ds.Tables("workers").DefaultView.RowFilter = "emp_id IN " & filterValues
-            End If
-            parentColumns = New DataColumn() {ds.Tables("workers").Columns("emp_id")}
-            childColumns = New DataColumn() {ds.Tables("orders").Columns("emp_id")}
-            ' Created without constraints, so orders whose emp_id has no loaded worker row are
-            ' kept.
-            relation = New DataRelation("workers_orders", parentColumns, childColumns, False)
-            ds.Relations.Add(relation)
-            parentColumns = New DataColumn() {ds.Tables("orders").Columns("order_num")}
-            childColumns = New DataColumn() {ds.Tables("DailyAttendance1").Columns("order_num")}
-            ' Created without constraints, so totals rows need no matching order row and order_num
-            ' need not be unique here.
-            relation = New DataRelation("orders_totals", parentColumns, childColumns, False)
-            ds.Relations.Add(relation)
-            Return ds
-        Catch ex As Exception
-            Throw
-        End Try
+            oleAdapter.Fill(ds, "workers")
+            oleAdapter.SelectCommand.CommandText = BuildItemQuery()
+            BindQueryValues(oleAdapter.SelectCommand)
+            oleAdapter.Fill(ds, "orders")
+            oleAdapter.SelectCommand.CommandText = BuildTotalsQuery()
+            BindQueryValues(oleAdapter.SelectCommand)
+            oleAdapter.Fill(ds, "DailyAttendance1")
+        End If
+        ' Only the DefaultView is filtered; the table keeps every worker row. When the joined
+        ' string is empty, no filter is set and all loaded workers stay visible.
+        Dim filterValues As String = DataAccess2.JoinColumnValues(ds.Tables("orders"), "emp_id")
+        If filterValues.Length > 0 Then
+            ds.Tables("workers").DefaultView.RowFilter = "emp_id IN " & filterValues
+        End If
+        parentColumns = New DataColumn() {ds.Tables("workers").Columns("emp_id")}
+        childColumns = New DataColumn() {ds.Tables("orders").Columns("emp_id")}
+        ' Created without constraints, so orders whose emp_id has no loaded worker row are
+        ' kept.
+        relation = New DataRelation("workers_orders", parentColumns, childColumns, False)
+        ds.Relations.Add(relation)
+        parentColumns = New DataColumn() {ds.Tables("orders").Columns("order_num")}
+        childColumns = New DataColumn() {ds.Tables("DailyAttendance1").Columns("order_num")}
+        ' Created without constraints, so totals rows need no matching order row and order_num
+        ' need not be unique here.
+        relation = New DataRelation("orders_totals", parentColumns, childColumns, False)
+        ds.Relations.Add(relation)
+        Return ds
     End Function
 
     Private Sub DatasetPreviewButton_Click(sender As Object, e As EventArgs) Handles DatasetPreviewButton.Click
