@@ -180,11 +180,7 @@ Public NotInheritable Class WinScpTransfer
             Using session = New WinSCP.Session()
                 Dim SessionOptions As WinSCP.SessionOptions = New WinSCP.SessionOptions()
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
-                If SP Is Nothing Then
-                    SessionOptions = BuildSessionOptions(DefaultSettings)
-                Else
-                    SessionOptions = BuildSessionOptions(SP)
-                End If
+                SessionOptions = BuildSessionOptions(If(SP, DefaultSettings))
                 If progressControl IsNot Nothing Then
                     ' ProgressBar is shared, so the control passed by the most recent call
                     ' receives all progress updates.
@@ -247,11 +243,7 @@ Public NotInheritable Class WinScpTransfer
             Using session = New WinSCP.Session()
                 Dim SessionOptions As WinSCP.SessionOptions = New WinSCP.SessionOptions()
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
-                If SP Is Nothing Then
-                    SessionOptions = BuildSessionOptions(DefaultSettings)
-                Else
-                    SessionOptions = BuildSessionOptions(SP)
-                End If
+                SessionOptions = BuildSessionOptions(If(SP, DefaultSettings))
                 If progressControl IsNot Nothing Then
                     ProgressBar = progressControl
                     ProgressBar.Properties.Step = 1
@@ -303,11 +295,7 @@ Public NotInheritable Class WinScpTransfer
             Using session = New WinSCP.Session()
                 Dim SessionOptions = New WinSCP.SessionOptions
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
-                If myObject Is Nothing Then
-                    SessionOptions = BuildSessionOptions(DefaultSettings)
-                Else
-                    SessionOptions = BuildSessionOptions(myObject)
-                End If
+                SessionOptions = BuildSessionOptions(If(myObject, DefaultSettings))
                 session.Open(SessionOptions)
                 CurrentTargetFile = AppHelper.CombineUrlSegments(PathAccept, filenames)
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Checking file " + filenames + " ...")
@@ -336,11 +324,7 @@ Public NotInheritable Class WinScpTransfer
             Using session = New WinSCP.Session()
                 Dim SessionOptions = New WinSCP.SessionOptions
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
-                If myObject Is Nothing Then
-                    SessionOptions = BuildSessionOptions(DefaultSettings)
-                Else
-                    SessionOptions = BuildSessionOptions(myObject)
-                End If
+                SessionOptions = BuildSessionOptions(If(myObject, DefaultSettings))
                 session.Open(SessionOptions)
                 CurrentTargetFile = AppHelper.CombineUrlSegments(PathAccept, filenames)
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Deleting file " + filenames + " ...")
@@ -367,11 +351,7 @@ Public NotInheritable Class WinScpTransfer
         Try
             Using Session = New WinSCP.Session()
                 Dim SessionOptions = New WinSCP.SessionOptions
-                If mysession Is Nothing Then
-                    SessionOptions = BuildSessionOptions(DefaultSettings)
-                Else
-                    SessionOptions = BuildSessionOptions(mysession)
-                End If
+                SessionOptions = BuildSessionOptions(If(mysession, DefaultSettings))
                 Session.Open(SessionOptions)
                 Try
                     ' Listing the folder tests whether it exists. Any failure here, not only a
