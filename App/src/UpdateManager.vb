@@ -486,9 +486,9 @@ Public NotInheritable Class UpdateManager
                                 ' message.
                                 Try
                                     Dim rs1 As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ReadConnectionFromRegistry(rs(CallerVerifier.GetString2(-1144030224)), 10, String.Empty), dbf, False)
+                                    huy = String.Empty : ngay_ks_da_ghi = String.Empty : svr = String.Empty : version = String.Empty
                                     If rs1.HasRows Then
                                         rs1.Read()
-                                        huy = String.Empty : ngay_ks_da_ghi = String.Empty : svr = String.Empty : version = String.Empty
                                         Try
                                             huy = rs1(CallerVerifier.GetString2(-1144342097))
                                             ngay_ks_da_ghi = rs1(CallerVerifier.GetString2(-1144504012))
@@ -505,8 +505,6 @@ Public NotInheritable Class UpdateManager
                                             line += 1
                                             ter += CallerVerifier.GetString2(-1143749286) & line.ToString & CallerVerifier.GetString2(-1143749330) & svr_1 & CallerVerifier.GetString2(-1143749313) & huy & CallerVerifier.GetString2(-1143749358) & ngay_ks_da_ghi & CallerVerifier.GetString2(-1143748865) & svr & CallerVerifier.GetString2(-1143748924) & rs(CallerVerifier.GetString2(-1144030224)) & CallerVerifier.GetString2(-1143748931) & version & CallerVerifier.GetString2(-1143748964)
                                         End If
-                                    Else
-                                        huy = String.Empty : ngay_ks_da_ghi = String.Empty : svr = String.Empty : version = String.Empty
                                     End If
                                 Catch
                                 End Try
@@ -535,9 +533,9 @@ Public NotInheritable Class UpdateManager
                     If excludeCurrent And verx = DataAccess2.ExtraConnectionString Then Continue For 'db đang chạy, ko thêm vào danh sách
                     dbf = CallerVerifier.GetString2(-1143749155)
                     Dim rs As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnDatabase(dbf, verx, String.Empty)
+                    huy = String.Empty : ngay_ks_da_ghi = String.Empty : svr = String.Empty : version = String.Empty
                     If rs.HasRows Then
                         rs.Read()
-                        huy = String.Empty : ngay_ks_da_ghi = String.Empty : svr = String.Empty : version = String.Empty
                         Try
                             huy = rs(CallerVerifier.GetString2(-1144342097))
                             ngay_ks_da_ghi = rs(CallerVerifier.GetString2(-1144504012))
@@ -546,8 +544,6 @@ Public NotInheritable Class UpdateManager
                         Catch eerr
                             GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143749219)) & eerr.Message.ToString, 10000)
                         End Try
-                    Else
-                        huy = String.Empty : ngay_ks_da_ghi = String.Empty : svr = String.Empty : version = String.Empty
                     End If
                     rs.Close() : rs = Nothing
 
