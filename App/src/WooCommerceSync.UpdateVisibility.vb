@@ -130,13 +130,14 @@ Partial Public NotInheritable Class WooCommerceSync
 
             Description = "Select * from " & DataAccess.BuildQualifiedPath("sp_san_pham_attribute", CallerVerifier.GetString2(-1144099316)) & " order by id_product_att "
             Dim ImageTable As DataTable = DataAccess2.FillDataTable(Description, CallerVerifier.GetString2(-1143314294))
-            If ImageTable IsNot Nothing Then ImageTable.PrimaryKey = {ImageTable.Columns(CallerVerifier.GetString2(-1144428399))}
 
             If ImageTable Is Nothing Then
                 If IsUpdate Then
                     GridHelper.ShowTimedAlert("Dữ liệu sản phẩm bị lỗi.", 10000)
                     Return False
                 End If
+            Else
+                ImageTable.PrimaryKey = {ImageTable.Columns(CallerVerifier.GetString2(-1144428399))}
             End If
 
             Description = CallerVerifier.GetString2(-1143795056) & Index.ToString & CallerVerifier.GetString2(-1144100262)
