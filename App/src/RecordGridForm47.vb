@@ -161,8 +161,10 @@ Public NotInheritable Class RecordGridForm47
     Private Sub LoadData()
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ' If filling fails, the grid keeps its previous data source and _changed is kept.
-            DataGrid.DataSource = DataAccess2.FillDataTable(_cmd_SqlText, "Dane")
+            ' A failed fill gives Nothing; the grid then keeps its rows and _changed is kept.
+            Dim table As DataTable = DataAccess2.FillDataTable(_cmd_SqlText, "Dane")
+            If table Is Nothing Then Exit Sub
+            DataGrid.DataSource = table
             ' Pending changes are forgotten on every load, so Refresh drops unsaved edits without
             ' asking.
             _changed.Clear()

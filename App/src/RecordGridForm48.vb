@@ -229,8 +229,9 @@ Public NotInheritable Class RecordGridForm48
       DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
       ' Plock is emptied before rebinding, so pending entries from the old data never apply to the
-      ' new rows.
-      Dim dt As Object = DataAccess2.FillDataTable(Pselq, CallerVerifier.GetString2(-1144099859))
+      ' new rows. A failed fill gives Nothing; the grid then keeps its rows and Plock.
+      Dim dt As DataTable = DataAccess2.FillDataTable(Pselq, CallerVerifier.GetString2(-1144099859))
+      If dt Is Nothing Then Exit Sub
       Plock.Clear()
       DataGrid.DataSource = dt
     Catch ex As Exception

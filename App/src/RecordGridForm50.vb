@@ -153,7 +153,10 @@ Public NotInheritable Class RecordGridForm50
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             'Adatok lekérdezése
-            DataGrid.DataSource = DataAccess2.FillDataTable(LekerdezesSql, CallerVerifier.GetString2(-1144099859))
+            Dim table As DataTable = DataAccess2.FillDataTable(LekerdezesSql, CallerVerifier.GetString2(-1144099859))
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            DataGrid.DataSource = table
 
             ' Pending deletions belong to the old data, so they are dropped once the reload succeeds.
             TorlesLista.Clear()

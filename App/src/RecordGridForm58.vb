@@ -203,7 +203,9 @@ Public NotInheritable Class RecordGridForm58
             ' Queued deletions are dropped on every successful reload. SaveItem only reloads, so
             ' unsaved edits and deletions are discarded.
             ' If the query fails, the previous data source stays in place and the error is shown.
-            RecordGrid.DataSource = DataAccess2.FillDataTable(CrSqCommand, CallerVerifier.GetString2(-1144099859))
+            Dim table As DataTable = DataAccess2.FillDataTable(CrSqCommand, CallerVerifier.GetString2(-1144099859))
+            If table Is Nothing Then Exit Sub
+            RecordGrid.DataSource = table
             lisGridDeleted.Clear()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -149,7 +149,10 @@ Public NotInheritable Class RecordGridForm6
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Deletions recorded in this list belong to the old data source, so a reload drops
             ' them without saving.
-            GridControl.DataSource = DataAccess2.FillDataTable(_where, "Data")
+            Dim table As DataTable = DataAccess2.FillDataTable(_where, "Data")
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            GridControl.DataSource = table
             _ListOldFinds.Clear()
         Catch ex As Exception
             SplashScreenManager.CloseForm(False)

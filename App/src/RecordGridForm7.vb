@@ -286,9 +286,10 @@ Public NotInheritable Class RecordGridForm7
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Reloaded data replaces any rows marked for deletion, so their pending keys are
-            ' dropped once the fill succeeds. If the fill throws, the grid keeps its previous
-            ' data source.
-            Dim loadedData As Object = DataAccess2.FillDataTable(QueryText, CallerVerifier.GetString2(-1144099859))
+            ' dropped once the fill succeeds. A failed fill gives Nothing; the grid then keeps its
+            ' rows and their pending deletions.
+            Dim loadedData As DataTable = DataAccess2.FillDataTable(QueryText, CallerVerifier.GetString2(-1144099859))
+            If loadedData Is Nothing Then Exit Sub
             DeletedKeys.Clear()
             GridControl.DataSource = loadedData
         Catch ex As Exception

@@ -223,7 +223,10 @@ Public NotInheritable Class RecordListForm
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Pending deletions refer to the rows being replaced, so they are dropped with them.
-            RecordGrid.DataSource = DataAccess2.FillDataTable(selectLiketablesql, "Lista e Pagesave")
+            Dim table As DataTable = DataAccess2.FillDataTable(selectLiketablesql, "Lista e Pagesave")
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            RecordGrid.DataSource = table
             deletedColumnNames.Clear()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -290,8 +290,11 @@ Public NotInheritable Class RecordListForm11
 
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
-            ' If loading fails, the error is swallowed and the previous data source stays.
-            GridControl.DataSource = DataAccess2.FillDataTable(getirmeSorgusu, "Liste")
+            ' A failed fill shows its alert and gives Nothing; the grid then keeps its rows and
+            ' their pending deletions.
+            Dim table As DataTable = DataAccess2.FillDataTable(getirmeSorgusu, "Liste")
+            If table Is Nothing Then Exit Sub
+            GridControl.DataSource = table
 
             ' Reloading replaces the rows, so deletions that were not saved are dropped.
             deleteSourceRows.Clear()

@@ -281,7 +281,9 @@ Public NotInheritable Class RecordListForm18
             ' A failed load is reported and leaves the previous data source in place. Finally
             ' always closes the wait form.
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            RecordGrid.DataSource = DataAccess2.FillDataTable(loadQuery, CallerVerifier.GetString2(-1144099859))
+            Dim table As DataTable = DataAccess2.FillDataTable(loadQuery, CallerVerifier.GetString2(-1144099859))
+            If table Is Nothing Then Exit Sub
+            RecordGrid.DataSource = table
             ' Reloading discards the old table, so keys queued for deletion no longer match any
             ' row and must not reach the next save.
             deletedKeys.Clear()

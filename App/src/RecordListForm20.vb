@@ -237,7 +237,10 @@ Public NotInheritable Class RecordListForm20
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Pending deletion keys refer to rows of the old data source, so they are dropped when
             ' the data is replaced.
-            Me.GridControl1.DataSource = DataAccess2.FillDataTable(_spParamsDefDef, "MainConnection")
+            Dim table As DataTable = DataAccess2.FillDataTable(_spParamsDefDef, "MainConnection")
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            Me.GridControl1.DataSource = table
             _selectedKeyFlds.Clear()
 
         Catch ex As Exception

@@ -217,7 +217,10 @@ Public NotInheritable Class RecordListForm5
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Pending deletions refer to the table being replaced, so they are dropped on every
             ' load, including Refresh.
-            DataGrid.DataSource = DataAccess2.FillDataTable(selectSql, "")
+            Dim table As DataTable = DataAccess2.FillDataTable(selectSql, "")
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            DataGrid.DataSource = table
             deletedIds.Clear()
 
         Finally

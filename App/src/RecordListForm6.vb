@@ -188,7 +188,10 @@ Public NotInheritable Class RecordListForm6
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' A reload drops unsaved grid rows, so their pending-insert list is cleared with them.
-            DataGrid.DataSource = DataAccess2.FillDataTable(SelectQueryOperation, CallerVerifier.GetString2(-1144099859))
+            Dim table As DataTable = DataAccess2.FillDataTable(SelectQueryOperation, CallerVerifier.GetString2(-1144099859))
+            ' A failed fill gives Nothing; the grid then keeps its rows and NewRowsToInsert.
+            If table Is Nothing Then Exit Sub
+            DataGrid.DataSource = table
             NewRowsToInsert.Clear()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -170,7 +170,10 @@ Public NotInheritable Class RecordListForm7
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' A reload discards deletions queued in mDelRows that were not saved yet.
-            GridControl.DataSource = DataAccess2.FillDataTable(mStr, CallerVerifier.GetString2(-1144099859))
+            Dim table As DataTable = DataAccess2.FillDataTable(mStr, CallerVerifier.GetString2(-1144099859))
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            GridControl.DataSource = table
             mDelRows.Clear()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -184,7 +184,10 @@ Public NotInheritable Class RecordListForm9
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
-            DataGrid.DataSource = DataAccess2.FillDataTable(strQuery, "Person_backup")
+            Dim table As DataTable = DataAccess2.FillDataTable(strQuery, "Person_backup")
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            DataGrid.DataSource = table
 
             ' A reload replaces all rows, so keys gathered for deletion are dropped as well.
             clProsesData.Clear()

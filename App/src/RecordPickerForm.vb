@@ -184,7 +184,10 @@ Public Class RecordPickerForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' A reload discards queued deletions, because the removed rows come back from the
             ' table.
-            GridControl1.DataSource = DataAccess2.FillDataTable(_mSqlStr, "")
+            Dim table As DataTable = DataAccess2.FillDataTable(_mSqlStr, "")
+            ' A failed fill gives Nothing; the grid then keeps its rows and their pending deletions.
+            If table Is Nothing Then Exit Sub
+            GridControl1.DataSource = table
             _sColsDeleted.Clear()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
