@@ -412,40 +412,36 @@ Public NotInheritable Class DateRangeForm
     ''' shows the error and runs no query.
     ''' </summary>
     Private Function BuildComboFilter() As String
-        Try
-            Dim xJanamit As String
-            Dim xArang As String
-            Dim xQueryKandal As String
-            xJanamit = String.Empty
-            xArang = String.Empty
-            xQueryKandal = String.Empty
-            xJanamit = GetComboFilterValue(CustomerCombo)
-            xArang = GetComboFilterValue(SupplierCombo)
-            xQueryKandal = GetComboFilterValue(ProductCombo)
-            If (xArang.Length > 0 Or xQueryKandal.Length > 0) And (xJanamit.Length = 0) Then
-                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
-            ElseIf (xQueryKandal.Length > 0 And xArang.Length = 0) Then
-                Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
-            End If
+        Dim xJanamit As String
+        Dim xArang As String
+        Dim xQueryKandal As String
+        xJanamit = String.Empty
+        xArang = String.Empty
+        xQueryKandal = String.Empty
+        xJanamit = GetComboFilterValue(CustomerCombo)
+        xArang = GetComboFilterValue(SupplierCombo)
+        xQueryKandal = GetComboFilterValue(ProductCombo)
+        If (xArang.Length > 0 Or xQueryKandal.Length > 0) And (xJanamit.Length = 0) Then
+            Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
+        ElseIf (xQueryKandal.Length > 0 And xArang.Length = 0) Then
+            Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
+        End If
 
-            Dim xResult As String
-            If xJanamit.Length > 0 Then
-                ' Each level appends its token plus one of two suffixes chosen by its check box.
-                ' Later levels are prefixed with the same separator the preselect step uses.
-                xResult = CallerVerifier.GetString2(-1144148638) & xJanamit & IIf(CustomerCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-            Else
-                Return String.Empty
-            End If
-            If xArang.Length > 0 Then
-                xResult += CallerVerifier.GetString2(-1144066343) & xArang & IIf(SupplierCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-            End If
-            If xQueryKandal.Length > 0 Then
-                xResult += CallerVerifier.GetString2(-1144066343) & xQueryKandal & IIf(ProductCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-            End If
-            Return xResult
-        Catch
-            Throw
-        End Try
+        Dim xResult As String
+        If xJanamit.Length > 0 Then
+            ' Each level appends its token plus one of two suffixes chosen by its check box.
+            ' Later levels are prefixed with the same separator the preselect step uses.
+            xResult = CallerVerifier.GetString2(-1144148638) & xJanamit & IIf(CustomerCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
+        Else
+            Return String.Empty
+        End If
+        If xArang.Length > 0 Then
+            xResult += CallerVerifier.GetString2(-1144066343) & xArang & IIf(SupplierCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
+        End If
+        If xQueryKandal.Length > 0 Then
+            xResult += CallerVerifier.GetString2(-1144066343) & xQueryKandal & IIf(ProductCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
+        End If
+        Return xResult
     End Function
     ''' <summary>
     ''' Compares against translated captions, so the match works in any UI language. The value
