@@ -342,37 +342,29 @@ Public NotInheritable Class TreeSelectionForm
     End Sub
 
     Private Sub getMappedCategories()
-        Try
-            arr_id.Clear()
-            column_ts_arriv_category_name = DataTree.Columns.ColumnByName("Category_Name")
-            For i As Integer = 0 To DataTree.Nodes.Count - 1
-                If DataTree.Nodes(i).Level = 0 Then
-                    getMappedCategoriesChild(DataTree.Nodes(i))
-                End If
-            Next
-        Catch
-            Throw
-        End Try
+        arr_id.Clear()
+        column_ts_arriv_category_name = DataTree.Columns.ColumnByName("Category_Name")
+        For i As Integer = 0 To DataTree.Nodes.Count - 1
+            If DataTree.Nodes(i).Level = 0 Then
+                getMappedCategoriesChild(DataTree.Nodes(i))
+            End If
+        Next
     End Sub
 
     Private Sub getMappedCategoriesChild(ByVal rootnode As TreeListNode)
-        Try
-            Dim col As TreeListColumn = DataTree.Columns.ColumnByName("category")
-            For i As Integer = 0 To rootnode.Nodes.Count - 1
-                If rootnode.Nodes(i).CheckState = CheckState.Checked Then
-                    ' This is assigned once per checked child and overwritten each time, so
-                    ' TextEdit1 ends up with the value from the last root that has a checked
-                    ' child.
-                    ServiceRegistry.GetSlot08().TextEdit1.Text = CStr(rootnode.GetValue(col))
-                    ' Child rows put the query's category_id as the sixth value, which lands in
-                    ' the sixth column added, "Category_Name". Ids are collected from there as
-                    ' strings.
-                    arr_id.Add(CStr(rootnode.Nodes(i).GetValue(column_ts_arriv_category_name)))
-                End If
-            Next
-        Catch
-            Throw
-        End Try
+        Dim col As TreeListColumn = DataTree.Columns.ColumnByName("category")
+        For i As Integer = 0 To rootnode.Nodes.Count - 1
+            If rootnode.Nodes(i).CheckState = CheckState.Checked Then
+                ' This is assigned once per checked child and overwritten each time, so
+                ' TextEdit1 ends up with the value from the last root that has a checked
+                ' child.
+                ServiceRegistry.GetSlot08().TextEdit1.Text = CStr(rootnode.GetValue(col))
+                ' Child rows put the query's category_id as the sixth value, which lands in
+                ' the sixth column added, "Category_Name". Ids are collected from there as
+                ' strings.
+                arr_id.Add(CStr(rootnode.Nodes(i).GetValue(column_ts_arriv_category_name)))
+            End If
+        Next
     End Sub
 
     Private Sub refreshCategoriesAdded()
