@@ -269,42 +269,37 @@ Public NotInheritable Class UpdateForm2
                     ArchiveService.ExtractZipWithLog(Nazwa_pliku_Pierwszego_Pliku, Folder_Pobierania, True, AppHelper.CombinePathSegments(Folder_Aplikacji, Nazwa_Instalatora & CallerVerifier.GetString2(-1144387815)), Me.List_Log_Pobierania)
 
 
-                    Try
-                        SqlParameters = New List(Of SqlParameter)
-                        SqlParameter_Nazwa_Dokumentu = New SqlParameter()
-                        SqlParameter_Nazwa_Dokumentu.ParameterName = "@Blad_Logowania"
-                        SqlParameter_Nazwa_Dokumentu.DbType = DbType.Double
-                        SqlParameter_Nazwa_Dokumentu.Value = Wynik_Logowania
-                        SqlParameters.Add(SqlParameter_Nazwa_Dokumentu)
+                    SqlParameters = New List(Of SqlParameter)
+                    SqlParameter_Nazwa_Dokumentu = New SqlParameter()
+                    SqlParameter_Nazwa_Dokumentu.ParameterName = "@Blad_Logowania"
+                    SqlParameter_Nazwa_Dokumentu.DbType = DbType.Double
+                    SqlParameter_Nazwa_Dokumentu.Value = Wynik_Logowania
+                    SqlParameters.Add(SqlParameter_Nazwa_Dokumentu)
 
-                        dt = DataAccess.LoadDataTable(CallerVerifier.GetString2(-1144385884), SqlParameters,
-                       CallerVerifier.GetString2(-1144099859), String.Empty, 10)
+                    dt = DataAccess.LoadDataTable(CallerVerifier.GetString2(-1144385884), SqlParameters,
+                   CallerVerifier.GetString2(-1144099859), String.Empty, 10)
 
-                        For Each dr As DataRow In dt.Rows
-                            Me.ProgressBar_Pobieranie.PerformStep()
-                            Me.ProgressBar_Pobieranie.Update()
-                            Me.LabelControl2.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144146270)) & CallerVerifier.GetString2(-1144118488) & Me.ProgressBar_Pobieranie.EditValue.ToString & CallerVerifier.GetString2(-1144118488) & TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144118488) & Ilosc_Plikow_Int.ToString
-                            Sciezka_Aplikacji = AppHelper.CombinePathSegments(Folder_Pobierania, dr(CallerVerifier.GetString2(-1144101327)).ToString & CallerVerifier.GetString2(-1144173060))
+                    For Each dr As DataRow In dt.Rows
+                        Me.ProgressBar_Pobieranie.PerformStep()
+                        Me.ProgressBar_Pobieranie.Update()
+                        Me.LabelControl2.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144146270)) & CallerVerifier.GetString2(-1144118488) & Me.ProgressBar_Pobieranie.EditValue.ToString & CallerVerifier.GetString2(-1144118488) & TranslationModule.Translate(CallerVerifier.GetString2(-1144058935)) & CallerVerifier.GetString2(-1144118488) & Ilosc_Plikow_Int.ToString
+                        Sciezka_Aplikacji = AppHelper.CombinePathSegments(Folder_Pobierania, dr(CallerVerifier.GetString2(-1144101327)).ToString & CallerVerifier.GetString2(-1144173060))
 
-                            Me.List_Log_Pobierania.Items.Insert(0, TranslationModule.Translate(CallerVerifier.GetString2(-1144385895)) & Sciezka_Aplikacji)
-                            If FileDownloader.DownloadFile(AppHelper.CombineUrlSegments(Adres_Pobierania, CStr(dr(CallerVerifier.GetString2(-1144385954)))),
-                    Sciezka_Aplikacji, Me.ProgressBar_Info_Pierwszego_Pliku, Me.LabelControl_Data_Publikacji,
-                    Me.LabelControl16, True, False) Then
-                                Me.List_Log_Pobierania.Items.Insert(0, TranslationModule.Translate(CallerVerifier.GetString2(-1144386015)) & Sciezka_Aplikacji)
-                                If dr(CallerVerifier.GetString2(-1144385556)) = 1 Then
-                                    Folder_Docelowy = Folder_Aplikacji
-                                Else
-                                    Folder_Docelowy = MainMenuHelper.ServerAddress
-                                End If
-                                ArchiveService.ExtractZipWithLog(Sciezka_Aplikacji, Folder_Pobierania, CBool(dr(CallerVerifier.GetString2(-1144385551))), AppHelper.CombinePathSegments(Folder_Docelowy, CStr(dr(CallerVerifier.GetString2(-1144385599)))), Me.List_Log_Pobierania)
+                        Me.List_Log_Pobierania.Items.Insert(0, TranslationModule.Translate(CallerVerifier.GetString2(-1144385895)) & Sciezka_Aplikacji)
+                        If FileDownloader.DownloadFile(AppHelper.CombineUrlSegments(Adres_Pobierania, CStr(dr(CallerVerifier.GetString2(-1144385954)))),
+                Sciezka_Aplikacji, Me.ProgressBar_Info_Pierwszego_Pliku, Me.LabelControl_Data_Publikacji,
+                Me.LabelControl16, True, False) Then
+                            Me.List_Log_Pobierania.Items.Insert(0, TranslationModule.Translate(CallerVerifier.GetString2(-1144386015)) & Sciezka_Aplikacji)
+                            If dr(CallerVerifier.GetString2(-1144385556)) = 1 Then
+                                Folder_Docelowy = Folder_Aplikacji
                             Else
-                                Exit Sub
+                                Folder_Docelowy = MainMenuHelper.ServerAddress
                             End If
-                        Next
-
-                    Catch es As Exception
-                        Throw
-                    End Try
+                            ArchiveService.ExtractZipWithLog(Sciezka_Aplikacji, Folder_Pobierania, CBool(dr(CallerVerifier.GetString2(-1144385551))), AppHelper.CombinePathSegments(Folder_Docelowy, CStr(dr(CallerVerifier.GetString2(-1144385599)))), Me.List_Log_Pobierania)
+                        Else
+                            Exit Sub
+                        End If
+                    Next
 
 
                     Me.List_Log_Pobierania.Items.Insert(0, TranslationModule.Translate(CallerVerifier.GetString2(-1144140646)))
