@@ -87,19 +87,10 @@ Partial Public NotInheritable Class SettingsForm2
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
-        ' These steps together decide the supplier text. If the element holds text, that
-        ' text wins. If the element is present but empty, the fallback is applied again after the
-        ' second read. If the element is absent, the fallback appears only when
-        ' the editor was already empty; otherwise its previous text stays.
-        Try
-            SupplierTextEdit.Text = root.Element(CallerVerifier.GetString2(-1144377328)).Value
-        Catch ex As Exception
-        End Try
-        ' This runs between two reads of the same element; the check is repeated after the
-        ' second read.
-        If SupplierTextEdit.Text = String.Empty Then SupplierTextEdit.Text = CallerVerifier.GetString2(-1142273518)
-        ' This reads the same element as the first read. A present but empty value therefore
-        ' replaces the fallback just set.
+        ' These two steps together decide the supplier text. If the element holds text, that
+        ' text wins. If the element is present but empty, the fallback is applied. If the element
+        ' is absent, the fallback appears only when the editor was already empty; otherwise its
+        ' previous text stays.
         Try
             SupplierTextEdit.Text = root.Element(CallerVerifier.GetString2(-1144377328)).Value
         Catch ex As Exception
