@@ -172,116 +172,108 @@ Public NotInheritable Class ReportParametersForm5
     End Sub
 
     Private Function BuildFullDataSet() As DataSet
-        Try
-            dsq = New DataSet
+        dsq = New DataSet
 
-            If DataAccess.IsDirty Then
-                DataAccess.ReopenConnection(DataAccess.Connection)
-                Dim osa As SqlClient.SqlDataAdapter = Nothing
-                osa = New SqlClient.SqlDataAdapter(BuildMasterQuery(), DataAccess.ConnectionString)
-                osa.Fill(dsq, CallerVerifier.GetString2(-1144242247))
-                osa.SelectCommand.CommandText = BuildDetailQuery()
-                osa.Fill(dsq, CallerVerifier.GetString2(-1144746991))
-                osa.SelectCommand.CommandText = BuildSourceQuery()
-                osa.Fill(dsq, CallerVerifier.GetString2(-1142196578))
-                osa.SelectCommand.CommandText = BuildSourceUpdateQuery()
-                osa.Fill(dsq, CallerVerifier.GetString2(-1142196629))
-            Else
-                DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
-                Dim oa As New OleDb.OleDbDataAdapter(BuildMasterQuery(), DataAccess2.SharedConnection)
-                oa.Fill(dsq, CallerVerifier.GetString2(-1144242247))
-                oa.SelectCommand.CommandText = BuildDetailQuery()
-                oa.Fill(dsq, CallerVerifier.GetString2(-1144746991))
-                oa.SelectCommand.CommandText = BuildSourceQuery()
-                oa.Fill(dsq, CallerVerifier.GetString2(-1142196578))
-                oa.SelectCommand.CommandText = BuildSourceUpdateQuery()
-                oa.Fill(dsq, CallerVerifier.GetString2(-1142196629))
-            End If
+        If DataAccess.IsDirty Then
+            DataAccess.ReopenConnection(DataAccess.Connection)
+            Dim osa As SqlClient.SqlDataAdapter = Nothing
+            osa = New SqlClient.SqlDataAdapter(BuildMasterQuery(), DataAccess.ConnectionString)
+            osa.Fill(dsq, CallerVerifier.GetString2(-1144242247))
+            osa.SelectCommand.CommandText = BuildDetailQuery()
+            osa.Fill(dsq, CallerVerifier.GetString2(-1144746991))
+            osa.SelectCommand.CommandText = BuildSourceQuery()
+            osa.Fill(dsq, CallerVerifier.GetString2(-1142196578))
+            osa.SelectCommand.CommandText = BuildSourceUpdateQuery()
+            osa.Fill(dsq, CallerVerifier.GetString2(-1142196629))
+        Else
+            DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
+            Dim oa As New OleDb.OleDbDataAdapter(BuildMasterQuery(), DataAccess2.SharedConnection)
+            oa.Fill(dsq, CallerVerifier.GetString2(-1144242247))
+            oa.SelectCommand.CommandText = BuildDetailQuery()
+            oa.Fill(dsq, CallerVerifier.GetString2(-1144746991))
+            oa.SelectCommand.CommandText = BuildSourceQuery()
+            oa.Fill(dsq, CallerVerifier.GetString2(-1142196578))
+            oa.SelectCommand.CommandText = BuildSourceUpdateQuery()
+            oa.Fill(dsq, CallerVerifier.GetString2(-1142196629))
+        End If
 
-            dsq.Tables(CallerVerifier.GetString2(-1144746991)).PrimaryKey =
-                         New DataColumn() _
-                         {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("kode"),
-                         dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("nourut")}
+        dsq.Tables(CallerVerifier.GetString2(-1144746991)).PrimaryKey =
+                     New DataColumn() _
+                     {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("kode"),
+                     dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("nourut")}
 
-            If ApplyFilterCheck.Checked = False Then
-                Dim mXid As String = DataAccess2.JoinColumnValues(dsq.Tables(CallerVerifier.GetString2(-1144746991)), "Id")
-                If mXid.Length > 0 Then dsq.Tables(CallerVerifier.GetString2(-1144242247)).DefaultView.RowFilter = CallerVerifier.GetString2(-1142382946) & mXid
-            End If
+        If ApplyFilterCheck.Checked = False Then
+            Dim mXid As String = DataAccess2.JoinColumnValues(dsq.Tables(CallerVerifier.GetString2(-1144746991)), "Id")
+            If mXid.Length > 0 Then dsq.Tables(CallerVerifier.GetString2(-1144242247)).DefaultView.RowFilter = CallerVerifier.GetString2(-1142382946) & mXid
+        End If
 
-            Dim pc() As DataColumn
-            Dim cc() As DataColumn
-            Dim rel As DataRelation
+        Dim pc() As DataColumn
+        Dim cc() As DataColumn
+        Dim rel As DataRelation
 
-            pc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144242247)).Columns("Id")}
-            cc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("Id")}
-            rel = New DataRelation(CallerVerifier.GetString2(-1142347412), pc, cc)
-            dsq.Relations.Add(rel)
+        pc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144242247)).Columns("Id")}
+        cc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("Id")}
+        rel = New DataRelation(CallerVerifier.GetString2(-1142347412), pc, cc)
+        dsq.Relations.Add(rel)
 
-            pc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("nourut")}
-            cc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1142196578)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1142196578)).Columns("nourut")}
-            rel = New DataRelation(CallerVerifier.GetString2(-1142196620), pc, cc, False)
-            dsq.Relations.Add(rel)
+        pc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("nourut")}
+        cc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1142196578)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1142196578)).Columns("nourut")}
+        rel = New DataRelation(CallerVerifier.GetString2(-1142196620), pc, cc, False)
+        dsq.Relations.Add(rel)
 
-            pc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1142196578)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1142196578)).Columns("nourut"), dsq.Tables(CallerVerifier.GetString2(-1142196578)).Columns(CallerVerifier.GetString2(-1144506837))}
-            cc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1142196629)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1142196629)).Columns("nourut"), dsq.Tables(CallerVerifier.GetString2(-1142196629)).Columns(CallerVerifier.GetString2(-1144506837))}
-            rel = New DataRelation(CallerVerifier.GetString2(-1142196666), pc, cc, False)
-            dsq.Relations.Add(rel)
+        pc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1142196578)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1142196578)).Columns("nourut"), dsq.Tables(CallerVerifier.GetString2(-1142196578)).Columns(CallerVerifier.GetString2(-1144506837))}
+        cc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1142196629)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1142196629)).Columns("nourut"), dsq.Tables(CallerVerifier.GetString2(-1142196629)).Columns(CallerVerifier.GetString2(-1144506837))}
+        rel = New DataRelation(CallerVerifier.GetString2(-1142196666), pc, cc, False)
+        dsq.Relations.Add(rel)
 
-            Return dsq
-        Catch ex As Exception
-            Throw
-        End Try
+        Return dsq
     End Function
 
     Private Function BuildDataSet() As DataSet
-        Try
-            dsq = New DataSet
-            If DataAccess.IsDirty Then
-                Dim osa As SqlClient.SqlDataAdapter = Nothing
-                DataAccess.ReopenConnection(DataAccess.Connection)
+        dsq = New DataSet
+        If DataAccess.IsDirty Then
+            Dim osa As SqlClient.SqlDataAdapter = Nothing
+            DataAccess.ReopenConnection(DataAccess.Connection)
 
-                osa = New SqlClient.SqlDataAdapter(BuildMasterQuery(), DataAccess.ConnectionString)
-                osa.Fill(dsq, CallerVerifier.GetString2(-1144242247))
-                osa.SelectCommand.CommandText = BuildDetailQuery()
-                osa.Fill(dsq, CallerVerifier.GetString2(-1144746991))
-                osa.SelectCommand.CommandText = BuildSourceUpdateQuery()
-                osa.Fill(dsq, CallerVerifier.GetString2(-1142196629))
-            Else
-                DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
-                Dim oa As New OleDb.OleDbDataAdapter(BuildMasterQuery(), DataAccess2.SharedConnection)
-                oa.Fill(dsq, CallerVerifier.GetString2(-1144242247))
-                oa.SelectCommand.CommandText = BuildDetailQuery()
-                oa.Fill(dsq, CallerVerifier.GetString2(-1144746991))
-                oa.SelectCommand.CommandText = BuildSourceUpdateQuery()
-                oa.Fill(dsq, CallerVerifier.GetString2(-1142196629))
-            End If
+            osa = New SqlClient.SqlDataAdapter(BuildMasterQuery(), DataAccess.ConnectionString)
+            osa.Fill(dsq, CallerVerifier.GetString2(-1144242247))
+            osa.SelectCommand.CommandText = BuildDetailQuery()
+            osa.Fill(dsq, CallerVerifier.GetString2(-1144746991))
+            osa.SelectCommand.CommandText = BuildSourceUpdateQuery()
+            osa.Fill(dsq, CallerVerifier.GetString2(-1142196629))
+        Else
+            DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
+            Dim oa As New OleDb.OleDbDataAdapter(BuildMasterQuery(), DataAccess2.SharedConnection)
+            oa.Fill(dsq, CallerVerifier.GetString2(-1144242247))
+            oa.SelectCommand.CommandText = BuildDetailQuery()
+            oa.Fill(dsq, CallerVerifier.GetString2(-1144746991))
+            oa.SelectCommand.CommandText = BuildSourceUpdateQuery()
+            oa.Fill(dsq, CallerVerifier.GetString2(-1142196629))
+        End If
 
-            dsq.Tables(CallerVerifier.GetString2(-1144746991)).PrimaryKey =
-                         New DataColumn() _
-                         {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("kode"),
-                         dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("nourut")}
+        dsq.Tables(CallerVerifier.GetString2(-1144746991)).PrimaryKey =
+                     New DataColumn() _
+                     {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("kode"),
+                     dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("nourut")}
 
-            Dim mXid As String = DataAccess2.JoinColumnValues(dsq.Tables(CallerVerifier.GetString2(-1144746991)), "Id")
-            If mXid.Length > 0 Then dsq.Tables(CallerVerifier.GetString2(-1144242247)).DefaultView.RowFilter = CallerVerifier.GetString2(-1142382946) & mXid
+        Dim mXid As String = DataAccess2.JoinColumnValues(dsq.Tables(CallerVerifier.GetString2(-1144746991)), "Id")
+        If mXid.Length > 0 Then dsq.Tables(CallerVerifier.GetString2(-1144242247)).DefaultView.RowFilter = CallerVerifier.GetString2(-1142382946) & mXid
 
-            Dim pc() As DataColumn
-            Dim cc() As DataColumn
-            Dim rel As DataRelation
+        Dim pc() As DataColumn
+        Dim cc() As DataColumn
+        Dim rel As DataRelation
 
-            pc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144242247)).Columns("Id")}
-            cc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("Id")}
-            rel = New DataRelation(CallerVerifier.GetString2(-1142347412), pc, cc)
-            dsq.Relations.Add(rel)
+        pc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144242247)).Columns("Id")}
+        cc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("Id")}
+        rel = New DataRelation(CallerVerifier.GetString2(-1142347412), pc, cc)
+        dsq.Relations.Add(rel)
 
-            pc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("nourut")}
-            cc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1142196629)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1142196629)).Columns("nourut")}
-            rel = New DataRelation(CallerVerifier.GetString2(-1142196666), pc, cc, False)
-            dsq.Relations.Add(rel)
+        pc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1144746991)).Columns("nourut")}
+        cc = New DataColumn() {dsq.Tables(CallerVerifier.GetString2(-1142196629)).Columns("kode"), dsq.Tables(CallerVerifier.GetString2(-1142196629)).Columns("nourut")}
+        rel = New DataRelation(CallerVerifier.GetString2(-1142196666), pc, cc, False)
+        dsq.Relations.Add(rel)
 
-            Return dsq
-        Catch ex As Exception
-            Throw
-        End Try
+        Return dsq
     End Function
 
     Private Sub btExportPdf_Click(sender As Object, e As EventArgs) Handles ListButton.Click
