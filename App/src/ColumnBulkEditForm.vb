@@ -7,6 +7,7 @@ Public NotInheritable Class ColumnBulkEditForm
 
     Private MyGrid As DevExpress.XtraGrid.Views.Grid.GridView
     Private MyGridDuplicate As DevExpress.XtraGrid.Views.Grid.GridView
+    Private IsBulkEditRunning As Boolean
 
     ''' <summary>
     ''' vGrid is the grid whose cells are changed. vGridDuplicate receives the duplicate report.
@@ -30,8 +31,16 @@ Public NotInheritable Class ColumnBulkEditForm
         End Try
     End Sub
 
+    Private Sub ColumnBulkEditForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If IsBulkEditRunning Then
+            e.Cancel = True
+        End If
+    End Sub
+
     Private Sub ReplaceButton_Click(sender As Object, e As EventArgs) Handles ReplaceButton.Click
+        If IsBulkEditRunning Then Exit Sub
         Try
+            IsBulkEditRunning = True
             If ColumnIndexEdit.EditValue > MyGrid.Columns.Count Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("Coloana {0} nu exist! Coloana maxima {1}"), ColumnIndexEdit.Text, MyGrid.Columns.Count), TranslationModule.Translate("Sistem"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
@@ -56,9 +65,14 @@ Public NotInheritable Class ColumnBulkEditForm
                 Me.ProgressBar.Properties.Minimum = 0
                 Me.ProgressBar.EditValue = 0
                 Dim sText As String
+                Dim SourceRows As New List(Of Integer)
+                For j As Integer = 0 To MyGrid.DataRowCount - 1
+                    SourceRows.Add(MyGrid.GetDataSourceRowIndex(j))
+                Next
                 ' Row handles 0 to DataRowCount - 1 address the data rows in their current view
                 ' order.
                 For i As Integer = 0 To MyGrid.DataRowCount - 1
+                    Dim RowHandle As Integer = MyGrid.GetRowHandle(SourceRows(i))
                     cTextpr = (i + 1).ToString + TranslationModule.Translate(" inlocuit")
                     ProgressBar.PerformStep()
                     ProgressBar.Update()
@@ -70,13 +84,13 @@ Public NotInheritable Class ColumnBulkEditForm
 
                     ' Focusing each row scrolls the grid to it, so the user can watch the edit
                     ' move through the table.
-                    MyGrid.FocusedRowHandle = i
+                    MyGrid.FocusedRowHandle = RowHandle
                     MyGrid.MakeRowVisible(MyGrid.FocusedRowHandle)
 
                     ' DBNull cells are skipped entirely, so the fill-empty mode below never
                     ' reaches them and they are not counted.
-                    If Not MyGrid.GetRowCellValue(i, ColumnNeed) Is DBNull.Value Then
-                        Dim sTextNew As String = CStr(MyGrid.GetRowCellValue(i, ColumnNeed))
+                    If Not MyGrid.GetRowCellValue(RowHandle, ColumnNeed) Is DBNull.Value Then
+                        Dim sTextNew As String = CStr(MyGrid.GetRowCellValue(RowHandle, ColumnNeed))
                         sText = sTextNew
 
                         ' With no search text, only cells that are already empty get the
@@ -99,7 +113,7 @@ Public NotInheritable Class ColumnBulkEditForm
                         ' Each write is wrapped in its own update block, so the grid redraws once
                         ' per row.
                         MyGrid.BeginUpdate()
-                        MyGrid.SetRowCellValue(i, ColumnNeed, sTextNew)
+                        MyGrid.SetRowCellValue(RowHandle, ColumnNeed, sTextNew)
                         MyGrid.EndUpdate()
                     End If
 
@@ -112,11 +126,15 @@ Public NotInheritable Class ColumnBulkEditForm
             GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate("{0} continutului celulelor inlocuit!"), inlocuite), 5000)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
+            IsBulkEditRunning = False
         End Try
     End Sub
 
     Private Sub PrependButton_Click(sender As Object, e As EventArgs) Handles PrependButton.Click
+        If IsBulkEditRunning Then Exit Sub
         Try
+            IsBulkEditRunning = True
             If ColumnIndexEdit.EditValue > MyGrid.Columns.Count Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("Coloana {0} nu exist! Coloana maxima {1}"), ColumnIndexEdit.Text, MyGrid.Columns.Count), TranslationModule.Translate("Sistem"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
@@ -144,6 +162,11 @@ Public NotInheritable Class ColumnBulkEditForm
                 ColumnNew = MyGrid.Columns(Convert.ToInt32(SourceColumnEdit.EditValue) - 1)
             End If
 
+            Dim SourceRows As New List(Of Integer)
+            For j As Integer = 0 To MyGrid.DataRowCount - 1
+                SourceRows.Add(MyGrid.GetDataSourceRowIndex(j))
+            Next
+
             If MyGrid.DataRowCount > 0 Then
                 Me.ProgressBar.Properties.Step = 1
                 Me.ProgressBar.Properties.PercentView = False
@@ -158,13 +181,14 @@ Public NotInheritable Class ColumnBulkEditForm
                     StatusLabel.Text = cTextpr
                     Me.Refresh()
 
-                    MyGrid.FocusedRowHandle = i
+                    Dim RowHandle As Integer = MyGrid.GetRowHandle(SourceRows(i))
+                    MyGrid.FocusedRowHandle = RowHandle
                     MyGrid.MakeRowVisible(MyGrid.FocusedRowHandle)
 
-                    Dim sTextOld As String = AppHelper.ToStringOrEmpty(MyGrid.GetRowCellValue(i, ColumnNeed))
+                    Dim sTextOld As String = AppHelper.ToStringOrEmpty(MyGrid.GetRowCellValue(RowHandle, ColumnNeed))
                     Dim sTextNew As String
                     If SourceColumnEdit.Text <> "" Then
-                        sTextNew = AppHelper.ToStringOrEmpty(MyGrid.GetRowCellValue(i, ColumnNew))
+                        sTextNew = AppHelper.ToStringOrEmpty(MyGrid.GetRowCellValue(RowHandle, ColumnNew))
                     Else
                         sTextNew = ValueEdit.Text
                     End If
@@ -175,7 +199,7 @@ Public NotInheritable Class ColumnBulkEditForm
                         ' This appends after the existing text. For example, "Ion" with source
                         ' "Pop" becomes "Ion Pop" when the check box is set, and "IonPop" when it
                         ' is not.
-                        MyGrid.SetRowCellValue(i, ColumnNeed, sTextOld & IIf(AddSpaceCheck.Checked, " ", String.Empty) & sTextNew)
+                        MyGrid.SetRowCellValue(RowHandle, ColumnNeed, sTextOld & IIf(AddSpaceCheck.Checked, " ", String.Empty) & sTextNew)
                         inlocuite = inlocuite + 1
                         MyGrid.EndUpdate()
                     End If
@@ -188,13 +212,17 @@ Public NotInheritable Class ColumnBulkEditForm
             GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate("{0} continutului celulelor inlocuit!"), inlocuite), 5000)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
+            IsBulkEditRunning = False
         End Try
 
 
     End Sub
 
     Private Sub DuplicatesButton_Click(sender As Object, e As EventArgs) Handles DuplicatesButton.Click
+        If IsBulkEditRunning Then Exit Sub
         Try
+            IsBulkEditRunning = True
             If ColumnIndexEdit.EditValue > MyGrid.Columns.Count Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("Coloana {0} nu exist! Coloana maxima {1}"), ColumnIndexEdit.Text, MyGrid.Columns.Count), TranslationModule.Translate("Sistem"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
@@ -250,6 +278,8 @@ Public NotInheritable Class ColumnBulkEditForm
             GridHelper.ShowErrorAlert(TranslationModule.Translate("Task-ul de verificare randamente s-a terminat, verifica erorile..."), 5000)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
+            IsBulkEditRunning = False
         End Try
     End Sub
 
