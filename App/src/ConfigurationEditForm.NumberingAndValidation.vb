@@ -155,7 +155,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
             ' at positions 3 to 6, segmentStart stops at 2 and codePart is Substring(3, 4).
             lastPlaceholderIndex = mask.LastIndexOf(CallerVerifier.GetString2(-1144099316))
             segmentStart = lastPlaceholderIndex - 1
-            Do While segmentStart > 0 And mask.Substring(segmentStart, 1) = CallerVerifier.GetString2(-1144099316)
+            Do While segmentStart >= 0 AndAlso mask.Substring(segmentStart, 1) = CallerVerifier.GetString2(-1144099316)
                 segmentStart -= 1
             Loop
 
@@ -234,7 +234,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
 
             lastPlaceholderIndex = mask.LastIndexOf(CallerVerifier.GetString2(-1144099316))
             segmentStart = lastPlaceholderIndex - 1
-            Do While segmentStart > 0 And mask.Substring(segmentStart, 1) = CallerVerifier.GetString2(-1144099316)
+            Do While segmentStart >= 0 AndAlso mask.Substring(segmentStart, 1) = CallerVerifier.GetString2(-1144099316)
                 segmentStart -= 1
             Loop
 
