@@ -75,6 +75,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
                         sqlCommand.ExecuteNonQuery()
                     Catch ex As Exception
                         sqlTransaction.Rollback()
+                        sqlConnection.Close()
                         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                         Exit Sub
                     End Try
@@ -100,6 +101,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
                             sqlCommand.ExecuteNonQuery()
                         Catch ex As Exception
                             sqlTransaction.Rollback()
+                            sqlConnection.Close()
                             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                             Exit Sub
                         End Try
@@ -133,6 +135,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
                         sqlCommand.ExecuteNonQuery()
                     Catch ex As Exception
                         sqlTransaction.Rollback()
+                        sqlConnection.Close()
                         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                         Exit Sub
                     End Try
@@ -140,12 +143,6 @@ Partial Public NotInheritable Class ConfigurationEditForm
                 End If
                 sqlTransaction.Commit()
                 sqlConnection.Close()
-                If _isNewRecord = True Then
-                    CloseWithResultAndCount(newId, detailId)
-                Else
-                    CloseWithResultAndCount(_recordId, 0)
-
-                End If
             Else
                 Dim oleConnection As OleDbConnection = New OleDbConnection(DataAccess2.ConnectionString)
                 oleCommand = New OleDbCommand
@@ -178,6 +175,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
                         oleCommand.ExecuteNonQuery()
                     Catch ex As Exception
                         oleTransaction.Rollback()
+                        oleConnection.Close()
                         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                         Exit Sub
                     End Try
@@ -205,6 +203,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
 
                         Catch ex As Exception
                             oleTransaction.Rollback()
+                            oleConnection.Close()
                             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                             Exit Sub
                         End Try
@@ -238,6 +237,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
                         oleCommand.ExecuteNonQuery()
                     Catch ex As Exception
                         oleTransaction.Rollback()
+                        oleConnection.Close()
                         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                         Exit Sub
                     End Try
