@@ -790,7 +790,7 @@ Partial Class ConfigurationForm2
         Me.MainTextEdit.Properties.Appearance.Options.UseTextOptions = True
         Me.MainTextEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.MainTextEdit.Properties.Mask.EditMask = "AA-000000000000"
-        Me.MainTextEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.MainTextEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Simple
         Me.MainTextEdit.Properties.Mask.UseMaskAsDisplayFormat = True
         Me.MainTextEdit.Size = New System.Drawing.Size(58, 20)
         Me.MainTextEdit.TabIndex = 547
