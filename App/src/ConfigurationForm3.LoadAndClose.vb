@@ -37,6 +37,7 @@ Partial Public NotInheritable Class ConfigurationForm3
             If _cachedEntry.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Return
             End If
 
             _dataSourceName = CallerVerifier.GetString2(-1144101327)
