@@ -124,8 +124,8 @@ Public NotInheritable Class ConnectionSettingsForm
                         DataAccess.ControlTypeName = "Data Source=" & ServerCombo.Text & ";Initial Catalog=" & ServerBox.Text & ";Persist Security Info=True;Integrated Security=False;User ID=" & DatabaseBox.Text & ";Password=" & PasswordBox.Text & ";"
                     Else
                         DataAccess.ControlTypeName = "Data Source=" & ServerCombo.Text & ";Initial Catalog=" & ServerBox.Text & ";Persist Security Info=True;Integrated Security=True"
+                        DataAccess.ControlTypeName += ";Trusted_Connection=Yes"
                     End If
-                    DataAccess.ControlTypeName += ";Trusted_Connection=Yes"
                 End If
                 DataAccess.ControlTypeName = DataAccess.ControlTypeName & ";Connection Timeout=" & PortSpin.Text & ";"
 
@@ -199,9 +199,9 @@ Public NotInheritable Class ConnectionSettingsForm
             For i As Integer = 0 To list1.Count - 1
                 Dim rw As DataRow = sts.NewRow()
                 rw("cjmeno") = list1(i)
-                rw("database") = list2(i)
-                rw("user") = list3(i)
-                rw("heslo") = list4(i)
+                rw("database") = If(i < list2.Count, list2(i), String.Empty)
+                rw("user") = If(i < list3.Count, list3(i), String.Empty)
+                rw("heslo") = If(i < list4.Count, list4(i), String.Empty)
                 sts.Rows.Add(rw)
             Next
 
