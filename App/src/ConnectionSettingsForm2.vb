@@ -102,7 +102,7 @@ Public NotInheritable Class ConnectionSettingsForm2
             If flag = False Then
                 DataAccess.BaseUrl = "Data Source=" & serverList(ComboBox1.SelectedIndex) & ";Initial Catalog=" & nameList(ComboBox1.SelectedIndex) & ";Persist Security Info=True;User ID=" & userList(ComboBox1.SelectedIndex) & ";Password=" & passwordList(ComboBox1.SelectedIndex) & ";"
             Else
-                DataAccess.BaseUrl = "Data Source=" & serverList(ComboBox1.SelectedIndex) & ";Initial Catalog=" & nameList(ComboBox1.SelectedIndex) & ";Persist Security Info=True;"
+                DataAccess.BaseUrl = "Data Source=" & serverList(ComboBox1.SelectedIndex) & ";Initial Catalog=" & nameList(ComboBox1.SelectedIndex) & ";Persist Security Info=True;Integrated Security=True;"
             End If
 
             ' The built string stays in DataAccess.BaseUrl even when opening fails.
