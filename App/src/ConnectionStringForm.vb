@@ -93,12 +93,12 @@ Public NotInheritable Class ConnectionStringForm
                     DataAccess.RunShellCommandAlt(ServerEdit.Text, Nothing, False, True)
                 Catch
                 End Try
-                DataAccess.BaseUrl = "Server=" & ServerEdit.Text & ";Initial Catalog=" & FilePathEdit.Text & ";"
+                DataAccess.BaseUrl = "Server=" & ServerEdit.Text & ";Initial Catalog=" & FilePathEdit.Text & ";Integrated Security=True;"
             Else
                 If IntegratedSecurityCheck.Checked = False Then
-                    DataAccess.BaseUrl = "Server=" & ServerEdit.Text & ";Database=" & DatabaseEdit.Text & ";User id=" & UserEdit.Text & ";Password=" & PasswordEdit.Text & ";"
+                    DataAccess.BaseUrl = (New SqlConnectionStringBuilder With {.DataSource = ServerEdit.Text, .InitialCatalog = DatabaseEdit.Text, .UserID = UserEdit.Text, .Password = PasswordEdit.Text}).ConnectionString & ";"
                 Else
-                    DataAccess.BaseUrl = "Server=" & ServerEdit.Text & ";Database=" & DatabaseEdit.Text & ";"
+                    DataAccess.BaseUrl = "Server=" & ServerEdit.Text & ";Database=" & DatabaseEdit.Text & ";Integrated Security=True;"
                 End If
             End If
             ' Every branch above ends with ";" so the timeout can be appended directly.
