@@ -38,6 +38,7 @@ Partial Public NotInheritable Class ContactEditForm
             ' keep only the first row. With no rows, every field keeps its designer value.
             If DataAccess.IsDirty Then
                 Dim reader_sql As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, _currentTitle, True)
+                Try
                 If reader_sql.HasRows Then
                     reader_sql.Read()
                     ' ConvertToIntOrZero turns a null type into 0, which matches none of the
@@ -56,7 +57,7 @@ Partial Public NotInheritable Class ContactEditForm
                     End If
                     _firstRecordId = CInt(reader_sql(CallerVerifier.GetString2(-1142974386)))
                     LookUpEdit2.EditValue = AppHelper.ConvertToIntOrZero(reader_sql(CallerVerifier.GetString2(-1142584334)))
-                    TabControl1.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583135)))
+                    TextEdit7.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583135)))
                     TextEdit6.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583157)))
                     TextEdit8.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583151)))
                     MemoEdit4.Text = AppHelper.ToStringOrEmpty(reader_sql(CallerVerifier.GetString2(-1142583183)))
@@ -72,10 +73,13 @@ Partial Public NotInheritable Class ContactEditForm
                     TextEdit13.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142582807)))
                     TextEdit14.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142582797)))
                 End If
+                Finally
                 reader_sql.Close()
+                End Try
                 reader_sql = Nothing
             Else
                 Dim reader_ole As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _currentTitle, True)
+                Try
                 If reader_ole.HasRows Then
                     reader_ole.Read()
                     LookUpEdit1.EditValue = AppHelper.ConvertToIntOrZero(reader_ole(CallerVerifier.GetString2(-1144033164)))
@@ -105,7 +109,9 @@ Partial Public NotInheritable Class ContactEditForm
                     TextEdit13.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142582807)))
                     TextEdit14.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142582797)))
                 End If
+                Finally
                 reader_ole.Close()
+                End Try
                 reader_ole = Nothing
             End If
             ' Both tabs and their buttons are switched only when TextEdit11 and TextEdit12 both
@@ -162,7 +168,7 @@ Partial Public NotInheritable Class ContactEditForm
                 CallerVerifier.GetString2(-1144077568) & AppHelper.EscapeQuotes(TextEdit4.Text) &
                 CallerVerifier.GetString2(-1144077084) & AppHelper.EscapeQuotes(TextEdit3.Text) &
                 CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1142582885) & LookUpEdit2.EditValue &
-                CallerVerifier.GetString2(-1142582935) & AppHelper.EscapeQuotes(TabControl1.Text) &
+                CallerVerifier.GetString2(-1142582935) & AppHelper.EscapeQuotes(TextEdit7.Text) &
                 CallerVerifier.GetString2(-1142582921) & AppHelper.EscapeQuotes(TextEdit6.Text) &
                 CallerVerifier.GetString2(-1144077124) & AppHelper.EscapeQuotes(MemoEdit2.Text) &
                 CallerVerifier.GetString2(-1144016215) & CallerVerifier.GetString2(-1142582960) & AppHelper.EscapeQuotes(TextEdit8.Text) &
@@ -236,16 +242,16 @@ Partial Public NotInheritable Class ContactEditForm
 
     ''' <summary>
     ''' Same routing for the second section: the key is ProfileId and the targets are TextEdit7,
-    ''' MemoEdit2 and SimpleButton6. The branch still tests LookUpEdit1's type.
+    ''' MemoEdit2 and SimpleButton6. The branch tests LookUpEdit2's type.
     ''' </summary>
     Private Sub RouteSecondAction(sender As Object, e As EventArgs)
         Dim result As String = SqlClauseBuilder.FindRowValue(TableLoader.SettingsTable, CallerVerifier.GetString2(-1144019153), ProfileId)
         TerminalConfig = JsonConvert.DeserializeObject(Of PaymentGateway2.PosSettings2)(result, PaymentGateway2.JsonSettings)
-        If LookUpEdit1.EditValue = 1 Then
+        If LookUpEdit2.EditValue = 1 Then
             RunFourthAsync(TextEdit7, MemoEdit2, SimpleButton6, TerminalConfig.POS_1155_ApiKey)
-        ElseIf LookUpEdit1.EditValue = 6 Then
+        ElseIf LookUpEdit2.EditValue = 6 Then
             RunFifthAsync(TextEdit7, MemoEdit2, SimpleButton6, TerminalConfig.POS_1155_ApiKey)
-        ElseIf LookUpEdit1.EditValue = 4 Then
+        ElseIf LookUpEdit2.EditValue = 4 Then
             RunThirdAsync(TextEdit7, MemoEdit2, SimpleButton6, TerminalConfig.POS_1155_ApiKey)
         End If
     End Sub
