@@ -27,6 +27,7 @@ Partial Public NotInheritable Class ContactEditForm
                 resolvedId = "PAY-" & referenceEdit.Text.Substring(8, referenceEdit.Text.Length - 8)
             Else
                 ' Leaving inside Try still runs Finally, so the button is enabled again.
+                GridHelper.ShowTimedAlert("Error Getting PayPal Transaction Data: enter the transaction link", 10000)
                 Exit Sub
             End If
             Dim result As PaymentGateway2.TransactionResult2 = Await PaymentGateway2.GetTransactionByIdAsync(resolvedId, apiKey)
@@ -66,6 +67,7 @@ Partial Public NotInheritable Class ContactEditForm
                 ' Same conversion as in LoadTransactionById.
                 transactionId = "PAY-" & searchBox.Text.Substring(8, searchBox.Text.Length - 8)
             Else
+                GridHelper.ShowTimedAlert("Error Getting PayPal Transaction Data: enter the transaction link", 10000)
                 Exit Sub
             End If
             Dim result As PaymentGateway2.TransactionResult2 = Await PaymentGateway2.GetTransactionAsync(transactionId, apiKey)
