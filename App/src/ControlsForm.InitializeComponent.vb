@@ -195,7 +195,7 @@ Partial Public NotInheritable Class ControlsForm
         Me.TextEdit48.EditValue = "3306"
         Me.TextEdit48.Location = New System.Drawing.Point(291, 26)
         Me.TextEdit48.Name = "textEdit4"
-        Me.TextEdit48.Properties.MaxLength = 2
+        Me.TextEdit48.Properties.MaxLength = 5
         Me.TextEdit48.Size = New System.Drawing.Size(26, 20)
         ToolTipTitleItem59.Text = "Info"
         ToolTipItem69.LeftIndent = 6
@@ -342,7 +342,7 @@ Partial Public NotInheritable Class ControlsForm
         Me.TextEdit46.EditValue = "C:\"
         Me.TextEdit46.Location = New System.Drawing.Point(289, 24)
         Me.TextEdit46.Name = "textEdit8"
-        Me.TextEdit46.Properties.MaxLength = 2
+        Me.TextEdit46.Properties.MaxLength = 0
         Me.TextEdit46.Size = New System.Drawing.Size(26, 20)
         ToolTipTitleItem61.Text = "Info"
         ToolTipItem71.LeftIndent = 6
