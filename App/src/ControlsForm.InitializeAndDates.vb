@@ -50,7 +50,7 @@ Partial Public NotInheritable Class ControlsForm
             GridHelper.BindCheckedComboBoxToQuery(CheckedComboBoxEdit32, CheckedComboBoxEdit32.Tag, "ID", "Description")
             CheckedComboBoxEdit32.CheckAll()
             Dim branchList2 As String = String.Empty
-            If DataAccess.SettingsKey.GetValue("user_role_active", False) And DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Length > 0 Then
+            If DataAccess.SettingsKey.GetValue("user_role", False) And DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Length > 0 Then
                 branchList2 = DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Replace(";"c, ","c)
             End If
             BranchCheckedComboBoxEdit2.Tag = "NOT 1=0" & IIf(branchList2.Length > 0, " AND u.Branch IN " & "(" & branchList2 & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class ControlsForm
             BranchCheckedComboBoxEdit2.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, "AtTeChmeGroup", False)
             BranchCheckedComboBoxEdit2.RefreshEditValue()
             Dim branchList3 As String = String.Empty
-            If DataAccess.SettingsKey.GetValue("user_role_active", False) And DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Length > 0 Then
+            If DataAccess.SettingsKey.GetValue("user_role", False) And DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Length > 0 Then
                 branchList3 = DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Replace(";"c, ","c)
             End If
             CheckedComboBoxEdit34.Tag = "NOT 1=0" & IIf(branchList3.Length > 0, " AND u.Branch IN " & "(" & branchList3 & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
@@ -199,9 +199,11 @@ Partial Public NotInheritable Class ControlsForm
     Private Sub OpenPreview(ByVal sender As Object, ByVal e As EventArgs)
         ' The dialog receives CheckedComboBoxEdit18 itself, not a copy of its value.
         Dim selectionForm As New SelectionForm3(String.Empty, 1024, 728, String.Empty, CheckedComboBoxEdit18, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
-        ' Owning the dialog keeps it above this form and ties its lifetime to this form.
+        ' Owning the dialog keeps it above this form while it is shown.
         Me.AddOwnedForm(selectionForm)
         selectionForm.ShowDialog()
+        Me.RemoveOwnedForm(selectionForm)
+        selectionForm.Dispose()
     End Sub
     Private Sub UpdateSelectionCount(ByVal sender As Object, ByVal e As EventArgs) Handles CheckedComboBoxEdit18.EditValueChanged
         Try
