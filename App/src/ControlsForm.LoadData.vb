@@ -51,12 +51,14 @@ Partial Public NotInheritable Class ControlsForm
 
                 _currentFilter = CallerVerifier.GetString2(-1143713974)
                 _primaryTotals = DataAccess2.FillDataTable(_currentFilter, CallerVerifier.GetString2(-1143713548))
-                _primaryTotals.PrimaryKey = {_primaryTotals.Columns(CallerVerifier.GetString2(-1144746660)), _primaryTotals.Columns(CallerVerifier.GetString2(-1144125052)), _primaryTotals.Columns(CallerVerifier.GetString2(-1144118778)), _primaryTotals.Columns(CallerVerifier.GetString2(-1144484059))}
-                DataAccess.AddDecimalColumn(_primaryTotals, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0D, -1)
-                DataAccess.AddDecimalColumn(_primaryTotals, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0D, -1)
-                For Each rt1 As DataRow In _primaryTotals.Rows
-                    DataAccess.FillNullColumnsWithDefaults(rt1, False)
-                Next
+                If _primaryTotals IsNot Nothing Then
+                    _primaryTotals.PrimaryKey = {_primaryTotals.Columns(CallerVerifier.GetString2(-1144746660)), _primaryTotals.Columns(CallerVerifier.GetString2(-1144125052)), _primaryTotals.Columns(CallerVerifier.GetString2(-1144118778)), _primaryTotals.Columns(CallerVerifier.GetString2(-1144484059))}
+                    DataAccess.AddDecimalColumn(_primaryTotals, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0D, -1)
+                    DataAccess.AddDecimalColumn(_primaryTotals, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0D, -1)
+                    For Each rt1 As DataRow In _primaryTotals.Rows
+                        DataAccess.FillNullColumnsWithDefaults(rt1, False)
+                    Next
+                End If
 
                 _currentFilter = CallerVerifier.GetString2(-1143713569)
                 _secondaryRecords = DataAccess2.FillDataTable(_currentFilter, CallerVerifier.GetString2(-1143713637))
@@ -156,12 +158,14 @@ Partial Public NotInheritable Class ControlsForm
 
                 _currentFilter = CallerVerifier.GetString2(-1143724912)
                 _secondaryTargetTable = DataAccess2.FillDataTable(_currentFilter, CallerVerifier.GetString2(-1143713548))
-                _secondaryTargetTable.PrimaryKey = {_secondaryTargetTable.Columns(CallerVerifier.GetString2(-1144746660)), _secondaryTargetTable.Columns(CallerVerifier.GetString2(-1144125052)), _secondaryTargetTable.Columns(CallerVerifier.GetString2(-1144118778)), _secondaryTargetTable.Columns(CallerVerifier.GetString2(-1144484059))}
-                DataAccess.AddDecimalColumn(_secondaryTargetTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0D, -1)
-                DataAccess.AddDecimalColumn(_secondaryTargetTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0D, -1)
-                For Each rt1 As DataRow In _secondaryTargetTable.Rows
-                    DataAccess.FillNullColumnsWithDefaults(rt1, False)
-                Next
+                If _secondaryTargetTable IsNot Nothing Then
+                    _secondaryTargetTable.PrimaryKey = {_secondaryTargetTable.Columns(CallerVerifier.GetString2(-1144746660)), _secondaryTargetTable.Columns(CallerVerifier.GetString2(-1144125052)), _secondaryTargetTable.Columns(CallerVerifier.GetString2(-1144118778)), _secondaryTargetTable.Columns(CallerVerifier.GetString2(-1144484059))}
+                    DataAccess.AddDecimalColumn(_secondaryTargetTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0D, -1)
+                    DataAccess.AddDecimalColumn(_secondaryTargetTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0D, -1)
+                    For Each rt1 As DataRow In _secondaryTargetTable.Rows
+                        DataAccess.FillNullColumnsWithDefaults(rt1, False)
+                    Next
+                End If
 
                 If cari_tree.EditValue.ToString.Length > 0 Then
                     _currentFilter = CallerVerifier.GetString2(-1143725028) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143724722), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143724715) & AppHelper.FormatQuotedDate(DateEdit7.Text) & CallerVerifier.GetString2(-1144790235) & AppHelper.FormatQuotedDate(DateEdit6.Text) & CallerVerifier.GetString2(-1144100262) & IIf(cari_tree.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144963560) & cari_tree.EditValue.ToString & CallerVerifier.GetString2(-1144051193), CallerVerifier.GetString2(-1143709916)) & CallerVerifier.GetString2(-1143725285) & IIf(IsGroupListUnchanged(), String.Empty, CallerVerifier.GetString2(-1144963513) & CheckedComboBoxEdit32.EditValue & CallerVerifier.GetString2(-1144051193)) & CallerVerifier.GetString2(-1143723873) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143724722), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143723604) & CallerVerifier.GetString2(-1143723647)
