@@ -25,6 +25,7 @@ Public NotInheritable Class CopyForm
                     Dim i As Object
                     Query = "SELECT * FROM [SolbetorBase_DocPassivi] Order By [Anno] Desc"
                     Reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, Query, True)
+                    Try
                     If Reader.HasRows Then
                         While Reader.Read
                             ' CBool throws on a DBNull flag. That aborts the whole run into the
@@ -57,6 +58,9 @@ Public NotInheritable Class CopyForm
                         Reader.Close()
                         Reader = Nothing
                     End If
+                    Finally
+                        If Reader IsNot Nothing Then Reader.Close()
+                    End Try
                 Else
                     Dim Reader As OleDbDataReader
                     Dim Folder As String
@@ -64,6 +68,7 @@ Public NotInheritable Class CopyForm
                     Dim i As Object
                     Query = "SELECT * FROM [SolbetorBase_DocPassivi] Order By [Anno] Desc"
                     Reader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, Query, True)
+                    Try
                     If Reader.HasRows Then
                         While Reader.Read
                             If CBool(Reader.Item("Rilevante")) Then
@@ -84,6 +89,9 @@ Public NotInheritable Class CopyForm
                         Reader.Close()
                         Reader = Nothing
                     End If
+                    Finally
+                        If Reader IsNot Nothing Then Reader.Close()
+                    End Try
 
                 End If
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Operazione riuscita"), TranslationModule.Translate("Errore"), MessageBoxButtons.OK, MessageBoxIcon.Information)
