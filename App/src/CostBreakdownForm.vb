@@ -164,6 +164,7 @@ Public Class CostBreakdownForm
     ''' </summary>
     Private Sub xtraFormBaoCaoNguongDoanhThu_Load()
         SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
+        Dim rdrOpen As System.Data.Common.DbDataReader = Nothing
         Try
             listIDOfWarehouses.Clear()
             ' IsDirty picks SqlClient or OleDb. Both branches fill the same lists, so a change to
@@ -171,6 +172,7 @@ Public Class CostBreakdownForm
             If DataAccess.IsDirty Then
                 DataAccess.ControlTypeName = ""
                 Dim dr As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
+                rdrOpen = dr
                 If dr.HasRows Then
                     While dr.Read
                         listIDOfWarehouses.Add(CInt(dr(0)))
@@ -182,6 +184,7 @@ Public Class CostBreakdownForm
                 listIDOfProviders.Clear()
                 DataAccess.ControlTypeName = ""
                 dr = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
+                rdrOpen = dr
                 If dr.HasRows Then
                     While dr.Read
                         listIDOfProviders.Add(CInt(dr(0)))
@@ -191,6 +194,7 @@ Public Class CostBreakdownForm
             Else
                 DataAccess.ControlTypeName = ""
                 Dim dr As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+                rdrOpen = dr
                 If dr.HasRows Then
                     While dr.Read
                         listIDOfWarehouses.Add(CInt(dr(0)))
@@ -200,6 +204,7 @@ Public Class CostBreakdownForm
                 listIDOfProviders.Clear()
                 DataAccess.ControlTypeName = ""
                 dr = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+                rdrOpen = dr
                 If dr.HasRows Then
                     While dr.Read
                         listIDOfProviders.Add(CInt(dr(0)))
@@ -210,6 +215,7 @@ Public Class CostBreakdownForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Load giá trị Kho bị rỗng " + ex.Message.ToString, 10000)
         Finally
+            If rdrOpen IsNot Nothing Then rdrOpen.Close()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -295,15 +301,15 @@ Public Class CostBreakdownForm
     ''' </summary>
     Private Sub LoadTable(ByVal tree As DevExpress.XtraTreeList.TreeList)
         SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
+        Dim drsSubSub As SqlDataReader = Nothing
+        Dim drsSubSubOleDb As OleDbDataReader = Nothing
+        Dim ds, dsSub As SqlDataReader
+        Dim dsOleDb, dsSubOleDb As OleDbDataReader
         Try
             tree.BeginUnboundLoad()
             ' With RootValue 0, nodes appended with a Nothing parent become roots.
             tree.RootValue = 0
-            Dim drsSubSub As SqlDataReader
-            Dim drsSubSubOleDb As OleDbDataReader
             Dim nodeItem, nodeIDWarehouse As TreeListNode
-            Dim ds, dsSub As SqlDataReader
-            Dim dsOleDb, dsSubOleDb As OleDbDataReader
             Dim nodeIDProvider As TreeListNode
             Dim nodeIDCats As TreeListNode = Nothing
             ' The root row carries no id, and its total cell is left unset.
@@ -426,11 +432,17 @@ Public Class CostBreakdownForm
                 End If
                 dsOleDb.Close()
             End If
-            tree.EndUnboundLoad()
         Catch ex As Exception
             SplashScreenManager.CloseForm(False)
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Title_Message_Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If drsSubSub IsNot Nothing Then drsSubSub.Close()
+            If dsSub IsNot Nothing Then dsSub.Close()
+            If ds IsNot Nothing Then ds.Close()
+            If drsSubSubOleDb IsNot Nothing Then drsSubSubOleDb.Close()
+            If dsSubOleDb IsNot Nothing Then dsSubOleDb.Close()
+            If dsOleDb IsNot Nothing Then dsOleDb.Close()
+            tree.EndUnboundLoad()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
