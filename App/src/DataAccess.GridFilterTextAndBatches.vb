@@ -93,7 +93,7 @@ Partial Public NotInheritable Class DataAccess
                             sql = sql & CallerVerifier.GetString2(-1144460651) & newValues(valueIndex) & CallerVerifier.GetString2(-1144460676)
                         End If
                     ElseIf columns.Sorts(valueIndex) = CallerVerifier.GetString2(-1144460352) Then
-                        If newValues(valueIndex).Length = 0 Or newValues(valueIndex) = CallerVerifier.GetString2(-1144224437) Then
+                        If newValues(valueIndex) Is Nothing OrElse newValues(valueIndex).Length = 0 OrElse newValues(valueIndex) = CallerVerifier.GetString2(-1144224437) Then
                             If columns.Formats.Contains(columns.Fields(valueIndex)) Then
                                 sql += columns.Widths(valueIndex) & CallerVerifier.GetString2(-1144066343)
                             Else
@@ -138,6 +138,7 @@ Partial Public NotInheritable Class DataAccess
             sql &= CallerVerifier.GetString2(-1144253922)
             Return sql
         Catch ex As Exception
+            XtraMessageBox.Show(CallerVerifier.GetString2(-1144460332) & ex.Message.ToString(), CallerVerifier.GetString2(-1144026065), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Return String.Empty
         End Try
     End Function
@@ -221,7 +222,7 @@ Partial Public NotInheritable Class DataAccess
                                 sql = sql & CallerVerifier.GetString2(-1144460651) & newValues(index) & CallerVerifier.GetString2(-1144460676)
                             End If
                         ElseIf columns.Sorts(index) = CallerVerifier.GetString2(-1144460352) Then
-                            If newValues(index).Length = 0 Or newValues(index) = CallerVerifier.GetString2(-1144224437) Then
+                            If newValues(index) Is Nothing OrElse newValues(index).Length = 0 OrElse newValues(index) = CallerVerifier.GetString2(-1144224437) Then
                                 If columns.Formats.Contains(columns.Fields(index)) Then
                                     sql += columns.Widths(index) & CallerVerifier.GetString2(-1144066343)
                                 Else
@@ -261,6 +262,7 @@ Partial Public NotInheritable Class DataAccess
             End If
             Return String.Empty
         Catch ex As Exception
+            XtraMessageBox.Show(CallerVerifier.GetString2(-1144460332) & ex.Message.ToString(), CallerVerifier.GetString2(-1144026065), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Return String.Empty
         End Try
     End Function
@@ -381,12 +383,13 @@ Partial Public NotInheritable Class DataAccess
 
     Public Shared Sub LoadLookUpValue(lookUp As LookUpEdit)
         Try
+            Dim originalValue As Object = lookUp.EditValue
             Dim currentValue As String = CStr(IIf(IsDBNull(lookUp.EditValue), String.Empty, lookUp.EditValue))
             BindLookUpFromQuery(lookUp, CStr(lookUp.Tag), lookUp.Properties.ValueMember, lookUp.Properties.DisplayMember, ConnectionString, String.Empty, False, 12)
             If currentValue = String.Empty Then
                 lookUp.EditValue = DBNull.Value
             Else
-                lookUp.EditValue = currentValue
+                lookUp.EditValue = originalValue
             End If
         Catch ex As Exception
         End Try
@@ -396,6 +399,7 @@ Partial Public NotInheritable Class DataAccess
         Try
             LoadLookUpEdit(lookUp, CStr(lookUp.Tag), lookUp.ValueMember, lookUp.DisplayMember, ConnectionString, String.Empty, False, 12)
         Catch ex As Exception
+            XtraMessageBox.Show(CallerVerifier.GetString2(-1144460332) & ex.Message.ToString(), CallerVerifier.GetString2(-1144026065), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try
     End Sub
 
