@@ -78,11 +78,13 @@ Partial Public NotInheritable Class DataAccess
             Else
                 ' Members are still set on an empty result, so the editor keeps its field names
                 ' with no list.
+                reader.Close()
                 lookUp.ValueMember = valueField
                 lookUp.DisplayMember = displayField
                 lookUp.DataSource = Nothing
             End If
         Catch
+            Throw
         End Try
     End Sub
 
@@ -108,6 +110,7 @@ Partial Public NotInheritable Class DataAccess
                 lookUp.ValueMember = valueField
                 lookUp.DisplayMember = displayField
                 lookUp.DataSource = Nothing
+                reader.Close()
             End If
 
             ' The popup grid is made read-only even when the query returned no rows.
