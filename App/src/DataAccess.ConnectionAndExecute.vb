@@ -109,7 +109,7 @@ Partial Public NotInheritable Class DataAccess
             msg &= "Trạng thái: " & sStatus
             XtraMessageBox.Show("Thông tin dịch vụ" & vbNewLine & msg, TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
-
+            XtraMessageBox.Show("Xuất hiện lỗi" & vbNewLine & ex.Message.ToString & vbNewLine & "Mời thử lại", TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End Try
     End Sub
 
@@ -122,14 +122,14 @@ Partial Public NotInheritable Class DataAccess
             Else
                 oReg_key = Microsoft.Win32.Registry.CurrentUser
             End If
-            ' The subkey is opened writable. A missing key returns empty, and denied access
+            ' The subkey is opened read-only. A missing key returns empty, and denied access
             ' throws, which also ends in empty.
-            Dim regKey As Microsoft.Win32.RegistryKey = oReg_key.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
+            Dim regKey As Microsoft.Win32.RegistryKey = oReg_key.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, False)
             If regKey Is Nothing Then Return String.Empty
             If (aDatabase = String.Empty) Then
                 aDatabase = regKey.GetValue("DB_Name", String.Empty)
             End If
-            If aServer.ToUpper.EndsWith("sdf") Then
+            If aServer.ToUpper.EndsWith("SDF") Then
                 Return ComposeConnectionString(regKey.GetValue("DbPath", String.Empty), aServer)
             End If
 
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class DataAccess
             Else
                 oReg_key = Microsoft.Win32.Registry.CurrentUser
             End If
-            Dim regKey As Microsoft.Win32.RegistryKey = oReg_key.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
+            Using regKey As Microsoft.Win32.RegistryKey = oReg_key.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
             If regKey Is Nothing Then Return String.Empty
             If (aDatabase = String.Empty) Then
                 aDatabase = regKey.GetValue("DB_Name", String.Empty)
@@ -191,6 +191,7 @@ Partial Public NotInheritable Class DataAccess
             ' here.
             ControlTypeName += ";port=" & regKey.GetValue("SQL_Port", "49921") & ";"
             Return ControlTypeName
+            End Using
         Catch
             Return String.Empty
         End Try
@@ -296,13 +297,15 @@ Partial Public NotInheritable Class DataAccess
     Public Shared Sub CheckForUpdates()
         Try
             Dim sNewM As String = QueryScalarString("KT1_Server")
+            Dim vNew As Version = Nothing
+            Version.TryParse(sNewM, vNew)
             ' A running version above the server value runs the built command. A lower one offers
             ' the upgrade, and equal does nothing. All errors, including a failed query, are
             ' swallowed.
-            If My.Application.Info.Version.ToString > sNewM Then
+            If vNew Is Nothing OrElse My.Application.Info.Version > vNew Then
                 ControlTypeName = CallerVerifier.GetString2(-1144515770) & My.Application.Info.Version.ToString & ")"
                 ExecuteNonQueryTransaction(ControlTypeName, String.Empty, 0, 30)
-            ElseIf My.Application.Info.Version.ToString < sNewM Then
+            ElseIf My.Application.Info.Version < vNew Then
                 ' The default button is No, so pressing Enter declines.
                 If MsgBox(String.Format("Phiên bản {0} đã có để nâng cấp" & vbNewLine & " từ phiên bản hiện tại: {1}" & vbNewLine & "Bạn có muốn nâng cấp", sNewM, My.Application.Info.Version.ToString), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2, TranslationModule.Translate("Yêu cầu")) = MsgBoxResult.Yes Then
                     ' After the updater starts, End stops the application at once without normal
@@ -340,12 +343,13 @@ Partial Public NotInheritable Class DataAccess
     ''' Tao mot DataReader tu SQL 
     ''' </summary>
     Public Shared Function ExecuteQueryReader(aConStr As String, ByVal aCommand As String, ByVal IsAlertErrorMsg As Boolean) As System.Data.SqlClient.SqlDataReader
+        Dim oConn As System.Data.SqlClient.SqlConnection = Nothing
         Try
             ' Controls are disabled while the command runs and re-enabled in Finally, also on
             ' error.
             DataAccess2.SetControlsEnabled(False)
             ' mo ket noi
-            Dim oConn As New System.Data.SqlClient.SqlConnection(aConStr)
+            oConn = New System.Data.SqlClient.SqlConnection(aConStr)
             ' Tao mot Command
             Dim cmd As New System.Data.SqlClient.SqlCommand(aCommand, oConn)
             ' tra ve kieu datareader
@@ -355,6 +359,7 @@ Partial Public NotInheritable Class DataAccess
             ExecuteQueryReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             Return ExecuteQueryReader
         Catch ex As Exception
+            If oConn IsNot Nothing Then oConn.Close()
             If (IsAlertErrorMsg = True) Then
                 XtraMessageBox.Show("Lỗi SQL" & vbNewLine & ex.Message.ToString & vbNewLine & aCommand, TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
@@ -364,9 +369,10 @@ Partial Public NotInheritable Class DataAccess
         End Try
     End Function
     Public Shared Function ExecuteProcedureReader(aConStr As String, ByVal aStoreProcedureName As String, ByVal slParamenter As List(Of System.Data.SqlClient.SqlParameter)) As System.Data.SqlClient.SqlDataReader
+        Dim oConn As System.Data.SqlClient.SqlConnection = Nothing
         Try
             ' mo ket noi
-            Dim oConn As New System.Data.SqlClient.SqlConnection(aConStr)
+            oConn = New System.Data.SqlClient.SqlConnection(aConStr)
             ' Tao mot Command
             Dim cmd As New System.Data.SqlClient.SqlCommand
             cmd.CommandText = aStoreProcedureName
@@ -390,6 +396,7 @@ Partial Public NotInheritable Class DataAccess
             ExecuteProcedureReader = or_datareader
             Return ExecuteProcedureReader
         Catch ex As Exception
+            If oConn IsNot Nothing Then oConn.Close()
             ' Unlike ExecuteStoredProcedure, this always shows the error and does not disable
             ' controls.
             XtraMessageBox.Show("Lỗi lưu trữ" & vbNewLine & ex.Message.ToString, TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -398,10 +405,11 @@ Partial Public NotInheritable Class DataAccess
 
     End Function
     Public Shared Function ExecuteStoredProcedure(ByVal aConStr As String, ByVal aStoreProcedureName As String, ByVal slParamenter As List(Of SqlClient.SqlParameter)) As System.Data.SqlClient.SqlDataReader
+        Dim oConn As System.Data.SqlClient.SqlConnection = Nothing
         Try
             DataAccess2.SetControlsEnabled(False)
             Dim or_datareader As System.Data.SqlClient.SqlDataReader
-            Dim oConn As New System.Data.SqlClient.SqlConnection(aConStr)
+            oConn = New System.Data.SqlClient.SqlConnection(aConStr)
             oConn.Open()
             ' Tao mot Command
             Dim cmd As New System.Data.SqlClient.SqlCommand
@@ -418,6 +426,7 @@ Partial Public NotInheritable Class DataAccess
             or_datareader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             Return or_datareader
         Catch ex As Exception
+            If oConn IsNot Nothing Then oConn.Close()
             XtraMessageBox.Show("Lỗi lưu trữ" & vbNewLine & ex.Message.ToString, TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return Nothing
         Finally
