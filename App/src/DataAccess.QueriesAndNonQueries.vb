@@ -90,8 +90,16 @@ Partial Public NotInheritable Class DataAccess
         Else
             connection.ConnectionString = ActiveConnectionString
         End If
-        ReopenConnection(connection)
-        Dim transaction As SqlTransaction = connection.BeginTransaction()
+        Dim transaction As SqlTransaction = Nothing
+        Try
+            ReopenConnection(connection)
+            transaction = connection.BeginTransaction()
+        Catch
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            connection.Close()
+            DataAccess2.SetControlsEnabled(True)
+            Throw
+        End Try
         command.Connection = connection
         command.Transaction = transaction
         command.CommandText = sql
@@ -149,7 +157,8 @@ Partial Public NotInheritable Class DataAccess
             command.CommandTimeout = timeout
             affectedRows = command.ExecuteNonQuery()
         Catch ex As SqlException
-
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             connection.Close()
@@ -223,6 +232,8 @@ Partial Public NotInheritable Class DataAccess
             transaction.Commit()
         Catch ex As SqlException
             transaction.Rollback()
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             connection.Close()
@@ -311,6 +322,8 @@ Partial Public NotInheritable Class DataAccess
             Return result
         Catch
             Return String.Empty
+        Finally
+            If PrimaryReader IsNot Nothing Then PrimaryReader.Close()
         End Try
     End Function
     Public Shared Function BuildColumnList(ByVal sql As String, ByVal prefix As String, ByVal plainList As Boolean) As String
@@ -332,6 +345,8 @@ Partial Public NotInheritable Class DataAccess
             Return result
         Catch
             Return String.Empty
+        Finally
+            If PrimaryReader IsNot Nothing Then PrimaryReader.Close()
         End Try
     End Function
     Public Shared Function QueryIntList(ByVal sql As String) As List(Of Integer)
@@ -346,7 +361,10 @@ Partial Public NotInheritable Class DataAccess
             End If
             PrimaryReader.Close()
             PrimaryReader = Nothing
-        Catch
+        Catch ex As Exception
+            If PrimaryReader IsNot Nothing Then PrimaryReader.Close()
+            PrimaryReader = Nothing
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
         Return values
     End Function
