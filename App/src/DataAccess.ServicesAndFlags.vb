@@ -188,6 +188,7 @@ Partial Public NotInheritable Class DataAccess
             Dim notice As String = String.Empty
 
             sc = New ServiceController(servicename)
+            Using sc
 
             Dim m As String 'status now
             Try
@@ -230,6 +231,7 @@ Partial Public NotInheritable Class DataAccess
             If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513957) + servicename + CallerVerifier.GetString2(-1144514042))
 
 #End Region
+            End Using
 
             Return True
 
@@ -253,6 +255,7 @@ Partial Public NotInheritable Class DataAccess
             Dim notice As String = String.Empty
 
             sc = New ServiceController(servicename)
+            Using sc
 
             Dim m As String 'status now
             Try
@@ -268,14 +271,19 @@ Partial Public NotInheritable Class DataAccess
 
 #Region "code"
 
-            ' Stopped, StopPending and Paused lead to a start. A service already running or
+            ' Stopped and StopPending lead to a start, Paused to a continue. A service already running or
             ' starting skips to the confirmation and returns True.
             If sc.Status.Equals(ServiceControllerStatus.Stopped) Or sc.Status.Equals(ServiceControllerStatus.StopPending) Or sc.Status.Equals(ServiceControllerStatus.Paused) Then
                 Try
                     notice = CallerVerifier.GetString2(-1144513587) + servicename
                     GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
 
-                    sc.Start()
+                    If sc.Status.Equals(ServiceControllerStatus.Paused) Then
+                        sc.Continue()
+                    Else
+                        If sc.Status.Equals(ServiceControllerStatus.StopPending) Then sc.WaitForStatus(ServiceControllerStatus.Stopped)
+                        sc.Start()
+                    End If
                     ' Waits with no timeout until the service reports Running.
                     sc.WaitForStatus(ServiceControllerStatus.Running)
 
@@ -291,6 +299,7 @@ Partial Public NotInheritable Class DataAccess
             If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513957) + servicename + CallerVerifier.GetString2(-1144118488) + TranslationModule.Translate(CallerVerifier.GetString2(-1144513664)))
 
 #End Region
+            End Using
 
             Return True
 
@@ -378,7 +387,7 @@ Partial Public NotInheritable Class DataAccess
             ' The finished query text stays in the shared ControlTypeName after this call.
             ' recordId is an Integer, so only selectClause and tableName carry free text into it.
             ControlTypeName = selectClause + CallerVerifier.GetString2(-1144519935) + tableName + CallerVerifier.GetString2(-1144252835) & recordId & CallerVerifier.GetString2(-1144100262)
-            Dim r As SqlClient.SqlDataReader = ExecuteQueryReader(ConnectionString, ControlTypeName, True)
+            Using r As SqlClient.SqlDataReader = ExecuteQueryReader(ConnectionString, ControlTypeName, True)
             Dim i As Integer
             Dim m As Integer
             Dim p As Integer
@@ -414,6 +423,7 @@ Partial Public NotInheritable Class DataAccess
                     values(p) = CallerVerifier.GetString2(-1144224437)
                 Next
             End If
+            End Using
 
         Catch ex As Exception
 
@@ -432,7 +442,7 @@ Partial Public NotInheritable Class DataAccess
             End If
 
             ControlTypeName = selectClause + CallerVerifier.GetString2(-1144519935) + tableName + CallerVerifier.GetString2(-1144252835) & recordId & CallerVerifier.GetString2(-1144100262)
-            Dim r As SqlClient.SqlDataReader = OpenReader(connString, ControlTypeName)
+            Using r As SqlClient.SqlDataReader = OpenReader(connString, ControlTypeName)
             Dim i As Integer
             Dim m As Integer
             If r.HasRows Then
@@ -454,8 +464,9 @@ Partial Public NotInheritable Class DataAccess
                     values(m) = CallerVerifier.GetString2(-1144224437)
                 Next
             End If
+            End Using
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
 
