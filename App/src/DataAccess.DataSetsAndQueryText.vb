@@ -213,8 +213,9 @@ Partial Public NotInheritable Class DataAccess
 
     Public Shared Function ExecuteStoredProcedure(ByVal connString As String, ByVal procedureName As String, ByVal parameters As List(Of SqlParameter), _
                                ByVal timeout As Integer) As SqlDataReader
+        Dim connection As SqlConnection = Nothing
         Try
-            Dim connection As New SqlConnection(connString)
+            connection = New SqlConnection(connString)
             Dim command As New SqlCommand
             Dim reader As SqlDataReader
 
@@ -236,6 +237,7 @@ Partial Public NotInheritable Class DataAccess
             Return reader
 
         Catch ex As Exception
+            If connection IsNot Nothing Then connection.Dispose()
             XtraMessageBox.Show(CallerVerifier.GetString2(-1144462239) & ex.Message.ToString, _
                                 CallerVerifier.GetString2(-1144101147), _
                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -336,6 +338,7 @@ Partial Public NotInheritable Class DataAccess
                 comboBox.ValueMember = valueMember
                 comboBox.DisplayMember = displayMember
                 comboBox.DataSource = Nothing
+                reader.Close()
             End If
         Catch
         End Try
@@ -356,6 +359,7 @@ Partial Public NotInheritable Class DataAccess
                 listBox.DataSource = table
             Else
                 listBox.DataSource = Nothing
+                reader.Close()
             End If
         Catch
         End Try
@@ -372,6 +376,7 @@ Partial Public NotInheritable Class DataAccess
                 grid.DataSource = table
             Else
                 grid.DataSource = Nothing
+                reader.Close()
             End If
         Catch
         End Try
@@ -534,12 +539,14 @@ Partial Public NotInheritable Class DataAccess
                 Do While sqlReader.Read
                     values.Add(sqlReader.Item(0))
                 Loop
+                sqlReader.Close()
             Else
                 Dim oleReader As OleDbDataReader
                 oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
                 Do While oleReader.Read
                     values.Add(oleReader.Item(0))
                 Loop
+                oleReader.Close()
             End If
             ReadIntList = values
         Catch
@@ -557,12 +564,14 @@ Partial Public NotInheritable Class DataAccess
                 Do While sqlReader.Read
                     values.Add(sqlReader.Item(0).ToString)
                 Loop
+                sqlReader.Close()
             Else
                 Dim oleReader As OleDbDataReader
                 oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
                 Do While oleReader.Read
                     values.Add(oleReader.Item(0))
                 Loop
+                oleReader.Close()
             End If
 
             ReadStringList = values
@@ -581,12 +590,14 @@ Partial Public NotInheritable Class DataAccess
                 Do While sqlReader.Read
                     result = result & sqlReader.Item(0).ToString & CallerVerifier.GetString2(-1144066343)
                 Loop
+                sqlReader.Close()
             Else
                 Dim oleReader As OleDbDataReader
                 oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
                 Do While oleReader.Read
                     result = result & oleReader.Item(0).ToString & CallerVerifier.GetString2(-1144066343)
                 Loop
+                oleReader.Close()
             End If
 
             If result.Length > 0 Then
@@ -621,7 +632,7 @@ Partial Public NotInheritable Class DataAccess
             Dim index As Int16
 
             If controls.Count > 0 Then
-                If oldValues.Count <> newValues.Count Then Return True
+                If oldValues.Count <> newValues.Count Then Return False
 
                 For index = 0 To count - 1
                     If Not controls(index) Is Nothing Then
