@@ -61,26 +61,34 @@ Partial Public NotInheritable Class DataAccess
     End Function
 
     Public Shared Function LoadWorkbookTable(ByVal FileName As String, ByVal _IsOSX As Boolean, ByVal tableName As String) As DataTable
+        Dim constr As OleDbConnection = Nothing
         Try
             Dim dsRawPlot As DataSet
             Dim ProviderName As String
             If _IsOSX Then ProviderName = "Microsoft.Jet.OLEDB.4.0" Else ProviderName = "Microsoft.ACE.OLEDB.12.0"
-            Dim constr As OleDbConnection = New OleDbConnection("Data Source=" & FileName & ";Provider=" & ProviderName & ";Extended Properties= Excel 8.0")
+            constr = New OleDbConnection("Data Source=" & FileName & ";Provider=" & ProviderName & ";Extended Properties= Excel 8.0")
             constr.Open()
             ' Worksheets appear in the schema with a trailing "$" and named ranges do not. The
-            ' tableName argument is used only if no entry ends in "$".
+            ' sheet named by tableName is used when listed; otherwise the first entry ending in "$",
+            ' and tableName itself only if no entry ends in "$".
             Dim newTableName As String = tableName & "$"
             '' Step 3, Check existing the tableName from Excel book.
             Dim objOleDBdr As Object
+            Dim firstSheet As String = Nothing
             For Each objOleDBdr In constr.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, Nothing).Rows
-                '//this trick using ende with $
-                If objOleDBdr("TABLE_NAME").ToString.EndsWith("$") Then
-                    ' The first entry the provider lists wins, which need not be the leftmost tab.
+                If String.Equals(objOleDBdr("TABLE_NAME").ToString, tableName & "$", StringComparison.OrdinalIgnoreCase) Then
                     newTableName = objOleDBdr("TABLE_NAME").ToString
+                    firstSheet = Nothing
                     '// aditional, exit at first finded
                     Exit For
                 End If
+                '//this trick using ende with $
+                If firstSheet Is Nothing AndAlso objOleDBdr("TABLE_NAME").ToString.EndsWith("$") Then
+                    ' The first entry the provider lists wins, which need not be the leftmost tab.
+                    firstSheet = objOleDBdr("TABLE_NAME").ToString
+                End If
             Next
+            If firstSheet IsNot Nothing Then newTableName = firstSheet
             Dim adapter As OleDbDataAdapter
             Try
                 adapter = New OleDbDataAdapter("SELECT * FROM [" & newTableName & "]", constr)
@@ -98,6 +106,8 @@ Partial Public NotInheritable Class DataAccess
         Catch ex As Exception
             ' Failure returns Nothing, so callers must check before using the table.
             GridHelper.ShowTimedAlert("File tidak bisa di akses" & ex.Message.ToString, 10000)
+        Finally
+            If constr IsNot Nothing Then constr.Dispose()
         End Try
         Return Nothing
     End Function
@@ -138,6 +148,8 @@ Partial Public NotInheritable Class DataAccess
                         End If
 
                     Next
+
+                    regKey.Dispose()
 
                 End If
 
@@ -196,6 +208,7 @@ Partial Public NotInheritable Class DataAccess
                        , ByVal ButuhDadakanKolom As String _
                        , inDropDownRows As Boolean _
                        , cbDropDownRows As Byte)
+        Dim idreader As SqlDataReader = Nothing
         Try
             ' The matching re-enable is in Finally, so controls come back even when the query
             ' fails.
@@ -211,7 +224,7 @@ Partial Public NotInheritable Class DataAccess
 
             Dim i As Integer
             Dim x As LookUpColumnInfoCollection
-            Dim idreader As SqlDataReader = ExecuteQueryReader(connstr, cbSQL, True)
+            idreader = ExecuteQueryReader(connstr, cbSQL, True)
 
             If idreader.HasRows Then
                 dt.Load(idreader)
@@ -274,10 +287,10 @@ Partial Public NotInheritable Class DataAccess
                 cb.Properties.DataSource = Nothing
             End If
 
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Error : " & ex.Message.ToString(), 10000)
         Finally
-
+            If idreader IsNot Nothing Then idreader.Close()
             DataAccess2.SetControlsEnabled(True)
         End Try
 
@@ -340,7 +353,8 @@ Partial Public NotInheritable Class DataAccess
                 cb.Properties.DisplayMember = cbDisplayMember
                 cb.Properties.DataSource = Nothing
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Error : " & ex.Message.ToString(), 10000)
         End Try
     End Sub
 
@@ -348,7 +362,8 @@ Partial Public NotInheritable Class DataAccess
         Try
             ' An exception skips the assignment, so the grid keeps its previous DataSource.
             gctrl.DataSource = FillTable(cbSQL, "Table").DefaultView
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Error : " & ex.Message.ToString(), 10000)
         End Try
     End Sub
 
@@ -363,7 +378,8 @@ Partial Public NotInheritable Class DataAccess
     Public Shared Sub BindGridToQuery(ByVal gctrl As GridControl, ByVal cbSQL As String, ByVal connstr As String)
         Try
             gctrl.DataSource = FillDataTableFromConnString(cbSQL, "Table", connstr).DefaultView
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Error : " & ex.Message.ToString(), 10000)
         End Try
     End Sub
 
@@ -379,6 +395,7 @@ Partial Public NotInheritable Class DataAccess
                 dtab.Load(idreader)
                 gctrl.DataSource = dtab
             Else
+                idreader.Close()
                 gctrl.DataSource = Nothing
             End If
 
@@ -415,6 +432,7 @@ Partial Public NotInheritable Class DataAccess
                 slEdit.Properties.ValueMember = cbValueMember
                 slEdit.Properties.DisplayMember = cbDisplayMember
             Else
+                idreader.Close()
                 slEdit.Properties.ValueMember = cbValueMember
                 slEdit.Properties.DisplayMember = cbDisplayMember
                 slEdit.Properties.DataSource = Nothing
@@ -451,6 +469,7 @@ Partial Public NotInheritable Class DataAccess
                     .Properties.DataSource = dtab
                 End With
             Else
+                idreader.Close()
                 CheckEdit.Properties.ValueMember = Val
                 CheckEdit.Properties.DisplayMember = Disp
                 CheckEdit.Properties.DataSource = Nothing
@@ -480,6 +499,7 @@ Partial Public NotInheritable Class DataAccess
                     .DisplayMember = Disp
                 End With
             Else
+                idreader.Close()
                 riEditX.DataSource = Nothing
                 riEditX.ValueMember = Val
                 riEditX.DisplayMember = Disp
