@@ -1,4 +1,5 @@
 Imports DevExpress.XtraEditors
+Imports System.Text.RegularExpressions
 
 Partial Public NotInheritable Class DataAccess
 
@@ -67,7 +68,7 @@ Partial Public NotInheritable Class DataAccess
                         If AppHelper.IsNullOrEmptyValue(dtEdit.EditValue) Then
                             sql += CallerVerifier.GetString2(-1144506517)
                         Else
-                            If dateTimeFields.Contains(columns.Fields(k)) Then
+                            If dateTimeFields IsNot Nothing AndAlso ContainsField(dateTimeFields, columns.Fields(k)) Then
                                 sql = sql + CallerVerifier.GetString2(-1144460651) + Format(dtEdit.EditValue, CallerVerifier.GetString2(-1144460732)) + CallerVerifier.GetString2(-1144460676)
                             Else
                                 sql = sql + CallerVerifier.GetString2(-1144460651) + FormatDateTime(CDate(dtEdit.EditValue), Microsoft.VisualBasic.DateFormat.ShortDate) + CallerVerifier.GetString2(-1144460676)
@@ -102,8 +103,10 @@ Partial Public NotInheritable Class DataAccess
                         ElseIf GetOperatorCode(columns.Sorts(k)) = 2 Then
                             If cboEdit.EditValue.ToString().Length = 0 Then
                                 sql += CallerVerifier.GetString2(-1144506517)
-                            Else
+                            ElseIf IsNumeric(cboEdit.EditValue) Then
                                 sql = sql + (String.Empty & cboEdit.EditValue & CallerVerifier.GetString2(-1144066343))
+                            Else
+                                sql = sql + (CallerVerifier.GetString2(-1144101247) & EscapeQuotes(cboEdit.EditValue) & CallerVerifier.GetString2(-1144016215))
                             End If
                         Else
                             sql = sql + (CallerVerifier.GetString2(-1144101247) & EscapeQuotes(cboEdit.EditValue) & CallerVerifier.GetString2(-1144016215))
@@ -131,6 +134,10 @@ Partial Public NotInheritable Class DataAccess
         Catch
             Return String.Empty
         End Try
+    End Function
+
+    Private Shared Function ContainsField(fieldList As String, field As String) As Boolean
+        Return Regex.IsMatch(fieldList, "(?<!\w)" & Regex.Escape(field) & "(?!\w)")
     End Function
 
     Private Shared Function EscapeQuotes(value As Object) As String
