@@ -140,7 +140,9 @@ Partial Public NotInheritable Class DataAccess
             ' Reads back the path written just above, so the image follows the DefaultTitle
             ' branch. Image.FromFile keeps the file open for as long as the image lives.
             If File.Exists(CStr(SettingsKey.GetValue(CallerVerifier.GetString2(-1144518067), String.Empty))) Then
+                Dim previousImage As Image = AppHost.AppHost.AppHost().BackgroundImage
                 AppHost.AppHost.AppHost().BackgroundImage = Image.FromFile(CStr(SettingsKey.GetValue(CallerVerifier.GetString2(-1144518067), String.Empty)))
+                If previousImage IsNot Nothing Then previousImage.Dispose()
                 ' The layout comes back as the string written earlier, or 2 when missing. The cast
                 ' must accept that value, and a failure here skips every write below.
                 AppHost.AppHost.AppHost().BackgroundImageLayout = CType(SettingsKey.GetValue(CallerVerifier.GetString2(-1144518124), 2), ImageLayout)
@@ -168,14 +170,15 @@ Partial Public NotInheritable Class DataAccess
         Else
             hive = Registry.CurrentUser
         End If
-        ' Under LocalMachine, opening for write needs write rights to that key. There is no Try,
-        ' so a denial reaches the caller. A missing key or value gives empty text.
-        Dim userKey As RegistryKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
-        If userKey Is Nothing Then
-            Return String.Empty
-        Else
-            Return CStr(userKey.GetValue(CallerVerifier.GetString2(-1144303693), String.Empty))
-        End If
+        ' The key is opened read-only. There is no Try, so a denial reaches the caller. A missing
+        ' key or value gives empty text.
+        Using userKey As RegistryKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, False)
+            If userKey Is Nothing Then
+                Return String.Empty
+            Else
+                Return CStr(userKey.GetValue(CallerVerifier.GetString2(-1144303693), String.Empty))
+            End If
+        End Using
     End Function
 
     Public Shared Function ReadSecondaryValue() As String
@@ -185,12 +188,13 @@ Partial Public NotInheritable Class DataAccess
         Else
             hive = Registry.CurrentUser
         End If
-        Dim userKey As RegistryKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
-        If userKey Is Nothing Then
-            Return String.Empty
-        Else
-            Return CStr(userKey.GetValue(CallerVerifier.GetString2(-1144303742), String.Empty))
-        End If
+        Using userKey As RegistryKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, False)
+            If userKey Is Nothing Then
+                Return String.Empty
+            Else
+                Return CStr(userKey.GetValue(CallerVerifier.GetString2(-1144303742), String.Empty))
+            End If
+        End Using
     End Function
 
     Public Shared Function ReadTertiaryValue() As String
@@ -200,15 +204,17 @@ Partial Public NotInheritable Class DataAccess
         Else
             hive = Registry.CurrentUser
         End If
-        Dim userKey As RegistryKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
-        If userKey Is Nothing Then
-            Return String.Empty
-        Else
-            Return CStr(userKey.GetValue(CallerVerifier.GetString2(-1144303721), String.Empty))
-        End If
+        Using userKey As RegistryKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, False)
+            If userKey Is Nothing Then
+                Return String.Empty
+            Else
+                Return CStr(userKey.GetValue(CallerVerifier.GetString2(-1144303721), String.Empty))
+            End If
+        End Using
     End Function
 
     Public Shared Function CheckAndUpgradeKey() As Boolean
+        Dim userKey As RegistryKey = Nothing
         Try
             Dim hive As RegistryKey
             If UseMachineHive = True Then
@@ -218,7 +224,7 @@ Partial Public NotInheritable Class DataAccess
             End If
             ' This is the same path and hive choice used by the three readers above and by
             ' BuildStatusText.
-            Dim userKey As RegistryKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
+            userKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
             If userKey Is Nothing Then
                 Return False
             Else
@@ -254,6 +260,8 @@ Partial Public NotInheritable Class DataAccess
             ' No Return follows the alert, so on any exception the function yields the Boolean
             ' default, False.
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString, 10000) ' Kayıt Defteri Uyarı
+        Finally
+            If userKey IsNot Nothing Then userKey.Close()
         End Try
     End Function
 
@@ -464,6 +472,7 @@ Partial Public NotInheritable Class DataAccess
     End Sub
 
     Public Shared Function BuildStatusText(includeAll As Boolean) As String
+        Dim userKey As RegistryKey = Nothing
         Try
             Dim hive As RegistryKey
             If UseMachineHive = True Then
@@ -471,7 +480,7 @@ Partial Public NotInheritable Class DataAccess
             Else
                 hive = Registry.CurrentUser
             End If
-            Dim userKey As RegistryKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
+            userKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
             If userKey Is Nothing Then
                 Return String.Empty
             End If
@@ -501,6 +510,8 @@ Partial Public NotInheritable Class DataAccess
             Return ControlTypeName
         Catch
             Return String.Empty
+        Finally
+            If userKey IsNot Nothing Then userKey.Close()
         End Try
     End Function
 
