@@ -273,7 +273,7 @@ Public NotInheritable Class DataAccess2
             reader_.Read()
             Dim read_ As Int32
 
-            read_ = CInt(reader_(0).ZdjecieLenght)
+            read_ = CInt(reader_(0))
             ReDim charbuff_(read_ - 1)
 
             reader_.GetChars(1, 0, charbuff_, 0, charbuff_.Length)
@@ -285,6 +285,7 @@ Public NotInheritable Class DataAccess2
         Finally
             cmd_.Dispose()
             cmd_ = Nothing
+            connStr_.Close()
         End Try
     End Function
 
@@ -545,7 +546,7 @@ Public NotInheritable Class DataAccess2
             dr_ = cmd_.ExecuteReader
             If dr_ IsNot Nothing AndAlso dr_.HasRows = True Then
                 dr_.Read()
-                ExecuteFirstValue = dr_.Item(0)
+                ExecuteFirstValue = If(IsDBNull(dr_.Item(0)), String.Empty, CStr(dr_.Item(0)))
                 dr_.Close()
             End If
             cmd_.Connection.Close()
@@ -974,7 +975,12 @@ Public NotInheritable Class DataAccess2
         SetControlsEnabled(False)
         SplashScreenManager.ShowForm(AppHost.AppHost.AppHost, GetType(WaitForm), True, True, False)
         If DataAccess.IsDirty Then
-            DataAccess.ExecuteNonQueryTransactionAt(sql, DataAccess.ConnectionString, affected, timeout)
+            Try
+                DataAccess.ExecuteNonQueryTransactionAt(sql, DataAccess.ConnectionString, affected, timeout)
+            Finally
+                SplashScreenManager.CloseForm(False)
+                SetControlsEnabled(True)
+            End Try
         Else
             Dim conn_ As New OleDbConnection
             Dim cmd_ As New OleDbCommand
@@ -1153,6 +1159,7 @@ Public NotInheritable Class DataAccess2
                             values(i_) = CallerVerifier.GetString2(-1144224437)
                         Next
                     End If
+                    sdr_.Close()
                 Catch ex As Exception
                     GridHelper.ShowTimedAlert("LoadCollection " & ex.Message.ToString, 10000)
                 End Try
@@ -1190,6 +1197,7 @@ Public NotInheritable Class DataAccess2
                             values(i_) = CallerVerifier.GetString2(-1144224437)
                         Next
                     End If
+                    dr_.Close()
                 Catch ex As Exception
                     GridHelper.ShowTimedAlert("LoadCollection " & ex.Message.ToString, 10000)
                 End Try
@@ -1500,11 +1508,13 @@ Public NotInheritable Class DataAccess2
                 While sdr_.Read()
                     ls_.Add(sdr_(0))
                 End While
+                sdr_.Close()
             Else
                 Dim odr_ As OleDbDataReader = ExecuteReaderOnConnection(ConnectionString, sql, True)
                 While odr_.Read()
                     ls_.Add(odr_(0))
                 End While
+                odr_.Close()
             End If
             Return ls_
         Catch
@@ -1643,7 +1653,12 @@ Public NotInheritable Class DataAccess2
             End If
             da_ = New OleDbDataAdapter(sql, conn_)
             ds_ = New DataSet
-            da_.Fill(ds_, tableName)
+            Try
+                da_.Fill(ds_, tableName)
+            Finally
+                conn_.Close()
+                conn_.Dispose()
+            End Try
             Return ds_.Tables(tableName)
         Catch
             Return Nothing
@@ -1939,7 +1954,7 @@ Public NotInheritable Class DataAccess2
             transakt_.Commit()
             XtraMessageBox.Show(String.Format(TranslationModule.Translate("Wykonano {0} instrukcji"), count_), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return count_
-        Catch ex_ As SqlClient.SqlException
+        Catch ex_ As OleDbException
             transakt_.Rollback()
             XtraMessageBox.Show(CallerVerifier.GetString2(-1144519260) & ex_.Message, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -2219,6 +2234,7 @@ Public NotInheritable Class DataAccess2
                                 oleTrans_.Rollback()
                                 SplashScreenManager.CloseForm(False)
                                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144519343) & ex3_.Message.ToString, 10000)
+                                Return False
                             End Try
                         Catch ex4_ As Exception
                             oleTrans_.Rollback()
