@@ -79,6 +79,8 @@ Partial Public NotInheritable Class DataBrowserForm
                         Return
                     End If
                     ReloadForm(Nothing, Nothing)
+                    ' A save that failed leaves _isDirty set, so the form stays open with the edits.
+                    If _isDirty Then e.Cancel = True
                 ElseIf result = DialogResult.Cancel Then
                     ' Cancel keeps the form open. No closes it and discards the edits.
                     e.Cancel = True
@@ -113,6 +115,7 @@ Partial Public NotInheritable Class DataBrowserForm
                 ' Marks the form as saved so the close that follows raises no save prompt.
                 _isSaved = True
                 Me.Close()
+                Return
             End If
             _keyColumn = CallerVerifier.GetString2(-1144101327)
             ' The control list fixes the size of the three arrays below, so this call must come
