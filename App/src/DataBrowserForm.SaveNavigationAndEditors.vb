@@ -117,10 +117,10 @@ Partial Public NotInheritable Class DataBrowserForm
                     RefreshTitle()
                 Else
                     XtraMessageBox.Show(TranslationModule.Translate("Απέτυχε η ενημέρωση της παραγγελίας!"), TranslationModule.Translate("Προσοχή!"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Return False
                 End If
 
-                ' Reached once the update statement has run, whatever its row count, so a caller
-                ' sees True even after the failure message above.
+                ' Reached only once the update statement has affected at least one row.
                 Return True
             End If
 
@@ -377,6 +377,7 @@ Partial Public NotInheritable Class DataBrowserForm
                             GetNinthTextEdit.Text = String.Empty
 
                             XtraMessageBox.Show("Δεν υπάρχει εγγραφή στο σύστημα", "Προσοχή!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            .Close()
                             Exit Sub
                         End If
 
@@ -414,6 +415,7 @@ Partial Public NotInheritable Class DataBrowserForm
                             GetNinthTextEdit.Text = String.Empty
 
                             XtraMessageBox.Show("Δεν υπάρχει εγγραφή στο σύστημα", "Προσοχή!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            .Close()
                             Exit Sub
                         End If
 
