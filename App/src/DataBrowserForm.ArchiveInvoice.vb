@@ -296,6 +296,11 @@ Partial Public NotInheritable Class DataBrowserForm
                     End Try
                 End Using
 
+                If Not Response Is Nothing Then Response.Dispose()
+                HttpClient.Dispose()
+
+                If Not RequestError Is Nothing Then Throw RequestError
+
                 If Not TestsMemo Is Nothing Then
                     TestsMemo.Text &= Content
                 End If
@@ -318,7 +323,7 @@ Partial Public NotInheritable Class DataBrowserForm
                             If Content.Length > 0 Then AppHelper.WriteTextFileWithEncodingName(ErrorPath, Content, "xml")
                         End If
 
-                        DataAccess.ControlTypeName = String.Format("Documento Id # [{0}] - inviato con successo in conservazione con protocollo: {1}", Heading, InvoiceId)
+                        DataAccess.ControlTypeName = String.Format("Documento Id # [{0}] - inviato con successo in conservazione con protocollo: {1}", InvoiceId, Heading)
 
                         Dim Count As Integer
 
