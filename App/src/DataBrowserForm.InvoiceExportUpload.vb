@@ -249,6 +249,10 @@ Partial Public NotInheritable Class DataBrowserForm
                     End Try
                 End Using
 
+                Client.Dispose()
+                If Response IsNot Nothing Then Response.Dispose()
+                If PostError IsNot Nothing Then Throw PostError
+
                 If LogBox IsNot Nothing Then LogBox.Text &= ResponseBody
 
                 If Response.StatusCode = HttpStatusCode.OK Then
@@ -306,7 +310,7 @@ Partial Public NotInheritable Class DataBrowserForm
                     End If
                 Else
                     If LogBox IsNot Nothing Then LogBox.Text &= Response.ToString()
-                    If ExportXml Then
+                    If ExportXml Or InvoiceModels.Status.AD_ExportXML Then
                         Dim ErrorLogPath As String = AppHelper.CombinePathSegments(AppHelper.GetOrCreateFolder(), String.Format(CallerVerifier.GetString2(-1144471002), InvoiceId))
                         If ResponseBody.Length > 0 Then AppHelper.WriteTextFileWithEncodingName(ErrorLogPath, ResponseBody, CallerVerifier.GetString2(-1144098366))
                     End If
