@@ -291,10 +291,11 @@ Partial Public Class DataBrowserForm
                         If OutText_Server_Risposta IsNot Nothing Then OutText_Server_Risposta.Text &= CaughtError.Message.ToString
                     End Try
                 End Using
+                CLIENT.Dispose()
 
                 If OutText_Server_Risposta IsNot Nothing Then OutText_Server_Risposta.Text &= ResponseBody
 
-                If Response.StatusCode = HttpStatusCode.OK Then
+                If Response IsNot Nothing AndAlso Response.StatusCode = HttpStatusCode.OK Then
                     ' A 200 reply whose body is not well-formed XML throws here and ends in the
                     ' outer Catch, returning False.
                     Dim ResponseDocument As XDocument = XDocument.Parse(ResponseBody)
@@ -358,7 +359,7 @@ Partial Public Class DataBrowserForm
                         Succeeded = False
                     End If
                 Else
-                    If OutText_Server_Risposta IsNot Nothing Then OutText_Server_Risposta.Text &= Response.ToString
+                    If OutText_Server_Risposta IsNot Nothing Then OutText_Server_Risposta.Text &= Response?.ToString
 
                     If ExportXmlEnabled Or InvoiceModels.Status.AD_ExportXML Then
                         Dim FailureArchivePath = AppHelper.CombinePathSegments(AppHelper.GetOrCreateFolder(), String.Format(CallerVerifier.GetString2(-1144458300), ReportId))
