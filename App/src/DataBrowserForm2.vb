@@ -91,6 +91,8 @@ Public NotInheritable Class DataBrowserForm2
                         ' and then nothing is saved. No reload is done because the form is
                         ' closing.
                         If Me.DataView.UpdateCurrentRow Then Me.SaveData(False) Else e.Cancel = True
+                        ' A failed save leaves the changes pending, and the form stays open with them.
+                        If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.mDefaultValues) Then e.Cancel = True
                     Case Windows.Forms.DialogResult.Cancel
                         e.Cancel = True
                 End Select
@@ -167,6 +169,7 @@ Public NotInheritable Class DataBrowserForm2
             If Me.mLayout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Δεν υπάρχει καθορισμένη διάταξη."), TranslationModule.Translate("Πρόβλημα"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("Code", "", Me.mLayout)
