@@ -14,10 +14,12 @@ Public NotInheritable Class DataChartForm
         End If
         datas = data : Me.Text = title : cotMA = argumentColumn
         cotTEN = valueColumn
+        startWidth = formWidth : startHeight = formHeight
 
     End Sub
 
     Private cotMA As String, cotTEN As String, datas As System.Data.DataTable
+    Private startWidth As Int32, startHeight As Int32
 
     Private Sub DataChartForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
@@ -25,7 +27,7 @@ Public NotInheritable Class DataChartForm
 
     Private Sub DataChartForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            FormLauncher.RestoreFormBounds(Me, 1024, 728)
+            FormLauncher.RestoreFormBounds(Me, startWidth, startHeight)
             ChartExporter.FillExportFormatItems(ValueFieldItem.Edit)
             ChartExporter.FillViewTypeItems(ChartTypeItem.Edit)
             ValueFieldItem.EditValue = TranslationModule.Translate(CallerVerifier.GetString2(-1144151532))
