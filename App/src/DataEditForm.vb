@@ -274,7 +274,7 @@ Public NotInheritable Class DataEditForm
             ListKeysDelete.Clear()
             ListKeysDelete = getIdselezionate()
             CreaTbEliminataMovimenti()
-            ControllareCampiObbligatori()
+            If Not ControllareCampiObbligatori() Then Exit Sub
             CreaTbinsert()
             If DataAccess2.RunScriptsWithProgressAndSql(Me, ScriptSql, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
                 If ricarica Then apriGridRapido()
