@@ -103,7 +103,7 @@ Public NotInheritable Class DataEditForm2
             ' A reload drops any keys still queued for deletion, including after each save.
             deletedKeys.Clear()
             viewName = "vstat_ng_Contact_ContactOnly"
-            whereClause = " AND IDXCC <= " & recordId.ToString & " Lines]"
+            whereClause = " AND IDXCC <= " & recordId.ToString
             selectQuery = DataAccess.JoinNonEmpty(viewName, whereClause, String.Empty)
             DataGrid.DataSource = DataAccess2.FillDataTable(selectQuery, " [ID]")
         Catch
