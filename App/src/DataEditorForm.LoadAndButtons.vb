@@ -18,8 +18,8 @@ Partial Public NotInheritable Class DataEditorForm
                 Me.ReferenceTwoTextEdit.Visible = True
                 Me.ReferenceTwoLabel.Visible = True
             End If
-            Dim sqlReader As SqlClient.SqlDataReader
-            Dim oleReader As OleDb.OleDbDataReader
+            Dim sqlReader As SqlClient.SqlDataReader = Nothing
+            Dim oleReader As OleDb.OleDbDataReader = Nothing
             Dim typeId, cycleValue As Integer
             Dim isEnabled As Boolean = False
             Dim extraFlag As Boolean
@@ -80,6 +80,9 @@ Partial Public NotInheritable Class DataEditorForm
                 ' A query failure is only shown. The checkbox setup below still runs with the
                 ' defaults.
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144460567) & ex.Message.ToString, 10000)
+            Finally
+                If sqlReader IsNot Nothing Then sqlReader.Close()
+                If oleReader IsNot Nothing Then oleReader.Close()
             End Try
             ' ActiveFilter must not be Nothing, or Length throws and the outer handler reports it.
             ' With any filter text, both boxes are cleared and the loaded flags are ignored.
