@@ -1,6 +1,7 @@
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 Imports Newtonsoft.Json
+Imports System.Threading.Tasks
 
 Partial Class DataEditorForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -28,7 +29,7 @@ Partial Class DataEditorForm
         End Try
     End Sub
 
-    Private Async Sub RunRefreshAsync()
+    Private Async Function RunRefreshAsync() As Task
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim processSucceeded As Boolean = False
@@ -50,7 +51,7 @@ Partial Class DataEditorForm
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
-    End Sub
+    End Function
 
     Private Async Sub RunLoadFormAsync(sender As Object, e As EventArgs) Handles btnSubmit.Click
         ' A rate that differs from the default is sent only after the user accepts resetting it to
@@ -80,9 +81,9 @@ Partial Class DataEditorForm
                                  StatusLabel, StatusPictureEdit, memoDetails, OwnboxInMarketingSendMail,
                                  PasswordInMarketingSendMail, _pendingNote, CInt(IIf(chkDelay.Checked, 60, 0)), chkOption.Checked)
 
-            ' RunRefreshAsync is an Async Sub and is not awaited, so this call returns at its
-            ' first Await and the Finally block below runs before the import and print finish.
-            If succeeded Then RunRefreshAsync()
+            ' RunRefreshAsync is awaited, so the Finally block below runs only after the import
+            ' and print finish.
+            If succeeded Then Await RunRefreshAsync()
         Catch ex As Exception
             ' This method has no Finally that closes the wait form, so it is closed here when the
             ' submit fails.
