@@ -209,7 +209,7 @@ Continuare:
             End If
             Try
                 Dim dtRecordCont As DataTable = DataAccess2.FillDataTable(AppHelper.LastReportPath, CallerVerifier.GetString2(-1144099859))
-                If dtRecordCont Is Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142074138), 5000)
+                If dtRecordCont Is Nothing OrElse dtRecordCont.Rows.Count = 0 Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142074138), 5000) : GoTo DupaCar
                 Dim dr As DataRow = dtRecordCont.Rows(0) : DataAccess.FillNullColumnsWithDefaults(dr, False)
                 ' These overwrite the code and body read by the first load. The values from this
                 ' row are the ones used below.
