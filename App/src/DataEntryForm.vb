@@ -20,6 +20,7 @@ Public NotInheritable Class DataEntryForm
         Dim yaz As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, PreviewButton, "Izgara Malzeme Adı", Nothing)
         Me.AddOwnedForm(yaz)
         yaz.ShowDialog()
+        yaz.Dispose()
     End Sub
 
     ''' <summary>
@@ -80,6 +81,7 @@ Public NotInheritable Class DataEntryForm
         Me.AddOwnedForm(yaz)
 
         yaz.ShowDialog()
+        yaz.Dispose()
     End Sub
 
     Private Sub listele(sender As Object, e As EventArgs) Handles SaveButton.Click
@@ -133,6 +135,7 @@ Public NotInheritable Class DataEntryForm
                 Else
                     SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show(TranslationModule.Translate("Kayıt Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    dr.Close()
                     Exit Sub
                 End If
                 dr.Close()
@@ -163,6 +166,7 @@ Public NotInheritable Class DataEntryForm
                 Else
                     SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show(TranslationModule.Translate("Kayıt Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    dr.Close()
                     Exit Sub
                 End If
                 dr.Close()
@@ -371,6 +375,7 @@ Public NotInheritable Class DataEntryForm
 
                 If DataAccess.IsDirty = True Then
                     Dim baglto As New SqlClient.SqlConnection(DataAccess.ConnectionString)
+                    Try
                     Dim komtr As New SqlClient.SqlCommand
                     Dim hucreSayac As Integer
                     Dim urunId As Integer
@@ -435,11 +440,9 @@ Public NotInheritable Class DataEntryForm
                     ' The header starts with quantity 0, status 1 and approval 0. Totals and user
                     ' columns are filled in after the detail lines.
                     bakiyeSql = "Insert Into TB_SERVICE_STOCK_INVOICE_DEMAND (ardemCariId,ardemCariSayisi,ardemHesapId,ardemMuhattap,ardemNumarasi,ardemTarihi,ardemSaati,ardemMiktar,ardemBaslik,ardemMalzeme,ardemIsletmeId,ardemDurumNu,ardemOnay) Select " & bakiyeTipi.ToString & "," & coutCaris.ToString & ", " & sayiDegeri(NameLookup.EditValue) & ",'" & AppHelper.EscapeQuotes(hesapplanToAdi) & "'," & IIf(sqlinew = 0, "NULL", sqlinew.ToString) & ",'" & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & "','" & AppHelper.GetTimeOfDayText() & "',0," & "'" & AppHelper.EscapeQuotes(icerikTur) & "','" & AppHelper.EscapeQuotes(depoGirisTipi) & "'," & IIf(for_isletme_id = 0, "NULL", for_isletme_id.ToString) & ",1" & ",0"
-                    komtr.CommandText = bakiyeSql
-                    komtr.ExecuteNonQuery()
-                    ' SCOPE_IDENTITY returns the id of the header row inserted just above in this
-                    ' scope, so it must run before any detail insert.
-                    komtr.CommandText = "Select SCOPE_IDENTITY()"
+                    ' SCOPE_IDENTITY returns the id of the header row inserted in this scope, so
+                    ' it runs in the same batch as the header insert, before any detail insert.
+                    komtr.CommandText = bakiyeSql & "; Select SCOPE_IDENTITY()"
                     belgeId = CInt(komtr.ExecuteScalar)
                     If belgeId > 0 Then
                         For hucreSayac = 0 To DataView.DataRowCount - 1
@@ -448,7 +451,7 @@ Public NotInheritable Class DataEntryForm
                                 urunId = CInt(DataView.GetRowCellValue(hucreSayac, "Ürün İd"))
                                 ' The last price is the highest value in the chosen currency
                                 ' column over all waybill lines of the product.
-                                bakiyeSql = "Select MAX(" & paraBirimiTipiBelirle() & ") From TB_WAYBILL_DETAIL where irsaliyeDetailProductId='" & urunId & "'"
+                                bakiyeSql = "Select ISNULL(MAX(" & paraBirimiTipiBelirle() & "),0) From TB_WAYBILL_DETAIL where irsaliyeDetailProductId='" & urunId & "'"
                                 komtr.CommandText = bakiyeSql
                                 sonFiyat = CDec(komtr.ExecuteScalar)
                                 ' The INSERT lists fifteen columns, and each step below appends
@@ -469,6 +472,7 @@ Public NotInheritable Class DataEntryForm
                                     sqlgon = sqlgon & "," & birimId.ToString
                                 Catch
                                     XtraMessageBox.Show(String.Format(TranslationModule.Translate("{0} ürününün birim bilgisi bulunamadı."), urunAdi), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                    sqlgon = sqlgon & ",NULL"
                                 End Try
                                 Try
                                     bakiyeSql = "Select " & DataAccess.BuildQualifiedPath("UrunRafId", "False") & " From TB_PRODUCT where UrunId='" & urunId & "'"
@@ -479,6 +483,7 @@ Public NotInheritable Class DataEntryForm
                                     sqlgon += "," & IIf(birimId = 0, "NULL", birimId.ToString)
                                 Catch ex As Exception
                                     GridHelper.ShowTimedAlert("Raf bilgisi okunamadı: " & ex.Message.ToString, 10000)
+                                    sqlgon += ",NULL"
                                 End Try
                                 ' EditionName is appended to the column name, so it decides which
                                 ' VAT rate column of the product is read.
@@ -493,9 +498,9 @@ Public NotInheritable Class DataEntryForm
                                 ' gives 118.
                                 kdvDahilFiyat = birimFiyat + birimFiyat * kdvOrani / 100
                                 sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(kdvDahilFiyat))
-                                maliyetBedel = birimFiyat
+                                maliyetBedel = birimFiyat * Convert.ToDecimal(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar"))
                                 iskonto = 0
-                                ' With price 12.345, VAT 18 and RoundingDigits 2, net is 12.35
+                                ' With price 12.345, quantity 1, VAT 18 and RoundingDigits 2, net is 12.35
                                 ' (AwayFromZero), VAT is 12.35 × 0.18 = 2.223, which rounds to
                                 ' 2.22, and the total is 14.57.
                                 netTutar = Math.Round(maliyetBedel - iskonto, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
@@ -577,6 +582,9 @@ Public NotInheritable Class DataEntryForm
                         transactionbaglnti.Rollback()
                         XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Finally
+                    End Try
+                    Finally
+                        baglto.Dispose()
                     End Try
 
                 Else
