@@ -148,6 +148,7 @@ Partial Public NotInheritable Class DataEntryForm2
                     RefreshData(False)
                 Else
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251170)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return False
                 End If
 
                 _mainGrid.Refresh()
@@ -275,13 +276,18 @@ Partial Public NotInheritable Class DataEntryForm2
 
     Private Sub OnNewClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         Try
-            ' Only a clean form is reset for a new record. When the form is dirty, Yes saves
-            ' through CommitAndSave, Cancel leaves, and the form is not reset in this call.
+            ' A clean form is reset for a new record. When the form is dirty, Yes saves
+            ' through CommitAndSave without a reset in this call, No discards and resets, and
+            ' Cancel leaves.
             If _isDirty Then
                 Dim result As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
                 If result = DialogResult.Yes Then
                     CommitAndSave(Nothing, Nothing)
+                ElseIf result = DialogResult.No Then
+                    ForceSync = True
+                    _recordId = 0
+                    FormLoad(Nothing, Nothing)
                 ElseIf result = DialogResult.Cancel Then
                     Exit Sub
                 End If
