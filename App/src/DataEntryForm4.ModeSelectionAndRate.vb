@@ -65,22 +65,6 @@ Partial Public NotInheritable Class DataEntryForm4
                     GridHelper.BindSearchLookUpFromDatabase(LinkedSearch, LinkedSearch.Properties.View, CStr(LinkedSearch.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144106731), CallerVerifier.GetString2(-1143595028), True, True)
                     LinkedSearch.Properties.View.OptionsView.ShowAutoFilterRow = True
                 End If
-                GridHelper.LoadLookUpValue(Combo11, CallerVerifier.GetString2(-1143590871))
-                ' Each load handler is called right after its lookup's value is restored, so the
-                ' fields that depend on it are refilled.
-                LoadDescription(Nothing, Nothing)
-                GridHelper.LoadSearchLookUpValue(LookUp34, CallerVerifier.GetString2(-1143590492))
-                LoadItemRecord(Nothing, Nothing)
-                GridHelper.LoadSearchLookUpValue(SecondItemSearch, CallerVerifier.GetString2(-1143590513))
-                LoadSecondItemRecord(Nothing, Nothing)
-                GridHelper.LoadLookUpValue(Combo31, CallerVerifier.GetString2(-1143590900))
-                GridHelper.LoadLookUpValue(PairedCombo, CallerVerifier.GetString2(-1143590891))
-                GridHelper.LoadSearchLookUpValue(LookUp54, CallerVerifier.GetString2(-1143590402))
-                LoadRecordDetails(Nothing, Nothing)
-                GridHelper.LoadSearchLookUpValue(LookUp48, CallerVerifier.GetString2(-1143590461))
-                LoadSecondRecord(Nothing, Nothing)
-                GridHelper.LoadSearchLookUpValue(LookUp8, CallerVerifier.GetString2(-1143590441))
-                LoadHeader(Nothing, Nothing)
             End If
             ' This reset runs in every mode. It empties the lookups, sets quantity spins to 1 and
             ' amounts to 0.0.
@@ -119,6 +103,25 @@ Partial Public NotInheritable Class DataEntryForm4
             TaxText.EditValue = 0.0
             TotalText.EditValue = 0.0
             GrandTotalText.EditValue = 0.0
+            ' Mode 3 restores the saved lookups after the reset, so the reset does not clear them.
+            If ModeSelector.EditValue = 3 Then
+                GridHelper.LoadLookUpValue(Combo11, CallerVerifier.GetString2(-1143590871))
+                ' Each load handler is called right after its lookup's value is restored, so the
+                ' fields that depend on it are refilled.
+                LoadDescription(Nothing, Nothing)
+                GridHelper.LoadSearchLookUpValue(LookUp34, CallerVerifier.GetString2(-1143590492))
+                LoadItemRecord(Nothing, Nothing)
+                GridHelper.LoadSearchLookUpValue(SecondItemSearch, CallerVerifier.GetString2(-1143590513))
+                LoadSecondItemRecord(Nothing, Nothing)
+                GridHelper.LoadLookUpValue(Combo31, CallerVerifier.GetString2(-1143590900))
+                GridHelper.LoadLookUpValue(PairedCombo, CallerVerifier.GetString2(-1143590891))
+                GridHelper.LoadSearchLookUpValue(LookUp54, CallerVerifier.GetString2(-1143590402))
+                LoadRecordDetails(Nothing, Nothing)
+                GridHelper.LoadSearchLookUpValue(LookUp48, CallerVerifier.GetString2(-1143590461))
+                LoadSecondRecord(Nothing, Nothing)
+                GridHelper.LoadSearchLookUpValue(LookUp8, CallerVerifier.GetString2(-1143590441))
+                LoadHeader(Nothing, Nothing)
+            End If
             ' Empty saved text means today. Other text is parsed with the current culture, and
             ' text that fails to parse lands in the Catch, skipping every step below.
             If startDateText = String.Empty Then StartDateEdit.DateTime = Today Else StartDateEdit.DateTime = Convert.ToDateTime(startDateText)
@@ -213,6 +216,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 ' through OLE DB, so it has to be valid for both providers.
                 If DataAccess.IsDirty Then
                     Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
+                    Try
                     ' Only the first row is used. When no row comes back, the fields keep their
                     ' previous contents.
                     If reader.HasRows Then
@@ -223,10 +227,13 @@ Partial Public NotInheritable Class DataEntryForm4
                         NameText.EditValue = reader(CallerVerifier.GetString2(-1143027133))
                         StatusLookUp.EditValue = reader(CallerVerifier.GetString2(-1144296947))
                     End If
+                    Finally
                     reader.Close()
                     reader = Nothing
+                    End Try
                 Else
                     Dim oleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sqlText, True)
+                    Try
                     If oleReader.HasRows Then
                         oleReader.Read()
                         SearchText.Text = CStr(oleReader(CallerVerifier.GetString2(-1144295887)))
@@ -234,8 +241,10 @@ Partial Public NotInheritable Class DataEntryForm4
                         NameText.EditValue = oleReader(CallerVerifier.GetString2(-1143027133))
                         StatusLookUp.EditValue = oleReader(CallerVerifier.GetString2(-1144296947))
                     End If
+                    Finally
                     oleReader.Close()
                     oleReader = Nothing
+                    End Try
                 End If
             Else
                 ' Without a valid item, the dependent fields are cleared rather than left stale.
@@ -326,6 +335,8 @@ Partial Public NotInheritable Class DataEntryForm4
             ' The notice shows for 5 seconds.
             GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144010461), 5000)
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
+            If oleReader IsNot Nothing Then oleReader.Close()
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143075873) & ex.Message.ToString, 10000)
         End Try
     End Sub
