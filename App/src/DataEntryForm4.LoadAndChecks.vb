@@ -296,9 +296,11 @@ Partial Public NotInheritable Class DataEntryForm4
                     Call sdr.Read()
                     If bln_ = True Then
                         Call DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143603136) & sdr(CallerVerifier.GetString2(-1144106731)), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Call sdr.Close()
                         Return False
                     End If
                 Else
+                    Call sdr.Close()
                     Return True
                 End If
                 Call sdr.Close()
@@ -309,9 +311,11 @@ Partial Public NotInheritable Class DataEntryForm4
                     Call adr.Read()
                     If bln_ = True Then
                         Call DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143603136) & adr(CallerVerifier.GetString2(-1144106731)), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Call adr.Close()
                         Return False
                     End If
                 Else
+                    Call adr.Close()
                     Return True
                 End If
                 Call adr.Close()
