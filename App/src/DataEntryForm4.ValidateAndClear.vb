@@ -112,17 +112,17 @@ Partial Public NotInheritable Class DataEntryForm4
                             End If
                         End If
                     End If
-                    If DispositionTypeGroup().EditValue = 3 Then
-                        If RemarksText().EditValue <> CalculatedFactorText().EditValue Then
-                            Dim pop As DialogResult = XtraMessageBox.Show("Amount Paid tidak sesuai dengan Nominal yang dipotong. Lanjutkan...?",
-                                              "Konfirmasi", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                            If pop = Windows.Forms.DialogResult.Yes Then
-                                Return True
-                            Else
-                                Return False
-                            End If
-                        End If
+                End If
 
+            End If
+            If isSalesIncentive AndAlso DispositionTypeGroup().EditValue = 3 Then
+                If RemarksText().EditValue <> CalculatedFactorText().EditValue Then
+                    Dim pop As DialogResult = XtraMessageBox.Show("Amount Paid tidak sesuai dengan Nominal yang dipotong. Lanjutkan...?",
+                                      "Konfirmasi", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+                    If pop = Windows.Forms.DialogResult.Yes Then
+                        Return True
+                    Else
+                        Return False
                     End If
                 End If
 
