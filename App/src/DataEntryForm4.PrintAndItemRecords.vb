@@ -196,6 +196,7 @@ Partial Public NotInheritable Class DataEntryForm4
                             DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             ' Exit Sub inside the Try still runs the Finally block, so both labels
                             ' are refreshed even when no brand is defined.
+                            dr.Close()
                             Exit Sub
                         End If
 
@@ -232,6 +233,7 @@ Partial Public NotInheritable Class DataEntryForm4
                             ' this branch in line with the other no-row paths.
                             FileNameText().EditValue = 0D
                             DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            dr.Close()
                             Exit Sub
                         End If
 
@@ -324,6 +326,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 If DataAccess.IsDirty Then
                     Dim dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
 
+                    Try
                     If dr.HasRows Then
                         dr.Read()
                         ' groupMarkUp is converted with CByte, so a value outside 0 to 255 throws
@@ -343,13 +346,16 @@ Partial Public NotInheritable Class DataEntryForm4
                         ' found.
                         Exit Sub
                     End If
+                    Finally
                     dr.Close()
+                    End Try
                     dr = Nothing
 
                 Else
 
                     Dim dr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, queryText, True)
 
+                    Try
                     If dr.HasRows Then
                         dr.Read()
                         groupMarkUp = CByte(dr(CallerVerifier.GetString2(-1144295311)))
@@ -362,7 +368,9 @@ Partial Public NotInheritable Class DataEntryForm4
                         GridHelper.ShowTimedAlert("Item entekhab nashode", 10000)
                         Exit Sub
                     End If
+                    Finally
                     dr.Close()
+                    End Try
                     dr = Nothing
 
                 End If
@@ -536,6 +544,7 @@ Partial Public NotInheritable Class DataEntryForm4
                             secondBrandCode = 0
                             secondBrandImportId = 0
                             DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            dr.Close()
                             Exit Sub
                         End If
 
@@ -570,6 +579,7 @@ Partial Public NotInheritable Class DataEntryForm4
                             secondBrandImportId = 0
                             PathText().EditValue = 0D
                             DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                            dr.Close()
                             Exit Sub
                         End If
 
