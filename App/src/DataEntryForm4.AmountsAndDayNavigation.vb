@@ -242,6 +242,7 @@ Partial Public NotInheritable Class DataEntryForm4
             Dim f As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, GridLookUpEdit_PartName)
             Me.AddOwnedForm(f)
             f.ShowDialog()
+            f.Dispose()
         Catch
         End Try
     End Sub
@@ -271,7 +272,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 strData = CallerVerifier.GetString2(-1143597109) + CInt(GridLookUpEdit_PartName.EditValue).ToString() + CallerVerifier.GetString2(-1144100262)
 
                 If DataAccess.IsLocalMode Then
-                    Dim dataReader_mysql As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, strData, True)
+                    Using dataReader_mysql As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, strData, True)
                     ' Only the first row is read. With no rows, the dates and quantity keep their
                     ' current values.
                     If dataReader_mysql.HasRows Then
@@ -288,9 +289,9 @@ Partial Public NotInheritable Class DataEntryForm4
                         End If
                     End If
                     dataReader_mysql.Close()
-                    dataReader_mysql = Nothing
+                    End Using
                 Else
-                    Dim dataReader_SQL As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strData, True)
+                    Using dataReader_SQL As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strData, True)
                     If dataReader_SQL.HasRows Then
                         dataReader_SQL.Read()
                         LookUp34.EditValue = dataReader_SQL(CallerVerifier.GetString2(-1144216835))
@@ -303,7 +304,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         End If
                     End If
                     dataReader_SQL.Close()
-                    dataReader_SQL = Nothing
+                    End Using
                 End If
                 ' The quantity is set to 1 before the second query. If that query returns no row,
                 ' the quantity stays 1, and the rate and memo keep their old values.
@@ -312,7 +313,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 strData = CallerVerifier.GetString2(-1143597179) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144488434), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1143597242) + CInt(GridLookUpEdit_PartName.EditValue).ToString() + CallerVerifier.GetString2(-1143597310)
 
                 If DataAccess.IsLocalMode Then
-                    Dim data_mysql As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, strData, True)
+                    Using data_mysql As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, strData, True)
                     If data_mysql.HasRows Then
                         data_mysql.Read()
                         Spin13.EditValue = data_mysql(CallerVerifier.GetString2(-1144126548))
@@ -320,10 +321,10 @@ Partial Public NotInheritable Class DataEntryForm4
                         Memo7.EditValue = data_mysql(CallerVerifier.GetString2(-1143416655))
                     End If
                     data_mysql.Close()
-                    data_mysql = Nothing
+                    End Using
 
                 Else
-                    Dim data_sql As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strData, True)
+                    Using data_sql As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strData, True)
                     If data_sql.HasRows Then
                         data_sql.Read()
                         Spin13.EditValue = data_sql(CallerVerifier.GetString2(-1144126548))
@@ -331,7 +332,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         Memo7.EditValue = data_sql(CallerVerifier.GetString2(-1143416655))
                     End If
                     data_sql.Close()
-                    data_sql = Nothing
+                    End Using
                 End If
 
 
@@ -363,6 +364,7 @@ Partial Public NotInheritable Class DataEntryForm4
             Dim f As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, CalTotalQty)
             Me.AddOwnedForm(f)
             f.ShowDialog()
+            f.Dispose()
         Catch
         End Try
     End Sub
