@@ -209,7 +209,7 @@ Partial Public NotInheritable Class DataEntryForm5
                                 Return MainTextEdit.Text
                             End If
                             padLength = lastCode.Length - MainTextEdit.Text.Length
-                            lastNumber = Convert.ToInt32(lastCode.Substring(MainTextEdit.Text.Length, lastCode.Length - MainTextEdit.Text.Length))
+                            lastNumber = Convert.ToInt64(lastCode.Substring(MainTextEdit.Text.Length, lastCode.Length - MainTextEdit.Text.Length))
                         Else
                             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144196297) & MainTextEdit.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144195852)
                             lastCode = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
@@ -223,7 +223,7 @@ Partial Public NotInheritable Class DataEntryForm5
                                 Return MainTextEdit.Text
                             End If
                             padLength = lastCode.Length - MainTextEdit.Text.Length
-                            lastNumber = Convert.ToInt32(lastCode.Substring(MainTextEdit.Text.Length, lastCode.Length - MainTextEdit.Text.Length))
+                            lastNumber = Convert.ToInt64(lastCode.Substring(MainTextEdit.Text.Length, lastCode.Length - MainTextEdit.Text.Length))
                         End If
                         ' For example, prefix "KM" with last code "KM0042" gives "KM0043". A full
                         ' counter such as "9999" gives "KM10000", one character longer.
@@ -280,17 +280,17 @@ Partial Public NotInheritable Class DataEntryForm5
                     End If
                 Next
                 position = mask.LastIndexOf(CallerVerifier.GetString2(-1144099316))
-                ' The result is the mask text up to its last counter character followed by a fixed
-                ' ending.
-                nextCode = mask.Substring(0, position) & CallerVerifier.GetString2(-1144101506)
+                ' The result is the built code up to the mask's last counter character followed by
+                ' a fixed ending. With nothing typed, the mask text stands in for it.
+                If currentValue.Length = 0 Then nextCode = mask
+                nextCode = nextCode.Substring(0, position) & CallerVerifier.GetString2(-1144101506)
                 Return nextCode
             End If
             position = mask.LastIndexOf(CallerVerifier.GetString2(-1144099316))
             digitStart = position - 1
             ' Walks left from the last counter character while the mask still holds that
-            ' character, which gives the final counter run. The walk stops at index 0 without
-            ' testing it.
-            While digitStart > 0 And mask.Substring(digitStart, 1) = CallerVerifier.GetString2(-1144099316)
+            ' character, which gives the final counter run. The walk also tests index 0.
+            While digitStart >= 0 AndAlso mask.Substring(digitStart, 1) = CallerVerifier.GetString2(-1144099316)
                 digitStart -= 1
             End While
             counterText = nextCode.Substring(digitStart + 1, position - digitStart)
@@ -440,10 +440,10 @@ Partial Public NotInheritable Class DataEntryForm5
     ''' up.
     ''' </summary>
     Private Sub BuildCategoryMenu()
+        Dim sqlReader As SqlDataReader = Nothing
+        Dim oleReader As OleDbDataReader = Nothing
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            Dim sqlReader As SqlDataReader
-            Dim oleReader As OleDbDataReader
             Dim subItem As BarSubItem
             Dim buttonItem As BarButtonItem
             Dim oleSubItem As BarSubItem
@@ -482,6 +482,7 @@ Partial Public NotInheritable Class DataEntryForm5
                             ' submenus in the first pass. Both places have to change together.
                             parentItem = CType(BarManager1.Items(CallerVerifier.GetString2(-1144194661) & sqlReader(2).ToString.ToUpper), BarSubItem)
                         End If
+                        If parentItem Is Nothing Then parentItem = GetBarSubMenu4
                         parentItem.ItemLinks.Add(buttonItem)
                         buttonItem.PaintStyle = BarItemPaintStyle.CaptionGlyph
                         buttonItem.Glyph = ImageResources.GetBitmap1214
@@ -521,6 +522,7 @@ Partial Public NotInheritable Class DataEntryForm5
                         Else
                             oleParentItem = CType(BarManager1.Items(CallerVerifier.GetString2(-1144194661) & oleReader(2).ToString.ToUpper), BarSubItem)
                         End If
+                        If oleParentItem Is Nothing Then oleParentItem = GetBarSubMenu4
                         oleParentItem.ItemLinks.Add(oleButtonItem)
                         oleButtonItem.PaintStyle = BarItemPaintStyle.CaptionGlyph
                         oleButtonItem.Glyph = ImageResources.GetBitmap1214
@@ -532,6 +534,8 @@ Partial Public NotInheritable Class DataEntryForm5
             End If
         Catch ex As Exception
         Finally
+            If sqlReader IsNot Nothing Then sqlReader.Close()
+            If oleReader IsNot Nothing Then oleReader.Close()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
