@@ -23,6 +23,7 @@ Partial Public Class DataEntryForm5
             Me.AddOwnedForm(F)
             F.Show()
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
     End Sub
 
@@ -191,14 +192,20 @@ Partial Public Class DataEntryForm5
     ''' </summary>
     Private Sub LoadPreviewImage(sender As Object, e As EventArgs) Handles FilePathBox.EditValueChanged
         _isDirty = True
-        If File.Exists(FilePathBox.Text) Then
-            ' Image.FromFile keeps the file open while the image lives, so the previewed file
-            ' cannot be overwritten or deleted meanwhile. An existing file that is not a readable
-            ' image makes FromFile throw, and this handler has no Try.
-            PreviewPicture.Image = Drawing.Image.FromFile(FilePathBox.Text)
-        Else
-            PreviewPicture.Image = Nothing
-        End If
+        Try
+            Dim previous As Drawing.Image = PreviewPicture.Image
+            If File.Exists(FilePathBox.Text) Then
+                ' Image.FromFile keeps the file open while the image lives, so the previewed file
+                ' cannot be overwritten or deleted meanwhile. An existing file that is not a readable
+                ' image makes FromFile throw; the Catch reports it and the previous image stays.
+                PreviewPicture.Image = Drawing.Image.FromFile(FilePathBox.Text)
+            Else
+                PreviewPicture.Image = Nothing
+            End If
+            If previous IsNot Nothing Then previous.Dispose()
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
+        End Try
     End Sub
 
     Private Sub BrowseForFile(sender As Object, e As EventArgs)
@@ -337,7 +344,7 @@ Partial Public Class DataEntryForm5
 
     ''' <summary>
     ''' Both values pass through ToSqlDecimalLiteral. A value that is not a number throws there, the
-    ''' empty Catch ends the handler, and no command is sent.
+    ''' Catch shows the error, and no command is sent.
     ''' </summary>
     Private Sub RunFilteredQuery(sender As Object, e As EventArgs)
         Try
@@ -354,6 +361,7 @@ Partial Public Class DataEntryForm5
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144194930)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
