@@ -39,6 +39,7 @@ Partial Public NotInheritable Class DataEntryForm5
             Next
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144252843) + ex.Message.ToString, 10000)
+            Throw
         End Try
     End Sub
     Private Sub CollectSecondaryRows()
@@ -193,7 +194,7 @@ Partial Public NotInheritable Class DataEntryForm5
                         End If
                         ItemsGrid.Refresh()
                         SummaryGrid.Refresh()
-                        Return True
+                        Return sek > 0
                     End If
                 Else
                     Return False
@@ -201,7 +202,8 @@ Partial Public NotInheritable Class DataEntryForm5
             Else
                 Return False
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         Finally
             FifthBarButton.Enabled = True
