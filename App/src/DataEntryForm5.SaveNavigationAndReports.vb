@@ -131,18 +131,19 @@ Partial Public NotInheritable Class DataEntryForm5
                 ' 6 is DialogResult.Yes and 2 is Cancel.
                 If answer = 6 Then '--Yes
                     SaveCurrentRecord(Nothing, Nothing)
+                    ' A failed save leaves the edits in place rather than blanking them.
+                    If Me._isDirty Then Exit Sub
                 ElseIf answer = 2 Then
                     Exit Sub
                 Else
                     'DoNothing
                 End If
-            Else
-                ' Setting the id to 0 disables the report actions and PromptPendingReplace, which
-                ' all need an id above 0, until the record is saved.
-                Me._isNewRecord = True
-                Me._currentId = 0
-                OnFormLoad(Nothing, Nothing)
             End If
+            ' Setting the id to 0 disables the report actions and PromptPendingReplace, which
+            ' all need an id above 0, until the record is saved.
+            Me._isNewRecord = True
+            Me._currentId = 0
+            OnFormLoad(Nothing, Nothing)
         Catch
         End Try
     End Sub
