@@ -177,13 +177,14 @@ Partial Public NotInheritable Class DataEntryForm6
         Try
             Dim xsize As TextEdit
             ' Numbers start at 1 and follow list order, so orderEdits(0) gets 1, orderEdits(1)
-            ' gets 2, and so on. An exception stops the loop with no message, and fields already
+            ' gets 2, and so on. An exception stops the loop and shows an alert, and fields already
             ' numbered keep their new values.
             For i = 0 To orderEdits.Count - 1
                 xsize = orderEdits(i)
                 xsize.EditValue = i + 1
             Next
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
