@@ -137,7 +137,7 @@ Partial Class DataEntryForm7
         Me.TE_vend_code.Location = New System.Drawing.Point(201, 37)
         Me.TE_vend_code.Name = "TE_vend_code"
         Me.TE_vend_code.Properties.Mask.BeepOnError = True
-        Me.TE_vend_code.Properties.Mask.EditMask = "<<Auto>>"
+        Me.TE_vend_code.Properties.Mask.EditMask = "[0-9]{2}:[0-9]{2}"
         Me.TE_vend_code.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TE_vend_code.Properties.MaxLength = 10
         Me.TE_vend_code.Size = New System.Drawing.Size(41, 20)
