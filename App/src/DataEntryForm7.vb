@@ -176,7 +176,7 @@ Public NotInheritable Class DataEntryForm7
                 doc_no = CLng(cmd.ExecuteScalar())
                 doc_no = doc_no + 1
                 Dim fields As String = "<sql: insert columns>"
-                Dim values As String = LookUpEdit6.EditValue.ToString() & "<sep>" & doc_no.ToString() & "<sep>" & AppHelper.QuoteWithSuffix(DateEdit1.Text, String.Empty) & "<sep-time>" & TE_vend_code.Text & "<sep-code>" & LookUpEdit1.EditValue & "<sep-code>" & LookUpEdit2.EditValue & "<sep-num>" & AppHelper.NormalizeDecimalPoint(TE_module_no.Text) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_doc_no.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_apply_amt.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_apply_to_num.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_unapplied_amt.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_description.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_amt_tax.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_amt_gross.EditValue)) & "<sep>" & TEpay_term_pcnt.EditValue
+                Dim values As String = LookUpEdit6.EditValue.ToString() & "<sep>" & doc_no.ToString() & "<sep>" & AppHelper.QuoteWithSuffix(DateEdit1.Text, String.Empty) & "<sep-time>" & TE_vend_code.Text.Replace("'", "''") & "<sep-code>" & LookUpEdit1.EditValue & "<sep-code>" & LookUpEdit2.EditValue & "<sep-num>" & AppHelper.NormalizeDecimalPoint(TE_module_no.Text) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_doc_no.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_apply_amt.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_apply_to_num.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_unapplied_amt.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_description.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_amt_tax.EditValue)) & "<sep>" & AppHelper.NormalizeDecimalPoint(CStr(TE_amt_gross.EditValue)) & "<sep>" & TEpay_term_pcnt.EditValue
                 AppHelper.AppendFieldToLists(MemoEdit2.Text, "<notes column>", fields, values, True, False, False)
                 AppHelper.AppendFieldToLists(LookUpEdit4.EditValue, "<tax column>", fields, values, True, False, False)
                 AppHelper.AppendFieldToLists(LookUpEdit3.EditValue, "<pay account column>", fields, values, True, False, False)
@@ -216,6 +216,8 @@ Public NotInheritable Class DataEntryForm7
             TE_amt_tax.EditValue = rate
             CalculateTax()
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+            LookUpEdit1.EditValue = Nothing
         End Try
     End Sub
 
