@@ -204,8 +204,8 @@ Partial Public NotInheritable Class DataEntryForm8
             request.countryCode = Me.TextEdit18.Text
             request.isCod = Me.CheckEdit4.Checked
             request.codAmountInCents = CInt(Me.TextEdit21.EditValue)
-            Dim client As New HttpClient()
-            Dim requestMessage As New HttpRequestMessage(HttpMethod.Put, PaymentGateway2.CachedConfig.ASP_EndPoint & CallerVerifier.GetString2(-1144171558))
+            Using client As New HttpClient()
+            Using requestMessage As New HttpRequestMessage(HttpMethod.Put, PaymentGateway2.CachedConfig.ASP_EndPoint & CallerVerifier.GetString2(-1144171558))
             requestMessage.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
             requestMessage.Headers.Add(CallerVerifier.GetString2(-1144006048), CallerVerifier.GetString2(-1144069704))
             requestMessage.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
@@ -220,7 +220,7 @@ Partial Public NotInheritable Class DataEntryForm8
             Try
                 ' A failed status does not stop the flow. Its code is written to MemoEdit2, then
                 ' the body read next replaces it.
-                Dim response As HttpResponseMessage = Await client.SendAsync(requestMessage)
+                Using response As HttpResponseMessage = Await client.SendAsync(requestMessage)
                 Try
                     response.EnsureSuccessStatusCode()
                 Catch statusError As Exception
@@ -239,11 +239,14 @@ Partial Public NotInheritable Class DataEntryForm8
                         GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144109796), 5000)
                     End If
                 End If
+                End Using
             Catch sendError As Exception
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144016612) + sendError.Message.ToString, 10000)
                 pendingError = sendError
                 Me.MemoEdit2.Text = sendError.Message.ToString
             End Try
+            End Using
+            End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
         End Try
