@@ -14,7 +14,7 @@ Partial Public NotInheritable Class DataEntryForm8
     Private Async Sub LookupOrder()
 
         Try
-            Dim client As New HttpClient()
+            Using client As New HttpClient()
 
             Dim request As New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.CachedConfig.ASP_EndPoint & CallerVerifier.GetString2(-1144006004) & TextEdit16.Text)
             request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
@@ -23,11 +23,12 @@ Partial Public NotInheritable Class DataEntryForm8
 
             request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & PaymentGateway2.CachedConfig.ASP_APIToken)
 
-            Dim response As HttpResponseMessage = Await client.SendAsync(request)
+            Using response As HttpResponseMessage = Await client.SendAsync(request)
             Try
                 response.EnsureSuccessStatusCode()
             Catch ex As Exception
                 MemoEdit2.Text = response.StatusCode.ToString()
+                Return
             End Try
 
             Dim content As Exception = Nothing
@@ -36,6 +37,7 @@ Partial Public NotInheritable Class DataEntryForm8
                 responseContent = Await response.Content.ReadAsStringAsync()
             Catch ex As Exception
                 content = ex
+                responseContent = Nothing
             End Try
 
             If responseContent Is Nothing Then
@@ -43,7 +45,6 @@ Partial Public NotInheritable Class DataEntryForm8
             Else
                 If responseContent <> String.Empty Then
 
-                    responseContent = System.Text.RegularExpressions.Regex.Unescape(responseContent)
                     MemoEdit2.Text = responseContent
                     Dim result As PaymentGateway2.ApiResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.ApiResponse)(responseContent)
                     Dim shipment = result.data.shipment
@@ -56,6 +57,8 @@ Partial Public NotInheritable Class DataEntryForm8
                 End If
 
             End If
+            End Using
+            End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString(), 10000)
         End Try
@@ -88,7 +91,7 @@ Partial Public NotInheritable Class DataEntryForm8
                 PaymentGateway2.LoadConfig()
             End If
 
-            ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls11
+            ServicePointManager.SecurityProtocol = ServicePointManager.SecurityProtocol Or SecurityProtocolType.Tls12
 
             Dim clientOptions As New RestClientOptions()
 
@@ -201,6 +204,7 @@ Partial Public NotInheritable Class DataEntryForm8
 
                 Catch ex As Exception
                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144172206) & ex.Message.ToString(), 10000)
+                    Return
                 End Try
 
                 Dim clientOptions As New RestClientOptions()
@@ -234,7 +238,7 @@ Partial Public NotInheritable Class DataEntryForm8
                 Try
                     Dim response As RestResponse = Await client.ExecutePostAsync(request)
 
-                    json = System.Text.RegularExpressions.Regex.Unescape(response.Content)
+                    json = response.Content
                     Dim returned As PaymentGateway2.Envelope = JsonConvert.DeserializeObject(Of PaymentGateway2.Envelope)(json)
 
                     Try
