@@ -49,6 +49,9 @@ Public Class DataGridEditForm
         _cb = cb
         _RepMemoEdit = RepMemoEdit
         _DropDownSortShow = DropDownSortShow
+        If Not ShowNewRow Then
+            MainGridView.OptionsView.NewItemRowPosition = DevExpress.XtraGrid.Views.Grid.NewItemRowPosition.None
+        End If
 
         If ShowFindPanel Then
             Me.FindPanelItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -92,7 +95,7 @@ Public Class DataGridEditForm
     ''' </summary>
     Private Sub DataGridEditForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
-            ' Set when the permission check in Load fails, so that close skips the save prompt.
+            ' Set when a check in Load fails, so that close skips the save prompt.
             If _NotCloseForm Then Return
 
             If GridHelper.HasPendingChangesOrDeletions(MainGridView, _ColumnNotEdited) Then
@@ -101,6 +104,7 @@ Public Class DataGridEditForm
                         MainGridView.CloseEditor()
                         If MainGridView.UpdateCurrentRow Then
                             _SaveData(False)
+                            If GridHelper.HasPendingChangesOrDeletions(MainGridView, _ColumnNotEdited) Then e.Cancel = True
                         Else
                             e.Cancel = True
                         End If
@@ -141,7 +145,9 @@ Public Class DataGridEditForm
             _Fields = DataAccess2.GetTableSchema(_TableName)
             If _Fields.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                _NotCloseForm = True
                 Me.Close()
+                Return
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144223736), CallerVerifier.GetString2(-1142916814), _Fields)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010703), CallerVerifier.GetString2(-1144288675), _Fields)
