@@ -177,7 +177,7 @@ Public NotInheritable Class DataGridForm10
         GridHelper.SetCustomizationVisible(Me.GridView1, True)
     End Sub
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
-        Me.GridView1.ShowFilterEditor(Me.GridView1.Columns(1))
+        Me.GridView1.ShowFilterEditor(If(Me.GridView1.Columns.Count > 1, Me.GridView1.Columns(1), Nothing))
 
     End Sub
     Private Sub ClearFilterItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ClearFilterItem.ItemClick
@@ -190,7 +190,7 @@ Public NotInheritable Class DataGridForm10
     Private Sub MultiSelectItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
         ' The caption follows the checked state and is translated each time it changes.
         If Me.MultiSelectItem.Checked Then
-            Me.MultiSelectItem.Caption = TranslationModule.Translate("Bul Paneli")
+            Me.MultiSelectItem.Caption = TranslationModule.Translate("Satır Seçimi")
             Me.GridView1.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
             Me.MultiSelectItem.Caption = TranslationModule.Translate("Hücre Seçimi")
