@@ -76,6 +76,7 @@ Partial Public NotInheritable Class DataGridForm11
                     Me.View.CloseEditor()
                     If Me.View.UpdateCurrentRow Then
                         main_form_Save_Click(False)
+                        If GridHelper.HasPendingChangesOrDeletions(View, excl_data_list) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -123,6 +124,7 @@ Partial Public NotInheritable Class DataGridForm11
                 XtraMessageBox.Show(TranslationModule.Translate("Erişilen Tablonun Detay Bilgilerine Ulaşılamadı! Yönetici Allah'ı" & Chr(13) & "Güzellikle Resetleyerek Sizin Sorumluluğunuzu Ortadan Kaldırır."),
                 TranslationModule.Translate("Sorun ile karşılaşıldı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("tpm", "You transfer the product", table_struct)
