@@ -94,9 +94,10 @@ Public NotInheritable Class DataGridForm12
                     ' CloseEditor commits the value still in the cell editor. Without it,
                     ' UpdateCurrentRow would post the row without the last typed value.
                     GridView.CloseEditor()
-                    ' If the current row fails validation, nothing is saved and closing goes on.
+                    ' If the current row fails validation or the save fails, the form stays open.
                     If GridView.UpdateCurrentRow() Then
                         SaveData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, sNewRows) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
