@@ -91,8 +91,10 @@ Public NotInheritable Class DataGridForm13
                     Me.GridView.CloseEditor()
                     Dim hasrowerror As Boolean = Me.GridView.UpdateCurrentRow()
                     ' Saves only when the current row was accepted. It passes False because the
-                    ' form is closing and a reload would be wasted.
+                    ' form is closing and a reload would be wasted. If the row is rejected or the
+                    ' save fails, the form stays open.
                     If hasrowerror = True Then Call BUpdate_Click(False)
+                    If hasrowerror = False OrElse GridHelper.HasPendingChangesOrDeletions(GridView, DeleteRowList) Then e.Cancel = True
                 ElseIf otvet = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -282,10 +284,10 @@ Public NotInheritable Class DataGridForm13
             Dim summa As GridColumn = view.Columns("Курс")
             ' Without a Курс column, only the currency check applies.
             If summa Is Nothing Then Exit Sub
-            ' An empty Курс makes CDec throw. The Catch swallows it, and the row keeps whatever
-            ' validity the currency check set.
-            Dim summaVal As Decimal = CDec(view.GetRowCellValue(e.RowHandle, summa))
-            ' A zero rate is rejected.
+            ' An empty Курс is treated as zero.
+            Dim summaObj As Object = view.GetRowCellValue(e.RowHandle, summa)
+            Dim summaVal As Decimal = If(String.IsNullOrWhiteSpace(Convert.ToString(summaObj)), 0D, CDec(summaObj))
+            ' A zero or empty rate is rejected.
             If summaVal = CDec(0) Then e.Valid = False : view.SetColumnError(summa, TranslationModule.Translate("Укажите Сумму"))
         Catch
         End Try
