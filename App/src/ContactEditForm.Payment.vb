@@ -122,6 +122,7 @@ Partial Public NotInheritable Class ContactEditForm
 
             If InvoiceModels.Settings.Parochos_URL_Api Is Nothing Then
                 XtraMessageBox.Show("EMPTY Parochos Api Url", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
             End If
             ' This check must run before the request is built, because the bearer header reads
             ' Parochos_TokenAccess.
@@ -160,6 +161,7 @@ Partial Public NotInheritable Class ContactEditForm
 
             If AppHelper.IsNullOrEmptyValue(ResponseBody) Then
                 MemoEdit6.Text = "Empty Response!"
+                Return
             End If
 
 
