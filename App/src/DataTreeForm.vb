@@ -86,12 +86,12 @@ Public NotInheritable Class DataTreeForm
 
     End Sub
     Private Sub RefDataBOMtoTree(ByVal mTree As DevExpress.XtraTreeList.TreeList)
+        Dim N4 As SqlDataReader = Nothing
+        Dim N5 As OleDbDataReader = Nothing
+        Dim N6 As SqlDataReader = Nothing
+        Dim N7 As OleDbDataReader = Nothing
         Try
             Dim N3 As DevExpress.XtraTreeList.Nodes.TreeListNode
-            Dim N4 As SqlDataReader
-            Dim N5 As OleDbDataReader
-            Dim N6 As SqlDataReader
-            Dim N7 As OleDbDataReader
             Dim N8 As DevExpress.XtraTreeList.Nodes.TreeListNode = Nothing
 
             ' Node creation is batched between BeginUnboundLoad and EndUnboundLoad.
@@ -190,8 +190,13 @@ Public NotInheritable Class DataTreeForm
             End If
 
 
-            mTree.EndUnboundLoad()
         Catch ex As System.Exception
+        Finally
+            If N4 IsNot Nothing AndAlso Not N4.IsClosed Then N4.Close()
+            If N6 IsNot Nothing AndAlso Not N6.IsClosed Then N6.Close()
+            If N5 IsNot Nothing AndAlso Not N5.IsClosed Then N5.Close()
+            If N7 IsNot Nothing AndAlso Not N7.IsClosed Then N7.Close()
+            mTree.EndUnboundLoad()
         End Try
 
 
