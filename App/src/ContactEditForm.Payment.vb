@@ -12,11 +12,11 @@ Partial Public NotInheritable Class ContactEditForm
         ' than 1, 6 and 4 only refresh TerminalConfig.
         Dim posDataString As String = SqlClauseBuilder.FindRowValue(TableLoader.bsem, CallerVerifier.GetString2(-1144019153), ProfileId)
         TerminalConfig = JsonConvert.DeserializeObject(Of PaymentGateway2.PosSettings2)(posDataString, PaymentGateway2.JsonSettings)
-        If LookUpEdit1.EditValue = 1 Then
+        If LookUpEdit2.EditValue = 1 Then
             RunFirstAsync(TextEdit7, MemoEdit2, SimpleButton7, TerminalConfig.POS_1155_ApiKey)
-        ElseIf LookUpEdit1.EditValue = 6 Then
+        ElseIf LookUpEdit2.EditValue = 6 Then
             RunSecondAsync(TextEdit7, MemoEdit2, SimpleButton7, TerminalConfig.POS_1155_ApiKey)
-        ElseIf LookUpEdit1.EditValue = 4 Then
+        ElseIf LookUpEdit2.EditValue = 4 Then
             RunThirdAsync(TextEdit7, MemoEdit2, SimpleButton7, TerminalConfig.POS_1155_ApiKey)
         End If
     End Sub
