@@ -257,6 +257,8 @@ Partial Public NotInheritable Class ControlsForm
         ' As an owned form it stays above this form, and ShowDialog blocks until it is closed.
         AddOwnedForm(Proses)
         Proses.ShowDialog()
+        RemoveOwnedForm(Proses)
+        Proses.Dispose()
     End Sub
 
     Private Sub UpdateSelectionCount2(sender As Object, e As EventArgs) Handles CheckedComboBoxEdit32.EditValueChanged
