@@ -124,8 +124,16 @@ Partial Public NotInheritable Class DataAccess
         Dim connection As New SqlConnection
         Dim command As New SqlCommand
         connection.ConnectionString = connectionString
-        ReopenConnection(connection)
-        Dim transaction As SqlTransaction = connection.BeginTransaction()
+        Dim transaction As SqlTransaction = Nothing
+        Try
+            ReopenConnection(connection)
+            transaction = connection.BeginTransaction()
+        Catch
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            connection.Close()
+            DataAccess2.SetControlsEnabled(True)
+            Throw
+        End Try
         command.Connection = connection
         command.Transaction = transaction
         command.CommandText = sql
@@ -150,7 +158,14 @@ Partial Public NotInheritable Class DataAccess
         Dim connection As New SqlConnection
         Dim command As New SqlCommand
         connection.ConnectionString = connectionString
-        ReopenConnection(connection)
+        Try
+            ReopenConnection(connection)
+        Catch
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            connection.Close()
+            DataAccess2.SetControlsEnabled(True)
+            Throw
+        End Try
         command.Connection = connection
         command.CommandText = sql
         Try
@@ -170,8 +185,15 @@ Partial Public NotInheritable Class DataAccess
         DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(AppHost, GetType(WaitForm), True, True, False)
         DataAccess2.SetControlsEnabled(False)
         Dim command As New SqlCommand
-        ReopenConnection(connection)
-        Dim transaction As SqlTransaction = connection.BeginTransaction()
+        Dim transaction As SqlTransaction = Nothing
+        Try
+            ReopenConnection(connection)
+            transaction = connection.BeginTransaction()
+        Catch
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            DataAccess2.SetControlsEnabled(True)
+            Throw
+        End Try
         command.Connection = connection
         command.Transaction = transaction
         command.CommandTimeout = timeout
@@ -245,8 +267,15 @@ Partial Public NotInheritable Class DataAccess
         Dim connection As New SqlConnection
         Dim command As New SqlCommand
         connection.ConnectionString = connectionString
-        ReopenConnection(connection)
-        Dim transaction As SqlTransaction = connection.BeginTransaction()
+        Dim transaction As SqlTransaction = Nothing
+        Try
+            ReopenConnection(connection)
+            transaction = connection.BeginTransaction()
+        Catch
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            connection.Close()
+            Throw
+        End Try
         command.Connection = connection
         command.Transaction = transaction
         command.CommandText = sql
@@ -268,8 +297,15 @@ Partial Public NotInheritable Class DataAccess
         Dim connection As New SqlConnection
         Dim command As New SqlCommand
         connection = CommandConnection
-        ReopenConnection(connection)
-        Dim transaction As SqlTransaction = connection.BeginTransaction()
+        Dim transaction As SqlTransaction = Nothing
+        Try
+            ReopenConnection(connection)
+            transaction = connection.BeginTransaction()
+        Catch
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            connection.Close()
+            Throw
+        End Try
         command.Connection = connection
         command.Transaction = transaction
         command.CommandText = sql
