@@ -124,7 +124,7 @@ Partial Public NotInheritable Class DataAccess
             End If
             ' The subkey is opened read-only. A missing key returns empty, and denied access
             ' throws, which also ends in empty.
-            Dim regKey As Microsoft.Win32.RegistryKey = oReg_key.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, False)
+            Using regKey As Microsoft.Win32.RegistryKey = oReg_key.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, False)
             If regKey Is Nothing Then Return String.Empty
             If (aDatabase = String.Empty) Then
                 aDatabase = regKey.GetValue("DB_Name", String.Empty)
@@ -154,6 +154,7 @@ Partial Public NotInheritable Class DataAccess
             ' source=SRV;User ID=sa;Password=;;port=1433;".
             ControlTypeName &= ";port=" & aPort.ToString & ";"
             Return ControlTypeName
+            End Using
         Catch
             Return String.Empty
         End Try
@@ -167,7 +168,7 @@ Partial Public NotInheritable Class DataAccess
             Else
                 oReg_key = Microsoft.Win32.Registry.CurrentUser
             End If
-            Using regKey As Microsoft.Win32.RegistryKey = oReg_key.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
+            Using regKey As Microsoft.Win32.RegistryKey = oReg_key.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, False)
             If regKey Is Nothing Then Return String.Empty
             If (aDatabase = String.Empty) Then
                 aDatabase = regKey.GetValue("DB_Name", String.Empty)
