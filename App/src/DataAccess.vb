@@ -480,7 +480,7 @@ Partial Public NotInheritable Class DataAccess
             Else
                 hive = Registry.CurrentUser
             End If
-            userKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, True)
+            userKey = hive.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, False)
             If userKey Is Nothing Then
                 Return String.Empty
             End If
