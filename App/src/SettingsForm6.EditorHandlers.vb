@@ -25,7 +25,9 @@ Partial Public NotInheritable Class SettingsForm6
                 ' The file is checked before loading. When it is missing, the current background
                 ' stays and the stored path is shown in the alert instead.
                 If File.Exists(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144518067), String.Empty))) Then
+                    Dim previousImage As Drawing.Image = AppHost.AppHost.AppHost.BackgroundImage
                     AppHost.AppHost.AppHost.BackgroundImage = Drawing.Image.FromFile(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144518067), String.Empty)))
+                    If previousImage IsNot Nothing Then previousImage.Dispose()
                     ' The stored layout defaults to 0 when absent, which casts to
                     ' ImageLayout.None.
                     AppHost.AppHost.AppHost.BackgroundImageLayout = CType(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144518124), 0), ImageLayout)
