@@ -533,4 +533,21 @@ Public Class FormJobsTests
             Assert.True(form.AutoSaveCheck.Checked)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub NonQueryOnAnUnreachableServerGivesTheMenuBack()
+        ' The server refuses the connection: the error reaches the caller and the menu is usable again.
+        Dim item = AppHost.AppHost.NavItem1
+        Dim saved = DataAccess.ConnectionString2
+        item.Tag = 1
+        item.Enabled = True
+        DataAccess.ConnectionString2 = "Data Source=127.0.0.1,1;User ID=u;Password=p;Connect Timeout=2"
+        Try
+            AnsweringMessageBoxes(Sub() Assert.ThrowsAny(Of Exception)(Sub() DataAccess.ExecuteNonQueryTransaction("UPDATE t SET a = 1", String.Empty, 0, 30)))
+            Assert.True(item.Enabled)
+        Finally
+            DataAccess.ConnectionString2 = saved
+            item.Tag = Nothing
+        End Try
+    End Sub
 End Class
