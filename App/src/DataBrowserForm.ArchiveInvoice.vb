@@ -372,8 +372,7 @@ Partial Public NotInheritable Class DataBrowserForm
                         TestsMemo.Text &= Response.ToString()
                     End If
 
-                    ' Here only ExportXml decides whether the response is saved.
-                    If ExportXml Then
+                    If ExportXml Or InvoiceModels.Status.AD_ExportXML Then
                         Dim FailedPath As String = AppHelper.CombinePathSegments(AppHelper.GetOrCreateFolder(), $"ArchivioFattura ID #[{InvoiceId}] - DCL Errore")
                         If Content.Length > 0 Then AppHelper.WriteTextFileWithEncodingName(FailedPath, Content, "xml")
                     End If
