@@ -190,6 +190,7 @@ Public NotInheritable Class DataEntryForm
                 Else
                     SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show(TranslationModule.Translate("Kayıt Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    sqldr.Close()
                     Exit Sub
                 End If
                 sqldr.Close()
@@ -212,6 +213,7 @@ Public NotInheritable Class DataEntryForm
                 Else
                     SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show(TranslationModule.Translate("Kayıt Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    sqldr.Close()
                     Exit Sub
                 End If
                 sqldr.Close()
@@ -589,6 +591,7 @@ Public NotInheritable Class DataEntryForm
 
                 Else
                     Dim baglto As New OleDb.OleDbConnection(DataAccess2.ConnectionString)
+                    Try
                     Dim komtr As New OleDb.OleDbCommand
                     Dim hucreSayac As Integer
                     Dim urunId As Integer
@@ -657,7 +660,8 @@ Public NotInheritable Class DataEntryForm
                                 ' Nulls in the price column count as 0 here before MAX is taken.
                                 bakiyeSql = "Select MAX(IIf(IsNull(" & paraBirimiTipiBelirle() & "),0," & paraBirimiTipiBelirle() & ")) From TB_WAYBILL_DETAIL where irsaliyeDetailProductId='" & urunId & "'"
                                 komtr.CommandText = bakiyeSql
-                                sonFiyat = CDec(komtr.ExecuteScalar)
+                                Dim sonFiyatDegeri As Object = komtr.ExecuteScalar
+                                sonFiyat = If(IsDBNull(sonFiyatDegeri), 0D, CDec(sonFiyatDegeri))
                                 sqlgon = "Insert Into TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL (aremDetDemandId,ardemDetPruductId,ardemDetUrunAdi,ardemDetBirimId,ardemDetRafId,ardemDetKdvOrani,ardemDetMiktar,ardemDetBirimFiyat,ardemDetKdvDahilFiyat,ardemDetTutar,ardemDetKdvTutari,ardemDetToplam,ardemDetEkMaliyet,ardemDetIskonto,ardemDetKdvDahil) Select " & belgeId.ToString & "," & urunId
                                 bakiyeSql = "Select TOP 1 UrunAdi From TB_PRODUCT where UrunId='" & urunId & "'"
                                 komtr.CommandText = bakiyeSql
@@ -670,6 +674,7 @@ Public NotInheritable Class DataEntryForm
                                     sqlgon = sqlgon & "," & birimId.ToString
                                 Catch
                                     XtraMessageBox.Show(String.Format(TranslationModule.Translate("{0} ürününün birim bilgisi bulunamadı."), urunAdi), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                    sqlgon = sqlgon & ",NULL"
                                 End Try
                                 Try
                                     bakiyeSql = "Select " & DataAccess.BuildQualifiedPath("UrunRafId", "False") & " From TB_PRODUCT where UrunId='" & urunId & "'"
@@ -678,6 +683,7 @@ Public NotInheritable Class DataEntryForm
                                     sqlgon += "," & IIf(birimId = 0, "NULL", birimId.ToString)
                                 Catch ex As Exception
                                     GridHelper.ShowTimedAlert("Raf bilgisi okunamadı: " & ex.Message.ToString, 10000)
+                                    sqlgon += ",NULL"
                                 End Try
                                 bakiyeSql = "Select UrunKdvOrani" & MainMenuHelper.EditionName & " From TB_PRODUCT where TB_PRODUCT.UrunId='" & urunId & "'"
                                 komtr.CommandText = bakiyeSql
@@ -688,7 +694,7 @@ Public NotInheritable Class DataEntryForm
                                 sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(birimFiyat))
                                 kdvDahilFiyat = birimFiyat + birimFiyat * kdvOrani / 100
                                 sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(kdvDahilFiyat))
-                                maliyetBedel = birimFiyat
+                                maliyetBedel = birimFiyat * Convert.ToDecimal(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar"))
                                 iskonto = 0
                                 netTutar = Math.Round(maliyetBedel - iskonto, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
                                 maliyetKDV = Math.Round(netTutar * (kdvOrani / 100), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
@@ -755,6 +761,9 @@ Public NotInheritable Class DataEntryForm
                         transactionbaglnti.Rollback()
                         XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Finally
+                    End Try
+                    Finally
+                        baglto.Dispose()
                     End Try
 
                 End If
