@@ -240,7 +240,7 @@ Partial Public NotInheritable Class DataEntryForm2
                         SaveParameters.Add(GridHelper.BuildUpdateScript(_mainGridView, TableName, MainKeyFieldName, MainTableDescriptor, MainFieldList, MainValueBuffer, MainParameterNames, MainTypeNames, False))
                     ElseIf _currentRow.RowState = DataRowState.Modified And Not ForceSync Then
                         ' CInt on the key cell throws if the key is empty or null. The Catch then
-                        ' ends the loop quietly, leaving SaveParameters with only the statements
+                        ' shows the error and rethrows, so SaveRecord sends none of the statements
                         ' built so far.
                         DataAccess2.FillListFromReader(MainUpdateKeys, ParentTableName, MainFieldList, MainKeyFieldName, CInt(_mainGridView.GetRowCellValue(i, _mainGridView.Columns.ColumnByFieldName(MainKeyFieldName))), String.Empty, 10)
                         GridHelper.GetRowValuesByFields(_mainGridView, i, MainFieldList, MainValueBuffer)
@@ -254,7 +254,10 @@ Partial Public NotInheritable Class DataEntryForm2
             For j = 0 To seekArguments
                 SaveParameters.Add(CallerVerifier.GetString2(-1144253916) & TableName & CallerVerifier.GetString2(-1144252861) & MainKeyFieldName & CallerVerifier.GetString2(-1144252835) & MainDeletedKeys(j))
             Next
-        Catch
+        Catch ex As Exception
+            ' SaveRecord catches this and returns False, so an incomplete batch is not sent.
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -287,7 +290,10 @@ Partial Public NotInheritable Class DataEntryForm2
             For j = 0 To seekArguments
                 SaveParameters.Add(CallerVerifier.GetString2(-1144253916) & ChildTableName & CallerVerifier.GetString2(-1144252861) & MainKeyFieldName & CallerVerifier.GetString2(-1144252835) & MainDeletedKeys(j))
             Next
-        Catch
+        Catch ex As Exception
+            ' SaveRecord catches this and returns False, so an incomplete batch is not sent.
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+            Throw
         End Try
     End Sub
     Private Sub CommitAndSave(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ButtonItem5.ItemClick
