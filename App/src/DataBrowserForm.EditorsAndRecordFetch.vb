@@ -97,6 +97,7 @@ Partial Public NotInheritable Class DataBrowserForm
             Dim previewForm As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, FirstSearchLookUp)
             AddOwnedForm(previewForm)
             previewForm.ShowDialog()
+            previewForm.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -380,6 +381,7 @@ Partial Public NotInheritable Class DataBrowserForm
             Dim previewForm As New RecordPickerForm3(AppHelper.LastReportPath, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, FirstSearchLookUp)
             AddOwnedForm(previewForm)
             previewForm.ShowDialog()
+            previewForm.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -411,6 +413,7 @@ Partial Public NotInheritable Class DataBrowserForm
             Dim previewForm As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, ItemSearchEdit())
             AddOwnedForm(previewForm)
             previewForm.ShowDialog()
+            previewForm.Dispose()
         Catch ex As Exception
         End Try
     End Sub
@@ -432,6 +435,7 @@ Partial Public NotInheritable Class DataBrowserForm
             Dim previewForm As New RecordPickerForm3(AppHelper.LastReportPath, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, ItemSearchEdit())
             AddOwnedForm(previewForm)
             previewForm.ShowDialog()
+            previewForm.Dispose()
         Catch ex As Exception
         End Try
     End Sub

@@ -367,6 +367,7 @@ Partial Public NotInheritable Class EntryEditForm5
             Dim pickerForm As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, RegionLookup)
             Me.AddOwnedForm(pickerForm)
             pickerForm.ShowDialog()
+            pickerForm.Dispose()
         Catch
         End Try
     End Sub

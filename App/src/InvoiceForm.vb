@@ -151,6 +151,7 @@ Public Class InvoiceForm
             Dim picker As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Me.CreditorSearchLookUpEdit)
             Me.AddOwnedForm(picker)
             picker.ShowDialog()
+            picker.Dispose()
         Catch ex As Exception
             Exit Sub
         End Try

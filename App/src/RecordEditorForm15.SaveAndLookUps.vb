@@ -191,6 +191,7 @@ Partial Public NotInheritable Class RecordEditorForm15
             Dim f As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, CustomerSearchLookUp)
             Me.AddOwnedForm(f)
             f.ShowDialog()
+            f.Dispose()
         Catch ex2 As Exception
         End Try
     End Sub
