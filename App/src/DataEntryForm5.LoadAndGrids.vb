@@ -69,6 +69,7 @@ Partial Public NotInheritable Class DataEntryForm5
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.LoadFailed = True
                 Me.Close()
+                Exit Sub
             End If
             Me.SourceName = CallerVerifier.GetString2(-1144101327)
             ' BoundControls must be filled before KeyFields, _columnNames and FieldValues are
