@@ -63,6 +63,7 @@ Partial Public NotInheritable Class DataEntryForm5
             Next
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144252895) + ex.Message.ToString, 10000)
+            Throw
         End Try
     End Sub
     Private Function HasInvalidCode() As Boolean
