@@ -151,15 +151,19 @@ Partial Public NotInheritable Class DataEntryForm5
     End Sub
     Private Sub PreviewImageFile2(sender As Object, e As EventArgs) Handles _textEdit52.EditValueChanged
         _isDirty = True
-        Dim previousImage As Image = PictureEdit17.Image
-        If File.Exists(_textEdit52.Text) = True Then
-            ' Image.FromFile keeps the file open while the image is in use.
-            PictureEdit17.Image = Image.FromFile(_textEdit52.Text)
-        Else
-            ' A missing file or an empty path clears the preview.
-            PictureEdit17.Image = Nothing
-        End If
-        If previousImage IsNot Nothing Then previousImage.Dispose()
+        Try
+            Dim previousImage As Image = PictureEdit17.Image
+            If File.Exists(_textEdit52.Text) = True Then
+                ' Image.FromFile keeps the file open while the image is in use.
+                PictureEdit17.Image = Image.FromFile(_textEdit52.Text)
+            Else
+                ' A missing file or an empty path clears the preview.
+                PictureEdit17.Image = Nothing
+            End If
+            If previousImage IsNot Nothing Then previousImage.Dispose()
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
+        End Try
     End Sub
 
     Private Sub OpenSelectedRecord(Optional sender As Object = Nothing, Optional e As DevExpress.XtraBars.ItemClickEventArgs = Nothing)
