@@ -90,6 +90,7 @@ Partial Public NotInheritable Class FilterForm
                 ' not be read.
                 _isDeleted = True
                 Me.Close()
+                Exit Sub
             End If
 
             _lastCategory = CallerVerifier.GetString2(-1144101327)

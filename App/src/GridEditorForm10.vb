@@ -140,6 +140,7 @@ Public NotInheritable Class GridEditorForm10
             If (columnLists.Fields Is Nothing) Then
                 XtraMessageBox.Show(TranslationModule.Translate("<size=10>Tabla de Mapeo no Encontrada</size>"), TranslationModule.Translate("<size=10>Error de Carga</size>"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("idCliente", "Me Id", columnLists)
             GridHelper.SetColumnLayoutValue("idDir", "idDoc", columnLists)

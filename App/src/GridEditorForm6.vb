@@ -170,6 +170,7 @@ Public NotInheritable Class GridEditorForm6
             If (columnLists.Fields Is Nothing) Then
                 XtraMessageBox.Show(TranslationModule.Translate("Tampilan Form tidak terdaftar, harap hubungi administrator."), TranslationModule.Translate("Informasi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("kO3wMtP5k093L2zM", "75Eh3Fm p%40F uN11oj6pS", columnLists)

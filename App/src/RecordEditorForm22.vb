@@ -80,6 +80,7 @@ Public Class RecordEditorForm22
             If (EditRow.Fields Is Nothing) Then
                 XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
                 Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("", "", EditRow)

@@ -173,6 +173,7 @@ Public NotInheritable Class RecordGridForm27
             If (Me.layoutDataType.Fields Is Nothing) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Form Daftar Pencarian Faktur Penjualan dengan nama tabel yang diberikan tidak ditemukan"), TranslationModule.Translate("Nama Tabel Tidak Ditemukan"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
 
