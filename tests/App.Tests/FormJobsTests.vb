@@ -550,4 +550,14 @@ Public Class FormJobsTests
             item.Tag = Nothing
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DataEntryForm5PathBoxNamingAFileThatIsNotAnImageLeavesThePreviewEmpty()
+        Dim notAnImage = _path & ".png"
+        File.WriteAllText(notAnImage, "plain text, not a picture")
+        Using form As New DataEntryForm5(False)
+            form.FilePathBox.Text = notAnImage
+            Assert.Null(form.PreviewPicture.Image)
+        End Using
+    End Sub
 End Class
