@@ -81,8 +81,8 @@ Public NotInheritable Class DataGridForm14
         vFmParentID = pRowID
 
         '-- Các chức năng Hiển thị cho các column--
-        If pShowAutoFilterRow = True Then FindPanelCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else FindPanelCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
-        If pShowFindPanel = True Then AutoFilterCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else AutoFilterCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        If pShowAutoFilterRow = True Then AutoFilterCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else AutoFilterCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+        If pShowFindPanel = True Then FindPanelCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else FindPanelCheckItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         '--End
 
     End Sub
@@ -109,6 +109,7 @@ Public NotInheritable Class DataGridForm14
                     If MainView.UpdateCurrentRow Then
                         ' The form is closing, so the grid is not reloaded after saving.
                         PostData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(MainView, vColumnDeleted) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -162,6 +163,7 @@ Public NotInheritable Class DataGridForm14
             If vFormLayout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Đơn vị - chưa đăng ký sử dụng phần mềm, xin vui lòng liên hệ hỗ trợ nhà phát hành."), TranslationModule.Translate("Thông Báo"), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' Clears the layout value for the three columns that ValidateRow requires.
