@@ -560,4 +560,35 @@ Public Class FormJobsTests
             Assert.Null(form.PreviewPicture.Image)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DataGridForm13StaysOpenWhenTheRowInEditIsRejectedAsItCloses()
+        Run("CREATE TABLE rates (СервисныйКодСтроки INTEGER, Parent TEXT, Валюта INTEGER, Курс DECIMAL)")
+        Dim form As New DataGridForm13("rates", "Id", String.Empty, "1")
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is made of hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("СервисныйКодСтроки", GetType(Integer))
+            rows.Columns.Add("Валюта", GetType(Integer))
+            rows.Columns.Add("Курс", GetType(Decimal))
+            rows.Rows.Add(1, 840, 90D)
+            rows.Rows.Add(2, 978, 98D)
+            rows.AcceptChanges()
+            form.Grid.DataSource = rows
+            Application.DoEvents()
+            ' One rate changed, then the first row's currency cleared and still in edit.
+            rows.Rows(1)("Курс") = 99D
+            form.GridView.FocusedRowHandle = 0
+            Dim edited = CType(form.GridView.GetRow(0), DataRowView)
+            edited.BeginEdit()
+            edited("Валюта") = DBNull.Value
+            ' Yes to "save the changes?": the row in edit fails validation, so nothing is saved.
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
