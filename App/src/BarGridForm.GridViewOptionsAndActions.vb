@@ -168,8 +168,8 @@ Partial Public NotInheritable Class BarGridForm
     End Sub
 
     Private Sub ShowFilterEditor31(ByVal sender As Object, ByVal e As ItemClickEventArgs)
-        ' The editor opens on the second column, so the grid needs at least two columns.
-        GridView_notepad_events.ShowFilterEditor(GridView_notepad_events.Columns(1))
+        ' The editor opens on the second column, or on none when the grid has fewer than two.
+        GridView_notepad_events.ShowFilterEditor(If(GridView_notepad_events.Columns.Count > 1, GridView_notepad_events.Columns(1), Nothing))
     End Sub
 
     Private Sub DisableViewOptions(ByVal sender As Object, ByVal e As ItemClickEventArgs)

@@ -181,9 +181,9 @@ Public NotInheritable Class DataGridForm17
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' Opens the editor on the second column, so the grid must have at least two columns or the
-        ' index throws.
-        MainView.ShowFilterEditor(Me.MainView.Columns(1))
+        ' Opens the editor on the second column, or on none when the grid has fewer than two
+        ' columns.
+        MainView.ShowFilterEditor(If(Me.MainView.Columns.Count > 1, Me.MainView.Columns(1), Nothing))
     End Sub
 
     Private Sub CollapseItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseItem.ItemClick

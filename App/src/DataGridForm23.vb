@@ -167,9 +167,9 @@ Public NotInheritable Class DataGridForm23
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' Opens the editor on the second column, so the view needs at least two columns or the
-        ' indexer throws.
-        GridView.ShowFilterEditor(GridView.Columns.Item(1))
+        ' Opens the editor on the second column, or on none when the view has fewer than two
+        ' columns.
+        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns.Item(1), Nothing))
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick

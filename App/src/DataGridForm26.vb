@@ -133,8 +133,8 @@ Public Class DataGridForm26
     End Sub
     Private Sub RefeshColumns(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
 
-        ' This opens the editor on the second column, so the grid needs at least two columns.
-        GridView.ShowFilterEditor(GridView.Columns(1))
+        ' This opens the editor on the second column, or on none when the grid has fewer than two.
+        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
 
     End Sub
     Private Sub RestoreGridColumnsItem(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

@@ -156,7 +156,7 @@ Public NotInheritable Class DataGridForm44
 
     Private Sub OnbiMiGrp_RadekClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorButton.ItemClick
         ' Index 1 is the second column, so the filter editor opens preset to it.
-        MainGridView.ShowFilterEditor(MainGridView.Columns(1))
+        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
     End Sub
 
     Private Sub OnbiMiVis_ObnovitClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllButton.ItemClick

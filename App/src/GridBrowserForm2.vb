@@ -128,8 +128,8 @@ Public NotInheritable Class GridBrowserForm2
         GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' This needs at least two columns, because index 1 is the second column.
-        GridView.ShowFilterEditor(GridView.Columns(1))
+        ' Index 1 is the second column; with fewer than two columns the editor opens on none.
+        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
     End Sub
     Private Sub CollapseGroupsItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, False, False, False)

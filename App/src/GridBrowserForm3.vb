@@ -135,8 +135,8 @@ Public NotInheritable Class GridBrowserForm3
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' The grid needs at least two columns, because Columns(1) is the second one.
-        GridView.ShowFilterEditor(GridView.Columns(1))
+        ' Columns(1) is the second one; with fewer than two columns the editor opens on none.
+        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

@@ -226,8 +226,8 @@ Public NotInheritable Class GridBrowserForm5
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' This needs at least two columns, because index 1 is the second column.
-        View.ShowFilterEditor(View.Columns(1))
+        ' Index 1 is the second column; with fewer than two columns the editor opens on none.
+        View.ShowFilterEditor(If(View.Columns.Count > 1, View.Columns(1), Nothing))
 
     End Sub
 

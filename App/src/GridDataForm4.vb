@@ -134,8 +134,8 @@ Public NotInheritable Class GridDataForm4
     End Sub
 
     Private Sub biAddSummar_Click(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' The grid needs at least two columns, or Columns.Item(1) throws.
-        DataView.ShowFilterEditor(DataView.Columns.Item(1))
+        ' Columns.Item(1) is the second column; with fewer than two the editor opens on none.
+        DataView.ShowFilterEditor(If(DataView.Columns.Count > 1, DataView.Columns.Item(1), Nothing))
     End Sub
 
     Private Sub biClose_Click(sender As Object, e As ItemClickEventArgs) Handles DeselectAllItem.ItemClick

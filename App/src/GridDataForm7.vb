@@ -173,8 +173,8 @@ Partial Public NotInheritable Class GridDataForm7
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' At least two columns are needed. Columns(1) is the second column.
-        Me.MainGridView.ShowFilterEditor(MainGridView.Columns(1))
+        ' Columns(1) is the second column; with fewer than two the editor opens on none.
+        Me.MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
     End Sub
 
     Private Sub ExportExcelItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ExportExcelItem.ItemClick

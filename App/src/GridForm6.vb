@@ -403,9 +403,9 @@ Public NotInheritable Class GridForm6
     End Sub
 
     Private Sub FilterEditorBarItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorBarItem.ItemClick
-        ' Needs at least two columns, because index 1 is the second column in the collection, not
-        ' the second visible one.
-        GrdMasterView.ShowFilterEditor(GrdMasterView.Columns(1))
+        ' Index 1 is the second column in the collection, not the second visible one. With fewer
+        ' than two columns the editor opens on none.
+        GrdMasterView.ShowFilterEditor(If(GrdMasterView.Columns.Count > 1, GrdMasterView.Columns(1), Nothing))
     End Sub
 
     Private Sub HideColumnsBarItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles HideColumnsBarItem.ItemClick

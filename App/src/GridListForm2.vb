@@ -165,8 +165,8 @@ Public Class GridListForm2
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' This call needs at least two columns, and opens the editor on the second one.
-        MainGridView.ShowFilterEditor(MainGridView.Columns(1))
+        ' This opens the editor on the second column, or on none when there are fewer than two.
+        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

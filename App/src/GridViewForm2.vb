@@ -131,8 +131,8 @@ Public NotInheritable Class GridViewForm2
         GridHelper.SetCustomizationVisible(Me.MainGridView, True)
     End Sub
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' Opens the editor on the second column, so the view needs at least two columns.
-        Me.MainGridView.ShowFilterEditor(Me.MainGridView.Columns(1))
+        ' Opens the editor on the second column, or on none when the view has fewer than two.
+        Me.MainGridView.ShowFilterEditor(If(Me.MainGridView.Columns.Count > 1, Me.MainGridView.Columns(1), Nothing))
     End Sub
     Private Sub CollapseAllItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(Me.MainGridView, False, False, False)

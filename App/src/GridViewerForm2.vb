@@ -194,9 +194,9 @@ Public Class GridViewerForm2
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
 
-        ' The filter editor opens on the second column, so the query must return at least two
-        ' columns.
-        Me.GridView.ShowFilterEditor(GridView.Columns(1))
+        ' The filter editor opens on the second column, or on none when the query returns fewer
+        ' than two columns.
+        Me.GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
 
     End Sub
 

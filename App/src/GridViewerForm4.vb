@@ -185,9 +185,9 @@ Public NotInheritable Class GridViewerForm4
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' Columns.Item(1) is the second column by index, so the main view needs at least two
-        ' columns.
-        Me.MainGridView.ShowFilterEditor(Me.MainGridView.Columns.Item(1))
+        ' Columns.Item(1) is the second column by index. When the main view has fewer than two
+        ' columns, the editor opens on none.
+        Me.MainGridView.ShowFilterEditor(If(Me.MainGridView.Columns.Count > 1, Me.MainGridView.Columns.Item(1), Nothing))
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick

@@ -169,8 +169,8 @@ Public NotInheritable Class GridViewerForm5
     End Sub
 
     Private Sub barbtnColumnFilter_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' The grid needs at least two columns, or this index throws.
-        MainGridView.ShowFilterEditor(MainGridView.Columns(1))
+        ' The editor opens on the second column, or on none when the grid has fewer than two.
+        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
     End Sub
     Private Sub barbtnGrupPanel_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)

@@ -157,8 +157,8 @@ Partial Public NotInheritable Class MainForm4
     End Sub
 
     Private Sub ShowFilterEditor9(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
-        ' Item(1) is the second column in collection order, so at least two columns must exist.
-        Call MainGridView.ShowFilterEditor(MainGridView.Columns.Item(1))
+        ' Item(1) is the second column in collection order; with fewer than two the editor opens on none.
+        Call MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns.Item(1), Nothing))
     End Sub
 
     Private Sub TurnOffGridOptions(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

@@ -202,8 +202,8 @@ Public NotInheritable Class MasterDetailGridForm
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' Opens the editor on the second column, so the master view needs at least two columns.
-        Me.MainGridView.ShowFilterEditor(Me.MainGridView.Columns(1))
+        ' Opens the editor on the second column, or on none when the master view has fewer than two.
+        Me.MainGridView.ShowFilterEditor(If(Me.MainGridView.Columns.Count > 1, Me.MainGridView.Columns(1), Nothing))
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

@@ -207,8 +207,8 @@ Public NotInheritable Class RecordBrowserForm
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' Needs at least two columns, because Item(1) is the second one.
-        RecordView.ShowFilterEditor(RecordView.Columns.Item(1))
+        ' Item(1) is the second column; with fewer than two the editor opens on none.
+        RecordView.ShowFilterEditor(If(RecordView.Columns.Count > 1, RecordView.Columns.Item(1), Nothing))
     End Sub
 
     Private Sub ClearSelectionItem_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearSelectionItem.ItemClick

@@ -165,8 +165,8 @@ Public NotInheritable Class RecordGridForm41
   End Sub
 
   Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-    ' This needs at least two columns, because index 1 is the second one.
-    GridView.ShowFilterEditor(GridView.Columns(1))
+    ' Index 1 is the second column; with fewer than two columns the editor opens on none.
+    GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
   End Sub
 
   Private Sub ClearFilterItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ClearFilterItem.ItemClick

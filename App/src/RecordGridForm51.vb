@@ -172,9 +172,9 @@ Public NotInheritable Class RecordGridForm51
     End Sub
 
     Private Sub BarButtonItem15_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' This opens the filter editor on the second column in collection order, so the grid needs
-        ' at least two columns.
-        GridView.ShowFilterEditor(GridView.Columns(1))
+        ' This opens the filter editor on the second column in collection order, or on none when
+        ' the grid has fewer than two columns.
+        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
     End Sub
 
     Private Sub BarButtonItem5_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles CopySelectedItem.ItemClick

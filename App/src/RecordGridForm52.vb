@@ -168,8 +168,8 @@ Partial Public NotInheritable Class RecordGridForm52
     ''' Mở form filter editor
     ''' </summary>
     Private Sub subtvb_FilterEditor(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' This needs at least two columns, because Columns(1) is the second one.
-        GridView1.ShowFilterEditor(GridView1.Columns(1))
+        ' Columns(1) is the second one; with fewer than two columns the editor opens on none.
+        GridView1.ShowFilterEditor(If(GridView1.Columns.Count > 1, GridView1.Columns(1), Nothing))
     End Sub
     Private Sub subtvb_CollapseColumns(sender As Object, e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView1, False, False, False)

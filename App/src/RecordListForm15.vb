@@ -172,8 +172,8 @@ Public NotInheritable Class RecordListForm15
     End Sub
 
     Private Sub btnOpenFilterFieldOfEditor_Click(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' Columns(1) is the second column, so the view needs at least two columns here.
-        MainGridView.ShowFilterEditor(MainGridView.Columns(1))
+        ' Columns(1) is the second column; with fewer than two the editor opens on none.
+        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
     End Sub
 
     Private Sub btnClearAll_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

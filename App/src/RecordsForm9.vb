@@ -234,9 +234,9 @@ Public NotInheritable Class RecordsForm9
         GridHelper.SetCustomizationVisible(RecordView, True)
     End Sub
     Private Sub brmSorting_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' Columns(1) is the second column of the collection, so the grid needs at least two
-        ' columns when this is clicked.
-        RecordView.ShowFilterEditor(RecordView.Columns(1))
+        ' Columns(1) is the second column of the collection. With fewer than two columns the editor
+        ' opens on none.
+        RecordView.ShowFilterEditor(If(RecordView.Columns.Count > 1, RecordView.Columns(1), Nothing))
     End Sub
     Private Sub brmExportPivot_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearFimItem.ItemClick
         GridHelper.SetColumnsVisibility(RecordView, False, False, False)

@@ -204,8 +204,8 @@ Public NotInheritable Class ResultGridForm
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        ' Opens with the second column preselected, so the grid needs at least two columns.
-        GridView.ShowFilterEditor(GridView.Columns(1))
+        ' Opens with the second column preselected, or with none when the grid has fewer than two.
+        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

@@ -165,9 +165,9 @@ Public NotInheritable Class SelectionForm5
 
     Private Sub _filterEditor(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorButton.ItemClick
         Dim view As ColumnView = MainGridView
-        ' Columns(1) is the "Select" column after _about. This call needs at least two grid
-        ' columns.
-        view.ShowFilterEditor(view.Columns(1))
+        ' Columns(1) is the "Select" column after _about. With fewer than two grid columns the
+        ' editor opens on none.
+        view.ShowFilterEditor(If(view.Columns.Count > 1, view.Columns(1), Nothing))
     End Sub
 
     Private Sub selpanin(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ShowGroupPanelButton.ItemClick

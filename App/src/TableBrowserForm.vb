@@ -214,8 +214,8 @@ Public NotInheritable Class TableBrowserForm
     End Sub
 
     Private Sub ShowFilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ShowFilterEditorItem.ItemClick
-        ' This needs at least two columns, because index 1 is the second column.
-        Me.MainGridView.ShowFilterEditor(Me.MainGridView.Columns(1))
+        ' Index 1 is the second column; with fewer than two columns the editor opens on none.
+        Me.MainGridView.ShowFilterEditor(If(Me.MainGridView.Columns.Count > 1, Me.MainGridView.Columns(1), Nothing))
     End Sub
 
     Private Sub CollapseGroupsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
