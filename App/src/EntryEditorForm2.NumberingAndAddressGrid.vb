@@ -264,7 +264,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' slice starting at 5.
             Length = customerNoMasked.LastIndexOf(CallerVerifier.GetString2(-1144099316))
             Dim currentIndex As Integer = Length - 1
-            While currentIndex > 0 And customerNoMasked.Substring(currentIndex, 1) = CallerVerifier.GetString2(-1144099316)
+            While currentIndex >= 0 AndAlso customerNoMasked.Substring(currentIndex, 1) = CallerVerifier.GetString2(-1144099316)
                 currentIndex = currentIndex - 1
             End While
             Dim availableCode As String = Res.Substring(currentIndex + 1, Length - currentIndex)
