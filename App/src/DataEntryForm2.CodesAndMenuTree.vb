@@ -102,7 +102,7 @@ Partial Public NotInheritable Class DataEntryForm2
             Dim lastZero As Integer = mask.LastIndexOf("0"c)
             Dim scanIndex As Integer = lastZero - 1
             Dim seriesPart As String = String.Empty
-            While scanIndex > 0 And mask.Substring(scanIndex, 1) = "0"c
+            While scanIndex >= 0 AndAlso mask.Substring(scanIndex, 1) = "0"c
                 scanIndex -= 1
             End While
             seriesPart = result.Substring(scanIndex + 1, lastZero - scanIndex)
