@@ -591,4 +591,23 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ConnectionStringFormTestKeepsAPasswordWithASemicolonWhole()
+        ' The connection test leaves the string it built in DataAccess.BaseUrl, open or not.
+        Using form As New ConnectionStringForm(String.Empty)
+            Open(form)
+            form.FilePathEdit.Text = String.Empty
+            form.IntegratedSecurityCheck.Checked = False
+            form.ServerEdit.Text = "127.0.0.1,1"
+            form.DatabaseEdit.Text = "Stock"
+            form.UserEdit.Text = "clerk"
+            form.PasswordEdit.Text = "pa;ss"
+            form.TimeoutSpinEdit.Text = "1"
+            form.TestButton.PerformClick()
+            Dim built As New System.Data.SqlClient.SqlConnectionStringBuilder(DataAccess.BaseUrl)
+            Assert.Equal("pa;ss", built.Password)
+            Assert.Equal("clerk", built.UserID)
+        End Using
+    End Sub
 End Class
