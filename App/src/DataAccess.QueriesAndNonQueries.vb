@@ -94,20 +94,13 @@ Partial Public NotInheritable Class DataAccess
         Try
             ReopenConnection(connection)
             transaction = connection.BeginTransaction()
-        Catch
-            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
-            connection.Close()
-            DataAccess2.SetControlsEnabled(True)
-            Throw
-        End Try
-        command.Connection = connection
-        command.Transaction = transaction
-        command.CommandText = sql
-        Try
+            command.Connection = connection
+            command.Transaction = transaction
+            command.CommandText = sql
             command.CommandTimeout = timeout
             affectedRows = command.ExecuteNonQuery()
             transaction.Commit()
-        Catch ex As SqlException
+        Catch ex As SqlException When transaction IsNot Nothing
             Dim sqlError As SqlException = ex
             transaction.Rollback()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -128,20 +121,13 @@ Partial Public NotInheritable Class DataAccess
         Try
             ReopenConnection(connection)
             transaction = connection.BeginTransaction()
-        Catch
-            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
-            connection.Close()
-            DataAccess2.SetControlsEnabled(True)
-            Throw
-        End Try
-        command.Connection = connection
-        command.Transaction = transaction
-        command.CommandText = sql
-        Try
+            command.Connection = connection
+            command.Transaction = transaction
+            command.CommandText = sql
             command.CommandTimeout = timeout
             affectedRows = command.ExecuteNonQuery()
             transaction.Commit()
-        Catch ex As SqlException
+        Catch ex As SqlException When transaction IsNot Nothing
             Dim sqlError As SqlException = ex
             transaction.Rollback()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -160,18 +146,11 @@ Partial Public NotInheritable Class DataAccess
         connection.ConnectionString = connectionString
         Try
             ReopenConnection(connection)
-        Catch
-            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
-            connection.Close()
-            DataAccess2.SetControlsEnabled(True)
-            Throw
-        End Try
-        command.Connection = connection
-        command.CommandText = sql
-        Try
+            command.Connection = connection
+            command.CommandText = sql
             command.CommandTimeout = timeout
             affectedRows = command.ExecuteNonQuery()
-        Catch ex As SqlException
+        Catch ex As SqlException When command.Connection IsNot Nothing
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -186,19 +165,13 @@ Partial Public NotInheritable Class DataAccess
         DataAccess2.SetControlsEnabled(False)
         Dim command As New SqlCommand
         Dim transaction As SqlTransaction = Nothing
+        Dim affectedRows As Integer
         Try
             ReopenConnection(connection)
             transaction = connection.BeginTransaction()
-        Catch
-            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
-            DataAccess2.SetControlsEnabled(True)
-            Throw
-        End Try
-        command.Connection = connection
-        command.Transaction = transaction
-        command.CommandTimeout = timeout
-        Dim affectedRows As Integer
-        Try
+            command.Connection = connection
+            command.Transaction = transaction
+            command.CommandTimeout = timeout
             command.CommandText = sql
             affectedRows = command.ExecuteNonQuery()
             transaction.Commit()
@@ -212,7 +185,7 @@ Partial Public NotInheritable Class DataAccess
                 End If
 
             End If
-        Catch ex As SqlException
+        Catch ex As SqlException When transaction IsNot Nothing
             Dim sqlError As SqlException = ex
             transaction.Rollback()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -222,7 +195,7 @@ Partial Public NotInheritable Class DataAccess
             If showNotice Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144519850) & sqlError.Message.ToString, 10000)
             End If
-        Catch ex As Exception
+        Catch ex As Exception When transaction IsNot Nothing
             transaction.Rollback()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             If showMessage Then
@@ -233,7 +206,7 @@ Partial Public NotInheritable Class DataAccess
             End If
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
-            transaction.Dispose()
+            If transaction IsNot Nothing Then transaction.Dispose()
             DataAccess2.SetControlsEnabled(True)
         End Try
         Return affectedRows
@@ -271,20 +244,14 @@ Partial Public NotInheritable Class DataAccess
         Try
             ReopenConnection(connection)
             transaction = connection.BeginTransaction()
-        Catch
-            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
-            connection.Close()
-            Throw
-        End Try
-        command.Connection = connection
-        command.Transaction = transaction
-        command.CommandText = sql
-        Try
+            command.Connection = connection
+            command.Transaction = transaction
+            command.CommandText = sql
             command.ExecuteNonQuery()
             command.CommandText = CallerVerifier.GetString2(-1144203384)
             scalarResult = CInt(command.ExecuteScalar())
             transaction.Commit()
-        Catch ex As SqlException
+        Catch ex As SqlException When transaction IsNot Nothing
             transaction.Rollback()
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -301,22 +268,16 @@ Partial Public NotInheritable Class DataAccess
         Try
             ReopenConnection(connection)
             transaction = connection.BeginTransaction()
-        Catch
-            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
-            connection.Close()
-            Throw
-        End Try
-        command.Connection = connection
-        command.Transaction = transaction
-        command.CommandText = sql
-        Try
+            command.Connection = connection
+            command.Transaction = transaction
+            command.CommandText = sql
             command.CommandTimeout = timeout
             Dim affectedRows As Integer = command.ExecuteNonQuery()
             transaction.Commit()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144514927) & affectedRows & CallerVerifier.GetString2(-1144514960), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return affectedRows
-        Catch ex As SqlException
+        Catch ex As SqlException When transaction IsNot Nothing
             Dim sqlError As SqlException = ex
             transaction.Rollback()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
