@@ -284,20 +284,16 @@ Partial Public NotInheritable Class DataEntryForm2
 
                 If result = DialogResult.Yes Then
                     CommitAndSave(Nothing, Nothing)
-                ElseIf result = DialogResult.No Then
-                    ForceSync = True
-                    _recordId = 0
-                    FormLoad(Nothing, Nothing)
+                    Exit Sub
                 ElseIf result = DialogResult.Cancel Then
                     Exit Sub
                 End If
-            Else
-                ' ForceSync and _recordId must be set before FormLoad so that the reload starts in
-                ' insert mode.
-                ForceSync = True
-                _recordId = 0
-                FormLoad(Nothing, Nothing)
             End If
+            ' ForceSync and _recordId must be set before FormLoad so that the reload starts in
+            ' insert mode.
+            ForceSync = True
+            _recordId = 0
+            FormLoad(Nothing, Nothing)
 
         Catch ex As Exception
         End Try
