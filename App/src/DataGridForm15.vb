@@ -87,6 +87,7 @@ Public Class DataGridForm15
                     ' reload because the form is closing.
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(DataView, deletedIds) Then e.Cancel = True
                 ElseIf result = 2 Then 'Cancel ise kapatmayı iptal et
                     e.Cancel = True
                 End If
@@ -178,8 +179,8 @@ Public Class DataGridForm15
             DataGrid.DataSource = DataAccess2.FillDataTable(querySql, CallerVerifier.GetString2(-1144099859))
         Catch
         Finally
-            ' This runs even when the fill throws. The error is swallowed and the grid keeps its
-            ' previous data source.
+            ' When the query fails, FillDataTable shows its own alert and returns Nothing, so the
+            ' grid is left empty.
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
