@@ -73,6 +73,7 @@ Public Class DataGridForm16
                     ' Save runs only if the focused row passes ValidateRow. It is called with
                     ' False because the form is closing and reloading would be wasted.
                     If DataView.UpdateCurrentRow() Then Save(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(DataView, CheckedOK) Then e.Cancel = True
                 ElseIf resp = Windows.Forms.DialogResult.Cancel Then
                     ' Aqui se cancela el cierre '
                     e.Cancel = True
@@ -129,6 +130,7 @@ Public Class DataGridForm16
             If Fields.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Exit Sub
             End If
 
             ' Layout values are stored in Fields before FillData and ApplyColumnLayout use them.
@@ -179,8 +181,8 @@ Public Class DataGridForm16
             DataGrid.DataSource = DataAccess2.FillDataTable(TextEditStatus, CallerVerifier.GetString2(-1144099859))
         Catch
         Finally
-            ' The wait form is closed even when loading fails. Errors are swallowed, and the grid
-            ' keeps its previous DataSource.
+            ' The wait form is closed even when loading fails. A failed query shows its own alert
+            ' in FillDataTable, which returns Nothing, so the grid is left empty.
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
