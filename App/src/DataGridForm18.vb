@@ -118,8 +118,10 @@ Public Class DataGridForm18
                         GridViewMain.CloseEditor()
                         ' CloseEditor pushes the open cell's value into the row. UpdateCurrentRow
                         ' then runs ValidateRow and returns False when the row is rejected, and in
-                        ' that case nothing is saved.
+                        ' that case nothing is saved and the window stays open, as it does when
+                        ' the save fails and changes are still pending.
                         If GridViewMain.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(GridViewMain, deletedKeys) Then e.Cancel = True
 
                     ElseIf answer = vbCancel Then
                         e.Cancel = True
@@ -253,8 +255,8 @@ Public Class DataGridForm18
             ' dropped along with the old data.
             deletedKeys.Clear()
 
-            ' If the query fails, the exception is swallowed and the grid keeps its previous data
-            ' source.
+            ' If the query fails, FillDataTable shows its own alert and returns Nothing, so the
+            ' grid is left empty.
             GridControlMain.DataSource = DataAccess2.FillDataTable(selectQuery, "z")
 
         Catch
