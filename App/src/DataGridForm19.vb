@@ -128,6 +128,8 @@ Public NotInheritable Class DataGridForm19
                     If DataView.UpdateCurrentRow Then
                         ' False skips the reload, since the form is closing.
                         SaveChanges(False)
+                        ' A failed save leaves the changes pending, and the form stays open.
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -144,7 +146,7 @@ Public NotInheritable Class DataGridForm19
     Private Sub SetupLookupEditors()
         Try
             ' Tag holds the query text, which is passed on to BindSearchLookUpFromQuery below.
-            firstSearchLookUp.Tag = "select top 1 " & MainMenuHelper.EditionName & " as DispName,* from ( " & DataAccess.FormatLabelText("SystemMemberStatus", "NmMemberStatus", False) & ") _Q order by DispName"
+            firstSearchLookUp.Tag = "select " & MainMenuHelper.EditionName & " as DispName,* from ( " & DataAccess.FormatLabelText("SystemMemberStatus", "NmMemberStatus", False) & ") _Q order by DispName"
             GridHelper.BindSearchLookUpFromQuery(firstSearchLookUp, firstSearchLookUp.View, firstSearchLookUp.Tag, "Id", "DispName", String.Empty, True)
             ' The editor is registered with the grid before it is assigned as a column editor.
             DataGrid.RepositoryItems.Add(firstSearchLookUp)
@@ -234,6 +236,7 @@ Public NotInheritable Class DataGridForm19
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Table not found"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("IdSystemMemberStatusFK", "NmMemberStatus", columnLists)
@@ -246,8 +249,8 @@ Public NotInheritable Class DataGridForm19
             whereClause = String.Empty
             ' Each later assignment replaces the earlier one, so only one condition applies.
             ' customFilter wins over secondFilterId, which wins over firstFilterId.
-            If firstFilterId > 0 Then whereClause = "Id = '" + firstFilterId.ToString + "'"
-            If secondFilterId > 0 Then whereClause = "IdCompany = '" + secondFilterId.ToString + "'"
+            If firstFilterId > 0 Then whereClause = "IdSystemMemberStatusFK = '" + firstFilterId.ToString + "'"
+            If secondFilterId > 0 Then whereClause = "IdColendarMonthFK = '" + secondFilterId.ToString + "'"
             If customFilter.Length > 0 Then whereClause = customFilter
 
 
@@ -414,10 +417,11 @@ Public NotInheritable Class DataGridForm19
                 Dim WB As Decimal = 0
                 WA = DataView.GetRowCellValue(e.RowHandle, DataView.Columns("NoRef"))
                 WB = DataView.GetRowCellValue(e.RowHandle, DataView.Columns("Amount"))
-                isUpdatingCell = True
                 ' This is the inverse of the formula above and gives the percent from Amount.
                 ' Example: NoRef 200 and Amount 180 give ((180 / 200) - 1) * -100 = 10.
-                DataView.SetRowCellValue(e.RowHandle, DataView.Columns("IdSalesPartChart1984FK"), ((WB / WA) - 1) * -100)
+                Dim wPercent As Decimal = ((WB / WA) - 1) * -100
+                isUpdatingCell = True
+                DataView.SetRowCellValue(e.RowHandle, DataView.Columns("IdSalesPartChart1984FK"), wPercent)
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -581,12 +585,14 @@ Public NotInheritable Class DataGridForm19
             ' IdSystemMemberStatusFK.
             wDataTable.PrimaryKey = New DataColumn() {wDataTable.Columns("Id")}
             Dim wCol As GridColumn = DataView.Columns("NoRef")
+            Dim wNotFound As Boolean = False
             DataGrid.BeginUpdate()
             ' DataRowCount covers only rows that pass the current filter. Filtered-out rows keep
             ' their values.
             For wLoop As Integer = 0 To DataView.DataRowCount - 1
                 wDataRow = wDataTable.Rows.Find(DataView.GetRowCellValue(wLoop, "IdSystemMemberStatusFK"))
                 If wDataRow Is Nothing Then
+                    wNotFound = True
                     GridHelper.ShowTimedAlert(TranslationModule.Translate("Could not find data> ") & DataView.GetRowCellValue(wLoop, "IdSystemMemberStatusFK"), 10000)
                 Else
                     DataView.SetRowCellValue(wLoop, DataView.Columns("Total"), wDataRow.Item("Total"))
@@ -600,7 +606,7 @@ Public NotInheritable Class DataGridForm19
                 DataView.Columns("NoRef").Caption = TranslationModule.Translate("Description")
                 DataView.Columns("Amount").Caption = TranslationModule.Translate("Translation")
             End If
-            GridHelper.ShowErrorAlert(TranslationModule.Translate("See columns total description not found"), 5000)
+            If wNotFound Then GridHelper.ShowErrorAlert(TranslationModule.Translate("See columns total description not found"), 5000)
         Catch
         Finally
             ' This sits in Finally so the grid resumes painting even after an error.
