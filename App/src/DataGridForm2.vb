@@ -79,8 +79,8 @@ Public NotInheritable Class DataGridForm2
     End Sub
 
     ''' <summary>
-    ''' Any failure is swallowed, and every step after the failing one is skipped, leaving the grid
-    ''' partly set up.
+    ''' Any failure is shown in an alert, and every step after the failing one is skipped,
+    ''' leaving the grid partly set up.
     ''' </summary>
     Private Sub viewfunction()
         Try
@@ -90,6 +90,7 @@ Public NotInheritable Class DataGridForm2
 
             ' The level names "1" and "2" are used as relation names, so the DataSet needs
             ' relations with those names for detail rows to appear.
+            MainGrid.LevelTree.Nodes.Clear()
             Dim GRIDCLONEGRIDLEVELNODE1 As GridLevelNode = MainGrid.LevelTree.Nodes.Add("1", GRIDCLONEGRID)
             GRIDCLONEGRID.ViewCaption = TranslationModule.Translate("Вкладка")
             ' The ID column must exist in both the main and the TableName table. If it is missing,
@@ -121,13 +122,14 @@ Public NotInheritable Class DataGridForm2
                 GridHelper.RemoveGridColumns(GRIDCLONEGRID, NameColumnsHidden)
             End If
             ' This removes the first NameView column by position, before the hidden columns are
-            ' removed. An empty table throws and is swallowed.
+            ' removed. An empty table throws and is shown in an alert.
             GRIDOBEDINITGRID.Columns.Remove(GRIDOBEDINITGRID.Columns(0))
             If NameColumnsHidden IsNot Nothing Then
                 GridHelper.RemoveGridColumns(GRIDOBEDINITGRID, NameColumnsHidden)
             End If
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
