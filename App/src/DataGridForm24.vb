@@ -208,6 +208,7 @@ Public NotInheritable Class DataGridForm24
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then RefreshFilter(Nothing, Nothing)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub DetailItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles DetailItem.ItemClick
