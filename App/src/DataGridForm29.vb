@@ -73,7 +73,8 @@ Public NotInheritable Class DataGridForm29
     Private Sub Form_FormClosing(ByVal sender As System.Object, ByVal e As FormClosingEventArgs) _
         Handles Me.FormClosing
 
-        ' Any error while checking or saving is swallowed, and closing goes ahead.
+        ' Any error while checking is swallowed, and closing goes ahead. A failed save keeps the
+        ' form open.
         Try
             ' Rows queued in m_CanDeletedList count as unsaved changes too.
             If GridHelper.HasPendingChangesOrDeletions(GridView, m_CanDeletedList) Then
@@ -90,6 +91,7 @@ Public NotInheritable Class DataGridForm29
                     If GridView.UpdateCurrentRow Then
                         ' The form is closing, so the grid is not reloaded after saving.
                         SaveData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, m_CanDeletedList) Then e.Cancel = True
                     End If
                 ElseIf Result = DialogResult.Cancel Then
                     ' Keeps the form open with the edits intact.
@@ -124,6 +126,7 @@ Public NotInheritable Class DataGridForm29
                                     MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 Me.Close()
+                Return
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144425617), CallerVerifier.GetString2(-1143161544), m_DatabaseRecord)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117929), CallerVerifier.GetString2(-1144169827), m_DatabaseRecord)
@@ -184,8 +187,8 @@ Public NotInheritable Class DataGridForm29
             GridControl.DataSource = DataAccess2.FillDataTable(m_Sql, CallerVerifier.GetString2(-1144099859))
         Catch
         Finally
-            ' Runs in Finally so a failed fill never leaves the wait form open. The failure itself
-            ' is swallowed and the previous DataSource stays bound.
+            ' Runs in Finally so a failed fill never leaves the wait form open. A failed fill
+            ' shows its own alert and returns Nothing, which empties the grid.
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
