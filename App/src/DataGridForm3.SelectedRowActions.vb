@@ -11,8 +11,8 @@ Partial Public NotInheritable Class DataGridForm3
     Private Sub CheckSelectedRowCode(aa As Object, [as] As EventArgs)
         Try
             ' GetDataRow gives Nothing when no data row is focused, for example on an empty grid
-            ' or a group row. The next line then throws, and the empty Catch turns the action into
-            ' a silent no-op.
+            ' or a group row. The next line then throws, and the Catch shows the error as an
+            ' alert.
             Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
             ' CInt forces the key to an integer before it is appended to the query text. A result
             ' of 0 means nothing was found, so an alert is shown for 10000 ms (10 s) instead of
@@ -24,7 +24,7 @@ Partial Public NotInheritable Class DataGridForm3
                 FormLauncher.ShowGridExportDialog(Me, id, Nothing, String.Empty, Nothing, False, Nothing, Nothing)
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -38,7 +38,7 @@ Partial Public NotInheritable Class DataGridForm3
                 FormLauncher.ShowGridExportDialog(Me, id, Nothing, String.Empty, Nothing, False, Nothing, Nothing)
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -52,7 +52,7 @@ Partial Public NotInheritable Class DataGridForm3
                 FormLauncher.ShowGridExportDialog(Me, id, Nothing, String.Empty, Nothing, False, Nothing, Nothing)
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -66,7 +66,7 @@ Partial Public NotInheritable Class DataGridForm3
                 FormLauncher.ShowGridExportDialog(Me, id, Nothing, String.Empty, Nothing, False, Nothing, Nothing)
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class DataGridForm3
                 FormLauncher.ShowGridExportDialog(Me, id, Nothing, String.Empty, Nothing, False, Nothing, Nothing)
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class DataGridForm3
             ' the grid is left as it was.
             If PostingService.PostWithPriceCheck(CInt(row(CallerVerifier.GetString2(-1144101327))), True, False) Then RefreshPreservingFilter(Nothing, Nothing)
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class DataGridForm3
             Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
             If PostingService.PostDebitNote(CInt(row(CallerVerifier.GetString2(-1144101327))), True, False) Then RefreshPreservingFilter(Nothing, Nothing)
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -170,7 +170,7 @@ Partial Public NotInheritable Class DataGridForm3
             Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
             If PostingService.PostCreditNote(CInt(row(CallerVerifier.GetString2(-1144101327))), True, False) Then RefreshPreservingFilter(Nothing, Nothing)
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class DataGridForm3
             Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
             If PostingService.PostAdjustmentDebit(CInt(row(CallerVerifier.GetString2(-1144101327))), True, False) Then RefreshPreservingFilter(Nothing, Nothing)
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -188,7 +188,7 @@ Partial Public NotInheritable Class DataGridForm3
             Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
             If PostingService.PostAdjustmentCredit(CInt(row(CallerVerifier.GetString2(-1144101327))), True, False) Then RefreshPreservingFilter(Nothing, Nothing)
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -197,7 +197,7 @@ Partial Public NotInheritable Class DataGridForm3
             Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
             If PostingService.PostBulkTransferReverse(CInt(row(CallerVerifier.GetString2(-1144101327))), True, False) Then RefreshPreservingFilter(Nothing, Nothing)
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -207,7 +207,7 @@ Partial Public NotInheritable Class DataGridForm3
             ' This is the only posting call here that passes True as the third argument.
             If PostingService.PostBulkTransfer(CInt(row(CallerVerifier.GetString2(-1144101327))), True, True) Then RefreshPreservingFilter(Nothing, Nothing)
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class DataGridForm3
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144049414)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class DataGridForm3
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144049414)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -290,7 +290,7 @@ Partial Public NotInheritable Class DataGridForm3
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then RefreshPreservingFilter(Nothing, Nothing)
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -339,7 +339,7 @@ Partial Public NotInheritable Class DataGridForm3
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144049414)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -350,7 +350,7 @@ Partial Public NotInheritable Class DataGridForm3
             Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
             If PostingService.PostStockIn(CInt(row(CallerVerifier.GetString2(-1144101327))), True, False) Then RefreshPreservingFilter(Nothing, Nothing)
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -365,7 +365,7 @@ Partial Public NotInheritable Class DataGridForm3
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) Then RefreshPreservingFilter(Nothing, Nothing)
             End If
         Catch ex As Exception
-            ' Unlike the delete, a failure here is shown to the user, prefixed with fixed text.
+            ' A failure here is shown to the user, prefixed with fixed text.
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144461037) & ex.Message.ToString, 10000)
         End Try
     End Sub
