@@ -63,6 +63,7 @@ Public Class DataGridForm30
                 ' Save runs only when the focused row passes ValidateRow, so an invalid row is
                 ' never written on close.
                 If GridView1.UpdateCurrentRow() Then Save(False) Else e.Cancel = True
+                If GridHelper.HasPendingChangesOrDeletions(GridView1, lst_SoloInput_Idx) Then e.Cancel = True
             ElseIf aa = DialogResult.Cancel Then
                 ' Cancel keeps the form open with its unsaved rows still in the grid.
                 e.Cancel = True
@@ -114,6 +115,7 @@ Public Class DataGridForm30
             If bsh_stru.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
             '
             GridHelper.SetColumnLayoutValue("attrib_emboss", "Etichetta visualizzata nell'immagine di spot", bsh_stru)
