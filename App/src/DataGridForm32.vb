@@ -75,6 +75,7 @@ Public NotInheritable Class DataGridForm32
                     ' If the row fails validation, UpdateCurrentRow returns False and nothing is
                     ' saved; the close is then cancelled.
                     If GridView.UpdateCurrentRow() Then aggiornaDs(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(GridView, deletedKeys) Then e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -124,6 +125,7 @@ Public NotInheritable Class DataGridForm32
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Errore durante il caricamento delle informazioni, operazione non completata."), TranslationModule.Translate("ATTENZIONE"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("CODICE_LOKHER", "img", columnLists)
@@ -358,6 +360,7 @@ Public NotInheritable Class DataGridForm32
             ' instead of running the update.
             Dim num As Integer = CInt(dataRowSelected("ID"))
             Dim msg As String = InputBox(TranslationModule.Translate("Inserisci il Identificativo a cui vuoi copiare i dati dal codice corrente. ATTENZIONE senza cambiamenti reciproci! "), TranslationModule.Translate("Copia Dati da codice a Id"), TranslationModule.Translate("Inserisci l'ID slegare questo codice da qualsiasi attività"), 300, 300)
+            If msg.Length = 0 OrElse msg = TranslationModule.Translate("Inserisci l'ID slegare questo codice da qualsiasi attività") Then Exit Sub
             Dim comando As New List(Of String)
             ' The typed ID and the code are embedded in quoted SQL literals, so each single quote
             ' is doubled to stay inside the literal.
