@@ -73,7 +73,7 @@ Public NotInheritable Class DataGridForm36
         FooterCheck.Checked = showFooter
         ' StartPosition is Manual in the designer, so the bounds restored here decide where the
         ' window opens.
-        FormLauncher.RestoreFormBounds(Me, 1000, 800)
+        FormLauncher.RestoreFormBounds(Me, formwidth, formheight)
     End Sub
 
 #Region "Form Control"
@@ -177,8 +177,8 @@ Public NotInheritable Class DataGridForm36
     Private Sub ExportButton_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportButton.ItemClick
         Try
             Dim viewz As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(GridControl.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-            ' Export only works when the main view is a GridView. Any export failure is swallowed
-            ' without a message.
+            ' Export only works when the main view is a GridView. ExportGridView shows any export
+            ' failure itself.
             If viewz Is Nothing Then Return
             GridHelper.ExportGridView(GridControl, viewz, CStr(ComboBoxItem.EditValue), False, True)
         Catch
