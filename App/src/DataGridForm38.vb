@@ -76,12 +76,13 @@ Partial Public NotInheritable Class DataGridForm38
 															TranslationModule.Translate("ویرایش"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 				If result = DialogResult.Yes Then
 					' Commits the open cell editor and then runs ValidateRow. If the current row
-					' is invalid, nothing is saved and closing still goes on.
+					' is invalid or the save fails, the form stays open.
 					GridView.CloseEditor()
 					If GridView.UpdateCurrentRow() Then
 						' Passes False because the form is closing, so reloading the grid would be
 						' wasted work.
 						SaveChanges(False)
+						If GridHelper.HasPendingChangesOrDeletions(GridView, deletedKeys) Then e.Cancel = True
 					Else
 						e.Cancel = True
 					End If
@@ -103,7 +104,7 @@ Partial Public NotInheritable Class DataGridForm38
 			Me.GridView.Columns("pic").ColumnEdit = editorLookUp
 
 			posNameLookUp.Tag = "<Query>SELECT DISTINCT pos_name as PosName FROM " & DataAccess.FormatLabelText("Mn121413515", String.Empty, False) & " ORDER BY pos_name ASC;</Query>"
-			GridHelper.BindRepositoryLookUpFromFile(posNameLookUp, CStr(posNameLookUp.Tag), "EditorMain", "PosName", String.Empty, False, 14)
+			GridHelper.BindRepositoryLookUpFromFile(posNameLookUp, CStr(posNameLookUp.Tag), "PosName", "PosName", String.Empty, False, 14)
 			Me.GridControl1.RepositoryItems.Add(posNameLookUp)
 			Me.GridView.Columns("PosName").ColumnEdit = posNameLookUp
 
