@@ -44,6 +44,8 @@ Public NotInheritable Class DataGridForm40
         multiSelectItem.Visibility = GridHelper.BoolToIndex(bShowEditRowOrNo)
         selectionModeItem.Visibility = GridHelper.BoolToIndex(bShowDocsOrNo)
         gridView.OptionsSelection.MultiSelect = bMultiSelectOrNo
+        multiSelectItem.Checked = bMultiSelectOrNo
+        selectionModeItem.Checked = SelectCellOrRow
         ' False means cell selection and True means row selection.
         If SelectCellOrRow = False Then
             gridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
@@ -187,6 +189,7 @@ Public NotInheritable Class DataGridForm40
             ' Errors from rebinding are not reported.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DataAccess2.BindGridFromCode(dataGrid, CreerTable_Operations)
+            dictSums.Clear()
         Catch
         Finally
             SplashScreenManager.CloseForm(False)
@@ -228,6 +231,10 @@ Public NotInheritable Class DataGridForm40
         dictSums.Clear()
     End Sub
 
+    Private Sub gridView_ColumnFilterChanged(sender As Object, e As EventArgs) Handles gridView.ColumnFilterChanged
+        dictSums.Clear()
+    End Sub
+
     Private Sub gridView_DoubleClick(sender As Object, e As EventArgs) Handles gridView.DoubleClick
         ' Nothing when no data row is focused, for example when a group row has focus.
         Dim tbRow As DataRow = gridView.GetDataRow(gridView.FocusedRowHandle)
@@ -258,7 +265,8 @@ Public NotInheritable Class DataGridForm40
             If e.KeyCode = Keys.Enter Then
                 gridView_DoubleClick(Nothing, Nothing)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 

@@ -62,6 +62,7 @@ namespace DevExpress.XtraGrid.Views.Base
         public event CustomColumnDataEventHandler CustomUnboundColumnData;
         public event EventHandler EndSorting;
         public event DevExpress.Data.SelectionChangedEventHandler SelectionChanged;
+        public event EventHandler ColumnFilterChanged;
 
         // ---- binding ----
 
@@ -685,7 +686,7 @@ namespace DevExpress.XtraGrid.Views.Base
         string filterText = string.Empty, findText = string.Empty;
         public bool ActiveFilterEnabled { get { return filterEnabled; } set { filterEnabled = value; ApplyFilter(); } }
         bool filterEnabled = true;
-        public string ActiveFilterString { get { return filterText; } set { filterText = value ?? string.Empty; ApplyFilter(); } }
+        public string ActiveFilterString { get { return filterText; } set { filterText = value ?? string.Empty; ApplyFilter(); if (ColumnFilterChanged != null) ColumnFilterChanged(this, EventArgs.Empty); } }
         public string RowFilter { get { return ActiveFilterString; } set { ActiveFilterString = value; } }
         public CriteriaOperator ActiveFilterCriteria
         {
