@@ -46,8 +46,8 @@ Public Class DataGridForm42
         If parentLookUp IsNot Nothing Then GridHelper.RefreshLookUpValue(parentLookUp)
     End Sub
     ''' <summary>
-    ''' Yes saves, No closes without saving, Cancel keeps the form open. Exceptions are swallowed so
-    ''' the close always proceeds.
+    ''' Yes saves, No closes without saving, Cancel keeps the form open. A failed save keeps the
+    ''' form open; other exceptions are swallowed so the close proceeds.
     ''' </summary>
     Private Sub DataGridForm42_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         Try
@@ -60,6 +60,7 @@ Public Class DataGridForm42
                     ' CloseEditor pushes the open cell edit into the row first. If
                     ' UpdateCurrentRow fails validation, no save runs and the form stays open.
                     If GridView1.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(GridView1, deletedKeys) Then e.Cancel = True
                 ElseIf answer = vbCancel Then
                     e.Cancel = True
                 End If
@@ -99,6 +100,7 @@ Public Class DataGridForm42
                 ' Stops loading when no schema fields are found for the table.
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144118778), CallerVerifier.GetString2(-1144099841), columnLayout)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144905434), CallerVerifier.GetString2(-1144905464), columnLayout)
