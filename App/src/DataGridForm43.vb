@@ -76,9 +76,11 @@ Public Class DataGridForm43
           GridView.CloseEditor()
 
           ' CloseEditor first commits the open cell into the row. UpdateCurrentRow returns False
-          ' when ValidateRow rejects the row, and then nothing is saved. False means no reload,
-          ' because the form is closing anyway.
+          ' when ValidateRow rejects the row, and then nothing is saved and the form stays open.
+          ' False means no reload, because the form is closing anyway.
           If GridView.UpdateCurrentRow = True Then bar_upd(False) Else e.Cancel = True
+          ' A failed save keeps the form open so the edits are not lost.
+          If GridHelper.HasPendingChangesOrDeletions(GridView, sq_cmp_to_upd) = True Then e.Cancel = True
         ElseIf risp = DialogResult.Cancel Then
           e.Cancel = True
         End If
@@ -131,6 +133,7 @@ Public Class DataGridForm43
       If sq_map.Fields Is Nothing Then
         XtraMessageBox.Show(TranslationModule.Translate("E0022"), TranslationModule.Translate("W0005"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Me.Close()
+        Exit Sub
       End If
       GridHelper.SetColumnLayoutValue("Codice_aziendale", CallerVerifier.GetString2(-1144099950), sq_map)
       GridHelper.SetColumnLayoutValue("Nik_t", CallerVerifier.GetString2(-1144895864), sq_map)
@@ -175,8 +178,8 @@ Public Class DataGridForm43
   Private Sub PopuLateMyGrid()
     Try
       SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-      ' Cleared before each load. If the fill fails, the old rows stay but this list is already
-      ' empty.
+      ' Cleared before each load. If the fill fails, FillDataTable shows its own alert and the
+      ' grid gets Nothing, so the old rows are gone too.
       sq_cmp_to_upd.Clear()
 
       GridControl.DataSource = DataAccess2.FillDataTable(sqc_cd_descr_field, CallerVerifier.GetString2(-1144099859))
