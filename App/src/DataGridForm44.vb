@@ -37,14 +37,11 @@ Public NotInheritable Class DataGridForm44
         Me.FilterEditorButton.Visibility = CType(GridHelper.BoolToIndex(showChangeSignFiltr), BarItemVisibility)
         Me.MultiSelectToggleCheckItem.Visibility = CType(GridHelper.BoolToIndex(showRestoreLayout), BarItemVisibility)
         Me.SelectionModeCheckItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelect), BarItemVisibility)
-        ' These two selection settings last only until Load, which sets MultiSelect from
-        ' MultiSelectToggleCheckItem and MultiSelectMode from SelectionModeCheckItem.
+        ' MultiSelect lasts only until Load, which sets it from MultiSelectToggleCheckItem. Load
+        ' sets MultiSelectMode from SelectionModeCheckItem, so showAutoWidth (row select when True)
+        ' is set on that item.
         Me.MainGridView.OptionsSelection.MultiSelect = showSelectMultiSelect
-        If showAutoWidth Then
-            Me.MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
-        Else
-            Me.MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
-        End If
+        Me.SelectionModeCheckItem.Checked = showAutoWidth
         Me.FooterCheckItem.Checked = showFooter
         ' CShort throws OverflowException for a width or height above 32767.
         FormLauncher.RestoreFormBounds(Me, CShort(intWidth), CShort(intHeight))
@@ -133,7 +130,7 @@ Public NotInheritable Class DataGridForm44
     End Sub
 
     Private Sub RicVyberSloupec_SetValue(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ApplyFilterButton.ItemClick
-        ' Export errors are swallowed without any message.
+        ' ExportGridView shows its own alert on export errors.
         Try
             Dim intView As GridView = TryCast(DataGrid.MainView, GridView)
             If intView Is Nothing Then Exit Sub
@@ -184,8 +181,8 @@ Public NotInheritable Class DataGridForm44
 
     Private Sub OnbiMiVis_RadkyClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshButton.ItemClick
         Try
-            ' The wait form is closed in Finally, even if the query fails. Query errors are
-            ' swallowed.
+            ' The wait form is closed in Finally, even if the query fails. A failed query is
+            ' alerted by FillDataTable, and the grid keeps its old rows.
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DataAccess2.BindGridFromCode(DataGrid, _sdoSQLQuery)
         Catch
