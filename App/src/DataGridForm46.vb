@@ -69,9 +69,10 @@ Public Class DataGridForm46
                 Dim result = XtraMessageBox.Show(TranslationModule.Translate("آیا اطلاعات ذخیره گردد؟"), TranslationModule.Translate("ثبت"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If result = DialogResult.Yes Then
                     ' Posts the open cell edit first. If the current row fails validation, nothing
-                    ' is saved.
+                    ' is saved and the close is cancelled. A failed save cancels the close too.
                     Me.GridView.CloseEditor()
                     If Me.GridView.UpdateCurrentRow() Then Call SaveChanges(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(GridView, DeletedIds) Then e.Cancel = True
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -104,6 +105,7 @@ Public Class DataGridForm46
             If FormColumns.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("فرم تعریف نشده است"), TranslationModule.Translate("مکن"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue(Chr(247) & "Deleted", "بایگانی", FormColumns)
             GridHelper.SetColumnLayoutValue(Chr(247) & "Title", "قیمت یک", FormColumns)
@@ -156,8 +158,8 @@ Public Class DataGridForm46
 
         Catch
         Finally
-            ' The splash screen always closes. Load errors are swallowed, leaving the previous
-            ' data source in place.
+            ' The splash screen always closes. A failed fill shows its own alert and leaves the
+            ' grid with Nothing as its data source.
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
 
