@@ -28,8 +28,14 @@ Public NotInheritable Class DataGridForm5
         InitializeComponent()
         'Add any initialization after the InitializeComponent() call.
 
-        If DataAccess.IsLocalMode Then Me.TempTabla = "hl_FileteCab_G" Else Me.TempTabla = "hl_FileteCab"
-        Me.ConStr = TempTabla
+        If TempTabla <> "" Then
+            Me.TempTabla = TempTabla
+        ElseIf DataAccess.IsLocalMode Then
+            Me.TempTabla = "hl_FileteCab_G"
+        Else
+            Me.TempTabla = "hl_FileteCab"
+        End If
+        Me.ConStr = ConStr
         ViewMenu.Visibility = GridHelper.BoolToIndex(disp_ButtCheckUncheck)
         FindPanelItem.Visibility = GridHelper.BoolToIndex(disp_btnExcel)
         GroupPanelItem.Visibility = GridHelper.BoolToIndex(disp_btnActualizarGird)
