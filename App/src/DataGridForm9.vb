@@ -161,6 +161,7 @@ Public NotInheritable Class DataGridForm9
                 XtraMessageBox.Show(TranslationModule.Translate("حدث خطأ في قراءة بارامترات الجدول "),
                                     TranslationModule.Translate("خطأ في الصلاحيات"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144246835), TabelInformation)
 
