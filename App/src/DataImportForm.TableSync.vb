@@ -60,7 +60,7 @@ Partial Public NotInheritable Class DataImportForm
             For x = 0 To ImportedTables.Count - 1
                 ' DoEvents lets the wait panel react. Hiding it stops the loop and returns False.
                 Application.DoEvents()
-                If WaitPanel.Visible = False Then Return False
+                If WaitPanel.Visible = False Then Transaction.Rollback() : Connection.Close() : Return False
                 If x > 0 Then
                     ' After the first table, the previous table and the current one are reloaded
                     ' through the transaction-bound Command, and their key columns are reapplied
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class DataImportForm
                 Else
                     ElapsedText = GetElapsedText()
                     GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142535916) & AllTables(x).TableName & CallerVerifier.GetString2(-1144118488) & ElapsedText & CallerVerifier.GetString2(-1142535463), FileGridView, Nothing, String.Empty, False)
-                    Return False
+                    Transaction.Rollback() : Connection.Close() : Return False
                 End If
             Next
             ' Delete statements queued by SyncTableRows run only after every table has been
@@ -86,6 +86,7 @@ Partial Public NotInheritable Class DataImportForm
                 Dim failedCount As Long = 0
                 Dim attempt As Integer = 0
                 Do
+                    failedCount = 0
                     LoadProgress.Properties.Maximum = PendingColumnNames.Count
                     LoadProgress.Properties.Minimum = 0
                     LoadProgress.EditValue = 0
@@ -97,8 +98,9 @@ Partial Public NotInheritable Class DataImportForm
                             Try
                                 Command.CommandText = PendingColumnNames.Item(x)
                                 Command.ExecuteNonQuery()
-                            Catch
+                            Catch deleteEx As Exception
                                 failedCount += 1
+                                If attempt = 4 Then GridHelper.AddTimestampedLogRow(deleteEx.Message.ToString & CallerVerifier.GetString2(-1144118488) & PendingColumnNames.Item(x), FileGridView, Nothing, String.Empty, False)
                             End Try
                             Application.DoEvents()
                         End If
@@ -111,6 +113,7 @@ Partial Public NotInheritable Class DataImportForm
             If ExecutedScripts.Count = 0 And PendingColumnNames.Count = 0 Then
                 GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142535569), FileGridView, Nothing, String.Empty, False)
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142535569), 5000)
+                Transaction.Rollback() : Connection.Close()
                 Return True
             End If
             Try
@@ -198,7 +201,7 @@ Partial Public NotInheritable Class DataImportForm
                                 Exit For
                             End If
                         Else
-                            found = True
+                            Continue For
                         End If
                     Next
                     If found = False Then missingColumns.Add(column.ColumnName)
@@ -206,6 +209,7 @@ Partial Public NotInheritable Class DataImportForm
             Next
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+            differences.Add(ex.Message.ToString)
         End Try
     End Sub
 
