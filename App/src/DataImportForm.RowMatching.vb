@@ -410,12 +410,12 @@ Partial Public NotInheritable Class DataImportForm
                             Else
                                 foreignAlias = Me.FindAliasForColumn(tableName, aliasName, mapGroup.Label, prefix, columnName)
 
-                                ' Returning True here leaves the remaining Removed entries as
-                                ' empty placeholders.
+                                ' Returning False here reports the failure; the remaining Removed
+                                ' entries stay empty placeholders.
                                 If foreignAlias = String.Empty Then
                                     mappedKey = String.Empty
                                     GridHelper.AddTimestampedLogRow("Terjadi kesalahan pencarian key asal untuk tabel asal " & mapGroup.Label & " , key baru " & tableName & " , key baru " & aliasName, Me.FileGridView, Nothing, String.Empty, False)
-                                    result = True
+                                    result = False
                                     Return result
                                 End If
                                 mappedKey = foreignAlias & Me.AssignmentOperator & prefix & Me.IgnoredColumnMarker & columnName
