@@ -277,7 +277,7 @@ Partial Public NotInheritable Class DataImportForm
             For Each candidate As DataRow In parentTable.Rows
                 LeftValueValid = AppHelper.IsNullOrEmptyValue(candidate.Item(keyColumn))
                 RightValueValid = AppHelper.IsNullOrEmptyValue(row.Item(sourceColumn))
-                If LeftValueValid Xor RightValueValid Then Return -1
+                If LeftValueValid Xor RightValueValid Then Continue For
                 If LeftValueValid And RightValueValid Then
                     Return CType(candidate.Item(GetTableAlias(candidate.Table.TableName, False)), Integer)
                 End If
@@ -319,7 +319,7 @@ Partial Public NotInheritable Class DataImportForm
             For Each candidate As DataRow In parentTable.Rows
                 LeftValueValid = AppHelper.IsNullOrEmptyValue(candidate.Item(keyColumn))
                 RightValueValid = AppHelper.IsNullOrEmptyValue(row.Item(sourceColumn))
-                If LeftValueValid Xor RightValueValid Then Return -1
+                If LeftValueValid Xor RightValueValid Then Continue For
                 If LeftValueValid And RightValueValid Then
                     Return CType(candidate.Item(GetTableAlias(candidate.Table.TableName, False)), Integer)
                 End If
