@@ -364,11 +364,11 @@ Partial Public NotInheritable Class DataImportForm
         Try
             Dim missingText As String
             If sourceTable Is Nothing Then
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142535626) & sourceTable.TableName & CallerVerifier.GetString2(-1142535191), FileGridView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142535626) & CallerVerifier.GetString2(-1142535191), FileGridView, Nothing, String.Empty, False)
                 Return False
             End If
             If targetTable Is Nothing Then
-                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142535268) & targetTable.TableName & CallerVerifier.GetString2(-1142535191), FileGridView, Nothing, String.Empty, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142535268) & CallerVerifier.GetString2(-1142535191), FileGridView, Nothing, String.Empty, False)
                 Return False
             End If
 
@@ -409,8 +409,8 @@ Partial Public NotInheritable Class DataImportForm
             sourceBuffers = SourceTables(tableIndex).Result
             For Each sourceColumn In sourceTable.Columns
                 ' A column whose name contains IgnoredColumnMarker is skipped on the source side.
-                ' On the target side it also sets matched, so once any ignored target column is
-                ' passed, the current source column is no longer reported as missing.
+                ' On the target side it is skipped as well and never counts as a match for the
+                ' current source column.
                 If sourceColumn.ColumnName.Contains(IgnoredColumnMarker) Then
                     Continue For
                 End If
@@ -426,7 +426,6 @@ Partial Public NotInheritable Class DataImportForm
                 Dim matched As Boolean = False
                 For Each targetColumn In targetTable.Columns
                     If targetColumn.ColumnName.Contains(IgnoredColumnMarker) Then
-                        matched = True
                         Continue For
                     End If
                     sourceIndex = sourceBuffers.ColumnNames.IndexOf(targetColumn.ColumnName)
@@ -439,7 +438,7 @@ Partial Public NotInheritable Class DataImportForm
                     End If
                     If sourceColumn.ColumnName = targetColumn.ColumnName Then
                         matched = True
-                        If sourceColumn.GetType.Name <> targetColumn.GetType.Name Then
+                        If sourceColumn.DataType.Name <> targetColumn.DataType.Name Then
 
                             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144472462) & sourceColumn.Table.TableName & CallerVerifier.GetString2(-1142532606) & AppHelper.EnsureWrapped(sourceColumn.ColumnName) & CallerVerifier.GetString2(-1144118488) & DescribeColumnValue(sourceColumn, schemaBuffers, schemaIndex)
                             ' Length, precision and scale mismatches build exactly this same text.
