@@ -96,14 +96,15 @@ Partial Public NotInheritable Class DataImportForm
                 source = DataAccess2.GetTableMetadata(tableName, PathBox.Text, String.Empty)
                 If source.Columns Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Exit Sub
                 End If
                 sourceColumns = source.Columns.ToArray().Select(Function(item) item.ToString()).ToList()
                 sourceColumns.Sort()
-                ' Differences are computed only when the column counts differ. With equal counts
-                ' diffColumns stays empty.
+                ' Differences are computed for every table. They are logged only when the column
+                ' counts differ.
+                diffColumns = AppHelper.GetSymmetricDifference(targetColumns, sourceColumns)
                 If target.Fields.Count <> source.Columns.Count Then
                     GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142099035) & tableName & CallerVerifier.GetString2(-1142099070) & target.Fields.Count & CallerVerifier.GetString2(-1142099111) & source.Columns.Count, FileGridView, Nothing, String.Empty, False)
-                    diffColumns = AppHelper.GetSymmetricDifference(targetColumns, sourceColumns)
                     For k As Integer = 0 To diffColumns.Count - 1
                         GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142099115) & k.ToString & CallerVerifier.GetString2(-1144519632) & diffColumns(k), FileGridView, Nothing, String.Empty, False)
                     Next
@@ -117,7 +118,7 @@ Partial Public NotInheritable Class DataImportForm
                 _connectionString = SqlClauseBuilder.BuildColumnListWithAlias(tableName, targetColumns, diffColumns, True)
                 Dim data As DataTable = DataAccess.FillDataTable(_connectionString, tableName, DataAccess.Connection)
                 If data Is Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142099192) & tableName, FileGridView, Nothing, String.Empty, False)
-                If data.Rows.Count > 0 Then
+                If data IsNot Nothing AndAlso data.Rows.Count > 0 Then
                     ' Extra scripts are gathered only when this table has rows.
                     If tableName = CallerVerifier.GetString2(-1144214960) Then
                         Dim receipts As DataTable = DataAccess.FillDataTable(CallerVerifier.GetString2(-1142099170), CallerVerifier.GetString2(-1144214960), DataAccess.Connection)
