@@ -8,7 +8,7 @@ Public Class DataImportForm2
             FirstLookUp.Tag = "select '>Select Rerason<' as ReasonListID, '>Select Rerason<' as ReasonName union all " & DataAccess.FormatLabelText("hr_getleavereason", String.Empty, False) & ""
             GridHelper.BindLookUpFromFile(FirstLookUp, CStr(FirstLookUp.Tag), "ReasonName", "ReasonListID", String.Empty, False, 12)
             SecondLookUp.Tag = "select '>Select Leave Type<' as LeaveListID, '>Select Leave Type<' as LeaveName union all " & DataAccess.FormatLabelText("HR_getSingleLeaveType", String.Empty, False) & ""
-            GridHelper.BindLookUpFromFile(SecondLookUp, CStr(SecondLookUp.Tag), "ReasonName", "LeaveListID", String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(SecondLookUp, CStr(SecondLookUp.Tag), "LeaveName", "LeaveListID", String.Empty, False, 12)
             ' Run once after binding so the button state matches the initial selections before any
             ' change event fires.
             TableValidation()
@@ -57,6 +57,8 @@ Public Class DataImportForm2
             Finally
                 SubmitButton.Enabled = True
             End Try
+        Else
+            SubmitButton.Enabled = True
         End If
     End Sub
     Private Sub ComboBoxEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles FirstLookUp.EditValueChanged
