@@ -226,6 +226,7 @@ Partial Public NotInheritable Class DataImportHelper
                                     GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142130692)) + CallerVerifier.GetString2(-1144118488) & currentRow.Item(CallerVerifier.GetString2(-1144124964)), logGrid, Nothing, String.Empty, True)
                                 End If
                                 logText &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142130692)) + CallerVerifier.GetString2(-1144118488) & currentRow.Item(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                                Continue For
                             End Try
 
                             ' This runs on the same command, connection and transaction right
