@@ -235,7 +235,6 @@ Partial Public NotInheritable Class DataImportHelper
                         AppHelper.AppendDecimalField(drw($"Cdate"), CallerVerifier.GetString2(-1142144779), fieldsx, cerValuesx)
                         AppHelper.AppendDecimalField(drw($"ID_Ac_File"), CallerVerifier.GetString2(-1144348928), fieldsx, cerValuesx)
                         AppHelper.AppendFieldToLists(drw($"Chk_Ac_File"), CallerVerifier.GetString2(-1142144808), fieldsx, cerValuesx, True, False, False)
-                        AppHelper.AppendDecimalField(drw(CallerVerifier.GetString2(-1144228279)), CallerVerifier.GetString2(-1142988463), fieldsx, cerValuesx)
                         AppHelper.AppendFieldIfNotEmpty(drw($"ID_Warehouse_Code"), CallerVerifier.GetString2(-1142144861), fieldsx, cerValuesx)
                         AppHelper.AppendFieldIfNotEmpty(drw($"ID_Warehouse_Name"), CallerVerifier.GetString2(-1142144844), fieldsx, cerValuesx)
                         AppHelper.AppendFieldIfNotEmpty(drw($"Cias"), CallerVerifier.GetString2(-1142144869), fieldsx, cerValuesx)
@@ -260,6 +259,7 @@ Partial Public NotInheritable Class DataImportHelper
                                 GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142144549)) & CallerVerifier.GetString2(-1144118488) & drw(CallerVerifier.GetString2(-1144124964)), TargetGrid, Nothing, String.Empty, True)
                             End If
                             rf += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142144549)) & CallerVerifier.GetString2(-1144118488) & drw(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                            Continue For
                         End Try
                         cmm.CommandText = CallerVerifier.GetString2(-1144354481)
                         Dim rowAflct As Integer = cmm.ExecuteScalar()
@@ -274,23 +274,26 @@ Partial Public NotInheritable Class DataImportHelper
                             sqlx = CallerVerifier.GetString2(-1142144720) & drw(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144100262)
 
                             DataAccess.CurrentReader = DataAccess.OpenReader(ConnectionString, sqlx)
-                            If DataAccess.CurrentReader.HasRows Then
-                                While DataAccess.CurrentReader.Read()
-                                    fieldsx = CallerVerifier.GetString2(-1142131131)
-                                    cerValuesx = $"{rowAflct.ToString}{CallerVerifier.GetString2(-1144274041)}{AppHelper.EscapeQuotes(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964)))}{CallerVerifier.GetString2(-1144016215)}{AppHelper.NormalizeDecimalPoint(DataAccess.CurrentReader($"Customer_ID_Branch"))}{String.Empty}"
-                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)), CallerVerifier.GetString2(-1142131194), fieldsx, cerValuesx, True, False, False)
-                                    AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144233979)), CallerVerifier.GetString2(-1142131180), fieldsx, cerValuesx)
-                                    sqlx = fieldsx & CallerVerifier.GetString2(-1144495455) & cerValuesx & CallerVerifier.GetString2(-1144100262)
-                                    cmm.CommandText = sqlx
-                                    cmm.ExecuteNonQuery()
-                                    If Not TargetGrid Is Nothing Then
-                                        GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142144340), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964))), TargetGrid, Nothing, String.Empty, True)
-                                    End If
-                                    rf += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142144340)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
-                                End While
+                            Try
+                                If DataAccess.CurrentReader.HasRows Then
+                                    While DataAccess.CurrentReader.Read()
+                                        fieldsx = CallerVerifier.GetString2(-1142131131)
+                                        cerValuesx = $"{rowAflct.ToString}{CallerVerifier.GetString2(-1144274041)}{AppHelper.EscapeQuotes(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964)))}{CallerVerifier.GetString2(-1144016215)}{AppHelper.NormalizeDecimalPoint(DataAccess.CurrentReader($"Customer_ID_Branch"))}{String.Empty}"
+                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)), CallerVerifier.GetString2(-1142131194), fieldsx, cerValuesx, True, False, False)
+                                        AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144233979)), CallerVerifier.GetString2(-1142131180), fieldsx, cerValuesx)
+                                        sqlx = fieldsx & CallerVerifier.GetString2(-1144495455) & cerValuesx & CallerVerifier.GetString2(-1144100262)
+                                        cmm.CommandText = sqlx
+                                        cmm.ExecuteNonQuery()
+                                        If Not TargetGrid Is Nothing Then
+                                            GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142144340), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964))), TargetGrid, Nothing, String.Empty, True)
+                                        End If
+                                        rf += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142144340)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
+                                    End While
+                                End If
+                            Finally
                                 DataAccess.CurrentReader.Close()
                                 DataAccess.CurrentReader = Nothing
-                            End If
+                            End Try
                         Else
                             If Not TargetGrid Is Nothing Then
                                 GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142144549)) & CallerVerifier.GetString2(-1144118488) & drw(CallerVerifier.GetString2(-1144124964)), TargetGrid, Nothing, String.Empty, True)
