@@ -240,6 +240,8 @@ Partial Public NotInheritable Class DataImportHelper
                         Catch ex As Exception
                             If logView IsNot Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & customerRow(CallerVerifier.GetString2(-1144124964)), logView, Nothing, String.Empty, True)
                             logText += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & customerRow(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                            hasError = True
+                            Exit For
 
                         End Try
 
@@ -264,6 +266,7 @@ Partial Public NotInheritable Class DataImportHelper
                                         If logView IsNot Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
                                         logText += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
                                         hasError = True
+                                        DataAccess.CurrentReader.Close() : DataAccess.CurrentReader = Nothing
                                         Exit For
 
                                     Else
@@ -322,6 +325,7 @@ Partial Public NotInheritable Class DataImportHelper
                                             If logView IsNot Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
                                             logText += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
                                             hasError = True
+                                            DataAccess.CurrentReader.Close() : DataAccess.CurrentReader = Nothing
                                             Exit For
                                         End Try
 
@@ -337,9 +341,9 @@ Partial Public NotInheritable Class DataImportHelper
                                         command.ExecuteNonQuery()
                                     End If
                                 Loop
-                                DataAccess.CurrentReader.Close() : DataAccess.CurrentReader = Nothing
 
                             End If
+                            DataAccess.CurrentReader.Close() : DataAccess.CurrentReader = Nothing
 
                         Else
 
@@ -352,7 +356,7 @@ Partial Public NotInheritable Class DataImportHelper
                     End If
                 Next
 
-                If insertedIds.Count > 0 Then
+                If insertedIds.Count > 0 OrElse hasError Then
                     If hasError Then
                         transaction.Rollback()
                         If logView IsNot Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143959540)), logView, Nothing, String.Empty, True)
