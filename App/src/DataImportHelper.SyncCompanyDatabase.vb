@@ -413,41 +413,46 @@ Partial Public NotInheritable Class DataImportHelper
                                     Try
                                         p_Command.CommandText = od_SQL
                                         p_Command.ExecuteNonQuery()
+
+                                        p_Command.CommandText = CallerVerifier.GetString2(-1144354481)
+                                        iva_ID = CInt(p_Command.ExecuteScalar())
                                     Catch
                                         If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142144549)) & CallerVerifier.GetString2(-1144118488) & odr(CallerVerifier.GetString2(-1144124964)), logView, Nothing, String.Empty, True)
                                         ms_Report &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142144549)) & CallerVerifier.GetString2(-1144118488) & odr(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                                        iva_ID = 0
                                     End Try
-
-                                    p_Command.CommandText = CallerVerifier.GetString2(-1144354481)
-                                    iva_ID = CInt(p_Command.ExecuteScalar())
                                     If iva_ID > 0 Then
                                         oList_ID_NewAdd.Add(iva_ID)
                                         If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142141483)), odr(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
                                         ms_Report &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142141483)), odr(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
                                         od_SQL = CallerVerifier.GetString2(-1142144720) & odr(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144100262)
                                         DataAccess.CurrentReader = DataAccess.OpenReader(sourceConnection, od_SQL)
+                                        Try
 
-                                        If DataAccess.CurrentReader.HasRows Then
-                                            Do While DataAccess.CurrentReader.Read
-                                                od_WC = CallerVerifier.GetString2(-1142131131)
-                                                ms_Odeslat = iva_ID.ToString & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964)))) & CallerVerifier.GetString2(-1144016215) & AppHelper.NormalizeDecimalPoint(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144126548)))) & String.Empty
+                                            If DataAccess.CurrentReader.HasRows Then
+                                                Do While DataAccess.CurrentReader.Read
+                                                    od_WC = CallerVerifier.GetString2(-1142131131)
+                                                    ms_Odeslat = iva_ID.ToString & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964)))) & CallerVerifier.GetString2(-1144016215) & AppHelper.NormalizeDecimalPoint(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144126548)))) & String.Empty
 
-                                                AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)), CallerVerifier.GetString2(-1142131194), od_WC, ms_Odeslat, True, False, False)
+                                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)), CallerVerifier.GetString2(-1142131194), od_WC, ms_Odeslat, True, False, False)
 
-                                                AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144233979)), CallerVerifier.GetString2(-1142131180), od_WC, ms_Odeslat)
+                                                    AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144233979)), CallerVerifier.GetString2(-1142131180), od_WC, ms_Odeslat)
 
-                                                od_SQL = od_WC & CallerVerifier.GetString2(-1144495455) & ms_Odeslat & CallerVerifier.GetString2(-1144100262)
-                                                p_Command.CommandText = od_SQL
-                                                p_Command.ExecuteNonQuery()
-                                                If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142144340)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
-                                                ms_Report &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142144340)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
-                                            Loop
+                                                    od_SQL = od_WC & CallerVerifier.GetString2(-1144495455) & ms_Odeslat & CallerVerifier.GetString2(-1144100262)
+                                                    p_Command.CommandText = od_SQL
+                                                    p_Command.ExecuteNonQuery()
+                                                    If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142144340)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
+                                                    ms_Report &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142144340)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
+                                                Loop
+                                            End If
+                                        Finally
                                             DataAccess.CurrentReader.Close()
                                             DataAccess.CurrentReader = Nothing
-                                        End If
+                                        End Try
                                     Else
                                         If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142144549)) & CallerVerifier.GetString2(-1144118488) & odr(CallerVerifier.GetString2(-1144124964)), logView, Nothing, String.Empty, True)
                                         ms_Report &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142144549)) & CallerVerifier.GetString2(-1144118488) & odr(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                                        oList_ID_NewAdd.Add(0)
                                     End If
                                 Else
                                     If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142144437)) & CallerVerifier.GetString2(-1144118488) & oList_ID_Add(Ri), logView, Nothing, String.Empty, True)
@@ -572,13 +577,14 @@ Partial Public NotInheritable Class DataImportHelper
                                     Try
                                         p_Command.CommandText = od_SQL
                                         p_Command.ExecuteNonQuery()
+
+                                        p_Command.CommandText = CallerVerifier.GetString2(-1144354481)
+                                        iap_ID = CInt(p_Command.ExecuteScalar())
                                     Catch
                                         If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & odr(CallerVerifier.GetString2(-1144124964)), logView, Nothing, String.Empty, True)
                                         ms_Report &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & odr(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                                        iap_ID = 0
                                     End Try
-
-                                    p_Command.CommandText = CallerVerifier.GetString2(-1144354481)
-                                    iap_ID = CInt(p_Command.ExecuteScalar())
                                     If iap_ID > 0 Then
                                         oList_ID_NewAddPF.Add(iap_ID)
                                         If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960660)), odr(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
@@ -586,73 +592,77 @@ Partial Public NotInheritable Class DataImportHelper
 
                                         od_SQL = CallerVerifier.GetString2(-1142143866) & odr(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144100262)
                                         DataAccess.CurrentReader = DataAccess.OpenReader(sourceConnection, od_SQL)
+                                        Try
 
-                                        If DataAccess.CurrentReader.HasRows Then
-                                            Do While DataAccess.CurrentReader.Read
-                                                od_WC = CallerVerifier.GetString2(-1142994092)
+                                            If DataAccess.CurrentReader.HasRows Then
+                                                Do While DataAccess.CurrentReader.Read
+                                                    od_WC = CallerVerifier.GetString2(-1142994092)
 
-                                                If AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753))) Or AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))) Then
-                                                    If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), odr(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
-                                                    ms_Report &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), odr(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
-                                                    b_Error = True
-                                                    GoTo Konec
-                                                End If
-                                                ms_Odeslat = CStr(iap_ID) & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144274019) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)))) & CallerVerifier.GetString2(-1144101247)
-
-                                                AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117424)), CallerVerifier.GetString2(-1143960139), od_WC, ms_Odeslat, True, False, False)
-                                                AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117386)), CallerVerifier.GetString2(-1143960186), od_WC, ms_Odeslat, True, False, False)
-                                                AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117398)), CallerVerifier.GetString2(-1142993681), od_WC, ms_Odeslat, True, False, False)
-                                                AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117435)), CallerVerifier.GetString2(-1143961791), od_WC, ms_Odeslat, True, False, False)
-                                                AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390225)), CallerVerifier.GetString2(-1142996265), od_WC, ms_Odeslat)
-                                                AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390300)), CallerVerifier.GetString2(-1142996346), od_WC, ms_Odeslat)
-                                                AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144098548)), CallerVerifier.GetString2(-1142993713), od_WC, ms_Odeslat, True, False, False)
-                                                AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144118496)), CallerVerifier.GetString2(-1142993704), od_WC, ms_Odeslat, True, False, False)
-                                                AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1143961343)), CallerVerifier.GetString2(-1143961315), od_WC, ms_Odeslat, True, False, False)
-
-                                                If DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347)) Is DBNull.Value Then
-                                                    If Not DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)) Is DBNull.Value Then
-                                                        ms_CisloFaktury = SaveRecordWithParent(p_Command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), CallerVerifier.GetString2(-1144224437), 40S, CallerVerifier.GetString2(-1144234784), String.Empty)
-                                                    Else
-                                                        ms_CisloFaktury = CallerVerifier.GetString2(-1144224437)
+                                                    If AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753))) Or AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))) Then
+                                                        If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), odr(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
+                                                        ms_Report &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), odr(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
+                                                        b_Error = True
+                                                        GoTo Konec
                                                     End If
-                                                Else
-                                                    ms_SQL_01 = SaveRecordByCode(p_Command, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347))), 40S, CallerVerifier.GetString2(-1144118350), String.Empty)
-                                                    ms_CisloFaktury = SaveRecordWithParent(p_Command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), ms_SQL_01, 40S, CallerVerifier.GetString2(-1144234784), String.Empty)
-                                                End If
+                                                    ms_Odeslat = CStr(iap_ID) & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144274019) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)))) & CallerVerifier.GetString2(-1144101247)
 
-                                                If ms_CisloFaktury <> CallerVerifier.GetString2(-1144224437) Then
-                                                    AppHelper.AppendFieldIfNotEmpty(ms_CisloFaktury, CallerVerifier.GetString2(-1142993665), od_WC, ms_Odeslat)
-                                                End If
+                                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117424)), CallerVerifier.GetString2(-1143960139), od_WC, ms_Odeslat, True, False, False)
+                                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117386)), CallerVerifier.GetString2(-1143960186), od_WC, ms_Odeslat, True, False, False)
+                                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117398)), CallerVerifier.GetString2(-1142993681), od_WC, ms_Odeslat, True, False, False)
+                                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117435)), CallerVerifier.GetString2(-1143961791), od_WC, ms_Odeslat, True, False, False)
+                                                    AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390225)), CallerVerifier.GetString2(-1142996265), od_WC, ms_Odeslat)
+                                                    AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390300)), CallerVerifier.GetString2(-1142996346), od_WC, ms_Odeslat)
+                                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144098548)), CallerVerifier.GetString2(-1142993713), od_WC, ms_Odeslat, True, False, False)
+                                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144118496)), CallerVerifier.GetString2(-1142993704), od_WC, ms_Odeslat, True, False, False)
+                                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1143961343)), CallerVerifier.GetString2(-1143961315), od_WC, ms_Odeslat, True, False, False)
 
-                                                od_SQL = od_WC & CallerVerifier.GetString2(-1144495455) & ms_Odeslat & CallerVerifier.GetString2(-1144100262)
-                                                Try
+                                                    If DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347)) Is DBNull.Value Then
+                                                        If Not DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)) Is DBNull.Value Then
+                                                            ms_CisloFaktury = SaveRecordWithParent(p_Command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), CallerVerifier.GetString2(-1144224437), 40S, CallerVerifier.GetString2(-1144234784), String.Empty)
+                                                        Else
+                                                            ms_CisloFaktury = CallerVerifier.GetString2(-1144224437)
+                                                        End If
+                                                    Else
+                                                        ms_SQL_01 = SaveRecordByCode(p_Command, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347))), 40S, CallerVerifier.GetString2(-1144118350), String.Empty)
+                                                        ms_CisloFaktury = SaveRecordWithParent(p_Command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), ms_SQL_01, 40S, CallerVerifier.GetString2(-1144234784), String.Empty)
+                                                    End If
+
+                                                    If ms_CisloFaktury <> CallerVerifier.GetString2(-1144224437) Then
+                                                        AppHelper.AppendFieldIfNotEmpty(ms_CisloFaktury, CallerVerifier.GetString2(-1142993665), od_WC, ms_Odeslat)
+                                                    End If
+
+                                                    od_SQL = od_WC & CallerVerifier.GetString2(-1144495455) & ms_Odeslat & CallerVerifier.GetString2(-1144100262)
+                                                    Try
+                                                        p_Command.CommandText = od_SQL
+                                                        p_Command.ExecuteNonQuery()
+
+                                                        If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), logView, Nothing, String.Empty, True)
+                                                        ms_Report &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), CallerVerifier.GetString2(-1144108132))
+                                                    Catch
+                                                        If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), odr(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
+                                                        ms_Report &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), odr(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
+                                                        b_Error = True
+                                                        GoTo Konec
+                                                    End Try
+
+                                                    p_Command.CommandText = CallerVerifier.GetString2(-1144354481)
+                                                    iap_BillingID = CInt(p_Command.ExecuteScalar())
+                                                    oList_ID_DetailPole_Add.Add(CInt(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144101327))))
+                                                    oList_ID_MainPole_Add.Add(iap_BillingID)
+
+                                                    od_SQL = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142993758) & iap_BillingID.ToString() & CallerVerifier.GetString2(-1144132016) & iap_ID.ToString() & CallerVerifier.GetString2(-1144100262)
                                                     p_Command.CommandText = od_SQL
                                                     p_Command.ExecuteNonQuery()
-
-                                                    If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), logView, Nothing, String.Empty, True)
-                                                    ms_Report &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), CallerVerifier.GetString2(-1144108132))
-                                                Catch
-                                                    If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), odr(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
-                                                    ms_Report &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), odr(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
-                                                    b_Error = True
-                                                    GoTo Konec
-                                                End Try
-
-                                                p_Command.CommandText = CallerVerifier.GetString2(-1144354481)
-                                                iap_BillingID = CInt(p_Command.ExecuteScalar())
-                                                oList_ID_DetailPole_Add.Add(CInt(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144101327))))
-                                                oList_ID_MainPole_Add.Add(iap_BillingID)
-
-                                                od_SQL = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142993758) & iap_BillingID.ToString() & CallerVerifier.GetString2(-1144132016) & iap_ID.ToString() & CallerVerifier.GetString2(-1144100262)
-                                                p_Command.CommandText = od_SQL
-                                                p_Command.ExecuteNonQuery()
-                                            Loop
+                                                Loop
+                                            End If
+                                        Finally
                                             DataAccess.CurrentReader.Close()
                                             DataAccess.CurrentReader = Nothing
-                                        End If
+                                        End Try
                                     Else
                                         If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & odr(CallerVerifier.GetString2(-1144124964)), logView, Nothing, String.Empty, True)
                                         ms_Report &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & odr(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                                        oList_ID_NewAddPF.Add(0)
                                     End If
                                 Else
                                     If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143959940)) & CallerVerifier.GetString2(-1144118488) & oList_ID_AddPF(Ti), logView, Nothing, String.Empty, True)
@@ -839,7 +849,7 @@ Konec:
                                     For Each odrd In t_ProductPage.Rows
                                         If includeIssued Then
                                             iIndex = oList_ID_Add.IndexOf(CInt(odrd(CallerVerifier.GetString2(-1144315611))))
-                                            If iIndex > -1 Then
+                                            If iIndex > -1 AndAlso oList_ID_NewAdd(iIndex) > 0 Then
                                                 iProductID = oList_ID_NewAdd(iIndex)
                                             Else
                                                 iProductID = LookupValue(od_MainCheck, od_ProductCheck, CInt(odrd(CallerVerifier.GetString2(-1144315611))))
