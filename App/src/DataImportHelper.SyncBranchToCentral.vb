@@ -223,8 +223,8 @@ Partial Public NotInheritable Class DataImportHelper
                     Dim i As Integer
                     For i = 0 To newKmiCodes.Count - 1
                         If Not progressBar Is Nothing Then progressBar.PerformStep()
-                        If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142129717)), newKmiCodes.Count), logGrid, Nothing, String.Empty, True)
-                        msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142129717)), newKmiCodes.Count), CallerVerifier.GetString2(-1144108132))
+                        If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142129717)), newKmiCodes(i)), logGrid, Nothing, String.Empty, True)
+                        msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142129717)), newKmiCodes(i)), CallerVerifier.GetString2(-1144108132))
 
                         q1 = CallerVerifier.GetString2(-1142129794) & newKmiCodes(i) & CallerVerifier.GetString2(-1144100262)
 
@@ -338,7 +338,6 @@ Partial Public NotInheritable Class DataImportHelper
                             AppHelper.AppendDecimalField(ra(CallerVerifier.GetString2(-1144241402)), CallerVerifier.GetString2(-1142144779), value, item)
                             AppHelper.AppendDecimalField(ra(CallerVerifier.GetString2(-1144229648)), CallerVerifier.GetString2(-1144348928), value, item)
                             AppHelper.AppendFieldToLists(ra(CallerVerifier.GetString2(-1144241928)), CallerVerifier.GetString2(-1142144808), value, item, True, False, False)
-                            AppHelper.AppendDecimalField(ra(CallerVerifier.GetString2(-1144228279)), CallerVerifier.GetString2(-1142988463), value, item)
                             AppHelper.AppendFieldIfNotEmpty(ra(CallerVerifier.GetString2(-1144229977)), CallerVerifier.GetString2(-1142144861), value, item)
                             q1 = value & CallerVerifier.GetString2(-1144495455) & item & CallerVerifier.GetString2(-1144100262)
 
@@ -349,6 +348,8 @@ Partial Public NotInheritable Class DataImportHelper
                             Catch ex As Exception
                                 If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142144549)) & CallerVerifier.GetString2(-1144118488) & ra(CallerVerifier.GetString2(-1144124964)), logGrid, Nothing, String.Empty, True)
                                 msgLog += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142144549)) & CallerVerifier.GetString2(-1144118488) & ra(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                                failed = True
+                                Exit For
                             End Try
 
                             dst_cmd.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -373,12 +374,14 @@ Partial Public NotInheritable Class DataImportHelper
                                         If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142144340)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964))), logGrid, Nothing, String.Empty, True)
                                         msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142144340)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
                                     Loop
-                                    DataAccess.CurrentReader.Close()
-                                    DataAccess.CurrentReader = Nothing
                                 End If
+                                DataAccess.CurrentReader.Close()
+                                DataAccess.CurrentReader = Nothing
                             Else
                                 If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142144549)) & CallerVerifier.GetString2(-1144118488) & ra(CallerVerifier.GetString2(-1144124964)), logGrid, Nothing, String.Empty, True)
                                 msgLog += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142144549)) & CallerVerifier.GetString2(-1144118488) & ra(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                                failed = True
+                                Exit For
                             End If
                         Else
                             If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142144437)) & CallerVerifier.GetString2(-1144118488) & CStr(newKmiCodes(i)), logGrid, Nothing, String.Empty, True)
@@ -475,6 +478,8 @@ Partial Public NotInheritable Class DataImportHelper
                             Catch ex As Exception
                                 If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142138215)) & CallerVerifier.GetString2(-1144118488) & ra(CallerVerifier.GetString2(-1144124964)), logGrid, Nothing, String.Empty, True)
                                 msgLog += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142138215)) & CallerVerifier.GetString2(-1144118488) & ra(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                                failed = True
+                                Exit For
                             End Try
 
                             dst_cmd.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -493,6 +498,8 @@ Partial Public NotInheritable Class DataImportHelper
                                             If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137770)), ra(CallerVerifier.GetString2(-1144124964))), logGrid, Nothing, String.Empty, True)
                                             msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137770)), ra(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
                                             failed = True
+                                            DataAccess.CurrentReader.Close()
+                                            DataAccess.CurrentReader = Nothing
 
                                             Exit For
                                         End If
@@ -534,6 +541,8 @@ Partial Public NotInheritable Class DataImportHelper
                                             If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137478)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), ra(CallerVerifier.GetString2(-1144124964))), logGrid, Nothing, String.Empty, True)
                                             msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137478)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), ra(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
                                             failed = True
+                                            DataAccess.CurrentReader.Close()
+                                            DataAccess.CurrentReader = Nothing
                                             Exit For
                                         End Try
                                         dst_cmd.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -546,12 +555,14 @@ Partial Public NotInheritable Class DataImportHelper
                                         dst_cmd.ExecuteNonQuery()
 
                                     Loop
-                                    DataAccess.CurrentReader.Close()
-                                    DataAccess.CurrentReader = Nothing
                                 End If
+                                DataAccess.CurrentReader.Close()
+                                DataAccess.CurrentReader = Nothing
                             Else
                                 If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142138215)) & CallerVerifier.GetString2(-1144118488) & ra(CallerVerifier.GetString2(-1144124964)), logGrid, Nothing, String.Empty, True)
                                 msgLog += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142138215)) & CallerVerifier.GetString2(-1144118488) & ra(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                                failed = True
+                                Exit For
                             End If
                         Else
                             If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142137109)) & CallerVerifier.GetString2(-1144118488) & CStr(newKmsCodes(i)), logGrid, Nothing, String.Empty, True)
@@ -815,7 +826,7 @@ Partial Public NotInheritable Class DataImportHelper
 
                 End If
             Catch ex As Exception
-                dst_Transaction.Rollback()
+                If Not dst_Transaction.Connection Is Nothing Then dst_Transaction.Rollback()
                 If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142152618)) & lastItem, logGrid, Nothing, String.Empty, True)
                 msgLog += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142152618)) & lastItem, CallerVerifier.GetString2(-1144108132))
 
