@@ -168,8 +168,8 @@ Partial Public NotInheritable Class DataImportHelper
                     GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142152168)), firstSourceFile, firstTargetFile), logView, Nothing, String.Empty, True)
                 End If
                 log += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142152168)), firstSourceFile, firstTargetFile), CallerVerifier.GetString2(-1144108132))
-                ' A failed download is only logged. The run goes on and later extracts whatever
-                ' file is at the target path.
+                ' A failed download is logged and the run stops before the service is touched or
+                ' any file is extracted.
                 If RemoteSync.DownloadFiles(firstSourceFile, firstTargetFile, True, True) = True Then
                     If logView IsNot Nothing Then
 
@@ -184,6 +184,7 @@ Partial Public NotInheritable Class DataImportHelper
                     End If
 
                     log += AppHelper.PrefixWithTimestamp(String.Concat(TranslationModule.Translate(CallerVerifier.GetString2(-1142151812)), CallerVerifier.GetString2(-1144118488), firstSourceFile), CallerVerifier.GetString2(-1144108132))
+                    Return False
                 End If
 
 
@@ -207,6 +208,7 @@ Partial Public NotInheritable Class DataImportHelper
                     End If
 
                     log += AppHelper.PrefixWithTimestamp(String.Concat(TranslationModule.Translate(CallerVerifier.GetString2(-1142151812)), CallerVerifier.GetString2(-1144118488), secondSourceFile), CallerVerifier.GetString2(-1144108132))
+                    Return False
                 End If
 
             Else
@@ -523,7 +525,7 @@ Partial Public NotInheritable Class DataImportHelper
 
             End If
             If progressBar IsNot Nothing Then progressBar.EditValue = 5
-            ' A failed synchronization is only logged; the function still returns True after it.
+            ' A failed synchronization is logged and the function returns False.
             If SyncDatabase(sourceConnection, targetConnection, companyId, logView, progressBar, False, False, False) = True Then
 
                 If logView IsNot Nothing Then
@@ -539,6 +541,7 @@ Partial Public NotInheritable Class DataImportHelper
                 End If
 
                 log += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142132302)), CallerVerifier.GetString2(-1144108132))
+                Return False
             End If
 
             If logView IsNot Nothing Then
