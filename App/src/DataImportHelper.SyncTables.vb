@@ -38,6 +38,7 @@ Partial Public NotInheritable Class DataImportHelper
         Dim mappedItemId As Integer
         Dim mappedSubId As Integer
         Dim subjectSuffix As String = String.Empty
+        Dim committed As Boolean = False
 
         Try
             missingIds = New List(Of Integer)
@@ -395,10 +396,10 @@ Partial Public NotInheritable Class DataImportHelper
                                     command.CommandText = sql
                                     command.ExecuteNonQuery()
                                 Loop
-
-                                DataAccess.CurrentReader.Close()
-                                DataAccess.CurrentReader = Nothing
                             End If
+
+                            DataAccess.CurrentReader.Close()
+                            DataAccess.CurrentReader = Nothing
                         Else
                             If logView IsNot Nothing Then
                                 GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & sourceRow(CallerVerifier.GetString2(-1144124964)), logView, Nothing, String.Empty, True)
@@ -480,7 +481,6 @@ secureExit:
                         AppHelper.AppendFieldToLists(sourceRow(CallerVerifier.GetString2(-1144204735)), CallerVerifier.GetString2(-1143515646), columnList, valueList, True, False, False)
                         AppHelper.AppendQuotedField(sourceRow(CallerVerifier.GetString2(-1143363301)), CallerVerifier.GetString2(-1143961114), columnList, valueList)
                         AppHelper.AppendFieldToLists(sourceRow(CallerVerifier.GetString2(-1143363291)), CallerVerifier.GetString2(-1144016224), columnList, valueList, True, False, False)
-                        AppHelper.AppendFieldIfNotEmpty(sourceRow(CallerVerifier.GetString2(-1144226630)), CallerVerifier.GetString2(-1143961704), columnList, valueList)
                         AppHelper.AppendFieldToLists(sourceRow(CallerVerifier.GetString2(-1144207338)), CallerVerifier.GetString2(-1143960927), columnList, valueList, True, False, False)
 
                         sql = columnList & CallerVerifier.GetString2(-1144495455) & valueList & CallerVerifier.GetString2(-1144100262)
@@ -575,6 +575,7 @@ secureExit:
                     End If
 
                     transaction.Commit()
+                    committed = True
 
                     If logView IsNot Nothing Then
                         GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143955975)), logView, Nothing, String.Empty, True)
@@ -608,7 +609,7 @@ secureExit:
                 End If
 
             Catch ex As Exception
-                transaction.Rollback()
+                If Not committed AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
                 If logView IsNot Nothing Then
                     GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142147154)) & lastLineValues, logView, Nothing, String.Empty, True)
                 End If
@@ -624,8 +625,12 @@ secureExit:
                 logText &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143905439)), CallerVerifier.GetString2(-1144108132))
 
                 If showMessages Then XtraMessageBox.Show(CallerVerifier.GetString2(-1142147173) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                result = False
+                result = committed
             Finally
+                If DataAccess.CurrentReader IsNot Nothing Then
+                    DataAccess.CurrentReader.Close()
+                    DataAccess.CurrentReader = Nothing
+                End If
                 connection.Close()
             End Try
 
