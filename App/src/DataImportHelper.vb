@@ -147,6 +147,8 @@ Partial Public NotInheritable Class DataImportHelper
             Return True
         Catch ex As Exception
 
+            SplashScreenManager.CloseForm(False)
+
             If grdv IsNot Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143024569) & ex.Message.ToString(), grdv, Nothing, String.Empty, True)
 
             strSyoriXmlHozon += AppHelper.PrefixWithTimestamp(CallerVerifier.GetString2(-1143024569) & ex.Message.ToString(), CallerVerifier.GetString2(-1144108132))
@@ -265,12 +267,14 @@ Partial Public NotInheritable Class DataImportHelper
                 If grdv IsNot Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142134990)), grdv, Nothing, String.Empty, True)
                 strSyoriXmlHozon += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142134990)), CallerVerifier.GetString2(-1144108132))
                 GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142134990)), 10000)
+                Return False
             End If
 
-            ' Also reached when the batch failed. That failure shows only in the log and the
-            ' alert, so callers cannot tell it from success by the return value.
+            ' Reached only when the batch succeeded; a failed batch returns False above.
             Return True
         Catch ex As Exception
+
+            SplashScreenManager.CloseForm(False)
 
             If grdv IsNot Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142134623) & ex.Message.ToString(), grdv, Nothing, String.Empty, True)
 
@@ -490,6 +494,8 @@ Partial Public NotInheritable Class DataImportHelper
             ' alert.
             Return True
         Catch ex As Exception
+
+            SplashScreenManager.CloseForm(False)
 
             If grdv IsNot Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142132463) & ex.Message.ToString(), grdv, Nothing, String.Empty, True)
 
