@@ -422,43 +422,44 @@ Partial Module DataImporter
             ' This setting is process-wide and applies to every later connection in the
             ' application, not just this request.
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
-            Dim UploadClient As New HttpClient()
-            ' The collection URL-encodes values, and its ToString yields name=value with no
-            ' leading question mark. SettingValue08 must therefore already end with the separator.
-            Dim query As NameValueCollection = HttpUtility.ParseQueryString(String.Empty)
-            UploadClient.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), ApiKey)
-            UploadClient.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), ApiSecret)
-            query(CallerVerifier.GetString2(-1144102692)) = RecordCode
-            Dim UploadUrl As String = SettingValue08 & query.ToString()
-            ' The body is a fixed string. The document code travels only in the query string.
-            Dim PayloadBytes As Byte() = Encoding.UTF8.GetBytes(CallerVerifier.GetString2(-1144076302))
+            Using UploadClient As New HttpClient()
+                ' The collection URL-encodes values, and its ToString yields name=value with no
+                ' leading question mark. SettingValue08 must therefore already end with the separator.
+                Dim query As NameValueCollection = HttpUtility.ParseQueryString(String.Empty)
+                UploadClient.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), ApiKey)
+                UploadClient.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), ApiSecret)
+                query(CallerVerifier.GetString2(-1144102692)) = RecordCode
+                Dim UploadUrl As String = SettingValue08 & query.ToString()
+                ' The body is a fixed string. The document code travels only in the query string.
+                Dim PayloadBytes As Byte() = Encoding.UTF8.GetBytes(CallerVerifier.GetString2(-1144076302))
 
-            Dim UploadResponse As HttpResponseMessage
-            Using PayloadContent As New ByteArrayContent(PayloadBytes)
-                PayloadContent.Headers.ContentType = New MediaTypeHeaderValue(CallerVerifier.GetString2(-1144102783))
-                UploadResponse = Await UploadClient.PostAsync(UploadUrl, PayloadContent)
-            End Using
+                Dim UploadResponse As HttpResponseMessage
+                Using PayloadContent As New ByteArrayContent(PayloadBytes)
+                    PayloadContent.Headers.ContentType = New MediaTypeHeaderValue(CallerVerifier.GetString2(-1144102783))
+                    UploadResponse = Await UploadClient.PostAsync(UploadUrl, PayloadContent)
+                End Using
 
-            ' Any status other than 200 is treated as a failed send, and nothing is recorded in
-            ' the database.
-            If UploadResponse.StatusCode = HttpStatusCode.OK Then
-                'registrar el envio en la base de datos
-                Dim Messages As New List(Of String)
-                ' Quotes in RecordCode are escaped because the code is embedded directly in the
-                ' SQL text.
-                Messages.Add(CallerVerifier.GetString2(-1144074787) & AppHelper.EscapeQuotes(RecordCode) & CallerVerifier.GetString2(-1144101247))
-                ' If the service accepted the document but the database script fails, the method
-                ' still returns False.
-                If DataAccess2.RunScriptsWithProgressAndSql(AppHost.AppHost.AppHost(), Messages, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
-                    Return True
+                ' Any status other than 200 is treated as a failed send, and nothing is recorded in
+                ' the database.
+                If UploadResponse.StatusCode = HttpStatusCode.OK Then
+                    'registrar el envio en la base de datos
+                    Dim Messages As New List(Of String)
+                    ' Quotes in RecordCode are escaped because the code is embedded directly in the
+                    ' SQL text.
+                    Messages.Add(CallerVerifier.GetString2(-1144074787) & AppHelper.EscapeQuotes(RecordCode) & CallerVerifier.GetString2(-1144101247))
+                    ' If the service accepted the document but the database script fails, the method
+                    ' still returns False.
+                    If DataAccess2.RunScriptsWithProgressAndSql(AppHost.AppHost.AppHost(), Messages, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
+                        Return True
+                    End If
+                    Return False
                 End If
-                Return False
-            End If
 
-            ' HttpResponseMessage.ToString shows the status line and headers, not the response
-            ' body.
-            If ShowMessages Then XtraMessageBox.Show(CallerVerifier.GetString2(-1144074914) & UploadResponse.ToString(), CallerVerifier.GetString2(-1144101147))
-            Return False
+                ' HttpResponseMessage.ToString shows the status line and headers, not the response
+                ' body.
+                If ShowMessages Then XtraMessageBox.Show(CallerVerifier.GetString2(-1144074914) & UploadResponse.ToString(), CallerVerifier.GetString2(-1144101147))
+                Return False
+            End Using
         Catch UploadError As Exception
             If ShowMessages Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144074967) & UploadError.Message.ToString(), 10000)
             Return False
