@@ -57,93 +57,94 @@ Partial Module DataImporter
             ' before the first request.
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
 
-            Dim httpClient As New System.Net.Http.HttpClient
-            Dim queryString As NameValueCollection = HttpUtility.ParseQueryString(String.Empty)
-            httpClient.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), ApiKey)
-            httpClient.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), ApiSecret)
-            If query <> CallerVerifier.GetString2(-1144099316) Then query = DecrementNumber(query)
-            queryString(CallerVerifier.GetString2(-1144102692)) = query
-            uurl = ApiEndpoint & queryString.ToString
-            If rowsCount <> String.Empty Then uurl = uurl & CallerVerifier.GetString2(-1144076162) & rowsCount 'dataPaging
-            If varlist <> String.Empty Then uurl = uurl & CallerVerifier.GetString2(-1144076211) & varlist
-            Dim fullData As String = uurl
-            Dim columnData As String = String.Empty
-            Dim rowsData As String = Nothing
-            Dim response As String = Nothing
-            Dim lastException As Exception = Nothing
-            Dim exceptionNumber As String = String.Empty
-            Dim exceptionString As String = String.Empty
+            Using httpClient As New System.Net.Http.HttpClient
+                Dim queryString As NameValueCollection = HttpUtility.ParseQueryString(String.Empty)
+                httpClient.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), ApiKey)
+                httpClient.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), ApiSecret)
+                If query <> CallerVerifier.GetString2(-1144099316) Then query = DecrementNumber(query)
+                queryString(CallerVerifier.GetString2(-1144102692)) = query
+                uurl = ApiEndpoint & queryString.ToString
+                If rowsCount <> String.Empty Then uurl = uurl & CallerVerifier.GetString2(-1144076162) & rowsCount 'dataPaging
+                If varlist <> String.Empty Then uurl = uurl & CallerVerifier.GetString2(-1144076211) & varlist
+                Dim fullData As String = uurl
+                Dim columnData As String = String.Empty
+                Dim rowsData As String = Nothing
+                Dim response As String = Nothing
+                Dim lastException As Exception = Nothing
+                Dim exceptionNumber As String = String.Empty
+                Dim exceptionString As String = String.Empty
 
-            Try
-                ' Each pass requests one page. columnData is reset at the top so the loop ends on
-                ' the first response without the paging marker.
-                Do
-                    columnData = String.Empty
-                    response = Await httpClient.GetStringAsync(fullData)
-                    If response.Contains(CallerVerifier.GetString2(-1144076194)) Then
-                        columnData = ExtractTagValue(response, CallerVerifier.GetString2(-1144076252))
-                        exceptionNumber = ExtractTagValue(columnData, CallerVerifier.GetString2(-1144102743))
-                        exceptionString = ExtractTagValue(columnData, CallerVerifier.GetString2(-1144102734))
+                Try
+                    ' Each pass requests one page. columnData is reset at the top so the loop ends on
+                    ' the first response without the paging marker.
+                    Do
+                        columnData = String.Empty
+                        response = Await httpClient.GetStringAsync(fullData)
+                        If response.Contains(CallerVerifier.GetString2(-1144076194)) Then
+                            columnData = ExtractTagValue(response, CallerVerifier.GetString2(-1144076252))
+                            exceptionNumber = ExtractTagValue(columnData, CallerVerifier.GetString2(-1144102743))
+                            exceptionString = ExtractTagValue(columnData, CallerVerifier.GetString2(-1144102734))
 
-                        ' Both values are needed to ask for the next page; if either is empty the
-                        ' request stops with an error and returns Nothing.
-                        If exceptionNumber.Length > 0 And exceptionString.Length > 0 Then
-                            ' The next page URL is always built from the base uurl, not the
-                            ' previous fullData, so paging parameters never pile up across passes.
-                            fullData = uurl & CallerVerifier.GetString2(-1144076276) & exceptionNumber & CallerVerifier.GetString2(-1144075797) & exceptionString
-                            If fullData Is Nothing Then fullData = String.Empty
+                            ' Both values are needed to ask for the next page; if either is empty the
+                            ' request stops with an error and returns Nothing.
+                            If exceptionNumber.Length > 0 And exceptionString.Length > 0 Then
+                                ' The next page URL is always built from the base uurl, not the
+                                ' previous fullData, so paging parameters never pile up across passes.
+                                fullData = uurl & CallerVerifier.GetString2(-1144076276) & exceptionNumber & CallerVerifier.GetString2(-1144075797) & exceptionString
+                                If fullData Is Nothing Then fullData = String.Empty
+                            Else
+                                tableEdit.Text = CallerVerifier.GetString2(-1144075784) & If(lastException Is Nothing, String.Empty, lastException.ToString)
+                                alert = tableEdit.Text
+                                If showalert = True Then GridHelper.ShowTimedAlert(alert, 10000)
+                                Return Nothing
+                            End If
+
+                            ' The paging section is cut out before the page is merged, so it does not
+                            ' end up in the saved data.
+                            response = RemoveTagSection(response, CallerVerifier.GetString2(-1144076252))
+                            InjectTagValues(rowsData, response)
                         Else
-                            tableEdit.Text = CallerVerifier.GetString2(-1144075784) & If(lastException Is Nothing, String.Empty, lastException.ToString)
-                            alert = tableEdit.Text
-                            If showalert = True Then GridHelper.ShowTimedAlert(alert, 10000)
-                            Return Nothing
+                            rowsData += response
                         End If
+                    Loop While columnData <> String.Empty
+                Catch ex As Exception
+                    ' A failure mid-paging ends the loop; it is reported below even if some pages were
+                    ' already collected in rowsData.
+                    lastException = ex
+                End Try
 
-                        ' The paging section is cut out before the page is merged, so it does not
-                        ' end up in the saved data.
-                        response = RemoveTagSection(response, CallerVerifier.GetString2(-1144076252))
-                        InjectTagValues(rowsData, response)
+                If tableEdit Is Nothing = False Then
+                    If rowsData Is Nothing OrElse lastException IsNot Nothing Then
+                        tableEdit.Text = CallerVerifier.GetString2(-1144076543) & lastException.ToString
+                        alert = tableEdit.Text
+                        If showalert = True Then GridHelper.ShowTimedAlert(alert, 10000)
+                        Return Nothing
                     Else
-                        rowsData += response
-                    End If
-                Loop While columnData <> String.Empty
-            Catch ex As Exception
-                ' A failure mid-paging ends the loop but keeps the pages already collected in
-                ' rowsData.
-                lastException = ex
-            End Try
-
-            If tableEdit Is Nothing = False Then
-                If rowsData Is Nothing Then
-                    tableEdit.Text = CallerVerifier.GetString2(-1144076543) & lastException.ToString
-                    alert = tableEdit.Text
-                    If showalert = True Then GridHelper.ShowTimedAlert(alert, 10000)
-                    Return Nothing
-                Else
-                    ' Results of 1,000,000 characters or more are not put in the text box, but
-                    ' they are still saved and loaded below.
-                    If rowsData.Length < 1000000 Then
-                        tableEdit.Text = rowsData
-                    Else
-                        tableEdit.Text = CallerVerifier.GetString2(-1144075913)
+                        ' Results of 1,000,000 characters or more are not put in the text box, but
+                        ' they are still saved and loaded below.
+                        If rowsData.Length < 1000000 Then
+                            tableEdit.Text = rowsData
+                        Else
+                            tableEdit.Text = CallerVerifier.GetString2(-1144075913)
+                        End If
                     End If
                 End If
-            End If
 
-            ' The data is written to a file and read back, so the DataSet is filled from the saved
-            ' XML.
-            ExportFolder = AppHelper.GetOrCreateFolder()
-            Dim xmlData As String = AppHelper.CombinePathSegments(ExportFolder, CallerVerifier.GetString2(-1144075340))
-            Dim sw As StreamWriter = New StreamWriter(xmlData)
-            sw.Write(rowsData)
-            sw.Flush()
-            sw.Close()
+                ' The data is written to a file and read back, so the DataSet is filled from the saved
+                ' XML.
+                ExportFolder = AppHelper.GetOrCreateFolder()
+                Dim xmlData As String = AppHelper.CombinePathSegments(ExportFolder, CallerVerifier.GetString2(-1144075340))
+                Dim sw As StreamWriter = New StreamWriter(xmlData)
+                sw.Write(rowsData)
+                sw.Flush()
+                sw.Close()
 
-            Thread.Sleep(1000)
+                Thread.Sleep(1000)
 
-            Dim ds As DataSet = New DataSet()
-            ds.ReadXml(xmlData)
-            Return ds
+                Dim ds As DataSet = New DataSet()
+                ds.ReadXml(xmlData)
+                Return ds
+            End Using
         Catch ex As Exception
             alert = ex.Message.ToString
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144099734) & ex.Message.ToString, 10000)
