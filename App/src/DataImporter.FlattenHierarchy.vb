@@ -149,7 +149,7 @@ Partial Module DataImporter
                         row1(CallerVerifier.GetString2(-1144126610)) = r_(CallerVerifier.GetString2(-1144126610))
                         row1(CallerVerifier.GetString2(-1144126595)) = Convert.ToDecimal(CallByName(r_(CallerVerifier.GetString2(-1144126595)), CallerVerifier.GetString2(-1144031903), CallType.Get, CallerVerifier.GetString2(-1144031885), CallerVerifier.GetString2(-1144066343)))
                         row1(CallerVerifier.GetString2(-1144126628)) = Convert.ToDecimal(CallByName(r_(CallerVerifier.GetString2(-1144126628)), CallerVerifier.GetString2(-1144031903), CallType.Get, CallerVerifier.GetString2(-1144031885), CallerVerifier.GetString2(-1144066343)))
-                        row1(CallerVerifier.GetString2(-1144126642)) = r_(CallerVerifier.GetString2(-1144126642))
+                        row1(CallerVerifier.GetString2(-1144126642)) = Convert.ToDecimal(CallByName(r_(CallerVerifier.GetString2(-1144126642)), CallerVerifier.GetString2(-1144031903), CallType.Get, CallerVerifier.GetString2(-1144031885), CallerVerifier.GetString2(-1144066343)))
 
                         Dim rel_sub As DataRelation = aa.Tables(CallerVerifier.GetString2(-1144126565)).ChildRelations(CallerVerifier.GetString2(-1144031914))
                         Dim p_reff_ As DataRow() = r_.GetChildRows(rel_sub)
