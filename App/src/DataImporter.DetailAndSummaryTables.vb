@@ -156,10 +156,10 @@ Partial Module DataImporter
                 '-----------------------------------------
                 Dim snc As DataRelation = source.Tables(CallerVerifier.GetString2(-1144103012)).ChildRelations(CallerVerifier.GetString2(-1144031773))
                 ' Only the first child row of this relation is read. GetChildRows returns an array
-                ' rather than Nothing, so the row count is what matters here. The length check
-                ' further down makes only the second relation optional.
+                ' rather than Nothing, so the row count is what matters here. A relation with no
+                ' child rows leaves its columns at their defaults.
                 Dim drs() As DataRow = dr.GetChildRows(snc)
-                If drs IsNot Nothing Then
+                If drs IsNot Nothing AndAlso drs.Length > 0 Then
                     nrow.Item(CallerVerifier.GetString2(-1144101281)) = drs(0).Item(CallerVerifier.GetString2(-1144103081))
                     ' The description is looked up by the code just written into the new row, so
                     ' this must stay after the assignment above.
@@ -176,7 +176,7 @@ Partial Module DataImporter
                 '-----------------------------------------
                 snc = source.Tables(CallerVerifier.GetString2(-1144103012)).ChildRelations(CallerVerifier.GetString2(-1144031814))
                 drs = dr.GetChildRows(snc)
-                If drs IsNot Nothing Then
+                If drs IsNot Nothing AndAlso drs.Length > 0 Then
                     nrow.Item(CallerVerifier.GetString2(-1144099448)) = drs(0).Item(CallerVerifier.GetString2(-1144117215))
                     ' IIf evaluates both branches before choosing, so the late-bound member call
                     ' with the character '0' runs even when stripCode is False. Only its result is
@@ -193,7 +193,7 @@ Partial Module DataImporter
                 '-----------------------------------------
                 snc = source.Tables(CallerVerifier.GetString2(-1144103012)).ChildRelations(CallerVerifier.GetString2(-1144031866))
                 drs = dr.GetChildRows(snc)
-                If drs IsNot Nothing Then
+                If drs IsNot Nothing AndAlso drs.Length > 0 Then
                     ' Each amount passes through the same late-bound member call with two fixed
                     ' string arguments, and Convert.ToDecimal then parses the result with the
                     ' current culture. A value that still does not parse raises into the outer
@@ -264,7 +264,7 @@ Partial Module DataImporter
                 '-----------------------------------------
                 Dim snc As DataRelation = source.Tables(CallerVerifier.GetString2(-1144103012)).ChildRelations(CallerVerifier.GetString2(-1144031773))
                 drs = dr.GetChildRows(snc)
-                If drs IsNot Nothing Then
+                If drs IsNot Nothing AndAlso drs.Length > 0 Then
                     nrow.Item(CallerVerifier.GetString2(-1144101281)) = drs(0).Item(CallerVerifier.GetString2(-1144103081))
                 End If
                 '-----------------------------------------
@@ -278,7 +278,7 @@ Partial Module DataImporter
                 '-----------------------------------------
                 snc = source.Tables(CallerVerifier.GetString2(-1144103012)).ChildRelations(CallerVerifier.GetString2(-1144031814))
                 drs = dr.GetChildRows(snc)
-                If drs IsNot Nothing Then
+                If drs IsNot Nothing AndAlso drs.Length > 0 Then
                     nrow.Item(CallerVerifier.GetString2(-1144099448)) = drs(0).Item(CallerVerifier.GetString2(-1144117215))
                     nrow.Item(CallerVerifier.GetString2(-1144102885)) = drs(0).Item(CallerVerifier.GetString2(-1144117188))
                     nrow.Item(CallerVerifier.GetString2(-1144099425)) = Convert.ToDateTime(drs(0).Item(CallerVerifier.GetString2(-1144117237)))
@@ -287,7 +287,7 @@ Partial Module DataImporter
                 '-----------------------------------------
                 snc = source.Tables(CallerVerifier.GetString2(-1144103012)).ChildRelations(CallerVerifier.GetString2(-1144031866))
                 drs = dr.GetChildRows(snc)
-                If drs IsNot Nothing Then
+                If drs IsNot Nothing AndAlso drs.Length > 0 Then
                     nrow.Item(CallerVerifier.GetString2(-1144099913)) = Convert.ToDecimal(CallByName(drs(0).Item(CallerVerifier.GetString2(-1144121619)), CallerVerifier.GetString2(-1144031903), CallType.Get, CallerVerifier.GetString2(-1144031885), CallerVerifier.GetString2(-1144066343)))
                     ''Katsayılar
                     nrow.Item(CallerVerifier.GetString2(-1144030987)) = Convert.ToDecimal(CallByName(drs(0).Item(CallerVerifier.GetString2(-1144121615)), CallerVerifier.GetString2(-1144031903), CallType.Get, CallerVerifier.GetString2(-1144031885), CallerVerifier.GetString2(-1144066343)))
