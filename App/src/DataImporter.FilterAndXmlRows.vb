@@ -133,11 +133,11 @@ Partial Module DataImporter
             ' the code child, because .Value is read on Nothing. Either way the Catch fires before
             ' any row is added.
             Dim bodydict As Dictionary(Of String, XElement) = searchbody.ToDictionary(
-                Function(bdelement) bdelement.Element(outerxnamespace + "m:Goods_Code").Value,
+                Function(bdelement) bdelement.Element(outerxnamespace + "Goods_Code").Value,
                 Function(bdelement) bdelement)
             ' A lookup keeps every value per goods code, unlike the dictionary above. Elements
             ' carrying the nil attribute are skipped, so they never reach the joined stock text.
-            Dim bodystokdict As ILookup(Of String, String) = doc.Descendants(outerxnamespace + CallerVerifier.GetString2(-1144049639)).Where(Function(fn) fn.Attribute("i:nil") Is Nothing).ToLookup(Function(element) element.Element(outerxnamespace + "t:GoodsCode").Value, Function(recheck) recheck.Element(outerxnamespace + "t:NewValue").Value())
+            Dim bodystokdict As ILookup(Of String, String) = doc.Descendants(outerxnamespace + CallerVerifier.GetString2(-1144049639)).Where(Function(fn) fn.GetNamespaceOfPrefix("i") Is Nothing OrElse fn.Attribute(fn.GetNamespaceOfPrefix("i") + "nil") Is Nothing).ToLookup(Function(element) element.Element(outerxnamespace + "GoodsCode").Value, Function(recheck) recheck.Element(outerxnamespace + "NewValue").Value())
             For Each header As XElement In doc.Descendants(outerxnamespace + CallerVerifier.GetString2(-1144049159))
                 Dim headerinfo As XElement = header.Element(outerxnamespace + CallerVerifier.GetString2(-1144049203))
                 If Not headerinfo Is Nothing Then
@@ -366,7 +366,7 @@ Partial Module DataImporter
                 dr(CallerVerifier.GetString2(-1144048939)) = GetElementText(itemElement.Element(CallerVerifier.GetString2(-1144048939)))
                 ' The stored value becomes the code text, then the separator, then its mapped
                 ' label.
-                dr(CallerVerifier.GetString2(-1144048939)) += CallerVerifier.GetString2(-1144104199) + MapStatusCode(CStr(dr(CallerVerifier.GetString2(-1144048939))))
+                dr(CallerVerifier.GetString2(-1144048939)) += CallerVerifier.GetString2(-1144104199) + MapStatusCode(dr(CallerVerifier.GetString2(-1144048939)).ToString())
                 dr(CallerVerifier.GetString2(-1144048987)) = ParseDateTimeOffset(itemElement.Element(CallerVerifier.GetString2(-1144048987)))
                 dr(CallerVerifier.GetString2(-1144049016)) = GetElementText(itemElement.Element(CallerVerifier.GetString2(-1144049016)))
                 dr(CallerVerifier.GetString2(-1144102692)) = GetElementText(itemElement.Element(CallerVerifier.GetString2(-1144102692)))
@@ -374,7 +374,8 @@ Partial Module DataImporter
                 If detail IsNot Nothing Then
                     dr(CallerVerifier.GetString2(-1144116116)) = GetElementText(detail.Element(CallerVerifier.GetString2(-1144116116)))
                     dr(CallerVerifier.GetString2(-1144048999)) = GetElementText(detail.Element(CallerVerifier.GetString2(-1144048999)))
-                    dr(CallerVerifier.GetString2(-1144048999)) += CallerVerifier.GetString2(-1144120496) + MapLevelNumber(CInt(ParseInt(detail.Element(CallerVerifier.GetString2(-1144048999)))))
+                    Dim levelValue As Object = ParseInt(detail.Element(CallerVerifier.GetString2(-1144048999)))
+                    dr(CallerVerifier.GetString2(-1144048999)) += CallerVerifier.GetString2(-1144120496) + MapLevelNumber(If(IsDBNull(levelValue), 0, CInt(levelValue)))
                     ' The column name and the source element name differ here, as they also do for
                     ' the second count column below.
                     dr(CallerVerifier.GetString2(-1144049043)) = ParseDateTimeOffset(detail.Element(CallerVerifier.GetString2(-1144048668)))
@@ -384,7 +385,7 @@ Partial Module DataImporter
                 Dim counts As XElement
                 If shipping IsNot Nothing Then
                     dr(CallerVerifier.GetString2(-1144096292)) = GetElementText(shipping.Element(CallerVerifier.GetString2(-1144096292)))
-                    dr(CallerVerifier.GetString2(-1144096292)) += CallerVerifier.GetString2(-1144120496) + MapCategoryCode(CStr(dr(CallerVerifier.GetString2(-1144096292))))
+                    dr(CallerVerifier.GetString2(-1144096292)) += CallerVerifier.GetString2(-1144120496) + MapCategoryCode(dr(CallerVerifier.GetString2(-1144096292)).ToString())
                     dr(CallerVerifier.GetString2(-1144096338)) = ParseBool(shipping.Element(CallerVerifier.GetString2(-1144096338)))
                     counts = shipping.Element(CallerVerifier.GetString2(-1144048673))
                     If counts IsNot Nothing Then
