@@ -186,42 +186,43 @@ Partial Friend Module DataImporter
             ' every later connection.
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
 
-            Dim client = New HttpClient
-            ' The query string is appended to SettingValue04 as is, so that setting must end where
-            ' the query begins.
-            Dim query As NameValueCollection = HttpUtility.ParseQueryString(String.Empty)
+            Using client As New HttpClient
+                ' The query string is appended to SettingValue04 as is, so that setting must end where
+                ' the query begins.
+                Dim query As NameValueCollection = HttpUtility.ParseQueryString(String.Empty)
 
-            client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), clientId)
-            client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), clientSecret)
-            query(CallerVerifier.GetString2(-1144102692)) = CallerVerifier.GetString2(-1144076481)
-            Dim requestUrl As String = SettingValue04 & query.ToString()
+                client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), clientId)
+                client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), clientSecret)
+                query(CallerVerifier.GetString2(-1144102692)) = CallerVerifier.GetString2(-1144076481)
+                Dim requestUrl As String = SettingValue04 & query.ToString()
 
-            Dim responseText As String = Nothing
-            Dim lastError As Exception = Nothing
+                Dim responseText As String = Nothing
+                Dim lastError As Exception = Nothing
 
-            Try
-                ' GetStringAsync throws on a non-success status, so any failure leaves
-                ' responseText as Nothing.
-                responseText = Await client.GetStringAsync(requestUrl)
+                Try
+                    ' GetStringAsync throws on a non-success status, so any failure leaves
+                    ' responseText as Nothing.
+                    responseText = Await client.GetStringAsync(requestUrl)
 
-            Catch ex As Exception
-                lastError = ex
-            End Try
+                Catch ex As Exception
+                    lastError = ex
+                End Try
 
-            If responseText Is Nothing Then
-                If verbose Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144076543) & lastError.ToString, 10000)
-                Return False
-            End If
+                If responseText Is Nothing Then
+                    If verbose Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144076543) & lastError.ToString, 10000)
+                    Return False
+                End If
 
-            If confirm Then
-                ' The wait form is closed before the message box opens, so it does not cover the
-                ' box.
-                SplashScreenManager.CloseForm(False)
+                If confirm Then
+                    ' The wait form is closed before the message box opens, so it does not cover the
+                    ' box.
+                    SplashScreenManager.CloseForm(False)
 
-                XtraMessageBox.Show(CallerVerifier.GetString2(-1144076152), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Information)
-            End If
+                    XtraMessageBox.Show(CallerVerifier.GetString2(-1144076152), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                End If
 
-            Return True
+                Return True
+            End Using
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144076191) & ex.Message.ToString, 10000)
