@@ -33,7 +33,7 @@ Partial Module DataImporter
             End If
 
             Dim data As DataSet
-            If id > 0 Then data = LoadReportDataSet(id, True, mode) Else data = LoadReportDataSet(id, True, mode)
+            If id > 0 Then data = LoadReportDataSet(id, True, mode) Else data = LoadReportDataSet(id2, True, mode)
 
             If data Is Nothing Then
                 status = CallerVerifier.GetString2(-1144111025) & CStr(id) & CallerVerifier.GetString2(-1144111036)
@@ -213,46 +213,50 @@ Partial Module DataImporter
                     Return False
                 End If
 
-                Dim client As New HttpClient()
-                ' The collection is empty, so the request URI is UploadUrl unchanged.
-                Dim query As NameValueCollection = HttpUtility.ParseQueryString(String.Empty)
-                client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), ApiKey)
-                client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), ApiSecret)
-                Dim requestUri As String = UploadUrl & query.ToString()
-                Dim response As HttpResponseMessage = Nothing
-                Dim lastError As Exception = Nothing
-                Dim bytes As Byte() = Encoding.UTF8.GetBytes(content)
+                Using client As New HttpClient()
+                    ' The collection is empty, so the request URI is UploadUrl unchanged.
+                    Dim query As NameValueCollection = HttpUtility.ParseQueryString(String.Empty)
+                    client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), ApiKey)
+                    client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), ApiSecret)
+                    Dim requestUri As String = UploadUrl & query.ToString()
+                    Dim response As HttpResponseMessage = Nothing
+                    Dim lastError As Exception = Nothing
+                    Dim bytes As Byte() = Encoding.UTF8.GetBytes(content)
 
-                Using body As New ByteArrayContent(bytes)
-                    Try
-                        body.Headers.ContentType = New MediaTypeHeaderValue(CallerVerifier.GetString2(-1144102783))
-                        ' Exceptions are kept rather than thrown, so a failed post leaves response
-                        ' as Nothing and reports lastError's message.
-                        response = Await client.PostAsync(requestUri, body)
-                    Catch ex As Exception
-                        lastError = ex
-                    End Try
+                    Using body As New ByteArrayContent(bytes)
+                        Try
+                            body.Headers.ContentType = New MediaTypeHeaderValue(CallerVerifier.GetString2(-1144102783))
+                            ' Exceptions are kept rather than thrown, so a failed post leaves response
+                            ' as Nothing and reports lastError's message.
+                            response = Await client.PostAsync(requestUri, body)
+                        Catch ex As Exception
+                            lastError = ex
+                        End Try
+                    End Using
+
+                    If response Is Nothing Then
+                        status = lastError.Message
+                        ShowStatusText(status, silent, showAlert, statusEdit)
+                        Return False
+                    End If
+
+                    Using response
+                        Dim responseText As String = Await response.Content.ReadAsStringAsync()
+                        If responseMemo IsNot Nothing Then responseMemo.Text = response.ToString() & Environment.NewLine & responseText
+
+                        ' Only 200 counts as success; any other code, including other 2xx codes, returns
+                        ' False with the response text as status.
+                        If response.StatusCode = HttpStatusCode.OK Then
+                            status = CallerVerifier.GetString2(-1144109709)
+                            ShowStatusText(status, silent, showAlert, statusEdit)
+                            GridHelper.ShowWarningAlert(CallerVerifier.GetString2(-1144109796), 5000)
+                        Else
+                            status = response.ToString() & Environment.NewLine & responseText
+                            ShowStatusText(status, silent, showAlert, statusEdit)
+                            Return False
+                        End If
+                    End Using
                 End Using
-
-                If response Is Nothing Then
-                    status = lastError.Message
-                    ShowStatusText(status, silent, showAlert, statusEdit)
-                    Return False
-                End If
-
-                If responseMemo IsNot Nothing Then responseMemo.Text = response.ToString()
-
-                ' Only 200 counts as success; any other code, including other 2xx codes, returns
-                ' False with the response text as status.
-                If response.StatusCode = HttpStatusCode.OK Then
-                    status = CallerVerifier.GetString2(-1144109709)
-                    ShowStatusText(status, silent, showAlert, statusEdit)
-                    GridHelper.ShowWarningAlert(CallerVerifier.GetString2(-1144109796), 5000)
-                Else
-                    status = response.ToString()
-                    ShowStatusText(status, silent, showAlert, statusEdit)
-                    Return False
-                End If
 
             End If
 
@@ -322,6 +326,7 @@ Partial Module DataImporter
             Catch ex As Exception
                 lastError = ex
             End Try
+            client.Dispose()
 
             ' The failed-download check runs only when a memo is given. Without one, a Nothing
             ' response yields an empty file, ReadXml throws, and the outer Catch reports it.
