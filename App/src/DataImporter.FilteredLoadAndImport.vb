@@ -48,60 +48,69 @@ Partial Module DataImporter
             ' Utworzenie klienta
             ServicePointManager.SecurityProtocol = SecurityProtocolType.Tls12
 
-            Dim client As HttpClient = New HttpClient
-            ' An empty query string gives an empty collection, so requestUrl is just BaseUrl.
-            Dim queryParams As NameValueCollection = HttpUtility.ParseQueryString(String.Empty)
-            client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), ApiKey)
-            client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), ApiSecret)
-            Dim requestUrl As String = BaseUrl & queryParams.ToString
-            ' Wysłanie żądania
-            Dim response As HttpResponseMessage = Nothing
-            Dim failure As Exception = Nothing
+            Using client As HttpClient = New HttpClient
+                ' An empty query string gives an empty collection, so requestUrl is just BaseUrl.
+                Dim queryParams As NameValueCollection = HttpUtility.ParseQueryString(String.Empty)
+                client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), ApiKey)
+                client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), ApiSecret)
+                Dim requestUrl As String = BaseUrl & queryParams.ToString
+                ' Wysłanie żądania
+                Dim response As HttpResponseMessage = Nothing
+                Dim failure As Exception = Nothing
 
-            'utworzenie buffora
-            Dim payloadBytes As Byte() = Encoding.UTF8.GetBytes(payload)
+                'utworzenie buffora
+                Dim payloadBytes As Byte() = Encoding.UTF8.GetBytes(payload)
 
-            'utworzenie zawartości przesyłanej do serwera http
-            Using content As New ByteArrayContent(payloadBytes)
-                ' The exception is kept rather than thrown so the memo can show it. In that case
-                ' response stays Nothing.
-                Try
-                    response = Await client.PostAsync(requestUrl, content)
-                Catch caughtError As Exception
-                    failure = caughtError
-                End Try
-            End Using
+                'utworzenie zawartości przesyłanej do serwera http
+                Using content As New ByteArrayContent(payloadBytes)
+                    ' The exception is kept rather than thrown so the memo can show it. In that case
+                    ' response stays Nothing.
+                    Try
+                        response = Await client.PostAsync(requestUrl, content)
+                    Catch caughtError As Exception
+                        failure = caughtError
+                    End Try
+                End Using
 
-            ' Przetworzenie odpowiedzi
-            If Not outputMemo Is Nothing Then
+                ' Przetworzenie odpowiedzi
+                If Not outputMemo Is Nothing Then
+                    If response Is Nothing Then
+                        outputMemo.Text = CallerVerifier.GetString2(-1144076543) & failure.ToString
+                        If showStatus Then
+                            GridHelper.ShowTimedAlert(outputMemo.Text, 10000)
+                        End If
+                        Return Nothing
+                    Else
+                        outputMemo.Text = response.ToString
+                    End If
+                End If
                 If response Is Nothing Then
-                    outputMemo.Text = CallerVerifier.GetString2(-1144076543) & failure.ToString
                     If showStatus Then
-                        GridHelper.ShowTimedAlert(outputMemo.Text, 10000)
+                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144076543) & failure.ToString, 10000)
                     End If
                     Return Nothing
-                Else
-                    outputMemo.Text = response.ToString
                 End If
-            End If
-            ' Zwrócenie wyników połaczenia 
-            ExportFolder = AppHelper.GetOrCreateFolder()
-            ' The reply always goes to the same file name in the export folder, so each call
-            ' overwrites the previous reply. ReadXml then reads from that file, so a reply that is
-            ' not valid DataSet XML ends in the Catch below.
-            Dim filePath As String = AppHelper.CombinePathSegments(ExportFolder, CallerVerifier.GetString2(-1144074261))
+                ' Zwrócenie wyników połaczenia 
+                ExportFolder = AppHelper.GetOrCreateFolder()
+                ' The reply always goes to the same file name in the export folder, so each call
+                ' overwrites the previous reply. ReadXml then reads from that file, so a reply that is
+                ' not valid DataSet XML ends in the Catch below.
+                Dim filePath As String = AppHelper.CombinePathSegments(ExportFolder, CallerVerifier.GetString2(-1144074261))
 
-            ' The writer is closed before ReadXml so the whole reply is on disk and the file is no
-            ' longer held open.
-            Dim writer As New StreamWriter(filePath)
-            writer.Write(Await response.Content.ReadAsStringAsync())
-            writer.Flush()
-            writer.Close()
+                ' The writer is closed before ReadXml so the whole reply is on disk and the file is no
+                ' longer held open.
+                Using writer As New StreamWriter(filePath)
+                    writer.Write(Await response.Content.ReadAsStringAsync())
+                    writer.Flush()
+                    writer.Close()
+                End Using
+                response.Dispose()
 
-            Dim data As New DataSet
-            data.ReadXml(filePath)
+                Dim data As New DataSet
+                data.ReadXml(filePath)
 
-            Return data
+                Return data
+            End Using
         Catch loadError As Exception
             ' Unexpected errors are always shown as an alert, whatever the value of showStatus.
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144099734) & loadError.Message.ToString, 10000)
@@ -136,41 +145,45 @@ Partial Module DataImporter
             ElseIf ApiSecret = String.Empty Then
                 LastResult.Success = False
                 LastResult.FileName = CallerVerifier.GetString2(-1144098582)
-            ElseIf InvoiceModels.Status IsNot Nothing AndAlso AppHelper.IsNullOrEmptyValue(InvoiceModels.Status.URL_DCL) = True Then
+            ElseIf InvoiceModels.Status Is Nothing OrElse AppHelper.IsNullOrEmptyValue(InvoiceModels.Status.URL_DCL) = True Then
                 LastResult.Success = False
                 LastResult.FileName = CallerVerifier.GetString2(-1144098659)
             Else
-                Dim client As HttpClient = New HttpClient
-                client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), ApiKey)
-                client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), ApiSecret)
-                Dim requestUrl As String = InvoiceModels.Status.URL_DCL & String.Format(CallerVerifier.GetString2(-1144098758), code)
-                ' Wysłanie żądania
-                Dim response As HttpResponseMessage = Nothing
-                Dim failure As Exception = Nothing
-                Dim responseBody As String = String.Empty
-                ' Exceptions are kept in failure. The body is read only when a response arrived.
-                Try
-                    response = Await client.GetAsync(requestUrl)
-                    ' Przetworzenie odpowiedzi
-                    If Not response Is Nothing Then responseBody = Await response.Content.ReadAsStringAsync()
-                Catch readError As Exception
-                    failure = readError
-                End Try
-                If response.StatusCode = HttpStatusCode.OK Then
-                    ' The raw reply is saved when the caller asks for it or when AD_ExportXML is
-                    ' set. An empty body is not written. The file name includes today's date.
-                    If saveXml = True Or InvoiceModels.Status.AD_ExportXML = True Then
-                        Dim exportPath As String = AppHelper.CombinePathSegments(AppHelper.GetOrCreateFolder(), String.Format(CallerVerifier.GetString2(-1144098789), Format(Today.Date, CallerVerifier.GetString2(-1144098317))))
-                        If responseBody.Length > 0 Then AppHelper.WriteTextFileWithEncodingName(exportPath, responseBody, CallerVerifier.GetString2(-1144098366))
+                Using client As HttpClient = New HttpClient
+                    client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102673), ApiKey)
+                    client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144102660), ApiSecret)
+                    Dim requestUrl As String = InvoiceModels.Status.URL_DCL & String.Format(CallerVerifier.GetString2(-1144098758), code)
+                    ' Wysłanie żądania
+                    Dim response As HttpResponseMessage = Nothing
+                    Dim failure As Exception = Nothing
+                    Dim responseBody As String = String.Empty
+                    ' Exceptions are kept in failure. The body is read only when a response arrived.
+                    Try
+                        response = Await client.GetAsync(requestUrl)
+                        ' Przetworzenie odpowiedzi
+                        If Not response Is Nothing Then responseBody = Await response.Content.ReadAsStringAsync()
+                    Catch readError As Exception
+                        failure = readError
+                    End Try
+                    If failure IsNot Nothing Then
+                        LastResult.Success = False
+                        LastResult.FileName = failure.Message
+                    ElseIf response.StatusCode = HttpStatusCode.OK Then
+                        ' The raw reply is saved when the caller asks for it or when AD_ExportXML is
+                        ' set. An empty body is not written. The file name includes today's date.
+                        If saveXml = True Or InvoiceModels.Status.AD_ExportXML = True Then
+                            Dim exportPath As String = AppHelper.CombinePathSegments(AppHelper.GetOrCreateFolder(), String.Format(CallerVerifier.GetString2(-1144098789), Format(Today.Date, CallerVerifier.GetString2(-1144098317))))
+                            If responseBody.Length > 0 Then AppHelper.WriteTextFileWithEncodingName(exportPath, responseBody, CallerVerifier.GetString2(-1144098366))
+                        End If
+                        ' FolderPath holds the XML reply text itself, not a folder path.
+                        ' FillRowsFromXml reads the rows from it below.
+                        LastResult.FolderPath = responseBody
+                        LastResult.Success = True
+                    Else
+                        LastResult.Success = False
+                        LastResult.FileName = String.Format(CallerVerifier.GetString2(-1144098338), response.StatusCode, responseBody)
                     End If
-                    ' FolderPath holds the XML reply text itself, not a folder path.
-                    ' FillRowsFromXml reads the rows from it below.
-                    LastResult.FolderPath = responseBody
-                    LastResult.Success = True
-                Else
-                    LastResult.Success = False
-                    LastResult.FileName = String.Format(CallerVerifier.GetString2(-1144098338), response.StatusCode, response.Content)
-                End If
+                End Using
             End If
         Catch showError As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144098451) & showError.Message.ToString, 10000)
