@@ -365,7 +365,7 @@ BodyReady:
 
                         ' A non-empty label is shown as a notice and counts as success (True). An
                         ' empty label goes through SetStatusMessage instead.
-                        If Label.Length > 0 Then
+                        If Not String.IsNullOrEmpty(Label) Then
                             DataImporter.LastMessage = String.Format(CallerVerifier.GetString2(-1144095809), SelectedIndex, Label)
                             GridHelper.ShowWarningNotice(DataImporter.LastMessage)
                             result = True
@@ -591,8 +591,8 @@ PageReady:
                             Else
                                 ' If either cursor value is missing, the whole download stops with
                                 ' Nothing and any content gathered so far is discarded.
-                                _outputMemo.Text = CallerVerifier.GetString2(-1144075784) & If(_lastError Is Nothing, String.Empty, _lastError.ToString())
-                                _message = _outputMemo.Text
+                                _message = CallerVerifier.GetString2(-1144075784) & If(_lastError Is Nothing, String.Empty, _lastError.ToString())
+                                If _outputMemo IsNot Nothing Then _outputMemo.Text = _message
                                 If _showMessages Then GridHelper.ShowTimedAlert(_message, 10000)
                                 result = Nothing
                                 GoTo Finish
@@ -611,10 +611,11 @@ PageReady:
                         If _nextSection <> String.Empty Then GoTo NextPage
 
                     Catch ex As Exception
-                        ' Fetch errors are not rethrown. The loop ends, and whatever content was
-                        ' already gathered is still used below.
+                        ' Errors after the first page are rethrown to the handler below. A failed
+                        ' first request ends the loop and is reported below.
                         _fetchError = ex
                         _lastError = _fetchError
+                        If _pageCount > 0 Then Throw
                     End Try
 
                     ' ************************************************************************************************
@@ -669,6 +670,7 @@ PageReady:
                 Finally
                     ' As in the save routine, the splash form is closed only when not suspended.
                     If currentState < 0 Then DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+                    If currentState < 0 AndAlso _client IsNot Nothing Then _client.Dispose()
                 End Try
 
             Catch ex As Exception
