@@ -31,6 +31,7 @@ Partial Public NotInheritable Class DataImporter2
                 Dim sourceKeyTable As DataTable
                 Dim scripts As List(Of String)
                 Dim trans As OleDbTransaction
+                Dim committed As Boolean = False
                 Dim n As Integer
                 Dim keyIds As List(Of Integer)
                 Dim linkedValue As String
@@ -303,6 +304,8 @@ Partial Public NotInheritable Class DataImporter2
                                 Catch ex As Exception
                                     If logList IsNot Nothing Then logList.Items.Insert(0, CallerVerifier.GetString2(-1143960976) & row(CallerVerifier.GetString2(-1144124964)))
                                     log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & row(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                                    hasError = True
+                                    Exit For
                                 End Try
 
                                 cmd.CommandText = CallerVerifier.GetString2(-1144349263)
@@ -644,7 +647,7 @@ Partial Public NotInheritable Class DataImporter2
                     End If
 
                     If hasError Then
-                        trans.Rollback()
+                        If trans.Connection IsNot Nothing Then trans.Rollback()
                         If logList IsNot Nothing Then logList.Items.Insert(0, CallerVerifier.GetString2(-1143959540))
                         log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143959540)), CallerVerifier.GetString2(-1144108132))
                         result = False
@@ -679,6 +682,7 @@ Partial Public NotInheritable Class DataImporter2
                         End If
 
                         trans.Commit()
+                        committed = True
                         If logList IsNot Nothing Then logList.Items.Insert(0, CallerVerifier.GetString2(-1143955975))
                         log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143955975)), CallerVerifier.GetString2(-1144108132))
 
@@ -729,14 +733,14 @@ Partial Public NotInheritable Class DataImporter2
                     End If
 
                 Catch ex As Exception
-                    trans.Rollback()
+                    If Not committed AndAlso trans.Connection IsNot Nothing Then trans.Rollback()
                     If logList IsNot Nothing Then logList.Items.Insert(0, CallerVerifier.GetString2(-1143905339) & lastValues)
                     log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143905348)) & lastValues, CallerVerifier.GetString2(-1144108132))
                     If logList IsNot Nothing Then logList.Items.Insert(0, CallerVerifier.GetString2(-1143905387) & ex.Message.ToString())
                     log &= AppHelper.PrefixWithTimestamp(CallerVerifier.GetString2(-1143905387) & ex.Message.ToString(), CallerVerifier.GetString2(-1144108132))
                     If logList IsNot Nothing Then logList.Items.Insert(0, CallerVerifier.GetString2(-1143905439))
                     log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143905439)), CallerVerifier.GetString2(-1144108132))
-                    result = False
+                    result = committed
                 Finally
                     conn.Close()
                 End Try
