@@ -30,6 +30,7 @@ Partial Public NotInheritable Class DataImporter2
                 Dim connection As SqlConnection
                 Dim followUpQueries As List(Of String)
                 Dim transaction As SqlTransaction
+                Dim committed As Boolean = False
                 Dim accountIndex As Integer
                 Dim siteIds As List(Of Integer)
                 Dim lookupId As String
@@ -184,8 +185,8 @@ Partial Public NotInheritable Class DataImporter2
                             log &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate("--offerta id {0}-insert testata"), offerHeaderIds(offerIndex)), CallerVerifier.GetString2(-1144108132))
                             sql = CallerVerifier.GetString2(-1143962223) & offerHeaderIds(offerIndex) & CallerVerifier.GetString2(-1144100262)
                             offerTable = DataAccess2.FillTable(sql, CallerVerifier.GetString2(-1144368560), sourceFile, String.Empty, True)
-                            offerTable.PrimaryKey = New DataColumn() {offerTable.Columns(CallerVerifier.GetString2(-1144101327))}
-                            If offerTable IsNot Nothing Then
+                            If offerTable IsNot Nothing AndAlso offerTable.Rows.Count > 0 Then
+                                offerTable.PrimaryKey = New DataColumn() {offerTable.Columns(CallerVerifier.GetString2(-1144101327))}
                                 sourceRow = offerTable.Rows(0)
                                 sqlHead = CallerVerifier.GetString2(-1143962292)
                                 sqlValues = AppHelper.FormatQuotedDate(CStr(sourceRow(CallerVerifier.GetString2(-1144232891)))) & CallerVerifier.GetString2(-1144066343) & AppHelper.WrapAndEscapeText(CStr(sourceRow(CallerVerifier.GetString2(-1144102463))), False)
@@ -265,12 +266,13 @@ Partial Public NotInheritable Class DataImporter2
                                 Try
                                     cmd.CommandText = sql
                                     cmd.ExecuteNonQuery()
+                                    cmd.CommandText = CallerVerifier.GetString2(-1144203384)
+                                    newOfferId = CInt(cmd.ExecuteScalar())
                                 Catch ex As Exception
+                                    newOfferId = 0
                                     If IsNothing(logList) = False Then logList.Items.Insert(0, "-errore 1 - " & sourceRow(CallerVerifier.GetString2(-1144124964)) & ex.Message.ToString)
                                     log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & sourceRow(CallerVerifier.GetString2(-1144124964)) & ex.Message.ToString, CallerVerifier.GetString2(-1144108132))
                                 End Try
-                                cmd.CommandText = CallerVerifier.GetString2(-1144203384)
-                                newOfferId = CInt(cmd.ExecuteScalar())
                                 If newOfferId > 0 Then
                                     newHeaderIds.Add(newOfferId)
                                     If IsNothing(logList) = False Then logList.Items.Insert(0, String.Format(TranslationModule.Translate("--inserita nuova testata offerta con id:{0}"), sourceRow(CallerVerifier.GetString2(-1144124964))))
@@ -330,10 +332,12 @@ Partial Public NotInheritable Class DataImporter2
                                         offerLines.Dispose()
                                     End If
                                 Else
+                                    newHeaderIds.Add(0)
                                     If IsNothing(logList) = False Then logList.Items.Insert(0, "-errore 1 - " & sourceRow(CallerVerifier.GetString2(-1144124964)))
                                     log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & sourceRow(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
                                 End If
                             Else
+                                newHeaderIds.Add(0)
                                 If IsNothing(logList) = False Then logList.Items.Insert(0, CallerVerifier.GetString2(-1143959849) & offerHeaderIds(offerIndex))
                                 log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143959940)) & CallerVerifier.GetString2(-1144118488) & offerHeaderIds(offerIndex), CallerVerifier.GetString2(-1144108132))
                             End If
@@ -358,6 +362,12 @@ Partial Public NotInheritable Class DataImporter2
                             index = offerHeaderIds.IndexOf(CInt(sourceRow(CallerVerifier.GetString2(-1144216835))))
                             If index > -1 Then
                                 linkedHeaderId = newHeaderIds(index)
+                                If linkedHeaderId = 0 Then
+                                    If IsNothing(logList) = False Then logList.Items.Insert(0, "-errore 2 - offerta: " & sourceRow(CallerVerifier.GetString2(-1144216835)))
+                                    log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate("-errore 2 - offerta: ") & sourceRow(CallerVerifier.GetString2(-1144216835)), CallerVerifier.GetString2(-1144108132))
+                                    aborted = True
+                                    Exit For
+                                End If
                             Else
                                 LookupLinkedIds(sourceLinks, targetHeaders, CInt(sourceRow(CallerVerifier.GetString2(-1144216835))), linkedHeaderId, linkedRowId)
                                 If linkedHeaderId = 0 Then
@@ -588,7 +598,7 @@ Partial Public NotInheritable Class DataImporter2
                         Next
                     End If
                     If aborted Then
-                        transaction.Rollback()
+                        If transaction.Connection IsNot Nothing Then transaction.Rollback()
                         If IsNothing(logList) = False Then logList.Items.Insert(0, CallerVerifier.GetString2(-1143959540))
                         log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143959540)), CallerVerifier.GetString2(-1144108132))
                         success = False
@@ -626,6 +636,7 @@ Partial Public NotInheritable Class DataImporter2
                             End If
                         End If
                         transaction.Commit()
+                        committed = True
                         If IsNothing(logList) = False Then logList.Items.Insert(0, "-comando eseguito in definitivo")
                         log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate("-comando eseguito in definitivo"), CallerVerifier.GetString2(-1144108132))
                         followUpQueries = New List(Of String)
@@ -670,14 +681,14 @@ Partial Public NotInheritable Class DataImporter2
                         success = True
                     End If
                 Catch ex As Exception
-                    transaction.Rollback()
+                    If Not committed AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
                     If IsNothing(logList) = False Then logList.Items.Insert(0, "-errore comando ultimo eseguito:" & lastValues)
                     log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143905348)) & lastValues, CallerVerifier.GetString2(-1144108132))
                     If IsNothing(logList) = False Then logList.Items.Insert(0, "-errore eseguendo: \n       " & ex.Message.ToString)
                     log &= AppHelper.PrefixWithTimestamp("-errore eseguendo: \n       " & ex.Message.ToString, CallerVerifier.GetString2(-1144108132))
                     If IsNothing(logList) = False Then logList.Items.Insert(0, "-errore comando eseguito anteprima")
                     log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate("-errore comando eseguito anteprima"), CallerVerifier.GetString2(-1144108132))
-                    success = False
+                    success = committed
                 Finally
                     connection.Close()
                 End Try
