@@ -65,6 +65,7 @@ Public NotInheritable Class GridViewerForm4
             Dim detailView As New DevExpress.XtraGrid.Views.Grid.GridView(Me.DataGrid)
             ' The level name must equal the name of the DataRelation between the two tables. If it
             ' differs, the grid does not use detailView for the detail rows.
+            Me.DataGrid.LevelTree.Nodes.Clear()
             Me.DataGrid.LevelTree.Nodes.Add(CallerVerifier.GetString2(-1144054754), detailView)
             detailView.ViewCaption = Me.detailCaption
             ' VisibleIndex -1 hides the key column but keeps it in the collection. The lookup

@@ -69,6 +69,7 @@ Public NotInheritable Class MasterDetailGridForm
             Dim detailView As New GridView(GridControl)
             ' The level key is the relation name, so it must equal a DataRelation in gridData or
             ' that level shows no rows.
+            GridControl.LevelTree.Nodes.Clear()
             Dim detailNode As GridLevelNode = GridControl.LevelTree.Nodes.Add(CallerVerifier.GetString2(-1142660083), detailView)
             detailView.ViewCaption = CallerVerifier.GetString2(-1144328448)
             ' Views created in code start without columns; captions and removals below act on
