@@ -251,18 +251,19 @@ Public NotInheritable Class DataGridForm17
 
     Private Sub MainView_CustomDrawFooter(ByVal sender As Object, ByVal e As RowObjectCustomDrawEventArgs) Handles MainView.CustomDrawFooter
         Try
-            Dim centerFormat As New StringFormat()
-            centerFormat.Alignment = StringAlignment.Near
-            centerFormat.LineAlignment = StringAlignment.Center
-            Dim bounds As Rectangle = e.Bounds
-            ' Moves the caption right by 10 pixels. A footer starting at X = 0 draws its text from
-            ' X = 10.
-            bounds.X += 10  ' Some padding
-            ' The standard footer is painted first and the form caption is drawn over it. Handled
-            ' then stops the grid from painting the footer again on top.
-            e.DefaultDraw()
-            e.Cache.DrawString(Me.Text, e.Appearance.GetFont(), e.Appearance.GetForeBrush(e.Cache), bounds, centerFormat)
-            e.[Handled] = True
+            Using centerFormat As New StringFormat()
+                centerFormat.Alignment = StringAlignment.Near
+                centerFormat.LineAlignment = StringAlignment.Center
+                Dim bounds As Rectangle = e.Bounds
+                ' Moves the caption right by 10 pixels. A footer starting at X = 0 draws its text
+                ' from X = 10.
+                bounds.X += 10  ' Some padding
+                ' The standard footer is painted first and the form caption is drawn over it.
+                ' Handled then stops the grid from painting the footer again on top.
+                e.DefaultDraw()
+                e.Cache.DrawString(Me.Text, e.Appearance.GetFont(), e.Appearance.GetForeBrush(e.Cache), bounds, centerFormat)
+                e.[Handled] = True
+            End Using
 
         Catch
         End Try
