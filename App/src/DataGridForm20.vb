@@ -104,9 +104,10 @@ Public NotInheritable Class DataGridForm20
                 Dim mOption As DialogResult = XtraMessageBox.Show(TranslationModule.Translate("Confirm_Discard"), TranslationModule.Translate("Confirm_Discard_Title"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If mOption = Windows.Forms.DialogResult.Yes Then
                     DataView.CloseEditor()
-                    ' If the current row fails validation, nothing is saved and the form still
-                    ' closes.
+                    ' If the current row fails validation or the save fails, the changes stay
+                    ' pending and the form stays open.
                     If DataView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(DataView, deletedKeys) Then e.Cancel = True
                 ElseIf mOption = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -143,6 +144,7 @@ Public NotInheritable Class DataGridForm20
             If columnInfo.Fields Is Nothing Then
                 Call XtraMessageBox.Show(TranslationModule.Translate("Select_Datatable_NO_NAME_ERROR"), TranslationModule.Translate("Report"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Call Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("IdArea", "Área", columnInfo)
