@@ -610,4 +610,37 @@ Public Class FormJobsTests
             Assert.Equal("clerk", built.UserID)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DataGridForm18StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the applications listed.
+        Run("CREATE TABLE Application (Id INTEGER, ColumnEditable TEXT, NomAppli INTEGER)",
+            "CREATE TRIGGER application_locked BEFORE UPDATE ON Application BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO Application VALUES (1, 'Stock', 4)")
+        Dim form As New DataGridForm18()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is joined with hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("ColumnEditable", GetType(String))
+            rows.Columns.Add("NomAppli", GetType(Integer))
+            rows.Rows.Add(1, "Stock", 4)
+            rows.AcceptChanges()
+            form.GridControlMain.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.BarButtonDelete.Caption).PerformClick())
+            ' Yes to "save the changes?": the database refuses the deletion, so it is still pending.
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+            ' Once the database takes the change, Yes saves it and the form closes.
+            Run("DROP TRIGGER application_locked")
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.True(form.IsDisposed)
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
