@@ -69,8 +69,8 @@ Public NotInheritable Class DataGridForm21
     End Sub
 
     ''' <summary>
-    ''' Set only when the feature check fails in Load, so closing skips the unsaved-changes prompt
-    ''' for a form that never showed its data.
+    ''' Set when the feature check or the table schema check fails in Load, so closing skips the
+    ''' unsaved-changes prompt for a form that never showed its data.
     ''' </summary>
     Private vazgecilsinmi As Boolean = False
     Private Sub Frms_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -83,9 +83,10 @@ Public NotInheritable Class DataGridForm21
                 If result = DialogResult.Yes Then
                     GridView1.CloseEditor()
                     ' UpdateCurrentRow returns False when row validation fails, and then nothing
-                    ' is saved.
+                    ' is saved. The form stays open then, and also when the save fails.
                     If GridView1.UpdateCurrentRow Then
                         ilk_degerleri_aktar(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView1, listelimi) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -139,7 +140,9 @@ Public NotInheritable Class DataGridForm21
             If ButonKontrol.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Config dosyasinda tanimlama EksikBak 4124"),
                                          TranslationModule.Translate("Yetkisi Yok / TM892"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                vazgecilsinmi = True
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("ALAN_ADI", "VERI_TIPI", ButonKontrol)
