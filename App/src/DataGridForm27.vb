@@ -34,6 +34,9 @@ Public NotInheritable Class DataGridForm27
         Else
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
+        ' Load reapplies both from these two items, so they are set from the arguments first.
+        MultiSelectRowsItem.Checked = multiSelect
+        MultiSelectItem.Checked = rowSelect
         FooterItem.Checked = showFooter
         ' Widths or heights above 32767 overflow Short and throw here.
         FormLauncher.RestoreFormBounds(Me, CShort(formWidth), CShort(formHeight))
@@ -76,9 +79,8 @@ Public NotInheritable Class DataGridForm27
             FindClick(Nothing, Nothing)
             showGroupClick(Nothing, Nothing)
             showAutoFilterClick(Nothing, Nothing)
-            ' This and the next call replace the MultiSelectMode and MultiSelect set from the
-            ' rowSelect and multiSelect arguments in the constructor, using the MultiSelectItem
-            ' and MultiSelectRowsItem check states.
+            ' This and the next call apply the MultiSelectItem and MultiSelectRowsItem check
+            ' states, which the constructor sets from the rowSelect and multiSelect arguments.
             show_MultiSelect_Click(Nothing, Nothing)
             changeSetting(Nothing, Nothing)
             showType_Click(Nothing, Nothing)
@@ -177,10 +179,10 @@ Public NotInheritable Class DataGridForm27
     ' Tải lại dữ liệu
     Private Sub resets_(sender As Object, e As ItemClickEventArgs) Handles RefreshItem.ItemClick
         Try
-            ' Finally closes the wait form even when the query throws. Errors are swallowed, so
-            ' the grid keeps its old data.
+            ' Finally closes the wait form even when the query throws. BindGrid reports its own
+            ' errors, and the grid keeps its old data. The reload uses the connection Load used.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            DatabaseHelper.BindGrid(DataGrid, _sql, String.Empty)
+            DatabaseHelper.BindGrid(DataGrid, _sql, sWhere)
         Catch
         Finally
             SplashScreenManager.CloseForm(False)
