@@ -51,6 +51,9 @@ Public NotInheritable Class DataGridForm28
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelect), BarItemVisibility)
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelectMode), BarItemVisibility)
         GridView.OptionsSelection.MultiSelect = multiSelect
+        ' Load reapplies both from these two items, so they are set from the arguments first.
+        MultiSelectItem.Checked = multiSelect
+        MultiSelectModeItem.Checked = rowSelect
 
         If rowSelect Then
             GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -231,7 +234,8 @@ Public NotInheritable Class DataGridForm28
                         MessageBoxButtons.OK,
                         MessageBoxIcon.Error)
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString)
         End Try
     End Sub
     Private Sub NewWindowMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles NewWindowMenuItem.Click
@@ -281,13 +285,7 @@ Public NotInheritable Class DataGridForm28
     Private Sub SaveItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles SaveItem.ItemClick
         Try
 
-            Dim ButtonOk As String
-            If DataAccess.IsDirty Then
-                ButtonOk = "Seç"
-            Else
-                ButtonOk = "Aç"
-            End If
-            DataAccess.ControlTypeName = CStr("UPDATE " & ButtonOk & " SET Checkbox = 1 WHERE CHECKBOX_ID = " & GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(Me.keyField)) & " ")
+            DataAccess.ControlTypeName = CStr("UPDATE " & Me.tableName & " SET Checkbox = 1 WHERE CHECKBOX_ID = " & GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(Me.keyField)) & " ")
             If DataAccess.IsDirty Then
                 DataAccess.ExecuteNonQueryTransactionAt(DataAccess.ControlTypeName, DataAccess.ConnectionString, 0, 30)
             Else
