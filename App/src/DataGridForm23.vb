@@ -46,7 +46,9 @@ Public NotInheritable Class DataGridForm23
 
         ' Load later calls MultiSelectModeItem_CheckedChanged and
         ' MultiSelectToggleItem_CheckedChanged, which set these two options again from the check
-        ' items' Checked values.
+        ' items' Checked values, so the items are set from the arguments first.
+        MultiSelectToggleItem.Checked = _multiselect
+        MultiSelectModeItem.Checked = _oneclickedit
         GridView.OptionsSelection.MultiSelect = _multiselect
         If _oneclickedit = True Then
             GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect

@@ -32,6 +32,9 @@ Public NotInheritable Class DataGridForm24
         FilterEditorItem.Visibility = GridHelper.BoolToIndex(ShowSecondaryPanel)
         MultiSelectItem.Visibility = GridHelper.BoolToIndex(ShowAdd)
         MultiSelectModeItem.Visibility = GridHelper.BoolToIndex(ShowDetails)
+        ' Load reapplies both from these two items, so they are set from the arguments first.
+        MultiSelectItem.Checked = MultiSelect
+        MultiSelectModeItem.Checked = CheckBoxSelect
         GridView.OptionsSelection.MultiSelect = MultiSelect
         If CheckBoxSelect Then
             GridView.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.RowSelect
@@ -69,8 +72,8 @@ Public NotInheritable Class DataGridForm24
             ShowHideFind(Nothing, Nothing)
             ShowHideGroupPanel(Nothing, Nothing)
             ShowHideAutoFilter(Nothing, Nothing)
-            ' These two calls take their state from the check items, which the designer checks.
-            ' That replaces the MultiSelect and CheckBoxSelect values set in the constructor.
+            ' These two calls take their state from the check items, which the constructor sets
+            ' from the MultiSelect and CheckBoxSelect arguments.
             ShowHideMultiSelect(Nothing, Nothing)
             ToggleMultiSelect(Nothing, Nothing)
             GridHelper.AddFooterSummary(GridView, "DosyaAdi", String.Empty, 2)

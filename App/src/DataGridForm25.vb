@@ -31,6 +31,9 @@ Public Class DataGridForm25
         BarCheckItem23.Visibility = GridHelper.BoolToIndex(bl)
         BarCheckItem7.Visibility = GridHelper.BoolToIndex(br)
 
+        ' Load reapplies both from these two items, so they are set from the arguments first.
+        BarCheckItem23.Checked = MultiSelect
+        BarCheckItem7.Checked = MultiMode
         GridView1.OptionsSelection.MultiSelect = MultiSelect
 
         If MultiMode Then
@@ -81,9 +84,8 @@ Public Class DataGridForm25
             BarCheckItem10_CheckedChanged(Nothing, Nothing)
             BarCheckItem8_CheckedChanged(Nothing, Nothing)
 
-            ' This call and the next overwrite the MultiSelectMode and MultiSelect values set from
-            ' the constructor arguments. Whatever BarCheckItem7 and BarCheckItem23 hold at load
-            ' time wins.
+            ' This call and the next apply BarCheckItem7 and BarCheckItem23, which the
+            ' constructor sets from the MultiMode and MultiSelect arguments.
             BarCheckItem7_CheckedChanged(Nothing, Nothing)
             BarCheckItem23_CheckedChanged(Nothing, Nothing)
 

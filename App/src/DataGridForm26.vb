@@ -33,10 +33,12 @@ Public Class DataGridForm26
         RowSelectItem.Visibility = CType(GridHelper.BoolToIndex(ShowShowFilterBarOptions), BarItemVisibility)
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(ShowMultiSelect), BarItemVisibility)
         ' Load calls ShowFilterHistory_CheckedChanged, which resets MultiSelect from
-        ' RowSelectItem.Checked, so this value only lasts until Load runs.
+        ' RowSelectItem.Checked, so the item is set from this value first.
+        Me.RowSelectItem.Checked = MultiSelectDo
         Me.GridView.OptionsSelection.MultiSelect = MultiSelectDo
         ' Load also resets this mode from MultiSelectItem.Checked through
-        ' ShowFilterAutoSuggest_CheckedChanged.
+        ' ShowFilterAutoSuggest_CheckedChanged, so that item is set first too.
+        Me.MultiSelectItem.Checked = MultiSelect
         If MultiSelect = True Then Me.GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect Else Me.GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         ' ShowGroupByBox sets the footer check item, and Load then copies it to ShowFooter.
         Me.FooterItem.Checked = ShowGroupByBox
