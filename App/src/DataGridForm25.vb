@@ -260,7 +260,7 @@ Public Class DataGridForm25
             Dim resDlg As DialogResult = XtraMessageBox.Show(TranslationModule.Translate("Anda Yakin Akan Menon-Aktifkan Baris Ini ?"), TranslationModule.Translate("Untuk Menon-aktifkan"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If resDlg = DialogResult.Yes Then
                 ' With no data row focused, dr is Nothing. The exception that follows is caught
-                ' below, so no script runs.
+                ' and shown below, so no script runs.
                 Dim dr As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
 
                 Dim listSql As New List(Of String)
@@ -274,7 +274,8 @@ Public Class DataGridForm25
                 End If
             End If
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
