@@ -99,9 +99,11 @@ Public Class DataGridForm33
                     ' then fails validation, nothing is saved and the form stays open.
                     GridMainView.CloseEditor()
                     If GridMainView.UpdateCurrentRow() Then
-                        ' False skips the reload because the form is closing. No closes without
-                        ' saving, and Cancel keeps the form open.
+                        ' False skips the reload because the form is closing. If the save fails,
+                        ' the form stays open. No closes without saving, and Cancel keeps the form
+                        ' open.
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridMainView, list_cpo_order) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -130,7 +132,7 @@ Public Class DataGridForm33
             GridMainView.Columns("Nome Fantasia").Width = 450
             GridMainView.Columns("Data cadastro").Width = 100
             GridMainView.Columns("Data").Width = 100
-            repos = GridHelper.CreatePrecisionTextEdit(2, 2)
+            repos = New RepositoryItemDateEdit()
             ' Registered with the grid before it is assigned to the two date columns.
             DataGrid.RepositoryItems.Add(repos)
             GridMainView.Columns("Data cadastro").ColumnEdit = repos
