@@ -100,9 +100,10 @@ Public NotInheritable Class DataGridForm37
                 Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate("Data belum disimpan. Simpan perubahan?"), TranslationModule.Translate("Simpan Data"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = DialogResult.Yes Then
                     GridView.CloseEditor()
-                    ' If the current row fails validation, nothing is saved and the form stays
+                    ' If the current row fails validation or the save fails, the form stays
                     ' open.
                     If GridView.UpdateCurrentRow() Then sSimpan(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(GridView, deletedKeys) Then e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -169,6 +170,7 @@ Public NotInheritable Class DataGridForm37
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Eksekusi tabel gagal"), TranslationModule.Translate("Informasi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
 
             GridHelper.SetColumnLayoutValue("Id", "Kode", columnLists)
