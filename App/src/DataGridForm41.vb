@@ -147,6 +147,7 @@ Public NotInheritable Class DataGridForm41
             If AcrSettings.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1143397368), CallerVerifier.GetString2(-1143397349), AcrSettings)
@@ -352,13 +353,13 @@ Public NotInheritable Class DataGridForm41
         Try
 
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            DataAccess2.ToIntOrDefault(Me.mainGridView.GetRowCellValue(Me.mainGridView.FocusedRowHandle, Me.mainGridView.Columns.Item(CallerVerifier.GetString2(-1143397313))), -1)
+            Dim focusedCode As Integer = DataAccess2.ToIntOrDefault(Me.mainGridView.GetRowCellValue(Me.mainGridView.FocusedRowHandle, Me.mainGridView.Columns.Item(CallerVerifier.GetString2(-1143397313))), -1)
 
             ' If this form already owns a form matching that name, it is reused. Otherwise a new
             ' DataGridForm18 is created.
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143398000)) Then
 
-                Dim MPM As New DataGridForm18(CallerVerifier.GetString2(-1144101327), String.Empty, CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, Nothing)
+                Dim MPM As New DataGridForm18(CallerVerifier.GetString2(-1144101327), String.Empty, If(focusedCode = -1, CallerVerifier.GetString2(-1144004860), CStr(focusedCode)), True, True, True, Nothing, Nothing)
 
                 ' As an owned form, it closes when this form closes.
                 Me.AddOwnedForm(MPM)
