@@ -332,7 +332,8 @@ Public NotInheritable Class DataGridForm4
             End If
 
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
     End Sub
@@ -372,7 +373,8 @@ Public NotInheritable Class DataGridForm4
             ' more.
             Btn_Stampa_Report(True)
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
     End Sub
@@ -410,7 +412,8 @@ Public NotInheritable Class DataGridForm4
 
             End If
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
     End Sub
