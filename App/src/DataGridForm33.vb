@@ -157,6 +157,7 @@ Public Class DataGridForm33
                 If objAcesso.Fields Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate("Erro, não foi possível carregar as configurações para este formulário."), TranslationModule.Translate("Informação do sistema"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     Me.Close()
+                    Exit Sub
                 End If
 
                 ' These run before ApplyColumnLayout, which receives the same objAcesso.

@@ -151,6 +151,7 @@ Partial Public NotInheritable Class DataGridForm38
 				XtraMessageBox.Show(TranslationModule.Translate("هیچ گونه فیلد اجباری تعیین نشده است برای جلوگیری از انجام تغییرات اشتباه جدول در حالت قفل تغییر کرد!"),
 									TranslationModule.Translate("ثبت نشد"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
 				Me.Close()
+				Exit Sub
 			End If
 			GridHelper.SetColumnLayoutValue("weight", "NoAction", columnLists)
 			GridHelper.SetColumnLayoutValue("pic", "Editor", columnLists)
