@@ -643,4 +643,28 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    End Sub
+
+    <Fact>
+
+    <Fact>
+    Public Sub DataGridForm40ReloadShowsTheRunningTotalsOfTheNewAmounts()
+        ' The form's columns are hidden strings, so the table's columns carry their numbers; the
+        ' amount column is "-1144026164".
+        Run("CREATE TABLE ops (""-1144789137"" INTEGER, ""-1144113049"" INTEGER, ""-1144212385"" TEXT, ""-1144496568"" TEXT, ""-1144026164"" DECIMAL)",
+            "INSERT INTO ops VALUES (1, 0, 'a', 'a', 10)",
+            "INSERT INTO ops VALUES (2, 0, 'b', 'b', 5)")
+        Using form As New DataGridForm40("SELECT * FROM ops ORDER BY ""-1144789137""", "Operations")
+            AnsweringMessageBoxes(Sub() Open(form))
+            Dim total = form.gridView.Columns.Cast(Of DevExpress.XtraGrid.Columns.GridColumn)().Single(Function(c) c.UnboundType = DevExpress.Data.UnboundColumnType.Decimal)
+            Assert.Equal(15D, CDec(form.gridView.GetRowCellValue(1, total)))
+            Run("UPDATE ops SET ""-1144026164"" = 20 WHERE ""-1144789137"" = 1")
+            AnsweringMessageBoxes(Sub()
+                                      BarButton(form, form.refreshItem.Caption).PerformClick()
+                                      Application.DoEvents()
+                                  End Sub)
+            Assert.Equal(25D, CDec(form.gridView.GetRowCellValue(1, total)))
+        End Using
+    End Sub
 End Class
