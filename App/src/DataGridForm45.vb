@@ -20,6 +20,7 @@ Public Class DataGridForm45
     Dim Posible_Categories As New List(Of String)
     Dim DAT_View_Categories As New List(Of String)
     Dim _dsPM As New DataSet
+    Dim DetailGridview As GridView
 
     ''' <summary>
     ''' Stores the view and query names for Select_Data and sets toolbar visibility and selection
@@ -50,14 +51,10 @@ Public Class DataGridForm45
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(Display_MultiSelect), BarItemVisibility)
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(Display_MultiSelect_Mode), BarItemVisibility)
 
-        ' These two selection settings last only until Form_Load, where the MultiSelectModeItem
-        ' and MultiSelectItem handlers overwrite them from the check items' own state.
-        Me.MainGridView.OptionsSelection.MultiSelect = MultiSelect
-        If RowSelect_Mode = True Then
-            Me.MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
-        Else
-            Me.MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
-        End If
+        ' Form_Load reapplies these two selection settings from the MultiSelectModeItem and
+        ' MultiSelectItem check items, so the check items are set from the same arguments.
+        Me.MultiSelectItem.Checked = MultiSelect
+        Me.MultiSelectModeItem.Checked = RowSelect_Mode
 
         Me.FooterItem.Checked = Display_Footer
         ' CShort throws OverflowException for sizes above 32767.
@@ -71,7 +68,7 @@ Public Class DataGridForm45
 
     ''' <summary>
     ''' Reloads the data set and rebuilds the detail level. An exception stops the remaining steps
-    ''' and is not passed to the caller.
+    ''' and is shown in an alert, unless the fetch already showed its own.
     ''' </summary>
     Private Sub Select_Data()
         Try
@@ -80,11 +77,13 @@ Public Class DataGridForm45
 
             MainGrid.DataSource = _dsPM.Tables(CurrentTableName)
 
-            ' A new detail GridView is built and added on every call, including each refresh.
-            ' DevExpress uses a level only when its key matches a relation name in the bound
-            ' DataSet.
-            Dim DetailGridview As New GridView(MainGrid)
-            MainGrid.LevelTree.Nodes.Add("DetailView", DetailGridview)
+            ' The detail GridView is built and added on the first call and reused on each
+            ' refresh. DevExpress uses a level only when its key matches a relation name in the
+            ' bound DataSet.
+            If DetailGridview Is Nothing Then
+                DetailGridview = New GridView(MainGrid)
+                MainGrid.LevelTree.Nodes.Add("DetailView", DetailGridview)
+            End If
             DetailGridview.ViewCaption = " جزئیات "
 
             ' VisibleIndex -1 hides the column but leaves it in the view's column collection.
@@ -104,7 +103,8 @@ Public Class DataGridForm45
             If Not DetailColumns Is Nothing Then GridHelper.RemoveGridColumns(DetailGridview, DetailColumns)
 
         Catch EX As Exception
-
+            ' A failed fetch returns Nothing after its own message box.
+            If _dsPM IsNot Nothing Then GridHelper.ShowTimedAlert(EX.Message.ToString, 10000)
         End Try
 
 
