@@ -101,11 +101,12 @@ Public NotInheritable Class DataGridForm7
                                               MessageBoxDefaultButton.Button2)
 
                 ' The default button is No. Yes commits the open cell editor and then the row. If
-                ' row validation fails, nothing is saved.
+                ' row validation fails, nothing is saved. A failed save keeps the form open.
                 If msg = Windows.Forms.DialogResult.Yes Then
                     MainGridView.CloseEditor()
                     If MainGridView.UpdateCurrentRow() Then
                         SimpanData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(MainGridView, ListKodeHapus) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
