@@ -64,9 +64,11 @@ Public NotInheritable Class DataGridForm8
                 Dim result As Integer = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Você deseja alterar um registro ?"), TranslationModule.Translate("Registro anterior"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If result = DialogResult.Yes Then
                     Me.DataView.CloseEditor()
-                    ' SaveChanges runs only when the focused row passes ValidateRow.
+                    ' SaveChanges runs only when the focused row passes ValidateRow. A failed save
+                    ' keeps the form open.
                     If Me.DataView.UpdateCurrentRow Then
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.DataView, deletedKeys) = True Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
