@@ -644,10 +644,6 @@ Public Class FormJobsTests
         End Try
     End Sub
 
-    End Sub
-
-    <Fact>
-
     <Fact>
     Public Sub DataGridForm40ReloadShowsTheRunningTotalsOfTheNewAmounts()
         ' The form's columns are hidden strings, so the table's columns carry their numbers; the
@@ -665,6 +661,32 @@ Public Class FormJobsTests
                                       Application.DoEvents()
                                   End Sub)
             Assert.Equal(25D, CDec(form.gridView.GetRowCellValue(1, total)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DataImportForm2SubmitGivesItsButtonBackWhenThereIsNothingToSend()
+        ' Outside the server mode (IsDirty off, as set up here) a submit sends nothing, and the
+        ' button it turned off for the send is usable again.
+        Using form As New DataImportForm2()
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The lookups' lists come from stored procedures, so the test gives them their rows.
+            Dim reasons As New DataTable
+            reasons.Columns.Add("ReasonListID", GetType(String))
+            reasons.Columns.Add("ReasonName", GetType(String))
+            reasons.Rows.Add("R1", "Illness")
+            Dim leaves As New DataTable
+            leaves.Columns.Add("LeaveListID", GetType(String))
+            leaves.Columns.Add("LeaveName", GetType(String))
+            leaves.Rows.Add("L1", "Annual leave")
+            form.FirstLookUp.Properties.DataSource = reasons
+            form.FirstLookUp.EditValue = "Illness"
+            form.SecondLookUp.Properties.DataSource = leaves
+            form.SecondLookUp.EditValue = "Annual leave"
+            Assert.True(form.SubmitButton.Enabled)
+            AnsweringMessageBoxes(Sub() form.SubmitButton.PerformClick())
+            Application.DoEvents()
+            Assert.True(form.SubmitButton.Enabled)
         End Using
     End Sub
 End Class
