@@ -308,6 +308,8 @@ Partial Public NotInheritable Class DataImportHelper
                             End If
 
                             logText &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & sourceRow(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
+                            hasError = True
+                            GoTo secureExit
                         End Try
 
                         command.CommandText = CallerVerifier.GetString2(-1144354481)
