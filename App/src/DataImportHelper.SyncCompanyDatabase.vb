@@ -388,7 +388,6 @@ Partial Public NotInheritable Class DataImportHelper
                                     AppHelper.AppendDecimalField(odr(CallerVerifier.GetString2(-1144241402)), CallerVerifier.GetString2(-1142144779), od_WC, ms_Odeslat)
                                     AppHelper.AppendDecimalField(odr(CallerVerifier.GetString2(-1144229648)), CallerVerifier.GetString2(-1144348928), od_WC, ms_Odeslat)
                                     AppHelper.AppendFieldToLists(odr(CallerVerifier.GetString2(-1144241928)), CallerVerifier.GetString2(-1142144808), od_WC, ms_Odeslat, True, False, False)
-                                    AppHelper.AppendDecimalField(odr(CallerVerifier.GetString2(-1144228279)), CallerVerifier.GetString2(-1142988463), od_WC, ms_Odeslat)
                                     AppHelper.AppendFieldIfNotEmpty(odr(CallerVerifier.GetString2(-1144229977)), CallerVerifier.GetString2(-1142144861), od_WC, ms_Odeslat)
                                     AppHelper.AppendFieldIfNotEmpty(odr(CallerVerifier.GetString2(-1144230215)), CallerVerifier.GetString2(-1142144844), od_WC, ms_Odeslat)
                                     AppHelper.AppendFieldIfNotEmpty(odr(CallerVerifier.GetString2(-1144230860)), CallerVerifier.GetString2(-1142144869), od_WC, ms_Odeslat)
