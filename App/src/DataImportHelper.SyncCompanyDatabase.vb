@@ -986,7 +986,7 @@ Konec:
                             SyncDatabase = True
                         End If
                     Catch ex As Exception
-                        p_Transaction.Rollback()
+                        If Not p_Transaction.Connection Is Nothing Then p_Transaction.Rollback()
                         If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143905348)) & ms_LastValues, logView, Nothing, String.Empty, True)
                         ms_Report &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143905348)) & ms_LastValues, CallerVerifier.GetString2(-1144108132))
                         If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143905387) & ex.Message.ToString, logView, Nothing, String.Empty, True)
