@@ -488,10 +488,10 @@ Partial Public NotInheritable Class DataImportHelper
                 If grdv IsNot Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142132302)), grdv, Nothing, String.Empty, True)
                 strSyoriXmlHozon += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142132302)), CallerVerifier.GetString2(-1144108132))
                 GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142132302)), 10000)
+                Return False
             End If
 
-            ' Also reached when the batch failed, which is reported only through the log and the
-            ' alert.
+            ' Reached only when the batch succeeded; a failed batch returns False above.
             Return True
         Catch ex As Exception
 
