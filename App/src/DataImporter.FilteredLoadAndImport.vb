@@ -73,23 +73,15 @@ Partial Module DataImporter
                 End Using
 
                 ' Przetworzenie odpowiedzi
-                If Not outputMemo Is Nothing Then
-                    If response Is Nothing Then
-                        outputMemo.Text = CallerVerifier.GetString2(-1144076543) & failure.ToString
-                        If showStatus Then
-                            GridHelper.ShowTimedAlert(outputMemo.Text, 10000)
-                        End If
-                        Return Nothing
-                    Else
-                        outputMemo.Text = response.ToString
-                    End If
-                End If
                 If response Is Nothing Then
+                    Dim failureText As String = CallerVerifier.GetString2(-1144076543) & failure.ToString
+                    If Not outputMemo Is Nothing Then outputMemo.Text = failureText
                     If showStatus Then
-                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144076543) & failure.ToString, 10000)
+                        GridHelper.ShowTimedAlert(failureText, 10000)
                     End If
                     Return Nothing
                 End If
+                If Not outputMemo Is Nothing Then outputMemo.Text = response.ToString
                 ' Zwrócenie wyników połaczenia 
                 ExportFolder = AppHelper.GetOrCreateFolder()
                 ' The reply always goes to the same file name in the export folder, so each call
