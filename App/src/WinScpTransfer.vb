@@ -43,6 +43,8 @@ Public NotInheritable Class WinScpTransfer
     End Class
     Public Shared Function BuildSessionOptions(myObject As ConnectionSettings) As WinSCP.SessionOptions
         Try
+            ' Nothing stands for DefaultSettings, as it does for every caller.
+            If myObject Is Nothing Then myObject = DefaultSettings
             Dim AA = New WinSCP.SessionOptions()
             With AA
                 ' Protocol 1 selects FTP, and any other value, including the default 0, selects
@@ -145,9 +147,8 @@ Public NotInheritable Class WinScpTransfer
             ' The wait form is shown inside Try so that Finally always closes it, even when
             ' opening or uploading fails.
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
-            Dim SessionOptions = New WinSCP.SessionOptions
             Using Session = New WinSCP.Session()
-                SessionOptions = BuildSessionOptions(If(myObject, DefaultSettings))
+                Dim SessionOptions As WinSCP.SessionOptions = BuildSessionOptions(myObject)
                 Session.Open(SessionOptions)
                 Dim PathFullTemp As String = AppHelper.CombinePathSegments(System.Windows.Forms.Application.StartupPath, "CheckUpload.txt")
                 ' This writes a small local probe file using code page 1253. Uploading it tests
@@ -178,9 +179,8 @@ Public NotInheritable Class WinScpTransfer
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
             Using session = New WinSCP.Session()
-                Dim SessionOptions As WinSCP.SessionOptions = New WinSCP.SessionOptions()
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
-                SessionOptions = BuildSessionOptions(If(SP, DefaultSettings))
+                Dim SessionOptions As WinSCP.SessionOptions = BuildSessionOptions(SP)
                 If progressControl IsNot Nothing Then
                     ' ProgressBar is shared, so the control passed by the most recent call
                     ' receives all progress updates.
@@ -241,9 +241,8 @@ Public NotInheritable Class WinScpTransfer
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
             Using session = New WinSCP.Session()
-                Dim SessionOptions As WinSCP.SessionOptions = New WinSCP.SessionOptions()
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
-                SessionOptions = BuildSessionOptions(If(SP, DefaultSettings))
+                Dim SessionOptions As WinSCP.SessionOptions = BuildSessionOptions(SP)
                 If progressControl IsNot Nothing Then
                     ProgressBar = progressControl
                     ProgressBar.Properties.Step = 1
@@ -293,9 +292,8 @@ Public NotInheritable Class WinScpTransfer
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
             Using session = New WinSCP.Session()
-                Dim SessionOptions = New WinSCP.SessionOptions
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
-                SessionOptions = BuildSessionOptions(If(myObject, DefaultSettings))
+                Dim SessionOptions As WinSCP.SessionOptions = BuildSessionOptions(myObject)
                 session.Open(SessionOptions)
                 CurrentTargetFile = AppHelper.CombineUrlSegments(PathAccept, filenames)
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Checking file " + filenames + " ...")
@@ -322,9 +320,8 @@ Public NotInheritable Class WinScpTransfer
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
             Using session = New WinSCP.Session()
-                Dim SessionOptions = New WinSCP.SessionOptions
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Start transfer...")
-                SessionOptions = BuildSessionOptions(If(myObject, DefaultSettings))
+                Dim SessionOptions As WinSCP.SessionOptions = BuildSessionOptions(myObject)
                 session.Open(SessionOptions)
                 CurrentTargetFile = AppHelper.CombineUrlSegments(PathAccept, filenames)
                 If lstResults IsNot Nothing Then lstResults.Items.Insert(0, "Deleting file " + filenames + " ...")
@@ -350,8 +347,7 @@ Public NotInheritable Class WinScpTransfer
     Public Shared Function EnsureRemoteDirectory(PathDir As String, mysession As ConnectionSettings) As Boolean
         Try
             Using Session = New WinSCP.Session()
-                Dim SessionOptions = New WinSCP.SessionOptions
-                SessionOptions = BuildSessionOptions(If(mysession, DefaultSettings))
+                Dim SessionOptions As WinSCP.SessionOptions = BuildSessionOptions(mysession)
                 Session.Open(SessionOptions)
                 Try
                     ' Listing the folder tests whether it exists. Any failure here, not only a
