@@ -50,7 +50,7 @@ Public NotInheritable Class ArchiveService
     ''' Nothing base means the current directory. For example, "..\a.txt" under "C:\data" resolves
     ''' to "C:\a.txt" and is rejected.
     ''' </summary>
-    Private Shared Function IsInsideFolder(ByVal baseFolder As String, ByVal entryName As String) As Boolean
+    Friend Shared Function IsInsideFolder(ByVal baseFolder As String, ByVal entryName As String) As Boolean
         Dim basePath As String = Path.GetFullPath(If(String.IsNullOrEmpty(baseFolder), ".", baseFolder))
         ' The trailing separator stops a sibling such as "C:\data2\x" from passing the prefix test
         ' for "C:\data". The comparison ignores case, as Windows paths do.

@@ -51,14 +51,12 @@ Public NotInheritable Class UpdateProgressForm
         End Try
     End Sub
     Private Shared Sub ExtractZipOverwrite(zipPath As String, destDir As String)
-        Dim root As String = Path.GetFullPath(destDir)
-        If Not root.EndsWith(Path.DirectorySeparatorChar.ToString()) Then root &= Path.DirectorySeparatorChar
         Using archive As ZipArchive = ZipFile.OpenRead(zipPath)
             For Each entry As ZipArchiveEntry In archive.Entries
-                Dim target As String = Path.GetFullPath(Path.Combine(root, entry.FullName))
-                If Not target.StartsWith(root, StringComparison.OrdinalIgnoreCase) Then
+                If Not ArchiveService.IsInsideFolder(destDir, entry.FullName) Then
                     Throw New IOException(entry.FullName)
                 End If
+                Dim target As String = Path.GetFullPath(Path.Combine(destDir, entry.FullName))
                 If String.IsNullOrEmpty(entry.Name) Then
                     Directory.CreateDirectory(target)
                 Else
