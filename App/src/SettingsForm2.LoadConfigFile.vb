@@ -1941,9 +1941,9 @@ Partial Public NotInheritable Class SettingsForm2
             Catch ex As Exception
             End Try
         Catch ex As Exception
-            ' This runs when a statement without its own Try throws. All
-            ' fields before Spin9 are already set by then and stay set. False again means no
-            ' exception is thrown if no splash form is open.
+            ' Every field above has its own Try, so this runs only when one of their Catch blocks
+            ' throws. All fields before Spin9 are already set by then and stay set. False again
+            ' means no exception is thrown if no splash form is open.
             SplashScreenManager.CloseForm(False)
             XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
