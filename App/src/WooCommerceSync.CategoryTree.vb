@@ -34,15 +34,14 @@ Partial Public NotInheritable Class WooCommerceSync
                     IdsToKeep.Add(getRowRemoteCat(CategoryTable, CStr(ParentRow(CallerVerifier.GetString2(-1143203453)))))
                     IsRoot = False
                     Dim CurrentParentId As Integer = CInt(ParentRow(CallerVerifier.GetString2(-1143203453)))
-                    Dim ChildId As Integer = CInt(CurrentRow(CallerVerifier.GetString2(-1144428399)))
                     Dim ChildIndex As Integer = -1
                     Do
                         ParentRow = AttributeTable.Rows.Find(CurrentParentId)
                         If ParentRow IsNot Nothing Then
-                            ' Ends the walk when an ancestor points back to the starting category
-                            ' or to any category already on the path, so a cyclic parent chain
-                            ' cannot loop forever.
-                            If ParentRow(CallerVerifier.GetString2(-1144428399)) <> ChildId And ChildIndex <> ParentRow(CallerVerifier.GetString2(-1143203453)) And Not IdPath.Contains(CInt(ParentRow(CallerVerifier.GetString2(-1144428399)))) Then
+                            ' Ends the walk when an ancestor points back to the category visited
+                            ' just before it or is already on the path, which starts with the
+                            ' category itself, so a cyclic parent chain cannot loop forever.
+                            If ChildIndex <> ParentRow(CallerVerifier.GetString2(-1143203453)) And Not IdPath.Contains(CInt(ParentRow(CallerVerifier.GetString2(-1144428399)))) Then
                                 ChildIndex = CurrentParentId
                                 CurrentParentId = CInt(ParentRow(CallerVerifier.GetString2(-1143203453)))
                                 IdPath.Add(CInt(ParentRow(CallerVerifier.GetString2(-1144428399))))
