@@ -526,11 +526,8 @@ Partial Public NotInheritable Class SelectionForm7
 
         If (Not Me.RegistroObj Is Nothing) Then
             Dim lista As String = Me.listaSelColumnas()
-            If (Me.RegistroObj.Text.Length > 0 AndAlso lista.Length > 0) Then
-                Me.RegistroObj.Text = Me.RegistroObj.Text & CallerVerifier.GetString2(-1144066343) & lista
-            Else
-                Me.RegistroObj.Text = Me.RegistroObj.Text & lista
-            End If
+            If (Me.RegistroObj.Text.Length > 0 AndAlso lista.Length > 0) Then lista = CallerVerifier.GetString2(-1144066343) & lista
+            Me.RegistroObj.Text = Me.RegistroObj.Text & lista
         End If
         Me.Close()
     End Sub
