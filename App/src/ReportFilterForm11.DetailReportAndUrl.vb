@@ -273,7 +273,7 @@ Partial Public Class ReportFilterForm11
             End If
             _selectedCount = CShort(LueNha_May.EditValue.ToString().Split(","c).Length)
             If _selectedCount <> LueNha_May.Properties.Items.Count Then
-                _categoryFilter = " AND NM.NhaMayId in (" & LueNha_May.EditValue.ToString() & ") "
+                _categoryFilter = LueNha_May.EditValue.ToString()
             End If
             If _fieldTable.Rows.Count = 0 Then
                 GridHelper.ShowTimedAlert("Không có dữ liệu chỉ tiêu.", 10000)
@@ -291,7 +291,7 @@ Partial Public Class ReportFilterForm11
             End If
             _selectedCount = CShort(LueTransfer.EditValue.ToString().Split(","c).Length)
             If _selectedCount <> LueTransfer.Properties.Items.Count Then
-                _departmentFilter = " AND NM.NhaMayId in (" & LueTransfer.EditValue.ToString() & ") "
+                _departmentFilter = LueTransfer.EditValue.ToString()
             End If
             _categoryFilter2 = String.Empty
             If Me.LueKPIId.EditValue.ToString().Length = 0 Then
@@ -300,32 +300,32 @@ Partial Public Class ReportFilterForm11
             End If
             _selectedCount = CShort(LueKPIId.EditValue.ToString().Split(","c).Length)
             If _selectedCount <> LueKPIId.Properties.Items.Count Then
-                _categoryFilter2 = " AND NM.NhaMayId in (" & LueKPIId.EditValue.ToString() & ") "
+                _categoryFilter2 = LueKPIId.EditValue.ToString()
             End If
             _extraFilter = String.Empty
             If Me.LueNhom.EditValue.ToString().Length <> 0 Then
                 _selectedCount = CShort(LueNhom.EditValue.ToString().Split(","c).Length)
                 If _selectedCount <> LueNhom.Properties.Items.Count Then
-                    _extraFilter = " AND NM.NhaMayId in (" & LueNhom.EditValue.ToString() & ") "
+                    _extraFilter = LueNhom.EditValue.ToString()
                 End If
             End If
             _filterExpression = String.Empty
             _currentFolderKey = String.Empty
             If _departmentFilter <> String.Empty Then
-                _filterExpression &= " AND TDKG.TransferId in (" & LueTransfer.EditValue.ToString() & ") "
-                _currentFolderKey &= " AND TDKG.TransferId in (" & LueTransfer.EditValue.ToString() & ") "
+                _filterExpression &= " AND TDKG.TransferId in (" & _departmentFilter & ") "
+                _currentFolderKey &= " AND TDKG.TransferId in (" & _departmentFilter & ") "
             End If
             If _categoryFilter2 <> String.Empty Then
-                _filterExpression &= " AND TDKG.KPIId in (" & LueKPIId.EditValue.ToString() & ") "
+                _filterExpression &= " AND TDKG.KPIId in (" & _categoryFilter2 & ") "
             End If
             If _tagValue <> String.Empty Then
                 _filterExpression &= " AND TDKG.KPIType in (" & _tagValue & ") "
             End If
             If _extraFilter <> String.Empty Then
-                _filterExpression &= " AND TDKG.NhomId in (" & LueNhom.EditValue.ToString() & ") "
+                _filterExpression &= " AND TDKG.NhomId in (" & _extraFilter & ") "
             End If
             If _categoryFilter <> String.Empty Then
-                _filterExpression &= " AND NM.NhaMayId in (" & LueNha_May.EditValue.ToString() & ") "
+                _filterExpression &= " AND NM.NhaMayId in (" & _categoryFilter & ") "
             End If
             _reportContext = New ReportFilter
             _reportContext.SetFilterExpression(_filterExpression)
