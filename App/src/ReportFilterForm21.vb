@@ -150,13 +150,9 @@ Public NotInheritable Class ReportFilterForm21
             ' to run when it is 1 and Tag is empty.
             PickerButton.TabIndex = 0
 
-            Dim selectedSocietaStr = String.Empty
             ' The saved setting is ';'-separated and each id is quoted separately for the IN list. An empty
             ' or missing setting adds no WHERE clause, so every customer is loaded.
-            If DataAccess.SettingsKey.GetValue("cU_FattureStampaSocieta", False) IsNot Nothing AndAlso
-               DataAccess.SettingsKey.GetValue("cU_FattureStampaSocieta", String.Empty).ToString.Length > 0 Then
-                selectedSocietaStr = DataAccess.SettingsKey.GetValue("cU_FattureStampaSocieta", String.Empty).ToString.Replace(";", "','")
-            End If
+            Dim selectedSocietaStr = DataAccess.SettingsKey.GetValue("cU_FattureStampaSocieta", String.Empty).ToString.Replace(";", "','")
             ' The query is kept in Tag; the combo shows Ragione_Sociale and stores PK_id. CheckAll
             ' makes every loaded row start selected.
             PrimaryMultiSelect.Tag = "SELECT PK_id ,Ragione_Sociale FROM " & DataAccess.BuildQuotedValue("Customers") & " " &
@@ -164,11 +160,7 @@ Public NotInheritable Class ReportFilterForm21
             GridHelper.BindCheckedComboBoxToQuery(PrimaryMultiSelect, CStr(PrimaryMultiSelect.Tag), "Ragione_Sociale", "PK_id")
             PrimaryMultiSelect.CheckAll()
 
-            Dim selectedFattureType = String.Empty
-            If DataAccess.SettingsKey.GetValue("cU_FattureStampaTipo", False) IsNot Nothing AndAlso
-                DataAccess.SettingsKey.GetValue("cU_FattureStampaTipo", String.Empty).ToString.Length > 0 Then
-                selectedFattureType = DataAccess.SettingsKey.GetValue("cU_FattureStampaTipo", String.Empty).ToString.Replace(";", "','")
-            End If
+            Dim selectedFattureType = DataAccess.SettingsKey.GetValue("cU_FattureStampaTipo", String.Empty).ToString.Replace(";", "','")
             ' Same table and shape as the first list, filtered by the cU_FattureStampaTipo setting
             ' instead.
             SecondaryMultiSelect.Tag = "SELECT PK_id ,Ragione_Sociale FROM " & DataAccess.BuildQuotedValue("Customers") & " " &
