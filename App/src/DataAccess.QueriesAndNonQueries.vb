@@ -116,9 +116,9 @@ Partial Public NotInheritable Class DataAccess
         DataAccess2.SetControlsEnabled(False)
         Dim connection As New SqlConnection
         Dim command As New SqlCommand
-        connection.ConnectionString = connectionString
         Dim transaction As SqlTransaction = Nothing
         Try
+            connection.ConnectionString = connectionString
             ReopenConnection(connection)
             transaction = connection.BeginTransaction()
             command.Connection = connection

@@ -975,12 +975,7 @@ Public NotInheritable Class DataAccess2
         SetControlsEnabled(False)
         SplashScreenManager.ShowForm(AppHost.AppHost.AppHost, GetType(WaitForm), True, True, False)
         If DataAccess.IsDirty Then
-            Try
-                DataAccess.ExecuteNonQueryTransactionAt(sql, DataAccess.ConnectionString, affected, timeout)
-            Finally
-                SplashScreenManager.CloseForm(False)
-                SetControlsEnabled(True)
-            End Try
+            DataAccess.ExecuteNonQueryTransactionAt(sql, DataAccess.ConnectionString, affected, timeout)
         Else
             Dim conn_ As New OleDbConnection
             Dim cmd_ As New OleDbCommand
