@@ -18,74 +18,70 @@ Partial Public NotInheritable Class DataAccess
     ''' </summary>
     Public Shared Sub LoadLookUpEdit(ByVal lookUp As RepositoryItemLookUpEdit, ByVal query As String, ByVal valueField As String, ByVal displayField As String,
                    ByVal connectionString As String, ByVal extraColumns As String, ByVal autoSearch As Boolean, ByVal maxRows As Byte)
-        Try
-            Dim table As New DataTable
-            Dim index As Integer
-            Dim lookUpColumns As LookUpColumnInfoCollection
-            Dim reader As SqlClient.SqlDataReader
+        Dim table As New DataTable
+        Dim index As Integer
+        Dim lookUpColumns As LookUpColumnInfoCollection
+        Dim reader As SqlClient.SqlDataReader
 
-            ' Unbinds first, so an empty result never leaves the previous rows in the list.
-            If lookUp.DataSource IsNot Nothing Then lookUp.DataSource = Nothing
-            lookUp.AllowNullInput = DefaultBoolean.False
-            lookUp.NullText = String.Empty
+        ' Unbinds first, so an empty result never leaves the previous rows in the list.
+        If lookUp.DataSource IsNot Nothing Then lookUp.DataSource = Nothing
+        lookUp.AllowNullInput = DefaultBoolean.False
+        lookUp.NullText = String.Empty
 
-            ' Appends the fixed suffix only when the query lacks it, so repeated calls with the
-            ' same text never add it twice.
-            If Not query.EndsWith(CallerVerifier.GetString2(-1144028248)) Then query = query + CallerVerifier.GetString2(-1144028248)
+        ' Appends the fixed suffix only when the query lacks it, so repeated calls with the
+        ' same text never add it twice.
+        If Not query.EndsWith(CallerVerifier.GetString2(-1144028248)) Then query = query + CallerVerifier.GetString2(-1144028248)
 
-            reader = ExecuteQueryReader(connectionString, query, True)
-            If reader.HasRows Then
-                lookUp.ValueMember = valueField
-                lookUp.DisplayMember = displayField
-                table.Load(reader)
-                lookUp.DataSource = table
-                If lookUp.Columns.VisibleCount = 0 Then
-                    lookUpColumns = lookUp.Columns
-                    lookUpColumns.Add(New LookUpColumnInfo(valueField, 0))
-                    ' The value column is hidden; only the display and extra columns are shown.
-                    lookUp.Columns(0).Visible = False
-                    lookUpColumns.Add(New LookUpColumnInfo(displayField))
-                    If extraColumns.Length > 0 Then
-                        Dim columnNames() As String = extraColumns.Split(","c)
-                        For index = 0 To columnNames.Length - 1
-                            lookUpColumns.Add(New LookUpColumnInfo(columnNames(index)))
-                        Next
-                        lookUp.BestFitMode = BestFitMode.BestFitResizePopup
-                        lookUp.HeaderClickMode = HeaderClickMode.AutoSearch
-                        ' The search mode choice applies only when extra columns were given;
-                        ' otherwise auto-filter is always used.
-                        If autoSearch Then
-                            lookUp.SearchMode = SearchMode.OnlyInPopup
-                        Else
-                            lookUp.SearchMode = SearchMode.AutoFilter
-                        End If
+        reader = ExecuteQueryReader(connectionString, query, True)
+        If reader.HasRows Then
+            lookUp.ValueMember = valueField
+            lookUp.DisplayMember = displayField
+            table.Load(reader)
+            lookUp.DataSource = table
+            If lookUp.Columns.VisibleCount = 0 Then
+                lookUpColumns = lookUp.Columns
+                lookUpColumns.Add(New LookUpColumnInfo(valueField, 0))
+                ' The value column is hidden; only the display and extra columns are shown.
+                lookUp.Columns(0).Visible = False
+                lookUpColumns.Add(New LookUpColumnInfo(displayField))
+                If extraColumns.Length > 0 Then
+                    Dim columnNames() As String = extraColumns.Split(","c)
+                    For index = 0 To columnNames.Length - 1
+                        lookUpColumns.Add(New LookUpColumnInfo(columnNames(index)))
+                    Next
+                    lookUp.BestFitMode = BestFitMode.BestFitResizePopup
+                    lookUp.HeaderClickMode = HeaderClickMode.AutoSearch
+                    ' The search mode choice applies only when extra columns were given;
+                    ' otherwise auto-filter is always used.
+                    If autoSearch Then
+                        lookUp.SearchMode = SearchMode.OnlyInPopup
                     Else
-                        lookUp.BestFitMode = BestFitMode.BestFitResizePopup
-                        lookUp.HeaderClickMode = HeaderClickMode.ColumnSorting
                         lookUp.SearchMode = SearchMode.AutoFilter
                     End If
-                End If
-
-                ' Index 1 is the display column when the columns were built above.
-                lookUp.AutoSearchColumnIndex = 1
-                ' The list height is capped at maxRows. With 3 rows and maxRows 10 it shows 3;
-                ' with 40 rows it shows 10.
-                If table.Rows.Count < maxRows Then
-                    lookUp.DropDownRows = table.Rows.Count
                 Else
-                    lookUp.DropDownRows = maxRows
+                    lookUp.BestFitMode = BestFitMode.BestFitResizePopup
+                    lookUp.HeaderClickMode = HeaderClickMode.ColumnSorting
+                    lookUp.SearchMode = SearchMode.AutoFilter
                 End If
-            Else
-                ' Members are still set on an empty result, so the editor keeps its field names
-                ' with no list.
-                reader.Close()
-                lookUp.ValueMember = valueField
-                lookUp.DisplayMember = displayField
-                lookUp.DataSource = Nothing
             End If
-        Catch
-            Throw
-        End Try
+
+            ' Index 1 is the display column when the columns were built above.
+            lookUp.AutoSearchColumnIndex = 1
+            ' The list height is capped at maxRows. With 3 rows and maxRows 10 it shows 3;
+            ' with 40 rows it shows 10.
+            If table.Rows.Count < maxRows Then
+                lookUp.DropDownRows = table.Rows.Count
+            Else
+                lookUp.DropDownRows = maxRows
+            End If
+        Else
+            ' Members are still set on an empty result, so the editor keeps its field names
+            ' with no list.
+            reader.Close()
+            lookUp.ValueMember = valueField
+            lookUp.DisplayMember = displayField
+            lookUp.DataSource = Nothing
+        End If
     End Sub
 
     Public Shared Sub LoadSearchLookUpEdit(ByVal lookUp As RepositoryItemSearchLookUpEdit, ByVal view As GridView, ByVal query As String, ByVal valueField As String,

@@ -459,43 +459,35 @@ ORDER BY CASE WHEN ses.OwnerType='CO' THEN 1 ELSE CASE WHEN ses.AccNo='00000001'
     End Sub
 
     Private Function GetOrInsertSerialNo(ByVal command As OleDbCommand, tableName As String, filterField As String, filterValue As String, textField As String, inputText As String, ByVal maxLength As Short, extraField As String, rowNo As String) As String
-        Try
-            If filterValue.Length = 0 Then
-                Return String.Empty
-            End If
-            command.CommandText = "SELECT SERIALNO FROM " + tableName + " WITH (Nolock) WHERE " + filterField + "='" + AppHelper.EscapeQuotes(filterValue) + "'"
-            Dim serialNo As Integer = CInt(command.ExecuteScalar)
-            If serialNo > 0 Then Return CStr(serialNo)
-            DataAccess.ControlTypeName = "INSERT INTO " + tableName + "(" + filterField + ", " + textField + ", RowNo) VALUES('" + AppHelper.TruncateWithWarning(filterValue, maxLength, Nothing, extraField, Nothing, "", rowNo) + "', '" + AppHelper.EscapeQuotes(inputText) + "', '" + AppHelper.EscapeQuotes(rowNo) + "')"
-            command.CommandText = DataAccess.ControlTypeName
-            command.ExecuteScalar()
-            command.CommandText = "SELECT [SERIALNO]=@@Identity"
-            serialNo = CInt(command.ExecuteScalar)
-            Return CStr(serialNo)
-        Catch ex As Exception
-            ' The caller's Catch rolls the transaction back and shows the error.
-            Throw
-        End Try
+        ' Errors go to the caller's Catch, which rolls the transaction back and shows them.
+        If filterValue.Length = 0 Then
+            Return String.Empty
+        End If
+        command.CommandText = "SELECT SERIALNO FROM " + tableName + " WITH (Nolock) WHERE " + filterField + "='" + AppHelper.EscapeQuotes(filterValue) + "'"
+        Dim serialNo As Integer = CInt(command.ExecuteScalar)
+        If serialNo > 0 Then Return CStr(serialNo)
+        DataAccess.ControlTypeName = "INSERT INTO " + tableName + "(" + filterField + ", " + textField + ", RowNo) VALUES('" + AppHelper.TruncateWithWarning(filterValue, maxLength, Nothing, extraField, Nothing, "", rowNo) + "', '" + AppHelper.EscapeQuotes(inputText) + "', '" + AppHelper.EscapeQuotes(rowNo) + "')"
+        command.CommandText = DataAccess.ControlTypeName
+        command.ExecuteScalar()
+        command.CommandText = "SELECT [SERIALNO]=@@Identity"
+        serialNo = CInt(command.ExecuteScalar)
+        Return CStr(serialNo)
     End Function
 
     Private Function GetOrInsertSerialNo(ByVal command As SqlCommand, tableName As String, filterField As String, filterValue As String, textField As String, inputText As String, ByVal maxLength As Short, extraField As String, rowNo As String) As String
-        Try
-            If filterValue.Length = 0 Then
-                Return String.Empty
-            End If
-            command.CommandText = "SELECT SERIALNO FROM " + tableName + " WITH (Nolock) WHERE " + filterField + "='" + AppHelper.EscapeQuotes(filterValue) + "'"
-            Dim serialNo As Integer = CInt(command.ExecuteScalar)
-            If serialNo > 0 Then Return CStr(serialNo)
-            DataAccess.ControlTypeName = "INSERT INTO " + tableName + "(" + filterField + ", " + textField + ", RowNo) VALUES('" + AppHelper.TruncateWithWarning(filterValue, maxLength, Nothing, extraField, Nothing, "", rowNo) + "', '" + AppHelper.EscapeQuotes(inputText) + "', '" + AppHelper.EscapeQuotes(rowNo) + "')"
-            command.CommandText = DataAccess.ControlTypeName
-            command.ExecuteScalar()
-            command.CommandText = "SELECT [SERIALNO]=LAST_INSERT_ID()"
-            serialNo = CInt(command.ExecuteScalar)
-            Return CStr(serialNo)
-        Catch ex As Exception
-            ' The caller's Catch rolls the transaction back and shows the error.
-            Throw
-        End Try
+        ' Errors go to the caller's Catch, which rolls the transaction back and shows them.
+        If filterValue.Length = 0 Then
+            Return String.Empty
+        End If
+        command.CommandText = "SELECT SERIALNO FROM " + tableName + " WITH (Nolock) WHERE " + filterField + "='" + AppHelper.EscapeQuotes(filterValue) + "'"
+        Dim serialNo As Integer = CInt(command.ExecuteScalar)
+        If serialNo > 0 Then Return CStr(serialNo)
+        DataAccess.ControlTypeName = "INSERT INTO " + tableName + "(" + filterField + ", " + textField + ", RowNo) VALUES('" + AppHelper.TruncateWithWarning(filterValue, maxLength, Nothing, extraField, Nothing, "", rowNo) + "', '" + AppHelper.EscapeQuotes(inputText) + "', '" + AppHelper.EscapeQuotes(rowNo) + "')"
+        command.CommandText = DataAccess.ControlTypeName
+        command.ExecuteScalar()
+        command.CommandText = "SELECT [SERIALNO]=LAST_INSERT_ID()"
+        serialNo = CInt(command.ExecuteScalar)
+        Return CStr(serialNo)
     End Function
 
     Private Sub ConvertNoCheck_CheckedChanged(sender As Object, e As EventArgs) Handles ConvertNoCheck.CheckedChanged
