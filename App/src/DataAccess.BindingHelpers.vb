@@ -77,8 +77,7 @@ Partial Public NotInheritable Class DataAccess
             Dim firstSheet As String = Nothing
             For Each objOleDBdr In constr.GetOleDbSchemaTable(OleDbSchemaGuid.Tables, Nothing).Rows
                 If String.Equals(objOleDBdr("TABLE_NAME").ToString, tableName & "$", StringComparison.OrdinalIgnoreCase) Then
-                    newTableName = objOleDBdr("TABLE_NAME").ToString
-                    firstSheet = Nothing
+                    firstSheet = objOleDBdr("TABLE_NAME").ToString
                     '// aditional, exit at first finded
                     Exit For
                 End If
