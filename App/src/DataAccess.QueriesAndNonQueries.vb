@@ -356,12 +356,11 @@ Partial Public NotInheritable Class DataAccess
                     values.Add(CInt(PrimaryReader(0)))
                 Loop
             End If
-            PrimaryReader.Close()
-            PrimaryReader = Nothing
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
             If PrimaryReader IsNot Nothing Then PrimaryReader.Close()
             PrimaryReader = Nothing
-            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
         Return values
     End Function
