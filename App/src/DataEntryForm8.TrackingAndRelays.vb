@@ -16,48 +16,47 @@ Partial Public NotInheritable Class DataEntryForm8
         Try
             Using client As New HttpClient()
 
-            Dim request As New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.CachedConfig.ASP_EndPoint & CallerVerifier.GetString2(-1144006004) & TextEdit16.Text)
-            request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            request.Headers.Add(CallerVerifier.GetString2(-1144006048), CallerVerifier.GetString2(-1144069704))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                Dim request As New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.CachedConfig.ASP_EndPoint & CallerVerifier.GetString2(-1144006004) & TextEdit16.Text)
+                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                request.Headers.Add(CallerVerifier.GetString2(-1144006048), CallerVerifier.GetString2(-1144069704))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
 
-            request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & PaymentGateway2.CachedConfig.ASP_APIToken)
+                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & PaymentGateway2.CachedConfig.ASP_APIToken)
 
-            Using response As HttpResponseMessage = Await client.SendAsync(request)
-            Try
-                response.EnsureSuccessStatusCode()
-            Catch ex As Exception
-                MemoEdit2.Text = response.StatusCode.ToString()
-                Return
-            End Try
+                Using response As HttpResponseMessage = Await client.SendAsync(request)
+                    Try
+                        response.EnsureSuccessStatusCode()
+                    Catch ex As Exception
+                        MemoEdit2.Text = response.StatusCode.ToString()
+                        Return
+                    End Try
 
-            Dim content As Exception = Nothing
-            Dim responseContent As String = String.Empty
-            Try
-                responseContent = Await response.Content.ReadAsStringAsync()
-            Catch ex As Exception
-                content = ex
-                responseContent = Nothing
-            End Try
+                    Dim content As Exception = Nothing
+                    Dim responseContent As String = String.Empty
+                    Try
+                        responseContent = Await response.Content.ReadAsStringAsync()
+                    Catch ex As Exception
+                        content = ex
+                    End Try
 
-            If responseContent Is Nothing Then
-                GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) & content.ToString(), 5000)
-            Else
-                If responseContent <> String.Empty Then
+                    If content IsNot Nothing Then
+                        GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) & content.ToString(), 5000)
+                    Else
+                        If responseContent <> String.Empty Then
 
-                    MemoEdit2.Text = responseContent
-                    Dim result As PaymentGateway2.ApiResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.ApiResponse)(responseContent)
-                    Dim shipment = result.data.shipment
-                    Dim trackingLink As String = shipment.tracking.trackingLink
-                    Dim trackingUri As Uri = Nothing
-                    If Uri.TryCreate(trackingLink, UriKind.Absolute, trackingUri) AndAlso (trackingUri.Scheme = Uri.UriSchemeHttp OrElse trackingUri.Scheme = Uri.UriSchemeHttps) Then
-                        Process.Start(trackingUri.AbsoluteUri)
+                            MemoEdit2.Text = responseContent
+                            Dim result As PaymentGateway2.ApiResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.ApiResponse)(responseContent)
+                            Dim shipment = result.data.shipment
+                            Dim trackingLink As String = shipment.tracking.trackingLink
+                            Dim trackingUri As Uri = Nothing
+                            If Uri.TryCreate(trackingLink, UriKind.Absolute, trackingUri) AndAlso (trackingUri.Scheme = Uri.UriSchemeHttp OrElse trackingUri.Scheme = Uri.UriSchemeHttps) Then
+                                Process.Start(trackingUri.AbsoluteUri)
+                            End If
+                            XtraTabControl1.SelectedTabPage = btraking
+                        End If
+
                     End If
-                    XtraTabControl1.SelectedTabPage = btraking
-                End If
-
-            End If
-            End Using
+                End Using
             End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString(), 10000)
