@@ -39,78 +39,78 @@ Partial Public NotInheritable Class ContactEditForm
             If DataAccess.IsDirty Then
                 Dim reader_sql As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, _currentTitle, True)
                 Try
-                If reader_sql.HasRows Then
-                    reader_sql.Read()
-                    ' ConvertToIntOrZero turns a null type into 0, which matches none of the
-                    ' routed types 1, 6 or 4.
-                    LookUpEdit1.EditValue = AppHelper.ConvertToIntOrZero(reader_sql(CallerVerifier.GetString2(-1144033164)))
-                    TextEdit2.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583473)))
-                    TextEdit5.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583471)))
-                    TextEdit1.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583489)))
-                    MemoEdit3.Text = AppHelper.ToStringOrEmpty(reader_sql(CallerVerifier.GetString2(-1142583521)))
-                    TextEdit4.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583045)))
-                    TextEdit3.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583100)))
-                    ' MemoEdit1 is only replaced when the stored value is non-empty; otherwise its
-                    ' current text stays.
-                    If Not AppHelper.IsNullOrEmptyValue(reader_sql(CallerVerifier.GetString2(-1144005608))) Then
-                        MemoEdit1.Text = CStr(reader_sql(CallerVerifier.GetString2(-1144005608)))
+                    If reader_sql.HasRows Then
+                        reader_sql.Read()
+                        ' ConvertToIntOrZero turns a null type into 0, which matches none of the
+                        ' routed types 1, 6 or 4.
+                        LookUpEdit1.EditValue = AppHelper.ConvertToIntOrZero(reader_sql(CallerVerifier.GetString2(-1144033164)))
+                        TextEdit2.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583473)))
+                        TextEdit5.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583471)))
+                        TextEdit1.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583489)))
+                        MemoEdit3.Text = AppHelper.ToStringOrEmpty(reader_sql(CallerVerifier.GetString2(-1142583521)))
+                        TextEdit4.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583045)))
+                        TextEdit3.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583100)))
+                        ' MemoEdit1 is only replaced when the stored value is non-empty; otherwise its
+                        ' current text stays.
+                        If Not AppHelper.IsNullOrEmptyValue(reader_sql(CallerVerifier.GetString2(-1144005608))) Then
+                            MemoEdit1.Text = CStr(reader_sql(CallerVerifier.GetString2(-1144005608)))
+                        End If
+                        _firstRecordId = CInt(reader_sql(CallerVerifier.GetString2(-1142974386)))
+                        LookUpEdit2.EditValue = AppHelper.ConvertToIntOrZero(reader_sql(CallerVerifier.GetString2(-1142584334)))
+                        TextEdit7.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583135)))
+                        TextEdit6.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583157)))
+                        TextEdit8.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583151)))
+                        MemoEdit4.Text = AppHelper.ToStringOrEmpty(reader_sql(CallerVerifier.GetString2(-1142583183)))
+                        TextEdit10.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583203)))
+                        TextEdit9.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583234)))
+                        ' Same rule as MemoEdit1: an empty stored value leaves MemoEdit2 untouched.
+                        If Not AppHelper.IsNullOrEmptyValue(reader_sql(CallerVerifier.GetString2(-1144005203))) Then
+                            MemoEdit2.Text = CStr(reader_sql(CallerVerifier.GetString2(-1144005203)))
+                        End If
+                        ProfileId = CInt(reader_sql(CallerVerifier.GetString2(-1142583269)))
+                        TextEdit11.Text = CStr(reader_sql(CallerVerifier.GetString2(-1144115105)))
+                        TextEdit12.Text = CStr(reader_sql(CallerVerifier.GetString2(-1144110634)))
+                        TextEdit13.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142582807)))
+                        TextEdit14.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142582797)))
                     End If
-                    _firstRecordId = CInt(reader_sql(CallerVerifier.GetString2(-1142974386)))
-                    LookUpEdit2.EditValue = AppHelper.ConvertToIntOrZero(reader_sql(CallerVerifier.GetString2(-1142584334)))
-                    TextEdit7.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583135)))
-                    TextEdit6.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583157)))
-                    TextEdit8.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583151)))
-                    MemoEdit4.Text = AppHelper.ToStringOrEmpty(reader_sql(CallerVerifier.GetString2(-1142583183)))
-                    TextEdit10.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583203)))
-                    TextEdit9.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142583234)))
-                    ' Same rule as MemoEdit1: an empty stored value leaves MemoEdit2 untouched.
-                    If Not AppHelper.IsNullOrEmptyValue(reader_sql(CallerVerifier.GetString2(-1144005203))) Then
-                        MemoEdit2.Text = CStr(reader_sql(CallerVerifier.GetString2(-1144005203)))
-                    End If
-                    ProfileId = CInt(reader_sql(CallerVerifier.GetString2(-1142583269)))
-                    TextEdit11.Text = CStr(reader_sql(CallerVerifier.GetString2(-1144115105)))
-                    TextEdit12.Text = CStr(reader_sql(CallerVerifier.GetString2(-1144110634)))
-                    TextEdit13.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142582807)))
-                    TextEdit14.Text = CStr(reader_sql(CallerVerifier.GetString2(-1142582797)))
-                End If
                 Finally
-                reader_sql.Close()
+                    reader_sql.Close()
                 End Try
                 reader_sql = Nothing
             Else
                 Dim reader_ole As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _currentTitle, True)
                 Try
-                If reader_ole.HasRows Then
-                    reader_ole.Read()
-                    LookUpEdit1.EditValue = AppHelper.ConvertToIntOrZero(reader_ole(CallerVerifier.GetString2(-1144033164)))
-                    TextEdit2.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583473)))
-                    TextEdit5.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583471)))
-                    TextEdit1.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583489)))
-                    MemoEdit3.Text = AppHelper.ToStringOrEmpty(reader_ole(CallerVerifier.GetString2(-1142583521)))
-                    TextEdit4.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583045)))
-                    TextEdit3.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583100)))
-                    If Not AppHelper.IsNullOrEmptyValue(reader_ole(CallerVerifier.GetString2(-1144005608))) Then
-                        MemoEdit1.Text = CStr(reader_ole(CallerVerifier.GetString2(-1144005608)))
+                    If reader_ole.HasRows Then
+                        reader_ole.Read()
+                        LookUpEdit1.EditValue = AppHelper.ConvertToIntOrZero(reader_ole(CallerVerifier.GetString2(-1144033164)))
+                        TextEdit2.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583473)))
+                        TextEdit5.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583471)))
+                        TextEdit1.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583489)))
+                        MemoEdit3.Text = AppHelper.ToStringOrEmpty(reader_ole(CallerVerifier.GetString2(-1142583521)))
+                        TextEdit4.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583045)))
+                        TextEdit3.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583100)))
+                        If Not AppHelper.IsNullOrEmptyValue(reader_ole(CallerVerifier.GetString2(-1144005608))) Then
+                            MemoEdit1.Text = CStr(reader_ole(CallerVerifier.GetString2(-1144005608)))
+                        End If
+                        _firstRecordId = CInt(reader_ole(CallerVerifier.GetString2(-1142974386)))
+                        LookUpEdit2.EditValue = AppHelper.ConvertToIntOrZero(reader_ole(CallerVerifier.GetString2(-1142584334)))
+                        TextEdit7.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583135)))
+                        TextEdit6.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583157)))
+                        TextEdit8.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583151)))
+                        MemoEdit4.Text = AppHelper.ToStringOrEmpty(reader_ole(CallerVerifier.GetString2(-1142583183)))
+                        TextEdit10.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583203)))
+                        TextEdit9.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583234)))
+                        If Not AppHelper.IsNullOrEmptyValue(reader_ole(CallerVerifier.GetString2(-1144005203))) Then
+                            MemoEdit2.Text = CStr(reader_ole(CallerVerifier.GetString2(-1144005203)))
+                        End If
+                        ProfileId = CInt(reader_ole(CallerVerifier.GetString2(-1142583269)))
+                        TextEdit11.Text = CStr(reader_ole(CallerVerifier.GetString2(-1144115105)))
+                        TextEdit12.Text = CStr(reader_ole(CallerVerifier.GetString2(-1144110634)))
+                        TextEdit13.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142582807)))
+                        TextEdit14.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142582797)))
                     End If
-                    _firstRecordId = CInt(reader_ole(CallerVerifier.GetString2(-1142974386)))
-                    LookUpEdit2.EditValue = AppHelper.ConvertToIntOrZero(reader_ole(CallerVerifier.GetString2(-1142584334)))
-                    TextEdit7.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583135)))
-                    TextEdit6.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583157)))
-                    TextEdit8.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583151)))
-                    MemoEdit4.Text = AppHelper.ToStringOrEmpty(reader_ole(CallerVerifier.GetString2(-1142583183)))
-                    TextEdit10.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583203)))
-                    TextEdit9.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142583234)))
-                    If Not AppHelper.IsNullOrEmptyValue(reader_ole(CallerVerifier.GetString2(-1144005203))) Then
-                        MemoEdit2.Text = CStr(reader_ole(CallerVerifier.GetString2(-1144005203)))
-                    End If
-                    ProfileId = CInt(reader_ole(CallerVerifier.GetString2(-1142583269)))
-                    TextEdit11.Text = CStr(reader_ole(CallerVerifier.GetString2(-1144115105)))
-                    TextEdit12.Text = CStr(reader_ole(CallerVerifier.GetString2(-1144110634)))
-                    TextEdit13.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142582807)))
-                    TextEdit14.Text = CStr(reader_ole(CallerVerifier.GetString2(-1142582797)))
-                End If
                 Finally
-                reader_ole.Close()
+                    reader_ole.Close()
                 End Try
                 reader_ole = Nothing
             End If

@@ -26,38 +26,38 @@ Public NotInheritable Class CopyForm
                     Query = "SELECT * FROM [SolbetorBase_DocPassivi] Order By [Anno] Desc"
                     Reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, Query, True)
                     Try
-                    If Reader.HasRows Then
-                        While Reader.Read
-                            ' CBool throws on a DBNull flag. That aborts the whole run into the
-                            ' Catch, and folders already created stay on disk.
-                            If CBool(Reader.Item("Rilevante")) Then
-                                Folder = AppHelper.CombinePathSegments(PathEdit.Text, AppHelper.ReplaceKnownTokens(CStr(Reader.Item("Anno")), "0^%"))
-                                If Not System.IO.Directory.Exists(Folder) Then
-                                    My.Computer.FileSystem.CreateDirectory(Folder)
-                                End If
-                                ' The DocAllegato value is the loop's upper bound, and each index
-                                ' picks a column by name. For example, a value of 2 reads
-                                ' DocAllegato1 and DocAllegato2. With 0 the row gets only its year
-                                ' folder.
-                                For i = 1 To Reader.Item("DocAllegato")
-                                    FolderByAnno = AppHelper.CombinePathSegments(Folder, AppHelper.ReplaceKnownTokens(CStr(Reader.Item("DocAllegato" & i.ToString.Trim)), "0^%"))
-                                    If Not System.IO.Directory.Exists(FolderByAnno) Then
-                                        My.Computer.FileSystem.CreateDirectory(FolderByAnno)
+                        If Reader.HasRows Then
+                            While Reader.Read
+                                ' CBool throws on a DBNull flag. That aborts the whole run into the
+                                ' Catch, and folders already created stay on disk.
+                                If CBool(Reader.Item("Rilevante")) Then
+                                    Folder = AppHelper.CombinePathSegments(PathEdit.Text, AppHelper.ReplaceKnownTokens(CStr(Reader.Item("Anno")), "0^%"))
+                                    If Not System.IO.Directory.Exists(Folder) Then
+                                        My.Computer.FileSystem.CreateDirectory(Folder)
                                     End If
-                                    ' The Id is built as index, attachment folder path and Tipo
-                                    ' joined by underscores. Quotes are doubled so they stay
-                                    ' inside the literal. For example, i=2, folder D:\Out\2023\A
-                                    ' and Tipo F give '2_D:\Out\2023\A_F'.
-                                    Query = "SELECT * FROM [SolbetorBase_DocPassivi] WHERE Id='" & i.ToString.Trim & "_" & FolderByAnno.Replace("'", "''") & "_" & Reader.Item("Tipo").ToString.Replace("'", "''") & "'"
-                                    ' The statement always runs through DataAccess2, even in the
-                                    ' SqlClient branch.
-                                    DataAccess2.ExecuteNonQueryWithProgress(Query, "", 0, 30)
-                                Next
-                            End If
-                        End While
-                        Reader.Close()
-                        Reader = Nothing
-                    End If
+                                    ' The DocAllegato value is the loop's upper bound, and each index
+                                    ' picks a column by name. For example, a value of 2 reads
+                                    ' DocAllegato1 and DocAllegato2. With 0 the row gets only its year
+                                    ' folder.
+                                    For i = 1 To Reader.Item("DocAllegato")
+                                        FolderByAnno = AppHelper.CombinePathSegments(Folder, AppHelper.ReplaceKnownTokens(CStr(Reader.Item("DocAllegato" & i.ToString.Trim)), "0^%"))
+                                        If Not System.IO.Directory.Exists(FolderByAnno) Then
+                                            My.Computer.FileSystem.CreateDirectory(FolderByAnno)
+                                        End If
+                                        ' The Id is built as index, attachment folder path and Tipo
+                                        ' joined by underscores. Quotes are doubled so they stay
+                                        ' inside the literal. For example, i=2, folder D:\Out\2023\A
+                                        ' and Tipo F give '2_D:\Out\2023\A_F'.
+                                        Query = "SELECT * FROM [SolbetorBase_DocPassivi] WHERE Id='" & i.ToString.Trim & "_" & FolderByAnno.Replace("'", "''") & "_" & Reader.Item("Tipo").ToString.Replace("'", "''") & "'"
+                                        ' The statement always runs through DataAccess2, even in the
+                                        ' SqlClient branch.
+                                        DataAccess2.ExecuteNonQueryWithProgress(Query, "", 0, 30)
+                                    Next
+                                End If
+                            End While
+                            Reader.Close()
+                            Reader = Nothing
+                        End If
                     Finally
                         If Reader IsNot Nothing Then Reader.Close()
                     End Try
@@ -69,26 +69,26 @@ Public NotInheritable Class CopyForm
                     Query = "SELECT * FROM [SolbetorBase_DocPassivi] Order By [Anno] Desc"
                     Reader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, Query, True)
                     Try
-                    If Reader.HasRows Then
-                        While Reader.Read
-                            If CBool(Reader.Item("Rilevante")) Then
-                                Folder = AppHelper.CombinePathSegments(PathEdit.Text, AppHelper.ReplaceKnownTokens(CStr(Reader.Item("Anno")), "0^%"))
-                                If Not System.IO.Directory.Exists(Folder) Then
-                                    My.Computer.FileSystem.CreateDirectory(Folder)
-                                End If
-                                For i = 1 To Reader.Item("DocAllegato")
-                                    FolderByAnno = AppHelper.CombinePathSegments(Folder, AppHelper.ReplaceKnownTokens(CStr(Reader.Item("DocAllegato" & i.ToString.Trim)), "0^%"))
-                                    If Not System.IO.Directory.Exists(FolderByAnno) Then
-                                        My.Computer.FileSystem.CreateDirectory(FolderByAnno)
+                        If Reader.HasRows Then
+                            While Reader.Read
+                                If CBool(Reader.Item("Rilevante")) Then
+                                    Folder = AppHelper.CombinePathSegments(PathEdit.Text, AppHelper.ReplaceKnownTokens(CStr(Reader.Item("Anno")), "0^%"))
+                                    If Not System.IO.Directory.Exists(Folder) Then
+                                        My.Computer.FileSystem.CreateDirectory(Folder)
                                     End If
-                                    Query = "SELECT * FROM [SolbetorBase_DocPassivi] WHERE Id='" & i.ToString.Trim & "_" & FolderByAnno.Replace("'", "''") & "_" & Reader.Item("Tipo").ToString.Replace("'", "''") & "'"
-                                    DataAccess2.ExecuteNonQueryWithProgress(Query, "", 0, 30)
-                                Next
-                            End If
-                        End While
-                        Reader.Close()
-                        Reader = Nothing
-                    End If
+                                    For i = 1 To Reader.Item("DocAllegato")
+                                        FolderByAnno = AppHelper.CombinePathSegments(Folder, AppHelper.ReplaceKnownTokens(CStr(Reader.Item("DocAllegato" & i.ToString.Trim)), "0^%"))
+                                        If Not System.IO.Directory.Exists(FolderByAnno) Then
+                                            My.Computer.FileSystem.CreateDirectory(FolderByAnno)
+                                        End If
+                                        Query = "SELECT * FROM [SolbetorBase_DocPassivi] WHERE Id='" & i.ToString.Trim & "_" & FolderByAnno.Replace("'", "''") & "_" & Reader.Item("Tipo").ToString.Replace("'", "''") & "'"
+                                        DataAccess2.ExecuteNonQueryWithProgress(Query, "", 0, 30)
+                                    Next
+                                End If
+                            End While
+                            Reader.Close()
+                            Reader = Nothing
+                        End If
                     Finally
                         If Reader IsNot Nothing Then Reader.Close()
                     End Try

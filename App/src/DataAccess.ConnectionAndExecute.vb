@@ -125,35 +125,35 @@ Partial Public NotInheritable Class DataAccess
             ' The subkey is opened read-only. A missing key returns empty, and denied access
             ' throws, which also ends in empty.
             Using regKey As Microsoft.Win32.RegistryKey = oReg_key.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, False)
-            If regKey Is Nothing Then Return String.Empty
-            If (aDatabase = String.Empty) Then
-                aDatabase = regKey.GetValue("DB_Name", String.Empty)
-            End If
-            If aServer.ToUpper.EndsWith("SDF") Then
-                Return ComposeConnectionString(regKey.GetValue("DbPath", String.Empty), aServer)
-            End If
+                If regKey Is Nothing Then Return String.Empty
+                If (aDatabase = String.Empty) Then
+                    aDatabase = regKey.GetValue("DB_Name", String.Empty)
+                End If
+                If aServer.ToUpper.EndsWith("SDF") Then
+                    Return ComposeConnectionString(regKey.GetValue("DbPath", String.Empty), aServer)
+                End If
 
-            ' SQL_Use 0 (the default) means SQL login with SQL_User (default "sa") and the stored
-            ' password. Any other value uses integrated security.
-            If regKey.GetValue("SQL_Use", 0) = 0 Then
-                ControlTypeName = "Provider=SQLOLEDB.1;Initial Catalog=" & aDatabase & ";data source=" & aServer _
-                                                & ";User ID=" & regKey.GetValue("SQL_User", "sa") _
-                                                & ";" & "Password=" & DecryptIfNeeded(regKey.GetValue("SQL_Pass", String.Empty)) _
-                                                & ";"
-            Else
-                ControlTypeName = "Integrated security=sspi;Initial Catalog=" & aDatabase _
-                                                & ";data source=" & aServer & ";User ID=sa;Password=;"
-            End If
-            If (aPort = 0) Then
-                ' A SQL_Port value that is not numeric fails the Integer conversion, so the whole
-                ' result becomes empty.
-                aPort = regKey.GetValue("SQL_Port", "1433")
-            End If
-            ' The part before ends in ';', so the result has ";;port=". For example server SRV,
-            ' database Sales, SQL_Use 1 and no SQL_Port give "...Initial Catalog=Sales;data
-            ' source=SRV;User ID=sa;Password=;;port=1433;".
-            ControlTypeName &= ";port=" & aPort.ToString & ";"
-            Return ControlTypeName
+                ' SQL_Use 0 (the default) means SQL login with SQL_User (default "sa") and the stored
+                ' password. Any other value uses integrated security.
+                If regKey.GetValue("SQL_Use", 0) = 0 Then
+                    ControlTypeName = "Provider=SQLOLEDB.1;Initial Catalog=" & aDatabase & ";data source=" & aServer _
+                                                    & ";User ID=" & regKey.GetValue("SQL_User", "sa") _
+                                                    & ";" & "Password=" & DecryptIfNeeded(regKey.GetValue("SQL_Pass", String.Empty)) _
+                                                    & ";"
+                Else
+                    ControlTypeName = "Integrated security=sspi;Initial Catalog=" & aDatabase _
+                                                    & ";data source=" & aServer & ";User ID=sa;Password=;"
+                End If
+                If (aPort = 0) Then
+                    ' A SQL_Port value that is not numeric fails the Integer conversion, so the whole
+                    ' result becomes empty.
+                    aPort = regKey.GetValue("SQL_Port", "1433")
+                End If
+                ' The part before ends in ';', so the result has ";;port=". For example server SRV,
+                ' database Sales, SQL_Use 1 and no SQL_Port give "...Initial Catalog=Sales;data
+                ' source=SRV;User ID=sa;Password=;;port=1433;".
+                ControlTypeName &= ";port=" & aPort.ToString & ";"
+                Return ControlTypeName
             End Using
         Catch
             Return String.Empty
@@ -169,29 +169,29 @@ Partial Public NotInheritable Class DataAccess
                 oReg_key = Microsoft.Win32.Registry.CurrentUser
             End If
             Using regKey As Microsoft.Win32.RegistryKey = oReg_key.OpenSubKey(CallerVerifier.GetString2(-1144517296) & RegistryPath, False)
-            If regKey Is Nothing Then Return String.Empty
-            If (aDatabase = String.Empty) Then
-                aDatabase = regKey.GetValue("DB_Name", String.Empty)
-            End If
-            ' This flag is read from SettingsKey, not from regKey. When it is 0 or missing, no
-            ' connection string is built.
-            If (SettingsKey.GetValue("UsingSqlEmbeded", 0) = 0) Then Return String.Empty
-            ' IsUsingDefaultDbServer True forces integrated security whatever SQL_Use says. This
-            ' string has no data source part.
-            If (regKey.GetValue("SQL_Use", 0) = 0 And IsUsingDefaultDbServer = False) Then
-                ControlTypeName = "Provider=SQLOLEDB.1;Initial Catalog=" & aDatabase _
-                                                & ";User ID=" & regKey.GetValue("SQL_User", "sa") _
-                                                & ";" & "Password=" & DecryptIfNeeded(regKey.GetValue("SQL_Pass", String.Empty)) _
-                                                & ";"
-            Else
-                ControlTypeName = "Integrated security=sspi;Initial Catalog=" & aDatabase _
-                                                & ";User ID=sa;Password=;"
-            End If
+                If regKey Is Nothing Then Return String.Empty
+                If (aDatabase = String.Empty) Then
+                    aDatabase = regKey.GetValue("DB_Name", String.Empty)
+                End If
+                ' This flag is read from SettingsKey, not from regKey. When it is 0 or missing, no
+                ' connection string is built.
+                If (SettingsKey.GetValue("UsingSqlEmbeded", 0) = 0) Then Return String.Empty
+                ' IsUsingDefaultDbServer True forces integrated security whatever SQL_Use says. This
+                ' string has no data source part.
+                If (regKey.GetValue("SQL_Use", 0) = 0 And IsUsingDefaultDbServer = False) Then
+                    ControlTypeName = "Provider=SQLOLEDB.1;Initial Catalog=" & aDatabase _
+                                                    & ";User ID=" & regKey.GetValue("SQL_User", "sa") _
+                                                    & ";" & "Password=" & DecryptIfNeeded(regKey.GetValue("SQL_Pass", String.Empty)) _
+                                                    & ";"
+                Else
+                    ControlTypeName = "Integrated security=sspi;Initial Catalog=" & aDatabase _
+                                                    & ";User ID=sa;Password=;"
+                End If
 
-            ' The port is appended as stored, with no numeric conversion, and defaults to 49921
-            ' here.
-            ControlTypeName += ";port=" & regKey.GetValue("SQL_Port", "49921") & ";"
-            Return ControlTypeName
+                ' The port is appended as stored, with no numeric conversion, and defaults to 49921
+                ' here.
+                ControlTypeName += ";port=" & regKey.GetValue("SQL_Port", "49921") & ";"
+                Return ControlTypeName
             End Using
         Catch
             Return String.Empty

@@ -190,47 +190,47 @@ Partial Public NotInheritable Class DataAccess
             sc = New ServiceController(servicename)
             Using sc
 
-            Dim m As String 'status now
-            Try
-                ' ServiceController does not check the name on construction. Reading Status is the
-                ' first step that fails for an unknown service, which is why it has its own
-                ' handler returning False.
-                m = sc.Status.ToString
-            Catch ex As Exception
-                If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144514275) + ex.Message + CallerVerifier.GetString2(-1144186110), logView, Nothing, String.Empty, True)
-                If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144514275) + ex.Message.ToString + CallerVerifier.GetString2(-1144186110))
-                Return False
-            End Try
-
-            notice = CallerVerifier.GetString2(-1144515976) + servicename + CallerVerifier.GetString2(-1144513838) + m
-            GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
-
-#Region "code"
-
-            ' Only Running or StartPending leads to a stop. Any other state skips to the
-            ' confirmation and returns True.
-            If sc.Status.Equals(ServiceControllerStatus.Running) Or sc.Status.Equals(ServiceControllerStatus.StartPending) Then
+                Dim m As String 'status now
                 Try
-                    notice = CallerVerifier.GetString2(-1144513888) + servicename
-                    GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
-
-                    sc.Stop()
-                    ' Waits with no timeout, so a service that never reaches Stopped blocks the
-                    ' calling thread.
-                    sc.WaitForStatus(ServiceControllerStatus.Stopped)
-
-                    notice = CallerVerifier.GetString2(-1144513918) + servicename + CallerVerifier.GetString2(-1144513897) + sc.Status.ToString
-                    GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
+                    ' ServiceController does not check the name on construction. Reading Status is the
+                    ' first step that fails for an unknown service, which is why it has its own
+                    ' handler returning False.
+                    m = sc.Status.ToString
                 Catch ex As Exception
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144513952) + servicename + CallerVerifier.GetString2(-1144118488) + ex.Message.ToString, logView, Nothing, String.Empty, True)
-                    If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513952) + ex.Message.ToString)
+                    If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144514275) + ex.Message + CallerVerifier.GetString2(-1144186110), logView, Nothing, String.Empty, True)
+                    If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144514275) + ex.Message.ToString + CallerVerifier.GetString2(-1144186110))
                     Return False
                 End Try
-            End If
 
-            If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513957) + servicename + CallerVerifier.GetString2(-1144514042))
+                notice = CallerVerifier.GetString2(-1144515976) + servicename + CallerVerifier.GetString2(-1144513838) + m
+                GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
 
-#End Region
+    #Region "code"
+
+                ' Only Running or StartPending leads to a stop. Any other state skips to the
+                ' confirmation and returns True.
+                If sc.Status.Equals(ServiceControllerStatus.Running) Or sc.Status.Equals(ServiceControllerStatus.StartPending) Then
+                    Try
+                        notice = CallerVerifier.GetString2(-1144513888) + servicename
+                        GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
+
+                        sc.Stop()
+                        ' Waits with no timeout, so a service that never reaches Stopped blocks the
+                        ' calling thread.
+                        sc.WaitForStatus(ServiceControllerStatus.Stopped)
+
+                        notice = CallerVerifier.GetString2(-1144513918) + servicename + CallerVerifier.GetString2(-1144513897) + sc.Status.ToString
+                        GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
+                    Catch ex As Exception
+                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144513952) + servicename + CallerVerifier.GetString2(-1144118488) + ex.Message.ToString, logView, Nothing, String.Empty, True)
+                        If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513952) + ex.Message.ToString)
+                        Return False
+                    End Try
+                End If
+
+                If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513957) + servicename + CallerVerifier.GetString2(-1144514042))
+
+    #End Region
             End Using
 
             Return True
@@ -257,48 +257,48 @@ Partial Public NotInheritable Class DataAccess
             sc = New ServiceController(servicename)
             Using sc
 
-            Dim m As String 'status now
-            Try
-                m = sc.Status.ToString
-            Catch ex As Exception
-                If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144514275) + ex.Message + CallerVerifier.GetString2(-1144186110), logView, Nothing, String.Empty, True)
-                If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144514275) + ex.Message.ToString + CallerVerifier.GetString2(-1144186110))
-                Return False
-            End Try
-
-            notice = CallerVerifier.GetString2(-1144515976) + servicename + CallerVerifier.GetString2(-1144513838) + m
-            GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
-
-#Region "code"
-
-            ' Stopped and StopPending lead to a start, Paused to a continue. A service already running or
-            ' starting skips to the confirmation and returns True.
-            If sc.Status.Equals(ServiceControllerStatus.Stopped) Or sc.Status.Equals(ServiceControllerStatus.StopPending) Or sc.Status.Equals(ServiceControllerStatus.Paused) Then
+                Dim m As String 'status now
                 Try
-                    notice = CallerVerifier.GetString2(-1144513587) + servicename
-                    GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
-
-                    If sc.Status.Equals(ServiceControllerStatus.Paused) Then
-                        sc.Continue()
-                    Else
-                        If sc.Status.Equals(ServiceControllerStatus.StopPending) Then sc.WaitForStatus(ServiceControllerStatus.Stopped)
-                        sc.Start()
-                    End If
-                    ' Waits with no timeout until the service reports Running.
-                    sc.WaitForStatus(ServiceControllerStatus.Running)
-
-                    notice = CallerVerifier.GetString2(-1144513918) + servicename + CallerVerifier.GetString2(-1144513897) + sc.Status.ToString
-                    GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
+                    m = sc.Status.ToString
                 Catch ex As Exception
-                    If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144513618) + servicename + CallerVerifier.GetString2(-1144118488) + ex.Message.ToString, logView, Nothing, String.Empty, True)
-                    If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513618) + servicename + CallerVerifier.GetString2(-1144118488) + ex.Message.ToString)
+                    If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144514275) + ex.Message + CallerVerifier.GetString2(-1144186110), logView, Nothing, String.Empty, True)
+                    If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144514275) + ex.Message.ToString + CallerVerifier.GetString2(-1144186110))
                     Return False
                 End Try
-            End If
 
-            If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513957) + servicename + CallerVerifier.GetString2(-1144118488) + TranslationModule.Translate(CallerVerifier.GetString2(-1144513664)))
+                notice = CallerVerifier.GetString2(-1144515976) + servicename + CallerVerifier.GetString2(-1144513838) + m
+                GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
 
-#End Region
+    #Region "code"
+
+                ' Stopped and StopPending lead to a start, Paused to a continue. A service already running or
+                ' starting skips to the confirmation and returns True.
+                If sc.Status.Equals(ServiceControllerStatus.Stopped) Or sc.Status.Equals(ServiceControllerStatus.StopPending) Or sc.Status.Equals(ServiceControllerStatus.Paused) Then
+                    Try
+                        notice = CallerVerifier.GetString2(-1144513587) + servicename
+                        GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
+
+                        If sc.Status.Equals(ServiceControllerStatus.Paused) Then
+                            sc.Continue()
+                        Else
+                            If sc.Status.Equals(ServiceControllerStatus.StopPending) Then sc.WaitForStatus(ServiceControllerStatus.Stopped)
+                            sc.Start()
+                        End If
+                        ' Waits with no timeout until the service reports Running.
+                        sc.WaitForStatus(ServiceControllerStatus.Running)
+
+                        notice = CallerVerifier.GetString2(-1144513918) + servicename + CallerVerifier.GetString2(-1144513897) + sc.Status.ToString
+                        GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
+                    Catch ex As Exception
+                        If Not logView Is Nothing Then GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144513618) + servicename + CallerVerifier.GetString2(-1144118488) + ex.Message.ToString, logView, Nothing, String.Empty, True)
+                        If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513618) + servicename + CallerVerifier.GetString2(-1144118488) + ex.Message.ToString)
+                        Return False
+                    End Try
+                End If
+
+                If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513957) + servicename + CallerVerifier.GetString2(-1144118488) + TranslationModule.Translate(CallerVerifier.GetString2(-1144513664)))
+
+    #End Region
             End Using
 
             Return True
@@ -388,41 +388,41 @@ Partial Public NotInheritable Class DataAccess
             ' recordId is an Integer, so only selectClause and tableName carry free text into it.
             ControlTypeName = selectClause + CallerVerifier.GetString2(-1144519935) + tableName + CallerVerifier.GetString2(-1144252835) & recordId & CallerVerifier.GetString2(-1144100262)
             Using r As SqlClient.SqlDataReader = ExecuteQueryReader(ConnectionString, ControlTypeName, True)
-            Dim i As Integer
-            Dim m As Integer
-            Dim p As Integer
+                Dim i As Integer
+                Dim m As Integer
+                Dim p As Integer
 
-            If r.HasRows Then
-                ' Every row is read, so with more than one row the last row's values win.
-                Do While r.Read()
-                    For i = 0 To r.FieldCount - 1
-                        ' Columns are matched to list slots by name through fieldNames. Columns
-                        ' not named there are skipped. values must be at least as long as
-                        ' fieldNames.
-                        m = fieldNames.IndexOf(r.GetName(i))
-                        If m > -1 Then
-                            ' DBNull.ToString gives an empty string, which IsDate rejects, so
-                            ' nulls fall through to the next branch even though the date test
-                            ' comes first. A date text of 19 characters with dateLength 10 keeps
-                            ' its first 10 characters. A dateLength longer than the text throws,
-                            ' and the catch below leaves the rest of the list as it was.
-                            If IsDate(r(i).ToString) And r(i).ToString.Length >= 10 Then
-                                values(m) = r(i).ToString.Substring(0, dateLength)
-                            ElseIf r(i) Is DBNull.Value Then
-                                values(m) = defaultValue
-                            Else
-                                values(m) = IIf(r(i).ToString = CallerVerifier.GetString2(-1144519918), String.Empty, r(i).ToString)
+                If r.HasRows Then
+                    ' Every row is read, so with more than one row the last row's values win.
+                    Do While r.Read()
+                        For i = 0 To r.FieldCount - 1
+                            ' Columns are matched to list slots by name through fieldNames. Columns
+                            ' not named there are skipped. values must be at least as long as
+                            ' fieldNames.
+                            m = fieldNames.IndexOf(r.GetName(i))
+                            If m > -1 Then
+                                ' DBNull.ToString gives an empty string, which IsDate rejects, so
+                                ' nulls fall through to the next branch even though the date test
+                                ' comes first. A date text of 19 characters with dateLength 10 keeps
+                                ' its first 10 characters. A dateLength longer than the text throws,
+                                ' and the catch below leaves the rest of the list as it was.
+                                If IsDate(r(i).ToString) And r(i).ToString.Length >= 10 Then
+                                    values(m) = r(i).ToString.Substring(0, dateLength)
+                                ElseIf r(i) Is DBNull.Value Then
+                                    values(m) = defaultValue
+                                Else
+                                    values(m) = IIf(r(i).ToString = CallerVerifier.GetString2(-1144519918), String.Empty, r(i).ToString)
+                                End If
                             End If
-                        End If
+                        Next
+                    Loop
+                Else
+                    ' When no row matches, every slot gets the same placeholder and defaultValue is
+                    ' not used.
+                    For p = 0 To values.Count - 1
+                        values(p) = CallerVerifier.GetString2(-1144224437)
                     Next
-                Loop
-            Else
-                ' When no row matches, every slot gets the same placeholder and defaultValue is
-                ' not used.
-                For p = 0 To values.Count - 1
-                    values(p) = CallerVerifier.GetString2(-1144224437)
-                Next
-            End If
+                End If
             End Using
 
         Catch ex As Exception
@@ -443,27 +443,27 @@ Partial Public NotInheritable Class DataAccess
 
             ControlTypeName = selectClause + CallerVerifier.GetString2(-1144519935) + tableName + CallerVerifier.GetString2(-1144252835) & recordId & CallerVerifier.GetString2(-1144100262)
             Using r As SqlClient.SqlDataReader = OpenReader(connString, ControlTypeName)
-            Dim i As Integer
-            Dim m As Integer
-            If r.HasRows Then
-                Do While r.Read()
-                    ' Here columns are matched by position. values must not be longer than the
-                    ' reader's field count, or the out-of-range read stops the fill part way.
-                    For i = 0 To values.Count - 1
-                        If IsDate(r(i).ToString) And r(i).ToString.Length >= 10 Then
-                            values(i) = r(i).ToString.Substring(0, dateLength)
-                        ElseIf r(i) Is DBNull.Value Then
-                            values(i) = defaultValue
-                        Else
-                            values(i) = IIf(r(i).ToString = CallerVerifier.GetString2(-1144519918), String.Empty, r(i).ToString)
-                        End If
+                Dim i As Integer
+                Dim m As Integer
+                If r.HasRows Then
+                    Do While r.Read()
+                        ' Here columns are matched by position. values must not be longer than the
+                        ' reader's field count, or the out-of-range read stops the fill part way.
+                        For i = 0 To values.Count - 1
+                            If IsDate(r(i).ToString) And r(i).ToString.Length >= 10 Then
+                                values(i) = r(i).ToString.Substring(0, dateLength)
+                            ElseIf r(i) Is DBNull.Value Then
+                                values(i) = defaultValue
+                            Else
+                                values(i) = IIf(r(i).ToString = CallerVerifier.GetString2(-1144519918), String.Empty, r(i).ToString)
+                            End If
+                        Next
+                    Loop
+                Else
+                    For m = 0 To values.Count - 1
+                        values(m) = CallerVerifier.GetString2(-1144224437)
                     Next
-                Loop
-            Else
-                For m = 0 To values.Count - 1
-                    values(m) = CallerVerifier.GetString2(-1144224437)
-                Next
-            End If
+                End If
             End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -378,213 +378,213 @@ Public NotInheritable Class DataEntryForm
                 If DataAccess.IsDirty = True Then
                     Dim baglto As New SqlClient.SqlConnection(DataAccess.ConnectionString)
                     Try
-                    Dim komtr As New SqlClient.SqlCommand
-                    Dim hucreSayac As Integer
-                    Dim urunId As Integer
-                    Dim kdvOrani As Decimal
-                    If baglto.State = ConnectionState.Closed Then
-                        baglto.Open()
-                    End If
-                    Dim transactionbaglnti As SqlClient.SqlTransaction
-                    transactionbaglnti = baglto.BeginTransaction()
-                    ' The command must carry the transaction; ADO.NET throws when a command runs
-                    ' on a connection with a pending transaction but none set.
-                    komtr.Connection = baglto
-                    komtr.Transaction = transactionbaglnti
-                    bakiyeSql = "Select hesapplanId From TB_HESAP_PLANI where hesapplanKodu=@hesapplanKodu"
-                    komtr.CommandText = bakiyeSql
-                    komtr.Parameters.AddWithValue("@hesapplanKodu", NameLookup.EditValue.ToString)
-                    ' When no account has this code, ExecuteScalar gives Nothing and CInt turns it
-                    ' into 0. The picked value is then used directly as the account id.
-                    hesapplanToId = CInt(komtr.ExecuteScalar)
-                    komtr.Parameters.Clear()
-                    If hesapplanToId = 0 Then
-                        hesapplanToId = CInt(NameLookup.EditValue)
-                    End If
-                    bakiyeSql = "Select hesapplanAdi From TB_HESAP_PLANI where hesapplanId='" & hesapplanToId.ToString & "'"
-                    komtr.CommandText = bakiyeSql
-                    hesapplanToAdi = CStr(komtr.ExecuteScalar)
-                    bakiyeSql = "Select COUNT(*) From TB_Hesap_plan_iliski where righthesapplanId='" & hesapplanToId.ToString & "'"
-                    komtr.CommandText = bakiyeSql
-                    ' CBool turns any count above zero into True; hesapTipi below is worked out
-                    ' the same way.
-                    hesapTipiAnaTransfer = CBool(komtr.ExecuteScalar)
-                    bakiyeSql = "Select COUNT(*) From TB_Hesap_plan_iliski where lefthesapplanId='" & hesapplanToId.ToString & "'"
-                    komtr.CommandText = bakiyeSql
-                    hesapTipi = CBool(komtr.ExecuteScalar)
-                    bakiyeSql = "Select COUNT(CarilerId) From TB_CARILER where CarilerHesapId='" & bakiyeTipi.ToString & "' "
-                    komtr.CommandText = bakiyeSql
-                    coutCaris = CInt(komtr.ExecuteScalar)
-                    ' This stops before any row is inserted when no current account is linked to
-                    ' the chosen account id.
-                    If coutCaris = 0 Then
-                        XtraMessageBox.Show(String.Format(TranslationModule.Translate("Çıkış kamestasyonunu {0} id numaralı bir cariye bağlı değil."), bakiyeTipi), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        Exit Sub
-                    End If
-                    ' The next entry number is the highest existing one plus one, for example 41
-                    ' gives 42. Otherwise the number is stored as NULL and the counterparty name
-                    ' is left empty.
-                    If hesapTipiAnaTransfer = True Then
-                        bakiyeSql = "Select MAX(girisNumaralHesap) From TB_HESAPLAR where HesapPlan='" & hesapplanToId.ToString & "'"
+                        Dim komtr As New SqlClient.SqlCommand
+                        Dim hucreSayac As Integer
+                        Dim urunId As Integer
+                        Dim kdvOrani As Decimal
+                        If baglto.State = ConnectionState.Closed Then
+                            baglto.Open()
+                        End If
+                        Dim transactionbaglnti As SqlClient.SqlTransaction
+                        transactionbaglnti = baglto.BeginTransaction()
+                        ' The command must carry the transaction; ADO.NET throws when a command runs
+                        ' on a connection with a pending transaction but none set.
+                        komtr.Connection = baglto
+                        komtr.Transaction = transactionbaglnti
+                        bakiyeSql = "Select hesapplanId From TB_HESAP_PLANI where hesapplanKodu=@hesapplanKodu"
                         komtr.CommandText = bakiyeSql
-                        sqlinew = CInt(komtr.ExecuteScalar)
-                        sqlinew += 1
-                    Else
-                        hesapplanToAdi = String.Empty
-                        sqlinew = 0
-                    End If
-                    ' A business id of 0 is stored as NULL in the insert below.
-                    bakiyeSql = "Select hesapplanIsletmeId From TB_HESAP_PLANI where hesapplanKodu=@hesapplanKodu"
-                    komtr.CommandText = bakiyeSql
-                    komtr.Parameters.AddWithValue("@hesapplanKodu", NameLookup.EditValue.ToString)
-                    for_isletme_id = CInt(komtr.ExecuteScalar)
-                    komtr.Parameters.Clear()
-                    ' The header starts with quantity 0, status 1 and approval 0. Totals and user
-                    ' columns are filled in after the detail lines.
-                    bakiyeSql = "Insert Into TB_SERVICE_STOCK_INVOICE_DEMAND (ardemCariId,ardemCariSayisi,ardemHesapId,ardemMuhattap,ardemNumarasi,ardemTarihi,ardemSaati,ardemMiktar,ardemBaslik,ardemMalzeme,ardemIsletmeId,ardemDurumNu,ardemOnay) Select " & bakiyeTipi.ToString & "," & coutCaris.ToString & ", " & sayiDegeri(NameLookup.EditValue) & ",'" & AppHelper.EscapeQuotes(hesapplanToAdi) & "'," & IIf(sqlinew = 0, "NULL", sqlinew.ToString) & ",'" & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & "','" & AppHelper.GetTimeOfDayText() & "',0," & "'" & AppHelper.EscapeQuotes(icerikTur) & "','" & AppHelper.EscapeQuotes(depoGirisTipi) & "'," & IIf(for_isletme_id = 0, "NULL", for_isletme_id.ToString) & ",1" & ",0"
-                    ' SCOPE_IDENTITY returns the id of the header row inserted in this scope, so
-                    ' it runs in the same batch as the header insert, before any detail insert.
-                    komtr.CommandText = bakiyeSql & "; Select SCOPE_IDENTITY()"
-                    belgeId = CInt(komtr.ExecuteScalar)
-                    If belgeId > 0 Then
-                        For hucreSayac = 0 To DataView.DataRowCount - 1
-                            'malzeme hareketleri girilecektir
-                            If Convert.ToDecimal(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar")) > 0 Then
-                                urunId = CInt(DataView.GetRowCellValue(hucreSayac, "Ürün İd"))
-                                ' The last price is the highest value in the chosen currency
-                                ' column over all waybill lines of the product.
-                                bakiyeSql = "Select ISNULL(MAX(" & paraBirimiTipiBelirle() & "),0) From TB_WAYBILL_DETAIL where irsaliyeDetailProductId='" & urunId & "'"
-                                komtr.CommandText = bakiyeSql
-                                sonFiyat = CDec(komtr.ExecuteScalar)
-                                ' The INSERT lists fifteen columns, and each step below appends
-                                ' exactly one value in the same order: demand, product, name,
-                                ' unit, shelf, VAT rate, quantity, unit price, VAT-included price,
-                                ' amount, VAT, total, extra cost, discount, VAT-included flag. If
-                                ' a step appends nothing, the values no longer line up with the
-                                ' columns.
-                                sqlgon = "Insert Into TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL (aremDetDemandId,ardemDetPruductId,ardemDetUrunAdi,ardemDetBirimId,ardemDetRafId,ardemDetKdvOrani,ardemDetMiktar,ardemDetBirimFiyat,ardemDetKdvDahilFiyat,ardemDetTutar,ardemDetKdvTutari,ardemDetToplam,ardemDetEkMaliyet,ardemDetIskonto,ardemDetKdvDahil) Select " & belgeId.ToString & "," & urunId
-                                bakiyeSql = "Select UrunAdi From TB_PRODUCT where UrunId='" & urunId & "'"
-                                komtr.CommandText = bakiyeSql
-                                urunAdi = CStr(komtr.ExecuteScalar)
-                                sqlgon = sqlgon & ",'" & AppHelper.EscapeQuotes(urunAdi) & "'"
-                                bakiyeSql = "Select UrunBirimId From TB_PRODUCT where UrunId='" & urunId & "'"
-                                komtr.CommandText = bakiyeSql
-                                Try
-                                    birimId = CInt(komtr.ExecuteScalar)
-                                    sqlgon = sqlgon & "," & birimId.ToString
-                                Catch
-                                    XtraMessageBox.Show(String.Format(TranslationModule.Translate("{0} ürününün birim bilgisi bulunamadı."), urunAdi), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                                    sqlgon = sqlgon & ",NULL"
-                                End Try
-                                Try
-                                    bakiyeSql = "Select " & DataAccess.BuildQualifiedPath("UrunRafId", "False") & " From TB_PRODUCT where UrunId='" & urunId & "'"
+                        komtr.Parameters.AddWithValue("@hesapplanKodu", NameLookup.EditValue.ToString)
+                        ' When no account has this code, ExecuteScalar gives Nothing and CInt turns it
+                        ' into 0. The picked value is then used directly as the account id.
+                        hesapplanToId = CInt(komtr.ExecuteScalar)
+                        komtr.Parameters.Clear()
+                        If hesapplanToId = 0 Then
+                            hesapplanToId = CInt(NameLookup.EditValue)
+                        End If
+                        bakiyeSql = "Select hesapplanAdi From TB_HESAP_PLANI where hesapplanId='" & hesapplanToId.ToString & "'"
+                        komtr.CommandText = bakiyeSql
+                        hesapplanToAdi = CStr(komtr.ExecuteScalar)
+                        bakiyeSql = "Select COUNT(*) From TB_Hesap_plan_iliski where righthesapplanId='" & hesapplanToId.ToString & "'"
+                        komtr.CommandText = bakiyeSql
+                        ' CBool turns any count above zero into True; hesapTipi below is worked out
+                        ' the same way.
+                        hesapTipiAnaTransfer = CBool(komtr.ExecuteScalar)
+                        bakiyeSql = "Select COUNT(*) From TB_Hesap_plan_iliski where lefthesapplanId='" & hesapplanToId.ToString & "'"
+                        komtr.CommandText = bakiyeSql
+                        hesapTipi = CBool(komtr.ExecuteScalar)
+                        bakiyeSql = "Select COUNT(CarilerId) From TB_CARILER where CarilerHesapId='" & bakiyeTipi.ToString & "' "
+                        komtr.CommandText = bakiyeSql
+                        coutCaris = CInt(komtr.ExecuteScalar)
+                        ' This stops before any row is inserted when no current account is linked to
+                        ' the chosen account id.
+                        If coutCaris = 0 Then
+                            XtraMessageBox.Show(String.Format(TranslationModule.Translate("Çıkış kamestasyonunu {0} id numaralı bir cariye bağlı değil."), bakiyeTipi), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Exit Sub
+                        End If
+                        ' The next entry number is the highest existing one plus one, for example 41
+                        ' gives 42. Otherwise the number is stored as NULL and the counterparty name
+                        ' is left empty.
+                        If hesapTipiAnaTransfer = True Then
+                            bakiyeSql = "Select MAX(girisNumaralHesap) From TB_HESAPLAR where HesapPlan='" & hesapplanToId.ToString & "'"
+                            komtr.CommandText = bakiyeSql
+                            sqlinew = CInt(komtr.ExecuteScalar)
+                            sqlinew += 1
+                        Else
+                            hesapplanToAdi = String.Empty
+                            sqlinew = 0
+                        End If
+                        ' A business id of 0 is stored as NULL in the insert below.
+                        bakiyeSql = "Select hesapplanIsletmeId From TB_HESAP_PLANI where hesapplanKodu=@hesapplanKodu"
+                        komtr.CommandText = bakiyeSql
+                        komtr.Parameters.AddWithValue("@hesapplanKodu", NameLookup.EditValue.ToString)
+                        for_isletme_id = CInt(komtr.ExecuteScalar)
+                        komtr.Parameters.Clear()
+                        ' The header starts with quantity 0, status 1 and approval 0. Totals and user
+                        ' columns are filled in after the detail lines.
+                        bakiyeSql = "Insert Into TB_SERVICE_STOCK_INVOICE_DEMAND (ardemCariId,ardemCariSayisi,ardemHesapId,ardemMuhattap,ardemNumarasi,ardemTarihi,ardemSaati,ardemMiktar,ardemBaslik,ardemMalzeme,ardemIsletmeId,ardemDurumNu,ardemOnay) Select " & bakiyeTipi.ToString & "," & coutCaris.ToString & ", " & sayiDegeri(NameLookup.EditValue) & ",'" & AppHelper.EscapeQuotes(hesapplanToAdi) & "'," & IIf(sqlinew = 0, "NULL", sqlinew.ToString) & ",'" & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & "','" & AppHelper.GetTimeOfDayText() & "',0," & "'" & AppHelper.EscapeQuotes(icerikTur) & "','" & AppHelper.EscapeQuotes(depoGirisTipi) & "'," & IIf(for_isletme_id = 0, "NULL", for_isletme_id.ToString) & ",1" & ",0"
+                        ' SCOPE_IDENTITY returns the id of the header row inserted in this scope, so
+                        ' it runs in the same batch as the header insert, before any detail insert.
+                        komtr.CommandText = bakiyeSql & "; Select SCOPE_IDENTITY()"
+                        belgeId = CInt(komtr.ExecuteScalar)
+                        If belgeId > 0 Then
+                            For hucreSayac = 0 To DataView.DataRowCount - 1
+                                'malzeme hareketleri girilecektir
+                                If Convert.ToDecimal(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar")) > 0 Then
+                                    urunId = CInt(DataView.GetRowCellValue(hucreSayac, "Ürün İd"))
+                                    ' The last price is the highest value in the chosen currency
+                                    ' column over all waybill lines of the product.
+                                    bakiyeSql = "Select ISNULL(MAX(" & paraBirimiTipiBelirle() & "),0) From TB_WAYBILL_DETAIL where irsaliyeDetailProductId='" & urunId & "'"
                                     komtr.CommandText = bakiyeSql
-                                    ' birimId is reused here for the shelf id, and a shelf id of 0
-                                    ' is stored as NULL.
-                                    birimId = CInt(komtr.ExecuteScalar)
-                                    sqlgon += "," & IIf(birimId = 0, "NULL", birimId.ToString)
-                                Catch ex As Exception
-                                    GridHelper.ShowTimedAlert("Raf bilgisi okunamadı: " & ex.Message.ToString, 10000)
-                                    sqlgon += ",NULL"
-                                End Try
-                                ' EditionName is appended to the column name, so it decides which
-                                ' VAT rate column of the product is read.
-                                bakiyeSql = "Select UrunKdvOrani" & MainMenuHelper.EditionName & " From TB_PRODUCT where TB_PRODUCT.UrunId='" & urunId & "'"
+                                    sonFiyat = CDec(komtr.ExecuteScalar)
+                                    ' The INSERT lists fifteen columns, and each step below appends
+                                    ' exactly one value in the same order: demand, product, name,
+                                    ' unit, shelf, VAT rate, quantity, unit price, VAT-included price,
+                                    ' amount, VAT, total, extra cost, discount, VAT-included flag. If
+                                    ' a step appends nothing, the values no longer line up with the
+                                    ' columns.
+                                    sqlgon = "Insert Into TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL (aremDetDemandId,ardemDetPruductId,ardemDetUrunAdi,ardemDetBirimId,ardemDetRafId,ardemDetKdvOrani,ardemDetMiktar,ardemDetBirimFiyat,ardemDetKdvDahilFiyat,ardemDetTutar,ardemDetKdvTutari,ardemDetToplam,ardemDetEkMaliyet,ardemDetIskonto,ardemDetKdvDahil) Select " & belgeId.ToString & "," & urunId
+                                    bakiyeSql = "Select UrunAdi From TB_PRODUCT where UrunId='" & urunId & "'"
+                                    komtr.CommandText = bakiyeSql
+                                    urunAdi = CStr(komtr.ExecuteScalar)
+                                    sqlgon = sqlgon & ",'" & AppHelper.EscapeQuotes(urunAdi) & "'"
+                                    bakiyeSql = "Select UrunBirimId From TB_PRODUCT where UrunId='" & urunId & "'"
+                                    komtr.CommandText = bakiyeSql
+                                    Try
+                                        birimId = CInt(komtr.ExecuteScalar)
+                                        sqlgon = sqlgon & "," & birimId.ToString
+                                    Catch
+                                        XtraMessageBox.Show(String.Format(TranslationModule.Translate("{0} ürününün birim bilgisi bulunamadı."), urunAdi), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                        sqlgon = sqlgon & ",NULL"
+                                    End Try
+                                    Try
+                                        bakiyeSql = "Select " & DataAccess.BuildQualifiedPath("UrunRafId", "False") & " From TB_PRODUCT where UrunId='" & urunId & "'"
+                                        komtr.CommandText = bakiyeSql
+                                        ' birimId is reused here for the shelf id, and a shelf id of 0
+                                        ' is stored as NULL.
+                                        birimId = CInt(komtr.ExecuteScalar)
+                                        sqlgon += "," & IIf(birimId = 0, "NULL", birimId.ToString)
+                                    Catch ex As Exception
+                                        GridHelper.ShowTimedAlert("Raf bilgisi okunamadı: " & ex.Message.ToString, 10000)
+                                        sqlgon += ",NULL"
+                                    End Try
+                                    ' EditionName is appended to the column name, so it decides which
+                                    ' VAT rate column of the product is read.
+                                    bakiyeSql = "Select UrunKdvOrani" & MainMenuHelper.EditionName & " From TB_PRODUCT where TB_PRODUCT.UrunId='" & urunId & "'"
+                                    komtr.CommandText = bakiyeSql
+                                    kdvOrani = CDec(komtr.ExecuteScalar)
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(kdvOrani))
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar")))
+                                    birimFiyat = sonFiyat
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(birimFiyat))
+                                    ' The VAT-included price is left unrounded, for example 100 at 18
+                                    ' gives 118.
+                                    kdvDahilFiyat = birimFiyat + birimFiyat * kdvOrani / 100
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(kdvDahilFiyat))
+                                    maliyetBedel = birimFiyat * Convert.ToDecimal(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar"))
+                                    iskonto = 0
+                                    ' With price 12.345, quantity 1, VAT 18 and RoundingDigits 2, net is 12.35
+                                    ' (AwayFromZero), VAT is 12.35 × 0.18 = 2.223, which rounds to
+                                    ' 2.22, and the total is 14.57.
+                                    netTutar = Math.Round(maliyetBedel - iskonto, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
+                                    maliyetKDV = Math.Round(netTutar * (kdvOrani / 100), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
+                                    maliyetTLKDV = Math.Round(netTutar + maliyetKDV, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetBedel))
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetKDV))
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetTLKDV))
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(ekMaliyet))
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(iskonto))
+                                    ' When hesapTipi is True, this path writes ExportFolderName as the
+                                    ' VAT-included flag, where the Access path writes "True".
+                                    sqlgon += " ,'" & IIf(hesapTipi, DataAccess.ExportFolderName, "False") & "'"
+                                    komtr.CommandText = sqlgon
+                                    komtr.ExecuteNonQuery()
+                                End If
+                            Next
+                            If hesapTipiAnaTransfer = True Then
+                                ' The last-number counter is only raised, never lowered, because of
+                                ' the "<" condition.
+                                bakiyeSql = "Update TB_HESAP_PLANI set hesapplanSonNumara=" & sqlinew & " where hesapplanId=" & hesapplanToId.ToString & " and hesapplanSonNumara<" & sqlinew & ";"
                                 komtr.CommandText = bakiyeSql
-                                kdvOrani = CDec(komtr.ExecuteScalar)
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(kdvOrani))
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar")))
-                                birimFiyat = sonFiyat
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(birimFiyat))
-                                ' The VAT-included price is left unrounded, for example 100 at 18
-                                ' gives 118.
-                                kdvDahilFiyat = birimFiyat + birimFiyat * kdvOrani / 100
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(kdvDahilFiyat))
-                                maliyetBedel = birimFiyat * Convert.ToDecimal(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar"))
-                                iskonto = 0
-                                ' With price 12.345, quantity 1, VAT 18 and RoundingDigits 2, net is 12.35
-                                ' (AwayFromZero), VAT is 12.35 × 0.18 = 2.223, which rounds to
-                                ' 2.22, and the total is 14.57.
-                                netTutar = Math.Round(maliyetBedel - iskonto, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-                                maliyetKDV = Math.Round(netTutar * (kdvOrani / 100), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-                                maliyetTLKDV = Math.Round(netTutar + maliyetKDV, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetBedel))
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetKDV))
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetTLKDV))
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(ekMaliyet))
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(iskonto))
-                                ' When hesapTipi is True, this path writes ExportFolderName as the
-                                ' VAT-included flag, where the Access path writes "True".
-                                sqlgon += " ,'" & IIf(hesapTipi, DataAccess.ExportFolderName, "False") & "'"
-                                komtr.CommandText = sqlgon
                                 komtr.ExecuteNonQuery()
                             End If
-                        Next
-                        If hesapTipiAnaTransfer = True Then
-                            ' The last-number counter is only raised, never lowered, because of
-                            ' the "<" condition.
-                            bakiyeSql = "Update TB_HESAP_PLANI set hesapplanSonNumara=" & sqlinew & " where hesapplanId=" & hesapplanToId.ToString & " and hesapplanSonNumara<" & sqlinew & ";"
+                            ' FormLauncher.ColorSchemeIndex is written into every user-id column of
+                            ' the header.
+                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemLastUpdateUserId=" & FormLauncher.ColorSchemeIndex & ",ardemOlusturanId=" & FormLauncher.ColorSchemeIndex & ",ardemOnaylayanId=" & FormLauncher.ColorSchemeIndex & ",ardemSorumluId=" & FormLauncher.ColorSchemeIndex & ",ardemLastUpdateDate=GETDATE() where ardemId='" & belgeId.ToString & "'"
                             komtr.CommandText = bakiyeSql
                             komtr.ExecuteNonQuery()
+                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL set ardemDetLastUpdateUserId=" & FormLauncher.ColorSchemeIndex & " where aremDetDemandId=" & belgeId.ToString
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemDurumNu=1 where ardemId='" & belgeId.ToString & "' "
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                            ' Header totals are recomputed from the detail lines just inserted. With
+                            ' no lines, SUM gives NULL.
+                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemNetToplam=(Select SUM(ardemDetToplam) From TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL where aremDetDemandId=ardemId) where ardemId='" & belgeId.ToString & "'"
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemKdvToplam=(Select SUM(ardemDetKdvTutari) From TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL where aremDetDemandId=ardemId) where ardemId='" & belgeId.ToString & "'"
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemFirma='" & DataAccess.ExportFolderName & "' WHERE ardemId='" & belgeId.ToString & "'"
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                            ' The approval date, amounts and remaining quantities are set only when
+                            ' CodeChars(1) reads "True".
+                            If CStr(FormLauncher.CodeChars(1)) = "True" Then
+                                ' The approval date is set only if it is still empty.
+                                bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemOnayTarihi=GETDATE() where ardemId='" & belgeId.ToString & "' and ardemOnayTarihi is null"
+                                komtr.CommandText = bakiyeSql
+                                komtr.ExecuteNonQuery()
+                                ' PendingAmount is added to the pending amount and taken from the
+                                ' remaining amount, so their sum stays the same. For example, 50 moves
+                                ' 50 from remaining to pending.
+                                bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemBekleyenTutar=ardemBekleyenTutar+" & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & ",ardemKalanTutar=ardemKalanTutar-" & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & " where ardemId='" & belgeId.ToString & "'"
+                                komtr.CommandText = bakiyeSql
+                                komtr.ExecuteNonQuery()
+                                ' This also resets lines whose parent is this request; the Access path
+                                ' matches on the request id only.
+                                bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL set ardemDetKalan=ardemDetMiktar where aremDetDemandId='" & belgeId.ToString & "' or aremDetParentId='" & belgeId.ToString & "'"
+                                komtr.CommandText = bakiyeSql
+                                komtr.ExecuteNonQuery()
+                            End If
+                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemKdvDahil='" & IIf(hesapTipi, DataAccess.ExportFolderName, "False") & "' where ardemId='" & belgeId.ToString & "'"
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                        Else
+                            XtraMessageBox.Show(TranslationModule.Translate("Taleb Kaydı Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Exit Sub
                         End If
-                        ' FormLauncher.ColorSchemeIndex is written into every user-id column of
-                        ' the header.
-                        bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemLastUpdateUserId=" & FormLauncher.ColorSchemeIndex & ",ardemOlusturanId=" & FormLauncher.ColorSchemeIndex & ",ardemOnaylayanId=" & FormLauncher.ColorSchemeIndex & ",ardemSorumluId=" & FormLauncher.ColorSchemeIndex & ",ardemLastUpdateDate=GETDATE() where ardemId='" & belgeId.ToString & "'"
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL set ardemDetLastUpdateUserId=" & FormLauncher.ColorSchemeIndex & " where aremDetDemandId=" & belgeId.ToString
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemDurumNu=1 where ardemId='" & belgeId.ToString & "' "
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        ' Header totals are recomputed from the detail lines just inserted. With
-                        ' no lines, SUM gives NULL.
-                        bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemNetToplam=(Select SUM(ardemDetToplam) From TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL where aremDetDemandId=ardemId) where ardemId='" & belgeId.ToString & "'"
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemKdvToplam=(Select SUM(ardemDetKdvTutari) From TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL where aremDetDemandId=ardemId) where ardemId='" & belgeId.ToString & "'"
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemFirma='" & DataAccess.ExportFolderName & "' WHERE ardemId='" & belgeId.ToString & "'"
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        ' The approval date, amounts and remaining quantities are set only when
-                        ' CodeChars(1) reads "True".
-                        If CStr(FormLauncher.CodeChars(1)) = "True" Then
-                            ' The approval date is set only if it is still empty.
-                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemOnayTarihi=GETDATE() where ardemId='" & belgeId.ToString & "' and ardemOnayTarihi is null"
-                            komtr.CommandText = bakiyeSql
-                            komtr.ExecuteNonQuery()
-                            ' PendingAmount is added to the pending amount and taken from the
-                            ' remaining amount, so their sum stays the same. For example, 50 moves
-                            ' 50 from remaining to pending.
-                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemBekleyenTutar=ardemBekleyenTutar+" & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & ",ardemKalanTutar=ardemKalanTutar-" & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & " where ardemId='" & belgeId.ToString & "'"
-                            komtr.CommandText = bakiyeSql
-                            komtr.ExecuteNonQuery()
-                            ' This also resets lines whose parent is this request; the Access path
-                            ' matches on the request id only.
-                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL set ardemDetKalan=ardemDetMiktar where aremDetDemandId='" & belgeId.ToString & "' or aremDetParentId='" & belgeId.ToString & "'"
-                            komtr.CommandText = bakiyeSql
-                            komtr.ExecuteNonQuery()
-                        End If
-                        bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemKdvDahil='" & IIf(hesapTipi, DataAccess.ExportFolderName, "False") & "' where ardemId='" & belgeId.ToString & "'"
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                    Else
-                        XtraMessageBox.Show(TranslationModule.Translate("Taleb Kaydı Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                        Exit Sub
-                    End If
 
-                    Try
-                        ' The detail form is opened only after a successful commit.
-                        transactionbaglnti.Commit()
-                        FormLauncher.OpenGridDetail(Me, belgeId, Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
-                    Catch ex As Exception
-                        transactionbaglnti.Rollback()
-                        XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Finally
-                    End Try
+                        Try
+                            ' The detail form is opened only after a successful commit.
+                            transactionbaglnti.Commit()
+                            FormLauncher.OpenGridDetail(Me, belgeId, Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
+                        Catch ex As Exception
+                            transactionbaglnti.Rollback()
+                            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Finally
+                        End Try
                     Finally
                         baglto.Dispose()
                     End Try
@@ -592,176 +592,176 @@ Public NotInheritable Class DataEntryForm
                 Else
                     Dim baglto As New OleDb.OleDbConnection(DataAccess2.ConnectionString)
                     Try
-                    Dim komtr As New OleDb.OleDbCommand
-                    Dim hucreSayac As Integer
-                    Dim urunId As Integer
-                    Dim kdvOrani As Decimal
-                    If baglto.State = ConnectionState.Closed Then
-                        baglto.Open()
-                    End If
-                    Dim transactionbaglnti As OleDb.OleDbTransaction
-                    transactionbaglnti = baglto.BeginTransaction()
-                    komtr.Connection = baglto
-                    komtr.Transaction = transactionbaglnti
+                        Dim komtr As New OleDb.OleDbCommand
+                        Dim hucreSayac As Integer
+                        Dim urunId As Integer
+                        Dim kdvOrani As Decimal
+                        If baglto.State = ConnectionState.Closed Then
+                            baglto.Open()
+                        End If
+                        Dim transactionbaglnti As OleDb.OleDbTransaction
+                        transactionbaglnti = baglto.BeginTransaction()
+                        komtr.Connection = baglto
+                        komtr.Transaction = transactionbaglnti
 
-                    bakiyeSql = "Select TOP 1 hesapplanId From TB_HESAP_PLANI where hesapplanKodu=?"
-                    komtr.CommandText = bakiyeSql
-                    komtr.Parameters.AddWithValue("@hesapplanKodu", NameLookup.EditValue.ToString)
-                    hesapplanToId = CInt(komtr.ExecuteScalar)
-                    komtr.Parameters.Clear()
-                    If hesapplanToId = 0 Then
-                        hesapplanToId = CInt(NameLookup.EditValue)
-                    End If
-                    bakiyeSql = "Select TOP 1 hesapplanAdi From TB_HESAP_PLANI where hesapplanId='" & hesapplanToId.ToString & "'"
-                    komtr.CommandText = bakiyeSql
-                    hesapplanToAdi = CStr(komtr.ExecuteScalar)
-                    bakiyeSql = "Select COUNT(*) From TB_Hesap_plan_iliski where righthesapplanId='" & hesapplanToId.ToString & "'"
-                    komtr.CommandText = bakiyeSql
-                    hesapTipiAnaTransfer = CBool(komtr.ExecuteScalar)
-                    bakiyeSql = "Select COUNT(*) From TB_Hesap_plan_iliski where lefthesapplanId='" & hesapplanToId.ToString & "'"
-                    komtr.CommandText = bakiyeSql
-                    hesapTipi = CBool(komtr.ExecuteScalar)
-                    bakiyeSql = "Select COUNT(CarilerId) From TB_CARILER where CarilerHesapId='" & bakiyeTipi.ToString & "' "
-                    komtr.CommandText = bakiyeSql
-                    coutCaris = CInt(komtr.ExecuteScalar)
-                    If coutCaris = 0 Then
-                        XtraMessageBox.Show(String.Format(TranslationModule.Translate("Çıkış kamestasyonunu {0} id numaralı bir cariye bağlı değil."), bakiyeTipi), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        Exit Sub
-                    End If
-                    If hesapTipiAnaTransfer = True Then
-                        bakiyeSql = "Select MAX(girisNumaralHesap) From TB_HESAPLAR where HesapPlan='" & hesapplanToId.ToString & "'"
+                        bakiyeSql = "Select TOP 1 hesapplanId From TB_HESAP_PLANI where hesapplanKodu=?"
                         komtr.CommandText = bakiyeSql
-                        sqlinew = CInt(komtr.ExecuteScalar)
-                        sqlinew += 1
-                    Else
-                        hesapplanToAdi = String.Empty
-                        sqlinew = 0
-                    End If
-                    bakiyeSql = "Select TOP 1 hesapplanIsletmeId From TB_HESAP_PLANI where hesapplanKodu=?"
-                    komtr.CommandText = bakiyeSql
-                    komtr.Parameters.AddWithValue("@hesapplanKodu", NameLookup.EditValue.ToString)
-                    for_isletme_id = CInt(komtr.ExecuteScalar)
-                    komtr.Parameters.Clear()
-                    ' Access needs # around the date literal, where the SQL Server insert uses
-                    ' quotes.
-                    bakiyeSql = "Insert Into TB_SERVICE_STOCK_INVOICE_DEMAND (ardemCariId,ardemCariSayisi,ardemHesapId,ardemMuhattap,ardemNumarasi,ardemTarihi,ardemSaati,ardemMiktar,ardemBaslik,ardemMalzeme,ardemIsletmeId,ardemDurumNu,ardemOnay) Select " & bakiyeTipi.ToString & "," & coutCaris.ToString & ", " & sayiDegeri(NameLookup.EditValue) & ",'" & AppHelper.EscapeQuotes(hesapplanToAdi) & "'," & IIf(sqlinew = 0, "NULL", sqlinew.ToString) & ",#" & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & "#,'" & AppHelper.GetTimeOfDayText() & "',0," & "'" & AppHelper.EscapeQuotes(icerikTur) & "','" & AppHelper.EscapeQuotes(depoGirisTipi) & "'," & IIf(for_isletme_id = 0, "NULL", for_isletme_id.ToString) & ",1" & ",0"
-                    komtr.CommandText = bakiyeSql
-                    komtr.ExecuteNonQuery()
+                        komtr.Parameters.AddWithValue("@hesapplanKodu", NameLookup.EditValue.ToString)
+                        hesapplanToId = CInt(komtr.ExecuteScalar)
+                        komtr.Parameters.Clear()
+                        If hesapplanToId = 0 Then
+                            hesapplanToId = CInt(NameLookup.EditValue)
+                        End If
+                        bakiyeSql = "Select TOP 1 hesapplanAdi From TB_HESAP_PLANI where hesapplanId='" & hesapplanToId.ToString & "'"
+                        komtr.CommandText = bakiyeSql
+                        hesapplanToAdi = CStr(komtr.ExecuteScalar)
+                        bakiyeSql = "Select COUNT(*) From TB_Hesap_plan_iliski where righthesapplanId='" & hesapplanToId.ToString & "'"
+                        komtr.CommandText = bakiyeSql
+                        hesapTipiAnaTransfer = CBool(komtr.ExecuteScalar)
+                        bakiyeSql = "Select COUNT(*) From TB_Hesap_plan_iliski where lefthesapplanId='" & hesapplanToId.ToString & "'"
+                        komtr.CommandText = bakiyeSql
+                        hesapTipi = CBool(komtr.ExecuteScalar)
+                        bakiyeSql = "Select COUNT(CarilerId) From TB_CARILER where CarilerHesapId='" & bakiyeTipi.ToString & "' "
+                        komtr.CommandText = bakiyeSql
+                        coutCaris = CInt(komtr.ExecuteScalar)
+                        If coutCaris = 0 Then
+                            XtraMessageBox.Show(String.Format(TranslationModule.Translate("Çıkış kamestasyonunu {0} id numaralı bir cariye bağlı değil."), bakiyeTipi), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Exit Sub
+                        End If
+                        If hesapTipiAnaTransfer = True Then
+                            bakiyeSql = "Select MAX(girisNumaralHesap) From TB_HESAPLAR where HesapPlan='" & hesapplanToId.ToString & "'"
+                            komtr.CommandText = bakiyeSql
+                            sqlinew = CInt(komtr.ExecuteScalar)
+                            sqlinew += 1
+                        Else
+                            hesapplanToAdi = String.Empty
+                            sqlinew = 0
+                        End If
+                        bakiyeSql = "Select TOP 1 hesapplanIsletmeId From TB_HESAP_PLANI where hesapplanKodu=?"
+                        komtr.CommandText = bakiyeSql
+                        komtr.Parameters.AddWithValue("@hesapplanKodu", NameLookup.EditValue.ToString)
+                        for_isletme_id = CInt(komtr.ExecuteScalar)
+                        komtr.Parameters.Clear()
+                        ' Access needs # around the date literal, where the SQL Server insert uses
+                        ' quotes.
+                        bakiyeSql = "Insert Into TB_SERVICE_STOCK_INVOICE_DEMAND (ardemCariId,ardemCariSayisi,ardemHesapId,ardemMuhattap,ardemNumarasi,ardemTarihi,ardemSaati,ardemMiktar,ardemBaslik,ardemMalzeme,ardemIsletmeId,ardemDurumNu,ardemOnay) Select " & bakiyeTipi.ToString & "," & coutCaris.ToString & ", " & sayiDegeri(NameLookup.EditValue) & ",'" & AppHelper.EscapeQuotes(hesapplanToAdi) & "'," & IIf(sqlinew = 0, "NULL", sqlinew.ToString) & ",#" & AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()) & "#,'" & AppHelper.GetTimeOfDayText() & "',0," & "'" & AppHelper.EscapeQuotes(icerikTur) & "','" & AppHelper.EscapeQuotes(depoGirisTipi) & "'," & IIf(for_isletme_id = 0, "NULL", for_isletme_id.ToString) & ",1" & ",0"
+                        komtr.CommandText = bakiyeSql
+                        komtr.ExecuteNonQuery()
 
-                    ' @@IDENTITY returns the last identity made on this connection, so it must run
-                    ' right after the header insert and before the detail inserts.
-                    komtr.CommandText = "Select @@IDENTITY"
-                    belgeId = CInt(komtr.ExecuteScalar)
-                    If belgeId > 0 Then
-                        For hucreSayac = 0 To DataView.DataRowCount - 1
-                            'malzeme hareketleri girilecektir
-                            If Convert.ToDecimal(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar")) > 0 Then
-                                urunId = CInt(DataView.GetRowCellValue(hucreSayac, "Ürün İd"))
-                                ' Nulls in the price column count as 0 here before MAX is taken.
-                                bakiyeSql = "Select MAX(IIf(IsNull(" & paraBirimiTipiBelirle() & "),0," & paraBirimiTipiBelirle() & ")) From TB_WAYBILL_DETAIL where irsaliyeDetailProductId='" & urunId & "'"
-                                komtr.CommandText = bakiyeSql
-                                Dim sonFiyatDegeri As Object = komtr.ExecuteScalar
-                                sonFiyat = If(IsDBNull(sonFiyatDegeri), 0D, CDec(sonFiyatDegeri))
-                                sqlgon = "Insert Into TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL (aremDetDemandId,ardemDetPruductId,ardemDetUrunAdi,ardemDetBirimId,ardemDetRafId,ardemDetKdvOrani,ardemDetMiktar,ardemDetBirimFiyat,ardemDetKdvDahilFiyat,ardemDetTutar,ardemDetKdvTutari,ardemDetToplam,ardemDetEkMaliyet,ardemDetIskonto,ardemDetKdvDahil) Select " & belgeId.ToString & "," & urunId
-                                bakiyeSql = "Select TOP 1 UrunAdi From TB_PRODUCT where UrunId='" & urunId & "'"
-                                komtr.CommandText = bakiyeSql
-                                urunAdi = CStr(komtr.ExecuteScalar)
-                                sqlgon = sqlgon & ",'" & AppHelper.EscapeQuotes(urunAdi) & "'"
-                                bakiyeSql = "Select TOP 1 UrunBirimId From TB_PRODUCT where UrunId='" & urunId & "'"
-                                komtr.CommandText = bakiyeSql
-                                Try
-                                    birimId = CInt(komtr.ExecuteScalar)
-                                    sqlgon = sqlgon & "," & birimId.ToString
-                                Catch
-                                    XtraMessageBox.Show(String.Format(TranslationModule.Translate("{0} ürününün birim bilgisi bulunamadı."), urunAdi), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                                    sqlgon = sqlgon & ",NULL"
-                                End Try
-                                Try
-                                    bakiyeSql = "Select " & DataAccess.BuildQualifiedPath("UrunRafId", "False") & " From TB_PRODUCT where UrunId='" & urunId & "'"
+                        ' @@IDENTITY returns the last identity made on this connection, so it must run
+                        ' right after the header insert and before the detail inserts.
+                        komtr.CommandText = "Select @@IDENTITY"
+                        belgeId = CInt(komtr.ExecuteScalar)
+                        If belgeId > 0 Then
+                            For hucreSayac = 0 To DataView.DataRowCount - 1
+                                'malzeme hareketleri girilecektir
+                                If Convert.ToDecimal(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar")) > 0 Then
+                                    urunId = CInt(DataView.GetRowCellValue(hucreSayac, "Ürün İd"))
+                                    ' Nulls in the price column count as 0 here before MAX is taken.
+                                    bakiyeSql = "Select MAX(IIf(IsNull(" & paraBirimiTipiBelirle() & "),0," & paraBirimiTipiBelirle() & ")) From TB_WAYBILL_DETAIL where irsaliyeDetailProductId='" & urunId & "'"
                                     komtr.CommandText = bakiyeSql
-                                    birimId = CInt(komtr.ExecuteScalar)
-                                    sqlgon += "," & IIf(birimId = 0, "NULL", birimId.ToString)
-                                Catch ex As Exception
-                                    GridHelper.ShowTimedAlert("Raf bilgisi okunamadı: " & ex.Message.ToString, 10000)
-                                    sqlgon += ",NULL"
-                                End Try
-                                bakiyeSql = "Select UrunKdvOrani" & MainMenuHelper.EditionName & " From TB_PRODUCT where TB_PRODUCT.UrunId='" & urunId & "'"
+                                    Dim sonFiyatDegeri As Object = komtr.ExecuteScalar
+                                    sonFiyat = If(IsDBNull(sonFiyatDegeri), 0D, CDec(sonFiyatDegeri))
+                                    sqlgon = "Insert Into TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL (aremDetDemandId,ardemDetPruductId,ardemDetUrunAdi,ardemDetBirimId,ardemDetRafId,ardemDetKdvOrani,ardemDetMiktar,ardemDetBirimFiyat,ardemDetKdvDahilFiyat,ardemDetTutar,ardemDetKdvTutari,ardemDetToplam,ardemDetEkMaliyet,ardemDetIskonto,ardemDetKdvDahil) Select " & belgeId.ToString & "," & urunId
+                                    bakiyeSql = "Select TOP 1 UrunAdi From TB_PRODUCT where UrunId='" & urunId & "'"
+                                    komtr.CommandText = bakiyeSql
+                                    urunAdi = CStr(komtr.ExecuteScalar)
+                                    sqlgon = sqlgon & ",'" & AppHelper.EscapeQuotes(urunAdi) & "'"
+                                    bakiyeSql = "Select TOP 1 UrunBirimId From TB_PRODUCT where UrunId='" & urunId & "'"
+                                    komtr.CommandText = bakiyeSql
+                                    Try
+                                        birimId = CInt(komtr.ExecuteScalar)
+                                        sqlgon = sqlgon & "," & birimId.ToString
+                                    Catch
+                                        XtraMessageBox.Show(String.Format(TranslationModule.Translate("{0} ürününün birim bilgisi bulunamadı."), urunAdi), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                                        sqlgon = sqlgon & ",NULL"
+                                    End Try
+                                    Try
+                                        bakiyeSql = "Select " & DataAccess.BuildQualifiedPath("UrunRafId", "False") & " From TB_PRODUCT where UrunId='" & urunId & "'"
+                                        komtr.CommandText = bakiyeSql
+                                        birimId = CInt(komtr.ExecuteScalar)
+                                        sqlgon += "," & IIf(birimId = 0, "NULL", birimId.ToString)
+                                    Catch ex As Exception
+                                        GridHelper.ShowTimedAlert("Raf bilgisi okunamadı: " & ex.Message.ToString, 10000)
+                                        sqlgon += ",NULL"
+                                    End Try
+                                    bakiyeSql = "Select UrunKdvOrani" & MainMenuHelper.EditionName & " From TB_PRODUCT where TB_PRODUCT.UrunId='" & urunId & "'"
+                                    komtr.CommandText = bakiyeSql
+                                    kdvOrani = CDec(komtr.ExecuteScalar)
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(kdvOrani))
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar")))
+                                    birimFiyat = sonFiyat
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(birimFiyat))
+                                    kdvDahilFiyat = birimFiyat + birimFiyat * kdvOrani / 100
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(kdvDahilFiyat))
+                                    maliyetBedel = birimFiyat * Convert.ToDecimal(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar"))
+                                    iskonto = 0
+                                    netTutar = Math.Round(maliyetBedel - iskonto, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
+                                    maliyetKDV = Math.Round(netTutar * (kdvOrani / 100), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
+                                    maliyetTLKDV = Math.Round(netTutar + maliyetKDV, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetBedel))
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetKDV))
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetTLKDV))
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(ekMaliyet))
+                                    sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(iskonto))
+                                    sqlgon += " ,'" & IIf(hesapTipi, "True", "False") & "'"
+                                    komtr.CommandText = sqlgon
+                                    komtr.ExecuteNonQuery()
+                                End If
+                            Next
+                            If hesapTipiAnaTransfer = True Then
+                                bakiyeSql = "Update TB_HESAP_PLANI set hesapplanSonNumara=" & sqlinew & " where hesapplanId=" & hesapplanToId.ToString & " and hesapplanSonNumara<" & sqlinew & ";"
                                 komtr.CommandText = bakiyeSql
-                                kdvOrani = CDec(komtr.ExecuteScalar)
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(kdvOrani))
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar")))
-                                birimFiyat = sonFiyat
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(birimFiyat))
-                                kdvDahilFiyat = birimFiyat + birimFiyat * kdvOrani / 100
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(kdvDahilFiyat))
-                                maliyetBedel = birimFiyat * Convert.ToDecimal(DataView.GetRowCellValue(hucreSayac, "Bekleyen Miktar"))
-                                iskonto = 0
-                                netTutar = Math.Round(maliyetBedel - iskonto, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-                                maliyetKDV = Math.Round(netTutar * (kdvOrani / 100), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-                                maliyetTLKDV = Math.Round(netTutar + maliyetKDV, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetBedel))
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetKDV))
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(maliyetTLKDV))
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(ekMaliyet))
-                                sqlgon = sqlgon & "," & AppHelper.NormalizeDecimalPoint(CStr(iskonto))
-                                sqlgon += " ,'" & IIf(hesapTipi, "True", "False") & "'"
-                                komtr.CommandText = sqlgon
                                 komtr.ExecuteNonQuery()
                             End If
-                        Next
-                        If hesapTipiAnaTransfer = True Then
-                            bakiyeSql = "Update TB_HESAP_PLANI set hesapplanSonNumara=" & sqlinew & " where hesapplanId=" & hesapplanToId.ToString & " and hesapplanSonNumara<" & sqlinew & ";"
+                            ' Nz falls back to ColorSchemeIndex when the first argument is null.
+                            bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemLastUpdateUserId=" & FormLauncher.ColorSchemeIndex & ", ardemOlusturanId=" & FormLauncher.ColorSchemeIndex & ", ardemOnaylayanId=" & FormLauncher.ColorSchemeIndex & ", ardemSorumluId=Nz(" & DataAccess.BuildQualifiedPath("ardemSorumluId", "False") & "," & FormLauncher.ColorSchemeIndex & "), ardemLastUpdateDate=Now() WHERE ardemId='" & belgeId.ToString & "'"
                             komtr.CommandText = bakiyeSql
                             komtr.ExecuteNonQuery()
+                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL set ardemDetLastUpdateUserId=" & FormLauncher.ColorSchemeIndex & " where aremDetDemandId=" & belgeId.ToString
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                            bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemDurumNu=1 WHERE ardemId='" & belgeId.ToString & "'"
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                            ' DSum is Access's domain aggregate; its criteria string is built per row
+                            ' from ardemId.
+                            bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemNetToplam=DSum('ardemDetToplam','TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL','aremDetDemandId=' & ardemId) WHERE ardemId='" & belgeId.ToString & "'"
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                            bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemKdvToplam=DSum('ardemDetKdvTutari','TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL','aremDetDemandId=' & ardemId) WHERE ardemId='" & belgeId.ToString & "' AND ardemDurumNu=1"
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                            If CStr(FormLauncher.CodeChars(1)) = "True" Then
+                                bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemOnayTarihi=Now() WHERE ardemId='" & belgeId.ToString & "' and ardemOnayTarihi is null"
+                                komtr.CommandText = bakiyeSql
+                                komtr.ExecuteNonQuery()
+                                bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemBekleyenTutar=ardemBekleyenTutar+" & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & ", ardemKalanTutar=ardemKalanTutar-" & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & " WHERE ardemId='" & belgeId.ToString & "'"
+                                komtr.CommandText = bakiyeSql
+                                komtr.ExecuteNonQuery()
+                                bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL SET ardemDetKalan=ardemDetMiktar WHERE aremDetDemandId='" & belgeId.ToString & "'"
+                                komtr.CommandText = bakiyeSql
+                                komtr.ExecuteNonQuery()
+                            End If
+                            bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemKdvDahil='" & IIf(hesapTipi, "True", "False") & "' where ardemId='" & belgeId.ToString & "'"
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                            bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemLastUpdateDate=Now() WHERE ardemId='" & belgeId.ToString & "'"
+                            komtr.CommandText = bakiyeSql
+                            komtr.ExecuteNonQuery()
+                        Else
+                            XtraMessageBox.Show(TranslationModule.Translate("Taleb Kaydı Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Exit Sub
                         End If
-                        ' Nz falls back to ColorSchemeIndex when the first argument is null.
-                        bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemLastUpdateUserId=" & FormLauncher.ColorSchemeIndex & ", ardemOlusturanId=" & FormLauncher.ColorSchemeIndex & ", ardemOnaylayanId=" & FormLauncher.ColorSchemeIndex & ", ardemSorumluId=Nz(" & DataAccess.BuildQualifiedPath("ardemSorumluId", "False") & "," & FormLauncher.ColorSchemeIndex & "), ardemLastUpdateDate=Now() WHERE ardemId='" & belgeId.ToString & "'"
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL set ardemDetLastUpdateUserId=" & FormLauncher.ColorSchemeIndex & " where aremDetDemandId=" & belgeId.ToString
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemDurumNu=1 WHERE ardemId='" & belgeId.ToString & "'"
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        ' DSum is Access's domain aggregate; its criteria string is built per row
-                        ' from ardemId.
-                        bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemNetToplam=DSum('ardemDetToplam','TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL','aremDetDemandId=' & ardemId) WHERE ardemId='" & belgeId.ToString & "'"
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemKdvToplam=DSum('ardemDetKdvTutari','TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL','aremDetDemandId=' & ardemId) WHERE ardemId='" & belgeId.ToString & "' AND ardemDurumNu=1"
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        If CStr(FormLauncher.CodeChars(1)) = "True" Then
-                            bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemOnayTarihi=Now() WHERE ardemId='" & belgeId.ToString & "' and ardemOnayTarihi is null"
-                            komtr.CommandText = bakiyeSql
-                            komtr.ExecuteNonQuery()
-                            bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemBekleyenTutar=ardemBekleyenTutar+" & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & ", ardemKalanTutar=ardemKalanTutar-" & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & " WHERE ardemId='" & belgeId.ToString & "'"
-                            komtr.CommandText = bakiyeSql
-                            komtr.ExecuteNonQuery()
-                            bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND_DETAIL SET ardemDetKalan=ardemDetMiktar WHERE aremDetDemandId='" & belgeId.ToString & "'"
-                            komtr.CommandText = bakiyeSql
-                            komtr.ExecuteNonQuery()
-                        End If
-                        bakiyeSql = "Update TB_SERVICE_STOCK_INVOICE_DEMAND set ardemKdvDahil='" & IIf(hesapTipi, "True", "False") & "' where ardemId='" & belgeId.ToString & "'"
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                        bakiyeSql = "UPDATE TB_SERVICE_STOCK_INVOICE_DEMAND SET ardemLastUpdateDate=Now() WHERE ardemId='" & belgeId.ToString & "'"
-                        komtr.CommandText = bakiyeSql
-                        komtr.ExecuteNonQuery()
-                    Else
-                        XtraMessageBox.Show(TranslationModule.Translate("Taleb Kaydı Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                        Exit Sub
-                    End If
 
-                    Try
-                        transactionbaglnti.Commit()
-                        FormLauncher.OpenGridDetail(Me, belgeId, Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
-                    Catch ex As Exception
-                        transactionbaglnti.Rollback()
-                        XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Finally
-                    End Try
+                        Try
+                            transactionbaglnti.Commit()
+                            FormLauncher.OpenGridDetail(Me, belgeId, Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
+                        Catch ex As Exception
+                            transactionbaglnti.Rollback()
+                            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Finally
+                        End Try
                     Finally
                         baglto.Dispose()
                     End Try

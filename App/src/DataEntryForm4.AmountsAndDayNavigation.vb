@@ -273,37 +273,37 @@ Partial Public NotInheritable Class DataEntryForm4
 
                 If DataAccess.IsLocalMode Then
                     Using dataReader_mysql As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, strData, True)
-                    ' Only the first row is read. With no rows, the dates and quantity keep their
-                    ' current values.
-                    If dataReader_mysql.HasRows Then
-                        dataReader_mysql.Read()
-                        LookUp34.EditValue = dataReader_mysql(CallerVerifier.GetString2(-1144216835))
-                        TextEdit_QtyPerDay.EditValue = dataReader_mysql(CallerVerifier.GetString2(-1144216835))
-                        EditTime_StartFromDate.DateTime = dataReader_mysql(CallerVerifier.GetString2(-1144104745))
-                        ' A null end date falls back to the start date, so the range is then zero
-                        ' days.
-                        If dataReader_mysql(CallerVerifier.GetString2(-1144179718)) Is DBNull.Value Then
-                            FoDate_0.DateTime = dataReader_mysql(CallerVerifier.GetString2(-1144104745))
-                        Else
-                            FoDate_0.DateTime = dataReader_mysql(CallerVerifier.GetString2(-1144179718))
+                        ' Only the first row is read. With no rows, the dates and quantity keep their
+                        ' current values.
+                        If dataReader_mysql.HasRows Then
+                            dataReader_mysql.Read()
+                            LookUp34.EditValue = dataReader_mysql(CallerVerifier.GetString2(-1144216835))
+                            TextEdit_QtyPerDay.EditValue = dataReader_mysql(CallerVerifier.GetString2(-1144216835))
+                            EditTime_StartFromDate.DateTime = dataReader_mysql(CallerVerifier.GetString2(-1144104745))
+                            ' A null end date falls back to the start date, so the range is then zero
+                            ' days.
+                            If dataReader_mysql(CallerVerifier.GetString2(-1144179718)) Is DBNull.Value Then
+                                FoDate_0.DateTime = dataReader_mysql(CallerVerifier.GetString2(-1144104745))
+                            Else
+                                FoDate_0.DateTime = dataReader_mysql(CallerVerifier.GetString2(-1144179718))
+                            End If
                         End If
-                    End If
-                    dataReader_mysql.Close()
+                        dataReader_mysql.Close()
                     End Using
                 Else
                     Using dataReader_SQL As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strData, True)
-                    If dataReader_SQL.HasRows Then
-                        dataReader_SQL.Read()
-                        LookUp34.EditValue = dataReader_SQL(CallerVerifier.GetString2(-1144216835))
-                        TextEdit_QtyPerDay.EditValue = dataReader_SQL(CallerVerifier.GetString2(-1144216835))
-                        EditTime_StartFromDate.DateTime = dataReader_SQL(CallerVerifier.GetString2(-1144104745))
-                        If dataReader_SQL(CallerVerifier.GetString2(-1144179718)) Is DBNull.Value Then
-                            FoDate_0.DateTime = dataReader_SQL(CallerVerifier.GetString2(-1144104745))
-                        Else
-                            FoDate_0.DateTime = dataReader_SQL(CallerVerifier.GetString2(-1144179718))
+                        If dataReader_SQL.HasRows Then
+                            dataReader_SQL.Read()
+                            LookUp34.EditValue = dataReader_SQL(CallerVerifier.GetString2(-1144216835))
+                            TextEdit_QtyPerDay.EditValue = dataReader_SQL(CallerVerifier.GetString2(-1144216835))
+                            EditTime_StartFromDate.DateTime = dataReader_SQL(CallerVerifier.GetString2(-1144104745))
+                            If dataReader_SQL(CallerVerifier.GetString2(-1144179718)) Is DBNull.Value Then
+                                FoDate_0.DateTime = dataReader_SQL(CallerVerifier.GetString2(-1144104745))
+                            Else
+                                FoDate_0.DateTime = dataReader_SQL(CallerVerifier.GetString2(-1144179718))
+                            End If
                         End If
-                    End If
-                    dataReader_SQL.Close()
+                        dataReader_SQL.Close()
                     End Using
                 End If
                 ' The quantity is set to 1 before the second query. If that query returns no row,
@@ -314,24 +314,24 @@ Partial Public NotInheritable Class DataEntryForm4
 
                 If DataAccess.IsLocalMode Then
                     Using data_mysql As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, strData, True)
-                    If data_mysql.HasRows Then
-                        data_mysql.Read()
-                        Spin13.EditValue = data_mysql(CallerVerifier.GetString2(-1144126548))
-                        RateThreeText.EditValue = data_mysql(CallerVerifier.GetString2(-1144212110))
-                        Memo7.EditValue = data_mysql(CallerVerifier.GetString2(-1143416655))
-                    End If
-                    data_mysql.Close()
+                        If data_mysql.HasRows Then
+                            data_mysql.Read()
+                            Spin13.EditValue = data_mysql(CallerVerifier.GetString2(-1144126548))
+                            RateThreeText.EditValue = data_mysql(CallerVerifier.GetString2(-1144212110))
+                            Memo7.EditValue = data_mysql(CallerVerifier.GetString2(-1143416655))
+                        End If
+                        data_mysql.Close()
                     End Using
 
                 Else
                     Using data_sql As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strData, True)
-                    If data_sql.HasRows Then
-                        data_sql.Read()
-                        Spin13.EditValue = data_sql(CallerVerifier.GetString2(-1144126548))
-                        RateThreeText.EditValue = data_sql(CallerVerifier.GetString2(-1144212110))
-                        Memo7.EditValue = data_sql(CallerVerifier.GetString2(-1143416655))
-                    End If
-                    data_sql.Close()
+                        If data_sql.HasRows Then
+                            data_sql.Read()
+                            Spin13.EditValue = data_sql(CallerVerifier.GetString2(-1144126548))
+                            RateThreeText.EditValue = data_sql(CallerVerifier.GetString2(-1144212110))
+                            Memo7.EditValue = data_sql(CallerVerifier.GetString2(-1143416655))
+                        End If
+                        data_sql.Close()
                     End Using
                 End If
 

@@ -217,33 +217,33 @@ Partial Public NotInheritable Class DataEntryForm4
                 If DataAccess.IsDirty Then
                     Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
                     Try
-                    ' Only the first row is used. When no row comes back, the fields keep their
-                    ' previous contents.
-                    If reader.HasRows Then
-                        reader.Read()
-                        SearchText.Text = CStr(reader(CallerVerifier.GetString2(-1144295887)))
-                        ' Tag keeps the raw column value next to its string form in Text.
-                        SearchText.Tag = reader(CallerVerifier.GetString2(-1144295887))
-                        NameText.EditValue = reader(CallerVerifier.GetString2(-1143027133))
-                        StatusLookUp.EditValue = reader(CallerVerifier.GetString2(-1144296947))
-                    End If
+                        ' Only the first row is used. When no row comes back, the fields keep their
+                        ' previous contents.
+                        If reader.HasRows Then
+                            reader.Read()
+                            SearchText.Text = CStr(reader(CallerVerifier.GetString2(-1144295887)))
+                            ' Tag keeps the raw column value next to its string form in Text.
+                            SearchText.Tag = reader(CallerVerifier.GetString2(-1144295887))
+                            NameText.EditValue = reader(CallerVerifier.GetString2(-1143027133))
+                            StatusLookUp.EditValue = reader(CallerVerifier.GetString2(-1144296947))
+                        End If
                     Finally
-                    reader.Close()
-                    reader = Nothing
+                        reader.Close()
+                        reader = Nothing
                     End Try
                 Else
                     Dim oleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sqlText, True)
                     Try
-                    If oleReader.HasRows Then
-                        oleReader.Read()
-                        SearchText.Text = CStr(oleReader(CallerVerifier.GetString2(-1144295887)))
-                        SearchText.Tag = oleReader(CallerVerifier.GetString2(-1144295887))
-                        NameText.EditValue = oleReader(CallerVerifier.GetString2(-1143027133))
-                        StatusLookUp.EditValue = oleReader(CallerVerifier.GetString2(-1144296947))
-                    End If
+                        If oleReader.HasRows Then
+                            oleReader.Read()
+                            SearchText.Text = CStr(oleReader(CallerVerifier.GetString2(-1144295887)))
+                            SearchText.Tag = oleReader(CallerVerifier.GetString2(-1144295887))
+                            NameText.EditValue = oleReader(CallerVerifier.GetString2(-1143027133))
+                            StatusLookUp.EditValue = oleReader(CallerVerifier.GetString2(-1144296947))
+                        End If
                     Finally
-                    oleReader.Close()
-                    oleReader = Nothing
+                        oleReader.Close()
+                        oleReader = Nothing
                     End Try
                 End If
             Else

@@ -327,27 +327,27 @@ Partial Public NotInheritable Class DataEntryForm4
                     Dim dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
 
                     Try
-                    If dr.HasRows Then
-                        dr.Read()
-                        ' groupMarkUp is converted with CByte, so a value outside 0 to 255 throws
-                        ' and is reported by the outer catch.
-                        groupMarkUp = CByte(dr(CallerVerifier.GetString2(-1144295311)))
+                        If dr.HasRows Then
+                            dr.Read()
+                            ' groupMarkUp is converted with CByte, so a value outside 0 to 255 throws
+                            ' and is reported by the outer catch.
+                            groupMarkUp = CByte(dr(CallerVerifier.GetString2(-1144295311)))
 
-                        ' The memo is overwritten only when PerSona2 has text. An empty value
-                        ' keeps whatever text was already there.
-                        If dr.Item("PerSona2").ToString.Length > 0 Then
-                            Memo7.Text = dr.Item("PerSona2")
+                            ' The memo is overwritten only when PerSona2 has text. An empty value
+                            ' keeps whatever text was already there.
+                            If dr.Item("PerSona2").ToString.Length > 0 Then
+                                Memo7.Text = dr.Item("PerSona2")
+                            End If
+
+                        Else
+                            GridHelper.ShowTimedAlert("Item entekhab nashode", 10000)
+                            ' The Finally block still runs after this exit, so
+                            ' UpdateSecondaryDirection and LoadHeader run even when no group row is
+                            ' found.
+                            Exit Sub
                         End If
-
-                    Else
-                        GridHelper.ShowTimedAlert("Item entekhab nashode", 10000)
-                        ' The Finally block still runs after this exit, so
-                        ' UpdateSecondaryDirection and LoadHeader run even when no group row is
-                        ' found.
-                        Exit Sub
-                    End If
                     Finally
-                    dr.Close()
+                        dr.Close()
                     End Try
                     dr = Nothing
 
@@ -356,20 +356,20 @@ Partial Public NotInheritable Class DataEntryForm4
                     Dim dr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, queryText, True)
 
                     Try
-                    If dr.HasRows Then
-                        dr.Read()
-                        groupMarkUp = CByte(dr(CallerVerifier.GetString2(-1144295311)))
+                        If dr.HasRows Then
+                            dr.Read()
+                            groupMarkUp = CByte(dr(CallerVerifier.GetString2(-1144295311)))
 
-                        If dr.Item("PerSona2").ToString.Length > 0 Then
-                            Memo7.Text = dr.Item("PerSona2")
+                            If dr.Item("PerSona2").ToString.Length > 0 Then
+                                Memo7.Text = dr.Item("PerSona2")
+                            End If
+
+                        Else
+                            GridHelper.ShowTimedAlert("Item entekhab nashode", 10000)
+                            Exit Sub
                         End If
-
-                    Else
-                        GridHelper.ShowTimedAlert("Item entekhab nashode", 10000)
-                        Exit Sub
-                    End If
                     Finally
-                    dr.Close()
+                        dr.Close()
                     End Try
                     dr = Nothing
 

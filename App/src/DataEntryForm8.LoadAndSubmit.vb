@@ -205,47 +205,47 @@ Partial Public NotInheritable Class DataEntryForm8
             request.isCod = Me.CheckEdit4.Checked
             request.codAmountInCents = CInt(Me.TextEdit21.EditValue)
             Using client As New HttpClient()
-            Using requestMessage As New HttpRequestMessage(HttpMethod.Put, PaymentGateway2.CachedConfig.ASP_EndPoint & CallerVerifier.GetString2(-1144171558))
-            requestMessage.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            requestMessage.Headers.Add(CallerVerifier.GetString2(-1144006048), CallerVerifier.GetString2(-1144069704))
-            requestMessage.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            requestMessage.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & PaymentGateway2.CachedConfig.ASP_APIToken)
-            Dim requestJson As String = String.Empty
-            requestJson = JsonConvert.SerializeObject(request, ApiClient.JsonSettings)
-            ' A Nothing encoding makes StringContent use UTF-8.
-            Dim content As New StringContent(requestJson, Nothing, CallerVerifier.GetString2(-1144069704))
-            requestMessage.Content = content
-            Dim responseBody As String = String.Empty
-            Dim pendingError As Exception = Nothing
-            Try
-                ' A failed status does not stop the flow. Its code is written to MemoEdit2, then
-                ' the body read next replaces it.
-                Using response As HttpResponseMessage = Await client.SendAsync(requestMessage)
-                Try
-                    response.EnsureSuccessStatusCode()
-                Catch statusError As Exception
-                    Me.MemoEdit2.Text = response.StatusCode.ToString()
-                End Try
-                responseBody = Await response.Content.ReadAsStringAsync()
-                Me.MemoEdit2.Text = responseBody
-                ' LastResponse is shared state, so it keeps the last reply after this form closes.
-                ' An empty body deserializes to Nothing, and the Status read then throws into the
-                ' send handler.
-                PaymentGateway2.LastResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.TransactionResult2)(responseBody)
-                ' An alert is raised only for this Status with a Result other than 1. Any other
-                ' Status shows only the raw reply.
-                If PaymentGateway2.LastResponse.Status = 3 Then
-                    If PaymentGateway2.LastResponse.Result <> 1 Then
-                        GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144109796), 5000)
-                    End If
-                End If
+                Using requestMessage As New HttpRequestMessage(HttpMethod.Put, PaymentGateway2.CachedConfig.ASP_EndPoint & CallerVerifier.GetString2(-1144171558))
+                    requestMessage.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                    requestMessage.Headers.Add(CallerVerifier.GetString2(-1144006048), CallerVerifier.GetString2(-1144069704))
+                    requestMessage.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                    requestMessage.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & PaymentGateway2.CachedConfig.ASP_APIToken)
+                    Dim requestJson As String = String.Empty
+                    requestJson = JsonConvert.SerializeObject(request, ApiClient.JsonSettings)
+                    ' A Nothing encoding makes StringContent use UTF-8.
+                    Dim content As New StringContent(requestJson, Nothing, CallerVerifier.GetString2(-1144069704))
+                    requestMessage.Content = content
+                    Dim responseBody As String = String.Empty
+                    Dim pendingError As Exception = Nothing
+                    Try
+                        ' A failed status does not stop the flow. Its code is written to MemoEdit2, then
+                        ' the body read next replaces it.
+                        Using response As HttpResponseMessage = Await client.SendAsync(requestMessage)
+                            Try
+                                response.EnsureSuccessStatusCode()
+                            Catch statusError As Exception
+                                Me.MemoEdit2.Text = response.StatusCode.ToString()
+                            End Try
+                            responseBody = Await response.Content.ReadAsStringAsync()
+                            Me.MemoEdit2.Text = responseBody
+                            ' LastResponse is shared state, so it keeps the last reply after this form closes.
+                            ' An empty body deserializes to Nothing, and the Status read then throws into the
+                            ' send handler.
+                            PaymentGateway2.LastResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.TransactionResult2)(responseBody)
+                            ' An alert is raised only for this Status with a Result other than 1. Any other
+                            ' Status shows only the raw reply.
+                            If PaymentGateway2.LastResponse.Status = 3 Then
+                                If PaymentGateway2.LastResponse.Result <> 1 Then
+                                    GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144109796), 5000)
+                                End If
+                            End If
+                        End Using
+                    Catch sendError As Exception
+                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144016612) + sendError.Message.ToString, 10000)
+                        pendingError = sendError
+                        Me.MemoEdit2.Text = sendError.Message.ToString
+                    End Try
                 End Using
-            Catch sendError As Exception
-                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144016612) + sendError.Message.ToString, 10000)
-                pendingError = sendError
-                Me.MemoEdit2.Text = sendError.Message.ToString
-            End Try
-            End Using
             End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)

@@ -204,40 +204,40 @@ Public Class ReportFilterForm18
                         daReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sql, True)
                         Try
 
-                        If daReader.HasRows Then
-                            daReader.Read()
+                            If daReader.HasRows Then
+                                daReader.Read()
 
-                            If Not AppHelper.IsNullOrEmptyValue(daReader("Stueckzahl")) Then
-                                stueckzahl = CDec(daReader("Stueckzahl"))
-                            Else
-                                stueckzahl = 0
+                                If Not AppHelper.IsNullOrEmptyValue(daReader("Stueckzahl")) Then
+                                    stueckzahl = CDec(daReader("Stueckzahl"))
+                                Else
+                                    stueckzahl = 0
+                                End If
+
+                                If Not AppHelper.IsNullOrEmptyValue(daReader("Verkaufserloes")) Then
+                                    verkaufserloes = CDec(daReader("Verkaufserloes"))
+                                Else
+                                    verkaufserloes = 0
+                                End If
+
+                                If stueckzahl <> 0 Then
+                                    summe3 = Math.Round(verkaufserloes / stueckzahl, 4)
+                                Else
+                                    summe3 = 0
+                                End If
+
+                                If AbsoluteValueCheck.Checked Then
+                                    summe3 = Math.Abs(summe3)
+                                End If
+
+                                If summe3 <> 0 Or Not HideZeroCheck.Checked Then
+                                    dtr1("Kriterium") = summe3
+                                    dtr1("") = dtr1("Kriterium") + dtr1("Kriterium") * dtr1("März") / 100
+                                    dtr1("") = dtr1("Kriterium") * dtr1("")
+                                    dtr1("") = dtr1("") * dtr1("")
+                                    dtr1("") = False
+                                End If
+
                             End If
-
-                            If Not AppHelper.IsNullOrEmptyValue(daReader("Verkaufserloes")) Then
-                                verkaufserloes = CDec(daReader("Verkaufserloes"))
-                            Else
-                                verkaufserloes = 0
-                            End If
-
-                            If stueckzahl <> 0 Then
-                                summe3 = Math.Round(verkaufserloes / stueckzahl, 4)
-                            Else
-                                summe3 = 0
-                            End If
-
-                            If AbsoluteValueCheck.Checked Then
-                                summe3 = Math.Abs(summe3)
-                            End If
-
-                            If summe3 <> 0 Or Not HideZeroCheck.Checked Then
-                                dtr1("Kriterium") = summe3
-                                dtr1("") = dtr1("Kriterium") + dtr1("Kriterium") * dtr1("März") / 100
-                                dtr1("") = dtr1("Kriterium") * dtr1("")
-                                dtr1("") = dtr1("") * dtr1("")
-                                dtr1("") = False
-                            End If
-
-                        End If
                         Finally
                             daReader.Close()
                         End Try
@@ -251,40 +251,40 @@ Public Class ReportFilterForm18
                         oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sql, True)
                         Try
 
-                        If oleReader.HasRows Then
-                            oleReader.Read()
+                            If oleReader.HasRows Then
+                                oleReader.Read()
 
-                            If Not AppHelper.IsNullOrEmptyValue(oleReader("Stueckzahl")) Then
-                                stueckzahlOle = CDec(oleReader("Stueckzahl"))
-                            Else
-                                stueckzahlOle = 0
+                                If Not AppHelper.IsNullOrEmptyValue(oleReader("Stueckzahl")) Then
+                                    stueckzahlOle = CDec(oleReader("Stueckzahl"))
+                                Else
+                                    stueckzahlOle = 0
+                                End If
+
+                                If Not AppHelper.IsNullOrEmptyValue(oleReader("Verkaufserloes")) Then
+                                    verkaufserloesOle = CDec(oleReader("Verkaufserloes"))
+                                Else
+                                    verkaufserloesOle = 0
+                                End If
+
+                                If stueckzahlOle <> 0 Then
+                                    summeOle = Math.Round(verkaufserloesOle / stueckzahlOle, 4)
+                                Else
+                                    summeOle = 0
+                                End If
+
+                                If AbsoluteValueCheck.Checked Then
+                                    summeOle = Math.Abs(summeOle)
+                                End If
+
+                                If summeOle <> 0 Or Not HideZeroCheck.Checked Then
+                                    dtr2("Kriterium") = summeOle
+                                    dtr2("") = dtr2("Kriterium") + dtr2("Kriterium") * dtr2("März") / 100
+                                    dtr2("") = dtr2("Kriterium") * dtr2("")
+                                    dtr2("") = dtr2("") * dtr2("")
+                                    dtr2("") = False
+                                End If
+
                             End If
-
-                            If Not AppHelper.IsNullOrEmptyValue(oleReader("Verkaufserloes")) Then
-                                verkaufserloesOle = CDec(oleReader("Verkaufserloes"))
-                            Else
-                                verkaufserloesOle = 0
-                            End If
-
-                            If stueckzahlOle <> 0 Then
-                                summeOle = Math.Round(verkaufserloesOle / stueckzahlOle, 4)
-                            Else
-                                summeOle = 0
-                            End If
-
-                            If AbsoluteValueCheck.Checked Then
-                                summeOle = Math.Abs(summeOle)
-                            End If
-
-                            If summeOle <> 0 Or Not HideZeroCheck.Checked Then
-                                dtr2("Kriterium") = summeOle
-                                dtr2("") = dtr2("Kriterium") + dtr2("Kriterium") * dtr2("März") / 100
-                                dtr2("") = dtr2("Kriterium") * dtr2("")
-                                dtr2("") = dtr2("") * dtr2("")
-                                dtr2("") = False
-                            End If
-
-                        End If
                         Finally
                             oleReader.Close()
                         End Try

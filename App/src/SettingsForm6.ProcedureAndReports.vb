@@ -57,40 +57,40 @@ Partial Public NotInheritable Class SettingsForm6
             ' ExecuteNonQuery.
             DataAccess.ReopenConnection(DataAccess.CommandConnection)
             Using lvCmd As New SqlCommand(CallerVerifier.GetString2(-1141924103), DataAccess.CommandConnection)
-            lvCmd.CommandType = CommandType.StoredProcedure
-            ' The input is declared as varchar of size 7, so SqlClient sends at most 7 characters
-            ' of noTrans.
-            lvCmd.Parameters.Add(CallerVerifier.GetString2(-1144161811), SqlDbType.VarChar, 7)
-            lvCmd.Parameters(CallerVerifier.GetString2(-1144161811)).Value = noTrans
-            lvCmd.Parameters.Add(CallerVerifier.GetString2(-1141924134), SqlDbType.VarChar, 50)
-            lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Direction = ParameterDirection.Output
-            lvCmd.Parameters.Add(CallerVerifier.GetString2(-1141924179), SqlDbType.VarChar, 50)
-            lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Direction = ParameterDirection.Output
-            lvCmd.Parameters.Add(CallerVerifier.GetString2(-1141924174), SqlDbType.VarChar, 50)
-            lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Direction = ParameterDirection.Output
-            lvCmd.Parameters.Add(CallerVerifier.GetString2(-1141924217), SqlDbType.VarChar, 50)
-            lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Direction = ParameterDirection.Output
-            ' A size of -1 declares varchar(max), so the message output has no length limit.
-            lvCmd.Parameters.Add(CallerVerifier.GetString2(-1144161831), SqlDbType.VarChar, -1)
-            lvCmd.Parameters(CallerVerifier.GetString2(-1144161831)).Direction = ParameterDirection.Output
+                lvCmd.CommandType = CommandType.StoredProcedure
+                ' The input is declared as varchar of size 7, so SqlClient sends at most 7 characters
+                ' of noTrans.
+                lvCmd.Parameters.Add(CallerVerifier.GetString2(-1144161811), SqlDbType.VarChar, 7)
+                lvCmd.Parameters(CallerVerifier.GetString2(-1144161811)).Value = noTrans
+                lvCmd.Parameters.Add(CallerVerifier.GetString2(-1141924134), SqlDbType.VarChar, 50)
+                lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Direction = ParameterDirection.Output
+                lvCmd.Parameters.Add(CallerVerifier.GetString2(-1141924179), SqlDbType.VarChar, 50)
+                lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Direction = ParameterDirection.Output
+                lvCmd.Parameters.Add(CallerVerifier.GetString2(-1141924174), SqlDbType.VarChar, 50)
+                lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Direction = ParameterDirection.Output
+                lvCmd.Parameters.Add(CallerVerifier.GetString2(-1141924217), SqlDbType.VarChar, 50)
+                lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Direction = ParameterDirection.Output
+                ' A size of -1 declares varchar(max), so the message output has no length limit.
+                lvCmd.Parameters.Add(CallerVerifier.GetString2(-1144161831), SqlDbType.VarChar, -1)
+                lvCmd.Parameters(CallerVerifier.GetString2(-1144161831)).Direction = ParameterDirection.Output
 
-            Dim iProses As String = String.Empty
-            lvCmd.ExecuteNonQuery()
+                Dim iProses As String = String.Empty
+                lvCmd.ExecuteNonQuery()
 
-            ' Each field changes only when its output is neither null nor empty. Otherwise the
-            ' text already in the box stays.
-            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Value) Then _textEdit52.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Value)
-            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Value) Then _textEdit62.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Value)
-            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Value) Then _textEdit7.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Value)
-            If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Value) Then txtWeb.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Value)
+                ' Each field changes only when its output is neither null nor empty. Otherwise the
+                ' text already in the box stays.
+                If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Value) Then _textEdit52.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924134)).Value)
+                If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Value) Then _textEdit62.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924179)).Value)
+                If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Value) Then _textEdit7.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924174)).Value)
+                If Not AppHelper.IsNullOrEmptyValue(lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Value) Then txtWeb.Text = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1141924217)).Value)
 
-            ' Only DBNull is filtered here. An empty string leaves iProses empty, so no alert is
-            ' shown.
-            If lvCmd.Parameters(CallerVerifier.GetString2(-1144161831)).Value IsNot DBNull.Value Then iProses = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1144161831)).Value)
+                ' Only DBNull is filtered here. An empty string leaves iProses empty, so no alert is
+                ' shown.
+                If lvCmd.Parameters(CallerVerifier.GetString2(-1144161831)).Value IsNot DBNull.Value Then iProses = CStr(lvCmd.Parameters(CallerVerifier.GetString2(-1144161831)).Value)
 
-            If iProses.Length > 0 Then
-                GridHelper.ShowErrorAlert(iProses, 5000)
-            End If
+                If iProses.Length > 0 Then
+                    GridHelper.ShowErrorAlert(iProses, 5000)
+                End If
             End Using
         Catch ex As System.Exception
             ' Failures from the connection, decryption or procedure all end here with their raw

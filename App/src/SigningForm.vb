@@ -31,19 +31,19 @@ Public NotInheritable Class SigningForm
                 Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, selectQuery, True)
 
                 Try
-                If reader.HasRows Then
-                    reader.Read()
-                    MarkEdit.Text = CStr(reader("by_selected_title"))
-                    UidEdit.Text = CStr(reader("uid"))
-                    QrCodeEdit.Text = CStr(reader("site"))
-                    QrUrlEdit.Text = CStr(reader(""))
-                    ReferenceEdit.Text = CStr(reader(""))
-                    ExternalIdEdit.Text = CStr(reader("externalSystemId"))
-                    AuthCodeEdit.Text = CStr(reader("authentication_code"))
-                    StatusLookup.EditValue = Convert.ToInt32(reader("doc_status"))
-                End If
+                    If reader.HasRows Then
+                        reader.Read()
+                        MarkEdit.Text = CStr(reader("by_selected_title"))
+                        UidEdit.Text = CStr(reader("uid"))
+                        QrCodeEdit.Text = CStr(reader("site"))
+                        QrUrlEdit.Text = CStr(reader(""))
+                        ReferenceEdit.Text = CStr(reader(""))
+                        ExternalIdEdit.Text = CStr(reader("externalSystemId"))
+                        AuthCodeEdit.Text = CStr(reader("authentication_code"))
+                        StatusLookup.EditValue = Convert.ToInt32(reader("doc_status"))
+                    End If
                 Finally
-                reader.Close()
+                    reader.Close()
                 End Try
                 reader = Nothing
             Else
@@ -51,19 +51,19 @@ Public NotInheritable Class SigningForm
                 Dim oleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, selectQuery, True)
 
                 Try
-                If oleReader.HasRows Then
-                    oleReader.Read()
-                    MarkEdit.Text = CStr(oleReader("by_selected_title"))
-                    UidEdit.Text = CStr(oleReader("uid"))
-                    QrCodeEdit.Text = CStr(oleReader("site"))
-                    QrUrlEdit.Text = CStr(oleReader(""))
-                    ReferenceEdit.Text = CStr(oleReader(""))
-                    ExternalIdEdit.Text = CStr(oleReader("externalSystemId"))
-                    AuthCodeEdit.Text = CStr(oleReader("authentication_code"))
-                    StatusLookup.EditValue = Convert.ToInt32(oleReader("doc_status"))
-                End If
+                    If oleReader.HasRows Then
+                        oleReader.Read()
+                        MarkEdit.Text = CStr(oleReader("by_selected_title"))
+                        UidEdit.Text = CStr(oleReader("uid"))
+                        QrCodeEdit.Text = CStr(oleReader("site"))
+                        QrUrlEdit.Text = CStr(oleReader(""))
+                        ReferenceEdit.Text = CStr(oleReader(""))
+                        ExternalIdEdit.Text = CStr(oleReader("externalSystemId"))
+                        AuthCodeEdit.Text = CStr(oleReader("authentication_code"))
+                        StatusLookup.EditValue = Convert.ToInt32(oleReader("doc_status"))
+                    End If
                 Finally
-                oleReader.Close()
+                    oleReader.Close()
                 End Try
                 oleReader = Nothing
             End If

@@ -95,25 +95,25 @@ Public Class SnippetEditorForm
             ' error is swallowed and leaves the list empty.
             If DataAccess.IsDirty Then
                 Using dr As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, SQL, True)
-                If dr.HasRows Then
-                    Do While dr.Read
-                        mf.Items.Add(dr("PrinterName"))
-                    Loop
-                Else
-                    XtraMessageBox.Show(TranslationModule.Translate("1170"), TranslationModule.Translate("505"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                End If
-                dr.Close()
+                    If dr.HasRows Then
+                        Do While dr.Read
+                            mf.Items.Add(dr("PrinterName"))
+                        Loop
+                    Else
+                        XtraMessageBox.Show(TranslationModule.Translate("1170"), TranslationModule.Translate("505"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    End If
+                    dr.Close()
                 End Using
             Else
                 Using dr As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, SQL, True)
-                If dr.HasRows Then
-                    Do While dr.Read
-                        mf.Items.Add(dr("PrinterName"))
-                    Loop
-                Else
-                    XtraMessageBox.Show(TranslationModule.Translate("1170"), TranslationModule.Translate("505"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                End If
-                dr.Close()
+                    If dr.HasRows Then
+                        Do While dr.Read
+                            mf.Items.Add(dr("PrinterName"))
+                        Loop
+                    Else
+                        XtraMessageBox.Show(TranslationModule.Translate("1170"), TranslationModule.Translate("505"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    End If
+                    dr.Close()
                 End Using
             End If
         Catch
@@ -252,10 +252,10 @@ Public Class SnippetEditorForm
                     Exit Sub
                 End If
                 Using oku As New StreamReader(OpenDialog.FileName)
-                ' Any file type, including .htm, is loaded into the plain body ContentMemo.
-                ContentMemo.Text = oku.ReadToEnd
-                ContentMemo_Validated(Nothing, Nothing)
-                oku.Close()
+                    ' Any file type, including .htm, is loaded into the plain body ContentMemo.
+                    ContentMemo.Text = oku.ReadToEnd
+                    ContentMemo_Validated(Nothing, Nothing)
+                    oku.Close()
                 End Using
             End If
         Catch

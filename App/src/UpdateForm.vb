@@ -392,10 +392,10 @@ Public Class UpdateForm
 .Host = "203.0.113.10",
 .Credentials = New NetworkCredential("ftp_user", "YOUR_FTP_PASSWORD")
 }
-            client.Connect()
-            client.UploadFile("new.7z", "")
+                client.Connect()
+                client.UploadFile("new.7z", "")
 
-            client.Disconnect()
+                client.Disconnect()
             End Using
             XtraMessageBox.Show("Successfully Upload Updates via FTP")
         Catch ex As Exception
@@ -410,14 +410,14 @@ Public Class UpdateForm
     .Host = "203.0.113.10",
     .Credentials = New NetworkCredential("ftp_user", "YOUR_FTP_PASSWORD")
 }
-            client.Connect()
-            If client.FileExists("") Then
-                client.DownloadFile("new.7z", "")
-            Else
-                XtraMessageBox.Show("The File not exist!", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            End If
+                client.Connect()
+                If client.FileExists("") Then
+                    client.DownloadFile("new.7z", "")
+                Else
+                    XtraMessageBox.Show("The File not exist!", "", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End If
 
-            client.Disconnect()
+                client.Disconnect()
             End Using
             XtraMessageBox.Show("Successfully Upload Updates via FTP")
         Catch ex As Exception

@@ -52,17 +52,17 @@ Public Class UpdateForm3
             End If
 
             Using sqlConns As SqlConnection = New SqlConnection(DataAccess.ConnectionString)
-            sqlConns.Open()
+                sqlConns.Open()
 
-            Dim tableconf As String = DataAccess.ReadSecondaryValue()
+                Dim tableconf As String = DataAccess.ReadSecondaryValue()
 
-            Dim sqlcomm As SqlCommand = New SqlCommand
-            sqlcomm.CommandType = CommandType.Text
-            sqlcomm.CommandText = "BACKUP DATABASE @dbName TO DISK = @diskPath WITH NOFORMAT, INIT, NAME = @dbName"
-            sqlcomm.Parameters.AddWithValue("@dbName", tableconf)
-            sqlcomm.Parameters.AddWithValue("@diskPath", PathEdit.Text)
-            sqlcomm.Connection = sqlConns
-            sqlcomm.ExecuteNonQuery()
+                Dim sqlcomm As SqlCommand = New SqlCommand
+                sqlcomm.CommandType = CommandType.Text
+                sqlcomm.CommandText = "BACKUP DATABASE @dbName TO DISK = @diskPath WITH NOFORMAT, INIT, NAME = @dbName"
+                sqlcomm.Parameters.AddWithValue("@dbName", tableconf)
+                sqlcomm.Parameters.AddWithValue("@diskPath", PathEdit.Text)
+                sqlcomm.Connection = sqlConns
+                sqlcomm.ExecuteNonQuery()
             End Using
             GridHelper.ShowWarningNotice("Backup berhasil")
 
@@ -276,31 +276,31 @@ Public Class UpdateForm3
         Dim config As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=C:\TimeLess\Apps\" & pathAplikasi & "\db_update.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
 
         Try
-        Using sqlConn As SqlConnection = New SqlConnection(config)
-        sqlConn.Open()
+            Using sqlConn As SqlConnection = New SqlConnection(config)
+                sqlConn.Open()
 
-        Dim backupFolder As String = "C:\TimeLess\Backup"
-        Dim backupName As String = pathAplikasi & "_" & Format(Now, "yyyyMMdd_HHmmss") & ".bak"
-        Dim backupFile As String = AppHelper.CombinePathSegments(backupFolder, backupName)
-        Dim zipFile As String = AppHelper.CombinePathSegments(backupFolder, backupName) & ".zip"
+                Dim backupFolder As String = "C:\TimeLess\Backup"
+                Dim backupName As String = pathAplikasi & "_" & Format(Now, "yyyyMMdd_HHmmss") & ".bak"
+                Dim backupFile As String = AppHelper.CombinePathSegments(backupFolder, backupName)
+                Dim zipFile As String = AppHelper.CombinePathSegments(backupFolder, backupName) & ".zip"
 
-        Dim sqlcomm As SqlCommand = New SqlCommand
-        sqlcomm.CommandType = CommandType.Text
-        sqlcomm.CommandText = "BACKUP DATABASE @dbName TO DISK = @diskPath WITH NOFORMAT, INIT, NAME = @dbName"
-        sqlcomm.Parameters.AddWithValue("@dbName", pathAplikasi)
-        sqlcomm.Parameters.AddWithValue("@diskPath", backupFile)
-        sqlcomm.Connection = sqlConn
-        sqlcomm.ExecuteNonQuery()
+                Dim sqlcomm As SqlCommand = New SqlCommand
+                sqlcomm.CommandType = CommandType.Text
+                sqlcomm.CommandText = "BACKUP DATABASE @dbName TO DISK = @diskPath WITH NOFORMAT, INIT, NAME = @dbName"
+                sqlcomm.Parameters.AddWithValue("@dbName", pathAplikasi)
+                sqlcomm.Parameters.AddWithValue("@diskPath", backupFile)
+                sqlcomm.Connection = sqlConn
+                sqlcomm.ExecuteNonQuery()
 
-        While Not File.Exists(backupFile)
-            System.Threading.Thread.Sleep(300)
-        End While
+                While Not File.Exists(backupFile)
+                    System.Threading.Thread.Sleep(300)
+                End While
 
-        If CBool(ArchiveService.CreateZipWithFile(backupFile, zipFile)) Then
-            GridHelper.ShowErrorAlert("Aman", 5000)
-        End If
+                If CBool(ArchiveService.CreateZipWithFile(backupFile, zipFile)) Then
+                    GridHelper.ShowErrorAlert("Aman", 5000)
+                End If
 
-        End Using
+            End Using
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Informasi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
