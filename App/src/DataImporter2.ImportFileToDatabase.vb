@@ -362,20 +362,14 @@ Partial Public NotInheritable Class DataImporter2
                             index = offerHeaderIds.IndexOf(CInt(sourceRow(CallerVerifier.GetString2(-1144216835))))
                             If index > -1 Then
                                 linkedHeaderId = newHeaderIds(index)
-                                If linkedHeaderId = 0 Then
-                                    If IsNothing(logList) = False Then logList.Items.Insert(0, "-errore 2 - offerta: " & sourceRow(CallerVerifier.GetString2(-1144216835)))
-                                    log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate("-errore 2 - offerta: ") & sourceRow(CallerVerifier.GetString2(-1144216835)), CallerVerifier.GetString2(-1144108132))
-                                    aborted = True
-                                    Exit For
-                                End If
                             Else
                                 LookupLinkedIds(sourceLinks, targetHeaders, CInt(sourceRow(CallerVerifier.GetString2(-1144216835))), linkedHeaderId, linkedRowId)
-                                If linkedHeaderId = 0 Then
-                                    If IsNothing(logList) = False Then logList.Items.Insert(0, "-errore 2 - offerta: " & sourceRow(CallerVerifier.GetString2(-1144216835)))
-                                    log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate("-errore 2 - offerta: ") & sourceRow(CallerVerifier.GetString2(-1144216835)), CallerVerifier.GetString2(-1144108132))
-                                    aborted = True
-                                    Exit For
-                                End If
+                            End If
+                            If linkedHeaderId = 0 Then
+                                If IsNothing(logList) = False Then logList.Items.Insert(0, "-errore 2 - offerta: " & sourceRow(CallerVerifier.GetString2(-1144216835)))
+                                log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate("-errore 2 - offerta: ") & sourceRow(CallerVerifier.GetString2(-1144216835)), CallerVerifier.GetString2(-1144108132))
+                                aborted = True
+                                Exit For
                             End If
                             If Not processedHeaderIds.Contains(CInt(sourceRow(CallerVerifier.GetString2(-1144118778)))) Then processedHeaderIds.Add(CInt(sourceRow(CallerVerifier.GetString2(-1144118778))))
                             If Not accountIds.Contains(linkedHeaderId) Then accountIds.Add(linkedHeaderId)
