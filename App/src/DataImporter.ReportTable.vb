@@ -105,10 +105,9 @@ Partial Module DataImporter
                 newRow(CallerVerifier.GetString2(-1144101176)) = sourceRow(CallerVerifier.GetString2(-1144101176))
                 newRow(CallerVerifier.GetString2(-1144102692)) = sourceRow(CallerVerifier.GetString2(-1144102692))
                 newRow(CallerVerifier.GetString2(-1144030665)) = GetCellValue(sourceRow, CallerVerifier.GetString2(-1144030665))
-                ' The stripped text is read only when GetCellValue finds a value in the same
-                ' column. When that column is missing or null, StripMarkers receives an
-                ' empty string and an empty string is stored.
-                newRow(CallerVerifier.GetString2(-1144030690)) = StripMarkers(If(IsDBNull(GetCellValue(sourceRow, CallerVerifier.GetString2(-1144030690))), String.Empty, GetCellValue(sourceRow, CallerVerifier.GetString2(-1144030690)).ToString()))
+                ' When the column is missing or null, GetCellText gives StripMarkers an empty
+                ' string and an empty string is stored.
+                newRow(CallerVerifier.GetString2(-1144030690)) = StripMarkers(GetCellText(sourceRow, CallerVerifier.GetString2(-1144030690)))
                 newRow(CallerVerifier.GetString2(-1144030677)) = GetCellValue(sourceRow, CallerVerifier.GetString2(-1144030677))
                 ' Any error while reading the flag source is swallowed. The flag and its text
                 ' column then keep their defaults, and the row is still built.
