@@ -200,8 +200,6 @@ Partial Public NotInheritable Class DataImportForm
                                 If schemaBuffers.ColumnFlags.Item(columnIndex) <> sourceBuffers.ColumnFlags.Item(otherIndex) Then differences.Add(CallerVerifier.GetString2(-1142535089) & secondTable.TableName & CallerVerifier.GetString2(-1142535088) & column.ColumnName & CallerVerifier.GetString2(-1142534724) & schemaBuffers.ColumnFlags.Item(columnIndex) & CallerVerifier.GetString2(-1144120496) & sourceBuffers.ColumnFlags.Item(otherIndex))
                                 Exit For
                             End If
-                        Else
-                            Continue For
                         End If
                     Next
                     If found = False Then missingColumns.Add(column.ColumnName)
