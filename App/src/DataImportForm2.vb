@@ -39,10 +39,10 @@ Public Class DataImportForm2
             XtraMessageBox.Show(TranslationModule.Translate("Please Select Leave Reason"), TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If
-        ' Disabled before saving so a second click cannot submit twice; Finally re-enables it on
-        ' success or failure.
-        SubmitButton.Enabled = False
         If DataAccess.IsDirty = True Then
+            ' Disabled before saving so a second click cannot submit twice; Finally re-enables it on
+            ' success or failure.
+            SubmitButton.Enabled = False
             Try
                 ' Doubling single quotes keeps the lookup text from ending the SQL string literal.
                 DataAccess.ControlTypeName = "Declare @Sub sysname select @Sub=DB_NAME()" & vbCrLf & _
@@ -57,8 +57,6 @@ Public Class DataImportForm2
             Finally
                 SubmitButton.Enabled = True
             End Try
-        Else
-            SubmitButton.Enabled = True
         End If
     End Sub
     Private Sub ComboBoxEdit1_EditValueChanged(sender As Object, e As EventArgs) Handles FirstLookUp.EditValueChanged
