@@ -71,6 +71,15 @@ Partial Public NotInheritable Class DataEntryForm4
                         Return False
                     End If
                 End If
+                If isSalesIncentive AndAlso RemarksText().EditValue <> CalculatedFactorText().EditValue Then
+                    Dim pop As DialogResult = XtraMessageBox.Show("Amount Paid tidak sesuai dengan Nominal yang dipotong. Lanjutkan...?",
+                                      "Konfirmasi", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+                    If pop = Windows.Forms.DialogResult.Yes Then
+                        Return True
+                    Else
+                        Return False
+                    End If
+                End If
             End If
 
             ' The receipt-code check runs only for disposition values below 3.
@@ -111,18 +120,6 @@ Partial Public NotInheritable Class DataEntryForm4
                                 Return False
                             End If
                         End If
-                    End If
-                End If
-
-            End If
-            If isSalesIncentive AndAlso DispositionTypeGroup().EditValue = 3 Then
-                If RemarksText().EditValue <> CalculatedFactorText().EditValue Then
-                    Dim pop As DialogResult = XtraMessageBox.Show("Amount Paid tidak sesuai dengan Nominal yang dipotong. Lanjutkan...?",
-                                      "Konfirmasi", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                    If pop = Windows.Forms.DialogResult.Yes Then
-                        Return True
-                    Else
-                        Return False
                     End If
                 End If
 
