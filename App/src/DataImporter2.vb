@@ -233,10 +233,13 @@ Partial Public NotInheritable Class DataImporter2
                         Else
                             If Not lboxAuDescription Is Nothing Then
                                 lboxAuDescription.Items.Insert(0, $"{SPACER}{RES_DXB_ERR_FILE_UNZIPPING_FAILED}")
-                                'ダウンロード失敗
-                                Return False
                             End If
+                            'ダウンロード失敗
+                            Return False
                         End If
+                    Else
+                        'ダウンロード失敗
+                        Return False
                     End If
                 End If
             End If
