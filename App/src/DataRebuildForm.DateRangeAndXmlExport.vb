@@ -147,6 +147,7 @@ Partial Public NotInheritable Class DataRebuildForm
         Dim dialog As New SelectionForm3(String.Empty, 1024, 728, String.Empty, PageCheckCombo, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         Me.AddOwnedForm(dialog)
         dialog.ShowDialog()
+        dialog.Dispose()
     End Sub
 
     Private Sub UpdateSelectionCount(ByVal sender As Object, ByVal e As EventArgs) Handles PageCheckCombo.EditValueChanged
@@ -317,7 +318,7 @@ Partial Public NotInheritable Class DataRebuildForm
                                     AppHelper.WriteOptionalXmlElement(writer, CallerVerifier.GetString2(-1143672403), CallerVerifier.GetString2(-1143672149) & row(CallerVerifier.GetString2(-1144181384)), String.Empty, String.Empty, False)
                                     AppHelper.WriteOptionalXmlElement(writer, CallerVerifier.GetString2(-1143672388), row(CallerVerifier.GetString2(-1144328328)), String.Empty, String.Empty, False)
                                     If row(CallerVerifier.GetString2(-1144293758)) = 3 Then taxCode = 0 Else taxCode = CInt(row(CallerVerifier.GetString2(-1144293758)))
-                                    AppHelper.WriteOptionalXmlElement(writer, CallerVerifier.GetString2(-1143672448), row(CallerVerifier.GetString2(-1144293758)), String.Empty, String.Empty, False)
+                                    AppHelper.WriteIntXmlElement(writer, CallerVerifier.GetString2(-1143672448), taxCode, String.Empty, String.Empty)
                                     AppHelper.WriteOptionalXmlElement(writer, CallerVerifier.GetString2(-1143672500), row(CallerVerifier.GetString2(-1144117404)), String.Empty, String.Empty, False)
                                     AppHelper.WriteOptionalXmlElement(writer, CallerVerifier.GetString2(-1143672496), row(CallerVerifier.GetString2(-1144117347)), String.Empty, String.Empty, False)
                                     AppHelper.WriteOptionalXmlElement(writer, CallerVerifier.GetString2(-1143672537), row(CallerVerifier.GetString2(-1144117398)), String.Empty, String.Empty, False)
