@@ -89,13 +89,15 @@ Partial Public NotInheritable Class DataRebuildForm
 
                 _filePath = CallerVerifier.GetString2(-1143670334)
                 _mappingTable = DataAccess2.FillDataTable(_filePath, CallerVerifier.GetString2(-1143713548))
-                _mappingTable.PrimaryKey = {_mappingTable.Columns(CallerVerifier.GetString2(-1144746660)), _mappingTable.Columns(CallerVerifier.GetString2(-1144125052)), _mappingTable.Columns(CallerVerifier.GetString2(-1144118778)),
-                                            _mappingTable.Columns(CallerVerifier.GetString2(-1144484059))}
-                DataAccess.AddDecimalColumn(_mappingTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0, -1)
-                DataAccess.AddDecimalColumn(_mappingTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0, -1)
-                For Each row As DataRow In _mappingTable.Rows
-                    DataAccess.FillNullColumnsWithDefaults(row, False)
-                Next
+                If _mappingTable IsNot Nothing Then
+                    _mappingTable.PrimaryKey = {_mappingTable.Columns(CallerVerifier.GetString2(-1144746660)), _mappingTable.Columns(CallerVerifier.GetString2(-1144125052)), _mappingTable.Columns(CallerVerifier.GetString2(-1144118778)),
+                                                _mappingTable.Columns(CallerVerifier.GetString2(-1144484059))}
+                    DataAccess.AddDecimalColumn(_mappingTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0, -1)
+                    DataAccess.AddDecimalColumn(_mappingTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0, -1)
+                    For Each row As DataRow In _mappingTable.Rows
+                        DataAccess.FillNullColumnsWithDefaults(row, False)
+                    Next
+                End If
 
                 _filePath = CallerVerifier.GetString2(-1143670462)
                 _lookupTable = DataAccess2.FillDataTable(_filePath, CallerVerifier.GetString2(-1143713637))
@@ -180,7 +182,7 @@ Partial Public NotInheritable Class DataRebuildForm
                             End If
                         Next
                     End If
-                    If _primaryArchiveTable Is Nothing Then _primaryArchiveTable = _primaryResultsTable.Copy
+                    If _primaryArchiveTable Is Nothing AndAlso _primaryResultsTable IsNot Nothing Then _primaryArchiveTable = _primaryResultsTable.Copy
 
                 End If
 
@@ -245,13 +247,15 @@ Partial Public NotInheritable Class DataRebuildForm
 
                 _filePath = CallerVerifier.GetString2(-1143724912)
                 _secondaryMappingTable = DataAccess2.FillDataTable(_filePath, CallerVerifier.GetString2(-1143713548))
-                _secondaryMappingTable.PrimaryKey = {_secondaryMappingTable.Columns(CallerVerifier.GetString2(-1144746660)), _secondaryMappingTable.Columns(CallerVerifier.GetString2(-1144125052)), _secondaryMappingTable.Columns(CallerVerifier.GetString2(-1144118778)),
-                                                     _secondaryMappingTable.Columns(CallerVerifier.GetString2(-1144484059))}
-                DataAccess.AddDecimalColumn(_secondaryMappingTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0, -1)
-                DataAccess.AddDecimalColumn(_secondaryMappingTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0, -1)
-                For Each row As DataRow In _secondaryMappingTable.Rows
-                    DataAccess.FillNullColumnsWithDefaults(row, False)
-                Next
+                If _secondaryMappingTable IsNot Nothing Then
+                    _secondaryMappingTable.PrimaryKey = {_secondaryMappingTable.Columns(CallerVerifier.GetString2(-1144746660)), _secondaryMappingTable.Columns(CallerVerifier.GetString2(-1144125052)), _secondaryMappingTable.Columns(CallerVerifier.GetString2(-1144118778)),
+                                                         _secondaryMappingTable.Columns(CallerVerifier.GetString2(-1144484059))}
+                    DataAccess.AddDecimalColumn(_secondaryMappingTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, 0, -1)
+                    DataAccess.AddDecimalColumn(_secondaryMappingTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, 0, -1)
+                    For Each row As DataRow In _secondaryMappingTable.Rows
+                        DataAccess.FillNullColumnsWithDefaults(row, False)
+                    Next
+                End If
 
                 If GroupCheckCombo.EditValue.ToString.Length > 0 Then
 
@@ -294,7 +298,7 @@ Partial Public NotInheritable Class DataRebuildForm
                             End If
                         Next
                     End If
-                    If _tableArchive Is Nothing Then _tableArchive = _tableResults.Copy
+                    If _tableArchive Is Nothing AndAlso _tableResults IsNot Nothing Then _tableArchive = _tableResults.Copy
 
                 End If
 
