@@ -120,7 +120,7 @@ Partial Public NotInheritable Class DataRebuildForm
                         ' Each row adds its rounded Miktar to the per-cost-item total whether it
                         ' landed in the order column or the invoice column. The code table must be
                         ' keyed on MasrefAd alone.
-                        _RowUpdate.BeginEdit() : _RowUpdate("ToplamSipFatMik") = _RowUpdate("ToplamSipFatMik") + Math.Round(drow("Miktar"), 5, MidpointRounding.AwayFromZero) + Math.Round(drow("Miktar"), 5, MidpointRounding.AwayFromZero) : _RowUpdate.EndEdit()
+                        _RowUpdate.BeginEdit() : _RowUpdate("ToplamSipFatMik") = _RowUpdate("ToplamSipFatMik") + Math.Round(drow("Miktar"), 5, MidpointRounding.AwayFromZero) : _RowUpdate.EndEdit()
 
                         ' This lets the form repaint during a long run. Other form events can run
                         ' between rows.
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class DataRebuildForm
 
                         If _RowUpdate Is Nothing Then _errorText += TranslationModule.Translate("98c1b7d2-3b59-4a09-a025-14b7046e44a5") & drow2("MasrefAd") : Return False
 
-                        _RowUpdate.BeginEdit() : _RowUpdate("ToplamSipFatMik") = _RowUpdate("ToplamSipFatMik") + Math.Round(drow2("Miktar"), 5, MidpointRounding.AwayFromZero) + Math.Round(drow2("Miktar"), 5, MidpointRounding.AwayFromZero) : _RowUpdate.EndEdit()
+                        _RowUpdate.BeginEdit() : _RowUpdate("ToplamSipFatMik") = _RowUpdate("ToplamSipFatMik") + Math.Round(drow2("Miktar"), 5, MidpointRounding.AwayFromZero) : _RowUpdate.EndEdit()
 
                         Application.DoEvents()
 
@@ -278,6 +278,7 @@ Partial Public NotInheritable Class DataRebuildForm
         ' An owned form stays above this form and is closed along with it.
         AddOwnedForm(ekranForm)
         ekranForm.ShowDialog()
+        ekranForm.Dispose()
     End Sub
 
 
