@@ -73,9 +73,8 @@ Partial Public NotInheritable Class DataSetLoader
                 GridHelper.ShowTimedAlert("Πρόβλημα στο ΔΕΛΟΙΠΑ" & ex.Message.ToString, 10000)
             End Try
 
-            ' columnPrefix is overwritten for every row, so after the series pass it holds the
-            ' value picked for the last row. The balance pass then uses that one prefix for every
-            ' row. With no rows it stays empty.
+            ' columnPrefix is overwritten for every row in the series pass. The balance pass picks
+            ' it again for each row from that row's own Series1. With no rows it stays empty.
             columnPrefix = String.Empty
 
             Try
@@ -195,10 +194,15 @@ Partial Public NotInheritable Class DataSetLoader
             For Each balanceRow In detailsTable.Rows
                 Try
 
-                    ' The query key always comes from the first row of the table, so every row in
-                    ' this pass receives the same result set. The SQL text is stored in
+                    ' The query key comes from the current row, so each row receives its own
+                    ' result set. The SQL text is stored in
                     ' AppHelper.LastReportPath before it is run.
-                    AppHelper.LastReportPath = CallerVerifier.GetString2(-1143966454) & detailsTable.Rows(0)("FromPPR_ID") & "  "
+                    If balanceRow("Series1") = 2 Then
+                        columnPrefix = CallerVerifier.GetString2(-1143968477)
+                    Else
+                        columnPrefix = CallerVerifier.GetString2(-1143967289)
+                    End If
+                    AppHelper.LastReportPath = CallerVerifier.GetString2(-1143966454) & balanceRow("FromPPR_ID") & "  "
                     dsapologion = DataAccess.FillDataTable(AppHelper.LastReportPath, CallerVerifier.GetString2(-1143416030), DataAccess.Connection)
 
                     ' A Nothing result is treated as a lost connection. The method closes the
@@ -231,7 +235,7 @@ Partial Public NotInheritable Class DataSetLoader
 
 
                         ' The same three values are written again as strings, into columns named
-                        ' with the prefix chosen in the series pass.
+                        ' with the prefix chosen for this row from its Series1.
                         balanceRow(columnPrefix & CallerVerifier.GetString2(-1143966122) & doy.ToString & CallerVerifier.GetString2(-1143966051)) = balanceSource(CallerVerifier.GetString2(-1144010416)).ToString
 
                         balanceRow(columnPrefix & CallerVerifier.GetString2(-1143966122) & doy.ToString & CallerVerifier.GetString2(-1143966100)) = balanceSource(CallerVerifier.GetString2(-1144110079)).ToString
@@ -349,9 +353,8 @@ Partial Public NotInheritable Class DataSetLoader
 
 
                     If hasKey = True Then
-                        ' hasKey is decided from the current row, but the query key is taken from
-                        ' the first row of the table.
-                        AppHelper.LastReportPath = "select * from ProductionOrdersTr where PredID = " & detailsTable.Rows(0)(CallerVerifier.GetString2(-1144749988)) & "  "
+                        ' hasKey and the query key are both taken from the current row.
+                        AppHelper.LastReportPath = "select * from ProductionOrdersTr where PredID = " & productionRow(CallerVerifier.GetString2(-1144749988)) & "  "
                         dsapologion = DataAccess.FillDataTable(AppHelper.LastReportPath, CallerVerifier.GetString2(-1143964981), DataAccess.Connection)
 
                         ' This is the last pass, so exiting here skips nothing further and shows
