@@ -35,7 +35,9 @@ Partial Public NotInheritable Class DataSetLoader
             ' This column is required. When it is null the load stops here, before any relations
             ' exist.
             If result.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143971318)) Is DBNull.Value Then
-                XtraMessageBox.Show(CallerVerifier.GetString2(-1143970827), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                If showMessages Then
+                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143970827)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                End If
                 Return Nothing
             Else
                 adapter.SelectCommand.CommandText = BuildSignedRequest(result.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143970952)), result.Tables(CallerVerifier.GetString2(-1143382466)).Rows(0)(CallerVerifier.GetString2(-1143971318)))
@@ -117,6 +119,7 @@ Partial Public NotInheritable Class DataSetLoader
                 parentKeys = {result.Tables(CallerVerifier.GetString2(-1143970461)).Columns(CallerVerifier.GetString2(-1144043418))}
                 childKeys = {result.Tables(CallerVerifier.GetString2(-1143970478)).Columns(CallerVerifier.GetString2(-1144043418))}
                 relation = New DataRelation(CallerVerifier.GetString2(-1143970127), parentKeys, childKeys)
+                result.Relations.Add(relation)
                 parentKeys = {result.Tables(CallerVerifier.GetString2(-1143970461)).Columns(CallerVerifier.GetString2(-1144216835))}
                 childKeys = {result.Tables(CallerVerifier.GetString2(-1143970553)).Columns(CallerVerifier.GetString2(-1144101327))}
                 relation = New DataRelation(CallerVerifier.GetString2(-1143970182), childKeys, parentKeys)
