@@ -95,9 +95,9 @@ Partial Public NotInheritable Class DataSetLoader
                         ' above 8 and its value is numeric. Fields 1 to 8 print exactly as stored,
                         ' even when they look like numbers.
                         If (IsNumeric(values(parts(index) - 1)) And CDbl(parts(index)) > 8) Then
-                            ' The point is swapped for a comma before Convert.ToDecimal, which
-                            ' parses with the current culture.
-                            Dim amount As Decimal = Convert.ToDecimal(values(parts(index) - 1).Replace("."c, ","c))
+                            ' The point is swapped for the current culture's decimal separator
+                            ' before Convert.ToDecimal, which parses with the current culture.
+                            Dim amount As Decimal = Convert.ToDecimal(values(parts(index) - 1).Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                             ' The pattern is "##,##0." followed by MaxDecimals, and the culture
                             ' name comes from LogDirectory. For example, with MaxDecimals "00" and
                             ' a culture that groups with commas and uses a point for decimals,
@@ -127,20 +127,20 @@ Partial Public NotInheritable Class DataSetLoader
                         ' throws, and the outer catch returns an empty string.
                         Dim fieldNumber As Integer = parts(index).Substring(lastQuote + 1, parts(index).Length - lastQuote - 1)
                         If (IsNumeric(values(fieldNumber - 1)) And fieldNumber > 7) Then
-                            Dim amount As Decimal = Convert.ToDecimal(values(fieldNumber - 1).Replace("."c, ","c))
+                            Dim amount As Decimal = Convert.ToDecimal(values(fieldNumber - 1).Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                             result &= parts(index).Substring(firstQuote + 1, lastQuote - firstQuote - 1) & amount.ToString("##,##0." & FormLauncher.MaxDecimals, System.Globalization.CultureInfo.CreateSpecificCulture(ReportContext.PrintJobRunner.LogDirectory)) & vbTab
                         Else
-                            result &= parts(index).Substring(firstQuote + 1, lastQuote - firstQuote - 1) & fieldNumber.ToString & vbTab
+                            result &= parts(index).Substring(firstQuote + 1, lastQuote - firstQuote - 1) & values(fieldNumber - 1) & vbTab
                         End If
                     Else
                         ' The text before the first marker is the field number, and it follows the
                         ' same Integer rule.
                         Dim fieldNumber As Integer = parts(index).Substring(0, firstQuote)
                         If (IsNumeric(values(fieldNumber - 1)) And fieldNumber > 7) Then
-                            Dim amount As Decimal = Convert.ToDecimal(values(fieldNumber - 1).Replace("."c, ","c))
+                            Dim amount As Decimal = Convert.ToDecimal(values(fieldNumber - 1).Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator))
                             result &= amount.ToString("##,##0." & FormLauncher.MaxDecimals, System.Globalization.CultureInfo.CreateSpecificCulture(ReportContext.PrintJobRunner.LogDirectory)) & parts(index).Substring(firstQuote + 1, lastQuote - firstQuote - 1) & vbTab
                         Else
-                            result &= fieldNumber.ToString & parts(index).Substring(firstQuote + 1, lastQuote - firstQuote - 1) & vbTab
+                            result &= values(fieldNumber - 1) & parts(index).Substring(firstQuote + 1, lastQuote - firstQuote - 1) & vbTab
                         End If
                     End If
 
@@ -226,9 +226,8 @@ Partial Public NotInheritable Class DataSetLoader
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
-        ' Nothing converts to False for a Boolean return, so this method returns False after a
-        ' completed run as well as on failure.
-        Return Nothing
+        ' A completed run returns True; failures return False above.
+        Return True
     End Function
 
     ''' <summary>
@@ -274,8 +273,8 @@ Partial Public NotInheritable Class DataSetLoader
             Return False
         Finally
         End Try
-        ' As in the synchronous version, Nothing here is False.
-        Return Nothing
+        ' As in the synchronous version, a completed run returns True.
+        Return True
     End Function
 
     Private Shared Sub RefreshGridAfterSave(owner As XtraForm, documentId As Integer, showErrors As Boolean)
