@@ -75,7 +75,7 @@ Public NotInheritable Class DataTransferForm
             End If
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
