@@ -16,11 +16,11 @@ Public NotInheritable Class DataTransferForm2
 
     Private Sub DataTransferForm2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            KeyColumnLookUp.Tag = "shop_id" & TranslationModule.Translate("database") & "|" & TranslationModule.Translate("host") & "|"
+            KeyColumnLookUp.Tag = "shop_id|" & TranslationModule.Translate("database") & "|" & TranslationModule.Translate("host") & "|"
             GridHelper.BindLookUpFromFile(KeyColumnLookUp, KeyColumnLookUp.Tag, "anag_shop", "{shop_id}|#|||unique", String.Empty, False, 12)
             KeyColumnLookUp.EditValue = 0
 
-            ModeLookUp.Tag = "shop_id" & TranslationModule.Translate("database") & "|" & TranslationModule.Translate("host") & "|"
+            ModeLookUp.Tag = "shop_id|" & TranslationModule.Translate("database") & "|" & TranslationModule.Translate("host") & "|"
             GridHelper.BindLookUpFromFile(ModeLookUp, ModeLookUp.Tag, "anag_shop", "{shop_id}|#|||unique", String.Empty, False, 12)
             ModeLookUp.EditValue = 0
 
@@ -81,11 +81,14 @@ Public NotInheritable Class DataTransferForm2
 
             Dim W1 As New StreamWriter(src_file, END1)
 
-            For x As Integer = 0 To DataGridView.DataRowCount() - 1
-                W1.WriteLine(DataGridView.GetRowCellValue(x, "cod_art") & "&" & DataGridView.GetRowCellValue(x, "des").ToString.Replace(SeparatorEdit.Text, String.Empty) & "&" & DataGridView.GetRowCellValue(x, "prod_id").ToString.Replace(SeparatorEdit.Text, String.Empty))
-            Next
-            W1.Flush()
-            W1.Close()
+            Try
+                For x As Integer = 0 To DataGridView.DataRowCount() - 1
+                    W1.WriteLine(DataGridView.GetRowCellValue(x, "cod_art") & SeparatorEdit.Text & DataGridView.GetRowCellValue(x, "des").ToString.Replace(SeparatorEdit.Text, String.Empty) & SeparatorEdit.Text & DataGridView.GetRowCellValue(x, "prod_id").ToString.Replace(SeparatorEdit.Text, String.Empty))
+                Next
+                W1.Flush()
+            Finally
+                W1.Close()
+            End Try
 
             If XtraMessageBox.Show(String.Format(TranslationModule.Translate("Il file [{0}] è stato creato con successo, vuoi aprilo in questo momento?"), src_file.Name), TranslationModule.Translate("Domanda"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 AppHelper.OpenFileIfNotEmpty(src_file.Name)
@@ -234,8 +237,13 @@ Public NotInheritable Class DataTransferForm2
                 Exit Sub
             End If
             Dim scp_dv As DataView
-            scp_dv = DirectCast(DataGrid.DataSource, DataView)
-            Dim scp_DAT As DataTable = scp_dv.ToTable
+            Dim scp_DAT As DataTable
+            If TypeOf DataGrid.DataSource Is DataTable Then
+                scp_DAT = DirectCast(DataGrid.DataSource, DataTable)
+            Else
+                scp_dv = DirectCast(DataGrid.DataSource, DataView)
+                scp_DAT = scp_dv.ToTable
+            End If
             scp_DAT.WriteXml(scp_FN, XmlWriteMode.WriteSchema)
             SetColumnWidths()
             GridHelper.ShowWarningNotice(TranslationModule.Translate("Esportazione completata"))
