@@ -82,7 +82,7 @@ Public NotInheritable Class DataTransferForm3
                 RefreshButton.Visible = True
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Cảnh báo!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -117,6 +117,7 @@ Public NotInheritable Class DataTransferForm3
             If DataAccess.IsLocalMode Then
 
                 Dim rSophuohn = DataAccess.ExecuteQueryReader(DataAccess.SelectCommand, DataAccess.BaseUrl, True)
+                Try
                 If rSophuohn.HasRows Then
                     Do While rSophuohn.Read
                         ProgressBar.PerformStep()
@@ -138,10 +139,13 @@ Public NotInheritable Class DataTransferForm3
                         End If
                     Loop
                 End If
+                Finally
                 rSophuohn.Close()
+                End Try
                 rSophuohn = Nothing
             Else
                 Dim rv = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, DataAccess.BaseUrl, True)
+                Try
                 If rv.HasRows Then
                     Do While rv.Read
                         ProgressBar.PerformStep()
@@ -159,7 +163,9 @@ Public NotInheritable Class DataTransferForm3
                         End If
                     Loop
                 End If
+                Finally
                 rv.Close()
+                End Try
                 rv = Nothing
             End If
             ' Reason is the sum of bum over the rows that passed the check, so the count shown
