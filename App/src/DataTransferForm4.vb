@@ -137,8 +137,8 @@ Public NotInheritable Class DataTransferForm4
     End Sub
 
     ''' <summary>
-    ''' Import. ReplaceExistingCheck adds Yes2 or No2 to the statement. Any exception is discarded
-    ''' without a message.
+    ''' Import. ReplaceExistingCheck adds Yes2 or No2 to the statement. Any exception is shown as a
+    ''' timed alert.
     ''' </summary>
     Private Sub ImportButton_Click(sender As Object, e As EventArgs) Handles ImportButton.Click
         Try
@@ -150,11 +150,12 @@ Public NotInheritable Class DataTransferForm4
                 End If
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Delete. DeleteDataCheck adds Yes2 or No2. Exceptions are discarded silently, as in the
+    ''' Delete. DeleteDataCheck adds Yes2 or No2. Exceptions are shown as a timed alert, as in the
     ''' import.
     ''' </summary>
     Private Sub DeleteButton_Click(sender As Object, e As EventArgs) Handles DeleteButton.Click
@@ -167,6 +168,7 @@ Public NotInheritable Class DataTransferForm4
                 End If
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -185,6 +187,7 @@ Public NotInheritable Class DataTransferForm4
                 newMDIChild.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -204,6 +207,7 @@ Public NotInheritable Class DataTransferForm4
                 End If
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -357,7 +361,7 @@ Public NotInheritable Class DataTransferForm4
     End Sub
 
     ''' <summary>
-    ''' Runs the predefined query chosen in QueryLookUp. Errors are discarded without a message.
+    ''' Runs the predefined query chosen in QueryLookUp. Errors are shown as a timed alert.
     ''' </summary>
     Private Sub RunQueryButton_Click(sender As Object, e As EventArgs) Handles RunQueryButton.Click
         Try
@@ -369,6 +373,7 @@ Public NotInheritable Class DataTransferForm4
                 End If
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
