@@ -132,13 +132,19 @@ Public NotInheritable Class DataViewerForm
                         If dr IsNot Nothing Then
                             ' A pair may be stored either way round. If ID_KEY matches a row key,
                             ' sysco_rsibt is the column key; otherwise the two are swapped. A
-                            ' column key missing from _columnKeys gives j = -1. Column "T-1" does
-                            ' not exist, so the load ends in the Catch and no table is returned.
-                            dr.BeginEdit() : j = _columnKeys.IndexOf(CStr(dr1.Item("sysco_rsibt"))) : dr.Item("T" + j.ToString) = dr1("DCVAL") : dr.EndEdit()
+                            ' column key missing from _columnKeys gives j = -1, and that pair is
+                            ' skipped.
+                            j = _columnKeys.IndexOf(CStr(dr1.Item("sysco_rsibt")))
+                            If j >= 0 Then
+                                dr.BeginEdit() : dr.Item("T" + j.ToString) = dr1("DCVAL") : dr.EndEdit()
+                            End If
                         Else
                             dr = dt.Rows.Find(dr1.Item("sysco_rsibt"))
                             If dr IsNot Nothing Then
-                                dr.BeginEdit() : j = _columnKeys.IndexOf(CStr(dr1.Item("ID_KEY"))) : dr.Item("T" + j.ToString) = dr1("DCVAL") : dr.EndEdit()
+                                j = _columnKeys.IndexOf(CStr(dr1.Item("ID_KEY")))
+                                If j >= 0 Then
+                                    dr.BeginEdit() : dr.Item("T" + j.ToString) = dr1("DCVAL") : dr.EndEdit()
+                                End If
                             End If
                         End If
                     Next
@@ -337,11 +343,11 @@ Public NotInheritable Class DataViewerForm
             If e.Column.Name <> "SysAr_AbgTong" Then
                 If _pivotMode > 0 Then
                     'Kiểm tra bảng nếu chưa có thì thêm, đã có thì cập nhật
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901643) + CStr(_selectedId) + CallerVerifier.GetString2(-1142155429) + _rowKeys.Item(e.RowHandle) + CallerVerifier.GetString2(-1142155464) + _columnKeys.Item(e.Column.VisibleIndex) + CallerVerifier.GetString2(-1144153456)
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901643) + CStr(_selectedId) + CallerVerifier.GetString2(-1142155429) + _rowKeys.Item(MainGridView.GetDataSourceRowIndex(e.RowHandle)) + CallerVerifier.GetString2(-1142155464) + _columnKeys.Item(CInt(e.Column.FieldName.Substring(1))) + CallerVerifier.GetString2(-1144153456)
                     _existingRecordId = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
                     If _existingRecordId = 0 Then
                         'Thêm vào bảng
-                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901760) + AppHelper.NormalizeDecimalPoint(CStr(AppHelper.ParseRoundedDecimal(e.Value, 8))) + CallerVerifier.GetString2(-1144066343) + _rowKeys.Item(e.RowHandle) + CallerVerifier.GetString2(-1144066343) + _columnKeys.Item(e.Column.VisibleIndex) + CallerVerifier.GetString2(-1144066343) + CStr(_selectedId) + CallerVerifier.GetString2(-1144100262)
+                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901760) + AppHelper.NormalizeDecimalPoint(CStr(AppHelper.ParseRoundedDecimal(e.Value, 8))) + CallerVerifier.GetString2(-1144066343) + _rowKeys.Item(MainGridView.GetDataSourceRowIndex(e.RowHandle)) + CallerVerifier.GetString2(-1144066343) + _columnKeys.Item(CInt(e.Column.FieldName.Substring(1))) + CallerVerifier.GetString2(-1144066343) + CStr(_selectedId) + CallerVerifier.GetString2(-1144100262)
                         Call DataAccess2.ExecuteNonQueryWithProgress(DataAccess.ControlTypeName, String.Empty, 0, 30)
                     Else
                         'Cập nhật vào bảng
@@ -350,11 +356,11 @@ Public NotInheritable Class DataViewerForm
                     End If
                 Else
                     'Kiểm tra bảng nếu chưa có thì thêm, đã có thì cập nhật
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901643) + CStr(_selectedId) + CallerVerifier.GetString2(-1142155429) + _rowKeys.Item(e.RowHandle) + CallerVerifier.GetString2(-1144153456)
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901643) + CStr(_selectedId) + CallerVerifier.GetString2(-1142155429) + _rowKeys.Item(MainGridView.GetDataSourceRowIndex(e.RowHandle)) + CallerVerifier.GetString2(-1144153456)
                     _existingRecordId = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
                     If _existingRecordId = 0 Then
                         'Thêm vào bảng
-                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901365) + AppHelper.NormalizeDecimalPoint(CStr(AppHelper.ParseRoundedDecimal(e.Value, 8))) + CallerVerifier.GetString2(-1144066343) + _rowKeys.Item(e.RowHandle) + CallerVerifier.GetString2(-1144066343) + CStr(_selectedId) + CallerVerifier.GetString2(-1144100262)
+                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901365) + AppHelper.NormalizeDecimalPoint(CStr(AppHelper.ParseRoundedDecimal(e.Value, 8))) + CallerVerifier.GetString2(-1144066343) + _rowKeys.Item(MainGridView.GetDataSourceRowIndex(e.RowHandle)) + CallerVerifier.GetString2(-1144066343) + CStr(_selectedId) + CallerVerifier.GetString2(-1144100262)
                         Call DataAccess2.ExecuteNonQueryWithProgress(DataAccess.ControlTypeName, String.Empty, 0, 30)
                     Else
                         'Cập nhật vào bảng
@@ -401,10 +407,10 @@ Public NotInheritable Class DataViewerForm
         MainGridView.ClearSelection()
     End Sub
     Private Sub MainGridView_CustomDrawRowIndicator(ByVal sender As Object, ByVal e As RowIndicatorCustomDrawEventArgs) Handles MainGridView.CustomDrawRowIndicator
-        ' Only data rows (handle ≥ 0) get a caption. _rowCaptions is read by row handle, so it
-        ' must have the same order and length as _rowKeys.
+        ' Only data rows (handle ≥ 0) get a caption. _rowCaptions is read by data source row
+        ' index, so it must have the same order and length as _rowKeys.
         If (e.Info.IsRowIndicator And e.RowHandle >= 0) Then
-            e.Info.DisplayText = _rowCaptions.Item(e.RowHandle)
+            e.Info.DisplayText = _rowCaptions.Item(MainGridView.GetDataSourceRowIndex(e.RowHandle))
         End If
     End Sub
     Private Sub PrintPreviewItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintPreviewItem.ItemClick
