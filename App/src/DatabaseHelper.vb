@@ -58,6 +58,7 @@ Public NotInheritable Class DatabaseHelper
         Try
             conn.ConnectionString = connectionString
             conn.Open()
+            TestConnection = True
             If showMessage Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144141988)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK)
             End If
@@ -320,25 +321,31 @@ Public NotInheritable Class DatabaseHelper
             DatabaseHelper.LineSeparator = CallerVerifier.GetString2(-1144142010)
             If DataAccess.IsDirty Then
                 Dim sqlReader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, CallerVerifier.GetString2(-1144140713), True)
-                If sqlReader.HasRows Then
-                    sqlReader.Read()
-                    RemoteSync.CurrentId = CInt(sqlReader.Item(CallerVerifier.GetString2(-1144140357)))
-                    DatabaseHelper.SettingText = CStr(sqlReader.Item(CallerVerifier.GetString2(-1144140408)))
-                    DatabaseHelper.BasePath = CStr(sqlReader.Item(CallerVerifier.GetString2(-1144140389)))
-                    If DatabaseHelper.BasePath.EndsWith(CallerVerifier.GetString2(-1144129081)) = False Then DatabaseHelper.BasePath = DatabaseHelper.BasePath & CallerVerifier.GetString2(-1144129081)
-                End If
-                sqlReader.Close()
+                Try
+                    If sqlReader.HasRows Then
+                        sqlReader.Read()
+                        RemoteSync.CurrentId = CInt(sqlReader.Item(CallerVerifier.GetString2(-1144140357)))
+                        DatabaseHelper.SettingText = CStr(sqlReader.Item(CallerVerifier.GetString2(-1144140408)))
+                        DatabaseHelper.BasePath = CStr(sqlReader.Item(CallerVerifier.GetString2(-1144140389)))
+                        If DatabaseHelper.BasePath.EndsWith(CallerVerifier.GetString2(-1144129081)) = False Then DatabaseHelper.BasePath = DatabaseHelper.BasePath & CallerVerifier.GetString2(-1144129081)
+                    End If
+                Finally
+                    sqlReader.Close()
+                End Try
                 sqlReader = Nothing
             Else
                 Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, CallerVerifier.GetString2(-1144140394), True)
-                If oleReader.HasRows Then
-                    oleReader.Read()
-                    RemoteSync.CurrentId = CInt(oleReader.Item(CallerVerifier.GetString2(-1144140357)))
-                    DatabaseHelper.SettingText = CStr(oleReader.Item(CallerVerifier.GetString2(-1144140408)))
-                    DatabaseHelper.BasePath = CStr(oleReader.Item(CallerVerifier.GetString2(-1144140389)))
-                    If DatabaseHelper.BasePath.EndsWith(CallerVerifier.GetString2(-1144129081)) = False Then DatabaseHelper.BasePath = DatabaseHelper.BasePath & CallerVerifier.GetString2(-1144129081)
-                End If
-                oleReader.Close()
+                Try
+                    If oleReader.HasRows Then
+                        oleReader.Read()
+                        RemoteSync.CurrentId = CInt(oleReader.Item(CallerVerifier.GetString2(-1144140357)))
+                        DatabaseHelper.SettingText = CStr(oleReader.Item(CallerVerifier.GetString2(-1144140408)))
+                        DatabaseHelper.BasePath = CStr(oleReader.Item(CallerVerifier.GetString2(-1144140389)))
+                        If DatabaseHelper.BasePath.EndsWith(CallerVerifier.GetString2(-1144129081)) = False Then DatabaseHelper.BasePath = DatabaseHelper.BasePath & CallerVerifier.GetString2(-1144129081)
+                    End If
+                Finally
+                    If oleReader IsNot Nothing Then oleReader.Close()
+                End Try
                 oleReader = Nothing
             End If
             RemoteSync.UpdateMenuCaption(RemoteSync.CurrentId)
@@ -391,7 +398,7 @@ Public NotInheritable Class DatabaseHelper
                     column = row.Table.Columns(i)
                     If column.ColumnName = keyColumn Then
                         If column.DataType Is Type.GetType(CallerVerifier.GetString2(-1144074090)) Then
-                            whereText = CallerVerifier.GetString2(-1144140083) & keyField & CallerVerifier.GetString2(-1144140065) & row.Item(column.ColumnName) & CallerVerifier.GetString2(-1144101247)
+                            whereText = CallerVerifier.GetString2(-1144140083) & keyField & CallerVerifier.GetString2(-1144140065) & AppHelper.EscapeQuotes(row.Item(column.ColumnName).ToString) & CallerVerifier.GetString2(-1144101247)
                         Else
                             whereText = CallerVerifier.GetString2(-1144140083) & keyField & CallerVerifier.GetString2(-1144140075) & row.Item(column.ColumnName)
                         End If
