@@ -110,6 +110,10 @@ Partial Module DatabaseScripts
             Return String.Empty
 
         Finally
+            Try
+                connection.Open("ALTER DATABASE [HotelDb] SET MULTI_USER", , 128)
+            Catch
+            End Try
             connection.Close()
             ' Placed in Finally so this call runs on every exit, including the early return when
             ' the connection fails.
@@ -139,9 +143,9 @@ Partial Module DatabaseScripts
             Dim Cmds As New List(Of String)
             Cmds.Add("USE [master]")
             ' SQL Server rejects MODIFY FILE SIZE unless the new size is larger than the current
-            ' one, so if either file is already 580MB or more the run stops at this step.
-            Cmds.Add("ALTER DATABASE [HotelDb] MODIFY FILE (NAME = N'HotelDb_DATA', SIZE = 580MB)")
-            Cmds.Add("ALTER DATABASE [HotelDb] MODIFY FILE (NAME = N'HotelDb_LOG', SiZE = 580MB)")
+            ' one, so each resize runs only while its file is still smaller than 580MB.
+            Cmds.Add("IF (SELECT size FROM sys.master_files WHERE database_id = DB_ID(N'HotelDb') AND name = N'HotelDb_DATA') < 580 * 128 ALTER DATABASE [HotelDb] MODIFY FILE (NAME = N'HotelDb_DATA', SIZE = 580MB)")
+            Cmds.Add("IF (SELECT size FROM sys.master_files WHERE database_id = DB_ID(N'HotelDb') AND name = N'HotelDb_LOG') < 580 * 128 ALTER DATABASE [HotelDb] MODIFY FILE (NAME = N'HotelDb_LOG', SiZE = 580MB)")
 
             Cmds.Add("USE [HotelDb]")
             ' Single-user mode is set only after the resize steps, so those two run without it.
@@ -212,6 +216,10 @@ Partial Module DatabaseScripts
             Return String.Empty
 
         Finally
+            Try
+                connection.Open("ALTER DATABASE [HotelDb] SET MULTI_USER", , 128)
+            Catch
+            End Try
             connection.Close()
             AppHelper.WriteRegistryFlag(15000, 0, False)
         End Try
@@ -237,6 +245,7 @@ Partial Module DatabaseScripts
             Dim Cmds As New List(Of String)
             Cmds.Add("USE [master]")
             Cmds.Add("ALTER DATABASE [HotelDb] SET SINGLE_USER WITH ROLLBACK IMMEDIATE")
+            Cmds.Add("USE [HotelDb]")
 
             ' The IS NULL test is needed because Logo_TypeId='0' is never true for a NULL value.
             Cmds.Add("UPDATE TK_Web_Companies SET Logo_TypeId='PNG' where Logo_TypeId='0' OR Logo_TypeId is null")
@@ -283,6 +292,10 @@ Partial Module DatabaseScripts
             Return String.Empty
 
         Finally
+            Try
+                connection.Open("ALTER DATABASE [HotelDb] SET MULTI_USER", , 128)
+            Catch
+            End Try
             connection.Close()
             AppHelper.WriteRegistryFlag(15000, 0, False)
         End Try
@@ -305,9 +318,10 @@ Partial Module DatabaseScripts
                 Return String.Empty
 
             End If
-            ' This batch has no USE statement, so these unqualified table names resolve in
-            ' whatever database the session is currently in.
+            ' This batch starts with USE [HotelDb], so these unqualified table names resolve in
+            ' the hotel database.
             Dim Cmds As New List(Of String)
+            Cmds.Add("USE [HotelDb]")
             ' There is no WHERE clause, so every company row gets TrcId '0'.
             Cmds.Add("UPDATE TK_Web_Companies SET TrcId='0'")
             Cmds.Add(SqlCmd_CheckExistTable("Tk_Web_CBs"))
