@@ -233,8 +233,8 @@ Partial Module DatabaseScripts
                 Return ""
             End If
             Dim trans As SqlTransaction = dssc.BeginTransaction()
-            ' No CommandTimeout is set here, so each script gets the SqlCommand default of 30
-            ' seconds instead of the 1800 used by the other batches.
+            ' Each script gets the same 1800-second limit used by the other batches.
+            dsc.CommandTimeout = 1800
             dsc.Connection = dssc
             dsc.Transaction = trans
 
