@@ -115,8 +115,8 @@ Partial Module DatabaseScripts
     End Function
 
     Public Function RunSelectedStep(ByVal target As String, ByVal stepName As String, ByVal progressBar As DevExpress.XtraEditors.ProgressBarControl, ByVal stepList As DevExpress.XtraEditors.ListBoxControl, ByVal flag As Boolean) As String
+        Dim itemText As String = Nothing
         Try
-            Dim itemText As String
             Dim result As String = String.Empty
             If stepName = CallerVerifier.GetString2(-1144471891) Then
                 ' Item 0 is marked for every step, whichever step is chosen. The text is read once
@@ -127,8 +127,8 @@ Partial Module DatabaseScripts
                 ' The list is repainted before the step runs, because the step returns only when
                 ' its work ends. Without this, the running mark may not show.
                 stepList.Refresh()
-                ' If a step throws, the outer Catch returns an empty string and item 0 keeps its
-                ' running mark.
+                ' If a step throws, the outer Catch restores item 0, shows the error and returns
+                ' an empty string.
                 result = RunComUpgrade(target, flag, progressBar)
                 stepList.SetItemValue(itemText & CallerVerifier.GetString2(-1144471888), 0)
                 stepList.Refresh()
@@ -277,7 +277,12 @@ Partial Module DatabaseScripts
             ' A step name that matches no branch returns an empty string and leaves the list
             ' unchanged.
             Return result
-        Catch
+        Catch ex As Exception
+            If itemText IsNot Nothing Then
+                stepList.SetItemValue(itemText, 0)
+                stepList.Refresh()
+            End If
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
             Return String.Empty
         End Try
 
