@@ -96,8 +96,8 @@ Public Class DatabaseUpdateForm
 
                 ' This connection has no Initial Catalog, so CREATE DATABASE runs against the
                 ' login's default database.
-                Dim cnn As New SqlConnection(GetConnectionString())
-                Dim com As New SqlCommand(String.Empty, cnn)
+                Using cnn As New SqlConnection(GetConnectionString())
+                Using com As New SqlCommand(String.Empty, cnn)
                 ' Closing brackets are doubled inside the bracketed name and single quotes inside
                 ' the file literal, following SQL Server quoting rules. FOR ATTACH registers the
                 ' copied file as the new database.
@@ -105,8 +105,8 @@ Public Class DatabaseUpdateForm
 
                 cnn.Open()
                 com.ExecuteNonQuery()
-                com.Dispose()
-                cnn.Dispose()
+                End Using
+                End Using
                 GridHelper.ShowWarningNotice(TranslationModule.Translate(" Creando base de datos en el SqLserver "))
 
                 BuildConnectionStringFor(TargetName.Text)
@@ -115,7 +115,7 @@ Public Class DatabaseUpdateForm
                 dato.Add("<add key='TCPIP'    value='si' />")
                 dato.Add("<add key='BDSQL'    value='' />")
 
-                If CheckIncludeDetails.Checked Then dato.Add("<add key='FACTVERSION' value='" & FormLauncher.LineCount.ToString) Else dato.Add("<add key='FACTVERSION' value='0' />")
+                If CheckIncludeDetails.Checked Then dato.Add("<add key='FACTVERSION' value='" & FormLauncher.LineCount.ToString & "' />") Else dato.Add("<add key='FACTVERSION' value='0' />")
 
                 dato.Add("<add key='APPNAME'  value='' />")
                 dato.Add("<add key='FPOWADM'  value='xadmin' />")
