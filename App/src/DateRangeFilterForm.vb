@@ -188,7 +188,7 @@ Public NotInheritable Class DateRangeFilterForm
             Next
             dtGuncellenecek = New DataTable
             dtGuncellenecek = DataAccess2.FillDataTable(BuildSecondaryQuery(), "bt4l4vcortwrazPU==")
-            If dtGuncellenecek Is Nothing OrElse dt.Rows.Count = 0 Then
+            If dtGuncellenecek Is Nothing OrElse dtGuncellenecek.Rows.Count = 0 Then
                 GridHelper.ShowTimedAlert("weLgwMFo6zbD4sB80ZZdN9ca8wbg4R1ztgeuz_s85rU=", 10000)
             Else
                 dtGuncellenecek.PrimaryKey = {dtGuncellenecek.Columns("tMmHopyvgosd-LmY4rcYoH9MdB5htJXO")}
