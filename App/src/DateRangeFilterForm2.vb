@@ -68,10 +68,11 @@ Public NotInheritable Class DateRangeFilterForm2
 
             filteredOrderCount = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
 
-            ' If any query throws, the empty Catch leaves the previous counts and caption in
-            ' place.
+            ' If any query throws, the Catch shows the error and the previous counts and caption
+            ' stay in place.
             FilterGroup.Text = String.Format(TranslationModule.Translate("Filtri (presenti {0} ordini su un totale di {1})"), filteredOrderCount, totalOrderCount)
-        Catch
+        Catch ex As Exception
+            Call GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Function AreAllProductsChecked() As Boolean
