@@ -213,6 +213,8 @@ Partial Public NotInheritable Class DateRangeFilterForm3
         ' with it.
         Me.AddOwnedForm(f)
         f.ShowDialog()
+        Me.RemoveOwnedForm(f)
+        f.Dispose()
     End Sub
 
     Private Sub RefreshSelectionCount(sender As Object, e As EventArgs) Handles CboGudangInternet.EditValueChanged
