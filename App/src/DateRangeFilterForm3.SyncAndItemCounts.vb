@@ -119,7 +119,7 @@ Partial Public NotInheritable Class DateRangeFilterForm3
                             Return False
                         End If
                         drAsli.BeginEdit()
-                        drAsli(Fields.ProdukCache_iQtyRemote) = drAsli(Fields.ProdukCache_iQtyRemote) + Math.Round(ItemRw(Fields.SalesOrderDetailCache_iQty), 5, MidpointRounding.AwayFromZero) + Math.Round(ItemRw(Fields.SalesOrderDetailCache_uPrice), 5, MidpointRounding.AwayFromZero)
+                        drAsli(Fields.ProdukCache_iQtyRemote) = drAsli(Fields.ProdukCache_iQtyRemote) + Math.Round(ItemRw(Fields.SalesOrderDetailCache_iQty), 5, MidpointRounding.AwayFromZero)
                         drAsli.EndEdit()
                         ' Lets queued UI events run between rows so the progress panel repaints.
                         ' Other handlers on this form can therefore run while the tables are only
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class DateRangeFilterForm3
                         End If
                         ''''  update produk varian asli (sumber)
                         drProdukVarianIdUnik.BeginEdit()
-                        drProdukVarianIdUnik(Fields.ProdukCache_iQtyRemote) = drProdukVarianIdUnik(Fields.ProdukCache_iQtyRemote) + Math.Round(ItemRw(Fields.SalesOrderDetailCache_iQty), 5, MidpointRounding.AwayFromZero) + Math.Round(ItemRw(Fields.SalesOrderDetailCache_uPrice), 5, MidpointRounding.AwayFromZero)
+                        drProdukVarianIdUnik(Fields.ProdukCache_iQtyRemote) = drProdukVarianIdUnik(Fields.ProdukCache_iQtyRemote) + Math.Round(ItemRw(Fields.SalesOrderDetailCache_iQty), 5, MidpointRounding.AwayFromZero)
                         drProdukVarianIdUnik.EndEdit()
                         Application.DoEvents() 'Enable events 
                     Next
@@ -254,6 +254,7 @@ Partial Public NotInheritable Class DateRangeFilterForm3
         Dim pickerForm = New RowPickerForm2(String.Empty, 1024, 728, String.Empty, txtEditNameMarket, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         Me.AddOwnedForm(pickerForm)
         pickerForm.ShowDialog()
+        pickerForm.Dispose()
     End Sub
 
     Private Sub CountSelectedItems(sender As Object, e As EventArgs) Handles txtEditNameMarket.EditValueChanged
