@@ -521,6 +521,7 @@ Public NotInheritable Class DateRangeForm
         Dim xGrowLimit As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, DetailsButton, TranslationModule.Translate(CallerVerifier.GetString2(-1144147420)))
         Me.AddOwnedForm(xGrowLimit)
         xGrowLimit.ShowDialog()
+        xGrowLimit.Dispose()
     End Sub
 
     Private Sub ClearSearchButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClearSearchButton.Click
