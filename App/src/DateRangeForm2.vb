@@ -127,9 +127,9 @@ Public Class DateRangeForm2
             DataAccess.ControlTypeName = "SELECT id FROM Fatture WHERE id_pren=" & idprenotazione.ToString & ";"
             Dim id_new_fattr As Integer = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
             ' Runs only when a Fatture row with this id_pren exists. The same dates are then
-            ' written to the row whose id is that Fatture id.
+            ' written to that Fatture row.
             If id_new_fattr > 0 Then
-                DataAccess.ControlTypeName = "UPDATE Prenotazioni SET CheckIn=#" & AppHelper.FormatValueForQuery(EndDateEdit.Text) & "#, CheckOut=#" & AppHelper.FormatValueForQuery(StartDateEdit.Text) & "# WHERE id=" & id_new_fattr.ToString
+                DataAccess.ControlTypeName = "UPDATE Fatture SET CheckIn=#" & AppHelper.FormatValueForQuery(EndDateEdit.Text) & "#, CheckOut=#" & AppHelper.FormatValueForQuery(StartDateEdit.Text) & "# WHERE id=" & id_new_fattr.ToString
                 DataAccess2.ExecuteWithStatus(DataAccess.ControlTypeName, 30, True, True, True)
             End If
             ' Runs after the updates so the refreshed list shows the saved dates.
