@@ -10,7 +10,7 @@ Partial Public NotInheritable Class DateRangeForm6
             ' down, so each source can only move it earlier.
             Dim dt As Object = CDate(Now.ToString("yyyy/MM/dd"))
 
-            DataAccess.BaseUrl = "SELECT `contract_date` FROM `contracts` ORDER BY `contracts`.`contract_code` ASC"
+            DataAccess.BaseUrl = "SELECT MIN(`contract_date`) FROM `contracts`"
             Dim pdf As Object = DataAccess2.ExecuteScalarObject(DataAccess.BaseUrl)
             ' A DBNull result is skipped and leaves dt unchanged.
             If pdf IsNot DBNull.Value Then
@@ -19,7 +19,7 @@ Partial Public NotInheritable Class DateRangeForm6
                     dt = pdf
                 End If
             End If
-            DataAccess.BaseUrl = "SELECT `contract_date` FROM `contracts_istanbul` ORDER BY `contracts_istanbul`.`contract_code` ASC"
+            DataAccess.BaseUrl = "SELECT MIN(`contract_date`) FROM `contracts_istanbul`"
             pdf = DataAccess2.ExecuteScalarObject(DataAccess.BaseUrl)
             If pdf IsNot DBNull.Value Then
                 If pdf < dt Then
@@ -27,7 +27,7 @@ Partial Public NotInheritable Class DateRangeForm6
                 End If
             End If
 
-            DataAccess.BaseUrl = "SELECT `bill_date` FROM `bills` ORDER BY `bills`.`bill_code` ASC"
+            DataAccess.BaseUrl = "SELECT MIN(`bill_date`) FROM `bills`"
             pdf = DataAccess2.ExecuteScalarObject(DataAccess.BaseUrl)
             If pdf IsNot DBNull.Value Then
                 If pdf < dt Then
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class DateRangeForm6
                 End If
             End If
 
-            DataAccess.BaseUrl = "SELECT `bill_date` FROM `bills_abroad` ORDER BY `bills_abroad`.`bill_code` ASC"
+            DataAccess.BaseUrl = "SELECT MIN(`bill_date`) FROM `bills_abroad`"
             pdf = DataAccess2.ExecuteScalarObject(DataAccess.BaseUrl)
             If pdf IsNot DBNull.Value Then
                 If pdf < dt Then
@@ -87,6 +87,8 @@ Partial Public NotInheritable Class DateRangeForm6
         ' Owning the dialog keeps it tied to this form while it is open.
         AddOwnedForm(Frm)
         Frm.ShowDialog()
+        RemoveOwnedForm(Frm)
+        Frm.Dispose()
     End Sub
 
     Private Sub UpdateItemCount(sender As Object, e As EventArgs) Handles ContractList.EditValueChanged
