@@ -100,6 +100,8 @@ Partial Public NotInheritable Class DateRangeForm6
                 _currentQuery = CallerVerifier.GetString2(-1143713974)
                 GroupOneItemTable = DataAccess2.FillDataTable(_currentQuery, CallerVerifier.GetString2(-1143713548))
 
+                If Not GroupOneItemTable Is Nothing Then
+
                 GroupOneItemTable.PrimaryKey = New DataColumn() {GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144746660)), GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144125052)), GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144118778)), GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144484059))}
 
                 DataAccess.AddDecimalColumn(GroupOneItemTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, Decimal.Zero, -1)
@@ -108,6 +110,7 @@ Partial Public NotInheritable Class DateRangeForm6
                 For Each drPo As DataRow In GroupOneItemTable.Rows
                     DataAccess.FillNullColumnsWithDefaults(drPo, False)
                 Next
+                End If
 
 
                 _currentQuery = CallerVerifier.GetString2(-1143713569)
@@ -220,6 +223,8 @@ Partial Public NotInheritable Class DateRangeForm6
 
                 GroupTwoItemTable = DataAccess2.FillDataTable(_currentQuery, CallerVerifier.GetString2(-1143713548))
 
+                If Not GroupTwoItemTable Is Nothing Then
+
                 GroupTwoItemTable.PrimaryKey = New DataColumn() {GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144746660)), GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144125052)), GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144118778)), GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144484059))}
 
                 DataAccess.AddDecimalColumn(GroupTwoItemTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, Decimal.Zero, -1)
@@ -228,6 +233,7 @@ Partial Public NotInheritable Class DateRangeForm6
                 For Each drPo2 As DataRow In GroupTwoItemTable.Rows
                     DataAccess.FillNullColumnsWithDefaults(drPo2, False)
                 Next
+                End If
 
                 If RegionList.EditValue.ToString.Length > 0 Then
                     _currentQuery = CallerVerifier.GetString2(-1143732136) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143724722), CallerVerifier.GetString2(-1144100244)) &
