@@ -115,10 +115,12 @@ Partial Public NotInheritable Class DateRangeForm6
                             Return False
                         Else
                             rCare.BeginEdit()
-                            ' Both rounded amounts are added to PriceByBuy, whichever of PriceAdd
-                            ' or PricePercent the option uses. Each matching extra row raises the
+                            ' Only the rounded amount is added to PriceByBuy, and only when the
+                            ' option uses PriceAdd. Each matching extra row raises the
                             ' price again.
-                            rCare.Item("PriceByBuy") = rCare.Item("PriceByBuy") + Math.Round(rtr.Item(CallerVerifier.GetString2(-1143721588)), 5, MidpointRounding.AwayFromZero) + Math.Round(rtr.Item(CallerVerifier.GetString2(-1144110079)), 5, MidpointRounding.AwayFromZero)
+                            If Not AppHelper.IsNullOrEmptyValue(rOp.Item("PriceAdd")) Then
+                                rCare.Item("PriceByBuy") = rCare.Item("PriceByBuy") + Math.Round(rtr.Item(CallerVerifier.GetString2(-1143721588)), 5, MidpointRounding.AwayFromZero)
+                            End If
                             rCare.EndEdit()
 
                         End If
@@ -265,10 +267,11 @@ Partial Public NotInheritable Class DateRangeForm6
     Private Sub OnBrowseClick(sender As Object, e As EventArgs)
         ' The picker works on StatusList. Adding it as an owned form ties it to this form before
         ' it opens modally.
-        Dim frm As New RowPickerForm2(String.Empty,
+        Using frm As New RowPickerForm2(String.Empty,
                                        1024, 728, String.Empty, StatusList, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
-        Me.AddOwnedForm(frm)
-        frm.ShowDialog()
+            Me.AddOwnedForm(frm)
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub OnCountItemsChanged(sender As Object, e As EventArgs) Handles StatusList.EditValueChanged
