@@ -13,7 +13,10 @@ Partial Public NotInheritable Class DateRangeForm6
             Dim mail As SnippetEditorForm
             Dim recipientAddress, subjectText, senderName As String
             Dim attachmentPaths As String = MailHelper.JoinExistingFilePaths(doc)
-            If doc.Count = 0 Then DevExpress.XtraEditors.XtraMessageBox.Show("Dosya Bulunamadı.", "Dosya Bulunamadı", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If doc.Count = 0 Then
+                DevExpress.XtraEditors.XtraMessageBox.Show("Dosya Bulunamadı.", "Dosya Bulunamadı", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
             ' A setting that is not stored comes back as an empty string instead of Nothing.
             recipientAddress = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143720607), String.Empty))
             subjectText = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143720632), String.Empty))
