@@ -415,7 +415,7 @@ Partial Class DateRangeReport
         'StartDateParameter
         '
         Me.StartDateParameter.Description = "Parameter1"
-        Me.StartDateParameter.Name = "Parameter1"
+        Me.StartDateParameter.Name = "Tarih3"
         Me.StartDateParameter.Type = GetType(Date)
         Me.StartDateParameter.ValueInfo = ""
         Me.StartDateParameter.Visible = False
@@ -449,7 +449,7 @@ Partial Class DateRangeReport
         'EndDateParameter
         '
         Me.EndDateParameter.Description = "Parameter2"
-        Me.EndDateParameter.Name = "Parameter2"
+        Me.EndDateParameter.Name = "Tarih4"
         Me.EndDateParameter.Type = GetType(Date)
         Me.EndDateParameter.ValueInfo = ""
         Me.EndDateParameter.Visible = False
@@ -546,7 +546,7 @@ Partial Class DateRangeReport
         'SecondStartDateParameter
         '
         Me.SecondStartDateParameter.Description = "Parameter1"
-        Me.SecondStartDateParameter.Name = "Parameter1"
+        Me.SecondStartDateParameter.Name = "Tarih1"
         Me.SecondStartDateParameter.Type = GetType(Date)
         Me.SecondStartDateParameter.ValueInfo = "2021-02-05"
         Me.SecondStartDateParameter.Visible = False
@@ -580,7 +580,7 @@ Partial Class DateRangeReport
         'SecondEndDateParameter
         '
         Me.SecondEndDateParameter.Description = "Parameter2"
-        Me.SecondEndDateParameter.Name = "Parameter2"
+        Me.SecondEndDateParameter.Name = "Tarih2"
         Me.SecondEndDateParameter.Type = GetType(Date)
         Me.SecondEndDateParameter.ValueInfo = "2021-02-05"
         Me.SecondEndDateParameter.Visible = False
