@@ -49,7 +49,7 @@ Public NotInheritable Class DateRangeReportForm2
 
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
     End Sub
@@ -78,7 +78,7 @@ Public NotInheritable Class DateRangeReportForm2
 
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
     End Sub
@@ -144,7 +144,7 @@ Public NotInheritable Class DateRangeReportForm2
 
 
         Catch aiy As Exception
-
+            GridHelper.ShowTimedAlert(aiy.Message.ToString, 10000)
         Finally
             TranslationModule.TranslateForm(Me, Nothing, Nothing)
 
@@ -410,6 +410,8 @@ Public NotInheritable Class DateRangeReportForm2
             Catch ex As OperationCanceledException
                 Throw
             Catch ex As Exception
+                GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+                Return
             End Try
 
             _keyColumns = New List(Of String)
@@ -637,6 +639,7 @@ Public NotInheritable Class DateRangeReportForm2
             Nothing)
         AddOwnedForm(newForm_)
         newForm_.ShowDialog()
+        newForm_.Dispose()
 
     End Sub
 
