@@ -67,6 +67,7 @@ Public NotInheritable Class DateRangeReportForm3
             End If
             Me.EndDateEdit.EditValue = FechaFin
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Public Sub UpdateStartDate()
@@ -88,6 +89,7 @@ Public NotInheritable Class DateRangeReportForm3
             End If
             Me.StartDateEdit.EditValue = FechaInicio
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -133,9 +135,9 @@ Public NotInheritable Class DateRangeReportForm3
         ' Clears first because the same command is reused for the second query and must not carry
         ' parameters twice.
         command.Parameters.Clear()
-        ' Bounds are cut to midnight before being bound.
+        ' Bounds are cut to midnight before being bound; the end bound is the midnight after the chosen day.
         Me.AddParameter(command, 0, System.Data.DbType.DateTime, Convert.ToDateTime(Me.StartDateEdit.EditValue).Date)
-        Me.AddParameter(command, 1, System.Data.DbType.DateTime, Convert.ToDateTime(Me.EndDateEdit.EditValue).Date)
+        Me.AddParameter(command, 1, System.Data.DbType.DateTime, Convert.ToDateTime(Me.EndDateEdit.EditValue).Date.AddDays(1))
         Dim ids As System.Collections.Generic.List(Of Integer) = Me.SelectedCompanyIds()
         For i As Integer = 0 To ids.Count - 1
             Me.AddParameter(command, 2 + i, System.Data.DbType.Int32, ids(i))
@@ -144,7 +146,7 @@ Public NotInheritable Class DateRangeReportForm3
 
     Overloads Function BuildQuery() As String
         Return " SELECT * from TBL_DOCUMENTOS WHERE TBL_DOCUMENTOS.FECHA >= " & Me.ParameterMarker(0) & _
-                " AND TBL_DOCUMENTOS.FECHA <= " & Me.ParameterMarker(1) & _
+                " AND TBL_DOCUMENTOS.FECHA < " & Me.ParameterMarker(1) & _
                 " AND TBL_DOCUMENTOS.ID_EMPRESA IN (0" & Me.CompanyIdList(2) & ") "
     End Function
     Overloads Function BuildDetailQuery() As String
@@ -170,19 +172,16 @@ Public NotInheritable Class DateRangeReportForm3
                     ") AS TOTAL, ROUND((CAST(TBL_DOCUMENTOS_DETALLE.PRECIO AS DECIMAL(18," & i_ & _
                     ")) - CAST(TBL_DOCUMENTOS_DETALLE.COSTO AS DECIMAL(18," & i_ & _
                     "))) * CAST(TBL_DOCUMENTOS_DETALLE.CANTIDAD AS DECIMAL(18," & i_ & ")), " & i_ & ") * " & DataAccess.BuildQualifiedPath("dbo", "FN_FACTOR") & "(TBL_DOCUMENTOS_DETALLE.ID_PRODUCTO, " & i_ & _
-                    ") AS COSTO, ROUND(CAST(TBL_DOCUMENTOS_DETALLE.TOTAL AS DECIMAL(18," & i_ & ")), " & i_ & ") * " & DataAccess.BuildQualifiedPath("dbo", "FN_FACTOR") & "(TBL_DOCUMENTOS_DETALLE.ID_PRODUCTO, " & i_ & _
-                    ") AS IMPORTE, ROUND(CAST(TBL_DOCUMENTOS_DETALLE.DESCUENTO AS DECIMAL(18," & i_ & _
-                    ")) - CAST(TBL_DOCUMENTOS_DETALLE.COSTO AS DECIMAL(18," & i_ & _
-                    ")), 2) AS UTILIDAD FROM TBL_DOCUMENTOS_DETALLE INNER JOIN TBL_DOCUMENTOS ON TBL_DOCUMENTOS_DETALLE.ID_DOCUMENTO = TBL_DOCUMENTOS.ID_DOCUMENTO WHERE TBL_DOCUMENTOS.FECHA >= " & Me.ParameterMarker(0) & _
-                    " AND TBL_DOCUMENTOS.FECHA <= " & Me.ParameterMarker(1) & _
+                    ") AS UTILIDAD FROM TBL_DOCUMENTOS_DETALLE INNER JOIN TBL_DOCUMENTOS ON TBL_DOCUMENTOS_DETALLE.ID_DOCUMENTO = TBL_DOCUMENTOS.ID_DOCUMENTO WHERE TBL_DOCUMENTOS.FECHA >= " & Me.ParameterMarker(0) & _
+                    " AND TBL_DOCUMENTOS.FECHA < " & Me.ParameterMarker(1) & _
                     " AND TBL_DOCUMENTOS.ID_EMPRESA IN (0" & Me.CompanyIdList(2) & ") " & "ORDER BY TBL_DOCUMENTOS_DETALLE.ID_DOCUMENTO"
         Else
             Return " SELECT TBL_DOCUMENTOS_DETALLE.ID_DOCUMENTO, ROUND(CAST(TBL_DOCUMENTOS_DETALLE.CANTIDAD AS DECIMAL(18," & i_ & ")), " & i_ & ") * " & DataAccess.BuildQualifiedPath("dbo", "FN_FACTOR") & "(TBL_DOCUMENTOS_DETALLE.ID_PRODUCTO, " & i_ & _
-                    ") AS CANTIDAD, ROUND(CAST(TBL_DOCUMENTOS_DETALLE.PRECIO AS DECIMAL(18," & i_ & _
-                    ")) * CAST(TBL_DOCUMENTOS_DETALLE.CANTIDAD AS DECIMAL(12," & i_ & ")), " & i_ & ") * " & DataAccess.BuildQualifiedPath("dbo", "FN_FACTOR") & "(TBL_DOCUMENTOS_DETALLE.ID_PRODUCTO, " & i_ & _
+                    ") AS CANTIDAD, ROUND(CAST(TBL_DOCUMENTOS_DETALLE.DESCUENTO AS DECIMAL(18," & i_ & _
+                    ")) / 100 * CAST(TBL_DOCUMENTOS_DETALLE.CANTIDAD AS DECIMAL(18," & i_ & ")), " & i_ & ") * " & DataAccess.BuildQualifiedPath("dbo", "FN_FACTOR") & "(TBL_DOCUMENTOS_DETALLE.ID_PRODUCTO, " & i_ & _
                     ") AS DESCUENTO, ROUND(CAST(TBL_DOCUMENTOS_DETALLE.IMPUESTO AS DECIMAL(18," & i_ & _
                     ")), 2) AS IMPUESTO FROM TBL_DOCUMENTOS_DETALLE INNER JOIN TBL_DOCUMENTOS ON TBL_DOCUMENTOS_DETALLE.ID_DOCUMENTO = TBL_DOCUMENTOS.ID_DOCUMENTO WHERE TBL_DOCUMENTOS.FECHA >= " & Me.ParameterMarker(0) & _
-                    " AND TBL_DOCUMENTOS.FECHA <= " & Me.ParameterMarker(1) & _
+                    " AND TBL_DOCUMENTOS.FECHA < " & Me.ParameterMarker(1) & _
                     " AND TBL_DOCUMENTOS.ID_EMPRESA IN (0" & Me.CompanyIdList(2) & ") " & "ORDER BY TBL_DOCUMENTOS_DETALLE.ID_DOCUMENTO"
         End If
     End Function
