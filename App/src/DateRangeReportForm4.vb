@@ -43,7 +43,7 @@ Public NotInheritable Class DateRangeReportForm4
 
         Try
 
-            Dim datmin As Object = CDate("12-31-9999")
+            Dim datmin As Object = CDate("01-01-0001")
             Dim dat As Object
             DataAccess.ControlTypeName = "SplData"
             dat = DataAccess2.ExecuteScalarObject(DataAccess.ControlTypeName)
@@ -65,7 +65,7 @@ Public NotInheritable Class DateRangeReportForm4
 
             ' AliceBlue marks that no lookup replaced the starting value. Azure marks that one
             ' did.
-            If datmin = CDate("12-31-9999") Then
+            If datmin = CDate("01-01-0001") Then
                 ToDate.BackColor = Color.AliceBlue
             Else
                 ToDate.BackColor = Color.Azure
@@ -73,17 +73,17 @@ Public NotInheritable Class DateRangeReportForm4
             ToDate.EditValue = datmin
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Mirror of ApplyLatestDate for FromDate, with a lower starting value and a "&lt;" comparison.
+    ''' Mirror of ApplyLatestDate for FromDate, with a higher starting value and a "&lt;" comparison.
     ''' </summary>
     Public Sub ApplyEarliestDate()
 
         Try
-            Dim datmax As Object = CDate("01-01-0001")
+            Dim datmax As Object = CDate("12-31-9999")
             Dim dat As Object
             DataAccess.ControlTypeName = "SplData"
             dat = DataAccess2.ExecuteScalarObject(DataAccess.ControlTypeName)
@@ -103,7 +103,7 @@ Public NotInheritable Class DateRangeReportForm4
                 If dat < datmax Then datmax = dat
             End If
 
-            If datmax = CDate("01-01-0001") Then
+            If datmax = CDate("12-31-9999") Then
                 FromDate.BackColor = Color.AliceBlue
             Else
                 FromDate.BackColor = Color.Azure
@@ -111,7 +111,7 @@ Public NotInheritable Class DateRangeReportForm4
             FromDate.EditValue = datmax
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
     End Sub
@@ -389,7 +389,7 @@ Public NotInheritable Class DateRangeReportForm4
 
                 DataAccess.ReopenConnection(DataAccess.Connection)
 
-                da = New SqlClient.SqlDataAdapter(BuildMainQuery(), DataAccess2.ConnectionString)
+                da = New SqlClient.SqlDataAdapter(BuildMainQuery(), DataAccess.ConnectionString)
                 ds = New DataSet()
 
                 da.Fill(ds, CallerVerifier.GetString2(-1144147403))
@@ -772,6 +772,7 @@ Public NotInheritable Class DateRangeReportForm4
 
         Me.AddOwnedForm(formZ)
         formZ.ShowDialog()
+        formZ.Dispose()
     End Sub
 
     Private Sub BrowseButton_Click(sender As Object, e As EventArgs) Handles BrowseButton.Click
