@@ -103,8 +103,8 @@ Public Class DateRangeReportForm5
 
             ToDate.EditValue = ufData
 
-        Catch
-
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Внимание"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
@@ -139,8 +139,8 @@ Public Class DateRangeReportForm5
 
             FromDate.EditValue = ufData
 
-        Catch
-
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Внимание"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
