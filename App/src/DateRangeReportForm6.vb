@@ -23,6 +23,8 @@ Public NotInheritable Class DateRangeReportForm6
     Private Sayac As Integer
     Private Liste As New List(Of String)
 
+    Private Yukleniyor As Boolean
+
     Public Sub New(Optional ByVal FiltreRaporIcin_ As String = "", Optional ByVal tarih1_ As DevExpress.XtraEditors.DateEdit = Nothing, Optional ByVal tarih2_ As DevExpress.XtraEditors.DateEdit = Nothing)
 
         InitializeComponent()
@@ -76,7 +78,9 @@ Public NotInheritable Class DateRangeReportForm6
 
             DateEndThree.EditValue = TarihSon
 
-        Catch
+        Catch ex As Exception
+
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         End Try
 
@@ -123,7 +127,9 @@ Public NotInheritable Class DateRangeReportForm6
 
             DateEndOne.EditValue = TarihSon
 
-        Catch
+        Catch ex As Exception
+
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         End Try
 
@@ -296,6 +302,9 @@ Public NotInheritable Class DateRangeReportForm6
         Dim oleOkuyucu2 As OleDbDataReader
         Dim sorgu As String
 
+        If Yukleniyor Then Return Nothing
+        Yukleniyor = True
+
         Try
 
             ' TabIndex 1 marks that a product date filter is required, so an empty Tag stops the
@@ -402,6 +411,13 @@ Public NotInheritable Class DateRangeReportForm6
 
                 Catch
 
+                Finally
+
+                    If sqlOkuyucu1 IsNot Nothing Then sqlOkuyucu1.Close()
+                    If oleOkuyucu1 IsNot Nothing Then oleOkuyucu1.Close()
+                    sqlOkuyucu1 = Nothing
+                    oleOkuyucu1 = Nothing
+
                 End Try
 
                 sorgu = ExportHelper.BuildQueryText(CInt(satir("ID")), AppHelper.FormatQuotedDate(Format(DateEndOne.DateTime.Date, "dd.MM.yyyy")), AppHelper.FormatQuotedDate(Format(DateEndThree.DateTime.Date, "dd.MM.yyyy")))
@@ -446,6 +462,13 @@ Public NotInheritable Class DateRangeReportForm6
 
                 Catch
 
+                Finally
+
+                    If sqlOkuyucu2 IsNot Nothing Then sqlOkuyucu2.Close()
+                    If oleOkuyucu2 IsNot Nothing Then oleOkuyucu2.Close()
+                    sqlOkuyucu2 = Nothing
+                    oleOkuyucu2 = Nothing
+
                 End Try
 
                 LblProgress.Text = String.Format("{0} / {1}", ProgressBar.EditValue, ProgressBar.Properties.Maximum)
@@ -465,6 +488,10 @@ Public NotInheritable Class DateRangeReportForm6
         Catch
 
             Return Nothing
+
+        Finally
+
+            Yukleniyor = False
 
         End Try
 
@@ -631,6 +658,7 @@ Public NotInheritable Class DateRangeReportForm6
         Dim sayfa As New PageSelectorForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, BtnOpenFilter, TranslationModule.Translate("Ürün Tarihi"))
         Me.AddOwnedForm(sayfa)
         sayfa.ShowDialog()
+        sayfa.Dispose()
     End Sub
 
     Private Sub BtnBrowseCriteria_Click(sender As System.Object, e As System.EventArgs) Handles BtnBrowseCriteria.Click
