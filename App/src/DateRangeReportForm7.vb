@@ -50,16 +50,16 @@ Public NotInheritable Class DateRangeReportForm7
             End If
             Dim wLoteRom As String = String.Empty
             ' The lot filter is used only when importing is enabled and a lot list is configured;
-            ' semicolons become commas.
+            ' each semicolon-separated lot is quoted on its own.
             If DataAccess.SettingsKey.GetValue("confg_importa", False) And DataAccess.SettingsKey.GetValue("confg_lote_entconhec", String.Empty).ToString.Length > 0 Then
-                wLoteRom = DataAccess.SettingsKey.GetValue("confg_lote_entconhec", String.Empty).ToString.Replace(";"c, ","c)
+                wLoteRom = DataAccess.SettingsKey.GetValue("confg_lote_entconhec", String.Empty).ToString.Replace(";", "','")
             End If
-            PagesCombo.Tag = "select distinct LOTE_ROM 'Codigo' , LOTE_ROM 'Lote Importado', CONVERT(VARCHAR(10),ent.RG_DATACAD,103) 'Data de Cadastro'  from ENTCONHEC ent where lote_rom" & IIf(wLoteRom.Length > 0, " in ('" & wLoteRom & "') ", String.Empty) & "and RG_ATIVO=1 order by 1 desc"
+            PagesCombo.Tag = "select distinct LOTE_ROM 'Codigo' , LOTE_ROM 'Lote Importado', CONVERT(VARCHAR(10),ent.RG_DATACAD,103) 'Data de Cadastro'  from ENTCONHEC ent where " & IIf(wLoteRom.Length > 0, "lote_rom in ('" & wLoteRom & "') and ", String.Empty) & "RG_ATIVO=1 order by 1 desc"
 
 
             GridHelper.BindCheckedComboBoxToQuery(PagesCombo, PagesCombo.Tag, "Lote Importado", "Data de Cadastro")
 
-            DataAccess.ControlTypeName = "SELECT Codigo 'Codigo',nome 'Nome' from clientes  where  Codigo NOT IN(0)  order by codigo"
+            DataAccess.ControlTypeName = PagesCombo.Tag.ToString
             PagesCombo.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, ",", False)
             PagesCombo.RefreshEditValue()
             Me.SelectedPagesCombo.Tag = " SELECT CODIGO 'Codigo',dsname 'Deposito'," & MainMenuHelper.BuildDisplayText("Codigo", "DEPOSITO", MainMenuHelper.UseUserData, String.Empty) & " FROM FILIAIS where DEPOSITOADM=1 and RG_ATIVO=1 ORDER BY DSNAME"
@@ -134,8 +134,8 @@ Public NotInheritable Class DateRangeReportForm7
             End If
             StartDate.EditValue = pd
 
-        Catch
-            ' Nenhum erro sera apresentado.
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     ''' <summary>
@@ -164,15 +164,15 @@ Public NotInheritable Class DateRangeReportForm7
             End If
             FromDate.EditValue = pd
 
-        Catch
-            ' Nenhum erro sera apresentado.
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Public Function BuildQueryText() As String
 
         ' When every depot is checked, the depot list argument is left out. Free-text values pass
         ' through SqlLiteralText so a quote inside them cannot end the SQL string.
-        DataAccess.ControlTypeName = "exec p_Proc_Fin_Relat_Motoristas '" & MainMenuHelper.BuildDisplayText("Codigo", "filial", MainMenuHelper.UseUserData, String.Empty) & "', " & DataAccess.DefaultBackgroundPath & "" & DataAccess.DefaultBackgroundPath & ", " & DataAccess.DefaultBackgroundPath & "" & DataAccess.DefaultBackgroundPath & ", " & DataAccess.DefaultBackgroundPath & "" & DataAccess.DefaultBackgroundPath & ", '" & SqlLiteralText(PagesCombo.EditValue) & "', " & AppHelper.FormatQuotedDate(FromDate.Text) & ", " & AppHelper.FormatQuotedDate(StartDate.Text) & "" & IIf(QtdExercChange(), String.Empty, ", '" & SqlLiteralText(SelectedPagesCombo.EditValue) & "') ")
+        DataAccess.ControlTypeName = "exec p_Proc_Fin_Relat_Motoristas '" & MainMenuHelper.BuildDisplayText("Codigo", "filial", MainMenuHelper.UseUserData, String.Empty) & "', " & DataAccess.DefaultBackgroundPath & "" & DataAccess.DefaultBackgroundPath & ", " & DataAccess.DefaultBackgroundPath & "" & DataAccess.DefaultBackgroundPath & ", " & DataAccess.DefaultBackgroundPath & "" & DataAccess.DefaultBackgroundPath & ", '" & SqlLiteralText(PagesCombo.EditValue) & "', " & AppHelper.FormatQuotedDate(FromDate.Text) & ", " & AppHelper.FormatQuotedDate(StartDate.Text) & "" & IIf(QtdExercChange(), String.Empty, ", '" & SqlLiteralText(SelectedPagesCombo.EditValue) & "' ")
 
         Return DataAccess.ControlTypeName
     End Function
@@ -274,8 +274,12 @@ Public NotInheritable Class DateRangeReportForm7
                 bRow.BeginEdit()
                 Try
 
-                    ' The four totals are not reset between rows and a failing call is swallowed,
-                    ' so each row gets whatever values these variables hold after the call.
+                    ' The four totals are reset before each call and a failing call is swallowed,
+                    ' so a row whose call fails gets zeros.
+                    exercFechados = 0
+                    exercAbertos = 0
+                    bRode2 = 0
+                    bRode1 = 0
                     SalesReports.ComputeTotals(CInt(bRow("EMP RODESPOSITO")), exercFechados, exercAbertos, bRode2, bRode1, UseRangeCheck.Checked, AppHelper.FormatQuotedDate(OptionEndDate.Text), AppHelper.FormatQuotedDate(OptionStartDate.Text), RangeCombo.EditValue)
                 Catch
                 End Try
@@ -429,6 +433,7 @@ Public NotInheritable Class DateRangeReportForm7
         Dim tpClien As New SelectionForm3(String.Empty, 1024, 728, String.Empty, SelectedPagesCombo, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
         AddOwnedForm(tpClien)
         tpClien.ShowDialog()
+        tpClien.Dispose()
 
     End Sub
 
