@@ -40,6 +40,7 @@ Public NotInheritable Class DateRangeReportForm8
             End If
             ToDate.EditValue = di
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 #End Region
@@ -67,7 +68,8 @@ Public NotInheritable Class DateRangeReportForm8
                 FromDate.BackColor = Color.Azure
             End If
             FromDate.EditValue = di
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 #End Region
@@ -106,10 +108,10 @@ Public NotInheritable Class DateRangeReportForm8
             If formular.Length > 0 Then
                 SelectionButton.Tag = formular
                 SelectionButton.TabIndex = 1
-                SelectionButton.Text = String.Format("asM00168", TranslationModule.Translate("Toti"))
+                SelectionButton.Text = String.Format(TranslationModule.Translate("asM00168"), TranslationModule.Translate("Toti"))
             Else
                 DataAccess.ControlTypeName = "ID_LG"
-                SelectionButton.Text = String.Format("asM00167", TranslationModule.Translate("Toti"), DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName))
+                SelectionButton.Text = String.Format(TranslationModule.Translate("asM00167"), TranslationModule.Translate("Toti"), DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName))
                 SelectionButton.Tag = String.Empty
                 SelectionButton.TabIndex = 0
             End If
@@ -269,10 +271,10 @@ Public NotInheritable Class DateRangeReportForm8
             If formular.Length > 0 Then
                 SelectionButton.Tag = formular
                 SelectionButton.TabIndex = 1
-                SelectionButton.Text = String.Format("asM00168", TranslationModule.Translate("Toti"))
+                SelectionButton.Text = String.Format(TranslationModule.Translate("asM00168"), TranslationModule.Translate("Toti"))
             Else
                 DataAccess.ControlTypeName = "ID_LG"
-                SelectionButton.Text = String.Format("asM00167", TranslationModule.Translate("Toti"), DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName))
+                SelectionButton.Text = String.Format(TranslationModule.Translate("asM00167"), TranslationModule.Translate("Toti"), DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName))
                 SelectionButton.Tag = String.Empty
                 SelectionButton.TabIndex = 0
             End If
@@ -304,6 +306,8 @@ Public NotInheritable Class DateRangeReportForm8
                                       True, True, True, SelectionButton, TranslationModule.Translate("Toti"), Nothing)
         AddOwnedForm(selectorAfirmBD)
         selectorAfirmBD.ShowDialog()
+        RemoveOwnedForm(selectorAfirmBD)
+        selectorAfirmBD.Dispose()
     End Sub
 
     Private Sub FilterButton_Click(sender As Object, e As EventArgs) Handles FilterButton.Click
@@ -317,5 +321,7 @@ Public NotInheritable Class DateRangeReportForm8
                                       True, True, True, SimpleButton6, "Toti")
         AddOwnedForm(selectorPagini)
         selectorPagini.ShowDialog()
+        RemoveOwnedForm(selectorPagini)
+        selectorPagini.Dispose()
     End Sub
 End Class
