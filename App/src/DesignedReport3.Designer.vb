@@ -552,7 +552,7 @@ Partial Public NotInheritable Class DesignedReport3
         'tableCell16
         '
         Me.tableCell16.CanGrow = False
-        Me.tableCell16.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tabSolbetor2.coeff_Cn", "N2")})
+        Me.tableCell16.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tabSolbetor2.coeff_Cn", "{0:N2}")})
         Me.tableCell16.Dpi = 254.0!
         Me.tableCell16.Name = "XrTableCell99"
         Me.tableCell16.StylePriority.UseTextAlignment = False
