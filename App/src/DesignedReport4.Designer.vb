@@ -370,6 +370,7 @@ Partial Public NotInheritable Class DesignedReport4
         Me.Cell20.Name = CallerVerifier.GetString2(-1144178569)
         Me.Cell20.StylePriority.UseTextAlignment = False
         XrSummary14.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.Cell20.Summary = XrSummary14
         Me.Cell20.Text = CallerVerifier.GetString2(-1144178569)
         Me.Cell20.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
