@@ -55,7 +55,7 @@ Public NotInheritable Class DetailForm4
             TextEdit13.Text = CStr(dr("TextEdit13"))
             cbk.Text = DataImporter.MapRegionCode(CStr(dr("TextEdit13")))
             TextEdit11.Text = AppHelper.ToStringOrEmpty(dr("TextEdit11"))
-            faturaGonderGuncelHesap(CStr(dr("komut")))
+            faturaGonderGuncelHesap(AppHelper.ToStringOrEmpty(dr("komut")))
             AppHelper.BindGridToTable(GridView1, ds.Tables("TBLSER"), String.Empty)
             GridView1.BestFitColumns()
             GridView1.OptionsView.ColumnAutoWidth = False
