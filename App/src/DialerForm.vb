@@ -151,11 +151,11 @@ Public NotInheritable Class DialerForm
 
 
     ''' <summary>
-    ''' Hangs up the line but leaves the window open.
+    ''' Dials the stored number and leaves the window open.
     ''' </summary>
     Private Sub CloseTheCallerId(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
         Try
-            MainMenuHelper.CallerIdentifier.CloseTelephoneLine()
+            MainMenuHelper.CallerIdentifier.CallTelephone(sCaller_, String.Empty)
         Catch ex As Exception
             LoadAlarm(ex.Message.ToString, 10000)
         End Try
