@@ -47,7 +47,11 @@ Public NotInheritable Class DifferenceCalculatorForm
             End Try
         Finally
             TranslationModule.TranslateForm(Me, Nothing, Nothing)
-            txt_tim_shaciet.EditValue = DataAccess2.ExecuteScalarDecimal("select shasiet_ceet FROM thaiza_monthm where shaciet_play=" & shsaciet.ToString() & "")
+            Try
+                txt_tim_shaciet.EditValue = DataAccess2.ExecuteScalarDecimal("select shasiet_ceet FROM thaiza_monthm where shaciet_play=" & shsaciet.ToString() & "")
+            Catch ex As Exception
+                GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
+            End Try
         End Try
     End Sub
 
