@@ -41,10 +41,12 @@ Partial Public NotInheritable Class DocumentEditorForm
                             GridHelper.ShowWarningNotice(String.Empty)
                         Else
                             GridHelper.ShowTimedAlert(dil.Resources.msgSaveError, 10000)
+                            Exit Sub
                         End If
                     Catch ex As Exception
                         sqlTran.Rollback()
                         DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString)
+                        Exit Sub
                     Finally
                         conn.Close()
                         conn.Dispose()
@@ -78,10 +80,12 @@ Partial Public NotInheritable Class DocumentEditorForm
                             GridHelper.ShowWarningNotice(String.Empty)
                         Else
                             GridHelper.ShowTimedAlert(dil.Resources.msgSaveError, 10000)
+                            Exit Sub
                         End If
                     Catch ex As Exception
                         OleDbTran.Rollback()
                         DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString)
+                        Exit Sub
                     Finally
                         connOLE.Close()
                         connOLE.Dispose()
@@ -99,8 +103,8 @@ Partial Public NotInheritable Class DocumentEditorForm
                     _gridView.SetRowCellValue(_rowHandle, _gridView.Columns(_columnName), notesMemo.Text)
                 End If
             End If
-            ' This runs after a failed save too, because the inner Catch handles it. Only an
-            ' exception reaching the outer Catch keeps the window open.
+            ' A failed save leaves the sub early, so the window stays open with the edits. An
+            ' exception reaching the outer Catch also keeps the window open.
             Me.Close()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
