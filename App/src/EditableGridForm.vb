@@ -114,6 +114,7 @@ Public NotInheritable Class EditableGridForm
                     Else
                         e.Cancel = True
                     End If
+                    If GridHelper.HasPendingChangesOrDeletions(GridView, In_aGridEditCriteria) Then e.Cancel = True
                 ElseIf nResult = DialogResult.Cancel Then
                     ' Cancel keeps the form open. No lets it close and drops the pending changes.
                     e.Cancel = True
@@ -162,6 +163,7 @@ Public NotInheritable Class EditableGridForm
             If In_aGridLayout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Table structure not found."), TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
 
             GridHelper.SetColumnLayoutValue("Code", "Code", In_aGridLayout)
@@ -217,8 +219,10 @@ Public NotInheritable Class EditableGridForm
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' The pending list belongs to the data that was loaded. Clearing it before binding new
             ' data keeps entries from the previous load out of save, delete and the close prompt.
+            Dim oData As Object = DataAccess2.FillDataTable(In_sSqlSelect, "Temp")
+            If oData Is Nothing Then Return
             In_aGridEditCriteria.Clear()
-            GridControl.DataSource = DataAccess2.FillDataTable(In_sSqlSelect, "Temp")
+            GridControl.DataSource = oData
         Catch
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
