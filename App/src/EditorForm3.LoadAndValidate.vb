@@ -22,6 +22,7 @@ Partial Public NotInheritable Class EditorForm3
             If CurrentRecord.PrimaryKeys Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             PendingTitle = CallerVerifier.GetString2(-1144101327)
