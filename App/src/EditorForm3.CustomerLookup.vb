@@ -55,8 +55,8 @@ Partial Public NotInheritable Class EditorForm3
                     Dim response As HttpResponseMessage = Await client.SendAsync(request)
                     ' Ανάγνωση της απάντησης ως string
                     Dim responseBody As String = Await response.Content.ReadAsStringAsync
-                    ' The body is unescaped before both the status check and the JSON parse, so
-                    ' both see the unescaped text.
+                    ' The body is unescaped for display, while the JSON parse reads the raw
+                    ' response text.
                     m1 = Regex.Unescape(responseBody)
                     If Not response.IsSuccessStatusCode Then
                         Me.Memo76.Text = String.Format(CallerVerifier.GetString2(-1142092641), response.StatusCode, m1)
@@ -64,7 +64,7 @@ Partial Public NotInheritable Class EditorForm3
                         Return String.Empty
                     End If
                     Dim root As InvoiceModels.ApiResponse = Nothing
-                    root = JsonConvert.DeserializeObject(Of InvoiceModels.ApiResponse)(m1)
+                    root = JsonConvert.DeserializeObject(Of InvoiceModels.ApiResponse)(responseBody)
                     ' A reply with no records is shown as it is and returned, so callers can tell
                     ' it apart from an empty result.
                     If root Is Nothing OrElse root.Data Is Nothing OrElse root.Data.Count = 0 Then
