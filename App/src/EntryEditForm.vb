@@ -59,6 +59,8 @@ Public Class EntryEditForm
                 CashId = 0
                 CashGroup = 0
                 CashCode = 0
+            Finally
+                If suplist_reader IsNot Nothing Then suplist_reader.Close()
             End Try
 
             If SupCode = 0 Then
@@ -66,15 +68,15 @@ Public Class EntryEditForm
                 SaveButton.Enabled = False
                 Exit Sub
             End If
-            ' Any positive cashgroup stops the form here. Zero, or a failed read, lets loading
+            ' A cashgroup of zero or less stops the form here. Any positive value lets loading
             ' continue.
-            If CashGroup > 0 Then
+            If CashGroup <= 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("There is no cash account group has been assigned to this company."), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 SaveButton.Enabled = False
                 Exit Sub
             End If
             Try
-                query = "select top 1 * from group_supplier where group_sn=" & SupCode.ToString
+                query = "select top 1 * from group_supplier where group_sn=" & SuppId.ToString
                 suplist_reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, query, True)
                 If suplist_reader.HasRows Then
                     suplist_reader.Read()
@@ -93,6 +95,8 @@ Public Class EntryEditForm
                 TotAmt = 0
 
                 AmountEdit.EditValue = 0
+            Finally
+                If suplist_reader IsNot Nothing Then suplist_reader.Close()
             End Try
 
             If TotAmt = 0 Then
@@ -138,10 +142,11 @@ Public Class EntryEditForm
     End Sub
 
     Private Sub load_details()
+        Dim details_reader As SqlDataReader = Nothing
         Try
             If TotAmt > 0 Then
                 query = "select " & DataAccess.BuildQualifiedPath("inv_no", "''") & " as inv_no, " & DataAccess.BuildQualifiedPath("inv_id", "0") & " as inv_id, " & DataAccess.BuildQualifiedPath("inv_total", "0") & " as inv_total, " & DataAccess.BuildQualifiedPath("inv_code", "''") & " as inv_code, " & DataAccess.BuildQualifiedPath("cash_ac_id", "0") & " as cash_ac_id, " & DataAccess.BuildQualifiedPath("inv_period", "''") & " as inv_period, " & DataAccess.BuildQualifiedPath("inv_address", "''") & " as inv_address, " & DataAccess.BuildQualifiedPath("inv_desc", "''") & " as inv_desc, " & DataAccess.BuildQualifiedPath("curr_rate", "''") & " as curr_rate, " & DataAccess.BuildQualifiedPath("inv_note", "''") & " as inv_note from supplier_invoices where inv_id=(" & TotAmt.ToString & ")"
-                Dim details_reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, query, True)
+                details_reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, query, True)
                 If details_reader.HasRows Then
                     details_reader.Read()
                     Try
@@ -190,6 +195,7 @@ Public Class EntryEditForm
             ' This Finally also runs after the Exit Sub in the no-details branch. For an invoice
             ' total of 1500 and a payment of 1000, it shows 500.
             ClosingBalanceEdit.EditValue = OpeningBalanceEdit.EditValue - AmountEdit.EditValue
+            If details_reader IsNot Nothing Then details_reader.Close()
 
 
         End Try
