@@ -186,6 +186,7 @@ Public NotInheritable Class EntryEditForm4
                 End If
             Catch
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("yoyomaize===>>") & TitleEdit.Text, TranslationModule.Translate("MAIZE"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End Try
 
             ' The stored group comes from _cat_id, while the target button's Tag comes from the
@@ -237,7 +238,7 @@ Public NotInheritable Class EntryEditForm4
             ' An owned form with this caption is reused. A new one is created only when none can
             ' be activated.
             If Not FormLauncher.ActivateOwnedForm(Me, "&عرض الباركود") Then
-                Dim frmAdd As New NumberEntryForm(_window_title, 0, String.Empty, _caption, 0, TitleEdit, CDec(TitleEdit.EditValue), Nothing, False, False)
+                Dim frmAdd As New NumberEntryForm(_window_title, 0, String.Empty, _caption, 0, TitleEdit, If(TitleEdit.Text.Length = 0, 0D, CDec(TitleEdit.EditValue)), Nothing, False, False)
                 Me.AddOwnedForm(frmAdd)
                 frmAdd.Show()
             End If
