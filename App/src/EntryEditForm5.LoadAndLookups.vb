@@ -203,6 +203,7 @@ Partial Public NotInheritable Class EntryEditForm5
             ' Without a field list the column layout below has nothing to apply to.
             If _currentRecord.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Me.Close()
+                Exit Sub
             End If
 
             ' Each call stores one column setting in _currentRecord. All of them must come before
