@@ -100,7 +100,7 @@ Partial Public Class EntryEditForm5
                 _ratePercent = AppHelper.ParseRoundedDecimal(LinesGridView.GetRowCellValue(e.RowHandle, LinesGridView.Columns(CallerVerifier.GetString2(-1144125052))), 8)
                 ' This is the inverse of the markup: base = price / (1 + rate / 100), so a price
                 ' of 230 at a rate of 15 gives back 200. A rate of -100 makes the divisor zero.
-                ' The resulting DivideByZeroException ends in the empty Catch, and the linked cell
+                ' The resulting DivideByZeroException ends in the Catch, and the linked cell
                 ' keeps its old value.
                 _balance = AppHelper.ParseRoundedDecimal(e.Value, 8) / (1 + (_ratePercent / 100))
                 _isConfirmed = True
@@ -132,6 +132,7 @@ Partial Public Class EntryEditForm5
                 RecalculateMargins()
             End If
         Catch
+            _isConfirmed = False
         End Try
     End Sub
 
