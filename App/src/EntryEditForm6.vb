@@ -93,6 +93,7 @@ Public NotInheritable Class EntryEditForm6
                         Exit Sub
                     End If
                     SaveItem_ItemClick(Nothing, Nothing)
+                    If isDirty Then e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -131,6 +132,7 @@ Public NotInheritable Class EntryEditForm6
                 ' Closes without the unsaved-changes prompt because the schema could not be read.
                 skipClosePrompt = True
                 Close()
+                Exit Sub
             End If
 
             keyColumn = CallerVerifier.GetString2(-1144101327)
@@ -196,6 +198,7 @@ Public NotInheritable Class EntryEditForm6
             ' Filling the controls fires change handlers that set isDirty. Resetting it here, even
             ' on failure, keeps a freshly loaded record clean.
             isDirty = False
+            isLoading = False
         End Try
     End Sub
 
@@ -448,9 +451,10 @@ Public NotInheritable Class EntryEditForm6
                 RefreshTitle()
             Else
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251170)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Return False
             End If
 
-            ' Reached even when no row was updated. The caller then still clears isDirty.
+            ' Reached only when a row was updated. The caller then clears isDirty.
             Return True
         Catch ex As Exception
             Return False
@@ -520,23 +524,23 @@ Public NotInheritable Class EntryEditForm6
                 Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = DialogResult.Yes Then
                     SaveItem_ItemClick(Nothing, Nothing)
+                    If isDirty Then Exit Sub
                 ElseIf answer = DialogResult.Cancel Then
                     Exit Sub
                 End If
-            Else
-                ' The form is reset for a new record by running Load again. This repeats the
-                ' permission checks, the schema read and the lookup binding.
-                insertMode = True
-                recordId = 0
-                EntryEditForm6_Load(Nothing, Nothing)
             End If
+            ' The form is reset for a new record by running Load again. This repeats the
+            ' permission checks, the schema read and the lookup binding.
+            insertMode = True
+            recordId = 0
+            EntryEditForm6_Load(Nothing, Nothing)
         Catch ex As Exception
         End Try
     End Sub
 
     ''' <summary>
-    ''' Returns True when navigation may continue: no pending changes, Yes with a valid entry, or
-    ''' No. It returns False on Cancel, on an invalid entry, or on an exception.
+    ''' Returns True when navigation may continue: no pending changes, Yes with a saved entry, or
+    ''' No. It returns False on Cancel, on an invalid entry or failed save, or on an exception.
     ''' </summary>
     Private Function ConfirmPendingChanges() As Boolean
         Try
@@ -550,7 +554,7 @@ Public NotInheritable Class EntryEditForm6
                 End If
 
                 SaveItem_ItemClick(Nothing, Nothing)
-                Return True
+                Return Not isDirty
             End If
             If answer = DialogResult.No Then
                 Return True
@@ -650,8 +654,10 @@ Public NotInheritable Class EntryEditForm6
     Private Sub SaveAsNewItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles saveAsNewItem.ItemClick
         ' The current field values are inserted as a new record. The insert permission and record
         ' limit apply.
+        Dim wasInsert As Boolean = insertMode
         insertMode = True
         SaveItem_ItemClick(Nothing, Nothing)
+        If insertMode Then insertMode = wasInsert
     End Sub
 
     Private Sub ViewDetailsItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles viewDetailsItem.ItemClick
@@ -700,6 +706,8 @@ Public NotInheritable Class EntryEditForm6
                 accountLookup.EditValue = DBNull.Value
             End If
         Catch ex As Exception
+        Finally
+            isSyncing = False
         End Try
     End Sub
 
@@ -721,6 +729,8 @@ Public NotInheritable Class EntryEditForm6
                 categoryLookup.EditValue = DBNull.Value
             End If
         Catch ex As Exception
+        Finally
+            isSyncing = False
         End Try
     End Sub
 
