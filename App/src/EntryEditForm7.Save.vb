@@ -235,7 +235,7 @@ Partial Public NotInheritable Class EntryEditForm7
                         SQLString = CallerVerifier.GetString2(-1144355073) & LookUpEdit4.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         sqlCmd.CommandText = SQLString
                         DocNumber = CInt(sqlCmd.ExecuteScalar)
-                        If DocNumber = 0 Then DocNumber = CInt(LookUpEdit1.EditValue)
+                        If DocNumber = 0 Then DocNumber = CInt(LookUpEdit4.EditValue)
 
                         SQLString = CallerVerifier.GetString2(-1144355187) & DocNumber.ToString & CallerVerifier.GetString2(-1144100262)
                         sqlCmd.CommandText = SQLString
@@ -409,6 +409,8 @@ Partial Public NotInheritable Class EntryEditForm7
                     End Try
                 Catch ex As Exception
                     XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : sqlTrans.Rollback() : Exit Sub
+                Finally
+                    sqlConn.Close()
                 End Try
 
             Else
@@ -528,7 +530,7 @@ Partial Public NotInheritable Class EntryEditForm7
 
                         If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit2, String.Empty, False, False) Then
 
-                            SQLString = BuildInvoiceLine(ChekLastId, rowKt, TextEdit4.Text, TextEdit3.Text, 1, CDec(TextEdit9.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel1().Text)), Currency)
+                            SQLString = BuildInvoiceLine(ChekLastId, rowKt, TextEdit4.Text, TextEdit2.Text, 1, CDec(TextEdit9.EditValue), Convert.ToDecimal(AppHelper.NormalizeDecimalComma(GetLabel1().Text)), Currency)
                             If SQLString.Length > 0 Then
                                 accessCommand.CommandText = SQLString : accessCommand.ExecuteNonQuery()
                             End If
@@ -779,6 +781,8 @@ Partial Public NotInheritable Class EntryEditForm7
                     End Try
                 Catch ex As Exception
                     XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : accessTransaction.Rollback() : Exit Sub
+                Finally
+                    accessConn.Close()
                 End Try
             End If
 
