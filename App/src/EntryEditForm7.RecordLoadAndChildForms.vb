@@ -91,6 +91,7 @@ Partial Public NotInheritable Class EntryEditForm7
                             maxQty = 0
                             Satuan_LiteBase = 0
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Call sDrSpl.Close()
                             Exit Sub
                         End If
                         ' Reached only when a row was read.
@@ -118,6 +119,7 @@ Partial Public NotInheritable Class EntryEditForm7
                             maxQty = 0
                             Satuan_LiteBase = 0
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Call sDrSpl.Close()
                             Exit Sub
                         End If
                         Call sDrSpl.Close()
@@ -184,33 +186,39 @@ Partial Public NotInheritable Class EntryEditForm7
                     CallerVerifier.GetString2(-1144295245) + LookUpEdit4.EditValue.ToString() + CallerVerifier.GetString2(-1144100262)
                 If DataAccess.IsDirty = True Then
                     Dim sDrSpl As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sSelectSql, True)
-                    If sDrSpl.HasRows = True Then
-                        Call sDrSpl.Read()
-                        ' The value must fit in a Byte (0 to 255). Otherwise the conversion throws
-                        ' and the outer Catch shows the alert.
-                        rankLevel = sDrSpl(CallerVerifier.GetString2(-1144295311))
-                        ' MemoEdit2 is overwritten only when the column has text. An empty column
-                        ' keeps whatever the memo already held.
-                        If sDrSpl(CallerVerifier.GetString2(-1144295346)).ToString().Length > 0 Then MemoEdit2.Text = sDrSpl(CallerVerifier.GetString2(-1144295346))
-                    Else
-                        ' Exit Sub still runs the Finally block, so the label and first
-                        ' recalculation below happen even when no row is found.
-                        XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                        Exit Sub
-                    End If
-                    Call sDrSpl.Close()
+                    Try
+                        If sDrSpl.HasRows = True Then
+                            Call sDrSpl.Read()
+                            ' The value must fit in a Byte (0 to 255). Otherwise the conversion throws
+                            ' and the outer Catch shows the alert.
+                            rankLevel = sDrSpl(CallerVerifier.GetString2(-1144295311))
+                            ' MemoEdit2 is overwritten only when the column has text. An empty column
+                            ' keeps whatever the memo already held.
+                            If sDrSpl(CallerVerifier.GetString2(-1144295346)).ToString().Length > 0 Then MemoEdit2.Text = sDrSpl(CallerVerifier.GetString2(-1144295346))
+                        Else
+                            ' Exit Sub still runs the Finally block, so the label and first
+                            ' recalculation below happen even when no row is found.
+                            XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Exit Sub
+                        End If
+                    Finally
+                        Call sDrSpl.Close()
+                    End Try
                     sDrSpl = Nothing
                 Else
                     Dim sDrSpl As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sSelectSql, True)
-                    If sDrSpl.HasRows = True Then
-                        Call sDrSpl.Read()
-                        rankLevel = sDrSpl(CallerVerifier.GetString2(-1144295311))
-                        If sDrSpl(CallerVerifier.GetString2(-1144295346)).ToString().Length > 0 Then MemoEdit2.Text = sDrSpl(CallerVerifier.GetString2(-1144295346))
-                    Else
-                        XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                        Exit Sub
-                    End If
-                    Call sDrSpl.Close()
+                    Try
+                        If sDrSpl.HasRows = True Then
+                            Call sDrSpl.Read()
+                            rankLevel = sDrSpl(CallerVerifier.GetString2(-1144295311))
+                            If sDrSpl(CallerVerifier.GetString2(-1144295346)).ToString().Length > 0 Then MemoEdit2.Text = sDrSpl(CallerVerifier.GetString2(-1144295346))
+                        Else
+                            XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Exit Sub
+                        End If
+                    Finally
+                        Call sDrSpl.Close()
+                    End Try
                     sDrSpl = Nothing
                 End If
             End If
@@ -284,6 +292,7 @@ Partial Public NotInheritable Class EntryEditForm7
                             maxQty2 = 0
                             Satuan_LiteBase2 = 0
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Call sDrSpl.Close()
                             Exit Sub
                         End If
                         Call sDrSpl.Close()
@@ -305,6 +314,7 @@ Partial Public NotInheritable Class EntryEditForm7
                             maxQty2 = 0
                             Satuan_LiteBase2 = 0
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Call sDrSpl.Close()
                             Exit Sub
                         End If
                         Call sDrSpl.Close()
