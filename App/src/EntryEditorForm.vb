@@ -149,13 +149,13 @@ Public NotInheritable Class EntryEditorForm
         Try
             ' A new calculator is opened only when ActivateOwnedForm returns False.
             If Not FormLauncher.ActivateOwnedForm(Me, "Tutar Hes.") Then
-                Dim currency_list As New NumberEntryForm("Tutar", 0, String.Empty, "Tutar", 0, AmountInput, CDec(AmountInput.EditValue), Nothing, False, False)
+                Dim currency_list As New NumberEntryForm("Tutar", 0, String.Empty, "Tutar", 0, AmountInput, If(AmountInput.Text.Length = 0, 0D, CDec(AmountInput.EditValue)), Nothing, False, False)
                 Me.AddOwnedForm(currency_list)
                 currency_list.Show()
             End If
 
         Catch ex1 As System.Exception
-
+            XtraMessageBox.Show(ex1.Message.ToString, TranslationModule.Translate("Mesaj"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
