@@ -153,6 +153,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142104905) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489890), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1144489928) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489972), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1142104987) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144920682), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1142105015) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489476), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1142104995) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489844), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1144489835) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489863), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1142105050) + _currentId.ToString + CallerVerifier.GetString2(-1142104726) & Me.GetCategoryLookup.EditValue & CallerVerifier.GetString2(-1144051193)
                 If DataAccess.IsDirty Then
                     Dim sqlReader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
+                    Try
                     If sqlReader.HasRows Then
                         sqlReader.Read()
                         Me.NameEdit.Text = sqlReader.Item(CallerVerifier.GetString2(-1144117404))
@@ -165,10 +166,13 @@ Partial Public NotInheritable Class EntryEditorForm2
                         Me.GetComboBox01.Text = sqlReader.Item(CallerVerifier.GetString2(-1144489292))
 
                     End If
-                    sqlReader.Close()
+                    Finally
+                        sqlReader.Close()
+                    End Try
                     sqlReader = Nothing
                 Else
                     Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+                    Try
                     If oleReader.HasRows Then
                         oleReader.Read()
                         Me.NameEdit.Text = oleReader.Item(CallerVerifier.GetString2(-1144117404))
@@ -181,7 +185,9 @@ Partial Public NotInheritable Class EntryEditorForm2
                         Me.GetComboBox01.Text = oleReader.Item(CallerVerifier.GetString2(-1144489292))
 
                     End If
-                    oleReader.Close()
+                    Finally
+                        oleReader.Close()
+                    End Try
                     oleReader = Nothing
                 End If
 
