@@ -263,8 +263,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                     ElseIf _currentRow.RowState = DataRowState.Modified And _isNewRecord = False Then
                         ' For a modified row, StringList5 is first filled from the reader using
                         ' the key held in column Text12. The statement built next depends on that
-                        ' list. The key cell is converted with CInt, and if that throws, the whole
-                        ' loop ends. Any statements added up to that point stay in StringList8.
+                        ' list. The key cell is converted with CInt, and if that throws, the
+                        ' exception goes to TrySave, which then runs no batch.
                         DataAccess2.FillListFromReader(StringList5, Text8, StringList7, Text12, CInt(MainGridView.GetRowCellValue(m, MainGridView.Columns.ColumnByFieldName(Text12))), String.Empty, 10)
                         GridHelper.GetRowValuesByFields(MainGridView, m, StringList7, StringList4)
 
@@ -278,6 +278,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 StringList8.Add(CallerVerifier.GetString2(-1144253916) & Text7 & CallerVerifier.GetString2(-1144252861) & Text12 & CallerVerifier.GetString2(-1144252835) & StringList6(j))
             Next
         Catch
+            Throw
         End Try
     End Sub
 End Class
