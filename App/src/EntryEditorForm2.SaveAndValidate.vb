@@ -31,8 +31,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                         StringList8.Add(GridHelper.BuildUpdateScript(DetailGridView, Text13, Text18, Record3, StringList14, StringList11, StringList15, StringList16, False))
                     ElseIf _currentRow.RowState = DataRowState.Modified And Not _isNewRecord Then
                         ' The key comes from the column named by Text18 and goes through CInt. A
-                        ' DBNull key throws, and the empty Catch then stops the loop with only the
-                        ' statements built so far in StringList8.
+                        ' DBNull key throws, and the exception goes to TrySave, which then runs no
+                        ' batch.
                         DataAccess2.FillControlsFromReader(StringList12, Text14, Text18, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(Text18))),
                                 String.Empty, 10, Nothing)
                         GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
@@ -48,6 +48,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 StringList8.Add(CallerVerifier.GetString2(-1144253916) & Text13 & CallerVerifier.GetString2(-1144252861) & Text12 & CallerVerifier.GetString2(-1144252835) & StringList6.Item(textIndex))
             Next textIndex
         Catch
+            Throw
         End Try
     End Sub
 
@@ -286,11 +287,12 @@ Partial Public NotInheritable Class EntryEditorForm2
                     RefreshData(False)
                 Else
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251170)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Return False
                 End If
                 Me.GetMainGrid().Refresh()
                 Me.GetDetailGrid().Refresh()
-                ' This is reached after the failure message as well. In edit mode the caller gets
-                ' True whatever ExecuteSqlBatch returned, and SaveChanges then clears _isDirty.
+                ' This is reached only after a successful batch. A failed one returns False above,
+                ' and SaveChanges then keeps _isDirty.
                 Return True
             End If
 
@@ -491,8 +493,8 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     ''' <summary>
     ''' True lets the caller go on, and No is the default button. After Yes, invalid input keeps the
-    ''' user on the form, while a failed save still returns True because SaveChanges reports no
-    ''' result. An exception falls through to the end and returns False.
+    ''' user on the form, and so does a failed save, because SaveChanges then leaves _isDirty
+    ''' set. An exception falls through to the end and returns False.
     ''' </summary>
     Private Function ConfirmDiscardChanges() As Boolean
         Try
@@ -503,7 +505,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 'controllo che sia un record (row) valido, in caso contrario, return
                 If Not ValidateInputs() Then Return False
                 SaveChanges(Nothing, Nothing)
-                Return True
+                Return Not _isDirty
             ElseIf res = Windows.Forms.DialogResult.No Then
                 Return True
             ElseIf res = Windows.Forms.DialogResult.Cancel Then
