@@ -330,6 +330,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                 frm.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
     End Sub
 
