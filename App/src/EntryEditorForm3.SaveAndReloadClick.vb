@@ -22,7 +22,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                     DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431333), AppHelper.GetLookUpValueOrNull(ChannelLookUp, False), Microsoft.Win32.RegistryValueKind.String)
                     DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1143431339), AppHelper.GetLookUpValueOrNull(RegionLookup, False), Microsoft.Win32.RegistryValueKind.String)
 
-                    DataSetLoader.PrintReportAsync(Me, _recordId, _captionEdited, True, True, False)
+                    Await DataSetLoader.PrintReportAsync(Me, _recordId, _captionEdited, True, True, False)
                     ExportSummaryGrid()
                     LoadFormValues()
                 End If
