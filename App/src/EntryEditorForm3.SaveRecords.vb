@@ -728,9 +728,10 @@ Partial Public Class EntryEditorForm3
                 XtraMessageBox.Show(SqlError.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             Catch CleanupError As Exception
-                Transaction.Rollback()
+                Dim Committed As Boolean = Transaction.Connection Is Nothing
+                If Not Committed Then Transaction.Rollback()
                 XtraMessageBox.Show(CleanupError.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return False
+                Return Committed
             Finally
                 Connection.Close()
             End Try
@@ -738,6 +739,8 @@ Partial Public Class EntryEditorForm3
             Transaction.Rollback()
             XtraMessageBox.Show(FinalError.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
+        Finally
+            Connection.Close()
         End Try
     End Function
 End Class
