@@ -225,6 +225,7 @@ Partial Public NotInheritable Class EntryEditorForm3
             If _loadedRecord.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
 
             _currentMode = CallerVerifier.GetString2(-1144101327)
@@ -236,6 +237,7 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' tables have been read.
             If Not LoadSettings() Then
                 Me.Close()
+                Return
             End If
 
             BuildControlLists()
