@@ -120,6 +120,8 @@ Partial Public NotInheritable Class EntryEditorForm3
                     ArchivedCheckEdit.Checked = True
                     btnXZBook.Checked = True
                 Else
+                    LookUpEdit07.EditValue = Nothing
+                    ArchivedCheckEdit.Checked = False
                     btnXZBook.Checked = False
                 End If
 
@@ -366,6 +368,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                 End If
             Next
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             RecalculateTotals()
         End Try
