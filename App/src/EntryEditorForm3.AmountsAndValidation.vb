@@ -23,7 +23,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                 frmmtk.Show()
             End If
         Catch ex As Exception
-
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -290,7 +290,9 @@ Partial Public NotInheritable Class EntryEditorForm3
                     If lineRow Is Nothing Then DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143430646)), _currentEdit.Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     ' _flagOne chooses which rate column is read. Zero uses the column named by
                     ' MainMenuHelper.EditionName; any other value uses _alternateKeyColumn.
-                    If _flagOne = 0 Then
+                    If lineRow Is Nothing Then
+                        taxRate = 0
+                    ElseIf _flagOne = 0 Then
                         taxRate = lineRow(MainMenuHelper.EditionName)
                     Else
                         taxRate = lineRow(_alternateKeyColumn)
@@ -344,6 +346,7 @@ Partial Public NotInheritable Class EntryEditorForm3
     End Sub
 
     Private Sub LoadHeaderInfo()
+        Dim reader As SqlClient.SqlDataReader = Nothing
         Try
             If _isDeleted Then Exit Sub
             ' The header text, approval level and pending count are cleared before the selection
@@ -359,7 +362,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                 CallerVerifier.GetString2(-1143430336) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295667), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144293607) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295174), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144293151) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295255), CallerVerifier.GetString2(-1144100244)) & _
                 CallerVerifier.GetString2(-1144832919) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144832906), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143430374) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144832846), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143374129) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015881), CallerVerifier.GetString2(-1144099316)) & _
                 CallerVerifier.GetString2(-1143015929) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015446), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143374127) & ItemLookup.EditValue.ToString.Replace("'", "''") & CallerVerifier.GetString2(-1144100262)
-            Dim reader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, Query, True)
+            reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, Query, True)
             If reader.HasRows Then
                 ' Only the first returned row is read.
                 reader.Read()
@@ -388,6 +391,7 @@ Partial Public NotInheritable Class EntryEditorForm3
         Finally
             ' This Finally block also runs on every early Exit Sub above. SyncLineEdits therefore
             ' runs whether the selection is empty, no row is found, or the load succeeds.
+            If reader IsNot Nothing Then reader.Close()
             SyncLineEdits()
         End Try
     End Sub
