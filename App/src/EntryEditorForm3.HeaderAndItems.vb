@@ -120,10 +120,11 @@ Partial Public NotInheritable Class EntryEditorForm3
                 FirstName = String.Empty
                 FirstTag = 0
                 FirstLevel = 0
+                dr.Close()
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            ' The reader is closed only on the path where a row was found.
+            ' The reader is closed here on the path where a row was found.
             dr.Close()
             dr = Nothing
             ' Only levels 1, 2 and 3 set a label. Level 0 or any other value leaves FirstLabel
@@ -189,6 +190,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                 SecondName = String.Empty
                 RateIndex = 0
                 SecondLevel = 0
+                dr.Close()
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
@@ -253,6 +255,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                 ThirdName = String.Empty
                 HeaderCount = 0
                 ThirdLevel = 0
+                dr.Close()
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
@@ -319,6 +322,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                 FourthName = String.Empty
                 FourthTag = 0
                 FourthLevel = 0
+                dr.Close()
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
