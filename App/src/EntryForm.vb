@@ -91,11 +91,14 @@ Public NotInheritable Class EntryForm
                 RepeatingLines = 0
                 RepeatingSFormId = 0
                 RepeatingRows = 0
+            Finally
+                If reader IsNot Nothing Then reader.Close()
             End Try
 
             If RepeatingRows > 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143417553)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Me.Close()
+                Exit Sub
             End If
 
             chkMark.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143417278), False))
@@ -128,6 +131,8 @@ Public NotInheritable Class EntryForm
                     RepeatingNBilling = String.Empty
                     RepeatingMarkId = 0
                     SupplierId = 0
+                Finally
+                    If reader IsNot Nothing Then reader.Close()
                 End Try
                 If RepeatingCustSupId = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143416701)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -229,6 +234,7 @@ Public NotInheritable Class EntryForm
                 Data.PrimaryKey = New DataColumn() {Data.Columns(CallerVerifier.GetString2(-1144212385))}
 
                 For Each captionRow In Data.Rows
+                    If CustomerRepeatingRows >= NotFpaList.Count Then Exit For
                     If Not PricesNamesList.Contains(CStr(captionRow(CallerVerifier.GetString2(-1144212385)))) Then
                         PricesNamesList.Add(CStr(captionRow(CallerVerifier.GetString2(-1144212385))))
                         CaptionTextvalue = SqlClauseBuilder.FindRowValue(Data, CallerVerifier.GetString2(-1144123753), CInt(captionRow(CallerVerifier.GetString2(-1144212385))))
@@ -399,6 +405,7 @@ Public NotInheritable Class EntryForm
                                     End If
                                 Catch ex As Exception
                                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144099734) & ex.Message.ToString, 10000)
+                                    Return False
                                 End Try
                             End If
                         Else
@@ -626,7 +633,7 @@ Public NotInheritable Class EntryForm
     End Function
 
     Private Sub SyncSeriesChain(ByVal prefix As String, ByVal number As Integer)
-        Dim chainReader As SqlDataReader
+        Dim chainReader As SqlDataReader = Nothing
         Dim firstId, secondId, thirdId, fourthId As Integer
         Try
             Dim chainQuery As String = CallerVerifier.GetString2(-1143414895) & LineAgId.ToString
@@ -648,6 +655,8 @@ Public NotInheritable Class EntryForm
             secondId = 0
             thirdId = 0
             fourthId = 0
+        Finally
+            If chainReader IsNot Nothing Then chainReader.Close()
         End Try
     End Sub
 
@@ -714,6 +723,11 @@ Public NotInheritable Class EntryForm
         Try
             If txtTaxisPeriod.Text = String.Empty Then Exit Sub
             AgAllocationType = 0
+            MarkId = 0
+            TaxisPeriod = 0
+            PaymentType = String.Empty
+            AgPaymentTagId = String.Empty
+            PayTypeId = 0
 
             If txtTaxisPeriod.EditValue = 1 Then
                 If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().ProductSearch, String.Empty, False, False) Then
@@ -763,6 +777,7 @@ Public NotInheritable Class EntryForm
                 AgPaymentTagId = String.Empty
                 PayTypeId = 0
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                markReader.Close()
                 Exit Sub
             End If
             markReader.Close()
@@ -826,7 +841,10 @@ Public NotInheritable Class EntryForm
                     TotalBase += tbVat.EditValue
                     tbCaption = CType(NotFpaList(currentControl), TextEdit)
                     RowGet = Data.Rows.Find(tbCaption.Tag)
-                    If RowGet Is Nothing Then XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143430646)), tbCaption.Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    If RowGet Is Nothing Then
+                        XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143430646)), tbCaption.Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Continue For
+                    End If
                     If TaxisPeriod = 0 Then
                         RowValue = CDec(RowGet(MainMenuHelper.EditionName))
                     Else
@@ -952,13 +970,14 @@ Public NotInheritable Class EntryForm
     End Sub
 
     Private Sub LoadsRgos()
+        Dim seriesReader As SqlDataReader = Nothing
         Try
             If FirstStartLoad Then Exit Sub
             txtTaxisId.Text = String.Empty
             If Not GridHelper.ValidateSearchLookUpEdit(srParastatiko, String.Empty, False, False) Then Exit Sub
 
             sqlquery = CallerVerifier.GetString2(-1144295917) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295491), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295550) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295574), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143430209) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015514), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143430336) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295667), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144293607) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295174), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144293151) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295255), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144832919) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144832906), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143430374) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144832846), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143429905) & srParastatiko.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
-            Dim seriesReader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlquery, True)
+            seriesReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlquery, True)
             If seriesReader.HasRows Then
                 seriesReader.Read()
                 TaxisId = CByte(seriesReader(CallerVerifier.GetString2(-1144295311)))
@@ -973,6 +992,7 @@ Public NotInheritable Class EntryForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
+            If seriesReader IsNot Nothing Then seriesReader.Close()
             ApplyPrices()
         End Try
     End Sub
