@@ -184,10 +184,12 @@ Partial Public NotInheritable Class EntryGridForm2
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-                ' Pending deletions are dropped on every load, so reloading discards them. A
-                ' failed query is swallowed and the previous data source stays.
+                ' Pending deletions are dropped on every successful load, so reloading discards them. A
+                ' failed query is reported by FillDataTable and the previous data source stays.
+                Dim data As DataTable = DataAccess2.FillDataTable(Me.querySql, "Data")
+                If data Is Nothing Then Return
+                Me.DataGrid.DataSource = data
                 Me.deletedKeys.Clear()
-                Me.DataGrid.DataSource = DataAccess2.FillDataTable(Me.querySql, "Data")
             Catch ex As System.Exception : End Try
         Finally : DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
