@@ -123,7 +123,7 @@ Partial Public NotInheritable Class EntryListForm
                     Me.Close()
                 Else
                     If DataAccess.IsDirty Then
-                        _sql = "cRef= '" & CStr(ProcessingState.SecondaryLayout.DepartmentId)
+                        _sql = "cRef= '" & CStr(ProcessingState.SecondaryLayout.DepartmentId) & "'"
                     Else
                         _sql = "cRef= " & CStr(ProcessingState.SecondaryLayout.DepartmentId)
                     End If
@@ -231,7 +231,7 @@ Partial Public NotInheritable Class EntryListForm
             End If
             ProcessingState.PrimaryLayout.SectionId = ProcessingState.SecondaryLayout.SectionId
             ProcessingState.PrimaryLayout.SectionName = ProcessingState.SecondaryLayout.SectionName
-            If ProcessingState.PrimaryLayout.SectionId > 0 Then
+            If ProcessingState.PrimaryLayout.SectionId > 0 AndAlso _sectionButton IsNot Nothing Then
                 _sectionButton.Tag = ProcessingState.PrimaryLayout.SectionId
                 _sectionButton.Text = ProcessingState.PrimaryLayout.SectionName
             End If
@@ -466,13 +466,15 @@ Partial Public NotInheritable Class EntryListForm
     End Sub
 
     Public Sub LoadSummary(ByVal loadDefault As Boolean)
+        Dim reader As System.Data.SqlClient.SqlDataReader = Nothing
+        Dim oleReader As OleDb.OleDbDataReader = Nothing
         Try
             ProcessingState.PrimaryLayout.DocumentPrefix = String.Empty
             ProcessingState.PrimaryLayout.DocumentNumber = 0
             If ProcessingState.PrimaryLayout.DepartmentId > 0 Then
                 _sql = "หน่วยนับ 1" & DataAccess.BuildQualifiedPath("0000_0000_0000", "000") & "PrdUntNo=" & CStr(ProcessingState.PrimaryLayout.DepartmentId) & CallerVerifier.GetString2(-1144100262)
                 If DataAccess.IsDirty Then
-                    Dim reader As System.Data.SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, _sql, True)
+                    reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, _sql, True)
                     If reader.HasRows Then
                         reader.Read()
                         ProcessingState.PrimaryLayout.DocumentPrefix = CStr(reader("iUntCod"))
@@ -485,7 +487,7 @@ Partial Public NotInheritable Class EntryListForm
                     reader.Close()
                     reader = Nothing
                 Else
-                    Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _sql, True)
+                    oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _sql, True)
                     If oleReader.HasRows Then
                         oleReader.Read()
                         ProcessingState.PrimaryLayout.DocumentPrefix = CStr(oleReader("iUntCod"))
@@ -501,6 +503,9 @@ Partial Public NotInheritable Class EntryListForm
             End If
         Catch ex As System.Exception
             GridHelper.ShowTimedAlert("เรียกใช้ หน่วยนับ เพื่อ แสดงใน ตะะกร้า ไม่สำเร็จ" & vbNewLine & ex.Message.ToString, 10000)
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            If oleReader IsNot Nothing Then oleReader.Close()
         End Try
     End Sub
 
