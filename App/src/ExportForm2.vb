@@ -145,6 +145,7 @@ Public NotInheritable Class ExportForm2
                 ' FileMode.Create replaces any existing file at this path.
                 Dim fs As New System.IO.FileStream(filePathEdit.Text, System.IO.FileMode.Create)
                 Dim reader As New System.IO.StreamWriter(fs, enc)
+                Try
 
                 ' When there are no rows the file is still created, empty, and the success prompt
                 ' below still appears.
@@ -170,12 +171,15 @@ Public NotInheritable Class ExportForm2
                     XtraMessageBox.Show(TranslationModule.Translate("Aucune données trouvées ::"), TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
 
+                reader.Flush()
+                fs.Flush()
+                Finally
                 MyDataX.Close()
                 MyDataX = Nothing
 
-                reader.Flush()
-                fs.Flush()
+                reader.Close()
                 fs.Close()
+                End Try
             Else
 
                 Dim vXData As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, GetSplFact, True)
@@ -183,6 +187,7 @@ Public NotInheritable Class ExportForm2
                 Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("iso-8859-1") '' ISO-8859-1 // Extended ASCII
                 Dim fs As New System.IO.FileStream(filePathEdit.Text, System.IO.FileMode.Create)
                 Dim reader As New System.IO.StreamWriter(fs, enc)
+                Try
 
                 If vXData.HasRows() Then
                     Do While vXData.Read()
@@ -203,12 +208,15 @@ Public NotInheritable Class ExportForm2
                     XtraMessageBox.Show(TranslationModule.Translate("Aucune données trouvées ::"), TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 End If
 
+                reader.Flush()
+                fs.Flush()
+                Finally
                 vXData.Close()
                 vXData = Nothing
 
-                reader.Flush()
-                fs.Flush()
+                reader.Close()
                 fs.Close()
+                End Try
             End If
 
             ' Only Yes opens the file, with its associated program; No and Cancel just return.
@@ -242,7 +250,8 @@ Public NotInheritable Class ExportForm2
                 vGView.Show()
             End If
 
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
