@@ -174,6 +174,7 @@ Public NotInheritable Class ExportForm5
 			' identical output.
 			If DataAccess.IsDirty Then
 				sqlReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, funcCreateSQL(), True)
+				Try
 				' Windows-1250 is the Central European code page, so Polish characters are written
 				' in that encoding rather than UTF-8.
 				Dim sqlEncoding As Encoding = Encoding.GetEncoding("windows-1250")
@@ -190,7 +191,7 @@ Public NotInheritable Class ExportForm5
 							' Every field, including the last, is followed by the delimiter, and
 							' no header row is written. For example, fields 5, "A" and 2024 give
 							' the line "5;A;2024;".
-							bodyCSV += sqlReader(i) & delimiter
+							bodyCSV += QuoteCsvField(sqlReader(i), delimiter) & delimiter
 						Next
 						sqlWriter.WriteLine(bodyCSV)
 						ProgressLabel.Text = String.Format(TranslationModule.Translate("Wyeksportowano {0} z {1}"), ProgressBar.EditValue, ProgressBar.Properties.Maximum)
@@ -206,8 +207,13 @@ Public NotInheritable Class ExportForm5
 				sqlWriter.Flush()
 				sqlStream.Flush()
 				sqlStream.Close()
+				Finally
+					If sqlReader IsNot Nothing Then sqlReader.Close()
+					If sqlStream IsNot Nothing Then sqlStream.Close()
+				End Try
 			Else
 				oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, funcCreateSQL(), True)
+				Try
 				Dim oleEncoding As Encoding = Encoding.GetEncoding("windows-1250")
 				oleStream = New FileStream(FilePathEdit.Text, FileMode.Create)
 				oleWriter = New StreamWriter(oleStream, oleEncoding)
@@ -217,7 +223,7 @@ Public NotInheritable Class ExportForm5
 						ProgressBar.Update()
 						bodyCSV = String.Empty
 						For j = 0 To oleReader.FieldCount - 1
-							bodyCSV += oleReader(j) & delimiter
+							bodyCSV += QuoteCsvField(oleReader(j), delimiter) & delimiter
 						Next
 						oleWriter.WriteLine(bodyCSV)
 						ProgressLabel.Text = String.Format(TranslationModule.Translate("Wyeksportowano {0} z {1}"), ProgressBar.EditValue, ProgressBar.Properties.Maximum)
@@ -231,6 +237,10 @@ Public NotInheritable Class ExportForm5
 				oleWriter.Flush()
 				oleStream.Flush()
 				oleStream.Close()
+				Finally
+					If oleReader IsNot Nothing Then oleReader.Close()
+					If oleStream IsNot Nothing Then oleStream.Close()
+				End Try
 			End If
 
 			' The default button is No. Both No and Cancel skip opening the file.
@@ -281,6 +291,15 @@ Public NotInheritable Class ExportForm5
 				gridForm.Show()
 			End If
 		Catch ex As Exception
+			DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Ostrzeżenie"), MessageBoxButtons.OK, MessageBoxIcon.Error)
 		End Try
 	End Sub
+
+	Private Function QuoteCsvField(value As Object, delimiter As Char) As String
+		Dim text As String = value & String.Empty
+		If text.IndexOfAny(New Char() {delimiter, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+			Return """" & text.Replace("""", """""") & """"
+		End If
+		Return text
+	End Function
 End Class
