@@ -77,7 +77,7 @@ Public NotInheritable Class ExportForm9
                 '------------------------------------------
                 TargetLookUp.Tag = "SELECT idlistsw, descri AS Descrizione, iva AS Iva, idiva AS IdIVA FROM " + DataAccess.Yes2 + ".listini ORDER BY 2"
 
-                GridHelper.BindLookUpFromFile(TargetLookUp, CStr(TargetLookUp.Tag), "Id", "Fornitore", String.Empty, False, 12)
+                GridHelper.BindLookUpFromFile(TargetLookUp, CStr(TargetLookUp.Tag), "idlistsw", "Descrizione", String.Empty, False, 12)
                 ' 0 stands for "no supplier list chosen". RunButton and ExportButton both branch
                 ' on it.
                 TargetLookUp.EditValue = 0
@@ -253,6 +253,8 @@ Public NotInheritable Class ExportForm9
     Private Sub OpenMenuItem_Click(sender As Object, e As EventArgs) Handles OpenMenuItem.Click
 
         Dim row As DataRow = GridView.GetDataRow(GridView.FocusedRowHandle)
+
+        If row Is Nothing Then Exit Sub
 
         FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(row("id")), DataGrid, String.Empty, Nothing, False, Nothing, GridView, Nothing, Nothing)
 
@@ -611,18 +613,18 @@ Public NotInheritable Class ExportForm9
                                 ' multiply gives 20.
                                 If TargetLookUp.EditValue = 0 Then
                                     If FormatLookUp.EditValue = 0 Then
-                                        scripts.Add("UPDATE listino_righe SET prezzo = " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE id = " & row("id") & "AND")
+                                        scripts.Add("UPDATE listino_righe SET prezzo = " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE id = " & row("id"))
                                     ElseIf FormatLookUp.EditValue = 1 Then
-                                        scripts.Add("UPDATE listino_righe SET prezzo = prezzo + " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE id = " & row("id") & "AND")
+                                        scripts.Add("UPDATE listino_righe SET prezzo = prezzo + " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE id = " & row("id"))
                                     Else
-                                        scripts.Add("UPDATE listino_righe SET prezzo = prezzo * " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE id = " & row("id") & "AND")
+                                        scripts.Add("UPDATE listino_righe SET prezzo = prezzo * " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE id = " & row("id"))
                                     End If
                                 ElseIf FormatLookUp.EditValue = 0 Then
-                                    scripts.Add("UPDATE listino_righe SET prezzo = " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE idart = " & row("id") & " AND idlistino = " & TargetLookUp.EditValue.ToString() & "AND")
+                                    scripts.Add("UPDATE listino_righe SET prezzo = " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE idart = " & row("id") & " AND idlistino = " & TargetLookUp.EditValue.ToString())
                                 ElseIf FormatLookUp.EditValue = 1 Then
-                                    scripts.Add("UPDATE listino_righe SET prezzo = prezzo + " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE idart = " & row("id") & " AND idlistino = " & TargetLookUp.EditValue.ToString() & "AND")
+                                    scripts.Add("UPDATE listino_righe SET prezzo = prezzo + " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE idart = " & row("id") & " AND idlistino = " & TargetLookUp.EditValue.ToString())
                                 Else
-                                    scripts.Add("UPDATE listino_righe SET prezzo = prezzo * " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE idart = " & row("id") & " AND idlistino = " & TargetLookUp.EditValue.ToString() & "AND")
+                                    scripts.Add("UPDATE listino_righe SET prezzo = prezzo * " & AppHelper.NormalizeDecimalPoint(CStr(row("ven_nas"))) & ", data_agg = " & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & " WHERE idart = " & row("id") & " AND idlistino = " & TargetLookUp.EditValue.ToString())
                                 End If
 
                             End If
@@ -643,7 +645,7 @@ Public NotInheritable Class ExportForm9
                             ' Without a supplier list, the history table depends on local mode.
                             scripts.Add("INSERT INTO " & IIf(DataAccess.IsLocalMode, "storico_locale", "storico") & " (data, ids) VALUES (" & AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) & ", " & "'" & idList & "')")
                         Else
-                            scripts.Add("INSERT INTO storico (data, ids, idlistino) VALUES (" + AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) + ", '" + idList + "', " + TargetLookUp.EditValue.ToString() + "AND")
+                            scripts.Add("INSERT INTO storico (data, ids, idlistino) VALUES (" + AppHelper.FormatQuotedDate(AppHelper.GetTodayShortDate()) + ", '" + idList + "', " + TargetLookUp.EditValue.ToString() + ")")
                         End If
 
                     End If
