@@ -191,6 +191,7 @@ Public NotInheritable Class DataTreeForm
 
 
         Catch ex As System.Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             If N4 IsNot Nothing AndAlso Not N4.IsClosed Then N4.Close()
             If N6 IsNot Nothing AndAlso Not N6.IsClosed Then N6.Close()
