@@ -689,4 +689,47 @@ Public Class FormJobsTests
             Assert.True(form.SubmitButton.Enabled)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DateRangeFilterForm3SyncAddsTheSoldQuantityAloneToTheRemoteStock()
+        ' One sold line of 2 pieces at a price of 15 for a product whose remote stock is 10.
+        Dim detail As New DataTable
+        For Each name In {"sIDMarket", "sName", "sCode", "sIDProdukVarian"}
+            detail.Columns.Add(name, GetType(String))
+        Next
+        detail.Columns.Add("SalesOrderDetailCache_iQty", GetType(Decimal))
+        detail.Columns.Add("SalesOrderDetailCache_uPrice", GetType(Decimal))
+        detail.Rows.Add("M1", "Shop", "C1", "V1", 2D, 15D)
+        Dim items As New DataTable
+        For Each name In {"sName", "sCode", "sIDMarket"}
+            items.Columns.Add(name, GetType(String))
+        Next
+        items.Columns.Add("iQty", GetType(Decimal))
+        items.Columns.Add("uPrice", GetType(Decimal))
+        items.PrimaryKey = {items.Columns(0), items.Columns(1), items.Columns(2)}
+        items.Rows.Add("Shop", "C1", "M1", 10D, 15D)
+        Dim summary As New DataTable
+        summary.Columns.Add("iID", GetType(Integer))
+        For Each name In {"sIDProdukVarian", "sName", "sCode", "sIDMarketRemote"}
+            summary.Columns.Add(name, GetType(String))
+        Next
+        For Each name In {"iQty", "uPrice", "ProdukCache_iQtyCache", "ProdukCache_uPriceCache"}
+            summary.Columns.Add(name, GetType(Decimal))
+        Next
+        summary.PrimaryKey = {summary.Columns(1), summary.Columns(2), summary.Columns(3), summary.Columns(4)}
+        Dim header As New DataTable
+        header.Columns.Add("sIDProdukVarian", GetType(String))
+        header.Columns.Add("ProdukCache_iQtyRemote", GetType(Decimal))
+        header.PrimaryKey = {header.Columns(0)}
+        header.Rows.Add("V1", 10D)
+        Using form As New DateRangeFilterForm3()
+            For Each pair In {Tuple.Create("ItemDetailTable", detail), Tuple.Create("ItemTable", items), Tuple.Create("SummaryTable", summary), Tuple.Create("HeaderTable", header)}
+                GetType(DateRangeFilterForm3).GetField(pair.Item1, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(form, pair.Item2)
+            Next
+            form.CheckEdit1.Checked = True
+            form.CheckEdit2.Checked = False
+            Assert.True(form.RunSync())
+            Assert.Equal(12D, CDec(header.Rows(0)("ProdukCache_iQtyRemote")))
+        End Using
+    End Sub
 End Class
