@@ -57,6 +57,7 @@ Partial Public NotInheritable Class EditorForm2
             If Options.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
             ' This is the same value passed as the third argument to every lookup bind. The
             ' lookups and the record fill therefore read with one setting.
