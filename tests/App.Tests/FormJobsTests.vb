@@ -156,6 +156,20 @@ Public Class FormJobsTests
     End Sub
 
     <Fact>
+    Public Sub DocumentEditorStaysOpenWithTheTextWhenItsRecordIsGone()
+        ' Record 8 was removed while its text was open: the update matches no row.
+        Run("CREATE TABLE notes (Id INTEGER PRIMARY KEY, Body TEXT)", "INSERT INTO notes VALUES (7, 'old text')")
+        Using form As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, "notes", "Body", "WHERE Id = @ID", 8, String.Empty)
+            AnsweringMessageBoxes(Sub() Open(form))
+            form.notesMemo.Text = "<p>new text</p>"
+            form.SubmitButton.PerformClick()
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+            Assert.Equal("<p>new text</p>", form.notesMemo.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ListingReportExportsToPdfTheRowsItsQueryFilled()
         ' ListingReport's fields are hidden strings, so its columns carry their numbers.
         Run("CREATE TABLE listing (""-1144377140"" TEXT, ""-1144785250"" TEXT, ""-1144795152"" TEXT)",
