@@ -151,6 +151,7 @@ Public NotInheritable Class DataReport
         Me.TotalCell.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:c}"
         XrSummary2.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TotalCell.Summary = XrSummary2
         Me.TotalCell.Text = "xrtcRec3_Val"
         Me.TotalCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
