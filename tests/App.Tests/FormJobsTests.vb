@@ -520,6 +520,29 @@ Public Class FormJobsTests
     End Sub
 
     <Fact>
+    Public Sub DataReportTotalCellRunsTheSumOverTheRows()
+        ' As PrintOptionsForm does: the query's table, in a data set, is the report's data member.
+        Dim table As New DataTable("tbc_Ord_Sent")
+        table.Columns.Add("SUM(tbc_Ord_Sent.Val_Rec_3)", GetType(Decimal))
+        For Each amount In {1.25D, 2.5D, 4D}
+            table.Rows.Add(amount)
+        Next
+        Dim data As New DataSet
+        data.Tables.Add(table)
+        Dim pdf = _path & ".pdf"
+        Using report As New DataReport()
+            report.DataSource = data
+            report.DataMember = table.TableName
+            report.ExportToPdf(pdf)
+        End Using
+        Dim reader = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text = reader.StandardOutput.ReadToEnd()
+        reader.WaitForExit()
+        Assert.Contains(String.Format("{0:c}", 3.75D), text)
+        Assert.Contains(String.Format("{0:c}", 7.75D), text)
+    End Sub
+
+    <Fact>
     Public Sub SalesReportsBalanceCountsThePendingMonthsSalesToo()
         Run("CREATE TABLE vendite (NUMEROREGISTRO INTEGER, STRONCIARE INTEGER, IDBILANCIOREV INTEGER, DATA DATETIME)",
             "INSERT INTO vendite VALUES (1, 0, 2024, '2024-01-10 00:00:00')",
