@@ -506,7 +506,7 @@ Public NotInheritable Class DetailListReport
         Me.DetailCell7.Name = "xrTableCell22"
         Me.DetailCell7.StylePriority.UseTextAlignment = False
         XrSummary2.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.None
         Me.DetailCell7.Summary = XrSummary2
         Me.DetailCell7.Text = "xrTableCell22"
         Me.DetailCell7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
