@@ -280,6 +280,7 @@ Public Class DateRangeReportForm
         Dim alTEM As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Me.PagesButton, TranslationModule.Translate(CallerVerifier.GetString2(-1144921873)), Nothing)
         MyBase.AddOwnedForm(alTEM)
         alTEM.ShowDialog()
+        alTEM.Dispose()
 
     End Sub
 
