@@ -98,8 +98,8 @@ Public Class DateRangeReportForm
             End If
             Me.EndDateEdit.EditValue = dtMin
 
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -121,8 +121,8 @@ Public Class DateRangeReportForm
                 Me.StartDateEdit.BackColor = Drawing.Color.Azure
             End If
             Me.StartDateEdit.EditValue = dtMax
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
