@@ -543,6 +543,30 @@ Public Class FormJobsTests
     End Sub
 
     <Fact>
+    Public Sub DateRangeReportShowsThePeriodsItsFormSetsByName()
+        ' As DateRangeReportForm6's preview sets them: Tarih3 and Tarih4 carry the first period,
+        ' shown in the left panel, and Tarih1 and Tarih2 the second. The narrow labels show the
+        ' start of each long date, so four days of the week tell the dates apart.
+        Dim days = {#1/5/2024#, #1/6/2024#, #1/7/2024#, #1/8/2024#}
+        Dim pdf = _path & ".pdf"
+        Using report As New DateRangeReport()
+            report.Parameters("Tarih3").Value = days(0)
+            report.Parameters("Tarih4").Value = days(1)
+            report.Parameters("Tarih1").Value = days(2)
+            report.Parameters("Tarih2").Value = days(3)
+            report.DataSource = New DataTable("Fatura")
+            report.ExportToPdf(pdf)
+        End Using
+        Dim reader = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text = reader.StandardOutput.ReadToEnd()
+        reader.WaitForExit()
+        Dim names = days.Select(Function(d) String.Format("{0:dddd}", d)).ToArray()
+        Dim line = text.Split(ControlChars.Lf).First(Function(l) l.Contains(names(0)))
+        Dim places = names.Select(Function(n) line.IndexOf(n)).ToArray()
+        Assert.True(places(0) < places(1) AndAlso places(1) < places(2) AndAlso places(2) < places(3), line)
+    End Sub
+
+    <Fact>
     Public Sub SalesReportsBalanceCountsThePendingMonthsSalesToo()
         Run("CREATE TABLE vendite (NUMEROREGISTRO INTEGER, STRONCIARE INTEGER, IDBILANCIOREV INTEGER, DATA DATETIME)",
             "INSERT INTO vendite VALUES (1, 0, 2024, '2024-01-10 00:00:00')",
