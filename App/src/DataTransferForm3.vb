@@ -118,53 +118,53 @@ Public NotInheritable Class DataTransferForm3
 
                 Dim rSophuohn = DataAccess.ExecuteQueryReader(DataAccess.SelectCommand, DataAccess.BaseUrl, True)
                 Try
-                If rSophuohn.HasRows Then
-                    Do While rSophuohn.Read
-                        ProgressBar.PerformStep()
-                        ProgressBar.Update()
-                        CODE = CStr(rSophuohn.Item("C_PTBHTBH_CODE"))
-                        ExportHelper.CheckRecord(CODE, C_CODE, C_ID, 0, 0, String.Empty, String.Empty, 1, 0, 0, False, False, False, 0, False, Status, Found, True, Exists, False, CType(Nothing, SqlCommand), Nothing, False, String.Empty, 0, 0, 0, 0, 0, 0, False, 0, String.Empty, 0, 0, 0)
-                        ' And evaluates all three operands, so Status.Length is read even when
-                        ' Exists or Found is False.
-                        If Exists And Found And Status.Length > 0 Then
-                            DataAccess.BaseUrl = "" & Status & ".set be:" & rSophuohn.Item("")
-                            Try
-                                ' bum is reset before each call so a call that throws does not add
-                                ' the previous row's count to Reason again.
-                                bum = 0
-                                DataAccess.ExecuteNonQueryTransactionAt(DataAccess.BaseUrl, String.Empty, bum, 30)
-                            Catch
-                            End Try
-                            Reason += bum
-                        End If
-                    Loop
-                End If
+                    If rSophuohn.HasRows Then
+                        Do While rSophuohn.Read
+                            ProgressBar.PerformStep()
+                            ProgressBar.Update()
+                            CODE = CStr(rSophuohn.Item("C_PTBHTBH_CODE"))
+                            ExportHelper.CheckRecord(CODE, C_CODE, C_ID, 0, 0, String.Empty, String.Empty, 1, 0, 0, False, False, False, 0, False, Status, Found, True, Exists, False, CType(Nothing, SqlCommand), Nothing, False, String.Empty, 0, 0, 0, 0, 0, 0, False, 0, String.Empty, 0, 0, 0)
+                            ' And evaluates all three operands, so Status.Length is read even when
+                            ' Exists or Found is False.
+                            If Exists And Found And Status.Length > 0 Then
+                                DataAccess.BaseUrl = "" & Status & ".set be:" & rSophuohn.Item("")
+                                Try
+                                    ' bum is reset before each call so a call that throws does not add
+                                    ' the previous row's count to Reason again.
+                                    bum = 0
+                                    DataAccess.ExecuteNonQueryTransactionAt(DataAccess.BaseUrl, String.Empty, bum, 30)
+                                Catch
+                                End Try
+                                Reason += bum
+                            End If
+                        Loop
+                    End If
                 Finally
-                rSophuohn.Close()
+                    rSophuohn.Close()
                 End Try
                 rSophuohn = Nothing
             Else
                 Dim rv = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, DataAccess.BaseUrl, True)
                 Try
-                If rv.HasRows Then
-                    Do While rv.Read
-                        ProgressBar.PerformStep()
-                        ProgressBar.Update()
-                        CODE = CStr(rv.Item("C_PTBHTBH_CODE"))
-                        ExportHelper.CheckRecord(CODE, C_CODE, C_ID, 0, 0, String.Empty, String.Empty, 1, 0, 0, False, False, False, 0, False, Status, Found, True, Exists, False, CType(Nothing, OleDbCommand), Nothing, False, String.Empty, 0, 0, 0, 0, 0, 0, False, 0, String.Empty, 0, 0, 0)
-                        If Exists And Found And Status.Length > 0 Then
-                            DataAccess.BaseUrl = "" & Status & ".set be:" & rv.Item("")
-                            Try
-                                bum = 0
-                                DataAccess2.ExecuteNonQueryWithProgress(DataAccess.BaseUrl, String.Empty, bum, 30)
-                            Catch
-                            End Try
-                            Reason += bum
-                        End If
-                    Loop
-                End If
+                    If rv.HasRows Then
+                        Do While rv.Read
+                            ProgressBar.PerformStep()
+                            ProgressBar.Update()
+                            CODE = CStr(rv.Item("C_PTBHTBH_CODE"))
+                            ExportHelper.CheckRecord(CODE, C_CODE, C_ID, 0, 0, String.Empty, String.Empty, 1, 0, 0, False, False, False, 0, False, Status, Found, True, Exists, False, CType(Nothing, OleDbCommand), Nothing, False, String.Empty, 0, 0, 0, 0, 0, 0, False, 0, String.Empty, 0, 0, 0)
+                            If Exists And Found And Status.Length > 0 Then
+                                DataAccess.BaseUrl = "" & Status & ".set be:" & rv.Item("")
+                                Try
+                                    bum = 0
+                                    DataAccess2.ExecuteNonQueryWithProgress(DataAccess.BaseUrl, String.Empty, bum, 30)
+                                Catch
+                                End Try
+                                Reason += bum
+                            End If
+                        Loop
+                    End If
                 Finally
-                rv.Close()
+                    rv.Close()
                 End Try
                 rv = Nothing
             End If

@@ -97,15 +97,15 @@ Public Class DatabaseUpdateForm
                 ' This connection has no Initial Catalog, so CREATE DATABASE runs against the
                 ' login's default database.
                 Using cnn As New SqlConnection(GetConnectionString())
-                Using com As New SqlCommand(String.Empty, cnn)
-                ' Closing brackets are doubled inside the bracketed name and single quotes inside
-                ' the file literal, following SQL Server quoting rules. FOR ATTACH registers the
-                ' copied file as the new database.
-                com.CommandText = "Create Database [" & TargetName.Text.Replace("]", "]]") & "] ON ( FILENAME = '" & dir.Replace("'", "''") & "' ) FOR ATTACH"
+                    Using com As New SqlCommand(String.Empty, cnn)
+                        ' Closing brackets are doubled inside the bracketed name and single quotes inside
+                        ' the file literal, following SQL Server quoting rules. FOR ATTACH registers the
+                        ' copied file as the new database.
+                        com.CommandText = "Create Database [" & TargetName.Text.Replace("]", "]]") & "] ON ( FILENAME = '" & dir.Replace("'", "''") & "' ) FOR ATTACH"
 
-                cnn.Open()
-                com.ExecuteNonQuery()
-                End Using
+                        cnn.Open()
+                        com.ExecuteNonQuery()
+                    End Using
                 End Using
                 GridHelper.ShowWarningNotice(TranslationModule.Translate(" Creando base de datos en el SqLserver "))
 

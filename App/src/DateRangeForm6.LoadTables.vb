@@ -102,14 +102,14 @@ Partial Public NotInheritable Class DateRangeForm6
 
                 If Not GroupOneItemTable Is Nothing Then
 
-                GroupOneItemTable.PrimaryKey = New DataColumn() {GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144746660)), GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144125052)), GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144118778)), GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144484059))}
+                    GroupOneItemTable.PrimaryKey = New DataColumn() {GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144746660)), GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144125052)), GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144118778)), GroupOneItemTable.Columns(CallerVerifier.GetString2(-1144484059))}
 
-                DataAccess.AddDecimalColumn(GroupOneItemTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, Decimal.Zero, -1)
-                DataAccess.AddDecimalColumn(GroupOneItemTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, Decimal.Zero, -1)
+                    DataAccess.AddDecimalColumn(GroupOneItemTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, Decimal.Zero, -1)
+                    DataAccess.AddDecimalColumn(GroupOneItemTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, Decimal.Zero, -1)
 
-                For Each drPo As DataRow In GroupOneItemTable.Rows
-                    DataAccess.FillNullColumnsWithDefaults(drPo, False)
-                Next
+                    For Each drPo As DataRow In GroupOneItemTable.Rows
+                        DataAccess.FillNullColumnsWithDefaults(drPo, False)
+                    Next
                 End If
 
 
@@ -225,14 +225,14 @@ Partial Public NotInheritable Class DateRangeForm6
 
                 If Not GroupTwoItemTable Is Nothing Then
 
-                GroupTwoItemTable.PrimaryKey = New DataColumn() {GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144746660)), GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144125052)), GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144118778)), GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144484059))}
+                    GroupTwoItemTable.PrimaryKey = New DataColumn() {GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144746660)), GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144125052)), GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144118778)), GroupTwoItemTable.Columns(CallerVerifier.GetString2(-1144484059))}
 
-                DataAccess.AddDecimalColumn(GroupTwoItemTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, Decimal.Zero, -1)
-                DataAccess.AddDecimalColumn(GroupTwoItemTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, Decimal.Zero, -1)
+                    DataAccess.AddDecimalColumn(GroupTwoItemTable, CallerVerifier.GetString2(-1143703405), True, String.Empty, Decimal.Zero, -1)
+                    DataAccess.AddDecimalColumn(GroupTwoItemTable, CallerVerifier.GetString2(-1143703431), True, String.Empty, Decimal.Zero, -1)
 
-                For Each drPo2 As DataRow In GroupTwoItemTable.Rows
-                    DataAccess.FillNullColumnsWithDefaults(drPo2, False)
-                Next
+                    For Each drPo2 As DataRow In GroupTwoItemTable.Rows
+                        DataAccess.FillNullColumnsWithDefaults(drPo2, False)
+                    Next
                 End If
 
                 If RegionList.EditValue.ToString.Length > 0 Then

@@ -154,18 +154,18 @@ Partial Public NotInheritable Class EntryEditorForm2
                 If DataAccess.IsDirty Then
                     Dim sqlReader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
                     Try
-                    If sqlReader.HasRows Then
-                        sqlReader.Read()
-                        Me.NameEdit.Text = sqlReader.Item(CallerVerifier.GetString2(-1144117404))
-                        Me.DepartmentEdit.Text = sqlReader.Item(CallerVerifier.GetString2(-1144489344))
-                        Me.GetSearchBox.Text = sqlReader.Item(CallerVerifier.GetString2(-1142104759))
-                        Me.GetText5.Text = sqlReader.Item(CallerVerifier.GetString2(-1142104741))
-                        Me.GetTextBox1.Text = sqlReader.Item(CallerVerifier.GetString2(-1142104791))
-                        Me.GetText07.Text = sqlReader.Item(CallerVerifier.GetString2(-1144123753))
-                        Me.GetFilterComboBox.Text = sqlReader.Item(CallerVerifier.GetString2(-1144489285))
-                        Me.GetComboBox01.Text = sqlReader.Item(CallerVerifier.GetString2(-1144489292))
+                        If sqlReader.HasRows Then
+                            sqlReader.Read()
+                            Me.NameEdit.Text = sqlReader.Item(CallerVerifier.GetString2(-1144117404))
+                            Me.DepartmentEdit.Text = sqlReader.Item(CallerVerifier.GetString2(-1144489344))
+                            Me.GetSearchBox.Text = sqlReader.Item(CallerVerifier.GetString2(-1142104759))
+                            Me.GetText5.Text = sqlReader.Item(CallerVerifier.GetString2(-1142104741))
+                            Me.GetTextBox1.Text = sqlReader.Item(CallerVerifier.GetString2(-1142104791))
+                            Me.GetText07.Text = sqlReader.Item(CallerVerifier.GetString2(-1144123753))
+                            Me.GetFilterComboBox.Text = sqlReader.Item(CallerVerifier.GetString2(-1144489285))
+                            Me.GetComboBox01.Text = sqlReader.Item(CallerVerifier.GetString2(-1144489292))
 
-                    End If
+                        End If
                     Finally
                         sqlReader.Close()
                     End Try
@@ -173,18 +173,18 @@ Partial Public NotInheritable Class EntryEditorForm2
                 Else
                     Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                     Try
-                    If oleReader.HasRows Then
-                        oleReader.Read()
-                        Me.NameEdit.Text = oleReader.Item(CallerVerifier.GetString2(-1144117404))
-                        Me.DepartmentEdit.Text = oleReader.Item(CallerVerifier.GetString2(-1144489344))
-                        Me.GetSearchBox.Text = oleReader.Item(CallerVerifier.GetString2(-1142104759))
-                        Me.GetText5.Text = oleReader.Item(CallerVerifier.GetString2(-1142104741))
-                        Me.GetTextBox1.Text = oleReader.Item(CallerVerifier.GetString2(-1142104791))
-                        Me.GetText07.Text = oleReader.Item(CallerVerifier.GetString2(-1144123753))
-                        Me.GetFilterComboBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144489285))
-                        Me.GetComboBox01.Text = oleReader.Item(CallerVerifier.GetString2(-1144489292))
+                        If oleReader.HasRows Then
+                            oleReader.Read()
+                            Me.NameEdit.Text = oleReader.Item(CallerVerifier.GetString2(-1144117404))
+                            Me.DepartmentEdit.Text = oleReader.Item(CallerVerifier.GetString2(-1144489344))
+                            Me.GetSearchBox.Text = oleReader.Item(CallerVerifier.GetString2(-1142104759))
+                            Me.GetText5.Text = oleReader.Item(CallerVerifier.GetString2(-1142104741))
+                            Me.GetTextBox1.Text = oleReader.Item(CallerVerifier.GetString2(-1142104791))
+                            Me.GetText07.Text = oleReader.Item(CallerVerifier.GetString2(-1144123753))
+                            Me.GetFilterComboBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144489285))
+                            Me.GetComboBox01.Text = oleReader.Item(CallerVerifier.GetString2(-1144489292))
 
-                    End If
+                        End If
                     Finally
                         oleReader.Close()
                     End Try

@@ -147,38 +147,38 @@ Public NotInheritable Class ExportForm2
                 Dim reader As New System.IO.StreamWriter(fs, enc)
                 Try
 
-                ' When there are no rows the file is still created, empty, and the success prompt
-                ' below still appears.
-                If MyDataX.HasRows() Then
-                    Do While MyDataX.Read()
-                        progressBar.PerformStep()
-                        progressBar.Update()
-                        vRowLn = String.Empty
+                    ' When there are no rows the file is still created, empty, and the success prompt
+                    ' below still appears.
+                    If MyDataX.HasRows() Then
+                        Do While MyDataX.Read()
+                            progressBar.PerformStep()
+                            progressBar.Update()
+                            vRowLn = String.Empty
 
-                        For zId As Integer = 0 To MyDataX.FieldCount - 1
-                            ' Each field is followed by the separator, so every line ends with
-                            ' one. For example, the values 12 and ABC give "12;ABC;".
-                            vRowLn += MyDataX.Item(zId) & vSeparator
-                        Next
+                            For zId As Integer = 0 To MyDataX.FieldCount - 1
+                                ' Each field is followed by the separator, so every line ends with
+                                ' one. For example, the values 12 and ABC give "12;ABC;".
+                                vRowLn += MyDataX.Item(zId) & vSeparator
+                            Next
 
-                        reader.WriteLine(vRowLn)
-                        progressLabel.Text = CStr(progressBar.EditValue & "/" & progressBar.Properties.Maximum)
+                            reader.WriteLine(vRowLn)
+                            progressLabel.Text = CStr(progressBar.EditValue & "/" & progressBar.Properties.Maximum)
 
-                        ' Lets the window repaint the progress bar and label between rows.
-                        Application.DoEvents()
-                    Loop
-                Else
-                    XtraMessageBox.Show(TranslationModule.Translate("Aucune données trouvées ::"), TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                End If
+                            ' Lets the window repaint the progress bar and label between rows.
+                            Application.DoEvents()
+                        Loop
+                    Else
+                        XtraMessageBox.Show(TranslationModule.Translate("Aucune données trouvées ::"), TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    End If
 
-                reader.Flush()
-                fs.Flush()
+                    reader.Flush()
+                    fs.Flush()
                 Finally
-                MyDataX.Close()
-                MyDataX = Nothing
+                    MyDataX.Close()
+                    MyDataX = Nothing
 
-                reader.Close()
-                fs.Close()
+                    reader.Close()
+                    fs.Close()
                 End Try
             Else
 
@@ -189,33 +189,33 @@ Public NotInheritable Class ExportForm2
                 Dim reader As New System.IO.StreamWriter(fs, enc)
                 Try
 
-                If vXData.HasRows() Then
-                    Do While vXData.Read()
-                        progressBar.PerformStep()
-                        progressBar.Update()
-                        vRowLn = String.Empty
+                    If vXData.HasRows() Then
+                        Do While vXData.Read()
+                            progressBar.PerformStep()
+                            progressBar.Update()
+                            vRowLn = String.Empty
 
-                        For i As Integer = 0 To vXData.FieldCount - 1
-                            vRowLn += vXData(i) & vSeparator
-                        Next
+                            For i As Integer = 0 To vXData.FieldCount - 1
+                                vRowLn += vXData(i) & vSeparator
+                            Next
 
-                        reader.WriteLine(vRowLn)
-                        progressLabel.Text = CStr(progressBar.EditValue & "/" & progressBar.Properties.Maximum)
+                            reader.WriteLine(vRowLn)
+                            progressLabel.Text = CStr(progressBar.EditValue & "/" & progressBar.Properties.Maximum)
 
-                        Application.DoEvents()
-                    Loop
-                Else
-                    XtraMessageBox.Show(TranslationModule.Translate("Aucune données trouvées ::"), TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                End If
+                            Application.DoEvents()
+                        Loop
+                    Else
+                        XtraMessageBox.Show(TranslationModule.Translate("Aucune données trouvées ::"), TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    End If
 
-                reader.Flush()
-                fs.Flush()
+                    reader.Flush()
+                    fs.Flush()
                 Finally
-                vXData.Close()
-                vXData = Nothing
+                    vXData.Close()
+                    vXData = Nothing
 
-                reader.Close()
-                fs.Close()
+                    reader.Close()
+                    fs.Close()
                 End Try
             End If
 

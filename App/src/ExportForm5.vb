@@ -175,38 +175,38 @@ Public NotInheritable Class ExportForm5
 			If DataAccess.IsDirty Then
 				sqlReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, funcCreateSQL(), True)
 				Try
-				' Windows-1250 is the Central European code page, so Polish characters are written
-				' in that encoding rather than UTF-8.
-				Dim sqlEncoding As Encoding = Encoding.GetEncoding("windows-1250")
-				' FileMode.Create overwrites an existing file. The file is created even when the
-				' query returns no rows.
-				sqlStream = New FileStream(FilePathEdit.Text, FileMode.Create)
-				sqlWriter = New StreamWriter(sqlStream, sqlEncoding)
-				If sqlReader.HasRows Then
-					While sqlReader.Read()
-						ProgressBar.PerformStep()
-						ProgressBar.Update()
-						bodyCSV = String.Empty
-						For i = 0 To sqlReader.FieldCount - 1
-							' Every field, including the last, is followed by the delimiter, and
-							' no header row is written. For example, fields 5, "A" and 2024 give
-							' the line "5;A;2024;".
-							bodyCSV += QuoteCsvField(sqlReader(i), delimiter) & delimiter
-						Next
-						sqlWriter.WriteLine(bodyCSV)
-						ProgressLabel.Text = String.Format(TranslationModule.Translate("Wyeksportowano {0} z {1}"), ProgressBar.EditValue, ProgressBar.Properties.Maximum)
-						' DoEvents lets the progress label and bar repaint while the loop holds
-						' the UI thread.
-						Application.DoEvents()
-					End While
-				Else
-					DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Brak danych do eksportu!"), TranslationModule.Translate("Ostrzeżenie"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-				End If
-				sqlReader.Close()
-				sqlReader = Nothing
-				sqlWriter.Flush()
-				sqlStream.Flush()
-				sqlStream.Close()
+					' Windows-1250 is the Central European code page, so Polish characters are written
+					' in that encoding rather than UTF-8.
+					Dim sqlEncoding As Encoding = Encoding.GetEncoding("windows-1250")
+					' FileMode.Create overwrites an existing file. The file is created even when the
+					' query returns no rows.
+					sqlStream = New FileStream(FilePathEdit.Text, FileMode.Create)
+					sqlWriter = New StreamWriter(sqlStream, sqlEncoding)
+					If sqlReader.HasRows Then
+						While sqlReader.Read()
+							ProgressBar.PerformStep()
+							ProgressBar.Update()
+							bodyCSV = String.Empty
+							For i = 0 To sqlReader.FieldCount - 1
+								' Every field, including the last, is followed by the delimiter, and
+								' no header row is written. For example, fields 5, "A" and 2024 give
+								' the line "5;A;2024;".
+								bodyCSV += QuoteCsvField(sqlReader(i), delimiter) & delimiter
+							Next
+							sqlWriter.WriteLine(bodyCSV)
+							ProgressLabel.Text = String.Format(TranslationModule.Translate("Wyeksportowano {0} z {1}"), ProgressBar.EditValue, ProgressBar.Properties.Maximum)
+							' DoEvents lets the progress label and bar repaint while the loop holds
+							' the UI thread.
+							Application.DoEvents()
+						End While
+					Else
+						DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Brak danych do eksportu!"), TranslationModule.Translate("Ostrzeżenie"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+					End If
+					sqlReader.Close()
+					sqlReader = Nothing
+					sqlWriter.Flush()
+					sqlStream.Flush()
+					sqlStream.Close()
 				Finally
 					If sqlReader IsNot Nothing Then sqlReader.Close()
 					If sqlStream IsNot Nothing Then sqlStream.Close()
@@ -214,29 +214,29 @@ Public NotInheritable Class ExportForm5
 			Else
 				oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, funcCreateSQL(), True)
 				Try
-				Dim oleEncoding As Encoding = Encoding.GetEncoding("windows-1250")
-				oleStream = New FileStream(FilePathEdit.Text, FileMode.Create)
-				oleWriter = New StreamWriter(oleStream, oleEncoding)
-				If oleReader.HasRows Then
-					While oleReader.Read()
-						ProgressBar.PerformStep()
-						ProgressBar.Update()
-						bodyCSV = String.Empty
-						For j = 0 To oleReader.FieldCount - 1
-							bodyCSV += QuoteCsvField(oleReader(j), delimiter) & delimiter
-						Next
-						oleWriter.WriteLine(bodyCSV)
-						ProgressLabel.Text = String.Format(TranslationModule.Translate("Wyeksportowano {0} z {1}"), ProgressBar.EditValue, ProgressBar.Properties.Maximum)
-						Application.DoEvents()
-					End While
-				Else
-					DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Brak danych do eksportu!"), TranslationModule.Translate("Ostrzeżenie"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-				End If
-				oleReader.Close()
-				oleReader = Nothing
-				oleWriter.Flush()
-				oleStream.Flush()
-				oleStream.Close()
+					Dim oleEncoding As Encoding = Encoding.GetEncoding("windows-1250")
+					oleStream = New FileStream(FilePathEdit.Text, FileMode.Create)
+					oleWriter = New StreamWriter(oleStream, oleEncoding)
+					If oleReader.HasRows Then
+						While oleReader.Read()
+							ProgressBar.PerformStep()
+							ProgressBar.Update()
+							bodyCSV = String.Empty
+							For j = 0 To oleReader.FieldCount - 1
+								bodyCSV += QuoteCsvField(oleReader(j), delimiter) & delimiter
+							Next
+							oleWriter.WriteLine(bodyCSV)
+							ProgressLabel.Text = String.Format(TranslationModule.Translate("Wyeksportowano {0} z {1}"), ProgressBar.EditValue, ProgressBar.Properties.Maximum)
+							Application.DoEvents()
+						End While
+					Else
+						DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Brak danych do eksportu!"), TranslationModule.Translate("Ostrzeżenie"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+					End If
+					oleReader.Close()
+					oleReader = Nothing
+					oleWriter.Flush()
+					oleStream.Flush()
+					oleStream.Close()
 				Finally
 					If oleReader IsNot Nothing Then oleReader.Close()
 					If oleStream IsNot Nothing Then oleStream.Close()
