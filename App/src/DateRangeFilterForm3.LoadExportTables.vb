@@ -14,10 +14,6 @@ Partial Public NotInheritable Class DateRangeFilterForm3
     Private SecondRecordTable2 As DataTable
     Private ExtraTable2 As DataTable
     Private SqlText As String
-
-    Private Shared Function EscapeSqlText(value As Object) As String
-        Return Convert.ToString(value).Replace("'", "''")
-    End Function
     ' The export's separator (from SeparatorEdit) and the messages of the rows it skipped; no piece declared them.
     Private FieldSeparator As String
     Private ErrorLog As String
@@ -43,8 +39,8 @@ Partial Public NotInheritable Class DateRangeFilterForm3
             If chkPPG.Checked Then
                 If cmbBusinessUnit.EditValue.ToString.Length > 0 Then
                     SqlText = String.Format(CallerVerifier.GetString2(-1143669797), AppHelper.FormatQuotedDate(tgl1.Text), AppHelper.FormatQuotedDate(tgl2.Text),
-                        IIf(cmbFG.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & EscapeSqlText(cmbFG.EditValue) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)),
-                        IIf(FirstListCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & EscapeSqlText(cmbBusinessUnit.EditValue) & CallerVerifier.GetString2(-1144051193)))
+                        IIf(cmbFG.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & AppHelper.EscapeQuotes(cmbFG.EditValue.ToString) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)),
+                        IIf(FirstListCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & AppHelper.EscapeQuotes(cmbBusinessUnit.EditValue.ToString) & CallerVerifier.GetString2(-1144051193)))
                     HeaderTable = DataAccess2.FillDataTable(SqlText, CallerVerifier.GetString2(-1144031639))
 
                     If Not HeaderTable Is Nothing Then
@@ -82,9 +78,9 @@ Partial Public NotInheritable Class DateRangeFilterForm3
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144051798), CallerVerifier.GetString2(-1144099316)) &
                         CallerVerifier.GetString2(-1143714553) & AppHelper.FormatQuotedDate(tgl1.Text) & CallerVerifier.GetString2(-1144790694) &
                         AppHelper.FormatQuotedDate(tgl2.Text) & CallerVerifier.GetString2(-1144100262) &
-                        IIf(cmbFG.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & EscapeSqlText(cmbFG.EditValue) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
+                        IIf(cmbFG.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & AppHelper.EscapeQuotes(cmbFG.EditValue.ToString) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
                         CallerVerifier.GetString2(-1143713814) &
-                        IIf(FirstListCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143713832) & EscapeSqlText(cmbBusinessUnit.EditValue) & CallerVerifier.GetString2(-1144051193)) &
+                        IIf(FirstListCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143713832) & AppHelper.EscapeQuotes(cmbBusinessUnit.EditValue.ToString) & CallerVerifier.GetString2(-1144051193)) &
                         CallerVerifier.GetString2(-1143713867)
 
                     ItemDetailTable = DataAccess2.FillDataTable(SqlText, CallerVerifier.GetString2(-1144031639))
@@ -135,9 +131,9 @@ Partial Public NotInheritable Class DateRangeFilterForm3
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143713438), CallerVerifier.GetString2(-1144100244)) &
                         CallerVerifier.GetString2(-1143713419) & AppHelper.FormatQuotedDate(tgl1.Text) & CallerVerifier.GetString2(-1144790694) &
                         AppHelper.FormatQuotedDate(tgl2.Text) & CallerVerifier.GetString2(-1144100262) &
-                        IIf(cmbFG.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & EscapeSqlText(cmbFG.EditValue) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
+                        IIf(cmbFG.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1144919876) & AppHelper.EscapeQuotes(cmbFG.EditValue.ToString) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) &
                         CallerVerifier.GetString2(-1143713814) &
-                        IIf(FirstListCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & EscapeSqlText(cmbBusinessUnit.EditValue) & CallerVerifier.GetString2(-1144051193)) &
+                        IIf(FirstListCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & AppHelper.EscapeQuotes(cmbBusinessUnit.EditValue.ToString) & CallerVerifier.GetString2(-1144051193)) &
                         CallerVerifier.GetString2(-1143685058) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143713438), CallerVerifier.GetString2(-1144100244)) &
                         CallerVerifier.GetString2(-1143712307) & CallerVerifier.GetString2(-1143712338)
@@ -158,8 +154,8 @@ Partial Public NotInheritable Class DateRangeFilterForm3
                 If cmbBusinessUnit.EditValue.ToString.Length > 0 Then
                     SqlText = CallerVerifier.GetString2(-1143712368) & AppHelper.FormatQuotedDate(tgl1.Text) & CallerVerifier.GetString2(-1143711903) &
                         AppHelper.FormatQuotedDate(tgl2.Text) & CallerVerifier.GetString2(-1144100262) &
-                        IIf(cmbRecordFilter.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1143711936) & EscapeSqlText(cmbRecordFilter.EditValue) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1143711939)) &
-                        IIf(FirstListCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & EscapeSqlText(cmbBusinessUnit.EditValue) & CallerVerifier.GetString2(-1144051193)) &
+                        IIf(cmbRecordFilter.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1143711936) & AppHelper.EscapeQuotes(cmbRecordFilter.EditValue.ToString) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1143711939)) &
+                        IIf(FirstListCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & AppHelper.EscapeQuotes(cmbBusinessUnit.EditValue.ToString) & CallerVerifier.GetString2(-1144051193)) &
                         CallerVerifier.GetString2(-1143711512)
 
                     RecordTable = DataAccess2.FillDataTable(SqlText, CallerVerifier.GetString2(-1143711538))
@@ -176,8 +172,8 @@ Partial Public NotInheritable Class DateRangeFilterForm3
 
                     SqlText = CallerVerifier.GetString2(-1143711530) & AppHelper.FormatQuotedDate(tgl1.Text) & CallerVerifier.GetString2(-1143711903) &
                         AppHelper.FormatQuotedDate(tgl2.Text) & CallerVerifier.GetString2(-1144219520) &
-                        IIf(cmbRecordFilter.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1143711936) & EscapeSqlText(cmbRecordFilter.EditValue) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1143711939)) &
-                        IIf(FirstListCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & EscapeSqlText(cmbBusinessUnit.EditValue) & CallerVerifier.GetString2(-1144051193)) &
+                        IIf(cmbRecordFilter.EditValue.ToString.Length > 0, CallerVerifier.GetString2(-1143711936) & AppHelper.EscapeQuotes(cmbRecordFilter.EditValue.ToString) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1143711939)) &
+                        IIf(FirstListCountUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & AppHelper.EscapeQuotes(cmbBusinessUnit.EditValue.ToString) & CallerVerifier.GetString2(-1144051193)) &
                         CallerVerifier.GetString2(-1143710796)
 
                     SecondRecordTable = DataAccess2.FillDataTable(SqlText, CallerVerifier.GetString2(-1143710861))
