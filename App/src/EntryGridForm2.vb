@@ -184,8 +184,9 @@ Partial Public NotInheritable Class EntryGridForm2
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-                ' Pending deletions are dropped on every successful load, so reloading discards them. A
-                ' failed query is reported by FillDataTable and the previous data source stays.
+                ' Pending deletions are dropped on every successful load, so reloading discards
+                ' them. A failed query is reported by FillDataTable, and the previous data and
+                ' pending deletions stay.
                 Dim data As DataTable = DataAccess2.FillDataTable(Me.querySql, "Data")
                 If data Is Nothing Then Return
                 Me.DataGrid.DataSource = data
