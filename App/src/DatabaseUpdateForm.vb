@@ -98,9 +98,9 @@ Public Class DatabaseUpdateForm
                 ' login's default database.
                 Using cnn As New SqlConnection(GetConnectionString())
                     Using com As New SqlCommand(String.Empty, cnn)
-                        ' Closing brackets are doubled inside the bracketed name and single quotes inside
-                        ' the file literal, following SQL Server quoting rules. FOR ATTACH registers the
-                        ' copied file as the new database.
+                        ' Closing brackets are doubled inside the bracketed name and single quotes
+                        ' inside the file literal, following SQL Server quoting rules. FOR ATTACH
+                        ' registers the copied file as the new database.
                         com.CommandText = "Create Database [" & TargetName.Text.Replace("]", "]]") & "] ON ( FILENAME = '" & dir.Replace("'", "''") & "' ) FOR ATTACH"
 
                         cnn.Open()
