@@ -169,7 +169,7 @@ Partial Public NotInheritable Class BarGridForm
 
     Private Sub ShowFilterEditor31(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         ' The editor opens on the second column, or on none when the grid has fewer than two.
-        GridView_notepad_events.ShowFilterEditor(If(GridView_notepad_events.Columns.Count > 1, GridView_notepad_events.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView_notepad_events)
     End Sub
 
     Private Sub DisableViewOptions(ByVal sender As Object, ByVal e As ItemClickEventArgs)

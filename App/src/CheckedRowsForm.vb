@@ -181,7 +181,7 @@ Public NotInheritable Class CheckedRowsForm
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        DataView.ShowFilterEditor(If(DataView.Columns.Count > 1, DataView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(DataView)
     End Sub
 
     Private Sub ClearFilterItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ClearFilterItem.ItemClick

@@ -250,7 +250,7 @@ Public NotInheritable Class CustomerForm
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        Me.CustomerView.ShowFilterEditor(If(Me.CustomerView.Columns.Count > 1, Me.CustomerView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.CustomerView)
     End Sub
 
     Private Sub ReportItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ReportItem.ItemClick

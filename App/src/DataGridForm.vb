@@ -167,7 +167,7 @@ Public NotInheritable Class DataGridForm
 
     Private Sub BarButtonItem9_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem9.ItemClick
         ' The filter editor opens on the column at index 1, which is the second column.
-        Me.GridView1.ShowFilterEditor(If(Me.GridView1.Columns.Count > 1, Me.GridView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.GridView1)
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick

@@ -177,7 +177,7 @@ Public NotInheritable Class DataGridForm10
         GridHelper.SetCustomizationVisible(Me.GridView1, True)
     End Sub
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
-        Me.GridView1.ShowFilterEditor(If(Me.GridView1.Columns.Count > 1, Me.GridView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.GridView1)
 
     End Sub
     Private Sub ClearFilterItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ClearFilterItem.ItemClick

@@ -183,7 +183,7 @@ Public NotInheritable Class DataGridForm17
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Opens the editor on the second column, or on none when the grid has fewer than two
         ' columns.
-        MainView.ShowFilterEditor(If(Me.MainView.Columns.Count > 1, Me.MainView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainView)
     End Sub
 
     Private Sub CollapseItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseItem.ItemClick

@@ -224,7 +224,7 @@ Public NotInheritable Class DataGridForm2
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Opens the filter editor on the column at index 1.
-        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

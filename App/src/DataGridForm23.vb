@@ -171,7 +171,7 @@ Public NotInheritable Class DataGridForm23
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Opens the editor on the second column, or on none when the view has fewer than two
         ' columns.
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns.Item(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick

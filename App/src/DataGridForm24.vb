@@ -129,7 +129,7 @@ Public NotInheritable Class DataGridForm24
         GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
     Private Sub ApplyFilterEditor(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
     Private Sub gridSearchTextClear(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, False, False, False)

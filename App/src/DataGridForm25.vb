@@ -159,7 +159,7 @@ Public Class DataGridForm25
 
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem6.ItemClick
         ' Opens the editor on the second column, or on none when the view has fewer than two.
-        GridView1.ShowFilterEditor(If(GridView1.Columns.Count > 1, GridView1.Columns.Item(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView1)
 
     End Sub
 

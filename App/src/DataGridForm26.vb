@@ -136,7 +136,7 @@ Public Class DataGridForm26
     Private Sub RefeshColumns(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
 
         ' This opens the editor on the second column, or on none when the grid has fewer than two.
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
 
     End Sub
     Private Sub RestoreGridColumnsItem(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

@@ -153,7 +153,7 @@ Public NotInheritable Class DataGridForm27
     ' Tạo 1 Filter cho Col
     Private Sub showAutoFiler_Column_Click(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' 1 thuộc gridcolumn
-        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
     Private Sub showbestWidth_click(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)

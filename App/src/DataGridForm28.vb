@@ -159,7 +159,7 @@ Public NotInheritable Class DataGridForm28
         GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
     Private Sub HideAllItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles HideAllItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, False, False, False)

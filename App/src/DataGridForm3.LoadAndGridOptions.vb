@@ -150,7 +150,7 @@ Partial Public NotInheritable Class DataGridForm3
 
     Private Sub ShowFilterEditor4(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
         ' The editor opens on the column at index 1, the second column.
-        GridView1.ShowFilterEditor(If(GridView1.Columns.Count > 1, GridView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView1)
     End Sub
 
     Private Sub DisableViewOption(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)

@@ -198,7 +198,7 @@ Public NotInheritable Class DataGridForm36
     End Sub
 
     Private Sub FilterEditorButton_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorButton.ItemClick
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
 
     Private Sub HideColumnsButton_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles HideColumnsButton.ItemClick

@@ -197,7 +197,7 @@ Public NotInheritable Class DataGridForm4
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
 
         ' The filter editor opens with the second column (index 1) preselected.
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
 
     End Sub
 

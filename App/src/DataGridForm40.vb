@@ -156,7 +156,7 @@ Public NotInheritable Class DataGridForm40
     End Sub
 
     Private Sub filterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles filterEditorItem.ItemClick
-        gridView.ShowFilterEditor(If(gridView.Columns.Count > 1, gridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(gridView)
     End Sub
 
     Private Sub clearSelectionItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles clearSelectionItem.ItemClick

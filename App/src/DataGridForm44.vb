@@ -153,7 +153,7 @@ Public NotInheritable Class DataGridForm44
 
     Private Sub OnbiMiGrp_RadekClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorButton.ItemClick
         ' Index 1 is the second column, so the filter editor opens preset to it.
-        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
 
     Private Sub OnbiMiVis_ObnovitClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllButton.ItemClick

@@ -200,7 +200,7 @@ Public Class DataGridForm45
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        Me.MainGridView.ShowFilterEditor(If(Me.MainGridView.Columns.Count > 1, Me.MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.MainGridView)
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick

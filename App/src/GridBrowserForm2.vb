@@ -129,7 +129,7 @@ Public NotInheritable Class GridBrowserForm2
     End Sub
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Index 1 is the second column; with fewer than two columns the editor opens on none.
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
     Private Sub CollapseGroupsItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, False, False, False)

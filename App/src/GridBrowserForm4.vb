@@ -154,7 +154,7 @@ Public Class GridBrowserForm4
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Opens the filter editor on the second column, or on none when the grid has fewer than two.
-        Me.GridView.ShowFilterEditor(If(Me.GridView.Columns.Count > 1, Me.GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.GridView)
     End Sub
 
     Private Sub ClearFiltersItem_ItemClick(sender As Object, ByVal e As ItemClickEventArgs) Handles ClearFiltersItem.ItemClick

@@ -227,7 +227,7 @@ Public NotInheritable Class GridBrowserForm5
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Index 1 is the second column; with fewer than two columns the editor opens on none.
-        View.ShowFilterEditor(If(View.Columns.Count > 1, View.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(View)
 
     End Sub
 

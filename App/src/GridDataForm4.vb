@@ -135,7 +135,7 @@ Public NotInheritable Class GridDataForm4
 
     Private Sub biAddSummar_Click(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Columns.Item(1) is the second column; with fewer than two the editor opens on none.
-        DataView.ShowFilterEditor(If(DataView.Columns.Count > 1, DataView.Columns.Item(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(DataView)
     End Sub
 
     Private Sub biClose_Click(sender As Object, e As ItemClickEventArgs) Handles DeselectAllItem.ItemClick

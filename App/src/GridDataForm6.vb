@@ -173,7 +173,7 @@ Public NotInheritable Class GridDataForm6
 
     Private Sub ShowFilter(sender As Object, e As ItemClickEventArgs) Handles FilterEditorButton.ItemClick
         ' Index 1 is the second column, so the filter editor opens on that column.
-        MainView.ShowFilterEditor(If(MainView.Columns.Count > 1, MainView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainView)
     End Sub
 
 

@@ -174,7 +174,7 @@ Partial Public NotInheritable Class GridDataForm7
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Columns(1) is the second column; with fewer than two the editor opens on none.
-        Me.MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.MainGridView)
     End Sub
 
     Private Sub ExportExcelItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ExportExcelItem.ItemClick

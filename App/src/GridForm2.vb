@@ -205,7 +205,7 @@ Public NotInheritable Class GridForm2
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        Me.DataView.ShowFilterEditor(If(Me.DataView.Columns.Count > 1, Me.DataView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.DataView)
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

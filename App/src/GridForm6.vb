@@ -405,7 +405,7 @@ Public NotInheritable Class GridForm6
     Private Sub FilterEditorBarItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorBarItem.ItemClick
         ' Index 1 is the second column in the collection, not the second visible one. With fewer
         ' than two columns the editor opens on none.
-        GrdMasterView.ShowFilterEditor(If(GrdMasterView.Columns.Count > 1, GrdMasterView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GrdMasterView)
     End Sub
 
     Private Sub HideColumnsBarItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles HideColumnsBarItem.ItemClick

@@ -214,7 +214,7 @@ Public NotInheritable Class GridForm7
 	End Sub
 
 	Private Sub FilterEditorItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-		Me.GridView.ShowFilterEditor(If(Me.GridView.Columns.Count > 1, Me.GridView.Columns(1), Nothing))
+		GridHelper.ShowFilterEditorOnSecondColumn(Me.GridView)
 	End Sub
 
 	Private Sub ClearGroupingItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearGroupingItem.ItemClick

@@ -162,7 +162,7 @@ Public NotInheritable Class GridForm8
 
     Private Sub ShowFilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ShowFilterEditorItem.ItemClick
         ' The filter editor opens on the column at index 1, which is the second column.
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
 
     Private Sub CollapseItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseItem.ItemClick

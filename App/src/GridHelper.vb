@@ -397,6 +397,11 @@ Partial Public NotInheritable Class GridHelper
         End Try
     End Sub
 
+    ' A view with fewer than two columns opens the editor with no column.
+    Public Shared Sub ShowFilterEditorOnSecondColumn(ByVal view As DevExpress.XtraGrid.Views.Base.ColumnView)
+        view.ShowFilterEditor(If(view.Columns.Count > 1, view.Columns(1), Nothing))
+    End Sub
+
     Public Shared Sub ConfigureReadOnlyGrid(ByVal view As GridView, ByVal lastHiddenColumn As Int16)
         Try
             view.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.False

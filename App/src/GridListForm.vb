@@ -126,7 +126,7 @@ Public NotInheritable Class GridListForm
 
     Private Sub SearchControl_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
         ' Opens the editor on the second column (index 1), or on none when there are fewer than two.
-        GridView1.ShowFilterEditor(If(GridView1.Columns.Count > 1, GridView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView1)
     End Sub
 
     Private Sub setRefresh_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonPrint.ItemClick

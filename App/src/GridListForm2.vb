@@ -166,7 +166,7 @@ Public Class GridListForm2
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' This opens the editor on the second column, or on none when there are fewer than two.
-        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

@@ -149,7 +149,7 @@ Public NotInheritable Class GridReportForm
 
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Opens the editor with the second column, index 1, preselected.
-        ReportGridView.ShowFilterEditor(If(ReportGridView.Columns.Count > 1, ReportGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(ReportGridView)
     End Sub
 
     Private Sub BTnFillter_ItemclickEventargs(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ResetLayoutItem.ItemClick

@@ -146,7 +146,7 @@ Public NotInheritable Class GridReportForm2
 
     Private Sub btnFilterEditor_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnFilterEditor.ItemClick
         ' Opens the editor on the second column, or on none when the result has fewer than two.
-        GridView1.ShowFilterEditor(If(GridView1.Columns.Count > 1, GridView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView1)
     End Sub
 
     Private Sub btnStandardView_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnStandardView.ItemClick

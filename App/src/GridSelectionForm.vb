@@ -215,7 +215,7 @@ Public NotInheritable Class GridSelectionForm
         GridHelper.SetCustomizationVisible(GridView1, True)
     End Sub
     Private Sub Popupcmb_Click3(sender As Object, e As ItemClickEventArgs) Handles MenuFilterEditor.ItemClick
-        GridView1.ShowFilterEditor(If(GridView1.Columns.Count > 1, GridView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView1)
     End Sub
     Private Sub Bar8_Click(sender As Object, e As ItemClickEventArgs) Handles CancelItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView1, False, False, False)

@@ -178,7 +178,7 @@ Public Class GridViewForm
     End Sub
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' The filter editor opens on the column at index 1, which is the second column.
-        MainView.ShowFilterEditor(If(MainView.Columns.Count > 1, MainView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainView)
     End Sub
     Private Sub HideColumnsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles HideColumnsItem.ItemClick
         GridHelper.SetColumnsVisibility(MainView, False, False, False)

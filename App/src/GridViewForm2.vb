@@ -132,7 +132,7 @@ Public NotInheritable Class GridViewForm2
     End Sub
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Opens the editor on the second column, or on none when the view has fewer than two.
-        Me.MainGridView.ShowFilterEditor(If(Me.MainGridView.Columns.Count > 1, Me.MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.MainGridView)
     End Sub
     Private Sub CollapseAllItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(Me.MainGridView, False, False, False)

@@ -196,7 +196,7 @@ Public Class GridViewerForm2
 
         ' The filter editor opens on the second column, or on none when the query returns fewer
         ' than two columns.
-        Me.GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.GridView)
 
     End Sub
 

@@ -257,7 +257,7 @@ Public NotInheritable Class GridViewerForm3
     End Sub
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' The filter editor opens with the second column (index 1) preselected.
-        MainView.ShowFilterEditor(If(MainView.Columns.Count > 1, MainView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainView)
     End Sub
     Private Sub ClearSelectionItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearSelectionItem.ItemClick
         GridHelper.SetColumnsVisibility(MainView, False, False, False)

@@ -188,7 +188,7 @@ Public NotInheritable Class GridViewerForm4
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Columns.Item(1) is the second column by index. When the main view has fewer than two
         ' columns, the editor opens on none.
-        Me.MainGridView.ShowFilterEditor(If(Me.MainGridView.Columns.Count > 1, Me.MainGridView.Columns.Item(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.MainGridView)
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick

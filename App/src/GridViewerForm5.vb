@@ -170,7 +170,7 @@ Public NotInheritable Class GridViewerForm5
 
     Private Sub barbtnColumnFilter_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' The editor opens on the second column, or on none when the grid has fewer than two.
-        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
     Private Sub barbtnGrupPanel_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)

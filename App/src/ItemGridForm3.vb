@@ -195,7 +195,7 @@ Public NotInheritable Class ItemGridForm3
     End Sub
 
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
-        GridView1.ShowFilterEditor(If(GridView1.Columns.Count > 1, GridView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView1)
     End Sub
 
     Private Sub A_Back_page_ItemClick(sender As Object, e As ItemClickEventArgs) Handles A_Back_page.ItemClick

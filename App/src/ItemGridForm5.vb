@@ -261,7 +261,7 @@ Public Partial NotInheritable Class ItemGridForm5
     End Sub
 
     Private Sub barButtonFilt_erEditor_Click(sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        MainView.ShowFilterEditor(If(MainView.Columns.Count > 1, MainView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainView)
     End Sub
 
     Private Sub FilterOFF_dataGridView1(sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick

@@ -167,7 +167,7 @@ Public Class MainForm11
 
     Private Sub BarItem1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnAktar.ItemClick
         ' Opens the filter editor with the column at index 1 preselected.
-        GridEkranView1.ShowFilterEditor(If(GridEkranView1.Columns.Count > 1, GridEkranView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridEkranView1)
     End Sub
 
     Private Sub BarButtonItem10_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnTasarimGoster.ItemClick

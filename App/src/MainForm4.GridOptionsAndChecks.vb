@@ -158,7 +158,7 @@ Partial Public NotInheritable Class MainForm4
 
     Private Sub ShowFilterEditor9(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         ' Item(1) is the second column in collection order; with fewer than two the editor opens on none.
-        Call MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns.Item(1), Nothing))
+        Call GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
 
     Private Sub TurnOffGridOptions(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

@@ -116,7 +116,7 @@ Public Class MainForm7
 
     Private Sub BarButtonSerachAs_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonSerachAs.ItemClick
         ' The editor opens on the second column, or on none with fewer than two; column 0 is hidden at load.
-        SchedulerGridView1.ShowFilterEditor(If(SchedulerGridView1.Columns.Count > 1, SchedulerGridView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(SchedulerGridView1)
     End Sub
 
     Private Sub btnExcel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles btnExcel.ItemClick

@@ -218,7 +218,7 @@ Partial Public NotInheritable Class MainGridForm
     End Sub
 
     Private Sub ShowFilterEditor48(sender As Object, e As ItemClickEventArgs)
-        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
 
     Private Sub CollapseAllGroups(sender As Object, e As ItemClickEventArgs)

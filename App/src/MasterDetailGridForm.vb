@@ -204,7 +204,7 @@ Public NotInheritable Class MasterDetailGridForm
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Opens the editor on the second column, or on none when the master view has fewer than two.
-        Me.MainGridView.ShowFilterEditor(If(Me.MainGridView.Columns.Count > 1, Me.MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.MainGridView)
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

@@ -265,7 +265,7 @@ Public NotInheritable Class OrdersForm
 
     Private Sub BarButtonItem7_ShowFilterEditor(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
 
-        Me.OrdersView.ShowFilterEditor(If(Me.OrdersView.Columns.Count > 1, Me.OrdersView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.OrdersView)
     End Sub
 
     Private Sub BarCheckItem4_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick

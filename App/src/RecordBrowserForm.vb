@@ -208,7 +208,7 @@ Public NotInheritable Class RecordBrowserForm
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Item(1) is the second column; with fewer than two the editor opens on none.
-        RecordView.ShowFilterEditor(If(RecordView.Columns.Count > 1, RecordView.Columns.Item(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(RecordView)
     End Sub
 
     Private Sub ClearSelectionItem_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearSelectionItem.ItemClick

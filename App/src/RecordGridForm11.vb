@@ -185,7 +185,7 @@ Partial Public NotInheritable Class RecordGridForm11
     Private Sub BarButtonItem7_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem7.ItemClick
         ' Index 1 refers to the second grid column. With columns created in data-table order, this
         ' is the check column moved in PasaDatos.
-        Me.GridView2.ShowFilterEditor(If(Me.GridView2.Columns.Count > 1, Me.GridView2.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.GridView2)
     End Sub
 
     Private Sub BarButtonItem10_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem10.ItemClick

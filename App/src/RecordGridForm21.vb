@@ -194,7 +194,7 @@ Public NotInheritable Class RecordGridForm21
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Opens the filter editor on the column at index 1, which is where PopulateData places the
         ' tick column.
-        DataGridView.ShowFilterEditor(If(DataGridView.Columns.Count > 1, DataGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(DataGridView)
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

@@ -175,7 +175,7 @@ Public NotInheritable Class RecordGridForm25
     End Sub
     Private Sub Filter(sender As Object, e As ItemClickEventArgs) Handles BtRecordSearch.ItemClick
         ' Opens the filter editor on the second column of the view.
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
     Private Sub EditFooter(sender As Object, e As ItemClickEventArgs) Handles BtBarImportGrid.ItemClick
         GridHelper.SetColumnsVisibility(GridView, False, False, False)

@@ -166,7 +166,7 @@ Public NotInheritable Class RecordGridForm41
 
   Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
     ' Index 1 is the second column; with fewer than two columns the editor opens on none.
-    GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+    GridHelper.ShowFilterEditorOnSecondColumn(GridView)
   End Sub
 
   Private Sub ClearFilterItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ClearFilterItem.ItemClick

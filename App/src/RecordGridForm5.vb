@@ -158,7 +158,7 @@ Public NotInheritable Class RecordGridForm5
     End Sub
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Opens the filter editor on the second column (index 1).
-        RecordView.ShowFilterEditor(If(RecordView.Columns.Count > 1, RecordView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(RecordView)
     End Sub
     Private Sub CollapseItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseItem.ItemClick
         GridHelper.SetColumnsVisibility(RecordView, False, False, False)

@@ -174,7 +174,7 @@ Public NotInheritable Class RecordGridForm51
     Private Sub BarButtonItem15_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' This opens the filter editor on the second column in collection order, or on none when
         ' the grid has fewer than two columns.
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
 
     Private Sub BarButtonItem5_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles CopySelectedItem.ItemClick

@@ -169,7 +169,7 @@ Partial Public NotInheritable Class RecordGridForm52
     ''' </summary>
     Private Sub subtvb_FilterEditor(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Columns(1) is the second one; with fewer than two columns the editor opens on none.
-        GridView1.ShowFilterEditor(If(GridView1.Columns.Count > 1, GridView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView1)
     End Sub
     Private Sub subtvb_CollapseColumns(sender As Object, e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView1, False, False, False)

@@ -222,7 +222,7 @@ Public Class RecordGridForm54
 
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        Me.RecordView.ShowFilterEditor(If(Me.RecordView.Columns.Count > 1, Me.RecordView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.RecordView)
     End Sub
 
 

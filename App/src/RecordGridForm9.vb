@@ -171,7 +171,7 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' The filter editor opens on the column at index 1, the second column.
-        DataView.ShowFilterEditor(If(DataView.Columns.Count > 1, DataView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(DataView)
     End Sub
 
     Private Sub ResetFiltersItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ResetFiltersItem.ItemClick

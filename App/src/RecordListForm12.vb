@@ -195,7 +195,7 @@ Public Class RecordListForm12
     End Sub
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' The editor opens on the column at index 1, which is the second column.
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns.Item(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
     Private Sub HideSummaryItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles HideSummaryItem.ItemClick
         Call GridHelper.SetColumnsVisibility(GridView, False, False, False)

@@ -173,7 +173,7 @@ Public NotInheritable Class RecordListForm15
 
     Private Sub btnOpenFilterFieldOfEditor_Click(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Columns(1) is the second column; with fewer than two the editor opens on none.
-        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
 
     Private Sub btnClearAll_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

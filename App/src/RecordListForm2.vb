@@ -149,7 +149,7 @@ Public Class RecordListForm2
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        Me.RecordView.ShowFilterEditor(If(Me.RecordView.Columns.Count > 1, Me.RecordView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.RecordView)
     End Sub
 
     Private Sub ClearFilterItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ClearFilterItem.ItemClick

@@ -181,7 +181,7 @@ Public NotInheritable Class RecordListForm3
 
     End Sub
     Private Sub setFilter_ItemClick(sender As Object, e As ItemClickEventArgs) Handles setFilter.ItemClick
-        viwMain.ShowFilterEditor(If(viwMain.Columns.Count > 1, viwMain.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(viwMain)
     End Sub
     Private Sub btnCollapseAll_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnCollapseAll.ItemClick
         GridHelper.SetColumnsVisibility(viwMain, False, False, False)

@@ -178,7 +178,7 @@ Public NotInheritable Class RecordListForm8
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' This opens the editor on the second column, or on none when there are fewer than two.
-        gridView1.ShowFilterEditor(If(gridView1.Columns.Count > 1, gridView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(gridView1)
     End Sub
 
     Private Sub ReloadItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ReloadItem.ItemClick

@@ -280,7 +280,7 @@ Public NotInheritable Class RecordPickerForm3
     End Sub
 
     Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        Me.RecordsView.ShowFilterEditor(If(Me.RecordsView.Columns.Count > 1, Me.RecordsView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.RecordsView)
     End Sub
 
     Private Sub CollapseAllItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick

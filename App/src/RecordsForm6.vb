@@ -254,7 +254,7 @@ Public NotInheritable Class RecordsForm6
 
     Private Sub OnShowFilterEditor(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' The filter editor opens on the column at index 1, which is the second column.
-        GridView.ShowFilterEditor(If(GridView.Columns.Count > 1, GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
 
     Private Sub OnHideColumns(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles DeleteAllItem.ItemClick

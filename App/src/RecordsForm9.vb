@@ -236,7 +236,7 @@ Public NotInheritable Class RecordsForm9
     Private Sub brmSorting_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Columns(1) is the second column of the collection. With fewer than two columns the editor
         ' opens on none.
-        RecordView.ShowFilterEditor(If(RecordView.Columns.Count > 1, RecordView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(RecordView)
     End Sub
     Private Sub brmExportPivot_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearFimItem.ItemClick
         GridHelper.SetColumnsVisibility(RecordView, False, False, False)

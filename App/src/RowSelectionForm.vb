@@ -205,7 +205,7 @@ Public NotInheritable Class RowSelectionForm
     End Sub
 
     Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles BarButtonItem2.ItemClick
-        GridView1.ShowFilterEditor(If(GridView1.Columns.Count > 1, GridView1.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(GridView1)
     End Sub
 
     Private Sub BarButtonItem12_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles BarButtonItem12.ItemClick

@@ -271,7 +271,7 @@ Public NotInheritable Class SelectionForm3
     End Sub
 
     Private Sub PopupShowFilterEdior(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        Me.GridView.ShowFilterEditor(If(Me.GridView.Columns.Count > 1, Me.GridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.GridView)
     End Sub
 
     Private Sub PopupClosePopup(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeItem.ItemClick

@@ -471,7 +471,7 @@ CallerVerifier.GetString2(-1143174710)
 
     Private Sub FiltreIslemi(sender As Object, e As ItemClickEventArgs) Handles FilterItem.ItemClick
         ' Opens the filter editor on the column at index 1 of the view's column collection.
-        MainView.ShowFilterEditor(If(MainView.Columns.Count > 1, MainView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainView)
     End Sub
 
     Private Sub SelectNoneItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SelectNoneItem.ItemClick

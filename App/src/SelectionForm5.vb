@@ -167,7 +167,7 @@ Public NotInheritable Class SelectionForm5
         Dim view As ColumnView = MainGridView
         ' Columns(1) is the "Select" column after _about. With fewer than two grid columns the
         ' editor opens on none.
-        view.ShowFilterEditor(If(view.Columns.Count > 1, view.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(view)
     End Sub
 
     Private Sub selpanin(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles ShowGroupPanelButton.ItemClick

@@ -247,7 +247,7 @@ Public NotInheritable Class SelectionGridForm2
         GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
     Private Sub W_cstm_SutunIslemleri_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
-        MainGridView.ShowFilterEditor(If(MainGridView.Columns.Count > 1, MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
     Private Sub W_B_Grouping_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ClearHighlightItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)

@@ -215,7 +215,7 @@ Public NotInheritable Class TableBrowserForm
 
     Private Sub ShowFilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ShowFilterEditorItem.ItemClick
         ' Index 1 is the second column; with fewer than two columns the editor opens on none.
-        Me.MainGridView.ShowFilterEditor(If(Me.MainGridView.Columns.Count > 1, Me.MainGridView.Columns(1), Nothing))
+        GridHelper.ShowFilterEditorOnSecondColumn(Me.MainGridView)
     End Sub
 
     Private Sub CollapseGroupsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
