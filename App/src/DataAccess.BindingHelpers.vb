@@ -224,6 +224,8 @@ Partial Public NotInheritable Class DataAccess
             Dim i As Integer
             Dim x As LookUpColumnInfoCollection
             idreader = ExecuteQueryReader(connstr, cbSQL, True)
+            ' Nothing means ExecuteQueryReader has already shown the SQL error.
+            If idreader Is Nothing Then Return
 
             If idreader.HasRows Then
                 dt.Load(idreader)

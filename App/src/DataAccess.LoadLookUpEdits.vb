@@ -33,6 +33,8 @@ Partial Public NotInheritable Class DataAccess
         If Not query.EndsWith(CallerVerifier.GetString2(-1144028248)) Then query = query + CallerVerifier.GetString2(-1144028248)
 
         reader = ExecuteQueryReader(connectionString, query, True)
+        ' Nothing means ExecuteQueryReader has already shown the SQL error.
+        If reader Is Nothing Then Return
         If reader.HasRows Then
             lookUp.ValueMember = valueField
             lookUp.DisplayMember = displayField

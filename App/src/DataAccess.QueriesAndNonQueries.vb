@@ -351,6 +351,8 @@ Partial Public NotInheritable Class DataAccess
         values.Clear()
         Try
             PrimaryReader = ExecuteQueryReader(ConnectionString2, sql, True)
+            ' Nothing means ExecuteQueryReader has already shown the SQL error.
+            If PrimaryReader Is Nothing Then Return values
             If PrimaryReader.HasRows Then
                 Do While PrimaryReader.Read
                     values.Add(CInt(PrimaryReader(0)))
