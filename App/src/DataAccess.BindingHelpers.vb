@@ -361,8 +361,10 @@ Partial Public NotInheritable Class DataAccess
 
     Public Shared Sub BindGridFromCache(ByVal gctrl As GridControl, ByVal cbSQL As String)
         Try
-            ' An exception skips the assignment, so the grid keeps its previous DataSource.
-            gctrl.DataSource = FillTable(cbSQL, "Table").DefaultView
+            ' FillTable gives Nothing when the query fails; the assignment is then skipped, so the
+            ' grid keeps its previous DataSource.
+            Dim table As DataTable = FillTable(cbSQL, "Table")
+            If table IsNot Nothing Then gctrl.DataSource = table.DefaultView
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error : " & ex.Message.ToString(), 10000)
         End Try
@@ -378,7 +380,8 @@ Partial Public NotInheritable Class DataAccess
 
     Public Shared Sub BindGridToQuery(ByVal gctrl As GridControl, ByVal cbSQL As String, ByVal connstr As String)
         Try
-            gctrl.DataSource = FillDataTableFromConnString(cbSQL, "Table", connstr).DefaultView
+            Dim table As DataTable = FillDataTableFromConnString(cbSQL, "Table", connstr)
+            If table IsNot Nothing Then gctrl.DataSource = table.DefaultView
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error : " & ex.Message.ToString(), 10000)
         End Try

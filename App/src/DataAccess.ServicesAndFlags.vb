@@ -432,8 +432,9 @@ Partial Public NotInheritable Class DataAccess
 
     End Sub
     ''' <summary>
-    ''' Differs from FillRowValues only in taking its own connection string and filling by position
-    ''' without a field-name list.
+    ''' Differs from FillRowValues in taking its own connection string, in filling by position
+    ''' without a field-name list, and in its errors: a failed query is not reported (OpenReader
+    ''' gives Nothing and values stay as they were), while other errors show a timed alert.
     ''' </summary>
     Public Shared Sub FillRowValuesFromConnection(connString As String, ByRef values As List(Of String), selectClause As String, tableName As String, recordId As Integer, defaultValue As String, dateLength As Int16)
         Try
@@ -445,6 +446,7 @@ Partial Public NotInheritable Class DataAccess
             Using r As SqlClient.SqlDataReader = OpenReader(connString, ControlTypeName)
                 Dim i As Integer
                 Dim m As Integer
+                If r Is Nothing Then Return
                 If r.HasRows Then
                     Do While r.Read()
                         ' Here columns are matched by position. values must not be longer than the
