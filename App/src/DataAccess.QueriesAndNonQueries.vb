@@ -217,15 +217,16 @@ Partial Public NotInheritable Class DataAccess
         Dim connection As New SqlConnection
         Dim command As New SqlCommand
         connection = CommandConnection
-        ReopenConnection(connection)
-        Dim transaction As SqlTransaction = connection.BeginTransaction()
-        command.Connection = connection
-        command.Transaction = transaction
-        command.CommandText = sql
+        Dim transaction As SqlTransaction = Nothing
         Try
+            ReopenConnection(connection)
+            transaction = connection.BeginTransaction()
+            command.Connection = connection
+            command.Transaction = transaction
+            command.CommandText = sql
             scalarResult = CInt(command.ExecuteScalar)
             transaction.Commit()
-        Catch ex As SqlException
+        Catch ex As SqlException When transaction IsNot Nothing
             transaction.Rollback()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
