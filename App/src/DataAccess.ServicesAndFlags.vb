@@ -205,7 +205,7 @@ Partial Public NotInheritable Class DataAccess
                 notice = CallerVerifier.GetString2(-1144515976) + servicename + CallerVerifier.GetString2(-1144513838) + m
                 GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
 
-    #Region "code"
+#Region "code"
 
                 ' Only Running or StartPending leads to a stop. Any other state skips to the
                 ' confirmation and returns True.
@@ -230,7 +230,7 @@ Partial Public NotInheritable Class DataAccess
 
                 If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513957) + servicename + CallerVerifier.GetString2(-1144514042))
 
-    #End Region
+#End Region
             End Using
 
             Return True
@@ -269,7 +269,7 @@ Partial Public NotInheritable Class DataAccess
                 notice = CallerVerifier.GetString2(-1144515976) + servicename + CallerVerifier.GetString2(-1144513838) + m
                 GridHelper.AddTimestampedLogRow(notice, logView, Nothing, String.Empty, True)
 
-    #Region "code"
+#Region "code"
 
                 ' Stopped and StopPending lead to a start, Paused to a continue. A service already running or
                 ' starting skips to the confirmation and returns True.
@@ -298,7 +298,7 @@ Partial Public NotInheritable Class DataAccess
 
                 If showMessage Then DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144513957) + servicename + CallerVerifier.GetString2(-1144118488) + TranslationModule.Translate(CallerVerifier.GetString2(-1144513664)))
 
-    #End Region
+#End Region
             End Using
 
             Return True
