@@ -13,6 +13,8 @@ Partial Public NotInheritable Class ConfigurationEditForm
         Dim sql As String
         Dim sqlCommand As SqlCommand
         Dim oleCommand As OleDbCommand
+        Dim sqlConnection As SqlConnection = Nothing
+        Dim oleConnection As OleDbConnection = Nothing
         Dim newId As Integer
         Dim detailId As Integer
         Try
@@ -42,7 +44,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
             End If
 
             If DataAccess.IsDirty = True Then
-                Dim sqlConnection As SqlConnection = New SqlConnection(DataAccess.ConnectionString)
+                sqlConnection = New SqlConnection(DataAccess.ConnectionString)
                 Dim sqlTransaction As SqlTransaction
                 sqlCommand = New SqlCommand
                 If sqlConnection.State = ConnectionState.Open Then sqlConnection.Close()
@@ -75,7 +77,6 @@ Partial Public NotInheritable Class ConfigurationEditForm
                         sqlCommand.ExecuteNonQuery()
                     Catch ex As Exception
                         sqlTransaction.Rollback()
-                        sqlConnection.Close()
                         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                         Exit Sub
                     End Try
@@ -101,7 +102,6 @@ Partial Public NotInheritable Class ConfigurationEditForm
                             sqlCommand.ExecuteNonQuery()
                         Catch ex As Exception
                             sqlTransaction.Rollback()
-                            sqlConnection.Close()
                             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                             Exit Sub
                         End Try
@@ -135,7 +135,6 @@ Partial Public NotInheritable Class ConfigurationEditForm
                         sqlCommand.ExecuteNonQuery()
                     Catch ex As Exception
                         sqlTransaction.Rollback()
-                        sqlConnection.Close()
                         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                         Exit Sub
                     End Try
@@ -144,7 +143,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
                 sqlTransaction.Commit()
                 sqlConnection.Close()
             Else
-                Dim oleConnection As OleDbConnection = New OleDbConnection(DataAccess2.ConnectionString)
+                oleConnection = New OleDbConnection(DataAccess2.ConnectionString)
                 oleCommand = New OleDbCommand
                 If oleConnection.State = ConnectionState.Closed Then oleConnection.Open()
                 Dim oleTransaction As OleDbTransaction = oleConnection.BeginTransaction
@@ -175,7 +174,6 @@ Partial Public NotInheritable Class ConfigurationEditForm
                         oleCommand.ExecuteNonQuery()
                     Catch ex As Exception
                         oleTransaction.Rollback()
-                        oleConnection.Close()
                         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                         Exit Sub
                     End Try
@@ -203,7 +201,6 @@ Partial Public NotInheritable Class ConfigurationEditForm
 
                         Catch ex As Exception
                             oleTransaction.Rollback()
-                            oleConnection.Close()
                             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                             Exit Sub
                         End Try
@@ -237,7 +234,6 @@ Partial Public NotInheritable Class ConfigurationEditForm
                         oleCommand.ExecuteNonQuery()
                     Catch ex As Exception
                         oleTransaction.Rollback()
-                        oleConnection.Close()
                         GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                         Exit Sub
                     End Try
@@ -272,6 +268,10 @@ Partial Public NotInheritable Class ConfigurationEditForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
             Exit Sub
+        Finally
+            ' Also closes the connection when a save step fails and the method exits early.
+            If sqlConnection IsNot Nothing Then sqlConnection.Dispose()
+            If oleConnection IsNot Nothing Then oleConnection.Dispose()
         End Try
     End Sub
     Private Sub CloseWithResult(ByVal newRecordId As Integer)
