@@ -55,8 +55,6 @@ Public NotInheritable Class CopyForm
                                     Next
                                 End If
                             End While
-                            Reader.Close()
-                            Reader = Nothing
                         End If
                     Finally
                         If Reader IsNot Nothing Then Reader.Close()
@@ -86,8 +84,6 @@ Public NotInheritable Class CopyForm
                                     Next
                                 End If
                             End While
-                            Reader.Close()
-                            Reader = Nothing
                         End If
                     Finally
                         If Reader IsNot Nothing Then Reader.Close()

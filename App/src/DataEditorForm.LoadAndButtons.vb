@@ -55,8 +55,6 @@ Partial Public NotInheritable Class DataEditorForm
                         ' were.
                         Return
                     End If
-                    sqlReader.Close()
-                    sqlReader = Nothing
                 Else
                     oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, AppHelper.LastReportPath, True)
                     If oleReader.HasRows Then
@@ -73,8 +71,6 @@ Partial Public NotInheritable Class DataEditorForm
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Return
                     End If
-                    oleReader.Close()
-                    oleReader = Nothing
                 End If
             Catch ex As Exception
                 ' A query failure is only shown. The checkbox setup below still runs with the
