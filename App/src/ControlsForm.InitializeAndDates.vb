@@ -49,20 +49,12 @@ Partial Public NotInheritable Class ControlsForm
             CheckedComboBoxEdit32.Tag = "NOT 1=0"
             GridHelper.BindCheckedComboBoxToQuery(CheckedComboBoxEdit32, CheckedComboBoxEdit32.Tag, "ID", "Description")
             CheckedComboBoxEdit32.CheckAll()
-            Dim branchList2 As String = String.Empty
-            If DataAccess.SettingsKey.GetValue("user_role", False) And DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Length > 0 Then
-                branchList2 = DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Replace(";"c, ","c)
-            End If
-            BranchCheckedComboBoxEdit2.Tag = "NOT 1=0" & IIf(branchList2.Length > 0, " AND u.Branch IN " & "(" & branchList2 & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
+            BranchCheckedComboBoxEdit2.Tag = "NOT 1=0" & IIf(branchList.Length > 0, " AND u.Branch IN " & "(" & branchList & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
             GridHelper.BindCheckedComboBoxToQuery(BranchCheckedComboBoxEdit2, BranchCheckedComboBoxEdit2.Tag, "KodeBranch", "NamaBranch")
             DataAccess.ControlTypeName = "SELECT DISTINCT a.ID, a.Description, a.Branch FROM Users AS a WHERE NOT a.ID='1602660883' AND NOT a.Branch ='' AND " + DataAccess.ExportFolderName + " ORDER BY a.Description ASC"
             BranchCheckedComboBoxEdit2.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, "AtTeChmeGroup", False)
             BranchCheckedComboBoxEdit2.RefreshEditValue()
-            Dim branchList3 As String = String.Empty
-            If DataAccess.SettingsKey.GetValue("user_role", False) And DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Length > 0 Then
-                branchList3 = DataAccess.SettingsKey.GetValue("user_role_active", String.Empty).ToString.Replace(";"c, ","c)
-            End If
-            CheckedComboBoxEdit34.Tag = "NOT 1=0" & IIf(branchList3.Length > 0, " AND u.Branch IN " & "(" & branchList3 & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
+            CheckedComboBoxEdit34.Tag = "NOT 1=0" & IIf(branchList.Length > 0, " AND u.Branch IN " & "(" & branchList & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
             GridHelper.BindCheckedComboBoxToQuery(CheckedComboBoxEdit34, CheckedComboBoxEdit34.Tag, "KodeBranch", "NamaBranch")
             DataAccess.ControlTypeName = "SELECT DISTINCT a.ID, a.Description, a.Branch FROM Users AS a WHERE NOT a.ID='1602660883' AND NOT a.Branch ='' AND " + DataAccess.ExportFolderName + " ORDER BY a.Description ASC"
             CheckedComboBoxEdit34.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, "AtTeChmeGroup", False)
