@@ -37,6 +37,19 @@ Public NotInheritable Class ColumnBulkEditForm
         End If
     End Sub
 
+    ''' <summary>
+    ''' The data source index of every data row, in the current view order. The edit loops map
+    ''' each back to its row handle, so a re-sort caused by an edit neither skips nor repeats a
+    ''' row.
+    ''' </summary>
+    Private Function GetSourceRows() As List(Of Integer)
+        Dim SourceRows As New List(Of Integer)
+        For j As Integer = 0 To MyGrid.DataRowCount - 1
+            SourceRows.Add(MyGrid.GetDataSourceRowIndex(j))
+        Next
+        Return SourceRows
+    End Function
+
     Private Sub ReplaceButton_Click(sender As Object, e As EventArgs) Handles ReplaceButton.Click
         If IsBulkEditRunning Then Exit Sub
         Try
@@ -65,12 +78,9 @@ Public NotInheritable Class ColumnBulkEditForm
                 Me.ProgressBar.Properties.Minimum = 0
                 Me.ProgressBar.EditValue = 0
                 Dim sText As String
-                Dim SourceRows As New List(Of Integer)
-                For j As Integer = 0 To MyGrid.DataRowCount - 1
-                    SourceRows.Add(MyGrid.GetDataSourceRowIndex(j))
-                Next
-                ' Row handles 0 to DataRowCount - 1 address the data rows in their current view
-                ' order.
+                ' The rows are taken in their view order before any edit, and each is found again
+                ' by its data source index.
+                Dim SourceRows As List(Of Integer) = GetSourceRows()
                 For i As Integer = 0 To MyGrid.DataRowCount - 1
                     Dim RowHandle As Integer = MyGrid.GetRowHandle(SourceRows(i))
                     cTextpr = (i + 1).ToString + TranslationModule.Translate(" inlocuit")
@@ -162,10 +172,7 @@ Public NotInheritable Class ColumnBulkEditForm
                 ColumnNew = MyGrid.Columns(Convert.ToInt32(SourceColumnEdit.EditValue) - 1)
             End If
 
-            Dim SourceRows As New List(Of Integer)
-            For j As Integer = 0 To MyGrid.DataRowCount - 1
-                SourceRows.Add(MyGrid.GetDataSourceRowIndex(j))
-            Next
+            Dim SourceRows As List(Of Integer) = GetSourceRows()
 
             If MyGrid.DataRowCount > 0 Then
                 Me.ProgressBar.Properties.Step = 1
