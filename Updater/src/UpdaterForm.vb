@@ -109,16 +109,14 @@ Public NotInheritable Class UpdaterForm
             ' BAJAMOS OTROS ARCHIVOS 
             Try
                 ' ZipLocal and CarpetaExtraccion are reused as scratch paths from here on. Each
-                ' companion block runs only when its source exists. A missing target is not
-                ' deleted, and the copy then creates it. A failure in one block does not stop the
-                ' others.
+                ' companion block runs only when its source exists. Its copy overwrites the target,
+                ' or creates it when missing. A failure in one block does not stop the others.
                 ZipLocal = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247144611))
 
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247144598))
-                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
-                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
+                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion, True)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
                     My.Computer.FileSystem.DeleteFile(ZipLocal)
@@ -131,8 +129,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145319))
-                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
-                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
+                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion, True)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
                     My.Computer.FileSystem.DeleteFile(ZipLocal)
@@ -145,8 +142,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145266))
-                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
-                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
+                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion, True)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
                     My.Computer.FileSystem.DeleteFile(ZipLocal)
@@ -159,8 +155,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145225))
-                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
-                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
+                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion, True)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
                     My.Computer.FileSystem.DeleteFile(ZipLocal)
@@ -174,8 +169,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145453))
-                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
-                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
+                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion, True)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
                     My.Computer.FileSystem.DeleteFile(ZipLocal)
@@ -188,8 +182,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145411))
-                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
-                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
+                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion, True)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
                     My.Computer.FileSystem.DeleteFile(ZipLocal)
@@ -202,8 +195,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145373))
-                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
-                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
+                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion, True)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
                     My.Computer.FileSystem.DeleteFile(ZipLocal)
@@ -217,8 +209,7 @@ Public NotInheritable Class UpdaterForm
                 If IO.File.Exists(ZipLocal) = True Then
 
                     CarpetaExtraccion = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145079))
-                    If IO.File.Exists(CarpetaExtraccion) Then My.Computer.FileSystem.DeleteFile(CarpetaExtraccion)
-                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion)
+                    My.Computer.FileSystem.CopyFile(ZipLocal, CarpetaExtraccion, True)
                     LogList.Items.Insert(0, StringLookup.cp(247144657) & ZipLocal & StringLookup.cp(247144626) & CarpetaExtraccion)
                     LogList.Refresh()
                     My.Computer.FileSystem.DeleteFile(ZipLocal)
