@@ -102,7 +102,6 @@ Public Class SnippetEditorForm
                     Else
                         XtraMessageBox.Show(TranslationModule.Translate("1170"), TranslationModule.Translate("505"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     End If
-                    dr.Close()
                 End Using
             Else
                 Using dr As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, SQL, True)
@@ -113,7 +112,6 @@ Public Class SnippetEditorForm
                     Else
                         XtraMessageBox.Show(TranslationModule.Translate("1170"), TranslationModule.Translate("505"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     End If
-                    dr.Close()
                 End Using
             End If
         Catch
@@ -255,7 +253,6 @@ Public Class SnippetEditorForm
                     ' Any file type, including .htm, is loaded into the plain body ContentMemo.
                     ContentMemo.Text = oku.ReadToEnd
                     ContentMemo_Validated(Nothing, Nothing)
-                    oku.Close()
                 End Using
             End If
         Catch
