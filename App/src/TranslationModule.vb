@@ -455,7 +455,7 @@ Module TranslationModule
                     imageMark = GetImageMark(term)
                     If imageMark.Length > 0 Then term = term.Replace(imageMark, String.Empty).Trim
                 End If
-                If Not Equals(term.Length, 0) Then currentBarItem.Caption = Translate(term) & IIf(imageMark.Length > 0, imageMark, String.Empty)
+                If Not Equals(term.Length, 0) Then currentBarItem.Caption = Translate(term) & imageMark
                 TranslateToolTip(currentBarItem.SuperTip)
             Next currentBarItem
 
