@@ -288,7 +288,6 @@ Partial Public NotInheritable Class DataEntryForm4
                                 FoDate_0.DateTime = dataReader_mysql(CallerVerifier.GetString2(-1144179718))
                             End If
                         End If
-                        dataReader_mysql.Close()
                     End Using
                 Else
                     Using dataReader_SQL As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strData, True)
@@ -303,7 +302,6 @@ Partial Public NotInheritable Class DataEntryForm4
                                 FoDate_0.DateTime = dataReader_SQL(CallerVerifier.GetString2(-1144179718))
                             End If
                         End If
-                        dataReader_SQL.Close()
                     End Using
                 End If
                 ' The quantity is set to 1 before the second query. If that query returns no row,
@@ -320,7 +318,6 @@ Partial Public NotInheritable Class DataEntryForm4
                             RateThreeText.EditValue = data_mysql(CallerVerifier.GetString2(-1144212110))
                             Memo7.EditValue = data_mysql(CallerVerifier.GetString2(-1143416655))
                         End If
-                        data_mysql.Close()
                     End Using
 
                 Else
@@ -331,7 +328,6 @@ Partial Public NotInheritable Class DataEntryForm4
                             RateThreeText.EditValue = data_sql(CallerVerifier.GetString2(-1144212110))
                             Memo7.EditValue = data_sql(CallerVerifier.GetString2(-1143416655))
                         End If
-                        data_sql.Close()
                     End Using
                 End If
 
