@@ -209,7 +209,6 @@ Partial Public NotInheritable Class DataEntryForm5
                                 Return MainTextEdit.Text
                             End If
                             padLength = lastCode.Length - MainTextEdit.Text.Length
-                            lastNumber = Convert.ToInt64(lastCode.Substring(MainTextEdit.Text.Length, lastCode.Length - MainTextEdit.Text.Length))
                         Else
                             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144196297) & MainTextEdit.Text.Replace("'", "''") & CallerVerifier.GetString2(-1144195852)
                             lastCode = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
@@ -223,7 +222,6 @@ Partial Public NotInheritable Class DataEntryForm5
                                 Return MainTextEdit.Text
                             End If
                             padLength = lastCode.Length - MainTextEdit.Text.Length
-                            lastNumber = Convert.ToInt64(lastCode.Substring(MainTextEdit.Text.Length, lastCode.Length - MainTextEdit.Text.Length))
                         End If
                         ' For example, prefix "KM" with last code "KM0042" gives "KM0043". A full
                         ' counter such as "9999" gives "KM10000", one character longer.
