@@ -38,8 +38,7 @@ Partial Public NotInheritable Class DataEntryForm5
                 _errorMessages.Add(CallerVerifier.GetString2(-1144253916) + MasterKey + CallerVerifier.GetString2(-1144252861) + _keyColumn + CallerVerifier.GetString2(-1144252835) + DeletedIds(i))
             Next
         Catch ex As Exception
-            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144252843) + ex.Message.ToString, 10000)
-            Throw
+            Throw New Exception(CallerVerifier.GetString2(-1144252843) + ex.Message.ToString, ex)
         End Try
     End Sub
     Private Sub CollectSecondaryRows()
@@ -62,8 +61,7 @@ Partial Public NotInheritable Class DataEntryForm5
                 _errorMessages.Add(CallerVerifier.GetString2(-1144253916) + DetailTable + CallerVerifier.GetString2(-1144252861) + _keyColumn + CallerVerifier.GetString2(-1144252835) + DeletedIds(i))
             Next
         Catch ex As Exception
-            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144252895) + ex.Message.ToString, 10000)
-            Throw
+            Throw New Exception(CallerVerifier.GetString2(-1144252895) + ex.Message.ToString, ex)
         End Try
     End Sub
     Private Function HasInvalidCode() As Boolean
