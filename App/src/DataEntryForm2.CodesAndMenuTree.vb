@@ -96,7 +96,10 @@ Partial Public NotInheritable Class DataEntryForm2
                     End If
                 Next
                 position = mask.LastIndexOf("0"c)
-                result = mask.Substring(0, position) & "1"
+                ' The result is the built code up to the mask's last counter character followed by
+                ' a fixed ending. With nothing typed, the mask text stands in for it.
+                If text.Length = 0 Then result = mask
+                result = result.Substring(0, position) & "1"
                 Return result
             End If
             Dim lastZero As Integer = mask.LastIndexOf("0"c)
