@@ -57,11 +57,9 @@ Partial Public NotInheritable Class DataEntryForm5
 
         _isDirty = True
 
-        ' Image.FromFile keeps the file locked while the image is alive. A file that exists but
-        ' cannot be decoded makes it throw, and nothing in this handler catches that.
-        Dim previousImage As Image = PictureEdit1.Image
-        If File.Exists(_textEdit9.Text) Then PictureEdit1.Image = Image.FromFile(_textEdit9.Text) Else PictureEdit1.Image = Nothing
-        If previousImage IsNot Nothing Then previousImage.Dispose()
+        ' A file that exists but cannot be decoded is reported by ShowPreviewImage, and the
+        ' previous image stays.
+        ShowPreviewImage(PictureEdit1, _textEdit9.Text)
 
     End Sub
 

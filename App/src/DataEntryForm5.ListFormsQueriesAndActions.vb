@@ -192,20 +192,7 @@ Partial Public Class DataEntryForm5
     ''' </summary>
     Private Sub LoadPreviewImage(sender As Object, e As EventArgs) Handles FilePathBox.EditValueChanged
         _isDirty = True
-        Try
-            Dim previous As Drawing.Image = PreviewPicture.Image
-            If File.Exists(FilePathBox.Text) Then
-                ' Image.FromFile keeps the file open while the image lives, so the previewed file
-                ' cannot be overwritten or deleted meanwhile. An existing file that is not a readable
-                ' image makes FromFile throw; the Catch reports it and the previous image stays.
-                PreviewPicture.Image = Drawing.Image.FromFile(FilePathBox.Text)
-            Else
-                PreviewPicture.Image = Nothing
-            End If
-            If previous IsNot Nothing Then previous.Dispose()
-        Catch ex As Exception
-            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
-        End Try
+        ShowPreviewImage(PreviewPicture, FilePathBox.Text)
     End Sub
 
     Private Sub BrowseForFile(sender As Object, e As EventArgs)
