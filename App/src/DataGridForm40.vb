@@ -186,7 +186,7 @@ Public NotInheritable Class DataGridForm40
     Private Sub refreshItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles refreshItem.ItemClick
         Try
             ' The wait form is closed in Finally, so it is removed even when rebinding fails.
-            ' Errors from rebinding are not reported.
+            ' A failed query is alerted by FillDataTable, and the grid keeps its old rows.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DataAccess2.BindGridFromCode(dataGrid, CreerTable_Operations)
             dictSums.Clear()
@@ -224,14 +224,10 @@ Public NotInheritable Class DataGridForm40
     End Sub
 
     ''' <summary>
-    ''' A new sort order changes which rows come before each row, so every cached total is dropped
-    ''' and then rebuilt on demand.
+    ''' A new sort order or column filter changes which rows come before each row, so every cached
+    ''' total is dropped and then rebuilt on demand.
     ''' </summary>
-    Private Sub gridView_EndSorting(sender As Object, e As EventArgs) Handles gridView.EndSorting
-        dictSums.Clear()
-    End Sub
-
-    Private Sub gridView_ColumnFilterChanged(sender As Object, e As EventArgs) Handles gridView.ColumnFilterChanged
+    Private Sub gridView_EndSortingOrColumnFilterChanged(sender As Object, e As EventArgs) Handles gridView.EndSorting, gridView.ColumnFilterChanged
         dictSums.Clear()
     End Sub
 
