@@ -50,17 +50,9 @@ Public NotInheritable Class DataGridForm28
         FilterEditorItem.Visibility = CType(GridHelper.BoolToIndex(showFilterEditor), BarItemVisibility)
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelect), BarItemVisibility)
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelectMode), BarItemVisibility)
-        GridView.OptionsSelection.MultiSelect = multiSelect
         ' Load reapplies both from these two items, so they are set from the arguments first.
         MultiSelectItem.Checked = multiSelect
         MultiSelectModeItem.Checked = rowSelect
-
-        If rowSelect Then
-            GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
-        Else
-            GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
-
-        End If
 
     End Sub
 

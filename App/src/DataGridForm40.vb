@@ -43,15 +43,10 @@ Public NotInheritable Class DataGridForm40
         filterEditorItem.Visibility = GridHelper.BoolToIndex(bShowAddRowOrNo)
         multiSelectItem.Visibility = GridHelper.BoolToIndex(bShowEditRowOrNo)
         selectionModeItem.Visibility = GridHelper.BoolToIndex(bShowDocsOrNo)
-        gridView.OptionsSelection.MultiSelect = bMultiSelectOrNo
+        ' Load reapplies both selection settings from these two items, so they are set from the
+        ' arguments. For SelectCellOrRow, False means cell selection and True means row selection.
         multiSelectItem.Checked = bMultiSelectOrNo
         selectionModeItem.Checked = SelectCellOrRow
-        ' False means cell selection and True means row selection.
-        If SelectCellOrRow = False Then
-            gridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
-        Else
-            gridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
-        End If
         ' CShort raises an OverflowException for sizes above 32767.
         FormLauncher.RestoreFormBounds(Me, CShort(Width), CShort(Height))
     End Sub

@@ -37,10 +37,10 @@ Public NotInheritable Class DataGridForm44
         Me.FilterEditorButton.Visibility = CType(GridHelper.BoolToIndex(showChangeSignFiltr), BarItemVisibility)
         Me.MultiSelectToggleCheckItem.Visibility = CType(GridHelper.BoolToIndex(showRestoreLayout), BarItemVisibility)
         Me.SelectionModeCheckItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelect), BarItemVisibility)
-        ' MultiSelect lasts only until Load, which sets it from MultiSelectToggleCheckItem. Load
-        ' sets MultiSelectMode from SelectionModeCheckItem, so showAutoWidth (row select when True)
-        ' is set on that item.
-        Me.MainGridView.OptionsSelection.MultiSelect = showSelectMultiSelect
+        ' Load sets MultiSelect from MultiSelectToggleCheckItem and MultiSelectMode from
+        ' SelectionModeCheckItem, so showSelectMultiSelect and showAutoWidth (row select when True)
+        ' are set on those items.
+        Me.MultiSelectToggleCheckItem.Checked = showSelectMultiSelect
         Me.SelectionModeCheckItem.Checked = showAutoWidth
         Me.FooterCheckItem.Checked = showFooter
         ' CShort throws OverflowException for a width or height above 32767.
