@@ -359,8 +359,9 @@ Public NotInheritable Class DataGridForm32
             ' With no focused data row this line throws, and the catch below shows that message
             ' instead of running the update.
             Dim num As Integer = CInt(dataRowSelected("ID"))
-            Dim msg As String = InputBox(TranslationModule.Translate("Inserisci il Identificativo a cui vuoi copiare i dati dal codice corrente. ATTENZIONE senza cambiamenti reciproci! "), TranslationModule.Translate("Copia Dati da codice a Id"), TranslationModule.Translate("Inserisci l'ID slegare questo codice da qualsiasi attività"), 300, 300)
-            If msg.Length = 0 OrElse msg = TranslationModule.Translate("Inserisci l'ID slegare questo codice da qualsiasi attività") Then Exit Sub
+            Dim defaultText As String = TranslationModule.Translate("Inserisci l'ID slegare questo codice da qualsiasi attività")
+            Dim msg As String = InputBox(TranslationModule.Translate("Inserisci il Identificativo a cui vuoi copiare i dati dal codice corrente. ATTENZIONE senza cambiamenti reciproci! "), TranslationModule.Translate("Copia Dati da codice a Id"), defaultText, 300, 300)
+            If msg.Length = 0 OrElse msg = defaultText Then Exit Sub
             Dim comando As New List(Of String)
             ' The typed ID and the code are embedded in quoted SQL literals, so each single quote
             ' is doubled to stay inside the literal.
