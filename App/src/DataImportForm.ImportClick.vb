@@ -83,9 +83,6 @@ Partial Public NotInheritable Class DataImportForm
             LoadProgress.EditValue = 0
 
             For i As Integer = 0 To tables.Count - 1
-                ' Reset per table so one table's differences do not drop columns from the next
-                ' table.
-                diffColumns.Clear()
                 Dim tableName As String = tables(i)
                 GridHelper.AddTimestampedLogRow(i.ToString & CallerVerifier.GetString2(-1142099004) & tableName, FileGridView, Nothing, String.Empty, False)
                 target = FormLauncher.LoadFormDefinition(tableName, DataAccess.Connection, DataAccess.ConnectionString)
