@@ -73,10 +73,6 @@ Partial Public NotInheritable Class DataSetLoader
                 GridHelper.ShowTimedAlert("Πρόβλημα στο ΔΕΛΟΙΠΑ" & ex.Message.ToString, 10000)
             End Try
 
-            ' columnPrefix is overwritten for every row in the series pass. The balance pass picks
-            ' it again for each row from that row's own Series1. With no rows it stays empty.
-            columnPrefix = String.Empty
-
             Try
 
 
@@ -84,7 +80,6 @@ Partial Public NotInheritable Class DataSetLoader
 
                     If seriesRow("Series1") = 2 Then
 
-                        columnPrefix = CallerVerifier.GetString2(-1143968477)
                         seriesRow.Delete()
                         seriesRow(CallerVerifier.GetString2(-1143968456)) = CallerVerifier.GetString2(-1143968491)
                         seriesRow(CallerVerifier.GetString2(-1143968014)) = CallerVerifier.GetString2(-1143968491)
@@ -95,7 +90,6 @@ Partial Public NotInheritable Class DataSetLoader
                         seriesRow.RejectChanges()
                     Else
 
-                        columnPrefix = CallerVerifier.GetString2(-1143967289)
                         seriesRow.Delete()
                         seriesRow(CallerVerifier.GetString2(-1143968456)) = CallerVerifier.GetString2(-1143967268)
                         seriesRow(CallerVerifier.GetString2(-1143967299)) = CallerVerifier.GetString2(-1143968491)
