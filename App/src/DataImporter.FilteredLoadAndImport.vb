@@ -91,12 +91,11 @@ Partial Module DataImporter
 
                 ' The writer is closed before ReadXml so the whole reply is on disk and the file is no
                 ' longer held open.
-                Using writer As New StreamWriter(filePath)
-                    writer.Write(Await response.Content.ReadAsStringAsync())
-                    writer.Flush()
-                    writer.Close()
+                Using response
+                    Using writer As New StreamWriter(filePath)
+                        writer.Write(Await response.Content.ReadAsStringAsync())
+                    End Using
                 End Using
-                response.Dispose()
 
                 Dim data As New DataSet
                 data.ReadXml(filePath)
