@@ -60,7 +60,7 @@ Partial Public NotInheritable Class DataImportForm
             For x = 0 To ImportedTables.Count - 1
                 ' DoEvents lets the wait panel react. Hiding it stops the loop and returns False.
                 Application.DoEvents()
-                If WaitPanel.Visible = False Then Transaction.Rollback() : Connection.Close() : Return False
+                If WaitPanel.Visible = False Then Transaction.Rollback() : Return False
                 If x > 0 Then
                     ' After the first table, the previous table and the current one are reloaded
                     ' through the transaction-bound Command, and their key columns are reapplied
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class DataImportForm
                 Else
                     ElapsedText = GetElapsedText()
                     GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142535916) & AllTables(x).TableName & CallerVerifier.GetString2(-1144118488) & ElapsedText & CallerVerifier.GetString2(-1142535463), FileGridView, Nothing, String.Empty, False)
-                    Transaction.Rollback() : Connection.Close() : Return False
+                    Transaction.Rollback() : Return False
                 End If
             Next
             ' Delete statements queued by SyncTableRows run only after every table has been
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class DataImportForm
             If ExecutedScripts.Count = 0 And PendingColumnNames.Count = 0 Then
                 GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1142535569), FileGridView, Nothing, String.Empty, False)
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142535569), 5000)
-                Transaction.Rollback() : Connection.Close()
+                Transaction.Rollback()
                 Return True
             End If
             Try
@@ -139,6 +139,8 @@ Partial Public NotInheritable Class DataImportForm
             End Try
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000) : GridHelper.AddTimestampedLogRow(ex.Message.ToString, FileGridView, Nothing, String.Empty, False) : Return False
+        Finally
+            If Connection IsNot Nothing Then Connection.Close()
         End Try
     End Function
 
