@@ -116,7 +116,7 @@ Partial Public NotInheritable Class WooCommerceSync
             Dim _categoryTable As DataTable = Nothing
             If _skipTableBuild = False Then
                 Dim _tableName As String = "kategori_produk"
-                _categoryTable = DataAccess2.FillDataTable(_tableName, "SELECT * FROM kategori_produk")
+                _categoryTable = DataAccess2.FillDataTable("SELECT * FROM kategori_produk", _tableName)
                 If _categoryTable Is Nothing Then
                     If _gridView IsNot Nothing Then GridHelper.AddTimestampedLogRow(JudulTabGrosirProduk, _gridView, Nothing, String.Empty, False)
                     Return False
