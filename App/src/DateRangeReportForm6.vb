@@ -388,9 +388,6 @@ Public NotInheritable Class DateRangeReportForm6
                             satir.EndEdit()
                         End If
 
-                        sqlOkuyucu1.Close()
-                        sqlOkuyucu1 = Nothing
-
                     Else
 
                         oleOkuyucu1 = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sorgu, True)
@@ -403,9 +400,6 @@ Public NotInheritable Class DateRangeReportForm6
                             satir("1AFS_KUR") = satir("1AFS_TOPLAMTUTAR") - satir("1AFV_TOPLAMTUTAR")
                             satir.EndEdit()
                         End If
-
-                        oleOkuyucu1.Close()
-                        oleOkuyucu1 = Nothing
 
                     End If
 
@@ -439,9 +433,6 @@ Public NotInheritable Class DateRangeReportForm6
                             satir.EndEdit()
                         End If
 
-                        sqlOkuyucu2.Close()
-                        sqlOkuyucu2 = Nothing
-
                     Else
 
                         oleOkuyucu2 = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sorgu, True)
@@ -454,9 +445,6 @@ Public NotInheritable Class DateRangeReportForm6
                             satir("2AFV_TOPLAMTUTAR") = satir("1AFV_KUR") - satir("2AFS_TOPLAMTUTAR")
                             satir.EndEdit()
                         End If
-
-                        oleOkuyucu2.Close()
-                        oleOkuyucu2 = Nothing
 
                     End If
 

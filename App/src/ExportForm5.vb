@@ -202,11 +202,8 @@ Public NotInheritable Class ExportForm5
 					Else
 						DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Brak danych do eksportu!"), TranslationModule.Translate("Ostrzeżenie"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
 					End If
-					sqlReader.Close()
-					sqlReader = Nothing
 					sqlWriter.Flush()
 					sqlStream.Flush()
-					sqlStream.Close()
 				Finally
 					If sqlReader IsNot Nothing Then sqlReader.Close()
 					If sqlStream IsNot Nothing Then sqlStream.Close()
@@ -232,11 +229,8 @@ Public NotInheritable Class ExportForm5
 					Else
 						DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Brak danych do eksportu!"), TranslationModule.Translate("Ostrzeżenie"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
 					End If
-					oleReader.Close()
-					oleReader = Nothing
 					oleWriter.Flush()
 					oleStream.Flush()
-					oleStream.Close()
 				Finally
 					If oleReader IsNot Nothing Then oleReader.Close()
 					If oleStream IsNot Nothing Then oleStream.Close()

@@ -88,8 +88,6 @@ Public NotInheritable Class SalesReports
                         sns += rDr.Item("Imponibile")
                     Loop
                 End If
-                rDr.Close()
-                rDr = Nothing
             Else
 
                 rDrC = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sVsql, True)
@@ -99,8 +97,6 @@ Public NotInheritable Class SalesReports
                         sns += rDrC.Item("Imponibile")
                     Loop
                 End If
-                rDrC.Close()
-                rDrC = Nothing
             End If
 
             If perivato Then
@@ -147,8 +143,6 @@ Public NotInheritable Class SalesReports
                         totScorporo += rDr.Item("Imponibile")
                     Loop
                 End If
-                rDr.Close()
-                rDr = Nothing
             Else
 
                 rDrC = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sVsql, True)
@@ -158,8 +152,6 @@ Public NotInheritable Class SalesReports
                         totScorporo += rDrC.Item("Imponibile")
                     Loop
                 End If
-                rDrC.Close()
-                rDrC = Nothing
             End If
 
             ivaScorporo = (totScorporo - totSaldo)
