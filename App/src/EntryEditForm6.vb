@@ -701,7 +701,6 @@ Public NotInheritable Class EntryEditForm6
                 ' The category decides its account. isSyncing keeps the account handler from
                 ' clearing the category just chosen.
                 accountLookup.EditValue = DataAccess2.ExecuteScalarInt(CStr(CallerVerifier.GetString2(-1142577265) & categoryLookup.EditValue & CallerVerifier.GetString2(-1144100262)))
-                isSyncing = False
             Else
                 accountLookup.EditValue = DBNull.Value
             End If
@@ -724,7 +723,6 @@ Public NotInheritable Class EntryEditForm6
                 Dim id As Integer = DataAccess2.ExecuteScalarInt(CStr(CallerVerifier.GetString2(-1142577334) & searchLookup.EditValue & CallerVerifier.GetString2(-1144100262)))
                 categoryLookup.EditValue = id
                 accountLookup.EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142577265) & CStr(id) & CallerVerifier.GetString2(-1144100262))
-                isSyncing = False
             Else
                 categoryLookup.EditValue = DBNull.Value
             End If
