@@ -771,11 +771,6 @@ Public NotInheritable Class EntryForm
                     GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144293771)), 10000)
                 End Try
             Else
-                TaxisPeriod = 0
-                PaymentType = String.Empty
-                AgAllocationType = 0
-                AgPaymentTagId = String.Empty
-                PayTypeId = 0
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 markReader.Close()
                 Exit Sub
