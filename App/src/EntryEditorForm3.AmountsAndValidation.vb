@@ -287,10 +287,10 @@ Partial Public NotInheritable Class EntryEditorForm3
                     ' Rows.Find needs a primary key on _lineTable. The key compared is the left
                     ' edit's Tag, not its text.
                     lineRow = _lineTable.Rows.Find(_currentEdit.Tag)
-                    If lineRow Is Nothing Then DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143430646)), _currentEdit.Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     ' _flagOne chooses which rate column is read. Zero uses the column named by
                     ' MainMenuHelper.EditionName; any other value uses _alternateKeyColumn.
                     If lineRow Is Nothing Then
+                        DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143430646)), _currentEdit.Text), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         taxRate = 0
                     ElseIf _flagOne = 0 Then
                         taxRate = lineRow(MainMenuHelper.EditionName)
