@@ -125,6 +125,7 @@ Public NotInheritable Class ExportForm2
 
             '' Pour progressBar
             Dim dTbRowCrownt As DataTable = DataAccess2.FillDataTable(GetSplFact, "SplFact")
+            If dTbRowCrownt Is Nothing Then Exit Sub
 
             progressBar.Properties.Step = 1
             progressBar.Properties.PercentView = True

@@ -162,6 +162,7 @@ Public NotInheritable Class ExportForm5
 			' The table is filled only to learn the row count for the progress bar maximum. The
 			' rows are then read a second time through a data reader.
 			table = DataAccess2.FillDataTable(funcCreateSQL(), "MovementRaportAdvance__")
+			If table Is Nothing Then Exit Sub
 			ProgressBar.Properties.Step = 1
 			ProgressBar.Properties.PercentView = True
 			ProgressBar.Properties.Maximum = table.Rows.Count
