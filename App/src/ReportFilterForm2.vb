@@ -206,7 +206,7 @@ Public NotInheritable Class ReportFilterForm2
         attr_listaString.Add(CStr(GroupList.EditValue))
         attr_listaString.Add(CStr(TypeList.EditValue))
         If IncludeCheck.Checked Then attr_listaString.Add("NO")
-        Return CallerVerifier.GetString2(-1142609044) & AppHelper.QuoteCommaSeparatedValues(CStr(AppHelper.JoinNonBlank(attr_listaString))) & CallerVerifier.GetString2(-1144802807) & AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144802318) & AppHelper.FormatQuotedDate(EndDateEdit.Text) & CallerVerifier.GetString2(-1144100262) & IIf(AllItemsSelected(), String.Empty, CallerVerifier.GetString2(-1142245698) & PageSelector.EditValue & ")") & CallerVerifier.GetString2(-1144219520) & CallerVerifier.GetString2(-1142166434) & BuildCloudProductFilter()
+        Return CallerVerifier.GetString2(-1142609044) & AppHelper.QuoteCommaSeparatedValues(CStr(AppHelper.JoinNonBlank(attr_listaString))) & CallerVerifier.GetString2(-1144802807) & AppHelper.FormatQuotedDate(StartDateEdit.Text) & CallerVerifier.GetString2(-1144802318) & AppHelper.FormatQuotedDate(EndDateEdit.Text) & CallerVerifier.GetString2(-1144100262) & IIf(AllItemsSelected(), String.Empty, CallerVerifier.GetString2(-1142245698) & PageSelector.EditValue & ")") & CallerVerifier.GetString2(-1144219520) & CallerVerifier.GetString2(-1142166434) & BuildProductFilter()
     End Function
 
     Private Function BuildCloudChartQuery() As String
@@ -234,33 +234,6 @@ Public NotInheritable Class ReportFilterForm2
     End Function
 
     Private Function BuildProductFilter() As String
-        Dim FirstValue As String = String.Empty
-        Dim SecondValue As String = String.Empty
-        Dim ThirdValue As String = String.Empty
-        FirstValue = CStr(FirstCombo.EditValue)
-        SecondValue = CStr(SecondCombo.EditValue)
-        ThirdValue = CStr(ThirdCombo.EditValue)
-        FirstValue = FirstValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
-        SecondValue = SecondValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
-        ThirdValue = ThirdValue.Replace("Non rettificato", CallerVerifier.GetString2(-1144046671))
-        If (SecondValue.Length > 0 Or ThirdValue.Length > 0) And FirstValue.Length = 0 Then
-            Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
-        End If
-        If ThirdValue.Length > 0 And SecondValue.Length = 0 Then
-            Throw New Exception(TranslationModule.Translate(CallerVerifier.GetString2(-1144791091)))
-        End If
-        Dim Filter As String
-        If FirstValue.Length > 0 Then
-            Filter = CallerVerifier.GetString2(-1144148638) & FirstValue & IIf(FirstCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-        Else
-            Return String.Empty
-        End If
-        If SecondValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & SecondValue & IIf(SecondCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-        If ThirdValue.Length > 0 Then Filter += CallerVerifier.GetString2(-1144066343) & ThirdValue & IIf(ThirdCheck.Checked, CallerVerifier.GetString2(-1144148623), CallerVerifier.GetString2(-1144148659))
-        Return Filter
-    End Function
-
-    Private Function BuildCloudProductFilter() As String
         Dim FirstValue As String = String.Empty
         Dim SecondValue As String = String.Empty
         Dim ThirdValue As String = String.Empty
