@@ -547,8 +547,6 @@ Public NotInheritable Class ReportFilterForm6
         Dim relation As DataRelation
         Dim parentColumns As DataColumn()
         Dim childColumns As DataColumn()
-        ds = New DataSet
-        ds = New DataSet
         If DataAccess.IsDirty Then
             DataAccess2.EnsureOpen(DataAccess2.SharedConnection)
             sqlAdapter = New SqlDataAdapter(BuildCategoryQuery(), DataAccess.Connection)
