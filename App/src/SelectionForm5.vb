@@ -181,7 +181,7 @@ Public NotInheritable Class SelectionForm5
     Private Sub weditArmed(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles MultiSelectModeItem.CheckedChanged
 
         If MultiSelectModeItem.Checked = True Then
-            MultiSelectModeItem.Caption = TranslationModule.Translate("Row select")
+            MultiSelectModeItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144292194))
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
             MultiSelectModeItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144307604))
