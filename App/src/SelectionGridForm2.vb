@@ -28,8 +28,8 @@ Public NotInheritable Class SelectionGridForm2
     Dim rpo4 As New RepositoryItemLookUpEdit
 
     ''' <summary>
-    ''' Grid options given here only hold until Load. Load reapplies MultiSelect and MultiSelectMode
-    ''' from MultiSelectItem and MultiSelectModeItem, which both start checked.
+    ''' multiSelect and rowSelectMode check or uncheck MultiSelectItem and MultiSelectModeItem. Load
+    ''' applies the view's MultiSelect and MultiSelectMode from those items, so both choices hold.
     ''' </summary>
     Public Sub New(Optional formWidth As Integer = 1024, Optional formHeight As Integer = 728, Optional recordId As String = "", Optional extraText As String = "",
         Optional showViewMenu As Boolean = True,
