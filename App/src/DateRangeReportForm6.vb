@@ -240,8 +240,8 @@ Public NotInheritable Class DateRangeReportForm6
 
             ds_10 = pluRaporPARAM_()
 
-            ' Nothing means the load warned, failed or stopped on a missing filter, and no report
-            ' is shown.
+            ' Nothing means the load warned, failed, stopped on a missing filter or was already
+            ' running (Yukleniyor), and no report is shown.
             If ds_10 Is Nothing Then Return
 
             If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.CodeChars(5)) = "QQ" Then
