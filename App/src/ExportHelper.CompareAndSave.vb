@@ -175,10 +175,13 @@ Partial Public NotInheritable Class ExportHelper
                         cc1.ExecuteNonQuery()
 
                         DataAccess.ControlTypeName = CallerVerifier.GetString2(-1141969228) + newId.ToString + CallerVerifier.GetString2(-1141969340) + recordId.ToString + CallerVerifier.GetString2(-1144100262)
+                        cc1.CommandText = DataAccess.ControlTypeName
+                        cc1.ExecuteNonQuery()
 
                         cc1t.Commit()
 
                     Else
+                        cc1t.Rollback()
                         GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1141969390), 10000)
                     End If
 
@@ -187,6 +190,9 @@ Partial Public NotInheritable Class ExportHelper
                     cc1t.Rollback()
                     XtraMessageBox.Show(CallerVerifier.GetString2(-1143555349) + ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return 0
+                Finally
+                    cc1.Dispose()
+                    c1.Dispose()
                 End Try
 
             Else
@@ -231,6 +237,7 @@ Partial Public NotInheritable Class ExportHelper
                         cc1t.Commit()
 
                     Else
+                        cc1t.Rollback()
                         GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1141969390), 10000)
                     End If
 
@@ -238,6 +245,9 @@ Partial Public NotInheritable Class ExportHelper
                     cc1t.Rollback()
                     XtraMessageBox.Show(CallerVerifier.GetString2(-1143555349) + ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return 0
+                Finally
+                    cc1.Dispose()
+                    c1.Dispose()
                 End Try
             End If
 
