@@ -24,6 +24,7 @@ Partial Public NotInheritable Class ExportHelper
         ' The start time is taken outside Try so that Finally can report the elapsed time on every
         ' exit, including early returns and exceptions.
         Dim mDate1 As DateTime = Now
+        Dim mRecalcOff As Boolean = False
 
         Try
 
@@ -285,12 +286,13 @@ Partial Public NotInheritable Class ExportHelper
             End If
 
             ' For document kind 1, recalculation is switched off while the cells are written and
-            ' switched back on once after the row is committed. Any return added before that point
-            ' would leave it off.
+            ' switched back on after the row is committed, or in the outer handler on failure. Any
+            ' return added before that point would leave it off.
             If documentKind = 1 Then
 
                 Try
 
+                    mRecalcOff = True
                     ServiceRegistry.GetSlot33().CanRecalculate = False
                     ServiceRegistry.GetSlot33().CanRecalculateVat = False
 
@@ -372,6 +374,7 @@ Partial Public NotInheritable Class ExportHelper
                 Try
 
                     ServiceRegistry.GetSlot33().CanRecalculate = True
+                    ServiceRegistry.GetSlot33().CanRecalculateVat = True
                     ServiceRegistry.GetSlot33().Recalculate()
 
                 Catch ex As Exception
@@ -386,6 +389,15 @@ Partial Public NotInheritable Class ExportHelper
             Return True
 
         Catch ex As Exception
+
+            If mRecalcOff Then
+                Try
+                    ServiceRegistry.GetSlot33().CanRecalculate = True
+                    ServiceRegistry.GetSlot33().CanRecalculateVat = True
+                    ServiceRegistry.GetSlot33().Recalculate()
+                Catch
+                End Try
+            End If
 
             ' With messages off, the caller learns of a failure only from the False result.
             If showMessages = True Then
@@ -459,15 +471,17 @@ Partial Public NotInheritable Class ExportHelper
 
                     mDr = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
 
-                    If mDr.HasRows Then
-                        mDr.Read()
-                        ' CDec fails on a null column. The handler then shows an alert, and
-                        ' amount1 may already hold its value when amount2 fails.
-                        amount1 = CDec(mDr(CallerVerifier.GetString2(-1144212035)))
-                        amount2 = CDec(mDr(CallerVerifier.GetString2(-1144123361)))
-                    End If
-
-                    mDr.Close()
+                    Try
+                        If mDr.HasRows Then
+                            mDr.Read()
+                            ' CDec fails on a null column. The handler then shows an alert, and
+                            ' amount1 may already hold its value when amount2 fails.
+                            amount1 = CDec(mDr(CallerVerifier.GetString2(-1144212035)))
+                            amount2 = CDec(mDr(CallerVerifier.GetString2(-1144123361)))
+                        End If
+                    Finally
+                        mDr.Close()
+                    End Try
                     mDr = Nothing
 
                 Else
@@ -478,12 +492,15 @@ Partial Public NotInheritable Class ExportHelper
 
                     mDr = command.ExecuteReader
 
-                    If mDr.HasRows Then
-                        mDr.Read()
-                        amount1 = CDec(mDr(CallerVerifier.GetString2(-1144212035)))
-                        amount2 = CDec(mDr(CallerVerifier.GetString2(-1144123361)))
-                    End If
-                    mDr.Close()
+                    Try
+                        If mDr.HasRows Then
+                            mDr.Read()
+                            amount1 = CDec(mDr(CallerVerifier.GetString2(-1144212035)))
+                            amount2 = CDec(mDr(CallerVerifier.GetString2(-1144123361)))
+                        End If
+                    Finally
+                        mDr.Close()
+                    End Try
                     mDr = Nothing
 
                 End If
