@@ -6,7 +6,8 @@ Partial Public NotInheritable Class ExportHelper
 
     ''' <summary>
     ''' Fills totalAmount and totalVolume for one company, type and depot on reportDate. Every error
-    ''' is swallowed, so the caller cannot tell a failure from a true zero.
+    ''' is caught: both totals are put back to 0, and the message is written to memo when one is
+    ''' given, or else shown as a timed alert.
     ''' </summary>
     Public Shared Sub ReadAmounts(ByVal companyId As Integer, ByVal typeId As Integer, ByVal depotId As Integer, ByRef totalAmount As Decimal, ByRef totalVolume As Decimal, ByVal reportDate As DateTime, ByVal command As SqlClient.SqlCommand, ByVal memo As MemoEdit)
 
@@ -41,29 +42,39 @@ Partial Public NotInheritable Class ExportHelper
             ' replaced.
             If command Is Nothing Then
                 Dim reader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                If reader.HasRows Then
-                    reader.Read()
-                    ' Only the first row is read. If the amount converts but the volume does not,
-                    ' the exception leaves totalAmount set and totalVolume at 0.
-                    totalAmount = CDec(reader(CallerVerifier.GetString2(-1144212035)))
-                    totalVolume = CDec(reader(CallerVerifier.GetString2(-1144123361)))
-                End If
-                reader.Close()
+                ' The reader has already shown its error, and both totals stay 0.
+                If reader Is Nothing Then Exit Sub
+                Try
+                    If reader.HasRows Then
+                        reader.Read()
+                        ' Only the first row is read. If the amount converts but the volume does not,
+                        ' the catch below puts totalAmount back to 0 as well.
+                        totalAmount = CDec(reader(CallerVerifier.GetString2(-1144212035)))
+                        totalVolume = CDec(reader(CallerVerifier.GetString2(-1144123361)))
+                    End If
+                Finally
+                    reader.Close()
+                End Try
                 reader = Nothing
             Else
                 command.CommandText = DataAccess.ControlTypeName
                 Dim reader As SqlClient.SqlDataReader = command.ExecuteReader
-                If reader.HasRows Then
-                    reader.Read()
-                    totalAmount = CDec(reader(CallerVerifier.GetString2(-1144212035)))
-                    totalVolume = CDec(reader(CallerVerifier.GetString2(-1144123361)))
-                End If
-                reader.Close()
+                Try
+                    If reader.HasRows Then
+                        reader.Read()
+                        totalAmount = CDec(reader(CallerVerifier.GetString2(-1144212035)))
+                        totalVolume = CDec(reader(CallerVerifier.GetString2(-1144123361)))
+                    End If
+                Finally
+                    reader.Close()
+                End Try
                 reader = Nothing
             End If
 
-        Catch
-
+        Catch ex As Exception
+            totalAmount = 0
+            totalVolume = 0
+            If memo IsNot Nothing Then memo.Text &= ex.Message & Environment.NewLine Else GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
 
