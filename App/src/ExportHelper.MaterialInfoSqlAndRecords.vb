@@ -29,34 +29,40 @@ Partial Public NotInheritable Class ExportHelper
                 sql = CallerVerifier.GetString2(-1143893147) + codePart.Replace("'", "''") + CallerVerifier.GetString2(-1144101318)
                 If command Is Nothing Then
                     reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sql, True)
-                    If reader.HasRows Then
-                        reader.Read()
-                        productId = reader(CallerVerifier.GetString2(-1144246894))
-                        productName = reader(CallerVerifier.GetString2(-1144295887))
-                        barcodeQuantity = reader(CallerVerifier.GetString2(-1143027160))
-                        unitId = reader(CallerVerifier.GetString2(-1144296924))
-                        If barcodeQuantity = 0 Then barcodeQuantity = 1
-                        isFound = True
-                        log += TranslationModule.Translate(CallerVerifier.GetString2(-1143894918)) + CallerVerifier.GetString2(-1144108132)
-                    End If
-                    reader.Close()
+                    Try
+                        If reader.HasRows Then
+                            reader.Read()
+                            productId = reader(CallerVerifier.GetString2(-1144246894))
+                            productName = reader(CallerVerifier.GetString2(-1144295887))
+                            barcodeQuantity = reader(CallerVerifier.GetString2(-1143027160))
+                            unitId = reader(CallerVerifier.GetString2(-1144296924))
+                            If barcodeQuantity = 0 Then barcodeQuantity = 1
+                            isFound = True
+                            log += TranslationModule.Translate(CallerVerifier.GetString2(-1143894918)) + CallerVerifier.GetString2(-1144108132)
+                        End If
+                    Finally
+                        reader.Close()
+                    End Try
                     reader = Nothing
                 Else
                     If Not logView Is Nothing And showMessages Then GridHelper.AddLogRow(CallerVerifier.GetString2(-1143894631), logView, Nothing, String.Empty)
                     command.CommandText = sql
                     reader = command.ExecuteReader
-                    If reader.HasRows Then
-                        reader.Read()
-                        productId = reader(CallerVerifier.GetString2(-1144246894))
-                        productName = reader(CallerVerifier.GetString2(-1144295887))
-                        barcodeQuantity = reader(CallerVerifier.GetString2(-1143027160))
-                        unitId = reader(CallerVerifier.GetString2(-1144296924))
-                        If barcodeQuantity = 0 Then barcodeQuantity = 1
-                        isFound = True
-                        log += TranslationModule.Translate(CallerVerifier.GetString2(-1143894918)) + CallerVerifier.GetString2(-1144108132)
-                    End If
-                    If Not logView Is Nothing And showMessages Then GridHelper.AddLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143894696)) + CallerVerifier.GetString2(-1144118488) + productName, logView, Nothing, String.Empty)
-                    reader.Close() : reader = Nothing
+                    Try
+                        If reader.HasRows Then
+                            reader.Read()
+                            productId = reader(CallerVerifier.GetString2(-1144246894))
+                            productName = reader(CallerVerifier.GetString2(-1144295887))
+                            barcodeQuantity = reader(CallerVerifier.GetString2(-1143027160))
+                            unitId = reader(CallerVerifier.GetString2(-1144296924))
+                            If barcodeQuantity = 0 Then barcodeQuantity = 1
+                            isFound = True
+                            log += TranslationModule.Translate(CallerVerifier.GetString2(-1143894918)) + CallerVerifier.GetString2(-1144108132)
+                        End If
+                        If Not logView Is Nothing And showMessages Then GridHelper.AddLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143894696)) + CallerVerifier.GetString2(-1144118488) + productName, logView, Nothing, String.Empty)
+                    Finally
+                        reader.Close() : reader = Nothing
+                    End Try
                 End If
             Else
                 log += TranslationModule.Translate(CallerVerifier.GetString2(-1143894751)) + CallerVerifier.GetString2(-1144108132)
@@ -96,7 +102,7 @@ Partial Public NotInheritable Class ExportHelper
                             If formatRow(CallerVerifier.GetString2(-1143404054)) > 0 Then
                                 priceFromBarcode = True
                                 text = barcode.Substring(formatRow(CallerVerifier.GetString2(-1143404054)) - 1, formatRow(CallerVerifier.GetString2(-1143404451))) + CallerVerifier.GetString2(-1144031885) + barcode.Substring(formatRow(CallerVerifier.GetString2(-1143404054)) - 1 + formatRow(CallerVerifier.GetString2(-1143404451)), formatRow(CallerVerifier.GetString2(-1143404387)))
-                                price = System.Convert.ToDecimal(text.Replace("."c, ","c))
+                                price = System.Convert.ToDecimal(text.Replace(","c, "."c), System.Globalization.CultureInfo.InvariantCulture)
                             Else
                                 text = 0
                                 price = 0
@@ -168,31 +174,34 @@ Partial Public NotInheritable Class ExportHelper
                             CallerVerifier.GetString2(-1143027427) & productId.ToString & CallerVerifier.GetString2(-1144100262)
                     If command Is Nothing Then
                         reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sql, True)
-                        If reader.HasRows Then
-                            reader.Read()
-                            productCode = reader(CallerVerifier.GetString2(-1143020910))
-                            If productName.Length = 0 Then productName = reader(CallerVerifier.GetString2(-1144295887))
-                            If unitId = 0 Then unitId = reader(CallerVerifier.GetString2(-1144296924))
-                            parentId = reader(CallerVerifier.GetString2(-1143027910))
-                            isActive = reader(CallerVerifier.GetString2(-1144230262))
-                            typeId = reader(CallerVerifier.GetString2(-1144296947))
-                            stockQuantity = reader(CallerVerifier.GetString2(-1143027750))
-                            taxRate = reader(CallerVerifier.GetString2(-1143027803))
-                            levelPrice = reader(CallerVerifier.GetString2(-1143027133))
-                            levelPrice2 = reader(CallerVerifier.GetString2(-1143027105))
-                            unitName = reader(CallerVerifier.GetString2(-1143027816))
-                            costPrice = reader(CallerVerifier.GetString2(-1143893322))
-                            categoryId = reader(CallerVerifier.GetString2(-1143027786))
-                            supplierId = reader(CallerVerifier.GetString2(-1143027891))
-                            discount = reader(CallerVerifier.GetString2(-1143027874))
-                            groupId = reader(CallerVerifier.GetString2(-1143021028))
-                            If reader(CallerVerifier.GetString2(-1143027958)) = 0 Then
-                                codeNumber = 0
-                            Else
-                                codeNumber = Integer.Parse(reader(CallerVerifier.GetString2(-1143027958)))
+                        Try
+                            If reader.HasRows Then
+                                reader.Read()
+                                productCode = reader(CallerVerifier.GetString2(-1143020910))
+                                If productName.Length = 0 Then productName = reader(CallerVerifier.GetString2(-1144295887))
+                                If unitId = 0 Then unitId = reader(CallerVerifier.GetString2(-1144296924))
+                                parentId = reader(CallerVerifier.GetString2(-1143027910))
+                                isActive = reader(CallerVerifier.GetString2(-1144230262))
+                                typeId = reader(CallerVerifier.GetString2(-1144296947))
+                                stockQuantity = reader(CallerVerifier.GetString2(-1143027750))
+                                taxRate = reader(CallerVerifier.GetString2(-1143027803))
+                                levelPrice = reader(CallerVerifier.GetString2(-1143027133))
+                                levelPrice2 = reader(CallerVerifier.GetString2(-1143027105))
+                                unitName = reader(CallerVerifier.GetString2(-1143027816))
+                                costPrice = reader(CallerVerifier.GetString2(-1143893322))
+                                categoryId = reader(CallerVerifier.GetString2(-1143027786))
+                                supplierId = reader(CallerVerifier.GetString2(-1143027891))
+                                discount = reader(CallerVerifier.GetString2(-1143027874))
+                                groupId = reader(CallerVerifier.GetString2(-1143021028))
+                                If reader(CallerVerifier.GetString2(-1143027958)) = 0 Then
+                                    codeNumber = 0
+                                Else
+                                    codeNumber = Integer.Parse(reader(CallerVerifier.GetString2(-1143027958)))
+                                End If
                             End If
-                        End If
-                        reader.Close()
+                        Finally
+                            reader.Close()
+                        End Try
                         reader = Nothing
                         If parentId > 0 Then
                             parentName = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1144311230) & parentId.ToString)
@@ -203,32 +212,35 @@ Partial Public NotInheritable Class ExportHelper
                         If Not CachedValue Is Nothing And showMessages Then GridHelper.AddLogRow(CallerVerifier.GetString2(-1143893351) & productId, logView, Nothing, String.Empty)
                         command.CommandText = sql
                         reader = command.ExecuteReader
-                        If reader.HasRows Then
-                            reader.Read()
-                            productCode = reader(CallerVerifier.GetString2(-1143020910))
-                            If productName.Length = 0 Then productName = reader(CallerVerifier.GetString2(-1144295887))
-                            If unitId = 0 Then unitId = reader(CallerVerifier.GetString2(-1144296924))
-                            parentId = reader(CallerVerifier.GetString2(-1143027910))
-                            isActive = reader(CallerVerifier.GetString2(-1144230262))
-                            typeId = reader(CallerVerifier.GetString2(-1144296947))
-                            stockQuantity = reader(CallerVerifier.GetString2(-1143027750))
-                            taxRate = reader(CallerVerifier.GetString2(-1143027803))
-                            levelPrice = reader(CallerVerifier.GetString2(-1143027133))
-                            levelPrice2 = reader(CallerVerifier.GetString2(-1143027105))
-                            unitName = reader(CallerVerifier.GetString2(-1143027816))
-                            costPrice = reader(CallerVerifier.GetString2(-1143893322))
-                            categoryId = reader(CallerVerifier.GetString2(-1143027786))
-                            supplierId = reader(CallerVerifier.GetString2(-1143027891))
-                            discount = reader(CallerVerifier.GetString2(-1143027874))
-                            groupId = reader(CallerVerifier.GetString2(-1143021028))
-                            If reader(CallerVerifier.GetString2(-1143027958)) = 0 Then
-                                codeNumber = 0
-                            Else
-                                codeNumber = Integer.Parse(reader(CallerVerifier.GetString2(-1143027958)))
+                        Try
+                            If reader.HasRows Then
+                                reader.Read()
+                                productCode = reader(CallerVerifier.GetString2(-1143020910))
+                                If productName.Length = 0 Then productName = reader(CallerVerifier.GetString2(-1144295887))
+                                If unitId = 0 Then unitId = reader(CallerVerifier.GetString2(-1144296924))
+                                parentId = reader(CallerVerifier.GetString2(-1143027910))
+                                isActive = reader(CallerVerifier.GetString2(-1144230262))
+                                typeId = reader(CallerVerifier.GetString2(-1144296947))
+                                stockQuantity = reader(CallerVerifier.GetString2(-1143027750))
+                                taxRate = reader(CallerVerifier.GetString2(-1143027803))
+                                levelPrice = reader(CallerVerifier.GetString2(-1143027133))
+                                levelPrice2 = reader(CallerVerifier.GetString2(-1143027105))
+                                unitName = reader(CallerVerifier.GetString2(-1143027816))
+                                costPrice = reader(CallerVerifier.GetString2(-1143893322))
+                                categoryId = reader(CallerVerifier.GetString2(-1143027786))
+                                supplierId = reader(CallerVerifier.GetString2(-1143027891))
+                                discount = reader(CallerVerifier.GetString2(-1143027874))
+                                groupId = reader(CallerVerifier.GetString2(-1143021028))
+                                If reader(CallerVerifier.GetString2(-1143027958)) = 0 Then
+                                    codeNumber = 0
+                                Else
+                                    codeNumber = Integer.Parse(reader(CallerVerifier.GetString2(-1143027958)))
+                                End If
                             End If
-                        End If
-                        If Not CachedValue Is Nothing And showMessages Then GridHelper.AddLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143893420)) + CallerVerifier.GetString2(-1144118488) + productName, logView, Nothing, String.Empty)
-                        reader.Close()
+                            If Not CachedValue Is Nothing And showMessages Then GridHelper.AddLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143893420)) + CallerVerifier.GetString2(-1144118488) + productName, logView, Nothing, String.Empty)
+                        Finally
+                            reader.Close()
+                        End Try
                         reader = Nothing
                         If parentId > 0 Then
                             command.CommandText = CallerVerifier.GetString2(-1144311230) & parentId.ToString
@@ -293,21 +305,27 @@ Partial Public NotInheritable Class ExportHelper
             If DataAccess.IsDirty = True Then
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143892029) + recordId.ToString + CallerVerifier.GetString2(-1144100262)
                 Dim reader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                If reader.HasRows Then
-                    While reader.Read
-                        RecordEntry(reader(CallerVerifier.GetString2(-1144315611)), String.Empty, reader(CallerVerifier.GetString2(-1144126548)), False, CallerVerifier.GetString2(-1144659975))
-                    End While
-                End If
-                reader.Close() : reader = Nothing
+                Try
+                    If reader.HasRows Then
+                        While reader.Read
+                            RecordEntry(reader(CallerVerifier.GetString2(-1144315611)), String.Empty, reader(CallerVerifier.GetString2(-1144126548)), False, CallerVerifier.GetString2(-1144659975))
+                        End While
+                    End If
+                Finally
+                    reader.Close() : reader = Nothing
+                End Try
             Else
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143892029) + recordId.ToString + CallerVerifier.GetString2(-1144100262)
                 Dim reader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                If reader.HasRows Then
-                    While reader.Read
-                        RecordEntry(reader(CallerVerifier.GetString2(-1144315611)), String.Empty, reader(CallerVerifier.GetString2(-1144126548)), False, CallerVerifier.GetString2(-1144659975))
-                    End While
-                End If
-                reader.Close() : reader = Nothing
+                Try
+                    If reader.HasRows Then
+                        While reader.Read
+                            RecordEntry(reader(CallerVerifier.GetString2(-1144315611)), String.Empty, reader(CallerVerifier.GetString2(-1144126548)), False, CallerVerifier.GetString2(-1144659975))
+                        End While
+                    End If
+                Finally
+                    reader.Close() : reader = Nothing
+                End Try
             End If
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1143892069) + ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
