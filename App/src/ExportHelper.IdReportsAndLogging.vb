@@ -38,8 +38,8 @@ Partial Public NotInheritable Class ExportHelper
 
     Public Shared Function LoadJoinedColumn(ByVal id As Integer) As String
         Dim result As String
-        Dim sqlReader As SqlDataReader
-        Dim oleReader As OleDbDataReader
+        Dim sqlReader As SqlDataReader = Nothing
+        Dim oleReader As OleDbDataReader = Nothing
         Try
             result = String.Empty
             Dim sql As String = CallerVerifier.GetString2(-1143892168) & id.ToString & CallerVerifier.GetString2(-1144100262)
@@ -66,7 +66,10 @@ Partial Public NotInheritable Class ExportHelper
             End If
             Return result
         Catch ex As Exception
-            Return String.Empty
+            Throw
+        Finally
+            If sqlReader IsNot Nothing AndAlso Not sqlReader.IsClosed Then sqlReader.Close()
+            If oleReader IsNot Nothing AndAlso Not oleReader.IsClosed Then oleReader.Close()
         End Try
     End Function
 
@@ -200,6 +203,7 @@ Partial Public NotInheritable Class ExportHelper
                 Dim j As Integer
                 Dim keys As New List(Of Integer)
                 keys = DataAccess2.ReadIntList(DataAccess.ControlTypeName)
+                If progressBar IsNot Nothing Then progressBar.Properties.Maximum = ids.Count * keys.Count
                 For i = 0 To ids.Count - 1
                     scripts.Add(CallerVerifier.GetString2(-1144012516) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144277653) & AppHelper.NormalizeDecimalPoint(CStr(ReadDecimalForId(ids(i)))) & CallerVerifier.GetString2(-1144132016) & ids(i) & CallerVerifier.GetString2(-1144100262))
                     For j = 0 To keys.Count - 1
