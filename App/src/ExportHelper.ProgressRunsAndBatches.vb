@@ -15,7 +15,10 @@ Partial Public NotInheritable Class ExportHelper
 
             If DataAccess.IsDirty Then
                 DataAccess.ControlTypeName = "Sorry sir/mam , this process only can use if you are use SQL Database."
-                DataAccess.ExecuteNonQueryReport(DataAccess.ControlTypeName, DataAccess.Connection, 300, True, False)
+                If showMessage Then
+                    XtraMessageBox.Show(TranslationModule.Translate(DataAccess.ControlTypeName), TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                End If
+                Return
             Else
                 If connectionText.Length = 0 Then
                     targetConnection = DataAccess2.ExtraConnectionString
@@ -24,7 +27,7 @@ Partial Public NotInheritable Class ExportHelper
                 End If
 
                 If total = 0 Then
-                    total = DataAccess2.ExecuteIntQuery("SELECT count(id) FROM tb_sync_sn_spesial WHERE updated_db = '1'", targetConnection, String.Empty)
+                    total = DataAccess2.ExecuteIntQuery("SELECT max(id) FROM tb_sync_sn_spesial WHERE updated_db = '1'", targetConnection, String.Empty)
                 End If
 
                 progressBar.Properties.Step = 1
@@ -56,6 +59,8 @@ Partial Public NotInheritable Class ExportHelper
         Catch ex As Exception
             If showMessage Then
                 XtraMessageBox.Show("Function error. Details : " & ex.Message.ToString, TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Else
+                Throw
             End If
         Finally
             SplashScreenManager.CloseForm(False)
@@ -79,23 +84,25 @@ Partial Public NotInheritable Class ExportHelper
             Dim reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
             Dim statements As New List(Of String)
 
-            If reader.HasRows Then
-                While reader.Read
-                    DataAccess.ControlTypeName = "REPLACE tb_sn_spesial SET id = '" & reader.Item("id").ToString.Replace("'", "''") & "', " &
-                    "plu_id = '" & reader.Item("plu_id").ToString.Replace("'", "''") & "', " &
-                    "sn = '" & reader.Item("sn").ToString.Replace("'", "''") & "';"
+            Try
+                If reader.HasRows Then
+                    While reader.Read
+                        DataAccess.ControlTypeName = "REPLACE tb_sn_spesial SET id = '" & reader.Item("id").ToString.Replace("'", "''") & "', " &
+                        "plu_id = '" & reader.Item("plu_id").ToString.Replace("'", "''") & "', " &
+                        "sn = '" & reader.Item("sn").ToString.Replace("'", "''") & "';"
 
-                    statements.Add(DataAccess.ControlTypeName)
+                        statements.Add(DataAccess.ControlTypeName)
 
-                    If Not progressBar Is Nothing Then
-                        progressBar.PerformStep()
-                        progressBar.Update()
-                    End If
-                End While
-            End If
-
-            reader.Close()
-            reader = Nothing
+                        If Not progressBar Is Nothing Then
+                            progressBar.PerformStep()
+                            progressBar.Update()
+                        End If
+                    End While
+                End If
+            Finally
+                reader.Close()
+                reader = Nothing
+            End Try
 
             If DataAccess2.RunScriptsWithProgressAndSql(Nothing, statements, 300, progressBar, 0, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
                 If showMessage Then
@@ -176,6 +183,8 @@ Partial Public NotInheritable Class ExportHelper
         Catch ex As Exception
             If showMessage Then
                 XtraMessageBox.Show("Function error. Details : " & ex.Message.ToString, TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Else
+                Throw
             End If
         Finally
             SplashScreenManager.CloseForm(False)
@@ -238,6 +247,8 @@ Partial Public NotInheritable Class ExportHelper
         Catch ex As Exception
             If showMessage Then
                 XtraMessageBox.Show("Function error. Details : " & ex.Message.ToString, TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Else
+                Throw
             End If
         Finally
             SplashScreenManager.CloseForm(False)
@@ -260,23 +271,25 @@ Partial Public NotInheritable Class ExportHelper
             Dim reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
             Dim statements As New List(Of String)
 
-            If reader.HasRows Then
-                While reader.Read
-                    DataAccess.ControlTypeName = "REPLACE tb_outlet_spesial SET id = '" & reader.Item("id").ToString.Replace("'", "''") & "', " &
-                    "no = '" & reader.Item("no").ToString.Replace("'", "''") & "', " &
-                    "device_insert = '" & reader.Item("device_insert").ToString.Replace("'", "''") & "';"
+            Try
+                If reader.HasRows Then
+                    While reader.Read
+                        DataAccess.ControlTypeName = "REPLACE tb_outlet_spesial SET id = '" & reader.Item("id").ToString.Replace("'", "''") & "', " &
+                        "no = '" & reader.Item("no").ToString.Replace("'", "''") & "', " &
+                        "device_insert = '" & reader.Item("device_insert").ToString.Replace("'", "''") & "';"
 
-                    statements.Add(DataAccess.ControlTypeName)
+                        statements.Add(DataAccess.ControlTypeName)
 
-                    If Not progressBar Is Nothing Then
-                        progressBar.PerformStep()
-                        progressBar.Update()
-                    End If
-                End While
-            End If
-
-            reader.Close()
-            reader = Nothing
+                        If Not progressBar Is Nothing Then
+                            progressBar.PerformStep()
+                            progressBar.Update()
+                        End If
+                    End While
+                End If
+            Finally
+                reader.Close()
+                reader = Nothing
+            End Try
 
             If DataAccess2.RunScriptsWithProgressAndSql(Nothing, statements, 300, progressBar, 0, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
                 If showMessage Then
@@ -431,7 +444,7 @@ Partial Public NotInheritable Class ExportHelper
 
             Return DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
         Catch
-            Return 0
+            Throw
         End Try
     End Function
 
@@ -440,9 +453,9 @@ Partial Public NotInheritable Class ExportHelper
         Try
             If volumeColumn.Length = 0 Then
                 volumeColumn = DataAccess.LogFolderName & "VOLUMETOKO" & DataAccess.LogFolderName
-                If valueColumn.Length = 0 Then
-                    valueColumn = DataAccess.LogFolderName & "VALUETOKO" & DataAccess.LogFolderName
-                End If
+            End If
+            If valueColumn.Length = 0 Then
+                valueColumn = DataAccess.LogFolderName & "VALUETOKO" & DataAccess.LogFolderName
             End If
 
             If DataAccess.IsDirty Then
@@ -481,9 +494,9 @@ Partial Public NotInheritable Class ExportHelper
 
             If volumeColumn.Length = 0 Then
                 volumeColumn = DataAccess.LogFolderName & "VOLUMETOKO" & DataAccess.LogFolderName
-                If valueColumn.Length = 0 Then
-                    valueColumn = DataAccess.LogFolderName & "VALUETOKO" & DataAccess.LogFolderName
-                End If
+            End If
+            If valueColumn.Length = 0 Then
+                valueColumn = DataAccess.LogFolderName & "VALUETOKO" & DataAccess.LogFolderName
             End If
 
             If DataAccess.IsDirty Then
@@ -514,9 +527,9 @@ Partial Public NotInheritable Class ExportHelper
         Try
             If volumeColumn.Length = 0 Then
                 volumeColumn = DataAccess.LogFolderName & "VOLUMETOKO" & DataAccess.LogFolderName
-                If valueColumn.Length = 0 Then
-                    valueColumn = DataAccess.LogFolderName & "VALUETOKO" & DataAccess.LogFolderName
-                End If
+            End If
+            If valueColumn.Length = 0 Then
+                valueColumn = DataAccess.LogFolderName & "VALUETOKO" & DataAccess.LogFolderName
             End If
 
             DataAccess.ControlTypeName = "select ifnull(sum(c." & volumeColumn & " * c." & valueColumn & "),0)" &
