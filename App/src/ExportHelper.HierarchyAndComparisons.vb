@@ -42,14 +42,18 @@ Partial Public NotInheritable Class ExportHelper
     ''' </summary>
     Public Shared Function FetchVariance(recordId As Integer) As Decimal
         Try
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142006088) + recordId.ToString + CallerVerifier.GetString2(-1144100262)
-            Dim startValue As Decimal = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142005877) + recordId.ToString + CallerVerifier.GetString2(-1144827313)
-            Dim endValue As Decimal = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
-            FetchVariance = endValue - startValue
+            FetchVariance = ComputeVariance(recordId)
         Catch
             FetchVariance = 0
         End Try
+    End Function
+
+    Private Shared Function ComputeVariance(recordId As Integer) As Decimal
+        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142006088) + recordId.ToString + CallerVerifier.GetString2(-1144100262)
+        Dim startValue As Decimal = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
+        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142005877) + recordId.ToString + CallerVerifier.GetString2(-1144827313)
+        Dim endValue As Decimal = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
+        Return endValue - startValue
     End Function
 
     ''' <summary>
@@ -60,9 +64,9 @@ Partial Public NotInheritable Class ExportHelper
 
         Try
             ' VB IIf evaluates both branch arguments, so both GetString2 calls run whichever way
-            ' DataAccess.IsDirty points. FetchVariance also runs a query here, and any failure
-            ' inside it becomes 0.
-            Dim sql As String = CallerVerifier.GetString2(-1144012516) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144277653) & AppHelper.NormalizeDecimalPoint(FetchVariance(recordId)) & CallerVerifier.GetString2(-1144132016) & recordId & CallerVerifier.GetString2(-1144100262)
+            ' DataAccess.IsDirty points. The variance query also runs here; an exception inside it
+            ' skips the write, while a query error is alerted by ExecuteScalarDecimal and reads 0.
+            Dim sql As String = CallerVerifier.GetString2(-1144012516) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144277653) & AppHelper.NormalizeDecimalPoint(ComputeVariance(recordId)) & CallerVerifier.GetString2(-1144132016) & recordId & CallerVerifier.GetString2(-1144100262)
             Dim connectionString As String = DataAccess2.ConnectionString
             Dim affected As Integer = 0
 
@@ -111,21 +115,23 @@ Partial Public NotInheritable Class ExportHelper
             ' DataAccess.IsDirty picks the provider: SqlClient reader when True, OleDb reader
             ' otherwise. Both branches use the same SQL text.
             If (DataAccess.IsDirty) Then
-                Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                If (reader.HasRows) Then
-                    Do While reader.Read
-                        ' A row is skipped if it is already in ids or equals the parent. This
-                        ' drops duplicates and keeps a cycle in the data from recursing forever.
-                        If Not ids.Contains(reader(0)) And reader(0) <> parentId Then found.Add(reader(0))
-                    Loop
-                End If
+                Using reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
+                    If (reader.HasRows) Then
+                        Do While reader.Read
+                            ' A row is skipped if it is already in ids or equals the parent. This
+                            ' drops duplicates and keeps a cycle in the data from recursing forever.
+                            If Not ids.Contains(reader(0)) And reader(0) <> parentId Then found.Add(reader(0))
+                        Loop
+                    End If
+                End Using
             Else
-                Dim reader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                If (reader.HasRows) Then
-                    Do While reader.Read
-                        If Not ids.Contains(reader(0)) And reader(0) <> parentId Then found.Add(reader(0))
-                    Loop
-                End If
+                Using reader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+                    If (reader.HasRows) Then
+                        Do While reader.Read
+                            If Not ids.Contains(reader(0)) And reader(0) <> parentId Then found.Add(reader(0))
+                        Loop
+                    End If
+                End Using
             End If
 
 
@@ -179,7 +185,12 @@ Partial Public NotInheritable Class ExportHelper
     ''' top of the chain.
     ''' </summary>
     Public Shared Sub CollectAncestors(childId As Integer, ids As List(Of Integer))
+        CollectAncestors(childId, ids, New HashSet(Of Integer))
+    End Sub
+
+    Private Shared Sub CollectAncestors(childId As Integer, ids As List(Of Integer), visited As HashSet(Of Integer))
         Try
+            If Not visited.Add(childId) Then Exit Sub
             Dim parentId As Integer
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142022049) + childId.ToString
             parentId = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
@@ -187,12 +198,12 @@ Partial Public NotInheritable Class ExportHelper
             If parentId = 0 Then Exit Sub
 
             ' A parent already present is not added twice, but the walk still continues upward
-            ' from it.
+            ' from it unless it was already walked.
             If ids.Contains(parentId) = False Then
                 ids.Add(parentId)
             End If
 
-            CollectAncestors(parentId, ids)
+            CollectAncestors(parentId, ids, visited)
 
 
         Catch
@@ -213,19 +224,21 @@ Partial Public NotInheritable Class ExportHelper
             Dim found As New List(Of Integer)
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143782902) + parentId.ToString
             If (DataAccess.IsDirty) Then
-                Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                If (reader.HasRows) Then
-                    Do While reader.Read
-                        If Not ids.Contains(reader(0)) And reader(0) <> parentId Then found.Add(reader(0))
-                    Loop
-                End If
+                Using reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
+                    If (reader.HasRows) Then
+                        Do While reader.Read
+                            If Not ids.Contains(reader(0)) And reader(0) <> parentId Then found.Add(reader(0))
+                        Loop
+                    End If
+                End Using
             Else
-                Dim reader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                If (reader.HasRows) Then
-                    Do While reader.Read
-                        If Not ids.Contains(reader(0)) And reader(0) <> parentId Then found.Add(reader(0))
-                    Loop
-                End If
+                Using reader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+                    If (reader.HasRows) Then
+                        Do While reader.Read
+                            If Not ids.Contains(reader(0)) And reader(0) <> parentId Then found.Add(reader(0))
+                        Loop
+                    End If
+                End Using
             End If
 
             If found.Count = 0 Then
@@ -574,13 +587,12 @@ Partial Public NotInheritable Class ExportHelper
 
             Dim query As String = CallerVerifier.GetString2(-1143562142) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144791252), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1143073595) + DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) + CallerVerifier.GetString2(-1142016176)
             Dim lookupTable As DataTable = DataAccess2.FillDataTable(query, CallerVerifier.GetString2(-1144031639))
-            lookupTable.PrimaryKey = {lookupTable.Columns(CallerVerifier.GetString2(-1144101327))}
-
             If lookupTable Is Nothing Then
                 DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
                 GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1142016237)), 10000)
                 Return False
             End If
+            lookupTable.PrimaryKey = {lookupTable.Columns(CallerVerifier.GetString2(-1144101327))}
 
             If progress IsNot Nothing Then
                 progress.Properties.Step = 1
