@@ -26,6 +26,7 @@ Partial Public NotInheritable Class ExportHelper
                     Dim updateForm = New UpdateProgressForm(True)
                     My.Forms.AppHost.AddOwnedForm(updateForm)
                     updateForm.ShowDialog()
+                    updateForm.Dispose()
                 Else
                     Return String.Empty
                 End If
@@ -52,6 +53,7 @@ Partial Public NotInheritable Class ExportHelper
                                                     True, True, True, True, Nothing, String.Empty, Nothing)
             My.Forms.AppHost.AddOwnedForm(browserForm)
             browserForm.ShowDialog()
+            browserForm.Dispose()
             ' The chosen row is read from FormLauncher.CurrentRow after the dialog closes; if it
             ' is Nothing, an empty string is returned.
             If FormLauncher.CurrentRow IsNot Nothing Then
