@@ -58,6 +58,7 @@ Public NotInheritable Class ExportOptionsForm
             End If
 
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
     End Sub
@@ -67,11 +68,12 @@ Public NotInheritable Class ExportOptionsForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If (databaseName.Length > 0 And FromCodeEdit.Text.Length > 0) And ToCodeEdit.Text.Length > 0 Then
                 FieldsComboBox.Tag = "SELECT INSERT_ID AS id, insert_name AS name FROM v_sys_line WHERE " + MainMenuHelper.BuildDisplayText("u_line", String.Empty, MainMenuHelper.UseDisplayNames, String.Empty) + DataAccess.DefaultBackgroundPath + " And setup_id = " + DataAccess.DefaultBackgroundPath +
-                    " UNION ALL SELECT '-2' AS id, 'VAT ' + insert_name + ' %' AS name  FROM v_SYS_FPA WHERE_CLAUSE AND " + DataAccess.DefaultBackgroundPath + "insert_parentid = " + FromCodeEdit.EditValue.ToString.Replace("'", "''") + " AND setup_id = " + ToCodeEdit.EditValue.ToString.Replace("'", "''") + " ORDER BY id"
+                    " UNION ALL SELECT '-2' AS id, 'VAT ' + insert_name + ' %' AS name  FROM v_SYS_FPA WHERE_CLAUSE AND " + DataAccess.DefaultBackgroundPath + "insert_parentid = '" + FromCodeEdit.EditValue.ToString.Replace("'", "''") + "' AND setup_id = '" + ToCodeEdit.EditValue.ToString.Replace("'", "''") + "' ORDER BY id"
                 If DataAccess.IsLocalMode Then DataAccess2.BindCheckedComboBox(FieldsComboBox, FieldsComboBox.Tag, "asiaf", "", String.Empty, connectionString) Else DataAccess2.BindCheckedComboBox(FieldsComboBox, FieldsComboBox.Tag, "asiaf", "", databaseName, String.Empty)
                 FieldsComboBox.CheckAll()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally : SplashScreenManager.CloseForm(False)
         End Try
 
@@ -151,31 +153,35 @@ Public NotInheritable Class ExportOptionsForm
             If DataAccess.IsLocalMode Then
                 sqlReader = DataAccess.OpenReader(connectionString, BuildFilter())
                 If sqlReader Is Nothing Then GridHelper.ShowTimedAlert(TranslationModule.Translate("Δε βρέθηκαν στοιχεία με αυτά τα κριτήρια"), 10000) : Return
-                DataAccess.BaseUrl = String.Empty
-                While sqlReader.Read
-                    rowCount += 1 : If sqlReader("value") > 0 Then positiveAmount = sqlReader("value") : negativeAmount = 0 Else If sqlReader("value") < 0 Then positiveAmount = 0 : negativeAmount = sqlReader("value") * -1 Else positiveAmount = 0 : negativeAmount = 0
-                    scripts.Add(vbCrLf + sqlReader("Να ερωτηθώ").ToString + vbCrLf)
-                    scripts.Add("{tab:IDgroup=" + AppHelper.FormatQuotedDate(DateEdit.Text) + ";row=-1;Color=-" + AppHelper.NormalizeDecimalPoint(CStr(positiveAmount)) + ";Backcolor=-" + AppHelper.NormalizeDecimalPoint(CStr(negativeAmount)) + ";Barcolor=-" + sqlReader("Να ερωτηθώ").ToString + "'")
-                    scripts.Add(vbCrLf + "{ld_}" + sqlReader("Να ερωτηθώ").ToString + vbCrLf)
-                End While
-                sqlReader.Close()
+                Try
+                    DataAccess.BaseUrl = String.Empty
+                    While sqlReader.Read
+                        rowCount += 1 : If sqlReader("value") > 0 Then positiveAmount = sqlReader("value") : negativeAmount = 0 Else If sqlReader("value") < 0 Then positiveAmount = 0 : negativeAmount = sqlReader("value") * -1 Else positiveAmount = 0 : negativeAmount = 0
+                        scripts.Add(vbCrLf + sqlReader("Να ερωτηθώ").ToString + vbCrLf)
+                        scripts.Add("{tab:IDgroup=" + AppHelper.FormatQuotedDate(DateEdit.Text) + ";row=-1;Color=-" + AppHelper.NormalizeDecimalPoint(CStr(positiveAmount)) + ";Backcolor=-" + AppHelper.NormalizeDecimalPoint(CStr(negativeAmount)) + ";Barcolor=-" + sqlReader("Να ερωτηθώ").ToString + "'")
+                        scripts.Add(vbCrLf + "{ld_}" + sqlReader("Να ερωτηθώ").ToString + vbCrLf)
+                    End While
+                Finally : sqlReader.Close()
+                End Try
             Else
                 oleReader = DataAccess2.ExecuteReaderOnDatabase(BuildFilter(), databaseName, String.Empty)
                 If oleReader Is Nothing Then GridHelper.ShowTimedAlert(TranslationModule.Translate("Δε βρέθηκαν στοιχεία με αυτά τα κριτήρια"), 10000) : Return
-                DataAccess.BaseUrl = String.Empty
-                While oleReader.Read
-                    rowCount += 1 : If oleReader("value") > 0 Then positiveAmount = oleReader("value") : negativeAmount = 0 Else If oleReader("value") < 0 Then positiveAmount = 0 : negativeAmount = oleReader("value") * -1 Else positiveAmount = 0 : negativeAmount = 0
-                    scripts.Add(vbCrLf + oleReader("Να ερωτηθώ").ToString + vbCrLf)
-                    scripts.Add("{tab:IDgroup=" + AppHelper.FormatQuotedDate(DateEdit.Text) + ";row=-1;Color=-" + AppHelper.NormalizeDecimalPoint(CStr(positiveAmount)) + ";Backcolor=-" + AppHelper.NormalizeDecimalPoint(CStr(negativeAmount)) + ";Barcolor=-" + oleReader("Να ερωτηθώ").ToString + "'")
-                    scripts.Add(vbCrLf + "{ld_}" + oleReader("Να ερωτηθώ").ToString + vbCrLf)
-                End While
-                oleReader.Close()
+                Try
+                    DataAccess.BaseUrl = String.Empty
+                    While oleReader.Read
+                        rowCount += 1 : If oleReader("value") > 0 Then positiveAmount = oleReader("value") : negativeAmount = 0 Else If oleReader("value") < 0 Then positiveAmount = 0 : negativeAmount = oleReader("value") * -1 Else positiveAmount = 0 : negativeAmount = 0
+                        scripts.Add(vbCrLf + oleReader("Να ερωτηθώ").ToString + vbCrLf)
+                        scripts.Add("{tab:IDgroup=" + AppHelper.FormatQuotedDate(DateEdit.Text) + ";row=-1;Color=-" + AppHelper.NormalizeDecimalPoint(CStr(positiveAmount)) + ";Backcolor=-" + AppHelper.NormalizeDecimalPoint(CStr(negativeAmount)) + ";Barcolor=-" + oleReader("Να ερωτηθώ").ToString + "'")
+                        scripts.Add(vbCrLf + "{ld_}" + oleReader("Να ερωτηθώ").ToString + vbCrLf)
+                    End While
+                Finally : oleReader.Close()
+                End Try
             End If
-            GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate("Έγιναν 0 εγγραφές"), rowCount.ToString), 5000)
+            GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate("Έγιναν {0} εγγραφές"), rowCount.ToString), 5000)
             If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) Then AppHost.AppHost.GetResultsForm().Show(Me) Else XtraMessageBox.Show(TranslationModule.Translate("Δε βρέθηκε αυτή η ανάλυση"), TranslationModule.Translate("Αποσυλλογή"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub SelectAllCheck_EditValueChanged(sender As System.Object, ByVal e As System.EventArgs) Handles SelectAllCheck.EditValueChanged
