@@ -159,8 +159,9 @@ Public Class ExportReportForm
         End Try
     End Sub
     Private Sub Xmlwriter()
+        Dim objWriter As XmlTextWriter = Nothing
         Try
-            Dim objWriter As New XmlTextWriter(TextEdit1.Text, System.Text.Encoding.UTF8)
+            objWriter = New XmlTextWriter(TextEdit1.Text, System.Text.Encoding.UTF8)
             ' True writes standalone="yes" in the declaration. The writer creates the file at the
             ' path in TextEdit1, or overwrites an existing one.
             objWriter.WriteStartDocument(True)
@@ -199,12 +200,15 @@ Public Class ExportReportForm
             XtraMessageBox.Show(TranslationModule.Translate("Elaborazione terminata Verificare"), TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
             ' XtraMessageBox.Show is modal, so Explorer opens on the output folder only after the
             ' user closes the message.
-            System.Diagnostics.Process.Start("explorer.exe", String.Format("/select,""{0}""", Path.GetDirectoryName(TextEdit1.Text)))
+            System.Diagnostics.Process.Start("explorer.exe", String.Format("/select,""{0}""", Path.GetFullPath(TextEdit1.Text)))
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If objWriter IsNot Nothing Then objWriter.Close()
         End Try
     End Sub
     Private Sub Xmlwriter_Coli(ByVal objWriter As XmlTextWriter)
+        Dim aperti As Integer = 0
         Try
             ' Rows are read through the view, so DataRowCount and row handles 0 to n-1 follow the
             ' user's auto-filter and sort. Only the rows visible in the grid are exported, in
@@ -215,10 +219,12 @@ Public Class ExportReportForm
                     Return
                 End If
                 objWriter.WriteStartElement("DocumentiAttivi")
+                aperti = 1
                 objWriter.WriteAttributeString("Tipo", "DocumentiAttivi")
                 Dim iRow As Integer
                 For iRow = 0 To GridViewExport.DataRowCount - 1
                     objWriter.WriteStartElement("rigagente")
+                    aperti = 2
                     ' CStr rejects DBNull, so an entry without an agent code fails the section
                     ' here.
                     objWriter.WriteElementString("Codice_Agente", CStr(GridViewExport.GetRowCellValue(iRow, "CODEAG")))
@@ -232,10 +238,15 @@ Public Class ExportReportForm
                     ' culture's date separator.
                     objWriter.WriteElementString("Importo", Format(GridViewExport.GetRowCellValue(iRow, "ImponibileAttivo652"), "0.00"))
                     objWriter.WriteEndElement()
+                    aperti = 1
                 Next
                 objWriter.WriteEndElement()
+                aperti = 0
             End If
         Catch ex As Exception
+            For i As Integer = 1 To aperti
+                objWriter.WriteEndElement()
+            Next
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -287,16 +298,19 @@ Public Class ExportReportForm
     End Function
     'Select
     Private Sub Xmlwriter_Totale(ByVal objWriter As XmlTextWriter)
+        Dim aperti As Integer = 0
         Try
             If GridView3.DataRowCount > 0 Then
                 If GridView3.GetRowCellValue(0, "DocumentoDataRegistrazione") Is DBNull.Value Then
                     Return
                 End If
                 objWriter.WriteStartElement("RigaRiepilogoIvaNonImponibile")
+                aperti = 1
                 objWriter.WriteAttributeString("Tipo", "DocumentiAttivi")
                 Dim iRow As Integer
                 For iRow = 0 To GridView3.DataRowCount - 1
                     objWriter.WriteStartElement("rigagente")
+                    aperti = 2
                     ' This section always leaves Codice_Contrattuale_Cliente empty. It shares its
                     ' element name and Tipo with Xmlwriter_Gestione, so in the file only this
                     ' field tells the two apart.
@@ -305,25 +319,33 @@ Public Class ExportReportForm
                     objWriter.WriteElementString("Data_Incasso", Format(GridView3.GetRowCellValue(iRow, "DataIncasso"), "dd/MM/yyyy"))
                     objWriter.WriteElementString("Importo", Format(GridView3.GetRowCellValue(iRow, "ImponibileAttivo652"), "0.00"))
                     objWriter.WriteEndElement()
+                    aperti = 1
                 Next
                 objWriter.WriteEndElement()
+                aperti = 0
             End If
         Catch ex As Exception
+            For i As Integer = 1 To aperti
+                objWriter.WriteEndElement()
+            Next
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     'Select
     Private Sub Xmlwriter_Gestione(ByVal objWriter As XmlTextWriter)
+        Dim aperti As Integer = 0
         Try
             If GridView2.DataRowCount > 0 Then
                 If GridView2.GetRowCellValue(0, "DocumentoDataRegistrazione") Is DBNull.Value Then
                     Return
                 End If
                 objWriter.WriteStartElement("RigaRiepilogoIvaNonImponibile")
+                aperti = 1
                 objWriter.WriteAttributeString("Tipo", "DocumentiAttivi")
                 Dim iRow As Integer
                 For iRow = 0 To GridView2.DataRowCount - 1
                     objWriter.WriteStartElement("rigagente")
+                    aperti = 2
                     ' CStr rejects DBNull, so a row whose client-name lookup found nothing fails
                     ' here. The catch below then reports the error.
                     objWriter.WriteElementString("Codice_Contrattuale_Cliente", CStr(GridView2.GetRowCellValue(iRow, "DenominazioneCliente")))
@@ -331,10 +353,15 @@ Public Class ExportReportForm
                     objWriter.WriteElementString("Data_Incasso", Format(GridView2.GetRowCellValue(iRow, "DataIncasso"), "dd/MM/yyyy"))
                     objWriter.WriteElementString("Importo", Format(GridView2.GetRowCellValue(iRow, "ImponibileAttivo652"), "0.00"))
                     objWriter.WriteEndElement()
+                    aperti = 1
                 Next
                 objWriter.WriteEndElement()
+                aperti = 0
             End If
         Catch ex As Exception
+            For i As Integer = 1 To aperti
+                objWriter.WriteEndElement()
+            Next
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -433,9 +460,9 @@ Public Class ExportReportForm
             'Carica Griglia
             Me.GridControlXml1.DataSource = dtGridxml
             Me.GridViewXml1.OptionsView.ColumnAutoWidth = True
-            GridHelper.AddFooterSummary(GridViewExport, "DocumentoDataRegistrazione", String.Empty, 2)
-            GridHelper.AddFooterSummary(GridViewExport, "DataIncasso", String.Empty, 2)
-            GridHelper.AddFooterSummary(GridViewExport, "DocumentoTipoRegistro", String.Empty, 2)
+            GridHelper.AddFooterSummary(GridViewXml1, "DocumentoDataRegistrazione", String.Empty, 2)
+            GridHelper.AddFooterSummary(GridViewXml1, "DataIncasso", String.Empty, 2)
+            GridHelper.AddFooterSummary(GridViewXml1, "DocumentoTipoRegistro", String.Empty, 2)
 
             dtGridxml = DataAccess2.FillDataTable(codt_dr_esenti656(), "ERR26")
             'Carica Griglia
@@ -452,16 +479,19 @@ Public Class ExportReportForm
 #Region "Esenti"
     'Select
     Private Sub XmlwriterEsenti(ByVal objWriter As XmlTextWriter)
+        Dim aperti As Integer = 0
         Try
             If GridViewXml1.DataRowCount > 0 Then
                 If GridViewXml1.GetRowCellValue(0, "DocumentoDataRegistrazione") Is DBNull.Value Then
                     Return
                 End If
                 objWriter.WriteStartElement("RiepilogoCompensiEsentiDaIVA")
+                aperti = 1
                 objWriter.WriteAttributeString("Tipo", "DocumentiAttivi")
                 Dim iRow As Integer, esente As Integer
                 For iRow = 0 To GridViewXml1.DataRowCount - 1
                     objWriter.WriteStartElement("rigagente")
+                    aperti = 2
                     objWriter.WriteElementString("Codice_Agente", CStr(GridViewXml1.GetRowCellValue(iRow, "CODEAG")))
                     objWriter.WriteElementString("Data_Documento", Format(GridViewXml1.GetRowCellValue(iRow, "DocumentoDataRegistrazione"), "dd/MM/yyyy"))
                     objWriter.WriteElementString("Data_Incasso", Format(GridViewXml1.GetRowCellValue(iRow, "DataIncasso"), "dd/MM/yyyy"))
@@ -478,10 +508,15 @@ Public Class ExportReportForm
                     End If
                     objWriter.WriteElementString("Esente", CStr(esente))
                     objWriter.WriteEndElement()
+                    aperti = 1
                 Next
                 objWriter.WriteEndElement()
+                aperti = 0
             End If
         Catch ex As Exception
+            For i As Integer = 1 To aperti
+                objWriter.WriteEndElement()
+            Next
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -513,12 +548,14 @@ Public Class ExportReportForm
     End Function
     'Select
     Private Sub XmlwriterRiepilogoCompensiEsentiDaIva(ByVal objWriter As XmlTextWriter)
+        Dim aperti As Integer = 0
         Try
             If GridViewXml2.DataRowCount > 0 Then
                 If GridViewXml2.GetRowCellValue(0, "DocumentoDataRegistrazione") Is DBNull.Value Then
                     Return
                 End If
                 objWriter.WriteStartElement("RiepilogoCompensiEsentiDaIVA")
+                aperti = 1
                 Dim iRow As Integer
                 ' Rows are not wrapped in a rigagente element here. Each row adds three sibling
                 ' elements straight under the section, so readers must group them in threes by
@@ -530,8 +567,12 @@ Public Class ExportReportForm
                     objWriter.WriteElementString("Importo", Format(GridViewXml2.GetRowCellValue(iRow, "ImponibileAttivo652"), "0.00"))
                 Next
                 objWriter.WriteEndElement()
+                aperti = 0
             End If
         Catch ex As Exception
+            For i As Integer = 1 To aperti
+                objWriter.WriteEndElement()
+            Next
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
