@@ -28,66 +28,74 @@ Public NotInheritable Class FileCopyForm
 
                         sqlStr = "SELECT * FROM Warehouse"
                         Dim fRead As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlStr, True)
-                        If fRead.HasRows Then
-                            Dim i As Object
+                        Try
+                            If fRead.HasRows Then
+                                Dim i As Object
 
-                            Do While fRead.Read
-                                ' Only warehouses flagged FolderImage get folders. Any exception
-                                ' ends the whole run in the Catch below, and folders and rows
-                                ' already handled stay changed.
-                                If CBool(fRead("FolderImage")) Then
-                                    folder = AppHelper.CombinePathSegments(PathEdit.Text, AppHelper.ReplaceKnownTokens(CStr(fRead("Description")), ""))
-                                    ' Existing folders are reused, so running this again adds only
-                                    ' what is missing.
-                                    If Not IO.Directory.Exists(folder) Then My.Computer.FileSystem.CreateDirectory(folder)
+                                Do While fRead.Read
+                                    ' Only warehouses flagged FolderImage get folders. Any exception
+                                    ' ends the whole run in the Catch below, and folders and rows
+                                    ' already handled stay changed.
+                                    If CBool(fRead("FolderImage")) Then
+                                        folder = AppHelper.CombinePathSegments(PathEdit.Text, AppHelper.ReplaceKnownTokens(CStr(fRead("Description")), ""))
+                                        ' Existing folders are reused, so running this again adds only
+                                        ' what is missing.
+                                        If Not IO.Directory.Exists(folder) Then My.Computer.FileSystem.CreateDirectory(folder)
 
-                                    ' CountInventory is the aisle count. Aisle i reads column
-                                    ' "fol" plus i and writes "AisleFolder" plus i, so a count of
-                                    ' 3 touches fol1 to fol3 and AisleFolder1 to AisleFolder3. A
-                                    ' count of zero adds no aisles.
-                                    For i = 1 To fRead("CountInventory")
-                                        Dim folderAisle = AppHelper.CombinePathSegments(folder, AppHelper.ReplaceKnownTokens(CStr(fRead("fol" & i.ToString.Trim)), ""))
-                                        If Not IO.Directory.Exists(folderAisle) Then My.Computer.FileSystem.CreateDirectory(folderAisle)
+                                        ' CountInventory is the aisle count. Aisle i reads column
+                                        ' "fol" plus i and writes "AisleFolder" plus i, so a count of
+                                        ' 3 touches fol1 to fol3 and AisleFolder1 to AisleFolder3. A
+                                        ' count of zero adds no aisles.
+                                        For i = 1 To fRead("CountInventory")
+                                            Dim folderAisle = AppHelper.CombinePathSegments(folder, AppHelper.ReplaceKnownTokens(CStr(fRead("fol" & i.ToString.Trim)), ""))
+                                            If Not IO.Directory.Exists(folderAisle) Then My.Computer.FileSystem.CreateDirectory(folderAisle)
 
-                                        ' Single quotes are doubled to fit inside the SQL
-                                        ' literals, so a path ending in Aisle 'B' is stored as
-                                        ' written.
-                                        sqlStr = "Update Item Set AisleFolder" & i.ToString.Trim & "='" & folderAisle.Replace("'", "''") & "' Where idItem='" & fRead("idItem").ToString.Replace("'", "''") & "'"
-                                        Call DataAccess2.ExecuteNonQueryWithProgress(sqlStr, "", 0, 30)
-                                    Next
-                                End If
-                            Loop
+                                            ' Single quotes are doubled to fit inside the SQL
+                                            ' literals, so a path ending in Aisle 'B' is stored as
+                                            ' written.
+                                            sqlStr = "Update Item Set AisleFolder" & i.ToString.Trim & "='" & folderAisle.Replace("'", "''") & "' Where idItem='" & fRead("idItem").ToString.Replace("'", "''") & "'"
+                                            Call DataAccess2.ExecuteNonQueryWithProgress(sqlStr, "", 0, 30)
+                                        Next
+                                    End If
+                                Loop
 
-                            fRead.Close()
-                            fRead = Nothing
+                                fRead.Close()
+                                fRead = Nothing
 
-                        End If
+                            End If
+                        Finally
+                            If fRead IsNot Nothing Then fRead.Close()
+                        End Try
                     Else
 
                         sqlStr = "SELECT * FROM Warehouse"
                         Dim fRead As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sqlStr, True)
-                        If fRead.HasRows Then
-                            Dim i As Object
+                        Try
+                            If fRead.HasRows Then
+                                Dim i As Object
 
-                            Do While fRead.Read
-                                If CBool(fRead("FolderImage")) Then
-                                    folder = AppHelper.CombinePathSegments(PathEdit.Text, AppHelper.ReplaceKnownTokens(CStr(fRead("Description")), ""))
-                                    If Not IO.Directory.Exists(folder) Then My.Computer.FileSystem.CreateDirectory(folder)
+                                Do While fRead.Read
+                                    If CBool(fRead("FolderImage")) Then
+                                        folder = AppHelper.CombinePathSegments(PathEdit.Text, AppHelper.ReplaceKnownTokens(CStr(fRead("Description")), ""))
+                                        If Not IO.Directory.Exists(folder) Then My.Computer.FileSystem.CreateDirectory(folder)
 
-                                    For i = 1 To fRead("CountInventory")
-                                        Dim folderAisle = AppHelper.CombinePathSegments(folder, AppHelper.ReplaceKnownTokens(CStr(fRead("fol" & i.ToString.Trim)), ""))
-                                        If Not IO.Directory.Exists(folderAisle) Then My.Computer.FileSystem.CreateDirectory(folderAisle)
+                                        For i = 1 To fRead("CountInventory")
+                                            Dim folderAisle = AppHelper.CombinePathSegments(folder, AppHelper.ReplaceKnownTokens(CStr(fRead("fol" & i.ToString.Trim)), ""))
+                                            If Not IO.Directory.Exists(folderAisle) Then My.Computer.FileSystem.CreateDirectory(folderAisle)
 
-                                        sqlStr = "Update Item Set AisleFolder" & i.ToString.Trim & "='" & folderAisle.Replace("'", "''") & "' Where idItem='" & fRead("idItem").ToString.Replace("'", "''") & "'"
-                                        Call DataAccess2.ExecuteNonQueryWithProgress(sqlStr, "", 0, 30)
-                                    Next
-                                End If
-                            Loop
+                                            sqlStr = "Update Item Set AisleFolder" & i.ToString.Trim & "='" & folderAisle.Replace("'", "''") & "' Where idItem='" & fRead("idItem").ToString.Replace("'", "''") & "'"
+                                            Call DataAccess2.ExecuteNonQueryWithProgress(sqlStr, "", 0, 30)
+                                        Next
+                                    End If
+                                Loop
 
-                            fRead.Close()
-                            fRead = Nothing
+                                fRead.Close()
+                                fRead = Nothing
 
-                        End If
+                            End If
+                        Finally
+                            If fRead IsNot Nothing Then fRead.Close()
+                        End Try
 
                     End If
                     XtraMessageBox.Show(TranslationModule.Translate("Secuencia de carpetas actualizada"), TranslationModule.Translate("Aviso"), MessageBoxButtons.OK, MessageBoxIcon.Information)
