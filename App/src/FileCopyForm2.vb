@@ -20,6 +20,7 @@ Public NotInheritable Class FileCopyForm2
     ''' becomes its own grid row. J numbers all grid rows from 1 across every database row.
     ''' </summary>
     Private Sub ListFiles()
+        Dim DRR As OleDb.OleDbDataReader = Nothing
         Try
 
             DistinationFolder = SourceTextBox.Text
@@ -39,12 +40,14 @@ Public NotInheritable Class FileCopyForm2
             DataAccess.AddStringColumn(dt, "HmlBoyutu", False, 0, String.Empty, String.Empty, -1)
             DataAccess.AddStringColumn(dt, "AcklmaSebebi", True, 0, String.Empty, String.Empty, -1)
 
-            Dim DRR As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnDatabase("Select  BarkodNO from RESIMLER Where ISDELETED=0", MainMenuHelper.DatabaseName, DataAccess2.DefaultSetting)
+            DRR = DataAccess2.ExecuteReaderOnDatabase("Select  BarkodNO, KaynakResmi from RESIMLER Where ISDELETED=0", MainMenuHelper.DatabaseName, DataAccess2.DefaultSetting)
 
 
             ' With no database rows, a warning is shown and the method leaves, so the grid keeps
             ' its previous contents.
             If DRR.HasRows Then
+                barkods.Clear()
+                dtlist.Clear()
                 Do While (DRR.Read())
                     ' SourceFolders is replaced for each database row. Nothing means that row adds
                     ' no grid rows.
@@ -92,6 +95,8 @@ Public NotInheritable Class FileCopyForm2
 
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("QUAVABEX-UYARI"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If DRR IsNot Nothing Then DRR.Close()
         End Try
     End Sub
 
@@ -184,7 +189,7 @@ Public NotInheritable Class FileCopyForm2
             End
 
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("QUAVABEX-UYARI"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
