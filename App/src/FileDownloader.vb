@@ -54,7 +54,7 @@ Public NotInheritable Class FileDownloader
 
                     If progressBar IsNot Nothing AndAlso totalFileSize > 0 Then
                         progressBar.Properties.Minimum = 0
-                        progressBar.Properties.Maximum = CInt(totalFileSize)
+                        progressBar.Properties.Maximum = CInt(Math.Min(totalFileSize, Integer.MaxValue))
                         progressBar.EditValue = 0
                     End If
 
@@ -75,7 +75,7 @@ Public NotInheritable Class FileDownloader
                             totalBytesRead += bytesRead
 
                             If progressBar IsNot Nothing AndAlso totalFileSize > 0 Then
-                                progressBar.EditValue = totalBytesRead
+                                progressBar.EditValue = If(totalFileSize > Integer.MaxValue, CLng(totalBytesRead * (CDbl(Integer.MaxValue) / totalFileSize)), totalBytesRead)
                             End If
 
                             If labelProcent IsNot Nothing AndAlso totalFileSize > 0 Then
@@ -162,7 +162,7 @@ Public NotInheritable Class FileDownloader
                 progressBar.Properties.Step = 1
                 progressBar.Properties.PercentView = True
                 progressBar.Properties.Minimum = 0
-                progressBar.Properties.Maximum = CInt(totalFileSize)
+                progressBar.Properties.Maximum = CInt(Math.Min(totalFileSize, Integer.MaxValue))
                 progressBar.EditValue = 0
             End If
 
@@ -249,8 +249,8 @@ Public NotInheritable Class FileDownloader
     Public Shared Function DownloadFileStreamed(url As String, fileNameLocal As String, progressBar As ProgressBarControl, labelProcent As LabelControl, labelRazmer As LabelControl, wait As Boolean, show_message As Boolean) As Boolean
         Dim totalFileSize As Long
         Dim request As HttpWebRequest
-        Dim response As HttpWebResponse
-        Dim localStream As FileStream
+        Dim response As HttpWebResponse = Nothing
+        Dim localStream As FileStream = Nothing
         Dim receiveBytes As Long = 0
 
         Try
@@ -289,7 +289,7 @@ Public NotInheritable Class FileDownloader
                 progressBar.Properties.Step = 1
                 progressBar.Properties.PercentView = True
                 progressBar.Properties.Minimum = 0
-                progressBar.Properties.Maximum = CInt(totalFileSize)
+                progressBar.Properties.Maximum = CInt(Math.Min(totalFileSize, Integer.MaxValue))
                 progressBar.EditValue = 0
             End If
 
@@ -320,6 +320,19 @@ Public NotInheritable Class FileDownloader
                                 MessageBoxButtons.OK,
                                 MessageBoxIcon.Error)
             Return False
+        Finally
+            If localStream IsNot Nothing Then
+                Try
+                    localStream.Close()
+                Catch
+                End Try
+            End If
+            If response IsNot Nothing Then
+                Try
+                    response.Close()
+                Catch
+                End Try
+            End If
         End Try
     End Function
     ''' <summary>
@@ -330,8 +343,8 @@ Public NotInheritable Class FileDownloader
     Public Shared Function TryDownloadFile(url As String, fileNameLocal As String, progressBar As ProgressBarControl, labelProcent As LabelControl, labelRazmer As LabelControl) As String
         Dim totalFileSize As Long
         Dim request As HttpWebRequest
-        Dim response As HttpWebResponse
-        Dim localStream As FileStream
+        Dim response As HttpWebResponse = Nothing
+        Dim localStream As FileStream = Nothing
         Dim receiveBytes As Long = 0
 
         Try
@@ -364,7 +377,7 @@ Public NotInheritable Class FileDownloader
                 progressBar.Properties.Step = 1
                 progressBar.Properties.PercentView = True
                 progressBar.Properties.Minimum = 0
-                progressBar.Properties.Maximum = CInt(totalFileSize)
+                progressBar.Properties.Maximum = CInt(Math.Min(totalFileSize, Integer.MaxValue))
                 progressBar.EditValue = 0
             End If
 
@@ -386,6 +399,19 @@ Public NotInheritable Class FileDownloader
             Return String.Empty
         Catch ex As Exception
             Return ex.Message.ToString()
+        Finally
+            If localStream IsNot Nothing Then
+                Try
+                    localStream.Close()
+                Catch
+                End Try
+            End If
+            If response IsNot Nothing Then
+                Try
+                    response.Close()
+                Catch
+                End Try
+            End If
         End Try
     End Function
 
@@ -400,8 +426,9 @@ Public NotInheritable Class FileDownloader
             End If
 
             If progressBar IsNot Nothing Then
-                ' EditValue is in bytes, matching the Maximum set to the total byte count.
-                progressBar.EditValue = curValue
+                ' EditValue is in bytes, matching the Maximum set to the total byte count. Totals
+                ' beyond Integer.MaxValue are scaled to a Maximum of Integer.MaxValue.
+                progressBar.EditValue = If(maxValue > Integer.MaxValue, CLng(curValue * (CDbl(Integer.MaxValue) / maxValue)), curValue)
                 ' Update forces an immediate repaint rather than waiting for the message loop.
                 progressBar.Update()
             End If
