@@ -23,11 +23,13 @@ Public NotInheritable Class FileExportForm
     End Sub
 
     Private Sub ExportButton_Click(sender As Object, e As EventArgs) Handles ExportButton.Click
+        Dim mrgWriter As StreamWriter = Nothing
+        Dim txtWriter As StreamWriter = Nothing
         Try
             Dim folderPath As String = AppHelper.BrowseForFolderUntilValid("\bin\")
             Dim folder As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(folderPath)
             ' AllDirectories includes every subfolder.
-            Dim files As System.IO.FileInfo() = folder.GetFiles("*.txt", System.IO.SearchOption.AllDirectories)
+            Dim files As System.IO.FileInfo() = folder.GetFiles("*", System.IO.SearchOption.AllDirectories)
 
             Dim mrgCount As Int32 = 0
             Dim txtCount As Int32 = 0
@@ -41,8 +43,8 @@ Public NotInheritable Class FileExportForm
             ' FileMode.Create truncates both outputs on every run.
             Dim mrgStream As New FileStream(mrgPath, FileMode.Create)
             Dim txtStream As New FileStream(txtPath, FileMode.Create)
-            Dim mrgWriter As New StreamWriter(mrgStream, fileEncoding)
-            Dim txtWriter As New StreamWriter(txtStream, fileEncoding)
+            mrgWriter = New StreamWriter(mrgStream, fileEncoding)
+            txtWriter = New StreamWriter(txtStream, fileEncoding)
 
             '7.3. foreach file put in endless file (also in text)
             For Each file As System.IO.FileInfo In files
@@ -92,6 +94,9 @@ Public NotInheritable Class FileExportForm
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
+            If mrgWriter IsNot Nothing Then mrgWriter.Close()
+            If txtWriter IsNot Nothing Then txtWriter.Close()
         End Try
 
 
