@@ -98,7 +98,8 @@ Public Class FileListForm
             Else
                 XtraMessageBox.Show(String.Format(TranslationModule.Translate(Base64Decode("WjpQdUZ3bUxkaVNiXGx1aGJodm96JmVkK3BSRUtRWjteY29UOC8mNW55NV4nZEJ4fCBGb2dEPA==")), folderPath), TranslationModule.Translate(Base64Decode("Z25LbVFyaVA5d1MrMGo5dEl1fndxbmNaU2cxS1l3dVNjU1gwemhuMkpYRlBUN0xIaGk4cm9kV0JqWmM=")), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(Base64Decode("Z25LbVFyaVA5d1MrMGo5dEl1fndxbmNaU2cxS1l3dVNjU1gwemhuMkpYRlBUN0xIaGk4cm9kV0JqWmM=")), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Close()
         End Try
@@ -116,7 +117,7 @@ Public Class FileListForm
             Dim scripts As New List(Of String)
             Dim siteName As String = GetSelectedSiteName()
             ' When the folder is already gone, the user may remove just its database record.
-            ' Whatever the answer, execution continues to the active-folder check below.
+            ' Whatever the answer, the handler then returns.
             If Not IO.Directory.Exists(folderPath) Then
                 If XtraMessageBox.Show(String.Format(TranslationModule.Translate(Base64Decode("WjpQdUZ3bUxkaVNiXGx1aGJodm96JmVkK3BSRUtRWjteY29UOC8mNW55NV4nZEJ4fCBGb2dEPA==")), folderPath) & Environment.NewLine & TranslationModule.Translate(Base64Decode("SSB9YXFRN1QiRn05NiAgIX9nKTt0PkJIJTN9In5p")) & Environment.NewLine & TranslationModule.Translate(Base64Decode("VSZCbkYtRHJQWk5GT3x6JE5DdHtET1l4KSMlQDRNRTVoT2s0RkAtR3QjUUVKRCc_LmU5QR4=")), TranslationModule.Translate(Base64Decode("UC10bUQ_cFM8diEnTv90KC8hVyR3P14vcyYuTUEhbT5wOg==")), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                     scripts.Add(Base64Decode("I35lZ3x7QH1GcyB7bGsoJU1KdzAqcin9KSE8ekB2eX1Dciw2fjImKnk8JHpAJTg2eyNCbjY=") & Replace(folderKey, "'", "''") & Base64Decode("MjAtQSM5PXFQR3p3OX1GcyMhaWlpbCJBQ25ZdUhpRSQpMihXOWshIDwpMX1GcyowISRMNVhFKE0qdENEQDJRdEd5RCloSm14QFgrQk1nQA=="))
@@ -125,11 +126,12 @@ Public Class FileListForm
                         RefreshFileList(Nothing, Nothing)
                     End If
                 End If
+                Exit Sub
             End If
-            ' Plain string equality, so a difference in letter case or a trailing separator makes
-            ' the same folder look different.
+            ' Compared as full paths without trailing separators and ignoring letter case, so the
+            ' same folder is recognised however it is written.
             Dim currentDir As New IO.DirectoryInfo(IO.Path.GetDirectoryName(DataAccess2.DefaultFileName))
-            If currentDir.FullName = folderPath Then
+            If String.Equals(currentDir.FullName.TrimEnd(IO.Path.DirectorySeparatorChar, IO.Path.AltDirectorySeparatorChar), New IO.DirectoryInfo(folderPath).FullName.TrimEnd(IO.Path.DirectorySeparatorChar, IO.Path.AltDirectorySeparatorChar), StringComparison.OrdinalIgnoreCase) Then
                 XtraMessageBox.Show(String.Format(TranslationModule.Translate(Base64Decode("WjpQdUZ3bUxkaVNiXGx1aGJodm96cSgqWFxKczJ9Y3RCS2M9Tl5Hc0ItZWo%")), siteName, folderPath) & Environment.NewLine & TranslationModule.Translate(Base64Decode("XyQTayNQOStoZj4_MWt0fTQYJ3ZeZVZjQyQrZiNg")), TranslationModule.Translate(Base64Decode("Z25LbVFyaVA5d1MrMGo5dEl1fndxbmNaU2cxS1l3dVNjU1gwemhuMkpYRlBUN0xIaGk4cm9kV0JqWmM=")), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ' The active data folder is never deleted from here.
                 Exit Sub
