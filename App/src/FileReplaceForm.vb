@@ -31,7 +31,7 @@ Public NotInheritable Class FileReplaceForm
                 Dim Sorgum As String = "SELECT * FROM " & DataAccess.BuildQualifiedPath("webdatasonlukullananlar", "TABLE_PREFIX") & ""
                 Dim sonuc As DataTable = DataAccess2.FillDataTable(Sorgum, "\")
                 For Each row In sonuc.Rows
-                    Dim datayol As String = row("ResimAdi")
+                    Dim datayol As String = row("ResimAdi").ToString()
                     ' Rows with an empty ResimAdi are skipped without a log row.
                     If datayol.Length > 0 Then
                         Dim dataad As String = System.IO.Path.GetFileName(datayol)
@@ -69,7 +69,7 @@ Public NotInheritable Class FileReplaceForm
                 Dim Sorgum As String = "SELECT  * FROM  " & DataAccess.BuildQualifiedPath("webdatasonlarbasindakiler", "TABLE_PREFIX") & ""
                 Dim sonuc As DataTable = DataAccess2.FillDataTable(Sorgum, "\")
                 For Each row In sonuc.Rows
-                    Dim datayol As String = row("ResimAdi")
+                    Dim datayol As String = row("ResimAdi").ToString()
                     If datayol.Length > 0 Then
                         Dim dataad As String = System.IO.Path.GetFileName(datayol)
                         Dim hedefdosya As String = AppHelper.CombinePathSegments(PathEditControl.Text, dataad)
@@ -98,7 +98,7 @@ Public NotInheritable Class FileReplaceForm
                 Dim Sorgum As String = "SELECT * FROM " & DataAccess.BuildQualifiedPath("webdatasonlukullananlar", "TABLE_PREFIX") & ""
                 Dim sonuc As DataTable = DataAccess2.FillDataTable(Sorgum, "\")
                 For Each row In sonuc.Rows
-                    Dim datayol As String = row("ResimAdi")
+                    Dim datayol As String = row("ResimAdi").ToString()
                     If datayol.Length > 0 Then
                         Dim dataad As String = System.IO.Path.GetFileName(datayol)
                         Dim hedefdosya As String = AppHelper.CombinePathSegments(PathEditControl.Text, dataad)
@@ -127,7 +127,7 @@ Public NotInheritable Class FileReplaceForm
                 Dim Sorgum As String = "SELECT  * FROM  " & DataAccess.BuildQualifiedPath("webdatasonlarbasindakiler", "TABLE_PREFIX") & ""
                 Dim sonuc As DataTable = DataAccess2.FillDataTable(Sorgum, "\")
                 For Each row In sonuc.Rows
-                    Dim datayol As String = row("ResimAdi")
+                    Dim datayol As String = row("ResimAdi").ToString()
                     If datayol.Length > 0 Then
                         Dim dataad As String = System.IO.Path.GetFileName(datayol)
                         Dim hedefdosya As String = AppHelper.CombinePathSegments(PathEditControl.Text, dataad)
@@ -152,8 +152,8 @@ Public NotInheritable Class FileReplaceForm
             End If
 
             ' The copies above happen at once, while the updates are only collected here. An
-            ' exception before this point, such as a null ResimAdi failing the String conversion,
-            ' leaves files copied but no row updated.
+            ' exception before this point, such as a failed copy, leaves files copied but no row
+            ' updated.
             If DataAccess2.RunScriptsWithProgressAndSql(Me, aktarilacakresimler, 30, ProgressBarControl, 0, False, Nothing, String.Empty, Nothing, True, String.Empty) = True Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(TranslationModule.Translate("Islemler Sona erdi." & vbCrLf)), FileGridViewControl, Nothing, String.Empty, True)
             If BackupCheckControl.Checked = True Then
                 ' BackupCheckControl gates the HTML rewrite. Only *.html files directly in the
@@ -181,16 +181,16 @@ Public NotInheritable Class FileReplaceForm
             Dim sw As StreamReader = New StreamReader(sourcefile, System.Text.Encoding.GetEncoding(kodtablosu))
             Dim alltext As String = sw.ReadToEnd()
             sw.Close()
-            ' Only the first "<img alt=" and the first " width=" in the file are used, so at most
+            ' Only the first "<img alt=" and the first " width=" after it are used, so at most
             ' one image per file is handled. A tag at position 0 fails the > 0 test and the file
             ' is left alone.
             Dim index1 As Integer = alltext.IndexOf("<img alt=")
-            Dim indexlast As Integer = alltext.IndexOf("""" & " width=")
+            Dim indexlast As Integer = alltext.IndexOf("""" & " width=", Math.Min(index1 + 17, alltext.Length))
             If index1 > 0 And indexlast > 0 Then
                 ' The path is taken to start 17 characters after "<img alt=", which fits markup
                 ' like <img alt="" src="PATH" width=. For index1 = 10 and indexlast = 40 that
-                ' reads 13 characters from position 27. If the first " width= comes before that
-                ' start, Substring throws and the catch below returns False.
+                ' reads 13 characters from position 27. The " width= is searched only from that
+                ' start onward.
                 Dim datayol As String = alltext.Substring(index1 + 17, indexlast - index1 - 17)
                 Dim datadosya As String = System.IO.Path.GetFileName(datayol)
                 Dim hedefdosya As String = AppHelper.CombinePathSegments(PathEditControl.Text, datadosya)
