@@ -83,7 +83,7 @@ Public NotInheritable Class FileScanForm
                     _Sizeinternal += _TotalFileSize
 
                     TotalSizeLabel.Text = TranslationModule.Translate("ID00150-Byte") & AppHelper.FormatByteSize(_TotalByte)
-                    ProcessedSizeLabel.Text = "ID00151-Total" & AppHelper.FormatByteSize(_Sizeinternal)
+                    ProcessedSizeLabel.Text = TranslationModule.Translate("ID00151-Total") & AppHelper.FormatByteSize(_Sizeinternal)
 
                     GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate("ID00319-File {0}, maka total byte {1}, total kilobyte {2}"), strFile, AppHelper.FormatByteSize(_Filesize), AppHelper.FormatByteSize(_TotalFileSize)), FileGridView, Nothing, String.Empty, False)
                 Next
