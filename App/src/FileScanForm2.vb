@@ -153,8 +153,8 @@ Public NotInheritable Class FileScanForm2
                     ElseIf line.IndexOf(".i_soundfile:") > -1 Then
                         LinkCountEdit.EditValue += 1
                         startIndex = line.IndexOf(".i_soundfile:")
-                        endIndex = line.IndexOf(CallerVerifier.GetString2(-1144128551), startIndex + 12)
-                        fileName = line.Substring(startIndex + 12, endIndex - startIndex - 12)
+                        endIndex = line.IndexOf(CallerVerifier.GetString2(-1144128551), startIndex + 13)
+                        fileName = line.Substring(startIndex + 13, endIndex - startIndex - 13)
                         ' A line ending in "//" continues on the next line. ExtractValue consumes
                         ' that line, so it is neither counted in PageCountEdit nor searched for
                         ' markers. Trailing spaces on the untrimmed line stop this check from
@@ -351,6 +351,7 @@ Public NotInheritable Class FileScanForm2
                 ' Cleared only after a successful write, so a failed save keeps the list. The next
                 ' save holds only what was scanned since.
                 fileList.Clear()
+                SaveFilesButton.Text = CallerVerifier.GetString2(-1143494511) + fileList.Count.ToString
                 AppHelper.OpenFileIfNotEmpty(fileName)
             End If
         Catch ex As Exception
@@ -371,6 +372,7 @@ Public NotInheritable Class FileScanForm2
             ' repeats that Distinct removes here.
             AppHelper.WriteLinesToFile(fileName, pageList.Distinct.ToList)
             pageList.Clear()
+            SavePagesButton.Text = CallerVerifier.GetString2(-1143494172) + pageList.Count.ToString
             AppHelper.OpenFileIfNotEmpty(fileName)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144940455) + ex.Message.ToString, 10000)
@@ -387,6 +389,7 @@ Public NotInheritable Class FileScanForm2
             linkList.Sort()
             AppHelper.WriteLinesToFile(fileName, linkList.Distinct.ToList)
             linkList.Clear()
+            SaveLinksButton.Text = CallerVerifier.GetString2(-1143494638) + linkList.Count.ToString
             AppHelper.OpenFileIfNotEmpty(fileName)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144940455) + ex.Message.ToString, 10000)
