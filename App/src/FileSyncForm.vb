@@ -77,11 +77,13 @@ Public NotInheritable Class FileSyncForm
             If WinScpTransfer.DefaultSettings.LastMessage <> String.Empty Then
                 XtraMessageBox.Show(WinScpTransfer.DefaultSettings.LastMessage, TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             If WinScpTransfer.DefaultSettings.StatusCode <> 1 Then
                 XtraMessageBox.Show("Koneksi FTP belum aktif. Mohon periksa pengaturan di menu Preferensi. Aplikasi akan menutup", "Peringatan", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' StatusFlag names the site folder on the server and the workbook and archive files in
@@ -89,6 +91,7 @@ Public NotInheritable Class FileSyncForm
             If WinScpTransfer.DefaultSettings.StatusFlag.Length = 0 Then
                 XtraMessageBox.Show("Kode Site Belum Di Isi. Mohon Isi Terlebih Dahulu Di Menu Peferensi. Aplikasi Akan Menutup", "Peringatan", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' Called directly to rebuild the grid and fill it from the server and the local
@@ -270,9 +273,8 @@ Public NotInheritable Class FileSyncForm
                     If Path.GetFileNameWithoutExtension(Me.FileGridView.GetRowCellDisplayText(i, "Nama File")) = Path.GetFileNameWithoutExtension(localFile) Then
                         Me.FileGridView.BeginDataUpdate()
                         Dim info As FileInfo = My.Computer.FileSystem.GetFileInfo(localFile)
-                        ' Local rows show the last access time, while server rows show the last
-                        ' write time.
-                        Me.FileGridView.SetRowCellValue(i, Me.FileGridView.Columns("Tanggal"), info.LastAccessTime)
+                        ' Local rows show the last write time, as server rows do.
+                        Me.FileGridView.SetRowCellValue(i, Me.FileGridView.Columns("Tanggal"), info.LastWriteTime)
                         ' Size is shown in KB, so 2048000 bytes gives 2000.
                         Me.FileGridView.SetRowCellValue(i, Me.FileGridView.Columns("Size"), info.Length / 1024)
                         Me.FileGridView.SetRowCellValue(i, Me.FileGridView.Columns("Versi"), "Local")
@@ -391,6 +393,7 @@ Public NotInheritable Class FileSyncForm
                     tableColumns = DataAccess2.GetTableMetadata(tableName, fileNameDiStandar, String.Empty)
                     If tableColumns.Columns Is Nothing Then
                         XtraMessageBox.Show(TranslationModule.Translate("Produk Import adalah Nothing, file tidak terimport dengan benar"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
                     End If
                     Dim columnValues As Object() = tableColumns.Columns.ToArray()
                     tableColumnNames = columnValues.Select(Function(s) s.ToString()).ToList()
@@ -430,6 +433,7 @@ Public NotInheritable Class FileSyncForm
 
                     If sourceTable Is Nothing Then
                         LogList.Items.Insert(0, "Gagal mereset field " & tableName)
+                        Exit Sub
                     End If
 
                     If sourceTable.Rows.Count > 0 Then
@@ -462,7 +466,7 @@ Public NotInheritable Class FileSyncForm
                     scripts.AddRange(extraScripts)
                     StatusLabel.Text = "Total script : " & scripts.Count.ToString() & " baris"
                     LogList.Items.Insert(0, "Total script : " & scripts.Count.ToString() & " baris")
-                    ' The result is only logged. In both cases the workbook is still zipped and
+                    ' On failure the export stops here, so the workbook is not zipped or
                     ' uploaded below.
                     If DataAccess2.RunScriptsWithProgress(Me, scripts, fileNameDiStandar, String.Empty, Me.ProgressBar, 300, False) Then
                         LogList.Items.Insert(0, "Proses update data berhasil")
@@ -470,6 +474,7 @@ Public NotInheritable Class FileSyncForm
                     Else
                         LogList.Items.Insert(0, "Proses update data gagal")
                         GridHelper.ShowErrorAlert("Proses update data gagal", 5000)
+                        Exit Sub
                     End If
                 End If
             Else
@@ -584,10 +589,9 @@ Public NotInheritable Class FileSyncForm
                 fileNameDiUpdate = AppHelper.CombineUrlSegments(WinScpTransfer.DefaultSettings.RemoteDirectory, WinScpTransfer.DefaultSettings.StatusFlag)
                 If WinScpTransfer.UploadFiles(fileNameDiUpdate, New List(Of String)(New String() {zipFile}), Nothing, True, LogList, ProgressBar) Then
                     LogList.Items.Insert(0, "Success Upload File Update")
-                    ' fileNameDiStandar is assigned only in ImportButton_Click, so this expects an
-                    ' export earlier in the same session.
-                    My.Computer.FileSystem.DeleteFile(fileNameDiStandar)
-                    LogList.Items.Insert(0, "File berhasil didelete " & Path.GetFileName(fileNameDiStandar))
+                    ' The uploaded archive is removed from dirUpdate.
+                    My.Computer.FileSystem.DeleteFile(zipFile)
+                    LogList.Items.Insert(0, "File berhasil didelete " & Path.GetFileName(zipFile))
                     RefreshButton_Click(Nothing, Nothing)
                 End If
             Else
