@@ -98,51 +98,57 @@ Public NotInheritable Class FileUtilities
             Dim header2 As String
             If DataAccess.IsLocalMode = True Then
                 Dim reader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.SelectCommand, query, True)
-                If reader.HasRows = True Then
-                    reader.Read()
-                    timestamp = CDate(reader("Timestamp"))
-                    channel = CStr(reader("Kanal"))
-                    senderName = CStr(reader("Sender"))
-                    header1 = CStr(reader("Header1"))
-                    recipient = CStr(reader("Empfänger"))
-                    header2 = CStr(reader("Header2"))
-                    ' The first line holds only four fields, with the timestamp formatted as
-                    ' MMdd_HHmm. The thread lines below hold seven fields, and their timestamp
-                    ' uses the default string form.
-                    line = Format(reader("Timestamp"), "MMdd_HHmm") & separator & reader("Kanal") & separator & reader("Sender") & separator & reader("Header1")
-                Else
-                    XtraMessageBox.Show(TranslationModule.Translate("Kanaldaten nicht gefunden"), TranslationModule.Translate("MyApp"), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
-                    Return False
-                End If
-                reader.Close()
-                reader = Nothing
+                Try
+                    If reader.HasRows = True Then
+                        reader.Read()
+                        timestamp = CDate(reader("Timestamp"))
+                        channel = CStr(reader("Kanal"))
+                        senderName = CStr(reader("Sender"))
+                        header1 = CStr(reader("Header1"))
+                        recipient = CStr(reader("Empfänger"))
+                        header2 = CStr(reader("Header2"))
+                        ' The first line holds only four fields, with the timestamp formatted as
+                        ' MMdd_HHmm. The thread lines below hold seven fields, and their timestamp
+                        ' uses the default string form.
+                        line = Format(reader("Timestamp"), "MMdd_HHmm") & separator & reader("Kanal") & separator & reader("Sender") & separator & reader("Header1")
+                    Else
+                        XtraMessageBox.Show(TranslationModule.Translate("Kanaldaten nicht gefunden"), TranslationModule.Translate("MyApp"), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+                        Return False
+                    End If
+                Finally
+                    reader.Close()
+                    reader = Nothing
+                End Try
             Else
                 Dim oleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, query, True)
-                If oleReader.HasRows = True Then
-                    oleReader.Read()
-                    timestamp = CDate(oleReader("Timestamp"))
-                    channel = CStr(oleReader("Kanal"))
-                    senderName = CStr(oleReader("Sender"))
-                    header1 = CStr(oleReader("Header1"))
-                    recipient = CStr(oleReader("Empfänger"))
-                    header2 = CStr(oleReader("Header2"))
-                    line = Format(oleReader("Timestamp"), "MMdd_HHmm") & separator & oleReader("Kanal") & separator & oleReader("Sender") & separator & oleReader("Header1")
-                Else
-                    XtraMessageBox.Show(TranslationModule.Translate("Kanaldaten nicht gefunden"), TranslationModule.Translate("MyApp"), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
-                    Return False
-                End If
-                oleReader.Close()
-                oleReader = Nothing
+                Try
+                    If oleReader.HasRows = True Then
+                        oleReader.Read()
+                        timestamp = CDate(oleReader("Timestamp"))
+                        channel = CStr(oleReader("Kanal"))
+                        senderName = CStr(oleReader("Sender"))
+                        header1 = CStr(oleReader("Header1"))
+                        recipient = CStr(oleReader("Empfänger"))
+                        header2 = CStr(oleReader("Header2"))
+                        line = Format(oleReader("Timestamp"), "MMdd_HHmm") & separator & oleReader("Kanal") & separator & oleReader("Sender") & separator & oleReader("Header1")
+                    Else
+                        XtraMessageBox.Show(TranslationModule.Translate("Kanaldaten nicht gefunden"), TranslationModule.Translate("MyApp"), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Exclamation)
+                        Return False
+                    End If
+                Finally
+                    oleReader.Close()
+                    oleReader = Nothing
+                End Try
             End If
 
             ' Rows are sorted by id, so the file lines follow id order.
             query = "select * from Kana_Kana where einzelKolonneInec=" & recordId.ToString & " order by id "
             threadTable = DataAccess2.FillDataTable(query, "OrderBy id")
-            threadTable.PrimaryKey = New DataColumn() {threadTable.Columns("id")}
             If threadTable Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Thread nicht gefunden:") & " " & CStr(recordId), TranslationModule.Translate("MyApp"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Return False
             End If
+            threadTable.PrimaryKey = New DataColumn() {threadTable.Columns("id")}
             fileName = "Mail"
 
             ' Builds the file name from the header fields. For example, a timestamp of 2 March
@@ -162,20 +168,24 @@ Public NotInheritable Class FileUtilities
             ' Characters not in windows-1252 are written as "?".
             Dim fileEncoding As Encoding = Encoding.GetEncoding("windows-1252")
             stream = New FileStream(fileName, FileMode.Create)
-            writer = New StreamWriter(stream, fileEncoding)
+            Try
+                writer = New StreamWriter(stream, fileEncoding)
 
-            writer.WriteLine(line)
-            For Each row As DataRow In threadTable.Rows
-                line = row("Timestamp") & separator & row("Kanal") & separator
-                line += row("Header1") & separator & row("Header2") & separator
-                line += row("Sender") & separator & row("Empfänger") & separator & AppHelper.ToStringOrEmpty(row("Text"))
                 writer.WriteLine(line)
-            Next
-            ' The writer is flushed before the stream is closed because closing the FileStream
-            ' directly does not push out text still buffered in the StreamWriter.
-            writer.Flush()
-            stream.Flush()
-            stream.Close()
+                For Each row As DataRow In threadTable.Rows
+                    line = row("Timestamp") & separator & row("Kanal") & separator
+                    line += row("Header1") & separator & row("Header2") & separator
+                    line += row("Sender") & separator & row("Empfänger") & separator & AppHelper.ToStringOrEmpty(row("Text"))
+                    writer.WriteLine(line)
+                Next
+                ' The writer is flushed before the stream is closed because closing the FileStream
+                ' directly does not push out text still buffered in the StreamWriter.
+                writer.Flush()
+                stream.Flush()
+                stream.Close()
+            Finally
+                stream.Close()
+            End Try
             If openAfterExport = True Then
                 AppHelper.OpenFileWithSplash(fileName)
             End If
@@ -205,6 +215,7 @@ Public NotInheritable Class FileUtilities
             ' The Catch below reports it.
             If source.Width <= maxWidth And source.Height <= maxHeight Then
                 If Not keepSmaller Then
+                    source.Dispose()
                     Return
                 Else
 
@@ -258,6 +269,7 @@ Public NotInheritable Class FileUtilities
 
         If source.Width <= maxWidth And source.Height <= maxHeight Then
             If Not keepSmaller Then
+                source.Dispose()
                 Return
             Else
                 maxWidth = source.Width
