@@ -51,7 +51,7 @@ Public NotInheritable Class FolderCreatorForm
                                     ' Single quotes in the path are doubled so it stays inside the
                                     ' SQL string literal, so a folder named O'Neil is sent as
                                     ' 'O''Neil'.
-                                    query = "Exce sp_CreateBackup " & db.ToString.Trim & ", '" & PUserPath.Replace("'", "''") & "', " & sqlStatementReader("ProfileID").ToString & ", 1"
+                                    query = "Exec sp_CreateBackup " & db.ToString.Trim & ", '" & PUserPath.Replace("'", "''") & "', " & sqlStatementReader("ProfileID").ToString & ", 1"
                                     ' The counter is set to zero before every backup call, so no
                                     ' value carries over from the previous database.
                                     cnt = 0
@@ -76,7 +76,7 @@ Public NotInheritable Class FolderCreatorForm
                                 For db = 1 To adoStatementReader("DB_Count")
                                     PUserPath = AppHelper.CombinePathSegments(PPath, AppHelper.ReplaceKnownTokens(CStr(adoStatementReader("DB_path_" & db.ToString.Trim)), "_"))
                                     If Not Directory.Exists(PUserPath) Then My.Computer.FileSystem.CreateDirectory(PUserPath)
-                                    query = "Exce sp_CreateBackup " & db.ToString.Trim & ", '" & PUserPath.Replace("'", "''") & "', " & adoStatementReader("ProfileID").ToString & ", 1"
+                                    query = "Exec sp_CreateBackup " & db.ToString.Trim & ", '" & PUserPath.Replace("'", "''") & "', " & adoStatementReader("ProfileID").ToString & ", 1"
                                     cnt = 0
                                     DataAccess2.ExecuteNonQueryWithProgress(query, String.Empty, cnt, 30)
                                 Next
@@ -93,6 +93,9 @@ Public NotInheritable Class FolderCreatorForm
             ' Any failure stops the remaining profiles, and folders made before the failure are
             ' kept.
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Внимание"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If sqlStatementReader IsNot Nothing Then sqlStatementReader.Close()
+            If adoStatementReader IsNot Nothing Then adoStatementReader.Close()
         End Try
     End Sub
 
