@@ -22,66 +22,74 @@ Public NotInheritable Class FolderExportForm
                 If DataAccess.IsDirty Then
                     Dim CmdStr As String = "select * from db_name order by id_name"
                     Dim drv_db As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, CmdStr, True)
-                    If (drv_db.HasRows) Then
-                        While drv_db.Read
-                            If CBool(drv_db("aktif")) = True Then
-                                'Replicate To Main
-                                Dim path_db As String = AppHelper.CombinePathSegments(TxtSrcFolder.Text, AppHelper.ReplaceKnownTokens(drv_db("nm_hearder"), CallerVerifier.GetString2(-1144076964)))
-                                If Not Directory.Exists(path_db) Then
-                                    My.Computer.FileSystem.CreateDirectory(path_db)
-                                End If
-                                ''
-                                For i = 1 To drv_db("capacity")
-
-                                    ' Column names are built from the loop index, so i = 2 reads
-                                    ' "file_name2"; capacity sets how many of these columns each
-                                    ' row uses, and a capacity of 0 creates no file folders and
-                                    ' runs no backups.
-                                    Dim path_bak As String = AppHelper.CombinePathSegments(path_db, AppHelper.ReplaceKnownTokens(drv_db("file_name" & i.ToString.Trim), CallerVerifier.GetString2(-1144076964)))
-                                    If Not Directory.Exists(path_bak) Then
-                                        My.Computer.FileSystem.CreateDirectory(path_bak)
+                    Try
+                        If (drv_db.HasRows) Then
+                            While drv_db.Read
+                                If CBool(drv_db("aktif")) = True Then
+                                    'Replicate To Main
+                                    Dim path_db As String = AppHelper.CombinePathSegments(TxtSrcFolder.Text, AppHelper.ReplaceKnownTokens(drv_db("nm_hearder"), CallerVerifier.GetString2(-1144076964)))
+                                    If Not Directory.Exists(path_db) Then
+                                        My.Computer.FileSystem.CreateDirectory(path_db)
                                     End If
-                                    '
-                                    CmdStr = CallerVerifier.GetString2(-1144373647) + i.ToString.Trim + CallerVerifier.GetString2(-1144374290) + path_bak + CallerVerifier.GetString2(-1144099705) + drv_db("id_name").ToString + CallerVerifier.GetString2(-1144100262)
-                                    DataAccess2.ExecuteNonQueryWithProgress(CmdStr, String.Empty, 0, 30)
-                                Next
+                                    ''
+                                    For i = 1 To drv_db("capacity")
 
-                            End If
-                        End While
-                        drv_db.Close()
-                        drv_db = Nothing
-                    End If
+                                        ' Column names are built from the loop index, so i = 2 reads
+                                        ' "file_name2"; capacity sets how many of these columns each
+                                        ' row uses, and a capacity of 0 creates no file folders and
+                                        ' runs no backups.
+                                        Dim path_bak As String = AppHelper.CombinePathSegments(path_db, AppHelper.ReplaceKnownTokens(drv_db("file_name" & i.ToString.Trim), CallerVerifier.GetString2(-1144076964)))
+                                        If Not Directory.Exists(path_bak) Then
+                                            My.Computer.FileSystem.CreateDirectory(path_bak)
+                                        End If
+                                        '
+                                        CmdStr = CallerVerifier.GetString2(-1144373647) + i.ToString.Trim + CallerVerifier.GetString2(-1144374290) + path_bak + CallerVerifier.GetString2(-1144099705) + drv_db("id_name").ToString + CallerVerifier.GetString2(-1144100262)
+                                        DataAccess2.ExecuteNonQueryWithProgress(CmdStr, String.Empty, 0, 30)
+                                    Next
+
+                                End If
+                            End While
+                            drv_db.Close()
+                            drv_db = Nothing
+                        End If
+                    Finally
+                        If drv_db IsNot Nothing Then drv_db.Close()
+                    End Try
                 Else
                     Dim CmdStr As String = "select * from db_name order by id_name"
                     Dim drv_db As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, CmdStr, True)
-                    If (drv_db.HasRows) Then
-                        While drv_db.Read
-                            ' A null "aktif" makes CBool throw, which ends the whole run at the
-                            ' Catch.
-                            If CBool(drv_db("aktif")) = True Then
-                                'Replicate To Main
-                                Dim path_db As String = AppHelper.CombinePathSegments(TxtSrcFolder.Text, AppHelper.ReplaceKnownTokens(drv_db("nm_hearder"), CallerVerifier.GetString2(-1144076964)))
-                                ' CreateDirectory also creates any missing parent folders.
-                                If Not Directory.Exists(path_db) Then
-                                    My.Computer.FileSystem.CreateDirectory(path_db)
-                                End If
-                                ''
-                                For i = 1 To drv_db("capacity")
-
-                                    Dim path_bak As String = AppHelper.CombinePathSegments(path_db, AppHelper.ReplaceKnownTokens(drv_db("file_name" & i.ToString.Trim), CallerVerifier.GetString2(-1144076964)))
-                                    If Not Directory.Exists(path_bak) Then
-                                        My.Computer.FileSystem.CreateDirectory(path_bak)
+                    Try
+                        If (drv_db.HasRows) Then
+                            While drv_db.Read
+                                ' A null "aktif" makes CBool throw, which ends the whole run at the
+                                ' Catch.
+                                If CBool(drv_db("aktif")) = True Then
+                                    'Replicate To Main
+                                    Dim path_db As String = AppHelper.CombinePathSegments(TxtSrcFolder.Text, AppHelper.ReplaceKnownTokens(drv_db("nm_hearder"), CallerVerifier.GetString2(-1144076964)))
+                                    ' CreateDirectory also creates any missing parent folders.
+                                    If Not Directory.Exists(path_db) Then
+                                        My.Computer.FileSystem.CreateDirectory(path_db)
                                     End If
-                                    '
-                                    CmdStr = CallerVerifier.GetString2(-1144373647) + i.ToString.Trim + CallerVerifier.GetString2(-1144374290) + path_bak + CallerVerifier.GetString2(-1144099705) + drv_db("id_name").ToString + CallerVerifier.GetString2(-1144100262)
-                                    DataAccess2.ExecuteNonQueryWithProgress(CmdStr, String.Empty, 0, 30)
-                                Next
+                                    ''
+                                    For i = 1 To drv_db("capacity")
 
-                            End If
-                        End While
-                        drv_db.Close()
-                        drv_db = Nothing
-                    End If
+                                        Dim path_bak As String = AppHelper.CombinePathSegments(path_db, AppHelper.ReplaceKnownTokens(drv_db("file_name" & i.ToString.Trim), CallerVerifier.GetString2(-1144076964)))
+                                        If Not Directory.Exists(path_bak) Then
+                                            My.Computer.FileSystem.CreateDirectory(path_bak)
+                                        End If
+                                        '
+                                        CmdStr = CallerVerifier.GetString2(-1144373647) + i.ToString.Trim + CallerVerifier.GetString2(-1144374290) + path_bak + CallerVerifier.GetString2(-1144099705) + drv_db("id_name").ToString + CallerVerifier.GetString2(-1144100262)
+                                        DataAccess2.ExecuteNonQueryWithProgress(CmdStr, String.Empty, 0, 30)
+                                    Next
+
+                                End If
+                            End While
+                            drv_db.Close()
+                            drv_db = Nothing
+                        End If
+                    Finally
+                        If drv_db IsNot Nothing Then drv_db.Close()
+                    End Try
                 End If
 
                 ' This shows even when no row was active.
