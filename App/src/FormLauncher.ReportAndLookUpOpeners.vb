@@ -174,6 +174,7 @@ Partial Module FormLauncher
             Dim editorForm As New EntryEditorForm2(True, 0, False, Nothing, Nothing, String.Empty, Nothing, Nothing, searchLookUp, CallerVerifier.GetString2(-1144101327), flag, repositoryLookUp, mode)
             editorForm.Show()
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ownerForm.Cursor = Cursors.Arrow
         End Try
@@ -230,6 +231,7 @@ Partial Module FormLauncher
             ownerForm.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ownerForm.Cursor = Cursors.Arrow
         End Try
@@ -250,6 +252,7 @@ Partial Module FormLauncher
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143288322)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ownerForm.Cursor = Cursors.Arrow
         End Try
@@ -276,6 +279,7 @@ Partial Module FormLauncher
             ownerForm.AddOwnedForm(gridForm)
             gridForm.Show()
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -291,6 +295,7 @@ Partial Module FormLauncher
             ownerForm.AddOwnedForm(entryForm)
             entryForm.Show()
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ownerForm.Cursor = Cursors.Arrow
         End Try
@@ -311,6 +316,7 @@ Partial Module FormLauncher
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143288322)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ownerForm.Cursor = Cursors.Arrow
         End Try
