@@ -95,7 +95,8 @@ Partial Module FormLauncher
             Dim frm = New RecordGridForm33(True, 0, False, Nothing, Nothing, String.Empty, Nothing, Nothing, repositoryLookUp, lookUpEdit)
             owner.AddOwnedForm(frm)
             frm.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             owner.Cursor = Cursors.Arrow
         End Try
@@ -128,7 +129,8 @@ Partial Module FormLauncher
             Else
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143288322)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             owner.Cursor = Cursors.Arrow
         End Try
@@ -136,8 +138,8 @@ Partial Module FormLauncher
 
     ''' <summary>
     ''' Builds a preview query whose base condition joins a fixed prefix to
-    ''' DataAccess.ExportFolderName. It uses the same edition check as the lookup launchers. Unlike
-    ''' the other previews, an exception here is discarded with no alert.
+    ''' DataAccess.ExportFolderName. It uses the same edition check as the lookup launchers. As in
+    ''' the other previews, an exception here is reported by the timed alert.
     ''' </summary>
     Public Sub OpenHtmlPreview(owner As XtraForm, ByVal filter As String, _
                          caption As String, _
@@ -170,7 +172,8 @@ Partial Module FormLauncher
             Dim frm As New GridListForm(DataAccess.ControlTypeName, caption, 1024, 728, layout, CallerVerifier.GetString2(-1144099316), True, True, True, True, True, True, True, True, True)
             owner.AddOwnedForm(frm)
             frm.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
