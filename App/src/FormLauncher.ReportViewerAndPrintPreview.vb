@@ -100,6 +100,7 @@ Partial Module FormLauncher
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143288322)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -118,6 +119,7 @@ Partial Module FormLauncher
                 filterForm.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
