@@ -140,7 +140,8 @@ Partial Module FormLauncher
 			Dim gridForm As New GridReportForm2(DataAccess.ControlTypeName, caption, 1024, 728, viewSettings, CallerVerifier.GetString2(-1144260941), True, True, True, True, True, True, True, True, True)
 			ownerForm.AddOwnedForm(gridForm)
 			gridForm.Show()
-		Catch
+		Catch ex As Exception
+			GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 		Finally
 			SplashScreenManager.CloseForm(False)
 		End Try
@@ -244,7 +245,8 @@ Partial Module FormLauncher
 			Dim batchForm As New BatchProcessForm2(True, 0, False, Nothing, Nothing, String.Empty, Nothing, Nothing)
 			ownerForm.AddOwnedForm(batchForm)
 			batchForm.Show()
-		Catch
+		Catch ex As Exception
+			GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 		Finally
 			ownerForm.Cursor = Cursors.Arrow
 		End Try
