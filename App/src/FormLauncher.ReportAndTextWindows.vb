@@ -18,7 +18,8 @@ Partial Friend Module FormLauncher
             ' created, not when it closes.
             parentForm.AddOwnedForm(editor)
             editor.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             parentForm.Cursor = Cursors.Arrow
         End Try
@@ -41,7 +42,8 @@ Partial Friend Module FormLauncher
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143288322)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             parentForm.Cursor = Cursors.Arrow
         End Try
@@ -199,7 +201,8 @@ Partial Friend Module FormLauncher
             Dim Scheda As New DataGridForm40(DataAccess.ControlTypeName, sourceName, 1024, 728, AdditionalFunction, CallerVerifier.GetString2(-1144260941), True, True, True, True, True, True, True, True, True)
             parentForm.AddOwnedForm(Scheda)
             Scheda.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' Finally runs whether the window opened or the build failed, so the wait form is
             ' always taken down.
@@ -280,7 +283,8 @@ Partial Friend Module FormLauncher
             Dim editor As New RecordEditorForm5(CallerVerifier.GetString2(-1143440453), CallerVerifier.GetString2(-1144101327), String.Empty, CallerVerifier.GetString2(-1144004860), True, True, True, Nothing, firstId, secondId, filter, mode)
             parentForm.AddOwnedForm(editor)
             editor.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
