@@ -65,7 +65,8 @@ Partial Module FormLauncher
             Dim browserForm As New DataBrowserForm(True, 0, False, Nothing, Nothing, String.Empty, Nothing, Nothing, repositoryEdit, lookUpEdit)
             ownerForm.AddOwnedForm(browserForm)
             browserForm.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Eroare: " & ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -85,9 +86,11 @@ Partial Module FormLauncher
                 ownerForm.AddOwnedForm(browserForm)
                 browserForm.Show()
             Else
+                SplashScreenManager.CloseForm(False)
                 XtraMessageBox.Show(TranslationModule.Translate("Nici un client selectat"), TranslationModule.Translate("Avertizment"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Eroare: " & ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -119,8 +122,8 @@ Partial Module FormLauncher
                 Dim editorForm As New EntryEditorForm3(False, "Club", recordId, gridControl, gridView, keyName)
                 ownerForm.AddOwnedForm(editorForm)
                 editorForm.Show()
-                ' This close must stay after Show, because this method has no Finally that closes
-                ' the wait form.
+                ' This close runs after Show. The Finally also closes the wait form when an
+                ' error skips this line.
                 SplashScreenManager.CloseForm(False)
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Nici un client selectat"), TranslationModule.Translate("Avertizment"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -128,6 +131,7 @@ Partial Module FormLauncher
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Eroare: " & ex.Message.ToString, 10000)
         Finally
+            SplashScreenManager.CloseForm(False)
         End Try
     End Sub
 
@@ -143,10 +147,13 @@ Partial Module FormLauncher
             ' This filter is fixed, so with both values empty the title becomes prefix & " and
             ' Dosar funerar" & suffix.
             filter = "Dosar funerar"
-            ' When IsDirty is False this line leaves ControlTypeName unchanged. The parts below
-            ' are then appended to whatever title this module-wide field still holds from an
-            ' earlier call.
-            If DataAccess.IsDirty Then DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143463014)
+            ' When IsDirty is False the title starts empty, so nothing this module-wide field
+            ' still holds from an earlier call carries over.
+            If DataAccess.IsDirty Then
+                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143463014)
+            Else
+                DataAccess.ControlTypeName = String.Empty
+            End If
             If primaryValue.Length > 0 Then
                 DataAccess.ControlTypeName = DataAccess.ControlTypeName & DataAccess.BuildWhereClause(filter, primaryValue, True, CallerVerifier.GetString2(-1144148584), CallerVerifier.GetString2(-1144148586))
             ElseIf secondaryValue.Length > 0 Then
@@ -174,9 +181,12 @@ Partial Module FormLauncher
             SplashScreenManager.ShowForm(ownerForm, GetType(WaitForm), True, True, False)
             Dim url As String = String.Empty
             filter = "Dosar funerar"
-            ' Same rule as in OpenChartPreview: without IsDirty the earlier ControlTypeName is
-            ' kept and extended.
-            If DataAccess.IsDirty Then DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143459703)
+            ' Same rule as in OpenChartPreview: without IsDirty the title starts empty.
+            If DataAccess.IsDirty Then
+                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143459703)
+            Else
+                DataAccess.ControlTypeName = String.Empty
+            End If
             If primaryValue.Length > 0 Then
                 DataAccess.ControlTypeName = DataAccess.ControlTypeName & DataAccess.BuildWhereClause(filter, primaryValue, True, CallerVerifier.GetString2(-1144148584), CallerVerifier.GetString2(-1144148586))
             ElseIf secondaryValue.Length > 0 Then
@@ -203,9 +213,12 @@ Partial Module FormLauncher
             SplashScreenManager.ShowForm(ownerForm, GetType(WaitForm), True, True, False)
             Dim url As String = String.Empty
             filter = "Dosar funerar"
-            ' Same rule as in OpenChartPreview: without IsDirty the earlier ControlTypeName is
-            ' kept and extended.
-            If DataAccess.IsDirty Then DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143457162)
+            ' Same rule as in OpenChartPreview: without IsDirty the title starts empty.
+            If DataAccess.IsDirty Then
+                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143457162)
+            Else
+                DataAccess.ControlTypeName = String.Empty
+            End If
             If primaryValue.Length > 0 Then
                 DataAccess.ControlTypeName = DataAccess.ControlTypeName & DataAccess.BuildWhereClause(filter, primaryValue, True, CallerVerifier.GetString2(-1144148584), CallerVerifier.GetString2(-1144148586))
             ElseIf secondaryValue.Length > 0 Then
