@@ -153,15 +153,15 @@ Partial Module FormLauncher
                     "WHERE ({0}.Price_List_disabled = 0) AND ((select SALE_PRICE_ID from {1} where cust_id ='{2}'))={0}.Price_List_ID",
                     DataAccess.BuildQualifiedPath("Price_List", String.Empty),
                     DataAccess.BuildQualifiedPath("Customer", String.Empty),
-                    Replace(CStr(settings.PriceListId()), "'", "''"))
+                    Replace(CStr(settings.CustomerId()), "'", "''"))
                 lookupCommand.CommandText = AppHelper.LastReportPath
                 DataAccess.CurrentReader = lookupCommand.ExecuteReader(CommandBehavior.SingleRow)
                 If DataAccess.CurrentReader.HasRows Then
                     Dim priceListTable As New DataTable
                     priceListTable.Load(DataAccess.CurrentReader)
                     settings.SetPriceListRow(priceListTable.Rows(0))
-                    DataAccess.CurrentReader.Close()
                 End If
+                DataAccess.CurrentReader.Close()
             End If
             insertCommand.Parameters("@Cust_ID").Value = settings.CustomerId()
             insertCommand.Parameters("@Price_List_Id").Value = settings.PriceListId()
@@ -194,7 +194,7 @@ Partial Module FormLauncher
             insertCommand.Parameters("@fe_Price_NoVat").Value = priceNoVat
             insertCommand.Parameters("@fe_Price_Vat").Value = priceVat
             insertCommand.Parameters("@fe_Line_gross").Value = lineGross
-            insertCommand.Parameters("@fe_Line_Net_After_Discount").Value = vatAmount
+            insertCommand.Parameters("@fe_Line_Net_After_Discount").Value = netAfterDiscount
             insertCommand.Parameters("@fe_Line_total").Value = lineTotal
             insertCommand.Parameters("@fe_Discount_1").Value = discountPercent
             insertCommand.Parameters("@fe_Discount_Amount_1").Value = discountAmount
@@ -237,12 +237,14 @@ Partial Module FormLauncher
             AppHelper.LastReportPath = "Update fetched_entry_detail  Set  fe_primary_report = 1  Where  fe_id  = " & entryId.ToString & ""
             command.CommandText = AppHelper.LastReportPath
             command.ExecuteNonQuery()
-            AppHelper.LastReportPath = "Update fetched_entry_detail  Set  temp_qty_detail = 1"
+            command.Parameters.AddWithValue("@fe_mdn", entryId)
+            AppHelper.LastReportPath = "Update fetched_entry_detail  Set  temp_qty_detail = 1 Where fe_mdn = @fe_mdn"
             command.CommandText = AppHelper.LastReportPath
             command.ExecuteNonQuery()
-            AppHelper.LastReportPath = "Update fetched_entry_detail Set temp_sn_qty=1"
+            AppHelper.LastReportPath = "Update fetched_entry_detail Set temp_sn_qty=1 Where fe_mdn = @fe_mdn"
             command.CommandText = AppHelper.LastReportPath
             command.ExecuteNonQuery()
+            command.Parameters.RemoveAt("@fe_mdn")
             AppHelper.LastReportPath = "Update fetched_entry_detail Set temp_disc_AFTER_VAT=0 Where fe_id = " & entryId.ToString & ""
             command.CommandText = AppHelper.LastReportPath
             command.ExecuteNonQuery()
@@ -292,7 +294,7 @@ Partial Module FormLauncher
         Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(connectionString, query, True)
         While reader.Read()
             columns.Fields.Add(BracketName(reader.Item(0).ToString))
-            If Not reader.Item(1).ToString.Contains(String.Empty) Then
+            If Not String.IsNullOrEmpty(reader.Item(1).ToString) Then
                 columns.Labels.Add(BracketName(reader.Item(0).ToString))
             Else
                 columns.Labels.Add(String.Empty)
@@ -309,7 +311,7 @@ Partial Module FormLauncher
 		                                                    from Options_Son POO 
 	                                                      LEFT JOIN Product p on
 		                                                    POO.PRODUCT_REF_NO =p.Product_Son_id 
-	                                                      WHERE p.Product_son_id In (" & codes & ")"
+	                                                      WHERE p.Product_Son_Code In (" & codes & ")"
         reader = DataAccess.ExecuteQueryReader(connectionString, query, True)
         While reader.Read()
             columns.Formats.Add(reader.Item(0).ToString)
@@ -352,8 +354,8 @@ Partial Module FormLauncher
             For index As Integer = 0 To columns.Labels.Count - 1
                 query += columns.Labels(index) & " "c & "Name: " & BracketName(columns.Alignments(index)) & " "c & ","
             Next
-            query = query.Remove(query.Length - 2, 1)
-            query = query + " from Product where Product_Son_Code in ('" + codes
+            query = query.Remove(query.Length - 1, 1)
+            query = query + " from Product where Product_Son_Code in ('" + codes + "')"
             Return query
         Catch
             Return String.Empty
@@ -411,7 +413,7 @@ Partial Module FormLauncher
 
     Public Sub ApplyParentColors(target As Control)
         target.BackColor = target.Parent.BackColor
-        target.ForeColor = target.Parent.BackColor
+        target.ForeColor = target.Parent.ForeColor
     End Sub
 
     Public Function GetLabelValue(label As ToolStripLabel) As Object
