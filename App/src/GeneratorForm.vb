@@ -77,6 +77,7 @@ Public Class GeneratorForm
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 Me.Close()
+                Exit Sub
 
             End If
 
