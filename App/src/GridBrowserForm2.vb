@@ -29,9 +29,11 @@ Public NotInheritable Class GridBrowserForm2
         MultiSelectItem.Visibility = GridHelper.BoolToIndex(bb6)
         MultiSelectModeItem.Visibility = GridHelper.BoolToIndex(bb7)
         ' The check handlers called during Load reapply MultiSelect and MultiSelectMode from
-        ' MultiSelectItem and MultiSelectModeItem, so bb8 and bb9 only last until the form loads.
+        ' MultiSelectItem and MultiSelectModeItem, so the items take bb8 and bb9 here.
         GridView.OptionsSelection.MultiSelect = bb8
         If bb9 Then GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect Else GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
+        MultiSelectItem.Checked = bb8
+        MultiSelectModeItem.Checked = bb9
         ' CShort throws an OverflowException when aa3 or aa4 is above 32767.
         FormLauncher.RestoreFormBounds(Me, CShort(aa3), CShort(aa4))
     End Sub
@@ -190,6 +192,7 @@ Public NotInheritable Class GridBrowserForm2
     End Sub
     Private Sub GridView_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles GridView.DoubleClick
         Dim linrgrid As DataRow = GridView.GetDataRow(GridView.FocusedRowHandle)
+        If linrgrid Is Nothing Then Return
         ' The focused row must have an "Id_" column that holds an integer.
         FormLauncher.OpenGridBrowser(Me, CInt(linrgrid("Id_")), GridControl, String.Empty, Nothing, False, Nothing, GridView, Nothing, Nothing)
     End Sub
@@ -215,6 +218,7 @@ Public NotInheritable Class GridBrowserForm2
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then ReloadGridData(Nothing, Nothing)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub GroupByItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles GroupByItem.ItemClick
