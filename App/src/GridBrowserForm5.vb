@@ -52,8 +52,8 @@ Public NotInheritable Class GridBrowserForm5
 
         ViewMenu.Visibility = GridHelper.BoolToIndex(ShowSalesTool)
 
-        FindPanelItem.Visibility = GridHelper.BoolToIndex(ShowGroupButton)
-        GroupPanelItem.Visibility = GridHelper.BoolToIndex(ShowGridSearchButton)
+        FindPanelItem.Visibility = GridHelper.BoolToIndex(ShowGridSearchButton)
+        GroupPanelItem.Visibility = GridHelper.BoolToIndex(ShowGroupButton)
         AutoFilterItem.Visibility = GridHelper.BoolToIndex(ShowGridFilterButton)
         FilterEditorItem.Visibility = GridHelper.BoolToIndex(ShowAddButton)
         MultiSelectItem.Visibility = GridHelper.BoolToIndex(ShowQuickModify)
@@ -67,6 +67,8 @@ Public NotInheritable Class GridBrowserForm5
         Else
             View.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
+        MultiSelectItem.Checked = ShowMultiSelect
+        MultiSelectModeItem.Checked = ShowEditCell
 
     End Sub
 
@@ -105,8 +107,8 @@ Public NotInheritable Class GridBrowserForm5
             GroupPanelItem_CheckedChanged(Nothing, Nothing)
             AutoFilterItem_CheckedChanged(Nothing, Nothing)
             MultiSelectModeItem_CheckedChanged(Nothing, Nothing)
-            ' This resets MultiSelect and MultiSelectMode from the check items, replacing the
-            ' values the constructor set.
+            ' This resets MultiSelect and MultiSelectMode from the check items, which the
+            ' constructor set to its values.
             MultiSelectItem_CheckedChanged(Nothing, Nothing)
 
             GridHelper.ApplyColumnWidths(Grid, View, Me, _MenuId, False, False)
@@ -202,7 +204,7 @@ Public NotInheritable Class GridBrowserForm5
     Private Sub CustomizeItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CustomizeItem.ItemClick
 
         ' imposta il controllo del menu
-        If MultiSelectModeItem.Checked Then
+        If View.CustomizationForm Is Nothing Then
 
             ' permette la modifica grafica delle colonne
             View.ShowCustomization()
