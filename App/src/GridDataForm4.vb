@@ -34,12 +34,14 @@ Public NotInheritable Class GridDataForm4
         MultiSelectToggle.Visibility = CType(GridHelper.BoolToIndex(fRowColumn), BarItemVisibility)
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(fGroupColumn), BarItemVisibility)
         ' Load later applies MultiSelectToggle.Checked and MultiSelectItem.Checked to the view, so
-        ' these two settings last only until then.
+        ' the two items take these settings too.
         DataView.OptionsSelection.MultiSelect = fGroupBy
         If fSelectionMode Then
             DataView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else : DataView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
+        MultiSelectToggle.Checked = fGroupBy
+        MultiSelectItem.Checked = fSelectionMode
         ' W and H go through CShort, so a value above 32767 throws OverflowException.
         FormLauncher.RestoreFormBounds(Me, CShort(W), CShort(H))
     End Sub
