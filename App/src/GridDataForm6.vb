@@ -40,6 +40,8 @@ Public NotInheritable Class GridDataForm6
 
         MultiSelectCheck.Visibility = CType(GridHelper.BoolToIndex(F), BarItemVisibility)
         MultiSelectModeCheck.Visibility = CType(GridHelper.BoolToIndex(G), BarItemVisibility)
+        Me.MultiSelectCheck.Checked = H
+        Me.MultiSelectModeCheck.Checked = I
         MainView.OptionsSelection.MultiSelect = H
         If I Then
             MainView.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.RowSelect
