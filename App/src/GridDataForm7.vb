@@ -65,6 +65,8 @@ Partial Public NotInheritable Class GridDataForm7
         Else
             Me.MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
+        Me.MultiSelectItem.Checked = rowSelect
+        Me.CheckRowItem.Checked = multiSelect
         FormLauncher.RestoreFormBounds(Me, CShort(formWidth), CShort(formHeight))
     End Sub
 
@@ -102,8 +104,8 @@ Partial Public NotInheritable Class GridDataForm7
             FindPanelItem_CheckedChanged(Nothing, Nothing)
             ShowGroupPanelItem_CheckedChanged(Nothing, Nothing)
             AutoFilterRowItem_CheckedChanged(Nothing, Nothing)
-            ' These two calls replace the constructor's multiSelect and rowSelect choices with the
-            ' check items' current states.
+            ' These two calls apply the check items' current states, which the constructor set
+            ' from its multiSelect and rowSelect choices.
             MultiSelectItem_CheckedChanged(Nothing, Nothing)
             CheckRowItem_CheckedChanged(Nothing, Nothing)
             GridHelper.ApplyColumnWidths(Me.DataGrid, Me.MainGridView, Me, Me._MD5Query, False, False)
@@ -275,6 +277,7 @@ Partial Public NotInheritable Class GridDataForm7
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, _Query, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then RefreshData(Nothing, Nothing)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
