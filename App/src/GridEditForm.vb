@@ -107,8 +107,9 @@ Public NotInheritable Class GridEditForm
                     ' runs ValidateRow, and a False result skips the save.
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow() Then
-                        ' No reload here because the form is closing.
+                        ' No reload here because the form is closing. A failed save keeps it open.
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, _deletedRowObjects) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -172,6 +173,7 @@ Public NotInheritable Class GridEditForm
                                     MessageBoxButtons.OK,
                                     MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             ' Column captions are written into _columns here, before ApplyColumnLayout applies
             ' them to the grid.
