@@ -77,21 +77,23 @@ Public Class GridEditForm2
 
     Private Sub GridEditForm2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
-            ' Set when the feature check fails in Load, so closing from there skips the
-            ' pending-changes prompt.
+            ' Set when the feature check or the schema read fails in Load, so closing from there
+            ' skips the pending-changes prompt.
             If skipClosePrompt Then Exit Sub
 
             ' Pending work includes deleted keys, so a close with only deletions still prompts.
             If GridHelper.HasPendingChangesOrDeletions(MainView, deletedKeys) Then
 
-                ' Button2 is No, so Enter closes without saving. Only Cancel keeps the form open.
+                ' Button2 is No, so Enter closes without saving. Cancel keeps the form open.
                 Select Case XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
                     Case DialogResult.Yes
                         MainView.CloseEditor()
                         ' UpdateCurrentRow must commit the focused row through ValidateRow before
-                        ' SaveChanges runs. reload is False because the form is closing.
+                        ' SaveChanges runs. reload is False because the form is closing. A rejected
+                        ' row or a failed save keeps the form open.
                         If MainView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(MainView, deletedKeys) Then e.Cancel = True
 
                     Case DialogResult.Cancel
                         e.Cancel = True
@@ -139,7 +141,9 @@ Public Class GridEditForm2
             columnLists = DataAccess2.GetTableSchema(tableName)
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
+                skipClosePrompt = True
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144863267), columnLists)
