@@ -102,8 +102,10 @@ Public Class GridEditForm5
                     'Kλεισε τον ενεργό editor πριν την αποθηκευση.
                     'Κάνε UPDATE την εγγραφή.
                     MainView.CloseEditor()
-                    ' False skips the reload, since the form is closing anyway.
+                    ' False skips the reload, since the form is closing anyway. A rejected row or a
+                    ' failed save keeps the form open.
                     If MainView.UpdateCurrentRow Then SaveTransact(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(MainView, NotTransactionRows) Then e.Cancel = True
                 ElseIf msgRes1 = vbCancel Then
                     e.Cancel = True
                 End If
