@@ -72,7 +72,7 @@ Public NotInheritable Class GridEditForm6
                 ' The lookup value is reassigned only when its current value fails validation and
                 ' the grid now has more rows than at load time. "And" evaluates both sides, so
                 ' ValidateLookUpEdit always runs.
-                If Not GridHelper.ValidateLookUpEdit(_lookUp, String.Empty, False, False) And obj_ScadenzeView.DataRowCount > _focusedRowHandle Then _lookUp.EditValue = DataAccess2.ExecuteScalarInt("SELECT " + Me._key + " FROM " + _tableName)
+                If Not GridHelper.ValidateLookUpEdit(_lookUp, String.Empty, False, False) And obj_ScadenzeView.DataRowCount > _focusedRowHandle Then _lookUp.EditValue = DataAccess2.ExecuteScalarInt("SELECT MAX(" + Me._key + ") FROM " + _tableName)
             End If
         End If
 
@@ -90,8 +90,9 @@ Public NotInheritable Class GridEditForm6
                 If answer = Windows.Forms.DialogResult.Yes Then
                     obj_ScadenzeView.CloseEditor()
                     ' Saves without reloading because the form is closing. If the current row
-                    ' fails validation, nothing is saved and the form stays open.
+                    ' fails validation or the save fails, the form stays open.
                     If obj_ScadenzeView.UpdateCurrentRow() Then BarSalva_Click(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(obj_ScadenzeView, _objL_ColumnReserved) Then e.Cancel = True
                 ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -133,7 +134,7 @@ Public NotInheritable Class GridEditForm6
             _alterTable = "ALTER TABLE " + _tableName
             _sqlWhere = String.Empty
             _orderBy = "Id"
-            _sqlSelect = DataAccess.JoinNonEmpty(_alterTable, _sqlWhere, _orderBy)
+            _sqlSelect = DataAccess.JoinNonEmpty("SELECT * FROM " + _tableName, _sqlWhere, _orderBy)
 
             Menu_LoadColumns()
             ' Baseline for the added-row check in FormClosed; see _focusedRowHandle.
