@@ -94,8 +94,10 @@ Public NotInheritable Class GridEditForm7
                 Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If answer = vbYes Then
                     ' CloseEditor pushes the open cell value into the row, and UpdateCurrentRow
-                    ' runs row validation. The save runs only if that validation passes.
+                    ' runs row validation. The save runs only if that validation passes. A rejected
+                    ' row or a failed save keeps the form open.
                     mainGridView.CloseEditor() : If mainGridView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(mainGridView, deletedKeys) Then e.Cancel = True
                 ElseIf answer = vbCancel Then
                     e.Cancel = True
                 End If
@@ -151,6 +153,7 @@ Public NotInheritable Class GridEditForm7
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144396810), CallerVerifier.GetString2(-1144854105), columnLists) ' activer fin par ;
