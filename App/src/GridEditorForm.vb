@@ -110,6 +110,7 @@ Public Class GridEditorForm
                 If answer = DialogResult.Yes Then
                     GridView.CloseEditor()
                     If GridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(GridView, deletedKeys) Then e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -180,6 +181,7 @@ Public Class GridEditorForm
             If columnInfo.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' These values are written into columnInfo before ApplyColumnLayout reads it further
