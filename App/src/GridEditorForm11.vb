@@ -151,7 +151,7 @@ Public NotInheritable Class GridEditorForm11
     End Sub
 
     Private Sub SaveAsForm(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Any exception here is swallowed and the close goes ahead.
+        ' A failed save keeps the form open; any other exception here is swallowed and the close goes ahead.
         Try
             If GridHelper.HasPendingChangesOrDeletions(GridView, DaftarNamaKolomTidakAda) Then
                 Dim sQuestion As Integer = XtraMessageBox.Show(TranslationModule.Translate("Data telah berubah, Yakin tinggal?"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
@@ -163,6 +163,7 @@ Public NotInheritable Class GridEditorForm11
                     If GridView.UpdateCurrentRow() Then
                         ' False skips reloading the grid because the form is closing.
                         SaveThisForm(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, DaftarNamaKolomTidakAda) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -215,6 +216,7 @@ Public NotInheritable Class GridEditorForm11
             If FormAtribValue.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Program telah dibersihkan. Masukan password kembali."), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             'Baca terlebih dahulu kolom-kolom dalam table
