@@ -107,10 +107,14 @@ Partial Public NotInheritable Class GridEditorForm16
                 If myDialogResult = 6 Then
                     DataView.CloseEditor()
                     ' UpdateCurrentRow returns False when the focused row fails ValidateRow. In
-                    ' that case nothing is saved and the form still closes.
+                    ' that case nothing is saved and the form stays open, as it does when the save
+                    ' fails and leaves the changes pending.
                     If DataView.UpdateCurrentRow Then
                         ' False skips the reload, because the form is closing.
                         save(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, varModifiedRowNOPEs) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf myDialogResult = 2 Then
                     e.Cancel = True
@@ -159,6 +163,7 @@ Partial Public NotInheritable Class GridEditorForm16
             If varTableFields.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Return
             End If
             '
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144030224), CallerVerifier.GetString2(-1144246832), varTableFields)
