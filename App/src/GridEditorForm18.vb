@@ -98,6 +98,8 @@ Public NotInheritable Class GridEditorForm18
                     ' Passes False because the form is closing and reloading the grid would be
                     ' wasted work. The save runs only if the focused row passes ValidateRow.
                     If DataView.UpdateCurrentRow Then GridView1_Update(False) Else e.Cancel = True
+                    ' A failed save leaves the changes pending, so the form stays open.
+                    If GridHelper.HasPendingChangesOrDeletions(DataView, v_GriddeleteNow) Then e.Cancel = True
                 ElseIf kq = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -128,6 +130,7 @@ Public NotInheritable Class GridEditorForm18
             If v_Info.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Không truy cập được danh sách cột"), TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' These values are set on v_Info before ApplyColumnLayout reads it. A column passed an
