@@ -163,10 +163,9 @@ Partial Public NotInheritable Class ExportHelper
                                 ' with a comma. With nn_inf=8, xx_cla=3, kk_inf=2 on
                                 ' "2012345012504", this takes "012" and "50" and gives "012,50".
                                 textValue = barcode.Substring(classRow("nn_inf") - 1, classRow("xx_cla")) & "," & barcode.Substring((classRow("nn_inf") - 1) + classRow("xx_cla"), classRow("kk_inf"))
-                                ' Dots become commas, and Convert.ToDecimal uses the current
-                                ' culture. So "012,50" reads as 12.50 only where the comma is the
-                                ' decimal separator.
-                                price = Convert.ToDecimal(textValue.Replace("."c, ","c))
+                                ' The comma becomes a dot and is read as the invariant decimal
+                                ' point, so "012,50" reads as 12.50 whatever the culture.
+                                price = Convert.ToDecimal(textValue.Replace(","c, "."c), Globalization.CultureInfo.InvariantCulture)
                             Else
                                 textValue = 0
                                 price = 0
