@@ -76,12 +76,14 @@ Partial Public NotInheritable Class GridEditorForm14
                     If Me.MainGridView.UpdateCurrentRow() Then
                         ' No reload, because the form is closing.
                         SaveChanges(False)
+                        ' A failed save leaves the changes pending, so the form stays open.
+                        If GridHelper.HasPendingChangesOrDeletions(Me.MainGridView, Me.deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
                 ElseIf answer = DialogResult.Cancel Then
-                    ' Cancel is the only answer that keeps the form open; No closes it and drops
-                    ' the pending edits and deletions.
+                    ' Cancel keeps the form open; No closes it and drops the pending edits and
+                    ' deletions.
                     e.Cancel = True
                 End If
             End If
