@@ -83,7 +83,7 @@ Public NotInheritable Class GridEditorForm17
     ''' <summary>
     ''' cancelform skips the prompt when loading closed the form. The default button is No. On Yes,
     ''' the open cell is committed and validated first; if validation fails, nothing is saved and
-    ''' the form stays open.
+    ''' the form stays open, as it does when the save fails and leaves the changes pending.
     ''' </summary>
     Private Sub ivnt_closing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
@@ -94,6 +94,7 @@ Public NotInheritable Class GridEditorForm17
                         Me.DataView.CloseEditor()
                         ' False skips the reload, since the form is closing.
                         If Me.DataView.UpdateCurrentRow() Then ADVS(False) Else e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(Me.DataView, delrows) Then e.Cancel = True
                     Case DialogResult.Cancel
                         e.Cancel = True
                 End Select
@@ -132,6 +133,7 @@ Public NotInheritable Class GridEditorForm17
             If cs.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Form nesneleri oluşturulurken bir sorun oluştu."), TranslationModule.Translate("UYARI"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
 
             ' These take cs, which ApplyColumnLayout below also takes, so keep them ahead of it.
