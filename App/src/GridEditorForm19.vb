@@ -73,10 +73,11 @@ Public NotInheritable Class GridEditorForm19
                 If result = DialogResult.Yes Then
                     ' CloseEditor pushes the value still in the cell into the row.
                     ' UpdateCurrentRow then runs ValidateRow, and the save only happens when the
-                    ' row passes.
+                    ' row passes. A failed save leaves the changes pending, so the form stays open.
                     Me.DataView.CloseEditor()
                     If DataView.UpdateCurrentRow Then
                         kayitiolustur(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -138,6 +139,7 @@ Public NotInheritable Class GridEditorForm19
                 If formColumns.Fields Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Me.Close()
+                    Return
                 End If
 
                 GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144181384), CallerVerifier.GetString2(-1144234784), formColumns)
@@ -177,8 +179,8 @@ Public NotInheritable Class GridEditorForm19
                 If DataImportHelper.IsReadOnlyMode() Or WinScpTransfer.DefaultSettings.UserRole = 2 Then
                     StatusBar.Visible = False
 
-                    DataView.OptionsBehavior.AllowAddRows = DefaultBoolean.True
-                    DataView.OptionsBehavior.AllowDeleteRows = DefaultBoolean.True
+                    DataView.OptionsBehavior.AllowAddRows = DefaultBoolean.False
+                    DataView.OptionsBehavior.AllowDeleteRows = DefaultBoolean.False
                     DataView.OptionsBehavior.Editable = False
 
                 End If
