@@ -82,9 +82,11 @@ Public Class GridEditorForm20
                 If dr = System.Windows.Forms.DialogResult.Yes Then
                     DataView.CloseEditor()
                     ' UpdateCurrentRow returns False when the current row fails ValidateRow. In
-                    ' that case nothing is saved and e.Cancel keeps the form open.
+                    ' that case nothing is saved and e.Cancel keeps the form open. A failed save
+                    ' leaves the changes pending, so the form stays open then too.
                     If DataView.UpdateCurrentRow = True Then
                         FormisWinaSaxelmZRvanelidatora(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, repItSQL) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
