@@ -793,4 +793,38 @@ Public Class FormJobsTests
             Assert.Equal(12D, CDec(header.Rows(0)("ProdukCache_iQtyRemote")))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub GridEditorForm20StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the rows listed.
+        Run("CREATE TABLE zz (Control INTEGER, unikaluri_kodi TEXT, Saxeli TEXT, folderi TEXT, ossfoldervisit TEXT)",
+            "CREATE TRIGGER zz_locked BEFORE UPDATE ON zz BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO zz VALUES (1, 'U1', 'First', '1', '1')")
+        Dim form As New GridEditorForm20("Control")
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is joined with hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Control", GetType(Integer))
+            For Each name In {"unikaluri_kodi", "Saxeli", "folderi", "ossfoldervisit"}
+                rows.Columns.Add(name, GetType(String))
+            Next
+            rows.Rows.Add(1, "U1", "First", "1", "1")
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
+            ' Yes to "save the changes?": the database refuses the deletion, so it is still pending.
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+            ' Once the database takes the change, Yes saves it and the form closes.
+            Run("DROP TRIGGER zz_locked")
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.True(form.IsDisposed)
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
