@@ -61,7 +61,7 @@ namespace DevExpress.XtraGrid.Views.Grid
 
         internal override void RaiseInitNewRow(int rowHandle) { if (InitNewRow != null) InitNewRow(this, new InitNewRowEventArgs(rowHandle)); }
 
-        internal override bool AllowDelete { get { return base.AllowDelete && behavior.AllowDeleteRows; } }
+        internal override bool AllowDelete { get { return base.AllowDelete && behavior.AllowDeleteRows != DefaultBoolean.False; } }
 
         internal override void ApplyOptions()
         {
@@ -89,7 +89,7 @@ namespace DevExpress.XtraGrid.Views.Grid
         partial void ApplyViewAppearance(DataGridView table);
         bool focusCellOnly { get { return behavior.Editable && !behavior.ReadOnly && !selection.MultiSelect; } }
 
-        bool AllowNewItemRow { get { return view.NewItemRowPosition != NewItemRowPosition.None && behavior.AllowAddRows && behavior.Editable && !behavior.ReadOnly; } }
+        bool AllowNewItemRow { get { return view.NewItemRowPosition != NewItemRowPosition.None && behavior.AllowAddRows != DefaultBoolean.False && behavior.Editable && !behavior.ReadOnly; } }
 
         internal override void AttachView(DataGridView table)
         {

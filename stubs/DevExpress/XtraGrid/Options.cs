@@ -73,9 +73,9 @@ namespace DevExpress.XtraGrid.Views.Grid
 
     public class GridOptionsBehavior : ColumnViewOptionsBehavior
     {
-        bool allowAddRows = true, allowDeleteRows = true;
-        public bool AllowAddRows { get { return allowAddRows; } set { Set(ref allowAddRows, value); } }
-        public bool AllowDeleteRows { get { return allowDeleteRows; } set { Set(ref allowDeleteRows, value); } }
+        DefaultBoolean allowAddRows = DefaultBoolean.Default, allowDeleteRows = DefaultBoolean.Default;
+        public DefaultBoolean AllowAddRows { get { return allowAddRows; } set { Set(ref allowAddRows, value); } }
+        public DefaultBoolean AllowDeleteRows { get { return allowDeleteRows; } set { Set(ref allowDeleteRows, value); } }
         public bool AutoUpdateTotalSummary { get; set; } = true;
         public bool AutoExpandAllGroups { get; set; }
         public bool AllowFixedGroups { get; set; }
