@@ -88,9 +88,11 @@ Public Class GridBrowserForm
                 If answer = DialogResult.Yes Then
                     DataView.CloseEditor()
                     ' UpdateCurrentRow is false when the focused row fails ValidateRow, e.g. an
-                    ' empty "ry", and then nothing is saved.
+                    ' empty "ry", and then nothing is saved. The form stays open then, and also
+                    ' when the save fails.
                     If DataView.UpdateCurrentRow() Then
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, DeletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -150,6 +152,7 @@ Public Class GridBrowserForm
             If ColumnLayout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Aprire prima le tabelle Correlate"), TranslationModule.Translate("Errore Form"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 MyBase.Close()
+                Exit Sub
             End If
             ' Captions go into ColumnLayout before ApplyColumnLayout reads it.
             GridHelper.SetColumnLayoutValue("ry", "Nome Variabile", ColumnLayout)
