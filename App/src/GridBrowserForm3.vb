@@ -37,6 +37,8 @@ Public NotInheritable Class GridBrowserForm3
         Else
             GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
+        MultiSelectItem.Checked = MultiSelect
+        MultiSelectModeItem.Checked = MultiSelectMode
         ' Width and height are narrowed to Int16, so values above 32767 throw an
         ' OverflowException.
         FormLauncher.RestoreFormBounds(Me, CType(FormWidth, System.Int16), CType(FormHeight, System.Int16))
@@ -66,11 +68,11 @@ Public NotInheritable Class GridBrowserForm3
             FindPanelItem_CheckedChanged(Nothing, Nothing)
             GroupPanelItem_CheckedChanged(Nothing, Nothing)
             AutoFilterRowItem_CheckedChanged(Nothing, Nothing)
-            ' The designer leaves this item checked, so this call puts RowSelect back and
-            ' overrides the MultiSelectMode value given to the constructor.
+            ' The constructor sets this item's check state from its MultiSelectMode value, so
+            ' this call keeps the selection mode given to the constructor.
             MultiSelectModeItem_CheckedChanged(Nothing, Nothing)
-            ' The designer leaves this item checked, so this call turns multi-select on again
-            ' whatever MultiSelect value the constructor received.
+            ' The constructor sets this item's check state from its MultiSelect value, so this
+            ' call keeps the multi-select value the constructor received.
             MultiSelectItem_CheckedChanged(Nothing, Nothing)
             GridHelper.AddFooterSummary(GridView, CallerVerifier.GetString2(-1144234618), String.Empty, 2)
             GridHelper.AddFooterSummary(GridView, CallerVerifier.GetString2(-1144099913), String.Empty, 2)
