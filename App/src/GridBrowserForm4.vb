@@ -30,10 +30,12 @@ Public Class GridBrowserForm4
         FilterEditorItem.Visibility = CType(GridHelper.BoolToIndex(autofilterrow), BarItemVisibility)
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(grouppanel), BarItemVisibility)
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(filterpanel), BarItemVisibility)
-        ' frm_Load later applies MultiSelectItem and MultiSelectModeItem, which both start
-        ' checked. That replaces the copypaste and checkboxselection choices made here.
+        ' frm_Load later applies MultiSelectItem and MultiSelectModeItem, so the items take the
+        ' copypaste and checkboxselection choices made here.
         Me.GridView.OptionsSelection.MultiSelect = copypaste
         If checkboxselection = True Then Me.GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect Else Me.GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
+        Me.MultiSelectItem.Checked = copypaste
+        Me.MultiSelectModeItem.Checked = checkboxselection
 
         ' Width and height are narrowed to Short, so values above 32767 overflow. The defaults,
         ' 1024 by 728, pass through unchanged.
