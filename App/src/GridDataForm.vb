@@ -101,8 +101,14 @@ Public Class GridDataForm
                     Me.GridView.CloseEditor()
                     ' CloseEditor commits the value in the open cell editor, and UpdateCurrentRow
                     ' posts the row. SaveIt runs only if the row passes validation. It gets False
-                    ' because the form is closing and a reload would be wasted.
-                    If Me.GridView.UpdateCurrentRow() Then Call SaveIt(False) Else e.Cancel = True
+                    ' because the form is closing and a reload would be wasted. The form stays
+                    ' open when the row fails validation or the save fails.
+                    If Me.GridView.UpdateCurrentRow() Then
+                        Call SaveIt(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.GridView, deletedRows) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf rt = 2 Then
                     e.Cancel = True
                 End If
@@ -170,6 +176,7 @@ Public Class GridDataForm
             If columnLists.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("", "Id", columnLists)
             GridHelper.SetColumnLayoutValue("", "", columnLists)
