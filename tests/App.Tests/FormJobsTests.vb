@@ -827,4 +827,29 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub GridBrowserFormStaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the variables listed.
+        Run("CREATE TABLE Variabili (Id INTEGER, azv TEXT, ry TEXT, bbs TEXT, eyu TEXT)",
+            "CREATE TRIGGER variabili_locked BEFORE UPDATE ON Variabili BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO Variabili VALUES (1, 'x', 'Rate', 'ten', '2024-01-01')")
+        Dim form As New GridBrowserForm()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            Assert.Equal(1, form.DataView.DataRowCount)
+            AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
+            ' Yes to "save the changes?": the database refuses the deletion, so it is still pending.
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+            ' Once the database takes the change, Yes saves it and the form closes.
+            Run("DROP TRIGGER variabili_locked")
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.True(form.IsDisposed)
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
