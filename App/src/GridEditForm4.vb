@@ -57,7 +57,7 @@ Partial Public NotInheritable Class GridEditForm4
     ''' </summary>
     Dim KeluarKemanaSaya As Boolean = False
     ''' <summary>
-    ''' Yes commits the active row and saves. If the row fails validation, nothing is saved and the
+    ''' Yes commits the active row and saves. If the row fails validation or the save fails, the
     ''' form stays open. Cancel keeps the form open. No (the default button) closes without
     ''' saving. Exceptions are swallowed so closing is never blocked by an error.
     ''' </summary>
@@ -73,6 +73,7 @@ Partial Public NotInheritable Class GridEditForm4
                     If GridView.UpdateCurrentRow = True Then
                         ' False skips the reload because the form is about to close.
                         Simpandata(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, strlistupdate) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -171,6 +172,7 @@ Partial Public NotInheritable Class GridEditForm4
             If gcdatatemp.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144869347), CallerVerifier.GetString2(-1144868083), gcdatatemp)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144859006), CallerVerifier.GetString2(-1144871562), gcdatatemp)
@@ -340,7 +342,7 @@ Partial Public NotInheritable Class GridEditForm4
 
     ''' <summary>
     ''' Three columns are required. After that, only one of the two cross-column rules is reported
-    ''' per pass, because of the ElseIf.
+    ''' per pass, because of the ElseIf. An empty flag cell counts as not set.
     ''' </summary>
     Private Sub GridView_ValidateRow(sender As Object, e As ValidateRowEventArgs) Handles GridView.ValidateRow
         Try
@@ -349,7 +351,7 @@ Partial Public NotInheritable Class GridEditForm4
             GridHelper.ValidateColumnNotEmpty(view, CallerVerifier.GetString2(-1144869373), e, True)
             GridHelper.ValidateColumnNotEmpty(view, CallerVerifier.GetString2(-1144859006), e, True)
 
-            If Not (view.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144218976)) Is DBNull.Value) And (view.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144856720)) = True) Then
+            If Not (view.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144218976)) Is DBNull.Value) AndAlso Not (view.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144856720)) Is DBNull.Value) AndAlso (view.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144856720)) = True) Then
                 e.Valid = False
                 view.SetColumnError(view.Columns(CallerVerifier.GetString2(-1144856720)), TranslationModule.Translate(CallerVerifier.GetString2(-1144867528)))
             ElseIf (view.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144872347)) = True) And (view.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144858664)) <> 0) Then
