@@ -852,4 +852,36 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub GridEditForm4StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the codes listed.
+        Run("CREATE TABLE Codes (Id INTEGER, Name TEXT)",
+            "CREATE TRIGGER codes_locked BEFORE UPDATE ON Codes BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO Codes VALUES (1, 'Cash')")
+        Dim form As New GridEditForm4("Codes", "Id")
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is made of hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("Name", GetType(String))
+            rows.Rows.Add(1, "Cash")
+            rows.AcceptChanges()
+            form.Grid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
+            ' Yes to "save the changes?": the database refuses the deletion, so it is still pending.
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+            ' Once the database takes the change, Yes saves it and the form closes.
+            Run("DROP TRIGGER codes_locked")
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.True(form.IsDisposed)
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
