@@ -117,6 +117,7 @@ Public NotInheritable Class GridEditorForm2
                     ' If the focused row fails validation, UpdateCurrentRow returns False and
                     ' nothing is saved. Reload is false because the form is closing.
                     If Me.DataView.UpdateCurrentRow() Then Call SaveChanges(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.deletedKeys) Then e.Cancel = True
                 ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
