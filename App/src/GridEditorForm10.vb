@@ -85,6 +85,7 @@ Public NotInheritable Class GridEditorForm10
                     Me.GridView.CloseEditor()
                     If (Me.GridView.UpdateCurrentRow()) Then
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, Me.deletedRows) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
