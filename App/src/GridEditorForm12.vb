@@ -119,6 +119,7 @@ Public NotInheritable Class GridEditorForm12
                     ' nothing is saved and the close is cancelled.
                     If MainGridView.UpdateCurrentRow Then
                         _UpdateAtributes(False)
+                        If GridHelper.HasPendingChangesOrDeletions(MainGridView, listRowCheckIdsTmp) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -222,6 +223,7 @@ Public NotInheritable Class GridEditorForm12
             If tmpStructForm.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Controller setup does not match e-mail client"), TranslationModule.Translate("Information"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("Code", "Код", tmpStructForm)
             GridHelper.SetColumnLayoutValue("Title", "Назва", tmpStructForm)
