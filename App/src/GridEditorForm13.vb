@@ -112,6 +112,7 @@ Public Class GridEditorForm13
                     If Me.DataView.UpdateCurrentRow() Then
                         ' No reload here, because the form is closing.
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.DataView, DeletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -179,6 +180,7 @@ Public Class GridEditorForm13
             If Layout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("فایل کانفیگ یافت نشد"), TranslationModule.Translate("خطا"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
 
