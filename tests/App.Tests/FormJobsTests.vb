@@ -884,4 +884,38 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub GridEditorForm12StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the parameters listed.
+        Run("CREATE TABLE AdditionalParameters (Id INTEGER, Code TEXT, Title TEXT, Value TEXT, AttributeTypeId INTEGER, IsPid INTEGER, Id_AtributeCode INTEGER)",
+            "CREATE TRIGGER parameters_locked BEFORE UPDATE ON AdditionalParameters BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO AdditionalParameters VALUES (1, 'W', 'Width', '10', 1, 0, 1)")
+        Dim form As New GridEditorForm12()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is joined with hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("Code", GetType(String))
+            rows.Columns.Add("Title", GetType(String))
+            rows.Rows.Add(1, "W", "Width")
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            ' The bar's delete button (SaveButton) queues the row's deletion.
+            AnsweringYes(Sub() BarButton(form, form.SaveButton.Caption).PerformClick())
+            ' Yes to "save?": the database refuses the deletion, so it is still pending.
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+            ' Once the database takes the change, Yes saves it and the form closes.
+            Run("DROP TRIGGER parameters_locked")
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.True(form.IsDisposed)
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
