@@ -918,4 +918,15 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub RunBatchWithProgressAlsoDeletesUpdatedRowsWhoseIdIsAboveTheRowCount()
+        ' Two updated sync rows of this data folder; after earlier deletes the second id lies far
+        ' above the number of rows.
+        Run("CREATE TABLE tb_sync_sn_spesial (id INTEGER PRIMARY KEY, flag_sync TEXT(50), updated_db TEXT(1))",
+            "INSERT INTO tb_sync_sn_spesial VALUES (1, '" & DataAccess.AppDataFolderName & "', '1')",
+            "INSERT INTO tb_sync_sn_spesial VALUES (1500, '" & DataAccess.AppDataFolderName & "', '1')")
+        ExportHelper.RunBatchWithProgress(1, 0, False, New DevExpress.XtraEditors.ProgressBarControl, _path)
+        Assert.Equal(0, DataAccess2.ExecuteScalarInt("SELECT count(*) FROM tb_sync_sn_spesial"))
+    End Sub
 End Class
