@@ -929,4 +929,33 @@ Public Class FormJobsTests
         ExportHelper.RunBatchWithProgress(1, 0, False, New DevExpress.XtraEditors.ProgressBarControl, _path)
         Assert.Equal(0, DataAccess2.ExecuteScalarInt("SELECT count(*) FROM tb_sync_sn_spesial"))
     End Sub
+
+    <Fact>
+    Public Sub ExportReportFormWritesTheNextSectionBesideARowThatFailed()
+        Dim xmlFile = _path & ".xml"
+        Using form As New ExportReportForm()
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's queries need the server, so the test gives two grids their rows. The
+            ' first grid's only entry has no agent code, so its section fails inside its row.
+            Dim entries As New DataTable
+            entries.Columns.Add("CODEAG", GetType(String))
+            entries.Columns.Add("DocumentoDataRegistrazione", GetType(Date))
+            entries.Rows.Add(DBNull.Value, New Date(2024, 3, 1))
+            form.GridExport.DataSource = entries
+            Dim totals As New DataTable
+            totals.Columns.Add("DocumentoDataRegistrazione", GetType(Date))
+            totals.Columns.Add("DataIncasso", GetType(Date))
+            totals.Columns.Add("ImponibileAttivo652", GetType(Decimal))
+            totals.Rows.Add(New Date(2024, 3, 1), New Date(2024, 3, 5), 100D)
+            form.GridControl3.DataSource = totals
+            Application.DoEvents()
+            form.DateEditZ.DateTime = New Date(2024, 3, 1)
+            form.DateEditA.DateTime = New Date(2024, 3, 31)
+            form.TextEdit1.Text = xmlFile
+            AnsweringMessageBoxes(Sub() form.BtnPreview.PerformClick())
+        End Using
+        Dim written = System.Xml.Linq.XDocument.Load(xmlFile)
+        Dim totalsSection = written.Descendants("RigaRiepilogoIvaNonImponibile").Single()
+        Assert.Equal("FatturaElettronicaheaderAgente", totalsSection.Parent.Name.LocalName)
+    End Sub
 End Class
