@@ -958,4 +958,27 @@ Public Class FormJobsTests
         Dim totalsSection = written.Descendants("RigaRiepilogoIvaNonImponibile").Single()
         Assert.Equal("FatturaElettronicaheaderAgente", totalsSection.Parent.Name.LocalName)
     End Sub
+
+    <Fact>
+    Public Sub FileReplaceFormRepointsThePageImageWhenAQuotedWidthComesBeforeTheImageTag()
+        ' A page whose table carries a quoted class and a width before the image tag, as pages
+        ' commonly do; the image exists and copying is on.
+        Dim folder = Directory.CreateDirectory(_path & ".site").FullName
+        Dim image = _path & ".png"
+        File.WriteAllBytes(image, New Byte() {1, 2, 3})
+        Dim page = _path & ".html"
+        File.WriteAllText(page, "<table class=""main"" width=""100%""><tr><td><img alt="""" src=""" & image & """ width=""80""></td></tr></table>")
+        Try
+            Using form As New FileReplaceForm()
+                form.PathEditControl.Text = folder
+                form.AutoStartCheckControl.Checked = True
+                Assert.True(form.ReplaceFilePath(page, "utf-8"))
+            End Using
+            Dim copy = AppHelper.CombinePathSegments(folder, Path.GetFileName(image))
+            Assert.True(File.Exists(copy))
+            Assert.Contains("src=""" & copy & """ width=""80""", File.ReadAllText(page))
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
 End Class
