@@ -981,4 +981,28 @@ Public Class FormJobsTests
             Directory.Delete(folder, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub SaveEntryLineWritesTheNetAmountAsTheLineNetAfterDiscount()
+        ' A line of 2 at 248 with 24% VAT included: net 200, VAT 48. The command holds only the
+        ' amount parameters, so the save stops after it has set them.
+        Dim priceList As New DataTable
+        priceList.Columns.Add("Saleprice_Description", GetType(String))
+        priceList.Columns.Add("Price_List_Discount", GetType(Decimal))
+        priceList.Rows.Add("Retail", 0D)
+        Dim line As New FormLauncher.FormatSettings
+        line.SetPriceListRow(priceList.Rows(0))
+        line.SetQuantity(2D)
+        line.SetAmount(248D)
+        line.SetVatRateOverride(24D)
+        line.SetPriceIncludesVat(True)
+        Using insert As New SqlClient.SqlCommand(), lookup As New SqlClient.SqlCommand()
+            For Each name In {"@Cust_ID", "@Price_List_Id", "@fe_Price_List_Description", "@fe_Discount", "@fe_Vat_Rate", "@fe_final_qty", "@fe_Price_NoVat", "@fe_Price_Vat", "@fe_Line_gross", "@fe_Line_Net_After_Discount", "@fe_Line_total"}
+                insert.Parameters.AddWithValue(name, DBNull.Value)
+            Next
+            FormLauncher.SaveEntryLine(insert, lookup, line)
+            Assert.Equal(248D, CDec(insert.Parameters("@fe_Line_total").Value))
+            Assert.Equal(200D, CDec(insert.Parameters("@fe_Line_Net_After_Discount").Value))
+        End Using
+    End Sub
 End Class
