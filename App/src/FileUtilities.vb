@@ -182,7 +182,6 @@ Public NotInheritable Class FileUtilities
                 ' directly does not push out text still buffered in the StreamWriter.
                 writer.Flush()
                 stream.Flush()
-                stream.Close()
             Finally
                 stream.Close()
             End Try
