@@ -128,6 +128,7 @@ Public NotInheritable Class GridEditForm6
             If _objD_DataSource.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Accesso negato. Non si dispone dei permessi per la visualizzazione dei dati"), TranslationModule.Translate("Gestione scadenze"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("Denominazione", "Descrizione", _objD_DataSource)
