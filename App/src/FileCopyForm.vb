@@ -59,9 +59,6 @@ Public NotInheritable Class FileCopyForm
                                     End If
                                 Loop
 
-                                fRead.Close()
-                                fRead = Nothing
-
                             End If
                         Finally
                             If fRead IsNot Nothing Then fRead.Close()
@@ -88,9 +85,6 @@ Public NotInheritable Class FileCopyForm
                                         Next
                                     End If
                                 Loop
-
-                                fRead.Close()
-                                fRead = Nothing
 
                             End If
                         Finally

@@ -49,8 +49,6 @@ Public NotInheritable Class FolderExportForm
 
                                 End If
                             End While
-                            drv_db.Close()
-                            drv_db = Nothing
                         End If
                     Finally
                         If drv_db IsNot Nothing Then drv_db.Close()
@@ -84,8 +82,6 @@ Public NotInheritable Class FolderExportForm
 
                                 End If
                             End While
-                            drv_db.Close()
-                            drv_db = Nothing
                         End If
                     Finally
                         If drv_db IsNot Nothing Then drv_db.Close()
