@@ -122,9 +122,6 @@ Partial Module FormLauncher
                 Dim editorForm As New EntryEditorForm3(False, "Club", recordId, gridControl, gridView, keyName)
                 ownerForm.AddOwnedForm(editorForm)
                 editorForm.Show()
-                ' This close runs after Show. The Finally also closes the wait form when an
-                ' error skips this line.
-                SplashScreenManager.CloseForm(False)
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Nici un client selectat"), TranslationModule.Translate("Avertizment"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
