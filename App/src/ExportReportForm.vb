@@ -207,6 +207,13 @@ Public Class ExportReportForm
             If objWriter IsNot Nothing Then objWriter.Close()
         End Try
     End Sub
+    ' Ends the elements a section left open when it failed, so the next section starts back
+    ' inside the header element.
+    Private Sub CloseOpenElements(ByVal objWriter As XmlTextWriter, ByVal count As Integer)
+        For i As Integer = 1 To count
+            objWriter.WriteEndElement()
+        Next
+    End Sub
     Private Sub Xmlwriter_Coli(ByVal objWriter As XmlTextWriter)
         Dim aperti As Integer = 0
         Try
@@ -244,9 +251,7 @@ Public Class ExportReportForm
                 aperti = 0
             End If
         Catch ex As Exception
-            For i As Integer = 1 To aperti
-                objWriter.WriteEndElement()
-            Next
+            CloseOpenElements(objWriter, aperti)
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -325,9 +330,7 @@ Public Class ExportReportForm
                 aperti = 0
             End If
         Catch ex As Exception
-            For i As Integer = 1 To aperti
-                objWriter.WriteEndElement()
-            Next
+            CloseOpenElements(objWriter, aperti)
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -359,9 +362,7 @@ Public Class ExportReportForm
                 aperti = 0
             End If
         Catch ex As Exception
-            For i As Integer = 1 To aperti
-                objWriter.WriteEndElement()
-            Next
+            CloseOpenElements(objWriter, aperti)
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -514,9 +515,7 @@ Public Class ExportReportForm
                 aperti = 0
             End If
         Catch ex As Exception
-            For i As Integer = 1 To aperti
-                objWriter.WriteEndElement()
-            Next
+            CloseOpenElements(objWriter, aperti)
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -570,9 +569,7 @@ Public Class ExportReportForm
                 aperti = 0
             End If
         Catch ex As Exception
-            For i As Integer = 1 To aperti
-                objWriter.WriteEndElement()
-            Next
+            CloseOpenElements(objWriter, aperti)
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("ERR2"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
