@@ -83,6 +83,20 @@ Public Class FormJobsTests
         Return parent.Controls.Cast(Of Control)().Select(Function(c) BarButton(c, caption)).FirstOrDefault(Function(i) i IsNot Nothing)
     End Function
 
+    ''' <summary>
+    ''' Answers Yes to the form's save question on closing while trigger still refuses its pending
+    ''' change, so the form stays open; then drops trigger, and Yes saves the change and closes it.
+    ''' </summary>
+    Private Sub AssertClosingWaitsForTheSave(form As Form, trigger As String)
+        AnsweringYes(Sub() form.Close())
+        Application.DoEvents()
+        Assert.False(form.IsDisposed)
+        Run("DROP TRIGGER " & trigger)
+        AnsweringYes(Sub() form.Close())
+        Application.DoEvents()
+        Assert.True(form.IsDisposed)
+    End Sub
+
     <Fact>
     Public Sub ConnectionSettingsFormShowsTheStoredServerInItsEditors()
         DataAccess.SettingsKey.SetValue("Server_auto", 1, RegistryValueKind.DWord)
@@ -691,15 +705,7 @@ Public Class FormJobsTests
             form.GridControlMain.DataSource = rows
             Application.DoEvents()
             AnsweringYes(Sub() BarButton(form, form.BarButtonDelete.Caption).PerformClick())
-            ' Yes to "save the changes?": the database refuses the deletion, so it is still pending.
-            AnsweringYes(Sub() form.Close())
-            Application.DoEvents()
-            Assert.False(form.IsDisposed)
-            ' Once the database takes the change, Yes saves it and the form closes.
-            Run("DROP TRIGGER application_locked")
-            AnsweringYes(Sub() form.Close())
-            Application.DoEvents()
-            Assert.True(form.IsDisposed)
+            AssertClosingWaitsForTheSave(form, "application_locked")
         Finally
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
@@ -814,15 +820,7 @@ Public Class FormJobsTests
             form.DataGrid.DataSource = rows
             Application.DoEvents()
             AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
-            ' Yes to "save the changes?": the database refuses the deletion, so it is still pending.
-            AnsweringYes(Sub() form.Close())
-            Application.DoEvents()
-            Assert.False(form.IsDisposed)
-            ' Once the database takes the change, Yes saves it and the form closes.
-            Run("DROP TRIGGER zz_locked")
-            AnsweringYes(Sub() form.Close())
-            Application.DoEvents()
-            Assert.True(form.IsDisposed)
+            AssertClosingWaitsForTheSave(form, "zz_locked")
         Finally
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
@@ -839,15 +837,7 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() Open(form))
             Assert.Equal(1, form.DataView.DataRowCount)
             AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
-            ' Yes to "save the changes?": the database refuses the deletion, so it is still pending.
-            AnsweringYes(Sub() form.Close())
-            Application.DoEvents()
-            Assert.False(form.IsDisposed)
-            ' Once the database takes the change, Yes saves it and the form closes.
-            Run("DROP TRIGGER variabili_locked")
-            AnsweringYes(Sub() form.Close())
-            Application.DoEvents()
-            Assert.True(form.IsDisposed)
+            AssertClosingWaitsForTheSave(form, "variabili_locked")
         Finally
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
@@ -871,15 +861,7 @@ Public Class FormJobsTests
             form.Grid.DataSource = rows
             Application.DoEvents()
             AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
-            ' Yes to "save the changes?": the database refuses the deletion, so it is still pending.
-            AnsweringYes(Sub() form.Close())
-            Application.DoEvents()
-            Assert.False(form.IsDisposed)
-            ' Once the database takes the change, Yes saves it and the form closes.
-            Run("DROP TRIGGER codes_locked")
-            AnsweringYes(Sub() form.Close())
-            Application.DoEvents()
-            Assert.True(form.IsDisposed)
+            AssertClosingWaitsForTheSave(form, "codes_locked")
         Finally
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
@@ -905,15 +887,7 @@ Public Class FormJobsTests
             Application.DoEvents()
             ' The bar's delete button (SaveButton) queues the row's deletion.
             AnsweringYes(Sub() BarButton(form, form.SaveButton.Caption).PerformClick())
-            ' Yes to "save?": the database refuses the deletion, so it is still pending.
-            AnsweringYes(Sub() form.Close())
-            Application.DoEvents()
-            Assert.False(form.IsDisposed)
-            ' Once the database takes the change, Yes saves it and the form closes.
-            Run("DROP TRIGGER parameters_locked")
-            AnsweringYes(Sub() form.Close())
-            Application.DoEvents()
-            Assert.True(form.IsDisposed)
+            AssertClosingWaitsForTheSave(form, "parameters_locked")
         Finally
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
