@@ -97,6 +97,14 @@ Public Class FormJobsTests
         Assert.True(form.IsDisposed)
     End Sub
 
+    ''' <summary>The text of a PDF file as pdftotext lays it out.</summary>
+    Private Shared Function PdfText(pdf As String) As String
+        Dim reader = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim text = reader.StandardOutput.ReadToEnd()
+        reader.WaitForExit()
+        Return text
+    End Function
+
     <Fact>
     Public Sub ConnectionSettingsFormShowsTheStoredServerInItsEditors()
         DataAccess.SettingsKey.SetValue("Server_auto", 1, RegistryValueKind.DWord)
@@ -199,9 +207,7 @@ Public Class FormJobsTests
             report.DataMember = data.Tables(0).TableName
             report.ExportToPdf(pdf)
         End Using
-        Dim reader = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim text = reader.StandardOutput.ReadToEnd()
-        reader.WaitForExit()
+        Dim text = PdfText(pdf)
         Dim lines = text.Split({ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
         Assert.Contains(lines, Function(l) l.Contains("ART-001") AndAlso l.Contains("Blue vase") AndAlso l.Contains("Ceramics"))
         Assert.Contains(lines, Function(l) l.Contains("ART-002") AndAlso l.Contains("Red bowl") AndAlso l.Contains("Glass"))
@@ -526,9 +532,7 @@ Public Class FormJobsTests
             report.DataSource = fatura
             report.ExportToPdf(pdf)
         End Using
-        Dim reader = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim text = reader.StandardOutput.ReadToEnd()
-        reader.WaitForExit()
+        Dim text = PdfText(pdf)
         Assert.True(text.Split(ControlChars.FormFeed).Length > 2, "the rows span more than one page")
         Assert.Contains(String.Format("{0:N2}", 80000D), text)
     End Sub
@@ -549,9 +553,7 @@ Public Class FormJobsTests
             report.DataMember = table.TableName
             report.ExportToPdf(pdf)
         End Using
-        Dim reader = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim text = reader.StandardOutput.ReadToEnd()
-        reader.WaitForExit()
+        Dim text = PdfText(pdf)
         Assert.Contains(String.Format("{0:c}", 3.75D), text)
         Assert.Contains(String.Format("{0:c}", 7.75D), text)
     End Sub
@@ -571,9 +573,7 @@ Public Class FormJobsTests
             report.DataSource = New DataTable("Fatura")
             report.ExportToPdf(pdf)
         End Using
-        Dim reader = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim text = reader.StandardOutput.ReadToEnd()
-        reader.WaitForExit()
+        Dim text = PdfText(pdf)
         Dim names = days.Select(Function(d) String.Format("{0:dddd}", d)).ToArray()
         Dim line = text.Split(ControlChars.Lf).First(Function(l) l.Contains(names(0)))
         Dim places = names.Select(Function(n) line.IndexOf(n)).ToArray()
