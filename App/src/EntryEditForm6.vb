@@ -520,14 +520,8 @@ Public NotInheritable Class EntryEditForm6
 
     Private Sub NewItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles newItem.ItemClick
         Try
-            If isDirty Then
-                Dim answer As DialogResult = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                If answer = DialogResult.Yes Then
-                    SaveItem_ItemClick(Nothing, Nothing)
-                    If isDirty Then Exit Sub
-                ElseIf answer = DialogResult.Cancel Then
-                    Exit Sub
-                End If
+            If Not ConfirmPendingChanges() Then
+                Exit Sub
             End If
             ' The form is reset for a new record by running Load again. This repeats the
             ' permission checks, the schema read and the lookup binding.
