@@ -404,8 +404,6 @@ Partial Public NotInheritable Class EntryEditForm7
                     Catch ex As Exception
                         sqlTrans.Rollback()
                         XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Finally
-                        sqlConn.Close()
                     End Try
                 Catch ex As Exception
                     XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : sqlTrans.Rollback() : Exit Sub
@@ -776,8 +774,6 @@ Partial Public NotInheritable Class EntryEditForm7
 
                     Catch ex As Exception
                         accessTransaction.Rollback() : XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Finally
-                        accessConn.Close()
                     End Try
                 Catch ex As Exception
                     XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : accessTransaction.Rollback() : Exit Sub

@@ -732,8 +732,6 @@ Partial Public Class EntryEditorForm3
                 If Not Committed Then Transaction.Rollback()
                 XtraMessageBox.Show(CleanupError.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return Committed
-            Finally
-                Connection.Close()
             End Try
         Catch FinalError As Exception
             Transaction.Rollback()
