@@ -18,38 +18,34 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub BuildPendingStatements()
         'sviluppo dei comandi SQL per il salvataggio del dettaglio
-        Try
-            Dim rowIndex As Integer
-            For rowIndex = 0 To DetailGridView.DataRowCount - 1
-                _currentRow = DetailGridView.GetDataRow(rowIndex)
-                ' VB Or evaluates both sides. For a new record every row enters here, Unchanged
-                ' ones included, and the next test sends all of them down the Added branch.
-                If _currentRow.RowState <> System.Data.DataRowState.Unchanged Or _isNewRecord Then
-                    If _currentRow.RowState = DataRowState.Added Or _isNewRecord Then
-                        'nuovo arrivato
-                        GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
-                        StringList8.Add(GridHelper.BuildUpdateScript(DetailGridView, Text13, Text18, Record3, StringList14, StringList11, StringList15, StringList16, False))
-                    ElseIf _currentRow.RowState = DataRowState.Modified And Not _isNewRecord Then
-                        ' The key comes from the column named by Text18 and goes through CInt. A
-                        ' DBNull key throws, and the exception goes to TrySave, which then runs no
-                        ' batch.
-                        DataAccess2.FillControlsFromReader(StringList12, Text14, Text18, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(Text18))),
-                                String.Empty, 10, Nothing)
-                        GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
-                        StringList8.Add(GridHelper.BuildInsertScript(DetailGridView, Text13, Text18, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(Text18))),
-                                         Record3, StringList14, StringList12, StringList11, False))
-                    End If
+        Dim rowIndex As Integer
+        For rowIndex = 0 To DetailGridView.DataRowCount - 1
+            _currentRow = DetailGridView.GetDataRow(rowIndex)
+            ' VB Or evaluates both sides. For a new record every row enters here, Unchanged
+            ' ones included, and the next test sends all of them down the Added branch.
+            If _currentRow.RowState <> System.Data.DataRowState.Unchanged Or _isNewRecord Then
+                If _currentRow.RowState = DataRowState.Added Or _isNewRecord Then
+                    'nuovo arrivato
+                    GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
+                    StringList8.Add(GridHelper.BuildUpdateScript(DetailGridView, Text13, Text18, Record3, StringList14, StringList11, StringList15, StringList16, False))
+                ElseIf _currentRow.RowState = DataRowState.Modified And Not _isNewRecord Then
+                    ' The key comes from the column named by Text18 and goes through CInt. A
+                    ' DBNull key throws, and the exception goes to TrySave, which then runs no
+                    ' batch.
+                    DataAccess2.FillControlsFromReader(StringList12, Text14, Text18, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(Text18))),
+                            String.Empty, 10, Nothing)
+                    GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
+                    StringList8.Add(GridHelper.BuildInsertScript(DetailGridView, Text13, Text18, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(Text18))),
+                                     Record3, StringList14, StringList12, StringList11, False))
                 End If
-            Next rowIndex
-            Dim textIndex As Integer
-            ' This adds one extra statement per entry of StringList6. TrySave clears that list
-            ' only after a successful insert of a new record.
-            For textIndex = 0 To StringList6.Count - 1
-                StringList8.Add(CallerVerifier.GetString2(-1144253916) & Text13 & CallerVerifier.GetString2(-1144252861) & Text12 & CallerVerifier.GetString2(-1144252835) & StringList6.Item(textIndex))
-            Next textIndex
-        Catch
-            Throw
-        End Try
+            End If
+        Next rowIndex
+        Dim textIndex As Integer
+        ' This adds one extra statement per entry of StringList6. TrySave clears that list
+        ' only after a successful insert of a new record.
+        For textIndex = 0 To StringList6.Count - 1
+            StringList8.Add(CallerVerifier.GetString2(-1144253916) & Text13 & CallerVerifier.GetString2(-1144252861) & Text12 & CallerVerifier.GetString2(-1144252835) & StringList6.Item(textIndex))
+        Next textIndex
     End Sub
 
     Private Sub SaveChanges(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

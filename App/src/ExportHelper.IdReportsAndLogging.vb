@@ -65,8 +65,6 @@ Partial Public NotInheritable Class ExportHelper
                 oleReader = Nothing
             End If
             Return result
-        Catch ex As Exception
-            Throw
         Finally
             If sqlReader IsNot Nothing AndAlso Not sqlReader.IsClosed Then sqlReader.Close()
             If oleReader IsNot Nothing AndAlso Not oleReader.IsClosed Then oleReader.Close()

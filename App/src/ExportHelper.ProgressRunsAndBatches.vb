@@ -435,17 +435,13 @@ Partial Public NotInheritable Class ExportHelper
     End Function
 
     Public Shared Function ReadDecimalForId(visitNo As Integer) As Decimal
-        Try
-            If DataAccess.IsDirty Then
-                DataAccess.ControlTypeName = "select fc_total from tb_visit_spesial where no_invoice = '" & visitNo.ToString & "'"
-            Else
-                DataAccess.ControlTypeName = "select fc_total from tb_visit_spesial where no = '" & visitNo.ToString & "'"
-            End If
+        If DataAccess.IsDirty Then
+            DataAccess.ControlTypeName = "select fc_total from tb_visit_spesial where no_invoice = '" & visitNo.ToString & "'"
+        Else
+            DataAccess.ControlTypeName = "select fc_total from tb_visit_spesial where no = '" & visitNo.ToString & "'"
+        End If
 
-            Return DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
-        Catch
-            Throw
-        End Try
+        Return DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
     End Function
 
 
