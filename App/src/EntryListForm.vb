@@ -484,8 +484,6 @@ Partial Public NotInheritable Class EntryListForm
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142983817)), TranslationModule.Translate("ตรวจสอบสิทธิ์"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Exit Sub
                     End If
-                    reader.Close()
-                    reader = Nothing
                 Else
                     oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _sql, True)
                     If oleReader.HasRows Then
@@ -497,8 +495,6 @@ Partial Public NotInheritable Class EntryListForm
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142983817)), TranslationModule.Translate("ตรวจสอบสิทธิ์"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Exit Sub
                     End If
-                    oleReader.Close()
-                    oleReader = Nothing
                 End If
             End If
         Catch ex As System.Exception

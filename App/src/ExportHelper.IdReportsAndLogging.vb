@@ -51,8 +51,6 @@ Partial Public NotInheritable Class ExportHelper
                     End While
                     result = result.Remove(result.Length - 1, 1)
                 End If
-                sqlReader.Close()
-                sqlReader = Nothing
             Else
                 oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sql, True)
                 If oleReader.HasRows Then
@@ -61,13 +59,11 @@ Partial Public NotInheritable Class ExportHelper
                     End While
                     result = result.Remove(result.Length - 1, 1)
                 End If
-                oleReader.Close()
-                oleReader = Nothing
             End If
             Return result
         Finally
-            If sqlReader IsNot Nothing AndAlso Not sqlReader.IsClosed Then sqlReader.Close()
-            If oleReader IsNot Nothing AndAlso Not oleReader.IsClosed Then oleReader.Close()
+            If sqlReader IsNot Nothing Then sqlReader.Close()
+            If oleReader IsNot Nothing Then oleReader.Close()
         End Try
     End Function
 
