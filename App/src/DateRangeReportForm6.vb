@@ -409,8 +409,6 @@ Public NotInheritable Class DateRangeReportForm6
 
                     If sqlOkuyucu1 IsNot Nothing Then sqlOkuyucu1.Close()
                     If oleOkuyucu1 IsNot Nothing Then oleOkuyucu1.Close()
-                    sqlOkuyucu1 = Nothing
-                    oleOkuyucu1 = Nothing
 
                 End Try
 
@@ -454,8 +452,6 @@ Public NotInheritable Class DateRangeReportForm6
 
                     If sqlOkuyucu2 IsNot Nothing Then sqlOkuyucu2.Close()
                     If oleOkuyucu2 IsNot Nothing Then oleOkuyucu2.Close()
-                    sqlOkuyucu2 = Nothing
-                    oleOkuyucu2 = Nothing
 
                 End Try
 
