@@ -491,73 +491,71 @@ Partial Public NotInheritable Class DataImportHelper
                                 msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142138332)), ra(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
                                 q1 = CallerVerifier.GetString2(-1142137915) & ra(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144100262)
                                 DataAccess.CurrentReader = DataAccess.OpenReader(sourceConnectionString, q1)
-                                If DataAccess.CurrentReader.HasRows Then
-                                    Do While DataAccess.CurrentReader.Read
-                                        value = CallerVerifier.GetString2(-1142137705)
-                                        If (AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753))) Or AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)))) Then
-                                            If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137770)), ra(CallerVerifier.GetString2(-1144124964))), logGrid, Nothing, String.Empty, True)
-                                            msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137770)), ra(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
-                                            failed = True
-                                            DataAccess.CurrentReader.Close()
-                                            DataAccess.CurrentReader = Nothing
-
-                                            Exit For
-                                        End If
-
-                                        item = CStr(idstok) & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144274019) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)))) & CallerVerifier.GetString2(-1144101247)
-
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117424)), CallerVerifier.GetString2(-1143960139), value, item, True, False, False)
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117386)), CallerVerifier.GetString2(-1143960186), value, item, True, False, False)
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117398)), CallerVerifier.GetString2(-1142993681), value, item, True, False, False)
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117435)), CallerVerifier.GetString2(-1143961791), value, item, True, False, False)
-                                        AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390225)), CallerVerifier.GetString2(-1142996265), value, item)
-                                        AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390300)), CallerVerifier.GetString2(-1142996346), value, item)
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144098548)), CallerVerifier.GetString2(-1142993713), value, item, True, False, False)
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144118496)), CallerVerifier.GetString2(-1142993704), value, item, True, False, False)
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1143961343)), CallerVerifier.GetString2(-1143961315), value, item, True, False, False)
-                                        If DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347)) Is DBNull.Value Then
-                                            If Not DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)) Is DBNull.Value Then
-                                                hasilupdateKMS = SaveRecordWithParent(dst_cmd, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), CallerVerifier.GetString2(-1144224437), 40, CallerVerifier.GetString2(-1144234784), String.Empty)
-                                            Else
-                                                hasilupdateKMS = CallerVerifier.GetString2(-1144224437)
+                                Try
+                                    If DataAccess.CurrentReader.HasRows Then
+                                        Do While DataAccess.CurrentReader.Read
+                                            value = CallerVerifier.GetString2(-1142137705)
+                                            If (AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753))) Or AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)))) Then
+                                                If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137770)), ra(CallerVerifier.GetString2(-1144124964))), logGrid, Nothing, String.Empty, True)
+                                                msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137770)), ra(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
+                                                failed = True
+                                                Exit For
                                             End If
-                                        Else
-                                            unitCode = SaveRecordByCode(dst_cmd, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347))), 40, CallerVerifier.GetString2(-1144118350), String.Empty)
-                                            hasilupdateKMS = SaveRecordWithParent(dst_cmd, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), unitCode, 40, CallerVerifier.GetString2(-1144234784), String.Empty)
-                                        End If
 
-                                        If (hasilupdateKMS <> CallerVerifier.GetString2(-1144224437)) Then
-                                            AppHelper.AppendFieldIfNotEmpty(hasilupdateKMS, CallerVerifier.GetString2(-1142993665), value, item)
-                                        End If
+                                            item = CStr(idstok) & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144274019) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)))) & CallerVerifier.GetString2(-1144101247)
 
-                                        q1 = value & CallerVerifier.GetString2(-1144495455) & item & CallerVerifier.GetString2(-1144100262)
-                                        Try
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117424)), CallerVerifier.GetString2(-1143960139), value, item, True, False, False)
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117386)), CallerVerifier.GetString2(-1143960186), value, item, True, False, False)
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117398)), CallerVerifier.GetString2(-1142993681), value, item, True, False, False)
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117435)), CallerVerifier.GetString2(-1143961791), value, item, True, False, False)
+                                            AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390225)), CallerVerifier.GetString2(-1142996265), value, item)
+                                            AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390300)), CallerVerifier.GetString2(-1142996346), value, item)
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144098548)), CallerVerifier.GetString2(-1142993713), value, item, True, False, False)
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144118496)), CallerVerifier.GetString2(-1142993704), value, item, True, False, False)
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1143961343)), CallerVerifier.GetString2(-1143961315), value, item, True, False, False)
+                                            If DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347)) Is DBNull.Value Then
+                                                If Not DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)) Is DBNull.Value Then
+                                                    hasilupdateKMS = SaveRecordWithParent(dst_cmd, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), CallerVerifier.GetString2(-1144224437), 40, CallerVerifier.GetString2(-1144234784), String.Empty)
+                                                Else
+                                                    hasilupdateKMS = CallerVerifier.GetString2(-1144224437)
+                                                End If
+                                            Else
+                                                unitCode = SaveRecordByCode(dst_cmd, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347))), 40, CallerVerifier.GetString2(-1144118350), String.Empty)
+                                                hasilupdateKMS = SaveRecordWithParent(dst_cmd, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), unitCode, 40, CallerVerifier.GetString2(-1144234784), String.Empty)
+                                            End If
+
+                                            If (hasilupdateKMS <> CallerVerifier.GetString2(-1144224437)) Then
+                                                AppHelper.AppendFieldIfNotEmpty(hasilupdateKMS, CallerVerifier.GetString2(-1142993665), value, item)
+                                            End If
+
+                                            q1 = value & CallerVerifier.GetString2(-1144495455) & item & CallerVerifier.GetString2(-1144100262)
+                                            Try
+                                                dst_cmd.CommandText = q1
+                                                dst_cmd.ExecuteNonQuery()
+
+                                                If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137377)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), logGrid, Nothing, String.Empty, True)
+                                                msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137377)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), CallerVerifier.GetString2(-1144108132))
+                                            Catch ex As Exception
+                                                If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137478)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), ra(CallerVerifier.GetString2(-1144124964))), logGrid, Nothing, String.Empty, True)
+                                                msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137478)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), ra(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
+                                                failed = True
+                                                Exit For
+                                            End Try
+                                            dst_cmd.CommandText = CallerVerifier.GetString2(-1144354481)
+                                            Dim iddetails As Integer = CInt(dst_cmd.ExecuteScalar())
+
+                                            sourceDetailIds.Add(CInt(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144101327))))
+                                            newDetailIds.Add(iddetails)
+                                            q1 = CallerVerifier.GetString2(-1143509536) & iddetails.ToString & CallerVerifier.GetString2(-1144132016) & idstok.ToString & CallerVerifier.GetString2(-1144100262)
                                             dst_cmd.CommandText = q1
                                             dst_cmd.ExecuteNonQuery()
 
-                                            If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137377)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), logGrid, Nothing, String.Empty, True)
-                                            msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137377)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), CallerVerifier.GetString2(-1144108132))
-                                        Catch ex As Exception
-                                            If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137478)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), ra(CallerVerifier.GetString2(-1144124964))), logGrid, Nothing, String.Empty, True)
-                                            msgLog += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142137478)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), ra(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
-                                            failed = True
-                                            DataAccess.CurrentReader.Close()
-                                            DataAccess.CurrentReader = Nothing
-                                            Exit For
-                                        End Try
-                                        dst_cmd.CommandText = CallerVerifier.GetString2(-1144354481)
-                                        Dim iddetails As Integer = CInt(dst_cmd.ExecuteScalar())
-
-                                        sourceDetailIds.Add(CInt(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144101327))))
-                                        newDetailIds.Add(iddetails)
-                                        q1 = CallerVerifier.GetString2(-1143509536) & iddetails.ToString & CallerVerifier.GetString2(-1144132016) & idstok.ToString & CallerVerifier.GetString2(-1144100262)
-                                        dst_cmd.CommandText = q1
-                                        dst_cmd.ExecuteNonQuery()
-
-                                    Loop
-                                End If
-                                DataAccess.CurrentReader.Close()
-                                DataAccess.CurrentReader = Nothing
+                                        Loop
+                                    End If
+                                Finally
+                                    DataAccess.CurrentReader.Close()
+                                    DataAccess.CurrentReader = Nothing
+                                End Try
                             Else
                                 If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142138215)) & CallerVerifier.GetString2(-1144118488) & ra(CallerVerifier.GetString2(-1144124964)), logGrid, Nothing, String.Empty, True)
                                 msgLog += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142138215)) & CallerVerifier.GetString2(-1144118488) & ra(CallerVerifier.GetString2(-1144124964)), CallerVerifier.GetString2(-1144108132))
