@@ -257,93 +257,94 @@ Partial Public NotInheritable Class DataImportHelper
                             sql = CallerVerifier.GetString2(-1142143866) & customerRow(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144100262)
 
                             DataAccess.CurrentReader = DataAccess.OpenReader(sourceConnection, sql)
-                            If DataAccess.CurrentReader.HasRows Then
+                            Try
+                                If DataAccess.CurrentReader.HasRows Then
 
-                                Do While DataAccess.CurrentReader.Read
+                                    Do While DataAccess.CurrentReader.Read
 
-                                    fieldList = CallerVerifier.GetString2(-1142994092)
-                                    If AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753))) Or AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))) Then
-                                        If logView IsNot Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
-                                        logText += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
-                                        hasError = True
-                                        DataAccess.CurrentReader.Close() : DataAccess.CurrentReader = Nothing
-                                        Exit For
-
-                                    Else
-
-                                        valueList = newId & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144274019) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)))) & CallerVerifier.GetString2(-1144101247)
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117424)), CallerVerifier.GetString2(-1143960139), fieldList, valueList, True, False, False)
-
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117386)), CallerVerifier.GetString2(-1143960186), fieldList, valueList, True, False, False)
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117398)), CallerVerifier.GetString2(-1142993681), fieldList, valueList, True, False, False)
-
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117435)), CallerVerifier.GetString2(-1143961791), fieldList, valueList, True, False, False)
-
-                                        AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390225)), CallerVerifier.GetString2(-1142996265), fieldList, valueList)
-                                        AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390300)), CallerVerifier.GetString2(-1142996346), fieldList, valueList)
-
-
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144098548)), CallerVerifier.GetString2(-1142993713), fieldList, valueList, True, False, False)
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144118496)), CallerVerifier.GetString2(-1142993704), fieldList, valueList, True, False, False)
-
-                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1143961343)), CallerVerifier.GetString2(-1143961315), fieldList, valueList, True, False, False)
-
-                                        If DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347)) Is DBNull.Value Then
-
-                                            If Not DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)) Is DBNull.Value Then
-
-                                                relatedValue = SaveRecordWithParent(command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)), CallerVerifier.GetString2(-1144117347), CallerVerifier.GetString2(-1144224437), 40, CallerVerifier.GetString2(-1144234784), String.Empty)
-
-                                            Else
-
-
-                                                relatedValue = CallerVerifier.GetString2(-1144224437)
-
-                                            End If
+                                        fieldList = CallerVerifier.GetString2(-1142994092)
+                                        If AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753))) Or AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))) Then
+                                            If logView IsNot Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
+                                            logText += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
+                                            hasError = True
+                                            Exit For
 
                                         Else
 
-                                            lookupValue = SaveRecordByCode(command, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347)), 40, CallerVerifier.GetString2(-1144118350), String.Empty)
+                                            valueList = newId & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144274019) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)))) & CallerVerifier.GetString2(-1144101247)
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117424)), CallerVerifier.GetString2(-1143960139), fieldList, valueList, True, False, False)
 
-                                            relatedValue = SaveRecordWithParent(command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)), CallerVerifier.GetString2(-1144117347), lookupValue, 40, CallerVerifier.GetString2(-1144234784), String.Empty)
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117386)), CallerVerifier.GetString2(-1143960186), fieldList, valueList, True, False, False)
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117398)), CallerVerifier.GetString2(-1142993681), fieldList, valueList, True, False, False)
 
-                                        End If
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117435)), CallerVerifier.GetString2(-1143961791), fieldList, valueList, True, False, False)
 
-                                        If relatedValue <> CallerVerifier.GetString2(-1144224437) Then
-                                            AppHelper.AppendFieldIfNotEmpty(relatedValue, CallerVerifier.GetString2(-1142993665), fieldList, valueList)
-                                        End If
+                                            AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390225)), CallerVerifier.GetString2(-1142996265), fieldList, valueList)
+                                            AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390300)), CallerVerifier.GetString2(-1142996346), fieldList, valueList)
 
-                                        sql = fieldList + CallerVerifier.GetString2(-1144495455) + valueList + CallerVerifier.GetString2(-1144100262)
-                                        Try
+
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144098548)), CallerVerifier.GetString2(-1142993713), fieldList, valueList, True, False, False)
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144118496)), CallerVerifier.GetString2(-1142993704), fieldList, valueList, True, False, False)
+
+                                            AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1143961343)), CallerVerifier.GetString2(-1143961315), fieldList, valueList, True, False, False)
+
+                                            If DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347)) Is DBNull.Value Then
+
+                                                If Not DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)) Is DBNull.Value Then
+
+                                                    relatedValue = SaveRecordWithParent(command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)), CallerVerifier.GetString2(-1144117347), CallerVerifier.GetString2(-1144224437), 40, CallerVerifier.GetString2(-1144234784), String.Empty)
+
+                                                Else
+
+
+                                                    relatedValue = CallerVerifier.GetString2(-1144224437)
+
+                                                End If
+
+                                            Else
+
+                                                lookupValue = SaveRecordByCode(command, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347)), 40, CallerVerifier.GetString2(-1144118350), String.Empty)
+
+                                                relatedValue = SaveRecordWithParent(command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)), CallerVerifier.GetString2(-1144117347), lookupValue, 40, CallerVerifier.GetString2(-1144234784), String.Empty)
+
+                                            End If
+
+                                            If relatedValue <> CallerVerifier.GetString2(-1144224437) Then
+                                                AppHelper.AppendFieldIfNotEmpty(relatedValue, CallerVerifier.GetString2(-1142993665), fieldList, valueList)
+                                            End If
+
+                                            sql = fieldList + CallerVerifier.GetString2(-1144495455) + valueList + CallerVerifier.GetString2(-1144100262)
+                                            Try
+                                                command.CommandText = sql
+                                                command.ExecuteNonQuery()
+                                                If logView IsNot Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), logView, Nothing, String.Empty, True)
+                                                logText += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), CallerVerifier.GetString2(-1144108132))
+
+
+                                            Catch ex As Exception
+                                                If logView IsNot Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
+                                                logText += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
+                                                hasError = True
+                                                Exit For
+                                            End Try
+
+                                            command.CommandText = CallerVerifier.GetString2(-1144354481)
+                                            newDetailId = command.ExecuteScalar
+
+                                            sourceDetailIds.Add(CInt(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144101327))))
+                                            insertedDetailIds.Add(newDetailId)
+
+                                            sql = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142993758) & newDetailId.ToString & CallerVerifier.GetString2(-1144132016) & newId.ToString & CallerVerifier.GetString2(-1144100262)
+
                                             command.CommandText = sql
                                             command.ExecuteNonQuery()
-                                            If logView IsNot Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), logView, Nothing, String.Empty, True)
-                                            logText += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), CallerVerifier.GetString2(-1144108132))
+                                        End If
+                                    Loop
 
-
-                                        Catch ex As Exception
-                                            If logView IsNot Nothing Then GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
-                                            logText += AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), customerRow.Item(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
-                                            hasError = True
-                                            DataAccess.CurrentReader.Close() : DataAccess.CurrentReader = Nothing
-                                            Exit For
-                                        End Try
-
-                                        command.CommandText = CallerVerifier.GetString2(-1144354481)
-                                        newDetailId = command.ExecuteScalar
-
-                                        sourceDetailIds.Add(CInt(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144101327))))
-                                        insertedDetailIds.Add(newDetailId)
-
-                                        sql = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142993758) & newDetailId.ToString & CallerVerifier.GetString2(-1144132016) & newId.ToString & CallerVerifier.GetString2(-1144100262)
-
-                                        command.CommandText = sql
-                                        command.ExecuteNonQuery()
-                                    End If
-                                Loop
-
-                            End If
-                            DataAccess.CurrentReader.Close() : DataAccess.CurrentReader = Nothing
+                                End If
+                            Finally
+                                DataAccess.CurrentReader.Close() : DataAccess.CurrentReader = Nothing
+                            End Try
 
                         Else
 
