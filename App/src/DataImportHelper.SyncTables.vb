@@ -326,82 +326,84 @@ Partial Public NotInheritable Class DataImportHelper
                             sql = CallerVerifier.GetString2(-1142149505) & sourceRow(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144100262)
 
                             DataAccess.CurrentReader = DataAccess.OpenReader(sourceConnection, sql)
+                            Try
 
-                            If DataAccess.CurrentReader.HasRows Then
-                                Do While DataAccess.CurrentReader.Read
-                                    columnList = CallerVerifier.GetString2(-1142994092)
+                                If DataAccess.CurrentReader.HasRows Then
+                                    Do While DataAccess.CurrentReader.Read
+                                        columnList = CallerVerifier.GetString2(-1142994092)
 
-                                    If AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753))) Or AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))) Then
-                                        If logView IsNot Nothing Then
-                                            GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), sourceRow(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
+                                        If AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753))) Or AppHelper.IsNullOrEmptyValue(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))) Then
+                                            If logView IsNot Nothing Then
+                                                GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), sourceRow(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
+                                            End If
+
+                                            logText &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), sourceRow(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
+                                            hasError = True
+                                            GoTo secureExit
                                         End If
 
-                                        logText &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960572)), sourceRow(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
-                                        hasError = True
-                                        GoTo secureExit
-                                    End If
+                                        valueList = newId & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144274019) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)))) & CallerVerifier.GetString2(-1144101247)
 
-                                    valueList = newId & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144123753)))) & CallerVerifier.GetString2(-1144274019) & AppHelper.EscapeQuotes(CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)))) & CallerVerifier.GetString2(-1144101247)
+                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117424)), CallerVerifier.GetString2(-1143960139), columnList, valueList, True, False, False)
+                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117386)), CallerVerifier.GetString2(-1143960186), columnList, valueList, True, False, False)
+                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117398)), CallerVerifier.GetString2(-1142993681), columnList, valueList, True, False, False)
+                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117435)), CallerVerifier.GetString2(-1143961791), columnList, valueList, True, False, False)
+                                        AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390225)), CallerVerifier.GetString2(-1142996265), columnList, valueList)
+                                        AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390300)), CallerVerifier.GetString2(-1142996346), columnList, valueList)
+                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144098548)), CallerVerifier.GetString2(-1142993713), columnList, valueList, True, False, False)
+                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144118496)), CallerVerifier.GetString2(-1142993704), columnList, valueList, True, False, False)
+                                        AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1143961343)), CallerVerifier.GetString2(-1143961315), columnList, valueList, True, False, False)
 
-                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117424)), CallerVerifier.GetString2(-1143960139), columnList, valueList, True, False, False)
-                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117386)), CallerVerifier.GetString2(-1143960186), columnList, valueList, True, False, False)
-                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117398)), CallerVerifier.GetString2(-1142993681), columnList, valueList, True, False, False)
-                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117435)), CallerVerifier.GetString2(-1143961791), columnList, valueList, True, False, False)
-                                    AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390225)), CallerVerifier.GetString2(-1142996265), columnList, valueList)
-                                    AppHelper.AppendFieldIfNotEmpty(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144390300)), CallerVerifier.GetString2(-1142996346), columnList, valueList)
-                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144098548)), CallerVerifier.GetString2(-1142993713), columnList, valueList, True, False, False)
-                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144118496)), CallerVerifier.GetString2(-1142993704), columnList, valueList, True, False, False)
-                                    AppHelper.AppendFieldToLists(DataAccess.CurrentReader(CallerVerifier.GetString2(-1143961343)), CallerVerifier.GetString2(-1143961315), columnList, valueList, True, False, False)
+                                        If DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347)) Is DBNull.Value Then
+                                            If Not DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)) Is DBNull.Value Then
+                                                parentCode = SaveRecordWithParent(command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), CallerVerifier.GetString2(-1144224437), 40S, CallerVerifier.GetString2(-1144234784), String.Empty)
+                                            Else
+                                                parentCode = CallerVerifier.GetString2(-1144224437)
+                                            End If
 
-                                    If DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347)) Is DBNull.Value Then
-                                        If Not DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384)) Is DBNull.Value Then
-                                            parentCode = SaveRecordWithParent(command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), CallerVerifier.GetString2(-1144224437), 40S, CallerVerifier.GetString2(-1144234784), String.Empty)
                                         Else
-                                            parentCode = CallerVerifier.GetString2(-1144224437)
+                                            categoryCode = SaveRecordByCode(command, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347))), 40S, CallerVerifier.GetString2(-1144118350), String.Empty)
+                                            parentCode = SaveRecordWithParent(command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), categoryCode, 40S, CallerVerifier.GetString2(-1144234784), String.Empty)
                                         End If
 
-                                    Else
-                                        categoryCode = SaveRecordByCode(command, CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144117347), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117347))), 40S, CallerVerifier.GetString2(-1144118350), String.Empty)
-                                        parentCode = SaveRecordWithParent(command, CallerVerifier.GetString2(-1142980635), CallerVerifier.GetString2(-1144181384), CStr(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144181384))), CallerVerifier.GetString2(-1144117347), categoryCode, 40S, CallerVerifier.GetString2(-1144234784), String.Empty)
-                                    End If
+                                        If parentCode <> CallerVerifier.GetString2(-1144224437) Then
+                                            AppHelper.AppendFieldIfNotEmpty(parentCode, CallerVerifier.GetString2(-1142993665), columnList, valueList)
+                                        End If
 
-                                    If parentCode <> CallerVerifier.GetString2(-1144224437) Then
-                                        AppHelper.AppendFieldIfNotEmpty(parentCode, CallerVerifier.GetString2(-1142993665), columnList, valueList)
-                                    End If
+                                        sql = columnList & CallerVerifier.GetString2(-1144495455) & valueList & CallerVerifier.GetString2(-1144100262)
+                                        Try
+                                            command.CommandText = sql
+                                            command.ExecuteNonQuery()
 
-                                    sql = columnList & CallerVerifier.GetString2(-1144495455) & valueList & CallerVerifier.GetString2(-1144100262)
-                                    Try
+                                            If logView IsNot Nothing Then
+                                                GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), logView, Nothing, String.Empty, True)
+                                            End If
+                                            logText &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), CallerVerifier.GetString2(-1144108132))
+
+                                        Catch
+                                            If logView IsNot Nothing Then
+                                                GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), sourceRow(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
+                                            End If
+                                            logText &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), sourceRow(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
+                                            hasError = True
+                                            GoTo secureExit
+                                        End Try
+
+                                        command.CommandText = CallerVerifier.GetString2(-1144203384)
+                                        newSubId = CInt(command.ExecuteScalar())
+                                        sourceSubIds.Add(CInt(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144101327))))
+                                        targetSubIds.Add(newSubId)
+
+                                        sql = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142993758) & newSubId.ToString & CallerVerifier.GetString2(-1144132016) & newId.ToString & CallerVerifier.GetString2(-1144100262)
+
                                         command.CommandText = sql
                                         command.ExecuteNonQuery()
-
-                                        If logView IsNot Nothing Then
-                                            GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), logView, Nothing, String.Empty, True)
-                                        End If
-                                        logText &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960213)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404))), CallerVerifier.GetString2(-1144108132))
-
-                                    Catch
-                                        If logView IsNot Nothing Then
-                                            GridHelper.AddTimestampedLogRow(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), sourceRow(CallerVerifier.GetString2(-1144124964))), logView, Nothing, String.Empty, True)
-                                        End If
-                                        logText &= AppHelper.PrefixWithTimestamp(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143960258)), DataAccess.CurrentReader(CallerVerifier.GetString2(-1144117404)), sourceRow(CallerVerifier.GetString2(-1144124964))), CallerVerifier.GetString2(-1144108132))
-                                        hasError = True
-                                        GoTo secureExit
-                                    End Try
-
-                                    command.CommandText = CallerVerifier.GetString2(-1144203384)
-                                    newSubId = CInt(command.ExecuteScalar())
-                                    sourceSubIds.Add(CInt(DataAccess.CurrentReader(CallerVerifier.GetString2(-1144101327))))
-                                    targetSubIds.Add(newSubId)
-
-                                    sql = CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142993758) & newSubId.ToString & CallerVerifier.GetString2(-1144132016) & newId.ToString & CallerVerifier.GetString2(-1144100262)
-
-                                    command.CommandText = sql
-                                    command.ExecuteNonQuery()
-                                Loop
-                            End If
-
-                            DataAccess.CurrentReader.Close()
-                            DataAccess.CurrentReader = Nothing
+                                    Loop
+                                End If
+                            Finally
+                                DataAccess.CurrentReader.Close()
+                                DataAccess.CurrentReader = Nothing
+                            End Try
                         Else
                             If logView IsNot Nothing Then
                                 GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1143961063)) & CallerVerifier.GetString2(-1144118488) & sourceRow(CallerVerifier.GetString2(-1144124964)), logView, Nothing, String.Empty, True)
@@ -629,10 +631,6 @@ secureExit:
                 If showMessages Then XtraMessageBox.Show(CallerVerifier.GetString2(-1142147173) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 result = committed
             Finally
-                If DataAccess.CurrentReader IsNot Nothing Then
-                    DataAccess.CurrentReader.Close()
-                    DataAccess.CurrentReader = Nothing
-                End If
                 connection.Close()
             End Try
 
