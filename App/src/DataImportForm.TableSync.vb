@@ -124,22 +124,17 @@ Partial Public NotInheritable Class DataImportForm
                         Transaction.Commit() : Return True
                     Catch commitEx As Exception
                         Transaction.Rollback() : XtraMessageBox.Show(commitEx.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
-                    Finally
-                        ' The connection is closed whether the commit succeeds or fails, and again
-                        ' by the outer Finally.
-                        Connection.Close()
                     End Try
                 Else
                     Transaction.Rollback() : Return True
                 End If
             Catch confirmEx As Exception
                 Transaction.Rollback() : GridHelper.AddTimestampedLogRow(confirmEx.Message.ToString, FileGridView, Nothing, String.Empty, False) : Return False
-            Finally
-                Connection.Close()
             End Try
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000) : GridHelper.AddTimestampedLogRow(ex.Message.ToString, FileGridView, Nothing, String.Empty, False) : Return False
         Finally
+            ' Every exit closes the connection here, after any rollback above.
             If Connection IsNot Nothing Then Connection.Close()
         End Try
     End Function
