@@ -613,7 +613,7 @@ secureExit:
                 End If
 
             Catch ex As Exception
-                If Not committed AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
+                If transaction.Connection IsNot Nothing Then transaction.Rollback()
                 If logView IsNot Nothing Then
                     GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142147154)) & lastLineValues, logView, Nothing, String.Empty, True)
                 End If

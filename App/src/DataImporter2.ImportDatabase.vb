@@ -733,7 +733,7 @@ Partial Public NotInheritable Class DataImporter2
                     End If
 
                 Catch ex As Exception
-                    If Not committed AndAlso trans.Connection IsNot Nothing Then trans.Rollback()
+                    If trans.Connection IsNot Nothing Then trans.Rollback()
                     If logList IsNot Nothing Then logList.Items.Insert(0, CallerVerifier.GetString2(-1143905339) & lastValues)
                     log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143905348)) & lastValues, CallerVerifier.GetString2(-1144108132))
                     If logList IsNot Nothing Then logList.Items.Insert(0, CallerVerifier.GetString2(-1143905387) & ex.Message.ToString())

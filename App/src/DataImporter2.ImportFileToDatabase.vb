@@ -675,7 +675,7 @@ Partial Public NotInheritable Class DataImporter2
                         success = True
                     End If
                 Catch ex As Exception
-                    If Not committed AndAlso transaction.Connection IsNot Nothing Then transaction.Rollback()
+                    If transaction.Connection IsNot Nothing Then transaction.Rollback()
                     If IsNothing(logList) = False Then logList.Items.Insert(0, "-errore comando ultimo eseguito:" & lastValues)
                     log &= AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1143905348)) & lastValues, CallerVerifier.GetString2(-1144108132))
                     If IsNothing(logList) = False Then logList.Items.Insert(0, "-errore eseguendo: \n       " & ex.Message.ToString)
