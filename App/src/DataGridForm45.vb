@@ -67,13 +67,15 @@ Public Class DataGridForm45
     End Sub
 
     ''' <summary>
-    ''' Reloads the data set and rebuilds the detail level. An exception stops the remaining steps
-    ''' and is shown in an alert, unless the fetch already showed its own.
+    ''' Reloads the data set and rebuilds the detail level. A failed fetch, which shows its own
+    ''' message, stops the remaining steps; an exception stops them and is shown in an alert.
     ''' </summary>
     Private Sub Select_Data()
         Try
 
             _dsPM = DataAccess2.FetchRelatedDataSet(CurrentViewName, CurrentTableName, CurrentViewCaption, CurrentParentKey, CurrentChildQueryKey, CurrentParentQueryKey)
+            ' A failed fetch returns Nothing after its own message box.
+            If _dsPM Is Nothing Then Exit Sub
 
             MainGrid.DataSource = _dsPM.Tables(CurrentTableName)
 
@@ -103,8 +105,7 @@ Public Class DataGridForm45
             If Not DetailColumns Is Nothing Then GridHelper.RemoveGridColumns(DetailGridview, DetailColumns)
 
         Catch EX As Exception
-            ' A failed fetch returns Nothing after its own message box.
-            If _dsPM IsNot Nothing Then GridHelper.ShowTimedAlert(EX.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(EX.Message.ToString, 10000)
         End Try
 
 
