@@ -341,13 +341,15 @@ Public NotInheritable Class DataViewerForm
             If _suppressEvents Then Exit Sub
             ' A column with this name is never written back.
             If e.Column.Name <> "SysAr_AbgTong" Then
+                Dim rowKey As String = _rowKeys.Item(MainGridView.GetDataSourceRowIndex(e.RowHandle))
                 If _pivotMode > 0 Then
+                    Dim columnKey As String = _columnKeys.Item(CInt(e.Column.FieldName.Substring(1)))
                     'Kiểm tra bảng nếu chưa có thì thêm, đã có thì cập nhật
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901643) + CStr(_selectedId) + CallerVerifier.GetString2(-1142155429) + _rowKeys.Item(MainGridView.GetDataSourceRowIndex(e.RowHandle)) + CallerVerifier.GetString2(-1142155464) + _columnKeys.Item(CInt(e.Column.FieldName.Substring(1))) + CallerVerifier.GetString2(-1144153456)
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901643) + CStr(_selectedId) + CallerVerifier.GetString2(-1142155429) + rowKey + CallerVerifier.GetString2(-1142155464) + columnKey + CallerVerifier.GetString2(-1144153456)
                     _existingRecordId = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
                     If _existingRecordId = 0 Then
                         'Thêm vào bảng
-                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901760) + AppHelper.NormalizeDecimalPoint(CStr(AppHelper.ParseRoundedDecimal(e.Value, 8))) + CallerVerifier.GetString2(-1144066343) + _rowKeys.Item(MainGridView.GetDataSourceRowIndex(e.RowHandle)) + CallerVerifier.GetString2(-1144066343) + _columnKeys.Item(CInt(e.Column.FieldName.Substring(1))) + CallerVerifier.GetString2(-1144066343) + CStr(_selectedId) + CallerVerifier.GetString2(-1144100262)
+                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901760) + AppHelper.NormalizeDecimalPoint(CStr(AppHelper.ParseRoundedDecimal(e.Value, 8))) + CallerVerifier.GetString2(-1144066343) + rowKey + CallerVerifier.GetString2(-1144066343) + columnKey + CallerVerifier.GetString2(-1144066343) + CStr(_selectedId) + CallerVerifier.GetString2(-1144100262)
                         Call DataAccess2.ExecuteNonQueryWithProgress(DataAccess.ControlTypeName, String.Empty, 0, 30)
                     Else
                         'Cập nhật vào bảng
@@ -356,11 +358,11 @@ Public NotInheritable Class DataViewerForm
                     End If
                 Else
                     'Kiểm tra bảng nếu chưa có thì thêm, đã có thì cập nhật
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901643) + CStr(_selectedId) + CallerVerifier.GetString2(-1142155429) + _rowKeys.Item(MainGridView.GetDataSourceRowIndex(e.RowHandle)) + CallerVerifier.GetString2(-1144153456)
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901643) + CStr(_selectedId) + CallerVerifier.GetString2(-1142155429) + rowKey + CallerVerifier.GetString2(-1144153456)
                     _existingRecordId = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
                     If _existingRecordId = 0 Then
                         'Thêm vào bảng
-                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901365) + AppHelper.NormalizeDecimalPoint(CStr(AppHelper.ParseRoundedDecimal(e.Value, 8))) + CallerVerifier.GetString2(-1144066343) + _rowKeys.Item(MainGridView.GetDataSourceRowIndex(e.RowHandle)) + CallerVerifier.GetString2(-1144066343) + CStr(_selectedId) + CallerVerifier.GetString2(-1144100262)
+                        DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142901365) + AppHelper.NormalizeDecimalPoint(CStr(AppHelper.ParseRoundedDecimal(e.Value, 8))) + CallerVerifier.GetString2(-1144066343) + rowKey + CallerVerifier.GetString2(-1144066343) + CStr(_selectedId) + CallerVerifier.GetString2(-1144100262)
                         Call DataAccess2.ExecuteNonQueryWithProgress(DataAccess.ControlTypeName, String.Empty, 0, 30)
                     Else
                         'Cập nhật vào bảng
