@@ -150,7 +150,6 @@ Public NotInheritable Class DataTreeForm
                         N4.Close()
                     End While
                 End If
-                N6.Close()
             Else
 
                 N7 = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
@@ -186,7 +185,6 @@ Public NotInheritable Class DataTreeForm
                         N5.Close()
                     End While
                 End If
-                N7.Close()
             End If
 
 
@@ -194,9 +192,9 @@ Public NotInheritable Class DataTreeForm
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             If N4 IsNot Nothing AndAlso Not N4.IsClosed Then N4.Close()
-            If N6 IsNot Nothing AndAlso Not N6.IsClosed Then N6.Close()
+            If N6 IsNot Nothing Then N6.Close()
             If N5 IsNot Nothing AndAlso Not N5.IsClosed Then N5.Close()
-            If N7 IsNot Nothing AndAlso Not N7.IsClosed Then N7.Close()
+            If N7 IsNot Nothing Then N7.Close()
             mTree.EndUnboundLoad()
         End Try
 
