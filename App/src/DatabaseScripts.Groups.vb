@@ -21,6 +21,16 @@ Partial Module DatabaseScripts
     End Sub
 
     ''' <summary>
+    ''' Sets [HotelDb] back to multi-user mode after a maintenance step. A failure is ignored.
+    ''' </summary>
+    Private Sub RestoreMultiUser(ByVal connection As ComApplication)
+        Try
+            connection.Open("ALTER DATABASE [HotelDb] SET MULTI_USER", , 128)
+        Catch
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' The maintenance commands for one table or stored procedure of the web tables: drop it when it
     ''' exists, and copy a table back, rows included, from the renamed database [GhostHotelDb] (a table
     ''' dropped withoutCopy is not copied back: the drop is the same).

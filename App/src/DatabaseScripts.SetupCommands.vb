@@ -110,10 +110,7 @@ Partial Module DatabaseScripts
             Return String.Empty
 
         Finally
-            Try
-                connection.Open("ALTER DATABASE [HotelDb] SET MULTI_USER", , 128)
-            Catch
-            End Try
+            RestoreMultiUser(connection)
             connection.Close()
             ' Placed in Finally so this call runs on every exit, including the early return when
             ' the connection fails.
@@ -216,10 +213,7 @@ Partial Module DatabaseScripts
             Return String.Empty
 
         Finally
-            Try
-                connection.Open("ALTER DATABASE [HotelDb] SET MULTI_USER", , 128)
-            Catch
-            End Try
+            RestoreMultiUser(connection)
             connection.Close()
             AppHelper.WriteRegistryFlag(15000, 0, False)
         End Try
@@ -292,10 +286,7 @@ Partial Module DatabaseScripts
             Return String.Empty
 
         Finally
-            Try
-                connection.Open("ALTER DATABASE [HotelDb] SET MULTI_USER", , 128)
-            Catch
-            End Try
+            RestoreMultiUser(connection)
             connection.Close()
             AppHelper.WriteRegistryFlag(15000, 0, False)
         End Try
