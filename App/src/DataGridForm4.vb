@@ -44,13 +44,10 @@ Public NotInheritable Class DataGridForm4
         Me.MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(BarShowColumnChooser), BarItemVisibility)
         Me.MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(BarShowFilterEditor), BarItemVisibility)
         ' Load reapplies MultiSelect and MultiSelectMode from MultiSelectItem and
-        ' MultiSelectModeItem, so these two values hold only until the form loads.
-        Me.GridView.OptionsSelection.MultiSelect = BarShowMultiSelectionMode
-        If BarShowMultiSelected = True Then
-            Me.GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
-        Else
-            Me.GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
-        End If
+        ' MultiSelectModeItem, so those items are set from the arguments (row select when
+        ' BarShowMultiSelected is True).
+        Me.MultiSelectItem.Checked = BarShowMultiSelectionMode
+        Me.MultiSelectModeItem.Checked = BarShowMultiSelected
 
         ' CShort overflows above 32767. The defaults of 1024 by 728 fit.
         FormLauncher.RestoreFormBounds(Me, CShort(w), CShort(h))
@@ -79,8 +76,9 @@ Public NotInheritable Class DataGridForm4
             GridView.OptionsFind.HighlightFindResults = True
             ' The handlers are called directly so the current check states reach the view even
             ' when no CheckedChanged fires. They read only the items, never sender or e. Only the
-            ' find panel is forced on. The other items keep their designer state, so the auto
-            ' filter row, which the designer turns on, ends up hidden here.
+            ' find panel is forced on. The two selection items keep the state the constructor
+            ' gave them and the others their designer state, so the auto filter row, which the
+            ' designer turns on, ends up hidden here.
             FindPanelItem.Checked = True
             FindPanelItem_CheckedChanged(Nothing, Nothing)
             GroupPanelItem_CheckedChanged(Nothing, Nothing)

@@ -43,12 +43,11 @@ Public NotInheritable Class DataGridForm5
         FilterEditorItem.Visibility = GridHelper.BoolToIndex(disp_btnVerFiltros)
         MultiSelectEnabledItem.Visibility = GridHelper.BoolToIndex(disp_btnSeleccion)
         MultiSelectModeItem.Visibility = GridHelper.BoolToIndex(disp_btnBuscadorRapido)
-        GridView.OptionsSelection.MultiSelect = Vis_PanelBuscadorRapido
-        If Vis_SeleccionMultiple Then
-            GridView.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.RowSelect
-        Else
-            GridView.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.CellSelect
-        End If
+        ' Load reapplies MultiSelect and MultiSelectMode from MultiSelectEnabledItem and
+        ' MultiSelectModeItem, so those items are set from the arguments (row select when
+        ' Vis_SeleccionMultiple is True).
+        MultiSelectEnabledItem.Checked = Vis_PanelBuscadorRapido
+        MultiSelectModeItem.Checked = Vis_SeleccionMultiple
     End Sub
 
     Private Sub fcp_accioneReportInicial(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
@@ -100,8 +99,8 @@ Public NotInheritable Class DataGridForm5
             AutoFilterItem.Checked = True
             AutoFilterItem_CheckedChanged(Nothing, Nothing)
 
-            ' This applies the mode from the item's Checked state, so it replaces the mode set in
-            ' the constructor. The next call does the same for MultiSelect.
+            ' This applies the mode from the item's Checked state, which the constructor set from
+            ' its argument. The next call does the same for MultiSelect.
             MultiSelectModeItem_CheckedChanged(Nothing, Nothing)
             MultiSelectEnabledItem_CheckedChanged(Nothing, Nothing)
 
