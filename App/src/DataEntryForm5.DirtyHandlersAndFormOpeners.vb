@@ -59,7 +59,7 @@ Partial Public NotInheritable Class DataEntryForm5
 
         ' A file that exists but cannot be decoded is reported by ShowPreviewImage, and the
         ' previous image stays.
-        ShowPreviewImage(PictureEdit1, _textEdit9.Text)
+        GridHelper.ShowPreviewImage(PictureEdit1, _textEdit9.Text)
 
     End Sub
 

@@ -151,30 +151,7 @@ Partial Public NotInheritable Class DataEntryForm5
     End Sub
     Private Sub PreviewImageFile2(sender As Object, e As EventArgs) Handles _textEdit52.EditValueChanged
         _isDirty = True
-        ShowPreviewImage(PictureEdit17, _textEdit52.Text)
-    End Sub
-
-    ''' <summary>
-    ''' Shows the image file at filePath in picture and disposes the image it replaces. Used by
-    ''' the change handlers of the three image path boxes.
-    ''' </summary>
-    Private Sub ShowPreviewImage(picture As PictureEdit, filePath As String)
-        Try
-            Dim previousImage As Image = picture.Image
-            If File.Exists(filePath) Then
-                ' Image.FromFile keeps the file open while the image lives, so the previewed file
-                ' cannot be overwritten or deleted meanwhile. An existing file that is not a
-                ' readable image makes FromFile throw; the Catch reports it and the previous image
-                ' stays.
-                picture.Image = Image.FromFile(filePath)
-            Else
-                ' A missing file or an empty path clears the preview.
-                picture.Image = Nothing
-            End If
-            If previousImage IsNot Nothing Then previousImage.Dispose()
-        Catch ex As Exception
-            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
-        End Try
+        GridHelper.ShowPreviewImage(PictureEdit17, _textEdit52.Text)
     End Sub
 
     Private Sub OpenSelectedRecord(Optional sender As Object = Nothing, Optional e As DevExpress.XtraBars.ItemClickEventArgs = Nothing)

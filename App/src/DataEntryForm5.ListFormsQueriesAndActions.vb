@@ -192,7 +192,7 @@ Partial Public Class DataEntryForm5
     ''' </summary>
     Private Sub LoadPreviewImage(sender As Object, e As EventArgs) Handles FilePathBox.EditValueChanged
         _isDirty = True
-        ShowPreviewImage(PreviewPicture, FilePathBox.Text)
+        GridHelper.ShowPreviewImage(PreviewPicture, FilePathBox.Text)
     End Sub
 
     Private Sub BrowseForFile(sender As Object, e As EventArgs)

@@ -104,6 +104,29 @@ Partial Public NotInheritable Class GridHelper
         ShowAlert(AppHost.AppHost.AppHost(), delay, 3, TranslationModule.Translate("Information"), Msg, ImageResources.BitmapResource030())
     End Sub
 
+    ''' <summary>
+    ''' Shows the image file at filePath in picture and disposes the image it replaces. Used by
+    ''' the change handlers of the image path boxes in DataEntryForm5 and SettingsForm8.
+    ''' </summary>
+    Friend Shared Sub ShowPreviewImage(picture As PictureEdit, filePath As String)
+        Try
+            Dim previousImage As Image = picture.Image
+            If File.Exists(filePath) Then
+                ' Image.FromFile keeps the file open while the image lives, so the previewed file
+                ' cannot be overwritten or deleted meanwhile. An existing file that is not a
+                ' readable image makes FromFile throw; the Catch reports it and the previous image
+                ' stays.
+                picture.Image = Image.FromFile(filePath)
+            Else
+                ' A missing file or an empty path clears the preview.
+                picture.Image = Nothing
+            End If
+            If previousImage IsNot Nothing Then previousImage.Dispose()
+        Catch ex As Exception
+            ShowTimedAlert(ex.Message.ToString(), 10000)
+        End Try
+    End Sub
+
 
     Public Shared Sub UpdateCheckedCount(ByVal edit As CheckedComboBoxEdit, ByVal lbl As LabelControl, prefix As String, ByRef i As Integer)
 

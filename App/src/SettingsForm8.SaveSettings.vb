@@ -97,19 +97,7 @@ Partial Public NotInheritable Class SettingsForm8
     Private Sub RefreshPreviewImage(ByVal sender As Object, ByVal e As EventArgs) Handles TitleEdit.TextChanged
         ' File.Exists returns False for an empty or malformed path, so such text clears the
         ' preview instead of throwing.
-        Try
-            Dim previousImage As Image = PreviewPicture.Image
-            If System.IO.File.Exists(TitleEdit.Text) Then
-                ' Image.FromFile keeps the file open while the image is in use, so the previewed file
-                ' stays locked until the next change disposes its image.
-                PreviewPicture.Image = Image.FromFile(TitleEdit.Text)
-            Else
-                PreviewPicture.Image = Nothing
-            End If
-            If previousImage IsNot Nothing Then previousImage.Dispose()
-        Catch ex As Exception
-            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
-        End Try
+        GridHelper.ShowPreviewImage(PreviewPicture, TitleEdit.Text)
     End Sub
 
     Private Sub OpenEditorForm(ByVal sender As Object, ByVal e As EventArgs)
