@@ -275,8 +275,6 @@ Partial Public NotInheritable Class DataEntryForm4
     ''' </summary>
     Public Function IsRecordUnique(tglBaru As String, tglLama As String, qty As Integer, baris As Integer, bln_ As Boolean) As Boolean
         Try
-            Dim sdr As System.Data.SqlClient.SqlDataReader
-            Dim adr As OleDb.OleDbDataReader
             ' This is the same optional baris clause as in IsPeriodAvailable.
             Dim zOpt As String = String.Empty : If baris > 0 Then zOpt = CallerVerifier.GetString2(-1143333690) & baris.ToString & CallerVerifier.GetString2(-1144219520)
 
@@ -289,37 +287,31 @@ Partial Public NotInheritable Class DataEntryForm4
             ' IsDirty selects the SqlClient reader; otherwise the same query text goes through the
             ' OleDb reader, so the text has to be valid for both.
             If DataAccess.IsDirty Then
-                sdr = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
-                ' Any returned row means a conflicting record. The first row is read so one of its
-                ' columns can be named in the message.
-                If sdr.HasRows Then
-                    Call sdr.Read()
-                    If bln_ = True Then
-                        Call DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143603136) & sdr(CallerVerifier.GetString2(-1144106731)), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        Call sdr.Close()
-                        Return False
+                Using sdr As System.Data.SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
+                    ' Any returned row means a conflicting record. The first row is read so one of its
+                    ' columns can be named in the message.
+                    If sdr.HasRows Then
+                        Call sdr.Read()
+                        If bln_ = True Then
+                            Call DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143603136) & sdr(CallerVerifier.GetString2(-1144106731)), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Return False
+                        End If
+                    Else
+                        Return True
                     End If
-                Else
-                    Call sdr.Close()
-                    Return True
-                End If
-                Call sdr.Close()
-                sdr = Nothing
+                End Using
             Else
-                adr = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, queryText, True)
-                If adr.HasRows Then
-                    Call adr.Read()
-                    If bln_ = True Then
-                        Call DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143603136) & adr(CallerVerifier.GetString2(-1144106731)), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                        Call adr.Close()
-                        Return False
+                Using adr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, queryText, True)
+                    If adr.HasRows Then
+                        Call adr.Read()
+                        If bln_ = True Then
+                            Call DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1143603136) & adr(CallerVerifier.GetString2(-1144106731)), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            Return False
+                        End If
+                    Else
+                        Return True
                     End If
-                Else
-                    Call adr.Close()
-                    Return True
-                End If
-                Call adr.Close()
-                adr = Nothing
+                End Using
             End If
             ' This is reached only when a matching row exists and bln_ is False, so the caller
             ' gets False without a message.
