@@ -215,8 +215,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 ' DataAccess.IsDirty selects the SqlClient path. Otherwise the same SQL text goes
                 ' through OLE DB, so it has to be valid for both providers.
                 If DataAccess.IsDirty Then
-                    Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
-                    Try
+                    Using reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
                         ' Only the first row is used. When no row comes back, the fields keep their
                         ' previous contents.
                         If reader.HasRows Then
@@ -227,13 +226,9 @@ Partial Public NotInheritable Class DataEntryForm4
                             NameText.EditValue = reader(CallerVerifier.GetString2(-1143027133))
                             StatusLookUp.EditValue = reader(CallerVerifier.GetString2(-1144296947))
                         End If
-                    Finally
-                        reader.Close()
-                        reader = Nothing
-                    End Try
+                    End Using
                 Else
-                    Dim oleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sqlText, True)
-                    Try
+                    Using oleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sqlText, True)
                         If oleReader.HasRows Then
                             oleReader.Read()
                             SearchText.Text = CStr(oleReader(CallerVerifier.GetString2(-1144295887)))
@@ -241,10 +236,7 @@ Partial Public NotInheritable Class DataEntryForm4
                             NameText.EditValue = oleReader(CallerVerifier.GetString2(-1143027133))
                             StatusLookUp.EditValue = oleReader(CallerVerifier.GetString2(-1144296947))
                         End If
-                    Finally
-                        oleReader.Close()
-                        oleReader = Nothing
-                    End Try
+                    End Using
                 End If
             Else
                 ' Without a valid item, the dependent fields are cleared rather than left stale.
@@ -263,8 +255,6 @@ Partial Public NotInheritable Class DataEntryForm4
     End Sub
 
     Private Sub ComputeRate(ByVal sender As Object, ByVal e As EventArgs)
-        Dim reader As SqlDataReader
-        Dim oleReader As OleDbDataReader
         Dim rate, fixedAmount, amount As Decimal
         Dim kind As Byte
         Dim rateName As String
@@ -287,38 +277,36 @@ Partial Public NotInheritable Class DataEntryForm4
             ' Same provider switch as in LoadRecordDetails3: one SQL text serves both SqlClient
             ' and OLE DB.
             If DataAccess.IsDirty Then
-                reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
-                If reader.HasRows Then
-                    reader.Read()
-                    kind = CByte(reader(CallerVerifier.GetString2(-1144879289)))
-                    rateName = CStr(reader(CallerVerifier.GetString2(-1144030224)))
-                    rate = CDec(reader(CallerVerifier.GetString2(-1144010687)))
-                    fixedAmount = CDec(reader(CallerVerifier.GetString2(-1144010669)))
-                    ' When the status carries neither a rate nor a fixed amount, the rate comes
-                    ' from the selected item instead. This lookup runs through DataAccess2 even on
-                    ' the SqlClient branch.
-                    If rate = 0 And fixedAmount = 0 Then
-                        sqlText = CallerVerifier.GetString2(-1143545550) & ItemSearch.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
-                        rate = DataAccess2.ExecuteScalarDecimal(sqlText)
+                Using reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
+                    If reader.HasRows Then
+                        reader.Read()
+                        kind = CByte(reader(CallerVerifier.GetString2(-1144879289)))
+                        rateName = CStr(reader(CallerVerifier.GetString2(-1144030224)))
+                        rate = CDec(reader(CallerVerifier.GetString2(-1144010687)))
+                        fixedAmount = CDec(reader(CallerVerifier.GetString2(-1144010669)))
+                        ' When the status carries neither a rate nor a fixed amount, the rate comes
+                        ' from the selected item instead. This lookup runs through DataAccess2 even on
+                        ' the SqlClient branch.
+                        If rate = 0 And fixedAmount = 0 Then
+                            sqlText = CallerVerifier.GetString2(-1143545550) & ItemSearch.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                            rate = DataAccess2.ExecuteScalarDecimal(sqlText)
+                        End If
                     End If
-                End If
-                reader.Close()
-                reader = Nothing
+                End Using
             Else
-                oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sqlText, True)
-                If oleReader.HasRows Then
-                    oleReader.Read()
-                    kind = CByte(oleReader(CallerVerifier.GetString2(-1144879289)))
-                    rateName = CStr(oleReader(CallerVerifier.GetString2(-1144030224)))
-                    rate = CDec(oleReader(CallerVerifier.GetString2(-1144010687)))
-                    fixedAmount = CDec(oleReader(CallerVerifier.GetString2(-1144010669)))
-                    If rate = 0 And fixedAmount = 0 Then
-                        sqlText = CallerVerifier.GetString2(-1143545550) & ItemSearch.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
-                        rate = DataAccess2.ExecuteScalarDecimal(sqlText)
+                Using oleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sqlText, True)
+                    If oleReader.HasRows Then
+                        oleReader.Read()
+                        kind = CByte(oleReader(CallerVerifier.GetString2(-1144879289)))
+                        rateName = CStr(oleReader(CallerVerifier.GetString2(-1144030224)))
+                        rate = CDec(oleReader(CallerVerifier.GetString2(-1144010687)))
+                        fixedAmount = CDec(oleReader(CallerVerifier.GetString2(-1144010669)))
+                        If rate = 0 And fixedAmount = 0 Then
+                            sqlText = CallerVerifier.GetString2(-1143545550) & ItemSearch.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
+                            rate = DataAccess2.ExecuteScalarDecimal(sqlText)
+                        End If
                     End If
-                End If
-                oleReader.Close()
-                oleReader = Nothing
+                End Using
             End If
             ' Percentage of the base amount: a base of 250 at a rate of 8 gives 20. If no status
             ' row was found, kind and rate stay 0, so the result is 0.
@@ -335,8 +323,6 @@ Partial Public NotInheritable Class DataEntryForm4
             ' The notice shows for 5 seconds.
             GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144010461), 5000)
         Catch ex As Exception
-            If reader IsNot Nothing Then reader.Close()
-            If oleReader IsNot Nothing Then oleReader.Close()
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143075873) & ex.Message.ToString, 10000)
         End Try
     End Sub
