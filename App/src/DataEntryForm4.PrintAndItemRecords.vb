@@ -161,84 +161,80 @@ Partial Public NotInheritable Class DataEntryForm4
                     ' same columns in the same way, so a change to one branch has to be made in
                     ' the other.
                     If DataAccess.IsDirty Then
-                        Dim dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
+                        Using dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
 
-                        If dr.HasRows Then
-                            dr.Read()
-                            ' Conversion errors are caught here and not passed to the outer catch.
-                            ' Fields assigned before the failing line keep their new values, and
-                            ' UpdatePrimaryDirection still runs afterwards.
-                            Try
-                                ' CByte accepts only 0 to 255. A MarkUp of 300 or -1 throws an
-                                ' OverflowException and ends up in the data alert below, with
-                                ' brandCode and brandImportId still 0.
-                                brandMarkUp = CByte(dr("MarkUp"))
-                                brandCode = CInt(dr("CodeBrand"))
-                                brandImportId = CInt(dr("ImportId"))
+                            If dr.HasRows Then
+                                dr.Read()
+                                ' Conversion errors are caught here and not passed to the outer catch.
+                                ' Fields assigned before the failing line keep their new values, and
+                                ' UpdatePrimaryDirection still runs afterwards.
+                                Try
+                                    ' CByte accepts only 0 to 255. A MarkUp of 300 or -1 throws an
+                                    ' OverflowException and ends up in the data alert below, with
+                                    ' brandCode and brandImportId still 0.
+                                    brandMarkUp = CByte(dr("MarkUp"))
+                                    brandCode = CInt(dr("CodeBrand"))
+                                    brandImportId = CInt(dr("ImportId"))
 
-                                FileNameText().EditValue = dr("OffPrice")
+                                    FileNameText().EditValue = dr("OffPrice")
 
-                                ' A PerSona of 0 is shown as an empty combo, not as the value 0.
-                                If dr("PerSona") = 0 Then
-                                    Combo31.EditValue = DBNull.Value
-                                Else
-                                    Combo31.EditValue = dr("PerSona")
-                                End If
+                                    ' A PerSona of 0 is shown as an empty combo, not as the value 0.
+                                    If dr("PerSona") = 0 Then
+                                        Combo31.EditValue = DBNull.Value
+                                    Else
+                                        Combo31.EditValue = dr("PerSona")
+                                    End If
 
-                            Catch ex As Exception
-                                GridHelper.ShowTimedAlert(TranslationModule.Translate("ﺩﺍﺩﻩ ﻫﺎ ﻧﺎﺩﺭﺳﺖ"), 10000)
-                            End Try
+                                Catch ex As Exception
+                                    GridHelper.ShowTimedAlert(TranslationModule.Translate("ﺩﺍﺩﻩ ﻫﺎ ﻧﺎﺩﺭﺳﺖ"), 10000)
+                                End Try
 
-                        Else
-                            brandMarkUp = 0
-                            brandCode = 0
-                            brandImportId = 0
-                            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            ' Exit Sub inside the Try still runs the Finally block, so both labels
-                            ' are refreshed even when no brand is defined.
-                            dr.Close()
-                            Exit Sub
-                        End If
+                            Else
+                                brandMarkUp = 0
+                                brandCode = 0
+                                brandImportId = 0
+                                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                ' Exit Sub inside the Try still runs the Finally block, so both labels
+                                ' are refreshed even when no brand is defined.
+                                Exit Sub
+                            End If
 
-                        dr.Close()
-                        dr = Nothing
+                        End Using
 
                     Else
-                        Dim dr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, queryText, True)
+                        Using dr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, queryText, True)
 
-                        If dr.HasRows Then
-                            dr.Read()
-                            Try
-                                brandMarkUp = CByte(dr("MarkUp"))
-                                brandCode = CInt(dr("CodeBrand"))
-                                brandImportId = CInt(dr("ImportId"))
+                            If dr.HasRows Then
+                                dr.Read()
+                                Try
+                                    brandMarkUp = CByte(dr("MarkUp"))
+                                    brandCode = CInt(dr("CodeBrand"))
+                                    brandImportId = CInt(dr("ImportId"))
 
-                                FileNameText().EditValue = dr("OffPrice")
+                                    FileNameText().EditValue = dr("OffPrice")
 
-                                If dr("PerSona") = 0 Then
-                                    Combo31.EditValue = DBNull.Value
-                                Else
-                                    Combo31.EditValue = dr("PerSona")
-                                End If
-                            Catch ex As Exception
-                                GridHelper.ShowTimedAlert(TranslationModule.Translate("ﺩﺍﺩﻩ ﻫﺎ ﻧﺎﺩﺭﺳﺖ"), 10000)
-                            End Try
+                                    If dr("PerSona") = 0 Then
+                                        Combo31.EditValue = DBNull.Value
+                                    Else
+                                        Combo31.EditValue = dr("PerSona")
+                                    End If
+                                Catch ex As Exception
+                                    GridHelper.ShowTimedAlert(TranslationModule.Translate("ﺩﺍﺩﻩ ﻫﺎ ﻧﺎﺩﺭﺳﺖ"), 10000)
+                                End Try
 
-                        Else
+                            Else
 
-                            brandMarkUp = 0
-                            brandCode = 0
-                            brandImportId = 0
-                            ' FileNameText was already set to 0 on entry. Setting it again keeps
-                            ' this branch in line with the other no-row paths.
-                            FileNameText().EditValue = 0D
-                            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            dr.Close()
-                            Exit Sub
-                        End If
+                                brandMarkUp = 0
+                                brandCode = 0
+                                brandImportId = 0
+                                ' FileNameText was already set to 0 on entry. Setting it again keeps
+                                ' this branch in line with the other no-row paths.
+                                FileNameText().EditValue = 0D
+                                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                Exit Sub
+                            End If
 
-                        dr.Close()
-                        dr = Nothing
+                        End Using
 
                     End If
 
@@ -324,9 +320,8 @@ Partial Public NotInheritable Class DataEntryForm4
                         CInt(Combo11.EditValue).ToString & CallerVerifier.GetString2(-1144100262)
 
                 If DataAccess.IsDirty Then
-                    Dim dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
+                    Using dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
 
-                    Try
                         If dr.HasRows Then
                             dr.Read()
                             ' groupMarkUp is converted with CByte, so a value outside 0 to 255 throws
@@ -346,16 +341,12 @@ Partial Public NotInheritable Class DataEntryForm4
                             ' found.
                             Exit Sub
                         End If
-                    Finally
-                        dr.Close()
-                    End Try
-                    dr = Nothing
+                    End Using
 
                 Else
 
-                    Dim dr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, queryText, True)
+                    Using dr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, queryText, True)
 
-                    Try
                         If dr.HasRows Then
                             dr.Read()
                             groupMarkUp = CByte(dr(CallerVerifier.GetString2(-1144295311)))
@@ -368,10 +359,7 @@ Partial Public NotInheritable Class DataEntryForm4
                             GridHelper.ShowTimedAlert("Item entekhab nashode", 10000)
                             Exit Sub
                         End If
-                    Finally
-                        dr.Close()
-                    End Try
-                    dr = Nothing
+                    End Using
 
                 End If
 
@@ -519,72 +507,68 @@ Partial Public NotInheritable Class DataEntryForm4
                         CInt(SecondLookUp.EditValue).ToString & CallerVerifier.GetString2(-1144100262)
 
                     If DataAccess.IsDirty Then
-                        Dim dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
+                        Using dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, queryText, True)
 
-                        If dr.HasRows Then
-                            dr.Read()
-                            Try
-                                secondBrandMarkUp = CByte(dr("MarkUp"))
-                                secondBrandCode = CInt(dr("CodeBrand"))
-                                secondBrandImportId = CInt(dr("ImportId"))
+                            If dr.HasRows Then
+                                dr.Read()
+                                Try
+                                    secondBrandMarkUp = CByte(dr("MarkUp"))
+                                    secondBrandCode = CInt(dr("CodeBrand"))
+                                    secondBrandImportId = CInt(dr("ImportId"))
 
-                                PathText().EditValue = dr("OffPrice")
+                                    PathText().EditValue = dr("OffPrice")
 
-                                If dr("PerSona") = 0 Then
-                                    SecondCombo.EditValue = DBNull.Value
-                                Else
-                                    SecondCombo.EditValue = dr("PerSona")
-                                End If
-                            Catch ex As Exception
-                                GridHelper.ShowTimedAlert(TranslationModule.Translate("ﺩﺍﺩﻩ ﻫﺎ ﻧﺎﺩﺭﺳﺖ"), 10000)
-                            End Try
+                                    If dr("PerSona") = 0 Then
+                                        SecondCombo.EditValue = DBNull.Value
+                                    Else
+                                        SecondCombo.EditValue = dr("PerSona")
+                                    End If
+                                Catch ex As Exception
+                                    GridHelper.ShowTimedAlert(TranslationModule.Translate("ﺩﺍﺩﻩ ﻫﺎ ﻧﺎﺩﺭﺳﺖ"), 10000)
+                                End Try
 
-                        Else
-                            secondBrandMarkUp = 0
-                            secondBrandCode = 0
-                            secondBrandImportId = 0
-                            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            dr.Close()
-                            Exit Sub
-                        End If
+                            Else
+                                secondBrandMarkUp = 0
+                                secondBrandCode = 0
+                                secondBrandImportId = 0
+                                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                Exit Sub
+                            End If
 
 
-                        dr.Close()
-                        dr = Nothing
+                        End Using
 
                     Else
-                        Dim dr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, queryText, True)
+                        Using dr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, queryText, True)
 
-                        If dr.HasRows Then
-                            dr.Read()
-                            Try
-                                secondBrandMarkUp = CByte(dr("MarkUp"))
-                                secondBrandCode = CInt(dr("CodeBrand"))
-                                secondBrandImportId = CInt(dr("ImportId"))
+                            If dr.HasRows Then
+                                dr.Read()
+                                Try
+                                    secondBrandMarkUp = CByte(dr("MarkUp"))
+                                    secondBrandCode = CInt(dr("CodeBrand"))
+                                    secondBrandImportId = CInt(dr("ImportId"))
 
-                                PathText().EditValue = dr("OffPrice")
+                                    PathText().EditValue = dr("OffPrice")
 
-                                If dr("PerSona") = 0 Then
-                                    SecondCombo.EditValue = DBNull.Value
-                                Else
-                                    SecondCombo.EditValue = dr("PerSona")
-                                End If
-                            Catch ex As Exception
-                                GridHelper.ShowTimedAlert(TranslationModule.Translate("ﺩﺍﺩﻩ ﻫﺎ ﻧﺎﺩﺭﺳﺖ"), 10000)
-                            End Try
+                                    If dr("PerSona") = 0 Then
+                                        SecondCombo.EditValue = DBNull.Value
+                                    Else
+                                        SecondCombo.EditValue = dr("PerSona")
+                                    End If
+                                Catch ex As Exception
+                                    GridHelper.ShowTimedAlert(TranslationModule.Translate("ﺩﺍﺩﻩ ﻫﺎ ﻧﺎﺩﺭﺳﺖ"), 10000)
+                                End Try
 
-                        Else
-                            secondBrandMarkUp = 0
-                            secondBrandCode = 0
-                            secondBrandImportId = 0
-                            PathText().EditValue = 0D
-                            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            dr.Close()
-                            Exit Sub
-                        End If
+                            Else
+                                secondBrandMarkUp = 0
+                                secondBrandCode = 0
+                                secondBrandImportId = 0
+                                PathText().EditValue = 0D
+                                DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("ﻋﺪﻡ ﺗﻌﺮﻳﻒ ﺑﺮﻧﺪ"), TranslationModule.Translate("ﺧﻄﺎ"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                Exit Sub
+                            End If
 
-                        dr.Close()
-                        dr = Nothing
+                        End Using
 
                     End If
 
