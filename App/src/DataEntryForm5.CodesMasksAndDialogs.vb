@@ -490,7 +490,6 @@ Partial Public NotInheritable Class DataEntryForm5
                         AddHandler buttonItem.ItemClick, AddressOf ProcessItemAndReload
                     End While
                 End If
-                sqlReader.Close()
             Else
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144195047) & CStr(_currentId) & CallerVerifier.GetString2(-1144194610)
                 oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
@@ -528,7 +527,6 @@ Partial Public NotInheritable Class DataEntryForm5
                         AddHandler oleButtonItem.ItemClick, AddressOf ProcessItemAndReload
                     End While
                 End If
-                oleReader.Close()
             End If
         Catch ex As Exception
         Finally
