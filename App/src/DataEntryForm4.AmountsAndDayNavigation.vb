@@ -239,10 +239,10 @@ Partial Public NotInheritable Class DataEntryForm4
         Try
             ' The picker writes its choice back into GridLookUpEdit_PartName. It is owned by this
             ' form and shown modally.
-            Dim f As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, GridLookUpEdit_PartName)
-            Me.AddOwnedForm(f)
-            f.ShowDialog()
-            f.Dispose()
+            Using f As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, GridLookUpEdit_PartName)
+                Me.AddOwnedForm(f)
+                f.ShowDialog()
+            End Using
         Catch
         End Try
     End Sub
@@ -357,10 +357,10 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub OpenEntryEditor(sender As Object, e As EventArgs)
         Try
             ' The same picker is used here, but it targets CalTotalQty.
-            Dim f As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, CalTotalQty)
-            Me.AddOwnedForm(f)
-            f.ShowDialog()
-            f.Dispose()
+            Using f As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, CalTotalQty)
+                Me.AddOwnedForm(f)
+                f.ShowDialog()
+            End Using
         Catch
         End Try
     End Sub
