@@ -85,6 +85,8 @@ Public NotInheritable Class DataEntryForm
     End Sub
 
     Private Sub listele(sender As Object, e As EventArgs) Handles SaveButton.Click
+        Dim dr As SqlClient.SqlDataReader = Nothing
+        Dim sqldr As OleDb.OleDbDataReader = Nothing
         Try
             If PreviewButton.Tag = String.Empty Then
                 XtraMessageBox.Show(TranslationModule.Translate("Lütfen Ürün Adı İçin Bir Referans seçiniz.!"), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -96,8 +98,6 @@ Public NotInheritable Class DataEntryForm
             End If
             ' The wait form is closed on every exit path by the Finally below.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            Dim dr As SqlClient.SqlDataReader
-            Dim sqldr As OleDb.OleDbDataReader
             Dim tablo As DataTable
             Dim dRowYeni As DataRow
             Dim eksikSayisi As Integer
@@ -135,7 +135,6 @@ Public NotInheritable Class DataEntryForm
                 Else
                     SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show(TranslationModule.Translate("Kayıt Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    dr.Close()
                     Exit Sub
                 End If
                 dr.Close()
@@ -166,7 +165,6 @@ Public NotInheritable Class DataEntryForm
                 Else
                     SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show(TranslationModule.Translate("Kayıt Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    dr.Close()
                     Exit Sub
                 End If
                 dr.Close()
@@ -190,7 +188,6 @@ Public NotInheritable Class DataEntryForm
                 Else
                     SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show(TranslationModule.Translate("Kayıt Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    sqldr.Close()
                     Exit Sub
                 End If
                 sqldr.Close()
@@ -213,7 +210,6 @@ Public NotInheritable Class DataEntryForm
                 Else
                     SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show(TranslationModule.Translate("Kayıt Bulunamadı."), TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    sqldr.Close()
                     Exit Sub
                 End If
                 sqldr.Close()
@@ -234,6 +230,8 @@ Public NotInheritable Class DataEntryForm
             SplashScreenManager.CloseForm(False)
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Uyarı !"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
+            If dr IsNot Nothing Then dr.Close()
+            If sqldr IsNot Nothing Then sqldr.Close()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
