@@ -1633,6 +1633,7 @@ Public NotInheritable Class DataAccess2
     End Sub
 
     Public Shared Function FillTable(ByVal sql As String, ByVal tableName As String, ByVal databasePath As String, ByVal password As String, ByVal forceLocal As Boolean) As DataTable
+        Dim conn_ As OleDbConnection = Nothing
         Try
             SetControlsEnabled(False)
             If sql.Length = 0 Then Return Nothing
@@ -1640,7 +1641,6 @@ Public NotInheritable Class DataAccess2
 
             Dim da_ As OleDbDataAdapter
             Dim ds_ As DataSet
-            Dim conn_ As New OleDbConnection
             If password.Length = 0 Then
                 conn_ = OpenConnection(databasePath)
             Else
@@ -1648,16 +1648,12 @@ Public NotInheritable Class DataAccess2
             End If
             da_ = New OleDbDataAdapter(sql, conn_)
             ds_ = New DataSet
-            Try
-                da_.Fill(ds_, tableName)
-            Finally
-                conn_.Close()
-                conn_.Dispose()
-            End Try
+            da_.Fill(ds_, tableName)
             Return ds_.Tables(tableName)
         Catch
             Return Nothing
         Finally
+            If conn_ IsNot Nothing Then conn_.Dispose()
             SetControlsEnabled(True)
         End Try
     End Function
