@@ -164,15 +164,14 @@ Public Class CostBreakdownForm
     ''' </summary>
     Private Sub xtraFormBaoCaoNguongDoanhThu_Load()
         SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-        Dim rdrOpen As System.Data.Common.DbDataReader = Nothing
+        Dim dr As System.Data.Common.DbDataReader = Nothing
         Try
             listIDOfWarehouses.Clear()
             ' IsDirty picks SqlClient or OleDb. Both branches fill the same lists, so a change to
             ' one branch must be made in the other.
             If DataAccess.IsDirty Then
                 DataAccess.ControlTypeName = ""
-                Dim dr As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                rdrOpen = dr
+                dr = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
                 If dr.HasRows Then
                     While dr.Read
                         listIDOfWarehouses.Add(CInt(dr(0)))
@@ -184,7 +183,6 @@ Public Class CostBreakdownForm
                 listIDOfProviders.Clear()
                 DataAccess.ControlTypeName = ""
                 dr = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                rdrOpen = dr
                 If dr.HasRows Then
                     While dr.Read
                         listIDOfProviders.Add(CInt(dr(0)))
@@ -193,8 +191,7 @@ Public Class CostBreakdownForm
                 dr.Close()
             Else
                 DataAccess.ControlTypeName = ""
-                Dim dr As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                rdrOpen = dr
+                dr = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
                 If dr.HasRows Then
                     While dr.Read
                         listIDOfWarehouses.Add(CInt(dr(0)))
@@ -204,7 +201,6 @@ Public Class CostBreakdownForm
                 listIDOfProviders.Clear()
                 DataAccess.ControlTypeName = ""
                 dr = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                rdrOpen = dr
                 If dr.HasRows Then
                     While dr.Read
                         listIDOfProviders.Add(CInt(dr(0)))
@@ -215,7 +211,7 @@ Public Class CostBreakdownForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Load giá trị Kho bị rỗng " + ex.Message.ToString, 10000)
         Finally
-            If rdrOpen IsNot Nothing Then rdrOpen.Close()
+            If dr IsNot Nothing Then dr.Close()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
