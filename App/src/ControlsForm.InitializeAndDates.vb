@@ -31,7 +31,8 @@ Partial Public NotInheritable Class ControlsForm
             ' The Tag holds the WHERE fragment for the branch query. "NOT 1=0" is always true, so
             ' the branch filter can be appended with AND or left off. The ';'-separated setting
             ' becomes a comma list, so "A;B" gives "u.Branch IN (A,B)".
-            BranchCheckedComboBoxEdit.Tag = "NOT 1=0" & IIf(branchList.Length > 0, " AND u.Branch IN " & "(" & branchList & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
+            Dim branchTag As String = "NOT 1=0" & IIf(branchList.Length > 0, " AND u.Branch IN " & "(" & branchList & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
+            BranchCheckedComboBoxEdit.Tag = branchTag
             GridHelper.BindCheckedComboBoxToQuery(BranchCheckedComboBoxEdit, BranchCheckedComboBoxEdit.Tag, "KodeBranch", "NamaBranch")
             ' DataAccess.ControlTypeName is a shared query holder. Each block overwrites it just
             ' before passing it on, so the blocks below must not depend on an earlier value.
@@ -49,12 +50,12 @@ Partial Public NotInheritable Class ControlsForm
             CheckedComboBoxEdit32.Tag = "NOT 1=0"
             GridHelper.BindCheckedComboBoxToQuery(CheckedComboBoxEdit32, CheckedComboBoxEdit32.Tag, "ID", "Description")
             CheckedComboBoxEdit32.CheckAll()
-            BranchCheckedComboBoxEdit2.Tag = "NOT 1=0" & IIf(branchList.Length > 0, " AND u.Branch IN " & "(" & branchList & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
+            BranchCheckedComboBoxEdit2.Tag = branchTag
             GridHelper.BindCheckedComboBoxToQuery(BranchCheckedComboBoxEdit2, BranchCheckedComboBoxEdit2.Tag, "KodeBranch", "NamaBranch")
             DataAccess.ControlTypeName = "SELECT DISTINCT a.ID, a.Description, a.Branch FROM Users AS a WHERE NOT a.ID='1602660883' AND NOT a.Branch ='' AND " + DataAccess.ExportFolderName + " ORDER BY a.Description ASC"
             BranchCheckedComboBoxEdit2.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, "AtTeChmeGroup", False)
             BranchCheckedComboBoxEdit2.RefreshEditValue()
-            CheckedComboBoxEdit34.Tag = "NOT 1=0" & IIf(branchList.Length > 0, " AND u.Branch IN " & "(" & branchList & ")", String.Empty) & " GROUP BY u.Branch ORDER BY u.Branch ASC"
+            CheckedComboBoxEdit34.Tag = branchTag
             GridHelper.BindCheckedComboBoxToQuery(CheckedComboBoxEdit34, CheckedComboBoxEdit34.Tag, "KodeBranch", "NamaBranch")
             DataAccess.ControlTypeName = "SELECT DISTINCT a.ID, a.Description, a.Branch FROM Users AS a WHERE NOT a.ID='1602660883' AND NOT a.Branch ='' AND " + DataAccess.ExportFolderName + " ORDER BY a.Description ASC"
             CheckedComboBoxEdit34.EditValue = DataAccess2.ConcatenateColumn(DataAccess.ControlTypeName, "AtTeChmeGroup", False)
