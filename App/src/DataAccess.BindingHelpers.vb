@@ -127,30 +127,30 @@ Partial Public NotInheritable Class DataAccess
 
                 ' A missing key gives Nothing here, and the method returns an empty list. Nothing
                 ' is returned only after an exception.
-                Dim regKey As RegistryKey = hklmReg.OpenSubKey("SYSTEM\CurrentControlSet\Services\iphlpsvc\Parameters\ProxyMgr", False)
+                Using regKey As RegistryKey = hklmReg.OpenSubKey("SYSTEM\CurrentControlSet\Services\iphlpsvc\Parameters\ProxyMgr", False)
 
-                If regKey IsNot Nothing Then
+                    If regKey IsNot Nothing Then
 
-                    ' The entries are the value names under the key; their data is not read.
-                    Dim proxymacs() As String = regKey.GetValueNames()
+                        ' The entries are the value names under the key; their data is not read.
+                        Dim proxymacs() As String = regKey.GetValueNames()
 
-                    For i As Integer = 0 To proxymacs.Length - 1
+                        For i As Integer = 0 To proxymacs.Length - 1
 
-                        Dim displayPart As String = proxymacs(i)
+                            Dim displayPart As String = proxymacs(i)
 
-                        ' An exact, case-sensitive match gives the bare machine name. Any other
-                        ' name is prefixed, e.g. "Wi-Fi" on PC01 becomes "PC01-Wi-Fi".
-                        If displayPart = "Local Area Connection" Then
-                            windowsDisplayNames.Add(machinename)
-                        Else
-                            windowsDisplayNames.Add(machinename & "-" & displayPart)
-                        End If
+                            ' An exact, case-sensitive match gives the bare machine name. Any other
+                            ' name is prefixed, e.g. "Wi-Fi" on PC01 becomes "PC01-Wi-Fi".
+                            If displayPart = "Local Area Connection" Then
+                                windowsDisplayNames.Add(machinename)
+                            Else
+                                windowsDisplayNames.Add(machinename & "-" & displayPart)
+                            End If
 
-                    Next
+                        Next
 
-                    regKey.Dispose()
+                    End If
 
-                End If
+                End Using
 
             End Using
 
