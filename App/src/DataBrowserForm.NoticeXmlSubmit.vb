@@ -292,6 +292,7 @@ Partial Public Class DataBrowserForm
                     End Try
                 End Using
                 CLIENT.Dispose()
+                If Response IsNot Nothing Then Response.Dispose()
 
                 If OutText_Server_Risposta IsNot Nothing Then OutText_Server_Risposta.Text &= ResponseBody
 
