@@ -165,11 +165,15 @@ Public NotInheritable Class GridEditorForm4
                     '
                     ' Chiude Editor
                     MainGridView.CloseEditor()
+                    Dim _saved As Boolean = FormChange
+                    FormChange = False
                     ' Aggiorna Riga Attiva
                     If MainGridView.UpdateCurrentRow() Then
                         ' Aggiorna i Dati nella Tabella
                         ControlDetail_FormChangeSelect(False)
                     End If
+                    If Not FormChange Then e.Cancel = True
+                    FormChange = FormChange Or _saved
                     '
                 ElseIf _ep = DialogResult.Cancel Then
                     '
@@ -243,6 +247,7 @@ Public NotInheritable Class GridEditorForm4
                                     MessageBoxButtons.OK,
                                     MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
             '
             If IsDetail Then
