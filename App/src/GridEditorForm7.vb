@@ -30,6 +30,7 @@ Public Class GridEditorForm7
     Private ExtraTables As List(Of String) = New List(Of String)
     Private ParentRepositoryLookUp As RepositoryItemLookUpEdit
     Private _lockMe As Boolean = False
+    Private _saveOk As Boolean = False
 
     ''' <summary>
     ''' showFindPanel and showAutoFilter only hide the bar items. Load still applies their check
@@ -80,7 +81,9 @@ Public Class GridEditorForm7
                     ' through ValidateRow, and the save runs only if the row posts.
                     DataView.CloseEditor()
                     ' No reload, since the form is going away.
-                    If DataView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
+                    _saveOk = False
+                    If DataView.UpdateCurrentRow() Then SaveChanges(False)
+                    If Not _saveOk Then e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -111,6 +114,7 @@ Public Class GridEditorForm7
             If ColumnSchema.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Return
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144893728), CallerVerifier.GetString2(-1144852934), ColumnSchema)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144852950), CallerVerifier.GetString2(-1144239601), ColumnSchema)
@@ -197,9 +201,11 @@ Public Class GridEditorForm7
             ' Disabled during the save to block a second click. Finally re-enables it even when
             ' the save throws.
             SaveItem.Enabled = False
+            _saveOk = False
             If GridHelper.SaveModifiedGridRows(Me, DataView, TableName, TablesSql, IdField, ColumnSchema,
                                      ColumnFields, TableNames, DeletedKeys, Nothing,
                                      Nothing, False) Then
+                _saveOk = True
 
                 ' Reloads only when the helper reports success, so failed rows stay on screen.
                 If reload Then LoadData()
