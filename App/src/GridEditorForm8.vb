@@ -27,6 +27,7 @@ Public NotInheritable Class GridEditorForm8
     ' Lưu trạng thái đã có thay đổi về data
     Dim dataChanged As Boolean = False
     Dim skipClosePrompt As Boolean = False
+    Dim lastSaveSucceeded As Boolean = False
 
     Public Sub New(Optional idColumnName As String = "Id", Optional formCaption As String = "", Optional relatedColumnName As String = "", Optional selectedValue As String = "-1", Optional showFindPanel As Boolean = True, Optional showAutoFilter As Boolean = True, Optional extraOption As Boolean = True,
                   Optional parentEdit As LookUpEdit = Nothing, Optional parentRepositoryEdit As RepositoryItemLookUpEdit = Nothing)
@@ -86,9 +87,11 @@ Public NotInheritable Class GridEditorForm8
                     ' The editor is closed first so the value being typed reaches the row. Nothing
                     ' is saved if the row fails validation. SaveData gets False because reloading
                     ' is pointless while closing.
-                    If Me.GridView.UpdateCurrentRow = True Then SaveData(False) Else e.Cancel = True
+                    lastSaveSucceeded = False
+                    If Me.GridView.UpdateCurrentRow = True Then SaveData(False)
+                    If lastSaveSucceeded = False Then e.Cancel = True
                 ElseIf result = DialogResult.Cancel Then
-                    ' Only Cancel keeps the form open; No closes and drops the changes.
+                    ' Cancel keeps the form open; No closes and drops the changes.
                     e.Cancel = True
                 End If
             End If
@@ -128,6 +131,7 @@ Public NotInheritable Class GridEditorForm8
             If tableColumns.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Không có dữ liệu "), TranslationModule.Translate("Chú ý"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             ' Sắp xếp hiển thị, Set order cho câu query
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144115265), CallerVerifier.GetString2(-1144246835), tableColumns)
@@ -234,6 +238,7 @@ Public NotInheritable Class GridEditorForm8
             ' dataChanged and the reload follow only when the save reports success.
             If GridHelper.SaveModifiedGridRows(Me, GridView, tableName, selectQuery, idColumn, tableColumns, columnNames, rowValues, deletedKeys, Nothing, Nothing, False) = True Then
                 dataChanged = True
+                lastSaveSucceeded = True
                 If reload = True Then
                     LoadData()
                 End If
