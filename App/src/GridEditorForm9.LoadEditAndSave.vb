@@ -54,6 +54,7 @@ Partial Public NotInheritable Class GridEditorForm9
             If _currentRecord.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ServiceRegistry.SetSlot115(Me)
