@@ -74,6 +74,8 @@ Partial Public NotInheritable Class GridEditorForm9
                 ' Color.FromName does not throw on an unknown name; it returns a colour whose ARGB
                 ' value is zero.
                 e.Appearance.BackColor = Color.FromName(_dataContext.KiniseisErgaColorSxetika)
+            ElseIf view.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144141484)) Is DBNull.Value Then
+                ' A row with no type keeps the default appearance.
             ElseIf view.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144141484)) = 1 Then
                 e.HighPriority = True
                 e.Appearance.BackColor = Color.FromName(_dataContext.KiniseisErgaColorEsoda)
