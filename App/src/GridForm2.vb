@@ -377,7 +377,8 @@ Public NotInheritable Class GridForm2
             For i As Integer = 0 To Me.DataView.DataRowCount - 1
                 ' Rows whose value is not greater than zero are unticked, so earlier ticks on them
                 ' are lost.
-                If Me.DataView.GetRowCellValue(i, valueColumn) > 0 Then
+                Dim cellValue As Object = Me.DataView.GetRowCellValue(i, valueColumn)
+                If Convert.ToString(cellValue).Length > 0 AndAlso cellValue > 0 Then
                     Me.DataView.SetRowCellValue(i, checkColumn, True)
                 Else
                     Me.DataView.SetRowCellValue(i, checkColumn, False)
