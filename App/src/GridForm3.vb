@@ -98,9 +98,15 @@ Public NotInheritable Class GridForm3
                     GridView.CloseEditor()
 
                     ' UpdateCurrentRow returns False when ValidateRow rejects the row. The save is
-                    ' then skipped.
+                    ' then skipped and the close is cancelled, as it is when the save fails.
                     If GridView.UpdateCurrentRow Then
+                        Dim _wasSaved As Boolean = dataSaved
+                        dataSaved = False
                         SaveData(False)
+                        If Not dataSaved Then
+                            e.Cancel = True
+                        End If
+                        dataSaved = dataSaved Or _wasSaved
                     Else
                         e.Cancel = True
                     End If
