@@ -45,6 +45,7 @@ Partial Public NotInheritable Class GridForm4
                     ' is saved and the close is cancelled.
                     If DataView.UpdateCurrentRow() Then
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, _pendingChanges) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
