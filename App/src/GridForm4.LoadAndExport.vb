@@ -150,6 +150,7 @@ Partial Public NotInheritable Class GridForm4
          If _filter.Fields Is Nothing Then
             DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Me.Close()
+            Exit Sub
          End If
 
          ' Each call receives _filter, the same schema object that ApplyColumnLayout reads later.
