@@ -15,7 +15,7 @@ Public NotInheritable Class GridForm7
 	''' <summary>
 	''' Maps a row handle to its running "total_gross_by_filter" value. An entry is computed once,
 	''' then reused. The cached values depend on row order, so the cache is emptied whenever sorting
-	''' ends.
+	''' ends or the filter changes.
 	''' </summary>
 	Private _sumGrossCache As New Dictionary(Of Integer, Object)
 
@@ -257,6 +257,7 @@ Public NotInheritable Class GridForm7
 			Dim currentRowHandle = Me.GridView.FocusedRowHandle
 
 			Me.GridView.Columns.Clear()
+			_sumGrossCache.Clear()
 
 			DataAccess2.BindGridFromCode(Me.GridControl, FromQuery_Key)
 
@@ -315,7 +316,7 @@ Public NotInheritable Class GridForm7
 		End Try
 	End Sub
 
-	Private Sub GridView_EndSorting(sender As Object, e As EventArgs) Handles GridView.EndSorting
+	Private Sub GridView_EndSorting(sender As Object, e As EventArgs) Handles GridView.EndSorting, GridView.ColumnFilterChanged
 		_sumGrossCache.Clear()
 	End Sub
 
