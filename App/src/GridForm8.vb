@@ -14,6 +14,7 @@ Public NotInheritable Class GridForm8
     Private queryText, layoutName, fixedColumnNames As String
     Private sourceDataSet As DataSet
     Private sourceTable As DataTable
+    Private initialWidth, initialHeight As Int32
 
     Public Sub New(ByVal query As String, ByVal title As String, Optional formWidth As Int32 = 1024, Optional formHeight As Int32 = 728, Optional layout As [String] = "", Optional fixedColumns As [String] = "", Optional showMainMenu As Boolean = True, Optional showFindPanel As Boolean = True, Optional showGroupPanel As Boolean = True, Optional showAutoFilterRow As Boolean = True, Optional showFilterEditor As Boolean = True, Optional showMultiSelectToggle As Boolean = True, Optional showMultiSelect As Boolean = True, Optional multiSelect As Boolean = True, Optional rowSelectMode As Boolean = True, Optional showFooter As Boolean = True, Optional columns As List(Of String) = Nothing, Optional captions As List(Of String) = Nothing, Optional removeColumns As List(Of String) = Nothing, Optional dataSource As DataSet = Nothing, Optional tableSource As DataTable = Nothing)
         InitializeComponent()
@@ -40,6 +41,10 @@ Public NotInheritable Class GridForm8
             GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
         FooterItem.Checked = showFooter
+        MultiSelectToggleItem.Checked = multiSelect
+        MultiSelectItem.Checked = rowSelectMode
+        initialWidth = formWidth
+        initialHeight = formHeight
         ' Width and height are narrowed to Short, so values above 32767 throw OverflowException.
         FormLauncher.RestoreFormBounds(Me, CType(formWidth, Short), CType(formHeight, Short))
     End Sub
@@ -50,7 +55,7 @@ Public NotInheritable Class GridForm8
 
     Private Sub GridForm8_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Try
-            FormLauncher.RestoreFormBounds(Me, 1024, 800)
+            FormLauncher.RestoreFormBounds(Me, CType(initialWidth, Short), CType(initialHeight, Short))
             GridHelper.AddDefaultComboItems(FilterEditItem.Edit)
             ' Items are added before the value is set, so the initial choice is one of the combo
             ' entries.
@@ -86,8 +91,8 @@ Public NotInheritable Class GridForm8
             ShowGroupPanelItem_CheckedChanged(Nothing, Nothing)
             AutoFilterRowItem_CheckedChanged(Nothing, Nothing)
             MultiSelectItem_CheckedChanged(Nothing, Nothing)
-            ' MultiSelect and MultiSelectMode are set again from the toolbar items here, so the
-            ' constructor's multiSelect and rowSelectMode values last only until Load.
+            ' MultiSelect and MultiSelectMode are set again from the toolbar items here, which the
+            ' constructor checks from its multiSelect and rowSelectMode values.
             MultiSelectToggleItem_CheckedChanged(Nothing, Nothing)
             FooterItem_CheckedChanged(Nothing, Nothing)
 
