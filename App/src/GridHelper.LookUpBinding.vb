@@ -30,7 +30,7 @@ Partial Public NotInheritable Class GridHelper
             ' The suffix is appended only once, so a name that already ends with it is used as
             ' given.
             If Not tableName.EndsWith(CallerVerifier.GetString2(-1144028248)) Then tableName += CallerVerifier.GetString2(-1144028248)
-            Dim dr_1 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, tableName, True)
+            Using dr_1 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, tableName, True)
             ' With no rows the members are still set and the editor is left with no source.
             If dr_1.HasRows Then
                 edit.ValueMember = valueMember
@@ -84,6 +84,7 @@ Partial Public NotInheritable Class GridHelper
                 edit.DisplayMember = displayMember
                 edit.DataSource = Nothing
             End If
+            End Using
         Catch ex As Exception
             ' Every exception is swallowed and shown as a timed alert; the caller gets no error
             ' back.
@@ -186,7 +187,7 @@ Partial Public NotInheritable Class GridHelper
         Catch ex As Exception
             ShowTimedAlert(CallerVerifier.GetString2(-1144507584) & ex.Message.ToString(), 10000)
         Finally
-            rd_2.Close() : rd_2 = Nothing
+            If rd_2 IsNot Nothing Then rd_2.Close() : rd_2 = Nothing
             dt.Dispose() : dt = Nothing
         End Try
 
@@ -350,7 +351,7 @@ Partial Public NotInheritable Class GridHelper
             End If
 
             If Not tableName.EndsWith(CallerVerifier.GetString2(-1144028248)) Then tableName += CallerVerifier.GetString2(-1144028248)
-            Dim dr_2 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, tableName, True)
+            Using dr_2 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, tableName, True)
             ' A Nothing reader is handled like an empty result.
             If dr_2 IsNot Nothing Then
                 If dr_2.HasRows Then
@@ -393,6 +394,7 @@ Partial Public NotInheritable Class GridHelper
                 edit.Properties.DisplayMember = displayMember
                 edit.Properties.DataSource = Nothing
             End If
+            End Using
         Catch ex As Exception
             ' displayMember is included so the alert shows which editor failed.
             ShowTimedAlert(CallerVerifier.GetString2(-1144507150) & displayMember & CallerVerifier.GetString2(-1144118488) & ex.Message.ToString(), 10000)
@@ -468,7 +470,7 @@ Partial Public NotInheritable Class GridHelper
             End If
 
             If Not tableName.EndsWith(CallerVerifier.GetString2(-1144028248)) Then tableName += CallerVerifier.GetString2(-1144028248)
-            Dim dr_3 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, tableName, True)
+            Using dr_3 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, tableName, True)
             If dr_3.HasRows Then
                 dt_5.Load(dr_3)
                 edit.Properties.DataSource = dt_5
@@ -504,6 +506,7 @@ Partial Public NotInheritable Class GridHelper
                 edit.Properties.DisplayMember = displayMember
                 edit.Properties.DataSource = Nothing
             End If
+            End Using
         Catch ex As Exception
             ShowTimedAlert(CallerVerifier.GetString2(-1144507286) & ex.Message.ToString(), 10000)
         End Try
