@@ -234,7 +234,7 @@ Partial Public NotInheritable Class GridHelper
                 Return
             End If
             Dim table As New DataTable
-            Dim reader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
+            Using reader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
             ' With no rows, DataSource is cleared rather than bound to an empty table, so earlier
             ' items do not linger.
             If reader.HasRows Then
@@ -247,6 +247,7 @@ Partial Public NotInheritable Class GridHelper
                 combo.Properties.DisplayMember = displayMember
                 combo.Properties.DataSource = Nothing
             End If
+            End Using
         Catch ex As Exception
             ShowTimedAlert(CallerVerifier.GetString2(-1144506763) + ex.Message.ToString, 10000)
         End Try
@@ -259,7 +260,7 @@ Partial Public NotInheritable Class GridHelper
                 Return
             End If
             Dim table As New DataTable
-            Dim reader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
+            Using reader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
             If reader.HasRows Then
                 table.Load(reader)
                 combo.DataSource = table
@@ -270,14 +271,15 @@ Partial Public NotInheritable Class GridHelper
                 combo.ValueMember = valueMember
                 combo.DisplayMember = displayMember
             End If
+            End Using
         Catch ex As Exception
             ShowTimedAlert(CallerVerifier.GetString2(-1144506763) + ex.Message.ToString, 10000)
         End Try
     End Sub
 
     ''' <summary>
-    ''' Fields, Alignments, Sorts and Widths are parallel lists, so one index is removed from all
-    ''' four. A field not in Fields gives index -1, which throws at the first RemoveAt, so nothing
+    ''' Fields, Alignments, Sorts, Widths and Filters are parallel lists, so one index is removed
+    ''' from all five. A field not in Fields gives index -1, which throws at the first RemoveAt, so nothing
     ''' is removed.
     ''' </summary>
     Public Shared Sub RemoveColumnLayoutEntry(fieldName As String, ByRef layout As ProcessingState.ColumnLists)
@@ -287,6 +289,7 @@ Partial Public NotInheritable Class GridHelper
             layout.Alignments.RemoveAt(index)
             layout.Sorts.RemoveAt(index)
             layout.Widths.RemoveAt(index)
+            layout.Filters.RemoveAt(index)
         Catch
         End Try
     End Sub
