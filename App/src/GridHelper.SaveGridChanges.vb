@@ -72,6 +72,7 @@ Partial Public NotInheritable Class GridHelper
                 End If
             Next
         Catch
+            Throw
         End Try
     End Sub
     Public Shared Function BuildUpdateScript(ByVal view As GridView, ByVal tableName As String, ByVal keyField As String, ByVal columnLists As ProcessingState.ColumnLists, ByVal columnNames As List(Of String), ByVal values As List(Of String), ByVal extraColumns As List(Of String), ByVal extraValues As List(Of String), ByVal includeKey As Boolean) As String
@@ -182,7 +183,7 @@ Partial Public NotInheritable Class GridHelper
                     If IsNumeric(extraValues(j)) = True Then
                         sql &= extraValues(j) & CallerVerifier.GetString2(-1144066343)
                     Else
-                        sql &= CallerVerifier.GetString2(-1144101247) & extraValues(j) & CallerVerifier.GetString2(-1144016215)
+                        sql &= CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(extraValues(j)) & CallerVerifier.GetString2(-1144016215)
                     End If
                 Next
             End If
