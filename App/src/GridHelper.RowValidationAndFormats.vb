@@ -229,7 +229,7 @@ Partial Public NotInheritable Class GridHelper
                 aL_Col.Format.FormatString = "n" & FormLauncher.ColorSchemeIndex.ToString
                 aL_Col.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
             ElseIf aL_FormatType = 2 Then
-                aL_Col.Format.FormatType = FormatType.Numeric
+                aL_Col.Format.FormatType = FormatType.DateTime
                 aL_Col.Format.FormatString = "{0:dd MMM yyyy}"
                 aL_Col.AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
             End If
@@ -273,7 +273,7 @@ Partial Public NotInheritable Class GridHelper
 
     Public Shared Sub FormatColumnAsNumber(ByVal aL_TableView As GridView, ByVal aL_FieldName As String, ByVal aL_Decimal_Places As Byte)
         aL_TableView.Columns(aL_FieldName).DisplayFormat.FormatType = FormatType.Numeric
-        aL_TableView.Columns(aL_FieldName).DisplayFormat.FormatString = "{0:n}"
+        aL_TableView.Columns(aL_FieldName).DisplayFormat.FormatString = "{0:n" & aL_Decimal_Places.ToString & "}"
         aL_TableView.Columns(aL_FieldName).AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
     End Sub
 
@@ -394,9 +394,9 @@ Partial Public NotInheritable Class GridHelper
         Dim ri_f_x As New RepositoryItemTextEdit
         ri_f_x.AllowNullInput = DefaultBoolean.False
         ri_f_x.EditFormat.FormatType = FormatType.Numeric
-        ri_f_x.EditFormat.FormatString = "{0:n}"
+        ri_f_x.EditFormat.FormatString = "{0:n" & aL_Decimal_Places.ToString & "}"
         ri_f_x.DisplayFormat.FormatType = FormatType.Numeric
-        ri_f_x.DisplayFormat.FormatString = "{0:n}"
+        ri_f_x.DisplayFormat.FormatString = "{0:n" & aL_Decimal_Places2.ToString & "}"
         Return ri_f_x
     End Function
 
@@ -420,14 +420,14 @@ Partial Public NotInheritable Class GridHelper
     Public Shared Function CreatePasswordTextEdit(ByVal aL_AllowNullInput As Boolean, ByVal aL_MaxLength As Integer) As RepositoryItemTextEdit
         Dim ri_f_x As New RepositoryItemTextEdit
         ri_f_x.PasswordChar = "*"c
-        ri_f_x.AllowNullInput = CType(aL_AllowNullInput, DefaultBoolean)
+        ri_f_x.AllowNullInput = If(aL_AllowNullInput, DefaultBoolean.True, DefaultBoolean.False)
         If aL_MaxLength > 0 Then ri_f_x.MaxLength = aL_MaxLength
         Return ri_f_x
     End Function
 
     Public Shared Function CreateTextEditWithMaxLength(ByVal aL_AllowNullInput As Boolean, ByVal aL_MaxLength As Integer) As RepositoryItemTextEdit
         Dim ri_f_x As New RepositoryItemTextEdit
-        ri_f_x.AllowNullInput = CType(aL_AllowNullInput, DefaultBoolean)
+        ri_f_x.AllowNullInput = If(aL_AllowNullInput, DefaultBoolean.True, DefaultBoolean.False)
         If aL_MaxLength > 0 Then ri_f_x.MaxLength = aL_MaxLength
         Return ri_f_x
     End Function
