@@ -21,7 +21,7 @@ Partial Public NotInheritable Class GridHelper
         If delaytime = 0 Then
             Exit Sub
         End If
-        Using alertControl1 As New DevExpress.XtraBars.Alerter.AlertControl
+        Dim alertControl1 As New DevExpress.XtraBars.Alerter.AlertControl
             Try : With alertControl1
                     .AutoHeight = True ' automatically determines the alert's height to display the entire message text
                     .AutoFormDelay = delaytime ' time, in milliseconds
@@ -32,7 +32,6 @@ Partial Public NotInheritable Class GridHelper
                     alert.Image = CType(ImageName, Image)
                     .Show(f, alert)
                 End With : Catch : End Try
-        End Using
     End Sub
 
     Public Shared Sub ShowNotice(Msg As String)
@@ -197,7 +196,7 @@ Partial Public NotInheritable Class GridHelper
             Dim iRowCount As Integer = g_primaryView.DataRowCount
             Dim i As Integer
             For i = 0 To iRowCount - 1
-                If strPrimaryKey = g_primaryView.GetRowCellValue(i, c_id) Then
+                If Not IsDBNull(g_primaryView.GetRowCellValue(i, c_id)) AndAlso strPrimaryKey = g_primaryView.GetRowCellValue(i, c_id) Then
                     FindRowIndexByValue = i
                     Exit Function
                 End If
@@ -283,7 +282,7 @@ Partial Public NotInheritable Class GridHelper
             repositoryItemCheckEdit.ImageOptions.ImageChecked = ImageResources.GetBitmap1133()
             repositoryItemCheckEdit.ImageOptions.ImageUnchecked = ImageResourceCache.Default.GetImage("Windows_16x16.Uncheck.png")
 
-            repositoryItemCheckEdit.CheckBoxOptions.Style = CheckBoxStyle.SvgCheckBox1
+            repositoryItemCheckEdit.CheckBoxOptions.Style = CheckBoxStyle.Custom
 
 
             gridv.Columns(ColumnName).ColumnEdit = repositoryItemCheckEdit
@@ -389,6 +388,7 @@ Partial Public NotInheritable Class GridHelper
             ' Open a file to Write  
             Dim _fs As New FileStream(strFileName, FileMode.Create)
             Dim _sWriter As New StreamWriter(_fs, utf8)
+            Try
 
             If Not _pb Is Nothing Then
                 With _pb.Properties
@@ -413,7 +413,7 @@ Partial Public NotInheritable Class GridHelper
                     End If
 
                     If Not lb_pr Is Nothing Then
-                        lb_pr.Text = (i + 1).ToString & " " & TranslationModule.Translate("of") & " " & _pb.Properties.Maximum.ToString
+                        lb_pr.Text = (i + 1).ToString & " " & TranslationModule.Translate("of") & " " & gridv.DataRowCount.ToString
                     End If
 
                     _sWriter.WriteLine(gridv.GetRowCellValue(i, "CommentLine"))
@@ -431,7 +431,7 @@ Partial Public NotInheritable Class GridHelper
                     End If
 
                     If Not lb_pr Is Nothing Then
-                        lb_pr.Text = (i + 1).ToString & " " & TranslationModule.Translate("of") & " " & _pb.Properties.Maximum.ToString
+                        lb_pr.Text = (i + 1).ToString & " " & TranslationModule.Translate("of") & " " & gridv.DataRowCount.ToString
                     End If
 
                     _sWriter.WriteLine(gridv.GetRowCellValue(i, "CommentLine"))
@@ -446,6 +446,9 @@ Partial Public NotInheritable Class GridHelper
             ' drop any text still buffered in the StreamWriter.
             _fs.Flush()
             _fs.Close()
+            Finally
+                If _fs.CanWrite Then _sWriter.Close()
+            End Try
 
             ' This opens the file in the program associated with its extension.
             If OpenFileAfterSaving Then System.Diagnostics.Process.Start(strFileName)
@@ -580,6 +583,7 @@ Partial Public NotInheritable Class GridHelper
             ' Repainting is batched until EndUpdate. The filter is cleared first, so a layout
             ' without a filter value starts unfiltered.
             grv.BeginUpdate()
+            Try
             grv.ActiveFilter.Clear()
 
             XmlR = New XmlTextReader(XMLfileLayout)
@@ -643,10 +647,12 @@ Partial Public NotInheritable Class GridHelper
 
             End While
 
+            Finally
             grv.EndUpdate()
 
 
-            XmlR.Close()
+            If XmlR IsNot Nothing Then XmlR.Close()
+            End Try
 
             ShowErrorAlert(TranslationModule.Translate("Successful import"), 5000)
 
