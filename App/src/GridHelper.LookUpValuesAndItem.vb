@@ -15,7 +15,11 @@ Partial Public NotInheritable Class GridHelper
             maxValue = 0
             Dim cellValue As Integer
             For rowIndex = 0 To view.DataRowCount - 1
-                cellValue = Convert.ToInt32(view.GetRowCellValue(rowIndex, fieldName))
+                Try
+                    cellValue = Convert.ToInt32(view.GetRowCellValue(rowIndex, fieldName))
+                Catch cellEx As Exception
+                    Continue For
+                End Try
                 If cellValue > maxValue Then maxValue = cellValue
             Next
             result = maxValue
