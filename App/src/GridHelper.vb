@@ -85,15 +85,16 @@ Partial Public NotInheritable Class GridHelper
                 ' The link path builds a separate landscape document from the control. The other
                 ' path uses the view's own PDF export.
                 If useLink And filename.Length > 0 Then
-                    Dim printableComponentLink1 As PrintableComponentLink =
-                            New PrintableComponentLink(New PrintingSystem)
+                    Using ps As PrintingSystem = New PrintingSystem,
+                            printableComponentLink1 As PrintableComponentLink = New PrintableComponentLink(ps)
 
-                    printableComponentLink1.Component = grid
-                    printableComponentLink1.Landscape = True
+                        printableComponentLink1.Component = grid
+                        printableComponentLink1.Landscape = True
 
-                    printableComponentLink1.CreateDocument(printableComponentLink1.PrintingSystem)
-                    ' Export the document to a Pdf file
-                    printableComponentLink1.PrintingSystem.ExportToPdf(filename)
+                        printableComponentLink1.CreateDocument(printableComponentLink1.PrintingSystem)
+                        ' Export the document to a Pdf file
+                        printableComponentLink1.PrintingSystem.ExportToPdf(filename)
+                    End Using
                     ' grid.Parent is read only for the log text. If the grid has no parent, this
                     ' throws after the file is written, and the Catch shows the message instead of
                     ' opening the file.
@@ -119,13 +120,13 @@ Partial Public NotInheritable Class GridHelper
                 If filename.Length > 0 Then
                     If useXlsxOptions Then
                         Dim et As DevExpress.Export.ExportType = DevExpress.Export.ExportType.WYSIWYG
-                        Dim exoptions As New DevExpress.XtraPrinting.XlsxExportOptionsEx With {
+                        Dim exoptions As New DevExpress.XtraPrinting.XlsExportOptionsEx With {
                             .ExportType = et
                         }
                         ' The setting is changed on the view itself and is not restored, so later
                         ' prints and exports of this view also skip print styles.
                         view.OptionsPrint.UsePrintStyles = False 'https://supportcenter.devexpress.com/ticket/details/a4383/a-cell-with-a-white-background-color-remains-selected-after-a-grid-is-exported-to-xls-x
-                        view.ExportToXlsx(filename, exoptions)
+                        view.ExportToXls(filename, exoptions)
                     Else
                         view.ExportToXls(filename)
                     End If
@@ -183,15 +184,16 @@ Partial Public NotInheritable Class GridHelper
                 ' As in the grid export, the link path prints the control in landscape, and the
                 ' other path uses the pivot grid's own export.
                 If useLink And filename.Length > 0 Then
-                    Dim printableComponentLink1 As PrintableComponentLink =
-                            New PrintableComponentLink(New PrintingSystem)
+                    Using ps As PrintingSystem = New PrintingSystem,
+                            printableComponentLink1 As PrintableComponentLink = New PrintableComponentLink(ps)
 
-                    printableComponentLink1.Component = pivotGrid
-                    printableComponentLink1.Landscape = True
+                        printableComponentLink1.Component = pivotGrid
+                        printableComponentLink1.Landscape = True
 
-                    printableComponentLink1.CreateDocument(printableComponentLink1.PrintingSystem)
-                    ' Export the document to a Pdf file
-                    printableComponentLink1.PrintingSystem.ExportToPdf(filename)
+                        printableComponentLink1.CreateDocument(printableComponentLink1.PrintingSystem)
+                        ' Export the document to a Pdf file
+                        printableComponentLink1.PrintingSystem.ExportToPdf(filename)
+                    End Using
                     MainMenuHelper.WriteLog(10, "Pivot" & pivotGrid.Text & " >>> Export to: " & filename)
                 ElseIf filename.Length > 0 Then
                     pivotGrid.ExportToPdf(filename)
@@ -250,6 +252,7 @@ Partial Public NotInheritable Class GridHelper
                 filename = filePath
             Else
                 filename = AppHelper.ShowSaveFileDialog("csv files (*.csv)|*.csv", String.Empty)
+                If filename.Length = 0 Then Return
             End If
             view.GridControl.ExportToCsv(filename)
             ' The file is opened with its associated program only on request. The export itself
@@ -444,7 +447,7 @@ Partial Public NotInheritable Class GridHelper
                 ' Each share is a fraction of the total, not a percentage: values 25 and 75 give a
                 ' total of 100, so the rows get 0.25 and 0.75. Midpoints round away from zero, so
                 ' 0.125 with two decimals becomes 0.13, not 0.12.
-                myRow(targetColumn) = Math.Round(myRow(sourceColumn) / totalCol, decimals, MidpointRounding.AwayFromZero)
+                If IsDBNull(myRow.Item(sourceColumn)) = False Then myRow(targetColumn) = Math.Round(myRow(sourceColumn) / totalCol, decimals, MidpointRounding.AwayFromZero)
             Next
         End If
 
