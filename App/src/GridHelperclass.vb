@@ -21,6 +21,7 @@ Partial Public NotInheritable Class GridHelper
 				slue.Properties.DataSource = Nothing
 			End If
 			dr = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sSql, True)
+			Try
 			If dr.HasRows Then
 				dTable.Load(dr)
 				slue.Properties.ValueMember = sVM
@@ -34,6 +35,9 @@ Partial Public NotInheritable Class GridHelper
 				slue.Properties.DisplayMember = sDM
 				slue.Properties.DataSource = Nothing
 			End If
+			Finally
+				dr.Close()
+			End Try
 			' Applied in both branches, so the popup grid is read-only even when it is empty.
 			view.OptionsBehavior.Editable = False
 			view.OptionsFind.HighlightFindResults = True
@@ -91,6 +95,7 @@ Partial Public NotInheritable Class GridHelper
 				aSearchLookUp.Properties.DataSource = Nothing
 			End If
 			dr = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sSql, True)
+			Try
 			If dr.HasRows Then
 				dTable.Load(dr)
 				aView.OptionsBehavior.AutoPopulateColumns = True
@@ -103,6 +108,9 @@ Partial Public NotInheritable Class GridHelper
 				aSearchLookUp.Properties.DisplayMember = sDM
 				aSearchLookUp.Properties.DataSource = Nothing
 			End If
+			Finally
+				dr.Close()
+			End Try
 			aView.OptionsBehavior.Editable = False
 			aView.OptionsFind.HighlightFindResults = True
 		Catch ex As Exception
@@ -256,7 +264,7 @@ Partial Public NotInheritable Class GridHelper
 						Else
 							sCombo.EditValue = pr_values(irr)
 						End If
-					Case "GridLookupEdit"
+					Case "GridLookUpEdit"
 						Dim sGrid As GridLookUpEdit
 						sGrid = CType(ctl(irr), GridLookUpEdit)
 						If sGrid.Properties.DataSource Is Nothing Or pr_values(irr) = "~" Or pr_values(irr) = String.Empty Then
@@ -349,6 +357,7 @@ Partial Public NotInheritable Class GridHelper
 			' The current value is captured before rebinding. In VB, Nothing compares equal to
 			' String.Empty, so a null and a DBNull value both end as DBNull.
 			Dim cLookedit As String = IIf(IsDBNull(mLook.EditValue), String.Empty, mLook.EditValue)
+			Dim oLookedit As Object = mLook.EditValue
 			If DataAccess.IsDirty Then
 				' The Tag holds the query or source text used to reload the list.
 				DataAccess.BindLookUpFromQuery(mLook, CStr(mLook.Tag), mLook.Properties.ValueMember, mLook.Properties.DisplayMember, DataAccess.ConnectionString, String.Empty, False, 12)
@@ -358,7 +367,7 @@ Partial Public NotInheritable Class GridHelper
 			If cLookedit = String.Empty Then
 				mLook.EditValue = DBNull.Value
 			Else
-				mLook.EditValue = cLookedit
+				mLook.EditValue = oLookedit
 			End If
 		Catch ex As Exception
 			ShowTimedAlert("Error in LU: " & ex.Message.ToString, 10000)
