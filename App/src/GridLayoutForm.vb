@@ -59,7 +59,7 @@ Public NotInheritable Class GridLayoutForm
             ' Displayed names are file names with the "<owner name> - " prefix and ".xml" removed.
             ' The other handlers rebuild the path from the combo text, so this format must match
             ' the one SaveButton_Click writes.
-            Dim File As IO.FileInfo() = di.GetFiles(XtraFormOwner.Name + "*.xml")
+            Dim File As IO.FileInfo() = di.GetFiles(XtraFormOwner.Name + " - *.xml")
             ' Set while the list is rebuilt so PreviewButton_Click ignores clicks. It is cleared
             ' in Finally, even on failure.
             LoadInProgress = True
