@@ -12,8 +12,8 @@ Public Class GridListForm2
     Dim ellips As String
 
     ''' <summary>
-    ''' Running totals are cached by data source row index. The cache is cleared only when a sort
-    ''' ends, so totals follow the new row order after re-sorting.
+    ''' Running totals are cached by data source row index. The cache is cleared when a sort ends,
+    ''' the filter changes or the data is reloaded, so totals follow the current row order.
     ''' </summary>
     Private RowSubtotals As New Dictionary(Of Integer, Object)()
     ''' <summary>
@@ -194,6 +194,7 @@ Public Class GridListForm2
     Public Sub ReloadLayout(sender As Object, e As ItemClickEventArgs) Handles ReloadItem.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
+            RowSubtotals.Clear()
             DataAccess2.BindGridFromCode(MainGrid, tb)
         Catch
         Finally
@@ -236,7 +237,7 @@ Public Class GridListForm2
         End Try
     End Sub
 
-    Private Sub MainGridView_EndSorting(sender As Object, e As EventArgs) Handles MainGridView.EndSorting
+    Private Sub MainGridView_EndSorting(sender As Object, e As EventArgs) Handles MainGridView.EndSorting, MainGridView.ColumnFilterChanged
         RowSubtotals.Clear()
     End Sub
 
