@@ -91,6 +91,7 @@ Public NotInheritable Class GridLookupForm2
                     ' ValidateRow, and it returns False for a rejected row. In that case nothing
                     ' is saved and the form stays open.
                     If GridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(GridView, _DeleteColIndexList) Then e.Cancel = True
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
