@@ -111,9 +111,9 @@ Public NotInheritable Class GridPickerForm
                 Dim hasilKonfirmasi As DialogResult = XtraMessageBox.Show(TranslationModule.Translate("simpan perubahan data?"), TranslationModule.Translate("Konfirmasi"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If hasilKonfirmasi = Windows.Forms.DialogResult.Yes Then
                     DataView.CloseEditor()
-                    ' If the current row fails ValidateRow, nothing is saved and the form still
-                    ' closes.
+                    ' If the current row fails ValidateRow or the save fails, the form stays open.
                     If DataView.UpdateCurrentRow() Then SaveRows(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(DataView, lnew) Then e.Cancel = True
                 ElseIf hasilKonfirmasi = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -170,6 +170,7 @@ Public NotInheritable Class GridPickerForm
             If _itemx.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("data tidak cocok untuk bagian ini, tidak ada harga"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("kode", "Kode", _itemx)
