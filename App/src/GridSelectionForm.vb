@@ -64,6 +64,8 @@ Public NotInheritable Class GridSelectionForm
         ItemCheckAll.Visibility = GridHelper.BoolToIndex(bar7)
 
         GridView1.OptionsSelection.MultiSelect = multiselect
+        MenuSubtotal.Checked = multiselect
+        ItemCheckAll.Checked = MultiRowSelect
 
         If MultiRowSelect Then
             GridView1.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -110,8 +112,8 @@ Public NotInheritable Class GridSelectionForm
             Call Me.Popupcmb_Click1(Nothing, Nothing)
 
             ' ItemCheckAll and MenuSubtotal start checked in the designer, so no CheckedChanged
-            ' fires at load. Calling the handlers applies them, which replaces the multiselect and
-            ' MultiRowSelect values set in the constructor.
+            ' fires at load. Calling the handlers applies them; the constructor sets both items from
+            ' its multiselect and MultiRowSelect arguments.
             Call Me.ItemCheckAll_CheckedChanged(Nothing, Nothing)
             Call Me.MenuSubtotal_CheckedChanged(Nothing, Nothing)
 
@@ -286,7 +288,7 @@ Public NotInheritable Class GridSelectionForm
             If BarCount IsNot Nothing Then BarCount.EditValue = Get_Select_List()
             If LookUpEdit_S IsNot Nothing Then
 
-                If MenuRow.Caption = "累計" Then
+                If cmbCount > 0 Then
                     LookUpEdit_S.EditValue = Get_Selected_Line()
                 Else
                     XtraMessageBox.Show(TranslationModule.Translate("行選択を行を、チェックボックスによる複数行選択にすると値取得ができます。"), TranslationModule.Translate("確認"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -472,7 +474,7 @@ Public NotInheritable Class GridSelectionForm
         If BarCount IsNot Nothing Then BarCount.EditValue = Get_Selected_Line1()
         If LookUpEdit_S IsNot Nothing Then
 
-            If MenuRow.Caption = "累計" Then
+            If cmbCount > 0 Then
                 LookUpEdit_S.EditValue = Get_Selected_Line()
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("行選択を行を、チェックボックスによる複数行選択にすると値取得ができます。"), TranslationModule.Translate("確認"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
