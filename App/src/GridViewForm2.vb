@@ -223,6 +223,7 @@ Public NotInheritable Class GridViewForm2
                 End If
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate("Atlas Bilgi Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
