@@ -20,6 +20,7 @@ Public NotInheritable Class GridViewerForm
 
         Me.Text = tltab
         tabtext = id
+        tabid = id
         keyid = kid
 
         BarStaticItem3.Caption = kid
@@ -151,7 +152,8 @@ Public NotInheritable Class GridViewerForm
             Finally
                 item.Close()
             End Try
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
 
         End Try
