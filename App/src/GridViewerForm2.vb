@@ -278,9 +278,11 @@ Public Class GridViewerForm2
     Private Sub GridView_DoubleClick(sender As Object, e As EventArgs) Handles GridView.DoubleClick
 
         Try
-            ' With no valid focused row, GetDataRow gives Nothing. The resulting error is
-            ' swallowed, so nothing opens.
+            ' With no valid focused row, GetDataRow gives Nothing, so nothing opens.
             Dim row As DataRow = GridView.GetDataRow(GridView.FocusedRowHandle)
+            If row Is Nothing Then
+                Return
+            End If
 
             ' Rows with etat = 1 open the detail view; every other value opens the export dialog
             ' instead. Both use id_entreprise, which must convert to Integer.
@@ -290,7 +292,8 @@ Public Class GridViewerForm2
                 FormLauncher.ShowGridExportDialog(Me, CInt(row("id_entreprise")), GridControl, String.Empty, Nothing, False, Nothing, GridView)
             End If
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Erreur lors de l'ouverture. ERROR= " & ex.Message.ToString, 10000)
         End Try
 
     End Sub
