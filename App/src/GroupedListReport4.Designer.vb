@@ -182,7 +182,7 @@ Public NotInheritable Class GroupedListReport4
         '
         'xrTableCell42
         '
-        Me.xrTableCell42.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Cantitate", "{0:dd-MM-yyyy}")})
+        Me.xrTableCell42.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Cantitate", "{0:n2}")})
         Me.xrTableCell42.Dpi = 254.0!
         Me.xrTableCell42.Name = "xrTableCell42"
         Me.xrTableCell42.StylePriority.UseTextAlignment = False
@@ -192,7 +192,7 @@ Public NotInheritable Class GroupedListReport4
         '
         'xrTableCell43
         '
-        Me.xrTableCell43.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PretUnitar", "{0:dd-MM-yyyy}")})
+        Me.xrTableCell43.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PretUnitar", "{0:n2}")})
         Me.xrTableCell43.Dpi = 254.0!
         Me.xrTableCell43.Name = "xrTableCell43"
         Me.xrTableCell43.StylePriority.UseTextAlignment = False
@@ -202,7 +202,7 @@ Public NotInheritable Class GroupedListReport4
         '
         'xrTableCell44
         '
-        Me.xrTableCell44.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ValoareRON", "{0:dd-MM-yyyy}")})
+        Me.xrTableCell44.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ValoareRON", "{0:n2}")})
         Me.xrTableCell44.Dpi = 254.0!
         Me.xrTableCell44.Name = "xrTableCell44"
         Me.xrTableCell44.StylePriority.UseTextAlignment = False
@@ -361,7 +361,7 @@ Public NotInheritable Class GroupedListReport4
         Me.XrLabelBDateSemnaturi6.StylePriority.UseBorders = False
         Me.XrLabelBDateSemnaturi6.StylePriority.UseFont = False
         Me.XrLabelBDateSemnaturi6.StylePriority.UseTextAlignment = False
-        XrSummary2.FormatString = "{0:dd-MM-yyyy}"
+        XrSummary2.FormatString = "{0:n2}"
         XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabelBDateSemnaturi6.Summary = XrSummary2
         Me.XrLabelBDateSemnaturi6.Text = "XrLabelBDateSemnaturi6"
@@ -382,7 +382,7 @@ Public NotInheritable Class GroupedListReport4
         Me.XrLabelBDateSemnaturi5.StylePriority.UseBorders = False
         Me.XrLabelBDateSemnaturi5.StylePriority.UseFont = False
         Me.XrLabelBDateSemnaturi5.StylePriority.UseTextAlignment = False
-        XrSummary3.FormatString = "{0:dd-MM-yyyy}"
+        XrSummary3.FormatString = "{0:n2}"
         XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabelBDateSemnaturi5.Summary = XrSummary3
         Me.XrLabelBDateSemnaturi5.Text = "XrLabelBDateSemnaturi5"
@@ -403,7 +403,7 @@ Public NotInheritable Class GroupedListReport4
         Me.XrLabelBDateSemnaturi4.StylePriority.UseBorders = False
         Me.XrLabelBDateSemnaturi4.StylePriority.UseFont = False
         Me.XrLabelBDateSemnaturi4.StylePriority.UseTextAlignment = False
-        XrSummary4.FormatString = "{0:dd-MM-yyyy}"
+        XrSummary4.FormatString = "{0:n2}"
         XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabelBDateSemnaturi4.Summary = XrSummary4
         Me.XrLabelBDateSemnaturi4.Text = "XrLabelBDateSemnaturi4"
@@ -601,7 +601,7 @@ Public NotInheritable Class GroupedListReport4
         Me.GroupFooter1.Dpi = 254.0!
         Me.GroupFooter1.HeightF = 105.8333!
         Me.GroupFooter1.Name = "GroupFooter1"
-        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'XrLine1
         '
@@ -626,7 +626,7 @@ Public NotInheritable Class GroupedListReport4
         Me.xrLabel38.StylePriority.UseBorders = False
         Me.xrLabel38.StylePriority.UseFont = False
         Me.xrLabel38.StylePriority.UseTextAlignment = False
-        XrSummary5.FormatString = "{0:dd-MM-yyyy}"
+        XrSummary5.FormatString = "{0:n2}"
         XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.xrLabel38.Summary = XrSummary5
         Me.xrLabel38.Text = "xrLabel38"
@@ -647,7 +647,7 @@ Public NotInheritable Class GroupedListReport4
         Me.xrLabel37.StylePriority.UseBorders = False
         Me.xrLabel37.StylePriority.UseFont = False
         Me.xrLabel37.StylePriority.UseTextAlignment = False
-        XrSummary6.FormatString = "{0:dd-MM-yyyy}"
+        XrSummary6.FormatString = "{0:n2}"
         XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.xrLabel37.Summary = XrSummary6
         Me.xrLabel37.Text = "xrLabel37"
@@ -668,7 +668,7 @@ Public NotInheritable Class GroupedListReport4
         Me.xrLabel36.StylePriority.UseBorders = False
         Me.xrLabel36.StylePriority.UseFont = False
         Me.xrLabel36.StylePriority.UseTextAlignment = False
-        XrSummary7.FormatString = "{0:dd-MM-yyyy}"
+        XrSummary7.FormatString = "{0:n2}"
         XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.xrLabel36.Summary = XrSummary7
         Me.xrLabel36.Text = "xrLabel36"
