@@ -415,7 +415,7 @@ Public NotInheritable Class GroupedReport3
         '
         Me.AddressLabel.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.AddressLabel.CanGrow = false
-        Me.AddressLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Me.StartDateParameter, "Text", "{0:#,##0.#}")})
+        Me.AddressLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Me.StartDateParameter, "Text", "{0:dd/MM/yyyy}")})
         Me.AddressLabel.Dpi = 254!
         Me.AddressLabel.Font = New System.Drawing.Font("Times New Roman", 10!)
         Me.AddressLabel.LocationFloat = New DevExpress.Utils.PointFloat(126.0159!, 15.875!)
@@ -469,7 +469,7 @@ Public NotInheritable Class GroupedReport3
         '
         Me.DateLabel.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.DateLabel.CanGrow = false
-        Me.DateLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Me.EndDateParameter, "Text", "{0:#,##0.#}")})
+        Me.DateLabel.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding(Me.EndDateParameter, "Text", "{0:dd/MM/yyyy}")})
         Me.DateLabel.Dpi = 254!
         Me.DateLabel.Font = New System.Drawing.Font("Times New Roman", 10!)
         Me.DateLabel.LocationFloat = New DevExpress.Utils.PointFloat(448.9243!, 15.875!)
