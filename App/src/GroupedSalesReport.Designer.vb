@@ -523,7 +523,7 @@ Public NotInheritable Class GroupedSalesReport
         'FooterCell2
         '
         Me.FooterCell2.CanGrow = False
-        Me.FooterCell2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tgl_ttd", "Text:{0}")})
+        Me.FooterCell2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tgl_ttd", "{0:dddd, dd-MMMM-yyyy}")})
         Me.FooterCell2.Dpi = 254.0!
         Me.FooterCell2.Name = "XrTableCell4"
         Me.FooterCell2.StylePriority.UseTextAlignment = False
