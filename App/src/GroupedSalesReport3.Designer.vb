@@ -220,6 +220,7 @@ Partial Class GroupedSalesReport3
         Me.ReportPageInfo.LocationFloat = New DevExpress.Utils.PointFloat(1668.376!, 14.47586!)
         Me.ReportPageInfo.Name = "XrPageInfo2"
         Me.ReportPageInfo.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.ReportPageInfo.PageInfo = DevExpress.XtraPrinting.PageInfo.DateTime
         Me.ReportPageInfo.SizeF = New System.Drawing.SizeF(301.6238!, 39.89915!)
         Me.ReportPageInfo.StylePriority.UseTextAlignment = False
         Me.ReportPageInfo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
@@ -582,7 +583,7 @@ Partial Class GroupedSalesReport3
             Or DevExpress.XtraPrinting.BorderSide.Right) _
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.GroupHeaderLabelTwo.Dpi = 254.0!
-        Me.GroupHeaderLabelTwo.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[ngay_download]")})
+        Me.GroupHeaderLabelTwo.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[lan_ban]")})
         Me.GroupHeaderLabelTwo.LocationFloat = New DevExpress.Utils.PointFloat(756.7084!, 25.00001!)
         Me.GroupHeaderLabelTwo.Name = "ghichu11"
         Me.GroupHeaderLabelTwo.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
