@@ -259,7 +259,7 @@ Partial NotInheritable Class GroupedSummaryReport
         Me.Label8.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.Label8.CanGrow = False
         Me.Label8.Dpi = 254.0!
-        Me.Label8.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[tienda]")})
+        Me.Label8.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "?FI")})
         Me.Label8.Font = New System.Drawing.Font("Arial", 10.0!)
         Me.Label8.LocationFloat = New DevExpress.Utils.PointFloat(126.0159!, 15.875!)
         Me.Label8.Name = "XrLabel29"
