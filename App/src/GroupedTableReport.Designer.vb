@@ -352,7 +352,7 @@ Partial Class GroupedTableReport
         Me.GroupFooterBand.Dpi = 254.0!
         Me.GroupFooterBand.HeightF = 58.20833!
         Me.GroupFooterBand.Name = "GroupFooter1"
-        Me.GroupFooterBand.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooterBand.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'GroupFooterLine
         '
