@@ -593,7 +593,7 @@ Public NotInheritable Class ImportForm
             ' prompt and the error tab.
             Dim res As Boolean = True
 
-            ' This counts detail lines written, not grid rows.
+            ' This counts documents written, one per grid row, not detail lines.
             Dim savedCount As Integer = 0
 
             LogoPicture.Visible = False
@@ -649,8 +649,9 @@ Public NotInheritable Class ImportForm
                             Continue For
                         End If
 
+                        Try
                         ' The value is parsed with a fixed culture, not the current one.
-                        Dim price As Decimal = Decimal.Parse(dritem.Item(CallerVerifier.GetString2(-1144236259)).ToString(), NumberStyles.Number, CultureInfo.GetCultureInfo(CallerVerifier.GetString2(-1144886974)))
+                        Dim price As Decimal = Decimal.Parse(Convert.ToString(dritem.Item(CallerVerifier.GetString2(-1144236259)), CultureInfo.GetCultureInfo(CallerVerifier.GetString2(-1144886974))), NumberStyles.Number, CultureInfo.GetCultureInfo(CallerVerifier.GetString2(-1144886974)))
 
                         Dim info As InvoiceModels.BuyerInfo = JsonConvert.DeserializeObject(Of InvoiceModels.BuyerInfo)(AppHelper.ToStringOrEmpty(drsup.Item(CallerVerifier.GetString2(-1144025505))))
 
@@ -710,7 +711,6 @@ Public NotInheritable Class ImportForm
                             insertCmd.Parameters(CallerVerifier.GetString2(-1142975244)).Value = price
                             insertCmd.Parameters(CallerVerifier.GetString2(-1142975289)).Value = String.Empty
 
-                            Try
                                 ' ExecuteScalar returns the new document id. A value of 0 or less
                                 ' skips this row with no log entry and no rollback.
                                 Dim newId As Integer = CInt(insertCmd.ExecuteScalar)
@@ -768,7 +768,6 @@ Public NotInheritable Class ImportForm
                                                 res = False
                                                 Exit For
                                             End If
-                                            savedCount = savedCount + 1
                                             Call GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142280704), code), ErrorView, Nothing, String.Empty, False)
                                             ' Stores the new document id on the grid row.
                                             ' DetailMenuItem_Click opens the document through it.
@@ -776,20 +775,22 @@ Public NotInheritable Class ImportForm
                                             MainView.SetRowCellValue(MainView.FocusedRowHandle, CallerVerifier.GetString2(-1144026576), String.Format(CallerVerifier.GetString2(-1142280704), code))
                                         Next
                                         If Not res Then Exit For
+                                        savedCount = savedCount + 1
 
                                     End If
 
                                 End If
 
-                            Catch ex As Exception
-                                Call GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142280245), ex.Message.ToString, code), ErrorView, Nothing, String.Empty, False)
-                                MainView.SetRowCellValue(MainView.FocusedRowHandle, CallerVerifier.GetString2(-1144026576), String.Format(CallerVerifier.GetString2(-1142280245), ex.Message.ToString, code))
-                                Call transaction.Rollback()
-                                res = False
-                                Exit For
-                            End Try
-
                         End If
+
+                        Catch ex As Exception
+                            If DataAccess.CurrentReader IsNot Nothing Then DataAccess.CurrentReader.Close()
+                            Call GridHelper.AddTimestampedLogRow(String.Format(CallerVerifier.GetString2(-1142280245), ex.Message.ToString, code), ErrorView, Nothing, String.Empty, False)
+                            MainView.SetRowCellValue(MainView.FocusedRowHandle, CallerVerifier.GetString2(-1144026576), String.Format(CallerVerifier.GetString2(-1142280245), ex.Message.ToString, code))
+                            Call transaction.Rollback()
+                            res = False
+                            Exit For
+                        End Try
 
                     End If
                 End If
@@ -823,13 +824,14 @@ Public NotInheritable Class ImportForm
             Else
                 ' On failure, the error tab is shown so the logged row messages are visible.
                 MainTabs.SelectedTabPage = ErrorTab
+                connection.Close()
                 Call XtraMessageBox.Show(CallerVerifier.GetString2(-1142280374), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
 
             LogoPicture.Visible = True
 
-            ' savedCount counts detail lines while DataRowCount counts grid rows, so the two match
-            ' only when the counts happen to line up.
+            ' savedCount counts saved documents, one per grid row, so it matches DataRowCount
+            ' only when every grid row was saved.
             If savedCount = MainView.DataRowCount Then
                 LogoPicture.Image = ImageResources.BitmapResource005()
             Else
@@ -888,7 +890,7 @@ Public NotInheritable Class ImportForm
             End If
 
         Catch exception As Exception
-
+            Call XtraMessageBox.Show(exception.Message.ToString, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -903,7 +905,7 @@ Public NotInheritable Class ImportForm
                 Call FormLauncher.OpenGridDetail(Me, CInt(cdr.Item(CallerVerifier.GetString2(-1142283272))), Nothing, String.Empty, Nothing, False, MainView, False, False, True)
             End If
         Catch exception As Exception
-
+            Call XtraMessageBox.Show(exception.Message.ToString, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -929,7 +931,7 @@ Public NotInheritable Class ImportForm
                 Call FormLauncher.OpenGridDetail(Me, CInt(cdr.Item(CallerVerifier.GetString2(-1142283276))), Nothing, String.Empty, Nothing, False, MainView, False, False, True)
             End If
         Catch exception As Exception
-
+            Call XtraMessageBox.Show(exception.Message.ToString, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
