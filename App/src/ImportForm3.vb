@@ -58,7 +58,7 @@ Public NotInheritable Class ImportForm3
             tabCausaliAcc.PrimaryKey = {tabCausaliAcc.Columns("id")}
 
             strSQL = "select " & DataAccess.BuildQualifiedPath("codice", "C:\Users\Renmero\Desktop") & ", " &
-                            DataAccess.BuildQualifiedPath("anno", "1") & " from ctbPianoContiAz"
+                            DataAccess.BuildQualifiedPath("anno", "1") & ", CodSottoconto, RipartizioneCosti from ctbPianoContiAz"
             tabPianoConti = DataAccess2.FillDataTable(strSQL, "ctbPianoContiAz")
             tabPianoConti.PrimaryKey = {tabPianoConti.Columns("codice")}
 
@@ -167,9 +167,9 @@ Public NotInheritable Class ImportForm3
                     ' the identity of the row just inserted. The next-line detail rows use it as
                     ' IdDocEstesaDoc.
                     strSQL = "insert into ctbPrimaNota (CodiceSocieta, CodiceValuta, ContoCostoRic, TipoRiga, NumProgrDocRif, DataDocumento, SerieDoc, " &
-                        "DTipologia, CausaleContabile, CodSottoconto, TipoPag, Progressivo, CodTipoValuta, Quantita) values (@CodiceSocieta, @CodiceValuta, " &
+                        "DTipologia, CausaleContabile, CodSottoconto, TipoPag, Progressivo, CodTipoValuta, Quantita, IdFile) values (@CodiceSocieta, @CodiceValuta, " &
                         "@ContoCostoRic, @TipoRiga, @NumProgrDocRif, @DataDocumento, @SerieDoc, @DTipologia, @CausaleContabile, @Sottoconto, @TipoPag, " &
-                        "@Progressivo, @CodTipoValuta, @Quantita); select SCOPE_IDENTITY()"
+                        "@Progressivo, @CodTipoValuta, @Quantita, @IdFile); select SCOPE_IDENTITY()"
                     MyCmdP1.CommandText = strSQL
                     ' Parameters are created once, and only their values change per row.
                     ' @Sottoconto feeds the CodSottoconto column.
@@ -187,12 +187,13 @@ Public NotInheritable Class ImportForm3
                     MyCmdP1.Parameters.Add("@Progressivo", SqlDbType.Int)
                     MyCmdP1.Parameters.Add("@CodTipoValuta", SqlDbType.Int)
                     MyCmdP1.Parameters.Add("@Quantita", SqlDbType.Real)
+                    MyCmdP1.Parameters.Add("@IdFile", SqlDbType.Int).Value = myFilePrimaNota
 
                     strSQL = "insert into ctbDEEstesaDoc (IdDocEstesaDoc, NumProgrDocRif, TipoOnere, DTipologia, ImportoRiga, ImponibileDoc, ImportoIVADoc, " &
                         "ImponibileEuro, ImportoIVAEuro, ImportoIVADetratto, ImportoIVADeducibile, ImportoIRAPDeducibile, IRAPPercDetrazione, IRAPGestiteDoc, " &
-                        "Ritenuta, NoteRiga) values (@IdDocEstesaDoc, @NumProgrDocRif, @TipoOnere, @DTipologia, @ImportoRiga, @ImponibileDocM, @ImportoIVADocM, " &
+                        "Ritenuta, NoteRiga, IdFile) values (@IdDocEstesaDoc, @NumProgrDocRif, @TipoOnere, @DTipologia, @ImportoRiga, @ImponibileDocM, @ImportoIVADocM, " &
                         "@ImponibileEuroM, @ImportoIVAEuroM, @ImportoIVADetrattoM, @ImportoIVADeducibileM, @ImportoIRAPDeducibileM, @IRAPPercDetrazioneM, " &
-                        "@IRAPGestiteDocM, @Ritenuta, @NoteRiga); select SCOPE_IDENTITY()"
+                        "@IRAPGestiteDocM, @Ritenuta, @NoteRiga, @IdFile); select SCOPE_IDENTITY()"
                     MyCmdDett.CommandText = strSQL
                     MyCmdDett.Parameters.Add("@IdDocEstesaDoc", SqlDbType.Int)
                     MyCmdDett.Parameters.Add("@NumProgrDocRif", SqlDbType.Int)
@@ -210,6 +211,7 @@ Public NotInheritable Class ImportForm3
                     MyCmdDett.Parameters.Add("@IRAPGestiteDocM", SqlDbType.Real)
                     MyCmdDett.Parameters.Add("@Ritenuta", SqlDbType.Bit)
                     MyCmdDett.Parameters.Add("@NoteRiga", SqlDbType.VarChar, 255)
+                    MyCmdDett.Parameters.Add("@IdFile", SqlDbType.Int).Value = myFilePrimaNota
 
                     Try
                         If DataView.DataRowCount > 0 Then
@@ -467,7 +469,7 @@ Public NotInheritable Class ImportForm3
                                             MyCmdDett.Parameters("@IRAPPercDetrazioneM").Value = 0
                                             MyCmdDett.Parameters("@IRAPGestiteDocM").Value = 0
                                             MyCmdDett.Parameters("@Ritenuta").Value = rowTP("RipartizioneCosti")
-                                            MyCmdDett.Parameters("@NoteRiga").Value = rowB1("NoteRiga")
+                                            MyCmdDett.Parameters("@NoteRiga").Value = String.Empty
 
                                             rcDett = CInt(MyCmdDett.ExecuteScalar())
                                             If rcDett > 0 Then
@@ -537,6 +539,7 @@ Public NotInheritable Class ImportForm3
                     Catch ex As Exception
                         MyTransaction.Rollback()
                         XtraMessageBox.Show("Errore: " & ex.Message.ToString, TranslationModule.Translate("Attenzione"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
                     End Try
 
                     ' Only Yes commits. No, Cancel or closing the dialog rolls back, and the
@@ -592,6 +595,8 @@ Public NotInheritable Class ImportForm3
 
                 Try
                     MyCmd2.CommandText = "SET DATEFORMAT mdy"
+                    MyCmd2.ExecuteNonQuery()
+                    MyCmd2.CommandText = "select @@IDENTITY"
 
                     strSQL = "insert into ctbPrimaNota (CodiceSocieta, CodiceValuta, ContoCostoRic, TipoRiga, NumProgrDocRif, DataDocumento, SerieDoc, " &
                         "DTipologia, CausaleContabile, CodSottoconto, TipoPag, Progressivo, CodTipoValuta, Quantita) values (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
@@ -833,7 +838,7 @@ Public NotInheritable Class ImportForm3
                                             MyCmdDett2.Parameters("@IRAPPercDetrazioneM").Value = 0
                                             MyCmdDett2.Parameters("@IRAPGestiteDocM").Value = 0
                                             MyCmdDett2.Parameters("@Ritenuta").Value = rowTP("RipartizioneCosti")
-                                            MyCmdDett2.Parameters("@NoteRiga").Value = rowB1("NoteRiga")
+                                            MyCmdDett2.Parameters("@NoteRiga").Value = String.Empty
 
                                             MyCmdDett2.ExecuteNonQuery()
                                             rcDett = CInt(MyCmd2.ExecuteScalar())
@@ -924,6 +929,7 @@ Public NotInheritable Class ImportForm3
                     Catch ex As Exception
                         MyTransaction2.Rollback()
                         XtraMessageBox.Show("Errore: " & ex.Message.ToString, TranslationModule.Translate("Attenzione"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
                     End Try
 
                     If XtraMessageBox.Show(TranslationModule.Translate("Confermi i dati inseriti, operazione irreversibile!"), TranslationModule.Translate("Conferma dati primanota"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question,
@@ -944,6 +950,8 @@ Public NotInheritable Class ImportForm3
                 Finally
                     MyConnection2.Close()
                     MyConnection2.Dispose()
+                    MyCmd2.Dispose()
+                    MyCmd2 = Nothing
                     MyCmdP1Ole.Dispose()
                     MyCmdP1Ole = Nothing
                     MyCmdDett2.Dispose()
@@ -1243,7 +1251,7 @@ Public NotInheritable Class ImportForm3
         Dim rowFind, rowB1 As DataRow
         Dim tmp As Integer
         Dim strData As String
-        Dim sr, sr2 As StreamReader
+        Dim sr As StreamReader = Nothing, sr2 As StreamReader = Nothing
 
         Try
             Dim totRighe, totDettagli As Integer
@@ -1553,6 +1561,8 @@ Public NotInheritable Class ImportForm3
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString)
         Finally
+            If sr IsNot Nothing Then sr.Dispose()
+            If sr2 IsNot Nothing Then sr2.Dispose()
             ImportButton.Enabled = True
         End Try
     End Sub
