@@ -23,6 +23,7 @@ Public Class ImportProgressForm
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Veriler Eşleştirilmekle kapatılıyor."), TranslationModule.Translate("Hata"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Me.Close()
+                Return
             End If
             Dim genelMagazaId As String = LicenseManager.ReadMachineKey()
             Dim genelDepartmanId As String = LicenseManager.ReadUserKey()
@@ -36,6 +37,7 @@ Public Class ImportProgressForm
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Firma/Firma Pazar Yeri Seçimi Yapmadınız"), TranslationModule.Translate("Hata"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
 
             If SelectedPlatform.Length > 0 Then
@@ -48,6 +50,7 @@ Public Class ImportProgressForm
                 SplashScreenManager.CloseForm(False)
                 XtraMessageBox.Show(TranslationModule.Translate("Ürün ve Pazar yeri Listesi Bulunamadı"), TranslationModule.Translate("Hata"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
             btnStart.Enabled = True
         Catch ex As Exception
@@ -137,11 +140,14 @@ Public Class ImportProgressForm
             listSqlParameters.Add(sqlParameter)
             Dim drGet As SqlDataReader = DataAccess.ExecuteStoredProcedure(DataAccess.BuildConnectionString(12), "Select ID From Firmalar (nolock)", listSqlParameters)
 
-            If drGet.HasRows Then
-                drGet.Read()
-                ID = CInt(drGet("ID"))
+            Try
+                If drGet.HasRows Then
+                    drGet.Read()
+                    ID = CInt(drGet("ID"))
+                End If
+            Finally
                 drGet.Close()
-            End If
+            End Try
             Return ID
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
