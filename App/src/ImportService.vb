@@ -15,9 +15,9 @@ Imports DevExpress.XtraEditors.Controls
 Public NotInheritable Class ImportService
 
     ''' <summary>
-    ''' Shared state with no locking. The option fields and linkedId are filled by
-    ''' LoadAccountSettings and read by both batch builders, so they carry over from one batch to
-    ''' the next. Two batches must never be built at the same time.
+    ''' Shared state with no locking. The option fields are filled by LoadAccountSettings and read
+    ''' by both batch builders, so they carry over from one batch to the next. linkedId is reset to
+    ''' 0 there on every call. Two batches must never be built at the same time.
     ''' </summary>
     Shared linkedId As Integer, optionEnabled As Boolean, optionBlocked As Boolean, optionClosed As Boolean
     Shared optionExtra As Boolean, optionLevel As Short, optionFlag As Boolean, optionValue As Integer
@@ -34,10 +34,12 @@ Public NotInheritable Class ImportService
 
 
     Private Shared Sub LoadAccountSettings(ByRef dtbMain As DataTable)
+        Dim dtrReader As SqlDataReader = Nothing, dtrReadera As OleDbDataReader = Nothing
         Try
-            ' The counter and the header column are cleared before the lookup, so they stay
-            ' cleared on every exit path, including the early returns and the Catch.
+            ' The counter, linkedId and the header column are cleared before the lookup, so they
+            ' stay cleared on every exit path, including the early returns and the Catch.
             resetCounter = 0
+            linkedId = 0
             dtbMain.Rows(0).BeginEdit()
             dtbMain.Rows(0)(CallerVerifier.GetString2(-1144104207)) = String.Empty
             dtbMain.Rows(0).EndEdit()
@@ -45,7 +47,7 @@ Public NotInheritable Class ImportService
             optionValue = 0
 
             If dtbMain.Rows(0)(CallerVerifier.GetString2(-1144118778)) > 0 Then
-                Dim strSql As String, dtrReader As SqlDataReader, dtrReadera As OleDbDataReader
+                Dim strSql As String
                 strSql = CallerVerifier.GetString2(-1143738820) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295574), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143738855) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015514), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143738384) & ToIdText(dtbMain.Rows(0)(CallerVerifier.GetString2(-1144118778))) & CallerVerifier.GetString2(-1144100262)
 
                 ' IsDirty selects the SqlClient reader (DataAccess) or the OleDb reader
@@ -106,7 +108,8 @@ Public NotInheritable Class ImportService
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143738525) + ex.Message.ToString, 10000)
         Finally
-
+            If dtrReader IsNot Nothing Then dtrReader.Close()
+            If dtrReadera IsNot Nothing Then dtrReadera.Close()
         End Try
     End Sub
 
@@ -116,7 +119,7 @@ Public NotInheritable Class ImportService
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144742068) & ToIdText(dtbMain.Rows(0)(CallerVerifier.GetString2(-1144118778))) & CallerVerifier.GetString2(-1144100262)
             linkedId = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
             ' A scalar result of 0 falls back to the header id itself. If the query throws, the
-            ' Catch leaves linkedId at its previous value.
+            ' Catch leaves linkedId at 0, as reset by LoadAccountSettings.
             If linkedId = 0 Then linkedId = CInt(dtbMain.Rows(0)(CallerVerifier.GetString2(-1144118778)))
         Catch ex As Exception
 
@@ -357,8 +360,8 @@ Public NotInheritable Class ImportService
             Next
 
             ' linkedId is Shared and only ResolveLinkedId assigns it. That happens only when
-            ' LoadAccountSettings found the option enabled and not blocked. Otherwise the value
-            ' left by an earlier batch (0 at start) goes into these statements.
+            ' LoadAccountSettings found the option enabled and not blocked. Otherwise 0, as reset
+            ' by LoadAccountSettings, goes into these statements.
             statements.Add(CallerVerifier.GetString2(-1144691715) & linkedId.ToString & CallerVerifier.GetString2(-1144100262))
 
 
@@ -1385,7 +1388,7 @@ Public NotInheritable Class ImportService
     End Function
 
     Public Shared Function SaveDataSetXml(ByVal dtsProto As DataSet, ByVal strFullName As String) As String
-        Dim dcmNetoProto As Decimal, strFullNameFinal As String, xtwFile As XmlTextWriter
+        Dim dcmNetoProto As Decimal, strFullNameFinal As String, xtwFile As XmlTextWriter = Nothing
 
         Try
             dcmNetoProto = SumAmounts(dtsProto.Tables(CallerVerifier.GetString2(-1144746991)))
@@ -1398,19 +1401,22 @@ Public NotInheritable Class ImportService
 
             xtwFile.Flush()
             xtwFile.Close()
+            xtwFile = Nothing
 
             Return strFullNameFinal
         Catch ex As Exception
             GridHelper.ShowAlertIfEnabled(ex.Message.ToString, 4000)
             Return String.Empty
+        Finally
+            If xtwFile IsNot Nothing Then xtwFile.Close()
         End Try
 
     End Function
 
     ''' <summary>
     ''' Replaces the 9 characters at offsets 9–17 of the file name with the amount digits,
-    ''' zero-padded to 9; for example, digits 123456 become 000123456. Math.Round never adds
-    ''' trailing zeros, so the digit count follows the value's own scale. A name shorter than 18
+    ''' zero-padded to 9; for example, digits 123456 become 000123456. The amount is always
+    ''' formatted with two decimal places, so the digit count does not vary with scale. A name shorter than 18
     ''' characters throws, and the input is returned unchanged.
     ''' </summary>
     Public Shared Function BuildFileName(ByVal strNameFile As String, ByVal dcmNeto As Decimal) As String
@@ -1418,7 +1424,7 @@ Public NotInheritable Class ImportService
 
         Try
             dcmNetoNot = Math.Round(dcmNeto, 2, MidpointRounding.AwayFromZero)
-            strNet = dcmNetoNot.ToString.Replace(CallerVerifier.GetString2(-1144066343), String.Empty)
+            strNet = dcmNetoNot.ToString("F2").Replace(CallerVerifier.GetString2(-1144066343), String.Empty)
             ' When strNameFile does not start with the folder and this suffix, nothing is removed
             ' and the offsets fall on the full path.
             strNetoNotFileName = strNameFile.Replace(MainMenuHelper.LastQuery & CallerVerifier.GetString2(-1144129081), String.Empty)
