@@ -111,7 +111,17 @@ Public NotInheritable Class InventoryGridForm
                     ' CloseEditor commits the cell being edited and UpdateCurrentRow validates the
                     ' row. Saving happens only if both succeed, and it does not reload because the
                     ' form is closing.
-                    If MainGridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
+                    If MainGridView.UpdateCurrentRow() Then
+                        Dim savedBefore As Boolean = dataSaved
+                        dataSaved = False
+                        SaveChanges(False)
+                        If Not dataSaved Then
+                            dataSaved = savedBefore
+                            e.Cancel = True
+                        End If
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf answer = 2 Then
                     e.Cancel = True
                 End If
