@@ -439,7 +439,7 @@ Partial Class InventoryListingReport
         'PageHeaderCell9
         '
         Me.PageHeaderCell9.CanGrow = False
-        Me.PageHeaderCell9.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0: dd/MM/yyyy')}'")})
+        Me.PageHeaderCell9.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0}")})
         Me.PageHeaderCell9.Dpi = 254.0!
         Me.PageHeaderCell9.Name = "XrTableCell30"
         Me.PageHeaderCell9.StylePriority.UseTextAlignment = False
@@ -483,7 +483,7 @@ Partial Class InventoryListingReport
         'PageHeaderCell4
         '
         Me.PageHeaderCell4.CanGrow = False
-        Me.PageHeaderCell4.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0: dd/MM/yyyy')}'")})
+        Me.PageHeaderCell4.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0}")})
         Me.PageHeaderCell4.Dpi = 254.0!
         Me.PageHeaderCell4.Name = "xrTableCell22"
         Me.PageHeaderCell4.StylePriority.UseTextAlignment = False
@@ -494,7 +494,7 @@ Partial Class InventoryListingReport
         'PageHeaderCell5
         '
         Me.PageHeaderCell5.CanGrow = False
-        Me.PageHeaderCell5.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0: dd/MM/yyyy')}'")})
+        Me.PageHeaderCell5.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0}")})
         Me.PageHeaderCell5.Dpi = 254.0!
         Me.PageHeaderCell5.Name = "xrTableCell25"
         Me.PageHeaderCell5.StylePriority.UseTextAlignment = False
@@ -505,7 +505,7 @@ Partial Class InventoryListingReport
         'PageHeaderCell6
         '
         Me.PageHeaderCell6.CanGrow = False
-        Me.PageHeaderCell6.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0: dd/MM/yyyy')}'")})
+        Me.PageHeaderCell6.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0}")})
         Me.PageHeaderCell6.Dpi = 254.0!
         Me.PageHeaderCell6.Name = "xrTableCell29"
         Me.PageHeaderCell6.StylePriority.UseTextAlignment = False
@@ -516,7 +516,7 @@ Partial Class InventoryListingReport
         'PageHeaderCell7
         '
         Me.PageHeaderCell7.CanGrow = False
-        Me.PageHeaderCell7.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0: dd/MM/yyyy')}'")})
+        Me.PageHeaderCell7.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0}")})
         Me.PageHeaderCell7.Dpi = 254.0!
         Me.PageHeaderCell7.Name = "xrTableCell31"
         Me.PageHeaderCell7.StylePriority.UseTextAlignment = False
@@ -527,7 +527,7 @@ Partial Class InventoryListingReport
         'PageHeaderCell8
         '
         Me.PageHeaderCell8.CanGrow = False
-        Me.PageHeaderCell8.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0: dd/MM/yyyy')}'")})
+        Me.PageHeaderCell8.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0}")})
         Me.PageHeaderCell8.Dpi = 254.0!
         Me.PageHeaderCell8.Name = "xrTableCell32"
         Me.PageHeaderCell8.StylePriority.UseTextAlignment = False
@@ -538,7 +538,7 @@ Partial Class InventoryListingReport
         'PageHeaderCell10
         '
         Me.PageHeaderCell10.CanGrow = False
-        Me.PageHeaderCell10.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0: dd/MM/yyyy')}'")})
+        Me.PageHeaderCell10.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0}")})
         Me.PageHeaderCell10.Dpi = 254.0!
         Me.PageHeaderCell10.Name = "xrTableCell34"
         Me.PageHeaderCell10.StylePriority.UseTextAlignment = False
@@ -549,7 +549,7 @@ Partial Class InventoryListingReport
         'PageHeaderCell11
         '
         Me.PageHeaderCell11.CanGrow = False
-        Me.PageHeaderCell11.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0: dd/MM/yyyy')}'")})
+        Me.PageHeaderCell11.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0}")})
         Me.PageHeaderCell11.Dpi = 254.0!
         Me.PageHeaderCell11.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold)
         Me.PageHeaderCell11.Name = "xrTableCell35"
@@ -562,7 +562,7 @@ Partial Class InventoryListingReport
         'PageHeaderCell12
         '
         Me.PageHeaderCell12.CanGrow = False
-        Me.PageHeaderCell12.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0: dd/MM/yyyy')}'")})
+        Me.PageHeaderCell12.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0}")})
         Me.PageHeaderCell12.Dpi = 254.0!
         Me.PageHeaderCell12.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold)
         Me.PageHeaderCell12.Name = "xrTableCell40"
@@ -575,7 +575,7 @@ Partial Class InventoryListingReport
         'PageHeaderCell13
         '
         Me.PageHeaderCell13.CanGrow = False
-        Me.PageHeaderCell13.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0: dd/MM/yyyy')}'")})
+        Me.PageHeaderCell13.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "[代理商]", "{0}")})
         Me.PageHeaderCell13.Dpi = 254.0!
         Me.PageHeaderCell13.Font = New System.Drawing.Font("Times New Roman", 9.75!, System.Drawing.FontStyle.Bold)
         Me.PageHeaderCell13.Name = "xrTableCell66"
