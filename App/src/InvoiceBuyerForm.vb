@@ -27,7 +27,7 @@ Public NotInheritable Class InvoiceBuyerForm
             PartyLookup.Tag = "Select AriXml from " & DataAccess.FormatLabelText("Tbl%%", String.Empty, False) & ") Order By 1"
             GridHelper.BindLookUpFromFile(PartyLookup, CStr(PartyLookup.Tag), "CodeName", "AriXml", String.Empty, False, 12)
 
-            JsonMemo.Text = DataAccess2.ExecuteScalarString("Select * from tblHadFieldTable where FieldName = " & _fieldKey.ToString)
+            JsonMemo.Text = DataAccess2.ExecuteScalarString("Select FieldValue from tblHadFieldTable where FieldName = " & _fieldKey.ToString)
             SimpleButton4_Click()
 
         Catch ex As Exception
@@ -106,6 +106,7 @@ Public NotInheritable Class InvoiceBuyerForm
                     Dim MyForm93 As UpdateProgressForm = New UpdateProgressForm(True)
                     Me.AddOwnedForm(MyForm93)
                     MyForm93.ShowDialog()
+                    MyForm93.Dispose()
                 Else
                     Return
                 End If
@@ -131,6 +132,7 @@ Public NotInheritable Class InvoiceBuyerForm
             Dim ss As RecordBrowserForm = New RecordBrowserForm(Dttb, 1024, 728, "ΒάσειςΧρηστών", Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
             Me.AddOwnedForm(ss)
             ss.ShowDialog()
+            ss.Dispose()
             ' The browser reports the picked row through FormLauncher.CurrentRow, not a return
             ' value.
             If FormLauncher.CurrentRow IsNot Nothing Then
