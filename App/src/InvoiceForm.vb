@@ -46,6 +46,7 @@ Public Class InvoiceForm
             ' A failure anywhere in loading leaves the later steps undone, but the form still
             ' opens.
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString, 10000)
+            Me.SaveButton.Enabled = False
             Exit Sub
         End Try
 
@@ -58,8 +59,9 @@ Public Class InvoiceForm
     Private Sub LoadFromJson()
         Try
             Dim invoice As InvoiceModels.InvoiceDetails = JsonConvert.DeserializeObject(Of InvoiceModels.InvoiceDetails)(DirectCast(Me.JsonMemoEdit, DevExpress.XtraEditors.TextEdit).Text)
+            If invoice Is Nothing Then Exit Sub
             '----------------
-            Me.PaymentDueDateEdit.DateTime = invoice.paymentDueDate.Value
+            If invoice.paymentDueDate.HasValue Then Me.PaymentDueDateEdit.DateTime = invoice.paymentDueDate.Value
             Me.PaymentTermsTextEdit.Text = invoice.paymentTerms
             Me.BuyerReferenceTextEdit.Text = invoice.buyerReference
             Me.BuyerReferenceNewTextEdit.Text = invoice.buyerReferenceNewBT10
@@ -72,7 +74,7 @@ Public Class InvoiceForm
             Me.InvoiceNoteTextEdit.Text = invoice.InvoiceNote
             ' Only the first credit transfer is shown. SaveToJson always writes back a list of
             ' exactly one.
-            If invoice.creditTransfers IsNot Nothing Then
+            If invoice.creditTransfers IsNot Nothing AndAlso invoice.creditTransfers.Count > 0 Then
                 Dim transfer As New InvoiceModels.CreditTransfer
                 transfer = invoice.creditTransfers(0)
                 Me.AccountNameTextEdit.Text = transfer.accountName
@@ -126,16 +128,15 @@ Public Class InvoiceForm
             invoice.InvoiceNote = Me.InvoiceNoteTextEdit.Text
             DirectCast(Me.JsonMemoEdit, DevExpress.XtraEditors.TextEdit).Text = JsonConvert.SerializeObject(invoice)
         Catch ex As Exception
-            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144025412) & ex.Message.ToString, 10000)
-            Exit Sub
+            Throw
         End Try
     End Sub
 
     Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
         Try
             SaveToJson()
-            ' SaveToJson reports its own errors and does not rethrow, so this statement always
-            ' runs with whatever text the hidden memo holds at this point.
+            ' SaveToJson rethrows its errors to the Catch below, which reports them once, so this
+            ' statement runs only when the hidden memo holds the newly serialized text.
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142572355) & AppHelper.EscapeQuotes(DirectCast(Me.JsonMemoEdit, DevExpress.XtraEditors.TextEdit).Text) & CallerVerifier.GetString2(-1144064406) & Me._recordId.ToString()
             DataAccess2.ExecuteWithStatus(DataAccess.ControlTypeName, 30, True, True, True)
         Catch ex As Exception
@@ -148,10 +149,10 @@ Public Class InvoiceForm
     Private Sub BrowseCreditorButton_Click(sender As Object, e As EventArgs) Handles BrowseCreditorButton.Click
         Try
             ' Errors from the picker are swallowed without any message.
-            Dim picker As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Me.CreditorSearchLookUpEdit)
-            Me.AddOwnedForm(picker)
-            picker.ShowDialog()
-            picker.Dispose()
+            Using picker As New RecordPickerForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Me.CreditorSearchLookUpEdit)
+                Me.AddOwnedForm(picker)
+                picker.ShowDialog()
+            End Using
         Catch ex As Exception
             Exit Sub
         End Try
@@ -218,6 +219,7 @@ Public Class InvoiceForm
                     Dim progressForm As New UpdateProgressForm(True)
                     Me.AddOwnedForm(progressForm)
                     progressForm.ShowDialog()
+                    progressForm.Dispose()
                 Else
                     Exit Sub
                 End If
@@ -239,6 +241,7 @@ Public Class InvoiceForm
             Dim browser As New RecordBrowserForm(buyerTable, 1024, 728, CallerVerifier.GetString2(-1142124999), Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, Nothing)
             Me.AddOwnedForm(browser)
             browser.ShowDialog()
+            browser.Dispose()
             ' The buyer fields are overwritten only when FormLauncher reports a current row after
             ' the browser closes.
             If FormLauncher.CurrentRow IsNot Nothing Then
