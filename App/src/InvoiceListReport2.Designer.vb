@@ -759,7 +759,7 @@ Public NotInheritable Class InvoiceListReport2
             Or DevExpress.XtraPrinting.BorderSide.Right) _
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.FooterLabel2.Dpi = 254.0!
-        Me.FooterLabel2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[tyt_nbdt_crdt__delivery__dtl____]")})
+        Me.FooterLabel2.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[tyt_nbdt_dt_dtiail__]")})
         Me.FooterLabel2.Font = New System.Drawing.Font("Gill Sans MT", 12.0!)
         Me.FooterLabel2.LocationFloat = New DevExpress.Utils.PointFloat(1641.77!, 37.04167!)
         Me.FooterLabel2.Name = "XrLabel37"
@@ -801,7 +801,7 @@ Public NotInheritable Class InvoiceListReport2
             Or DevExpress.XtraPrinting.BorderSide.Right) _
             Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
         Me.FooterTotalLabel.Dpi = 254.0!
-        Me.FooterTotalLabel.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[clori_cmplte__delivery__dtl____]")})
+        Me.FooterTotalLabel.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[tyt_nbdt_crdt__dtiail__]")})
         Me.FooterTotalLabel.Font = New System.Drawing.Font("Gill Sans MT", 12.0!)
         Me.FooterTotalLabel.LocationFloat = New DevExpress.Utils.PointFloat(1908.862!, 37.04167!)
         Me.FooterTotalLabel.Name = "XrLabel26_t1_text"
@@ -836,7 +836,7 @@ Public NotInheritable Class InvoiceListReport2
         Me.SummaryLabel1.StylePriority.UseFont = False
         Me.SummaryLabel1.StylePriority.UseTextAlignment = False
         XrSummary6.IgnoreNullValues = True
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel1.Summary = XrSummary6
         Me.SummaryLabel1.Text = "xrlbl_cfg_nm"
         Me.SummaryLabel1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -860,7 +860,7 @@ Public NotInheritable Class InvoiceListReport2
         Me.SummaryLabel2.StylePriority.UseFont = False
         Me.SummaryLabel2.StylePriority.UseTextAlignment = False
         XrSummary7.IgnoreNullValues = True
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel2.Summary = XrSummary7
         Me.SummaryLabel2.Text = "xrlbl_cfg_address"
         Me.SummaryLabel2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
@@ -895,7 +895,7 @@ Public NotInheritable Class InvoiceListReport2
         Me.SummaryLabel4.StylePriority.UseFont = False
         Me.SummaryLabel4.StylePriority.UseTextAlignment = False
         XrSummary8.IgnoreNullValues = True
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel4.Summary = XrSummary8
         Me.SummaryLabel4.Text = "xrlbl_group_total_text"
         Me.SummaryLabel4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
