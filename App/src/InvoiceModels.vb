@@ -70,7 +70,7 @@ Partial Module InvoiceModels
 
             ' The transfer list is always reset, and at most the first loaded transfer is kept.
             Invoice.creditTransfers = New List(Of CreditTransfer)
-            If loaded.creditTransfers IsNot Nothing Then
+            If loaded.creditTransfers IsNot Nothing AndAlso loaded.creditTransfers.Count > 0 Then
                 Invoice.creditTransfers.Add(loaded.creditTransfers.Item(0))
             End If
 
@@ -390,7 +390,18 @@ Partial Module InvoiceModels
             ' actually answered with an HTTP status.
             Res.status = 2
             If httpResponse2 IsNot Nothing Then Res.errorCode = CStr(httpResponse2.StatusCode)
-            Res.errorMessage = CallerVerifier.GetString2(-1144034267) + e.Message + CallerVerifier.GetString2(-1144118488) + If(e.Response Is Nothing, String.Empty, e.Response.ToString)
+            Dim errorBody As String = String.Empty
+            If e.Response IsNot Nothing Then
+                Try
+                    Using errReader As StreamReader = New StreamReader(e.Response.GetResponseStream())
+                        errorBody = errReader.ReadToEnd()
+                    End Using
+                Catch
+                Finally
+                    e.Response.Close()
+                End Try
+            End If
+            Res.errorMessage = CallerVerifier.GetString2(-1144034267) + e.Message + CallerVerifier.GetString2(-1144118488) + errorBody
         End Try
         ' The memo receives the serialized result in both the success and WebException paths.
         If _memo IsNot Nothing Then
