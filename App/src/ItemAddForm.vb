@@ -65,6 +65,7 @@ Public Class ItemAddForm
       If m_Columns.Fields Is Nothing Then
         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Me.Close()
+        Exit Sub
       End If
       m_KeyField = CallerVerifier.GetString2(-1144101327)
       ' LoadRecord and BuildSaveSql both depend on this control list, so it must be collected
@@ -308,6 +309,7 @@ Public Class ItemAddForm
         GridHelper.FocusRowByValue(m_GridView, CStr(m_RecordId), m_IdColumn)
       End If
     Catch ex As Exception
+      GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
     Finally
       BtnSave.Enabled = True
     End Try
