@@ -98,7 +98,7 @@ Public NotInheritable Class ItemDetailsForm
             ItemInfoDescriptionEdit.Text = ServiceRegistry.GetSlot06().TitleBox.Text
 
         Catch ex As Exception
-
+            GridHelper.ShowTimedAlert("Błąd ustawienia wartości domyślnych: " + ex.Message.ToString, 10000)
         End Try
     End Sub
 
