@@ -91,6 +91,10 @@ Public NotInheritable Class ItemEditForm
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         Finally
+            If drAnagrafica IsNot Nothing Then
+                drAnagrafica.Close()
+                drAnagrafica = Nothing
+            End If
             ' This runs in Finally, so captions are translated even when loading fails.
             TranslationModule.TranslateForm(Me, Nothing, Nothing)
         End Try
@@ -191,14 +195,14 @@ Public NotInheritable Class ItemEditForm
 
         Try
             ' When slot 33 is empty, the document is opened behind a wait form first. Any error
-            ' there is swallowed silently.
+            ' there is shown once the wait form is closed.
             If ServiceRegistry.GetSlot33() Is Nothing Then
                 Try
                     SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                     ProcessingState.OpenDocument(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144011262), String.Empty)))
                     ServiceRegistry.GetSlot33().sistema_nuovaIns(_IdPrg)
                 Catch ex As Exception
-                    'NOP
+                    Throw
                 Finally
                     SplashScreenManager.CloseForm(False)
                 End Try
