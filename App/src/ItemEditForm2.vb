@@ -50,6 +50,8 @@ Public NotInheritable Class ItemEditForm2
                 secondLinkId = 0
                 thirdLinkId = 0
                 blockCount = 0
+            Finally
+                If reader IsNot Nothing Then reader.Close()
             End Try
             If secondLinkId = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Er is geen BTW nummer toegewezen aan de leverancier"), TranslationModule.Translate("Fout"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -61,7 +63,7 @@ Public NotInheritable Class ItemEditForm2
                 SaveButton.Enabled = False
                 Exit Sub
             End If
-            If blockCount > 0 Then
+            If blockCount = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Er is geen tijdzone toegewezen aan de leverancier"), TranslationModule.Translate("Fout"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 SaveButton.Enabled = False
                 Exit Sub
@@ -78,6 +80,8 @@ Public NotInheritable Class ItemEditForm2
             Catch
                 productId = 0
                 ReferenceEdit.EditValue = 0
+            Finally
+                If reader IsNot Nothing Then reader.Close()
             End Try
             If productId = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143428783)), TranslationModule.Translate("Fout"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -131,6 +135,7 @@ Public NotInheritable Class ItemEditForm2
                         CallerVerifier.GetString2(-1144489489) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489476), CallerVerifier.GetString2(-1144100244)) &
                         CallerVerifier.GetString2(-1144489517) & productId.ToString & CallerVerifier.GetString2(-1144100262)
                     Dim detailReader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
+                    Try
                     If detailReader.HasRows Then
                         detailReader.Read()
                         Try
@@ -158,7 +163,9 @@ Public NotInheritable Class ItemEditForm2
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate("Fout"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Exit Sub
                     End If
+                    Finally
                     detailReader.Close()
+                    End Try
                     detailReader = Nothing
                 Else
                     DetailCodeEdit.Text = String.Empty
@@ -178,10 +185,12 @@ Public NotInheritable Class ItemEditForm2
     End Sub
 
     Private Sub SaveButton_Click(sender As System.Object, e As System.EventArgs) Handles SaveButton.Click
+        Dim saved As Boolean = False
         Try
             SaveButton.Enabled = False
 
             If SaveOrder() Then
+                saved = True
                 PostingService.UpdatePostingStatus(recordId, 15)
                 ReportContext.PrintState.PrintRecord(Me, newOrderId, False, True, True, True, True)
 
@@ -196,7 +205,7 @@ Public NotInheritable Class ItemEditForm2
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            SaveButton.Enabled = True
+            If Not saved Then SaveButton.Enabled = True
         End Try
     End Sub
 
