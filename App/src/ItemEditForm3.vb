@@ -64,14 +64,15 @@ Public NotInheritable Class ItemEditForm3
             XtraMessageBox.Show(TranslationModule.Translate("Geen prijs ingevuld!"), TranslationModule.Translate("Even geduld aub"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         Else
             Try
+                ' The quantity is converted before anything is written. If CInt throws on text
+                ' that is not a number, the price text and quantity stay as they were, and the
+                ' dialog stays open.
+                Dim newQuantity As Integer = CInt(AmountEdit.Text)
                 ProcessingState.Current.PriceText = TitleEdit.Text
-                ' PriceText is written before the quantity is converted. If CInt throws on text
-                ' that is not a number, the new price text is already stored, the quantity stays
-                ' as it was, and the dialog stays open.
-                ProcessingState.Current.Quantity = CInt(AmountEdit.Text)
+                ProcessingState.Current.Quantity = newQuantity
                 Me.Close()
             Catch ex As Exception
-
+                XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Even geduld aub"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             End Try
         End If
     End Sub
@@ -95,7 +96,7 @@ Public NotInheritable Class ItemEditForm3
                 numberForm.Show()
             End If
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Even geduld aub"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try
     End Sub
 
