@@ -28,6 +28,7 @@ Public NotInheritable Class ItemEditForm5 : Inherits DevExpress.XtraEditors.Xtra
             Else
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142723224)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Close()
+                Exit Sub
             End If
 
             Try
