@@ -195,7 +195,7 @@ Public NotInheritable Class ItemEditorForm2
                 ProgressCountEdit.Refresh()
                 ' With 15 or fewer ids, every call is passed isLastItem True.
                 If ids.Length > 15 Then
-                    If index = ids.Length Then
+                    If index = ids.Length - 1 Then
                         isLastItem = True
                     Else
                         isLastItem = False
