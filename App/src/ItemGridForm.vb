@@ -140,7 +140,17 @@ Public Class ItemGridForm
                     MainView.CloseEditor()
                     ' CloseEditor pushes the open cell edit into the row. UpdateCurrentRow returns
                     ' False when ValidateRow rejects the row, and then adjust is not called.
-                    If MainView.UpdateCurrentRow Then adjust(False)
+                    If MainView.UpdateCurrentRow Then
+                        Dim wasMigratable As Boolean = migratable
+                        migratable = False
+                        adjust(False)
+                        If Not migratable Then
+                            migratable = wasMigratable
+                            e.Cancel = True
+                        End If
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf asw = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -404,7 +414,7 @@ Public Class ItemGridForm
             ' just before each write makes that nested call return at once and clear the flag, so
             ' one flag is spent per write and the lookup queries do not run again.
             If skipCVC Then skipCVC = False : Exit Sub
-            If e.Column.Name = "Id_Brg" Then
+            If e.Column.FieldName = "Id_Brg" Then
                 Dim mxL As Integer = 0
                 ' An empty Id_Brg cell holds DBNull, and CInt would throw on it. A missing item
                 ' leaves mxL at 0, which takes the branch that clears Satuan and sets Jml_Ori to
