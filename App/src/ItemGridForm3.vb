@@ -60,9 +60,11 @@ Public NotInheritable Class ItemGridForm3
         Me.BarCheckItem_MultiSelectModeControlClick_TF.Visibility = CType(GridHelper.BoolToIndex(BarCheckItem_MultiSelectModeControlClick_TF_IN), BarItemVisibility)
         ' Load later calls BarCheckItemHide_CheckedChanged and
         ' BarCheckItem_MultiSelectModeControlClick_TF_CheckedChanged. Those replace MultiSelect
-        ' and MultiSelectMode with the two check states, so the values set here last only until
-        ' the form loads.
+        ' and MultiSelectMode with the two check states, so the check states are set from the
+        ' same arguments.
         GridView1.OptionsSelection.MultiSelect = MultiSelect_IN
+        Me.BarCheckItemHide.Checked = MultiSelect_IN
+        Me.BarCheckItem_MultiSelectModeControlClick_TF.Checked = MultiSelectMode_RowSelect_IN
 
         If MultiSelectMode_RowSelect_IN = True Then
             GridView1.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
