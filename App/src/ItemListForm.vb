@@ -69,6 +69,7 @@ Public NotInheritable Class ItemListForm
                 frBalik.Show()
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -103,7 +104,7 @@ Public NotInheritable Class ItemListForm
             Else
                 RpcInd = SecondLookUp.EditValue.ToString
             End If
-            sOznacenie = "Odoslanie výkazového výboru " & RpcInd & "" & sID.ToString & ")"
+            sOznacenie = "Odoslanie výkazového výboru " & RpcInd & " DD(" & sID.ToString & ")"
             SendReport(sOznacenie)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, "Chyba pri odoslaní", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -111,7 +112,7 @@ Public NotInheritable Class ItemListForm
     End Sub
 
     Private Sub ExportButton_Click(sender As Object, e As EventArgs) Handles ExportButton.Click
-        sOznacenie = "Odoslanie menu " & FilterEdit.Text & " " & sID.ToString & ")"
+        sOznacenie = "Odoslanie menu " & FilterEdit.Text & " DD(" & sID.ToString & ")"
         SendReport(sOznacenie)
     End Sub
 
