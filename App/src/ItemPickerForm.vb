@@ -31,6 +31,7 @@ Public Class ItemPickerForm
         Try
             Cursor = Cursors.WaitCursor
             fa_feltolt()
+            ertekek_beallitasa()
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Hiba történt a folyamat során. " & ex.Message.ToString, 10000)
         End Try
@@ -45,9 +46,9 @@ Public Class ItemPickerForm
                 ' (", or with it at index 0, no node is pre-checked.
                 CurrentCount = DataAccess.ControlTypeName.IndexOf("in (")
                 If CurrentCount > 0 Then
-                    ' Keeps the text after "in (" minus its last two characters. The rest is split
+                    ' Keeps the text after "in (" minus its closing parenthesis. The rest is split
                     ' on commas into node keys.
-                    DataAccess.ControlTypeName = DataAccess.ControlTypeName.Substring(CurrentCount + 4, DataAccess.ControlTypeName.Length - CurrentCount - 6)
+                    DataAccess.ControlTypeName = DataAccess.ControlTypeName.Substring(CurrentCount + 4, DataAccess.ControlTypeName.Length - CurrentCount - 5)
                 Else
                     Exit Sub
                 End If
@@ -99,7 +100,7 @@ Public Class ItemPickerForm
                     With MyNode
                         ' The node Name is the code. It serves as the lookup key when pre-checking
                         ' and as the value collected by IsChecked.
-                        .Nodes.Add(MyReader.Item("Fkod").ToString, MyReader.Item("Fnev").ToString, 0)
+                        .Nodes.Add(MyReader.Item(0).ToString, MyReader.Item(1).ToString, 0)
                     End With
                 Loop
             End If
@@ -111,6 +112,11 @@ Public Class ItemPickerForm
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Hiba történt a folyamat során. " & ex.Message.ToString, 10000)
+        Finally
+            If MyReader IsNot Nothing Then
+                MyReader.Close()
+                MyReader = Nothing
+            End If
         End Try
     End Sub
 
@@ -158,7 +164,7 @@ Public Class ItemPickerForm
         Try
             Dim vlt As String = String.Empty
             Dim meretszo As String = "Termekfa.Fkod"
-            If SelectedCountBox.Text <> "0" Then
+            If SelectedCountBox.Text <> "0" AndAlso ertek <> String.Empty Then
                 vlt = " and " & meretszo & " in (" & ertek & ")"
             End If
             If vlt = String.Empty Then
