@@ -59,6 +59,7 @@ Public Class ItemPickerForm2
 
                 Dim rdr As SqlDataReader
                 rdr = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, mSql, True)
+                Try
                 If rdr.HasRows Then
                     Do While rdr.Read
                         ' Column 1 becomes the button text and column 0 its Tag, so the query must
@@ -68,18 +69,23 @@ Public Class ItemPickerForm2
                         ProcessingState.AddCheckButton(Me.FlowLayoutPanel1, CStr(rdr.Item(1)), CStr(rdr.Item(0)), mButtonId, mButtonWidth, mButtonHeight, AddressOf Button1_Click, mFlag, mStyle1, mStyle2, mStyle3, mField, mSelectMode, Nothing)
                     Loop
                 End If
-                rdr.Close()
+                Finally
+                    rdr.Close()
+                End Try
                 rdr = Nothing
             Else
 
                 Dim rdr As OleDbDataReader
                 rdr = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, mSql, True)
+                Try
                 If rdr.HasRows Then
                     Do While rdr.Read
                         ProcessingState.AddCheckButton(Me.FlowLayoutPanel1, CStr(rdr.Item(1)), CStr(rdr.Item(0)), mButtonId, mButtonWidth, mButtonHeight, AddressOf Button1_Click, mFlag, mStyle1, mStyle2, mStyle3, mField, mSelectMode, Nothing)
                     Loop
                 End If
-                rdr.Close()
+                Finally
+                    rdr.Close()
+                End Try
                 rdr = Nothing
 
             End If
