@@ -47,6 +47,7 @@ Public NotInheritable Class ItemPickerForm3
             ' loop must be made in the other.
             If DataAccess.IsLocalMode Then
                 Dim dr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.SelectCommand, olisBareEV, True)
+                Try
                 If dr.HasRows Then
                     While dr.Read
                         ' Column 1 and column 0 of each row are passed in that order, so the query
@@ -54,16 +55,21 @@ Public NotInheritable Class ItemPickerForm3
                         ProcessingState.AddCheckButton(ItemsPanel, dr.Item(1), dr.Item(0), elementWidth, ELementHeigth, ELementBorder, AddressOf Checked_Chang, ElementSensFleche, ElementImgURL, ElementImgValue, ElementColor, ElementFont, ElementFontsize, Nothing)
                     End While
                 End If
-                dr.Close()
+                Finally
+                    dr.Close()
+                End Try
                 dr = Nothing
             Else
                 Dim dr As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, olisBareEV, True)
+                Try
                 If dr.HasRows Then
                     While dr.Read
                         ProcessingState.AddCheckButton(ItemsPanel, dr.Item(1), dr.Item(0), elementWidth, ELementHeigth, ELementBorder, AddressOf Checked_Chang, ElementSensFleche, ElementImgURL, ElementImgValue, ElementColor, ElementFont, ElementFontsize, Nothing)
                     End While
                 End If
-                dr.Close()
+                Finally
+                    dr.Close()
+                End Try
                 dr = Nothing
             End If
 
