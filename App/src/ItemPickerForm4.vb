@@ -417,9 +417,9 @@ Public NotInheritable Class ItemPickerForm4
             ' The view toggle sets the direction: checked adds 1, unchecked takes 1 away.
             If ViewToggleItem.Checked Then delta = 1 Else delta = -1
 
-            ' The count is not held at zero here, so a negative value reaches the caption, the
-            ' style and ApplySelection.
-            SetItemCount(button, count + delta)
+            ' The count is held at zero here, so no negative value reaches the caption, the
+            ' style or ApplySelection.
+            SetItemCount(button, Math.Max(0D, count + delta))
 
             UpdateTotal()
 
@@ -658,8 +658,9 @@ Public NotInheritable Class ItemPickerForm4
 
                     ' And binds tighter than Or, so this reads as (product And variation) Or
                     ' (product And no variation checked) Or (variation And no product checked).
-                    ' Because VB And/Or do not short-circuit, both buttons must be found.
-                    If Not (categoryButton.Checked And subcategoryButton.Checked Or categoryButton.Checked And subcategoryCheckedCount = 0 Or subcategoryButton.Checked And categoryCheckedCount = 0) Then
+                    ' Because VB And/Or do not short-circuit, the product button must be found. A
+                    ' missing variation button counts as unchecked.
+                    If Not (categoryButton.Checked And (subcategoryButton IsNot Nothing AndAlso subcategoryButton.Checked) Or categoryButton.Checked And subcategoryCheckedCount = 0 Or (subcategoryButton IsNot Nothing AndAlso subcategoryButton.Checked) And categoryCheckedCount = 0) Then
                         categoryVisible = False
                     End If
                 ElseIf Not (categoryButton.Checked Or categoryButton.Checked And subcategoryCheckedCount = 0) Then
@@ -975,13 +976,13 @@ Public NotInheritable Class ItemPickerForm4
 
             Dim openIndex, closeIndex As Integer
 
-            ' This rewrites the text between the first "(" and the first ")" that follows it. For
-            ' example, "Tea (2)" with count 3 becomes "Tea (3)". GetItemCount reads from the last
-            ' "(", so both meet on the same number only while descriptions hold no parentheses.
+            ' This rewrites the text between the last "(" and the last ")". For
+            ' example, "Tea (2)" with count 3 becomes "Tea (3)". GetItemCount also reads from the
+            ' last "(", so both meet on the same number.
             ' With no such pair, the caption is left as it is.
-            openIndex = button.Text.IndexOf("(")
+            openIndex = button.Text.LastIndexOf("(")
 
-            closeIndex = button.Text.IndexOf(")")
+            closeIndex = button.Text.LastIndexOf(")")
 
             If openIndex > -1 And closeIndex > -1 And closeIndex > openIndex Then
 
@@ -1054,6 +1055,9 @@ Public NotInheritable Class ItemPickerForm4
             Me.AddOwnedForm(gridForm)
 
             gridForm.ShowDialog()
+
+            Me.RemoveOwnedForm(gridForm)
+            gridForm.Dispose()
 
 
         Catch
