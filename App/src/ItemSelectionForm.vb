@@ -335,8 +335,8 @@ Public NotInheritable Class ItemSelectionForm
                 rowDescription = String.Empty
                 articleId = 0
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144315538)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                ' Closing from inside Load does not stop the handler, so the remaining load steps
-                ' still run on empty lists.
+                ' Closing from inside Load does not stop the handler, so Load checks documentId
+                ' and skips the remaining load steps.
                 Me.Close()
             Else
                 rowHandle = sourceView.FocusedRowHandle
@@ -374,9 +374,11 @@ Public NotInheritable Class ItemSelectionForm
                             primaryGroupName = CStr(reader(CallerVerifier.GetString2(-1144315062)))
                             secondaryGroupName = CStr(reader(CallerVerifier.GetString2(-1144315045)))
                         Else
+                            reader.Close()
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144315052)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                             Return
                         End If
+                        reader.Close()
 
                         leftGroup.Text = primaryGroupName
                         expandCheckItem.Caption = primaryGroupName & CallerVerifier.GetString2(-1144314711)
@@ -428,9 +430,11 @@ Public NotInheritable Class ItemSelectionForm
                             primaryGroupName = CStr(oleReader(CallerVerifier.GetString2(-1144315062)))
                             secondaryGroupName = CStr(oleReader(CallerVerifier.GetString2(-1144315045)))
                         Else
+                            oleReader.Close()
                             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144315052)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                             Return
                         End If
+                        oleReader.Close()
 
                         leftGroup.Text = primaryGroupName
                         expandCheckItem.Caption = primaryGroupName & CallerVerifier.GetString2(-1144314711)
@@ -570,9 +574,9 @@ Public NotInheritable Class ItemSelectionForm
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
-            ' Runs even when closing is cancelled, so slot 39 is cleared and the bounds are saved
-            ' while the form stays open.
-            ServiceRegistry.SetSlot39(Nothing)
+            ' Runs even when closing is cancelled, so the bounds are saved while the form stays
+            ' open. Slot 39 is cleared only when the close goes ahead.
+            If Not e.Cancel Then ServiceRegistry.SetSlot39(Nothing)
             FormLauncher.SaveFormBounds(Me)
         End Try
     End Sub
@@ -592,6 +596,7 @@ Public NotInheritable Class ItemSelectionForm
             FormLauncher.RestoreFormBounds(Me, 1000, 760)
             LoadButtonSettings()
             LoadRowData()
+            If documentId = 0 Then Return
             CreateFilterButtons()
             BuildResultTable()
             CreateResultButtons()
@@ -1039,11 +1044,11 @@ Public NotInheritable Class ItemSelectionForm
             ' Save only rewrites the allocation table. Confirm also writes the total into the
             ' source row and refreshes that row's allocations.
             If updateSource Then
-                ' If GetDataRow returns Nothing, the focused data row is tried instead. Both
-                ' branches write the same rounded total.
+                ' If GetDataRow returns Nothing, the data row the form was opened for is tried
+                ' instead. Both branches write the same rounded total.
                 focusedRow = sourceView.GetDataRow(sourceView.FocusedRowHandle)
                 If focusedRow Is Nothing Then
-                    focusedRow = sourceView.GetFocusedDataRow()
+                    focusedRow = sourceView.GetDataRow(rowHandle)
                     focusedRow.BeginEdit()
                     focusedRow(CallerVerifier.GetString2(-1144126548)) = AppHelper.ParseRoundedDecimal(amountItem.Caption, 8)
                     focusedRow.EndEdit()
