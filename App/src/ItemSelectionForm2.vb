@@ -348,12 +348,13 @@ Public NotInheritable Class ItemSelectionForm2
             End If
 
             CategoryPanel.Controls.Clear()
-            DataAccess.ControlTypeName = "SELECT feintc,feinte,feinpt,feinpd FROM FVS_Elenco_Interventi_PrestazioniTipo WHERE 1=1"
+            DataAccess.ControlTypeName = "SELECT * FROM FVS_Elenco_Interventi_PrestazioniTipo WHERE 1=1"
 
             If DataAccess.IsDirty Then
 
                 Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
 
+                Try
                 If reader.HasRows Then
 
                     Do While reader.Read
@@ -364,14 +365,16 @@ Public NotInheritable Class ItemSelectionForm2
                     Loop
 
                 End If
-
+                Finally
                 reader.Close()
+                End Try
                 reader = Nothing
 
             Else
 
                 Dim oleReader As OleDbDataReader = (DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True))
 
+                Try
                 If oleReader.HasRows Then
 
                     Do While oleReader.Read
@@ -382,8 +385,9 @@ Public NotInheritable Class ItemSelectionForm2
                     Loop
 
                 End If
-
+                Finally
                 oleReader.Close()
+                End Try
                 oleReader = Nothing
 
             End If
