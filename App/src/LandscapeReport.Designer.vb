@@ -82,7 +82,7 @@ Partial Class LandscapeReport
         Me.PageNumberLabel.SizeF = New System.Drawing.SizeF(508.0002!, 47.625!)
         Me.PageNumberLabel.StylePriority.UseTextAlignment = False
         Me.PageNumberLabel.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        Me.PageNumberLabel.TextFormatString = " "
+        Me.PageNumberLabel.TextFormatString = "{0}"
         '
         'LandscapeReport
         '
