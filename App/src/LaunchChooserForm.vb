@@ -57,11 +57,13 @@ Public NotInheritable Class LaunchChooserForm
                         ServiceRegistry.GetSlot33().Close()
                     End If
                     ProcessingState.OpenDocument(DataAccess.SettingsKey.GetValue("msfolder1", String.Empty))
+                    Close()
                 ElseIf localFileFound Then
                     If ServiceRegistry.GetSlot33() IsNot Nothing Then
                         ServiceRegistry.GetSlot33().Close()
                     End If
                     ProcessingState.OpenDocument(DataAccess.SettingsKey.GetValue("msfolder2", String.Empty))
+                    Close()
                 End If
             End If
         Catch ex As Exception
