@@ -97,6 +97,7 @@ Public NotInheritable Class LengthClassForm
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144234065), CallerVerifier.GetString2(-1144246835), columnLists)
             GridHelper.SetColumnLayoutValue("name", CallerVerifier.GetString2(-1144246832), columnLists)
@@ -275,6 +276,7 @@ Public NotInheritable Class LengthClassForm
             list_of_temp = DataAccess.ReadStringList(CallerVerifier.GetString2(-1144247007))
             Dim i As Integer
             views.BeginUpdate()
+            Try
             For i = 0 To list_of_temp.Count - 1
                 views.AddNewRow()
                 views.SetRowCellValue(views.FocusedRowHandle, views.Columns(CallerVerifier.GetString2(-1144234065)), MainView.GetRowCellValue(MainView.FocusedRowHandle, MainView.Columns(CallerVerifier.GetString2(-1144234065))))
@@ -283,7 +285,9 @@ Public NotInheritable Class LengthClassForm
                 ' Each row is committed before the next AddNewRow starts another one.
                 views.UpdateCurrentRow()
             Next
-            views.EndUpdate()
+            Finally
+                views.EndUpdate()
+            End Try
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
