@@ -163,12 +163,14 @@ Public NotInheritable Class ListProcessForm
                 ProgressBar.Properties.Maximum = fBarcode_baru.Length
                 ProgressBar.Properties.Minimum = 0
                 ProgressBar.EditValue = 0
-                ' This loop has no blank-entry check, so every split entry yields a DELETE.
+                ' Blank entries produce no DELETE and no progress step.
                 For i As Integer = 0 To fBarcode_baru.Length - 1
-                    ProgressBar.PerformStep()
-                    ProgressBar.Update()
-                    Application.DoEvents()
-                    ListItem.Add("DELETE AMB_02 WHERE AssetLokal = '" & SqlValue(fBarcode_baru(i)) & "';")
+                    If Not fBarcode_baru(i).Trim = String.Empty Then
+                        ProgressBar.PerformStep()
+                        ProgressBar.Update()
+                        Application.DoEvents()
+                        ListItem.Add("DELETE AMB_02 WHERE AssetLokal = '" & SqlValue(fBarcode_baru(i)) & "';")
+                    End If
                 Next
 
                 fFileName_Temp = vbCrLf
