@@ -96,7 +96,7 @@ Public NotInheritable Class ListingReport4
         Me.RunningCountCell.Dpi = 254.0!
         Me.RunningCountCell.Name = "RunningCountCell"
         Me.RunningCountCell.StylePriority.UseTextAlignment = False
-        summary.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        summary.Func = DevExpress.XtraReports.UI.SummaryFunc.RecordNumber
         summary.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
         Me.RunningCountCell.Summary = summary
         Me.RunningCountCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
@@ -268,7 +268,7 @@ Public NotInheritable Class ListingReport4
         Me.HeaderCell2.CanGrow = False
         Me.HeaderCell2.Dpi = 254.0!
         Me.HeaderCell2.Name = "HeaderCell2"
-        Me.HeaderCell2.Text = "Nom et Prenom"
+        Me.HeaderCell2.Text = "Nom"
         Me.HeaderCell2.Weight = 0.22967671337464945R
         '
         'HeaderCell3
@@ -276,7 +276,7 @@ Public NotInheritable Class ListingReport4
         Me.HeaderCell3.CanGrow = False
         Me.HeaderCell3.Dpi = 254.0!
         Me.HeaderCell3.Name = "HeaderCell3"
-        Me.HeaderCell3.Text = "Fonctions"
+        Me.HeaderCell3.Text = "Prenom"
         Me.HeaderCell3.Weight = 0.5940258041225429R
         '
         'HeaderCell4
@@ -284,7 +284,7 @@ Public NotInheritable Class ListingReport4
         Me.HeaderCell4.CanGrow = False
         Me.HeaderCell4.Dpi = 254.0!
         Me.HeaderCell4.Name = "HeaderCell4"
-        Me.HeaderCell4.Text = "Candidatures"
+        Me.HeaderCell4.Text = "Fonctions"
         Me.HeaderCell4.Weight = 0.238491261299903R
         '
         'HeaderCell5
