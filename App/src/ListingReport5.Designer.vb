@@ -171,7 +171,7 @@ Partial Class ListingReport5
         'NestedDetailCellFour
         '
         Me.NestedDetailCellFour.CanGrow = False
-        Me.NestedDetailCellFour.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tgl_sjr", "{0:N0}")})
+        Me.NestedDetailCellFour.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tgl_sjr", "{0:d}")})
         Me.NestedDetailCellFour.Dpi = 254.0!
         Me.NestedDetailCellFour.Name = "xrTanggalKirimDokumen"
         Me.NestedDetailCellFour.StylePriority.UseTextAlignment = False
@@ -204,7 +204,7 @@ Partial Class ListingReport5
         'NestedDetailCellSeven
         '
         Me.NestedDetailCellSeven.CanGrow = False
-        Me.NestedDetailCellSeven.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tgl_dokter", "{0:N0}")})
+        Me.NestedDetailCellSeven.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tgl_dokter", "{0:d}")})
         Me.NestedDetailCellSeven.Dpi = 254.0!
         Me.NestedDetailCellSeven.Name = "xrStatusSJP"
         Me.NestedDetailCellSeven.StylePriority.UseTextAlignment = False
@@ -250,6 +250,7 @@ Partial Class ListingReport5
         Me.GroupFooterLabelEight.StylePriority.UseFont = False
         Me.GroupFooterLabelEight.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:N0}"
+        XrSummary2.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary2.IgnoreNullValues = True
         XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.GroupFooterLabelEight.Summary = XrSummary2
@@ -450,6 +451,7 @@ Partial Class ListingReport5
         Me.GroupFooterLabelFive.StylePriority.UseFont = False
         Me.GroupFooterLabelFive.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:N0}"
+        XrSummary4.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary4.IgnoreNullValues = True
         XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.GroupFooterLabelFive.Summary = XrSummary4
@@ -699,6 +701,7 @@ Partial Class ListingReport5
         Me.GroupFooterLabelTwo.StylePriority.UseFont = False
         Me.GroupFooterLabelTwo.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:N0}"
+        XrSummary7.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary7.IgnoreNullValues = True
         XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.GroupFooterLabelTwo.Summary = XrSummary7
@@ -721,6 +724,7 @@ Partial Class ListingReport5
         Me.GroupFooterLabelOne.StylePriority.UseFont = False
         Me.GroupFooterLabelOne.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:N0}"
+        XrSummary8.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary8.IgnoreNullValues = True
         XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.GroupFooterLabelOne.Summary = XrSummary8
