@@ -707,7 +707,7 @@ Public NotInheritable Class ListingReport6
         Me.RunningTotalCell.StylePriority.UseTextAlignment = False
         Me.RunningTotalCell.Text = "XrTableCell130"
         Me.RunningTotalCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
-        Me.RunningTotalCell.TextFormatString = "{0:dd MMM yyyy}"
+        Me.RunningTotalCell.TextFormatString = "{0:#,##0.00}"
         Me.RunningTotalCell.Weight = 0.23984260347314415R
         '
         'TopTable
@@ -760,7 +760,7 @@ Public NotInheritable Class ListingReport6
         Me.TopCellThree.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[Total_Amt]")})
         Me.TopCellThree.Name = "XrTableCell135"
         Me.TopCellThree.StylePriority.UseTextAlignment = False
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.None
         Me.TopCellThree.Summary = XrSummary4
         Me.TopCellThree.Text = "XrTableCell135"
         Me.TopCellThree.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
