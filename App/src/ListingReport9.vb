@@ -416,6 +416,7 @@ Public NotInheritable Class ListingReport9
         Me.SeventhCell.Name = CallerVerifier.GetString2(-1144178637)
         Me.SeventhCell.StylePriority.UseTextAlignment = False
         XrSummary2.Func = DevExpress.XtraReports.UI.SummaryFunc.RunningSum
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
         Me.SeventhCell.Summary = XrSummary2
         Me.SeventhCell.Text = CallerVerifier.GetString2(-1144178637)
         Me.SeventhCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
