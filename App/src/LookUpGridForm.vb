@@ -74,6 +74,7 @@ Public NotInheritable Class LookUpGridForm
         Me.UserTextLookUpEdit2 = UserTextLookUpEdit2
         Me.kolomDxLookUpEdit1 = kce_idp
         Me.nama_tabel_awal = namatabelp
+        If namatabelp.Length > 0 Then Me.nama_tabel = namatabelp
         If addRecc Then Me.excel_xlsx.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else Me.excel_xlsx.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         If addRows Then Me.BarCheckItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else Me.BarCheckItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
     End Sub
@@ -108,7 +109,11 @@ Public NotInheritable Class LookUpGridForm
                     ' Uses populatelagi False because the form is closing and reloading the grid
                     ' is pointless. If the row fails validation, UpdateCurrentRow returns False
                     ' and nothing is saved.
-                    If Me.GridView1.UpdateCurrentRow Then Me.InsertUpdate_after_Close(False) Else e.Cancel = True
+                    Dim simpan_sebelum As Boolean = Me.sukses_simpan
+                    Me.sukses_simpan = False
+                    If Me.GridView1.UpdateCurrentRow Then Me.InsertUpdate_after_Close(False)
+                    If Not Me.sukses_simpan Then e.Cancel = True
+                    Me.sukses_simpan = Me.sukses_simpan OrElse simpan_sebelum
                 ElseIf sure = vbCancel Then
                     ' Cancel keeps the form open. No closes without saving.
                     e.Cancel = True
@@ -167,6 +172,7 @@ Public NotInheritable Class LookUpGridForm
 
             ' Taken after the load and before any edit, as the baseline for the close-time
             ' comparison.
+            Me.GridControl1.ForceInitialize()
             jumlah_data_grid1_before = Me.GridView1.DataRowCount
             GridHelper.ApplyColumnLayout(Me.GridView1, Me.form_array_keys, Me.form_fields)
             ' Sized from form_fields, which ApplyColumnLayout fills, so these must come after it.
