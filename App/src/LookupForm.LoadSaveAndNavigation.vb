@@ -74,6 +74,7 @@ Partial Public NotInheritable Class LookupForm
             If _columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             _keyField = CallerVerifier.GetString2(-1144101327)
             ' The controls come from the table's column list, and their order is the slot order
@@ -199,6 +200,7 @@ Partial Public NotInheritable Class LookupForm
                 GridHelper.FocusRowByValue(_gridView, CStr(_currentIndex), _columnName)
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SaveButton.Enabled = True
         End Try
