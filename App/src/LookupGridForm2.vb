@@ -18,7 +18,7 @@ Public Class LookupGridForm2
     Private keyColumn As String
     Private layoutKey As String = "IdSavn"
     Private initialValue As String
-    Private selectSql As String = "ItemGroup"
+    Private selectSql As String = ""
     Private currentValues As New List(Of String)
 
     Private previousValues As New List(Of String)
