@@ -74,6 +74,10 @@ namespace DevExpress.XtraGrid.Views.Base
 
         public override void ExportToXls(string filePath) { WriteWorkbook(new NPOI.HSSF.UserModel.HSSFWorkbook(), filePath, null); }
         public override void ExportToXlsx(string filePath) { WriteWorkbook(new NPOI.XSSF.UserModel.XSSFWorkbook(), filePath, null); }
+        public void ExportToXls(string filePath, DevExpress.XtraPrinting.XlsExportOptions options)
+        {
+            WriteWorkbook(new NPOI.HSSF.UserModel.HSSFWorkbook(), filePath, options == null ? null : options.SheetName);
+        }
         public void ExportToXlsx(string filePath, DevExpress.XtraPrinting.XlsxExportOptions options)
         {
             WriteWorkbook(new NPOI.XSSF.UserModel.XSSFWorkbook(), filePath, options == null ? null : options.SheetName);
