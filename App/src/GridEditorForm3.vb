@@ -61,9 +61,9 @@ Public NotInheritable Class GridEditorForm3
             If Me.parentLookUpEdit IsNot Nothing Then
                 GridHelper.RefreshLookUpValue(Me.parentLookUpEdit)
                 ' Runs only when the parent lookup no longer holds a valid value and rows were
-                ' added since the form opened. The parent then gets the key from the first row the
-                ' query returns.
-                If GridHelper.ValidateLookUpEdit(Me.parentLookUpEdit, String.Empty, False, False) = False And Me.DataView.DataRowCount > Me.initialRowCount Then Me.parentLookUpEdit.EditValue = DataAccess2.ExecuteScalarInt("select top 1 " & Me.keyField & " from " & Me.tableName)
+                ' added since the form opened. The parent then gets the highest key, taken as the
+                ' newest row.
+                If GridHelper.ValidateLookUpEdit(Me.parentLookUpEdit, String.Empty, False, False) = False And Me.DataView.DataRowCount > Me.initialRowCount Then Me.parentLookUpEdit.EditValue = DataAccess2.ExecuteScalarInt("select top 1 " & Me.keyField & " from " & Me.tableName & " order by " & Me.keyField & " desc")
             End If
             If Me.parentRepositoryLookUp IsNot Nothing Then GridHelper.InitLookUpRepository(Me.parentRepositoryLookUp)
         End If
@@ -80,8 +80,9 @@ Public NotInheritable Class GridEditorForm3
                 If answer = DialogResult.Yes Then
                     Me.DataView.CloseEditor()
                     ' UpdateCurrentRow runs ValidateRow. If the focused row fails, nothing is
-                    ' saved, and e.Cancel keeps the form open.
+                    ' saved, and e.Cancel keeps the form open; so does a failed save.
                     If DataView.UpdateCurrentRow = True Then SaveData(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.deletedKeys) = True Then e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     'An huy dong lenh
                     e.Cancel = True
@@ -136,7 +137,7 @@ Public NotInheritable Class GridEditorForm3
             FormLauncher.RestoreFormBounds(Me, 860, 700)
             Me.columnLists = DataAccess2.GetTableSchema(Me.tableName)
             ' No fields means the user has no readable column on this table.
-            If Me.columnLists.Fields Is Nothing Then XtraMessageBox.Show(TranslationModule.Translate("No have permission on any column"), TranslationModule.Translate("error"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Me.Close()
+            If Me.columnLists.Fields Is Nothing Then XtraMessageBox.Show(TranslationModule.Translate("No have permission on any column"), TranslationModule.Translate("error"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Me.Close() : Exit Sub
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144124964), "Notes", Me.columnLists)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144246894), CallerVerifier.GetString2(-1144246832), Me.columnLists)
             GridHelper.SetColumnLayoutValue("Ent_From", CallerVerifier.GetString2(-1144902306), Me.columnLists)
