@@ -104,8 +104,8 @@ Public NotInheritable Class GridEditorForm5
             ' the unsaved-changes prompt.
             If form_closing Then Return
             ' The prompt's default button is No, so pressing Enter closes the form without saving.
-            ' Yes saves without reloading the grid, because the form is about to go away. Cancel
-            ' is the only answer that keeps the form open.
+            ' Yes saves without reloading the grid, because the form is about to go away. Cancel,
+            ' or a Yes whose save does not go through, keeps the form open.
             If GridHelper.HasPendingChangesOrDeletions(GridView, arr_gd_rowedit) Then
 
                 Dim v_reply As Integer = XtraMessageBox.Show(TranslationModule.Translate(My.Resources.x_adakah_perlu_simpan_segera), TranslationModule.Translate(My.Resources.x_notice), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
@@ -117,6 +117,7 @@ Public NotInheritable Class GridEditorForm5
                     Else
                         e.Cancel = True
                     End If
+                    If GridHelper.HasPendingChangesOrDeletions(GridView, arr_gd_rowedit) Then e.Cancel = True
 
                 ElseIf v_reply = DialogResult.Cancel Then
                     e.Cancel = True
@@ -158,6 +159,7 @@ Public NotInheritable Class GridEditorForm5
             If IsNothing(columnLists.Fields) Then
                 XtraMessageBox.Show(TranslationModule.Translate(My.Resources.x_senarai_maklumat_tidak_dijumpai), TranslationModule.Translate(My.Resources.x_ralat), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
 
             GridHelper.SetColumnLayoutValue(My.Resources.x_nama_pengguna, My.Resources.x_field_title_nama_pengguna, columnLists)
