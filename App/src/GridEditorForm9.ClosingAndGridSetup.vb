@@ -59,12 +59,13 @@ Partial Public NotInheritable Class GridEditorForm9
                     ' not be part of the save.
                     DataGridView.CloseEditor()
                     ' When UpdateCurrentRow returns False, SaveChanges is not called and the form
-                    ' stays open.
+                    ' stays open. A failed save leaves the changes pending and keeps it open too.
                     If DataGridView.UpdateCurrentRow Then
                         SaveChanges(False)
                     Else
                         e.Cancel = True
                     End If
+                    If GridHelper.HasPendingChangesOrDeletions(DataGridView, _hiddenColumns) Then e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     ' Cancel keeps the window open with the edits intact. No closes without
                     ' saving.
