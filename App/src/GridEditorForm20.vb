@@ -55,9 +55,9 @@ Public Class GridEditorForm20
                 If GridHelper.ValidateLookUpEdit(SearchLookupedi, String.Empty, False, False) = False And DataView.DataRowCount > cst_grid_DtaRowCount Then
                     ' Runs only after a successful save, when the refreshed lookup no longer holds
                     ' a valid value and the grid has more rows than when the form loaded. The
-                    ' lookup then gets the first value of the FormisRejimi column read back from
-                    ' the table.
-                    SearchLookupedi.EditValue = DataAccess2.ExecuteScalarInt("Select top 1 " & FormisRejimi & " from " & cst_Forma_Saxeli_Revisebis_Checkis_VetripebTan)
+                    ' lookup then gets the highest value of the FormisRejimi column, taken as the
+                    ' newest row.
+                    SearchLookupedi.EditValue = DataAccess2.ExecuteScalarInt("Select top 1 " & FormisRejimi & " from " & cst_Forma_Saxeli_Revisebis_Checkis_VetripebTan & " order by " & FormisRejimi & " desc")
                 End If
             End If
             If Not _RepositoryItemis_SearchLookupedi Is Nothing Then
