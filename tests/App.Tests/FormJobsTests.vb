@@ -979,4 +979,30 @@ Public Class FormJobsTests
             Assert.Equal(200D, CDec(insert.Parameters("@fe_Line_Net_After_Discount").Value))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub GridEditorForm5StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the users listed.
+        Run("CREATE TABLE x_openquery (Id INTEGER, x_nama_pengguna TEXT, x_kata_laluan_pengguna TEXT, x_peringkat TEXT)",
+            "CREATE TRIGGER openquery_locked BEFORE UPDATE ON x_openquery BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO x_openquery VALUES (1, 'ana', 'secret', '1')")
+        Dim form As New GridEditorForm5()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is joined from resource names, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            For Each name In {"x_nama_pengguna", "x_kata_laluan_pengguna", "x_peringkat"}
+                rows.Columns.Add(name, GetType(String))
+            Next
+            rows.Rows.Add(1, "ana", "secret", "1")
+            rows.AcceptChanges()
+            form.GridControl.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "openquery_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
