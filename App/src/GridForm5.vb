@@ -86,6 +86,7 @@ Public NotInheritable Class GridForm5
                         If GridView.UpdateCurrentRow Then
                             ' False skips the reload because the window is about to close.
                             SaveData2(False)
+                            If GridHelper.HasPendingChangesOrDeletions(GridView, _UpTextOld) Then e.Cancel = True
                         Else
                             e.Cancel = True
                         End If
@@ -135,6 +136,7 @@ Public NotInheritable Class GridForm5
             If _XmlLayout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate("SystemMessage11"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144114034), CallerVerifier.GetString2(-1144031413), _XmlLayout)
