@@ -68,10 +68,12 @@ Public NotInheritable Class GridForm6
         MultiSelectCheckItem.Visibility = CType(GridHelper.BoolToIndex(EnableMultiSelect), BarItemVisibility)
         MultiSelectModeCheckItem.Visibility = CType(GridHelper.BoolToIndex(EnableSelectMode), BarItemVisibility)
         ' Load calls MultiSelectCheckItem_CheckedChanged, which copies that item's Checked state
-        ' (True from the designer) over this value.
+        ' over this value, so the item is set from this value too.
         Me.GrdMasterView.OptionsSelection.MultiSelect = MultiSelect
+        MultiSelectCheckItem.Checked = MultiSelect
         ' Load also calls MultiSelectModeCheckItem_CheckedChanged, so the item's Checked state,
-        ' not this argument, decides the mode once the form is shown.
+        ' set here from this argument, decides the mode once the form is shown.
+        MultiSelectModeCheckItem.Checked = MultiSelectMode
         If MultiSelectMode = True Then
             Me.GrdMasterView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
@@ -88,7 +90,7 @@ Public NotInheritable Class GridForm6
     End Sub
     Private Sub GridForm6_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            FormLauncher.RestoreFormBounds(Me, 1024, 800)
+            FormLauncher.RestoreFormBounds(Me, CShort(Me.Width), CShort(Me.Height))
             GridHelper.AddDefaultComboItems(CType(RepoTextSearch.Edit, Repository.RepositoryItemComboBox))
             ' This prompt stays in the search box until the user types, and Export passes whatever
             ' the box holds.
@@ -457,9 +459,9 @@ Public NotInheritable Class GridForm6
             ' Skips negative handles so only data rows are recoloured.
             If e.RowHandle < 0 Then Return
             If UpdateProc = 1 Then
-                ' CInt throws on a DBNull or non-numeric value. The Catch then shows an alert for
-                ' that row, and this handler runs on every row repaint.
-                Dim rowType As Integer = CInt(GrdMasterView.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144059688)))
+                ' A DBNull or non-numeric value gives rowType 0, so the row gets no colour.
+                Dim typeValue As Object = GrdMasterView.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144059688))
+                Dim rowType As Integer = If(IsNumeric(typeValue), CInt(typeValue), 0)
                 If rowType = 1 Then
                     e.Appearance.BackColor = Color.LightBlue
                 ElseIf rowType = 2 Then
