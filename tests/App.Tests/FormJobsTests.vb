@@ -1005,4 +1005,28 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub GridForm5StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the rows listed.
+        Run("CREATE TABLE VW_GONGNGENGXINSHIJIANML (Id INTEGER, Name TEXT)",
+            "CREATE TRIGGER gongneng_locked BEFORE UPDATE ON VW_GONGNGENGXINSHIJIANML BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO VW_GONGNGENGXINSHIJIANML VALUES (1, 'First')")
+        Dim form As New GridForm5()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is made of hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("Name", GetType(String))
+            rows.Rows.Add(1, "First")
+            rows.AcceptChanges()
+            form.GridControl.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "gongneng_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
