@@ -62,7 +62,7 @@ Partial Public NotInheritable Class GridHelper
             Dim rowCount As Integer = view.DataRowCount
             Dim i As Integer
             For i = 0 To rowCount - 1
-                If value = view.GetRowCellValue(i, column) Then
+                If Not IsDBNull(view.GetRowCellValue(i, column)) AndAlso value = view.GetRowCellValue(i, column) Then
                     view.FocusedRowHandle = i
                     view.SelectRow(view.FocusedRowHandle)
                     view.MakeRowVisible(view.FocusedRowHandle)
@@ -364,9 +364,10 @@ Partial Public NotInheritable Class GridHelper
             Dim comboItems As ComboBoxItemCollection = combo.Properties.Items
             Dim itemCount As Integer = 0
             If DataAccess.IsDirty = True Then
-                Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, query, True)
-                If reader.HasRows Then
+                Using reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, query, True)
+                If reader.HasRows OrElse clearItems = True Then
                     comboItems.BeginUpdate()
+                    Try
                     If clearItems = True Then
                         comboItems.Clear()
                     End If
@@ -378,13 +379,16 @@ Partial Public NotInheritable Class GridHelper
                         comboItems.Add(extraItem)
                         itemCount += 1
                     End If
+                    Finally
                     comboItems.EndUpdate()
+                    End Try
                 End If
-                reader.Close()
+                End Using
             Else
-                Dim reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
-                If reader.HasRows Then
+                Using reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
+                If reader.HasRows OrElse clearItems = True Then
                     comboItems.BeginUpdate()
+                    Try
                     If clearItems = True Then
                         comboItems.Clear()
                     End If
@@ -396,9 +400,11 @@ Partial Public NotInheritable Class GridHelper
                         comboItems.Add(extraItem)
                         itemCount += 1
                     End If
+                    Finally
                     comboItems.EndUpdate()
+                    End Try
                 End If
-                reader.Close()
+                End Using
             End If
             If sorted = True Then
                 combo.Properties.Sorted = True
@@ -460,10 +466,11 @@ Partial Public NotInheritable Class GridHelper
         Try
             Dim itemCount As Integer = 0
             If DataAccess.IsDirty = True Then
-                Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, query, True)
-                If reader.HasRows Then
+                Using reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, query, True)
+                If reader.HasRows OrElse clearItems = True Then
                     Dim comboItems As ComboBoxItemCollection = item.Items
                     comboItems.BeginUpdate()
+                    Try
                     If clearItems = True Then
                         comboItems.Clear()
                     End If
@@ -475,14 +482,17 @@ Partial Public NotInheritable Class GridHelper
                         comboItems.Add(extraItem)
                         itemCount += 1
                     End If
+                    Finally
                     comboItems.EndUpdate()
+                    End Try
                 End If
-                reader.Close()
+                End Using
             Else
-                Dim reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
-                If reader.HasRows Then
+                Using reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
+                If reader.HasRows OrElse clearItems = True Then
                     Dim comboItems As ComboBoxItemCollection = item.Items
                     comboItems.BeginUpdate()
+                    Try
                     If clearItems = True Then
                         comboItems.Clear()
                     End If
@@ -494,9 +504,11 @@ Partial Public NotInheritable Class GridHelper
                         comboItems.Add(extraItem)
                         itemCount += 1
                     End If
+                    Finally
                     comboItems.EndUpdate()
+                    End Try
                 End If
-                reader.Close()
+                End Using
             End If
             If sorted = True Then
                 item.Sorted = True
