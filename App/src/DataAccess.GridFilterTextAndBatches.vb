@@ -130,7 +130,7 @@ Partial Public NotInheritable Class DataAccess
                     If IsNumeric(extraValues(extraValueIndex)) Then
                         sql = sql & extraValues(extraValueIndex) & CallerVerifier.GetString2(-1144066343)
                     Else
-                        sql = sql & CallerVerifier.GetString2(-1144101247) & extraValues(extraValueIndex) & CallerVerifier.GetString2(-1144016215)
+                        sql = sql & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(extraValues(extraValueIndex)) & CallerVerifier.GetString2(-1144016215)
                     End If
                 Next
             End If
