@@ -1029,4 +1029,18 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub NewRowCodeFollowsTheHighestCodeWhenAnotherRowHasNone()
+        ' The forms number a new row as the highest code plus one; a row without a code must not
+        ' turn that into 1 again.
+        Dim table As New DataTable
+        table.Columns.Add("Id", GetType(String))
+        table.Rows.Add("0003")
+        table.Rows.Add(DBNull.Value)
+        table.Rows.Add("0007")
+        Using grid As New DevExpress.XtraGrid.GridControl With {.DataSource = table}
+            Assert.Equal(7, GridHelper.GetMaxColumnValue(CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView), "Id"))
+        End Using
+    End Sub
 End Class
