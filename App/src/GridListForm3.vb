@@ -91,6 +91,7 @@ Public NotInheritable Class GridListForm3
                     If MainGridView.UpdateCurrentRow() Then
                         ' False means no reload after saving, because the form is closing.
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(MainGridView, cancelledIds) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -148,7 +149,7 @@ Public NotInheritable Class GridListForm3
             ' creare obiect query
             columnLists = DataAccess2.GetTableSchema(tableName)
             If columnLists.Fields Is Nothing Then
-                XtraMessageBox.Show(TranslationModule.Translate(0126820555588892084), TranslationModule.Translate(quitappBox), MessageBoxButtons.OK, MessageBoxIcon.Error) : Me.Close()
+                XtraMessageBox.Show(TranslationModule.Translate(0126820555588892084), TranslationModule.Translate(quitappBox), MessageBoxButtons.OK, MessageBoxIcon.Error) : Me.Close() : Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(fMaloc, fAdresn, columnLists)
