@@ -100,6 +100,7 @@ Public NotInheritable Class GridLookupForm
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow Then
                         ImportCustomerData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, aDELETED_DATA) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
