@@ -1630,6 +1630,8 @@ Public NotInheritable Class DataAccess2
                 grid.DataSource = FillTable(sql, CallerVerifier.GetString2(-1144099859), databasePath, password, False).DefaultView
             End If
         Catch
+            ' DataAccess.FillDataTable has already shown its own error; FillTable shows none.
+            If Not DataAccess.IsDirty Then GridHelper.ShowTimedAlert("Błąd SQL: " & sql, 10000)
         End Try
     End Sub
 

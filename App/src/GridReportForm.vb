@@ -177,8 +177,8 @@ Public NotInheritable Class GridReportForm
 
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ReloadItem.ItemClick
         Try
-            ' The wait form is closed in Finally even when the rebind fails, and the error itself
-            ' is swallowed.
+            ' The wait form is closed in Finally even when the rebind fails; BindGridView reports
+            ' the error itself.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             DataAccess2.BindGridView(ReportGrid, _tablo, sp, String.Empty)
         Catch
