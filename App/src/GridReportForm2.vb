@@ -196,7 +196,8 @@ Public NotInheritable Class GridReportForm2
         If dr Is Nothing Then
             Return
         End If
-        ' The first column must convert to Integer. A DBNull or text value throws here.
+        ' The first column must convert to Integer. A DBNull or text value opens nothing.
+        If IsDBNull(dr(0)) OrElse Not IsNumeric(dr(0)) Then Return
         FormLauncher.OpenGridWindow(Me, CInt(dr(0)), GridControl1, String.Empty, Nothing, False, GridView1)
     End Sub
 
