@@ -1043,4 +1043,29 @@ Public Class FormJobsTests
             Assert.Equal(7, GridHelper.GetMaxColumnValue(CType(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView), "Id"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub GridListForm3StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the rows listed.
+        Run("CREATE TABLE SolbetorDb (Id INTEGER, fMaloc TEXT, pos TEXT)",
+            "CREATE TRIGGER solbetordb_locked BEFORE UPDATE ON SolbetorDb BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO SolbetorDb VALUES (1, 'Hall', 'P1')")
+        Dim form As New GridListForm3()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query stands for a hidden string, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("fMaloc", GetType(String))
+            rows.Columns.Add("pos", GetType(String))
+            rows.Rows.Add(1, "Hall", "P1")
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "solbetordb_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
