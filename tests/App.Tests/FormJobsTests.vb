@@ -1068,4 +1068,19 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub GridListForm2RunningTotalFollowsTheRowsAFilterLeaves()
+        Run("CREATE TABLE prima1 (Record INTEGER, Categoria INTEGER, Mastro TEXT, Stato TEXT, Adv_lab INTEGER, Imponibile DECIMAL, Imposta DECIMAL, Valore DECIMAL)",
+            "INSERT INTO prima1 VALUES (1, 1, 'a', 'a', 0, 0, 0, 10)",
+            "INSERT INTO prima1 VALUES (2, 1, 'b', 'b', 0, 0, 0, 5)")
+        Using form As New GridListForm2("SELECT * FROM prima1 ORDER BY Record", "Prima nota")
+            AnsweringMessageBoxes(Sub() Open(form))
+            Assert.Equal(15D, CDec(form.MainGridView.GetRowCellValue(1, "MY_TOTALE")))
+            ' The user filters the second record alone, so its running total is its own amount.
+            form.MainGridView.ActiveFilterString = "[Record] = 2"
+            Application.DoEvents()
+            Assert.Equal(5D, CDec(form.MainGridView.GetRowCellValue(0, "MY_TOTALE")))
+        End Using
+    End Sub
 End Class
