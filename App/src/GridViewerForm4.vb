@@ -44,6 +44,8 @@ Public NotInheritable Class GridViewerForm4
         Me.MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelect), DevExpress.XtraBars.BarItemVisibility)
         Me.MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelectMode), DevExpress.XtraBars.BarItemVisibility)
         Me.MainGridView.OptionsSelection.MultiSelect = allowMultiSelect
+        Me.MultiSelectItem.Checked = allowMultiSelect
+        Me.MultiSelectModeItem.Checked = rowSelect
         If rowSelect Then
             Me.MainGridView.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.RowSelect
         Else
@@ -111,8 +113,8 @@ Public NotInheritable Class GridViewerForm4
 
                 ' The handlers only read the items' Checked state, so Nothing arguments are fine.
                 ' Calling them makes the grid match the items even when no CheckedChanged event
-                ' fired. They also overwrite the MultiSelect and MultiSelectMode values set in the
-                ' constructor with the state of MultiSelectItem and MultiSelectModeItem.
+                ' fired. They also reapply the MultiSelect and MultiSelectMode values from
+                ' MultiSelectItem and MultiSelectModeItem, which the constructor sets.
                 Call Me.FindPanelItem_CheckedChanged(Nothing, Nothing)
                 Call Me.GroupPanelItem_CheckedChanged(Nothing, Nothing)
                 Call Me.AutoFilterRowItem_CheckedChanged(Nothing, Nothing)
