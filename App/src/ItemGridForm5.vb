@@ -67,6 +67,8 @@ Public Partial NotInheritable Class ItemGridForm5
         MultiSelectModeItem.Visibility = GridHelper.BoolToIndex(show_SelectMode)
 
         MainView.OptionsSelection.MultiSelect = Type_select
+        MultiSelectItem.Checked = Type_select
+        MultiSelectModeItem.Checked = row_Select
         If row_Select Then
             MainView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
@@ -190,9 +192,8 @@ Public Partial NotInheritable Class ItemGridForm5
             _group1_CheckedChanged(Nothing, Nothing)
             AutoFilterRowItem.Checked = True
             _autoFilter_CheckedChanged(Nothing, Nothing)
-            ' These handlers copy the bar items' checked states into the grid. Both items are
-            ' checked in the designer, so the Type_select and row_Select arguments of the
-            ' constructor are overwritten here.
+            ' These handlers copy the bar items' checked states into the grid. The constructor
+            ' sets both items from its Type_select and row_Select arguments.
             _multiSelectMode_CheckedChanged(Nothing, Nothing)
             _multichose_CheckedChanged(Nothing, Nothing)
             ' Every column is made read-only first. The lines below then make only the amount
@@ -289,7 +290,7 @@ Public Partial NotInheritable Class ItemGridForm5
     Private Sub Reload_Click(sender As Object, ByVal e As ItemClickEventArgs) Handles ReloadItem.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            DataAccess2.BindGridFromCode(DataGrid, _strSql)
+            LoadData()
         Catch ex As Exception
         Finally
             SplashScreenManager.CloseForm(False)
@@ -369,12 +370,12 @@ Public Partial NotInheritable Class ItemGridForm5
     End Sub
 
     ''' <summary>
-    ''' Fires while the value is being edited, before it is stored. CBool turns any nonzero value
-    ''' into True.
+    ''' Fires while the value is being edited, before it is stored. Only a value above zero counts
+    ''' as True.
     ''' </summary>
     Private Sub _dgdv21_CellValueChanging(ByVal sender As System.Object, ByVal e As CellValueChangedEventArgs) Handles MainView.CellValueChanging
         If e.Column.FieldName = CallerVerifier.GetString2(-1144234618) Then
-            _dgdv21_DoS21(e.RowHandle, CBool(e.Value))
+            _dgdv21_DoS21(e.RowHandle, CDec(e.Value) > 0)
         End If
     End Sub
 
