@@ -1083,4 +1083,28 @@ Public Class FormJobsTests
             Assert.Equal(5D, CDec(form.MainGridView.GetRowCellValue(0, "MY_TOTALE")))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ItemGridFormStaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the balances listed.
+        Run("CREATE TABLE dtb_v_AkuSisasal (Id INTEGER, Id_Brg INTEGER, Satuan TEXT, Kredit REAL, Debet REAL, Jml_Ori REAL, Nominal REAL, Keterangan TEXT)",
+            "CREATE TRIGGER balances_locked BEFORE UPDATE ON dtb_v_AkuSisasal BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO dtb_v_AkuSisasal VALUES (1, 5, 'Box', 0, 2, 2, 2, 'Opening')")
+        Dim form As New ItemGridForm()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is ordered with a hidden string, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("Satuan", GetType(String))
+            rows.Rows.Add(1, "Box")
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "balances_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
