@@ -878,7 +878,7 @@ Partial Public NotInheritable Class GroupedReport2
         Me.GroupFooterTanggal.HeightF = 129.6458!
         Me.GroupFooterTanggal.Level = 3
         Me.GroupFooterTanggal.Name = "GroupFooterTanggal"
-        Me.GroupFooterTanggal.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooterTanggal.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'SeventhLabel
         '
