@@ -101,7 +101,7 @@ Partial Public NotInheritable Class InvoiceReport
         'NameCell
         '
         Me.NameCell.Dpi = 254.0!
-        Me.NameCell.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[NoPra]")})
+        Me.NameCell.ExpressionBindings.AddRange(New DevExpress.XtraReports.UI.ExpressionBinding() {New DevExpress.XtraReports.UI.ExpressionBinding("BeforePrint", "Text", "[nama_brg]")})
         Me.NameCell.Name = "XrTableCell29"
         Me.NameCell.StylePriority.UseTextAlignment = False
         Me.NameCell.Text = "XrTableCell29"
@@ -116,7 +116,7 @@ Partial Public NotInheritable Class InvoiceReport
         Me.ItemCell.StylePriority.UseTextAlignment = False
         Me.ItemCell.Text = "XrTableCell21"
         Me.ItemCell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        Me.ItemCell.TextFormatString = "{0:#,0}"
+        Me.ItemCell.TextFormatString = "{0:d}"
         Me.ItemCell.Weight = 0.19747940075193931R
         '
         'TotalCell
