@@ -210,7 +210,7 @@ Public NotInheritable Class ListingReport13
         '
         'DetailCell9
         '
-        Me.DetailCell9.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tbl_so_pymt.amt", "{0:dd/MM/yyyy}")})
+        Me.DetailCell9.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tbl_so_pymt.amt", "{0:n2}")})
         Me.DetailCell9.Dpi = 254.0!
         Me.DetailCell9.Font = New System.Drawing.Font("Times New Roman", 8.0!)
         Me.DetailCell9.Name = "XrTableCell96"
@@ -222,7 +222,7 @@ Public NotInheritable Class ListingReport13
         '
         'FooterCell2
         '
-        Me.FooterCell2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tbl_so_pymt.payamount", "{0:dd/MM/yyyy}")})
+        Me.FooterCell2.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tbl_so_pymt.payamount", "{0:n2}")})
         Me.FooterCell2.Dpi = 254.0!
         Me.FooterCell2.Font = New System.Drawing.Font("Times New Roman", 8.0!)
         Me.FooterCell2.Name = "XrTableCell101"
@@ -234,7 +234,7 @@ Public NotInheritable Class ListingReport13
         '
         'FooterCell3
         '
-        Me.FooterCell3.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tbl_so_pymt.beforetax", "{0:dd/MM/yyyy}")})
+        Me.FooterCell3.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tbl_so_pymt.beforetax", "{0:n2}")})
         Me.FooterCell3.Dpi = 254.0!
         Me.FooterCell3.Font = New System.Drawing.Font("Times New Roman", 8.0!)
         Me.FooterCell3.Name = "XrTableCell90"
@@ -246,7 +246,7 @@ Public NotInheritable Class ListingReport13
         '
         'DetailCell11
         '
-        Me.DetailCell11.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tbl_so_pymt.afterdisc", "{0:dd/MM/yyyy}")})
+        Me.DetailCell11.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "tbl_so_pymt.afterdisc", "{0:n2}")})
         Me.DetailCell11.Dpi = 254.0!
         Me.DetailCell11.Font = New System.Drawing.Font("Times New Roman", 8.0!)
         Me.DetailCell11.Name = "XrTableCell85"
@@ -406,7 +406,8 @@ Public NotInheritable Class ListingReport13
         Me.SummaryLabel1.StylePriority.UseBorders = False
         Me.SummaryLabel1.StylePriority.UseFont = False
         Me.SummaryLabel1.StylePriority.UseTextAlignment = False
-        XrSummary2.FormatString = "{0:dd/MM/yyyy}"
+        XrSummary2.FormatString = "{0}"
+        XrSummary2.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel1.Summary = XrSummary2
         Me.SummaryLabel1.Text = "Label11"
@@ -427,7 +428,8 @@ Public NotInheritable Class ListingReport13
         Me.SummaryLabel2.StylePriority.UseBorders = False
         Me.SummaryLabel2.StylePriority.UseFont = False
         Me.SummaryLabel2.StylePriority.UseTextAlignment = False
-        XrSummary3.FormatString = "{0:dd/MM/yyyy}"
+        XrSummary3.FormatString = "{0}"
+        XrSummary3.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel2.Summary = XrSummary3
         Me.SummaryLabel2.Text = "XrLabel49"
@@ -448,7 +450,7 @@ Public NotInheritable Class ListingReport13
         Me.SummaryLabel3.StylePriority.UseBorders = False
         Me.SummaryLabel3.StylePriority.UseFont = False
         Me.SummaryLabel3.StylePriority.UseTextAlignment = False
-        XrSummary4.FormatString = "{0:dd/MM/yyyy}"
+        XrSummary4.FormatString = "{0:n2}"
         XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel3.Summary = XrSummary4
         Me.SummaryLabel3.Text = "SummaryLabel3"
@@ -469,7 +471,7 @@ Public NotInheritable Class ListingReport13
         Me.SummaryLabel4.StylePriority.UseBorders = False
         Me.SummaryLabel4.StylePriority.UseFont = False
         Me.SummaryLabel4.StylePriority.UseTextAlignment = False
-        XrSummary5.FormatString = "{0:dd/MM/yyyy}"
+        XrSummary5.FormatString = "{0:n2}"
         XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel4.Summary = XrSummary5
         Me.SummaryLabel4.Text = "XrLabel38"
@@ -490,7 +492,7 @@ Public NotInheritable Class ListingReport13
         Me.SummaryLabel5.StylePriority.UseBorders = False
         Me.SummaryLabel5.StylePriority.UseFont = False
         Me.SummaryLabel5.StylePriority.UseTextAlignment = False
-        XrSummary6.FormatString = "{0:dd/MM/yyyy}"
+        XrSummary6.FormatString = "{0:n2}"
         XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SummaryLabel5.Summary = XrSummary6
         Me.SummaryLabel5.Text = "XrLabel45"
@@ -524,7 +526,7 @@ Public NotInheritable Class ListingReport13
         Me.TotalLabel1.StylePriority.UseBorders = False
         Me.TotalLabel1.StylePriority.UseFont = False
         Me.TotalLabel1.StylePriority.UseTextAlignment = False
-        XrSummary7.FormatString = "{0:dd/MM/yyyy}"
+        XrSummary7.FormatString = "{0:n2}"
         XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TotalLabel1.Summary = XrSummary7
         Me.TotalLabel1.Text = "XrLabel48"
@@ -545,7 +547,7 @@ Public NotInheritable Class ListingReport13
         Me.TotalLabel2.StylePriority.UseBorders = False
         Me.TotalLabel2.StylePriority.UseFont = False
         Me.TotalLabel2.StylePriority.UseTextAlignment = False
-        XrSummary8.FormatString = "{0:dd/MM/yyyy}"
+        XrSummary8.FormatString = "{0:n2}"
         XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TotalLabel2.Summary = XrSummary8
         Me.TotalLabel2.Text = "XrLabel15"
@@ -566,7 +568,8 @@ Public NotInheritable Class ListingReport13
         Me.TotalLabel3.StylePriority.UseBorders = False
         Me.TotalLabel3.StylePriority.UseFont = False
         Me.TotalLabel3.StylePriority.UseTextAlignment = False
-        XrSummary9.FormatString = "{0:dd/MM/yyyy}"
+        XrSummary9.FormatString = "{0}"
+        XrSummary9.Func = DevExpress.XtraReports.UI.SummaryFunc.Count
         XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.TotalLabel3.Summary = XrSummary9
         Me.TotalLabel3.Text = "XrLabel37"
