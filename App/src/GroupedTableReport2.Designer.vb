@@ -680,7 +680,7 @@ Partial Public NotInheritable Class GroupedTableReport2
         Me.GroupFooter.KeepTogether = True
         Me.GroupFooter.Level = 2
         Me.GroupFooter.Name = "GroupFooter3"
-        Me.GroupFooter.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooter.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'GetLabel2
         '
