@@ -208,7 +208,7 @@ Partial Public NotInheritable Class GroupedListReport2
         Me.GroupFooter1.KeepTogether = True
         Me.GroupFooter1.Level = 2
         Me.GroupFooter1.Name = CallerVerifier.GetString2(-1144192993)
-        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooter1.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'GroupHeader2
         '
