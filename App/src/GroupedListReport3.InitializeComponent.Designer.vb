@@ -883,7 +883,7 @@ Partial NotInheritable Class GroupedListReport3
         Me.GroupFooterSection.HeightF = 129.6458!
         Me.GroupFooterSection.Level = 2
         Me.GroupFooterSection.Name = CallerVerifier.GetString2(-1144797397)
-        Me.GroupFooterSection.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooterSection.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'PhoneLabel
         '
