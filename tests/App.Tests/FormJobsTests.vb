@@ -1107,4 +1107,25 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ListingReport13PrintsThePaymentAmountsAndTheirTotalAsNumbers()
+        Dim payments As New DataTable("tbl_so_pymt")
+        For Each column In {"acccode", "memo", "compname", "remark"}
+            payments.Columns.Add(column, GetType(String))
+        Next
+        For Each column In {"amt", "payamount", "beforetax", "afterdisc"}
+            payments.Columns.Add(column, GetType(Decimal))
+        Next
+        payments.Rows.Add("1100", "Deposit", "Acme", "", 1000.25D, 0D, 0D, 0D)
+        payments.Rows.Add("1100", "Balance", "Acme", "", 2000.5D, 0D, 0D, 0D)
+        Dim pdf = _path & ".pdf"
+        Using report As New ListingReport13()
+            report.DataSource = payments
+            report.ExportToPdf(pdf)
+        End Using
+        Dim text = PdfText(pdf)
+        Assert.Contains(String.Format("{0:n2}", 1000.25D), text)
+        Assert.Contains(String.Format("{0:n2}", 3000.75D), text)
+    End Sub
 End Class
