@@ -1128,4 +1128,18 @@ Public Class FormJobsTests
         Assert.Contains(String.Format("{0:n2}", 1000.25D), text)
         Assert.Contains(String.Format("{0:n2}", 3000.75D), text)
     End Sub
+
+    <Fact>
+    Public Sub InvoiceBuyerFormSaveKeepsTheStoredBuyer()
+        Run("CREATE TABLE tblHadFieldTable (FieldName INTEGER, FieldValue TEXT)",
+            "INSERT INTO tblHadFieldTable VALUES (7, '{""buyerReference"":""R-12"",""buyerIdentifier"":""B-34"",""Parastatiko"":null}')")
+        Using form As New InvoiceBuyerForm(7)
+            AnsweringMessageBoxes(Sub() Open(form))
+            Assert.Equal("B-34", form.BuyerIdentifierEdit.Text)
+            AnsweringMessageBoxes(Sub() form.PreviewButton.PerformClick())
+            Dim saved = Newtonsoft.Json.JsonConvert.DeserializeObject(Of InvoiceModels.BuyerInfo)(DataAccess2.ExecuteScalarString("SELECT FieldValue FROM tblHadFieldTable WHERE FieldName = 7"))
+            Assert.Equal("B-34", saved.buyerIdentifier)
+            Assert.Equal("R-12", saved.buyerReference)
+        End Using
+    End Sub
 End Class
