@@ -1142,4 +1142,24 @@ Public Class FormJobsTests
             Assert.Equal("R-12", saved.buyerReference)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ItemEditForm3KeepsThePriceTextWhenTheAmountIsNoNumber()
+        Dim saved = ProcessingState.Current
+        ProcessingState.Current.NotSelected = False
+        ProcessingState.Current.PriceText = "Tea"
+        ProcessingState.Current.Quantity = 2
+        Try
+            Using form As New ItemEditForm3(0, 0, 0, False, String.Empty, String.Empty, String.Empty, "Item")
+                Open(form)
+                form.TitleEdit.Text = "Coffee"
+                form.AmountEdit.Text = "two"
+                AnsweringMessageBoxes(Sub() form.OkButton.PerformClick())
+                Assert.Equal("Tea", ProcessingState.Current.PriceText)
+                Assert.Equal(2, ProcessingState.Current.Quantity)
+            End Using
+        Finally
+            ProcessingState.Current = saved
+        End Try
+    End Sub
 End Class
