@@ -98,7 +98,7 @@ Public NotInheritable Class DataGridForm19
                     ' The lookup gets a key read from the table only when its current value fails
                     ' validation and the grid holds more rows than at load.
                     If Not GridHelper.ValidateLookUpEdit(targetLookUpEdit, String.Empty, False, False) And DataView.DataRowCount > initialRowCount Then
-                        targetLookUpEdit.EditValue = DataAccess2.ExecuteScalarInt("select top 1 " & keyFieldName & " from " & tableName)
+                        targetLookUpEdit.EditValue = DataAccess2.ExecuteScalarInt("select top 1 " & keyFieldName & " from " & tableName & " order by " & keyFieldName & " desc")
                     End If
                 End If
                 If Not targetRepositoryLookUp Is Nothing Then
