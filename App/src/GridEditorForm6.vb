@@ -118,13 +118,8 @@ Public NotInheritable Class GridEditorForm6
                     Me.DataView.CloseEditor()
                     If (Me.DataView.UpdateCurrentRow) Then
                         ' This does not reload, because the form is closing.
-                        Dim savedBefore As Boolean = dataSaved
-                        dataSaved = False
                         SaveChanges(False)
-                        If (Not dataSaved) Then
-                            dataSaved = savedBefore
-                            e.Cancel = True
-                        End If
+                        If GridHelper.HasPendingChangesOrDeletions(Me.DataView, deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If

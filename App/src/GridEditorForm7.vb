@@ -30,7 +30,6 @@ Public Class GridEditorForm7
     Private ExtraTables As List(Of String) = New List(Of String)
     Private ParentRepositoryLookUp As RepositoryItemLookUpEdit
     Private _lockMe As Boolean = False
-    Private _saveOk As Boolean = False
 
     ''' <summary>
     ''' showFindPanel and showAutoFilter only hide the bar items. Load still applies their check
@@ -81,9 +80,8 @@ Public Class GridEditorForm7
                     ' through ValidateRow, and the save runs only if the row posts.
                     DataView.CloseEditor()
                     ' No reload, since the form is going away.
-                    _saveOk = False
-                    If DataView.UpdateCurrentRow() Then SaveChanges(False)
-                    If Not _saveOk Then e.Cancel = True
+                    If DataView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(DataView, DeletedKeys) Then e.Cancel = True
                 ElseIf answer = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -201,11 +199,9 @@ Public Class GridEditorForm7
             ' Disabled during the save to block a second click. Finally re-enables it even when
             ' the save throws.
             SaveItem.Enabled = False
-            _saveOk = False
             If GridHelper.SaveModifiedGridRows(Me, DataView, TableName, TablesSql, IdField, ColumnSchema,
                                      ColumnFields, TableNames, DeletedKeys, Nothing,
                                      Nothing, False) Then
-                _saveOk = True
 
                 ' Reloads only when the helper reports success, so failed rows stay on screen.
                 If reload Then LoadData()

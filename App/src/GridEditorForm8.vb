@@ -27,7 +27,6 @@ Public NotInheritable Class GridEditorForm8
     ' Lưu trạng thái đã có thay đổi về data
     Dim dataChanged As Boolean = False
     Dim skipClosePrompt As Boolean = False
-    Dim lastSaveSucceeded As Boolean = False
 
     Public Sub New(Optional idColumnName As String = "Id", Optional formCaption As String = "", Optional relatedColumnName As String = "", Optional selectedValue As String = "-1", Optional showFindPanel As Boolean = True, Optional showAutoFilter As Boolean = True, Optional extraOption As Boolean = True,
                   Optional parentEdit As LookUpEdit = Nothing, Optional parentRepositoryEdit As RepositoryItemLookUpEdit = Nothing)
@@ -87,9 +86,8 @@ Public NotInheritable Class GridEditorForm8
                     ' The editor is closed first so the value being typed reaches the row. Nothing
                     ' is saved if the row fails validation. SaveData gets False because reloading
                     ' is pointless while closing.
-                    lastSaveSucceeded = False
-                    If Me.GridView.UpdateCurrentRow = True Then SaveData(False)
-                    If lastSaveSucceeded = False Then e.Cancel = True
+                    If Me.GridView.UpdateCurrentRow = True Then SaveData(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(Me.GridView, deletedKeys) = True Then e.Cancel = True
                 ElseIf result = DialogResult.Cancel Then
                     ' Cancel keeps the form open; No closes and drops the changes.
                     e.Cancel = True
@@ -238,7 +236,6 @@ Public NotInheritable Class GridEditorForm8
             ' dataChanged and the reload follow only when the save reports success.
             If GridHelper.SaveModifiedGridRows(Me, GridView, tableName, selectQuery, idColumn, tableColumns, columnNames, rowValues, deletedKeys, Nothing, Nothing, False) = True Then
                 dataChanged = True
-                lastSaveSucceeded = True
                 If reload = True Then
                     LoadData()
                 End If

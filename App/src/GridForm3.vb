@@ -100,13 +100,8 @@ Public NotInheritable Class GridForm3
                     ' UpdateCurrentRow returns False when ValidateRow rejects the row. The save is
                     ' then skipped and the close is cancelled, as it is when the save fails.
                     If GridView.UpdateCurrentRow Then
-                        Dim _wasSaved As Boolean = dataSaved
-                        dataSaved = False
                         SaveData(False)
-                        If Not dataSaved Then
-                            e.Cancel = True
-                        End If
-                        dataSaved = dataSaved Or _wasSaved
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If

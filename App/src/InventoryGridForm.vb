@@ -112,13 +112,8 @@ Public NotInheritable Class InventoryGridForm
                     ' row. Saving happens only if both succeed, and it does not reload because the
                     ' form is closing.
                     If MainGridView.UpdateCurrentRow() Then
-                        Dim savedBefore As Boolean = dataSaved
-                        dataSaved = False
                         SaveChanges(False)
-                        If Not dataSaved Then
-                            dataSaved = savedBefore
-                            e.Cancel = True
-                        End If
+                        If GridHelper.HasPendingChangesOrDeletions(MainGridView, deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If

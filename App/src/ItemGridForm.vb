@@ -141,13 +141,8 @@ Public Class ItemGridForm
                     ' CloseEditor pushes the open cell edit into the row. UpdateCurrentRow returns
                     ' False when ValidateRow rejects the row, and then adjust is not called.
                     If MainView.UpdateCurrentRow Then
-                        Dim wasMigratable As Boolean = migratable
-                        migratable = False
                         adjust(False)
-                        If Not migratable Then
-                            migratable = wasMigratable
-                            e.Cancel = True
-                        End If
+                        If GridHelper.HasPendingChangesOrDeletions(Me.MainView, delRow) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If

@@ -97,11 +97,8 @@ Public Class ItemGridForm2
                     Me.MainGridView.CloseEditor()
                     If (Me.MainGridView.UpdateCurrentRow) Then
                         ' There is no refresh here because the form is closing.
-                        Dim savedBefore As Boolean = dataSaved
-                        dataSaved = False
                         SaveChanges(False)
-                        If Not dataSaved Then e.Cancel = True
-                        dataSaved = dataSaved Or savedBefore
+                        If GridHelper.HasPendingChangesOrDeletions(Me.MainGridView, deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If

@@ -109,11 +109,8 @@ Public NotInheritable Class LookUpGridForm
                     ' Uses populatelagi False because the form is closing and reloading the grid
                     ' is pointless. If the row fails validation, UpdateCurrentRow returns False
                     ' and nothing is saved.
-                    Dim simpan_sebelum As Boolean = Me.sukses_simpan
-                    Me.sukses_simpan = False
-                    If Me.GridView1.UpdateCurrentRow Then Me.InsertUpdate_after_Close(False)
-                    If Not Me.sukses_simpan Then e.Cancel = True
-                    Me.sukses_simpan = Me.sukses_simpan OrElse simpan_sebelum
+                    If Me.GridView1.UpdateCurrentRow Then Me.InsertUpdate_after_Close(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(Me.GridView1, Me.gridView1_cantNull) Then e.Cancel = True
                 ElseIf sure = vbCancel Then
                     ' Cancel keeps the form open. No closes without saving.
                     e.Cancel = True
