@@ -14,7 +14,6 @@ Public NotInheritable Class GridForm8
     Private queryText, layoutName, fixedColumnNames As String
     Private sourceDataSet As DataSet
     Private sourceTable As DataTable
-    Private initialWidth, initialHeight As Int32
 
     Public Sub New(ByVal query As String, ByVal title As String, Optional formWidth As Int32 = 1024, Optional formHeight As Int32 = 728, Optional layout As [String] = "", Optional fixedColumns As [String] = "", Optional showMainMenu As Boolean = True, Optional showFindPanel As Boolean = True, Optional showGroupPanel As Boolean = True, Optional showAutoFilterRow As Boolean = True, Optional showFilterEditor As Boolean = True, Optional showMultiSelectToggle As Boolean = True, Optional showMultiSelect As Boolean = True, Optional multiSelect As Boolean = True, Optional rowSelectMode As Boolean = True, Optional showFooter As Boolean = True, Optional columns As List(Of String) = Nothing, Optional captions As List(Of String) = Nothing, Optional removeColumns As List(Of String) = Nothing, Optional dataSource As DataSet = Nothing, Optional tableSource As DataTable = Nothing)
         InitializeComponent()
@@ -43,8 +42,6 @@ Public NotInheritable Class GridForm8
         FooterItem.Checked = showFooter
         MultiSelectToggleItem.Checked = multiSelect
         MultiSelectItem.Checked = rowSelectMode
-        initialWidth = formWidth
-        initialHeight = formHeight
         ' Width and height are narrowed to Short, so values above 32767 throw OverflowException.
         FormLauncher.RestoreFormBounds(Me, CType(formWidth, Short), CType(formHeight, Short))
     End Sub
@@ -55,7 +52,7 @@ Public NotInheritable Class GridForm8
 
     Private Sub GridForm8_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Try
-            FormLauncher.RestoreFormBounds(Me, CType(initialWidth, Short), CType(initialHeight, Short))
+            FormLauncher.RestoreFormBounds(Me, CType(Me.Width, Short), CType(Me.Height, Short))
             GridHelper.AddDefaultComboItems(FilterEditItem.Edit)
             ' Items are added before the value is set, so the initial choice is one of the combo
             ' entries.
