@@ -158,6 +158,8 @@ Public NotInheritable Class LookupSelectionForm
 
                         SaveChanges(False)
 
+                        If GridHelper.HasPendingChangesOrDeletions(MainView, DeletedKeys) Then e.Cancel = True
+
                     Else
                         e.Cancel = True
                     End If
