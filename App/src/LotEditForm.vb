@@ -49,6 +49,8 @@ Public NotInheritable Class LotEditForm
                 secondId = 0
                 thirdId = 0
                 pendingCount = 0
+            Finally
+                If reader IsNot Nothing Then reader.Close()
             End Try
             If firstId = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -81,6 +83,8 @@ Public NotInheritable Class LotEditForm
             Catch ex As Exception
                 loanId = 0
                 ComputedEdit.EditValue = 0
+            Finally
+                If reader IsNot Nothing Then reader.Close()
             End Try
             If loanId = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -179,6 +183,7 @@ Public NotInheritable Class LotEditForm
                     CodeEdit.Text = String.Empty
                     IdentifierEdit.Tag = "0"
                     XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    loanReader.Close()
                     Return
                 End If
                 loanReader.Close()
@@ -195,7 +200,7 @@ Public NotInheritable Class LotEditForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         Finally
-            BalanceEdit.EditValue = BaseValueEdit.EditValue + TotalEdit.EditValue
+            BalanceEdit.EditValue = BaseValueEdit.EditValue - TotalEdit.EditValue
         End Try
     End Sub
 
@@ -281,7 +286,8 @@ Public NotInheritable Class LotEditForm
                 nextNumber = 0
                 queryText = "SELECT max(kas_nopinjaman.nomor) FROM kas_nopinjaman WHERE kas_nopinjaman.tipe='" & RecordLookUp.EditValue.ToString() & "'"
                 command.CommandText = queryText
-                nextNumber = CInt(command.ExecuteScalar())
+                Dim maxNumber As Object = command.ExecuteScalar()
+                If maxNumber IsNot Nothing AndAlso Not IsDBNull(maxNumber) Then nextNumber = CInt(maxNumber)
                 nextNumber = nextNumber + 1
                 queryText = "SELECT kas_nopinjaman.nomortransaksi FROM kas_nopinjaman WHERE kas_nopinjaman.tipe='" & RecordLookUp.EditValue.ToString() & "'"
                 command.CommandText = queryText
@@ -290,9 +296,7 @@ Public NotInheritable Class LotEditForm
                 valueList = loanId.ToString() & "," & RecordLookUp.EditValue.ToString() & "," & AppHelper.QuoteWithSuffix(DateEdit.Text, String.Empty) & "" & TimeEdit.Text & "" & transactionNumber & "" & nextNumber.ToString() & ""
                 AppHelper.AppendFieldToLists(NotesMemo.Text, "", tableName, valueList, True, False, False)
                 queryText = tableName & "" & valueList & "'"
-                command.CommandText = queryText
-                command.ExecuteNonQuery()
-                command.CommandText = "SELECT LAST_INSERT_ID()"
+                command.CommandText = queryText & "; SELECT SCOPE_IDENTITY()"
                 newLoanId = CInt(command.ExecuteScalar())
                 If newLoanId > 0 Then
                     If GridHelper.ValidateLookUpEdit(ThirdLookUp, String.Empty, False, False) And AmountEdit.EditValue > 0 Then
