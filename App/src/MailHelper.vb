@@ -21,27 +21,34 @@ Public NotInheritable Class MailHelper
             ' either way.
             If DataAccess.IsDirty Then
                 sqlReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, query, True)
-                If sqlReader.HasRows Then
-                    sqlReader.Read()
-                    titleText = sqlReader.Item(CallerVerifier.GetString2(-1144184845))
-                    templateFile = AppHelper.ToStringOrEmpty(sqlReader.Item(CallerVerifier.GetString2(-1144184865)))
-                    fileSuffix = AppHelper.ToStringOrEmpty(sqlReader.Item(CallerVerifier.GetString2(-1144184923)))
-                Else
-                    ' With no row a warning is shown, but the editor still opens with an empty
-                    ' title and template.
-                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144184953)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                End If
+                Try
+                    If sqlReader.HasRows Then
+                        sqlReader.Read()
+                        titleText = sqlReader.Item(CallerVerifier.GetString2(-1144184845))
+                        templateFile = AppHelper.ToStringOrEmpty(sqlReader.Item(CallerVerifier.GetString2(-1144184865)))
+                        fileSuffix = AppHelper.ToStringOrEmpty(sqlReader.Item(CallerVerifier.GetString2(-1144184923)))
+                    Else
+                        ' With no row a warning is shown, but the editor still opens with an empty
+                        ' title and template.
+                        XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144184953)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    End If
+                Finally
+                    sqlReader.Close() : sqlReader = Nothing
+                End Try
             Else
                 oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
-                If oleReader.HasRows Then
-                    oleReader.Read()
-                    titleText = oleReader.Item(CallerVerifier.GetString2(-1144184845))
-                    templateFile = AppHelper.ToStringOrEmpty(oleReader.Item(CallerVerifier.GetString2(-1144184865)))
-                    fileSuffix = AppHelper.ToStringOrEmpty(oleReader.Item(CallerVerifier.GetString2(-1144184923)))
-                Else
-                    XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144184953)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                End If
-                oleReader.Close() : oleReader = Nothing
+                Try
+                    If oleReader.HasRows Then
+                        oleReader.Read()
+                        titleText = oleReader.Item(CallerVerifier.GetString2(-1144184845))
+                        templateFile = AppHelper.ToStringOrEmpty(oleReader.Item(CallerVerifier.GetString2(-1144184865)))
+                        fileSuffix = AppHelper.ToStringOrEmpty(oleReader.Item(CallerVerifier.GetString2(-1144184923)))
+                    Else
+                        XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144184953)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    End If
+                Finally
+                    oleReader.Close() : oleReader = Nothing
+                End Try
             End If
             fileSuffix = ReportHelper.InsertSuffixBeforeExtension(templateFile, fileSuffix)
             Dim editorForm As New SnippetEditorForm(recipient, titleText, templateFile, True, fileSuffix, attachments, String.Empty)
@@ -137,10 +144,11 @@ Public NotInheritable Class MailHelper
     Public Shared Function SendMailWithAttachments(senderAddress As String, senderName As String, toAddresses As String, ccAddresses As String, bccAddresses As String, subject As String, body As String, htmlBody As String, plainBody As String, showSuccess As Boolean, attachments As String, accountId As Int32, showErrors As Boolean) As Boolean
         ' The Finally block closes the splash screen on every path, including the early returns.
         ' The earlier CloseForm calls close it before a message box is shown.
+        Dim message As MailMessage = Nothing 'Objekt 
+        Dim client As System.Net.Mail.SmtpClient = Nothing
         DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Nothing, GetType(WaitForm), True, True, False)
         Try
 
-            Dim message As MailMessage  'Objekt 
             ' This tests only the raw strings. Text that holds only invalid addresses passes here
             ' and is rejected later, once the addresses have been filtered.
             If toAddresses.Length = 0 And ccAddresses.Length = 0 And bccAddresses.Length = 0 Then
@@ -174,29 +182,36 @@ Public NotInheritable Class MailHelper
 
                 If DataAccess.IsDirty Then
                     sqlReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, query, True)
-                    sqlReader.Read()
-                    sender = sqlReader.Item(CallerVerifier.GetString2(-1144134767)) 'sender
-                    displayName = sqlReader.Item(CallerVerifier.GetString2(-1144201457)) 'DisplayName
-                    host = sqlReader.Item(CallerVerifier.GetString2(-1144134809)) 'Host
-                    user = sqlReader.Item(CallerVerifier.GetString2(-1144134800)) 'user
-                    password = sqlReader.Item(CallerVerifier.GetString2(-1144134847)) 'pass
-                    useSsl = sqlReader.Item(CallerVerifier.GetString2(-1144134830))
-                    port = sqlReader.Item(CallerVerifier.GetString2(-1144134872))
-                    sqlReader.Close()
+                    Try
+                        sqlReader.Read()
+                        sender = sqlReader.Item(CallerVerifier.GetString2(-1144134767)) 'sender
+                        displayName = sqlReader.Item(CallerVerifier.GetString2(-1144201457)) 'DisplayName
+                        host = sqlReader.Item(CallerVerifier.GetString2(-1144134809)) 'Host
+                        user = sqlReader.Item(CallerVerifier.GetString2(-1144134800)) 'user
+                        password = sqlReader.Item(CallerVerifier.GetString2(-1144134847)) 'pass
+                        useSsl = sqlReader.Item(CallerVerifier.GetString2(-1144134830))
+                        port = sqlReader.Item(CallerVerifier.GetString2(-1144134872))
+                    Finally
+                        sqlReader.Close()
+                    End Try
                 Else
                     oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
-                    oleReader.Read()
-                    sender = oleReader.Item(CallerVerifier.GetString2(-1144134767)) 'sender
-                    displayName = oleReader.Item(CallerVerifier.GetString2(-1144201457)) 'DisplayName
-                    host = oleReader.Item(CallerVerifier.GetString2(-1144134809)) 'Host
-                    user = oleReader.Item(CallerVerifier.GetString2(-1144134800)) 'user
-                    password = oleReader.Item(CallerVerifier.GetString2(-1144134847)) 'pass
-                    useSsl = oleReader.Item(CallerVerifier.GetString2(-1144134830))
-                    port = oleReader.Item(CallerVerifier.GetString2(-1144134872))
-                    oleReader.Close()
+                    Try
+                        oleReader.Read()
+                        sender = oleReader.Item(CallerVerifier.GetString2(-1144134767)) 'sender
+                        displayName = oleReader.Item(CallerVerifier.GetString2(-1144201457)) 'DisplayName
+                        host = oleReader.Item(CallerVerifier.GetString2(-1144134809)) 'Host
+                        user = oleReader.Item(CallerVerifier.GetString2(-1144134800)) 'user
+                        password = oleReader.Item(CallerVerifier.GetString2(-1144134847)) 'pass
+                        useSsl = oleReader.Item(CallerVerifier.GetString2(-1144134830))
+                        port = oleReader.Item(CallerVerifier.GetString2(-1144134872))
+                    Finally
+                        oleReader.Close()
+                    End Try
                 End If
             Catch ex As Exception
-                If showErrors Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144134875) + TranslationModule.Translate(CallerVerifier.GetString2(-1144134864)) + CallerVerifier.GetString2(-1144108132) + ex.Message.ToString, 8000) : Return False
+                If showErrors Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144134875) + TranslationModule.Translate(CallerVerifier.GetString2(-1144134864)) + CallerVerifier.GetString2(-1144108132) + ex.Message.ToString, 8000)
+                Return False
             End Try
 
             ' Non-blank arguments override the account's sender address and display name.
@@ -243,10 +258,10 @@ Public NotInheritable Class MailHelper
                 Next
             End If
 
-            Dim client As New System.Net.Mail.SmtpClient 'Definice SMTP klienta
+            client = New System.Net.Mail.SmtpClient 'Definice SMTP klienta
             client.Host = host
             client.Credentials = New System.Net.NetworkCredential(user, password) 'Uzivatelske jmeno a heslo pro SMTP
-            client.UseDefaultCredentials = True
+            If user.Length = 0 Then client.UseDefaultCredentials = True
             client.EnableSsl = useSsl
             client.Port = port
             Try
@@ -283,7 +298,7 @@ Public NotInheritable Class MailHelper
                 If showSuccess Then GridHelper.ShowSecondaryAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144185405)), 6000)
                 Return True
             Catch ex As SmtpFailedRecipientException
-                If showSuccess Then GridHelper.ShowTertiaryAlert(CallerVerifier.GetString2(-1144134382) + TranslationModule.Translate(CallerVerifier.GetString2(-1144135196)) + CallerVerifier.GetString2(-1144108132) + ex.Message.ToString + CallerVerifier.GetString2(-1144118488) + ex.FailedRecipient, 8000)
+                If showErrors Then GridHelper.ShowTertiaryAlert(CallerVerifier.GetString2(-1144134382) + TranslationModule.Translate(CallerVerifier.GetString2(-1144135196)) + CallerVerifier.GetString2(-1144108132) + ex.Message.ToString + CallerVerifier.GetString2(-1144118488) + ex.FailedRecipient, 8000)
                 Return False
             End Try
         Catch ex As Exception
@@ -291,6 +306,8 @@ Public NotInheritable Class MailHelper
             Return False
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            If client IsNot Nothing Then client.Dispose()
+            If message IsNot Nothing Then message.Dispose()
         End Try
     End Function
 
