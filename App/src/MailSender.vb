@@ -85,11 +85,12 @@ Public NotInheritable Class MailSender
                         Password = "<SMTP_PASSWORD>"
                     End If
                 Else
-                    Dim lines As String = "SELECT * FROM MAILACCOUNT WHERE MID = " & aid.ToString & "; limit 1"
+                    Dim lines As String = "SELECT * FROM MAILACCOUNT WHERE MID = " & aid.ToString & " limit 1"
                     ' Both branches read the same columns from MAILACCOUNT. Keep them in step when
                     ' adding or renaming a field.
                     If DataAccess.IsDirty Then
                         Dim dtr = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, lines, True)
+                        Try
                         dtr.Read()
                         FromMail = dtr.Item("MFROMADDRESS")
                         FromName = dtr.Item("MAPPNAME")
@@ -99,9 +100,12 @@ Public NotInheritable Class MailSender
                         porta = dtr.Item("MPORT")
                         Dim abilitato As Boolean = dtr.Item("MMAILABILITATO")
                         sslconn = dtr.Item("MSSL_IMAPBIND")
-                        dtr.Close()
+                        Finally
+                            dtr.Close()
+                        End Try
                     Else
                         Dim dtr = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, lines, True)
+                        Try
                         dtr.Read()
                         FromMail = dtr.Item("MFROMADDRESS")
                         FromName = dtr.Item("MAPPNAME")
@@ -111,17 +115,21 @@ Public NotInheritable Class MailSender
                         porta = dtr.Item("MPORT")
                         Dim abilitato As Boolean = dtr.Item("MMAILABILITATO")
                         sslconn = dtr.Item("MSSL_IMAPBIND")
-                        dtr.Close()
+                        Finally
+                            dtr.Close()
+                        End Try
                     End If
 
                 End If
             Catch ex As Exception
-                ' Without mostraerrori, a failed lookup does not stop the method. Sending
-                ' continues with whatever values were read before the error.
+                ' A failed lookup always stops the method. The popup is shown only with
+                ' mostraerrori.
                 If mostraerrori Then
                     GridHelper.ShowTimedAlert("Error mailClient " & TranslationModule.Translate("MAIL") & ": " & ex.Message.ToString, 8000)
                     Return False
                 End If
+                If Not grv Is Nothing Then GridHelper.AddTimestampedLogRow(String.Format("Errore durante invio a {0}: {1}", toAddresses, ex.Message.ToString), grv, Nothing, String.Empty, False)
+                Return False
             End Try
             ' A caller's non-blank sender address or display name overrides the account values. A
             ' whitespace-only value counts as blank.
@@ -402,7 +410,7 @@ Public NotInheritable Class MailSender
             ' then passed as html, body and bodyAlt.
             DataAccess.ControlTypeName = "Invio file: " & filename & ": " & oggetto
 
-            SendMail(String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, "Invio file " & filename, DataAccess.ControlTypeName, DataAccess.ControlTypeName, DataAccess.ControlTypeName, True, dirinvio, 0, True, True, False, Nothing)
+            SendMail(String.Empty, String.Empty, CallerVerifier.GetString2(-1144172394), String.Empty, String.Empty, "Invio file " & filename, DataAccess.ControlTypeName, DataAccess.ControlTypeName, DataAccess.ControlTypeName, True, dirinvio, 0, True, True, False, Nothing)
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error InviaMail " & ex.Message.ToString, 10000)
