@@ -158,13 +158,17 @@ Partial Public NotInheritable Class MainForm
                             CallerVerifier.GetString2(-1144066343) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142739332), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142738817) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144039520), CallerVerifier.GetString2(-1144101506)) & CallerVerifier.GetString2(-1142738874)
 
                 Dim sdr As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, AppHelper.LastReportPath, True)
+                Try
                 If sdr.HasRows Then
                     sdr.Read()
                     _ownerName = sdr(CallerVerifier.GetString2(-1144699691))
                     _itemCount = sdr(CallerVerifier.GetString2(-1142738904))
                     _amount = AppHelper.RoundToPlaces(sdr(CallerVerifier.GetString2(-1142738893)), -1)
                     If (sdr(CallerVerifier.GetString2(-1142071929)) = 4) And (sdr(CallerVerifier.GetString2(-1143869317)) > 1) Then _suffixText = CallerVerifier.GetString2(-1142738938) & sdr(CallerVerifier.GetString2(-1144899845))
-                End If : sdr.Close() : sdr = Nothing
+                End If
+                Finally
+                    sdr.Close() : sdr = Nothing
+                End Try
 
             Else
                 AppHelper.LastReportPath = CallerVerifier.GetString2(-1142739232) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142739266), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142739306) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142739332), CallerVerifier.GetString2(-1144099316)) &
@@ -172,13 +176,17 @@ Partial Public NotInheritable Class MainForm
                             CallerVerifier.GetString2(-1144066343) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142739332), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142738817) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144039520), CallerVerifier.GetString2(-1144101506)) & CallerVerifier.GetString2(-1142738874)
 
                 Dim sdr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, AppHelper.LastReportPath, True)
+                Try
                 If sdr.HasRows Then
                     sdr.Read()
                     _ownerName = sdr(CallerVerifier.GetString2(-1144699691))
                     _itemCount = sdr(CallerVerifier.GetString2(-1142738904))
                     _amount = AppHelper.RoundToPlaces(sdr(CallerVerifier.GetString2(-1142738893)), -1)
                     If (sdr(CallerVerifier.GetString2(-1142071929)) = 4) And (sdr(CallerVerifier.GetString2(-1143869317)) > 1) Then _suffixText = CallerVerifier.GetString2(-1142738938) & sdr(CallerVerifier.GetString2(-1144899845))
-                End If : sdr.Close() : sdr = Nothing
+                End If
+                Finally
+                    sdr.Close() : sdr = Nothing
+                End Try
             End If
             If _itemCount = 0 Then
                 Me.GetResultLabel.Text = CallerVerifier.GetString2(-1142738453) : Me.GetResultLabel.ForeColor = Color.Red
@@ -261,7 +269,7 @@ Partial Public NotInheritable Class MainForm
             End If
 
         Catch ex As Exception
-            Exit Sub
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString, 10000)
         End Try
     End Sub
 
