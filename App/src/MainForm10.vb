@@ -163,8 +163,8 @@ Public NotInheritable Class MainForm10
                 Me.AddOwnedForm(gridForm)
                 gridForm.Show()
             End If
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
