@@ -363,6 +363,7 @@ Public NotInheritable Class MainForm12
 
           Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144139643) & ex.Message.ToString, 10000)
+            Return
           End Try
 
           Try
