@@ -28,6 +28,7 @@ Partial Public NotInheritable Class MainForm14
             If _currentState.KeyColumns Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             _reportCode = CallerVerifier.GetString2(-1144101327)
             SetFormTag()
