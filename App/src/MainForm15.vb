@@ -410,7 +410,7 @@ Public Class MainForm15
     Private Sub SecondaryLookup_EditValueChanged(sender As Object, e As EventArgs) Handles SecondaryLookup.EditValueChanged
         Try
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142364738) & SecondaryLookup.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
-            _stockCheckMode = CByte(DataAccess2.ExecuteScalarBool(DataAccess.ControlTypeName))
+            _stockCheckMode = DataAccess2.ExecuteScalarByte(DataAccess.ControlTypeName)
         Catch : End Try
     End Sub
 
@@ -500,6 +500,7 @@ Public Class MainForm15
                         l_parancs.CommandText = l_sql
                         l_tipusId = CInt(l_parancs.ExecuteScalar)
                         If l_tipusId = 0 Then l_tipusId = CInt(SecondaryLookup.EditValue)
+                        l_sorszam = 0
                         l_sql = CallerVerifier.GetString2(-1144355187) & SecondaryLookup.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         l_parancs.CommandText = l_sql
                         l_elotag = CStr(l_parancs.ExecuteScalar)
@@ -643,6 +644,7 @@ Public Class MainForm15
                         l_parancs.CommandText = l_sql
                         l_tipusId = CInt(l_parancs.ExecuteScalar)
                         If l_tipusId = 0 Then l_tipusId = CInt(SecondaryLookup.EditValue)
+                        l_sorszam = 0
                         l_sql = CallerVerifier.GetString2(-1144509307) & SecondaryLookup.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
                         l_parancs.CommandText = l_sql
                         l_elotag = CStr(l_parancs.ExecuteScalar)
