@@ -254,9 +254,9 @@ Partial Public NotInheritable Class MainForm16
            kay(CallerVerifier.GetString2(-1144101281)).ToString.Trim, CallerVerifier.GetString2(-1144116808),
            CDate(kay(CallerVerifier.GetString2(-1144099425))).Date.ToString(CallerVerifier.GetString2(-1144001026)), CallerVerifier.GetString2(-1144116808),
            kay(CallerVerifier.GetString2(-1144102885)).ToString, CallerVerifier.GetString2(-1144116808),
-             Math.Round(CDec(kay(CallerVerifier.GetString2(-1144099913))), 2).ToString(CallerVerifier.GetString2(-1144034122)), CallerVerifier.GetString2(-1144116808),
-             Math.Round(CDec(kay(CallerVerifier.GetString2(-1144030987))), 2).ToString(CallerVerifier.GetString2(-1144034122)), CallerVerifier.GetString2(-1144116808),
-             Math.Round(CDec(kay(CallerVerifier.GetString2(-1144031158))) + CDec(kay(CallerVerifier.GetString2(-1144031022))), 2).ToString(CallerVerifier.GetString2(-1144034122))
+             Math.Abs(Math.Round(CDec(kay(CallerVerifier.GetString2(-1144099913))), 2)).ToString(CallerVerifier.GetString2(-1144034122)), CallerVerifier.GetString2(-1144116808),
+             Math.Abs(Math.Round(CDec(kay(CallerVerifier.GetString2(-1144030987))), 2)).ToString(CallerVerifier.GetString2(-1144034122)), CallerVerifier.GetString2(-1144116808),
+             Math.Abs(Math.Round(CDec(kay(CallerVerifier.GetString2(-1144031158))) + CDec(kay(CallerVerifier.GetString2(-1144031022))), 2)).ToString(CallerVerifier.GetString2(-1144034122))
         )
                 ' Matching is exact and ordinal. A key that differs only in letter case, inner
                 ' spacing or number format counts as unregistered, and its row is kept.
