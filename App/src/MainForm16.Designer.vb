@@ -500,7 +500,7 @@ Partial Public NotInheritable Class MainForm16
         StartDatePicker.Properties.EditFormat.FormatString = "G"
         StartDatePicker.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         StartDatePicker.Properties.Mask.UseMaskAsDisplayFormat = True
-        StartDatePicker.Properties.MaskSettings.Set("MaskManagerType", "G")
+        StartDatePicker.Properties.MaskSettings.Set("mask", "G")
         StartDatePicker.Properties.ShowWeekNumbers = True
         StartDatePicker.Size = New Size(85, 20)
         StartDatePicker.TabIndex = 634
@@ -519,7 +519,7 @@ Partial Public NotInheritable Class MainForm16
         EndDatePicker.Properties.EditFormat.FormatString = "G"
         EndDatePicker.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         EndDatePicker.Properties.Mask.UseMaskAsDisplayFormat = True
-        EndDatePicker.Properties.MaskSettings.Set("MaskManagerType", "G")
+        EndDatePicker.Properties.MaskSettings.Set("mask", "G")
         EndDatePicker.Properties.ShowWeekNumbers = True
         EndDatePicker.Size = New Size(85, 20)
         EndDatePicker.TabIndex = 633
