@@ -170,6 +170,7 @@ Partial Public NotInheritable Class MainForm2
                         GridHelper.ShowAlertIfOptionEnabled(CallerVerifier.GetString2(-1143019627) & CStr(PaddingValue) & CallerVerifier.GetString2(-1143019708) & CStr(NumarInrgFaraFiltraGestiuni) & CallerVerifier.GetString2(-1143019761), 15000)
                     End If
                 Catch ex As Exception
+                    Throw
                 Finally
                     DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
                 End Try
@@ -369,6 +370,8 @@ Partial Public NotInheritable Class MainForm2
             Me.ItemsGrid.Select()
 
         Catch ex As Exception
+            If ItemsGridView.IsNewItemRow(ItemsGridView.FocusedRowHandle) Then ItemsGridView.CancelUpdateCurrentRow()
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144507498) & ex.Message.ToString, 10000)
         Finally
             IsEnabledJ = False
             Me.SearchEdit.Select()
@@ -408,6 +411,7 @@ Partial Public NotInheritable Class MainForm2
                     amount = CDec(dr(CallerVerifier.GetString2(-1144295311)))
                 Else
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143018289)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    dr.Close()
                     Return String.Empty
                 End If
                 dr.Close()
@@ -420,6 +424,7 @@ Partial Public NotInheritable Class MainForm2
                     amount = CDec(drO(CallerVerifier.GetString2(-1144295311)))
                 Else
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143018289)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    drO.Close()
                     Return String.Empty
                 End If
                 drO.Close()
