@@ -57,23 +57,29 @@ Partial Public NotInheritable Class MainForm2
                 If DataAccess.IsDirty Then
                     Dim oReader As SqlClient.SqlDataReader
                     oReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, stm, True)
-                    ' With no row returned, qty stays 0 and nothing is repriced.
-                    If oReader.HasRows Then
-                        oReader.Read()
-                        qty = oReader(CallerVerifier.GetString2(-1143018452))
-                        stock = oReader(CallerVerifier.GetString2(-1143018488))
-                    End If
-                    oReader.Close()
+                    Try
+                        ' With no row returned, qty stays 0 and nothing is repriced.
+                        If oReader.HasRows Then
+                            oReader.Read()
+                            qty = oReader(CallerVerifier.GetString2(-1143018452))
+                            stock = oReader(CallerVerifier.GetString2(-1143018488))
+                        End If
+                    Finally
+                        oReader.Close()
+                    End Try
                     oReader = Nothing
                 Else
                     Dim oReader As OleDb.OleDbDataReader
                     oReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, stm, True)
-                    If oReader.HasRows Then
-                        oReader.Read()
-                        qty = oReader(CallerVerifier.GetString2(-1143018452))
-                        stock = oReader(CallerVerifier.GetString2(-1143018488))
-                    End If
-                    oReader.Close()
+                    Try
+                        If oReader.HasRows Then
+                            oReader.Read()
+                            qty = oReader(CallerVerifier.GetString2(-1143018452))
+                            stock = oReader(CallerVerifier.GetString2(-1143018488))
+                        End If
+                    Finally
+                        oReader.Close()
+                    End Try
                     oReader = Nothing
                 End If
             End If
