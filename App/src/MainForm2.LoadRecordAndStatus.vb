@@ -219,10 +219,10 @@ Partial Public NotInheritable Class MainForm2
 #Region "Functions"
 
     Public Sub LoadRecord(ByVal createFlow As Boolean, ByVal fromOperation As Boolean)
+        Dim sqlReader As SqlClient.SqlDataReader = Nothing
+        Dim oleReader As OleDb.OleDbDataReader = Nothing
         Try
 
-            Dim sqlReader As SqlClient.SqlDataReader
-            Dim oleReader As OleDb.OleDbDataReader
 
             ' An order that was already accepted before this load keeps no offer text or offer id.
             ' The accepted flag itself is read again from the database further down.
@@ -445,6 +445,9 @@ Partial Public NotInheritable Class MainForm2
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143015140) & ex.Message.ToString, 10000)
 
         Finally
+
+            If sqlReader IsNot Nothing AndAlso Not sqlReader.IsClosed Then sqlReader.Close()
+            If oleReader IsNot Nothing AndAlso Not oleReader.IsClosed Then oleReader.Close()
 
             ' Runs even after an exception or the no-row exit, so the captions always follow the
             ' current ModeCode.
