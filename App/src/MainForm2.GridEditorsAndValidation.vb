@@ -365,7 +365,7 @@ Partial Public NotInheritable Class MainForm2
     Private Sub RunPendingAction()
         Try
             ' Values of PageIndex other than 1 to 4 do nothing, and every exception in this method
-            ' is swallowed without a message.
+            ' is shown in a timed alert.
             If PageIndex = 1 Then
                 RefreshReport()
                 Exit Sub
@@ -391,7 +391,8 @@ Partial Public NotInheritable Class MainForm2
                 ExportReport()
             End If
 
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
