@@ -56,8 +56,6 @@ Partial Public NotInheritable Class MainForm2
     Private Sub RunProcess()
 
         mStarTime = Now()
-        _elapsed = Now.Subtract(mStarTime)
-        ReportContext.PrintJobRunner.TimingLog = CallerVerifier.GetString2(-1143024299) & Math.Round(_elapsed.TotalSeconds, 3).ToString & CallerVerifier.GetString2(-1144108132)
 
         Try
 
@@ -119,6 +117,8 @@ Partial Public NotInheritable Class MainForm2
         Finally
             ContentPanel.Enabled = True
             SearchEdit.Select()
+            _elapsed = Now.Subtract(mStarTime)
+            ReportContext.PrintJobRunner.TimingLog = CallerVerifier.GetString2(-1143024299) & Math.Round(_elapsed.TotalSeconds, 3).ToString & CallerVerifier.GetString2(-1144108132)
         End Try
 
     End Sub
@@ -126,8 +126,8 @@ Partial Public NotInheritable Class MainForm2
     Private Sub PrintReports()
 
         Dim dtPoleis As DataTable
-        Dim dr As SqlDataReader
-        Dim drOle As OleDbDataReader
+        Dim dr As SqlDataReader = Nothing
+        Dim drOle As OleDbDataReader = Nothing
         Dim PRNT As AlnoLin.Printing.PrintReport
         Dim cntPrint As Integer
         Dim dsn As DataSet
@@ -253,7 +253,7 @@ Partial Public NotInheritable Class MainForm2
                             ' Copies are added so that later edits to dtPoleis do not change a
                             ' dataset that has already been printed.
                             dsn.Tables.Add(dtPoleis.Copy)
-                            dsn.Tables.Add(dtTemp.Copy)
+                            If dtTemp IsNot Nothing Then dsn.Tables.Add(dtTemp.Copy)
                             dsn.Tables.Add(dtOrder.Copy)
                             dsn.Tables.Add(dtVersionMitroo.Copy)
 
@@ -324,7 +324,7 @@ Partial Public NotInheritable Class MainForm2
                             dtPoleis.Rows(0).EndEdit()
 
                             dsn.Tables.Add(dtPoleis.Copy)
-                            dsn.Tables.Add(dtTemp.Copy)
+                            If dtTemp IsNot Nothing Then dsn.Tables.Add(dtTemp.Copy)
                             dsn.Tables.Add(dtOrder.Copy)
                             dsn.Tables.Add(dtVersionMitroo.Copy)
 
@@ -380,6 +380,9 @@ Partial Public NotInheritable Class MainForm2
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
+            If dr IsNot Nothing Then dr.Close()
+            If drOle IsNot Nothing Then drOle.Close()
         End Try
 
     End Sub
