@@ -156,25 +156,31 @@ Partial Public NotInheritable Class MainForm2
                             ' defaults.
                             If DataAccess.IsDirty Then
                                 Dim sqlReader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                                If sqlReader.HasRows Then
-                                    sqlReader.Read()
-                                    useMinus = CBool(sqlReader(CallerVerifier.GetString2(-1143018829)))
-                                    useStart = CBool(sqlReader(CallerVerifier.GetString2(-1143018809)))
-                                    usePlus = CBool(sqlReader(CallerVerifier.GetString2(-1143018837)))
-                                End If
-                                sqlReader.Close()
-                                sqlReader = Nothing
+                                Try
+                                    If sqlReader.HasRows Then
+                                        sqlReader.Read()
+                                        useMinus = CBool(sqlReader(CallerVerifier.GetString2(-1143018829)))
+                                        useStart = CBool(sqlReader(CallerVerifier.GetString2(-1143018809)))
+                                        usePlus = CBool(sqlReader(CallerVerifier.GetString2(-1143018837)))
+                                    End If
+                                Finally
+                                    sqlReader.Close()
+                                    sqlReader = Nothing
+                                End Try
 
                             Else
                                 Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                                If oleReader.HasRows Then
-                                    oleReader.Read()
-                                    useMinus = CBool(oleReader(CallerVerifier.GetString2(-1143018829)))
-                                    useStart = CBool(oleReader(CallerVerifier.GetString2(-1143018809)))
-                                    usePlus = CBool(oleReader(CallerVerifier.GetString2(-1143018837)))
-                                End If
-                                oleReader.Close()
-                                oleReader = Nothing
+                                Try
+                                    If oleReader.HasRows Then
+                                        oleReader.Read()
+                                        useMinus = CBool(oleReader(CallerVerifier.GetString2(-1143018829)))
+                                        useStart = CBool(oleReader(CallerVerifier.GetString2(-1143018809)))
+                                        usePlus = CBool(oleReader(CallerVerifier.GetString2(-1143018837)))
+                                    End If
+                                Finally
+                                    oleReader.Close()
+                                    oleReader = Nothing
+                                End Try
 
                             End If
 
@@ -395,6 +401,9 @@ Partial Public NotInheritable Class MainForm2
             Next
 
             ' Totals and status are refreshed once, after all rows.
+            ItemsGridView.CloseEditor()
+            ItemsGridView.UpdateCurrentRow()
+
             LoadTotals()
 
             UpdateStatusText2()
