@@ -84,7 +84,7 @@ Partial Public NotInheritable Class MainForm2
             XtraMessageBox.Show(CallerVerifier.GetString2(-1143022840) + ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         Finally
-            DataFileSet.Dispose()
+            If DataFileSet IsNot Nothing Then DataFileSet.Dispose()
             DataFileSet = Nothing
         End Try
     End Function
@@ -127,7 +127,11 @@ Partial Public NotInheritable Class MainForm2
                 ServiceRegistry.GetSlot02.CodeEdit.EditValue = CodeEdit.EditValue
                 ServiceRegistry.GetSlot02.TotalEdit.EditValue = PathEdit.EditValue
                 ServiceRegistry.GetSlot02.InfoEdit.Text = FilterEdit.Text
-                If LogMessage.Length = 0 Then ServiceRegistry.GetSlot02.ItemPicture.Image = Nothing
+                If LogMessage.Length = 0 AndAlso ServiceRegistry.GetSlot02.ItemPicture.Image IsNot Nothing Then
+                    Dim previousImage As System.Drawing.Image = ServiceRegistry.GetSlot02.ItemPicture.Image
+                    ServiceRegistry.GetSlot02.ItemPicture.Image = Nothing
+                    previousImage.Dispose()
+                End If
                 Dim picturePath As String
                 If AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))) = True Then Exit Sub
                 ServiceRegistry.GetSlot02.ItemNameLabel.Text = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753)))
@@ -224,8 +228,8 @@ Partial Public NotInheritable Class MainForm2
                 UpdateStatusText2()
                 TitleEdit.Text = String.Empty
             End If
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
