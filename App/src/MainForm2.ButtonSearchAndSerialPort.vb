@@ -9,6 +9,7 @@ Partial Public Class MainForm2
     Private _UrunBarkod As String
     Private _BarkodList As List(Of String)
     Private _BarkodSecond As String
+    Private _SerialRemainder As String = String.Empty
     Public _ButtonWidth As Integer
     Public _ButtonHeight As Integer
     Public _ButtonMaxByColumn As Integer
@@ -23,6 +24,7 @@ Partial Public Class MainForm2
         Try
             ShowSummary()
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -63,10 +65,14 @@ Partial Public Class MainForm2
     Private Sub RebuildButtons2()
         Try
             ' The search box is added first, so it sits at the top of the rebuilt panel.
+            Do While ContentPanel.Controls.Count > 0
+                ContentPanel.Controls(0).Dispose()
+            Loop
             ContentPanel.Controls.Clear()
             AddSearchBox()
             ProcessingState.AddButton(ContentPanel, TranslationModule.Translate("All"), "ShowAll", _ButtonMaxByColumn, _ButtonWidth, _ButtonHeight, AddressOf ShowAllButtons, _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, ButtonOption, Nothing)
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
         End Try
     End Sub
@@ -196,7 +202,7 @@ Partial Public Class MainForm2
         Try
             ' A value above zero turns reading on and is used as the read timer interval in
             ' milliseconds.
-            Dim BarkodOku As Long = Convert.ToInt32(DataAccess.SettingsKey.GetValue("BarkodOkuEnable", "False"))
+            Dim BarkodOku As Long = Convert.ToInt32(DataAccess.SettingsKey.GetValue("BarkodOkuEnable", "0"))
             If BarkodOku > 0 Then
                 If _ComPortName = String.Empty Then
                     GridHelper.ShowTimedAlert(TranslationModule.Translate("ComPortNull"), 10000)
@@ -205,7 +211,7 @@ Partial Public Class MainForm2
                 End If
                 SerialPort = New SerialPort(_ComPortName)
                 SerialPort.Open()
-                FilterEdit.Text = TranslationModule.Translate("BarkodReadingText" + BarkodOku.ToString + "BarkodReadingSpeedText")
+                FilterEdit.Text = TranslationModule.Translate("BarkodReadingText") + BarkodOku.ToString + TranslationModule.Translate("BarkodReadingSpeedText")
                 DescriptionMemo.Visible = True
                 ModifiedLabel.Visible = True
                 RefreshTimer.Interval = BarkodOku
@@ -214,7 +220,7 @@ Partial Public Class MainForm2
                 Thumbnail.ToolTip = FilterEdit.Text
                 ' A second setting gives the queue timer interval. At zero, codes are still
                 ' collected but the queue is not drained automatically.
-                BarkodOku = Convert.ToInt32(DataAccess.SettingsKey.GetValue("BarkodOkuSearchEnable", "False"))
+                BarkodOku = Convert.ToInt32(DataAccess.SettingsKey.GetValue("BarkodOkuSearchEnable", "0"))
                 If BarkodOku > 0 Then
                     AutoSaveTimer.Interval = BarkodOku
                     AutoSaveTimer.Enabled = True
@@ -238,7 +244,7 @@ Partial Public Class MainForm2
                 FilterEdit.Text = "BarkodLastText" + SearchEdit.Text
                 ProcessCurrentRow()
                 ' The code runs and leaves the queue only when the search narrows the grid to
-                ' exactly one row. Otherwise it stays at the head and is retried on the next tick.
+                ' exactly one row. Otherwise it is reported and removed from the queue.
                 If ItemsGridView.DataRowCount = 1 Then
 
                     RunProcess()
@@ -247,6 +253,9 @@ Partial Public Class MainForm2
                     End If
                 Else
                     GridHelper.ShowTimedAlert(TranslationModule.Translate("BarkodNullError"), 10000)
+                    If _BarkodList.Count > 0 Then
+                        _BarkodList.RemoveAt(0)
+                    End If
                 End If
 
             End If
@@ -262,17 +271,21 @@ Partial Public Class MainForm2
             ' restarts it even after an error.
             RefreshTimer.Stop()
             Thumbnail.Visible = False
-            Dim values As String = SerialPort.ReadExisting
+            Dim values As String = _SerialRemainder + SerialPort.ReadExisting
+            _SerialRemainder = String.Empty
             FilterEdit.Text = String.Empty
 
             ' Reads are split on carriage return. Only trimmed parts of exactly 13 characters are
-            ' queued, so fragments and blank parts are dropped.
+            ' queued. A shorter trailing part is kept and joined to the next read; other fragments
+            ' and blank parts are dropped.
             Dim parts() As String = values.Split(Chr(13))
             For i As Integer = 0 To parts.Length - 1
                 parts(i) = parts(i).Trim
                 If parts(i).Length = 13 Then
                     _BarkodList.Add(parts(i))
                     FilterEdit.Text += parts(i) + " "
+                ElseIf i = parts.Length - 1 AndAlso parts(i).Length > 0 AndAlso parts(i).Length < 13 Then
+                    _SerialRemainder = parts(i)
                 End If
 
             Next
