@@ -51,7 +51,7 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents SaveButton As DevExpress.XtraEditors.SimpleButton
 
     ''' <summary>
-    ''' Any exception is swallowed, so closing goes on unless e.Cancel was already set.
+    ''' Any exception is shown to the user and keeps the form open.
     ''' </summary>
     Private Sub ConfirmFormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
@@ -81,6 +81,8 @@ Partial Public NotInheritable Class MainForm2
                 End If
             End If
         Catch ex As Exception
+            e.Cancel = True
+            XtraMessageBox.Show(ex.Message, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
         End Try
     End Sub
 
