@@ -60,6 +60,8 @@ Partial Public NotInheritable Class MainForm2
                             If AutoRefreshReport Then RefreshReport()
                         End If
 
+                    Else
+                        Return False
                     End If
 
 
@@ -70,6 +72,8 @@ Partial Public NotInheritable Class MainForm2
                     If SaveButton IsNot Nothing Then SaveButton.Enabled = True
                 End Try
 
+            Else
+                Return False
             End If
 
             Return True
