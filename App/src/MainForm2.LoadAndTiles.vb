@@ -24,7 +24,7 @@ Partial Public NotInheritable Class MainForm2
         Try
             _buttonPanel = GetPanelByMode(CByte(_attributeMode))
             _buttonPanel.SuspendLayout()
-            If _groupMode = 7 Then
+            If _attributeMode = 7 Then
                 RebuildButtons2()
             Else
                 _buttonPanel.SuspendLayout()
@@ -36,27 +36,33 @@ Partial Public NotInheritable Class MainForm2
                 ' Each attribute value of the listed products becomes one button that calls
                 ' ResetSelection when clicked. Its top and bottom labels are picked per product
                 ' id.
-                Dim dispid As String = String.Format("('{0}')", _productIds.Replace(";"c, ","c))
+                Dim dispid As String = String.Format("('{0}')", _productIds.Replace(";", "','"))
                 ' IsDirty picks the SQL Server reader. Otherwise the query runs over the OLE DB
                 ' connection, and the buttons are built the same way.
                 If DataAccess.IsDirty Then
                     DataAccess.ControlTypeName = "select id, product_id, value_name as name, value_code from ecommerce_product_attribute_values where status = 1 and product_id in " & dispid & ";"
                     Dim dr1 As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                    If dr1.HasRows Then
-                        Do While dr1.Read
-                            ProcessingState.AddButton(_buttonPanel, FormatAmount(CStr(dr1("id")), DecimalPlaces, CDec(dr1("value_code"))), CStr(dr1("name")), TileSize, TileWidth, TileHeight, AddressOf ResetSelection, AllowEdit, TileStyle, PickLabel(CInt(dr1("product_id")), TileTopText), PickLabel(CInt(dr1("product_id")), TileBottomText), String.Empty, 7, Nothing)
-                        Loop
-                    End If
-                    dr1.Close() : dr1 = Nothing
+                    Try
+                        If dr1.HasRows Then
+                            Do While dr1.Read
+                                ProcessingState.AddButton(_buttonPanel, FormatAmount(CStr(dr1("id")), DecimalPlaces, CDec(dr1("value_code"))), CStr(dr1("name")), TileSize, TileWidth, TileHeight, AddressOf ResetSelection, AllowEdit, TileStyle, PickLabel(CInt(dr1("product_id")), TileTopText), PickLabel(CInt(dr1("product_id")), TileBottomText), String.Empty, 7, Nothing)
+                            Loop
+                        End If
+                    Finally
+                        dr1.Close() : dr1 = Nothing
+                    End Try
                 Else
                     DataAccess.ControlTypeName = "select id, product_id, value_name as name, value_code from ecommerce_product_attribute_value where status = 1 and product_id in " & dispid & ";"
                     Dim dr2 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                    If dr2.HasRows Then
-                        Do While dr2.Read
-                            ProcessingState.AddButton(_buttonPanel, FormatAmount(CStr(dr2("id")), DecimalPlaces, CDec(dr2("value_code"))), CStr(dr2("name")), TileSize, TileWidth, TileHeight, AddressOf ResetSelection, AllowEdit, TileStyle, PickLabel(CInt(dr2("product_id")), TileTopText), PickLabel(CInt(dr2("product_id")), TileBottomText), String.Empty, 7, Nothing)
-                        Loop
-                    End If
-                    dr2.Close() : dr2 = Nothing
+                    Try
+                        If dr2.HasRows Then
+                            Do While dr2.Read
+                                ProcessingState.AddButton(_buttonPanel, FormatAmount(CStr(dr2("id")), DecimalPlaces, CDec(dr2("value_code"))), CStr(dr2("name")), TileSize, TileWidth, TileHeight, AddressOf ResetSelection, AllowEdit, TileStyle, PickLabel(CInt(dr2("product_id")), TileTopText), PickLabel(CInt(dr2("product_id")), TileBottomText), String.Empty, 7, Nothing)
+                            Loop
+                        End If
+                    Finally
+                        dr2.Close() : dr2 = Nothing
+                    End Try
                 End If
             End If
         Catch ex As Exception
@@ -105,22 +111,28 @@ Partial Public NotInheritable Class MainForm2
 
                 If DataAccess.IsDirty Then
                     Dim dr1 As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                    If dr1.HasRows Then
-                        Do While dr1.Read
-                            ' Each group button opens the detail form when clicked. The trimmed
-                            ' class web_id is passed along as its extra text.
-                            ProcessingState.AddButton(_buttonPanel, CStr(dr1("id")), CStr(dr1("name")), TileSize, TileWidth, TileHeight, AddressOf OpenDetailForm, AllowEdit, TileStyle, TileTopText, TileBottomText, CStr(dr1("websitegroup")), 7, Nothing)
-                        Loop
-                    End If
-                    dr1.Close() : dr1 = Nothing
+                    Try
+                        If dr1.HasRows Then
+                            Do While dr1.Read
+                                ' Each group button opens the detail form when clicked. The trimmed
+                                ' class web_id is passed along as its extra text.
+                                ProcessingState.AddButton(_buttonPanel, CStr(dr1("id")), CStr(dr1("name")), TileSize, TileWidth, TileHeight, AddressOf OpenDetailForm, AllowEdit, TileStyle, TileTopText, TileBottomText, CStr(dr1("websitegroup")), 7, Nothing)
+                            Loop
+                        End If
+                    Finally
+                        dr1.Close() : dr1 = Nothing
+                    End Try
                 Else
                     Dim dr2 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                    If dr2.HasRows Then
-                        Do While dr2.Read
-                            ProcessingState.AddButton(_buttonPanel, CStr(dr2("id")), CStr(dr2("name")), TileSize, TileWidth, TileHeight, AddressOf OpenDetailForm, AllowEdit, TileStyle, TileTopText, TileBottomText, CStr(dr2("websitegroup")), 7, Nothing)
-                        Loop
-                    End If
-                    dr2.Close() : dr2 = Nothing
+                    Try
+                        If dr2.HasRows Then
+                            Do While dr2.Read
+                                ProcessingState.AddButton(_buttonPanel, CStr(dr2("id")), CStr(dr2("name")), TileSize, TileWidth, TileHeight, AddressOf OpenDetailForm, AllowEdit, TileStyle, TileTopText, TileBottomText, CStr(dr2("websitegroup")), 7, Nothing)
+                            Loop
+                        End If
+                    Finally
+                        dr2.Close() : dr2 = Nothing
+                    End Try
                 End If
 
             End If
@@ -144,9 +156,11 @@ Partial Public NotInheritable Class MainForm2
                     ss.Show()
                 End If
             Catch ex As Exception
+                XtraMessageBox.Show("Komuniste ne nderua :" & ex.Message.ToString, TranslationModule.Translate("MENYJA KRYESORE"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
             End Try
-            ' Errors while opening the list are swallowed, and the results page is still shown in
-            ' mode 7.
+            ' Errors while opening the list are reported, and then the results page is not shown
+            ' in mode 7.
             If _groupMode = 7 Then SetResultsPageVisible(True)
         Catch ex As Exception
         End Try
