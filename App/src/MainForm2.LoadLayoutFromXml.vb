@@ -89,10 +89,10 @@ Partial Public NotInheritable Class MainForm2
                 If ProcessingState.SecondaryRecord.FormReferenceId = 0 Then
                     SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show(TranslationModule.Translate("ثبت فاکتور فروش برای این فرم ممکن نیست"), TranslationModule.Translate("توجه"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    ' Close does not leave this method. Every step below still runs against the
-                    ' closing form, including the option, filter and partner queries and any
-                    ' further message boxes they raise.
+                    ' Close does not leave this method, so Return ends the load here; only the
+                    ' Finally block still runs.
                     Close()
+                    Return
                 Else
                     '--- فرآیند عادی برای فاکتور فروشی که در بانک فاکتور موقت وجود دارد
                     LoadRecordDetails(ProcessingState.SecondaryRecord.FormReferenceId, True, False)
@@ -154,6 +154,7 @@ Partial Public NotInheritable Class MainForm2
                     ' branches.
                     If DataAccess.IsDirty = True Then
                         Dim sqlReader As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, CachedText, True)
+                        Try
                         If sqlReader.HasRows = True Then
                             sqlReader.Read()
                             ' A DBNull or non-convertible column throws here and lands in the
@@ -170,10 +171,13 @@ Partial Public NotInheritable Class MainForm2
                             ' branch returns the same way.
                             Return
                         End If
+                        Finally
                         sqlReader.Close()
+                        End Try
                         sqlReader = Nothing
                     Else
                         Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, CachedText, True)
+                        Try
                         If oleReader.HasRows = True Then
                             oleReader.Read()
                             ProcessingState.SecondaryRecord.IsDependentCover = CType(oleReader("boolLastItem"), Boolean)
@@ -182,7 +186,9 @@ Partial Public NotInheritable Class MainForm2
                             XtraMessageBox.Show(TranslationModule.Translate("اطلاعات شراکت برای این فرم درسیستم موجود نیست"), TranslationModule.Translate("توجه"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             Return
                         End If
+                        Finally
                         oleReader.Close()
+                        End Try
                         oleReader = Nothing
                     End If
                 Catch ex As Exception
@@ -1374,16 +1380,17 @@ Partial Public NotInheritable Class MainForm2
                     IsFixed = Boolean.Parse(settingsRoot.Element("IsFix").Value)
                 Catch
                 End Try
-                ' This read has no Try of its own. A missing ShowPriceWareHouse element, or text
-                ' other than True or False, throws straight to the outer handler. Nothing read
-                ' after it is then applied: not the edit field widths, heights or fonts, the
-                ' separator character, or the registry-backed user values at the end.
+                ' A missing ShowPriceWareHouse element, or text other than True or False, leaves
+                ' PriceSourceCaption as it was, and loading continues.
+                Try
                 If Boolean.Parse(settingsRoot.Element("ShowPriceWareHouse").Value) Then
                     '--- اگر قیمت فروش انبار را نشان بده
                     PriceSourceCaption = "استفاده از قیمت فروش پیشفرض"
                 Else
                     PriceSourceCaption = "استفاده از قیمت تمام شده کالا"
                 End If
+                Catch
+                End Try
                 Try
                     SearchEditWidth = Integer.Parse(settingsRoot.Element("txtWareHousewidth").Value)
                 Catch
@@ -1836,11 +1843,11 @@ Partial Public NotInheritable Class MainForm2
                 Catch
                 End Try
                 Try
-                    ' Every '.' is turned into ',' before Convert.ToDecimal parses with the
-                    ' current culture; "1.5" reaches the parser as "1,5". Unlike the other reads,
+                    ' Every ',' is turned into '.' before Convert.ToDecimal parses with the
+                    ' invariant culture; "1.5" and "1,5" both give 1.5. Unlike the other reads,
                     ' a failure here sets DefaultAmount to 0 instead of keeping its previous
                     ' value.
-                    DefaultAmount = Convert.ToDecimal(settingsRoot.Element("ScaleFactor").Value.ToString.Replace("."c, ","c))
+                    DefaultAmount = Convert.ToDecimal(settingsRoot.Element("ScaleFactor").Value.ToString.Replace(","c, "."c), System.Globalization.CultureInfo.InvariantCulture)
                 Catch
                     DefaultAmount = 0
                 End Try
