@@ -549,8 +549,8 @@ Partial Public NotInheritable Class MainForm2
 
     Private Sub ReloadItemsPanel()
 
-        Dim adaptorsql As SqlDataReader
-        Dim adaptor As OleDbDataReader
+        Dim adaptorsql As SqlDataReader = Nothing
+        Dim adaptor As OleDbDataReader = Nothing
 
         ' The check runs before anything is cleared, so a missing value leaves the current buttons
         ' on screen.
@@ -600,20 +600,23 @@ Partial Public NotInheritable Class MainForm2
                     ' once per button.
                     _buttonPanel.SuspendLayout()
 
+                    Try
                     While adaptorsql.Read
 
                         ' The same integer column picks both labels, so a row always shows a
                         ' matching primary and secondary label.
                         ProcessingState.AddButton(_buttonPanel, FormatAmount(CStr(adaptorsql.Item(CallerVerifier.GetString2(-1144123753))), PriceFormat, CDec(adaptorsql.Item(CallerVerifier.GetString2(-1144232649)))), CStr(adaptorsql.Item(CallerVerifier.GetString2(-1144101327))), TileFontSize, TileWidth, TileHeight, AddressOf ResetSelection, AllowEdit, TileStyle, PickLabel(CInt(adaptorsql.Item(CallerVerifier.GetString2(-1144937834))), PrimaryLabel), PickLabel(CInt(adaptorsql.Item(CallerVerifier.GetString2(-1144937834))), SecondaryLabel), String.Empty, 7, Nothing)
                     End While
-
+                    Finally
 
                     _buttonPanel.ResumeLayout()
+                    End Try
 
                 End If
 
-                ' The reader is closed only after all rows are read. A conversion error on a
-                ' DBNull field jumps to Catch, and the buttons added so far remain.
+                ' The reader is closed here after all rows are read, or in Finally on error. A
+                ' conversion error on a DBNull field jumps to Catch, and the buttons added so far
+                ' remain.
                 adaptorsql.Close()
                 adaptorsql = Nothing
 
@@ -625,13 +628,15 @@ Partial Public NotInheritable Class MainForm2
 
                     _buttonPanel.SuspendLayout()
 
+                    Try
                     While adaptor.Read
 
                         ProcessingState.AddButton(_buttonPanel, FormatAmount(CStr(adaptor.Item(CallerVerifier.GetString2(-1144123753))), PriceFormat, CDec(adaptor.Item(CallerVerifier.GetString2(-1144232649)))), CStr(adaptor.Item(CallerVerifier.GetString2(-1144101327))), TileFontSize, TileWidth, TileHeight, AddressOf ResetSelection, AllowEdit, TileStyle, PickLabel(CInt(adaptor.Item(CallerVerifier.GetString2(-1144937834))), PrimaryLabel), PickLabel(CInt(adaptor.Item(CallerVerifier.GetString2(-1144937834))), SecondaryLabel), String.Empty, 7, Nothing)
                     End While
-
+                    Finally
 
                     _buttonPanel.ResumeLayout()
+                    End Try
 
                 End If
 
@@ -647,6 +652,9 @@ Partial Public NotInheritable Class MainForm2
             XtraMessageBox.Show(CallerVerifier.GetString2(-1143065026) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         Finally
+
+            If adaptorsql IsNot Nothing Then adaptorsql.Close()
+            If adaptor IsNot Nothing Then adaptor.Close()
 
             If _viewMode = 7 Then
                 SetResultsPageVisible(False)
