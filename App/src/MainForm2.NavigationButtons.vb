@@ -373,6 +373,7 @@ Partial Public NotInheritable Class MainForm2
                     DataAccess.ControlTypeName = String.Format(CallerVerifier.GetString2(-1143063278), DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143060706), CallerVerifier.GetString2(-1144100244)), IIf(UseGroupQuery, CallerVerifier.GetString2(-1144231981), CallerVerifier.GetString2(-1144232469)), Btn.Tag)
                     If DataAccess.IsDirty Then
                         Dim sqlReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
+                        Try
                         If sqlReader.HasRows Then
                             _buttonPanel.SuspendLayout()
                             While sqlReader.Read
@@ -384,10 +385,13 @@ Partial Public NotInheritable Class MainForm2
                             End While
                             _buttonPanel.ResumeLayout()
                         End If
+                        Finally
                         sqlReader.Close()
+                        End Try
                         sqlReader = Nothing
                     Else
                         Dim oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+                        Try
                         If oleReader.HasRows Then
                             _buttonPanel.SuspendLayout()
                             While oleReader.Read
@@ -395,7 +399,9 @@ Partial Public NotInheritable Class MainForm2
                             End While
                             _buttonPanel.ResumeLayout()
                         End If
+                        Finally
                         oleReader.Close()
+                        End Try
                         oleReader = Nothing
                     End If
 
@@ -406,6 +412,7 @@ Partial Public NotInheritable Class MainForm2
                     DataAccess.ControlTypeName = String.Format(CallerVerifier.GetString2(-1143062554), DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143060706), CallerVerifier.GetString2(-1144100244)), IIf(UseGroupQuery, CallerVerifier.GetString2(-1144231981), CallerVerifier.GetString2(-1144232469)), Btn.Tag)
                     If DataAccess.IsDirty Then
                         Dim sqlReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
+                        Try
                         If sqlReader.HasRows Then
                             _buttonPanel.SuspendLayout()
                             While sqlReader.Read
@@ -413,10 +420,13 @@ Partial Public NotInheritable Class MainForm2
                             End While
                             _buttonPanel.ResumeLayout()
                         End If
+                        Finally
                         sqlReader.Close()
+                        End Try
                         sqlReader = Nothing
                     Else
                         Dim oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+                        Try
                         If oleReader.HasRows Then
                             _buttonPanel.SuspendLayout()
                             While oleReader.Read
@@ -424,7 +434,9 @@ Partial Public NotInheritable Class MainForm2
                             End While
                             _buttonPanel.ResumeLayout()
                         End If
+                        Finally
                         oleReader.Close()
+                        End Try
                         oleReader = Nothing
                     End If
                 End If
