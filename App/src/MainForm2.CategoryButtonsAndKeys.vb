@@ -82,7 +82,7 @@ Partial Public NotInheritable Class MainForm2
                     ProcessingState.AddButton(_buttonPanel, CStr(o1("ItemName")), CStr(o1("ProductID")), CategoryTextSize, CategoryWidth, CategoryHeight, New EventHandler(AddressOf LoadSubcategoryButtons), CanSelect, _categoryImageKey, GroupName, _categoryTooltip, String.Empty, CategoryButtonStyle, Nothing)
                 Next
 
-                DataAccess.BaseUrl = String.Format("SELECT ProductID,ItemCode,ItemName,ItemPics from itemClassification where CategoryID='{0}' ORDER BY UrutanID DESC", DataAccess.BuildQualifiedPath("Product", "CategoryID"), Convert.ToString(TryCast(sbutton, Control).Tag).Replace("'", "''"))
+                DataAccess.BaseUrl = String.Format("SELECT ProductID,ItemCode,ItemName,ItemPics from itemClassification where CategoryID='{1}' ORDER BY UrutanID DESC", DataAccess.BuildQualifiedPath("Product", "CategoryID"), Convert.ToString(TryCast(sbutton, Control).Tag).Replace("'", "''"))
                 ItemTable = DataAccess2.FillDataTable(DataAccess.BaseUrl, "createProduk")
                 ' An empty product list returns without a message, because subcategory buttons may
                 ' already fill the panel.
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class MainForm2
 
             Else
 
-                DataAccess.BaseUrl = String.Format("SELECT * from itemproduct where CategoryID='{0}' ORDER BY UrutanID DESC", DataAccess.BuildQualifiedPath("Product", "CategoryID"), Convert.ToString(TryCast(sbutton, Control).Tag).Replace("'", "''"))
+                DataAccess.BaseUrl = String.Format("SELECT * from itemproduct where CategoryID='{1}' ORDER BY UrutanID DESC", DataAccess.BuildQualifiedPath("Product", "CategoryID"), Convert.ToString(TryCast(sbutton, Control).Tag).Replace("'", "''"))
                 ItemTable = DataAccess2.FillDataTable(DataAccess.BaseUrl, "createProduk")
                 If ItemTable Is Nothing OrElse ItemTable.Rows.Count = 0 Then
                     XtraMessageBox.Show(String.Format("Produk dalam kategori {0} belum tersedia,tunggu proses sinkronisasi", sbutton.Text), "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class MainForm2
                 _buttonPanel.ResumeLayout()
             End If
 
-            DataAccess.BaseUrl = String.Format("SELECT * from itemproduct where CategoryID='{0}' ORDER BY UrutanID DESC", DataAccess.BuildQualifiedPath("Product", "CategoryID"), Convert.ToString(TryCast(sbutton, Control).Tag).Replace("'", "''"))
+            DataAccess.BaseUrl = String.Format("SELECT * from itemproduct where CategoryID='{1}' ORDER BY UrutanID DESC", DataAccess.BuildQualifiedPath("Product", "CategoryID"), Convert.ToString(TryCast(sbutton, Control).Tag).Replace("'", "''"))
             ItemTable = DataAccess2.FillDataTable(DataAccess.BaseUrl, "createProductGroup")
             If ItemTable Is Nothing OrElse ItemTable.Rows.Count = 0 Then
                 XtraMessageBox.Show(String.Format("Produk dalam kategori {0} belum tersedia,tunggu proses sinkronisasi123", sbutton.Text), "Informasi", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -219,11 +219,6 @@ Partial Public NotInheritable Class MainForm2
         Try
             Dim countNo = -1
 
-            If CStr(FormLauncher.CodeChars(0)) = "Penjualan" Then
-                XtraMessageBox.Show(TranslationModule.Translate("Produk ini untuk Catatan bukan untuk Penjualan"), TranslationModule.Translate("Informasi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return
-            End If
-
             ' Stops before touching the grid when no price sector is chosen.
             If currentSectorId = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("Pilih Sektor Harga "), TranslationModule.Translate("Informasi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -292,7 +287,7 @@ Partial Public NotInheritable Class MainForm2
 
             ElseIf e.KeyCode = Keys.F2 And e.Alt Then
                 OpenExportDialog()
-            ElseIf SeparatorChar.ToString.Length > 0 Then
+            ElseIf SeparatorChar.ToString.Length > 0 AndAlso (e.Control And e.KeyCode = Asc(SeparatorChar)) Then
 
                 ' The key code is compared with the character code of SeparatorChar. This matches
                 ' letters only in upper case: "S" is 83, which is Keys.S, but "s" is 115, which is
