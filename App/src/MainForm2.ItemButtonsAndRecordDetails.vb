@@ -83,8 +83,8 @@ Partial Public NotInheritable Class MainForm2
                 ' query fails.
                 SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
-                ' Errors inside this block are absorbed by its Catch, so the outer message box
-                ' reports only failures from preparing the panel.
+                ' Errors inside this block are passed on once the wait form is closed, so the outer
+                ' message box reports them.
                 Try
                     DataAccess.ControlTypeName = "Select ano.id,anl.nume as NumeAnaf,anl.cantitate AS Cantitate,anl.cantitate2 AS Cantitate2,anl.simbol,colva.id as id_categorie,colva.Nume as DenumireCategorie,anl.id as idAbo,anl.Observ as Observatii From " & DataAccess.DefaultBackgroundPath & "." & DataAccess.DefaultBackgroundPath & "abo_nomcos_contracte ano Inner join " & DataAccess.DefaultBackgroundPath & "." & DataAccess.DefaultBackgroundPath & " " & DataAccess.BuildQualifiedPath("ana_nom_anal_pachet anl On ano.id_anl=anl.Id", "anl") & " " & DataAccess.DefaultBackgroundPath & "." & DataAccess.DefaultBackgroundPath & " " & DataAccess.BuildQualifiedPath("Inner Join col_varste colva On anl.id_colva=colva.id", "anl") & " Where ano.id_tip_anx=21 and id_aba=" & ProcessingState.PrimaryRecord.RecordId & " '"
 
@@ -92,32 +92,39 @@ Partial Public NotInheritable Class MainForm2
                     ' OleDb. Both loops must stay alike in columns and handler.
                     If DataAccess.IsDirty Then
                         Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                        If reader.HasRows Then
-                            _buttonPanel.SuspendLayout()
-                            Do While reader.Read
-                                ' Column 1 supplies the caption and the column named by
-                                ' CaretPrefix the other value. OnPickItemClick later reads the
-                                ' button's Tag as the user id.
-                                ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnPickItemClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
-                            Loop
-                            _buttonPanel.ResumeLayout()
-                        End If
-                        reader.Close()
+                        Try
+                            If reader.HasRows Then
+                                _buttonPanel.SuspendLayout()
+                                Do While reader.Read
+                                    ' Column 1 supplies the caption and the column named by
+                                    ' CaretPrefix the other value. OnPickItemClick later reads the
+                                    ' button's Tag as the user id.
+                                    ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnPickItemClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
+                                Loop
+                                _buttonPanel.ResumeLayout()
+                            End If
+                        Finally
+                            reader.Close()
+                        End Try
                         reader = Nothing
                     Else
                         Dim reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                        If reader.HasRows Then
-                            _buttonPanel.SuspendLayout()
-                            Do While reader.Read
-                                ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnPickItemClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
-                            Loop
-                            _buttonPanel.ResumeLayout()
-                        End If
-                        reader.Close()
+                        Try
+                            If reader.HasRows Then
+                                _buttonPanel.SuspendLayout()
+                                Do While reader.Read
+                                    ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnPickItemClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
+                                Loop
+                                _buttonPanel.ResumeLayout()
+                            End If
+                        Finally
+                            reader.Close()
+                        End Try
                         reader = Nothing
                     End If
 
-                Catch
+                Catch ex As Exception
+                    Throw
                 Finally
                     SplashScreenManager.CloseForm(False)
                 End Try
@@ -168,31 +175,37 @@ Partial Public NotInheritable Class MainForm2
                     If PaddingValue > 0 Then
                         ' The count always goes through DataAccess2, whichever provider loads the
                         ' list.
-                        total = DataAccess2.ExecuteScalarInt("Select count(*) From Produse" & DataAccess.AppDataFolderName)
+                        total = DataAccess2.ExecuteScalarInt("Select count(*) from ana_nomen ana Where is_active=1 And categ_ana='Rom' And Exists(Select 1 From ana_nom_anal_pachet anl Where anl.id_anal=ana.Id AND id_anal IS NOT NULL) " & DataAccess.AppDataFolderName)
                     End If
                     DataAccess.ControlTypeName = "Select" & If(PaddingValue = 0, String.Empty, " Top " & CStr(PaddingValue)) & " ana.Id, " & MainMenuHelper.BuildDisplayText("ana.denumire", "Denumire", MainMenuHelper.FeatureOneEnabled, String.Empty) & " from ana_nomen ana Where is_active=1 And categ_ana='Rom' And Exists(Select 1 From ana_nom_anal_pachet anl Where anl.id_anal=ana.Id AND id_anal IS NOT NULL) " & DataAccess.AppDataFolderName & " Order By ana.denumire"
 
                     If DataAccess.IsDirty Then
                         Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                        If reader.HasRows Then
-                            _buttonPanel.SuspendLayout()
-                            Do While reader.Read
-                                ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnSelectItemByIdClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
-                            Loop
-                            _buttonPanel.ResumeLayout()
-                        End If
-                        reader.Close()
+                        Try
+                            If reader.HasRows Then
+                                _buttonPanel.SuspendLayout()
+                                Do While reader.Read
+                                    ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnSelectItemByIdClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
+                                Loop
+                                _buttonPanel.ResumeLayout()
+                            End If
+                        Finally
+                            reader.Close()
+                        End Try
                         reader = Nothing
                     Else
                         Dim reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                        If reader.HasRows Then
-                            _buttonPanel.SuspendLayout()
-                            Do While reader.Read
-                                ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnSelectItemByIdClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
-                            Loop
-                            _buttonPanel.ResumeLayout()
-                        End If
-                        reader.Close()
+                        Try
+                            If reader.HasRows Then
+                                _buttonPanel.SuspendLayout()
+                                Do While reader.Read
+                                    ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnSelectItemByIdClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
+                                Loop
+                                _buttonPanel.ResumeLayout()
+                            End If
+                        Finally
+                            reader.Close()
+                        End Try
                         reader = Nothing
                     End If
                     ' For example, PaddingValue 50 and 120 products gives "Prezentate 50 produse
@@ -200,7 +213,8 @@ Partial Public NotInheritable Class MainForm2
                     If total > PaddingValue And PaddingValue > 0 Then
                         GridHelper.ShowAlertIfOptionEnabled(String.Format(TranslationModule.Translate("Prezentate {0} produse din totalul de {1} produse."), PaddingValue, total), 15000)
                     End If
-                Catch
+                Catch ex As Exception
+                    Throw
                 Finally
                     SplashScreenManager.CloseForm(False)
                 End Try
@@ -265,6 +279,9 @@ Partial Public NotInheritable Class MainForm2
                         End If
                         If UserButton IsNot Nothing Then UserButton.Text = CStr(reader("nrab"))
                     Catch
+                        CountFinal = 0
+                        ProcessingState.PrimaryRecord.UserId = 0
+                        If UserButton IsNot Nothing Then UserButton.Text = String.Empty
                         GridHelper.ShowTimedAlert(TranslationModule.Translate("Eroare in structura create abonaent !"), 10000)
                     End Try
                 Else
@@ -282,6 +299,7 @@ Partial Public NotInheritable Class MainForm2
                     ProcessingState.PrimaryRecord.UserId = 0
                     CountFinal = 0
                     XtraMessageBox.Show(TranslationModule.Translate("Nu exista abonament parinte !"), TranslationModule.Translate(cNumeProgram), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    reader.Close()
                     Return
                 End If
                 reader.Close()
@@ -316,6 +334,9 @@ Partial Public NotInheritable Class MainForm2
                         End If
                         If UserButton IsNot Nothing Then UserButton.Text = CStr(oleReader("nrab"))
                     Catch
+                        CountFinal = 0
+                        ProcessingState.PrimaryRecord.UserId = 0
+                        If UserButton IsNot Nothing Then UserButton.Text = String.Empty
                         GridHelper.ShowTimedAlert(TranslationModule.Translate("Eroare in structura create abonaent !"), 10000)
                     End Try
 
@@ -331,6 +352,7 @@ Partial Public NotInheritable Class MainForm2
                     ProcessingState.PrimaryRecord.UserId = 0
                     CountFinal = 0
                     XtraMessageBox.Show(TranslationModule.Translate("Nu exista abonament parinte !"), TranslationModule.Translate(cNumeProgram), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    oleReader.Close()
                     Return
                 End If
                 oleReader.Close()
@@ -436,25 +458,31 @@ Partial Public NotInheritable Class MainForm2
                 DataAccess.ControlTypeName = "Select*From col_varste where Id<>1 " & IIf(AdultCategories, colva_adult, col_varste_pedi) & " Order By Nume"
                 If DataAccess.IsDirty Then
                     Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                    If reader.HasRows Then
-                        _buttonPanel.SuspendLayout()
-                        Do While reader.Read
-                            ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnSaveViewModeClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
-                        Loop
-                        _buttonPanel.ResumeLayout()
-                    End If
-                    reader.Close()
+                    Try
+                        If reader.HasRows Then
+                            _buttonPanel.SuspendLayout()
+                            Do While reader.Read
+                                ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnSaveViewModeClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
+                            Loop
+                            _buttonPanel.ResumeLayout()
+                        End If
+                    Finally
+                        reader.Close()
+                    End Try
                     reader = Nothing
                 Else
                     Dim reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                    If reader.HasRows Then
-                        _buttonPanel.SuspendLayout()
-                        Do While reader.Read
-                            ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnSaveViewModeClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
-                        Loop
-                        _buttonPanel.ResumeLayout()
-                    End If
-                    reader.Close()
+                    Try
+                        If reader.HasRows Then
+                            _buttonPanel.SuspendLayout()
+                            Do While reader.Read
+                                ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnSaveViewModeClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
+                            Loop
+                            _buttonPanel.ResumeLayout()
+                        End If
+                    Finally
+                        reader.Close()
+                    End Try
                     reader = Nothing
                 End If
             End If
@@ -503,25 +531,31 @@ Partial Public NotInheritable Class MainForm2
             DataAccess.ControlTypeName = "select*from colectiv"
             If DataAccess.IsDirty Then
                 Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                If reader.HasRows Then
-                    _buttonPanel.SuspendLayout()
-                    Do While reader.Read
-                        ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnApplyTagToCellClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
-                    Loop
-                    _buttonPanel.ResumeLayout()
-                End If
-                reader.Close()
+                Try
+                    If reader.HasRows Then
+                        _buttonPanel.SuspendLayout()
+                        Do While reader.Read
+                            ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnApplyTagToCellClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
+                        Loop
+                        _buttonPanel.ResumeLayout()
+                    End If
+                Finally
+                    reader.Close()
+                End Try
                 reader = Nothing
             Else
                 Dim reader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                If reader.HasRows Then
-                    _buttonPanel.SuspendLayout()
-                    Do While reader.Read
-                        ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnApplyTagToCellClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
-                    Loop
-                    _buttonPanel.ResumeLayout()
-                End If
-                reader.Close()
+                Try
+                    If reader.HasRows Then
+                        _buttonPanel.SuspendLayout()
+                        Do While reader.Read
+                            ProcessingState.AddButton(_buttonPanel, CStr(reader(1)), CStr(reader(CaretPrefix)), ButtonWidth, ButtonHeight, ButtonSpacing, New EventHandler(AddressOf OnApplyTagToCellClick), _showIcons, ButtonImageKey, ButtonTooltip, ButtonGroupName, String.Empty, 7, Nothing)
+                        Loop
+                        _buttonPanel.ResumeLayout()
+                    End If
+                Finally
+                    reader.Close()
+                End Try
                 reader = Nothing
             End If
         Catch ex As Exception
