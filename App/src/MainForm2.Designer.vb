@@ -560,7 +560,7 @@ Partial Public NotInheritable Class MainForm2
         Me.PathEdit.Properties.Appearance.Options.UseForeColor = True
         Me.PathEdit.Properties.Appearance.Options.UseTextOptions = True
         Me.PathEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
-        Me.PathEdit.Properties.Mask.EditMask = "currentDateTime: {0}"
+        Me.PathEdit.Properties.Mask.EditMask = "n2"
         Me.PathEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
         Me.PathEdit.Properties.Mask.UseMaskAsDisplayFormat = True
         Me.PathEdit.Properties.ReadOnly = True
