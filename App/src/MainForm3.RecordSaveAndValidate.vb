@@ -80,7 +80,7 @@ Partial Public NotInheritable Class MainForm3
     ''' </summary>
     Private Sub LoadRecord()
 
-        Dim reader As SqlDataReader
+        Dim reader As SqlDataReader = Nothing
         Try
             Dim firstParameters = New List(Of SqlParameter) From {
             New SqlParameter With {.ParameterName = CallerVerifier.GetString2(-1144165905), .DbType = DbType.AnsiStringFixedLength, .Size = 7, .Value = _cacheContent}
@@ -118,8 +118,8 @@ Partial Public NotInheritable Class MainForm3
                     RadioGroup1.EditValue = Convert.ToByte(0)
                 End If
 
-                reader.Close()
             End If
+            reader.Close()
             ' Each row of this result carries one power-of-two flag from 1 to 256. It ticks the
             ' matching checkbox and puts the row's amount in that flag's box. For example, a row
             ' with flag 16 ticks CheckEdit7 and fills TextEdit24. Rows with any other flag value
@@ -167,6 +167,7 @@ Partial Public NotInheritable Class MainForm3
 
         Catch
         Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
             ' Runs in Finally so the grid loads even when the record or its amounts fail to load.
             LoadGridData()
         End Try
