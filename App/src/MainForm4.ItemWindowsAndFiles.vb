@@ -69,10 +69,11 @@ Partial Public NotInheritable Class MainForm4
 
     Private Sub ShowItemEditor(sender As Object, e As EventArgs)
         Try
-            ' Execution continues after this message, so the window below is still opened for a
-            ' row without an Id.
+            ' Execution stops after this message, so the window below is not opened for a row
+            ' without an Id.
             If AppHelper.IsNullOrEmptyValue(Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id"))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("No puede agregar más pagos a una OP"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
             ' A new window is created only when this call returns False.
             If FormLauncher.ActivateOwnedForm(Me, "posfecha") = False Then
@@ -94,6 +95,7 @@ Partial Public NotInheritable Class MainForm4
         Try
             If AppHelper.IsNullOrEmptyValue(Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id"))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("No puede agregar más pagos a una OP"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
             If FormLauncher.ActivateOwnedForm(Me, "posfecha") = False Then
                 ' This follows the same pattern as ShowItemEditor; only the window class differs.
@@ -110,6 +112,7 @@ Partial Public NotInheritable Class MainForm4
         Try
             If AppHelper.IsNullOrEmptyValue(Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id"))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("No puede agregar más pagos a una OP"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
             If FormLauncher.ActivateOwnedForm(Me, "posfecha") = False Then
                 Dim new_intijo As New RecordGridForm27("Id", Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id_Nom_Payroll_Out")), "Id", True, True, True, Nothing, Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id")))
@@ -125,6 +128,7 @@ Partial Public NotInheritable Class MainForm4
         Try
             If AppHelper.IsNullOrEmptyValue(Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id"))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("No puede agregar más pagos a una OP"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
             If FormLauncher.ActivateOwnedForm(Me, "posfecha") = False Then
                 Dim new_intijo As New RecordGridForm42("Id", Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id_Nom_Payroll_Out")), "Id", True, True, True, Nothing, Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id")))
@@ -140,6 +144,7 @@ Partial Public NotInheritable Class MainForm4
         Try
             If AppHelper.IsNullOrEmptyValue(Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id"))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("No puede agregar más pagos a una OP"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
             If FormLauncher.ActivateOwnedForm(Me, "posfecha") = False Then
                 ' Unlike the three handlers above, the first argument here is "Pagos_Nomina"
@@ -157,6 +162,7 @@ Partial Public NotInheritable Class MainForm4
         Try
             If AppHelper.IsNullOrEmptyValue(Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id"))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("No puede agregar más pagos a una OP"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
             If FormLauncher.ActivateOwnedForm(Me, "posfecha") = False Then
                 Dim new_intijo As New ProductSpecialForm("Pagos_Nomina", Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id_Nom_Payroll_Out")), "Id", True, True, True, Nothing, Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id")))
@@ -172,6 +178,7 @@ Partial Public NotInheritable Class MainForm4
         Try
             If AppHelper.IsNullOrEmptyValue(Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id"))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("No puede agregar más pagos a una OP"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
             If FormLauncher.ActivateOwnedForm(Me, "posfecha") = False Then
                 Dim new_intijo As New ProductDiscountForm("Pagos_Nomina", Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id_Nom_Payroll_Out")), "Id", True, True, True, Nothing, Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id")))
@@ -187,6 +194,7 @@ Partial Public NotInheritable Class MainForm4
         Try
             If AppHelper.IsNullOrEmptyValue(Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id"))) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("No puede agregar más pagos a una OP"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
             If FormLauncher.ActivateOwnedForm(Me, "posfecha") = False Then
                 Dim new_intijo As New RewardGridForm("Pagos_Nomina", Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id_Nom_Payroll_Out")), "Id", True, True, True, Nothing, Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item("Id")))
@@ -286,10 +294,9 @@ Partial Public NotInheritable Class MainForm4
 
     Private Sub OpenContainingFolder(sender As Object, e As EventArgs)
         Try
-            ' GetDirectoryName takes the folder of the file, so Explorer selects that folder
-            ' inside its parent, not the file itself. The quotes keep paths with spaces intact. An
-            ' empty path makes GetDirectoryName throw, and the error is ignored.
-            Process.Start("explorer.exe", String.Format("/n, /root, /select, ""{0}""", Path.GetDirectoryName(CStr(Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, "RutaArchivo")))))
+            ' Explorer opens the file's folder and selects the file itself. The quotes keep paths
+            ' with spaces intact. Any error is ignored.
+            Process.Start("explorer.exe", String.Format("/n, /select, ""{0}""", CStr(Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, "RutaArchivo"))))
         Catch ex As Exception
         End Try
     End Sub
@@ -331,6 +338,7 @@ Partial Public NotInheritable Class MainForm4
             If Me.GetShowPreviewItem.Checked Then
                 ' e.FocusedRowHandle is the newly focused row. The view's FocusedRowHandle is not
                 ' used here.
+                Dim imagen_anterior As Drawing.Image = TryCast(Me.GetImageEditItem.EditValue, Drawing.Image)
                 If Not AppHelper.IsNullOrEmptyValue(Me.MainGridView.GetRowCellValue(e.FocusedRowHandle, "RutaArchivo")) Then
                     ' Image.FromFile keeps the file open for as long as the image object lives. A
                     ' non-image file or a missing path throws, and the empty Catch leaves the
@@ -338,6 +346,9 @@ Partial Public NotInheritable Class MainForm4
                     Me.GetImageEditItem.EditValue = Drawing.Image.FromFile(Me.MainGridView.GetRowCellValue(e.FocusedRowHandle, "RutaArchivo"))
                 Else
                     Me.GetImageEditItem.EditValue = Nothing
+                End If
+                If imagen_anterior IsNot Nothing Then
+                    imagen_anterior.Dispose()
                 End If
             End If
         Catch ex As Exception
