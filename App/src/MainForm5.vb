@@ -116,6 +116,7 @@ Public NotInheritable Class MainForm5
             Dim dosyaYolu As String
             ' With no folders returned, the user is warned and the grid keeps its previous data
             ' source.
+            Try
             If reader.HasRows Then
                 While reader.Read()
                     ' Reassigned for every folder; a Nothing result just skips that folder.
@@ -144,7 +145,9 @@ Public NotInheritable Class MainForm5
                 XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate("UYARI"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
+            Finally
             reader.Close()
+            End Try
             reader = Nothing
             ' The extra file directly under the order folder is added only when it exists. It is
             ' numbered after the last folder file.
@@ -226,6 +229,7 @@ Public NotInheritable Class MainForm5
                 End If
             Else
                 reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, "", True)
+                Try
                 If reader.HasRows Then
                     While reader.Read()
                         If Not listeTumDegerler.Contains(CStr(reader(""))) Then
@@ -252,7 +256,9 @@ Public NotInheritable Class MainForm5
                     XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate("UYARI"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
+                Finally
                 reader.Close()
+                End Try
                 reader = Nothing
             End If
             ' The database named in the settings is appended as a last row, but only if it was not
