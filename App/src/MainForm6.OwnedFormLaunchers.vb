@@ -59,7 +59,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(form)
                 form.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
             ' CloseForm(False) does not throw when no wait form is open. That lets the same
             ' Finally serve paths that returned or failed before ShowForm ran.
@@ -75,7 +77,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(form)
                 form.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -125,7 +129,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(form)
                 form.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -209,13 +215,19 @@ Partial Public NotInheritable Class AppHost
 
     ''' <summary>
     ''' The window returned by AppHost is shown with this form as owner. No ActivateOwnedForm check
-    ''' is made, so the result of showing it again depends on what GetMainWindow returns.
+    ''' is made; when the window GetMainWindow returns is already visible it is brought forward.
     ''' </summary>
     Private Sub ShowExternalMainWindow(sender As Object, e As ItemClickEventArgs) Handles Button464.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            AppHost.AppHost.GetMainWindow().Show(Me)
-        Catch
+            If AppHost.AppHost.GetMainWindow().Visible Then
+                AppHost.AppHost.GetMainWindow().Activate()
+            Else
+                AppHost.AppHost.GetMainWindow().Show(Me)
+            End If
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -451,7 +463,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(AppHost.AppHost.GetChildForm())
                 AppHost.AppHost.GetChildForm().Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -497,7 +511,9 @@ Partial Public NotInheritable Class AppHost
                 ' share one caption.
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143618781)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message, Me.Text, System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -505,7 +521,7 @@ Partial Public NotInheritable Class AppHost
 
     ''' <summary>
     ''' This handler has no wait form and no Try block. An exception from GetWindowThree or Show
-    ''' goes to the caller instead of being discarded as in the other external-window handlers.
+    ''' goes to the caller instead of being caught as in the other external-window handlers.
     ''' </summary>
     Private Sub ShowExternalWindowThree(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem24.ItemClick
         AppHost.AppHost.GetWindowThree().Show(Me)
