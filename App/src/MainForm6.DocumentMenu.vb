@@ -113,14 +113,22 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
     Private Sub ShowCoqrWindow(sender As Object, e As ItemClickEventArgs) Handles Button485.ItemClick
-        ' There is no wait form, reuse check or Try here. Any exception from Show goes back to the
-        ' menu's click dispatch.
-        AppHost.coqr.Show(Me)
+        ' There is no wait form or Try here. A visible window is brought forward; otherwise any
+        ' exception from Show goes back to the menu's click dispatch.
+        If AppHost.coqr.Visible Then
+            AppHost.coqr.Activate()
+        Else
+            AppHost.coqr.Show(Me)
+        End If
     End Sub
     Private Sub ShowCowcWindow(sender As Object, e As ItemClickEventArgs) Handles Button486.ItemClick
-        ' This has the same bare Show(Me) as the handler above, with no wait form and no exception
-        ' handling.
-        AppHost.cowc.Show(Me)
+        ' This has the same visibility check and Show(Me) as the handler above, with no wait form
+        ' and no exception handling.
+        If AppHost.cowc.Visible Then
+            AppHost.cowc.Activate()
+        Else
+            AppHost.cowc.Show(Me)
+        End If
     End Sub
     Private Sub OpenContractDocument(sender As Object, e As ItemClickEventArgs) Handles Button487.ItemClick
         Try
