@@ -21,8 +21,8 @@ Partial Public NotInheritable Class AppHost
     ''' <summary>
     ''' Pattern shared by the launch handlers below. The wait panel is shown first so it covers
     ''' construction of the form. A new form is built only when ActivateOwnedForm returns False for
-    ''' the key. Finally closes the panel on every path, including when construction throws and the
-    ''' empty Catch drops the exception.
+    ''' the key. Finally closes the panel on every path. When construction throws, the Catch closes
+    ''' it first, so it cannot cover the message, and shows the exception message.
     ''' </summary>
     Private Sub OpenDocumentForm(sender As Object, e As ItemClickEventArgs) Handles Button516.ItemClick
         Try
@@ -34,7 +34,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -52,7 +54,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -79,7 +83,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -94,7 +100,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -108,10 +116,16 @@ Partial Public NotInheritable Class AppHost
     Private Sub ShowMainWindow(sender As Object, e As ItemClickEventArgs) Handles Button523.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ' No ActivateOwnedForm check here. The main window is shown with this form as owner on
-            ' every click.
-            AppHost.AppHost.MainWindow().Show(Me)
-        Catch
+            ' No ActivateOwnedForm check here. The main window is shown with this form as owner, or
+            ' brought forward when it is already visible.
+            If AppHost.AppHost.MainWindow().Visible Then
+                AppHost.AppHost.MainWindow().Activate()
+            Else
+                AppHost.AppHost.MainWindow().Show(Me)
+            End If
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -126,7 +140,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -141,7 +157,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -156,7 +174,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -171,7 +191,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -260,7 +282,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -275,7 +299,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -290,7 +316,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -357,7 +385,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -372,7 +402,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -387,7 +419,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -402,7 +436,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -417,7 +453,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -432,7 +470,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -447,7 +487,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -463,7 +505,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(AppHost.AppHost.CurrentChildForm())
                 AppHost.AppHost.CurrentChildForm().Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -478,7 +522,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -493,7 +539,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -508,7 +556,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -523,7 +573,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -538,7 +590,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -553,7 +607,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -568,7 +624,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -583,7 +641,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
@@ -598,7 +658,9 @@ Partial Public NotInheritable Class AppHost
                 AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Close Waiting Panel
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
