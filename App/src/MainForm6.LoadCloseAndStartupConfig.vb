@@ -40,6 +40,8 @@ Partial Public NotInheritable Class AppHost
                 dockPanel1.Show()
             End If
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -55,6 +57,8 @@ Partial Public NotInheritable Class AppHost
                 dockPanel1.Show()
             End If
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -196,7 +200,6 @@ Partial Public NotInheritable Class AppHost
                 Dim alertInfoMessage As New AlertInfo(TranslationModule.Translate(CallerVerifier.GetString2(-1143646703)), String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143646272)), mainByte, rowCount))
                 alertInfoMessage.Image = ImageResources.GetBitmap443()
                 RibbonAlerter43.Show(Me, alertInfoMessage)
-                RibbonAlerter43.Dispose()
             End If
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1143646341) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -475,7 +478,7 @@ Partial Public NotInheritable Class AppHost
             MainMenuHelper.UpdateMenuVisibility()
             ' The background image is applied only when a path is stored and the file exists. A
             ' stored path to a missing file shows an alert for 10000 ms instead.
-            If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144518067), String.Empty).ToString.Length > 0 Then
+            If DataAccess.SettingsKey IsNot Nothing AndAlso DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144518067), String.Empty).ToString.Length > 0 Then
                 If IO.File.Exists(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144518067), String.Empty)) Then
                     Me.BackgroundImage = System.Drawing.Image.FromFile(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144518067), String.Empty))
                     ' The stored integer is used as the image layout. A missing value falls back
@@ -533,7 +536,7 @@ Partial Public NotInheritable Class AppHost
             ' screen.
             SplashScreenManager.CloseForm(False)
             ' A missing value falls back to False (0), so the update runs only when 1 is stored.
-            If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143658426), False) = 1 Then
+            If DataAccess.SettingsKey IsNot Nothing AndAlso DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143658426), False) = 1 Then
                 RunUpdate(Nothing, Nothing)
             End If
         End Try
