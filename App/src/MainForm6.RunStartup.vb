@@ -618,6 +618,14 @@ Partial Public NotInheritable Class AppHost
 
             Catch ex As Exception
                 GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143666284)), 10000)
+                If rd68 IsNot Nothing Then
+                    rd68.Close()
+                    rd68 = Nothing
+                End If
+                If rd IsNot Nothing Then
+                    rd.Close()
+                    rd = Nothing
+                End If
 
             End Try
             ' A minimum of 2 is enforced even when the settings read above failed and TaxPrecision
