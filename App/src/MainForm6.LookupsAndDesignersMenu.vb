@@ -102,10 +102,12 @@ Partial Public NotInheritable Class AppHost
                 frm.Show()
             End If
         Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Runs on success, on reuse and on error, so the wait form never outlives the handler.
-            ' False means no exception if it is already closed. Exceptions above are discarded, so
-            ' a failed open shows nothing to the user.
+            ' False means no exception if it is already closed. Exceptions above are shown to the
+            ' user by the Catch.
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
