@@ -361,6 +361,7 @@ Partial Public NotInheritable Class AppHost
             Dim slotForm As New SaveSlotForm(False)
             Me.AddOwnedForm(slotForm)
             slotForm.ShowDialog()
+            slotForm.Dispose()
         Catch
         Finally
         End Try
