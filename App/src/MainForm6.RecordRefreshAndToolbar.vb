@@ -18,6 +18,7 @@ Partial Public NotInheritable Class AppHost
             ' One component instance is created here and reused for every file of every row.
             app = New ComApplication
             Dim reader = DataAccess2.ExecuteReaderOnDatabase(CallerVerifier.GetString2(-1144494760), MainMenuHelper.DatabaseName, DataAccess2.DefaultSetting)
+            Try
             If reader.HasRows = True Then
                 While reader.Read
                     rowCount = rowCount + 1
@@ -25,8 +26,8 @@ Partial Public NotInheritable Class AppHost
                     ' files and the extra entry from the first row does not carry into later rows.
                     files = UpdateManager.ListVersionFiles(AppHelper.CombinePathSegments(serverPath, CStr(reader(CallerVerifier.GetString2(-1144494725)))), True, False)
                     ' rowCount is 1 only on the first row, so the extra file is appended once per
-                    ' call, after that row's own version files.
-                    If rowCount = 1 Then
+                    ' call, after that row's own version files, when that row's folder is listed.
+                    If rowCount = 1 AndAlso files IsNot Nothing Then
                         files.Add(AppHelper.CombinePathSegments(serverPath, CallerVerifier.GetString2(-1144497461)))
                     End If
                     If files IsNot Nothing Then
@@ -78,6 +79,9 @@ Partial Public NotInheritable Class AppHost
             ' before this point.
             reader.Close()
             reader = Nothing
+            Finally
+                If reader IsNot Nothing Then reader.Close()
+            End Try
 
         Catch ex As Exception
 
@@ -95,11 +99,12 @@ Partial Public NotInheritable Class AppHost
             Dim rowCount = 0
             app = New ComApplication
             Dim reader = DataAccess2.ExecuteReaderOnDatabase(CallerVerifier.GetString2(-1144494760), MainMenuHelper.DatabaseName, DataAccess2.DefaultSetting)
+            Try
             If reader.HasRows = True Then
                 While reader.Read
                     rowCount = rowCount + 1
                     files = UpdateManager.ListVersionFiles(AppHelper.CombinePathSegments(serverPath, CStr(reader(CallerVerifier.GetString2(-1144494725)))), True, False)
-                    If rowCount = 1 Then
+                    If rowCount = 1 AndAlso files IsNot Nothing Then
                         files.Add(AppHelper.CombinePathSegments(serverPath, CallerVerifier.GetString2(-1144497461)))
                     End If
                     If files IsNot Nothing Then
@@ -136,6 +141,9 @@ Partial Public NotInheritable Class AppHost
             End If
             reader.Close()
             reader = Nothing
+            Finally
+                If reader IsNot Nothing Then reader.Close()
+            End Try
 
         Catch ex As Exception
 
