@@ -41,6 +41,7 @@ Partial Public NotInheritable Class AppHost
         ' The owner set by AddOwnedForm also serves as the dialog's owner, so ShowDialog needs no
         ' argument here.
         f.ShowDialog()
+        f.Dispose()
     End Sub
 
     Private Sub OpenQnDialog(aa As Object, [as] As DevExpress.XtraBars.ItemClickEventArgs) Handles Button269.ItemClick
@@ -48,6 +49,7 @@ Partial Public NotInheritable Class AppHost
             Dim f As New FileListForm(False)
             AddOwnedForm(f)
             f.ShowDialog()
+            f.Dispose()
         Catch nn As Exception
         End Try
     End Sub
@@ -58,6 +60,7 @@ Partial Public NotInheritable Class AppHost
             Dim f As New FileListForm(True)
             AddOwnedForm(f)
             f.ShowDialog()
+            f.Dispose()
         Catch nn As Exception
         End Try
     End Sub
@@ -69,6 +72,7 @@ Partial Public NotInheritable Class AppHost
             Dim f As New SaveSlotForm(False)
             AddOwnedForm(f)
             f.ShowDialog()
+            f.Dispose()
         Else
             Call OpenQnDialog(Nothing, Nothing)
         End If
@@ -404,6 +408,7 @@ Partial Public NotInheritable Class AppHost
             ' set last.
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143605659)
             Dim dR = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
+            Try
             If dR.HasRows Then
                 While dR.Read
                     ' Rows whose column 0 is empty or only whitespace are skipped, so no unnamed
@@ -434,7 +439,7 @@ Partial Public NotInheritable Class AppHost
                     Dim bsi As BarSubItem
                     ' An empty column 2 puts the button straight under the root submenu. Any other
                     ' value must name a group created by the first pass.
-                    If dR.Item(2).ToString.Length = 0 Then
+                    If dR.Item(2).ToString.Trim.Length = 0 Then
                         bsi = ToolbarSubItem10
                     Else
                         bsi = CType(BarManager1.Items(CallerVerifier.GetString2(-1144194661) & dR.Item(2).ToString.ToUpper), BarSubItem)
@@ -449,6 +454,9 @@ Partial Public NotInheritable Class AppHost
                 End While
             End If
             dR.Close()
+            Finally
+                If dR IsNot Nothing Then dR.Close()
+            End Try
         Catch
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
