@@ -21,6 +21,8 @@ Public Class MainForm7
         Me.BarCheckItem5.Visibility = GridHelper.BoolToIndex(ShowSelectModeItem)
         Me.SchedulerGridView1.OptionsSelection.MultiSelect = GridSelectionMultiSelect
         If MultiSelectMode Then Me.SchedulerGridView1.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.RowSelect Else Me.SchedulerGridView1.OptionsSelection.MultiSelectMode = DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.CellSelect
+        Me.BarCheckItem3.Checked = GridSelectionMultiSelect
+        Me.BarCheckItem5.Checked = MultiSelectMode
     End Sub
 #End Region
 #Region "Load"
@@ -47,7 +49,7 @@ Public Class MainForm7
             BarCheckItem4.Checked = True
             BarCheckItem4_CheckedChanged(Nothing, Nothing)
             ' This and the next call reapply selection from BarCheckItem5 and BarCheckItem3,
-            ' replacing the MultiSelect and MultiSelectMode values set in the constructor.
+            ' which the constructor set from its MultiSelect and MultiSelectMode arguments.
             BarCheckItem5_CheckedChanged(Nothing, Nothing)
             BarCheckItem3_CheckedChanged(Nothing, Nothing)
             ' The first column is hidden. A result with no columns throws here, which skips
