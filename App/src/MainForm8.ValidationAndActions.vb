@@ -172,7 +172,8 @@ Partial Public NotInheritable Class MainForm8
                 End If
             End If
             Return True
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
             Return False
         End Try
 
@@ -201,6 +202,7 @@ Partial Public NotInheritable Class MainForm8
                     ' Keeps the new id so that actions which need a saved record work without
                     ' reloading the form.
                     __recordId = kimlik
+                    __isNewRecord = False
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143576897) & DataAccess.FalseText & CallerVerifier.GetString2(-1143350853) & DataAccess.FalseText & CallerVerifier.GetString2(-1143350884) & DataAccess.FalseText & CallerVerifier.GetString2(-1143350943) & DataAccess.FalseText & CallerVerifier.GetString2(-1143350965) & DataAccess.FalseText & CallerVerifier.GetString2(-1143350996) & DataAccess.FalseText & CallerVerifier.GetString2(-1143350548) & DataAccess.FalseText & CallerVerifier.GetString2(-1143350541) & DataAccess.FalseText & CallerVerifier.GetString2(-1143350590) & DataAccess.FalseText & CallerVerifier.GetString2(-1143350613) & DataAccess.FalseText & CallerVerifier.GetString2(-1143350599) & DataAccess.FalseText & CallerVerifier.GetString2(-1144132016) & kimlik.ToString & CallerVerifier.GetString2(-1144100262)
                     DataAccess2.ExecuteNonQueryWithProgress(DataAccess.ControlTypeName, String.Empty, 0, 30)
                     ' The master grid is rebound and refocused on the saved row only when a master
@@ -420,8 +422,8 @@ Partial Public NotInheritable Class MainForm8
                 Me.AddOwnedForm(frm)
                 frm.Show()
             End If
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
 
         End Try
