@@ -62,6 +62,7 @@ Partial Public NotInheritable Class MainForm9
             If _selectedItem.KeyColumns Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("No Hay configurada una Empresa para Facturacion Electronica."), TranslationModule.Translate("Atencion..."), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             _currentName = CallerVerifier.GetString2(-1144475816)
