@@ -20,7 +20,9 @@ Partial Public NotInheritable Class MainForm9
                 Me.AddOwnedForm(form)
                 form.Show()
             End If
-        Catch
+        Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             ' Runs on every path, including an exception while activating or building the form, so
             ' the wait screen never stays open. False keeps this call from throwing when no wait
@@ -37,7 +39,9 @@ Partial Public NotInheritable Class MainForm9
                 Me.AddOwnedForm(form)
                 form.Show()
             End If
-        Catch
+        Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -51,7 +55,9 @@ Partial Public NotInheritable Class MainForm9
                 Me.AddOwnedForm(form)
                 form.Show()
             End If
-        Catch
+        Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -69,7 +75,9 @@ Partial Public NotInheritable Class MainForm9
                 Me.AddOwnedForm(form)
                 form.Show()
             End If
-        Catch
+        Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -83,7 +91,9 @@ Partial Public NotInheritable Class MainForm9
                 Me.AddOwnedForm(form)
                 form.Show()
             End If
-        Catch
+        Catch ex As Exception
+            SplashScreenManager.CloseForm(False)
+            XtraMessageBox.Show(Me, ex.Message)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
