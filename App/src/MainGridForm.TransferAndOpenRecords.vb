@@ -18,6 +18,7 @@ Partial Public NotInheritable Class MainGridForm
         ' GetDataRow returns the DataRow behind the focused handle. The key column read below must
         ' hold a value before anything is written.
         Dim r As DataRow = MainGridView().GetDataRow(MainGridView().FocusedRowHandle)
+        If r Is Nothing Then Exit Sub
 
         If AppHelper.IsNullOrEmptyValue(r(CallerVerifier.GetString2(-1144101327))) Then
             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142682075)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -58,6 +59,7 @@ Partial Public NotInheritable Class MainGridForm
                     ' Every statement below runs on this one transaction, so the new record and
                     ' all its linked changes are committed together or not at all.
                     Dim objTr As SqlTransaction = cnn.BeginTransaction()
+                    Dim bCommitted As Boolean = False
 
                     cmd.Connection = cnn
                     cmd.Transaction = objTr
@@ -158,6 +160,7 @@ Partial Public NotInheritable Class MainGridForm
                         ' Commit comes only after every statement has succeeded. An exception
                         ' anywhere above reaches the Catch, which rolls the whole set back.
                         objTr.Commit()
+                        bCommitted = True
 
                         GridHelper.ShowWarningNotice(String.Empty)
 
@@ -169,8 +172,9 @@ Partial Public NotInheritable Class MainGridForm
                         FormLauncher.OpenGridDetail(Me, nLaborID, Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
 
                     Catch ex As Exception
-                        objTr.Rollback()
+                        If Not bCommitted Then objTr.Rollback()
                         DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        If Not bCommitted Then Exit Sub
                     Finally
                         ' Runs on every path, including the early Exit Sub when no ID was
                         ' obtained.
@@ -184,6 +188,7 @@ Partial Public NotInheritable Class MainGridForm
                     ' the Open call.
                     If cnn.State = ConnectionState.Closed Then cnn.Open()
                     Dim objTr As OleDbTransaction = cnn.BeginTransaction()
+                    Dim bCommitted As Boolean = False
 
                     cmd.Connection = cnn
                     cmd.Transaction = objTr
@@ -270,6 +275,7 @@ Partial Public NotInheritable Class MainGridForm
                         cmd.ExecuteNonQuery()
 
                         objTr.Commit()
+                        bCommitted = True
 
                         GridHelper.ShowWarningNotice(String.Empty)
 
@@ -278,8 +284,9 @@ Partial Public NotInheritable Class MainGridForm
                         FormLauncher.OpenGridDetail(Me, nLaborID, Nothing, String.Empty, Nothing, False, Nothing, False, False, True)
 
                     Catch ex As Exception
-                        objTr.Rollback()
+                        If Not bCommitted Then objTr.Rollback()
                         DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        If Not bCommitted Then Exit Sub
                     Finally
                         cnn.Close()
                     End Try
@@ -329,8 +336,8 @@ Partial Public NotInheritable Class MainGridForm
         Try
 
             Dim r As DataRow = MainGridView().GetDataRow(MainGridView().FocusedRowHandle)
-            ' CBool needs a Boolean-convertible cell. A DBNull makes it throw, and the empty Catch
-            ' below swallows that without a message.
+            ' CBool needs a Boolean-convertible cell. A DBNull makes it throw, and the Catch
+            ' below reports it.
             If CBool(r.Item(CallerVerifier.GetString2(-1144259293))) = True Then
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1142677738), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
@@ -356,7 +363,8 @@ Partial Public NotInheritable Class MainGridForm
 
             End If
 
-        Catch
+        Catch Ex As Exception
+            GridHelper.ShowTimedAlert(Ex.Message.ToString(), 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
