@@ -1162,4 +1162,14 @@ Public Class FormJobsTests
             ProcessingState.Current = saved
         End Try
     End Sub
+
+    <Fact>
+    Public Sub MainForm7KeepsTheSingleCellSelectionItsCallerAskedFor()
+        Run("CREATE TABLE Visits (Id INTEGER, Name TEXT)", "INSERT INTO Visits VALUES (1, 'Dana')")
+        Using form As New MainForm7(Caption_SQL:="Visits", GridSelectionMultiSelect:=False, MultiSelectMode:=False)
+            AnsweringMessageBoxes(Sub() Open(form))
+            Assert.False(form.SchedulerGridView1.OptionsSelection.MultiSelect)
+            Assert.Equal(DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.CellSelect, form.SchedulerGridView1.OptionsSelection.MultiSelectMode)
+        End Using
+    End Sub
 End Class
