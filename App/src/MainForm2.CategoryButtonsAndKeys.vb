@@ -483,6 +483,9 @@ Partial Public NotInheritable Class MainForm2
                 SecondTabPage.PageVisible = False
 
                 ContentPanel.SuspendLayout()
+                Do While ContentPanel.Controls.Count > 0
+                    ContentPanel.Controls(0).Dispose()
+                Loop
                 ContentPanel.Controls.Clear()
                 ContentPanel.ResumeLayout()
 
