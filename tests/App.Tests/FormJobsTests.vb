@@ -1172,4 +1172,21 @@ Public Class FormJobsTests
             Assert.Equal(DevExpress.XtraGrid.Views.Grid.GridMultiSelectMode.CellSelect, form.SchedulerGridView1.OptionsSelection.MultiSelectMode)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub MainForm2SubcategoryButtonListsTheProductsOfItsCategory()
+        Run("CREATE TABLE itemproduct (ProductID INTEGER, ProductName TEXT, Price REAL, ItemType INTEGER, ItemPics TEXT, CategoryID TEXT, UrutanID INTEGER)",
+            "INSERT INTO itemproduct VALUES (7, 'Coffee', 12.5, 0, '', '3', 1)",
+            "INSERT INTO itemproduct VALUES (8, 'Tea', 9, 0, '', '4', 2)")
+        Using form As New MainForm2("Store")
+            form.ItemTextSize = 10
+            form.ItemImageKey = String.Empty
+            form.ItemPrimaryLabel = String.Empty
+            form.ItemSecondaryLabel = String.Empty
+            Dim subcategory As New DevExpress.XtraEditors.SimpleButton With {.Text = "Drinks", .Tag = "3"}
+            Dim click = GetType(MainForm2).GetMethod("LoadSubcategoryButtons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            AnsweringMessageBoxes(Sub() click.Invoke(form, {subcategory, EventArgs.Empty}))
+            Assert.Equal({"7"}, form.SidePanel.Controls.Cast(Of Control)().Select(Function(button) CStr(button.Tag)).ToArray())
+        End Using
+    End Sub
 End Class
