@@ -301,6 +301,8 @@ Partial Public NotInheritable Class RecordEditForm2
             ' Runs once after the loop, even if some rows failed. An empty table exits before
             ' this, so the form is not marked modified. Finally still refreshes the group
             ' selection.
+            _gridView2.CloseEditor()
+            _gridView2.UpdateCurrentRow()
             _isModified = True
             RecalculateTotals()
         Catch ex As Exception
