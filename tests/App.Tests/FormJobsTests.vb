@@ -1189,4 +1189,35 @@ Public Class FormJobsTests
             Assert.Equal({"7"}, form.SidePanel.Controls.Cast(Of Control)().Select(Function(button) CStr(button.Tag)).ToArray())
         End Using
     End Sub
+
+    <Fact>
+    Public Sub MainForm2AppendRowsCountsTheLastPickedItemInTheTotal()
+        Dim saved = ProcessingState.PrimaryRecord
+        Try
+            Using form As New MainForm2(String.Empty)
+                ' The receipt lines, their columns named by the hidden strings' numbers; a line's
+                ' amount is its quantity times 5.
+                Dim lines As New DataTable
+                lines.Columns.Add("-1144315611", GetType(Integer))
+                lines.Columns.Add("-1144126548", GetType(Decimal))
+                lines.Columns.Add("-1143016827", GetType(String))
+                lines.Columns.Add("-1144397672", GetType(String))
+                lines.Columns.Add("-1144010416", GetType(Decimal), "ISNULL([-1144126548], 0) * 5")
+                form.ItemsGrid.DataSource = lines
+                ' What the item picker hands over: two items, 2 and 3 pieces.
+                Dim picked As New DataTable
+                picked.Columns.Add("-1144212385", GetType(Integer))
+                picked.Columns.Add("-1144234618", GetType(Decimal))
+                picked.Columns.Add("-1144310788", GetType(String))
+                picked.Columns.Add("-1144310804", GetType(String))
+                picked.Rows.Add(11, 2D, "Tea", "A")
+                picked.Rows.Add(12, 3D, "Coffee", "B")
+                AnsweringMessageBoxes(Sub() form.AppendRows(picked))
+                Assert.Equal(2, form.ItemsGridView.DataRowCount)
+                Assert.Equal(25D, CDec(form.NameEdit.EditValue))
+            End Using
+        Finally
+            ProcessingState.PrimaryRecord = saved
+        End Try
+    End Sub
 End Class
