@@ -259,10 +259,11 @@ Partial Public NotInheritable Class MainForm9
             End If
 
         Catch ex As Exception
-
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Atencion..."), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' The wait form is closed in Finally, so it also closes when creating the window
-            ' throws. That exception is otherwise ignored.
+            ' throws. That exception is shown to the user.
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -289,7 +290,8 @@ Partial Public NotInheritable Class MainForm9
             End If
 
         Catch ex As Exception
-
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Atencion..."), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -307,7 +309,8 @@ Partial Public NotInheritable Class MainForm9
             End If
 
         Catch ex As Exception
-
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Atencion..."), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
@@ -326,7 +329,8 @@ Partial Public NotInheritable Class MainForm9
             End If
 
         Catch ex As Exception
-
+            DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Atencion..."), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
