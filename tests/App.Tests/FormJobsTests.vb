@@ -1220,4 +1220,24 @@ Public Class FormJobsTests
             ProcessingState.PrimaryRecord = saved
         End Try
     End Sub
+
+    <Fact>
+    Public Sub MainForm9WithoutAnInvoicingCompanyWarnsOnceAndCloses()
+        ' The form's settings table is there, but no invoicing company gives it key columns.
+        Run("CREATE TABLE ""-1144329556"" (Id INTEGER, Name TEXT)")
+        Dim boxes As Integer = 0
+        Dim form As New MainForm9()
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                           boxes += 1
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            Open(form)
+        End Using
+        Assert.Equal(1, boxes)
+        Assert.True(form.IsDisposed)
+    End Sub
 End Class
