@@ -318,6 +318,7 @@ Partial Public NotInheritable Class MainForm14
                         If aranacak.Length > 0 Then
                             DataAccess.ReopenConnection(DataAccess.CommandConnection)
                             sdtacmdnesneyaz = New SqlCommand("SP_PSBSelectPNO", DataAccess.CommandConnection)
+                            Using sdtacmdnesneyaz
                             sdtacmdnesneyaz.CommandType = CommandType.StoredProcedure
 
                             ' The parameter size limits the value sent, so a key longer than 7
@@ -370,6 +371,7 @@ Partial Public NotInheritable Class MainForm14
                             Catch
 
                             End Try
+                            End Using
                         Else
                             XtraMessageBox.Show(TranslationModule.Translate("Arama kriterleri içinde uygun bir kayıt bulunamamıştır"), TranslationModule.Translate("Uyarı!"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End If
