@@ -31,11 +31,11 @@ Partial Public NotInheritable Class MainForm16
                     & CallerVerifier.GetString2(-1144116808) _
                     & ra(CallerVerifier.GetString2(-1144102885)).ToString() _
                     & CallerVerifier.GetString2(-1144116808) _
-                    & Math.Round(CDec(ra(CallerVerifier.GetString2(-1144099913))), 2).ToString(CallerVerifier.GetString2(-1144034122)) _
+                    & Math.Abs(Math.Round(CDec(ra(CallerVerifier.GetString2(-1144099913))), 2)).ToString(CallerVerifier.GetString2(-1144034122)) _
                     & CallerVerifier.GetString2(-1144116808) _
-                    & Math.Round(CDec(ra(CallerVerifier.GetString2(-1144030987))), 2).ToString(CallerVerifier.GetString2(-1144034122)) _
+                    & Math.Abs(Math.Round(CDec(ra(CallerVerifier.GetString2(-1144030987))), 2)).ToString(CallerVerifier.GetString2(-1144034122)) _
                     & CallerVerifier.GetString2(-1144116808) _
-                    & Math.Round(CDec(ra(CallerVerifier.GetString2(-1144031158))) + CDec(ra(CallerVerifier.GetString2(-1144031022))), 2).ToString(
+                    & Math.Abs(Math.Round(CDec(ra(CallerVerifier.GetString2(-1144031158))) + CDec(ra(CallerVerifier.GetString2(-1144031022))), 2)).ToString(
                         CallerVerifier.GetString2(-1144034122))
                 yaImportados.Add(claveA)
             Next
@@ -150,11 +150,11 @@ Partial Public NotInheritable Class MainForm16
                     & CallerVerifier.GetString2(-1144116808) _
                     & rVenta(CallerVerifier.GetString2(-1144102885)).ToString() _
                     & CallerVerifier.GetString2(-1144116808) _
-                    & Math.Round(CDec(rVenta(CallerVerifier.GetString2(-1144099913))), 2).ToString(CallerVerifier.GetString2(-1144034122)) _
+                    & Math.Abs(Math.Round(CDec(rVenta(CallerVerifier.GetString2(-1144099913))), 2)).ToString(CallerVerifier.GetString2(-1144034122)) _
                     & CallerVerifier.GetString2(-1144116808) _
-                    & Math.Round(CDec(rVenta(CallerVerifier.GetString2(-1144030987))), 2).ToString(CallerVerifier.GetString2(-1144034122)) _
+                    & Math.Abs(Math.Round(CDec(rVenta(CallerVerifier.GetString2(-1144030987))), 2)).ToString(CallerVerifier.GetString2(-1144034122)) _
                     & CallerVerifier.GetString2(-1144116808) _
-                    & Math.Round(CDec(rVenta(CallerVerifier.GetString2(-1144031158))) + CDec(rVenta(CallerVerifier.GetString2(-1144031022))), 2).ToString(
+                    & Math.Abs(Math.Round(CDec(rVenta(CallerVerifier.GetString2(-1144031158))) + CDec(rVenta(CallerVerifier.GetString2(-1144031022))), 2)).ToString(
                         CallerVerifier.GetString2(-1144034122))
 
                 If faltantes.ContainsKey(clave) Then
