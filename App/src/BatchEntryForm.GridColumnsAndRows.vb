@@ -288,7 +288,7 @@ Partial NotInheritable Class BatchEntryForm
             ' If no company is selected, ToString throws and the Catch leaves _actionMode
             ' unchanged.
             DataAccess.BaseUrl = CallerVerifier.GetString2(-1142364738) & cboCom.EditValue.ToString() & CallerVerifier.GetString2(-1144100262)
-            _actionMode = CByte(DataAccess2.ExecuteScalarBool(DataAccess.BaseUrl))
+            _actionMode = DataAccess2.ExecuteScalarByte(DataAccess.BaseUrl)
 
 
         Catch ex As Exception
