@@ -83,6 +83,7 @@ Partial Public Class LookupGridForm3
                 If GridView.UpdateCurrentRow Then
                     'Add and update data in table.
                     LoadFirstCategory(False)
+                    If GridHelper.HasPendingChangesOrDeletions(GridView, RmvList) Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
