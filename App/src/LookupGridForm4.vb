@@ -98,6 +98,7 @@ Public NotInheritable Class LookupGridForm4
                         ' If row validation rejects the current row, nothing is saved. The reload
                         ' is skipped because the form is closing.
                         If DataView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, deletedKeys) Then e.Cancel = True
                     Case Windows.Forms.DialogResult.Cancel
                         e.Cancel = True
                 End Select
