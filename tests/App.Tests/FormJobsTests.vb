@@ -1240,4 +1240,29 @@ Public Class FormJobsTests
         Assert.Equal(1, boxes)
         Assert.True(form.IsDisposed)
     End Sub
+
+    <Fact>
+    Public Sub LookupGridForm3StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the lookup rows listed.
+        Run("CREATE TABLE LookupTable (Id INTEGER, Plat INTEGER, rrncd INTEGER, rrnpm INTEGER, rrnrcn INTEGER, NOMORAJU INTEGER)",
+            "CREATE TRIGGER lookuptable_locked BEFORE UPDATE ON LookupTable BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO LookupTable VALUES (1, 5, 1, 0, 0, 5)")
+        Dim form As New LookupGridForm3()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query has no valid source, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            For Each name In {"Id", "Plat", "rrncd", "rrnpm", "rrnrcn", "NOMORAJU"}
+                rows.Columns.Add(name, GetType(Integer))
+            Next
+            rows.Rows.Add(1, 5, 1, 0, 0, 5)
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "lookuptable_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
