@@ -75,10 +75,6 @@ Partial Public NotInheritable Class AppHost
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143608053)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            ' This is reached only when every row has finished. The early returns above leave
-            ' before this point.
-            reader.Close()
-            reader = Nothing
             Finally
                 If reader IsNot Nothing Then reader.Close()
             End Try
@@ -139,8 +135,6 @@ Partial Public NotInheritable Class AppHost
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143608053)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
-            reader.Close()
-            reader = Nothing
             Finally
                 If reader IsNot Nothing Then reader.Close()
             End Try

@@ -453,7 +453,6 @@ Partial Public NotInheritable Class AppHost
                     AddHandler bbi.ItemClick, AddressOf LaunchBarItemProcess
                 End While
             End If
-            dR.Close()
             Finally
                 If dR IsNot Nothing Then dR.Close()
             End Try
