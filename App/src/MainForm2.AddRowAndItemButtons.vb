@@ -169,8 +169,6 @@ Partial Public NotInheritable Class MainForm2
                     If NumarInrgFaraFiltraGestiuni > PaddingValue And PaddingValue > 0 Then
                         GridHelper.ShowAlertIfOptionEnabled(CallerVerifier.GetString2(-1143019627) & CStr(PaddingValue) & CallerVerifier.GetString2(-1143019708) & CStr(NumarInrgFaraFiltraGestiuni) & CallerVerifier.GetString2(-1143019761), 15000)
                     End If
-                Catch ex As Exception
-                    Throw
                 Finally
                     DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
                 End Try

@@ -123,8 +123,6 @@ Partial Public NotInheritable Class MainForm2
                         reader = Nothing
                     End If
 
-                Catch ex As Exception
-                    Throw
                 Finally
                     SplashScreenManager.CloseForm(False)
                 End Try
@@ -213,8 +211,6 @@ Partial Public NotInheritable Class MainForm2
                     If total > PaddingValue And PaddingValue > 0 Then
                         GridHelper.ShowAlertIfOptionEnabled(String.Format(TranslationModule.Translate("Prezentate {0} produse din totalul de {1} produse."), PaddingValue, total), 15000)
                     End If
-                Catch ex As Exception
-                    Throw
                 Finally
                     SplashScreenManager.CloseForm(False)
                 End Try
