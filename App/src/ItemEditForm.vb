@@ -201,8 +201,6 @@ Public NotInheritable Class ItemEditForm
                     SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                     ProcessingState.OpenDocument(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144011262), String.Empty)))
                     ServiceRegistry.GetSlot33().sistema_nuovaIns(_IdPrg)
-                Catch ex As Exception
-                    Throw
                 Finally
                     SplashScreenManager.CloseForm(False)
                 End Try
