@@ -104,8 +104,6 @@ Public Class ItemPickerForm
                     End With
                 Loop
             End If
-            MyReader.Close()
-            MyReader = Nothing
             MyNode.ExpandAll()
             ' Counts children only; the root is not included.
             TotalCountBox.Text = MyNode.Nodes.Count
