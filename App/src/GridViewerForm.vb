@@ -6,7 +6,6 @@ Imports DevExpress.XtraSplashScreen
 Public NotInheritable Class GridViewerForm
 
     Private tabid As String
-    Private tabtext As String
     Dim soselect As Integer
     Dim checkall As Boolean = False
     Dim keyid As String
@@ -19,7 +18,6 @@ Public NotInheritable Class GridViewerForm
         Me.gridControl.DataSource = tb.DefaultView
 
         Me.Text = tltab
-        tabtext = id
         tabid = id
         keyid = kid
 
