@@ -655,12 +655,13 @@ Public NotInheritable Class ItemPickerForm4
 
                 If _hasSubcategories > 0 Then
                     subcategoryButton = GetSubcategoryButton(button)
+                    ' A missing variation button counts as unchecked.
+                    Dim subcategoryChecked As Boolean = subcategoryButton IsNot Nothing AndAlso subcategoryButton.Checked
 
                     ' And binds tighter than Or, so this reads as (product And variation) Or
                     ' (product And no variation checked) Or (variation And no product checked).
-                    ' Because VB And/Or do not short-circuit, the product button must be found. A
-                    ' missing variation button counts as unchecked.
-                    If Not (categoryButton.Checked And (subcategoryButton IsNot Nothing AndAlso subcategoryButton.Checked) Or categoryButton.Checked And subcategoryCheckedCount = 0 Or (subcategoryButton IsNot Nothing AndAlso subcategoryButton.Checked) And categoryCheckedCount = 0) Then
+                    ' Because VB And/Or do not short-circuit, the product button must be found.
+                    If Not (categoryButton.Checked And subcategoryChecked Or categoryButton.Checked And subcategoryCheckedCount = 0 Or subcategoryChecked And categoryCheckedCount = 0) Then
                         categoryVisible = False
                     End If
                 ElseIf Not (categoryButton.Checked Or categoryButton.Checked And subcategoryCheckedCount = 0) Then
