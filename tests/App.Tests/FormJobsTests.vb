@@ -52,14 +52,21 @@ Public Class FormJobsTests
         Next
     End Sub
 
-    ''' <summary>Presses OK on each message box that comes up while work runs.</summary>
-    Private Shared Sub AnsweringMessageBoxes(work As Action)
+    ''' <summary>Presses OK on each message box that comes up while work runs, and returns how many came up.</summary>
+    Private Shared Function AnsweringMessageBoxes(work As Action) As Integer
+        Dim closed As Integer = 0
         Using timer As New Timer With {.Interval = 100}
-            AddHandler timer.Tick, Sub() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList().ForEach(Sub(box) box.Close())
+            AddHandler timer.Tick, Sub()
+                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
+                                           closed += 1
+                                           box.Close()
+                                       Next
+                                   End Sub
             timer.Start()
             work()
         End Using
-    End Sub
+        Return closed
+    End Function
 
     ''' <summary>Presses Yes on each message box that asks, and closes the others, while work runs.</summary>
     Private Shared Sub AnsweringYes(work As Action)
@@ -1225,19 +1232,8 @@ Public Class FormJobsTests
     Public Sub MainForm9WithoutAnInvoicingCompanyWarnsOnceAndCloses()
         ' The form's settings table is there, but no invoicing company gives it key columns.
         Run("CREATE TABLE ""-1144329556"" (Id INTEGER, Name TEXT)")
-        Dim boxes As Integer = 0
         Dim form As New MainForm9()
-        Using timer As New Timer With {.Interval = 100}
-            AddHandler timer.Tick, Sub()
-                                       For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "MessageBoxForm").ToList()
-                                           boxes += 1
-                                           box.Close()
-                                       Next
-                                   End Sub
-            timer.Start()
-            Open(form)
-        End Using
-        Assert.Equal(1, boxes)
+        Assert.Equal(1, AnsweringMessageBoxes(Sub() Open(form)))
         Assert.True(form.IsDisposed)
     End Sub
 
