@@ -213,7 +213,6 @@ Partial Public NotInheritable Class DateRangeFilterForm3
         ' with it.
         Me.AddOwnedForm(f)
         f.ShowDialog()
-        Me.RemoveOwnedForm(f)
         f.Dispose()
     End Sub
 

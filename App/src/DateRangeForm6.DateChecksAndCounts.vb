@@ -87,7 +87,6 @@ Partial Public NotInheritable Class DateRangeForm6
         ' Owning the dialog keeps it tied to this form while it is open.
         AddOwnedForm(Frm)
         Frm.ShowDialog()
-        RemoveOwnedForm(Frm)
         Frm.Dispose()
     End Sub
 

@@ -306,7 +306,6 @@ Public NotInheritable Class DateRangeReportForm8
                                       True, True, True, SelectionButton, TranslationModule.Translate("Toti"), Nothing)
         AddOwnedForm(selectorAfirmBD)
         selectorAfirmBD.ShowDialog()
-        RemoveOwnedForm(selectorAfirmBD)
         selectorAfirmBD.Dispose()
     End Sub
 
@@ -321,7 +320,6 @@ Public NotInheritable Class DateRangeReportForm8
                                       True, True, True, SimpleButton6, "Toti")
         AddOwnedForm(selectorPagini)
         selectorPagini.ShowDialog()
-        RemoveOwnedForm(selectorPagini)
         selectorPagini.Dispose()
     End Sub
 End Class
