@@ -64,16 +64,12 @@ Partial Public NotInheritable Class GridHelper
         Next
     End Sub
     Public Shared Sub GetRowValuesByFields(ByVal view As GridView, ByVal rowHandle As Integer, ByVal fieldNames As List(Of String), ByRef values As List(Of String))
-        Try
-            values = DataAccess.CreateBlankStrings(fieldNames.Count)
-            For index As Integer = 0 To fieldNames.Count - 1
-                If view.GetRowCellValue(rowHandle, view.Columns.ColumnByFieldName(fieldNames(index))) Is DBNull.Value = False Then
-                    values(index) = view.GetRowCellValue(rowHandle, view.Columns.ColumnByFieldName(fieldNames(index)))
-                End If
-            Next
-        Catch
-            Throw
-        End Try
+        values = DataAccess.CreateBlankStrings(fieldNames.Count)
+        For index As Integer = 0 To fieldNames.Count - 1
+            If view.GetRowCellValue(rowHandle, view.Columns.ColumnByFieldName(fieldNames(index))) Is DBNull.Value = False Then
+                values(index) = view.GetRowCellValue(rowHandle, view.Columns.ColumnByFieldName(fieldNames(index)))
+            End If
+        Next
     End Sub
     Public Shared Function BuildUpdateScript(ByVal view As GridView, ByVal tableName As String, ByVal keyField As String, ByVal columnLists As ProcessingState.ColumnLists, ByVal columnNames As List(Of String), ByVal values As List(Of String), ByVal extraColumns As List(Of String), ByVal extraValues As List(Of String), ByVal includeKey As Boolean) As String
         Try
