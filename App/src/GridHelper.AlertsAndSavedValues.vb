@@ -440,14 +440,10 @@ Partial Public NotInheritable Class GridHelper
                 Next
 
             End If
-            ' Clean up  
-            _sWriter.Flush()
-            ' The writer was flushed just before this, since closing only the FileStream would
-            ' drop any text still buffered in the StreamWriter.
-            _fs.Flush()
-            _fs.Close()
             Finally
-                If _fs.CanWrite Then _sWriter.Close()
+                ' Closing the writer flushes the text it still buffers and then closes the
+                ' FileStream, whether the rows were all written or one of them failed.
+                _sWriter.Close()
             End Try
 
             ' This opens the file in the program associated with its extension.
