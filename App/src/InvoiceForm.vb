@@ -94,48 +94,44 @@ Public Class InvoiceForm
     ''' written with the default of a new object, not the value loaded from the database.
     ''' </summary>
     Private Sub SaveToJson()
-        Try
-            Dim invoice As New InvoiceModels.InvoiceDetails
-            invoice.paymentDueDate = Me.PaymentDueDateEdit.DateTime
-            invoice.paymentTerms = Me.PaymentTermsTextEdit.Text
-            invoice.buyerReference = Me.BuyerReferenceTextEdit.Text
-            invoice.buyerReferenceNewBT10 = Me.BuyerReferenceNewTextEdit.Text
-            invoice.buyerIdentifier = Me.BuyerIdentifierTextEdit.Text
-            invoice.projectReference = Me.ProjectReferenceTextEdit.Text
-            invoice.contractReference = Me.ContractReferenceTextEdit.Text
-            invoice.purchaseOrderReference = Me.PurchaseOrderTextEdit.Text
-            invoice.paymentMeansTypeCode = DirectCast(Me.PaymentMeansComboBoxEdit, DevExpress.XtraEditors.TextEdit).Text
-            ' The creditor id is stored only when the lookup validates. Otherwise it is written as
-            ' null.
-            If GridHelper.ValidateSearchLookUpEdit(Me.CreditorSearchLookUpEdit, String.Empty, False, False) Then
-                invoice.CreditorReferenceId = DirectCast(DirectCast(Me.CreditorSearchLookUpEdit, DevExpress.XtraEditors.BaseEdit).EditValue, Integer?)
-            Else
-                invoice.CreditorReferenceId = Nothing
-            End If
-            ' A transfer is always written, even when all three account fields are empty.
-            invoice.creditTransfers = New List(Of InvoiceModels.CreditTransfer)
-            Dim transfer As New InvoiceModels.CreditTransfer
-            transfer.accountName = Me.AccountNameTextEdit.Text
-            transfer.accountIdentifier = Me.AccountIdentifierTextEdit.Text
-            transfer.serviceProviderIdentifier = Me.ServiceProviderTextEdit.Text
-            invoice.creditTransfers.Add(transfer)
-            '----------------
-            If GridHelper.ValidateLookUpEdit(Me.TransmissionFailureLookUpEdit, String.Empty, False, False) Then
-                invoice.transmissionFailureId = DirectCast(DirectCast(Me.TransmissionFailureLookUpEdit, DevExpress.XtraEditors.BaseEdit).EditValue, Integer?)
-            Else
-                invoice.transmissionFailureId = Nothing
-            End If
-            invoice.InvoiceNote = Me.InvoiceNoteTextEdit.Text
-            DirectCast(Me.JsonMemoEdit, DevExpress.XtraEditors.TextEdit).Text = JsonConvert.SerializeObject(invoice)
-        Catch ex As Exception
-            Throw
-        End Try
+        Dim invoice As New InvoiceModels.InvoiceDetails
+        invoice.paymentDueDate = Me.PaymentDueDateEdit.DateTime
+        invoice.paymentTerms = Me.PaymentTermsTextEdit.Text
+        invoice.buyerReference = Me.BuyerReferenceTextEdit.Text
+        invoice.buyerReferenceNewBT10 = Me.BuyerReferenceNewTextEdit.Text
+        invoice.buyerIdentifier = Me.BuyerIdentifierTextEdit.Text
+        invoice.projectReference = Me.ProjectReferenceTextEdit.Text
+        invoice.contractReference = Me.ContractReferenceTextEdit.Text
+        invoice.purchaseOrderReference = Me.PurchaseOrderTextEdit.Text
+        invoice.paymentMeansTypeCode = DirectCast(Me.PaymentMeansComboBoxEdit, DevExpress.XtraEditors.TextEdit).Text
+        ' The creditor id is stored only when the lookup validates. Otherwise it is written as
+        ' null.
+        If GridHelper.ValidateSearchLookUpEdit(Me.CreditorSearchLookUpEdit, String.Empty, False, False) Then
+            invoice.CreditorReferenceId = DirectCast(DirectCast(Me.CreditorSearchLookUpEdit, DevExpress.XtraEditors.BaseEdit).EditValue, Integer?)
+        Else
+            invoice.CreditorReferenceId = Nothing
+        End If
+        ' A transfer is always written, even when all three account fields are empty.
+        invoice.creditTransfers = New List(Of InvoiceModels.CreditTransfer)
+        Dim transfer As New InvoiceModels.CreditTransfer
+        transfer.accountName = Me.AccountNameTextEdit.Text
+        transfer.accountIdentifier = Me.AccountIdentifierTextEdit.Text
+        transfer.serviceProviderIdentifier = Me.ServiceProviderTextEdit.Text
+        invoice.creditTransfers.Add(transfer)
+        '----------------
+        If GridHelper.ValidateLookUpEdit(Me.TransmissionFailureLookUpEdit, String.Empty, False, False) Then
+            invoice.transmissionFailureId = DirectCast(DirectCast(Me.TransmissionFailureLookUpEdit, DevExpress.XtraEditors.BaseEdit).EditValue, Integer?)
+        Else
+            invoice.transmissionFailureId = Nothing
+        End If
+        invoice.InvoiceNote = Me.InvoiceNoteTextEdit.Text
+        DirectCast(Me.JsonMemoEdit, DevExpress.XtraEditors.TextEdit).Text = JsonConvert.SerializeObject(invoice)
     End Sub
 
     Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
         Try
             SaveToJson()
-            ' SaveToJson rethrows its errors to the Catch below, which reports them once, so this
+            ' SaveToJson leaves its errors to the Catch below, which reports them once, so this
             ' statement runs only when the hidden memo holds the newly serialized text.
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142572355) & AppHelper.EscapeQuotes(DirectCast(Me.JsonMemoEdit, DevExpress.XtraEditors.TextEdit).Text) & CallerVerifier.GetString2(-1144064406) & Me._recordId.ToString()
             DataAccess2.ExecuteWithStatus(DataAccess.ControlTypeName, 30, True, True, True)
