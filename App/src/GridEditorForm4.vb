@@ -165,15 +165,14 @@ Public NotInheritable Class GridEditorForm4
                     '
                     ' Chiude Editor
                     MainGridView.CloseEditor()
-                    Dim _saved As Boolean = FormChange
-                    FormChange = False
                     ' Aggiorna Riga Attiva
                     If MainGridView.UpdateCurrentRow() Then
                         ' Aggiorna i Dati nella Tabella
                         ControlDetail_FormChangeSelect(False)
+                        If GridHelper.HasPendingChangesOrDeletions(MainGridView, CustomList) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
-                    If Not FormChange Then e.Cancel = True
-                    FormChange = FormChange Or _saved
                     '
                 ElseIf _ep = DialogResult.Cancel Then
                     '
