@@ -301,7 +301,7 @@ Public NotInheritable Class DataAccess2
             reader_ = cmd_.ExecuteReader(CommandBehavior.CloseConnection)
             Return reader_
         Catch
-            If cn_ IsNot Nothing Then cn_.Close()
+            cn_.Close()
             Return Nothing
         Finally
             cmd_.Dispose()
