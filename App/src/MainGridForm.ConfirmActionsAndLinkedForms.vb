@@ -100,7 +100,7 @@ Partial Public NotInheritable Class MainGridForm
 
             ' The empty-check below relies on JoinColumnValues returning String.Empty for no rows
             ' and for errors alike.
-            ids = JoinColumnValues(MainGridView, CallerVerifier.GetString2(-1144101327))
+            ids = JoinColumnValues(MainGridView, CallerVerifier.GetString2(-1144066343))
 
             If ids.Length > 0 Then
 
@@ -195,8 +195,8 @@ Partial Public NotInheritable Class MainGridForm
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142627805)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -359,8 +359,8 @@ Partial Public NotInheritable Class MainGridForm
             Else
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142626569), 10000)
             End If
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -378,8 +378,8 @@ Partial Public NotInheritable Class MainGridForm
             Else
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142626680), 10000)
             End If
-        Catch
-
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
