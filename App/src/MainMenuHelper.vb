@@ -126,7 +126,7 @@ Public NotInheritable Class MainMenuHelper
     Public Shared Sub WriteLog(ByVal code As Integer, ByVal message As String)
         Try
             If ReportsEnabled = False Then Exit Sub
-            Dim sql As String = CallerVerifier.GetString2(-1143748242) & AppHelper.SelectedFilter & CallerVerifier.GetString2(-1144016215) & IIf(DataAccess.IsDirty = True, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144066343) & code & CallerVerifier.GetString2(-1144185606) & message & CallerVerifier.GetString2(-1144101318)
+            Dim sql As String = CallerVerifier.GetString2(-1143748242) & AppHelper.SelectedFilter & CallerVerifier.GetString2(-1144016215) & IIf(DataAccess.IsDirty = True, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1144066343) & code & CallerVerifier.GetString2(-1144185606) & If(message, String.Empty).Replace("'", "''") & CallerVerifier.GetString2(-1144101318)
             DataAccess2.ExecuteNonQueryWithProgress(sql, String.Empty, 0, 30)
         Catch
 
