@@ -94,6 +94,7 @@ Public NotInheritable Class ManufacturerGridForm
             If answer = System.Windows.Forms.DialogResult.Yes Then
                 Me.DataView.CloseEditor()
                 If Me.DataView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
+                If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.deletedIds) Then e.Cancel = True
             ElseIf answer = System.Windows.Forms.DialogResult.Cancel Then
                 e.Cancel = True
             End If
