@@ -44,6 +44,8 @@ Public NotInheritable Class MasterDetailGridForm
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelect), BarItemVisibility)
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelectMode), BarItemVisibility)
         MainGridView.OptionsSelection.MultiSelect = multiSelect
+        MultiSelectItem.Checked = multiSelect
+        MultiSelectModeItem.Checked = rowSelectMode
         If rowSelectMode Then
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
@@ -63,8 +65,18 @@ Public NotInheritable Class MasterDetailGridForm
         FormLauncher.SaveFormBounds(Me)
     End Sub
 
+    Private Sub ClearDetailLevels(nodes As GridLevelNodeCollection)
+        For Each node As GridLevelNode In nodes
+            ClearDetailLevels(node.Nodes)
+            GridControl.ViewCollection.Remove(node.LevelTemplate)
+            node.LevelTemplate.Dispose()
+        Next
+        nodes.Clear()
+    End Sub
+
     Private Sub LoadData()
         Try
+            ClearDetailLevels(GridControl.LevelTree.Nodes)
             GridControl.DataSource = gridData.Tables(masterTableName)
             Dim detailView As New GridView(GridControl)
             ' The level key is the relation name, so it must equal a DataRelation in gridData or
@@ -109,6 +121,7 @@ Public NotInheritable Class MasterDetailGridForm
                 GridHelper.RemoveGridColumns(subDetailView, gridRemovedColumns)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
