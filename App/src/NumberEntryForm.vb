@@ -227,16 +227,15 @@ Public Class NumberEntryForm
             Else
                 Dim _Grid As GridView = Nothing
 
-                ' Only modes below 8 fetch the grid; in the others _Grid stays Nothing.
-                If operationMode < 8 Then
+                ' Modes below 8, 9 and 10 fetch the grid; in the others _Grid stays Nothing.
+                If operationMode < 8 Or operationMode = 9 Or operationMode = 10 Then
                     _Grid = ServiceRegistry.GetSlot33().ItemsGridView
                     ServiceRegistry.GetSlot33().askn = False
                 End If
 
                 Try
                     Dim amount, currentValue As Decimal
-                    ' On a parse error amount stays 0 after the message, and the chosen mode still
-                    ' runs with 0.
+                    ' On a parse error the message is shown and no mode runs.
                     Try
                         If TextEdit6.Text.Length = 0 Then
                             amount = 0
@@ -245,6 +244,7 @@ Public Class NumberEntryForm
 
                     Catch ex As Exception
                         XtraMessageBox.Show(TranslationModule.Translate("Valoarea introdusa eronata:") & TextEdit6.Text, TranslationModule.Translate("Eroare"), MessageBoxButtons.OK, MessageBoxIcon.[Error])
+                        Exit Sub
 
                     End Try
                     If (operationMode <> 8) And (operationMode <> 11) Then
@@ -307,7 +307,7 @@ Public Class NumberEntryForm
                 Catch ex As Exception
                     GridHelper.ShowTimedAlert("Eroare! OK" + ex.Message.ToString, 10000)
                 Finally
-                    ' Reselection is limited to modes below 8 because only they set _Grid.
+                    ' Reselection is limited to modes below 8.
                     If operationMode < 8 Then
                         _Grid.ClearSelection()
                         _Grid.SelectRow(_Grid.FocusedRowHandle)
