@@ -66,7 +66,7 @@ Public NotInheritable Class NumberToWords
             ' Rounds to two places with ties away from zero, so 0.125 becomes 0.13. Format follows
             ' the current culture; commas are turned into dots so a culture that writes a comma as
             ' its decimal separator gives the same text as one that writes a dot.
-            formatted = Format(Math.Round(value, 2, MidpointRounding.AwayFromZero), CallerVerifier.GetString2(-1144186590)).ToString.Replace(","c, "."c)
+            formatted = Format(Math.Round(Math.Abs(value), 2, MidpointRounding.AwayFromZero), CallerVerifier.GetString2(-1144186590)).ToString.Replace(","c, "."c)
             Try
                 Dim pos As Integer = formatted.IndexOf(CallerVerifier.GetString2(-1144031885))
                 If pos > -1 Then
@@ -86,6 +86,7 @@ Public NotInheritable Class NumberToWords
                 ' string.
                 result = formatted
             End Try
+            If value < 0 Then result = "-" & result
         End If
         Return result
     End Function
@@ -169,8 +170,8 @@ Public NotInheritable Class NumberToWords
             result = words.Trim
         Catch
             ' digits has already been padded here, so a failing input such as "-5" comes back as
-            ' "0-5". A negative amount reaches this point because Convert.ToByte cannot parse the
-            ' minus sign.
+            ' "0-5". ToWords passes the whole part without its sign, so a negative amount does not
+            ' reach this point.
             result = digits
         End Try
         Return result
