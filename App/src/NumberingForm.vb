@@ -94,8 +94,8 @@ Public Class NumberingForm
                 ' Category and type are restored from what FormClosed saved. A stored 0 means none
                 ' and becomes DBNull, so the lookup shows empty. IIf evaluates both arguments, so
                 ' the setting is read twice.
-                CategoryLookUp.EditValue = IIf(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169596), DBNull.Value) = 0, DBNull.Value, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169596), DBNull.Value))
-                TypeLookUp.EditValue = IIf(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169603), DBNull.Value) = 0, DBNull.Value, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169603), DBNull.Value))
+                CategoryLookUp.EditValue = IIf(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169596), 0) = 0, DBNull.Value, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169596), DBNull.Value))
+                TypeLookUp.EditValue = IIf(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169603), 0) = 0, DBNull.Value, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169603), DBNull.Value))
 
                 RangeEndLookUp.Tag = CallerVerifier.GetString2(-1144288351) & TranslationModule.Translate(CallerVerifier.GetString2(-1144912319)) & CallerVerifier.GetString2(-1144909829) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980679)) & CallerVerifier.GetString2(-1144909921) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980684)) & CallerVerifier.GetString2(-1142980707) & TranslationModule.Translate(CallerVerifier.GetString2(-1142980749)) & CallerVerifier.GetString2(-1142980794)
                 GridHelper.BindLookUpFromFile(RangeEndLookUp, CStr(RangeEndLookUp.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144256874), String.Empty, False, 12)
