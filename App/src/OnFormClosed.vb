@@ -47,7 +47,7 @@ Private iRowCountInicial As Integer = 0
 ''' </summary>
 Private bIsLinkedRecord As Boolean = False
 ''' <summary>
-''' Set when the feature check fails, so the closing prompt about unsaved changes is skipped.
+''' Set when the feature check or the schema read fails, so the closing prompt about unsaved changes is skipped.
 ''' </summary>
 Private blnCerrarForm As Boolean = False
 
@@ -144,7 +144,7 @@ Private Sub frmComponentesVarios_FormClosing(ByVal sender As Object, ByVal e As 
 
                 If CxcGridView1.UpdateCurrentRow Then
                     BarButtonItem1Actived(False)
-
+                    If GridHelper.HasPendingChangesOrDeletions(CxcGridView1, alcxc) Then e.Cancel = True
                 Else
                     e.Cancel = True
                 End If
@@ -199,7 +199,9 @@ Private Sub frmComponentesVarios_Load(ByVal sender As Object, ByVal e As System.
         If aeStructFromParent.Fields Is Nothing Then
 
             XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            blnCerrarForm = True
             Me.Close()
+            Exit Sub
 
         End If
 
