@@ -67,6 +67,7 @@ Public NotInheritable Class OptionsForm
                         recordsForm.Show()
                     End If
                 Catch ex As Exception
+                    GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
                 Finally
                     DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
                 End Try
@@ -79,6 +80,7 @@ Public NotInheritable Class OptionsForm
                 End If
             End If
         Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("پیغام سیستم"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub btnDeptContract_Click(sender As Object, e As EventArgs) Handles btnDeptContract.Click
