@@ -128,14 +128,14 @@ Partial Public NotInheritable Class OptionsForm2
             CheckEdit06.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143128004), False))
 
 
-            LookUpEdit04.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144250294), DBNull.Value)))
-            LookUpEdit03.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234168), DBNull.Value)))
-            LookUpEdit02.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234065), DBNull.Value)))
-            LookUpEdit01.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234482), DBNull.Value)))
-            LookUpEdit05.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234385), DBNull.Value)))
+            LookUpEdit04.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144250294), String.Empty)))
+            LookUpEdit03.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234168), String.Empty)))
+            LookUpEdit02.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234065), String.Empty)))
+            LookUpEdit01.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234482), String.Empty)))
+            LookUpEdit05.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144234385), String.Empty)))
             TextEdit01.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143112391), String.Empty))
 
-            ThemeChoice.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143126170), DBNull.Value)))
+            ThemeChoice.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143126170), String.Empty)))
 
             DatabaseText.Text = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143125820), String.Empty))
 
@@ -153,7 +153,7 @@ Partial Public NotInheritable Class OptionsForm2
             GeneralOptionCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143124780), False))
             AutoStartCheck.Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143125339), False))
 
-            EncodingChoice.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143125288), DBNull.Value)))
+            EncodingChoice.EditValue = AppHelper.ParseIntOrNull(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143125288), String.Empty)))
             ' CDec parses a stored text value with the current culture, so a value written under
             ' another decimal separator can convert differently or throw. The same holds for
             ' TimeoutSpin below.
