@@ -60,7 +60,6 @@ Partial Public NotInheritable Class OptionsForm3
             End If
 
             PopulateDefaults()
-            LoadSettingsFromXml(True)
 
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
