@@ -124,6 +124,9 @@ Public NotInheritable Class OrdersForm
             ' Must run after DataSource is set, because it writes through the view by row handle
             ' and needs the "Orden", "Omitir" and "Id" columns to exist.
             CargaOrdenes()
+            If Hoy.Length > 0 Then
+                CheckRowsByIds(Hoy)
+            End If
             OrdersView.Columns("Id").Fixed = FixedStyle.Left
             OrdersView.Columns("Omitir").Fixed = FixedStyle.Left
         Catch ex As Exception
