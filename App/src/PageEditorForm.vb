@@ -63,6 +63,10 @@ Public NotInheritable Class PageEditorForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
+            If dr IsNot Nothing Then
+                dr.Close()
+                dr = Nothing
+            End If
             ' In Finally so the labels are translated even when loading fails.
             TranslationModule.TranslateForm(Me, Nothing, Nothing)
         End Try
@@ -96,7 +100,8 @@ Public NotInheritable Class PageEditorForm
                     frm.Show()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' In Finally so the wait form also closes when building the window throws.
             SplashScreenManager.CloseForm(False)
@@ -113,7 +118,8 @@ Public NotInheritable Class PageEditorForm
                     frm.Show()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
@@ -129,7 +135,8 @@ Public NotInheritable Class PageEditorForm
                     frm.Show()
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
