@@ -43,7 +43,7 @@ Public Class PageLinkForm
             Me.AddOwnedForm(fncpopup)
             fncpopup.Show()
         Catch ex As Exception
-
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("tp_Lettura"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
