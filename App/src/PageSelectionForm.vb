@@ -22,6 +22,7 @@ Public NotInheritable Class PageSelectionForm
                 If DataAccess.ExecuteScalarFlag("select rol from accounts where usrname =''") = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate("Bu formu görüntülemeye yetkiniz bulunmamaktadır."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Me.Close()
+                    Return
                 End If
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Yazılım ValdaNia tarafınıdan kullanıma kapatılmıştır."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -40,18 +41,20 @@ Public NotInheritable Class PageSelectionForm
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Müşteri listesinde istediğiniz kriterde müşteri yoktur."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
             If mfatno.Length > 0 Then
                 ' Quotes are stripped and the rest is split on commas, so "'A1','B2'" gives two
                 ' entries, A1 and B2, and the title becomes "Bonus Puan Aktar(2)".
                 MList = mfatno.ToString.Replace("'", String.Empty).Replace("')", String.Empty).Split(","c)
                 Text = String.Format("{0}({1})", TranslationModule.Translate("Bonus Puan Aktar"), MList.Length)
-                ButtonEdit1.Tag = "Select no,open_account_code from open_account_code where open_account_code_type_id=2 and active_passive=1 and firma_id =" & DataAccess.FormatLabelText("gAxFr", String.Empty, False) & " Order By open_account_code.id Desc"
+                ButtonEdit1.Tag = "Select id,no,open_account_code from open_account_code where open_account_code_type_id=2 and active_passive=1 and firma_id =" & DataAccess.FormatLabelText("gAxFr", String.Empty, False) & " Order By open_account_code.id Desc"
                 DataAccess.BindLookUpFromQuery(ButtonEdit1, CStr(ButtonEdit1.Tag), "id", "Btp.Konaklama", DataAccess.BuildConnectionString(12), String.Empty, False, 12)
             Else
                 SplashScreenManager.CloseForm(False)
                 XtraMessageBox.Show(TranslationModule.Translate("Bağlı faturalar üzerinden bu işlem yapılmalıdır."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Return
             End If
             BtnYukle.Enabled = True
         Catch ex As Exception
@@ -151,11 +154,14 @@ Public NotInheritable Class PageSelectionForm
             mPrmtr0.Value = aValu
             slPrm.Add(mPrmtr0)
             dr = DataAccess.ExecuteStoredProcedure(DataAccess.BuildConnectionString(12), "select id from firmalar where firmalar.cari_kod=@CariKod", slPrm)
-            If dr.HasRows Then
-                dr.Read()
-                mCari = CInt(dr("id"))
+            Try
+                If dr.HasRows Then
+                    dr.Read()
+                    mCari = CInt(dr("id"))
+                End If
+            Finally
                 dr.Close()
-            End If
+            End Try
             mIndx = mCari
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
