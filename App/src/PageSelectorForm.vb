@@ -67,6 +67,8 @@ Public NotInheritable Class PageSelectorForm
         MultiSelectCheckItem.Visibility = CType(GridHelper.BoolToIndex(expf), DevExpress.XtraBars.BarItemVisibility)
         SelectMultipleItem.Visibility = CType(GridHelper.BoolToIndex(filtre), DevExpress.XtraBars.BarItemVisibility)
         GridView.OptionsSelection.MultiSelect = distrf
+        MultiSelectCheckItem.Checked = distrf
+        SelectMultipleItem.Checked = multiSelect
         If (multiSelect) Then
             GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
         Else
@@ -258,7 +260,8 @@ Public NotInheritable Class PageSelectorForm
     Private Sub RefreshButton_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshButton.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            DataAccess2.BindGridFromCode(GridControl, strSql)
+            LoadData()
+            MarkSelectedRows()
         Catch ex As Exception
         Finally
             SplashScreenManager.CloseForm(False)
