@@ -72,11 +72,11 @@ Public NotInheritable Class PageSetupForm
 
                 If storeFilter.Length > 0 Then
 
-                    Me.PagesComboBox.Tag = "SELECT idStork FROM store where Flag = 1 AND StoreKey IN (" + storeFilter.ToString + ")"
+                    Me.PagesComboBox.Tag = "SELECT idStore FROM store where Flag = 1 AND StoreKey IN (" + storeFilter.ToString + ")"
 
                 Else
 
-                    Me.PagesComboBox.Tag = "SELECT idStork FROM store where Flag = 1"
+                    Me.PagesComboBox.Tag = "SELECT idStore FROM store where Flag = 1"
 
                 End If
 
@@ -103,17 +103,17 @@ Public NotInheritable Class PageSetupForm
             Me.PageWidthEdit.Value = CDec(DataAccess.SettingsKey.GetValue("sm_defaultPageWidth", "800"))
             Me.PageHeightEdit.Value = CDec(DataAccess.SettingsKey.GetValue("sm_pageHeight", "310"))
 
-            Me.MarginTopEdit.Value = CDec(DataAccess.SettingsKey.GetValue("sm_topMargin", ""))
+            Me.MarginTopEdit.Value = CDec(DataAccess.SettingsKey.GetValue("sm_topMargin", Me.MarginTopEdit.Value))
 
-            Me.MarginBottomEdit.Value = CDec(DataAccess.SettingsKey.GetValue("sm_bottomMargin", ""))
+            Me.MarginBottomEdit.Value = CDec(DataAccess.SettingsKey.GetValue("sm_bottomMargin", Me.MarginBottomEdit.Value))
 
-            Me.MarginLeftEdit.Value = CDec(DataAccess.SettingsKey.GetValue("sm_leftMargin", ""))
+            Me.MarginLeftEdit.Value = CDec(DataAccess.SettingsKey.GetValue("sm_leftMargin", Me.MarginLeftEdit.Value))
 
-            Me.MarginRightEdit.Value = CDec(DataAccess.SettingsKey.GetValue("sm_defaultPageHeight", ""))
+            Me.MarginRightEdit.Value = CDec(DataAccess.SettingsKey.GetValue("sm_defaultPageHeight", Me.MarginRightEdit.Value))
 
 
             Me.DetailHeightEdit.Value = CDec(DataAccess.SettingsKey.GetValue("sm_rightMargin", "310"))
-            Me.PageOffsetEdit.Value = CDec(DataAccess.SettingsKey.GetValue("mp_rowsPerTable", ""))
+            Me.PageOffsetEdit.Value = CDec(DataAccess.SettingsKey.GetValue("mp_rowsPerTable", Me.PageOffsetEdit.Value))
             Me.ColumnsEdit.Value = CDec(DataAccess.SettingsKey.GetValue("mp_tablesPerRow", "1"))
 
         Catch ex As Exception
@@ -258,7 +258,7 @@ Public NotInheritable Class PageSetupForm
 
                             detail = DataAccess2.FillDataTable(BuildItemJoinClause(CInt(sqlReader("idStore"))), "MultiplePrice")
 
-                            DataAccess.FillNullColumnsWithDefaults(detail.Rows(0), False)
+                            If detail IsNot Nothing AndAlso detail.Rows.Count > 0 Then DataAccess.FillNullColumnsWithDefaults(detail.Rows(0), False)
 
                             For copyIndex = 1 To sqlReader("Copies")
 
@@ -270,7 +270,7 @@ Public NotInheritable Class PageSetupForm
                                 row("Color") = sqlReader("Color")
                                 row("SalesPrice") = sqlReader("Price")
 
-                                If detail IsNot Nothing Then
+                                If detail IsNot Nothing AndAlso detail.Rows.Count > 0 Then
                                     row("Size") = detail.Rows(0)("Size")
                                     row("Style number") = detail.Rows(0)("Style number")
                                     row("Inseam") = detail.Rows(0)("InseamSize")
@@ -345,7 +345,7 @@ Public NotInheritable Class PageSetupForm
 
                             detail = DataAccess2.FillDataTable(BuildItemJoinClause(CInt(oleReader("idStore"))), "MultiplePrice")
 
-                            DataAccess.FillNullColumnsWithDefaults(detail.Rows(0), False)
+                            If detail IsNot Nothing AndAlso detail.Rows.Count > 0 Then DataAccess.FillNullColumnsWithDefaults(detail.Rows(0), False)
 
                             For oleCopyIndex = 1 To oleReader("Copies")
 
@@ -357,7 +357,7 @@ Public NotInheritable Class PageSetupForm
                                 row("Color") = oleReader("Color")
                                 row("SalesPrice") = oleReader("Price")
 
-                                If detail IsNot Nothing Then
+                                If detail IsNot Nothing AndAlso detail.Rows.Count > 0 Then
                                     row("Size") = detail.Rows(0)("Size")
                                     row("Style number") = detail.Rows(0)("Style number")
                                     row("Inseam") = detail.Rows(0)("InseamSize")
@@ -421,7 +421,7 @@ Public NotInheritable Class PageSetupForm
                 If report IsNot Nothing Then
 
                     reportData = New System.Data.DataSet
-                    reportData.Tables.Add(table.Copy)
+                    reportData.Tables.Add(table.DefaultView.ToTable)
                     reportData.Tables.Add(DataAccess2.FillDataTable(ReportContext.BuildSettingsSummary(), "Product").Copy)
                     report.DataSource = reportData
                     report.DataMember = reportData.Tables(0).TableName
@@ -460,6 +460,9 @@ Public NotInheritable Class PageSetupForm
         Finally
             Me.PrintButton.Enabled = True
 
+            If sqlReader IsNot Nothing Then sqlReader.Close()
+            If oleReader IsNot Nothing Then oleReader.Close()
+
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
 
@@ -473,6 +476,7 @@ Public NotInheritable Class PageSetupForm
 
             If AppHelper.IsFileAccessible(Me.FileNameEdit.Text) = False Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Directorio o archvio no encontrado"), TranslationModule.Translate("Alerta"), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
 
             Dim report As DevExpress.XtraReports.UI.XtraReport = GridHelper.LoadReportLayout(Me.FileNameEdit.Text, False)
