@@ -34,17 +34,19 @@ Public Class PageSourceForm
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not _editor Then
-                Dim client As New WebClient()
-                client.Encoding = Encoding.UTF8
-                ' content keeps the downloaded HTML; the open and save-as-PDF buttons use it
-                ' rather than the browser.
-                content = client.DownloadString(_url)
+                Using client As New WebClient()
+                    client.Encoding = Encoding.UTF8
+                    ' content keeps the downloaded HTML; the open and save-as-PDF buttons use it
+                    ' rather than the browser.
+                    content = client.DownloadString(_url)
+                End Using
                 AppHelper.LoadHtmlIntoBrowser(BrowserControl, content)
                 UrlEdit.EditValue = _url
                 UrlLabel.Text = _url
                 SourceMemo.Visible = False
             Else
-                ' In editor mode content stays empty until SourceMemo is validated.
+                ' In editor mode content starts as the given HTML and is refreshed when SourceMemo is validated.
+                content = _url
                 SourceMemo.Text = _url
                 AppHelper.LoadHtmlIntoBrowser(BrowserControl, _url)
                 UrlEdit.Visible = False
