@@ -21,7 +21,7 @@ Public NotInheritable Class PageViewerForm
     End Sub
 
 
-    Private Sub PageViewerForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Async Sub PageViewerForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             If hasFile Then
                 arrLink = Me.HtmlText
@@ -30,7 +30,7 @@ Public NotInheritable Class PageViewerForm
                 Me.webViewer.Source = New Uri(arrLink)
                 ' The awaited result replaces wjm, so the print, save-as and email buttons use it
                 ' rather than the constructor argument.
-                wjm = AppHelper.ReadWebViewResultAsync(webViewer).GetAwaiter().GetResult()
+                wjm = Await AppHelper.ReadWebViewResultAsync(webViewer)
             Else
                 AppHelper.LoadHtmlIntoWebView(webViewer, wjm)
 
