@@ -130,7 +130,7 @@ Partial Class PaymentEditForm
         Me.ReceiptNumberText.Location = New System.Drawing.Point(195, 128)
         Me.ReceiptNumberText.Name = "eku_new_tb"
         Me.ReceiptNumberText.Properties.Mask.BeepOnError = True
-        Me.ReceiptNumberText.Properties.Mask.EditMask = "#####.00"
+        Me.ReceiptNumberText.Properties.Mask.EditMask = "\d{0,5}(\.\d{0,2})?"
         Me.ReceiptNumberText.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.ReceiptNumberText.Properties.MaxLength = 10
         Me.ReceiptNumberText.Size = New System.Drawing.Size(41, 20)
