@@ -50,6 +50,8 @@ Public NotInheritable Class PaymentEditForm
                 ' below.
                 eOrderNum = Nothing
                 eMain = Nothing
+            Finally
+                If sdrA IsNot Nothing Then sdrA.Close()
             End Try
             ' Each early exit below disables saving and leaves the later fields at their designer
             ' defaults.
@@ -79,6 +81,8 @@ Public NotInheritable Class PaymentEditForm
             Catch ex As Exception
                 eLine = Nothing
                 TotalAmountText.EditValue = 0
+            Finally
+                If sdrA IsNot Nothing Then sdrA.Close()
             End Try
             ' With no Orders row, eLine stays 0 and LoadCustomerDetails is never reached.
             If eLine = 0 Then
@@ -132,36 +136,39 @@ Public NotInheritable Class PaymentEditForm
                        DataAccess.BuildQualifiedPath("Balance", "''") & " As Balance," & _
                        DataAccess.BuildQualifiedPath("Remark", "''") & " As Remark from Orders_Customers Where (Line=" & eLine.ToString & ")"
                 Dim sdrB As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, eCmd, True)
-                If sdrB.HasRows Then
-                    sdrB.Read()
-                    Try
-                        CodeText.Text = CStr(sdrB.Item("Code"))
-                        PhoneText.Text = CStr(sdrB.Item("Phone"))
-                        YearText.Text = CStr(sdrB.Item("Year"))
-                        AddressText.Text = CStr(sdrB.Item("Address"))
-                        CustomerNameText.Text = CStr(sdrB.Item("CustomerName"))
-                        OrderCodeText.Text = CStr(sdrB.Item("OrderCode"))
-                        PhoneText.Tag = sdrB.Item("PhoneId")
-                        CustomerLookup.EditValue = sdrB.Item("CustomerId")
-                        StatusText.EditValue = sdrB.Item("Balance")
-                        ' If the stored customer id is not valid in the lookup, the last saved
-                        ' choice is restored instead.
-                        If Not GridHelper.ValidateLookUpEdit(CustomerLookup, String.Empty, False, False) Then GridHelper.ApplySavedLookUpValue(CustomerLookup, "PaymentEdit_Customer")
-                    Catch ex As Exception
-                        GridHelper.ShowTimedAlert(TranslationModule.Translate("Σφάλμα ανάγνωσης στοιχείων πελάτη."), 10000)
-                    End Try
-                Else
-                    CodeText.Text = String.Empty
-                    PhoneText.Text = String.Empty
-                    YearText.Text = String.Empty
-                    AddressText.Text = String.Empty
-                    CustomerNameText.Text = String.Empty
-                    OrderCodeText.Text = String.Empty
-                    PhoneText.Tag = "0"
-                    XtraMessageBox.Show(TranslationModule.Translate("Δεν βρέθηκαν στοιχεία πελάτη."), TranslationModule.Translate("Προσοχή"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                    Exit Sub
-                End If
-                sdrB.Close()
+                Try
+                    If sdrB.HasRows Then
+                        sdrB.Read()
+                        Try
+                            CodeText.Text = CStr(sdrB.Item("Code"))
+                            PhoneText.Text = CStr(sdrB.Item("Phone"))
+                            YearText.Text = CStr(sdrB.Item("Year"))
+                            AddressText.Text = CStr(sdrB.Item("Address"))
+                            CustomerNameText.Text = CStr(sdrB.Item("CustomerName"))
+                            OrderCodeText.Text = CStr(sdrB.Item("OrderCode"))
+                            PhoneText.Tag = sdrB.Item("PhoneId")
+                            CustomerLookup.EditValue = sdrB.Item("CustomerId")
+                            StatusText.EditValue = sdrB.Item("Balance")
+                            ' If the stored customer id is not valid in the lookup, the last saved
+                            ' choice is restored instead.
+                            If Not GridHelper.ValidateLookUpEdit(CustomerLookup, String.Empty, False, False) Then GridHelper.ApplySavedLookUpValue(CustomerLookup, "PaymentEdit_Customer")
+                        Catch ex As Exception
+                            GridHelper.ShowTimedAlert(TranslationModule.Translate("Σφάλμα ανάγνωσης στοιχείων πελάτη."), 10000)
+                        End Try
+                    Else
+                        CodeText.Text = String.Empty
+                        PhoneText.Text = String.Empty
+                        YearText.Text = String.Empty
+                        AddressText.Text = String.Empty
+                        CustomerNameText.Text = String.Empty
+                        OrderCodeText.Text = String.Empty
+                        PhoneText.Tag = "0"
+                        XtraMessageBox.Show(TranslationModule.Translate("Δεν βρέθηκαν στοιχεία πελάτη."), TranslationModule.Translate("Προσοχή"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        Exit Sub
+                    End If
+                Finally
+                    If sdrB IsNot Nothing Then sdrB.Close()
+                End Try
                 sdrB = Nothing
             Else
                 PhoneText.Text = String.Empty
@@ -183,9 +190,10 @@ Public NotInheritable Class PaymentEditForm
     Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
         Try
             ' The button is disabled to block a second click while saving. Finally re-enables it
-            ' on every path.
+            ' unless the payment is saved, as the load refuses a second entry.
             SaveButton.Enabled = False
             If Check_Prepare_Finish_kefalaio() = True Then
+                eMain = insertedNum
                 PostingService.UpdatePostingStatus(main_id, 12)
                 ReportContext.PrintState.ParLoadFunction(Me, insertedNum, False, True, True, True, True)
                 ' The form closes only when that other window is open to be refreshed.
@@ -198,7 +206,7 @@ Public NotInheritable Class PaymentEditForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            SaveButton.Enabled = True
+            SaveButton.Enabled = (eMain = 0)
         End Try
     End Sub
     Private Function Prepare_Customer() As Boolean
