@@ -131,7 +131,7 @@ Partial Class PaymentEntryForm
         Me.ReferenceEdit.Location = New System.Drawing.Point(198, 150)
         Me.ReferenceEdit.Name = "TextEdit3"
         Me.ReferenceEdit.Properties.Mask.BeepOnError = True
-        Me.ReferenceEdit.Properties.Mask.EditMask = "#"
+        Me.ReferenceEdit.Properties.Mask.EditMask = "\d*"
         Me.ReferenceEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.ReferenceEdit.Properties.MaxLength = 10
         Me.ReferenceEdit.Size = New System.Drawing.Size(41, 20)
