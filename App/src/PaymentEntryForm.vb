@@ -48,6 +48,8 @@ Public NotInheritable Class PaymentEntryForm
                 CariAdres_ID = 0
                 OdemeID = 0
                 ToplamTutar = 0
+            Finally
+                If oku IsNot Nothing Then oku.Close()
             End Try
             If CariID = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Böyle Bir Sevk Kaydı Bulunamadı..."), TranslationModule.Translate("Dikkat?"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -70,6 +72,8 @@ Public NotInheritable Class PaymentEntryForm
             Catch
                 UrunID = 0
                 ProjectTotalEdit.EditValue = 0
+            Finally
+                If oku IsNot Nothing Then oku.Close()
             End Try
 
             If UrunID = 0 Then
@@ -79,7 +83,7 @@ Public NotInheritable Class PaymentEntryForm
             End If
 
             Try
-                Sorgu = "select * from CariHesapUrunler where IrsaliyeID=" & CariID.ToString
+                Sorgu = "select * from CariHesapUrunler where IrsaliyeID=" & IrsaliyeID.ToString
                 dt = DataAccess.FillDataTable(Sorgu, "CariHesapUrunler", DataAccess.Connection)
                 If dt IsNot Nothing Then
                     For Each dr As DataRow In dt.Rows
@@ -143,7 +147,7 @@ Public NotInheritable Class PaymentEntryForm
         End Try
     End Sub
     Private Sub AdminVerginoGetir()
-        Dim oku1 As SqlClient.SqlDataReader
+        Dim oku1 As SqlClient.SqlDataReader = Nothing
         Try
             If UrunID > 0 Then
                 Sorgu = "select " & DataAccess.BuildQualifiedPath("Gonderen_Unvan", "''") & " as Gonderen_Unvan," & DataAccess.BuildQualifiedPath("Gonderen_VergiNo", "0") & " as Gonderen_VergiNo," & DataAccess.BuildQualifiedPath("Gonderen_VergiDairesi", "0") & " as Gonderen_VergiDairesi," & DataAccess.BuildQualifiedPath("Gonderen_Telefon", "''") & " as Gonderen_Telefon," & DataAccess.BuildQualifiedPath("Gonderen_Fax", "0") & " as Gonderen_Fax," & DataAccess.BuildQualifiedPath("Gonderen_Adi", "''") & " as Gonderen_Adi," & DataAccess.BuildQualifiedPath("Gonderen_Adres", "''") & " as Gonderen_Adres," & DataAccess.BuildQualifiedPath("Gonderen_Ilce", "''") & " as Gonderen_Ilce," & DataAccess.BuildQualifiedPath("Gonderen_Ulke", "''") & " as Gonderen_Ulke," & DataAccess.BuildQualifiedPath("Gonderen_Il", "''") & " as Gonderen_Il From Irsaliye Where ID='" & UrunID.ToString & "'"
@@ -187,6 +191,7 @@ Public NotInheritable Class PaymentEntryForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
+            If oku1 IsNot Nothing Then oku1.Close()
             BalanceEdit.EditValue = AmountEdit.EditValue - TotalEdit.EditValue
         End Try
     End Sub
@@ -194,6 +199,7 @@ Public NotInheritable Class PaymentEntryForm
         Try
             SaveButton.Enabled = False
             If Irsaliyegeckaydet() = True Then
+                OdemeID = NewID
                 PostingService.UpdatePostingStatus(IrsaliyeID, 14)
                 ReportContext.PrintState.PrintRecord(Me, NewID, False, True, True, True, True)
                 If ServiceRegistry.GetSlot91() IsNot Nothing Then
@@ -207,7 +213,7 @@ Public NotInheritable Class PaymentEntryForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
-            SaveButton.Enabled = True
+            SaveButton.Enabled = (OdemeID = 0)
         End Try
     End Sub
     Private Function GiresSeperKontrol() As Boolean
@@ -283,7 +289,6 @@ Public NotInheritable Class PaymentEntryForm
                     scom.Parameters.Clear()
                     scom.Parameters.AddWithValue("@StokID", CategoryLookUp.EditValue)
                     Stok_Varis_Adet = scom.ExecuteScalar
-                    Stok_Varis_Adet += 1
                     Sorgu = "Select Max(ID) From StokDurumlari where iptal=0 and StokID=@StokID"
                     scom.CommandText = Sorgu
                     sonStokID = scom.ExecuteScalar
@@ -291,15 +296,13 @@ Public NotInheritable Class PaymentEntryForm
                     cname = "Insert Into Odemeler(UrunID,PersonelID,Tarih,BelgeNo,StokDurumID,Sira,Iptal"
                     cdeger = UrunID.ToString & ",@PersonelID," & AppHelper.QuoteWithSuffix(DateEdit.Text, String.Empty) & ",@BelgeNo," & sonStokID & "," & Stok_Varis_Adet.ToString & ",0"
                     AppHelper.AppendFieldToLists(NotesMemo.Text, "Aciklama", cname, cdeger, True, False, False)
-                    Sorgu = cname & ") Values (" & cdeger & ")"
+                    Sorgu = cname & ") Values (" & cdeger & ");select Cast(SCOPE_IDENTITY() as int)"
                     scom.CommandText = Sorgu
                     scom.Parameters.Clear()
                     scom.Parameters.AddWithValue("@PersonelID", CategoryLookUp.EditValue)
                     scom.Parameters.AddWithValue("@BelgeNo", ReferenceEdit.Text)
-                    scom.ExecuteNonQuery()
-                    scom.Parameters.Clear()
-                    scom.CommandText = "select Max(ID) from Odemeler"
                     NewID = scom.ExecuteScalar
+                    scom.Parameters.Clear()
                     If NewID > 0 Then
                         If GridHelper.ValidateLookUpEdit(ProjectLookUp, String.Empty, False, False) And PaymentEdit.EditValue > 0 Then
                             cname = "Insert Into OdemeDetaylari(OdemeID,KasaID,Tutar"
