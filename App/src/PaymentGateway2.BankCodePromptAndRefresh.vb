@@ -32,48 +32,51 @@ Partial Module PaymentGateway2
                     GridHelper.ShowErrorAlert("Anda Harus Memasukan Kode Bank GRABPAY/OVO?", 5000)
                     Return String.Empty
                 End If
-                Dim Client As HttpClient = New HttpClient()
-                Dim Request = New HttpRequestMessage(HttpMethod.Post, TrimTrailingSeparator(CachedConfig.Mellon.POS_Endpoint) & CachedConfig.Mellon.Version & "/bank/update-bank-account/payment/kreditpintar")
-                Request.Headers.Add("Cache-Control", "no-cache")
-                Request.Headers.Add("Accept", "application/json")
-                Request.Headers.Add("Authorization", "Bearer " & CachedConfig.Mellon.POS_TokenAccessCustomer)
+                Using Client As HttpClient = New HttpClient()
+                    Using Request = New HttpRequestMessage(HttpMethod.Post, TrimTrailingSeparator(CachedConfig.Mellon.POS_Endpoint) & CachedConfig.Mellon.Version & "/bank/update-bank-account/payment/kreditpintar")
+                        Request.Headers.Add("Cache-Control", "no-cache")
+                        Request.Headers.Add("Accept", "application/json")
+                        Request.Headers.Add("Authorization", "Bearer " & CachedConfig.Mellon.POS_TokenAccessCustomer)
 
-                Dim paramDefine = New ApiError With {
-                    .Type = "BolehkanVOID",
-                    .Code = EnteredCode
-                }
+                        Dim paramDefine = New ApiError With {
+                            .Type = "BolehkanVOID",
+                            .Code = EnteredCode
+                        }
 
-                Dim JsonBody As String = JsonConvert.SerializeObject(paramDefine, JsonSettings)
-                Dim Content As StringContent = New StringContent(JsonBody, Nothing, "no-cache")
-                Request.Content = Content
+                        Dim JsonBody As String = JsonConvert.SerializeObject(paramDefine, JsonSettings)
+                        Dim Content As StringContent = New StringContent(JsonBody, Nothing, "application/json")
+                        Request.Content = Content
 
-                ' A failed status only writes the status code to the memo. Execution continues, so
-                ' the error response body is still read and parsed below.
-                Dim Response As HttpResponseMessage = Await Client.SendAsync(Request)
-                Try
-                    Response.EnsureSuccessStatusCode()
-                Catch ex As Exception
-                    If Not EditText Is Nothing Then EditText.Text = Response.StatusCode.ToString()
-                End Try
+                        ' A failed status only writes the status code to the memo. Execution continues, so
+                        ' the error response body is still read and parsed below.
+                        Using Response As HttpResponseMessage = Await Client.SendAsync(Request)
+                            Try
+                                Response.EnsureSuccessStatusCode()
+                            Catch ex As Exception
+                                If Not EditText Is Nothing Then EditText.Text = Response.StatusCode.ToString()
+                            End Try
 
-                Dim LastError As Exception = Nothing
-                Dim ResponseText As String = String.Empty
-                Try
-                    ResponseText = Await Response.Content.ReadAsStringAsync()
-                    ' This overwrites the status code written above, so the memo keeps the status
-                    ' code only if reading the body fails.
-                    If Not EditText Is Nothing Then EditText.Text = ResponseText
+                            Dim LastError As Exception = Nothing
+                            Dim ResponseText As String = String.Empty
+                            Try
+                                ResponseText = Await Response.Content.ReadAsStringAsync()
+                                ' This overwrites the status code written above, so the memo keeps the status
+                                ' code only if reading the body fails.
+                                If Not EditText Is Nothing Then EditText.Text = ResponseText
 
-                    ' The parsed response is also kept in the module-level field. A null result
-                    ' makes .Id throw, which the catch below turns into an empty return.
-                    LastAuthCodeResponse = JsonConvert.DeserializeObject(Of AuthCodeResponse)(ResponseText, JsonSettings)
-                    Return LastAuthCodeResponse.Id
-                Catch ReadError As Exception
-                    LastError = ReadError
-                End Try
-                If ResponseText Is Nothing Then
-                    GridHelper.ShowErrorAlert("Terdapat Kesalahan Response Server:" & LastError.ToString, 5000)
-                End If
+                                ' The parsed response is also kept in the module-level field. A null result
+                                ' makes .Id throw, which the catch below turns into an empty return.
+                                LastAuthCodeResponse = JsonConvert.DeserializeObject(Of AuthCodeResponse)(ResponseText, JsonSettings)
+                                Return LastAuthCodeResponse.Id
+                            Catch ReadError As Exception
+                                LastError = ReadError
+                            End Try
+                            If LastError IsNot Nothing Then
+                                GridHelper.ShowErrorAlert("Terdapat Kesalahan Response Server:" & LastError.ToString, 5000)
+                            End If
+                        End Using
+                    End Using
+                End Using
             End If
             Return String.Empty
         Catch OuterError As Exception
@@ -117,41 +120,44 @@ Partial Module PaymentGateway2
             If CachedConfig.Mellon Is Nothing Then LoadConfig()
             Await SetEnabledAsync(True)
 
-            Dim Client As HttpClient = New HttpClient()
-            Dim Request = New HttpRequestMessage(HttpMethod.Get, TrimTrailingSeparator(CachedConfig.Mellon.POS_Endpoint) & CachedConfig.Mellon.Version & "/outlet/account-balance")
-            Request.Headers.Add("Cache-Control", "no-cache")
-            Request.Headers.Add("Accept", "application/json")
-            ' This header selects which market's balance entries are returned.
-            Request.Headers.Add("X-Market-Id", MarketId)
-            Request.Headers.Add("Authorization", "Bearer " & CachedConfig.Mellon.POS_TokenAccessCustomer)
-            Dim Response As HttpResponseMessage = Await Client.SendAsync(Request)
-            Try
-                Response.EnsureSuccessStatusCode()
-            Catch StatusError As Exception
-                If Not StatusMemo Is Nothing Then StatusMemo.Text = Response.StatusCode.ToString()
-            End Try
+            Using Client As HttpClient = New HttpClient()
+                Using Request = New HttpRequestMessage(HttpMethod.Get, TrimTrailingSeparator(CachedConfig.Mellon.POS_Endpoint) & CachedConfig.Mellon.Version & "/outlet/account-balance")
+                    Request.Headers.Add("Cache-Control", "no-cache")
+                    Request.Headers.Add("Accept", "application/json")
+                    ' This header selects which market's balance entries are returned.
+                    Request.Headers.Add("X-Market-Id", MarketId)
+                    Request.Headers.Add("Authorization", "Bearer " & CachedConfig.Mellon.POS_TokenAccessCustomer)
+                    Using Response As HttpResponseMessage = Await Client.SendAsync(Request)
+                        Try
+                            Response.EnsureSuccessStatusCode()
+                        Catch StatusError As Exception
+                            If Not StatusMemo Is Nothing Then StatusMemo.Text = Response.StatusCode.ToString()
+                        End Try
 
-            Dim LastError As Exception = Nothing
-            Dim ResponseText As String = String.Empty
-            Try
-                ResponseText = Await Response.Content.ReadAsStringAsync()
-                If Not StatusMemo Is Nothing Then StatusMemo.Text = ResponseText
-                execPayloadPage = JsonConvert.DeserializeObject(Of TerminalPage)(ResponseText, JsonSettings)
-                Dim ResultIds As String = String.Empty
-                ' A missing results list throws here and ends in the empty return below.
-                For n As Integer = 0 To execPayloadPage.results.Count - 1
-                    ResultIds &= execPayloadPage.results(n).Id & ","
-                Next
-                ' Drops the trailing comma, so ids 5 and 9 give "5,9". An empty list returns "",
-                ' the same as a failure.
-                If ResultIds.Length > 0 Then ResultIds = ResultIds.Substring(0, ResultIds.Length - 1)
-                Return ResultIds
-            Catch ReadError As Exception
-                LastError = ReadError
-            End Try
-            If ResponseText Is Nothing Then
-                GridHelper.ShowErrorAlert("Terdapat Kesalahan Response Server:" & LastError.ToString, 5000)
-            End If
+                        Dim LastError As Exception = Nothing
+                        Dim ResponseText As String = String.Empty
+                        Try
+                            ResponseText = Await Response.Content.ReadAsStringAsync()
+                            If Not StatusMemo Is Nothing Then StatusMemo.Text = ResponseText
+                            execPayloadPage = JsonConvert.DeserializeObject(Of TerminalPage)(ResponseText, JsonSettings)
+                            Dim ResultIds As String = String.Empty
+                            ' A missing results list throws here and ends in the empty return below.
+                            For n As Integer = 0 To execPayloadPage.results.Count - 1
+                                ResultIds &= execPayloadPage.results(n).Id & ","
+                            Next
+                            ' Drops the trailing comma, so ids 5 and 9 give "5,9". An empty list returns "",
+                            ' the same as a failure.
+                            If ResultIds.Length > 0 Then ResultIds = ResultIds.Substring(0, ResultIds.Length - 1)
+                            Return ResultIds
+                        Catch ReadError As Exception
+                            LastError = ReadError
+                        End Try
+                        If LastError IsNot Nothing Then
+                            GridHelper.ShowErrorAlert("Terdapat Kesalahan Response Server:" & LastError.ToString, 5000)
+                        End If
+                    End Using
+                End Using
+            End Using
             Return String.Empty
         Catch OuterError As Exception
             GridHelper.ShowTimedAlert("Koneski Pihak Mellon POS Bermasalah:" & OuterError.Message.ToString(), 10000)
