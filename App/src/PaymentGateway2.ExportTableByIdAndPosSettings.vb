@@ -68,6 +68,8 @@ LabGetData:
                 ' tempReceive stays Nothing.
                 If DetailMemo IsNot Nothing Then DetailMemo.Text = response.StatusCode.ToString
             End Try
+            response.Dispose()
+            Client.Dispose()
 
             If Not tempReceive.NextPage = String.Empty Then
                 GoTo LabGetData
@@ -236,6 +238,10 @@ LabGetData:
                     ' A failing page shows an alert and leaves Page as Nothing.
                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014751) + PageError.Message.ToString, 10000)
                 End Try
+                Response.Dispose()
+                httpClient.Dispose()
+                ' A failed page was reported above; the caller gets Nothing, not a partial list.
+                If Page Is Nothing Then Return Nothing
 
                 If Not Page.next = String.Empty Then
                     GoTo LabGetData
