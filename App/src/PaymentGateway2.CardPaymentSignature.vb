@@ -97,8 +97,8 @@ Partial Module PaymentGateway2
             ' The overrides below are written into InvoiceModels.Settings, so the replaced
             ' username and password stay in place for any later caller that reads Settings.
             If InvoiceModels.Settings IsNot Nothing Then
-                If RowIndex = 2 And InvoiceModels.Settings.Ylida_URLInvoice.StartsWith(CallerVerifier.GetString2(-1144004804)) Then SellerVat = CallerVerifier.GetString2(-1144105039)
-                If RowIndex = 5 And InvoiceModels.Settings.Parochos_URL_Api.StartsWith(CallerVerifier.GetString2(-1144105087)) Then SellerVat = CallerVerifier.GetString2(-1144105114)
+                If RowIndex = 2 AndAlso InvoiceModels.Settings.Ylida_URLInvoice IsNot Nothing AndAlso InvoiceModels.Settings.Ylida_URLInvoice.StartsWith(CallerVerifier.GetString2(-1144004804)) Then SellerVat = CallerVerifier.GetString2(-1144105039)
+                If RowIndex = 5 AndAlso InvoiceModels.Settings.Parochos_URL_Api IsNot Nothing AndAlso InvoiceModels.Settings.Parochos_URL_Api.StartsWith(CallerVerifier.GetString2(-1144105087)) Then SellerVat = CallerVerifier.GetString2(-1144105114)
                 If (RowIndex = 3 Or RowIndex = 6) AndAlso InvoiceModels.Settings.ESKAP_One_Call_Send IsNot Nothing AndAlso InvoiceModels.Settings.ESKAP_One_Call_Send.StartsWith(CallerVerifier.GetString2(-1144105098), StringComparison.OrdinalIgnoreCase) Then
                     InvoiceModels.Settings.ESKAP_Username_MePartner = CallerVerifier.GetString2(-1144105173)
                     InvoiceModels.Settings.ESKAP_Password_MePartner = CallerVerifier.GetString2(-1144105157)
@@ -238,74 +238,77 @@ Partial Module PaymentGateway2
                     Result4.Result = False
                     Return Result4
                 End If
-                Dim Client As New HttpClient()
-                Dim SignRequest As New HttpRequestMessage(HttpMethod.Post, InvoiceModels.Settings.Ylida_URLsign)
-                ' Basic authentication from username and password. ASCII encoding turns any
-                ' non-ASCII character into '?'.
-                Dim Payload As Byte() = Encoding.ASCII.GetBytes(InvoiceModels.Settings.Ylida_Username & CallerVerifier.GetString2(-1144069676) & InvoiceModels.Settings.Ylida_Password)
-                Client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue(CallerVerifier.GetString2(-1144069716), Convert.ToBase64String(Payload))
-                Dim Body As String = JsonConvert.SerializeObject(Record, JsonSettings)
-                Result4.JSON_Text = Body
-                ' A Nothing encoding makes StringContent fall back to UTF-8.
-                Dim Content As New StringContent(Body, Nothing, CallerVerifier.GetString2(-1144069704))
-                SignRequest.Content = Content
-                Dim Response As HttpResponseMessage = Await Client.SendAsync(SignRequest)
-                Try
-                    ' A non-success status is reported with only the exception message; the
-                    ' response body is not read.
-                    Response.EnsureSuccessStatusCode()
-                Catch [Error] As Exception
-                    Result4.MessageBack = CallerVerifier.GetString2(-1144020167) & [Error].Message.ToString
-                    Result4.Result = False
-                    Return Result4
-                End Try
-                Dim ResponseText As String = String.Empty
-                Try
-                    ResponseText = Await Response.Content.ReadAsStringAsync()
-                    Try
-                        Dim Entry As InvoiceMarkingResult = JsonConvert.DeserializeObject(Of InvoiceMarkingResult)(ResponseText, JsonSettings)
-                        ' An empty invoiceSignatures array throws here. The catch below returns
-                        ' the full exception text.
-                        If Entry.invoiceSignatures(0).signature Is Nothing Then
-                            Result4.MessageBack = CallerVerifier.GetString2(-1144019764) & ResponseText
-                            Result4.Result = False
-                        Else
-                            ' The response is attached before CheckSignature so that the record
-                            ' passed to it carries the provider's answer.
-                            Record.Signature_Response = Entry
-                            If Attempt <> 4 Then
-                                ' signedAt is Unix time, converted to local time and formatted the
-                                ' same way as the returned SignatureTimestamp.
-                                Dim Locale As String = CallerVerifier.GetString2(-1144020967) & Format(UnixTimeToLocalDateTime(CDbl(Entry.invoiceSignatures(0).signedAt)), CallerVerifier.GetString2(-1144020386)) & CallerVerifier.GetString2(-1144104199) & TableName
-                                If Not CBool(CheckSignature(Index, Offset, Prefix, Entry.invoiceSignatures(0).signature, Nothing, Record, Locale, Nothing)) Then
-                                    Result4.MessageBack = CallerVerifier.GetString2(-1144019811)
+                Using Client As New HttpClient()
+                    Using SignRequest As New HttpRequestMessage(HttpMethod.Post, InvoiceModels.Settings.Ylida_URLsign)
+                        ' Basic authentication from username and password. ASCII encoding turns any
+                        ' non-ASCII character into '?'.
+                        Dim Payload As Byte() = Encoding.ASCII.GetBytes(InvoiceModels.Settings.Ylida_Username & CallerVerifier.GetString2(-1144069676) & InvoiceModels.Settings.Ylida_Password)
+                        Client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue(CallerVerifier.GetString2(-1144069716), Convert.ToBase64String(Payload))
+                        Dim Body As String = JsonConvert.SerializeObject(Record, JsonSettings)
+                        Result4.JSON_Text = Body
+                        ' A Nothing encoding makes StringContent fall back to UTF-8.
+                        Dim Content As New StringContent(Body, Nothing, CallerVerifier.GetString2(-1144069704))
+                        SignRequest.Content = Content
+                        Using Response As HttpResponseMessage = Await Client.SendAsync(SignRequest)
+                            Try
+                                ' A non-success status is reported with only the exception message; the
+                                ' response body is not read.
+                                Response.EnsureSuccessStatusCode()
+                            Catch [Error] As Exception
+                                Result4.MessageBack = CallerVerifier.GetString2(-1144020167) & [Error].Message.ToString
+                                Result4.Result = False
+                                Return Result4
+                            End Try
+                            Dim ResponseText As String = String.Empty
+                            Try
+                                ResponseText = Await Response.Content.ReadAsStringAsync()
+                                Try
+                                    Dim Entry As InvoiceMarkingResult = JsonConvert.DeserializeObject(Of InvoiceMarkingResult)(ResponseText, JsonSettings)
+                                    ' An empty invoiceSignatures array throws here. The catch below returns
+                                    ' the full exception text.
+                                    If Entry.invoiceSignatures(0).signature Is Nothing Then
+                                        Result4.MessageBack = CallerVerifier.GetString2(-1144019764) & ResponseText
+                                        Result4.Result = False
+                                    Else
+                                        ' The response is attached before CheckSignature so that the record
+                                        ' passed to it carries the provider's answer.
+                                        Record.Signature_Response = Entry
+                                        If Attempt <> 4 Then
+                                            ' signedAt is Unix time, converted to local time and formatted the
+                                            ' same way as the returned SignatureTimestamp.
+                                            Dim Locale As String = CallerVerifier.GetString2(-1144020967) & Format(UnixTimeToLocalDateTime(CDbl(Entry.invoiceSignatures(0).signedAt)), CallerVerifier.GetString2(-1144020386)) & CallerVerifier.GetString2(-1144104199) & TableName
+                                            If Not CBool(CheckSignature(Index, Offset, Prefix, Entry.invoiceSignatures(0).signature, Nothing, Record, Locale, Nothing)) Then
+                                                Result4.MessageBack = CallerVerifier.GetString2(-1144019811)
+                                                Result4.Result = False
+                                                Return Result4
+                                            End If
+                                        End If
+                                        Dim Handler As New FiscalSignatureInfo
+                                        If Attempt = 5 Then
+                                            Handler.Uid = Entry.invoiceSignatures(0).signedContent
+                                        Else
+                                            Handler.Uid = Entry.invoiceSignatures(0).uidHash
+                                        End If
+                                        Handler.NetAmount = CInt(Entry.invoiceSignatures(0).netAmount * 100)
+                                        Handler.VatAmount = CInt(Entry.invoiceSignatures(0).vatAmount * 100)
+                                        Handler.TotalAmount = CInt(Entry.invoiceSignatures(0).grossAmount * 100)
+                                        Handler.ProviderId = CInt(Prefix)
+                                        Handler.Signature = Entry.invoiceSignatures(0).signature
+                                        Handler.SignatureTimestamp = Format(UnixTimeToLocalDateTime(CDbl(Entry.invoiceSignatures(0).signedAt)), CallerVerifier.GetString2(-1144020386))
+                                        Result4.ProvidersData = Handler
+                                        Result4.Result = True
+                                    End If
+                                Catch Failure As Exception
+                                    Result4.MessageBack = Failure.ToString
                                     Result4.Result = False
-                                    Return Result4
-                                End If
-                            End If
-                            Dim Handler As New FiscalSignatureInfo
-                            If Attempt = 5 Then
-                                Handler.Uid = Entry.invoiceSignatures(0).signedContent
-                            Else
-                                Handler.Uid = Entry.invoiceSignatures(0).uidHash
-                            End If
-                            Handler.NetAmount = CInt(Entry.invoiceSignatures(0).netAmount * 100)
-                            Handler.VatAmount = CInt(Entry.invoiceSignatures(0).vatAmount * 100)
-                            Handler.TotalAmount = CInt(Entry.invoiceSignatures(0).grossAmount * 100)
-                            Handler.ProviderId = CInt(Prefix)
-                            Handler.Signature = Entry.invoiceSignatures(0).signature
-                            Handler.SignatureTimestamp = Format(UnixTimeToLocalDateTime(CDbl(Entry.invoiceSignatures(0).signedAt)), CallerVerifier.GetString2(-1144020386))
-                            Result4.ProvidersData = Handler
-                            Result4.Result = True
-                        End If
-                    Catch Failure As Exception
-                        Result4.MessageBack = Failure.ToString
-                        Result4.Result = False
-                    End Try
-                Catch Fault As Exception
-                    Result4.MessageBack = Fault.ToString
-                    Result4.Result = False
-                End Try
+                                End Try
+                            Catch Fault As Exception
+                                Result4.MessageBack = Fault.ToString
+                                Result4.Result = False
+                            End Try
+                        End Using
+                    End Using
+                End Using
             ElseIf RowIndex = 5 Then
                 Dim Submission As New InvoiceSubmission
                 Submission.totalValue = Amount2 + Balance
@@ -439,68 +442,71 @@ Partial Module PaymentGateway2
                 Policy.Signature_Response = Nothing
 
                 Dim NspCode As String = GetNspCode(Version2)
-                Dim RetryClient = New HttpClient()
-                Dim RetryMessage As New HttpRequestMessage(HttpMethod.Post, InvoiceModels.Settings.ESKAP_createSignature & CallerVerifier.GetString2(-1144019250) & NspCode)
-                RetryMessage.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-                RetryMessage.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-                Dim RetryBody As String = JsonConvert.SerializeObject(Policy, JsonSettings)
-                Result4.JSON_Text = RetryBody
-                Dim RetryContent = New StringContent(RetryBody, Nothing, CallerVerifier.GetString2(-1144069704))
-                RetryMessage.Content = RetryContent
-                Dim RetryResponse As HttpResponseMessage = Await RetryClient.SendAsync(RetryMessage)
-                Try
-                    RetryResponse.EnsureSuccessStatusCode()
-                Catch SendError As Exception
-                    Result4.MessageBack = CallerVerifier.GetString2(-1144019234) & SendError.Message.ToString
-                    Result4.Result = False
-                    Return Result4
-                End Try
-                Dim Status2 As String = String.Empty
-                Try
-                    Status2 = Await RetryResponse.Content.ReadAsStringAsync()
-                    Try
-                        ' This response is parsed without JsonSettings, unlike the other provider
-                        ' responses.
-                        Dim Filter As SignatureInfo2 = JsonConvert.DeserializeObject(Of SignatureInfo2)(Status2)
-                        If Filter.signature Is Nothing Then
-                            Result4.MessageBack = CallerVerifier.GetString2(-1144019764) & Status2
-                            Result4.Result = False
-                        Else
-                            Policy.Signature_Response = Filter
+                Using RetryClient As New HttpClient()
+                    Using RetryMessage As New HttpRequestMessage(HttpMethod.Post, InvoiceModels.Settings.ESKAP_createSignature & CallerVerifier.GetString2(-1144019250) & NspCode)
+                        RetryMessage.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                        RetryMessage.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                        Dim RetryBody As String = JsonConvert.SerializeObject(Policy, JsonSettings)
+                        Result4.JSON_Text = RetryBody
+                        Dim RetryContent = New StringContent(RetryBody, Nothing, CallerVerifier.GetString2(-1144069704))
+                        RetryMessage.Content = RetryContent
+                        Using RetryResponse As HttpResponseMessage = Await RetryClient.SendAsync(RetryMessage)
+                            Try
+                                RetryResponse.EnsureSuccessStatusCode()
+                            Catch SendError As Exception
+                                Result4.MessageBack = CallerVerifier.GetString2(-1144019234) & SendError.Message.ToString
+                                Result4.Result = False
+                                Return Result4
+                            End Try
+                            Dim Status2 As String = String.Empty
+                            Try
+                                Status2 = Await RetryResponse.Content.ReadAsStringAsync()
+                                Try
+                                    ' This response is parsed without JsonSettings, unlike the other provider
+                                    ' responses.
+                                    Dim Filter As SignatureInfo2 = JsonConvert.DeserializeObject(Of SignatureInfo2)(Status2)
+                                    If Filter.signature Is Nothing Then
+                                        Result4.MessageBack = CallerVerifier.GetString2(-1144019764) & Status2
+                                        Result4.Result = False
+                                    Else
+                                        Policy.Signature_Response = Filter
 
-                            If Attempt <> 4 Then
-                                Dim Reason As String = CallerVerifier.GetString2(-1144020967) & Route.recstamp & CallerVerifier.GetString2(-1144104199) & TableName
-                                If Not CBool(CheckSignature(Index, Offset, Prefix, Filter.signature, Policy, Nothing, Reason, Nothing)) Then
-                                    Result4.MessageBack = CallerVerifier.GetString2(-1144019811)
+                                        If Attempt <> 4 Then
+                                            Dim Reason As String = CallerVerifier.GetString2(-1144020967) & Route.recstamp & CallerVerifier.GetString2(-1144104199) & TableName
+                                            If Not CBool(CheckSignature(Index, Offset, Prefix, Filter.signature, Policy, Nothing, Reason, Nothing)) Then
+                                                Result4.MessageBack = CallerVerifier.GetString2(-1144019811)
+                                                Result4.Result = False
+                                                Return Result4
+                                            End If
+                                        End If
+
+                                        Dim Cursor As New FiscalSignatureInfo
+                                        If Attempt = 5 Then
+                                            Cursor.Uid = Filter.digest
+                                        Else
+                                            Cursor.Uid = Route.uid
+                                        End If
+                                        Cursor.NetAmount = Route.netAmount
+                                        Cursor.VatAmount = Route.vatAmount
+                                        Cursor.TotalAmount = Route.totAmount
+                                        Cursor.ProviderId = CInt(Prefix)
+                                        Cursor.Signature = Filter.signature
+                                        Cursor.SignatureTimestamp = Route.recstamp
+                                        Result4.ProvidersData = Cursor
+
+                                        Result4.Result = True
+                                    End If
+                                Catch Timeout3 As Exception
+                                    Result4.MessageBack = Timeout3.ToString
                                     Result4.Result = False
-                                    Return Result4
-                                End If
-                            End If
-
-                            Dim Cursor As New FiscalSignatureInfo
-                            If Attempt = 5 Then
-                                Cursor.Uid = Filter.digest
-                            Else
-                                Cursor.Uid = Route.uid
-                            End If
-                            Cursor.NetAmount = Route.netAmount
-                            Cursor.VatAmount = Route.vatAmount
-                            Cursor.TotalAmount = Route.totAmount
-                            Cursor.ProviderId = CInt(Prefix)
-                            Cursor.Signature = Filter.signature
-                            Cursor.SignatureTimestamp = Route.recstamp
-                            Result4.ProvidersData = Cursor
-
-                            Result4.Result = True
-                        End If
-                    Catch Timeout3 As Exception
-                        Result4.MessageBack = Timeout3.ToString
-                        Result4.Result = False
-                    End Try
-                Catch ReadError As Exception
-                    Result4.MessageBack = ReadError.ToString
-                    Result4.Result = False
-                End Try
+                                End Try
+                            Catch ReadError As Exception
+                                Result4.MessageBack = ReadError.ToString
+                                Result4.Result = False
+                            End Try
+                        End Using
+                    End Using
+                End Using
             End If
         Catch Notice As Exception
             Result4.MessageBack = CallerVerifier.GetString2(-1144019359) & Notice.Message.ToString
