@@ -26,28 +26,30 @@ Partial Module PaymentGateway2
             Dim page As PagedResponse
             Do
                 page = Nothing
-                Dim client As New HttpClient()
-                Dim request As New HttpRequestMessage(HttpMethod.Get, url)
-                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-                request.Headers.Add(CallerVerifier.GetString2(-1144017834), token)
-                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.Nexi.POS_TokenAccessCustomer)
-                Dim response As HttpResponseMessage = Await client.SendAsync(request)
-                Try
-                    ' A non-success status lands in the inner Catch, which shows an alert but does
-                    ' not rethrow.
-                    response.EnsureSuccessStatusCode()
-                    json = Await response.Content.ReadAsStringAsync()
-                    page = JsonConvert.DeserializeObject(Of PagedResponse)(json, JsonSettings)
-                    If page IsNot Nothing Then
-                        results.AddRange(page.results)
-                        ' Each next request goes to the link the server returned rather than to a
-                        ' URL built from path.
-                        url = page.NextPage
-                    End If
-                Catch pageError As Exception
-                    GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014779) & pageError.Message.ToString(), 10000)
-                End Try
+                Using client As New HttpClient()
+                    Dim request As New HttpRequestMessage(HttpMethod.Get, url)
+                    request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                    request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                    request.Headers.Add(CallerVerifier.GetString2(-1144017834), token)
+                    request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.Nexi.POS_TokenAccessCustomer)
+                    Using response As HttpResponseMessage = Await client.SendAsync(request)
+                        Try
+                            ' A non-success status lands in the inner Catch, which shows an alert but does
+                            ' not rethrow.
+                            response.EnsureSuccessStatusCode()
+                            json = Await response.Content.ReadAsStringAsync()
+                            page = JsonConvert.DeserializeObject(Of PagedResponse)(json, JsonSettings)
+                            If page IsNot Nothing Then
+                                results.AddRange(page.results)
+                                ' Each next request goes to the link the server returned rather than to a
+                                ' URL built from path.
+                                url = page.NextPage
+                            End If
+                        Catch pageError As Exception
+                            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014779) & pageError.Message.ToString(), 10000)
+                        End Try
+                    End Using
+                End Using
             Loop While page IsNot Nothing AndAlso page.NextPage <> String.Empty
             Return results
         Catch ex As Exception
