@@ -89,6 +89,7 @@ Partial Module PaymentGateway2
                 LastPaymentResponse = JsonConvert.DeserializeObject(Of PaymentResponse)(reponse, JsonSettings)
                 Return LastPaymentResponse
             Catch ex As Exception
+                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString(), 10000)
                 lastError = ex
                 Return Nothing
             End Try
@@ -126,7 +127,7 @@ Partial Module PaymentGateway2
             Dim page As TerminalPage
 
             ' Each pass appends one page's results and then requests the next link. Paging stops
-            ' when the server returns an empty next link.
+            ' when the server returns an empty next link or a page cannot be read.
             Do
                 Dim client As New System.Net.Http.HttpClient()
 
@@ -149,13 +150,22 @@ Partial Module PaymentGateway2
                         ' The next link replaces the whole URL, so the server must send it as a
                         ' full address rather than a relative path.
                         url = page.next
+                    Else
+                        result.SetSuccess(False)
+                        result.SetMessage(suasuersp.StatusCode.ToString())
                     End If
                 Catch ex As Exception
                     page = Nothing
                     result.SetSuccess(False)
                     result.SetMessage(suasuersp.StatusCode.ToString())
                 End Try
-            Loop While page.next <> String.Empty
+
+                suasuersp.Dispose()
+                request.Dispose()
+                client.Dispose()
+            Loop While page IsNot Nothing AndAlso page.next <> String.Empty
+
+            If page Is Nothing Then Return result
 
             Try
                 Dim table As New DataTable(CallerVerifier.GetString2(-1144099859))
