@@ -70,38 +70,40 @@ Partial Module PaymentGateway2
 
             Await SetActiveAsync(True)
 
-            Dim cClient As New HttpClient()
-            Dim gRequisicao As New HttpRequestMessage(HttpMethod.Get, TrimTrailingSeparator(CachedConfig.EPay.POS_Endpoint) & CallerVerifier.GetString2(-1144014690) & id)
-            gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
-            gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144017834), access)
-            gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.EPay.POS_TokenAccessCustomer)
+            Using cClient As New HttpClient()
+                Dim gRequisicao As New HttpRequestMessage(HttpMethod.Get, TrimTrailingSeparator(CachedConfig.EPay.POS_Endpoint) & CallerVerifier.GetString2(-1144014690) & id)
+                gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
+                gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144017834), access)
+                gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.EPay.POS_TokenAccessCustomer)
 
-            Dim gResponse As HttpResponseMessage = Await cClient.SendAsync(gRequisicao)
+                Using gResponse As HttpResponseMessage = Await cClient.SendAsync(gRequisicao)
 
-            ' A non-2xx status throws HttpRequestException here, which the outer handler reports
-            ' with its own alert, separate from the parse-error alert.
-            gResponse.EnsureSuccessStatusCode()
+                    ' A non-2xx status throws HttpRequestException here, which the outer handler reports
+                    ' with its own alert, separate from the parse-error alert.
+                    gResponse.EnsureSuccessStatusCode()
 
-            Dim resposta As String = String.Empty
-            ' Read and parse failures are caught here so they get a different message from
-            ' transport and status errors.
-            Try
-                resposta = Await gResponse.Content.ReadAsStringAsync()
-                Dim fileObj As PagedResult = JsonConvert.DeserializeObject(Of PagedResult)(resposta)
+                    Dim resposta As String = String.Empty
+                    ' Read and parse failures are caught here so they get a different message from
+                    ' transport and status errors.
+                    Try
+                        resposta = Await gResponse.Content.ReadAsStringAsync()
+                        Dim fileObj As PagedResult = JsonConvert.DeserializeObject(Of PagedResult)(resposta)
 
-                ' Only the first item of the page is returned; a zero count gives Nothing, and the
-                ' caller treats that as a missing record.
-                If fileObj.count > 0 Then
-                    Return fileObj.results(0)
-                End If
-                Return Nothing
+                        ' Only the first item of the page is returned; a zero count gives Nothing, and the
+                        ' caller treats that as a missing record.
+                        If fileObj.count > 0 Then
+                            Return fileObj.results(0)
+                        End If
+                        Return Nothing
 
-            Catch innerEx As Exception
-                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & innerEx.Message.ToString, 10000)
-                Return Nothing
-            End Try
+                    Catch innerEx As Exception
+                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & innerEx.Message.ToString, 10000)
+                        Return Nothing
+                    End Try
+                End Using
+            End Using
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString, 10000)
@@ -121,46 +123,49 @@ Partial Module PaymentGateway2
             Dim gFolder As String = CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144005980), String.Empty))
             AppHelper.EnsureDataFolder(False)
 
-            Dim cClient As New HttpClient()
-            Dim gRequisicao As New HttpRequestMessage(HttpMethod.Get, CachedConfig.ASP_EndPoint & CallerVerifier.GetString2(-1144006004) & code & CallerVerifier.GetString2(-1144005997))
-            gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144006048), CallerVerifier.GetString2(-1144069704))
-            gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.ASP_APIToken)
+            Using cClient As New HttpClient()
+                Dim gRequisicao As New HttpRequestMessage(HttpMethod.Get, CachedConfig.ASP_EndPoint & CallerVerifier.GetString2(-1144006004) & code & CallerVerifier.GetString2(-1144005997))
+                gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144006048), CallerVerifier.GetString2(-1144069704))
+                gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                gRequisicao.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.ASP_APIToken)
 
-            Dim gResponse As HttpResponseMessage = Await cClient.SendAsync(gRequisicao)
+                Using gResponse As HttpResponseMessage = Await cClient.SendAsync(gRequisicao)
 
-            Try
-                ' A non-success status does not throw here. It is reported with an alert and the
-                ' method returns False.
-                If gResponse.IsSuccessStatusCode Then
-                    Dim gContent As HttpContent = gResponse.Content
-                    Dim gStream As Stream = Await gContent.ReadAsStreamAsync()
+                    Try
+                        ' A non-success status does not throw here. It is reported with an alert and the
+                        ' method returns False.
+                        If gResponse.IsSuccessStatusCode Then
+                            Dim gContent As HttpContent = gResponse.Content
+                            Using gStream As Stream = Await gContent.ReadAsStreamAsync()
 
-                    If gStream IsNot Stream.Null Then
-                        Dim gSavedPath As String = AppHelper.CombinePathSegments(gFolder, code & CallerVerifier.GetString2(-1144006067))
-                        UploadStreamAsync(gStream, gFolder, code & CallerVerifier.GetString2(-1144006067))
+                                If gStream IsNot Stream.Null Then
+                                    Dim gSavedPath As String = AppHelper.CombinePathSegments(gFolder, code & CallerVerifier.GetString2(-1144006067))
+                                    Await UploadStreamAsync(gStream, gFolder, code & CallerVerifier.GetString2(-1144006067))
 
-                        ' The file is opened with its associated program only if it exists at the
-                        ' expected path. Otherwise an alert is shown.
-                        If File.Exists(gSavedPath) Then
-                            Process.Start(gSavedPath)
-                            Return True
+                                    ' The file is opened with its associated program only if it exists at the
+                                    ' expected path. Otherwise an alert is shown.
+                                    If File.Exists(gSavedPath) Then
+                                        Process.Start(gSavedPath)
+                                        Return True
+                                    End If
+                                    GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144006054), 10000)
+                                Else
+                                    GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144006109), 10000)
+                                End If
+                            End Using
+                        Else
+                            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144006134), 10000)
                         End If
-                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144006054), 10000)
-                    Else
-                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144006109), 10000)
-                    End If
-                Else
-                    GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144006134), 10000)
-                End If
 
-                Return False
+                        Return False
 
-            Catch innerEx As Exception
-                If statusMemo IsNot Nothing Then statusMemo.Text = gResponse.StatusCode.ToString()
-                Return False
-            End Try
+                    Catch innerEx As Exception
+                        If statusMemo IsNot Nothing Then statusMemo.Text = gResponse.StatusCode.ToString()
+                        Return False
+                    End Try
+                End Using
+            End Using
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144010000) & ex.Message.ToString, 10000)
