@@ -64,45 +64,47 @@ Partial Module PaymentGateway2
         Try
             If PaymentGateway2.CachedConfig.Nexi Is Nothing Then PaymentGateway2.LoadConfig()
 
-            Dim client As New HttpClient()
-            Dim request As New HttpRequestMessage(HttpMethod.Post, PaymentGateway2.TrimTrailingSeparator(PaymentGateway2.CachedConfig.Nexi.POS_Endpoint) & CallerVerifier.GetString2(-1144028770))
+            Using client As New HttpClient()
+                Dim request As New HttpRequestMessage(HttpMethod.Post, PaymentGateway2.TrimTrailingSeparator(PaymentGateway2.CachedConfig.Nexi.POS_Endpoint) & CallerVerifier.GetString2(-1144028770))
 
-            request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
 
-            Dim jsonSend As String = JsonConvert.SerializeObject(vData, PaymentGateway2.JsonSettings)
-            Dim stringContent As New StringContent(jsonSend,
-                                        Nothing, CallerVerifier.GetString2(-1144069704))
-            request.Content = stringContent
-            Dim response = Await client.SendAsync(request)
+                Dim jsonSend As String = JsonConvert.SerializeObject(vData, PaymentGateway2.JsonSettings)
+                Dim stringContent As New StringContent(jsonSend,
+                                            Nothing, CallerVerifier.GetString2(-1144069704))
+                request.Content = stringContent
+                Using response = Await client.SendAsync(request)
 
-            Dim jsonResponse As String
-            Try
-                ' A non-success status does not stop the call. The status code goes to the memo,
-                ' and the body is still read and parsed below, so the memo ends up holding the
-                ' body.
-                response.EnsureSuccessStatusCode()
-            Catch ex As Exception
-                If txeToken Is Nothing = False Then txeToken.Text = response.StatusCode.ToString()
-            End Try
+                    Dim jsonResponse As String
+                    Try
+                        ' A non-success status does not stop the call. The status code goes to the memo,
+                        ' and the body is still read and parsed below, so the memo ends up holding the
+                        ' body.
+                        response.EnsureSuccessStatusCode()
+                    Catch ex As Exception
+                        If txeToken Is Nothing = False Then txeToken.Text = response.StatusCode.ToString()
+                    End Try
 
-            Dim errorResponse As Exception = Nothing
-            jsonResponse = String.Empty
+                    Dim errorResponse As Exception = Nothing
+                    jsonResponse = String.Empty
 
 
-            Try
-                jsonResponse = Await response.Content.ReadAsStringAsync
+                    Try
+                        jsonResponse = Await response.Content.ReadAsStringAsync
 
-                If txeToken Is Nothing = False Then txeToken.Text = jsonResponse
+                        If txeToken Is Nothing = False Then txeToken.Text = jsonResponse
 
-                ' The module-level copy is replaced only when parsing succeeds; on failure it
-                ' keeps the previous response and Nothing is returned.
-                LastPaymentResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.PaymentResponse)(jsonResponse, PaymentGateway2.JsonSettings)
-                Result = LastPaymentResponse
-            Catch ex As Exception
-                errorResponse = ex
-                Result = Nothing
-            End Try
+                        ' The module-level copy is replaced only when parsing succeeds; on failure it
+                        ' keeps the previous response and Nothing is returned.
+                        LastPaymentResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.PaymentResponse)(jsonResponse, PaymentGateway2.JsonSettings)
+                        Result = LastPaymentResponse
+                    Catch ex As Exception
+                        errorResponse = ex
+                        Result = Nothing
+                    End Try
+                End Using
+            End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString, 10000)
             Result = Nothing
@@ -132,49 +134,51 @@ Partial Module PaymentGateway2
                 Return String.Empty
             End If
 
-            Dim client As New HttpClient()
-            Dim request As New HttpRequestMessage(HttpMethod.Post, PaymentGateway2.TrimTrailingSeparator(PaymentGateway2.CachedConfig.EPay.POS_Endpoint) & CallerVerifier.GetString2(-1144028591))
+            Using client As New HttpClient()
+                Dim request As New HttpRequestMessage(HttpMethod.Post, PaymentGateway2.TrimTrailingSeparator(PaymentGateway2.CachedConfig.EPay.POS_Endpoint) & CallerVerifier.GetString2(-1144028591))
 
-            request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
-            request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & PaymentGateway2.CachedConfig.EPay.POS_TokenAccessCustomer)
+                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
+                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & PaymentGateway2.CachedConfig.EPay.POS_TokenAccessCustomer)
 
-            Dim vData As New PaymentGateway2.ApiError
-            vData.Type = CallerVerifier.GetString2(-1144028612)
-            vData.Code = tokenRevoke
+                Dim vData As New PaymentGateway2.ApiError
+                vData.Type = CallerVerifier.GetString2(-1144028612)
+                vData.Code = tokenRevoke
 
-            Dim jsonSend As String = JsonConvert.SerializeObject(vData, PaymentGateway2.JsonSettings)
-            Dim stringContent As New StringContent(jsonSend,
-                                        Nothing, CallerVerifier.GetString2(-1144069704))
-            request.Content = stringContent
-            Dim response = Await client.SendAsync(request)
+                Dim jsonSend As String = JsonConvert.SerializeObject(vData, PaymentGateway2.JsonSettings)
+                Dim stringContent As New StringContent(jsonSend,
+                                            Nothing, CallerVerifier.GetString2(-1144069704))
+                request.Content = stringContent
+                Using response = Await client.SendAsync(request)
 
-            Dim jsonResponse As String
-            Try
-                response.EnsureSuccessStatusCode()
-            Catch ex As Exception
-                If txeToken Is Nothing = False Then txeToken.Text = response.StatusCode.ToString()
-            End Try
+                    Dim jsonResponse As String
+                    Try
+                        response.EnsureSuccessStatusCode()
+                    Catch ex As Exception
+                        If txeToken Is Nothing = False Then txeToken.Text = response.StatusCode.ToString()
+                    End Try
 
-            Dim errorResponse As Exception = Nothing
-            jsonResponse = String.Empty
+                    Dim errorResponse As Exception = Nothing
+                    jsonResponse = String.Empty
 
 
-            Try
-                jsonResponse = Await response.Content.ReadAsStringAsync
+                    Try
+                        jsonResponse = Await response.Content.ReadAsStringAsync
 
-                If txeToken Is Nothing = False Then txeToken.Text = jsonResponse
+                        If txeToken Is Nothing = False Then txeToken.Text = jsonResponse
 
-                LastAuthCodeResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.AuthCodeResponse)(jsonResponse, PaymentGateway2.JsonSettings)
-                ' Success returns only the Id; every other path returns an empty string.
-                Result = LastAuthCodeResponse.Id
-                Return Result
-            Catch ex As Exception
-                errorResponse = ex
-            End Try
+                        LastAuthCodeResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.AuthCodeResponse)(jsonResponse, PaymentGateway2.JsonSettings)
+                        ' Success returns only the Id; every other path returns an empty string.
+                        Result = LastAuthCodeResponse.Id
+                        Return Result
+                    Catch ex As Exception
+                        errorResponse = ex
+                    End Try
 
-            If jsonResponse Is Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) & errorResponse.ToString, 5000)
-            Result = String.Empty
+                    If errorResponse IsNot Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) & errorResponse.ToString, 5000)
+                    Result = String.Empty
+                End Using
+            End Using
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString, 10000)
@@ -200,39 +204,41 @@ Partial Module PaymentGateway2
 
             Await PaymentGateway2.SetEnabledAsync(True)
 
-            Dim client As New HttpClient()
-            Dim request As New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.TrimTrailingSeparator(PaymentGateway2.CachedConfig.Mellon.POS_Endpoint) & PaymentGateway2.CachedConfig.Mellon.Version & CallerVerifier.GetString2(-1144014728) & token)
+            Using client As New HttpClient()
+                Dim request As New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.TrimTrailingSeparator(PaymentGateway2.CachedConfig.Mellon.POS_Endpoint) & PaymentGateway2.CachedConfig.Mellon.Version & CallerVerifier.GetString2(-1144014728) & token)
 
-            request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            request.Headers.Add(CallerVerifier.GetString2(-1144017834), taxcode)
-            request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
+                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                request.Headers.Add(CallerVerifier.GetString2(-1144017834), taxcode)
+                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
 
-            Dim response = Await client.SendAsync(request)
+                Using response = Await client.SendAsync(request)
 
-            ' Unlike the other requests, a non-success status throws here and ends in the outer
-            ' handler with Nothing.
-            response.EnsureSuccessStatusCode()
+                    ' Unlike the other requests, a non-success status throws here and ends in the outer
+                    ' handler with Nothing.
+                    response.EnsureSuccessStatusCode()
 
-            Dim jsonResponse As String
-            Dim errorResponse As Exception = Nothing
-            jsonResponse = String.Empty
+                    Dim jsonResponse As String
+                    Dim errorResponse As Exception = Nothing
+                    jsonResponse = String.Empty
 
-            Try
-                jsonResponse = Await response.Content.ReadAsStringAsync
+                    Try
+                        jsonResponse = Await response.Content.ReadAsStringAsync
 
-                Dim listResult As PaymentGateway2.PagedResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.PagedResponse)(jsonResponse)
-                ' Only the first record is returned; a count of zero gives Nothing.
-                If listResult.count > 0 Then
-                    Result = listResult.results(0)
-                Else
-                    Result = Nothing
-                End If
-            Catch ex As Exception
-                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & ex.Message.ToString, 10000)
-                errorResponse = ex
-                Result = Nothing
-            End Try
+                        Dim listResult As PaymentGateway2.PagedResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.PagedResponse)(jsonResponse)
+                        ' Only the first record is returned; a count of zero gives Nothing.
+                        If listResult.count > 0 Then
+                            Result = listResult.results(0)
+                        Else
+                            Result = Nothing
+                        End If
+                    Catch ex As Exception
+                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & ex.Message.ToString, 10000)
+                        errorResponse = ex
+                        Result = Nothing
+                    End Try
+                End Using
+            End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString, 10000)
             Result = Nothing
