@@ -28,31 +28,36 @@ Partial Friend Module PaymentGateway2
             Dim page As TransactionModels.PagedTransactions
             Do
                 page = Nothing
-                Dim client As New HttpClient()
-                Dim request As New HttpRequestMessage(HttpMethod.Get, cursor)
-                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-                request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
-                request.Headers.Add(CallerVerifier.GetString2(-1144017834), accessToken)
-                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.EPay.POS_TokenAccessCustomer)
-                Dim response As HttpResponseMessage = Await client.SendAsync(request)
-                Try
-                    response.EnsureSuccessStatusCode()
-                    responseText = Await response.Content.ReadAsStringAsync()
-                    page = JsonConvert.DeserializeObject(Of TransactionModels.PagedTransactions)(responseText, JsonSettings)
-                    If page IsNot Nothing Then
-                        ' Pages are appended in the order they arrive, so results keep the
-                        ' server's ordering across pages.
-                        results.AddRange(page.results)
-                        ' The next request goes to the URL the server returned, not to one built
-                        ' from the endpoint and query.
-                        cursor = page.next
-                    End If
-                Catch ex As Exception
-                    ' A failure on one page is reported to the user here instead of leaving the
-                    ' method through the outer handler.
-                    GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014779) & ex.Message.ToString(), 10000)
-                End Try
+                Using client As New HttpClient()
+                    Using request As New HttpRequestMessage(HttpMethod.Get, cursor)
+                        request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                        request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                        request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
+                        request.Headers.Add(CallerVerifier.GetString2(-1144017834), accessToken)
+                        request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.EPay.POS_TokenAccessCustomer)
+                        Using response As HttpResponseMessage = Await client.SendAsync(request)
+                            Try
+                                response.EnsureSuccessStatusCode()
+                                responseText = Await response.Content.ReadAsStringAsync()
+                                page = JsonConvert.DeserializeObject(Of TransactionModels.PagedTransactions)(responseText, JsonSettings)
+                                If page IsNot Nothing Then
+                                    ' Pages are appended in the order they arrive, so results keep the
+                                    ' server's ordering across pages.
+                                    results.AddRange(page.results)
+                                    ' The next request goes to the URL the server returned, not to one built
+                                    ' from the endpoint and query.
+                                    cursor = page.next
+                                End If
+                            Catch ex As Exception
+                                ' A failure on one page is reported to the user here instead of leaving the
+                                ' method through the outer handler.
+                                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014779) & ex.Message.ToString(), 10000)
+                            End Try
+                        End Using
+                    End Using
+                End Using
+                ' A failed page was reported above; the caller gets Nothing, not a partial list.
+                If page Is Nothing Then Return Nothing
             Loop While page.next <> String.Empty
             Return results
         Catch ex As Exception
@@ -79,30 +84,33 @@ Partial Friend Module PaymentGateway2
             SplashScreenManager.ShowForm(AppHost.AppHost.AppHost, GetType(WaitForm), True, True, False)
             Await RefreshCustomerTokenAsync(True)
 
-            Dim client As New HttpClient()
-            Dim request As New HttpRequestMessage(HttpMethod.Get, TrimTrailingSeparator(CachedConfig.Nexi.POS_Endpoint) & CallerVerifier.GetString2(-1144014690) & transactionId)
-            request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            request.Headers.Add(CallerVerifier.GetString2(-1144017834), accessToken)
-            request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.Nexi.POS_TokenAccessCustomer)
-            Dim response As HttpResponseMessage = Await client.SendAsync(request)
-            ' A non-success status throws outside the inner handler, so it is reported with the
-            ' outer message.
-            response.EnsureSuccessStatusCode()
-            Dim responseText As String = String.Empty
-            Try
-                responseText = Await response.Content.ReadAsStringAsync()
-                Dim result As PagedResult = JsonConvert.DeserializeObject(Of PagedResult)(responseText)
-                ' Only the first match is returned; with a zero count the caller gets Nothing, the
-                ' same as on failure.
-                If result.count > 0 Then
-                    Return result.results(0)
-                End If
-                Return Nothing
-            Catch ex As Exception
-                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & ex.Message.ToString(), 10000)
-                Return Nothing
-            End Try
+            Using client As New HttpClient()
+                Using request As New HttpRequestMessage(HttpMethod.Get, TrimTrailingSeparator(CachedConfig.Nexi.POS_Endpoint) & CallerVerifier.GetString2(-1144014690) & transactionId)
+                    request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                    request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                    request.Headers.Add(CallerVerifier.GetString2(-1144017834), accessToken)
+                    request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.Nexi.POS_TokenAccessCustomer)
+                    Using response As HttpResponseMessage = Await client.SendAsync(request)
+                        ' A non-success status throws outside the inner handler, so it is reported with the
+                        ' outer message.
+                        response.EnsureSuccessStatusCode()
+                        Dim responseText As String = String.Empty
+                        Try
+                            responseText = Await response.Content.ReadAsStringAsync()
+                            Dim result As PagedResult = JsonConvert.DeserializeObject(Of PagedResult)(responseText)
+                            ' Only the first match is returned; with a zero count the caller gets Nothing, the
+                            ' same as on failure.
+                            If result.count > 0 Then
+                                Return result.results(0)
+                            End If
+                            Return Nothing
+                        Catch ex As Exception
+                            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & ex.Message.ToString(), 10000)
+                            Return Nothing
+                        End Try
+                    End Using
+                End Using
+            End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString(), 10000)
             Return Nothing
