@@ -111,35 +111,37 @@ Partial Module PaymentGateway2
     Friend Async Function ProcessRequestAsync(ByVal payload As Credentials, ByVal outputEdit As MemoEdit) As Task(Of PaymentResponse)
         Try
             If CachedConfig.Mellon Is Nothing Then LoadConfig()
-            Dim httpClient As New HttpClient()
-            Dim requestMessage As New HttpRequestMessage(HttpMethod.Post, TrimTrailingSeparator(CachedConfig.Mellon.POS_Endpoint) + CallerVerifier.GetString2(-1144028770))
-            requestMessage.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            requestMessage.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            Dim jsonBody As String = JsonConvert.SerializeObject(payload, JsonSettings)
-            Dim content As New StringContent(jsonBody, Nothing, CallerVerifier.GetString2(-1144069704))
-            requestMessage.Content = content
+            Using httpClient As New HttpClient()
+                Using requestMessage As New HttpRequestMessage(HttpMethod.Post, TrimTrailingSeparator(CachedConfig.Mellon.POS_Endpoint) + CallerVerifier.GetString2(-1144028770))
+                    requestMessage.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                    requestMessage.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                    Dim jsonBody As String = JsonConvert.SerializeObject(payload, JsonSettings)
+                    Dim content As New StringContent(jsonBody, Nothing, CallerVerifier.GetString2(-1144069704))
+                    requestMessage.Content = content
 
-            Dim response As HttpResponseMessage = Await httpClient.SendAsync(requestMessage)
-            ' A failed status does not stop processing. The body is still read and parsed, and its
-            ' text replaces the status code in outputEdit.
-            Try
-                response.EnsureSuccessStatusCode()
-            Catch statusError As Exception
-                If outputEdit IsNot Nothing Then outputEdit.Text = response.StatusCode.ToString()
-            End Try
+                    Dim response As HttpResponseMessage = Await httpClient.SendAsync(requestMessage)
+                    ' A failed status does not stop processing. The body is still read and parsed, and its
+                    ' text replaces the status code in outputEdit.
+                    Try
+                        response.EnsureSuccessStatusCode()
+                    Catch statusError As Exception
+                        If outputEdit IsNot Nothing Then outputEdit.Text = response.StatusCode.ToString()
+                    End Try
 
-            Dim readError As Exception = Nothing
-            Dim responseText As String = String.Empty
-            Try
-                responseText = Await response.Content.ReadAsStringAsync()
-                If outputEdit IsNot Nothing Then outputEdit.Text = responseText
-                ' If parsing throws, LastPaymentResponse keeps its earlier value.
-                LastPaymentResponse = JsonConvert.DeserializeObject(Of PaymentResponse)(responseText, JsonSettings)
-                Return LastPaymentResponse
-            Catch readEx As Exception
-                readError = readEx
-                Return Nothing
-            End Try
+                    Dim readError As Exception = Nothing
+                    Dim responseText As String = String.Empty
+                    Try
+                        responseText = Await response.Content.ReadAsStringAsync()
+                        If outputEdit IsNot Nothing Then outputEdit.Text = responseText
+                        ' If parsing throws, LastPaymentResponse keeps its earlier value.
+                        LastPaymentResponse = JsonConvert.DeserializeObject(Of PaymentResponse)(responseText, JsonSettings)
+                        Return LastPaymentResponse
+                    Catch readEx As Exception
+                        readError = readEx
+                        Return Nothing
+                    End Try
+                End Using
+            End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString(), 10000)
             Return Nothing
