@@ -91,49 +91,49 @@ Partial Module PaymentGateway2
             ASPSave.ASP_Carriers = CachedConfig.ASP_Carriers
 
             ASPSave.Mellon = New PosSettings
-            ASPSave.Mellon.POS_Endpoint = CachedConfig.Mellon.POS_Endpoint
-            ASPSave.Mellon.Version = CachedConfig.Mellon.Version
-            ASPSave.Mellon.POS_UsernameCustomer = CachedConfig.Mellon.POS_UsernameCustomer
-            ASPSave.Mellon.POS_PasswordCustomer = CachedConfig.Mellon.POS_PasswordCustomer
-            ASPSave.Mellon.POS_Timeout = CachedConfig.Mellon.POS_Timeout
-            ASPSave.Mellon.POS_TokenAccessCustomer = CachedConfig.Mellon.POS_TokenAccessCustomer
-            ASPSave.Mellon.POS_TokenRefreshCustomer = CachedConfig.Mellon.POS_TokenRefreshCustomer
             If Not CachedConfig.Mellon Is Nothing Then
+                ASPSave.Mellon.POS_Endpoint = CachedConfig.Mellon.POS_Endpoint
+                ASPSave.Mellon.Version = CachedConfig.Mellon.Version
+                ASPSave.Mellon.POS_UsernameCustomer = CachedConfig.Mellon.POS_UsernameCustomer
+                ASPSave.Mellon.POS_PasswordCustomer = CachedConfig.Mellon.POS_PasswordCustomer
+                ASPSave.Mellon.POS_Timeout = CachedConfig.Mellon.POS_Timeout
+                ASPSave.Mellon.POS_TokenAccessCustomer = CachedConfig.Mellon.POS_TokenAccessCustomer
+                ASPSave.Mellon.POS_TokenRefreshCustomer = CachedConfig.Mellon.POS_TokenRefreshCustomer
                 ASPSave.Mellon.POS_TokenAccessCustomerTime = CachedConfig.Mellon.POS_TokenAccessCustomerTime
                 ASPSave.Mellon.POS_TokenRefreshCustomerTime = CachedConfig.Mellon.POS_TokenRefreshCustomerTime
             End If
 
             ASPSave.Nexi = New PosSettings
-            ASPSave.Nexi.POS_Endpoint = CachedConfig.Nexi.POS_Endpoint
-            ASPSave.Nexi.POS_UsernameCustomer = CachedConfig.Nexi.POS_UsernameCustomer
-            ASPSave.Nexi.POS_PasswordCustomer = CachedConfig.Nexi.POS_PasswordCustomer
-            ASPSave.Nexi.POS_Timeout = CachedConfig.Nexi.POS_Timeout
-            ASPSave.Nexi.POS_TokenAccessCustomer = CachedConfig.Nexi.POS_TokenAccessCustomer
-            ASPSave.Nexi.POS_TokenRefreshCustomer = CachedConfig.Nexi.POS_TokenRefreshCustomer
             If Not CachedConfig.Nexi Is Nothing Then
+                ASPSave.Nexi.POS_Endpoint = CachedConfig.Nexi.POS_Endpoint
+                ASPSave.Nexi.POS_UsernameCustomer = CachedConfig.Nexi.POS_UsernameCustomer
+                ASPSave.Nexi.POS_PasswordCustomer = CachedConfig.Nexi.POS_PasswordCustomer
+                ASPSave.Nexi.POS_Timeout = CachedConfig.Nexi.POS_Timeout
+                ASPSave.Nexi.POS_TokenAccessCustomer = CachedConfig.Nexi.POS_TokenAccessCustomer
+                ASPSave.Nexi.POS_TokenRefreshCustomer = CachedConfig.Nexi.POS_TokenRefreshCustomer
                 ASPSave.Nexi.POS_TokenAccessCustomerTime = CachedConfig.Nexi.POS_TokenAccessCustomerTime
                 ASPSave.Nexi.POS_TokenRefreshCustomerTime = CachedConfig.Nexi.POS_TokenRefreshCustomerTime
             End If
 
             ASPSave.EPay = New PosSettings
-            ASPSave.EPay.POS_Endpoint = CachedConfig.EPay.POS_Endpoint
-            ASPSave.EPay.POS_UsernameCustomer = CachedConfig.EPay.POS_UsernameCustomer
-            ASPSave.EPay.POS_PasswordCustomer = CachedConfig.EPay.POS_PasswordCustomer
-            ASPSave.EPay.POS_Timeout = CachedConfig.EPay.POS_Timeout
-            ASPSave.EPay.POS_TokenAccessCustomer = CachedConfig.EPay.POS_TokenAccessCustomer
-            ASPSave.EPay.POS_TokenRefreshCustomer = CachedConfig.EPay.POS_TokenRefreshCustomer
             If Not CachedConfig.EPay Is Nothing Then
+                ASPSave.EPay.POS_Endpoint = CachedConfig.EPay.POS_Endpoint
+                ASPSave.EPay.POS_UsernameCustomer = CachedConfig.EPay.POS_UsernameCustomer
+                ASPSave.EPay.POS_PasswordCustomer = CachedConfig.EPay.POS_PasswordCustomer
+                ASPSave.EPay.POS_Timeout = CachedConfig.EPay.POS_Timeout
+                ASPSave.EPay.POS_TokenAccessCustomer = CachedConfig.EPay.POS_TokenAccessCustomer
+                ASPSave.EPay.POS_TokenRefreshCustomer = CachedConfig.EPay.POS_TokenRefreshCustomer
                 ASPSave.EPay.POS_TokenAccessCustomerTime = CachedConfig.EPay.POS_TokenAccessCustomerTime
                 ASPSave.EPay.POS_TokenRefreshCustomerTime = CachedConfig.EPay.POS_TokenRefreshCustomerTime
             End If
 
             ASPSave.Viva = New GatewayConfig
-            ASPSave.Viva.POS_Endpoint = CachedConfig.Viva.POS_Endpoint
-            ASPSave.Viva.POS_Endpoint2 = CachedConfig.Viva.POS_Endpoint2
-            ASPSave.Viva.POS_ClientId = CachedConfig.Viva.POS_ClientId
-            ASPSave.Viva.POS_ClientSecret = CachedConfig.Viva.POS_ClientSecret
-            ASPSave.Viva.POS_AccessToken = CachedConfig.Viva.POS_AccessToken
             If Not CachedConfig.Viva Is Nothing Then
+                ASPSave.Viva.POS_Endpoint = CachedConfig.Viva.POS_Endpoint
+                ASPSave.Viva.POS_Endpoint2 = CachedConfig.Viva.POS_Endpoint2
+                ASPSave.Viva.POS_ClientId = CachedConfig.Viva.POS_ClientId
+                ASPSave.Viva.POS_ClientSecret = CachedConfig.Viva.POS_ClientSecret
+                ASPSave.Viva.POS_AccessToken = CachedConfig.Viva.POS_AccessToken
                 ASPSave.Viva.POS_AccessTokenTime = CachedConfig.Viva.POS_AccessTokenTime
             End If
 
@@ -257,38 +257,41 @@ Partial Module PaymentGateway2
                 GridHelper.ShowErrorAlert("", 5000)
                 Return String.Empty
             End If
-            Dim HttpClient As New System.Net.Http.HttpClient()
-            Dim HttpRequest As New HttpRequestMessage(HttpMethod.Post, TrimTrailingSeparator(CachedConfig.Nexi.POS_Endpoint) & "")
-            HttpRequest.Headers.Add("", "")
-            HttpRequest.Headers.Add("", "")
-            HttpRequest.Headers.Add("", "" & CachedConfig.Nexi.POS_TokenAccessCustomer)
-            Dim AuthRequest As New ApiError()
-            AuthRequest.Type = ""
-            AuthRequest.Code = InputCode
-            Dim AuthRequestJson As String = JsonConvert.SerializeObject(AuthRequest, JsonSettings)
-            Dim RequestContent As New StringContent(AuthRequestJson, Nothing, "")
-            HttpRequest.Content = RequestContent
-            Dim HttpResponse As HttpResponseMessage = Await HttpClient.SendAsync(HttpRequest)
-            ' A failing status does not stop the method. The status code is shown in BoxIn, and
-            ' the body is still read and parsed.
-            Try
-                HttpResponse.EnsureSuccessStatusCode()
-            Catch FirstError As Exception
-                If BoxIn IsNot Nothing Then BoxIn.Text = HttpResponse.StatusCode.ToString()
-            End Try
-            Dim LastError As Exception = Nothing
-            Dim ResponseBody As String = String.Empty
-            Try
-                ResponseBody = Await HttpResponse.Content.ReadAsStringAsync()
-                If BoxIn IsNot Nothing Then BoxIn.Text = ResponseBody
-                LastAuthCodeResponse = JsonConvert.DeserializeObject(Of AuthCodeResponse)(ResponseBody, JsonSettings)
-                ' A reply that deserializes to Nothing makes this line throw. The inner handler
-                ' catches it and the method returns an empty string.
-                Return LastAuthCodeResponse.Id
-            Catch ParseError As Exception
-                LastError = ParseError
-            End Try
-            If ResponseBody Is Nothing Then GridHelper.ShowErrorAlert("" & LastError.ToString(), 5000)
+            Using HttpClient As New System.Net.Http.HttpClient()
+                Using HttpRequest As New HttpRequestMessage(HttpMethod.Post, TrimTrailingSeparator(CachedConfig.Nexi.POS_Endpoint) & "")
+                    HttpRequest.Headers.Add("", "")
+                    HttpRequest.Headers.Add("", "")
+                    HttpRequest.Headers.Add("", "" & CachedConfig.Nexi.POS_TokenAccessCustomer)
+                    Dim AuthRequest As New ApiError()
+                    AuthRequest.Type = ""
+                    AuthRequest.Code = InputCode
+                    Dim AuthRequestJson As String = JsonConvert.SerializeObject(AuthRequest, JsonSettings)
+                    Dim RequestContent As New StringContent(AuthRequestJson, Nothing, "")
+                    HttpRequest.Content = RequestContent
+                    Using HttpResponse As HttpResponseMessage = Await HttpClient.SendAsync(HttpRequest)
+                        ' A failing status does not stop the method. The status code is shown in BoxIn, and
+                        ' the body is still read and parsed.
+                        Try
+                            HttpResponse.EnsureSuccessStatusCode()
+                        Catch FirstError As Exception
+                            If BoxIn IsNot Nothing Then BoxIn.Text = HttpResponse.StatusCode.ToString()
+                        End Try
+                        Dim LastError As Exception = Nothing
+                        Dim ResponseBody As String = String.Empty
+                        Try
+                            ResponseBody = Await HttpResponse.Content.ReadAsStringAsync()
+                            If BoxIn IsNot Nothing Then BoxIn.Text = ResponseBody
+                            LastAuthCodeResponse = JsonConvert.DeserializeObject(Of AuthCodeResponse)(ResponseBody, JsonSettings)
+                            ' A reply that deserializes to Nothing makes this line throw. The inner handler
+                            ' catches it and the method returns an empty string.
+                            Return LastAuthCodeResponse.Id
+                        Catch ParseError As Exception
+                            LastError = ParseError
+                        End Try
+                        If LastError IsNot Nothing Then GridHelper.ShowErrorAlert("" & LastError.ToString(), 5000)
+                    End Using
+                End Using
+            End Using
             Return String.Empty
         Catch OuterError As Exception
             GridHelper.ShowTimedAlert("" & OuterError.Message.ToString, 10000)
