@@ -24,122 +24,123 @@ Partial Module PaymentGateway2
                 DevExpress.XtraEditors.XtraMessageBox.Show("POS budget plan " & StepIndex & ".", "Information", MessageBoxButtons.OK, MessageBoxIcon.Error) : Return False
             End If
             Dim ClientOptions As New RestSharp.RestClientOptions()
-            Dim RestClient As New RestSharp.RestClient(ClientOptions)
-            If Dialog.POS_1155_TerminalId = String.Empty Then GridHelper.ShowErrorAlert("Invalid terminal id.", 5000) : Return False
-            Dim RestRequest As RestSharp.RestRequest
-            If Attempt = 1 Then
-                ' Config is loaded on first use, because the endpoint, version and token are read
-                ' from it on the next lines.
-                If CachedConfig.Mellon Is Nothing Then LoadConfig()
-                Await SetEnabledAsync(Dialog.POS_1155_NewToken)
-                ' Unlike the EPay URL, no "/" is inserted between the endpoint and the version
-                ' here.
-                RestRequest = New RestSharp.RestRequest(TrimTrailingSeparator(CachedConfig.Mellon.POS_Endpoint) & CachedConfig.Mellon.Version & "/" & Dialog.POS_1155_txninit & "", RestSharp.Method.Post)
-                RestRequest.AddHeader("APIKey", Dialog.POS_1155_ApiKey)
-                RestRequest.AddHeader("Content-Type", "application/json")
-                RestRequest.AddHeader("TokenCustomerAccess", "Bearer " & CachedConfig.Mellon.POS_TokenAccessCustomer)
-            Else
-                If CachedConfig.EPay Is Nothing Then LoadConfig()
-                Await SetActiveAsync(Dialog.POS_1155_NewToken)
-                RestRequest = New RestSharp.RestRequest(TrimTrailingSeparator(CachedConfig.EPay.POS_Endpoint) & "/" & Dialog.POS_1155_txninit & "", RestSharp.Method.Post)
-                RestRequest.AddHeader("APIKey", Dialog.POS_1155_ApiKey)
-                RestRequest.AddHeader("Content-Type", "application/json")
-                RestRequest.AddHeader("Accept-Encoding", "gzip")
-                RestRequest.AddHeader("TokenCustomerAccess", "Bearer " & CachedConfig.EPay.POS_TokenAccessCustomer)
-            End If
-
-            Dim Succeeded As Boolean = False
-
-            If StatusLabel IsNot Nothing Then StatusLabel.Text = "Refresh" : Picture.Image = ImageResources.GetBitmap1162() : Form.Refresh()
-
-            Dim AccessToken = String.Empty
-
-            Dim Credentials As New ApiCredentials
-            Credentials.OriginalIdentifierType = ReadyCount
-            Credentials.OriginalIdentifier = StatusText
-            ' The timeout comes from the same config as the endpoint, chosen by Attempt.
-            Credentials.Timeout = IIf(Attempt = 1, CachedConfig.Mellon.POS_Timeout, CachedConfig.EPay.POS_Timeout)
-
-            AccessToken = JsonConvert.SerializeObject(Credentials, JsonSettings)
-
-            RestRequest.AddStringBody(AccessToken, RestSharp.DataFormat.Json)
-
-            ' The memo shows the exact JSON body that was sent.
-            If CodeMemo IsNot Nothing Then CodeMemo.Text = AccessToken
-
-            Dim ContentText As String = String.Empty
-            Dim FirstRequestError As Exception = Nothing
-
-            Try
-                Dim RestResponse As RestSharp.RestResponse = Await RestClient.ExecutePostAsync(RestRequest)
-
-                ' The raw content is shown before parsing, so it stays visible if deserialization
-                ' fails. An empty reply is replaced with a prompt to check settlement manually.
-                If ResponseMemo IsNot Nothing Then ResponseMemo.Text = RestResponse.Content : If ResponseMemo.Text = String.Empty Then ResponseMemo.Text = "No available feedback for current transaction." & vbCrLf & "Please manually check the transaction settlement."
-
-                Dim ResponseData As ApiResponseData = JsonConvert.DeserializeObject(Of ApiResponseData)(RestResponse.Content, JsonSettings)
-
-                If ResponseData IsNot Nothing Then
-
-                    ' After a successful parse, the raw text is replaced by the re-serialized
-                    ' object.
-                    If ResponseMemo IsNot Nothing Then ResponseMemo.Text = JsonConvert.SerializeObject(ResponseData, JsonSettings)
-
-                    If ResponseData.Status = 3 Then
-
-                        If ResponseData.Result = 1 Then
-                            Succeeded = True
-                            If StatusLabel IsNot Nothing Then StatusLabel.Text = "Done" : Picture.Image = ImageResources.GetBitmap1162() : Form.Refresh()
-                            ' MaxAttempts 1–4 each set LastReportPath to the ElapsedSeconds text,
-                            ' for example 42 becomes "42". A value above 4 leaves the previous
-                            ' LastReportPath in place, and that path is still executed.
-                            If MaxAttempts > 0 Then
-                                If MaxAttempts = 1 Then AppHelper.LastReportPath = "" & ElapsedSeconds.ToString() Else If MaxAttempts = 2 Then AppHelper.LastReportPath = "" & ElapsedSeconds.ToString() Else If MaxAttempts = 3 Then AppHelper.LastReportPath = "" & ElapsedSeconds.ToString() Else If MaxAttempts = 4 Then AppHelper.LastReportPath = "" & ElapsedSeconds.ToString()
-
-                                ' The database result only picks which message appears. Succeeded
-                                ' is already True, so the function returns True even when no row
-                                ' is affected.
-                                If DataAccess2.ExecuteWithStatus(AppHelper.LastReportPath, 30, False, False, True) > 0 Then
-                                    GridHelper.ShowWarningNotice("Done")
-                                Else
-                                    DevExpress.XtraEditors.XtraMessageBox.Show("Done amount not preferred.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                                End If
-                            End If
-                        Else
-                            If ResponseMemo IsNot Nothing Then ResponseMemo.Text = GetShipmentLabel(ResponseData.Result)
-                        End If
-
-                    End If
-
-                    ' This also runs when Status is not 3, so any unsuccessful parsed reply fills
-                    ' ErrorMemo.
-                    If Succeeded = False Then
-                        If ErrorMemo IsNot Nothing Then
-                            Dim BodyText = String.Empty
-                            BodyText = "id : " & ResponseData._id & vbCrLf
-                            BodyText = BodyText & "status : " & GetPaymentLabel(ResponseData.Status) & vbCrLf
-                            BodyText = BodyText & "result : " & GetShipmentLabel(ResponseData.Result) & vbCrLf
-
-                            ErrorMemo.Text = BodyText
-
-                        End If
-                    End If
-
+            Using RestClient As New RestSharp.RestClient(ClientOptions)
+                If Dialog.POS_1155_TerminalId = String.Empty Then GridHelper.ShowErrorAlert("Invalid terminal id.", 5000) : Return False
+                Dim RestRequest As RestSharp.RestRequest
+                If Attempt = 1 Then
+                    ' Config is loaded on first use, because the endpoint, version and token are read
+                    ' from it on the next lines.
+                    If CachedConfig.Mellon Is Nothing Then LoadConfig()
+                    Await SetEnabledAsync(Dialog.POS_1155_NewToken)
+                    ' Unlike the EPay URL, no "/" is inserted between the endpoint and the version
+                    ' here.
+                    RestRequest = New RestSharp.RestRequest(TrimTrailingSeparator(CachedConfig.Mellon.POS_Endpoint) & CachedConfig.Mellon.Version & "/" & Dialog.POS_1155_txninit & "", RestSharp.Method.Post)
+                    RestRequest.AddHeader("APIKey", Dialog.POS_1155_ApiKey)
+                    RestRequest.AddHeader("Content-Type", "application/json")
+                    RestRequest.AddHeader("TokenCustomerAccess", "Bearer " & CachedConfig.Mellon.POS_TokenAccessCustomer)
+                Else
+                    If CachedConfig.EPay Is Nothing Then LoadConfig()
+                    Await SetActiveAsync(Dialog.POS_1155_NewToken)
+                    RestRequest = New RestSharp.RestRequest(TrimTrailingSeparator(CachedConfig.EPay.POS_Endpoint) & "/" & Dialog.POS_1155_txninit & "", RestSharp.Method.Post)
+                    RestRequest.AddHeader("APIKey", Dialog.POS_1155_ApiKey)
+                    RestRequest.AddHeader("Content-Type", "application/json")
+                    RestRequest.AddHeader("Accept-Encoding", "gzip")
+                    RestRequest.AddHeader("TokenCustomerAccess", "Bearer " & CachedConfig.EPay.POS_TokenAccessCustomer)
                 End If
 
-                If Succeeded = False Then
-                    If StatusLabel IsNot Nothing Then StatusLabel.Text = "Refresh" : Picture.Image = ImageResources.GetBitmap1162() : Form.Refresh()
-                End If
+                Dim Succeeded As Boolean = False
 
-                Return Succeeded
-
-            Catch FirstError As Exception
-                GridHelper.ShowTimedAlert("POS processing error." & vbCrLf & FirstError.Message.ToString, 10000)
-                FirstRequestError = FirstError
                 If StatusLabel IsNot Nothing Then StatusLabel.Text = "Refresh" : Picture.Image = ImageResources.GetBitmap1162() : Form.Refresh()
-                Return False
 
-            End Try
+                Dim AccessToken = String.Empty
+
+                Dim Credentials As New ApiCredentials
+                Credentials.OriginalIdentifierType = ReadyCount
+                Credentials.OriginalIdentifier = StatusText
+                ' The timeout comes from the same config as the endpoint, chosen by Attempt.
+                Credentials.Timeout = IIf(Attempt = 1, CachedConfig.Mellon.POS_Timeout, CachedConfig.EPay.POS_Timeout)
+
+                AccessToken = JsonConvert.SerializeObject(Credentials, JsonSettings)
+
+                RestRequest.AddStringBody(AccessToken, RestSharp.DataFormat.Json)
+
+                ' The memo shows the exact JSON body that was sent.
+                If CodeMemo IsNot Nothing Then CodeMemo.Text = AccessToken
+
+                Dim ContentText As String = String.Empty
+                Dim FirstRequestError As Exception = Nothing
+
+                Try
+                    Dim RestResponse As RestSharp.RestResponse = Await RestClient.ExecutePostAsync(RestRequest)
+
+                    ' The raw content is shown before parsing, so it stays visible if deserialization
+                    ' fails. An empty reply is replaced with a prompt to check settlement manually.
+                    If ResponseMemo IsNot Nothing Then ResponseMemo.Text = RestResponse.Content : If ResponseMemo.Text = String.Empty Then ResponseMemo.Text = "No available feedback for current transaction." & vbCrLf & "Please manually check the transaction settlement."
+
+                    Dim ResponseData As ApiResponseData = JsonConvert.DeserializeObject(Of ApiResponseData)(RestResponse.Content, JsonSettings)
+
+                    If ResponseData IsNot Nothing Then
+
+                        ' After a successful parse, the raw text is replaced by the re-serialized
+                        ' object.
+                        If ResponseMemo IsNot Nothing Then ResponseMemo.Text = JsonConvert.SerializeObject(ResponseData, JsonSettings)
+
+                        If ResponseData.Status = 3 Then
+
+                            If ResponseData.Result = 1 Then
+                                Succeeded = True
+                                If StatusLabel IsNot Nothing Then StatusLabel.Text = "Done" : Picture.Image = ImageResources.GetBitmap1162() : Form.Refresh()
+                                ' MaxAttempts 1–4 each set LastReportPath to the ElapsedSeconds text,
+                                ' for example 42 becomes "42". A value above 4 sets no path and
+                                ' skips the database step.
+                                If MaxAttempts > 0 And MaxAttempts <= 4 Then
+                                    If MaxAttempts = 1 Then AppHelper.LastReportPath = "" & ElapsedSeconds.ToString() Else If MaxAttempts = 2 Then AppHelper.LastReportPath = "" & ElapsedSeconds.ToString() Else If MaxAttempts = 3 Then AppHelper.LastReportPath = "" & ElapsedSeconds.ToString() Else If MaxAttempts = 4 Then AppHelper.LastReportPath = "" & ElapsedSeconds.ToString()
+
+                                    ' The database result only picks which message appears. Succeeded
+                                    ' is already True, so the function returns True even when no row
+                                    ' is affected.
+                                    If DataAccess2.ExecuteWithStatus(AppHelper.LastReportPath, 30, False, False, True) > 0 Then
+                                        GridHelper.ShowWarningNotice("Done")
+                                    Else
+                                        DevExpress.XtraEditors.XtraMessageBox.Show("Done amount not preferred.", "Information", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                    End If
+                                End If
+                            Else
+                                If ResponseMemo IsNot Nothing Then ResponseMemo.Text = GetShipmentLabel(ResponseData.Result)
+                            End If
+
+                        End If
+
+                        ' This also runs when Status is not 3, so any unsuccessful parsed reply fills
+                        ' ErrorMemo.
+                        If Succeeded = False Then
+                            If ErrorMemo IsNot Nothing Then
+                                Dim BodyText = String.Empty
+                                BodyText = "id : " & ResponseData._id & vbCrLf
+                                BodyText = BodyText & "status : " & GetPaymentLabel(ResponseData.Status) & vbCrLf
+                                BodyText = BodyText & "result : " & GetShipmentLabel(ResponseData.Result) & vbCrLf
+
+                                ErrorMemo.Text = BodyText
+
+                            End If
+                        End If
+
+                    End If
+
+                    If Succeeded = False Then
+                        If StatusLabel IsNot Nothing Then StatusLabel.Text = "Refresh" : Picture.Image = ImageResources.GetBitmap1162() : Form.Refresh()
+                    End If
+
+                    Return Succeeded
+
+                Catch FirstError As Exception
+                    GridHelper.ShowTimedAlert("POS processing error." & vbCrLf & FirstError.Message.ToString, 10000)
+                    FirstRequestError = FirstError
+                    If StatusLabel IsNot Nothing Then StatusLabel.Text = "Refresh" : Picture.Image = ImageResources.GetBitmap1162() : Form.Refresh()
+                    Return False
+
+                End Try
+            End Using
 
         Catch LastError As Exception
             GridHelper.ShowTimedAlert("POS generic error." & vbCrLf & LastError.Message.ToString, 10000)
@@ -214,36 +215,40 @@ Loop_ProcessTransationList:
 
             Dim _resultPage As PagedResponse = Nothing
             ' A new client is created for each page request.
-            Dim _httpClient As System.Net.Http.HttpClient = New System.Net.Http.HttpClient
-            Dim _httpRequest As HttpRequestMessage = New HttpRequestMessage(System.Net.Http.HttpMethod.Get, _nextUrl)
+            Using _httpClient As System.Net.Http.HttpClient = New System.Net.Http.HttpClient
+                Using _httpRequest As HttpRequestMessage = New HttpRequestMessage(System.Net.Http.HttpMethod.Get, _nextUrl)
 
-            _httpRequest.Headers.Add("Accept-Encoding", "gzip")
-            _httpRequest.Headers.TryAddWithoutValidation("Content-Type", "application/json")
-            _httpRequest.Headers.Add("APIKey", _apiKey)
-            _httpRequest.Headers.Add("TokenCustomerAccess", "Bearer " & CachedConfig.Mellon.POS_TokenAccessCustomer)
+                    _httpRequest.Headers.Add("Accept-Encoding", "gzip")
+                    _httpRequest.Headers.TryAddWithoutValidation("Content-Type", "application/json")
+                    _httpRequest.Headers.Add("APIKey", _apiKey)
+                    _httpRequest.Headers.Add("TokenCustomerAccess", "Bearer " & CachedConfig.Mellon.POS_TokenAccessCustomer)
 
-            Dim _httpResponse As System.Net.Http.HttpResponseMessage = Await _httpClient.SendAsync(_httpRequest)
+                    Using _httpResponse As System.Net.Http.HttpResponseMessage = Await _httpClient.SendAsync(_httpRequest)
 
-            Try
-                ' A non-success HTTP status throws here and is reported by the inner handler.
-                _httpResponse.EnsureSuccessStatusCode()
+                        Try
+                            ' A non-success HTTP status throws here and is reported by the inner handler.
+                            _httpResponse.EnsureSuccessStatusCode()
 
-                _responseBody = Await _httpResponse.Content.ReadAsStringAsync
+                            _responseBody = Await _httpResponse.Content.ReadAsStringAsync
 
-                _resultPage = JsonConvert.DeserializeObject(Of PagedResponse)(_responseBody, JsonSettings)
+                            _resultPage = JsonConvert.DeserializeObject(Of PagedResponse)(_responseBody, JsonSettings)
 
-                ' Results are added only after a page parses.
-                If _resultPage IsNot Nothing Then
-                    _accumulatedResults.AddRange(_resultPage.results)
-                    _nextUrl = _resultPage.NextPage
-                End If
-            Catch _pageError As Exception
-                GridHelper.ShowTimedAlert("Web services request error." & vbCrLf & _pageError.Message.ToString, 10000)
-            End Try
+                            ' Results are added only after a page parses.
+                            If _resultPage IsNot Nothing Then
+                                _accumulatedResults.AddRange(_resultPage.results)
+                                _nextUrl = _resultPage.NextPage
+                            End If
+                        Catch _pageError As Exception
+                            GridHelper.ShowTimedAlert("Web services request error." & vbCrLf & _pageError.Message.ToString, 10000)
+                        End Try
+                    End Using
+                End Using
+            End Using
 
-            ' If the page failed, _resultPage is Nothing, so this line throws and the outer
-            ' handler returns Nothing instead of partial results. A Nothing NextPage compares
-            ' equal to String.Empty in VB, which ends the loop.
+            ' If the page failed, _resultPage is Nothing and Nothing is returned instead of
+            ' partial results. A Nothing NextPage compares equal to String.Empty in VB, which
+            ' ends the loop.
+            If _resultPage Is Nothing Then Return Nothing
             If _resultPage.NextPage <> String.Empty Then GoTo Loop_ProcessTransationList
 
             Return _accumulatedResults
