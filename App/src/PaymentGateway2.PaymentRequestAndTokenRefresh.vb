@@ -152,54 +152,56 @@ Partial Module PaymentGateway2
             If CachedConfig.Nexi Is Nothing Then
                 LoadConfig()
             End If
-            Dim client As New HttpClient()
+            Using client As New HttpClient()
 
-            Dim request As New HttpRequestMessage(HttpMethod.Post, TrimTrailingSeparator(CachedConfig.Nexi.POS_Endpoint) & CallerVerifier.GetString2(-1144028827))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            Dim tokenRequest As New RefreshRequest With {
-                .refresh = refreshToken
-            }
-            Dim body As String = JsonConvert.SerializeObject(tokenRequest, JsonSettings)
-            Dim content As New StringContent(body, Nothing, CallerVerifier.GetString2(-1144069704))
-            request.Content = content
-            Dim response = Await client.SendAsync(request)
+                Dim request As New HttpRequestMessage(HttpMethod.Post, TrimTrailingSeparator(CachedConfig.Nexi.POS_Endpoint) & CallerVerifier.GetString2(-1144028827))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                Dim tokenRequest As New RefreshRequest With {
+                    .refresh = refreshToken
+                }
+                Dim body As String = JsonConvert.SerializeObject(tokenRequest, JsonSettings)
+                Dim content As New StringContent(body, Nothing, CallerVerifier.GetString2(-1144069704))
+                request.Content = content
+                Using response = Await client.SendAsync(request)
 
-            Dim responseError As Exception
+                    Dim responseError As Exception
 
-            Try
-                ' A non-success status does not stop the call. The body is still read and parsed
-                ' below, and it overwrites the status code already written to logMemo.
-                response.EnsureSuccessStatusCode()
-            Catch ex As Exception
-                responseError = ex
-                If logMemo IsNot Nothing Then
-                    logMemo.Text = response.StatusCode.ToString()
+                    Try
+                        ' A non-success status does not stop the call. The body is still read and parsed
+                        ' below, and it overwrites the status code already written to logMemo.
+                        response.EnsureSuccessStatusCode()
+                    Catch ex As Exception
+                        responseError = ex
+                        If logMemo IsNot Nothing Then
+                            logMemo.Text = response.StatusCode.ToString()
 
-                End If
-            End Try
+                        End If
+                    End Try
 
-            Dim readError As Exception = Nothing
+                    Dim readError As Exception = Nothing
 
-            Dim responseText = String.Empty
+                    Dim responseText = String.Empty
 
-            Try
-                Dim text = Await response.Content.ReadAsStringAsync()
+                    Try
+                        Dim text = Await response.Content.ReadAsStringAsync()
 
-                responseText = text
+                        responseText = text
 
-                If logMemo IsNot Nothing Then
-                    logMemo.Text = responseText
-                End If
+                        If logMemo IsNot Nothing Then
+                            logMemo.Text = responseText
+                        End If
 
-                Dim token = JsonConvert.DeserializeObject(Of TokenResponse)(responseText, JsonSettings)
-                ' If the body deserializes to Nothing, reading access throws, and the catch
-                ' returns Nothing.
-                Return token.access
-            Catch ex As Exception
-                readError = ex
-                Return Nothing
-            End Try
+                        Dim token = JsonConvert.DeserializeObject(Of TokenResponse)(responseText, JsonSettings)
+                        ' If the body deserializes to Nothing, reading access throws, and the catch
+                        ' returns Nothing.
+                        Return token.access
+                    Catch ex As Exception
+                        readError = ex
+                        Return Nothing
+                    End Try
+                End Using
+            End Using
 
         Catch ex As Exception
             ' Send failures, such as network errors, land here and show an alert for 10000 ms (10
@@ -284,54 +286,60 @@ Partial Module PaymentGateway2
             Dim page As TerminalPage = Nothing
 
             Do
-                Dim client As New HttpClient()
+                Using client As New HttpClient()
 
-                Dim request As New HttpRequestMessage(HttpMethod.Get, requestUrl)
-                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-                request.Headers.Add(CallerVerifier.GetString2(-1144017834), merchantId)
-                ' This uses the cached customer access token as it stands and does not renew it
-                ' first.
-                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.Mellon.POS_TokenAccessCustomer)
+                    Dim request As New HttpRequestMessage(HttpMethod.Get, requestUrl)
+                    request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                    request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                    request.Headers.Add(CallerVerifier.GetString2(-1144017834), merchantId)
+                    ' This uses the cached customer access token as it stands and does not renew it
+                    ' first.
+                    request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.Mellon.POS_TokenAccessCustomer)
 
-                Dim response = Await client.SendAsync(request)
+                    Using response = Await client.SendAsync(request)
 
-                Dim requestError As Exception
+                        Dim requestError As Exception
 
-                Try
-                    response.EnsureSuccessStatusCode()
+                        Try
+                            response.EnsureSuccessStatusCode()
 
-                    Dim text = Await response.Content.ReadAsStringAsync()
+                            Dim text = Await response.Content.ReadAsStringAsync()
 
-                    responseJson = text
+                            responseJson = text
 
-                    page = JsonConvert.DeserializeObject(Of TerminalPage)(responseJson, JsonSettings)
+                            page = JsonConvert.DeserializeObject(Of TerminalPage)(responseJson, JsonSettings)
 
-                    If page IsNot Nothing Then
-                        results.AddRange(page.results)
-                        ' The next-page link replaces the whole request URL, so each later request
-                        ' goes exactly to the address the service returned. Results from every
-                        ' page are collected before any row is built.
-                        requestUrl = page.next
-                    End If
+                            If page IsNot Nothing Then
+                                results.AddRange(page.results)
+                                ' The next-page link replaces the whole request URL, so each later request
+                                ' goes exactly to the address the service returned. Results from every
+                                ' page are collected before any row is built.
+                                requestUrl = page.next
+                            End If
 
-                Catch ex As Exception
-                    requestError = ex
+                        Catch ex As Exception
+                            requestError = ex
 
-                    page = Nothing
+                            page = Nothing
 
-                    result.SetSuccess(False)
-                    ' The message becomes the status code's name, and the loop then goes on to the
-                    ' next-page check.
-                    result.SetMessage(response.StatusCode.ToString())
+                            result.SetSuccess(False)
+                            ' The message becomes the status code's name, and the loop then goes on to the
+                            ' next-page check.
+                            result.SetMessage(response.StatusCode.ToString())
 
-                End Try
+                        End Try
 
-                ' The loop stops once the next-page link is empty. VB's string = treats Nothing as
-                ' equal to String.Empty, so a JSON null for next also ends the loop.
-                If page.next = String.Empty Then
-                    Exit Do
-                End If
+                        ' The loop stops once the next-page link is empty. VB's string = treats Nothing as
+                        ' equal to String.Empty, so a JSON null for next also ends the loop.
+                        If page Is Nothing Then
+                            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144009426) & result.GetMessage(), 10000)
+                            Return result
+                        End If
+                        If page.next = String.Empty Then
+                            Exit Do
+                        End If
+                    End Using
+                End Using
             Loop
 
             Try
