@@ -29,37 +29,39 @@ Partial Friend Module PaymentGateway2
             SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
             Await SetActiveAsync(True)
 
-            Dim Client = New HttpClient()
-            Dim Request As New HttpRequestMessage(HttpMethod.Get, TrimTrailingSeparator(CachedConfig.EPay.POS_Endpoint) & CallerVerifier.GetString2(-1144014728) & Ecr_Code)
-            Request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            Request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            Request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
-            Request.Headers.Add(CallerVerifier.GetString2(-1144017834), AccessToken)
-            Request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.EPay.POS_TokenAccessCustomer)
-            Dim Response As HttpResponseMessage = Await Client.SendAsync(Request)
-            ' A non-success status throws here, outside the inner Try, so the outer handler shows
-            ' the alert and returns Nothing.
-            Response.EnsureSuccessStatusCode()
+            Using Client As New HttpClient()
+                Dim Request As New HttpRequestMessage(HttpMethod.Get, TrimTrailingSeparator(CachedConfig.EPay.POS_Endpoint) & CallerVerifier.GetString2(-1144014728) & Ecr_Code)
+                Request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                Request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                Request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
+                Request.Headers.Add(CallerVerifier.GetString2(-1144017834), AccessToken)
+                Request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.EPay.POS_TokenAccessCustomer)
+                Using Response As HttpResponseMessage = Await Client.SendAsync(Request)
+                    ' A non-success status throws here, outside the inner Try, so the outer handler shows
+                    ' the alert and returns Nothing.
+                    Response.EnsureSuccessStatusCode()
 
-            Dim [Error] As Exception = Nothing
-            Dim JsonText As String = String.Empty
+                    Dim [Error] As Exception = Nothing
+                    Dim JsonText As String = String.Empty
 
-            Dim Page As PagedResponse
-            Try
-                JsonText = Await Response.Content.ReadAsStringAsync()
-                Page = JsonConvert.DeserializeObject(Of PagedResponse)(JsonText)
-                ' Only the first entry of results is returned, even when count reports several. A
-                ' count of zero gives Nothing.
-                If Page.count > 0 Then
-                    Return Page.results(0)
-                Else
-                    Return Nothing
-                End If
-            Catch LoadError As Exception
-                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & LoadError.Message.ToString, 10000)
-                [Error] = LoadError
-                Return Nothing
-            End Try
+                    Dim Page As PagedResponse
+                    Try
+                        JsonText = Await Response.Content.ReadAsStringAsync()
+                        Page = JsonConvert.DeserializeObject(Of PagedResponse)(JsonText)
+                        ' Only the first entry of results is returned, even when count reports several. A
+                        ' count of zero gives Nothing.
+                        If Page.count > 0 Then
+                            Return Page.results(0)
+                        Else
+                            Return Nothing
+                        End If
+                    Catch LoadError As Exception
+                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & LoadError.Message.ToString, 10000)
+                        [Error] = LoadError
+                        Return Nothing
+                    End Try
+                End Using
+            End Using
         Catch SetupError As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & SetupError.Message.ToString, 10000)
             Return Nothing
@@ -142,24 +144,28 @@ Partial Friend Module PaymentGateway2
                 ' This is reset on every pass, so a page that fails to read leaves it Nothing
                 ' rather than holding the previous page.
                 PageResult = Nothing
-                Dim Client = New HttpClient()
-                Dim Request As New HttpRequestMessage(HttpMethod.Get, RequestUrl)
-                Request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-                Request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-                Request.Headers.Add(CallerVerifier.GetString2(-1144017834), AccessToken)
-                Request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.Mellon.POS_TokenAccessCustomer)
-                Dim Response As HttpResponseMessage = Await Client.SendAsync(Request)
-                Try
-                    Response.EnsureSuccessStatusCode()
-                    JsonBody = Await Response.Content.ReadAsStringAsync()
-                    PageResult = JsonConvert.DeserializeObject(Of PagedResult)(JsonBody, JsonSettings)
-                    If PageResult IsNot Nothing Then
-                        Transactions.AddRange(PageResult.results)
-                        RequestUrl = PageResult.next
-                    End If
-                Catch ReadError As Exception
-                    GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014751) & ReadError.Message.ToString, 10000)
-                End Try
+                Using Client As New HttpClient()
+                    Dim Request As New HttpRequestMessage(HttpMethod.Get, RequestUrl)
+                    Request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                    Request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                    Request.Headers.Add(CallerVerifier.GetString2(-1144017834), AccessToken)
+                    Request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.Mellon.POS_TokenAccessCustomer)
+                    Using Response As HttpResponseMessage = Await Client.SendAsync(Request)
+                        Try
+                            Response.EnsureSuccessStatusCode()
+                            JsonBody = Await Response.Content.ReadAsStringAsync()
+                            PageResult = JsonConvert.DeserializeObject(Of PagedResult)(JsonBody, JsonSettings)
+                            If PageResult IsNot Nothing Then
+                                Transactions.AddRange(PageResult.results)
+                                RequestUrl = PageResult.next
+                            End If
+                        Catch ReadError As Exception
+                            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014751) & ReadError.Message.ToString, 10000)
+                        End Try
+                    End Using
+                End Using
+                ' A failed page was reported above; the caller gets Nothing, not a partial list.
+                If PageResult Is Nothing Then Return Nothing
             Loop While PageResult.next <> String.Empty
 
             Return Transactions
