@@ -48,44 +48,47 @@ Partial Module PaymentGateway2
 
             If CachedConfig.EPay Is Nothing Then LoadConfig()
 
-            Dim client As New HttpClient()
-            Dim request As New HttpRequestMessage(HttpMethod.Post, TrimTrailingSeparator(CachedConfig.EPay.POS_Endpoint) + CallerVerifier.GetString2(-1144028827))
-            request.Headers.Add("Accept", "application/json")
-            request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
+            Using client As New HttpClient()
+                Using request As New HttpRequestMessage(HttpMethod.Post, TrimTrailingSeparator(CachedConfig.EPay.POS_Endpoint) + CallerVerifier.GetString2(-1144028827))
+                    request.Headers.Add("Accept", "application/json")
+                    request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
 
-            Dim requestBody As New RefreshRequest()
-            requestBody.refresh = refreshToken
-            Dim json As String = JsonConvert.SerializeObject(requestBody, JsonSettings)
-            ' With no encoding given, StringContent sends the body as UTF-8.
-            Dim content As New StringContent(json, Nothing, "application/json")
-            request.Content = content
+                    Dim requestBody As New RefreshRequest()
+                    requestBody.refresh = refreshToken
+                    Dim json As String = JsonConvert.SerializeObject(requestBody, JsonSettings)
+                    ' With no encoding given, StringContent sends the body as UTF-8.
+                    Dim content As New StringContent(json, Nothing, "application/json")
+                    request.Content = content
 
-            Dim response As HttpResponseMessage = Await client.SendAsync(request)
+                    Using response As HttpResponseMessage = Await client.SendAsync(request)
 
-            ' A non-success status does not stop the method. The status code goes to the memo, and
-            ' the body is still read and parsed below.
-            Try
-                response.EnsureSuccessStatusCode()
-            Catch responseError As Exception
-                If outputMemo IsNot Nothing Then outputMemo.Text = response.StatusCode.ToString()
-            End Try
+                        ' A non-success status does not stop the method. The status code goes to the memo, and
+                        ' the body is still read and parsed below.
+                        Try
+                            response.EnsureSuccessStatusCode()
+                        Catch responseError As Exception
+                            If outputMemo IsNot Nothing Then outputMemo.Text = response.StatusCode.ToString()
+                        End Try
 
-            Dim lastError As Exception = Nothing
-            Dim responseText As String = String.Empty
+                        Dim lastError As Exception = Nothing
+                        Dim responseText As String = String.Empty
 
-            ' Parse failures are caught here and return Nothing without an alert, so the caller
-            ' only sees a missing token.
-            Try
-                responseText = Await response.Content.ReadAsStringAsync()
-                ' This overwrites any status code written above, so the memo ends up showing the
-                ' raw response body.
-                If outputMemo IsNot Nothing Then outputMemo.Text = responseText
-                Dim tokenResult As TokenResponse = JsonConvert.DeserializeObject(Of TokenResponse)(responseText, JsonSettings)
-                Return tokenResult.access
-            Catch ex As Exception
-                lastError = ex
-                Return Nothing
-            End Try
+                        ' Parse failures are caught here and return Nothing without an alert, so the caller
+                        ' only sees a missing token.
+                        Try
+                            responseText = Await response.Content.ReadAsStringAsync()
+                            ' This overwrites any status code written above, so the memo ends up showing the
+                            ' raw response body.
+                            If outputMemo IsNot Nothing Then outputMemo.Text = responseText
+                            Dim tokenResult As TokenResponse = JsonConvert.DeserializeObject(Of TokenResponse)(responseText, JsonSettings)
+                            Return tokenResult.access
+                        Catch ex As Exception
+                            lastError = ex
+                            Return Nothing
+                        End Try
+                    End Using
+                End Using
+            End Using
 
         Catch outerError As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + outerError.Message.ToString(), 10000)
@@ -165,34 +168,42 @@ Partial Module PaymentGateway2
             ' The results of each page are appended in order. In VB, a next link of Nothing
             ' compares equal to String.Empty, so it also ends the loop.
             Do
-                Dim client As New HttpClient()
-                Dim request As New HttpRequestMessage(HttpMethod.Get, nextUrl)
+                Using client As New HttpClient()
+                    Using request As New HttpRequestMessage(HttpMethod.Get, nextUrl)
 
-                request.Headers.Add("Accept", "application/json")
-                request.Headers.Add("x-api-key", "YOUR_API_KEY")
-                request.Headers.Add("RefreshToken", refreshToken)
-                request.Headers.Add("Authorization", "Bearer " + CachedConfig.Nexi.POS_TokenAccessCustomer)
+                        request.Headers.Add("Accept", "application/json")
+                        request.Headers.Add("x-api-key", "YOUR_API_KEY")
+                        request.Headers.Add("RefreshToken", refreshToken)
+                        request.Headers.Add("Authorization", "Bearer " + CachedConfig.Nexi.POS_TokenAccessCustomer)
 
-                Dim response As HttpResponseMessage = Await client.SendAsync(request)
+                        Using response As HttpResponseMessage = Await client.SendAsync(request)
 
-                Try
-                    response.EnsureSuccessStatusCode()
+                            Try
+                                response.EnsureSuccessStatusCode()
 
-                    responseJson = Await response.Content.ReadAsStringAsync()
+                                responseJson = Await response.Content.ReadAsStringAsync()
 
-                    page = JsonConvert.DeserializeObject(Of TerminalPage)(responseJson, JsonSettings)
+                                page = JsonConvert.DeserializeObject(Of TerminalPage)(responseJson, JsonSettings)
 
-                    If page IsNot Nothing Then
-                        results.AddRange(page.results)
-                        nextUrl = page.[next]
-                    End If
-                Catch pageError As Exception
-                    page = Nothing
-                    result3.SetSuccess(False)
-                    result3.SetMessage(response.StatusCode.ToString())
-                End Try
+                                If page IsNot Nothing Then
+                                    results.AddRange(page.results)
+                                    nextUrl = page.[next]
+                                End If
+                            Catch pageError As Exception
+                                page = Nothing
+                                result3.SetSuccess(False)
+                                result3.SetMessage(response.StatusCode.ToString())
+                            End Try
+                        End Using
+                    End Using
+                End Using
 
-            Loop While page.[next] <> String.Empty
+            Loop While page IsNot Nothing AndAlso page.[next] <> String.Empty
+
+            If page Is Nothing Then
+                result3.SetSuccess(False)
+                Return result3
+            End If
 
             Try
                 ' Creazione dell'oggetto DataTable e della configurazione
