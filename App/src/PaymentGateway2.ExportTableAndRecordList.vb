@@ -35,7 +35,7 @@ Partial Module PaymentGateway2
                 ' empty.
                 NextUrl = TrimTrailingSeparator(CachedConfig.Mellon.POS_Endpoint) & CachedConfig.Mellon.Version & CallerVerifier.GetString2(-1144014411)
             ElseIf PaymentType = CallerVerifier.GetString2(-1144014408) Then
-                NextUrl = TrimTrailingSeparator(CachedConfig.Mellon.POS_Endpoint) & CallerVerifier.GetString2(-1144014411)
+                NextUrl = TrimTrailingSeparator(CachedConfig.EPay.POS_Endpoint) & CallerVerifier.GetString2(-1144014411)
             End If
 
             Dim Filter As PagedResult
@@ -46,34 +46,36 @@ Partial Module PaymentGateway2
                 ' on Nothing, which throws into the outer handler, and the pages already gathered
                 ' are dropped.
                 Filter = Nothing
-                Dim Client = New HttpClient()
-                Dim request = New HttpRequestMessage(HttpMethod.Get, NextUrl)
-                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-                If PaymentType = CallerVerifier.GetString2(-1144014408) Then request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
-                request.Headers.Add(CallerVerifier.GetString2(-1144017834), Query.POS_1155_ApiKey)
-                ' IIf evaluates both of its arguments, so CachedConfig.Mellon and
-                ' CachedConfig.EPay must both be set here, whichever type is asked for. The header
-                ' method is invoked by name at run time.
-                CallByName(request.Headers, CallerVerifier.GetString2(-1144014439), CallType.Method, CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & IIf(PaymentType = CallerVerifier.GetString2(-1144014419), CachedConfig.Mellon.POS_TokenAccessCustomer, CachedConfig.EPay.POS_TokenAccessCustomer))
+                Using Client = New HttpClient()
+                    Dim request = New HttpRequestMessage(HttpMethod.Get, NextUrl)
+                    request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                    request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                    If PaymentType = CallerVerifier.GetString2(-1144014408) Then request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
+                    request.Headers.Add(CallerVerifier.GetString2(-1144017834), Query.POS_1155_ApiKey)
+                    ' IIf evaluates both of its arguments, so CachedConfig.Mellon and
+                    ' CachedConfig.EPay must both be set here, whichever type is asked for. The header
+                    ' method is invoked by name at run time.
+                    CallByName(request.Headers, CallerVerifier.GetString2(-1144014439), CallType.Method, CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & IIf(PaymentType = CallerVerifier.GetString2(-1144014419), CachedConfig.Mellon.POS_TokenAccessCustomer, CachedConfig.EPay.POS_TokenAccessCustomer))
 
-                Dim Response = Await Client.SendAsync(request)
+                    Using Response = Await Client.SendAsync(request)
 
-                Try
-                    Response.EnsureSuccessStatusCode()
+                        Try
+                            Response.EnsureSuccessStatusCode()
 
-                    ResponseBody = Await Response.Content.ReadAsStringAsync()
-                    Filter = JsonConvert.DeserializeObject(Of PagedResult)(ResponseBody, JsonSettings)
+                            ResponseBody = Await Response.Content.ReadAsStringAsync()
+                            Filter = JsonConvert.DeserializeObject(Of PagedResult)(ResponseBody, JsonSettings)
 
-                    If Filter IsNot Nothing Then
-                        Transactions.AddRange(Filter.results)
-                        NextUrl = Filter.next
-                    End If
+                            If Filter IsNot Nothing Then
+                                Transactions.AddRange(Filter.results)
+                                NextUrl = Filter.next
+                            End If
 
-                Catch LoadError As Exception
-                    ' A failed status or parse is written to ErrorMemo only and not rethrown here.
-                    If ErrorMemo IsNot Nothing Then ErrorMemo.Text = Response.StatusCode.ToString()
-                End Try
+                        Catch LoadError As Exception
+                            ' A failed status or parse is written to ErrorMemo only and not rethrown here.
+                            If ErrorMemo IsNot Nothing Then ErrorMemo.Text = Response.StatusCode.ToString()
+                        End Try
+                    End Using
+                End Using
 
             Loop While Filter.next <> String.Empty
 
@@ -245,34 +247,35 @@ Partial Module PaymentGateway2
 
             Do
                 Page = Nothing
-                Dim Client = New HttpClient()
-                Dim request = New HttpRequestMessage(HttpMethod.Get, NextUrl)
-                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-                request.Headers.Add(CallerVerifier.GetString2(-1144017834), ApiKey)
-                ' The authorization header is added directly here rather than by name as in
-                ' ExportTableAsync.
-                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.Nexi.POS_TokenAccessCustomer)
+                Using Client = New HttpClient()
+                    Dim request = New HttpRequestMessage(HttpMethod.Get, NextUrl)
+                    request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                    request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                    request.Headers.Add(CallerVerifier.GetString2(-1144017834), ApiKey)
+                    ' The authorization header is added directly here rather than by name as in
+                    ' ExportTableAsync.
+                    request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.Nexi.POS_TokenAccessCustomer)
 
-                Dim Response = Await Client.SendAsync(request)
+                    Using Response = Await Client.SendAsync(request)
 
-                Try
-                    Response.EnsureSuccessStatusCode()
+                        Try
+                            Response.EnsureSuccessStatusCode()
 
-                    ResponseBody = Await Response.Content.ReadAsStringAsync()
-                    Page = JsonConvert.DeserializeObject(Of PagedResult)(ResponseBody, JsonSettings)
+                            ResponseBody = Await Response.Content.ReadAsStringAsync()
+                            Page = JsonConvert.DeserializeObject(Of PagedResult)(ResponseBody, JsonSettings)
 
-                    If Page IsNot Nothing Then
-                        Transactions.AddRange(Page.results)
-                        NextUrl = Page.next
-                    End If
+                            If Page IsNot Nothing Then
+                                Transactions.AddRange(Page.results)
+                                NextUrl = Page.next
+                            End If
 
-                Catch ex As Exception
-                    ' The page's alert is shown first. Page is still Nothing, so the loop
-                    ' condition throws and the outer handler shows a second alert and returns
-                    ' Nothing.
-                    GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014751) & ex.Message.ToString(), 10000)
-                End Try
+                        Catch ex As Exception
+                            ' Page is still Nothing, so the method returns Nothing below.
+                            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014751) & ex.Message.ToString(), 10000)
+                        End Try
+                    End Using
+                End Using
+                If Page Is Nothing Then Return Nothing
 
             Loop While Page.next <> String.Empty
 
