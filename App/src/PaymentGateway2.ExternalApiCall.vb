@@ -10,58 +10,61 @@ Partial Module PaymentGateway2
 
             Dim apiResponse As String
             If CachedConfig.ASP_EndPoint Is Nothing Then LoadConfig()
-            Dim client As New System.Net.Http.HttpClient
+            Using client As New System.Net.Http.HttpClient
 
-            Dim request = New Net.Http.HttpRequestMessage(Net.Http.HttpMethod.Get, CachedConfig.ASP_EndPoint & Apis.ApiEnpoints _
-               .getDeiktesDwsisKerdous)
-            request.Headers.Add("user-token", "<USER_TOKEN>")
-            request.Headers.Add("company-token", "<USER_TOKEN>")
-            request.Headers.Add("item-type", "PRODUCT")
-            request.Headers.Add("Authorization", "Bearer " & CachedConfig.ASP_APIToken)
+                Using request = New Net.Http.HttpRequestMessage(Net.Http.HttpMethod.Get, CachedConfig.ASP_EndPoint & Apis.ApiEnpoints _
+                   .getDeiktesDwsisKerdous)
+                request.Headers.Add("user-token", "<USER_TOKEN>")
+                request.Headers.Add("company-token", "<USER_TOKEN>")
+                request.Headers.Add("item-type", "PRODUCT")
+                request.Headers.Add("Authorization", "Bearer " & CachedConfig.ASP_APIToken)
 
-            Dim response = Await client.SendAsync(request)
+                Using response = Await client.SendAsync(request)
 
 
-            Try
-                response.EnsureSuccessStatusCode()
-            Catch ex As Exception
-                ' A failed status only raises an alert; the body is still read and parsed below.
-                GridHelper.ShowTimedAlert(response.StatusCode.ToString, 10000)
-            End Try
+                    Try
+                        response.EnsureSuccessStatusCode()
+                    Catch ex As Exception
+                        ' A failed status only raises an alert; the body is still read and parsed below.
+                        GridHelper.ShowTimedAlert(response.StatusCode.ToString, 10000)
+                    End Try
 
-            Dim exexp As Exception = Nothing
-            apiResponse = String.Empty
-            Try
-                ' If reading fails, apiResponse stays String.Empty and the function returns "".
-                apiResponse = Await response.Content.ReadAsStringAsync()
-            Catch ex As Exception
-                exexp = ex
-            End Try
+                    Dim exexp As Exception = Nothing
+                    apiResponse = String.Empty
+                    Try
+                        ' If reading fails, the error is shown and the function returns "".
+                        apiResponse = Await response.Content.ReadAsStringAsync()
+                    Catch ex As Exception
+                        exexp = ex
+                    End Try
 
-            If apiResponse Is Nothing Then
-                GridHelper.ShowErrorAlert("resError:" & exexp.ToString, 5000)
-                Return ""
-            End If
-            If apiResponse <> String.Empty Then
-                Dim jsonParse2 As Text.Json.Nodes.JsonNode = Text.Json.JsonSerializer.Deserialize(Of Text.Json.Nodes.JsonNode)(apiResponse)
+                    If exexp IsNot Nothing Then
+                        GridHelper.ShowErrorAlert("resError:" & exexp.ToString, 5000)
+                        Return ""
+                    End If
+                    If apiResponse <> String.Empty Then
+                        Dim jsonParse2 As Text.Json.Nodes.JsonNode = Text.Json.JsonSerializer.Deserialize(Of Text.Json.Nodes.JsonNode)(apiResponse)
 
-                ' "data" must be a JSON object; each property value supplies slug and uuid, and
-                ' its key is ignored. A missing or non-object "data" throws into the outer
-                ' handler, which returns "".
-                Dim _apotelesma = jsonParse2("data").AsObject()
-                Dim _kerdosCategories As New List(Of CarrierInfo)
-                For Each kv As KeyValuePair(Of String, Text.Json.Nodes.JsonNode) In _apotelesma.AsEnumerable()
-                    Dim _kerdosCategory As New CarrierInfo With {
-                            .slug = kv.Value("slug"),
-                            .uuid = kv.Value("uuid")
-                        }
-                    _kerdosCategories.Add(_kerdosCategory)
-                Next
-                Dim newJson As String = Newtonsoft.Json.JsonConvert.SerializeObject(_kerdosCategories)
-                Return newJson
-            Else
-                Return ""
-            End If
+                        ' "data" must be a JSON object; each property value supplies slug and uuid, and
+                        ' its key is ignored. A missing or non-object "data" throws into the outer
+                        ' handler, which returns "".
+                        Dim _apotelesma = jsonParse2("data").AsObject()
+                        Dim _kerdosCategories As New List(Of CarrierInfo)
+                        For Each kv As KeyValuePair(Of String, Text.Json.Nodes.JsonNode) In _apotelesma.AsEnumerable()
+                            Dim _kerdosCategory As New CarrierInfo With {
+                                    .slug = kv.Value("slug"),
+                                    .uuid = kv.Value("uuid")
+                                }
+                            _kerdosCategories.Add(_kerdosCategory)
+                        Next
+                        Dim newJson As String = Newtonsoft.Json.JsonConvert.SerializeObject(_kerdosCategories)
+                        Return newJson
+                    Else
+                        Return ""
+                    End If
+                End Using
+                End Using
+            End Using
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error : " & ex.Message.ToString, 10000)
