@@ -26,26 +26,32 @@ Public NotInheritable Class PeriodSelectionForm
             ' Both branches read the same columns, so keep them in step when the query changes.
             If DataAccess.IsDirty Then
                 Dim dr As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                ' With no row, vFrom and vTo stay at Date.MinValue and the labels keep ":".
-                If dr.HasRows Then
-                    dr.Read()
-                    vFrom = dr("date_start")
-                    vTo = dr("date_end")
-                    StartDateLabel.Text = dr("remarks") & " : " & dr("code")
-                    EndDateLabel.Text = dr("date_start") & " : " & dr("date_end")
-                End If
-                dr.Close()
+                Try
+                    ' With no row, vFrom and vTo stay at Date.MinValue and the labels keep ":".
+                    If dr.HasRows Then
+                        dr.Read()
+                        vFrom = dr("date_start")
+                        vTo = dr("date_end")
+                        StartDateLabel.Text = dr("remarks") & " : " & dr("code")
+                        EndDateLabel.Text = dr("date_start") & " : " & dr("date_end")
+                    End If
+                Finally
+                    dr.Close()
+                End Try
                 dr = Nothing
             Else
                 Dim dr As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                If dr.HasRows Then
-                    dr.Read()
-                    vFrom = dr("date_start")
-                    vTo = dr("date_end")
-                    StartDateLabel.Text = dr("remarks") & " : " & dr("code")
-                    EndDateLabel.Text = dr("date_start") & " : " & dr("date_end")
-                End If
-                dr.Close()
+                Try
+                    If dr.HasRows Then
+                        dr.Read()
+                        vFrom = dr("date_start")
+                        vTo = dr("date_end")
+                        StartDateLabel.Text = dr("remarks") & " : " & dr("code")
+                        EndDateLabel.Text = dr("date_start") & " : " & dr("date_end")
+                    End If
+                Finally
+                    dr.Close()
+                End Try
                 dr = Nothing
             End If
 
@@ -79,7 +85,7 @@ Public NotInheritable Class PeriodSelectionForm
             DataAccess.ControlTypeName = "select COUNT(*) from tdiscount_d where Xrefid <> " & vPKID.ToString & ";"
             Dim nCheck As Integer = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
             If nCheck > 0 Then
-                DataAccess.ControlTypeName = "update tdiscount_d set code='" & CodeEditor.EditValue.ToString.Replace("'", "''") & "' where Xrefid=" & nCheck.ToString
+                DataAccess.ControlTypeName = "update tdiscount_d set code='" & CodeEditor.EditValue.ToString.Replace("'", "''") & "' where Xrefid=" & vPKID.ToString
                 DataAccess2.ExecuteWithStatus(DataAccess.ControlTypeName, 30, True, True, True)
             End If
 
