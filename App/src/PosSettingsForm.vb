@@ -136,7 +136,7 @@ Public NotInheritable Class PosSettingsForm
     Private Async Sub btnIsnVar_Click(sender As Object, e As EventArgs) Handles RefreshButton.Click
         Try
 
-            If PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
+            If PaymentGateway2.CachedConfig Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
             Dim ag As New PaymentGateway2.Credentials
             ' Credentials come from the cache, not the edit boxes, so unsaved username or password
             ' edits are not used until Save.
