@@ -46,45 +46,47 @@ Public NotInheritable Class PosTestForm
 
     Private Async Sub ResultsButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ResultsButton.Click
         Try
-            ' Config is loaded only when Mellon is Nothing. Later clicks reuse CachedConfig.
-            If PaymentGateway2.CachedConfig.Mellon Is Nothing Then PaymentGateway2.LoadConfig()
-            Dim client As HttpClient = New HttpClient()
-            Dim request = New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.CachedConfig.Mellon.POS_Endpoint + CallerVerifier.GetString2(-1144017801))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            ' The header is sent with an empty value. HttpRequestHeaders accepts an empty string
-            ' here.
-            request.Headers.Add(CallerVerifier.GetString2(-1144017834), String.Empty)
-            request.Headers.Add(CallerVerifier.GetString2(-1144063519), CallerVerifier.GetString2(-1142087665))
-            request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
-            ' An empty body with a Nothing encoding, so StringContent falls back to UTF-8 and only
-            ' the media type argument matters.
-            Dim requestContent = New StringContent(String.Empty, Nothing, CallerVerifier.GetString2(-1144135655))
-            request.Content = requestContent
-            ' Await resumes on the WinForms synchronization context, so the OutputMemo writes
-            ' below run on the UI thread.
-            Dim response = Await client.SendAsync(request)
-            Try
-                ' A non-success status is not fatal. The Catch only shows the status code, and the
-                ' body is still read and deserialized below.
-                response.EnsureSuccessStatusCode()
-            Catch ex As Exception
-                OutputMemo.Text = response.StatusCode.ToString()
-            End Try
-            Dim myException As Exception = Nothing
-            Dim myResponse As String = String.Empty
-            Try
-                myResponse = Await response.Content.ReadAsStringAsync()
-                PaymentGateway2.TerminalResponse = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PaymentGateway2.TerminalPage)(myResponse)
-                ' Each pass overwrites SelectedTerminal, so it ends as the last result. An empty
-                ' results list leaves the previous value in place.
-                For c = 0 To PaymentGateway2.TerminalResponse.results.Count - 1
-                    PaymentGateway2.SelectedTerminal = PaymentGateway2.TerminalResponse.results(c)
-                Next
-            Catch ex As Exception
-                myException = ex
-            End Try
-            If myResponse Is Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) + myException.ToString(), 5000)
+            ' Config is loaded only when it or Mellon is Nothing. Later clicks reuse CachedConfig.
+            If PaymentGateway2.CachedConfig Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon Is Nothing Then PaymentGateway2.LoadConfig()
+            Using client As HttpClient = New HttpClient()
+                Dim request = New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.CachedConfig.Mellon.POS_Endpoint + CallerVerifier.GetString2(-1144017801))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                ' The header is sent with an empty value. HttpRequestHeaders accepts an empty string
+                ' here.
+                request.Headers.Add(CallerVerifier.GetString2(-1144017834), String.Empty)
+                request.Headers.Add(CallerVerifier.GetString2(-1144063519), CallerVerifier.GetString2(-1142087665))
+                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
+                ' An empty body with a Nothing encoding, so StringContent falls back to UTF-8 and only
+                ' the media type argument matters.
+                Dim requestContent = New StringContent(String.Empty, Nothing, CallerVerifier.GetString2(-1144135655))
+                request.Content = requestContent
+                ' Await resumes on the WinForms synchronization context, so the OutputMemo writes
+                ' below run on the UI thread.
+                Using response = Await client.SendAsync(request)
+                    Try
+                        ' A non-success status is not fatal. The Catch only shows the status code, and the
+                        ' body is still read and deserialized below.
+                        response.EnsureSuccessStatusCode()
+                    Catch ex As Exception
+                        OutputMemo.Text = response.StatusCode.ToString()
+                    End Try
+                    Dim myException As Exception = Nothing
+                    Dim myResponse As String = String.Empty
+                    Try
+                        myResponse = Await response.Content.ReadAsStringAsync()
+                        PaymentGateway2.TerminalResponse = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PaymentGateway2.TerminalPage)(myResponse)
+                        ' Each pass overwrites SelectedTerminal, so it ends as the last result. An empty
+                        ' results list leaves the previous value in place.
+                        For c = 0 To PaymentGateway2.TerminalResponse.results.Count - 1
+                            PaymentGateway2.SelectedTerminal = PaymentGateway2.TerminalResponse.results(c)
+                        Next
+                    Catch ex As Exception
+                        myException = ex
+                    End Try
+                    If myException IsNot Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) + myException.ToString(), 5000)
+                End Using
+            End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
         End Try
@@ -92,7 +94,7 @@ Public NotInheritable Class PosTestForm
 
     Private Async Sub SendPostButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SendPostButton.Click
         Try
-            If PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
+            If PaymentGateway2.CachedConfig Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
             ' This runs before the strContentToSendMust check, so it takes effect even when the
             ' handler exits without sending.
             Await PaymentGateway2.SetEnabledAsync(False)
@@ -100,45 +102,47 @@ Public NotInheritable Class PosTestForm
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144013212), 5000)
                 Exit Sub
             End If
-            Dim client As HttpClient = New HttpClient()
-            Dim request = New HttpRequestMessage(HttpMethod.Post, PaymentGateway2.CachedConfig.Mellon.POS_Endpoint + PaymentGateway2.ApiPrefix + CallerVerifier.GetString2(-1144017801) + strContentToSendMust + CallerVerifier.GetString2(-1144017850))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
-            request.Headers.Add(CallerVerifier.GetString2(-1144017834), String.Empty)
-            ' CurrentRequest is shared. RestPostButton_Click writes the same fields with different
-            ' values, and whichever handler ran last decides what is serialized next.
-            PaymentGateway2.CurrentRequest.TxnType = 0
-            PaymentGateway2.CurrentRequest.Amount = 102
-            PaymentGateway2.CurrentRequest.CustomerReference = CallerVerifier.GetString2(-1142087324)
-            PaymentGateway2.CurrentRequest.Timeout = 180
-            ' The request is serialized with ApiClient.JsonSettings, whereas
-            ' ParseResponseButton_Click reads with PaymentGateway2.JsonSettings.
-            strURL = Newtonsoft.Json.JsonConvert.SerializeObject(PaymentGateway2.CurrentRequest, ApiClient.JsonSettings)
-            Dim requestContent = New StringContent(strURL, Nothing, CallerVerifier.GetString2(-1144069704))
-            request.Content = requestContent
-            Dim response = Await client.SendAsync(request)
-            Try
-                response.EnsureSuccessStatusCode()
-            Catch ex As Exception
-                OutputMemo.Text = response.StatusCode.ToString()
-            End Try
-            Dim myException As Exception = Nothing
-            Dim myResponse As String = String.Empty
-            Try
-                myResponse = Await response.Content.ReadAsStringAsync()
-                Dim resultText As String = String.Empty
-                OutputMemo.Text = myResponse
-                PaymentGateway2.LastResponse = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PaymentGateway2.TransactionResult2)(myResponse)
-                ' GetShipmentLabel runs only for Status 3. For any other status resultText stays
-                ' empty.
-                If PaymentGateway2.LastResponse.Status = 3 Then
-                    resultText = PaymentGateway2.GetShipmentLabel(PaymentGateway2.LastResponse.Result)
-                End If
-                Console.WriteLine(PaymentGateway2.LastResponse.TransactionId)
-            Catch ex As Exception
-                myException = ex
-            End Try
-            If myResponse Is Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) + myException.ToString(), 5000)
+            Using client As HttpClient = New HttpClient()
+                Dim request = New HttpRequestMessage(HttpMethod.Post, PaymentGateway2.CachedConfig.Mellon.POS_Endpoint + PaymentGateway2.ApiPrefix + CallerVerifier.GetString2(-1144017801) + strContentToSendMust + CallerVerifier.GetString2(-1144017850))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
+                request.Headers.Add(CallerVerifier.GetString2(-1144017834), String.Empty)
+                ' CurrentRequest is shared. RestPostButton_Click writes the same fields with different
+                ' values, and whichever handler ran last decides what is serialized next.
+                PaymentGateway2.CurrentRequest.TxnType = 0
+                PaymentGateway2.CurrentRequest.Amount = 102
+                PaymentGateway2.CurrentRequest.CustomerReference = CallerVerifier.GetString2(-1142087324)
+                PaymentGateway2.CurrentRequest.Timeout = 180
+                ' The request is serialized with ApiClient.JsonSettings, whereas
+                ' ParseResponseButton_Click reads with PaymentGateway2.JsonSettings.
+                strURL = Newtonsoft.Json.JsonConvert.SerializeObject(PaymentGateway2.CurrentRequest, ApiClient.JsonSettings)
+                Dim requestContent = New StringContent(strURL, Nothing, CallerVerifier.GetString2(-1144069704))
+                request.Content = requestContent
+                Using response = Await client.SendAsync(request)
+                    Try
+                        response.EnsureSuccessStatusCode()
+                    Catch ex As Exception
+                        OutputMemo.Text = response.StatusCode.ToString()
+                    End Try
+                    Dim myException As Exception = Nothing
+                    Dim myResponse As String = String.Empty
+                    Try
+                        myResponse = Await response.Content.ReadAsStringAsync()
+                        Dim resultText As String = String.Empty
+                        OutputMemo.Text = myResponse
+                        PaymentGateway2.LastResponse = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PaymentGateway2.TransactionResult2)(myResponse)
+                        ' GetShipmentLabel runs only for Status 3. For any other status resultText stays
+                        ' empty.
+                        If PaymentGateway2.LastResponse.Status = 3 Then
+                            resultText = PaymentGateway2.GetShipmentLabel(PaymentGateway2.LastResponse.Result)
+                        End If
+                        Console.WriteLine(PaymentGateway2.LastResponse.TransactionId)
+                    Catch ex As Exception
+                        myException = ex
+                    End Try
+                    If myException IsNot Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) + myException.ToString(), 5000)
+                End Using
+            End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
         End Try
@@ -170,7 +174,7 @@ Public NotInheritable Class PosTestForm
 
     Private Async Sub RestPostButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RestPostButton.Click
         Try
-            If PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
+            If PaymentGateway2.CachedConfig Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
             Await PaymentGateway2.SetEnabledAsync(False)
             If strContentToSendMust = String.Empty Then
                 GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144013212), 5000)
@@ -229,100 +233,102 @@ Public NotInheritable Class PosTestForm
 
     Private Async Sub TransactionDetailButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TransactionDetailButton.Click
         Try
-            If PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
+            If PaymentGateway2.CachedConfig Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
             ' The final False keeps ShowForm from throwing when a wait form is already open.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' This handler and HistoryButton_Click pass True. The other senders pass False.
             Await PaymentGateway2.SetEnabledAsync(True)
-            Dim client As HttpClient = New HttpClient()
-            Dim restRequest = New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.CachedConfig.Mellon.POS_Endpoint + PaymentGateway2.ApiPrefix + CallerVerifier.GetString2(-1144014411))
-            restRequest.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            restRequest.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            restRequest.Headers.Add(CallerVerifier.GetString2(-1144017834), String.Empty)
-            restRequest.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
-            Dim response = Await client.SendAsync(restRequest)
-            Try
-                response.EnsureSuccessStatusCode()
-            Catch ex As Exception
-                OutputMemo.Text = response.StatusCode.ToString()
-            End Try
-            Dim myException As Exception = Nothing
-            Dim myResponse As String = String.Empty
-            Try
-                myResponse = Await response.Content.ReadAsStringAsync()
-                Dim devicesList = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PaymentGateway2.PagedResult)(myResponse)
-                Dim strMark As String = CStr(devicesList.results.Count)
-                If Not devicesList Is Nothing Then
-                    Dim dtTrans As DataTable = New DataTable
-                    ' Each column name added here is looked up again when the row values are
-                    ' assigned below. Renaming or adding a column means editing both places.
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144101327), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014441), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014494), -1, False, 0, False)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014468), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014518), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014528), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014512), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014556), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014537), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014585), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014569), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014086), -1, False, 0, False)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014140), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014122), -1, False, 0, False)
-                    DataAccess.AddBoolColumn(dtTrans, CallerVerifier.GetString2(-1144014172), False, -1, False)
-                    DataAccess.AddBoolColumn(dtTrans, CallerVerifier.GetString2(-1144014155), False, -1, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014208), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014179), -1, False, 0, False)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014212), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014262), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014245), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014295), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014286), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014310), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144013844), True, 0, String.Empty, String.Empty, -1)
-                    For i = 0 To devicesList.results.Count - 1
-                        Dim rSarch As PaymentGateway2.TransactionResult = devicesList.results(i)
-                        Dim dtRecord As DataRow = dtTrans.NewRow
-                        ' The row number is 1-based, while i counts from 0.
-                        dtRecord(CallerVerifier.GetString2(-1144101327)) = i + 1
-                        dtRecord(CallerVerifier.GetString2(-1144014441)) = rSarch.id
-                        dtRecord(CallerVerifier.GetString2(-1144014494)) = rSarch.TxnType
-                        dtRecord(CallerVerifier.GetString2(-1144014468)) = rSarch.TID
-                        dtRecord(CallerVerifier.GetString2(-1144014518)) = rSarch.MID
-                        dtRecord(CallerVerifier.GetString2(-1144014528)) = rSarch.Timestamp
-                        dtRecord(CallerVerifier.GetString2(-1144014512)) = rSarch.VoidTimestamp
-                        dtRecord(CallerVerifier.GetString2(-1144014556)) = AppHelper.ParseIntOrZero(rSarch.Amount)
-                        dtRecord(CallerVerifier.GetString2(-1144014537)) = AppHelper.ParseIntOrZero(rSarch.DccAmount)
-                        dtRecord(CallerVerifier.GetString2(-1144014585)) = AppHelper.ParseIntOrZero(rSarch.TipAmount)
-                        dtRecord(CallerVerifier.GetString2(-1144014569)) = AppHelper.ParseIntOrZero(rSarch.CashbackAmount)
-                        dtRecord(CallerVerifier.GetString2(-1144014086)) = AppHelper.ParseIntOrZero(rSarch.LoyaltyRedemptionAmount)
-                        dtRecord(CallerVerifier.GetString2(-1144014140)) = rSarch.CardPAN
-                        dtRecord(CallerVerifier.GetString2(-1144014122)) = rSarch.Instalments
-                        dtRecord(CallerVerifier.GetString2(-1144014172)) = rSarch.Approved
-                        dtRecord(CallerVerifier.GetString2(-1144014155)) = rSarch.Voided
-                        dtRecord(CallerVerifier.GetString2(-1144014208)) = rSarch.STAN
-                        dtRecord(CallerVerifier.GetString2(-1144014179)) = rSarch.BatchNumber
-                        dtRecord(CallerVerifier.GetString2(-1144014212)) = rSarch.RRN
-                        dtRecord(CallerVerifier.GetString2(-1144014262)) = rSarch.AuthCode
-                        dtRecord(CallerVerifier.GetString2(-1144014245)) = rSarch.OriginalRRN
-                        dtRecord(CallerVerifier.GetString2(-1144014295)) = rSarch.OriginalAuthCode
-                        dtRecord(CallerVerifier.GetString2(-1144014286)) = rSarch.CustomerReference
-                        dtTrans.Rows.Add(dtRecord)
-                    Next
-                    ' All three grid handlers pass the same key. When ActivateOwnedForm returns
-                    ' True, no new GridForm8 is created and dtTrans is never shown.
-                    If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144029664)) = False Then
-                        Dim aid As GridForm8 = New GridForm8(String.Empty, CallerVerifier.GetString2(-1142076133), 1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, True, Nothing, Nothing, Nothing, Nothing, dtTrans)
-                        Me.AddOwnedForm(aid)
-                        aid.Show()
-                    End If
-                End If
-            Catch ex As Exception
-                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) + ex.Message.ToString, 10000)
-                myException = ex
-            End Try
-            If myResponse Is Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) + myException.ToString, 5000)
+            Using client As HttpClient = New HttpClient()
+                Dim restRequest = New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.CachedConfig.Mellon.POS_Endpoint + PaymentGateway2.ApiPrefix + CallerVerifier.GetString2(-1144014411))
+                restRequest.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                restRequest.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                restRequest.Headers.Add(CallerVerifier.GetString2(-1144017834), String.Empty)
+                restRequest.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
+                Using response = Await client.SendAsync(restRequest)
+                    Try
+                        response.EnsureSuccessStatusCode()
+                    Catch ex As Exception
+                        OutputMemo.Text = response.StatusCode.ToString()
+                    End Try
+                    Dim myException As Exception = Nothing
+                    Dim myResponse As String = String.Empty
+                    Try
+                        myResponse = Await response.Content.ReadAsStringAsync()
+                        Dim devicesList = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PaymentGateway2.PagedResult)(myResponse)
+                        If Not devicesList Is Nothing Then
+                            Dim strMark As String = CStr(devicesList.results.Count)
+                            Dim dtTrans As DataTable = New DataTable
+                            ' Each column name added here is looked up again when the row values are
+                            ' assigned below. Renaming or adding a column means editing both places.
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144101327), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014441), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014494), -1, False, 0, False)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014468), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014518), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014528), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014512), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014556), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014537), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014585), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014569), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014086), -1, False, 0, False)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014140), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014122), -1, False, 0, False)
+                            DataAccess.AddBoolColumn(dtTrans, CallerVerifier.GetString2(-1144014172), False, -1, False)
+                            DataAccess.AddBoolColumn(dtTrans, CallerVerifier.GetString2(-1144014155), False, -1, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014208), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014179), -1, False, 0, False)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014212), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014262), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014245), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014295), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014286), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014310), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144013844), True, 0, String.Empty, String.Empty, -1)
+                            For i = 0 To devicesList.results.Count - 1
+                                Dim rSarch As PaymentGateway2.TransactionResult = devicesList.results(i)
+                                Dim dtRecord As DataRow = dtTrans.NewRow
+                                ' The row number is 1-based, while i counts from 0.
+                                dtRecord(CallerVerifier.GetString2(-1144101327)) = i + 1
+                                dtRecord(CallerVerifier.GetString2(-1144014441)) = rSarch.id
+                                dtRecord(CallerVerifier.GetString2(-1144014494)) = rSarch.TxnType
+                                dtRecord(CallerVerifier.GetString2(-1144014468)) = rSarch.TID
+                                dtRecord(CallerVerifier.GetString2(-1144014518)) = rSarch.MID
+                                dtRecord(CallerVerifier.GetString2(-1144014528)) = rSarch.Timestamp
+                                dtRecord(CallerVerifier.GetString2(-1144014512)) = rSarch.VoidTimestamp
+                                dtRecord(CallerVerifier.GetString2(-1144014556)) = AppHelper.ParseIntOrZero(rSarch.Amount)
+                                dtRecord(CallerVerifier.GetString2(-1144014537)) = AppHelper.ParseIntOrZero(rSarch.DccAmount)
+                                dtRecord(CallerVerifier.GetString2(-1144014585)) = AppHelper.ParseIntOrZero(rSarch.TipAmount)
+                                dtRecord(CallerVerifier.GetString2(-1144014569)) = AppHelper.ParseIntOrZero(rSarch.CashbackAmount)
+                                dtRecord(CallerVerifier.GetString2(-1144014086)) = AppHelper.ParseIntOrZero(rSarch.LoyaltyRedemptionAmount)
+                                dtRecord(CallerVerifier.GetString2(-1144014140)) = rSarch.CardPAN
+                                dtRecord(CallerVerifier.GetString2(-1144014122)) = rSarch.Instalments
+                                dtRecord(CallerVerifier.GetString2(-1144014172)) = rSarch.Approved
+                                dtRecord(CallerVerifier.GetString2(-1144014155)) = rSarch.Voided
+                                dtRecord(CallerVerifier.GetString2(-1144014208)) = rSarch.STAN
+                                dtRecord(CallerVerifier.GetString2(-1144014179)) = rSarch.BatchNumber
+                                dtRecord(CallerVerifier.GetString2(-1144014212)) = rSarch.RRN
+                                dtRecord(CallerVerifier.GetString2(-1144014262)) = rSarch.AuthCode
+                                dtRecord(CallerVerifier.GetString2(-1144014245)) = rSarch.OriginalRRN
+                                dtRecord(CallerVerifier.GetString2(-1144014295)) = rSarch.OriginalAuthCode
+                                dtRecord(CallerVerifier.GetString2(-1144014286)) = rSarch.CustomerReference
+                                dtTrans.Rows.Add(dtRecord)
+                            Next
+                            ' All three grid handlers pass the same key. When ActivateOwnedForm returns
+                            ' True, no new GridForm8 is created and dtTrans is never shown.
+                            If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144029664)) = False Then
+                                Dim aid As GridForm8 = New GridForm8(String.Empty, CallerVerifier.GetString2(-1142076133), 1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, True, Nothing, Nothing, Nothing, Nothing, dtTrans)
+                                Me.AddOwnedForm(aid)
+                                aid.Show()
+                            End If
+                        End If
+                    Catch ex As Exception
+                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) + ex.Message.ToString, 10000)
+                        myException = ex
+                    End Try
+                    If myException IsNot Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) + myException.ToString, 5000)
+                End Using
+            End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
         Finally
@@ -334,73 +340,75 @@ Public NotInheritable Class PosTestForm
 
     Private Async Sub SalesReportButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SalesReportButton.Click
         Try
-            If PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
+            If PaymentGateway2.CachedConfig Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Await PaymentGateway2.SetEnabledAsync(False)
-            Dim client As HttpClient = New HttpClient()
-            Dim restRequest = New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.CachedConfig.Mellon.POS_Endpoint + PaymentGateway2.ApiPrefix + CallerVerifier.GetString2(-1144013834))
-            restRequest.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            restRequest.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            restRequest.Headers.Add(CallerVerifier.GetString2(-1144017834), String.Empty)
-            restRequest.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
-            Dim response = Await client.SendAsync(restRequest)
-            Try
-                response.EnsureSuccessStatusCode()
-            Catch ex As Exception
-                OutputMemo.Text = response.StatusCode.ToString()
-            End Try
-            Dim myException As Exception = Nothing
-            Dim myResponse As String = String.Empty
-            Try
-                myResponse = Await response.Content.ReadAsStringAsync()
-                Dim reportList = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PaymentGateway2.PagedResponse)(myResponse)
-                Dim strMark As String = CStr(reportList.results.Count)
-                If Not reportList Is Nothing Then
-                    Dim dtTrans As DataTable = New DataTable
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144101327), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014441), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144013860), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144013905), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014494), -1, False, 0, False)
-                    DataAccess.AddBoolColumn(dtTrans, CallerVerifier.GetString2(-1144013894), False, -1, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014556), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014585), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144013897), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014122), -1, False, 0, False)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014286), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144013948), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1142087399), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1142086931), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144013931), True, 0, String.Empty, String.Empty, -1)
-                    For i = 0 To reportList.results.Count - 1
-                        Dim rSarch As PaymentGateway2.ResultItem = reportList.results(i)
-                        Dim dtRecord As DataRow = dtTrans.NewRow
-                        dtRecord(CallerVerifier.GetString2(-1144101327)) = i + 1
-                        dtRecord(CallerVerifier.GetString2(-1144014441)) = rSarch.id
-                        dtRecord(CallerVerifier.GetString2(-1144013860)) = rSarch.Status
-                        dtRecord(CallerVerifier.GetString2(-1144013905)) = rSarch.Result
-                        dtRecord(CallerVerifier.GetString2(-1144014494)) = rSarch.TxnType
-                        dtRecord(CallerVerifier.GetString2(-1144013894)) = rSarch.Void
-                        dtRecord(CallerVerifier.GetString2(-1144014556)) = AppHelper.ParseIntOrZero(rSarch.Amount)
-                        dtRecord(CallerVerifier.GetString2(-1144014585)) = AppHelper.ParseIntOrZero(rSarch.TipAmount)
-                        dtRecord(CallerVerifier.GetString2(-1144013897)) = rSarch.CurrencyCode
-                        dtRecord(CallerVerifier.GetString2(-1144014122)) = rSarch.Instalments
-                        dtRecord(CallerVerifier.GetString2(-1144014286)) = rSarch.CustomerReference
-                        dtRecord(CallerVerifier.GetString2(-1144013948)) = rSarch.Terminal
-                        dtRecord(CallerVerifier.GetString2(-1144013931)) = rSarch.TransactionId
-                        dtTrans.Rows.Add(dtRecord)
-                    Next
-                    If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144029664)) = False Then
-                        Dim aid As GridForm8 = New GridForm8(String.Empty, CallerVerifier.GetString2(-1142076919), 1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, True, Nothing, Nothing, Nothing, Nothing, dtTrans)
-                        Me.AddOwnedForm(aid)
-                        aid.Show()
-                    End If
-                End If
-            Catch ex As Exception
-                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) + ex.Message.ToString, 10000)
-                myException = ex
-            End Try
-            If myResponse Is Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) + myException.ToString, 5000)
+            Using client As HttpClient = New HttpClient()
+                Dim restRequest = New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.CachedConfig.Mellon.POS_Endpoint + PaymentGateway2.ApiPrefix + CallerVerifier.GetString2(-1144013834))
+                restRequest.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                restRequest.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                restRequest.Headers.Add(CallerVerifier.GetString2(-1144017834), String.Empty)
+                restRequest.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
+                Using response = Await client.SendAsync(restRequest)
+                    Try
+                        response.EnsureSuccessStatusCode()
+                    Catch ex As Exception
+                        OutputMemo.Text = response.StatusCode.ToString()
+                    End Try
+                    Dim myException As Exception = Nothing
+                    Dim myResponse As String = String.Empty
+                    Try
+                        myResponse = Await response.Content.ReadAsStringAsync()
+                        Dim reportList = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PaymentGateway2.PagedResponse)(myResponse)
+                        If Not reportList Is Nothing Then
+                            Dim strMark As String = CStr(reportList.results.Count)
+                            Dim dtTrans As DataTable = New DataTable
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144101327), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014441), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144013860), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144013905), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014494), -1, False, 0, False)
+                            DataAccess.AddBoolColumn(dtTrans, CallerVerifier.GetString2(-1144013894), False, -1, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014556), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014585), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144013897), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014122), -1, False, 0, False)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014286), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144013948), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1142087399), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1142086931), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144013931), True, 0, String.Empty, String.Empty, -1)
+                            For i = 0 To reportList.results.Count - 1
+                                Dim rSarch As PaymentGateway2.ResultItem = reportList.results(i)
+                                Dim dtRecord As DataRow = dtTrans.NewRow
+                                dtRecord(CallerVerifier.GetString2(-1144101327)) = i + 1
+                                dtRecord(CallerVerifier.GetString2(-1144014441)) = rSarch.id
+                                dtRecord(CallerVerifier.GetString2(-1144013860)) = rSarch.Status
+                                dtRecord(CallerVerifier.GetString2(-1144013905)) = rSarch.Result
+                                dtRecord(CallerVerifier.GetString2(-1144014494)) = rSarch.TxnType
+                                dtRecord(CallerVerifier.GetString2(-1144013894)) = rSarch.Void
+                                dtRecord(CallerVerifier.GetString2(-1144014556)) = AppHelper.ParseIntOrZero(rSarch.Amount)
+                                dtRecord(CallerVerifier.GetString2(-1144014585)) = AppHelper.ParseIntOrZero(rSarch.TipAmount)
+                                dtRecord(CallerVerifier.GetString2(-1144013897)) = rSarch.CurrencyCode
+                                dtRecord(CallerVerifier.GetString2(-1144014122)) = rSarch.Instalments
+                                dtRecord(CallerVerifier.GetString2(-1144014286)) = rSarch.CustomerReference
+                                dtRecord(CallerVerifier.GetString2(-1144013948)) = rSarch.Terminal
+                                dtRecord(CallerVerifier.GetString2(-1144013931)) = rSarch.TransactionId
+                                dtTrans.Rows.Add(dtRecord)
+                            Next
+                            If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144029664)) = False Then
+                                Dim aid As GridForm8 = New GridForm8(String.Empty, CallerVerifier.GetString2(-1142076919), 1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, True, Nothing, Nothing, Nothing, Nothing, dtTrans)
+                                Me.AddOwnedForm(aid)
+                                aid.Show()
+                            End If
+                        End If
+                    Catch ex As Exception
+                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) + ex.Message.ToString, 10000)
+                        myException = ex
+                    End Try
+                    If myException IsNot Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) + myException.ToString, 5000)
+                End Using
+            End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
         Finally
@@ -438,11 +446,11 @@ Public NotInheritable Class PosTestForm
             Dim responseText As String = String.Empty
             Try
                 Dim response As RestResponse = Await client.ExecuteAsync(request)
-                responseText = System.Text.RegularExpressions.Regex.Unescape(response.Content)
+                responseText = response.Content
+                OutputMemo.Text = responseText
             Catch ex As Exception
                 OutputMemo.Text = CallerVerifier.GetString2(-1142087168) + ex.Message.ToString
             End Try
-            OutputMemo.Text = responseText
             ' An empty responseText deserializes to Nothing, and reading status then raises, which
             ' the outer Catch reports.
             Dim result As InvoiceModels.ApiResponse2 = Newtonsoft.Json.JsonConvert.DeserializeObject(Of InvoiceModels.ApiResponse2)(responseText)
@@ -461,44 +469,46 @@ Public NotInheritable Class PosTestForm
                     Dim settingsText As String = DataAccess.QueryScalarString(CallerVerifier.GetString2(-1144044017))
                     InvoiceModels.LoadSettings(settingsText)
                 End If
-                Dim client As HttpClient = New HttpClient()
-                Dim request = New HttpRequestMessage(HttpMethod.Post, CallerVerifier.GetString2(-1142086713))
-                request.Headers.Add(CallerVerifier.GetString2(-1144063519), InvoiceModels.Settings.ESKAP_Cookie)
-                ' A fixed boundary must not occur inside any part's content, or the receiver
-                ' splits the body in the wrong place. MultipartFormDataContent also rejects a
-                ' boundary longer than 70 characters or one that ends with a space.
-                Dim formContent = New MultipartFormDataContent(CallerVerifier.GetString2(-1142086761))
-                Dim firstFile As String = CallerVerifier.GetString2(-1142086945)
-                Dim secondFile As String = CallerVerifier.GetString2(-1142087061)
-                formContent.Add(New StringContent(InvoiceModels.Settings.ESKAP_Username_MePartner), CallerVerifier.GetString2(-1144063492))
-                formContent.Add(New StringContent(InvoiceModels.Settings.ESKAP_Password_MePartner), CallerVerifier.GetString2(-1144063543))
-                formContent.Add(New StringContent(InvoiceModels.Settings.ESKAP_customers_id), CallerVerifier.GetString2(-1144063526))
-                formContent.Add(New StringContent(InvoiceModels.Settings.ESKAP_recipient_email), CallerVerifier.GetString2(-1144063569))
-                ' Both files are read fully into memory before the request is built. A missing
-                ' file throws here and nothing is sent.
-                Dim firstBytes As Byte() = System.IO.File.ReadAllBytes(firstFile)
-                Dim secondBytes As Byte() = System.IO.File.ReadAllBytes(secondFile)
-                ' Passing a file name as the third argument marks the part as a file upload in
-                ' Content-Disposition. The same string serves as field name and file name.
-                formContent.Add(New StreamContent(New System.IO.MemoryStream(firstBytes)), CallerVerifier.GetString2(-1142087134), CallerVerifier.GetString2(-1142087134))
-                formContent.Add(New StreamContent(New System.IO.MemoryStream(secondBytes)), CallerVerifier.GetString2(-1142087119), CallerVerifier.GetString2(-1142087119))
-                request.Content = formContent
-                Dim response = Await client.SendAsync(request)
-                Try
-                    response.EnsureSuccessStatusCode()
-                Catch ex As Exception
-                    OutputMemo.Text = response.StatusCode.ToString()
-                End Try
-                Dim myException As Exception = Nothing
-                Dim myResponse As String = String.Empty
-                Try
-                    myResponse = Await response.Content.ReadAsStringAsync()
-                Catch ex As Exception
-                    myException = ex
-                End Try
-                OutputMemo.Text = myResponse
-                Dim result As InvoiceModels.ApiResponse2 = Newtonsoft.Json.JsonConvert.DeserializeObject(Of InvoiceModels.ApiResponse2)(myResponse)
-                Dim status = result.status
+                Using client As HttpClient = New HttpClient()
+                    Dim request = New HttpRequestMessage(HttpMethod.Post, CallerVerifier.GetString2(-1142086713))
+                    request.Headers.Add(CallerVerifier.GetString2(-1144063519), InvoiceModels.Settings.ESKAP_Cookie)
+                    ' A fixed boundary must not occur inside any part's content, or the receiver
+                    ' splits the body in the wrong place. MultipartFormDataContent also rejects a
+                    ' boundary longer than 70 characters or one that ends with a space.
+                    Dim formContent = New MultipartFormDataContent(CallerVerifier.GetString2(-1142086761))
+                    Dim firstFile As String = CallerVerifier.GetString2(-1142086945)
+                    Dim secondFile As String = CallerVerifier.GetString2(-1142087061)
+                    formContent.Add(New StringContent(InvoiceModels.Settings.ESKAP_Username_MePartner), CallerVerifier.GetString2(-1144063492))
+                    formContent.Add(New StringContent(InvoiceModels.Settings.ESKAP_Password_MePartner), CallerVerifier.GetString2(-1144063543))
+                    formContent.Add(New StringContent(InvoiceModels.Settings.ESKAP_customers_id), CallerVerifier.GetString2(-1144063526))
+                    formContent.Add(New StringContent(InvoiceModels.Settings.ESKAP_recipient_email), CallerVerifier.GetString2(-1144063569))
+                    ' Both files are read fully into memory before the request is built. A missing
+                    ' file throws here and nothing is sent.
+                    Dim firstBytes As Byte() = System.IO.File.ReadAllBytes(firstFile)
+                    Dim secondBytes As Byte() = System.IO.File.ReadAllBytes(secondFile)
+                    ' Passing a file name as the third argument marks the part as a file upload in
+                    ' Content-Disposition. The same string serves as field name and file name.
+                    formContent.Add(New StreamContent(New System.IO.MemoryStream(firstBytes)), CallerVerifier.GetString2(-1142087134), CallerVerifier.GetString2(-1142087134))
+                    formContent.Add(New StreamContent(New System.IO.MemoryStream(secondBytes)), CallerVerifier.GetString2(-1142087119), CallerVerifier.GetString2(-1142087119))
+                    request.Content = formContent
+                    Using response = Await client.SendAsync(request)
+                        Try
+                            response.EnsureSuccessStatusCode()
+                        Catch ex As Exception
+                            OutputMemo.Text = response.StatusCode.ToString()
+                        End Try
+                        Dim myException As Exception = Nothing
+                        Dim myResponse As String = String.Empty
+                        Try
+                            myResponse = Await response.Content.ReadAsStringAsync()
+                        Catch ex As Exception
+                            myException = ex
+                        End Try
+                        OutputMemo.Text = myResponse
+                        Dim result As InvoiceModels.ApiResponse2 = Newtonsoft.Json.JsonConvert.DeserializeObject(Of InvoiceModels.ApiResponse2)(myResponse)
+                        Dim status = result.status
+                    End Using
+                End Using
             Catch ex As Exception
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
             End Try
@@ -683,93 +693,95 @@ Public NotInheritable Class PosTestForm
 
     Private Async Sub HistoryButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles HistoryButton.Click
         Try
-            If PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
+            If PaymentGateway2.CachedConfig Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon.POS_Endpoint Is Nothing Then PaymentGateway2.LoadConfig()
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Await PaymentGateway2.SetEnabledAsync(True)
-            Dim client As HttpClient = New HttpClient()
-            Dim request = New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.CachedConfig.Mellon.POS_Endpoint + PaymentGateway2.ApiPrefix + CallerVerifier.GetString2(-1142086822))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            request.Headers.Add(CallerVerifier.GetString2(-1144017834), String.Empty)
-            request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
-            Dim response = Await client.SendAsync(request)
-            Try
-                response.EnsureSuccessStatusCode()
-            Catch ex As Exception
-                OutputMemo.Text = response.StatusCode.ToString()
-            End Try
-            Dim myException As Exception = Nothing
-            Dim myResponse As String = String.Empty
-            Try
-                myResponse = Await response.Content.ReadAsStringAsync()
-                Dim devicesList = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PaymentGateway2.PagedResult)(myResponse)
-                Dim strMark As String = CStr(devicesList.results.Count)
-                If Not devicesList Is Nothing Then
-                    Dim dtTrans As DataTable = New DataTable
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144101327), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014441), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014494), -1, False, 0, False)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014468), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014518), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014528), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014512), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014556), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014537), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014585), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014569), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014086), -1, False, 0, False)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014140), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014122), -1, False, 0, False)
-                    DataAccess.AddBoolColumn(dtTrans, CallerVerifier.GetString2(-1144014172), False, -1, False)
-                    DataAccess.AddBoolColumn(dtTrans, CallerVerifier.GetString2(-1144014155), False, -1, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014208), -1, False, 0, False)
-                    DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014179), -1, False, 0, False)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014212), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014262), False, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014245), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014295), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014286), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014310), True, 0, String.Empty, String.Empty, -1)
-                    DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144013844), True, 0, String.Empty, String.Empty, -1)
-                    For i = 0 To devicesList.results.Count - 1
-                        Dim rSarch As PaymentGateway2.TransactionResult = devicesList.results(i)
-                        Dim dtRecord As DataRow = dtTrans.NewRow
-                        dtRecord(CallerVerifier.GetString2(-1144101327)) = i + 1
-                        dtRecord(CallerVerifier.GetString2(-1144014441)) = rSarch.id
-                        dtRecord(CallerVerifier.GetString2(-1144014494)) = rSarch.TxnType
-                        dtRecord(CallerVerifier.GetString2(-1144014468)) = rSarch.TID
-                        dtRecord(CallerVerifier.GetString2(-1144014518)) = rSarch.MID
-                        dtRecord(CallerVerifier.GetString2(-1144014528)) = rSarch.Timestamp
-                        dtRecord(CallerVerifier.GetString2(-1144014512)) = rSarch.VoidTimestamp
-                        dtRecord(CallerVerifier.GetString2(-1144014556)) = AppHelper.ParseIntOrZero(rSarch.Amount)
-                        dtRecord(CallerVerifier.GetString2(-1144014537)) = AppHelper.ParseIntOrZero(rSarch.DccAmount)
-                        dtRecord(CallerVerifier.GetString2(-1144014585)) = AppHelper.ParseIntOrZero(rSarch.TipAmount)
-                        dtRecord(CallerVerifier.GetString2(-1144014569)) = AppHelper.ParseIntOrZero(rSarch.CashbackAmount)
-                        dtRecord(CallerVerifier.GetString2(-1144014086)) = AppHelper.ParseIntOrZero(rSarch.LoyaltyRedemptionAmount)
-                        dtRecord(CallerVerifier.GetString2(-1144014140)) = rSarch.CardPAN
-                        dtRecord(CallerVerifier.GetString2(-1144014122)) = rSarch.Instalments
-                        dtRecord(CallerVerifier.GetString2(-1144014172)) = rSarch.Approved
-                        dtRecord(CallerVerifier.GetString2(-1144014155)) = rSarch.Voided
-                        dtRecord(CallerVerifier.GetString2(-1144014208)) = rSarch.STAN
-                        dtRecord(CallerVerifier.GetString2(-1144014179)) = rSarch.BatchNumber
-                        dtRecord(CallerVerifier.GetString2(-1144014212)) = rSarch.RRN
-                        dtRecord(CallerVerifier.GetString2(-1144014262)) = rSarch.AuthCode
-                        dtRecord(CallerVerifier.GetString2(-1144014245)) = rSarch.OriginalRRN
-                        dtRecord(CallerVerifier.GetString2(-1144014295)) = rSarch.OriginalAuthCode
-                        dtRecord(CallerVerifier.GetString2(-1144014286)) = rSarch.CustomerReference
-                        dtTrans.Rows.Add(dtRecord)
-                    Next
-                    If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144029664)) = False Then
-                        Dim aid As GridForm8 = New GridForm8(String.Empty, CallerVerifier.GetString2(-1142076133), 1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, True, Nothing, Nothing, Nothing, Nothing, dtTrans)
-                        Me.AddOwnedForm(aid)
-                        aid.Show()
-                    End If
-                End If
-            Catch ex As Exception
-                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) + ex.Message.ToString, 10000)
-                myException = ex
-            End Try
-            If myResponse Is Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) + myException.ToString, 5000)
+            Using client As HttpClient = New HttpClient()
+                Dim request = New HttpRequestMessage(HttpMethod.Get, PaymentGateway2.CachedConfig.Mellon.POS_Endpoint + PaymentGateway2.ApiPrefix + CallerVerifier.GetString2(-1142086822))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                request.Headers.Add(CallerVerifier.GetString2(-1144017834), String.Empty)
+                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
+                Using response = Await client.SendAsync(request)
+                    Try
+                        response.EnsureSuccessStatusCode()
+                    Catch ex As Exception
+                        OutputMemo.Text = response.StatusCode.ToString()
+                    End Try
+                    Dim myException As Exception = Nothing
+                    Dim myResponse As String = String.Empty
+                    Try
+                        myResponse = Await response.Content.ReadAsStringAsync()
+                        Dim devicesList = Newtonsoft.Json.JsonConvert.DeserializeObject(Of PaymentGateway2.PagedResult)(myResponse)
+                        If Not devicesList Is Nothing Then
+                            Dim strMark As String = CStr(devicesList.results.Count)
+                            Dim dtTrans As DataTable = New DataTable
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144101327), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014441), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014494), -1, False, 0, False)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014468), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014518), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014528), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014512), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014556), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014537), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014585), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014569), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014086), -1, False, 0, False)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014140), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014122), -1, False, 0, False)
+                            DataAccess.AddBoolColumn(dtTrans, CallerVerifier.GetString2(-1144014172), False, -1, False)
+                            DataAccess.AddBoolColumn(dtTrans, CallerVerifier.GetString2(-1144014155), False, -1, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014208), -1, False, 0, False)
+                            DataAccess.AddIntColumn(dtTrans, CallerVerifier.GetString2(-1144014179), -1, False, 0, False)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014212), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014262), False, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014245), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014295), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014286), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144014310), True, 0, String.Empty, String.Empty, -1)
+                            DataAccess.AddStringColumn(dtTrans, CallerVerifier.GetString2(-1144013844), True, 0, String.Empty, String.Empty, -1)
+                            For i = 0 To devicesList.results.Count - 1
+                                Dim rSarch As PaymentGateway2.TransactionResult = devicesList.results(i)
+                                Dim dtRecord As DataRow = dtTrans.NewRow
+                                dtRecord(CallerVerifier.GetString2(-1144101327)) = i + 1
+                                dtRecord(CallerVerifier.GetString2(-1144014441)) = rSarch.id
+                                dtRecord(CallerVerifier.GetString2(-1144014494)) = rSarch.TxnType
+                                dtRecord(CallerVerifier.GetString2(-1144014468)) = rSarch.TID
+                                dtRecord(CallerVerifier.GetString2(-1144014518)) = rSarch.MID
+                                dtRecord(CallerVerifier.GetString2(-1144014528)) = rSarch.Timestamp
+                                dtRecord(CallerVerifier.GetString2(-1144014512)) = rSarch.VoidTimestamp
+                                dtRecord(CallerVerifier.GetString2(-1144014556)) = AppHelper.ParseIntOrZero(rSarch.Amount)
+                                dtRecord(CallerVerifier.GetString2(-1144014537)) = AppHelper.ParseIntOrZero(rSarch.DccAmount)
+                                dtRecord(CallerVerifier.GetString2(-1144014585)) = AppHelper.ParseIntOrZero(rSarch.TipAmount)
+                                dtRecord(CallerVerifier.GetString2(-1144014569)) = AppHelper.ParseIntOrZero(rSarch.CashbackAmount)
+                                dtRecord(CallerVerifier.GetString2(-1144014086)) = AppHelper.ParseIntOrZero(rSarch.LoyaltyRedemptionAmount)
+                                dtRecord(CallerVerifier.GetString2(-1144014140)) = rSarch.CardPAN
+                                dtRecord(CallerVerifier.GetString2(-1144014122)) = rSarch.Instalments
+                                dtRecord(CallerVerifier.GetString2(-1144014172)) = rSarch.Approved
+                                dtRecord(CallerVerifier.GetString2(-1144014155)) = rSarch.Voided
+                                dtRecord(CallerVerifier.GetString2(-1144014208)) = rSarch.STAN
+                                dtRecord(CallerVerifier.GetString2(-1144014179)) = rSarch.BatchNumber
+                                dtRecord(CallerVerifier.GetString2(-1144014212)) = rSarch.RRN
+                                dtRecord(CallerVerifier.GetString2(-1144014262)) = rSarch.AuthCode
+                                dtRecord(CallerVerifier.GetString2(-1144014245)) = rSarch.OriginalRRN
+                                dtRecord(CallerVerifier.GetString2(-1144014295)) = rSarch.OriginalAuthCode
+                                dtRecord(CallerVerifier.GetString2(-1144014286)) = rSarch.CustomerReference
+                                dtTrans.Rows.Add(dtRecord)
+                            Next
+                            If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144029664)) = False Then
+                                Dim aid As GridForm8 = New GridForm8(String.Empty, CallerVerifier.GetString2(-1142076133), 1024, 728, String.Empty, String.Empty, True, True, True, True, True, True, True, True, True, True, Nothing, Nothing, Nothing, Nothing, dtTrans)
+                                Me.AddOwnedForm(aid)
+                                aid.Show()
+                            End If
+                        End If
+                    Catch ex As Exception
+                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) + ex.Message.ToString, 10000)
+                        myException = ex
+                    End Try
+                    If myException IsNot Nothing Then GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) + myException.ToString, 5000)
+                End Using
+            End Using
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
         Finally
@@ -778,7 +790,7 @@ Public NotInheritable Class PosTestForm
     End Sub
 
     ''' <summary>
-    ''' Any failure here, such as a workbook with no worksheet or table, is caught with no message.
+    ''' Any failure here, such as a workbook with no worksheet or table, is caught and shown in a timed alert.
     ''' </summary>
     Private Sub ExcelExportButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExcelExportButton.Click
         Try
@@ -796,6 +808,7 @@ Public NotInheritable Class PosTestForm
             Dim exporter As DataTableExporter = firstWorksheet.CreateDataTableExporter(firstTable.Range, sheetData, True)
             AddHandler exporter.CellValueConversionError, New CellValueConversionErrorEventHandler(AddressOf OnExportCellValueConversionError)
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -831,7 +844,7 @@ Public NotInheritable Class PosTestForm
 
     Private Sub WebRequestButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WebRequestButton.Click
         Try
-            If PaymentGateway2.CachedConfig.Mellon Is Nothing Then PaymentGateway2.LoadConfig()
+            If PaymentGateway2.CachedConfig Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon Is Nothing Then PaymentGateway2.LoadConfig()
             Dim strEndpoint As String = PaymentGateway2.CachedConfig.Mellon.POS_Endpoint + CallerVerifier.GetString2(-1144017801)
             Dim request As HttpWebRequest = CType(WebRequest.Create(strEndpoint), HttpWebRequest)
             request.Headers.Add(CallerVerifier.GetString2(-1144017834), String.Empty)
@@ -860,26 +873,27 @@ Public NotInheritable Class PosTestForm
 
     Private Sub ClientGetButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClientGetButton.Click
         Try
-            If PaymentGateway2.CachedConfig.Mellon Is Nothing Then PaymentGateway2.LoadConfig()
+            If PaymentGateway2.CachedConfig Is Nothing OrElse PaymentGateway2.CachedConfig.Mellon Is Nothing Then PaymentGateway2.LoadConfig()
             Dim strEndpoint As String = PaymentGateway2.CachedConfig.Mellon.POS_Endpoint
-            Dim client As HttpClient = New HttpClient()
-            ' GetAsync paths resolve against BaseAddress by Uri rules. A base without a trailing
-            ' slash loses its last segment, and a path starting with "/" replaces the base path.
-            client.BaseAddress = New Uri(CallerVerifier.GetString2(-1142085428))
-            client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144017834), CallerVerifier.GetString2(-1142085448))
-            client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue(CallerVerifier.GetString2(-1144064894), PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
-            client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144063519), CallerVerifier.GetString2(-1142085487))
-            ' .Result blocks the UI thread until the response arrives. Failures surface as
-            ' AggregateException and are swallowed by the empty Catch.
-            Dim response As HttpResponseMessage = client.GetAsync(CallerVerifier.GetString2(-1142085170)).Result
-            If (response.IsSuccessStatusCode) Then
-                Dim responseBody As String = response.Content.ReadAsStringAsync().Result
-                Console.WriteLine(responseBody)
-            Else
-                Console.WriteLine(CallerVerifier.GetString2(-1142024339) + response.StatusCode.ToString())
-            End If
-            client.Dispose()
+            Using client As HttpClient = New HttpClient()
+                ' GetAsync paths resolve against BaseAddress by Uri rules. A base without a trailing
+                ' slash loses its last segment, and a path starting with "/" replaces the base path.
+                client.BaseAddress = New Uri(CallerVerifier.GetString2(-1142085428))
+                client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144017834), CallerVerifier.GetString2(-1142085448))
+                client.DefaultRequestHeaders.Authorization = New AuthenticationHeaderValue(CallerVerifier.GetString2(-1144064894), PaymentGateway2.CachedConfig.Mellon.POS_TokenAccessCustomer)
+                client.DefaultRequestHeaders.Add(CallerVerifier.GetString2(-1144063519), CallerVerifier.GetString2(-1142085487))
+                ' .Result blocks the UI thread until the response arrives. Failures surface as
+                ' AggregateException and are reported by the Catch.
+                Dim response As HttpResponseMessage = client.GetAsync(CallerVerifier.GetString2(-1142085170)).Result
+                If (response.IsSuccessStatusCode) Then
+                    Dim responseBody As String = response.Content.ReadAsStringAsync().Result
+                    Console.WriteLine(responseBody)
+                Else
+                    Console.WriteLine(CallerVerifier.GetString2(-1142024339) + response.StatusCode.ToString())
+                End If
+            End Using
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
         End Try
     End Sub
 
