@@ -72,11 +72,11 @@ Public NotInheritable Class PostingForm
             ' The count is inclusive. Equal dates give 1, and the 1st to the 3rd gives 3.
             Dim dayCount As Long = DateDiff(DateInterval.Day, Me.StartDateEdit.DateTime, Me.EndDateEdit.DateTime) + 1
 
-            If dayCount < 0 Then
+            If dayCount < 1 Then
                 XtraMessageBox.Show("Δεν μπορεί η ημερομηνία Έως να είναι πρίν την ημερομηνία Από....", "Ειδοποίηση", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
                 ' Only Yes proceeds. Button2 is the default, so Enter answers No.
-                If XtraMessageBox.Show(String.Format("Έχουν βρεθεί {0} παραστατικά για αποστολή από {1} έως {2}. Θα συνεχίσω με την αποστολή" + vbNewLine + "(ΠΡΟΣΟΧΗ! Η εντολή αυτή θα αποστείλει ΟΛΑ ΤΑ  παραστατικά στο Μητρώο)" + vbNewLine + vbNewLine + "Να συνεχίσω?", dayCount, Me.StartDateEdit.Text, Me.EndDateEdit.Text), "Ερώτηση", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
+                If XtraMessageBox.Show(String.Format("Έχουν βρεθεί {0} ημέρες για αποστολή από {1} έως {2}. Θα συνεχίσω με την αποστολή" + vbNewLine + "(ΠΡΟΣΟΧΗ! Η εντολή αυτή θα αποστείλει ΟΛΑ ΤΑ  παραστατικά στο Μητρώο)" + vbNewLine + vbNewLine + "Να συνεχίσω?", dayCount, Me.StartDateEdit.Text, Me.EndDateEdit.Text), "Ερώτηση", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                     MessageList.Items.Clear()
                     MessageList.Items.Insert(0, ("ΕΝΑΡΞΗ ΑΠΟΣΤΟΛΗΣ ΠΑΡΑΣΤΑΤΙΚΩΝ ΚΑΙ ΑΡΧΕΙΩΝ (ΑΔΙΑΦΑΝΕΙΑΣ) ΠΡΟΣ ΜΗΤΡΩΟ. ΠΑΡΑΚΑΛΩ ΠΕΡΙΜΕΝΕΤΕ..."))
 
@@ -116,7 +116,7 @@ Public NotInheritable Class PostingForm
     Private Function ValidateSettings(ByVal settings As PaymentGateway2.AccountingSummary) As Boolean
         Try
             Dim dayCount As Long = DateDiff(DateInterval.Day, Me.StartDateEdit.DateTime, Me.EndDateEdit.DateTime) + 1
-            If dayCount < 0 Then
+            If dayCount < 1 Then
                 XtraMessageBox.Show("Δεν μπορεί η ημερομηνία Έως να είναι πρίν την ημερομηνία Από....", "Ειδοποίηση", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             End If
@@ -840,7 +840,7 @@ Public NotInheritable Class PostingForm
                             queryCommand.CommandText = AppHelper.LastReportPath
                             parId = CInt(queryCommand.ExecuteScalar)
                             If parId = 0 Then
-                                parId = settings.ExodoYper_ParastatikoId
+                                parId = settings.Exodo_ParastatikoId
                             End If
 
                             series = String.Empty
@@ -970,8 +970,11 @@ Public NotInheritable Class PostingForm
                         transaction.Rollback()
                     End If
                 Catch ex As Exception
-                    transaction.Rollback()
-                    Return
+                    GridHelper.ShowTimedAlert("ERROR: " + ex.Message.ToString(), 10000)
+                    If Not committed Then
+                        transaction.Rollback()
+                        Return
+                    End If
                 Finally
                     ' Runs after commit, rollback, or a failure inside this block, so the
                     ' connection is closed on every path that reaches the prompt.
@@ -1004,6 +1007,11 @@ Public NotInheritable Class PostingForm
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Ειδοποίηση"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 transaction.Rollback()
                 Return
+            Finally
+                insertCommand.Dispose()
+                queryCommand.Dispose()
+                itemsCommand.Dispose()
+                connection.Dispose()
             End Try
 
         Catch ex As Exception
@@ -1024,7 +1032,8 @@ Public NotInheritable Class PostingForm
                 Me.AddOwnedForm(detailsForm)
                 detailsForm.Show()
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(("ERROR: ") + ex.Message.ToString(), 10000)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
