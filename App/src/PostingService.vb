@@ -42,10 +42,11 @@ Public NotInheritable Class PostingService
                     Released = Reader(CallerVerifier.GetString2(-1143766327))
                 End If
 
+                Reader.Close()
+
             Catch SelectError As Exception
                 GridHelper.ShowTimedAlert(SelectError.Message.ToString, 10000)
-                ' A read error shows an alert and zeroes everything. This passes the blocking
-                ' check below, just as a missing row does.
+                ' A read error shows an alert, zeroes everything and stops the posting.
                 DocumentId = 0
                 Rejected = 0
                 Shipped = 0
@@ -58,6 +59,7 @@ Public NotInheritable Class PostingService
                 Backordered = 0
                 Allocated = 0
                 Released = 0
+                Return False
             End Try
 
             ' Any rejected, damaged, missing, pending or backordered quantity stops the posting
@@ -149,9 +151,10 @@ Public NotInheritable Class PostingService
                                 End If
 
                             Catch RunError As Exception
-                                ' An exception from the import is only shown as an alert; posting
-                                ' still continues to the batch.
+                                ' An exception from the import is shown as an alert and stops the
+                                ' posting.
                                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144099734) + RunError.Message.ToString, 10000)
+                                Return False
                             End Try
 
                         End If
@@ -245,8 +248,8 @@ Public NotInheritable Class PostingService
                 Dim sql As String = CallerVerifier.GetString2(-1143425413) + id.ToString
                 reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sql, True)
 
-                ' A missing row or a read error leaves every value at 0. This passes all three
-                ' checks below, and ids then holds a single 0.
+                ' A missing row leaves every value at 0. This passes all three checks below, and
+                ' ids then holds a single 0. A read error stops the posting.
                 If reader.HasRows Then
                     reader.Read()
                     linkedId = reader(CallerVerifier.GetString2(-1143425211))
@@ -257,8 +260,11 @@ Public NotInheritable Class PostingService
                     amortisationAction = reader(CallerVerifier.GetString2(-1143409100))
                 End If
 
+                reader.Close()
+
             Catch ex As Exception
                 GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+                Return False
             End Try
 
             ' The checks run in this order: status, then supplier or cost action, then center or
@@ -341,6 +347,7 @@ Public NotInheritable Class PostingService
 
         Dim journalId, linkedId As Integer
         Dim amount As Decimal
+        Dim amountFailed As Boolean
         Dim reader As SqlClient.SqlDataReader
 
         Try
@@ -361,6 +368,8 @@ Public NotInheritable Class PostingService
                         journalId = reader(CallerVerifier.GetString2(-1143412355))
                         linkedId = reader(CallerVerifier.GetString2(-1143412414))
                     End If
+
+                    reader.Close()
 
                 Catch exx As Exception
                     ' A failed read resets both ids to 0 with no alert. The zero checks below then
@@ -394,13 +403,17 @@ Public NotInheritable Class PostingService
                     If reader.HasRows Then
                         reader.Read()
                         ' Rounded to two places with midpoints away from zero, e.g. 12.345 becomes
-                        ' 12.35 and -12.345 becomes -12.35. With no row, or on a read error,
-                        ' amount stays 0.
+                        ' 12.35 and -12.345 becomes -12.35. With no row amount stays 0. A read
+                        ' error is shown and stops the prompted path below.
                         amount = Math.Round(reader(CallerVerifier.GetString2(-1144490887)), 2, MidpointRounding.AwayFromZero)
                     End If
 
+                    reader.Close()
+
                 Catch exc As Exception
+                    GridHelper.ShowTimedAlert(exc.Message.ToString, 10000)
                     amount = 0
+                    amountFailed = True
                 End Try
 
                 scripts = New List(Of String)
@@ -425,6 +438,8 @@ Public NotInheritable Class PostingService
                     scripts.Add(CallerVerifier.GetString2(-1143411039) + linkedId.ToString + CallerVerifier.GetString2(-1144100262))
 
                 Else
+
+                    If amountFailed Then Return False
 
                     ' The second prompt shows the usage count and the formatted amount. Anything
                     ' but Yes cancels before any script is queued.
@@ -508,6 +523,8 @@ Public NotInheritable Class PostingService
                         linkedId = reader(CallerVerifier.GetString2(-1143429402))
                         noteId = reader(CallerVerifier.GetString2(-1143429426))
                     End If
+
+                    reader.Close()
 
                 Catch exx As Exception
                     headerId = 0
@@ -613,6 +630,8 @@ Public NotInheritable Class PostingService
                         noteId = reader(CallerVerifier.GetString2(-1143429426))
                     End If
 
+                    reader.Close()
+
                 Catch exx As Exception
                     dueId = 0
                     linkedId = 0
@@ -712,6 +731,8 @@ Public NotInheritable Class PostingService
                         noteId = reader(CallerVerifier.GetString2(-1143409087))
                     End If
 
+                    reader.Close()
+
                 Catch exx As Exception
                     headerId = 0
                     linkedId = 0
@@ -808,6 +829,8 @@ Public NotInheritable Class PostingService
                         linkedId = reader(CallerVerifier.GetString2(-1143409052))
                         noteId = reader(CallerVerifier.GetString2(-1143409087))
                     End If
+
+                    reader.Close()
 
                 Catch exx As Exception
                     dueId = 0
@@ -906,6 +929,8 @@ Public NotInheritable Class PostingService
                         linkedId = reader(CallerVerifier.GetString2(-1143409052))
                         noteId = reader(CallerVerifier.GetString2(-1143409087))
                     End If
+
+                    reader.Close()
 
                 Catch exx As Exception
                     headerId = 0
@@ -1043,6 +1068,8 @@ Public NotInheritable Class PostingService
                         linkedId = reader(CallerVerifier.GetString2(-1143429402))
                         noteId = reader(CallerVerifier.GetString2(-1143429426))
                     End If
+
+                    reader.Close()
 
                 Catch exx As Exception
                     headerId = 0
