@@ -470,6 +470,7 @@ Public NotInheritable Class PriceListForm
                 Else
                     GridHelper.ShowTimedAlert(TranslationModule.Translate("CoTheKoTinhDuoc"), 10000)
 
+                    bypass = False
                     Exit Sub
                 End If
                 MainView.SetRowCellValue(e.RowHandle, MainView.Columns("GiaBan1"), giavon)
@@ -523,6 +524,7 @@ Public NotInheritable Class PriceListForm
                 Else
                     GridHelper.ShowTimedAlert(TranslationModule.Translate("CoTheKoTinhDuoc"), 10000)
 
+                    bypass = False
                     Exit Sub
                 End If
                 MainView.SetRowCellValue(e.RowHandle, MainView.Columns("GiaBan2"), giavon)
@@ -557,6 +559,7 @@ Public NotInheritable Class PriceListForm
                 Else
                     GridHelper.ShowTimedAlert(TranslationModule.Translate("CoTheKoTinhDuoc"), 10000)
 
+                    bypass = False
                     Exit Sub
                 End If
 
@@ -566,6 +569,7 @@ Public NotInheritable Class PriceListForm
             End If
 
         Catch ex As Exception
+            bypass = False
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
