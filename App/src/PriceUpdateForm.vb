@@ -174,6 +174,8 @@ Public Class PriceUpdateForm
             DataAccess.ControlTypeName = "代號᷉᷉᷉᷉᷉" & LookUpEdit1.EditValue & ";"
             TextEdit1.EditValue = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
         Catch ex As Exception
+            TextEdit1.EditValue = 0
+            XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate("錯誤訊息᷂"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
