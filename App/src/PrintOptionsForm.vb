@@ -44,7 +44,8 @@ Public NotInheritable Class PrintOptionsForm
             Else
                 FileGroup.Visible = False
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -109,18 +110,18 @@ Public NotInheritable Class PrintOptionsForm
 
         If DataAccess.IsDirty = True Then
             Return "Exec PM_BangKeTinhHinhTL200TT200 " _
-                & IIf(PageSelectorButton.TabIndex = 0, String.Empty, "@PeriodGroup=" & PageSelectorButton.Tag & "*,") _
+                & IIf(PageSelectorButton.TabIndex = 0, String.Empty, "@PeriodGroup='" & PageSelectorButton.Tag & "',") _
                 & " " & "@DateFrom='" & AppHelper.NormalizeDecimalPoint(CStr(StartDateEdit.EditValue)) _
                 & "',@DateTo='" & AppHelper.NormalizeDecimalPoint(CStr(EndDateEdit.EditValue)) _
-                & "',@Where='" & where _
+                & "',@Where='" & where & "'" _
                 & GetGroupFilter()
         Else
             Return "Exec PM_BangKeTinhHinhTL200TT200 " _
-                & IIf(PageSelectorButton.TabIndex = 0, String.Empty, "@PeriodGroup=" & PageSelectorButton.Tag & "*,") _
-                & GetGroupFilter() _
-                & ",@DateFrom='" & AppHelper.NormalizeDecimalPoint(CStr(StartDateEdit.EditValue)) _
+                & IIf(PageSelectorButton.TabIndex = 0, String.Empty, "@PeriodGroup='" & PageSelectorButton.Tag & "',") _
+                & "@DateFrom='" & AppHelper.NormalizeDecimalPoint(CStr(StartDateEdit.EditValue)) _
                 & "',@DateTo='" & AppHelper.NormalizeDecimalPoint(CStr(EndDateEdit.EditValue)) _
-                & "',@Where='" & where
+                & "',@Where='" & where & "'" _
+                & GetGroupFilter()
         End If
     End Function
 
@@ -180,7 +181,8 @@ Public NotInheritable Class PrintOptionsForm
                 Me.AddOwnedForm(frmExcel)
                 frmExcel.Show()
             End If
-        Catch
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("THÔNG BÁO"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Cursors.Arrow
         End Try
