@@ -108,7 +108,7 @@ Public NotInheritable Class ProcessingState
             ElseIf mode = 2 Then
                 LoadPicture(ServiceRegistry.GetSlot03().GetFirstPicture(), firstImagePath)
                 LoadPicture(ServiceRegistry.GetSlot03().GetSecondPicture(), secondImagePath)
-                If String.IsNullOrWhiteSpace(note) Then
+                If Not String.IsNullOrWhiteSpace(note) Then
                     ServiceRegistry.GetSlot03().GetNoteEdit().EditValue = note
                     ServiceRegistry.GetSlot03().GetNoteEdit().Text = note
                 End If
@@ -136,7 +136,9 @@ Public NotInheritable Class ProcessingState
             Dim fs As New System.IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.Read)
             Try
 
-                pb.Image = Image.FromStream(fs)
+                Using img As Image = Image.FromStream(fs)
+                    pb.Image = New Bitmap(img)
+                End Using
 
             Finally
                 ' chiude il file per liberare eventuali risorse del sistema operativo
@@ -1139,7 +1141,7 @@ Public NotInheritable Class ProcessingState
             Dim strCC As String
             ' Only commas are stripped. Under a comma-decimal culture, 12.50 prints as 12,50 and
             ' becomes 1250, padded to 000001250.
-            Dim strTot As String = Math.Round(tot, 2).ToString().Replace(",", String.Empty)
+            Dim strTot As String = Math.Round(tot, 2).ToString("0.00").Replace(",", String.Empty)
 
 
             ' cc must be below 9999999 to fit seven digits. 9999999 and above return the fixed
@@ -1407,9 +1409,9 @@ Public NotInheritable Class ProcessingState
 
             s = s.Replace(MainMenuHelper.LastQuery & CallerVerifier.GetString2(-1144129081), String.Empty)
 
-            ' Replaces the single character at position 21 of the bare file name with one of two
+            ' Replaces the single character at position 20 of the bare file name with one of two
             ' markers chosen by posted. IIf evaluates both GetString2 calls either way.
-            Return s.Substring(0, 21) & IIf(posted, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & s.Substring(22, s.Length - 22)
+            Return s.Substring(0, 20) & IIf(posted, CallerVerifier.GetString2(-1144101506), CallerVerifier.GetString2(-1144099316)) & s.Substring(21, s.Length - 21)
 
         Catch
             Return String.Empty
@@ -1541,6 +1543,7 @@ Public NotInheritable Class ProcessingState
                 Return intFileName.Name
             Else
                 Dim delete As String
+                Array.Sort(files, Function(a, b) b.LastWriteTimeUtc.CompareTo(a.LastWriteTimeUtc))
                 For imb As Integer = 1 To files.Length - 1
                     delete = AppHelper.CombinePathSegments(MainMenuHelper.LastQuery, files(imb).Name)
                     Try
@@ -1935,8 +1938,7 @@ Public NotInheritable Class ProcessingState
     ''' <param name="w"></param>
     Private Shared Sub BuildScriptLines(gr As DevExpress.XtraGrid.Views.Grid.GridView, ac As ColumnLists, w As List(Of String))
 
-        ' Any failure is swallowed, so SaveRecord goes on with whatever lines were built up to
-        ' that row.
+        ' Any failure is passed on to SaveRecord, which then sends nothing and returns False.
         Try
 
             Dim rowIndex As Integer
@@ -1978,7 +1980,7 @@ Public NotInheritable Class ProcessingState
             Next
 
         Catch
-
+            Throw
         End Try
 
     End Sub
