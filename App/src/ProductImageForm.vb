@@ -48,6 +48,10 @@ Public NotInheritable Class ProductImageForm
         FormLauncher.SaveFormBounds(Me)
         ' The caller's lookup is refreshed so it sees rows added or changed here.
         If Me.SourceLookUp IsNot Nothing Then GridHelper.RefreshLookUpValue(Me.SourceLookUp)
+        For Each cached As Object In Me.ImageCache.Values
+            If cached IsNot Nothing Then DirectCast(cached, Image).Dispose()
+        Next
+        Me.ImageCache.Clear()
     End Sub
 
     Private Sub ProductImageForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -61,6 +65,7 @@ Public NotInheritable Class ProductImageForm
                     Me.DataView.CloseEditor()
                     If Me.DataView.UpdateCurrentRow() = True Then
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.DeletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -133,6 +138,7 @@ Public NotInheritable Class ProductImageForm
             If Me.ColumnInfo.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             ' Column layout values go into ColumnInfo before ApplyColumnLayout reads it.
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144622751), CallerVerifier.GetString2(-1144223305), Me.ColumnInfo)
@@ -359,6 +365,7 @@ Public NotInheritable Class ProductImageForm
             ' has focus.
             If Me.DataView.FocusedRowHandle = -2147483647 Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143161979), 10000)
+                Exit Sub
             End If
             If Me.DataView.GetRowCellValue(Me.DataView.FocusedRowHandle, Me.DataView.Columns(CallerVerifier.GetString2(-1144235139))) IsNot DBNull.Value Then
                 ' Starting a file path opens it in the program the shell associates with its type.
