@@ -415,8 +415,10 @@ Public NotInheritable Class ProductImportForm
                         ' Only ancestors whose stored value is below 4 add a tag to the path.
                         If ParentRow("") < 4 Then
                             LevelPath = LevelPath & BuildLevelTag(CByte(ParentRow("")), CInt(ParentRow(""))) & ""
-                            ParentId = CInt(ParentRow(""))
                         End If
+                        ParentId = CInt(ParentRow(""))
+                    Else
+                        Exit While
                     End If
                 End While
                 ' Substring drops the last character of the path. An empty path raises
@@ -697,6 +699,8 @@ Public NotInheritable Class ProductImportForm
             ' showing.
             SplashScreenManager.CloseForm(False)
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
+            SplashScreenManager.CloseForm(False)
         End Try
     End Sub
 
