@@ -94,6 +94,7 @@ Partial Public NotInheritable Class ProductSpecialForm
                     gridView1.CloseEditor()
                     ' The save runs only if the focused row passes gridView_ValidateRow.
                     If gridView1.UpdateCurrentRow() Then Me.SaveData(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(gridView1, listGridFocusedCol) Then e.Cancel = True
                 ElseIf iMsgRes = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -190,6 +191,7 @@ Partial Public NotInheritable Class ProductSpecialForm
             If columnLayout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("Kode Barang", CallerVerifier.GetString2(-1144223305), columnLayout)
             GridHelper.SetColumnLayoutValue("Size Region", CallerVerifier.GetString2(-1143192962), columnLayout)
