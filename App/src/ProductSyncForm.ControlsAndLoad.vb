@@ -76,6 +76,7 @@ Partial Public NotInheritable Class ProductSyncForm
             Me.AddOwnedForm(gform)
             gform.Show()
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
