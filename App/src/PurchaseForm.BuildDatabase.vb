@@ -95,7 +95,7 @@ Partial Public NotInheritable Class PurchaseForm
             idList = DataAccess.ReadIntList(CallerVerifier.GetString2(-1143091053))
             If idList.Count = 0 Then
                 _query = CallerVerifier.GetString2(-1143091083)
-                DataAccess2.ExecuteNonQueryWithProgress(_query, String.Empty, 0, 30)
+                DataAccess2.ExecuteNonQueryWithProgress(_query, String.Empty, count, 30)
                 GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143090760) & count.ToString(), ItemsGridView, Nothing, String.Empty, False)
                 idList = DataAccess.ReadIntList(CallerVerifier.GetString2(-1143090817))
             End If
@@ -191,6 +191,7 @@ Partial Public NotInheritable Class PurchaseForm
             End If
             GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143089377) & count.ToString(), ItemsGridView, Nothing, String.Empty, False)
 
+            count = 0
             _exportItems.Add(CallerVerifier.GetString2(-1143090242) & DatabaseHelper.LineSeparator & CallerVerifier.GetString2(-1143088904))
             _query = CallerVerifier.GetString2(-1143088936)
             _resultTable = DataAccess2.FillDataTable(_query, CallerVerifier.GetString2(-1144031639))
@@ -377,7 +378,7 @@ Partial Public NotInheritable Class PurchaseForm
             _query = CallerVerifier.GetString2(-1143101473) & DataAccess.ConfigFileName & CallerVerifier.GetString2(-1143112762) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144051193)
             _resultTable = DataAccess2.FillDataTable(_query, CallerVerifier.GetString2(-1144031639))
             _exportFileName = CallerVerifier.GetString2(-1143090393) & DatabaseHelper.LineSeparator & CallerVerifier.GetString2(-1143101193)
-            If Not DatabaseHelper.BuildPaddedStatements(_resultTable, _exportFileName, _exportItems, ItemsGridView, 0, False, nextNumber, CallerVerifier.GetString2(-1143206711), CallerVerifier.GetString2(-1144249874)) Then
+            If Not DatabaseHelper.BuildPaddedStatements(_resultTable, _exportFileName, _exportItems, ItemsGridView, count, False, nextNumber, CallerVerifier.GetString2(-1143206711), CallerVerifier.GetString2(-1144249874)) Then
                 GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143101364), ItemsGridView, Nothing, String.Empty, False)
                 Exit Sub
             End If
@@ -398,12 +399,12 @@ Partial Public NotInheritable Class PurchaseForm
                 Try
                     For Each sourceRow As DataRow In _resultTable.Rows
                         parentRow = treeTable.Rows.Find(sourceRow(CallerVerifier.GetString2(-1144428399)))
-                        Do
+                        Do While parentRow IsNot Nothing
                             parentId = CInt(parentRow(CallerVerifier.GetString2(-1143203453)))
                             statement = _exportFileName & sourceRow(CallerVerifier.GetString2(-1144622751)) & CallerVerifier.GetString2(-1144066343) & parentRow(CallerVerifier.GetString2(-1144428399)) & CallerVerifier.GetString2(-1144100262)
                             If Not _exportItems.Contains(statement) Then _exportItems.Add(statement)
                             parentRow = treeTable.Rows.Find(parentId)
-                        Loop While parentRow IsNot Nothing
+                        Loop
                     Next
                     GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143100758), ItemsGridView, Nothing, String.Empty, False)
                 Catch ex As Exception
@@ -540,7 +541,7 @@ Partial Public NotInheritable Class PurchaseForm
                 baseTable.PrimaryKey = New DataColumn() {baseTable.Columns(CallerVerifier.GetString2(-1144314380))}
                 For Each baseRow As DataRow In baseTable.Rows
                     _exportFileName = CallerVerifier.GetString2(-1143090393) & DatabaseHelper.LineSeparator & CallerVerifier.GetString2(-1143097443)
-                    _exportItems.Add(_exportFileName & baseRow(CallerVerifier.GetString2(-1144314380)) & CallerVerifier.GetString2(-1144066343) & offset + baseRow(CallerVerifier.GetString2(-1144673804)) & CallerVerifier.GetString2(-1143097565) & j.ToString() & CallerVerifier.GetString2(-1144100262))
+                    _exportItems.Add(_exportFileName & baseRow(CallerVerifier.GetString2(-1144314380)) & CallerVerifier.GetString2(-1144066343) & offset + baseRow(CallerVerifier.GetString2(-1144673804)) & CallerVerifier.GetString2(-1143097565) & rowNumber.ToString() & CallerVerifier.GetString2(-1144100262))
                     rowNumber += 1
                     For j = 0 To groupIds.Count - 1
                         _exportFileName = CallerVerifier.GetString2(-1143090393) & DatabaseHelper.LineSeparator & CallerVerifier.GetString2(-1143097544)
