@@ -124,7 +124,7 @@ Partial Public NotInheritable Class PurchaseForm
     End Sub
 
     Private Sub LoadRecordsFromDatabase(ByVal sender As Object, ByVal e As EventArgs)
-        If _selectedPath = String.Empty Then DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Indicare un progetto!"), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation)
+        If _selectedPath = String.Empty Then DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Indicare un progetto!"), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation) : Exit Sub
         Dim answer As DialogResult
         ' The prompt is YesNoCancel with the second button as default, so pressing Enter answers
         ' No. Only Yes proceeds. No and Cancel both leave the data untouched, and every
