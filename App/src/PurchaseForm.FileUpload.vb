@@ -15,86 +15,87 @@ Partial Public NotInheritable Class PurchaseForm
         Try
             LocalPath = DataAccess.SettingsKey.GetValue("LOCALPATH", String.Empty)
 
-            Dim ftp As New FluentFTP.FtpClient
-            ftp.Host = DataAccess.SettingsKey.GetValue("NETWORKADDRESS", String.Empty)
-            ftp.Credentials = New Net.NetworkCredential(DataAccess.SettingsKey.GetValue("USER", String.Empty).ToString, DataAccess.SettingsKey.GetValue("PASS", String.Empty).ToString)
-            ' Connecting before any logging means a bad host or bad credentials go straight to the
-            ' Catch block, which logs only the exception message.
-            ftp.Connect()
+            Using ftp As New FluentFTP.FtpClient
+                ftp.Host = DataAccess.SettingsKey.GetValue("NETWORKADDRESS", String.Empty)
+                ftp.Credentials = New Net.NetworkCredential(DataAccess.SettingsKey.GetValue("USER", String.Empty).ToString, DataAccess.SettingsKey.GetValue("PASS", String.Empty).ToString)
+                ' Connecting before any logging means a bad host or bad credentials go straight to the
+                ' Catch block, which logs only the exception message.
+                ftp.Connect()
 
-            GridHelper.BindNoteColumn(ItemsGrid, ItemsGridView, False)
-            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143110320), ItemsGridView, Nothing, String.Empty, False)
-            RefreshButton.Visible = True
-            RefreshButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143091698))
+                GridHelper.BindNoteColumn(ItemsGrid, ItemsGridView, False)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143110320), ItemsGridView, Nothing, String.Empty, False)
+                RefreshButton.Visible = True
+                RefreshButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143091698))
 
-            ' Forces a repaint so the log row and the button appear before the blocking query and
-            ' uploads start.
-            Refresh()
+                ' Forces a repaint so the log row and the button appear before the blocking query and
+                ' uploads start.
+                Refresh()
 
-            _query = CallerVerifier.GetString2(-1143109917) & DataAccess.ConfigFileName & CallerVerifier.GetString2(-1143112762) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144051193)
+                _query = CallerVerifier.GetString2(-1143109917) & DataAccess.ConfigFileName & CallerVerifier.GetString2(-1143112762) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144051193)
 
-            _resultTable = DataAccess2.FillDataTable(_query, CallerVerifier.GetString2(-1144031639))
+                _resultTable = DataAccess2.FillDataTable(_query, CallerVerifier.GetString2(-1144031639))
 
-            ' Rows with an empty path are skipped without a log row. Paths that do not exist
-            ' locally are logged and skipped, so one bad row never stops the pass.
-            For Each myDataRow In _resultTable.Rows
-                ' DoEvents lets the form process clicks between files. The loop stops as soon as
-                ' RefreshButton.Text equals the translated value checked below, which is also the
-                ' value the Finally block restores.
-                System.Windows.Forms.Application.DoEvents()
-                If RefreshButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144793485)) Then
-                    ' Exit Sub still runs the Finally block, which hides the button and resets its
-                    ' text.
-                    Exit Sub
-                End If
+                ' Rows with an empty path are skipped without a log row. Paths that do not exist
+                ' locally are logged and skipped, so one bad row never stops the pass.
+                For Each myDataRow In _resultTable.Rows
+                    ' DoEvents lets the form process clicks between files. The loop stops as soon as
+                    ' RefreshButton.Text equals the translated value checked below, which is also the
+                    ' value the Finally block restores.
+                    System.Windows.Forms.Application.DoEvents()
+                    If RefreshButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144793485)) Then
+                        ' Exit Sub still runs the Finally block, which hides the button and resets its
+                        ' text.
+                        Exit Sub
+                    End If
 
-                If AppHelper.IsNullOrEmptyValue(myDataRow(CallerVerifier.GetString2(-1144235139))) Then
-                ElseIf File.Exists(myDataRow(CallerVerifier.GetString2(-1144235139))) Then
-                    LocalFile = myDataRow(CallerVerifier.GetString2(-1144235139))
-                    ' Quotes are escaped and separators normalized before the path is appended to
-                    ' LOCALPATH, so the remote layout follows the local path.
-                    RemoteFileName = DatabaseHelper.NormalizePath(AppHelper.EscapeQuotes(myDataRow(CallerVerifier.GetString2(-1144235139))), DatabaseHelper.PathSeparator)
-                    RemoteFileName = AppHelper.CombineUrlSegments(LocalPath, RemoteFileName)
+                    If AppHelper.IsNullOrEmptyValue(myDataRow(CallerVerifier.GetString2(-1144235139))) Then
+                    ElseIf File.Exists(myDataRow(CallerVerifier.GetString2(-1144235139))) Then
+                        LocalFile = myDataRow(CallerVerifier.GetString2(-1144235139))
+                        ' Quotes are escaped and separators normalized before the path is appended to
+                        ' LOCALPATH, so the remote layout follows the local path.
+                        RemoteFileName = DatabaseHelper.NormalizePath(AppHelper.EscapeQuotes(myDataRow(CallerVerifier.GetString2(-1144235139))), DatabaseHelper.PathSeparator)
+                        RemoteFileName = AppHelper.CombineUrlSegments(LocalPath, RemoteFileName)
 
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144246616) & myDataRow(CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1143110009) & LocalFile & CallerVerifier.GetString2(-1143110046) & RemoteFileName & CallerVerifier.GetString2(-1144151703), ItemsGridView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144246616) & myDataRow(CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1143110009) & LocalFile & CallerVerifier.GetString2(-1143110046) & RemoteFileName & CallerVerifier.GetString2(-1144151703), ItemsGridView, Nothing, String.Empty, False)
 
-                    ' The True argument lets FluentFTP create missing remote directories.
-                    ' FtpVerify.None skips any check after the upload.
-                    ftp.UploadFile(LocalFile, RemoteFileName, CType(-1, FluentFTP.FtpRemoteExists), True, FluentFTP.FtpVerify.None)
-                Else
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143110025) & myDataRow(CallerVerifier.GetString2(-1144235139)) & CallerVerifier.GetString2(-1144150754), ItemsGridView, Nothing, String.Empty, False)
-                End If
-            Next
+                        ' The True argument lets FluentFTP create missing remote directories.
+                        ' FtpVerify.None skips any check after the upload.
+                        ftp.UploadFile(LocalFile, RemoteFileName, CType(-1, FluentFTP.FtpRemoteExists), True, FluentFTP.FtpVerify.None)
+                    Else
+                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143110025) & myDataRow(CallerVerifier.GetString2(-1144235139)) & CallerVerifier.GetString2(-1144150754), ItemsGridView, Nothing, String.Empty, False)
+                    End If
+                Next
 
-            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143110084), ItemsGridView, Nothing, String.Empty, False)
-            ' This is the second pass. Its query has the same shape as the first, with a different
-            ' leading part. Rows are handled exactly as above, except for the prefix of the
-            ' missing-file log row.
-            _query = CallerVerifier.GetString2(-1143109693) & DataAccess.ConfigFileName & CallerVerifier.GetString2(-1143112762) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144051193)
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143110084), ItemsGridView, Nothing, String.Empty, False)
+                ' This is the second pass. Its query has the same shape as the first, with a different
+                ' leading part. Rows are handled exactly as above, except for the prefix of the
+                ' missing-file log row.
+                _query = CallerVerifier.GetString2(-1143109693) & DataAccess.ConfigFileName & CallerVerifier.GetString2(-1143112762) & DataAccess.AppDataFolderName & CallerVerifier.GetString2(-1144051193)
 
-            _resultTable = DataAccess2.FillDataTable(_query, CallerVerifier.GetString2(-1144031639))
-            GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143109852), ItemsGridView, Nothing, String.Empty, False)
+                _resultTable = DataAccess2.FillDataTable(_query, CallerVerifier.GetString2(-1144031639))
+                GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143109852), ItemsGridView, Nothing, String.Empty, False)
 
-            For Each myDataRow In _resultTable.Rows
-                System.Windows.Forms.Application.DoEvents()
-                If RefreshButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144793485)) Then
-                    Exit Sub
-                End If
+                For Each myDataRow In _resultTable.Rows
+                    System.Windows.Forms.Application.DoEvents()
+                    If RefreshButton.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144793485)) Then
+                        Exit Sub
+                    End If
 
-                If AppHelper.IsNullOrEmptyValue(myDataRow(CallerVerifier.GetString2(-1144235139))) Then
-                ElseIf File.Exists(myDataRow(CallerVerifier.GetString2(-1144235139))) Then
-                    LocalFile = myDataRow(CallerVerifier.GetString2(-1144235139))
-                    RemoteFileName = DatabaseHelper.NormalizePath(AppHelper.EscapeQuotes(myDataRow(CallerVerifier.GetString2(-1144235139))), DatabaseHelper.PathSeparator)
-                    RemoteFileName = AppHelper.CombineUrlSegments(LocalPath, RemoteFileName)
+                    If AppHelper.IsNullOrEmptyValue(myDataRow(CallerVerifier.GetString2(-1144235139))) Then
+                    ElseIf File.Exists(myDataRow(CallerVerifier.GetString2(-1144235139))) Then
+                        LocalFile = myDataRow(CallerVerifier.GetString2(-1144235139))
+                        RemoteFileName = DatabaseHelper.NormalizePath(AppHelper.EscapeQuotes(myDataRow(CallerVerifier.GetString2(-1144235139))), DatabaseHelper.PathSeparator)
+                        RemoteFileName = AppHelper.CombineUrlSegments(LocalPath, RemoteFileName)
 
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144246616) & myDataRow(CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1143110009) & LocalFile & CallerVerifier.GetString2(-1143110046) & RemoteFileName & CallerVerifier.GetString2(-1144151703), ItemsGridView, Nothing, String.Empty, False)
+                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1144246616) & myDataRow(CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1143110009) & LocalFile & CallerVerifier.GetString2(-1143110046) & RemoteFileName & CallerVerifier.GetString2(-1144151703), ItemsGridView, Nothing, String.Empty, False)
 
-                    ftp.UploadFile(LocalFile, RemoteFileName, CType(-1, FluentFTP.FtpRemoteExists), True, FluentFTP.FtpVerify.None)
-                Else
-                    GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143109387) & myDataRow(CallerVerifier.GetString2(-1144235139)) & CallerVerifier.GetString2(-1144150754), ItemsGridView, Nothing, String.Empty, False)
-                End If
-            Next
-            ftp.Disconnect()
+                        ftp.UploadFile(LocalFile, RemoteFileName, CType(-1, FluentFTP.FtpRemoteExists), True, FluentFTP.FtpVerify.None)
+                    Else
+                        GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143109387) & myDataRow(CallerVerifier.GetString2(-1144235139)) & CallerVerifier.GetString2(-1144150754), ItemsGridView, Nothing, String.Empty, False)
+                    End If
+                Next
+                ftp.Disconnect()
+            End Using
 
             GridHelper.AddTimestampedLogRow(CallerVerifier.GetString2(-1143122896), ItemsGridView, Nothing, String.Empty, False)
         Catch ex As Exception
