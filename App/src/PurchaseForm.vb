@@ -278,7 +278,7 @@ Partial Public NotInheritable Class PurchaseForm
                 FilterHintLabel.ForeColor = Drawing.Color.Green
             Else
                 FilterHintLabel.ForeColor = Drawing.Color.Blue
-                FilterHintLabel.Enabled = False
+                FilterApplyButton.Enabled = False
             End If
 
             _currentUser = DatabaseHelper.BuildRecordText(0, String.Empty)
