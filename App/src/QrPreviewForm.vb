@@ -100,7 +100,11 @@ Partial Public Class QrPreviewForm
             Dim fileName As String = AppHelper.ShowSaveFileDialog("triandiq", String.Empty)
             If fileName.Length > 0 Then
                 gambar = QrCodeControl.ExportToImage()
-                gambar.Save(fileName)
+                Try
+                    gambar.Save(fileName)
+                Finally
+                    gambar.Dispose()
+                End Try
                 GridHelper.ShowWarningNotice("janji_qrzz " & fileName & "knbwzz")
             End If
         Catch ex As Exception
@@ -127,7 +131,7 @@ Partial Public Class QrPreviewForm
             html = AppHelper.ShowSaveFileDialog("html", String.Empty)
 
             If html.Length > 0 Then
-                GridHelper.SaveHtmlAsPdf(htmlContent, html)
+                GridHelper.SaveHtmlAsPdf(sourceText, html)
 
                 AppHelper.OpenFileWithSplash(html)
 
