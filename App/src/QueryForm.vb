@@ -192,7 +192,7 @@ Public NotInheritable Class QueryForm
             DataView.Columns.Clear()
             ' A name that is not in the set gives Nothing, which leaves the grid empty.
             DataGrid.DataSource = multiDataSet.Tables(TableSelector.Text)
-            DataGrid.DataMember = TableSelector.Text
+            DataGrid.DataMember = String.Empty
             DataView.BestFitColumns()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -487,11 +487,13 @@ Public NotInheritable Class QueryForm
                 ' Rows are loaded one at a time in selection order, each awaited before the next
                 ' starts.
                 Dim result As DataSet = Await DataImporter.LoadDataSetAsync(recordId, String.Empty, title, True, True, ResultMemo, ContentMemo, True, 0, True, False)
-                If result IsNot Nothing Then
+                If result IsNot Nothing AndAlso result.Tables.Contains("Dati") AndAlso result.Tables("Dati").Rows.Count > 0 Then
                     ' Only the first row of the "Dati" table is read. Its provincia is mapped into
                     ' the grid's regione cell for this row.
                     Dim resultRow As DataRow = result.Tables("Dati").Rows(0)
-                    DataView.SetRowCellValue(rowHandle, "regione", DataImporter.MapRegionCode(CStr(resultRow("provincia"))))
+                    If Not resultRow.IsNull("provincia") Then
+                        DataView.SetRowCellValue(rowHandle, "regione", DataImporter.MapRegionCode(CStr(resultRow("provincia"))))
+                    End If
                 Else
                     GridHelper.ShowTimedAlert("Nessun dato restituito.", 10000)
                 End If
