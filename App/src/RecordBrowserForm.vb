@@ -43,8 +43,9 @@ Public NotInheritable Class RecordBrowserForm
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(ToAutoSelectOnCLickColumn), BarItemVisibility)
 
         ' Load later reruns the MultiSelect and MultiSelectMode handlers, so the check states of
-        ' MultiSelectItem and MultiSelectModeItem replace these two settings before the user sees
-        ' the grid.
+        ' MultiSelectItem and MultiSelectModeItem are set to match these two settings.
+        MultiSelectItem.Checked = ToMultiRowsSelection
+        MultiSelectModeItem.Checked = ToMultiColumnSelection
         RecordView.OptionsSelection.MultiSelect = ToMultiRowsSelection
         If ToMultiColumnSelection Then RecordView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect Else RecordView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
 
@@ -147,7 +148,7 @@ Public NotInheritable Class RecordBrowserForm
                 ' EditValue is a comma-separated list. Removing "Все_значения" leaves an empty
                 ' entry, e.g. "A,Все_значения,B" becomes "A", "", "B". A Nothing EditValue or Tag
                 ' throws and ends in the Catch, shown for 10 * 1000 ms = 10 s.
-                fieldcaptionStringList.AddRange(SearchStringListCheckedCombobox.EditValue.ToString().Replace("Все_значения", String.Empty).Split(","c))
+                fieldcaptionStringList.AddRange(SearchStringListCheckedCombobox.EditValue.ToString().Replace("Все_значения", String.Empty).Split(","c).Select(Function(s) s.Trim()))
             End If
 
             If btnAdd IsNot Nothing Then
@@ -159,7 +160,7 @@ Public NotInheritable Class RecordBrowserForm
             Dim CurrRow As Integer
 
             For CurrRow = 0 To RecordView.DataRowCount - 1
-                ' The match is exact, with no trimming, so "A, B" yields " B", which does not mark
+                ' The match is exact; combo entries are trimmed, so "A, B" yields "B", which marks
                 ' a row named "B".
                 If fieldcaptionStringList.Contains(CStr(RecordView.GetRowCellValue(CurrRow, FieldCaptionColumn))) Then
                     ' Rows are only marked, never unmarked.
