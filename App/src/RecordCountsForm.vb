@@ -64,6 +64,8 @@ Public Class RecordCountsForm
                 gelen_vesait_ = 0
                 gelen_vesait_sened_ = 0
                 servis_ = 0
+            Finally
+                If dr IsNot Nothing Then dr.Close()
             End Try
 
             ' Each step is disabled while the id it depends on is 0. GetBitmap303 marks the next
