@@ -47,6 +47,10 @@ Public NotInheritable Class RecordDetailForm
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
+            If DBRead IsNot Nothing Then
+                DBRead.Close()
+                DBRead = Nothing
+            End If
             ' Runs in Finally so the form is translated even when loading fails.
             TranslationModule.TranslateForm(Me, Nothing, Nothing)
         End Try
@@ -87,15 +91,16 @@ Public NotInheritable Class RecordDetailForm
                     Stat = 5
                 End If
                 'query update data
-                StrInput = "UPDATE tb_trx_jasa SET stat=" + Stat.ToString() + ", id_jasa=" + JasaId.ToString() + ", tglKembali_skrg=?, ket_jasa=?, tgl_janji=? WHERE id_jasa="
+                StrInput = "UPDATE tb_trx_jasa SET stat=" + Stat.ToString() + ", id_jasa=" + JasaId.ToString() + ", tglKembali_skrg=?, ket_jasa=?, tgl_janji=? WHERE id_jasa=?"
                 cm.CommandText = StrInput
-                ' OleDb binds parameters by position, not by name, so these three must stay in the
-                ' same order as the ? marks: return date, price notes, deadline.
+                ' OleDb binds parameters by position, not by name, so these four must stay in the
+                ' same order as the ? marks: return date, price notes, deadline, service id.
                 cm.Parameters.AddWithValue("@tglKembali_skrg", AppHelper.SwapDayMonthFormat(AppHelper.GetTodayShortDate()))
                 cm.Parameters.AddWithValue("@ket_jasa", HargaJasaText.Text)
                 cm.Parameters.AddWithValue("@tgl_janji", AppHelper.SwapDayMonthFormat(gara_Date.Text))
+                cm.Parameters.AddWithValue("@id_jasa", JasaId)
                 cm.ExecuteNonQuery()
-                ' Cleared so the next command on this object runs without the three update values.
+                ' Cleared so the next command on this object runs without the four update values.
                 cm.Parameters.Clear()
 
                 'check id
