@@ -47,14 +47,14 @@ Public NotInheritable Class RecordDetailForm2
                 If veriOku.HasRows Then
                     veriOku.Read()
                     CodeEdit.Text = veriOku.Item("IDYonetimBelge")
-                    NameEdit.Text = veriOku.Item("Modul")
-                    TitleEdit.Text = veriOku.Item("BelgeAdi")
-                    StreetEdit.Text = veriOku.Item("IslemTipi")
-                    CityEdit.Text = veriOku.Item("Onayla")
-                    FaxEdit.Text = veriOku.Item("Onaylayan")
-                    PhoneEdit.Text = veriOku.Item("Duzenleyen")
-                    EmailEdit.Text = veriOku.Item("Gorev")
-                    PostalCodeEdit.Text = veriOku.Item("PolitikaAdi")
+                    NameEdit.Text = veriOku.Item("Modul").ToString()
+                    TitleEdit.Text = veriOku.Item("BelgeAdi").ToString()
+                    StreetEdit.Text = veriOku.Item("IslemTipi").ToString()
+                    CityEdit.Text = veriOku.Item("Onayla").ToString()
+                    FaxEdit.Text = veriOku.Item("Onaylayan").ToString()
+                    PhoneEdit.Text = veriOku.Item("Duzenleyen").ToString()
+                    EmailEdit.Text = veriOku.Item("Gorev").ToString()
+                    PostalCodeEdit.Text = veriOku.Item("PolitikaAdi").ToString()
                     veriOku.Close()
                     veriOku = Nothing
                 End If
@@ -68,6 +68,8 @@ Public NotInheritable Class RecordDetailForm2
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
+            If veriOku IsNot Nothing AndAlso Not veriOku.IsClosed Then veriOku.Close()
+            veriOku = Nothing
             ' Translation is in Finally so the form is translated even when loading fails.
             TranslationModule.TranslateForm(Me, Nothing, Nothing)
         End Try
