@@ -67,6 +67,7 @@ Public NotInheritable Class RecordEditForm
             If PropreietaCliente.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("fgngncvbncvbjhxv"), TranslationModule.Translate("vsdfjht43087fh"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             CampoChiave = "Id"
@@ -224,9 +225,11 @@ Public NotInheritable Class RecordEditForm
                     Return
                 End If
                 Dim id As Integer = DataAccess2.ExecuteScalarInTransaction(uscita, True)
-                ' A positive id is the key of the new row. The linked grid is reloaded and focused
-                ' on it only when a grid query was passed in.
+                ' A positive id is the key of the new row, which later saves update. The linked
+                ' grid is reloaded and focused on it only when a grid query was passed in.
                 If id > 0 Then
+                    index2 = id
+                    bnoperazione_edit = False
                     If _GridviewFocus.Length > 0 Then
                         DataAccess2.BindGridFromCode(_GridControl, _GridviewFocus)
                         GridHelper.FocusRowByValue(_Gridview, CStr(id), _GridviewField)
@@ -242,6 +245,7 @@ Public NotInheritable Class RecordEditForm
                 End If
             End If
         Catch ex As Exception
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message, TranslationModule.Translate("vsdfjht43087fh"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             SaveItem.Enabled = True
         End Try
