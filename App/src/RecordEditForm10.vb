@@ -107,6 +107,7 @@ Public Class RecordEditForm10
       If lomake_t.Fields Is Nothing Then
         XtraMessageBox.Show(TranslationModule.Translate("Lomakkeen määrityksiä ei löytynyt"), TranslationModule.Translate("Huomio"), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         Me.Close()
+        Exit Sub
       End If
       avainkentta = "Id"
       hallitsimet_List_t = GridHelper.CollectFormControls(Me, lomake_t) 'Kerää dataan sidotut kentät
@@ -154,14 +155,15 @@ Public Class RecordEditForm10
   ''' </summary>
   Private Sub LoadRecord(aa As Integer)
     Try
-      avainarvo = aa
       ' One blank slot per data-bound control, in the same order as hallitsimet_List_t, so value n
       ' goes to control n.
       hallitsimet_nimet = DataAccess.CreateBlankStrings(hallitsimet_List_t.Count)
-      DataAccess2.FillControlsFromReader(hallitsimet_nimet, viimeisin_data, avainkentta, avainarvo, String.Empty, 10, Nothing)
+      DataAccess2.FillControlsFromReader(hallitsimet_nimet, viimeisin_data, avainkentta, aa, String.Empty, 10, Nothing)
       GridHelper.FillControlValues(0, Me, hallitsimet_List_t, hallitsimet_nimet)
+      avainarvo = aa
       Text = "Yhteystiedot = " & txtName.Text
-    Catch
+    Catch ex As Exception
+      GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
     End Try
   End Sub
 
@@ -190,17 +192,24 @@ Public Class RecordEditForm10
           XtraMessageBox.Show(TranslationModule.Translate("Tallennus ei onnistunut"), TranslationModule.Translate("Huomio"), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Warning)
           Return
         End If
-        DataAccess2.ExecuteScalarInTransaction(tallenna_muutokset, True)
+        Dim uusi_avain As Integer = DataAccess2.ExecuteScalarInTransaction(tallenna_muutokset, True)
+        ' A failed insert returns 0 and leaves the form in add mode; a positive key is the new
+        ' row, which later saves update.
+        If uusi_avain > 0 Then
+          avainarvo = uusi_avain
+          muut = False
+          btnSave.Caption = TranslationModule.Translate("Tallenna")
+        End If
       Else
         tallenna_muutokset = CStr(DataAccess2.BuildUpdateSql(Me, muokkaaja_t, avainkentta, lomake_t, hallitsimet_List_t, avainarvo, Nothing, Nothing, String.Empty, False, String.Empty))
         DataAccess2.ExecuteNonQueryTransacted(tallenna_muutokset)
       End If
-    Catch
+    Catch ex As Exception
+      GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
     Finally
       btnSave.Enabled = True
       If ServiceRegistry.GetSlot48() IsNot Nothing Then ServiceRegistry.GetSlot48().CargarDatos()
-      ' In add mode avainarvo still holds the constructor value, 0 by default, so that value is
-      ' the one looked up.
+      ' After an insert avainarvo holds the new key, so that value is the one looked up.
       GridHelper.FocusRowByValue(gridn, CStr(avainarvo), perusavain)  'Valitse sama rivi uudelleen
     End Try
   End Sub
