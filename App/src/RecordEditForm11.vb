@@ -70,6 +70,7 @@ Public NotInheritable Class RecordEditForm11
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow Then
                         Call SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, DelList) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -166,6 +167,7 @@ Public NotInheritable Class RecordEditForm11
             If cm.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144622751), CallerVerifier.GetString2(-1144223305), cm)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144427997), CallerVerifier.GetString2(-1143199720), cm)
