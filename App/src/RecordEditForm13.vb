@@ -106,6 +106,7 @@ Public NotInheritable Class RecordEditForm13
                                                            MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' Zamkniecie okna.
                 Me.Close()
+                Exit Sub
 
             End If
 
@@ -215,17 +216,17 @@ Public NotInheritable Class RecordEditForm13
 
         Try
 
-            ' Saves the key first, so a later save in update mode writes to the row that was just
-            ' loaded, including rows reached by navigation.
-            głID = Rekord
             ' Dodawanie listy pol do listy.
             głListaPolPowiazanych = DataAccess.CreateBlankStrings(głListaODO.Count)
 
             ' The list passed here has one entry for each control in głListaODO. FillControlValues
             ' then pairs the values with those controls.
-            DataAccess2.FillControlsFromReader(głListaPolPowiazanych, głWartość_Zaznaczonego_Pola_Wybranego_Rekordu, głŹródło_Danych_Na_Podstawie_Uprawnień, głID, String.Empty, 10, Nothing)
+            DataAccess2.FillControlsFromReader(głListaPolPowiazanych, głWartość_Zaznaczonego_Pola_Wybranego_Rekordu, głŹródło_Danych_Na_Podstawie_Uprawnień, Rekord, String.Empty, 10, Nothing)
 
             GridHelper.FillControlValues(0, Me, głListaODO, głListaPolPowiazanych)
+            ' Saves the key after the values are shown, so a later save in update mode writes to the
+            ' row that was just loaded, including rows reached by navigation.
+            głID = Rekord
 
         Catch ex As Exception
 
@@ -298,10 +299,14 @@ Public NotInheritable Class RecordEditForm13
 
                 End If
 
-                ' The grid is refreshed and focused only when the insert returns a positive key.
+                ' The grid is refreshed and focused only when the insert returns a positive key,
+                ' which later saves update.
                 Dim Id As Integer = DataAccess2.ExecuteScalarInTransaction(głWartość_Dodanego_Rekordu, True)
 
                 If Id > 0 Then
+
+                    głID = Id
+                    głEdycja = False
 
                     ' Odswiezenie danych w grid control.
                     DataAccess2.BindGridFromCode(głObiektGridControl, głNrIdentyfikacyjny)
@@ -328,6 +333,9 @@ Public NotInheritable Class RecordEditForm13
             End If
 
         Catch ex As Exception
+
+            ' Wyświetlenie okna z błędem.
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         Finally
 
