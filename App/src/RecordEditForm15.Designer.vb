@@ -144,7 +144,7 @@ Partial Class RecordEditForm15
         Me.CodeEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.CodeEdit.Properties.Mask.BeepOnError = True
         Me.CodeEdit.Properties.Mask.EditMask = "\d{3}\.\d{3}\.\d{3}-\d{2}"
-        Me.CodeEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.CodeEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.CodeEdit.Properties.Mask.UseMaskAsDisplayFormat = True
         Me.CodeEdit.Properties.NullText = "___________"
         Me.CodeEdit.Properties.ReadOnly = True
@@ -189,7 +189,7 @@ Partial Class RecordEditForm15
         Me.SecondCodeEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.SecondCodeEdit.Properties.Mask.BeepOnError = True
         Me.SecondCodeEdit.Properties.Mask.EditMask = "\d{3}\.\d{3}\.\d{3}-\d{2}"
-        Me.SecondCodeEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.SecondCodeEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.SecondCodeEdit.Properties.Mask.UseMaskAsDisplayFormat = True
         Me.SecondCodeEdit.Properties.NullText = "___________"
         Me.SecondCodeEdit.Properties.ReadOnly = True
