@@ -30,6 +30,7 @@ Public NotInheritable Class RecordEditForm15
                     SplashScreenManager.CloseForm(False)
                     XtraMessageBox.Show(String.Format(TranslationModule.Translate("Um outro usuário está inserindo uma despesa para o participante deste cadastro" & vbCrLf & "(usuário(s) lockado(s):{0}: {1}" & vbCrLf & vbCrLf & "Tente acessar a tela novamente assim que o outro usuário em questão finalizar a inserção desta despesa"), Me.lockCount, "Cadastro Participante"), TranslationModule.Translate("Erro ao registrar despesa"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Me.Close()
+                    Exit Sub
                 End If
 
                 Try
@@ -45,12 +46,18 @@ Public NotInheritable Class RecordEditForm15
                     Me.recordOwnerId = 0
                     QuantityEdit.EditValue = 0 'valor cobrado e pago da mensalidade
                     SubtitleEdit.EditValue = 0 'valor cobrado e pago da mensalidade
+                Finally
+                    If DataAccess.CurrentReader IsNot Nothing Then
+                        DataAccess.CurrentReader.Close()
+                        DataAccess.CurrentReader = Nothing
+                    End If
                 End Try
             Else
                 SplashScreenManager.CloseForm(False)
                 XtraMessageBox.Show(TranslationModule.Translate("Você deve escolher pelo menos 1 mensalidade para pagar"), TranslationModule.Translate("Erro ao registrar despesa"), MessageBoxButtons.OK, MessageBoxIcon.Error)
 
                 Me.Close()
+                Exit Sub
             End If
 
             If Me.recordOwnerId = 0 Then
@@ -131,6 +138,7 @@ Public NotInheritable Class RecordEditForm15
                     CountEdit.Text = String.Empty
                     ReferenceEdit.Tag = "___________"
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate("Erro ao registrar despesa"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    reader.Close()
                     Exit Sub
                 End If
                 reader.Close()
@@ -247,10 +255,7 @@ Public NotInheritable Class RecordEditForm15
                 Dim cminto As String = Me.recordOwnerId.ToString & CallerVerifier.GetString2(-1144066343) & OwnerLookUp.EditValue.ToString & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(DateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & LimitEdit.Text & CallerVerifier.GetString2(-1144252568) & nfce_ultnum & CallerVerifier.GetString2(-1144016215) & max_num_trans.ToString
                 AppHelper.AppendFieldToLists(NotesMemo.Text, CallerVerifier.GetString2(-1144488434), intoto, cminto, True, False, False)
                 Me.sqlText = intoto & "values (" & cminto & CallerVerifier.GetString2(-1144100262)
-                cmm.CommandText = Me.sqlText
-                cmm.ExecuteNonQuery()
-
-                cmm.CommandText = "select MAX(id) from Contas_Pagar (nolock)"
+                cmm.CommandText = Me.sqlText & "; select CAST(SCOPE_IDENTITY() AS int)"
                 newRecordId = CInt(cmm.ExecuteScalar)
 
                 If newRecordId > 0 Then
@@ -272,7 +277,7 @@ Public NotInheritable Class RecordEditForm15
                     cmm.CommandText = Me.sqlText
                     cmm.ExecuteNonQuery()
 
-                    Me.sqlText = "insert into Relacao_Mensalidades_Lancamentos ( Lnc_id, Mnt_id ) values(" & newRecordId.ToString & ", " & selectedIds
+                    Me.sqlText = "insert into Relacao_Mensalidades_Lancamentos ( Lnc_id, Mnt_id ) values(" & newRecordId.ToString & ", " & selectedIds & ")"
                     cmm.CommandText = Me.sqlText
                     cmm.ExecuteNonQuery()
                 End If
