@@ -44,6 +44,11 @@ Public NotInheritable Class RecordEditForm16
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         Finally
+            If EditReader IsNot Nothing Then
+                EditReader.Close()
+                EditReader = Nothing
+            End If
+
             ' The form is translated even when loading fails.
             TranslationModule.TranslateForm(Me, Nothing, Nothing)
 
