@@ -16,7 +16,7 @@ Partial Public NotInheritable Class RecordEditForm2
             Dim factor As Integer
             If fromDatabase And RecordId.Length > 0 Then
                 ' Each field is read with its own scalar query on the same key. A failing query
-                ' leaves the row part-edited, because the Catch only shows an alert.
+                ' cancels the open edit, and the Catch shows an alert and passes the error on.
                 factor = DataAccess2.ExecuteScalarInt("SELECT da FROM dv WHERE bq = '" & Replace(RecordId, "'", "''") & "' AND co = " & ReportContext.PrintJobRunner.ccal)
                 With ds.Tables("dv").Rows(0)
                     .BeginEdit()
@@ -121,6 +121,8 @@ Partial Public NotInheritable Class RecordEditForm2
             End With
         Catch ex As Exception
             GridHelper.ShowTimedAlert(TranslationModule.Translate("1569301160") & " " & ex.Message.ToString, 10000)
+            ds.Tables("dv").Rows(0).CancelEdit()
+            Throw
         End Try
     End Sub
 
