@@ -222,79 +222,87 @@ Partial Public NotInheritable Class RecordEditForm2
                     If DataAccess.IsDirty Then
                         Dim reader As SqlDataReader
                         reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, LoadQuery, True)
-                        If reader.HasRows Then
-                            ' Only the first row is used, and any other rows are ignored.
-                            reader.Read()
+                        Try
+                            If reader.HasRows Then
+                                ' Only the first row is used, and any other rows are ignored.
+                                reader.Read()
 
-                            ' The implicit conversion to Byte throws an OverflowException for
-                            ' values outside 0 to 255. The Catch below would then leave the form
-                            ' partly filled.
-                            _byteValue3 = reader.Item(CallerVerifier.GetString2(-1144293758))
-                            _amount12 = reader.Item(CallerVerifier.GetString2(-1144489327))
-                            PendingNumber = reader.Item(CallerVerifier.GetString2(-1144293780))
-                            Me.EighthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144124964))
-                            Me.NinthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144489298))
-                            Me.TwelfthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1142995988))
-                            Me.TenthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144105847))
-                            IsActive = reader.Item(CallerVerifier.GetString2(-1144913848))
-                            _maxRows = reader.Item(CallerVerifier.GetString2(-1144354951))
-                            ' A 0 in this column stands for no entry. The look-up is set to DBNull
-                            ' so it shows empty instead of searching for key 0.
-                            If reader.Item(CallerVerifier.GetString2(-1142556146)) = 0 Then
-                                Me.secondaryLookUp.EditValue = DBNull.Value
+                                ' The implicit conversion to Byte throws an OverflowException for
+                                ' values outside 0 to 255. The Catch below would then leave the form
+                                ' partly filled.
+                                _byteValue3 = reader.Item(CallerVerifier.GetString2(-1144293758))
+                                _amount12 = reader.Item(CallerVerifier.GetString2(-1144489327))
+                                PendingNumber = reader.Item(CallerVerifier.GetString2(-1144293780))
+                                Me.EighthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144124964))
+                                Me.NinthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144489298))
+                                Me.TwelfthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1142995988))
+                                Me.TenthTextBox.Text = reader.Item(CallerVerifier.GetString2(-1144105847))
+                                IsActive = reader.Item(CallerVerifier.GetString2(-1144913848))
+                                _maxRows = reader.Item(CallerVerifier.GetString2(-1144354951))
+                                ' A 0 in this column stands for no entry. The look-up is set to DBNull
+                                ' so it shows empty instead of searching for key 0.
+                                If reader.Item(CallerVerifier.GetString2(-1142556146)) = 0 Then
+                                    Me.secondaryLookUp.EditValue = DBNull.Value
+                                Else
+                                    Me.secondaryLookUp.EditValue = reader.Item(CallerVerifier.GetString2(-1142556146))
+                                End If
                             Else
-                                Me.secondaryLookUp.EditValue = reader.Item(CallerVerifier.GetString2(-1142556146))
+                                ' Not found: fields are blanked and a warning is shown. Unlike the
+                                ' invalid-selection path, ClearDetailFields is not called here.
+                                Me.EighthTextBox.Text = String.Empty
+                                Me.NinthTextBox.Text = String.Empty
+                                Me.TwelfthTextBox.Text = String.Empty
+                                Me.TenthTextBox.Text = String.Empty
+                                Me.AmountEdit.EditValue = 0
+                                Me.SecondLookUp.Properties.DataSource = Nothing
+                                _byteValue3 = 0
+                                _categoryLabel = String.Empty
+                                IsActive = False
+                                Me.secondaryLookUp.EditValue = DBNull.Value
+                                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                Return
                             End If
-                        Else
-                            ' Not found: fields are blanked and a warning is shown. Unlike the
-                            ' invalid-selection path, ClearDetailFields is not called here.
-                            Me.EighthTextBox.Text = String.Empty
-                            Me.NinthTextBox.Text = String.Empty
-                            Me.TwelfthTextBox.Text = String.Empty
-                            Me.TenthTextBox.Text = String.Empty
-                            Me.AmountEdit.EditValue = 0
-                            Me.SecondLookUp.Properties.DataSource = Nothing
-                            _byteValue3 = 0
-                            _categoryLabel = String.Empty
-                            IsActive = False
-                            Me.secondaryLookUp.EditValue = DBNull.Value
-                            XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            Return
-                        End If
+                        Finally
+                            reader.Close()
+                        End Try
                     Else
                         Dim oleReader As OleDbDataReader
                         oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, LoadQuery, True)
-                        If oleReader.HasRows Then
-                            oleReader.Read()
+                        Try
+                            If oleReader.HasRows Then
+                                oleReader.Read()
 
-                            _byteValue3 = oleReader.Item(CallerVerifier.GetString2(-1144293758))
-                            _amount12 = oleReader.Item(CallerVerifier.GetString2(-1144489327))
-                            PendingNumber = oleReader.Item(CallerVerifier.GetString2(-1144293780))
-                            Me.EighthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144124964))
-                            Me.NinthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144489298))
-                            Me.TwelfthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1142995988))
-                            Me.TenthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144105847))
-                            IsActive = oleReader.Item(CallerVerifier.GetString2(-1144913848))
-                            _maxRows = oleReader.Item(CallerVerifier.GetString2(-1144354951))
-                            If oleReader.Item(CallerVerifier.GetString2(-1142556146)) = 0 Then
-                                Me.secondaryLookUp.EditValue = DBNull.Value
+                                _byteValue3 = oleReader.Item(CallerVerifier.GetString2(-1144293758))
+                                _amount12 = oleReader.Item(CallerVerifier.GetString2(-1144489327))
+                                PendingNumber = oleReader.Item(CallerVerifier.GetString2(-1144293780))
+                                Me.EighthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144124964))
+                                Me.NinthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144489298))
+                                Me.TwelfthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1142995988))
+                                Me.TenthTextBox.Text = oleReader.Item(CallerVerifier.GetString2(-1144105847))
+                                IsActive = oleReader.Item(CallerVerifier.GetString2(-1144913848))
+                                _maxRows = oleReader.Item(CallerVerifier.GetString2(-1144354951))
+                                If oleReader.Item(CallerVerifier.GetString2(-1142556146)) = 0 Then
+                                    Me.secondaryLookUp.EditValue = DBNull.Value
+                                Else
+                                    Me.secondaryLookUp.EditValue = oleReader.Item(CallerVerifier.GetString2(-1142556146))
+                                End If
                             Else
-                                Me.secondaryLookUp.EditValue = oleReader.Item(CallerVerifier.GetString2(-1142556146))
+                                Me.EighthTextBox.Text = String.Empty
+                                Me.NinthTextBox.Text = String.Empty
+                                Me.TwelfthTextBox.Text = String.Empty
+                                Me.TenthTextBox.Text = String.Empty
+                                Me.AmountEdit.EditValue = 0
+                                Me.SecondLookUp.Properties.DataSource = Nothing
+                                _byteValue3 = 0
+                                _categoryLabel = String.Empty
+                                IsActive = False
+                                Me.secondaryLookUp.EditValue = DBNull.Value
+                                XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                Return
                             End If
-                        Else
-                            Me.EighthTextBox.Text = String.Empty
-                            Me.NinthTextBox.Text = String.Empty
-                            Me.TwelfthTextBox.Text = String.Empty
-                            Me.TenthTextBox.Text = String.Empty
-                            Me.AmountEdit.EditValue = 0
-                            Me.SecondLookUp.Properties.DataSource = Nothing
-                            _byteValue3 = 0
-                            _categoryLabel = String.Empty
-                            IsActive = False
-                            Me.secondaryLookUp.EditValue = DBNull.Value
-                            XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            Return
-                        End If
+                        Finally
+                            oleReader.Close()
+                        End Try
                     End If
                     ' Values other than 1, 2 or 3 leave _categoryLabel with whatever the previous
                     ' selection set.
