@@ -77,7 +77,9 @@ Partial Public NotInheritable Class RecordEditForm2
                     _gridView2.SetColumnError(_gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548)), "")
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            e.Valid = False
+            e.ErrorText = ex.Message
         Finally
         End Try
     End Sub
