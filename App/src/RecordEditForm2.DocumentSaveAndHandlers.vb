@@ -120,7 +120,8 @@ Partial Public NotInheritable Class RecordEditForm2
                 End If
 
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("Hata Var ! " + ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Function GetCodeText(id As Integer) As String
