@@ -1261,4 +1261,30 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub ManufacturerGridFormStaysOpenWhenTheSaveOnClosingFails()
+        ' The form reads its columns from the table that a hidden string names. No statement of its
+        ' save can name that table here, so Yes on closing meets a failed save, and the pending
+        ' deletion must keep the form open.
+        Run("CREATE TABLE [-1144257107] (manufacturer_id INTEGER, name TEXT)")
+        Dim form As New ManufacturerGridForm()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is made of hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("manufacturer_id", GetType(Integer))
+            rows.Columns.Add("name", GetType(String))
+            rows.Rows.Add(1, "Acme")
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.RefreshItem.Caption).PerformClick())
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
