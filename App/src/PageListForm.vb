@@ -79,11 +79,13 @@ Public NotInheritable Class PageListForm
                 If answer = vbYes Then
                     GetPagesView.CloseEditor()
                     ' If the current row fails validation (for example an empty Descrizione),
-                    ' nothing is saved and the form stays open. Otherwise only Cancel keeps it open, and
-                    ' No closes it and drops the changes.
+                    ' nothing is saved and the form stays open; so does a failed save, which leaves
+                    ' the changes pending. Cancel also keeps it open, and No closes it and drops the
+                    ' changes.
                     If GetPagesView.UpdateCurrentRow() Then
                         ' There is no reload here because the form is about to close.
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GetPagesView, deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
