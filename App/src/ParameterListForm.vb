@@ -66,8 +66,10 @@ Public NotInheritable Class ParameterListForm
                         ' editor reaches the row. If the row fails validation, nothing is saved.
                         RecordView.CloseEditor()
                         If RecordView.UpdateCurrentRow = True Then
-                            ' False skips the reload, because the form is closing anyway.
+                            ' False skips the reload, because the form is closing anyway. A failed
+                            ' save leaves the changes pending and the form open.
                             Salva(False)
+                            If GridHelper.HasPendingChangesOrDeletions(Me.RecordView, wfnm) = True Then e.Cancel = True
                         Else
                             e.Cancel = True
                         End If
