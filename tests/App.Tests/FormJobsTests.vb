@@ -1287,4 +1287,33 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub PageListFormStaysOpenWhenTheSaveOnClosingFails()
+        ' The table the form saves to takes no change, so the deletion can't be saved.
+        Run("CREATE TABLE [63468820] (Id INTEGER, SedeId INTEGER, Descrizione TEXT)",
+            "CREATE TRIGGER sedi_locked BEFORE UPDATE ON [63468820] BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO [63468820] VALUES (1, 1, 'Roma')")
+        Dim form As New PageListForm()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form reads its rows from another table than the one it saves to, so the test
+            ' gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("SedeId", GetType(Integer))
+            rows.Columns.Add("Descrizione", GetType(String))
+            rows.Rows.Add(1, 1, "Roma")
+            rows.AcceptChanges()
+            form.GetPagesGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.GetDeleteItem.Caption).PerformClick())
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+            Assert.Equal(0, form.GetPagesView.DataRowCount)
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
