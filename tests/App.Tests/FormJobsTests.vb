@@ -1316,4 +1316,48 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub BankCodePromptPostsTheEnteredCodeAndReturnsTheId()
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        Dim url = "http://127.0.0.1:" & CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+        Dim saved = PaymentGateway2.CachedConfig
+        Using listener As New Net.HttpListener()
+            listener.Prefixes.Add(url & "/")
+            listener.Start()
+            Dim received As String = Nothing
+            Threading.Tasks.Task.Run(Sub()
+                                         Dim context = listener.GetContext()
+                                         received = New StreamReader(context.Request.InputStream).ReadToEnd()
+                                         Dim body = Text.Encoding.UTF8.GetBytes("{""Id"":""7""}")
+                                         context.Response.OutputStream.Write(body, 0, body.Length)
+                                         context.Response.Close()
+                                     End Sub)
+            PaymentGateway2.CachedConfig = New PaymentGateway2.PosConfig With {.Mellon = New PaymentGateway2.PosSettings With {.POS_Endpoint = url, .Version = "/v1", .POS_TokenAccessCustomer = "token"}}
+            Try
+                Dim id As Threading.Tasks.Task(Of String)
+                ' The user types the bank code 123 into the prompt and presses OK.
+                Using timer As New Timer With {.Interval = 100}
+                    AddHandler timer.Tick, Sub()
+                                               For Each prompt In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Controls.OfType(Of TextBox)().Any()).ToList()
+                                                   prompt.Controls.OfType(Of TextBox)().First().Text = "123"
+                                                   prompt.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                                               Next
+                                           End Sub
+                    timer.Start()
+                    id = PaymentGateway2.ReadMemoByIdAsync(Nothing)
+                    Dim waited = Stopwatch.StartNew()
+                    While Not id.IsCompleted AndAlso waited.Elapsed.TotalSeconds < 20
+                        Application.DoEvents()
+                    End While
+                End Using
+                Assert.Equal("7", id.Result)
+                Assert.Contains("123", received)
+            Finally
+                PaymentGateway2.CachedConfig = saved
+            End Try
+        End Using
+    End Sub
 End Class
