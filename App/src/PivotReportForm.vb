@@ -218,7 +218,7 @@ Public NotInheritable Class PivotReportForm
                 PivotField6.SummaryType = PivotSummaryType.Sum
                 PivotField6.CellFormat.FormatString = "#"
             ElseIf SummaryCombo.EditValue = TranslationModule.Translate("Rupiah") Then
-                PivotField6.SummaryType = PivotSummaryType.Count
+                PivotField6.SummaryType = PivotSummaryType.Sum
                 PivotField6.CellFormat.FormatString = "Rp #"
             ElseIf SummaryCombo.EditValue = TranslationModule.Translate("Rata-rata") Then
                 PivotField6.SummaryType = PivotSummaryType.Average
