@@ -73,8 +73,8 @@ Partial Public NotInheritable Class RecordBrowserForm2
             End If
 
             If GridHelper.HasPendingChangesOrDeletions(GridView, sShowText) Then
-                ' Yes saves and then closes, No closes and drops pending edits, Cancel keeps the
-                ' form open. The default button is No.
+                ' Yes saves and then closes unless the save fails, No closes and drops pending
+                ' edits, Cancel keeps the form open. The default button is No.
                 Dim resultDr As Integer = XtraMessageBox.Show(TranslationModule.Translate("هل تريد الاستمرار بالاغلاق؟"), TranslationModule.Translate("تأكيد اغلاق النافذة"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
                 If resultDr = DialogResult.Yes Then
@@ -85,6 +85,7 @@ Partial Public NotInheritable Class RecordBrowserForm2
                     If GridView.UpdateCurrentRow() Then
                         ' False skips the reload, since the form is closing.
                         SaveData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, sShowText) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -101,7 +102,6 @@ Partial Public NotInheritable Class RecordBrowserForm2
     Private Sub SetGridColumnsLayout(view As DevExpress.XtraGrid.Views.Grid.GridView)
         Try
             ' Any of these columns missing throws, and the error is ignored.
-            GridView.Columns("CurrName").Visible = False
             GridView.Columns("CurrName").Width = 130
             GridView.Columns("CurrAbbr").Width = 300
 
@@ -126,6 +126,7 @@ Partial Public NotInheritable Class RecordBrowserForm2
             If dtSetting_ColumnsName.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("تحتاج الى اعداد الحقول في القواعد الاساسية"), TranslationModule.Translate("عفوا"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("CurrName", "bic_readonly", dtSetting_ColumnsName)
