@@ -1360,4 +1360,24 @@ Public Class FormJobsTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub RecordDetailFormSaveWritesTheNotesToItsOwnService()
+        Run("CREATE TABLE tb_mstr_jasa (id_jasa INTEGER, nm_jasa TEXT, harga_jasa TEXT, no_jasa TEXT, keterangan TEXT)",
+            "INSERT INTO tb_mstr_jasa VALUES (4, 'Screen repair', '50', 'J-4', 'cracked')",
+            "CREATE TABLE tb_trx_jasa (idTrxJasa INTEGER, id_jasa INTEGER, stat INTEGER, tglKembali_skrg TEXT, ket_jasa TEXT, tgl_janji TEXT)",
+            "INSERT INTO tb_trx_jasa VALUES (1, 4, 0, NULL, NULL, NULL)",
+            "INSERT INTO tb_trx_jasa VALUES (2, 5, 0, NULL, NULL, NULL)")
+        Using form As New RecordDetailForm(4, 1)
+            Open(form)
+            Assert.Equal("Screen repair", form.nm_jasa.Text)
+            form.gara_Date.EditValue = New Date(2025, 3, 14)
+            form.HargaJasaText.Text = "50 agreed"
+            ' Yes to "is the data right?".
+            AnsweringYes(Sub() form.SimpleButton1.PerformClick())
+            Assert.Equal("50 agreed", DataAccess2.ExecuteScalarString("SELECT ket_jasa FROM tb_trx_jasa WHERE id_jasa = 4"))
+            Assert.Equal("3", DataAccess2.ExecuteScalarString("SELECT stat FROM tb_trx_jasa WHERE id_jasa = 4"))
+            Assert.Equal("0", DataAccess2.ExecuteScalarString("SELECT stat FROM tb_trx_jasa WHERE id_jasa = 5"))
+        End Using
+    End Sub
 End Class
