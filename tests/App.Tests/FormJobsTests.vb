@@ -1380,4 +1380,25 @@ Public Class FormJobsTests
             Assert.Equal("0", DataAccess2.ExecuteScalarString("SELECT stat FROM tb_trx_jasa WHERE id_jasa = 5"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub PriceListFormRecalculatesThePriceEditedAfterAMarginOnARowWithoutCost()
+        Using form As New PriceListForm("(1,2)")
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query names SQL Server tables, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            For Each name In {"ID", "GiaVon", "GiaVonBinhQuan", "VAT", "GiaBan1", "GiaBan1SauThue", "NgayBanHang"}
+                rows.Columns.Add(name, GetType(Decimal))
+            Next
+            rows.Rows.Add(1, 0, 0, 10, 100, 110, 0)
+            rows.Rows.Add(2, 100, 100, 10, 100, 110, 0)
+            form.Grid.DataSource = rows
+            Application.DoEvents()
+            ' No price follows from a margin on a row without cost; the next edit still counts.
+            form.MainView.SetRowCellValue(0, form.MainView.Columns("NgayBanHang"), 20)
+            form.MainView.SetRowCellValue(1, form.MainView.Columns("GiaBan1"), 120)
+            Assert.Equal(132D, CDec(rows.Rows(1)("GiaBan1SauThue")))
+            Assert.Equal(20D, CDec(rows.Rows(1)("NgayBanHang")))
+        End Using
+    End Sub
 End Class
