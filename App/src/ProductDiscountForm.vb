@@ -61,6 +61,7 @@ Public NotInheritable Class ProductDiscountForm
                     ' then nothing is saved.
                     If Me.DataView.UpdateCurrentRow Then
                         Call SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me._changedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -177,6 +178,7 @@ Public NotInheritable Class ProductDiscountForm
             If Me._columnLists.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Δεν βρέθηκε ο πίνακας"), TranslationModule.Translate("Σφάλμα"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
 
             ' These layout codes go into _columnLists before ApplyColumnLayout reads it. Moving
