@@ -1401,4 +1401,28 @@ Public Class FormJobsTests
             Assert.Equal(20D, CDec(rows.Rows(1)("NgayBanHang")))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub ProductDiscountFormStaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the discounts listed.
+        Run("CREATE TABLE product_discount (product_discount_id INTEGER, product_catalogue_id INTEGER, product_id INTEGER, action INTEGER, qty INTEGER, value REAL, retail REAL, date_from TEXT, date_to TEXT)",
+            "CREATE TRIGGER discounts_locked BEFORE UPDATE ON product_discount BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO product_discount VALUES (1, 1, 5, 1, 0, 10, 0, '2026-01-01', '2026-12-31')")
+        Dim form As New ProductDiscountForm()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is ordered with a hidden string, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("product_discount_id", GetType(Integer))
+            rows.Columns.Add("product_id", GetType(Integer))
+            rows.Rows.Add(1, 5)
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "discounts_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
