@@ -1425,4 +1425,24 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub KeepLatestFileKeepsTheNewestVersionOfAStatement()
+        Dim saved = MainMenuHelper.LastQuery
+        Dim folder = _path & ".statements"
+        Directory.CreateDirectory(folder)
+        Try
+            MainMenuHelper.LastQuery = folder
+            File.WriteAllText(Path.Combine(folder, "ON-0007-000001250-1.xml"), "old")
+            File.WriteAllText(Path.Combine(folder, "ON-0007-000001300-2.xml"), "new")
+            ' The version the folder lists first is the older one, written a day earlier.
+            Dim listed = New DirectoryInfo(folder).GetFiles("ON-0007*.xml")
+            File.SetLastWriteTimeUtc(listed(0).FullName, DateTime.UtcNow.AddDays(-1))
+            ' The name handed back is the file that the statement is read from and written to.
+            Assert.Equal(listed(1).Name, ProcessingState.KeepLatestFile(7))
+        Finally
+            MainMenuHelper.LastQuery = saved
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
 End Class
