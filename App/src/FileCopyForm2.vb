@@ -79,9 +79,6 @@ Public NotInheritable Class FileCopyForm2
                 Exit Sub
             End If
 
-            DRR.Close()
-            DRR = Nothing
-
             ' Column settings come after binding, because the grid columns are created from the
             ' table.
             FileGrid.DataSource = dt
