@@ -1057,7 +1057,6 @@ Public NotInheritable Class ItemPickerForm4
 
             gridForm.ShowDialog()
 
-            Me.RemoveOwnedForm(gridForm)
             gridForm.Dispose()
 
 
