@@ -1388,27 +1388,24 @@ Public NotInheritable Class ImportService
     End Function
 
     Public Shared Function SaveDataSetXml(ByVal dtsProto As DataSet, ByVal strFullName As String) As String
-        Dim dcmNetoProto As Decimal, strFullNameFinal As String, xtwFile As XmlTextWriter = Nothing
+        Dim dcmNetoProto As Decimal, strFullNameFinal As String
 
         Try
             dcmNetoProto = SumAmounts(dtsProto.Tables(CallerVerifier.GetString2(-1144746991)))
             strFullNameFinal = BuildFileName(strFullName, dcmNetoProto)
             ' The file is written as UTF-16 with its schema, so ReadXml with ReadSchema restores
             ' the column types.
-            xtwFile = New XmlTextWriter(strFullNameFinal, System.Text.Encoding.Unicode)
+            Using xtwFile As New XmlTextWriter(strFullNameFinal, System.Text.Encoding.Unicode)
 
-            dtsProto.WriteXml(xtwFile, XmlWriteMode.WriteSchema)
+                dtsProto.WriteXml(xtwFile, XmlWriteMode.WriteSchema)
 
-            xtwFile.Flush()
-            xtwFile.Close()
-            xtwFile = Nothing
+                xtwFile.Flush()
+            End Using
 
             Return strFullNameFinal
         Catch ex As Exception
             GridHelper.ShowAlertIfEnabled(ex.Message.ToString, 4000)
             Return String.Empty
-        Finally
-            If xtwFile IsNot Nothing Then xtwFile.Close()
         End Try
 
     End Function
