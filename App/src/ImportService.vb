@@ -34,7 +34,6 @@ Public NotInheritable Class ImportService
 
 
     Private Shared Sub LoadAccountSettings(ByRef dtbMain As DataTable)
-        Dim dtrReader As SqlDataReader = Nothing, dtrReadera As OleDbDataReader = Nothing
         Try
             ' The counter, linkedId and the header column are cleared before the lookup, so they
             ' stay cleared on every exit path, including the early returns and the Catch.
@@ -54,42 +53,40 @@ Public NotInheritable Class ImportService
                 ' (DataAccess2). The same strSql text goes to both, so it must be valid for either
                 ' provider.
                 If DataAccess.IsDirty Then
-                    dtrReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, strSql, True)
-                    If dtrReader.HasRows Then
-                        dtrReader.Read()
-                        optionEnabled = dtrReader(CallerVerifier.GetString2(-1144901792))
-                        optionLevel = CShort(dtrReader(CallerVerifier.GetString2(-1143015307)))
-                        optionFlag = dtrReader(CallerVerifier.GetString2(-1143015355))
-                        optionValue = dtrReader(CallerVerifier.GetString2(-1143015378))
-                        optionExtra = dtrReader(CallerVerifier.GetString2(-1144374668))
-                        optionClosed = dtrReader(CallerVerifier.GetString2(-1144901818))
-                        optionBlocked = dtrReader(CallerVerifier.GetString2(-1144901846))
-                    Else
-                        ' With no matching row, a message is shown and the Sub returns with the
-                        ' option fields still holding their previous values. It returns nothing,
-                        ' so the caller goes on to ValidateBatch either way.
-                        DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                        Exit Sub
-                    End If
-                    dtrReader.Close()
-                    dtrReader = Nothing
+                    Using dtrReader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, strSql, True)
+                        If dtrReader.HasRows Then
+                            dtrReader.Read()
+                            optionEnabled = dtrReader(CallerVerifier.GetString2(-1144901792))
+                            optionLevel = CShort(dtrReader(CallerVerifier.GetString2(-1143015307)))
+                            optionFlag = dtrReader(CallerVerifier.GetString2(-1143015355))
+                            optionValue = dtrReader(CallerVerifier.GetString2(-1143015378))
+                            optionExtra = dtrReader(CallerVerifier.GetString2(-1144374668))
+                            optionClosed = dtrReader(CallerVerifier.GetString2(-1144901818))
+                            optionBlocked = dtrReader(CallerVerifier.GetString2(-1144901846))
+                        Else
+                            ' With no matching row, a message is shown and the Sub returns with the
+                            ' option fields still holding their previous values. It returns nothing,
+                            ' so the caller goes on to ValidateBatch either way.
+                            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Exit Sub
+                        End If
+                    End Using
                 Else
-                    dtrReadera = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strSql, True)
-                    If dtrReadera.HasRows Then
-                        dtrReadera.Read()
-                        optionEnabled = dtrReadera(CallerVerifier.GetString2(-1144901792))
-                        optionLevel = CShort(dtrReadera(CallerVerifier.GetString2(-1143015307)))
-                        optionFlag = dtrReadera(CallerVerifier.GetString2(-1143015355))
-                        optionValue = dtrReadera(CallerVerifier.GetString2(-1143015378))
-                        optionExtra = dtrReadera(CallerVerifier.GetString2(-1144374668))
-                        optionClosed = dtrReadera(CallerVerifier.GetString2(-1144901818))
-                        optionBlocked = dtrReadera(CallerVerifier.GetString2(-1144901846))
-                    Else
-                        DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                        Exit Sub
-                    End If
-                    dtrReadera.Close()
-                    dtrReadera = Nothing
+                    Using dtrReadera As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strSql, True)
+                        If dtrReadera.HasRows Then
+                            dtrReadera.Read()
+                            optionEnabled = dtrReadera(CallerVerifier.GetString2(-1144901792))
+                            optionLevel = CShort(dtrReadera(CallerVerifier.GetString2(-1143015307)))
+                            optionFlag = dtrReadera(CallerVerifier.GetString2(-1143015355))
+                            optionValue = dtrReadera(CallerVerifier.GetString2(-1143015378))
+                            optionExtra = dtrReadera(CallerVerifier.GetString2(-1144374668))
+                            optionClosed = dtrReadera(CallerVerifier.GetString2(-1144901818))
+                            optionBlocked = dtrReadera(CallerVerifier.GetString2(-1144901846))
+                        Else
+                            DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                            Exit Sub
+                        End If
+                    End Using
                 End If
 
                 ' Both alert branches show the same text. Only the enabled-and-not-blocked case
@@ -107,9 +104,6 @@ Public NotInheritable Class ImportService
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143738525) + ex.Message.ToString, 10000)
-        Finally
-            If dtrReader IsNot Nothing Then dtrReader.Close()
-            If dtrReadera IsNot Nothing Then dtrReadera.Close()
         End Try
     End Sub
 
