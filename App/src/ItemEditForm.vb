@@ -5,7 +5,6 @@ Imports System.Text.RegularExpressions
 Public NotInheritable Class ItemEditForm
 #Region "Variabili"
     Private _IdPrg As Integer = 0 'Contine l'ID del documento da visualizzre
-    Private drAnagrafica As OleDb.OleDbDataReader
     Private strSQLAnagrafica As String
     Private strRicerca As String
     Private _X, _Y As Integer
@@ -58,28 +57,27 @@ Public NotInheritable Class ItemEditForm
             ' An id of zero or less skips the query and only shows the alert.
             If _IdPrg > 0 Then
                 strSQLAnagrafica = "SELECT * FROM kmeautomezz where IdAutomezz=" & _IdPrg & CallerVerifier.GetString2(-1144100262)
-                drAnagrafica = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strSQLAnagrafica, True)
-                ' With no matching row the fields stay empty, but highlighting and the grid still
-                ' run.
-                If drAnagrafica.HasRows = True Then
-                    ' Accedi al primo record e leggi il valore del campi
-                    drAnagrafica.Read()
+                Using drAnagrafica As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, strSQLAnagrafica, True)
+                    ' With no matching row the fields stay empty, but highlighting and the grid still
+                    ' run.
+                    If drAnagrafica.HasRows = True Then
+                        ' Accedi al primo record e leggi il valore del campi
+                        drAnagrafica.Read()
 
-                    CodeEdit.Text = drAnagrafica("Codice")
-                    NameEdit.Text = drAnagrafica("Ragione_Sociale")
-                    AddressEdit.Text = drAnagrafica("Nominativo")
-                    ReferenceEdit.Text = drAnagrafica("Riferimento")
-                    CountryEdit.Text = drAnagrafica("Contatto")
-                    PhoneEdit.Text = drAnagrafica("Citta")
-                    PostalCodeEdit.Text = drAnagrafica("Indirizzo")
-                    EmailEdit.Text = drAnagrafica("Provincia")
-                    CityEdit.Text = drAnagrafica("Cap")
+                        CodeEdit.Text = drAnagrafica("Codice")
+                        NameEdit.Text = drAnagrafica("Ragione_Sociale")
+                        AddressEdit.Text = drAnagrafica("Nominativo")
+                        ReferenceEdit.Text = drAnagrafica("Riferimento")
+                        CountryEdit.Text = drAnagrafica("Contatto")
+                        PhoneEdit.Text = drAnagrafica("Citta")
+                        PostalCodeEdit.Text = drAnagrafica("Indirizzo")
+                        EmailEdit.Text = drAnagrafica("Provincia")
+                        CityEdit.Text = drAnagrafica("Cap")
 
-                    ' A null column cannot convert to text. It jumps to the alert and skips both
-                    ' the highlighting and the grid.
-                    drAnagrafica.Close()
-                    drAnagrafica = Nothing
-                End If
+                        ' A null column cannot convert to text. It jumps to the alert and skips both
+                        ' the highlighting and the grid.
+                    End If
+                End Using
 
                 OpzioniAbbellimento()
                 LoadGrid()
@@ -91,10 +89,6 @@ Public NotInheritable Class ItemEditForm
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
 
         Finally
-            If drAnagrafica IsNot Nothing Then
-                drAnagrafica.Close()
-                drAnagrafica = Nothing
-            End If
             ' This runs in Finally, so captions are translated even when loading fails.
             TranslationModule.TranslateForm(Me, Nothing, Nothing)
         End Try
