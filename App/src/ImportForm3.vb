@@ -1251,7 +1251,6 @@ Public NotInheritable Class ImportForm3
         Dim rowFind, rowB1 As DataRow
         Dim tmp As Integer
         Dim strData As String
-        Dim sr As StreamReader = Nothing, sr2 As StreamReader = Nothing
 
         Try
             Dim totRighe, totDettagli As Integer
@@ -1297,68 +1296,67 @@ Public NotInheritable Class ImportForm3
             cnt = 0
             ' Both files are read with Windows code page 1253. A file in another encoding would
             ' mis-decode any non-ASCII text.
-            sr = New StreamReader(FirstFileEdit.Text, System.Text.Encoding.GetEncoding(1253))
-            Me.Refresh()
-            r1 = False
+            Using sr As New StreamReader(FirstFileEdit.Text, System.Text.Encoding.GetEncoding(1253))
+                Me.Refresh()
+                r1 = False
 
-            ProgressBar.Properties.Step = 1
-            ProgressBar.Properties.PercentView = False
-            ProgressBar.Properties.Maximum = totRighe
-            ProgressBar.Properties.Minimum = 0
-            ProgressBar.EditValue = 0
-            ProgressCaption.Text = "Lettura testata..."
-            Me.Refresh()
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = False
+                ProgressBar.Properties.Maximum = totRighe
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
+                ProgressCaption.Text = "Lettura testata..."
+                Me.Refresh()
 
-            ' r1 stops the read after an invalid date. The detail loop checks r1 too, so after
-            ' that error Dettaglio stays empty.
-            Do While Not sr.EndOfStream And Not r1
-                TestoRiga = sr.ReadLine()
-                ProgressBar.PerformStep()
-                ProgressBar.Update()
-                If TestoRiga.Length > 0 Then
-                    rowB = tabTestata.NewRow()
-                    cnt = cnt + 1
-                    rowB("codice") = cnt
-                    ' Header layout by 0-based offset: 0 TipoRiga, 1-6 NumeroDocumento, 7-8
-                    ' codArticolo, 9 Valuta, 10-15 TestoRiga, 16-24 Importo, 88-96 Residuo,
-                    ' 156-161 date as ddMMyy, 162-163 CodiceIva, 169-174 Sottoconto.
-                    rowB("TipoRiga") = TestoRiga.Substring(0, 1).Trim
-                    ' The argument is always a String, never Nothing, so -1 never comes back. A
-                    ' blank or non-numeric field gives 0, and 0 is stored.
-                    tmp = ToIntOrMinusOne(TestoRiga.Substring(1, 6).Trim)
-                    If Not tmp = -1 Then rowB("NumeroDocumento") = tmp
-                    rowB("codArticolo") = TestoRiga.Substring(7, 2).Trim
-                    ' Key = codArticolo & TipoRiga & NumeroDocumento: "01", "F" and 123 give
-                    ' "01F123". A detail line matches only if its trimmed pieces give the same
-                    ' text.
-                    rowB("Chiave") = rowB("codArticolo") & rowB("TipoRiga") & rowB("NumeroDocumento")
-                    tmp = ToIntOrMinusOne(TestoRiga.Substring(9, 1).Trim)
-                    If Not tmp = -1 Then rowB("Valuta") = tmp
-                    rowB("TestoRiga") = TestoRiga.Substring(10, 6).Trim
-                    ' Substring throws for lines shorter than 175 characters, aborting the whole
-                    ' read. GetLength returns "" instead for short trailing fields.
-                    rowB("Sottoconto") = TestoRiga.Substring(169, 6).Trim
-                    rowB("CodiceIva") = GetLength(TestoRiga, 162, 2)
-                    importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(16, 9).Trim, 8)
-                    rowB("Importo") = importo
-                    importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(88, 9).Trim, 8)
-                    rowB("Residuo") = importo
-                    strData = GetLength(TestoRiga, 156, 6)
-                    If strData.Length = 6 Then
-                        ' Day and month come from the first four digits, and the year is 2000 +
-                        ' the last two.
-                        rowB("DataRegistrazione") = New DateTime(CInt("20" & strData.Substring(4, 2)), CInt(strData.Substring(2, 2)), CInt(strData.Substring(0, 2)), 0, 0, 0)
-                    Else
-                        r1 = True
-                        XtraMessageBox.Show("Data non valida alla riga " & CStr(cnt) & ". Importazione interrotta.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                ' r1 stops the read after an invalid date. The detail loop checks r1 too, so after
+                ' that error Dettaglio stays empty.
+                Do While Not sr.EndOfStream And Not r1
+                    TestoRiga = sr.ReadLine()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
+                    If TestoRiga.Length > 0 Then
+                        rowB = tabTestata.NewRow()
+                        cnt = cnt + 1
+                        rowB("codice") = cnt
+                        ' Header layout by 0-based offset: 0 TipoRiga, 1-6 NumeroDocumento, 7-8
+                        ' codArticolo, 9 Valuta, 10-15 TestoRiga, 16-24 Importo, 88-96 Residuo,
+                        ' 156-161 date as ddMMyy, 162-163 CodiceIva, 169-174 Sottoconto.
+                        rowB("TipoRiga") = TestoRiga.Substring(0, 1).Trim
+                        ' The argument is always a String, never Nothing, so -1 never comes back. A
+                        ' blank or non-numeric field gives 0, and 0 is stored.
+                        tmp = ToIntOrMinusOne(TestoRiga.Substring(1, 6).Trim)
+                        If Not tmp = -1 Then rowB("NumeroDocumento") = tmp
+                        rowB("codArticolo") = TestoRiga.Substring(7, 2).Trim
+                        ' Key = codArticolo & TipoRiga & NumeroDocumento: "01", "F" and 123 give
+                        ' "01F123". A detail line matches only if its trimmed pieces give the same
+                        ' text.
+                        rowB("Chiave") = rowB("codArticolo") & rowB("TipoRiga") & rowB("NumeroDocumento")
+                        tmp = ToIntOrMinusOne(TestoRiga.Substring(9, 1).Trim)
+                        If Not tmp = -1 Then rowB("Valuta") = tmp
+                        rowB("TestoRiga") = TestoRiga.Substring(10, 6).Trim
+                        ' Substring throws for lines shorter than 175 characters, aborting the whole
+                        ' read. GetLength returns "" instead for short trailing fields.
+                        rowB("Sottoconto") = TestoRiga.Substring(169, 6).Trim
+                        rowB("CodiceIva") = GetLength(TestoRiga, 162, 2)
+                        importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(16, 9).Trim, 8)
+                        rowB("Importo") = importo
+                        importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(88, 9).Trim, 8)
+                        rowB("Residuo") = importo
+                        strData = GetLength(TestoRiga, 156, 6)
+                        If strData.Length = 6 Then
+                            ' Day and month come from the first four digits, and the year is 2000 +
+                            ' the last two.
+                            rowB("DataRegistrazione") = New DateTime(CInt("20" & strData.Substring(4, 2)), CInt(strData.Substring(2, 2)), CInt(strData.Substring(0, 2)), 0, 0, 0)
+                        Else
+                            r1 = True
+                            XtraMessageBox.Show("Data non valida alla riga " & CStr(cnt) & ". Importazione interrotta.", "Attenzione", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End If
+                        ' A header with a bad date is still added, without DataRegistrazione, before
+                        ' the loop stops.
+                        tabTestata.Rows.Add(rowB)
                     End If
-                    ' A header with a bad date is still added, without DataRegistrazione, before
-                    ' the loop stops.
-                    tabTestata.Rows.Add(rowB)
-                End If
-            Loop
-            sr.Close()
-            sr.Dispose()
+                Loop
+            End Using
 
             tabDettaglio = New DataTable
             tabDettaglio.TableName = "Dettaglio"
@@ -1376,51 +1374,50 @@ Public NotInheritable Class ImportForm3
             DataAccess.AddBoolColumn(tabDettaglio, "Selezionato", False, -1, False)
             DataAccess.AddStringColumn(tabDettaglio, "NoteRiga", False, 0, String.Empty, String.Empty, -1)
 
-            sr2 = New StreamReader(SecondFileEdit.Text, System.Text.Encoding.GetEncoding(1253))
-            cnt = 0
-            ProgressCaption.Text = "Lettura dettaglio..."
-            Me.Refresh()
+            Using sr2 As New StreamReader(SecondFileEdit.Text, System.Text.Encoding.GetEncoding(1253))
+                cnt = 0
+                ProgressCaption.Text = "Lettura dettaglio..."
+                Me.Refresh()
 
-            ProgressBar.Properties.Step = 1
-            ProgressBar.Properties.PercentView = False
-            ProgressBar.Properties.Maximum = totDettagli
-            ProgressBar.Properties.Minimum = 0
-            ProgressBar.EditValue = 0
+                ProgressBar.Properties.Step = 1
+                ProgressBar.Properties.PercentView = False
+                ProgressBar.Properties.Maximum = totDettagli
+                ProgressBar.Properties.Minimum = 0
+                ProgressBar.EditValue = 0
 
-            Do While Not sr2.EndOfStream And Not r1
-                TestoRiga = sr2.ReadLine()
-                ProgressBar.PerformStep()
-                ProgressBar.Update()
-                If TestoRiga.Length > 0 Then
-                    rowB = tabDettaglio.NewRow()
-                    cnt = cnt + 1
-                    rowB("codice") = cnt
-                    ' Detail layout by 0-based offset: 0 TipoRiga, 1-6 NumeroDocumento, 7-12
-                    ' CodiceCliFor, 20 codArticolo (one character), 22-30 ImportoIVA, 31-39
-                    ' Imponibile, 40-48 TotaleDocumento, 51-56 Residuo, 63-64 CodiceIva, 65-76
-                    ' NoteRiga.
-                    rowB("TipoRiga") = TestoRiga.Substring(0, 1).Trim
-                    tmp = ToIntOrMinusOne(TestoRiga.Substring(1, 6).Trim)
-                    If Not tmp = -1 Then rowB("NumeroDocumento") = tmp
-                    rowB("codArticolo") = TestoRiga.Substring(20, 1).Trim
-                    rowB("Chiave") = rowB("codArticolo") & rowB("TipoRiga") & rowB("NumeroDocumento")
-                    rowB("CodiceCliFor") = TestoRiga.Substring(7, 6).Trim
-                    rowB("CodiceIva") = GetLength(TestoRiga, 63, 2)
-                    ' NoteRiga is kept untrimmed. Lines shorter than 77 characters throw here.
-                    rowB("NoteRiga") = TestoRiga.Substring(65, 12)
-                    importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(22, 9).Trim, 8)
-                    rowB("ImportoIVA") = importo
-                    importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(31, 9).Trim, 8)
-                    rowB("Imponibile") = importo
-                    importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(40, 9).Trim, 8)
-                    rowB("TotaleDocumento") = importo
-                    importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(51, 6).Trim, 8)
-                    rowB("Residuo") = importo
-                    tabDettaglio.Rows.Add(rowB)
-                End If
-            Loop
-            sr2.Close()
-            sr2.Dispose()
+                Do While Not sr2.EndOfStream And Not r1
+                    TestoRiga = sr2.ReadLine()
+                    ProgressBar.PerformStep()
+                    ProgressBar.Update()
+                    If TestoRiga.Length > 0 Then
+                        rowB = tabDettaglio.NewRow()
+                        cnt = cnt + 1
+                        rowB("codice") = cnt
+                        ' Detail layout by 0-based offset: 0 TipoRiga, 1-6 NumeroDocumento, 7-12
+                        ' CodiceCliFor, 20 codArticolo (one character), 22-30 ImportoIVA, 31-39
+                        ' Imponibile, 40-48 TotaleDocumento, 51-56 Residuo, 63-64 CodiceIva, 65-76
+                        ' NoteRiga.
+                        rowB("TipoRiga") = TestoRiga.Substring(0, 1).Trim
+                        tmp = ToIntOrMinusOne(TestoRiga.Substring(1, 6).Trim)
+                        If Not tmp = -1 Then rowB("NumeroDocumento") = tmp
+                        rowB("codArticolo") = TestoRiga.Substring(20, 1).Trim
+                        rowB("Chiave") = rowB("codArticolo") & rowB("TipoRiga") & rowB("NumeroDocumento")
+                        rowB("CodiceCliFor") = TestoRiga.Substring(7, 6).Trim
+                        rowB("CodiceIva") = GetLength(TestoRiga, 63, 2)
+                        ' NoteRiga is kept untrimmed. Lines shorter than 77 characters throw here.
+                        rowB("NoteRiga") = TestoRiga.Substring(65, 12)
+                        importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(22, 9).Trim, 8)
+                        rowB("ImportoIVA") = importo
+                        importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(31, 9).Trim, 8)
+                        rowB("Imponibile") = importo
+                        importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(40, 9).Trim, 8)
+                        rowB("TotaleDocumento") = importo
+                        importo = AppHelper.ParseRoundedDecimal(TestoRiga.Substring(51, 6).Trim, 8)
+                        rowB("Residuo") = importo
+                        tabDettaglio.Rows.Add(rowB)
+                    End If
+                Loop
+            End Using
 
             totImportato = 0
             totDaImportare = 0
@@ -1561,8 +1558,6 @@ Public NotInheritable Class ImportForm3
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString)
         Finally
-            If sr IsNot Nothing Then sr.Dispose()
-            If sr2 IsNot Nothing Then sr2.Dispose()
             ImportButton.Enabled = True
         End Try
     End Sub
