@@ -614,11 +614,9 @@ Partial Public NotInheritable Class MainForm2
 
                 End If
 
-                ' The reader is closed here after all rows are read, or in Finally on error. A
+                ' The reader is closed in Finally, after all rows are read or on error. A
                 ' conversion error on a DBNull field jumps to Catch, and the buttons added so far
                 ' remain.
-                adaptorsql.Close()
-                adaptorsql = Nothing
 
             Else
 
@@ -639,9 +637,6 @@ Partial Public NotInheritable Class MainForm2
                     End Try
 
                 End If
-
-                adaptor.Close()
-                adaptor = Nothing
 
             End If
 
