@@ -302,9 +302,6 @@ Partial Public NotInheritable Class MainForm2
                     Exit Sub
                 End If
 
-                dr.Close()
-                dr = Nothing
-
             Else
 
                 ' OleDb
@@ -363,9 +360,6 @@ Partial Public NotInheritable Class MainForm2
                     GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144743627)), 10000)
                     Exit Sub
                 End If
-
-                drOle.Close()
-                drOle = Nothing
 
             End If
 
