@@ -161,8 +161,6 @@ Partial Public NotInheritable Class MainForm3
                         SecondTextBox.EditValue = reader.Item(CallerVerifier.GetString2(-1144335926))
                     End If
                 End While
-
-                reader.Close()
             End If
 
         Catch
