@@ -25,12 +25,13 @@ Partial Public NotInheritable Class AppHost
                     ' Each row's result replaces files, so the list holds only the current row's
                     ' files and the extra entry from the first row does not carry into later rows.
                     files = UpdateManager.ListVersionFiles(AppHelper.CombinePathSegments(serverPath, CStr(reader(CallerVerifier.GetString2(-1144494725)))), True, False)
-                    ' rowCount is 1 only on the first row, so the extra file is appended once per
-                    ' call, after that row's own version files, when that row's folder is listed.
-                    If rowCount = 1 AndAlso files IsNot Nothing Then
-                        files.Add(AppHelper.CombinePathSegments(serverPath, CallerVerifier.GetString2(-1144497461)))
-                    End If
                     If files IsNot Nothing Then
+                        ' rowCount is 1 only on the first row, so the extra file is appended once
+                        ' per call, after that row's own version files, when that row's folder is
+                        ' listed.
+                        If rowCount = 1 Then
+                            files.Add(AppHelper.CombinePathSegments(serverPath, CallerVerifier.GetString2(-1144497461)))
+                        End If
                         For h = 0 To files.Count - 1
                             ' Any document still open is closed before the next one opens, so the
                             ' component never holds more than one at a time. The Finally block
@@ -100,10 +101,10 @@ Partial Public NotInheritable Class AppHost
                 While reader.Read
                     rowCount = rowCount + 1
                     files = UpdateManager.ListVersionFiles(AppHelper.CombinePathSegments(serverPath, CStr(reader(CallerVerifier.GetString2(-1144494725)))), True, False)
-                    If rowCount = 1 AndAlso files IsNot Nothing Then
-                        files.Add(AppHelper.CombinePathSegments(serverPath, CallerVerifier.GetString2(-1144497461)))
-                    End If
                     If files IsNot Nothing Then
+                        If rowCount = 1 Then
+                            files.Add(AppHelper.CombinePathSegments(serverPath, CallerVerifier.GetString2(-1144497461)))
+                        End If
                         For h = 0 To files.Count - 1
                             If app.Count = 1 Then
                                 app.Close()
