@@ -503,9 +503,6 @@ Partial Public NotInheritable Class AppHost
                     Else
                         GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143667535)), 10000)
                     End If
-
-                    rd68.Close()
-                    rd68 = Nothing
                 Else
                     Dim qr2 As String = CallerVerifier.GetString2(-1143667668) & column & CallerVerifier.GetString2(-1144354416)
                     rd = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, qr2, False)
@@ -611,22 +608,14 @@ Partial Public NotInheritable Class AppHost
                         GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143667535)), 10000)
                     End If
 
-                    rd.Close()
-                    rd = Nothing
-
                 End If
 
             Catch ex As Exception
                 GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143666284)), 10000)
-                If rd68 IsNot Nothing Then
-                    rd68.Close()
-                    rd68 = Nothing
-                End If
-                If rd IsNot Nothing Then
-                    rd.Close()
-                    rd = Nothing
-                End If
 
+            Finally
+                If rd68 IsNot Nothing Then rd68.Close()
+                If rd IsNot Nothing Then rd.Close()
             End Try
             ' A minimum of 2 is enforced even when the settings read above failed and TaxPrecision
             ' was never assigned.
