@@ -41,35 +41,35 @@ Partial Module PaymentGateway2
 ' arrival order.
 LabGetData:
             Dim tempReceive As PagedResponse = Nothing
-            Dim Client As New HttpClient
-            Dim request As New HttpRequestMessage(HttpMethod.Get, Caption)
-            request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-            request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-            ' Only the EPay request gets this extra header.
-            If Label = CallerVerifier.GetString2(-1144014408) Then
-                request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
-            End If
-            request.Headers.Add(CallerVerifier.GetString2(-1144017834), Config.POS_1155_ApiKey)
-            ' The token comes from the cached config of the provider chosen by Label. The API key
-            ' above comes from the Config argument instead, so the two can come from different
-            ' sources.
-            request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & IIf(Label = CallerVerifier.GetString2(-1144014419), CachedConfig.Mellon.POS_TokenAccessCustomer, CachedConfig.EPay.POS_TokenAccessCustomer))
-            Dim response As HttpResponseMessage = Await Client.SendAsync(request)
-            Try
-                response.EnsureSuccessStatusCode()
-                ResponseBody = Await response.Content.ReadAsStringAsync
-                tempReceive = JsonConvert.DeserializeObject(Of PagedResponse)(ResponseBody, JsonSettings)
-                If tempReceive IsNot Nothing Then
-                    Items.AddRange(tempReceive.results)
-                    Caption = tempReceive.NextPage
+            Using Client As New HttpClient
+                Dim request As New HttpRequestMessage(HttpMethod.Get, Caption)
+                request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                ' Only the EPay request gets this extra header.
+                If Label = CallerVerifier.GetString2(-1144014408) Then
+                    request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
                 End If
-            Catch ex As System.Exception
-                ' A failed page only writes its status code to DetailMemo; no alert is shown and
-                ' tempReceive stays Nothing.
-                If DetailMemo IsNot Nothing Then DetailMemo.Text = response.StatusCode.ToString
-            End Try
-            response.Dispose()
-            Client.Dispose()
+                request.Headers.Add(CallerVerifier.GetString2(-1144017834), Config.POS_1155_ApiKey)
+                ' The token comes from the cached config of the provider chosen by Label. The API key
+                ' above comes from the Config argument instead, so the two can come from different
+                ' sources.
+                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & IIf(Label = CallerVerifier.GetString2(-1144014419), CachedConfig.Mellon.POS_TokenAccessCustomer, CachedConfig.EPay.POS_TokenAccessCustomer))
+                Using response As HttpResponseMessage = Await Client.SendAsync(request)
+                    Try
+                        response.EnsureSuccessStatusCode()
+                        ResponseBody = Await response.Content.ReadAsStringAsync
+                        tempReceive = JsonConvert.DeserializeObject(Of PagedResponse)(ResponseBody, JsonSettings)
+                        If tempReceive IsNot Nothing Then
+                            Items.AddRange(tempReceive.results)
+                            Caption = tempReceive.NextPage
+                        End If
+                    Catch ex As System.Exception
+                        ' A failed page only writes its status code to DetailMemo; no alert is shown and
+                        ' tempReceive stays Nothing.
+                        If DetailMemo IsNot Nothing Then DetailMemo.Text = response.StatusCode.ToString
+                    End Try
+                End Using
+            End Using
 
             If Not tempReceive.NextPage = String.Empty Then
                 GoTo LabGetData
@@ -217,29 +217,29 @@ LabGetData:
 ' and the loop ends when that link is empty, returning every collected item.
 LabGetData:
                 Dim Page As PagedResult = Nothing
-                Dim httpClient As New HttpClient
-                Dim Request As New HttpRequestMessage(HttpMethod.Get, RequestUrl)
-                Request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
-                Request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
-                Request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
-                Request.Headers.Add(CallerVerifier.GetString2(-1144017834), ApiKey)
-                Request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + CachedConfig.EPay.POS_TokenAccessCustomer)
-                Dim Response As HttpResponseMessage = Await httpClient.SendAsync(Request)
-                Try
-                    Response.EnsureSuccessStatusCode()
-                    ls_errorText = Await Response.Content.ReadAsStringAsync
+                Using httpClient As New HttpClient
+                    Dim Request As New HttpRequestMessage(HttpMethod.Get, RequestUrl)
+                    Request.Headers.Add(CallerVerifier.GetString2(-1144064780), CallerVerifier.GetString2(-1144069704))
+                    Request.Headers.Add(CallerVerifier.GetString2(-1144064825), CallerVerifier.GetString2(-1144064853))
+                    Request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
+                    Request.Headers.Add(CallerVerifier.GetString2(-1144017834), ApiKey)
+                    Request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) + CachedConfig.EPay.POS_TokenAccessCustomer)
+                    Using Response As HttpResponseMessage = Await httpClient.SendAsync(Request)
+                        Try
+                            Response.EnsureSuccessStatusCode()
+                            ls_errorText = Await Response.Content.ReadAsStringAsync
 
-                    Page = JsonConvert.DeserializeObject(Of PagedResult)(ls_errorText, JsonSettings)
-                    If Page IsNot Nothing Then
-                        Items.AddRange(Page.results)
-                        RequestUrl = Page.next
-                    End If
-                Catch PageError As System.Exception
-                    ' A failing page shows an alert and leaves Page as Nothing.
-                    GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014751) + PageError.Message.ToString, 10000)
-                End Try
-                Response.Dispose()
-                httpClient.Dispose()
+                            Page = JsonConvert.DeserializeObject(Of PagedResult)(ls_errorText, JsonSettings)
+                            If Page IsNot Nothing Then
+                                Items.AddRange(Page.results)
+                                RequestUrl = Page.next
+                            End If
+                        Catch PageError As System.Exception
+                            ' A failing page shows an alert and leaves Page as Nothing.
+                            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144014751) + PageError.Message.ToString, 10000)
+                        End Try
+                    End Using
+                End Using
                 ' A failed page was reported above; the caller gets Nothing, not a partial list.
                 If Page Is Nothing Then Return Nothing
 
