@@ -129,40 +129,39 @@ Partial Module PaymentGateway2
             ' Each pass appends one page's results and then requests the next link. Paging stops
             ' when the server returns an empty next link or a page cannot be read.
             Do
-                Dim client As New System.Net.Http.HttpClient()
+                Using client As New System.Net.Http.HttpClient()
 
-                Dim request As New System.Net.Http.HttpRequestMessage(System.Net.Http.HttpMethod.Get, url)
+                    Using request As New System.Net.Http.HttpRequestMessage(System.Net.Http.HttpMethod.Get, url)
 
-                request.Headers.Add("Accept", "application/json")
-                request.Headers.Add(CallerVerifier.GetString2(-1144017834), CustomerToken)
-                request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
-                request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.EPay.POS_TokenAccessCustomer)
+                        request.Headers.Add("Accept", "application/json")
+                        request.Headers.Add(CallerVerifier.GetString2(-1144017834), CustomerToken)
+                        request.Headers.Add(CallerVerifier.GetString2(-1144063946), CallerVerifier.GetString2(-1144017882))
+                        request.Headers.Add(CallerVerifier.GetString2(-1144034201), CallerVerifier.GetString2(-1144006029) & CachedConfig.EPay.POS_TokenAccessCustomer)
 
-                Dim suasuersp As Net.Http.HttpResponseMessage = Await client.SendAsync(request)
+                        Using suasuersp As Net.Http.HttpResponseMessage = Await client.SendAsync(request)
 
-                Try
-                    suasuersp.EnsureSuccessStatusCode()
-                    reponse = Await suasuersp.Content.ReadAsStringAsync()
+                            Try
+                                suasuersp.EnsureSuccessStatusCode()
+                                reponse = Await suasuersp.Content.ReadAsStringAsync()
 
-                    page = JsonConvert.DeserializeObject(Of TerminalPage)(reponse, JsonSettings)
-                    If page IsNot Nothing Then
-                        results.AddRange(page.results)
-                        ' The next link replaces the whole URL, so the server must send it as a
-                        ' full address rather than a relative path.
-                        url = page.next
-                    Else
-                        result.SetSuccess(False)
-                        result.SetMessage(suasuersp.StatusCode.ToString())
-                    End If
-                Catch ex As Exception
-                    page = Nothing
-                    result.SetSuccess(False)
-                    result.SetMessage(suasuersp.StatusCode.ToString())
-                End Try
-
-                suasuersp.Dispose()
-                request.Dispose()
-                client.Dispose()
+                                page = JsonConvert.DeserializeObject(Of TerminalPage)(reponse, JsonSettings)
+                                If page IsNot Nothing Then
+                                    results.AddRange(page.results)
+                                    ' The next link replaces the whole URL, so the server must send it as a
+                                    ' full address rather than a relative path.
+                                    url = page.next
+                                Else
+                                    result.SetSuccess(False)
+                                    result.SetMessage(suasuersp.StatusCode.ToString())
+                                End If
+                            Catch ex As Exception
+                                page = Nothing
+                                result.SetSuccess(False)
+                                result.SetMessage(suasuersp.StatusCode.ToString())
+                            End Try
+                        End Using
+                    End Using
+                End Using
             Loop While page IsNot Nothing AndAlso page.next <> String.Empty
 
             If page Is Nothing Then Return result
