@@ -200,10 +200,8 @@ Partial Module PaymentGateway2
 
             Loop While page IsNot Nothing AndAlso page.[next] <> String.Empty
 
-            If page Is Nothing Then
-                result3.SetSuccess(False)
-                Return result3
-            End If
+            ' A new result reads as failed, and only the table step below marks it successful.
+            If page Is Nothing Then Return result3
 
             Try
                 ' Creazione dell'oggetto DataTable e della configurazione
