@@ -138,8 +138,6 @@ Public NotInheritable Class RecordEditForm15
                     CountEdit.Text = String.Empty
                     ReferenceEdit.Tag = "___________"
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate("Erro ao registrar despesa"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                    reader.Close()
-                    Exit Sub
                 End If
                 reader.Close()
                 reader = Nothing
