@@ -1939,49 +1939,43 @@ Public NotInheritable Class ProcessingState
     Private Shared Sub BuildScriptLines(gr As DevExpress.XtraGrid.Views.Grid.GridView, ac As ColumnLists, w As List(Of String))
 
         ' Any failure is passed on to SaveRecord, which then sends nothing and returns False.
-        Try
+        Dim rowIndex As Integer
+        Dim row As DataRow
 
-            Dim rowIndex As Integer
-            Dim row As DataRow
+        Dim mefl As New List(Of String)
 
-            Dim mefl As New List(Of String)
+        Dim boh As Integer
 
-            Dim boh As Integer
+        Dim count As Integer = gr.DataRowCount
 
-            Dim count As Integer = gr.DataRowCount
+        ' Cleared here and not in SaveRecord, so SaveRecord must call this before it adds its
+        ' own lines.
+        ScriptLines.Clear()
 
-            ' Cleared here and not in SaveRecord, so SaveRecord must call this before it adds its
-            ' own lines.
-            ScriptLines.Clear()
+        ' Row handles 0 to DataRowCount - 1 follow the view's current sort and filter, so rows
+        ' hidden by a filter get no line.
+        For rowIndex = 0 To count - 1
 
-            ' Row handles 0 to DataRowCount - 1 follow the view's current sort and filter, so rows
-            ' hidden by a filter get no line.
-            For rowIndex = 0 To count - 1
+            row = gr.GetDataRow(rowIndex)
 
-                row = gr.GetDataRow(rowIndex)
+            If row.RowState <> DataRowState.Unchanged Or True Then
 
-                If row.RowState <> DataRowState.Unchanged Or True Then
+                boh = AppHelper.ToInt32Safe(gr.GetRowCellValue(rowIndex, gr.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))))
 
-                    boh = AppHelper.ToInt32Safe(gr.GetRowCellValue(rowIndex, gr.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))))
+                If row.RowState = DataRowState.Added Or True Or boh = 0 Then
 
-                    If row.RowState = DataRowState.Added Or True Or boh = 0 Then
+                    ' mefl receives this row's values for the fields listed in w and goes
+                    ' straight to BuildUpdateScript.
+                    GridHelper.GetRowValuesByFields(gr, rowIndex, w, mefl)
 
-                        ' mefl receives this row's values for the fields listed in w and goes
-                        ' straight to BuildUpdateScript.
-                        GridHelper.GetRowValuesByFields(gr, rowIndex, w, mefl)
+                    ScriptLines.Add(GridHelper.BuildUpdateScript(gr, CallerVerifier.GetString2(-1144447387), CallerVerifier.GetString2(-1144101327), ac, w, mefl,
+                                       New List(Of String)({CallerVerifier.GetString2(-1144246573)}),
+                                       New List(Of String)({CallerVerifier.GetString2(-1144746660)}), False))
 
-                        ScriptLines.Add(GridHelper.BuildUpdateScript(gr, CallerVerifier.GetString2(-1144447387), CallerVerifier.GetString2(-1144101327), ac, w, mefl,
-                                           New List(Of String)({CallerVerifier.GetString2(-1144246573)}),
-                                           New List(Of String)({CallerVerifier.GetString2(-1144746660)}), False))
-
-                    End If
                 End If
+            End If
 
-            Next
-
-        Catch
-            Throw
-        End Try
+        Next
 
     End Sub
 
