@@ -44,8 +44,8 @@ Partial Public Class RecordEditForm2
                     FormLauncher.OpenGridWindow(Me, rf, Nothing, String.Empty, Nothing, True, Nothing)
                 End If
             End If
-        Catch
-
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub ShowReport(sender As Object, e As EventArgs)
@@ -119,7 +119,7 @@ Partial Public Class RecordEditForm2
                 iskonto = GetAmount(RowHandle)
                 Dim tut2 As String
                 tut2 = InputBox(TranslationModule.Translate(CallerVerifier.GetString2(-1142779716)), TranslationModule.Translate(CallerVerifier.GetString2(-1144889571)), CallerVerifier.GetString2(-1144101506), 300, 300)
-                If AppHelper.ParseRoundedDecimal(tut2, 8) = 0 Then
+                If AppHelper.ParseRoundedDecimal(tut2, 8) = 0 OrElse iskonto + AppHelper.ParseRoundedDecimal(tut2, 8) <= 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142779755)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     IsApplied = False
                     Exit Sub
@@ -212,8 +212,9 @@ Partial Public Class RecordEditForm2
             RecalculateTotals()
 
             IsApplied = True
-        Catch
+        Catch ex As Exception
             IsApplied = False
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             RefreshGroupSelection(_gridView2.FocusedRowHandle)
         End Try
@@ -223,7 +224,10 @@ Partial Public Class RecordEditForm2
             For i = 0 To _gridView2.DataRowCount - 1
                 _gridView2.SetRowCellValue(i, _gridView2.Columns(CallerVerifier.GetString2(-1144745529)), GetRowKey(i))
                 If markAdded = True Then
-                    _currentRow.SetAdded()
+                    If _currentRow.RowState <> DataRowState.Added Then
+                        _currentRow.AcceptChanges()
+                        _currentRow.SetAdded()
+                    End If
                 End If
 
             Next
