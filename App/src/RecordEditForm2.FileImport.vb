@@ -8,18 +8,19 @@ Partial Public NotInheritable Class RecordEditForm2
     Inherits XtraForm
 
     Private Sub ImportFile(sender As Object, e As EventArgs)
+        Dim sr As StreamReader = Nothing
         Try
 
             Dim fileName As String
-            ' The dialog opens in the folder of the path kept in settings, or in the startup
+            ' The dialog opens in the folder kept in settings, or in the startup
             ' folder when no value is stored. An empty name ends the import before the wait form
             ' appears.
-            fileName = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144130682), String.Empty, False, TranslationModule.Translate(CallerVerifier.GetString2(-1142725632)), Path.GetDirectoryName(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144130721), Application.StartupPath)))
+            fileName = AppHelper.BrowseForFilteredFile(CallerVerifier.GetString2(-1144130682), String.Empty, False, TranslationModule.Translate(CallerVerifier.GetString2(-1142725632)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144130721), Application.StartupPath))
             If fileName.Length = 0 Then Exit Sub
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim t As String = CallerVerifier.GetString2(-1143001173)
             ' The file is decoded as Windows code page 1253, whatever encoding it was saved in.
-            Dim sr As StreamReader = New StreamReader(fileName, Encoding.GetEncoding(1253))
+            sr = New StreamReader(fileName, Encoding.GetEncoding(1253))
             Dim line As String
             line = sr.ReadLine()
             Dim values As String()
@@ -87,10 +88,10 @@ Partial Public NotInheritable Class RecordEditForm2
 
                     End If
                 Catch ex As Exception
-                    ' A row with fewer than three fields also makes this message throw. The outer
-                    ' handler then ends the whole import.
+                    ' A row with fewer than three fields shows an empty value in this message, and
+                    ' the import goes on with the next row.
                     SplashScreenManager.CloseForm(False)
-                    XtraMessageBox.Show(CallerVerifier.GetString2(-1144246616) & values(2) & CallerVerifier.GetString2(-1144108132) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    XtraMessageBox.Show(CallerVerifier.GetString2(-1144246616) & If(values.Length > 2, values(2), String.Empty) & CallerVerifier.GetString2(-1144108132) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
                     ' Totals are recalculated after every row, whether it was added, rejected or
                     ' failed.
@@ -107,6 +108,7 @@ Partial Public NotInheritable Class RecordEditForm2
         Finally
             ' Runs on every path, so the wait form never stays open.
             SplashScreenManager.CloseForm(False)
+            If sr IsNot Nothing Then sr.Dispose()
 
         End Try
     End Sub
