@@ -29,7 +29,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 End If
             Next
             For noteIndex = 0 To _pendingNotes.Count - 1
-                articleIds.Add(articleId)
+                articleIds.Add(AppHelper.ToInt32Safe(_pendingNotes(noteIndex)))
             Next
 
             ' A failed send only shows an error. Nothing is retried or rolled back.
