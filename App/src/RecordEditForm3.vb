@@ -37,26 +37,32 @@ Public NotInheritable Class RecordEditForm3
             ' to the VAT lookup.
             Dim ctrlacli As Integer = DataAccess2.ExecuteScalarInt("select id from SM_Soggetti where COD='" & Replace(txtdes.Text, "'", "''") & "'")
             If ctrlacli = 0 Then
-                soggetto = "select id from SM_Soggetti where partita='" & Replace(globalValue.Item("pvi").ToString(), "'", "''") & "'"
+                soggetto = "select id, COD from SM_Soggetti where partita='" & Replace(globalValue.Item("pvi").ToString(), "'", "''") & "'"
                 ' Local mode reads through the SqlClient reader, otherwise through the OleDb
                 ' connection. Both branches must set x and txtcodice the same way.
                 If DataAccess.IsLocalMode Then
                     myCommands = DataAccess.ExecuteQueryReader(DataAccess.SelectCommand, soggetto, True)
-                    If myCommands.HasRows Then
-                        myCommands.Read()
-                        x = myCommands.Item("id")
-                        txtcodice.Text = myCommands.Item("COD")
-                    End If
-                    myCommands.Close()
+                    Try
+                        If myCommands.HasRows Then
+                            myCommands.Read()
+                            x = myCommands.Item("id")
+                            txtcodice.Text = myCommands.Item("COD")
+                        End If
+                    Finally
+                        myCommands.Close()
+                    End Try
                     myCommands = Nothing
                 Else
                     myCommands2 = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, soggetto, True)
-                    If myCommands2.HasRows Then
-                        myCommands2.Read()
-                        x = myCommands2.Item("id")
-                        txtcodice.Text = myCommands2.Item("COD")
-                    End If
-                    myCommands2.Close()
+                    Try
+                        If myCommands2.HasRows Then
+                            myCommands2.Read()
+                            x = myCommands2.Item("id")
+                            txtcodice.Text = myCommands2.Item("COD")
+                        End If
+                    Finally
+                        myCommands2.Close()
+                    End Try
                     myCommands2 = Nothing
                 End If
                 If x = 0 Then
