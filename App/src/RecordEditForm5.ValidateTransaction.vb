@@ -89,7 +89,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 Return False
             End If
 
-            If Not GridHelper.ValidateLookUpEdit(RegionLookUp, String.Empty, False, False) And GridHelper.ValidateLookUpEdit(StatusLookUp, String.Empty, False, False) Then
+            If Not GridHelper.ValidateLookUpEdit(RegionLookUp, String.Empty, False, False) And Not GridHelper.ValidateLookUpEdit(StatusLookUp, String.Empty, False, False) Then
                 XtraMessageBox.Show(TranslationModule.Translate("Please select a customer and a posting account !"), TranslationModule.Translate("Transaction Validation !"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
@@ -113,12 +113,12 @@ Partial Public NotInheritable Class RecordEditForm5
 
             If NameTextEdit2.Text.Length > 0 Then
                 If DataAccess.IsDirty Then
-                    If Convert.ToInt64(NameTextEdit2.Text) > Long.MaxValue Then
+                    If Convert.ToDecimal(NameTextEdit2.Text) > Long.MaxValue Then
                         XtraMessageBox.Show(TranslationModule.Translate("Invalid transaction number !") & " transaction number is too large.", TranslationModule.Translate("Transaction Validation !"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Return False
                     End If
                 Else
-                    If Convert.ToInt32(NameTextEdit2.Text) > Integer.MaxValue Then
+                    If Convert.ToDecimal(NameTextEdit2.Text) > Integer.MaxValue Then
                         XtraMessageBox.Show(TranslationModule.Translate("Invalid transaction number !") & " transaction number is too large.", TranslationModule.Translate("Transaction Validation !"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Return False
                     End If
@@ -162,7 +162,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 End If
             End If
 
-            If Not _isNewRecord2 Then
+            If _isNewRecord2 Then
                 If CodeTextEdit.Text.Length > 0 And CodeTextEdit.Text <> "0" Then
                     XtraMessageBox.Show(TranslationModule.Translate("Cannot enter booking folio number while saving new transaction !"), TranslationModule.Translate("Transaction Validation !"), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
@@ -306,7 +306,7 @@ Partial Public NotInheritable Class RecordEditForm5
             Return insufficientCount
         Catch ex As Exception
         End Try
-        Return False
+        Return Math.Max(insufficientCount, 1)
     End Function
 
     Private Sub OnNewItemClick(sender As Object, e As ItemClickEventArgs)
