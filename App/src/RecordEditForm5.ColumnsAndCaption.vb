@@ -63,78 +63,84 @@ Partial Public NotInheritable Class RecordEditForm5
             If DataAccess.IsDirty = True Then
                 Dim reader As SqlClient.SqlDataReader
                 reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                If reader.HasRows = True Then
-                    ' All columns are hidden first, so only the columns placed below end up
-                    ' visible.
-                    GridHelper.SetColumnsVisibility(ItemsGridView, False, False, False)
-                    reader.Read()
-                    For fieldIndex As Integer = 0 To reader.FieldCount - 1
-                        ' A field becomes a column only when its value converts to True
-                        ' (non-zero). The same value is then passed as the layout size. For
-                        ' example, a field holding 80 is shown in the next slot with 80.
-                        If CBool(reader(fieldIndex)) = True Then
-                            columnIndex += 1S
-                            GridHelper.SetColumnLayout(ItemsGridView, reader.GetName(fieldIndex), CInt(reader(fieldIndex)), CInt(columnIndex))
-                        End If
-                    Next
-                End If
-                If CBool(reader(CallerVerifier.GetString2(-1144309511))) = True Then
-                    CheckEditor01.CheckState = CheckState.Checked
-                Else
-                    CheckEditor01.CheckState = CheckState.Unchecked
-                End If
-                ' Each column's edit switch is the negation of a flag field, so a set flag locks
-                ' that column.
-                SetColumnEditable(CallerVerifier.GetString2(-1144110079), CBool(Not reader(CallerVerifier.GetString2(-1142772646))))
-                ' This flag field also locks the column on the next line.
-                SetColumnEditable(CallerVerifier.GetString2(-1144122903), CBool(Not reader(CallerVerifier.GetString2(-1142772693))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144745496), CBool(Not reader(CallerVerifier.GetString2(-1142772693))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144123753), CBool(Not reader(CallerVerifier.GetString2(-1144295887))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144212466), CBool(Not reader(CallerVerifier.GetString2(-1142772673))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144212035), CBool(Not reader(CallerVerifier.GetString2(-1142772721))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144212110), CBool(Not reader(CallerVerifier.GetString2(-1142772708))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144123361), CBool(Not reader(CallerVerifier.GetString2(-1143027803))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144123118), CBool(Not reader(CallerVerifier.GetString2(-1143416655))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144010416), CBool(Not reader(CallerVerifier.GetString2(-1142772250))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144113078), CBool(Not reader(CallerVerifier.GetString2(-1144490887))))
-                yearlyValue = CInt(reader(CallerVerifier.GetString2(-1144229648)))
-                ' The same field locks or unlocks its own column: it is editable only when the
-                ' value is above 0.
-                SetColumnEditable(CallerVerifier.GetString2(-1144229648), CBool(IIf(reader(CallerVerifier.GetString2(-1144229648)) > 0, True, False)))
-                reader.Close()
+                Try
+                    If reader.HasRows = True Then
+                        ' All columns are hidden first, so only the columns placed below end up
+                        ' visible.
+                        GridHelper.SetColumnsVisibility(ItemsGridView, False, False, False)
+                        reader.Read()
+                        For fieldIndex As Integer = 0 To reader.FieldCount - 1
+                            ' A field becomes a column only when its value converts to True
+                            ' (non-zero). The same value is then passed as the layout size. For
+                            ' example, a field holding 80 is shown in the next slot with 80.
+                            If CBool(reader(fieldIndex)) = True Then
+                                columnIndex += 1S
+                                GridHelper.SetColumnLayout(ItemsGridView, reader.GetName(fieldIndex), CInt(reader(fieldIndex)), CInt(columnIndex))
+                            End If
+                        Next
+                    End If
+                    If CBool(reader(CallerVerifier.GetString2(-1144309511))) = True Then
+                        CheckEditor01.CheckState = CheckState.Checked
+                    Else
+                        CheckEditor01.CheckState = CheckState.Unchecked
+                    End If
+                    ' Each column's edit switch is the negation of a flag field, so a set flag locks
+                    ' that column.
+                    SetColumnEditable(CallerVerifier.GetString2(-1144110079), CBool(Not reader(CallerVerifier.GetString2(-1142772646))))
+                    ' This flag field also locks the column on the next line.
+                    SetColumnEditable(CallerVerifier.GetString2(-1144122903), CBool(Not reader(CallerVerifier.GetString2(-1142772693))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144745496), CBool(Not reader(CallerVerifier.GetString2(-1142772693))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144123753), CBool(Not reader(CallerVerifier.GetString2(-1144295887))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144212466), CBool(Not reader(CallerVerifier.GetString2(-1142772673))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144212035), CBool(Not reader(CallerVerifier.GetString2(-1142772721))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144212110), CBool(Not reader(CallerVerifier.GetString2(-1142772708))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144123361), CBool(Not reader(CallerVerifier.GetString2(-1143027803))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144123118), CBool(Not reader(CallerVerifier.GetString2(-1143416655))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144010416), CBool(Not reader(CallerVerifier.GetString2(-1142772250))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144113078), CBool(Not reader(CallerVerifier.GetString2(-1144490887))))
+                    yearlyValue = CInt(reader(CallerVerifier.GetString2(-1144229648)))
+                    ' The same field locks or unlocks its own column: it is editable only when the
+                    ' value is above 0.
+                    SetColumnEditable(CallerVerifier.GetString2(-1144229648), CBool(IIf(reader(CallerVerifier.GetString2(-1144229648)) > 0, True, False)))
+                Finally
+                    reader.Close()
+                End Try
             Else
                 Dim oleReader As OleDb.OleDbDataReader
                 oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                If oleReader.HasRows = True Then
+                Try
+                    If oleReader.HasRows = True Then
 
-                    GridHelper.SetColumnsVisibility(ItemsGridView, False, False, False)
-                    oleReader.Read()
-                    ' Unlike the SqlClient branch, every field here takes a slot, with no True
-                    ' test first.
-                    For fieldIndex As Integer = 0 To oleReader.FieldCount - 1
-                        columnIndex += 1S
-                        GridHelper.SetColumnLayout(ItemsGridView, oleReader.GetName(fieldIndex), CInt(oleReader(fieldIndex)), CInt(columnIndex))
-                    Next
-                End If
-                If oleReader(CallerVerifier.GetString2(-1144309511)) > 0 Then
-                    CheckEditor01.CheckState = CheckState.Checked
-                Else
-                    CheckEditor01.CheckState = CheckState.Unchecked
-                End If
-                SetColumnEditable(CallerVerifier.GetString2(-1144110079), CBool(Not oleReader(CallerVerifier.GetString2(-1142772646))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144122903), CBool(Not oleReader(CallerVerifier.GetString2(-1142772693))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144745496), CBool(Not oleReader(CallerVerifier.GetString2(-1142772693))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144123753), CBool(Not oleReader(CallerVerifier.GetString2(-1144295887))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144212466), CBool(Not oleReader(CallerVerifier.GetString2(-1142772673))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144212035), CBool(Not oleReader(CallerVerifier.GetString2(-1142772721))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144212110), CBool(Not oleReader(CallerVerifier.GetString2(-1142772708))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144123361), CBool(Not oleReader(CallerVerifier.GetString2(-1143027803))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144123118), CBool(Not oleReader(CallerVerifier.GetString2(-1143416655))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144010416), CBool(Not oleReader(CallerVerifier.GetString2(-1142772250))))
-                SetColumnEditable(CallerVerifier.GetString2(-1144113078), CBool(Not oleReader(CallerVerifier.GetString2(-1144490887))))
-                yearlyValue = CInt(oleReader(CallerVerifier.GetString2(-1144229648)))
-                SetColumnEditable(CallerVerifier.GetString2(-1144229648), CBool(IIf(oleReader(CallerVerifier.GetString2(-1144229648)) > 0, True, False)))
-                oleReader.Close()
+                        GridHelper.SetColumnsVisibility(ItemsGridView, False, False, False)
+                        oleReader.Read()
+                        ' Unlike the SqlClient branch, every field here takes a slot, with no True
+                        ' test first.
+                        For fieldIndex As Integer = 0 To oleReader.FieldCount - 1
+                            columnIndex += 1S
+                            GridHelper.SetColumnLayout(ItemsGridView, oleReader.GetName(fieldIndex), CInt(oleReader(fieldIndex)), CInt(columnIndex))
+                        Next
+                    End If
+                    If oleReader(CallerVerifier.GetString2(-1144309511)) > 0 Then
+                        CheckEditor01.CheckState = CheckState.Checked
+                    Else
+                        CheckEditor01.CheckState = CheckState.Unchecked
+                    End If
+                    SetColumnEditable(CallerVerifier.GetString2(-1144110079), CBool(Not oleReader(CallerVerifier.GetString2(-1142772646))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144122903), CBool(Not oleReader(CallerVerifier.GetString2(-1142772693))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144745496), CBool(Not oleReader(CallerVerifier.GetString2(-1142772693))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144123753), CBool(Not oleReader(CallerVerifier.GetString2(-1144295887))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144212466), CBool(Not oleReader(CallerVerifier.GetString2(-1142772673))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144212035), CBool(Not oleReader(CallerVerifier.GetString2(-1142772721))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144212110), CBool(Not oleReader(CallerVerifier.GetString2(-1142772708))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144123361), CBool(Not oleReader(CallerVerifier.GetString2(-1143027803))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144123118), CBool(Not oleReader(CallerVerifier.GetString2(-1143416655))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144010416), CBool(Not oleReader(CallerVerifier.GetString2(-1142772250))))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144113078), CBool(Not oleReader(CallerVerifier.GetString2(-1144490887))))
+                    yearlyValue = CInt(oleReader(CallerVerifier.GetString2(-1144229648)))
+                    SetColumnEditable(CallerVerifier.GetString2(-1144229648), CBool(IIf(oleReader(CallerVerifier.GetString2(-1144229648)) > 0, True, False)))
+                Finally
+                    oleReader.Close()
+                End Try
             End If
             If yearlyValue > 0 Then
                 ' The extra column sits right after the column it depends on, not at the end. The
