@@ -112,6 +112,8 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' the else branch and clears that state instead.
     ''' </summary>
     Private Sub RefreshRecord()
+        Dim sqlReader As SqlDataReader = Nothing
+        Dim oleReader As OleDbDataReader = Nothing
         Try
             ' Number03 must take the old default product before Number02 is reset. The
             ' product-lookup logic below compares against it to tell whether the user changed the
@@ -141,9 +143,10 @@ Partial Public NotInheritable Class RecordEditForm5
                 Dim urunAciklamasi As String 'Ürün Açıklaması
                 Dim anahtarKelimeler As String 'Anahtar Kelimeler
                 Dim baskiAyari As String
+                Dim newValueeee As Boolean = Bradezo
 
                 If DataAccess.IsDirty = True Then
-                    Dim sqlReader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, _query, True)
+                    sqlReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, _query, True)
                     If sqlReader.HasRows Then
                         sqlReader.Read()
                         stokGrubu = sqlReader.Item(CallerVerifier.GetString2(-1144858664))
@@ -183,13 +186,14 @@ Partial Public NotInheritable Class RecordEditForm5
                         ' Number08 stay 0 and the price and name fields stay empty, because they
                         ' were cleared above.
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142772051)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        sqlReader.Close()
                         Exit Sub
                     End If
                     sqlReader.Close()
                     sqlReader = Nothing
 
                 Else
-                    Dim oleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _query, True)
+                    oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _query, True)
                     If oleReader.HasRows Then
                         '--Bilgiler Dolduruluyor--
                         oleReader.Read()
@@ -225,6 +229,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
                     Else
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142772051)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                        oleReader.Close()
                         Exit Sub
                     End If
                     oleReader.Close()
@@ -245,8 +250,6 @@ Partial Public NotInheritable Class RecordEditForm5
                 LookupEditor01.EditValue = DataAccess2.ExecuteScalarNullable(CallerVerifier.GetString2(-1142772138) & CInt(CategoryLookUp2.EditValue).ToString & CallerVerifier.GetString2(-1144100262))
 
                 RecalculateAmounts()
-
-                Dim newValueeee As Boolean = Bradezo
 
                 If newValueeee <> Bradezo Then
                     ConfirmAndDelete()
@@ -401,6 +404,8 @@ Partial Public NotInheritable Class RecordEditForm5
 
             End If
         Catch ex As Exception
+            If sqlReader IsNot Nothing Then sqlReader.Close()
+            If oleReader IsNot Nothing Then oleReader.Close()
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144061054) & CStr(ex.Message.ToString), 10000)
         Finally
             ' This runs on every exit, including the Exit Sub after a missing row and any
