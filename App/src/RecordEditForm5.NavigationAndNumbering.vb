@@ -308,7 +308,6 @@ Partial Public NotInheritable Class RecordEditForm5
                                 AppHost.AppHost.GetInstance().Show(Me)
                             End If
                             ServiceRegistry.GetSlot30().ReloadData()
-                        Catch ex As Exception
                         Finally
                             SplashScreenManager.CloseForm(False)
                         End Try
