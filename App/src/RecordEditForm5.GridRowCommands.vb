@@ -37,29 +37,35 @@ Partial Public NotInheritable Class RecordEditForm5
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142767963) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489890), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489928) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489972), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142104987) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489476), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142104995) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489844), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489835) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489863), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142105050) & ProductSearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1142104726) & NrDoc.EditValue.ToString & CallerVerifier.GetString2(-1144051193)
                 If DataAccess.IsDirty Then
                     Dim MySql As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
-                    If MySql.HasRows Then
-                        MySql.Read()
-                        OwnerTextEdit.Text = MySql(CallerVerifier.GetString2(-1144117404))
-                        TotalTva.Text = MySql(CallerVerifier.GetString2(-1144489344))
-                        DataIesire.Text = MySql(CallerVerifier.GetString2(-1142104759))
-                        Responsabil.Text = MySql(CallerVerifier.GetString2(-1142104741))
-                        TextEditor04.Text = MySql(CallerVerifier.GetString2(-1144489285))
-                        CodObiectiv.Text = MySql(CallerVerifier.GetString2(-1144489292))
-                    End If
-                    MySql.Close()
+                    Try
+                        If MySql.HasRows Then
+                            MySql.Read()
+                            OwnerTextEdit.Text = MySql(CallerVerifier.GetString2(-1144117404))
+                            TotalTva.Text = MySql(CallerVerifier.GetString2(-1144489344))
+                            DataIesire.Text = MySql(CallerVerifier.GetString2(-1142104759))
+                            Responsabil.Text = MySql(CallerVerifier.GetString2(-1142104741))
+                            TextEditor04.Text = MySql(CallerVerifier.GetString2(-1144489285))
+                            CodObiectiv.Text = MySql(CallerVerifier.GetString2(-1144489292))
+                        End If
+                    Finally
+                        MySql.Close()
+                    End Try
                     MySql = Nothing
                 Else
                     Dim MyRd As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, DataAccess.ControlTypeName, True)
-                    If MyRd.HasRows Then
-                        MyRd.Read()
-                        OwnerTextEdit.Text = MyRd(CallerVerifier.GetString2(-1144117404))
-                        TotalTva.Text = MyRd(CallerVerifier.GetString2(-1144489344))
-                        DataIesire.Text = MyRd(CallerVerifier.GetString2(-1142104759))
-                        Responsabil.Text = MyRd(CallerVerifier.GetString2(-1142104741))
-                        TextEditor04.Text = MyRd(CallerVerifier.GetString2(-1144489285))
-                        CodObiectiv.Text = MyRd(CallerVerifier.GetString2(-1144489292))
-                    End If
-                    MyRd.Close()
+                    Try
+                        If MyRd.HasRows Then
+                            MyRd.Read()
+                            OwnerTextEdit.Text = MyRd(CallerVerifier.GetString2(-1144117404))
+                            TotalTva.Text = MyRd(CallerVerifier.GetString2(-1144489344))
+                            DataIesire.Text = MyRd(CallerVerifier.GetString2(-1142104759))
+                            Responsabil.Text = MyRd(CallerVerifier.GetString2(-1142104741))
+                            TextEditor04.Text = MyRd(CallerVerifier.GetString2(-1144489285))
+                            CodObiectiv.Text = MyRd(CallerVerifier.GetString2(-1144489292))
+                        End If
+                    Finally
+                        MyRd.Close()
+                    End Try
                     MyRd = Nothing
                 End If
                 If Not _isLoading Then
@@ -193,6 +199,8 @@ Partial Public NotInheritable Class RecordEditForm5
                 Flag23 = False
             End If
         Catch ex As Exception
+            e.Valid = False
+            e.ErrorText = ex.Message
         End Try
     End Sub
 
@@ -236,6 +244,11 @@ Partial Public NotInheritable Class RecordEditForm5
                 EditItem01.Refresh()
                 If GridView1.IsGroupRow(i) = False Then
                     articleId = 0
+                    unitPrice = 0
+                    statusValue = 0
+                    availableAmount = 0
+                    documentNumber = String.Empty
+                    Number21 = 0
                     If AppHelper.IsNullOrEmptyValue(GridView1.GetRowCellValue(i, CallerVerifier.GetString2(-1144315611))) = False Then
                         articleId = GridView1.GetRowCellValue(i, CallerVerifier.GetString2(-1144315611))
                     End If
@@ -243,27 +256,33 @@ Partial Public NotInheritable Class RecordEditForm5
                         sqlText = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296004), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144296059) & IIf(DocumentName.Length > 0, DocumentName, CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144296089) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296141), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144296174) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295693), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142783904) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143027640), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142783936) & CallerVerifier.GetString2(-1144295808) & articleId.ToString & CallerVerifier.GetString2(-1144100262)
                         If DataAccess.IsDirty Then
                             sqlReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
-                            If sqlReader.HasRows Then
-                                sqlReader.Read()
-                                statusValue = sqlReader(CallerVerifier.GetString2(-1143020938))
-                                availableAmount = sqlReader(CallerVerifier.GetString2(-1143027865))
-                                unitPrice = sqlReader(CallerVerifier.GetString2(-1143027133))
-                                documentNumber = sqlReader(CallerVerifier.GetString2(-1143027816))
-                                Number21 = sqlReader(CallerVerifier.GetString2(-1143021028))
-                            End If
-                            sqlReader.Close()
+                            Try
+                                If sqlReader.HasRows Then
+                                    sqlReader.Read()
+                                    statusValue = sqlReader(CallerVerifier.GetString2(-1143020938))
+                                    availableAmount = sqlReader(CallerVerifier.GetString2(-1143027865))
+                                    unitPrice = sqlReader(CallerVerifier.GetString2(-1143027133))
+                                    documentNumber = sqlReader(CallerVerifier.GetString2(-1143027816))
+                                    Number21 = sqlReader(CallerVerifier.GetString2(-1143021028))
+                                End If
+                            Finally
+                                sqlReader.Close()
+                            End Try
                             sqlReader = Nothing
                         Else
                             oleReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sqlText, True)
-                            If oleReader.HasRows Then
-                                oleReader.Read()
-                                statusValue = oleReader(CallerVerifier.GetString2(-1143020938))
-                                availableAmount = oleReader(CallerVerifier.GetString2(-1143027865))
-                                unitPrice = oleReader(CallerVerifier.GetString2(-1143027133))
-                                documentNumber = oleReader(CallerVerifier.GetString2(-1143027816))
-                                Number21 = oleReader(CallerVerifier.GetString2(-1143021028))
-                            End If
-                            oleReader.Close()
+                            Try
+                                If oleReader.HasRows Then
+                                    oleReader.Read()
+                                    statusValue = oleReader(CallerVerifier.GetString2(-1143020938))
+                                    availableAmount = oleReader(CallerVerifier.GetString2(-1143027865))
+                                    unitPrice = oleReader(CallerVerifier.GetString2(-1143027133))
+                                    documentNumber = oleReader(CallerVerifier.GetString2(-1143027816))
+                                    Number21 = oleReader(CallerVerifier.GetString2(-1143021028))
+                                End If
+                            Finally
+                                oleReader.Close()
+                            End Try
                             oleReader = Nothing
                         End If
                         If statusValue = -999 Then
