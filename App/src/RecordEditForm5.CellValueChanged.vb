@@ -77,6 +77,9 @@ Partial Public NotInheritable Class RecordEditForm5
                         ' Number21 is reset here because it is passed to BuildAmountDescription
                         ' further down, whether or not the item row is found.
                         Me.Number21 = 0
+                        Me.Number25 = 0
+                        Me.Number19 = 0
+                        Me.Amount06 = 0
                         Dim MsPriceN As Decimal = 0
                         Dim MsPriceD As Decimal = 0
                         TmPrice = 0
@@ -89,61 +92,67 @@ Partial Public NotInheritable Class RecordEditForm5
                         ' block must be copied to the other.
                         If DataAccess.IsDirty Then
                             Dim info0 As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sql2, True)
-                            If info0.HasRows Then
-                                info0.Read()
-                                MsName = info0.Item(CallerVerifier.GetString2(-1144295887))
-                                MsItem = info0.Item(CallerVerifier.GetString2(-1144296924))
-                                Me.Number25 = info0.Item(CallerVerifier.GetString2(-1143027910))
-                                Me.Flag32 = info0.Item(CallerVerifier.GetString2(-1144230262))
-                                MsItemSec = info0.Item(CallerVerifier.GetString2(-1144296947))
-                                MsWeight = info0.Item(CallerVerifier.GetString2(-1143020938))
-                                MsPriceN = info0.Item(CallerVerifier.GetString2(-1143027133))
-                                MsPriceD = info0.Item(CallerVerifier.GetString2(-1143027105))
-                                MsItemType = info0.Item(CallerVerifier.GetString2(-1143027786))
-                                MsJwt = info0.Item(CallerVerifier.GetString2(-1143027816))
-                                MsPriceK = info0.Item(CallerVerifier.GetString2(-1143027865))
-                                price = info0.Item(CallerVerifier.GetString2(-1143027891))
-                                Me.Amount02 = info0.Item(CallerVerifier.GetString2(-1143027874))
-                                Me.Number21 = info0.Item(CallerVerifier.GetString2(-1143021028))
-                                Me.Amount06 = info0.Item(CallerVerifier.GetString2(-1143027750))
-                                ' A zero in this column stores 0. Any other value goes through
-                                ' Integer.Parse, so a non-numeric value throws and ends in the
-                                ' Catch block.
-                                If info0.Item(CallerVerifier.GetString2(-1143027958)) = 0 Then
-                                    Me.Number19 = 0
-                                Else
-                                    Me.Number19 = Integer.Parse(info0.Item(CallerVerifier.GetString2(-1143027958)))
+                            Try
+                                If info0.HasRows Then
+                                    info0.Read()
+                                    MsName = info0.Item(CallerVerifier.GetString2(-1144295887))
+                                    MsItem = info0.Item(CallerVerifier.GetString2(-1144296924))
+                                    Me.Number25 = info0.Item(CallerVerifier.GetString2(-1143027910))
+                                    Me.Flag32 = info0.Item(CallerVerifier.GetString2(-1144230262))
+                                    MsItemSec = info0.Item(CallerVerifier.GetString2(-1144296947))
+                                    MsWeight = info0.Item(CallerVerifier.GetString2(-1143020938))
+                                    MsPriceN = info0.Item(CallerVerifier.GetString2(-1143027133))
+                                    MsPriceD = info0.Item(CallerVerifier.GetString2(-1143027105))
+                                    MsItemType = info0.Item(CallerVerifier.GetString2(-1143027786))
+                                    MsJwt = info0.Item(CallerVerifier.GetString2(-1143027816))
+                                    MsPriceK = info0.Item(CallerVerifier.GetString2(-1143027865))
+                                    price = info0.Item(CallerVerifier.GetString2(-1143027891))
+                                    Me.Amount02 = info0.Item(CallerVerifier.GetString2(-1143027874))
+                                    Me.Number21 = info0.Item(CallerVerifier.GetString2(-1143021028))
+                                    Me.Amount06 = info0.Item(CallerVerifier.GetString2(-1143027750))
+                                    ' A zero in this column stores 0. Any other value goes through
+                                    ' Integer.Parse, so a non-numeric value throws and ends in the
+                                    ' Catch block.
+                                    If info0.Item(CallerVerifier.GetString2(-1143027958)) = 0 Then
+                                        Me.Number19 = 0
+                                    Else
+                                        Me.Number19 = Integer.Parse(info0.Item(CallerVerifier.GetString2(-1143027958)))
+                                    End If
                                 End If
-                            End If
-                            info0.Close()
-                            info0 = Nothing
+                            Finally
+                                info0.Close()
+                                info0 = Nothing
+                            End Try
                         Else
                             Dim info0 As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sql2, True)
-                            If info0.HasRows Then
-                                info0.Read()
-                                MsName = info0.Item(CallerVerifier.GetString2(-1144295887))
-                                MsItem = info0.Item(CallerVerifier.GetString2(-1144296924))
-                                Me.Number25 = info0.Item(CallerVerifier.GetString2(-1143027910))
-                                Me.Flag32 = info0.Item(CallerVerifier.GetString2(-1144230262))
-                                MsItemSec = info0.Item(CallerVerifier.GetString2(-1144296947))
-                                MsWeight = info0.Item(CallerVerifier.GetString2(-1143020938))
-                                MsPriceN = info0.Item(CallerVerifier.GetString2(-1143027133))
-                                MsPriceD = info0.Item(CallerVerifier.GetString2(-1143027105))
-                                MsItemType = info0.Item(CallerVerifier.GetString2(-1143027786))
-                                MsJwt = info0.Item(CallerVerifier.GetString2(-1143027816))
-                                MsPriceK = info0.Item(CallerVerifier.GetString2(-1143027865))
-                                price = info0.Item(CallerVerifier.GetString2(-1143027891))
-                                Me.Amount02 = info0.Item(CallerVerifier.GetString2(-1143027874))
-                                Me.Number21 = info0.Item(CallerVerifier.GetString2(-1143021028))
-                                Me.Amount06 = info0.Item(CallerVerifier.GetString2(-1143027750))
-                                If info0.Item(CallerVerifier.GetString2(-1143027958)) = 0 Then
-                                    Me.Number19 = 0
-                                Else
-                                    Me.Number19 = Integer.Parse(info0.Item(CallerVerifier.GetString2(-1143027958)))
+                            Try
+                                If info0.HasRows Then
+                                    info0.Read()
+                                    MsName = info0.Item(CallerVerifier.GetString2(-1144295887))
+                                    MsItem = info0.Item(CallerVerifier.GetString2(-1144296924))
+                                    Me.Number25 = info0.Item(CallerVerifier.GetString2(-1143027910))
+                                    Me.Flag32 = info0.Item(CallerVerifier.GetString2(-1144230262))
+                                    MsItemSec = info0.Item(CallerVerifier.GetString2(-1144296947))
+                                    MsWeight = info0.Item(CallerVerifier.GetString2(-1143020938))
+                                    MsPriceN = info0.Item(CallerVerifier.GetString2(-1143027133))
+                                    MsPriceD = info0.Item(CallerVerifier.GetString2(-1143027105))
+                                    MsItemType = info0.Item(CallerVerifier.GetString2(-1143027786))
+                                    MsJwt = info0.Item(CallerVerifier.GetString2(-1143027816))
+                                    MsPriceK = info0.Item(CallerVerifier.GetString2(-1143027865))
+                                    price = info0.Item(CallerVerifier.GetString2(-1143027891))
+                                    Me.Amount02 = info0.Item(CallerVerifier.GetString2(-1143027874))
+                                    Me.Number21 = info0.Item(CallerVerifier.GetString2(-1143021028))
+                                    Me.Amount06 = info0.Item(CallerVerifier.GetString2(-1143027750))
+                                    If info0.Item(CallerVerifier.GetString2(-1143027958)) = 0 Then
+                                        Me.Number19 = 0
+                                    Else
+                                        Me.Number19 = Integer.Parse(info0.Item(CallerVerifier.GetString2(-1143027958)))
+                                    End If
                                 End If
-                            End If
-                            info0.Close()
-                            info0 = Nothing
+                            Finally
+                                info0.Close()
+                                info0 = Nothing
+                            End Try
                         End If
 
                         ' Text28 is looked up only for a positive Number25. It is written to the
@@ -158,6 +167,7 @@ Partial Public NotInheritable Class RecordEditForm5
                         ' Text21. The item's own name and code are the fallbacks.
                         If Me.Flag23 Then
                             sql2 = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144295986) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144126548), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143027144) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144233979), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142783357) & Me.Text21 & CallerVerifier.GetString2(-1144101318)
+                            Me.Number13 = 0
                             If DataAccess.IsDirty Then
                                 Dim info1 As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sql2, True)
                                 If info1.HasRows Then
@@ -264,6 +274,8 @@ Partial Public NotInheritable Class RecordEditForm5
                             Else
                                 sql2 = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144295986) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144126548), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143027144) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144233979), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142783473) & tmpx0.ToString & CallerVerifier.GetString2(-1144100262)
 
+                                Me.Text25 = String.Empty
+                                Me.Number13 = 0
                                 If DataAccess.IsDirty Then
                                     Dim info2 As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sql2, True)
                                     If info2.HasRows Then
