@@ -158,7 +158,7 @@ Partial Public NotInheritable Class RecordEditForm5
                         End Try
                         CType(CType(ar.Properties, DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEditBase).View, DevExpress.XtraGrid.Views.Base.ColumnView).ActiveFilterString = ActiveStr
                         CType(CType(ar.Properties, DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEditBase).View, DevExpress.XtraGrid.Views.Base.ColumnView).ActiveFilterEnabled = True
-                        CType(CType(ar.Properties, DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEditBase).View, DevExpress.XtraGrid.Views.Base.ColumnView).ApplyFindFilter(ActiveStr)
+                        CType(CType(ar.Properties, DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEditBase).View, DevExpress.XtraGrid.Views.Base.ColumnView).ApplyFindFilter(String.Empty)
                     Else
                         CType(CType(ar.Properties, DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEditBase).View, DevExpress.XtraGrid.Views.Base.ColumnView).ActiveFilterString = String.Empty
                         CType(CType(ar.Properties, DevExpress.XtraEditors.Repository.RepositoryItemGridLookUpEditBase).View, DevExpress.XtraGrid.Views.Base.ColumnView).ActiveFilterEnabled = False
