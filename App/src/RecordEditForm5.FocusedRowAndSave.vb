@@ -146,7 +146,7 @@ Partial Public NotInheritable Class RecordEditForm5
             End If
 
             Dim NoviKod As Integer = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1142781681) & CategoryLookUp2.EditValue.ToString & CallerVerifier.GetString2(-1144100262))
-            If uso = 0 Then
+            If NoviKod = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142781245)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
@@ -244,7 +244,8 @@ Partial Public NotInheritable Class RecordEditForm5
         Try
             _isDirty = True
             If GridHelper.ValidateLookUpEdit(RegionLookUp, String.Empty, False, False) Then
-                If Convert.ToDecimal(EmailTextEdit.Text) = 0 Then ApplyRoundingToEdit(Nothing, Nothing)
+                Dim emailValue As Decimal = 0
+                If Not Decimal.TryParse(EmailTextEdit.Text, emailValue) OrElse emailValue = 0 Then ApplyRoundingToEdit(Nothing, Nothing)
                 UpdateButtonEnabled(RegionLookUp, BrowseButton)
             Else
                 BrowseButton.Enabled = False
