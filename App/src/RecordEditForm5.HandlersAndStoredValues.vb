@@ -253,7 +253,8 @@ Partial Public NotInheritable Class RecordEditForm5
                 FormLauncher.OpenGridDetail(Me, CType(Me.grid_Kalemler_View.GetRowCellValue(Me.grid_Kalemler_View.FocusedRowHandle, Me.grid_Kalemler_View.Columns("MalzemeTalebiKalemi_rID")), Integer), Nothing, String.Empty, Nothing, True, Nothing, False, False, True)
 
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("işlem gerçekleştirilemedi." & ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -273,7 +274,8 @@ Partial Public NotInheritable Class RecordEditForm5
 
                 End If
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert("işlem gerçekleştirilemedi." & ex.Message.ToString, 10000)
         End Try
     End Sub
 
