@@ -331,9 +331,10 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Sub SelectAllRows(sender As Object, e As EventArgs)
         Try
             For i As Integer = 0 To MainGridView.DataRowCount - 1
-                ' Only rows whose column value equals 0 are recalculated. An exception stops the
-                ' loop at that row and suppresses the alert without any message.
-                If MainGridView.GetRowCellValue(i, MainGridView.Columns(CallerVerifier.GetString2(-1144212035))) = 0 And Not MainGridView.IsGroupRow(i) Then CalculateRow(i)
+                ' Only rows whose column value is empty or equals 0 are recalculated. An exception
+                ' stops the loop at that row and suppresses the alert without any message.
+                Dim cellValue As Object = MainGridView.GetRowCellValue(i, MainGridView.Columns(CallerVerifier.GetString2(-1144212035)))
+                If (AppHelper.IsNullOrEmptyValue(cellValue) OrElse cellValue = 0) And Not MainGridView.IsGroupRow(i) Then CalculateRow(i)
             Next
             GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144010461)), 5000)
         Catch
@@ -366,8 +367,8 @@ Partial Public NotInheritable Class RecordEditForm5
                     ' to correct.
                     FilterTextEdit.Text = String.Empty
                 End If
-            Catch
-
+            Catch ex As Exception
+                DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
     End Sub
@@ -427,12 +428,13 @@ Partial Public NotInheritable Class RecordEditForm5
                 Exit Sub
             End If
 
-            Dim ids() As String = idList.Split(","c)
-            For index = 0 To ids.Length - 1
-                ' Each row receives CDec of the raw text, not the value tested above. A
-                ' non-numeric or empty id, as in "4,,7", throws partway through: rows already
-                ' appended remain, while _isDirty and the totals are not updated.
-                AppendRow(CInt(ids(index)), CDec(amountText), -1D)
+            Dim ids() As String = idList.Split(New Char() {","c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim rowIds() As Integer = Array.ConvertAll(ids, Function(s) CInt(s))
+            For index = 0 To rowIds.Length - 1
+                ' Each row receives CDec of the raw text, not the value tested above. Empty ids
+                ' are skipped, and every id is converted before the first row is appended, so a
+                ' non-numeric id appends no rows.
+                AppendRow(rowIds(index), CDec(amountText), -1D)
             Next
 
             ' The record is marked changed only after every id has been appended.
