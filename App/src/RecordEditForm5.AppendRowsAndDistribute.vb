@@ -224,7 +224,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     If Not AppHelper.IsNullOrEmptyValue(ViewChiTiet.GetRowCellValue(i, ViewChiTiet.Columns("id_vt"))) And Not ViewChiTiet.IsGroupRow(i) Then
                         Dim _id_vt As Int32 = CInt(ViewChiTiet.GetRowCellValue(i, ViewChiTiet.Columns("id_vt")))
 
-                        ' Any exception ends the method with no message; rows already written keep
+                        ' Any exception ends the method with a message; rows already written keep
                         ' their new values.
                         ViewChiTiet.SetRowCellValue(i, ViewChiTiet.Columns(CallerVerifier.GetString2(-1144125052)), QuerySourcePrice(CInt(_id_vt.ToString)))
 
@@ -233,6 +233,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Dữ liệu đã được cập nhật!"), 5000)
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
