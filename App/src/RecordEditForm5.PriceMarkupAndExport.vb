@@ -162,7 +162,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 Dim factor As Decimal = DataAccess2.ExecuteScalarDecimal(sSqlFactorPrefix + DataAccess.BuildQualifiedPath(sDatabaseName, sFactorTable) + sSqlFactorWhere & CInt(GridViewOrder.GetRowCellValue(GridViewOrder.FocusedRowHandle, GridViewOrder.Columns(fProduct_Code))))
                 baseCost = unitPrice * factor
                 ' Stops before the division below when the unit price is zero.
-                If unitPrice = 0 Or (1 - inRate) = 0 Then
+                If unitPrice = 0 Or (1 - inRate / 100) = 0 Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(sKeyPriceZeroValue), TranslationModule.Translate(sMessageTitle), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return
                 Else
@@ -281,10 +281,10 @@ Partial Public NotInheritable Class RecordEditForm5
             Else
                 DataAccess.ControlTypeName = ("SELECT * FROM admin_tblProducts WHERE id IN(" & codeList & ")")
                 Dim productsTable As DataTable = DataAccess2.FillDataTable(DataAccess.ControlTypeName, "dt_tblProducts")
-                productsTable.PrimaryKey = New DataColumn() {productsTable.Columns(fKeyField)}
                 If (productsTable Is Nothing) Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(sKeyProductsNotFound), TranslationModule.Translate(sMessageTitle), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Else
+                    productsTable.PrimaryKey = New DataColumn() {productsTable.Columns(fKeyField)}
                     Dim fileName As String = AppHelper.ShowSaveFileDialog("eposeconnector.txt", Me.BuildExportFileName(1))
                     If (fileName.Length <> 0) Then
                         ' Characters outside code page 1252 are written as '?' by the default
