@@ -128,7 +128,8 @@ Partial Public NotInheritable Class RecordEditForm5
                 FormLauncher.OpenGridChildForm(Me, DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName), Nothing, String.Empty, Nothing, False, Nothing, Nothing)
 
             End If
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub OpenNewDetailWindow(ByVal sender As System.Object, ByVal e As System.EventArgs)
