@@ -23,10 +23,11 @@ Partial Public NotInheritable Class RecordEditForm5
                     MainGridView.SetRowCellValue(rowIndex, MainGridView.Columns(CallerVerifier.GetString2(-1144212035)), MainGridView.GetRowCellValue(rowIndex, MainGridView.Columns(CallerVerifier.GetString2(-1144212035))))
                 End If
             Next
-            ' The confirmation appears only if the loop finishes. Any exception is swallowed with
-            ' no message.
+            ' The confirmation appears only if the loop finishes. Any exception is reported in a
+            ' timed alert.
             GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144010461)), 5000)
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     ''' <summary>
@@ -68,11 +69,11 @@ Partial Public NotInheritable Class RecordEditForm5
             End If
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142724533) + codeList + CallerVerifier.GetString2(-1144100262)
             Dim table As DataTable = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144355573))
-            table.PrimaryKey = New DataColumn() {table.Columns(CallerVerifier.GetString2(-1144101327))}
             If table Is Nothing Then
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1142724606), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
+            table.PrimaryKey = New DataColumn() {table.Columns(CallerVerifier.GetString2(-1144101327))}
             Dim s As String
             Dim TuDong As Integer = 0
             MainGridView.ClearSelection()
@@ -123,7 +124,8 @@ Partial Public NotInheritable Class RecordEditForm5
             Dim frm As New RecordGridForm37(CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1142724303), CStr(selectedValue), CallerVerifier.GetString2(-1144004860), True, True, True, LookupEditor01, Nothing)
             AddOwnedForm(frm)
             frm.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub RefreshAll(sender As Object, e As EventArgs)
@@ -238,7 +240,7 @@ Partial Public NotInheritable Class RecordEditForm5
             Dim view As GridView = MainGridView
             view.GridControl.Focus()
             Dim rowHandle As Integer = view.FocusedRowHandle
-            If rowHandle >= (view.DataRowCount - 1) Then Exit Sub
+            If rowHandle < 0 OrElse rowHandle >= (view.DataRowCount - 1) Then Exit Sub
             Dim drCurr As DataRow = view.GetDataRow(rowHandle)
             Dim drPrev As DataRow = view.GetDataRow(rowHandle + 1)
             ' This uses the same dependent-record guard as MoveRowUp, applied to both rows.
@@ -284,7 +286,8 @@ Partial Public NotInheritable Class RecordEditForm5
             Dim dm As New MainForm(CStr(_selectedId), True)
             AddOwnedForm(dm)
             dm.Show()
-        Catch
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub OpenEditForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -464,6 +467,8 @@ Partial Public NotInheritable Class RecordEditForm5
             RecalculateMargin()
             GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144010461)), 5000)
         Catch ex As Exception
+            If reader IsNot Nothing Then reader.Close()
+            If oleReader IsNot Nothing Then oleReader.Close()
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143075873) + ex.Message.ToString, 10000)
         End Try
     End Sub
@@ -476,7 +481,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
     ''' <summary>
     ''' Each qualifying row runs its own scalar query, so the cost grows with the row count. If an
-    ''' error occurs, rows already updated keep their new values, no message is shown, and the
+    ''' error occurs, rows already updated keep their new values, an alert is shown, and the
     ''' confirmation is skipped.
     ''' </summary>
     Private Sub GenerateRowCodes()
@@ -489,6 +494,7 @@ Partial Public NotInheritable Class RecordEditForm5
             Next
             GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144010461)), 5000)
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub GenerateRowCodesHandler(sender As Object, e As EventArgs)
