@@ -103,6 +103,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 ' message and returns False.
                 If newId > 0 Then
                     _selectedId = newId
+                    _isNewRecord2 = False
                     IdTextEdit.Text = newId.ToString()
                     Amount07 = CDec(RemarkTextEdit.EditValue)
                     Amount08 = CDec(SearchTextEdit2.EditValue)
@@ -121,15 +122,11 @@ Partial Public NotInheritable Class RecordEditForm5
                         ' When the setting is missing, the default False is compared with 1 and
                         ' fails, so SettleSaleBatch runs.
                         If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143046848), False) = 1 Then
-                            SalesPoster.SettleSaleBatchFromRows(newId, _isNewRecord2, CInt(CategoryLookUp2.EditValue), Numbers2, Numbers3)
+                            SalesPoster.SettleSaleBatchFromRows(newId, True, CInt(CategoryLookUp2.EditValue), Numbers2, Numbers3)
                         Else
-                            SalesPoster.SettleSaleBatch(newId, _isNewRecord2, CInt(CategoryLookUp2.EditValue), Numbers2, Numbers3)
+                            SalesPoster.SettleSaleBatch(newId, True, CInt(CategoryLookUp2.EditValue), Numbers2, Numbers3)
                         End If
                     End If
-                    ' This is cleared only after settlement, because SettleSaleBatch and
-                    ' SettleSaleBatchFromRows must still receive True for a new record. A second
-                    ' save on this form takes the update branch.
-                    _isNewRecord2 = False
                     ApplyGridFilter()
                     RenderTitleTag(False)
                     FifthBarButton.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144025067))
@@ -306,14 +303,16 @@ Partial Public NotInheritable Class RecordEditForm5
                     Flag29 = True
                 Else
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251170)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+                    Return False
                 End If
-                ' True is returned whether or not the batch at RunScriptsWithProgressAndSql
-                ' succeeded. On failure the user only sees the message above.
+                ' True is returned only when the batch at RunScriptsWithProgressAndSql
+                ' succeeded. On failure the user sees the message above and False is returned.
                 Return True
             End If
         Catch FailedError As Exception
             ' Any exception, including one from BindGrid or a cast after a successful insert, ends
-            ' here. The caller only gets False and no message is shown.
+            ' here. Its message is shown and the caller gets False.
+            XtraMessageBox.Show(FailedError.Message, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Return False
         End Try
     End Function
