@@ -128,20 +128,26 @@ Partial Public NotInheritable Class RecordEditForm5
 
                 If DataAccess.IsDirty Then
                     Dim SqlReader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, _query, True)
-                    If SqlReader.HasRows Then
-                        SqlReader.Read()
-                        ResolvedName = SqlReader(CallerVerifier.GetString2(-1144110634))
-                        Dim SecondaryValue As String = SqlReader(CallerVerifier.GetString2(-1143419659))
-                    End If
-                    SqlReader.Close() : SqlReader = Nothing
+                    Try
+                        If SqlReader.HasRows Then
+                            SqlReader.Read()
+                            ResolvedName = SqlReader(CallerVerifier.GetString2(-1144110634))
+                            Dim SecondaryValue As String = SqlReader(CallerVerifier.GetString2(-1143419659))
+                        End If
+                    Finally
+                        SqlReader.Close() : SqlReader = Nothing
+                    End Try
                 Else
                     Dim OleReader As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _query, True)
-                    If OleReader.HasRows Then
-                        OleReader.Read()
-                        ResolvedName = OleReader(CallerVerifier.GetString2(-1144110634))
-                        Dim SecondaryValue As String = OleReader(CallerVerifier.GetString2(-1143419659))
-                    End If
-                    OleReader.Close() : OleReader = Nothing
+                    Try
+                        If OleReader.HasRows Then
+                            OleReader.Read()
+                            ResolvedName = OleReader(CallerVerifier.GetString2(-1144110634))
+                            Dim SecondaryValue As String = OleReader(CallerVerifier.GetString2(-1143419659))
+                        End If
+                    Finally
+                        OleReader.Close() : OleReader = Nothing
+                    End Try
                 End If
             Catch Failure As Exception
                 GridHelper.ShowTimedAlert($"Error no controlado al cargar el nombre " + Failure.Message.ToString, 10000)
@@ -211,6 +217,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 End If
             End If
         Catch ValidationError As Exception
+            GridHelper.ShowTimedAlert($"Error no controlado al traspasar el cliente " + ValidationError.Message.ToString, 10000)
         End Try
     End Sub
 End Class
