@@ -111,6 +111,8 @@ Partial Public Class RecordEditForm5
 
 
         Catch ex As Exception
+            If sqlReader IsNot Nothing Then sqlReader.Close() : sqlReader = Nothing
+            If oleReader IsNot Nothing Then oleReader.Close() : oleReader = Nothing
             XtraMessageBox.Show(CallerVerifier.GetString2(-1142756175) & ex.Message.ToString, TranslationModule.Translate("Erori"),
                                 MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return String.Empty
@@ -154,7 +156,7 @@ Partial Public Class RecordEditForm5
                     row.BeginEdit()
 
                     'Se completeaza datatable-ul.
-                    row(CallerVerifier.GetString2(-1144312971)) = newActivityId
+                    row(CallerVerifier.GetString2(-1144312971)) = selectedActivityId
 
                     'Se termina editarea datatable-ului.
                     row.EndEdit()
@@ -348,6 +350,9 @@ Partial Public Class RecordEditForm5
 
 
         Catch ex As Exception
+
+            If sqlReader IsNot Nothing Then sqlReader.Close() : sqlReader = Nothing
+            If oleReader IsNot Nothing Then oleReader.Close() : oleReader = Nothing
 
             'Se afiseaza eroarea.
             XtraMessageBox.Show(
