@@ -75,7 +75,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 MainGrid.RepositoryItems.Add(RepoTextEdit4)
                 MainGridView.Columns("CariKod_ABCD").ColumnEdit = RepoTextEdit4
                 MainGridView.Columns("Fiyat_Girisi").ColumnEdit = RepoTextEdit2
-                MainGridView.Columns("KayitTarihi").ColumnEdit = RepoTextEdit4
+                MainGridView.Columns("KayitTarihi").ColumnEdit = RepoTextEdit2
 
                 ' Kilometre_Kodu is touched only when WarehouseCode is non-empty. ApplyGridLayout
                 ' uses the same test.
