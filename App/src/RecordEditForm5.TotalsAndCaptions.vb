@@ -229,8 +229,8 @@ Partial Public NotInheritable Class RecordEditForm5
     End Sub
 
     Private Sub ClearInputs()
-        ' An exception at any step skips every reset after it, including the grid and detail-table
-        ' clearing.
+        ' An exception at any step skips the field resets after it; the dirty flag, grid and
+        ' detail-table clearing still run in the Finally block.
         Try
             HeaderTextEdit.Text = String.Empty
             StartDateEdit.Text = String.Empty
@@ -280,13 +280,18 @@ Partial Public NotInheritable Class RecordEditForm5
             LoggingCheck.Checked = False
             ActiveCheckEdit.Checked = False
             ClearTextFields()
-            ' Reset after the field changes above, so the new entry starts unmodified.
-            _isDirty = False
-            BindGrid(False)
-            MainGrid.DataSource = Nothing
-            TableLoader.DetailTable.Rows.Clear()
         Catch
 
+        Finally
+            ' Reset after the field changes above, so the new entry starts unmodified.
+            _isDirty = False
+            Try
+                BindGrid(False)
+                MainGrid.DataSource = Nothing
+                TableLoader.DetailTable.Rows.Clear()
+            Catch
+
+            End Try
         End Try
     End Sub
 
