@@ -162,7 +162,7 @@ Partial Public NotInheritable Class RecordEditForm5
             If Items12(33).Length > 0 Then HeightTextEdit.EditValue = Items12(33)
             If Items12(34).Length > 0 Then WeightTextEdit.EditValue = Items12(34)
             If Items12(35).Length > 0 Then VolumeTextEdit.EditValue = Items12(35)
-            If Items12(36).Length > 0 Then CommentMemoEdit.EditValue = String.Empty
+            If Items12(36).Length > 0 Then CommentMemoEdit.EditValue = Items12(36)
             If Items12(37).Length > 0 Then ObservationTextEdit.EditValue = Items12(37)
             If Items12(38).Length > 0 Then DueDateEdit.Text = Items12(38)
             If Items12(39).Length > 0 Then BillingLookUp.EditValue = Convert.ToInt32(Items12(39))
@@ -281,11 +281,11 @@ Partial Public NotInheritable Class RecordEditForm5
             MainGrid.BeginUpdate()
             For rowHandle As Integer = 0 To MainGridView.DataRowCount - 1
                 MainGridView.FocusedRowHandle = rowHandle
-                ' Only rows with a quantity and a zero price are priced, so prices already present
-                ' are never overwritten here.
+                ' Only rows with a quantity and a zero or empty price are priced, so prices already
+                ' present are never overwritten here.
                 If MainGridView.GetRowCellValue(rowHandle, MainGridView.Columns("DbrCantidad")) IsNot DBNull.Value Then
                     If MainGridView.GetRowCellValue(rowHandle, MainGridView.Columns("DbrCantidad")).ToString.Length > 0 Then
-                        If MainGridView.GetRowCellValue(rowHandle, MainGridView.Columns("PrArPrecio2")) = 0 Then
+                        If AppHelper.IsNullOrEmptyValue(MainGridView.GetRowCellValue(rowHandle, MainGridView.Columns("PrArPrecio2"))) OrElse MainGridView.GetRowCellValue(rowHandle, MainGridView.Columns("PrArPrecio2")) = 0 Then
                             CalculateRow(rowHandle)
                         End If
                     End If
