@@ -155,8 +155,9 @@ Partial Public NotInheritable Class RecordEditForm5
                 End If
             End If
             Return False
-        Catch
-            Return False
+        Catch ex As Exception
+            XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return True
         End Try
     End Function
     Private Sub OnCloseItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
