@@ -80,6 +80,11 @@ Public NotInheritable Class RecordEditForm6
                 lockedMarker = 0
                 savedType = 0
                 savedStatus = 0
+                GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
+                Me.Close()
+                Return
+            Finally
+                If entryReader IsNot Nothing Then entryReader.Close()
             End Try
 
             If lockedMarker > 0 Then
@@ -103,6 +108,8 @@ Public NotInheritable Class RecordEditForm6
             Catch ex As Exception
                 defaultDocCode = String.Empty
                 defaultDocNumber = 0
+            Finally
+                If entryReader IsNot Nothing Then entryReader.Close()
             End Try
 
             If firstEntryId = 0 Then
@@ -131,6 +138,8 @@ Public NotInheritable Class RecordEditForm6
                     firstLinkedId = 0
                     firstDocCode = CStr(0)
                     firstDocNumber = 0
+                Finally
+                    If entryReader IsNot Nothing Then entryReader.Close()
                 End Try
                 If firstLinkedId = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143408291)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -150,6 +159,8 @@ Public NotInheritable Class RecordEditForm6
                     secondLinkedId = 0
                     secondDocCode = CStr(0)
                     secondDocNumber = 0
+                Finally
+                    If entryReader IsNot Nothing Then entryReader.Close()
                 End Try
                 If secondLinkedId = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143407938)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -214,8 +225,8 @@ Public NotInheritable Class RecordEditForm6
 
                 sqlText = CallerVerifier.GetString2(-1143406937) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143406995) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355419), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143406677) & filterText & CallerVerifier.GetString2(-1144100262)
                 itemTable = DataAccess.FillDataTable(sqlText, CallerVerifier.GetString2(-1143406721), DataAccess.Connection)
-                itemTable.PrimaryKey = New DataColumn() {itemTable.Columns(CallerVerifier.GetString2(-1144212385))}
                 If itemTable IsNot Nothing Then
+                    itemTable.PrimaryKey = New DataColumn() {itemTable.Columns(CallerVerifier.GetString2(-1144212385))}
                     If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407569), String.Empty) <> String.Empty Then
                         firstRowData = itemTable.Rows.Find(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407569), String.Empty))
                         itemName = SqlClauseBuilder.FindRowValue(itemTable, CallerVerifier.GetString2(-1144123753), CInt(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407569), String.Empty)))
@@ -270,7 +281,7 @@ Public NotInheritable Class RecordEditForm6
                 For Each entryRow As DataRow In existingRows.Rows
                     sqlText = CallerVerifier.GetString2(-1143406937) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143406995) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355419), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143422526) & entryRow(CallerVerifier.GetString2(-1144315611)) & CallerVerifier.GetString2(-1144100262)
                     itemTable = DataAccess.FillDataTable(sqlText, CallerVerifier.GetString2(-1143406721), DataAccess.Connection)
-                    FillRowFromEntry(rowIndex, entryRow, itemTable.Rows(0))
+                    FillRowFromEntry(rowIndex, entryRow, If(itemTable IsNot Nothing AndAlso itemTable.Rows.Count > 0, itemTable.Rows(0), Nothing))
                     rowIndex += 1
                 Next
 
@@ -295,8 +306,8 @@ Public NotInheritable Class RecordEditForm6
 
                     sqlText = CallerVerifier.GetString2(-1143406937) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143422622) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355419), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143406677) & filterText & CallerVerifier.GetString2(-1144100262)
                     itemTable = DataAccess.FillDataTable(sqlText, CallerVerifier.GetString2(-1143406721), DataAccess.Connection)
-                    itemTable.PrimaryKey = New DataColumn() {itemTable.Columns(CallerVerifier.GetString2(-1144212385))}
                     If itemTable IsNot Nothing Then
+                        itemTable.PrimaryKey = New DataColumn() {itemTable.Columns(CallerVerifier.GetString2(-1144212385))}
                         If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407569), String.Empty) <> String.Empty Then
                             If Not affectedItemIds.Contains(CInt(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407569), String.Empty))) Then
                                 foundRow = itemTable.Rows.Find(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143407569), String.Empty))
@@ -358,6 +369,7 @@ Public NotInheritable Class RecordEditForm6
                 ThirdRowNameEdit.ForeColor = Color.Blue
             End If
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
         End Try
     End Sub
 
@@ -477,6 +489,7 @@ Public NotInheritable Class RecordEditForm6
             Dim sqlCmd As SqlCommand = New SqlCommand()
             If sqlConn.State = ConnectionState.Closed Then sqlConn.Open()
             Dim sqlTrans As SqlTransaction = sqlConn.BeginTransaction()
+            Dim committed As Boolean = False
             sqlCmd.Connection = sqlConn
             sqlCmd.Transaction = sqlTrans
 
@@ -772,6 +785,7 @@ Public NotInheritable Class RecordEditForm6
                 End If
 
                 sqlTrans.Commit()
+                committed = True
 
                 filterText = AppHelper.BuildInClauseFromIntegers(affectedAccountIds, CallerVerifier.GetString2(-1144475816))
                 SalesReports.SendTextMessage(filterText, True, True)
@@ -788,6 +802,10 @@ Public NotInheritable Class RecordEditForm6
                 Return True
 
             Catch ex As Exception
+                If committed Then
+                    GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
+                    Return True
+                End If
                 sqlTrans.Rollback()
                 XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Return False
@@ -861,16 +879,19 @@ Public NotInheritable Class RecordEditForm6
             sqlText = CallerVerifier.GetString2(-1144294668) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294771), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144294767) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294815), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294840) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294830), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294854) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294430), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294453) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294436), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294468) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294538), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294569) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294596), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294628) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294145), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294182) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294233), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143420315) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294348), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294382) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144293893), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143420326) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489844), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489835) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489863), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489905) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489890), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489928) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489972), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489489) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489476), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489517) & firstAccountId.ToString() & CallerVerifier.GetString2(-1144100262)
             Dim accountReader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
             If accountReader.HasRows Then
-                accountReader.Read()
                 Try
+                    accountReader.Read()
                     firstAccountName = CStr(accountReader(CallerVerifier.GetString2(-1144102463)))
                     firstAccountRefId = CInt(accountReader(CallerVerifier.GetString2(-1144354951)))
                 Catch ex As Exception
+                    firstAccountName = String.Empty
+                    firstAccountRefId = 0
                     GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144293771)), 10000)
                 End Try
             Else
                 firstAccountName = String.Empty
                 firstAccountRefId = 0
+                accountReader.Close()
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Return
             End If
@@ -905,16 +926,19 @@ Public NotInheritable Class RecordEditForm6
             sqlText = CallerVerifier.GetString2(-1144294668) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294771), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144294767) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294815), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294840) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294830), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294854) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294430), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294453) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294436), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294468) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294538), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294569) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294596), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294628) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294145), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294182) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294233), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143420315) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144294348), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144294382) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144293893), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143420326) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489844), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489835) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489863), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489905) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489890), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489928) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489972), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489489) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144489476), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144489517) & secondAccountId.ToString() & CallerVerifier.GetString2(-1144100262)
             Dim accountReader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
             If accountReader.HasRows Then
-                accountReader.Read()
                 Try
+                    accountReader.Read()
                     secondAccountName = CStr(accountReader(CallerVerifier.GetString2(-1144102463)))
                     secondAccountRefId = Convert.ToInt32(accountReader(CallerVerifier.GetString2(-1144354951)))
                 Catch ex As Exception
+                    secondAccountName = String.Empty
+                    secondAccountRefId = 0
                     GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144293771)), 10000)
                 End Try
             Else
                 secondAccountName = String.Empty
                 secondAccountRefId = 0
+                accountReader.Close()
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144293402)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Return
             End If
