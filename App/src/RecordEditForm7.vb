@@ -59,6 +59,7 @@ Public NotInheritable Class RecordEditForm7
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Akses tidak diijinkan!"), TranslationModule.Translate("Informasi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' Both loading and saving use keyColumn, so it must be set before either runs.
@@ -103,10 +104,10 @@ Public NotInheritable Class RecordEditForm7
 
     Private Sub langSetFormMenu()
         Try
-            ' The query is kept in Tag and passed as text to the lookup binder. "root" is the
-            ' value member, matching keyColumn.
+            ' The query is kept in Tag and passed as text to the lookup binder. "id" is the
+            ' value member.
             CategoryLookUp.Tag = "select cuk.id, cuk.reference, cuk.name from guest cuk" & TranslationModule.Translate(vbNewLine & "and cuk.company_owner_id %owner_id") & vbNewLine & TranslationModule.Translate("and cuk.active %true") & vbNewLine & TranslationModule.Translate("and cuk.mature = true") & vbNewLine
-            GridHelper.BindLookUpFromFile(CategoryLookUp, CStr(CategoryLookUp.Tag), "root", "name", String.Empty, False, 12)
+            GridHelper.BindLookUpFromFile(CategoryLookUp, CStr(CategoryLookUp.Tag), "id", "name", String.Empty, False, 12)
 
             ' All three printer combos are filled from the same list.
             GridHelper.FillComboBoxItems(StageCombo, AppHelper.GetPrinterNamesWithExtras(True, False), True, 12, False)
@@ -228,7 +229,7 @@ Public NotInheritable Class RecordEditForm7
 
     ''' <summary>
     ''' SaveButton stays disabled while saving so a second click cannot start another insert or
-    ''' update. The Finally block turns it back on after every early Exit Sub and every swallowed
+    ''' update. The Finally block turns it back on after every early Exit Sub and every
     ''' error.
     ''' </summary>
     Private Sub SimpanData(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveButton.ItemClick
@@ -274,6 +275,7 @@ Public NotInheritable Class RecordEditForm7
             End If
 
         Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveButton.Enabled = True
         End Try
