@@ -98,7 +98,12 @@ Public NotInheritable Partial Class RecordEditForm8
                     grdView.CloseEditor()
                     ' A Yes answer saves without refreshing. Cancel keeps the form open, and No
                     ' closes it and discards changes.
-                    If grdView.UpdateCurrentRow() Then SaveData(False) Else e.Cancel = True
+                    If grdView.UpdateCurrentRow() Then
+                        SaveData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(grdView, deletedKeys) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 Case DialogResult.Cancel
                     e.Cancel = True
             End Select
@@ -151,6 +156,7 @@ Public NotInheritable Partial Class RecordEditForm8
                 If columnLists.Fields Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Me.Close()
+                    Exit Sub
                 End If
 
                 GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144246835), columnLists)
