@@ -197,7 +197,7 @@ Partial Class RecordEditForm9
         Me.AmountEdit.Properties.Appearance.Options.UseTextOptions = True
         Me.AmountEdit.Properties.Appearance.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
         Me.AmountEdit.Properties.Mask.EditMask = "(\d+(\.\d{0,2})?)?"
-        Me.AmountEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
+        Me.AmountEdit.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.AmountEdit.Properties.Mask.UseMaskAsDisplayFormat = True
         Me.AmountEdit.Size = New System.Drawing.Size(60, 20)
         Me.AmountEdit.TabIndex = 594
