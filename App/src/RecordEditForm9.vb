@@ -102,6 +102,7 @@ Public NotInheritable Class RecordEditForm9
 
             Try
                 sqlText = "select s_ruleunitcourse,s_rule from s_rule where s_id=" & sourceId.ToString
+                If reader IsNot Nothing Then reader.Close()
                 reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
                 If reader.HasRows = True Then
                     reader.Read()
@@ -134,7 +135,8 @@ Public NotInheritable Class RecordEditForm9
                 SecondTypeEdit_EditValueChanged(Nothing, Nothing)
 
                 Try
-                    sqlText = "select s_id,s_qty,s_detailmain from s_pf where p_id=" & firstParentId.ToString
+                    sqlText = "select s_id,s_qty,s_detailmain,s_ruleunitcourse,s_rule from s_pf where p_id=" & firstParentId.ToString
+                    If reader IsNot Nothing Then reader.Close()
                     reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
                     If reader.HasRows = True Then
                         reader.Read()
@@ -155,10 +157,12 @@ Public NotInheritable Class RecordEditForm9
                 If firstItemId = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate("ไม่พบข้อมูลพื้นที่หลักของชั้นหนังสือนี้"), TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Me.Close()
+                    Exit Sub
                 End If
 
                 Try
-                    sqlText = "select s_id,s_qty,s_detailmain from s_pf where p_id=" & secondParentId.ToString
+                    sqlText = "select s_id,s_qty,s_detailmain,s_ruleunitcourse,s_rule from s_pf where p_id=" & secondParentId.ToString
+                    If reader IsNot Nothing Then reader.Close()
                     reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
                     If reader.HasRows = True Then
                         reader.Read()
@@ -175,12 +179,14 @@ Public NotInheritable Class RecordEditForm9
                 If secondItemId = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate("ไม่พบข้อมูลพื้นที่ย่อยของชั้นหนังสือนี้"), TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Me.Close()
+                    Exit Sub
                 End If
 
                 Try
                     ' ownerId selects the rule row used for posting in LoadLookUps. A value of 0
                     ' stops the form with a warning.
                     sqlText = "select p_id,u_id from s_pic where s_id=" & firstParentId.ToString
+                    If reader IsNot Nothing Then reader.Close()
                     reader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, True)
                     If reader.HasRows = True Then
                         reader.Read()
@@ -193,6 +199,7 @@ Public NotInheritable Class RecordEditForm9
                 If ownerId = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate("ไม่พบข้อมูลก็อปปี้ของชั้นหนังสือนี้"), TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Me.Close()
+                    Exit Sub
                 End If
             End If
 
@@ -204,6 +211,7 @@ Public NotInheritable Class RecordEditForm9
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
+            If reader IsNot Nothing Then reader.Close()
             ' Translation runs in Finally, so the form's texts are translated even when loading
             ' failed.
             TranslationModule.TranslateForm(Me, Nothing, Nothing)
@@ -400,6 +408,7 @@ Public NotInheritable Class RecordEditForm9
 
 
             Dim sql As SqlTransaction
+            Dim committed As Boolean = False
 
 
             If sqlcon.State = ConnectionState.Closed Then
@@ -478,7 +487,7 @@ Public NotInheritable Class RecordEditForm9
                 check2 = cmd.ExecuteScalar()
 
                 ' A lastRepairId of 0 is written as a NULL document number.
-                sqlquery = "select max(s_id) from s_repair where s_name=" & Me.FirstLookUp.EditValue.ToString & ""
+                sqlquery = "select isnull(max(s_id),0) from s_repair where s_name=" & Me.FirstLookUp.EditValue.ToString & ""
                 cmd.CommandText = sqlquery
                 lastRepairId = cmd.ExecuteScalar
 
@@ -559,13 +568,11 @@ Public NotInheritable Class RecordEditForm9
     & "," & IIf(Me.NotesMemo.Text.Length = 0, "null", "'" & AppHelper.EscapeQuotes(Me.NotesMemo.Text) & "'") _
     & ""
 
-                cmd.CommandText = sqlquery
-                cmd.ExecuteNonQuery()
+                cmd.CommandText = sqlquery & "; select scope_identity()"
 
-                ' The new history id is read back as the highest s_id in s_stockhistory on this
+                ' The new history id is read back as the identity created by this insert on this
                 ' same transaction. Every update that follows in this block is keyed on it, and a
                 ' result of 0 or less rolls back everything done so far.
-                cmd.CommandText = "select max(s_id) from s_stockhistory"
                 newhistorysum = cmd.ExecuteScalar()
 
                 If newhistorysum > 0 Then
@@ -661,7 +668,7 @@ Public NotInheritable Class RecordEditForm9
                 cmd.CommandText = sqlquery
                 check2 = cmd.ExecuteScalar()
 
-                sqlquery = "select max(s_id) from s_repair where s_name=" & Me.SecondLookUp.EditValue.ToString & ""
+                sqlquery = "select isnull(max(s_id),0) from s_repair where s_name=" & Me.SecondLookUp.EditValue.ToString & ""
                 cmd.CommandText = sqlquery
                 lastRepairId = cmd.ExecuteScalar
 
@@ -729,10 +736,8 @@ Public NotInheritable Class RecordEditForm9
     & "," & IIf(Me.NotesMemo.Text.Length = 0, "null", "'" & AppHelper.EscapeQuotes(Me.NotesMemo.Text) & "'") _
     & ""
 
-                cmd.CommandText = sqlquery
-                cmd.ExecuteNonQuery()
+                cmd.CommandText = sqlquery & "; select scope_identity()"
 
-                cmd.CommandText = "select max(s_id) from s_stockhistory"
                 newhistorysum2 = cmd.ExecuteScalar()
 
                 If newhistorysum2 > 0 Then
@@ -795,6 +800,7 @@ Public NotInheritable Class RecordEditForm9
                 ' Only the steps before Commit are undone together. The messages, log entries and
                 ' notices below run after the history and posting rows are already stored.
                 sql.Commit()
+                committed = True
                 miu = AppHelper.BuildInClauseFromIntegers(aid, ",")
 
                 SalesReports.SendTextMessage(miu, True, True)
@@ -822,9 +828,9 @@ Public NotInheritable Class RecordEditForm9
             Catch ex As Exception
                 ' Any failure inside the transaction rolls back every write. The connection is
                 ' closed in Finally on every path.
-                sql.Rollback()
+                If Not committed Then sql.Rollback()
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Return False
+                Return committed
             Finally
                 sqlcon.Close()
             End Try
@@ -926,6 +932,7 @@ Public NotInheritable Class RecordEditForm9
                 ' for a rule id of 0 before inserting any history.
                 firstRuleName = String.Empty
                 firstRuleId = 0
+                ruleReader.Close()
                 XtraMessageBox.Show(TranslationModule.Translate("ไม่พบกฎการคิดค่าบริการของพนักงานนี้"), TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return
             End If
@@ -990,6 +997,7 @@ Public NotInheritable Class RecordEditForm9
             Else
                 secondRuleName = String.Empty
                 secondRuleId = 0
+                ruleReader.Close()
                 XtraMessageBox.Show(TranslationModule.Translate("ไม่พบกฎการคิดค่าบริการของพนักงานนี้"), TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return
             End If
