@@ -80,6 +80,7 @@ Public NotInheritable Class RecordEditorForm11
                 RecordGridView.CloseEditor()
                 ' Passing False skips the reload, because the form is closing anyway.
                 If RecordGridView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
+                If GridHelper.HasPendingChangesOrDeletions(RecordGridView, Newtemp) Then e.Cancel = True
             ElseIf otved = DialogResult.Cancel Then
                 e.Cancel = True
             End If
@@ -149,6 +150,7 @@ Public NotInheritable Class RecordEditorForm11
             If ColumnInfo.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(msgRecordNotLoad), TranslationModule.Translate(msgWarning), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(balance_id_name, colDeleted, ColumnInfo)
