@@ -81,6 +81,7 @@ Public NotInheritable Class RecordEditorForm12
                     GridView.CloseEditor()
                     ' The reload is skipped because the form is about to close.
                     If GridView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(GridView, Me.deletedKeys) Then e.Cancel = True
 
                 ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
@@ -338,7 +339,7 @@ Public NotInheritable Class RecordEditorForm12
     Private Sub GridView_CellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView.CellValueChanged
         ' Only changes to these columns recalculate the row. arzO is read-only in the grid, so it
         ' changes here only when code sets it.
-        If e.Column.Name = "arzO" Or e.Column.Name = "arzY" Or e.Column.Name = "arzX" Or e.Column.Name = "byanKasht" Then
+        If e.Column.FieldName = "arzO" Or e.Column.FieldName = "arzY" Or e.Column.FieldName = "arzX" Or e.Column.FieldName = "byanKasht" Then
 
 
             CalculateRow(e.RowHandle)
