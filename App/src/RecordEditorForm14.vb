@@ -54,6 +54,7 @@ Partial Public NotInheritable Class RecordEditorForm14
                 If cTbl.Fields Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate("No se graba en base de datos."), TranslationModule.Translate("Atención"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                     Me.Close()
+                    Exit Sub
                 End If
                 cDef = "bat"
 
@@ -164,6 +165,8 @@ Partial Public NotInheritable Class RecordEditorForm14
                     ' The grid is rebound and focused only when the insert returns a key above
                     ' zero. Otherwise the grid is left as it was.
                     If intId > 0 Then
+                        lNew = False
+                        idTab = intId
                         DataAccess2.BindGridFromCode(gcGrid, cTitleView)
                         GridHelper.FocusRowByValue(gvGrid, CStr(intId), cKeyField)
                     End If
@@ -177,6 +180,7 @@ Partial Public NotInheritable Class RecordEditorForm14
                     GridHelper.FocusRowByValue(gvGrid, CStr(idTab), cKeyField)
                 End If
             Catch ex As System.Exception
+                XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Atención"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End Try
         Finally
             SaveItemButton.Enabled = True
