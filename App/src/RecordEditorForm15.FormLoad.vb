@@ -109,94 +109,96 @@ Partial Public NotInheritable Class RecordEditorForm15
       If DataAccess.IsDirty Then
         query = CallerVerifier.GetString2(-1143770630) & CStr(_recordId)
         Dim sqlReader As System.Data.SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, query, True)
-        If sqlReader.HasRows Then
-          sqlReader.Read()
-          NotesMemo().Text = CStr(sqlReader(CallerVerifier.GetString2(-1143770211)))
-          NameTextEdit().Text = CStr(sqlReader(CallerVerifier.GetString2(-1143770270)))
-          CodeTextEdit().Text = CStr(sqlReader(CallerVerifier.GetString2(-1143770254)))
-          ' A null column leaves the lookup's EditValue unchanged. The value is assigned even when
-          ' that selector was hidden and left unbound above.
-          If Not sqlReader(CallerVerifier.GetString2(-1144217318)) Is DBNull.Value Then LocationLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144217318))
-          If Not sqlReader(CallerVerifier.GetString2(-1144464422)) Is DBNull.Value Then GroupLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144464422))
-          If Not sqlReader(CallerVerifier.GetString2(-1144217255)) Is DBNull.Value Then StatusLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144217255))
-          If Not sqlReader(CallerVerifier.GetString2(-1144216835)) Is DBNull.Value Then ItemSearchLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144216835))
-          If Not sqlReader(CallerVerifier.GetString2(-1144216999)) Is DBNull.Value Then CustomerSearchLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144216999))
-          If Not sqlReader(CallerVerifier.GetString2(-1144217004)) Is DBNull.Value Then ProductSearchLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144217004))
-          If Not sqlReader(CallerVerifier.GetString2(-1144216597)) Is DBNull.Value Then CategoryLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144216597))
-          If Not sqlReader(CallerVerifier.GetString2(-1144227774)) Is DBNull.Value Then SupplierSearchLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144227774))
-          If Not sqlReader(CallerVerifier.GetString2(-1144216742)) Is DBNull.Value Then UnitLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144216742))
-          ' A null active flag always unchecks the box instead of leaving the designer value.
-          If Not sqlReader(CallerVerifier.GetString2(-1144217587)) Is DBNull.Value Then ActiveCheck().Checked = CBool(sqlReader(CallerVerifier.GetString2(-1144217587))) Else ActiveCheck().Checked = False
-          If Not sqlReader(CallerVerifier.GetString2(-1143770301)) Is DBNull.Value Then PendingCount = CInt(sqlReader(CallerVerifier.GetString2(-1143770301)))
-          ' One datetime column fills both a date editor and a time editor. A null value puts the
-          ' current moment in both.
-          If Not sqlReader(CallerVerifier.GetString2(-1144459128)) Is DBNull.Value Then
-            EndDateEdit().DateTime = CDate(sqlReader(CallerVerifier.GetString2(-1144459128)))
-            EndTimeEdit().Time = CDate(sqlReader(CallerVerifier.GetString2(-1144459128)))
-          Else
-            EndDateEdit().DateTime = Now
-            EndTimeEdit().Time = Now
-          End If
-          If Not sqlReader(CallerVerifier.GetString2(-1143770286)) Is DBNull.Value Then
-            StartDateEdit().DateTime = CDate(sqlReader(CallerVerifier.GetString2(-1143770286)))
-            StartTimeEdit().Time = CDate(sqlReader(CallerVerifier.GetString2(-1143770286)))
-          Else
-            StartDateEdit().DateTime = Now
-            StartTimeEdit().Time = Now
-          End If
-          If Not sqlReader(CallerVerifier.GetString2(-1144470140)) Is DBNull.Value Then
-            EndDateEdit.DateTime = CDate(sqlReader(CallerVerifier.GetString2(-1144470140)))
-            EndTimeEdit.Time = CDate(sqlReader(CallerVerifier.GetString2(-1144470140)))
-          Else
-            EndDateEdit.DateTime = Now
-            EndTimeEdit.Time = Now
-          End If
-        Else : GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143770324)), 10000) : End If
-        sqlReader.Close() : sqlReader = Nothing
+        Try
+          If sqlReader.HasRows Then
+            sqlReader.Read()
+            NotesMemo().Text = CStr(sqlReader(CallerVerifier.GetString2(-1143770211)))
+            NameTextEdit().Text = CStr(sqlReader(CallerVerifier.GetString2(-1143770270)))
+            CodeTextEdit().Text = CStr(sqlReader(CallerVerifier.GetString2(-1143770254)))
+            ' A null column leaves the lookup's EditValue unchanged. The value is assigned even when
+            ' that selector was hidden and left unbound above.
+            If Not sqlReader(CallerVerifier.GetString2(-1144217318)) Is DBNull.Value Then LocationLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144217318))
+            If Not sqlReader(CallerVerifier.GetString2(-1144464422)) Is DBNull.Value Then GroupLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144464422))
+            If Not sqlReader(CallerVerifier.GetString2(-1144217255)) Is DBNull.Value Then StatusLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144217255))
+            If Not sqlReader(CallerVerifier.GetString2(-1144216835)) Is DBNull.Value Then ItemSearchLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144216835))
+            If Not sqlReader(CallerVerifier.GetString2(-1144216999)) Is DBNull.Value Then CustomerSearchLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144216999))
+            If Not sqlReader(CallerVerifier.GetString2(-1144217004)) Is DBNull.Value Then ProductSearchLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144217004))
+            If Not sqlReader(CallerVerifier.GetString2(-1144216597)) Is DBNull.Value Then CategoryLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144216597))
+            If Not sqlReader(CallerVerifier.GetString2(-1144227774)) Is DBNull.Value Then SupplierSearchLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144227774))
+            If Not sqlReader(CallerVerifier.GetString2(-1144216742)) Is DBNull.Value Then UnitLookUp().EditValue = sqlReader(CallerVerifier.GetString2(-1144216742))
+            ' A null active flag always unchecks the box instead of leaving the designer value.
+            If Not sqlReader(CallerVerifier.GetString2(-1144217587)) Is DBNull.Value Then ActiveCheck().Checked = CBool(sqlReader(CallerVerifier.GetString2(-1144217587))) Else ActiveCheck().Checked = False
+            If Not sqlReader(CallerVerifier.GetString2(-1143770301)) Is DBNull.Value Then PendingCount = CInt(sqlReader(CallerVerifier.GetString2(-1143770301)))
+            ' One datetime column fills both a date editor and a time editor. A null value puts the
+            ' current moment in both.
+            If Not sqlReader(CallerVerifier.GetString2(-1144459128)) Is DBNull.Value Then
+              EndDateEdit().DateTime = CDate(sqlReader(CallerVerifier.GetString2(-1144459128)))
+              EndTimeEdit().Time = CDate(sqlReader(CallerVerifier.GetString2(-1144459128)))
+            Else
+              EndDateEdit().DateTime = Now
+              EndTimeEdit().Time = Now
+            End If
+            If Not sqlReader(CallerVerifier.GetString2(-1143770286)) Is DBNull.Value Then
+              StartDateEdit().DateTime = CDate(sqlReader(CallerVerifier.GetString2(-1143770286)))
+              StartTimeEdit().Time = CDate(sqlReader(CallerVerifier.GetString2(-1143770286)))
+            Else
+              StartDateEdit().DateTime = Now
+              StartTimeEdit().Time = Now
+            End If
+            If Not sqlReader(CallerVerifier.GetString2(-1144470140)) Is DBNull.Value Then
+              EndDateEdit.DateTime = CDate(sqlReader(CallerVerifier.GetString2(-1144470140)))
+              EndTimeEdit.Time = CDate(sqlReader(CallerVerifier.GetString2(-1144470140)))
+            Else
+              EndDateEdit.DateTime = Now
+              EndTimeEdit.Time = Now
+            End If
+          Else : GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143770324)), 10000) : End If
+        Finally : sqlReader.Close() : sqlReader = Nothing : End Try
       Else
         ' This query must return the same column names as the SqlClient query above, because the
         ' reads below use the same keys.
         query = CallerVerifier.GetString2(-1143769915) & CStr(_recordId)
         Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, query, True)
-        If oleReader.HasRows Then
-          oleReader.Read()
-          NotesMemo().Text = CStr(oleReader(CallerVerifier.GetString2(-1143770211)))
-          NameTextEdit().Text = CStr(oleReader(CallerVerifier.GetString2(-1143770270)))
-          CodeTextEdit().Text = CStr(oleReader(CallerVerifier.GetString2(-1143770254)))
-          If Not oleReader(CallerVerifier.GetString2(-1144217318)) Is DBNull.Value Then LocationLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144217318))
-          If Not oleReader(CallerVerifier.GetString2(-1144464422)) Is DBNull.Value Then GroupLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144464422))
-          If Not oleReader(CallerVerifier.GetString2(-1144217255)) Is DBNull.Value Then StatusLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144217255))
-          If Not oleReader(CallerVerifier.GetString2(-1144216835)) Is DBNull.Value Then ItemSearchLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144216835))
-          If Not oleReader(CallerVerifier.GetString2(-1144216999)) Is DBNull.Value Then CustomerSearchLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144216999))
-          If Not oleReader(CallerVerifier.GetString2(-1144217004)) Is DBNull.Value Then ProductSearchLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144217004))
-          If Not oleReader(CallerVerifier.GetString2(-1144216597)) Is DBNull.Value Then CategoryLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144216597))
-          If Not oleReader(CallerVerifier.GetString2(-1144227774)) Is DBNull.Value Then SupplierSearchLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144227774))
-          If Not oleReader(CallerVerifier.GetString2(-1144216742)) Is DBNull.Value Then UnitLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144216742))
-          If Not oleReader(CallerVerifier.GetString2(-1144217587)) Is DBNull.Value Then ActiveCheck().Checked = CBool(oleReader(CallerVerifier.GetString2(-1144217587))) Else ActiveCheck().Checked = False
-          If Not oleReader(CallerVerifier.GetString2(-1143770301)) Is DBNull.Value Then PendingCount = CInt(oleReader(CallerVerifier.GetString2(-1143770301)))
-          If Not oleReader(CallerVerifier.GetString2(-1144459128)) Is DBNull.Value Then
-            EndDateEdit().DateTime = CDate(oleReader(CallerVerifier.GetString2(-1144459128)))
-            EndTimeEdit().Time = CDate(oleReader(CallerVerifier.GetString2(-1144459128)))
-          Else
-            EndDateEdit().DateTime = Now
-            EndTimeEdit().Time = Now
-          End If
-          If Not oleReader(CallerVerifier.GetString2(-1143770286)) Is DBNull.Value Then
-            StartDateEdit().DateTime = CDate(oleReader(CallerVerifier.GetString2(-1143770286)))
-            StartTimeEdit().Time = CDate(oleReader(CallerVerifier.GetString2(-1143770286)))
-          Else
-            StartDateEdit().DateTime = Now
-            StartTimeEdit().Time = Now
-          End If
-          If Not oleReader(CallerVerifier.GetString2(-1144470140)) Is DBNull.Value Then
-            EndDateEdit.DateTime = CDate(oleReader(CallerVerifier.GetString2(-1144470140)))
-            EndTimeEdit.Time = CDate(oleReader(CallerVerifier.GetString2(-1144470140)))
-          Else
-            EndDateEdit.DateTime = Now
-            EndTimeEdit.Time = Now
-          End If
-        Else : GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143770324)), 10000) : End If
-        oleReader.Close() : oleReader = Nothing
+        Try
+          If oleReader.HasRows Then
+            oleReader.Read()
+            NotesMemo().Text = CStr(oleReader(CallerVerifier.GetString2(-1143770211)))
+            NameTextEdit().Text = CStr(oleReader(CallerVerifier.GetString2(-1143770270)))
+            CodeTextEdit().Text = CStr(oleReader(CallerVerifier.GetString2(-1143770254)))
+            If Not oleReader(CallerVerifier.GetString2(-1144217318)) Is DBNull.Value Then LocationLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144217318))
+            If Not oleReader(CallerVerifier.GetString2(-1144464422)) Is DBNull.Value Then GroupLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144464422))
+            If Not oleReader(CallerVerifier.GetString2(-1144217255)) Is DBNull.Value Then StatusLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144217255))
+            If Not oleReader(CallerVerifier.GetString2(-1144216835)) Is DBNull.Value Then ItemSearchLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144216835))
+            If Not oleReader(CallerVerifier.GetString2(-1144216999)) Is DBNull.Value Then CustomerSearchLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144216999))
+            If Not oleReader(CallerVerifier.GetString2(-1144217004)) Is DBNull.Value Then ProductSearchLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144217004))
+            If Not oleReader(CallerVerifier.GetString2(-1144216597)) Is DBNull.Value Then CategoryLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144216597))
+            If Not oleReader(CallerVerifier.GetString2(-1144227774)) Is DBNull.Value Then SupplierSearchLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144227774))
+            If Not oleReader(CallerVerifier.GetString2(-1144216742)) Is DBNull.Value Then UnitLookUp().EditValue = oleReader(CallerVerifier.GetString2(-1144216742))
+            If Not oleReader(CallerVerifier.GetString2(-1144217587)) Is DBNull.Value Then ActiveCheck().Checked = CBool(oleReader(CallerVerifier.GetString2(-1144217587))) Else ActiveCheck().Checked = False
+            If Not oleReader(CallerVerifier.GetString2(-1143770301)) Is DBNull.Value Then PendingCount = CInt(oleReader(CallerVerifier.GetString2(-1143770301)))
+            If Not oleReader(CallerVerifier.GetString2(-1144459128)) Is DBNull.Value Then
+              EndDateEdit().DateTime = CDate(oleReader(CallerVerifier.GetString2(-1144459128)))
+              EndTimeEdit().Time = CDate(oleReader(CallerVerifier.GetString2(-1144459128)))
+            Else
+              EndDateEdit().DateTime = Now
+              EndTimeEdit().Time = Now
+            End If
+            If Not oleReader(CallerVerifier.GetString2(-1143770286)) Is DBNull.Value Then
+              StartDateEdit().DateTime = CDate(oleReader(CallerVerifier.GetString2(-1143770286)))
+              StartTimeEdit().Time = CDate(oleReader(CallerVerifier.GetString2(-1143770286)))
+            Else
+              StartDateEdit().DateTime = Now
+              StartTimeEdit().Time = Now
+            End If
+            If Not oleReader(CallerVerifier.GetString2(-1144470140)) Is DBNull.Value Then
+              EndDateEdit.DateTime = CDate(oleReader(CallerVerifier.GetString2(-1144470140)))
+              EndTimeEdit.Time = CDate(oleReader(CallerVerifier.GetString2(-1144470140)))
+            Else
+              EndDateEdit.DateTime = Now
+              EndTimeEdit.Time = Now
+            End If
+          Else : GridHelper.ShowTimedAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143770324)), 10000) : End If
+        Finally : oleReader.Close() : oleReader = Nothing : End Try
       End If
 
       ' These counts come from DataAccess2 whichever branch loaded the record. The caption uses
