@@ -84,13 +84,13 @@ Partial Public NotInheritable Class RecordEditorForm15
     End Sub
 
     Private Sub LoadMenuItems()
+        Dim reader As SqlDataReader = Nothing
+        Dim oleReader As OleDbDataReader = Nothing
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143783013) & CStr(_recordId) & CallerVerifier.GetString2(-1144194610)
 
-            Dim reader As SqlDataReader
-            Dim oleReader As OleDbDataReader
             Dim subItem As BarSubItem
             Dim buttonItem As BarButtonItem
             Dim oleSubItem As BarSubItem
@@ -185,6 +185,8 @@ Partial Public NotInheritable Class RecordEditorForm15
 
         Catch ex As Exception
         Finally
+            If reader IsNot Nothing AndAlso Not reader.IsClosed Then reader.Close()
+            If oleReader IsNot Nothing AndAlso Not oleReader.IsClosed Then oleReader.Close()
             SplashScreenManager.CloseForm(False)
 
         End Try
