@@ -122,11 +122,12 @@ Public Class RecordEditorForm16
                     If RecordView.UpdateCurrentRow Then
                         ' No reload is needed because the form is closing.
                         Save(False)
+                        If GridHelper.HasPendingChangesOrDeletions(RecordView, ArrDataDeleteVariant) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
                 ElseIf result = DialogResult.Cancel Then
-                    ' Only Cancel keeps the form open. No closes it and drops the edits.
+                    ' Cancel keeps the form open. No closes it and drops the edits.
                     e.Cancel = True
                 End If
             End If
@@ -466,7 +467,7 @@ Public Class RecordEditorForm16
                 End If
             Next
         Catch ex As Exception
-            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Hati - Hati"), MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.Error)
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Hati - Hati"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' EndUpdate sits in Finally so that an exception cannot leave the grid's painting
             ' suspended after BeginUpdate.
