@@ -79,6 +79,7 @@ Public NotInheritable Class RecordEditorForm17
                     ' UpdateCurrentRow fails validation, nothing is saved.
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow Then Call ItemEdit(False) Else e.Cancel = True
+                    If GridHelper.HasPendingChangesOrDeletions(DataView, DeletedKeys) Then e.Cancel = True
                 ElseIf Result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -140,11 +141,10 @@ Public NotInheritable Class RecordEditorForm17
             Call FormLauncher.RestoreFormBounds(Me, 650, 440)
             Apps = DataAccess2.GetTableSchema(TabelUtama)
 
-            ' Close does not end this method, so the steps below still run and any failure is
-            ' caught below.
             If Apps.Fields Is Nothing Then
                 Call DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Data Tidak Ditemukan"), TranslationModule.Translate("Attention"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             Call GridHelper.SetColumnLayoutValue("GroupName", "Group Name", Apps)
