@@ -69,6 +69,7 @@ Public NotInheritable Class RecordEditorForm21
                         Me.GridviewMain.CloseEditor()
                         If Me.GridviewMain.UpdateCurrentRow() Then
                             kayıt(False)
+                            If GridHelper.HasPendingChangesOrDeletions(Me.GridviewMain, RemovedRows) Then e.Cancel = True
                         Else
                             e.Cancel = True
                         End If
@@ -116,6 +117,7 @@ Public NotInheritable Class RecordEditorForm21
             If User.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Column definition file is missing. Setting window cannot be found."), TranslationModule.Translate("Hata"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' The column names "OptionName" and "categoryId" must match those used in ValidateRow
