@@ -84,7 +84,12 @@ Public Class RecordEditorForm23
                     Me.GridView.CloseEditor()
                     ' The save is done without a reload, since the window is closing. If the
                     ' current row fails validation, nothing is saved and the window stays open.
-                    If Me.GridView.UpdateCurrentRow() Then esitle(False) Else e.Cancel = True
+                    If Me.GridView.UpdateCurrentRow() Then
+                        esitle(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.GridView, ounsetted_NULL_LTE) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf sonuc = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -113,6 +118,7 @@ Public Class RecordEditorForm23
                 If kyt.Fields Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Me.Close()
+                    Exit Sub
                 End If
             End If
 
