@@ -321,10 +321,14 @@ Partial Public NotInheritable Class RecordEditorForm25
                     RefreshCaption()
                 Else
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251170)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    _sqlScripts.Clear()
+                    Return False
                 End If
             End If
             Return True
         Catch ex As Exception
+            _sqlScripts.Clear()
+            XtraMessageBox.Show(ex.Message, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End Try
     End Function
@@ -352,6 +356,7 @@ Partial Public NotInheritable Class RecordEditorForm25
                 _sqlScripts.Add(CallerVerifier.GetString2(-1144253916) & _detailTable & CallerVerifier.GetString2(-1144252861) & _detailKeyField & CallerVerifier.GetString2(-1144252835) & _deletedKeys(deletedIndex))
             Next
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
