@@ -77,7 +77,7 @@ Partial Public NotInheritable Class RecordEditorForm25
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = sender
             ' Rows whose ObjectCode is DBNull skip these checks. Any exception is swallowed,
             ' leaving e.Valid as it was.
-            If Not view.GetRowCellValue(view.FocusedRowHandle, "ObjectCode") Is DBNull.Value Then
+            If Not view.GetRowCellValue(view.FocusedRowHandle, "ObjectCode") Is DBNull.Value AndAlso AppHelper.IsNullOrEmptyValue(e.Value) Then
                 If view.FocusedColumn.FieldName = "Quantity" Then
                     e.ErrorText = TranslationModule.Translate("Bạn phải nhập Số lượng của cặp TK Nợ - TK Có")
                     e.Valid = False
