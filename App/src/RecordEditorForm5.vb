@@ -87,7 +87,12 @@ Public NotInheritable Class RecordEditorForm5
                     ' CloseEditor commits the open cell and UpdateCurrentRow runs ValidateRow. If
                     ' the row is rejected, nothing is saved and the close is cancelled. The
                     ' grid is not reloaded because the form is going away.
-                    If RecordGridView.UpdateCurrentRow() Then Call SaveChanges(False) Else e.Cancel = True
+                    If RecordGridView.UpdateCurrentRow() Then
+                        Call SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(RecordGridView, RemovePermanentData) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf RetValInt = System.Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -159,6 +164,7 @@ Public NotInheritable Class RecordEditorForm5
             If tblinfo_columns.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' These values are registered in tblinfo_columns before ApplyColumnLayout reads it.
