@@ -195,7 +195,9 @@ Public NotInheritable Class RecordEditorForm6
 				conn.Close()
 				SplashScreenManager.CloseForm(False)
 			End Try
-		Catch
+		Catch ex As Exception
+			SplashScreenManager.CloseForm(False)
+			MsgBox(ex.Message)
 		End Try
 	End Function
 
@@ -251,7 +253,8 @@ Public NotInheritable Class RecordEditorForm6
 				Return
 			End If
 
-			Dim val As Decimal = CType(view.GetRowCellValue(e.RowHandle, column), Decimal)
+			Dim cellValue As Object = view.GetRowCellValue(e.RowHandle, column)
+			Dim val As Decimal = If(cellValue Is Nothing OrElse IsDBNull(cellValue), 0D, CType(cellValue, Decimal))
 			If val = 0 Then
 				e.Valid = False
 				view.SetColumnError(column, CallerVerifier.GetString2(-1144224798))
@@ -281,6 +284,7 @@ Public NotInheritable Class RecordEditorForm6
 			Try
 				objResponse = CType(wrGETURL.GetResponse(), HttpWebResponse)
 			Catch ex As WebException
+				If ex.Response Is Nothing Then Throw
 				objResponse = CType(ex.Response, HttpWebResponse)
 			End Try
 
@@ -291,10 +295,11 @@ Public NotInheritable Class RecordEditorForm6
 				Dim objStreamReader As StreamReader = New StreamReader(responseStream, System.Text.Encoding.UTF8)
 				Dim strHTML As String = objStreamReader.ReadToEnd()
 
-				objResponse.Close()
 				objStreamReader.Close()
 			End If
-		Catch
+			objResponse.Close()
+		Catch ex As Exception
+			MsgBox(ex.Message)
 		End Try
 	End Sub
 
