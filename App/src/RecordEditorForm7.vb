@@ -41,22 +41,28 @@ Public NotInheritable Class RecordEditorForm7
                     If DataAccess.IsDirty Then
                         Dim myReader As SqlClient.SqlDataReader
                         myReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, SQL, True)
-                        If myReader.HasRows Then
-                            myReader.Read()
-                            KayitID = myReader.Item("KayitID")
-                            TextEdit6.Text = myReader.Item("UrunAd")
-                        End If
-                        myReader.Close() : myReader = Nothing
+                        Try
+                            If myReader.HasRows Then
+                                myReader.Read()
+                                KayitID = myReader.Item("KayitID")
+                                TextEdit6.Text = myReader.Item("UrunAd")
+                            End If
+                        Finally
+                            myReader.Close() : myReader = Nothing
+                        End Try
                     Else
                         Dim myReader2 As OleDb.OleDbDataReader
                         myReader2 = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, SQL, True)
-                        If myReader2.HasRows Then
-                            myReader2.Read()
-                            KayitID = myReader2.Item("KayitID")
-                            TextEdit6.Text = myReader2.Item("UrunAd")
-                        End If
-                        myReader2.Close()
-                        myReader2 = Nothing
+                        Try
+                            If myReader2.HasRows Then
+                                myReader2.Read()
+                                KayitID = myReader2.Item("KayitID")
+                                TextEdit6.Text = myReader2.Item("UrunAd")
+                            End If
+                        Finally
+                            myReader2.Close()
+                            myReader2 = Nothing
+                        End Try
                     End If
                     ' Nothing was found, so a placeholder is shown and the lookup button is
                     ' disabled.
@@ -162,7 +168,7 @@ Public NotInheritable Class RecordEditorForm7
 
             Dim PID As Integer = DataAccess2.ExecuteScalarInt(" select KayitID from [@KAYN] where KayitTuru =N'" & Convert.ToString(irsaliyeRow("OrjinalTanimID")).Replace("'", "''") & "';")
             If PID = 0 Then
-                GridHelper.ShowTimedAlert("Henüz olay tipleri Random oluşturulmamış!", 10000)
+                GridHelper.ShowTimedAlert("Henüz olay tipleri Random oluşturulmamış!", 10000) : Exit Sub
             Else
                 ' The window is opened first; its event type and fields are set afterwards.
                 FormLauncher.OpenListWindow(Me, Nothing, Nothing, String.Empty, True)
