@@ -32,6 +32,7 @@ Public Class RecordEditorForm8
     Dim TekFiyat As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
     Dim SatirIds As List(Of Integer) = New List(Of Integer)
     Dim ZorKapat As Boolean = False
+    Dim KayitBasarili As Boolean = False
 #End Region
 
 
@@ -61,7 +62,9 @@ Public Class RecordEditorForm8
                 Dim Soru As Integer = CInt(DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2))
                 If Soru = Windows.Forms.DialogResult.Yes Then
                     DataGridView.CloseEditor()
-                    If DataGridView.UpdateCurrentRow() Then GuncelleGen(False) Else e.Cancel = True
+                    KayitBasarili = False
+                    If DataGridView.UpdateCurrentRow() Then GuncelleGen(False)
+                    If Not KayitBasarili Then e.Cancel = True
                 ElseIf Soru = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -114,6 +117,7 @@ Public Class RecordEditorForm8
             If tb.Fields IsNot Nothing Then : Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             BtnTopluGuncelle.EditValue = AppHelper.GetTodayShortDate()
@@ -289,12 +293,16 @@ Public Class RecordEditorForm8
 
             AlmayaYonelik()
 
-            Numerikkontrol()
+            If Not Numerikkontrol() Then Throw New InvalidCastException()
 
             AlmacakYonelik()
 
-            If DataAccess2.RunScriptsWithProgressAndSql(Me, SqlAyristirildi, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) Then If Onay Then VerileriYenile()
-        Catch
+            If DataAccess2.RunScriptsWithProgressAndSql(Me, SqlAyristirildi, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
+                KayitBasarili = True
+                If Onay Then VerileriYenile()
+            End If
+        Catch ex As Exception
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             SaveItem.Enabled = True
         End Try
