@@ -273,6 +273,7 @@ Public NotInheritable Class RecordEditorForm9
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Return
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144648865), CallerVerifier.GetString2(-1143852443), columnLists)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144403251), CallerVerifier.GetString2(-1143852450), columnLists)
