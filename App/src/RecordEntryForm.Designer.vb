@@ -211,7 +211,7 @@ Partial NotInheritable Class RecordEntryForm
         Me.EndDateEdit.Properties.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
         Me.EndDateEdit.Properties.EditFormat.FormatString = "d"
         Me.EndDateEdit.Properties.EditFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.EndDateEdit.Properties.MaskSettings.Set("MaskManagerType", "d")
+        Me.EndDateEdit.Properties.MaskSettings.Set("mask", "d")
         Me.EndDateEdit.Properties.ShowWeekNumbers = True
         Me.EndDateEdit.Size = New System.Drawing.Size(167, 20)
         Me.EndDateEdit.TabIndex = 322
