@@ -116,6 +116,11 @@ Public NotInheritable Class RecordForm
 
                     SaveButton_ItemClick(Nothing, Nothing)
 
+                    If isModified Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
+
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
                     Exit Sub
@@ -174,6 +179,7 @@ Public NotInheritable Class RecordForm
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.skipClosePrompt = True
                 Me.Close()
+                Exit Sub
             End If
 
             keyField = CallerVerifier.GetString2(-1144101327)
@@ -201,6 +207,7 @@ Public NotInheritable Class RecordForm
             ClearFields()
             ConfigureButtons()
             LoadDefaults()
+            isModified = False
 
             ' All three lists must match formControls.Count, since each index stands for one
             ' control.
@@ -242,6 +249,7 @@ Public NotInheritable Class RecordForm
         Try
             ClearFields()
             Me.recordId = id
+            Me.isNewRecord = False
             ' TitleEdit was just cleared, so this title is provisional. UpdateTitle below sets the
             ' real one once the fields are filled.
             Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142506192)) & CallerVerifier.GetString2(-1144118488) & TitleEdit.Text
@@ -593,7 +601,7 @@ Public NotInheritable Class RecordForm
 
                 sqlText = DataAccess2.BuildUpdateSql(Me, Me.tableName, Me.keyField, Me.tableSchema, Me.formControls, Me.recordId, Me.editedValues, Me.loadedValues, String.Empty, False, String.Empty)
 
-                ' Zero affected rows shows a message, but still returns True below.
+                ' Zero affected rows shows a message and returns False.
                 If DataAccess2.ExecuteNonQueryTransacted(sqlText) > 0 Then
 
                     AfterSave()
@@ -602,6 +610,7 @@ Public NotInheritable Class RecordForm
 
                 Else
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251170)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Return False
                 End If
 
                 Return True
@@ -688,7 +697,7 @@ Public NotInheritable Class RecordForm
 
                 SaveButton_ItemClick(Nothing, Nothing)
 
-                Return True
+                Return Not isModified
             ElseIf result = vbNo Then
                 Return True
             ElseIf result = vbCancel Then
@@ -896,8 +905,11 @@ Public NotInheritable Class RecordForm
                 ' Switching to new-record mode makes the save insert the current field values as a
                 ' separate record.
                 isCopying = True
+                Dim wasNewRecord As Boolean = isNewRecord
                 isNewRecord = True
                 SaveButton_ItemClick(Nothing, Nothing)
+                ' A failed save leaves the form on the record it had before the copy.
+                If isNewRecord Then isNewRecord = wasNewRecord
             Else
                 Exit Sub
             End If
