@@ -53,32 +53,38 @@ Public NotInheritable Class RecordForm2
             ' in the Catch below.
             If DataAccess.IsDirty Then
                 Dim _myDataReader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, _mSql, True)
-                If _myDataReader.HasRows Then
-                    _myDataReader.Read()
-                    Me.JsonMemo.Text = CStr(_myDataReader(CallerVerifier.GetString2(-1144699675)))
-                    Me.VehicleIdEdit.Text = CStr(_myDataReader(CallerVerifier.GetString2(-1144110634)))
-                    Me.UrlEdit.Text = CStr(_myDataReader(CallerVerifier.GetString2(-1144699664)))
-                    _recordStatus = CInt(_myDataReader(CallerVerifier.GetString2(-1144699709)))
-                    Me.VehicleNumberEdit.Text = CStr(_myDataReader(CallerVerifier.GetString2(-1144116116)))
-                    _recordState = CStr(_myDataReader(CallerVerifier.GetString2(-1144699691)))
-                    _isAllowed = CBool(_myDataReader(CallerVerifier.GetString2(-1144109250)))
-                End If
-                _myDataReader.Close()
-                _myDataReader = Nothing
+                Try
+                    If _myDataReader.HasRows Then
+                        _myDataReader.Read()
+                        Me.JsonMemo.Text = CStr(_myDataReader(CallerVerifier.GetString2(-1144699675)))
+                        Me.VehicleIdEdit.Text = CStr(_myDataReader(CallerVerifier.GetString2(-1144110634)))
+                        Me.UrlEdit.Text = CStr(_myDataReader(CallerVerifier.GetString2(-1144699664)))
+                        _recordStatus = CInt(_myDataReader(CallerVerifier.GetString2(-1144699709)))
+                        Me.VehicleNumberEdit.Text = CStr(_myDataReader(CallerVerifier.GetString2(-1144116116)))
+                        _recordState = CStr(_myDataReader(CallerVerifier.GetString2(-1144699691)))
+                        _isAllowed = CBool(_myDataReader(CallerVerifier.GetString2(-1144109250)))
+                    End If
+                Finally
+                    _myDataReader.Close()
+                    _myDataReader = Nothing
+                End Try
             Else
                 Dim _myDataAdapter As OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _mSql, True)
-                If _myDataAdapter.HasRows Then
-                    _myDataAdapter.Read()
-                    Me.JsonMemo.Text = CStr(_myDataAdapter(CallerVerifier.GetString2(-1144699675)))
-                    Me.VehicleIdEdit.Text = CStr(_myDataAdapter(CallerVerifier.GetString2(-1144110634)))
-                    Me.UrlEdit.Text = CStr(_myDataAdapter(CallerVerifier.GetString2(-1144699664)))
-                    _recordStatus = CInt(_myDataAdapter(CallerVerifier.GetString2(-1144699709)))
-                    Me.VehicleNumberEdit.Text = CStr(_myDataAdapter(CallerVerifier.GetString2(-1144116116)))
-                    _recordState = CStr(_myDataAdapter(CallerVerifier.GetString2(-1144699691)))
-                    _isAllowed = CBool(_myDataAdapter(CallerVerifier.GetString2(-1144109250)))
-                End If
-                _myDataAdapter.Close()
-                _myDataAdapter = Nothing
+                Try
+                    If _myDataAdapter.HasRows Then
+                        _myDataAdapter.Read()
+                        Me.JsonMemo.Text = CStr(_myDataAdapter(CallerVerifier.GetString2(-1144699675)))
+                        Me.VehicleIdEdit.Text = CStr(_myDataAdapter(CallerVerifier.GetString2(-1144110634)))
+                        Me.UrlEdit.Text = CStr(_myDataAdapter(CallerVerifier.GetString2(-1144699664)))
+                        _recordStatus = CInt(_myDataAdapter(CallerVerifier.GetString2(-1144699709)))
+                        Me.VehicleNumberEdit.Text = CStr(_myDataAdapter(CallerVerifier.GetString2(-1144116116)))
+                        _recordState = CStr(_myDataAdapter(CallerVerifier.GetString2(-1144699691)))
+                        _isAllowed = CBool(_myDataAdapter(CallerVerifier.GetString2(-1144109250)))
+                    End If
+                Finally
+                    _myDataAdapter.Close()
+                    _myDataAdapter = Nothing
+                End Try
             End If
 
             ' Close does not leave this handler, so the loading steps below still run after the
@@ -233,7 +239,7 @@ Public NotInheritable Class RecordForm2
             AppHelper.WriteOptionalXmlElement(xmlWriter, CallerVerifier.GetString2(-1144116116), Me.VehicleNumberEdit.Text, String.Empty, String.Empty, False)
             AppHelper.WriteIntXmlElement(xmlWriter, CallerVerifier.GetString2(-1144048999), Me.TransportTypeLookup.EditValue, String.Empty, String.Empty)
             AppHelper.WriteOptionalXmlElement(xmlWriter, CallerVerifier.GetString2(-1144049036), Me.CarrierVatEdit.Text, String.Empty, String.Empty, False)
-            If Not String.IsNullOrWhiteSpace(Me.MainTabPage.Text) Then AppHelper.WriteOptionalXmlElement(xmlWriter, CallerVerifier.GetString2(-1144685636), PaymentGateway2.SessionState.comments, String.Empty, String.Empty, False)
+            If Not String.IsNullOrWhiteSpace(Me.MainTabPage.Text) Then AppHelper.WriteOptionalXmlElement(xmlWriter, CallerVerifier.GetString2(-1144685636), Me.MainTabPage.Text, String.Empty, String.Empty, False)
 
             ' The first call closes the inner element and the second closes the root, in reverse
             ' order of opening.
