@@ -99,6 +99,7 @@ Public NotInheritable Class RecordForm3
                     Exit Sub
                 End If
                 Me.SaveButton_ItemClick(Nothing, Nothing)
+                If Me.isModified Then e.Cancel = True
 
             ElseIf result = Windows.Forms.DialogResult.Cancel Then
                 e.Cancel = True
@@ -140,6 +141,7 @@ Public NotInheritable Class RecordForm3
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Hand)
                 Me.skipClosePrompt = True
                 Me.Close()
+                Exit Sub
             End If
 
             Me.keyField = "PRId"
@@ -156,9 +158,10 @@ Public NotInheritable Class RecordForm3
             Me.BindLookUps()
             Me.ClearFields()
             Me.ApplyEditMode()
-            ' For a new record this sets the date, and DateEdit_EditValueChanged then marks the
-            ' form modified before the user types anything.
+            ' For a new record this sets the date. DateEdit_EditValueChanged marks the form
+            ' modified then, so the flag is cleared after it.
             Me.SetDefaults()
+            Me.isModified = False
 
             ' The three value lists are sized from dataControls, so they must be built after
             ' CollectFormControls. Each index lines up with one control.
@@ -194,6 +197,7 @@ Public NotInheritable Class RecordForm3
         Try
             Me.ClearFields()
             Me.recordId = id
+            Me.isNewRecord = False
             ' RefreshDetail, called further down, replaces this title with one built from the
             ' number field.
             Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144223480)) + Me.dateEdit.Text
@@ -566,6 +570,7 @@ Public NotInheritable Class RecordForm3
 
                 Else
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251170)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Asterisk)
+                    Return False
                 End If
 
 
@@ -651,9 +656,9 @@ Public NotInheritable Class RecordForm3
     End Sub
 
     ''' <summary>
-    ''' Returns True when the caller may go on: nothing changed, No, or Yes with a valid save.
-    ''' Cancel and invalid input return False. Any other result or an exception falls through and
-    ''' returns the Boolean default, False.
+    ''' Returns True when the caller may go on: nothing changed, No, or Yes with a successful save.
+    ''' Cancel, invalid input and a failed save return False. Any other result or an exception
+    ''' falls through and returns the Boolean default, False.
     ''' </summary>
     Private Function ConfirmSaveChanges() As Boolean
         Try
@@ -664,7 +669,7 @@ Public NotInheritable Class RecordForm3
             If result = Windows.Forms.DialogResult.Yes Then
                 If Me.ValidateInput Then
                     Me.SaveButton_ItemClick(Nothing, Nothing)
-                    Return True
+                    Return Not Me.isModified
 
                 End If
                 Return False
