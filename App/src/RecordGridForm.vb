@@ -90,7 +90,12 @@ Public NotInheritable Class RecordGridForm
                     ' Yes closes the open editor first so the cell being edited is included. The
                     ' save runs only if the current row passes validation. Passing False saves
                     ' without reloading a grid that is about to go away.
-                    If DataView.UpdateCurrentRow() Then Language(False) Else e.Cancel = True
+                    If DataView.UpdateCurrentRow() Then
+                        Language(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, StatusSimpan) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf jawab = DialogResult.Cancel Then
                     ' Cancel keeps the form open. No closes it and discards pending edits and
                     ' deletions.
@@ -140,6 +145,7 @@ Public NotInheritable Class RecordGridForm
             If Fungsi.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Data tidak ditemukan"), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144124964), "Id", Fungsi)
@@ -321,7 +327,7 @@ Public NotInheritable Class RecordGridForm
     Private Sub DataView_DoubleClick(sender As Object, e As EventArgs) Handles DataView.DoubleClick
         ' A row whose key is DBNull, such as a new unsaved row, opens nothing. This handler reads
         ' DataView, not the sender, so the context menu can reuse it.
-        If DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns.Item(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
+        If DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns.Item(CallerVerifier.GetString2(-1144101327))) Is Nothing OrElse DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns.Item(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
         Else
             Dim Form As New ConfigurationForm3(False, 0, CallerVerifier.GetString2(-1144101327), CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns.Item(CallerVerifier.GetString2(-1144101327)))), dxGrid, DataView, String.Empty)
             ' As an owned form, the detail window is closed and minimized together with this form.
