@@ -346,9 +346,8 @@ Partial Public NotInheritable Class RecordGridForm11
             Try
                 Me.GridControl2.BeginUpdate()
                 For i = 0 To Me.GridView2.DataRowCount - 1
-                    ' CStr on a null label cell throws. The loop stops at that row with an alert,
-                    ' and the rows after it keep their previous state.
-                    If (listaetiquetas.Contains(CStr(Me.GridView2.GetRowCellValue(i, ColumnaEtiqueta)))) Then
+                    ' A null label cell matches no label, so that row is unticked.
+                    If (Not IsDBNull(Me.GridView2.GetRowCellValue(i, ColumnaEtiqueta)) AndAlso listaetiquetas.Contains(CStr(Me.GridView2.GetRowCellValue(i, ColumnaEtiqueta)))) Then
                         Me.GridView2.SetRowCellValue(i, column2, True)
                     Else
                         Me.GridView2.SetRowCellValue(i, column2, False)
@@ -568,6 +567,7 @@ Partial Public NotInheritable Class RecordGridForm11
         Try
             If AppHelper.IsNullOrEmptyValue(Me.GridView2.GetRowCellValue(Me.GridView2.FocusedRowHandle, Me.GridView2.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143129730)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
             End If
             ' An owned form that is already open is activated rather than opened again.
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144208788)) Then
