@@ -29,6 +29,7 @@ Public NotInheritable Class RecordGridForm12
     Private laScriptToExecute As List(Of String) = New List(Of String)
     Private laint As List(Of Integer) = New List(Of Integer)
     Private llBerubah As Boolean = False
+    Private llTersimpan As Boolean = False
 
     Public Sub New(ByVal asTitle As String, Optional ByVal asKey As String = "Id",
                    Optional ByVal asModuleTitle As String = "", Optional ByVal lsDefaultFilter As String = "-1",
@@ -76,6 +77,9 @@ Public NotInheritable Class RecordGridForm12
                     DataGridView.CloseEditor()
                     If DataGridView.UpdateCurrentRow() Then
                         SimpanData(False)
+                        If Not llTersimpan Then e.Cancel = True
+                    Else
+                        e.Cancel = True
                     End If
                 ElseIf lsPesan = DialogResult.Cancel Then
                     e.Cancel = True
@@ -123,6 +127,7 @@ Public NotInheritable Class RecordGridForm12
                 XtraMessageBox.Show(TranslationModule.Translate("Invalid rules name"),
                                     TranslationModule.Translate("Informasi kurang"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             DateEditItem.EditValue = AppHelper.GetTodayShortDate()
@@ -296,16 +301,18 @@ Public NotInheritable Class RecordGridForm12
     Private Sub SimpanData(ByVal abMuat As Boolean)
         Try
             SaveItem.Enabled = False
+            llTersimpan = False
             laScriptToExecute.Clear()
             laint.Clear()
             laint = BacaBerubahPackNo()
 
             BuatScriptRouteUpdate()
-            BacaBerubah()
+            If Not BacaBerubah() Then Exit Sub
             BuatScriptScanOutPackRecord()
 
             If DataAccess2.RunScriptsWithProgressAndSql(Me, laScriptToExecute, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True,
                                    String.Empty) Then
+                llTersimpan = True
 
                 If abMuat Then
                     MuatTampilan()
