@@ -71,10 +71,10 @@ Public NotInheritable Class RecordGridForm13
                 Dim response As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 If response = DialogResult.Yes Then
                     MainGridView.CloseEditor()
-                    ' If the current row fails validation, nothing is saved, but the form still
-                    ' closes.
+                    ' If the current row fails validation or the save fails, the form stays open.
                     If MainGridView.UpdateCurrentRow() Then
                         SaveData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.MainGridView, configDel) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -106,6 +106,7 @@ Public NotInheritable Class RecordGridForm13
             If m_RecordInput.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             ' Captions are set on m_RecordInput before ApplyColumnLayout reads it.
             GridHelper.SetColumnLayoutValue("ma_dm", CallerVerifier.GetString2(-1144246832), m_RecordInput)
