@@ -96,7 +96,12 @@ Public NotInheritable Class RecordGridForm14
                         ' UpdateCurrentRow returns False when the focused row fails ValidateRow,
                         ' and then nothing is saved. False is passed so the grid is not reloaded
                         ' while the form closes.
-                        If Me.DataView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
+                        If Me.DataView.UpdateCurrentRow Then
+                            SaveChanges(False)
+                            If GridHelper.HasPendingChangesOrDeletions(Me.DataView, deletedKeys) Then e.Cancel = True
+                        Else
+                            e.Cancel = True
+                        End If
                     Case Windows.Forms.DialogResult.Cancel
                         ' Cancel keeps the form open. Answering No closes it and discards pending
                         ' edits and deletions. Any exception in this handler also lets the close
@@ -144,6 +149,7 @@ Public NotInheritable Class RecordGridForm14
 
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144671498), columnLists)
