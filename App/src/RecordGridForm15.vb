@@ -134,6 +134,7 @@ Partial Public NotInheritable Class RecordGridForm15
                     ' nothing is saved and the window stays open.
                     If gridView1.UpdateCurrentRow Then
                         act_data(False)
+                        If GridHelper.HasPendingChangesOrDeletions(gridView1, ArrayChange) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -184,6 +185,7 @@ Partial Public NotInheritable Class RecordGridForm15
             If afqInfo.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144246835), afqInfo)
@@ -417,7 +419,7 @@ Partial Public NotInheritable Class RecordGridForm15
 
     Private Sub CrearAct(sender As Object, e As EventArgs) Handles gridView1.DoubleClick
         ' Rows without an ID yet are skipped; CInt would throw on DBNull.
-        If Not gridView1.GetRowCellValue(gridView1.FocusedRowHandle, gridView1.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
+        If Not gridView1.GetRowCellValue(gridView1.FocusedRowHandle, gridView1.Columns(CallerVerifier.GetString2(-1144101327))) Is Nothing AndAlso Not gridView1.GetRowCellValue(gridView1.FocusedRowHandle, gridView1.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
 
             Dim xptr As New RecordEditForm7(False, 0, CallerVerifier.GetString2(-1144101327), CInt(gridView1.GetRowCellValue(gridView1.FocusedRowHandle, gridView1.Columns(CallerVerifier.GetString2(-1144101327)))), Me.gridControl1, Me.gridView1, String.Empty)
             ' An owned form closes and minimizes with this window and stays above it.
