@@ -70,7 +70,7 @@ Public NotInheritable Class RecordGridForm16
     End Sub
 
     Private Sub RecordGridForm16_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
-        ' Any exception is swallowed, so a failing save never blocks closing.
+        ' Any exception is swallowed. A save that does not succeed keeps the form open.
         Try
             If m_SkipCloseCheck Then Exit Sub
             If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.m_DeletedKeys) Then
@@ -83,6 +83,7 @@ Public NotInheritable Class RecordGridForm16
                         ' Passes False because the form is closing, so reloading the grid would be
                         ' wasted.
                         Me.SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.m_DeletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -117,6 +118,7 @@ Public NotInheritable Class RecordGridForm16
             If Me.m_Columns.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("edfb676d-42e6-4f1a-8be3-9b20d5ee6755"), TranslationModule.Translate("0b1b78db-4c35-4aba-bd56-635118ba9ded"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144675809), CallerVerifier.GetString2(-1144675345), Me.m_Columns)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010703), CallerVerifier.GetString2(-1144146270), Me.m_Columns)
