@@ -83,11 +83,12 @@ Public NotInheritable Class RecordGridForm19
                     If Me.DataView.UpdateCurrentRow Then
                         ' No reload, since the form is closing.
                         Event_Save(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.DataView, DeleteRowData) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
                 ElseIf Result = MsgBoxResult.Cancel Then
-                    ' Only Cancel keeps the form open. No closes it and drops the pending edits.
+                    ' Cancel keeps the form open. No closes it and drops the pending edits.
                     e.Cancel = True
                 End If
             End If
