@@ -88,7 +88,12 @@ Public NotInheritable Class RecordGridForm2
                     GridView.CloseEditor()
                     ' UpdateCurrentRow returns False when the current row fails validation, and
                     ' then nothing is saved. False means no reload, because the form is closing.
-                    If GridView.UpdateCurrentRow Then Call kaydet(False) Else e.Cancel = True
+                    If GridView.UpdateCurrentRow Then
+                        Call kaydet(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, degisen) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf SilDonus = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -147,6 +152,7 @@ Public NotInheritable Class RecordGridForm2
             If Transfer.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             Call GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144675809), CallerVerifier.GetString2(-1144672848), Transfer)
             Call GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010703), CallerVerifier.GetString2(-1144288675), Transfer)
