@@ -86,10 +86,15 @@ Public NotInheritable Class RecordGridForm20
                     Dim ast = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Uložiť dáta?"), TranslationModule.Translate("Pred uzatvorením, sú neuložené zmeny."), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                     If ast = DialogResult.Yes Then
                         ' Posts the open cell editor first, so UpdateCurrentRow validates the
-                        ' edited value. If validation fails, nothing is saved and closing
-                        ' continues.
+                        ' edited value. If validation fails, nothing is saved and the form
+                        ' stays open.
                         GridView.CloseEditor()
-                        If GridView.UpdateCurrentRow Then UlozZmeny(False) Else e.Cancel = True
+                        If GridView.UpdateCurrentRow Then
+                            UlozZmeny(False)
+                            If GridHelper.HasPendingChangesOrDeletions(GridView, deletedKeys) Then e.Cancel = True
+                        Else
+                            e.Cancel = True
+                        End If
                     ElseIf ast = DialogResult.Cancel Then
                         e.Cancel = True
                     End If
@@ -126,11 +131,10 @@ Public NotInheritable Class RecordGridForm20
                 accessDenied = True
                 Me.Close()
             End If
-            ' Close does not leave this handler, so the steps below also run after a denied access
-            ' or an empty schema.
+            ' Close does not leave this handler, so the steps below also run after a denied access.
             FormLauncher.RestoreFormBounds(Me, 760, 700)
             columnLists = DataAccess2.GetTableSchema(tableName)
-            If columnLists.Fields Is Nothing Then DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Není načítané formulár, z ktorého je strom generovaný. Formulár, z ktorého pochádza strom, musí obsahovať Formroot, aby fungovaly niektoré funkcie (napr. Vykonať prepočet všetkých). Detaily v checkOpenedForms."), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Me.Close()
+            If columnLists.Fields Is Nothing Then DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Není načítané formulár, z ktorého je strom generovaný. Formulár, z ktorého pochádza strom, musí obsahovať Formroot, aby fungovaly niektoré funkcie (napr. Vykonať prepočet všetkých). Detaily v checkOpenedForms."), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Me.Close() : Exit Sub
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144246835), columnLists)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144246832), columnLists)
@@ -317,7 +321,7 @@ Public NotInheritable Class RecordGridForm20
     ''' non-null key must convert with CInt. The detail form is owned, so it closes with this form.
     ''' </summary>
     Private Sub KlientVýrazy_Text(sender As Object, e As EventArgs) Handles GridView.DoubleClick
-        If GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
+        If GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value OrElse GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(CallerVerifier.GetString2(-1144101327))) Is Nothing Then
         Else
 
             Dim en As New RecordEditForm(False, 0, CallerVerifier.GetString2(-1144101327), CInt(GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(CallerVerifier.GetString2(-1144101327)))), DataGrid, GridView, String.Empty)
