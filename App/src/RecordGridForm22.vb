@@ -89,7 +89,12 @@ Public NotInheritable Class RecordGridForm22
                         ' UpdateCurrentRow returns False when the current row fails ValidateRow,
                         ' and then nothing is saved. Passing False skips the reload because the
                         ' form is closing.
-                        If gvPIC.UpdateCurrentRow() Then subSave(False) Else e.Cancel = True
+                        If gvPIC.UpdateCurrentRow() Then
+                            subSave(False)
+                            If GridHelper.HasPendingChangesOrDeletions(gvPIC, aryGridReadOnly) Then e.Cancel = True
+                        Else
+                            e.Cancel = True
+                        End If
                     Case DialogResult.Cancel
                         ' Cancel keeps the form open with its edits intact.
                         e.Cancel = True
@@ -148,6 +153,7 @@ Public NotInheritable Class RecordGridForm22
             If cls.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Class Company bi loi. Xin vui long kiem tra lai."), TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Me.Close()
+                Exit Sub
             End If
 
             ' These captions are recorded in cls before ApplyColumnLayout receives the same cls.
@@ -315,7 +321,7 @@ Public NotInheritable Class RecordGridForm22
 
     Private Sub gvPIC_DoubleClick(sender As Object, e As EventArgs) Handles gvPIC.DoubleClick
         ' A row not yet saved has a DBNull ID, so nothing opens until it is saved.
-        If gvPIC.GetRowCellValue(gvPIC.FocusedRowHandle, gvPIC.Columns("ID")) Is DBNull.Value Then Exit Sub
+        If gvPIC.GetRowCellValue(gvPIC.FocusedRowHandle, gvPIC.Columns("ID")) Is DBNull.Value OrElse gvPIC.GetRowCellValue(gvPIC.FocusedRowHandle, gvPIC.Columns("ID")) Is Nothing Then Exit Sub
         FormLauncher.OpenLookUpSearchGrid(Me, CInt(gvPIC.GetRowCellValue(gvPIC.FocusedRowHandle, gvPIC.Columns("ID"))),
                   gcItem, String.Empty, Nothing, False, Nothing, gvPIC, Nothing, "ID", Nothing)
     End Sub
@@ -329,6 +335,7 @@ Public NotInheritable Class RecordGridForm22
 #Region "Custom"
 
     Private Sub subGroup()
+        Dim blnBegun As Boolean = False
         Try
             ' InputBox returns an empty string on Cancel, so cancelling shows the same message as
             ' blank input.
@@ -340,6 +347,7 @@ Public NotInheritable Class RecordGridForm22
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim colMoney As GridColumn = gvPIC.Columns.ColumnByFieldName("GroupName")
             gcItem.BeginUpdate()
+            blnBegun = True
             ' Each value is a row handle from GetSelectedRows. BeginUpdate makes the grid repaint
             ' once after all rows are set.
             For Each intColumn As Integer In gvPIC.GetSelectedRows
@@ -347,7 +355,7 @@ Public NotInheritable Class RecordGridForm22
             Next
         Catch
         Finally
-            gcItem.EndUpdate()
+            If blnBegun Then gcItem.EndUpdate()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
