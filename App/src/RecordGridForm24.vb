@@ -54,7 +54,7 @@ Public NotInheritable Class RecordGridForm24
                 If Not GridHelper.ValidateLookUpEdit(Me.oFilter_LookUpEdit, String.Empty, False, False) And Me.GridView.DataRowCount > iRowCount_BeforeSave Then
                     ' Runs only when the caller's lookup fails validation and the grid holds more
                     ' data rows than it had after the first load, so rows were added here.
-                    Me.oFilter_LookUpEdit.EditValue = DataAccess2.ExecuteScalarInt("SELECT COUNT(" & Me.sParent_ColName & ") FROM " & Me.sTableName)
+                    Me.oFilter_LookUpEdit.EditValue = DataAccess2.ExecuteScalarInt("SELECT MAX(" & Me.sParent_ColName & ") FROM " & Me.sTableName)
                 End If
             End If
             If Me.oFilter_LookUp_RepositoryItem IsNot Nothing Then
@@ -77,7 +77,12 @@ Public NotInheritable Class RecordGridForm24
                     Me.GridView.CloseEditor()
                     ' The open editor is pushed into the row first. The save runs only if the row
                     ' passes validation, and it does not reload because the form is closing.
-                    If Me.GridView.UpdateCurrentRow() Then SaveGridTable(False) Else e.Cancel = True
+                    If Me.GridView.UpdateCurrentRow() Then
+                        SaveGridTable(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.GridView, Me.aValueBeforeSave) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf result = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -136,6 +141,7 @@ Public NotInheritable Class RecordGridForm24
             If oSettings_Table.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Connection failed, please check your internet connection"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("display_name", "display_name", Me.oSettings_Table)
             GridHelper.SetColumnLayoutValue("name", "name", Me.oSettings_Table)
@@ -352,7 +358,7 @@ Public NotInheritable Class RecordGridForm24
     Private Sub GridView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView.DoubleClick
         ' A row whose isVisible is DBNull, such as one not yet saved, opens the lookup without a
         ' record. Otherwise the value is converted with CInt and passed on.
-        If Me.GridView.GetRowCellValue(Me.GridView.FocusedRowHandle, Me.GridView.Columns("isVisible")) Is DBNull.Value Then
+        If Me.GridView.GetRowCellValue(Me.GridView.FocusedRowHandle, Me.GridView.Columns("isVisible")) Is DBNull.Value OrElse Me.GridView.GetRowCellValue(Me.GridView.FocusedRowHandle, Me.GridView.Columns("isVisible")) Is Nothing Then
             FormLauncher.OpenRepositoryLookUp(Me, Nothing, Nothing)
         Else
             FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(Me.GridView.GetRowCellValue(Me.GridView.FocusedRowHandle, Me.GridView.Columns("isVisible"))), Me.GridControl, String.Empty, Nothing, False, Nothing, Me.GridView, Nothing, Nothing)
