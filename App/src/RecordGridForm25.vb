@@ -47,7 +47,9 @@ Public NotInheritable Class RecordGridForm25
         BtBarAllowEditing.Visibility = GridHelper.BoolToIndex(acttrash)
         BtBarAlwaysShowHorzBar.Visibility = GridHelper.BoolToIndex(actsearch)
         ' Load later calls Reading and Updating, which set MultiSelectMode and MultiSelect again
-        ' from the check items.
+        ' from the check items, so the check items are set to match.
+        BtBarAllowEditing.Checked = actmulti
+        BtBarAlwaysShowHorzBar.Checked = actsingle
         GridView.OptionsSelection.MultiSelect = actmulti
         If actsingle Then
             GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
