@@ -98,6 +98,7 @@ Public Class RecordGridForm29
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow Then
                         ZwxSaveData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, vbIdsClearSeparate) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
