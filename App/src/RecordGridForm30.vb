@@ -71,7 +71,12 @@ Public NotInheritable Class RecordGridForm30
                 If result = DialogResult.Yes Then
                     RecordView.CloseEditor()
                     ' The save runs only if the row being edited passes ValidateRow.
-                    If RecordView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
+                    If RecordView.UpdateCurrentRow() Then
+                        SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(RecordView, deletedKeys) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf result = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -113,6 +118,7 @@ Public NotInheritable Class RecordGridForm30
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.Close()
+                Exit Sub
             End If
             ' Layout values go into columnLists before ApplyColumnLayout reads them.
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144374720), CallerVerifier.GetString2(-1144246835), columnLists)
