@@ -1445,4 +1445,25 @@ Public Class FormJobsTests
             Directory.Delete(folder, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub RecordEditForm3ListsTheDocumentsOfThePartyFoundByItsVatNumber()
+        Run("CREATE TABLE SM_Soggetti (id INTEGER, COD TEXT, partita TEXT)",
+            "INSERT INTO SM_Soggetti VALUES (5, 'C005', 'IT123')",
+            "CREATE TABLE EBC_DocumentiTestate (id INTEGER, D1 TEXT, DTD TEXT, n1 INTEGER, cli INTEGER)",
+            "CREATE TABLE EBC_DocumentiDettagli (idtes INTEGER, um TEXT, qta REAL, imp REAL, tipo INTEGER)",
+            "INSERT INTO EBC_DocumentiTestate VALUES (9, 'Fattura', '2024-01-02', 12, 5)",
+            "INSERT INTO EBC_DocumentiDettagli VALUES (9, 'pz', 2, 30, 3)")
+        ' The record's own code is not linked to a party yet; its VAT number is the party's.
+        Dim record As New DataTable
+        record.Columns.Add("COD", GetType(String))
+        record.Columns.Add("sog", GetType(String))
+        record.Columns.Add("pvi", GetType(String))
+        record.Rows.Add("NEW01", "Rossi", "IT123")
+        Using form As New RecordEditForm3(record.Rows(0), Nothing)
+            AnsweringMessageBoxes(Sub() Open(form))
+            Assert.Equal("C005", form.txtcodice.Text)
+            Assert.Equal(1, form.Filtro.DataRowCount)
+        End Using
+    End Sub
 End Class
