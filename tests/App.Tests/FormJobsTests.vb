@@ -1466,4 +1466,24 @@ Public Class FormJobsTests
             Assert.Equal(1, form.Filtro.DataRowCount)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub RecordEditForm5RowSwapMovesTheDetailsOfBothRows()
+        Dim saved = TableLoader.DetailTable
+        Try
+            ' The details of two lines, their line column named by the hidden string's number.
+            Dim details As New DataTable
+            details.Columns.Add("-1144312971", GetType(Integer))
+            details.Rows.Add(1)
+            details.Rows.Add(2)
+            TableLoader.DetailTable = details
+            Using form As New RecordEditForm5(False)
+                Dim swap = GetType(RecordEditForm5).GetMethod("ReplaceValue", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Assert.True(CBool(swap.Invoke(form, {1, 2})))
+            End Using
+            Assert.Equal({2, 1}, details.Rows.Cast(Of DataRow)().Select(Function(row) CInt(row(0))).ToArray())
+        Finally
+            TableLoader.DetailTable = saved
+        End Try
+    End Sub
 End Class
