@@ -1486,4 +1486,16 @@ Public Class FormJobsTests
             TableLoader.DetailTable = saved
         End Try
     End Sub
+
+    <Fact>
+    Public Sub RecordEditForm5CopiedHeaderKeepsItsComment()
+        ' A copied header: every entry empty but the comment.
+        Dim copied = Enumerable.Repeat(String.Empty, 45).ToList()
+        copied(36) = "Fragile"
+        Using form As New RecordEditForm5(False, DepolarForQuery:=copied)
+            Dim apply = GetType(RecordEditForm5).GetMethod("ApplySavedValues", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            AnsweringMessageBoxes(Sub() apply.Invoke(form, Nothing))
+            Assert.Equal("Fragile", CStr(form.CommentMemoEdit.EditValue))
+        End Using
+    End Sub
 End Class
