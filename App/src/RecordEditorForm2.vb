@@ -139,7 +139,12 @@ Partial Public NotInheritable Class RecordEditorForm2
 					' and in that case SaveRecords is not called. SaveRecords runs with reload
 					' False, so no reload follows the save on close.
 					DataView.CloseEditor()
-					If DataView.UpdateCurrentRow() Then SaveRecords(False) Else e.Cancel = True
+					If DataView.UpdateCurrentRow() Then
+						SaveRecords(False)
+						If GridHelper.HasPendingChangesOrDeletions(DataView, deletedKeys) Then e.Cancel = True
+					Else
+						e.Cancel = True
+					End If
 				ElseIf result = System.Windows.Forms.DialogResult.Cancel Then
 					e.Cancel = True
 				End If
@@ -174,6 +179,7 @@ Partial Public NotInheritable Class RecordEditorForm2
 				If columnLists.Fields Is Nothing Then
 					DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
 					Me.Close()
+					Return
 				End If
 			End If
 			' columnLists.Fields needs at least two entries here; index 1 is the column after the
@@ -207,8 +213,8 @@ Partial Public NotInheritable Class RecordEditorForm2
 			'Si el usuario solo tiene acceso en modo lectura, ocultamos aquellas opciones que podrían dar pie a modificaciones no deseables
 			If DataImportHelper.IsReadOnlyUser() Or WinScpTransfer.DefaultSettings.AccessMode = 2 Then
 				BottomBar.Visible = False
-				DataView.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.True
-				DataView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.True
+				DataView.OptionsBehavior.AllowAddRows = DevExpress.Utils.DefaultBoolean.False
+				DataView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.False
 				DataView.OptionsBehavior.Editable = False
 			End If
 		Catch ex As Exception
@@ -378,6 +384,7 @@ Partial Public NotInheritable Class RecordEditorForm2
 	''' </summary>
 	Private Sub DataGrid_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles DataGrid.KeyDown
 		If e.KeyCode = Keys.Delete Then
+			If DataView.OptionsBehavior.AllowDeleteRows = DevExpress.Utils.DefaultBoolean.False Then Return
 			If (DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> System.Windows.Forms.DialogResult.Yes) Then Return
 			GridHelper.CollectAndDeleteSelectedRows(DataView, deletedKeys, gridName)
 		End If
