@@ -101,6 +101,7 @@ Public Class RecordEditorForm3
                     If MainGridView.UpdateCurrentRow() Then
                         ' No reload, since the form is closing.
                         SaveData(False)
+                        If GridHelper.HasPendingChangesOrDeletions(MainGridView, deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -143,6 +144,7 @@ Public Class RecordEditorForm3
             If IsNothing(columnLists.Fields) Then
                 XtraMessageBox.Show(TranslationModule.Translate("Vùng dữ liệu chưa tồn tại. Bạn vui lòng tạo mới!"), TranslationModule.Translate("Thông báo"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue("Name", "", columnLists)
             GridHelper.SetColumnLayoutValue("Desc", "", columnLists)
