@@ -123,6 +123,7 @@ Public NotInheritable Class RecordEditorForm4
                     If MainView.UpdateCurrentRow() Then
                         ' No reload here, because the form is closing.
                         Savechanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(MainView, ServerUniques) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
