@@ -1498,4 +1498,28 @@ Public Class FormJobsTests
             Assert.Equal("Fragile", CStr(form.CommentMemoEdit.EditValue))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub RecordEditorForm3StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the units listed.
+        Run("CREATE TABLE Unit_ID (Id INTEGER, image TEXT, Name TEXT, ""Desc"" TEXT)",
+            "CREATE TRIGGER units_locked BEFORE UPDATE ON Unit_ID BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO Unit_ID VALUES (1, 'a.png', 'Box', 'Carton box')")
+        Dim form As New RecordEditorForm3()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is joined with hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("Name", GetType(String))
+            rows.Rows.Add(1, "Box")
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "units_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
