@@ -1522,4 +1522,28 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub RecordEditForm8StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the items listed.
+        Run("CREATE TABLE KITM_B (Id INTEGER, Name TEXT)",
+            "CREATE TRIGGER items_locked BEFORE UPDATE ON KITM_B BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO KITM_B VALUES (1, 'Kit')")
+        Dim form As New RecordEditForm8()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is made of hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("Name", GetType(String))
+            rows.Rows.Add(1, "Kit")
+            rows.AcceptChanges()
+            form.grd.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.deleteBarSubItems.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "items_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
