@@ -148,6 +148,7 @@ Partial Public NotInheritable Class RecordEditorForm15
             Dim f As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, ItemSearchLookUp)
             AddOwnedForm(f)
             f.ShowDialog()
+            f.Dispose()
 
         Catch ex As Exception
         End Try
@@ -181,6 +182,7 @@ Partial Public NotInheritable Class RecordEditorForm15
             Dim f As New RowPickerForm2(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, SupplierSearchLookUp)
             AddOwnedForm(f)
             f.ShowDialog()
+            f.Dispose()
 
         Catch ex As Exception
         End Try
@@ -201,6 +203,7 @@ Partial Public NotInheritable Class RecordEditorForm15
             Dim frmVarianti As GridSelectionForm = New GridSelectionForm(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, ProductSearchLookUp)
             AddOwnedForm(frmVarianti)
             frmVarianti.ShowDialog()
+            frmVarianti.Dispose()
         Catch ex2 As Exception
         End Try
     End Sub
@@ -265,6 +268,7 @@ Partial Public NotInheritable Class RecordEditorForm15
             Dim f As New SelectionForm3(String.Empty, 1024, 728, String.Empty, Nothing, String.Empty, True, True, True, True, True, True, True, True, True, Nothing, String.Empty, RegionSearchLookUp)
             AddOwnedForm(f)
             f.ShowDialog()
+            f.Dispose()
 
         Catch ex As Exception
         End Try
