@@ -1546,4 +1546,29 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub RecordEditorForm17StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the item groups.
+        Run("CREATE TABLE barang_group (Id INTEGER, GroupName TEXT, SupplierGroupRef INTEGER)",
+            "CREATE TRIGGER barang_group_locked BEFORE UPDATE ON barang_group BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO barang_group VALUES (1, 'Tools', 2)")
+        Dim form As New RecordEditorForm17()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is joined with hidden strings, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("GroupName", GetType(String))
+            rows.Columns.Add("SupplierGroupRef", GetType(Integer))
+            rows.Rows.Add(1, "Tools", 2)
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.DeleteButton.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "barang_group_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
