@@ -1571,4 +1571,28 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub RecordEditorForm12RecalculatesTheRowWhoseLengthIsEdited()
+        Run("CREATE TABLE calc (calculator_item_id INTEGER, circleMobda5 REAL, arzO REAL, arzY REAL, arzX REAL, arzF REAL, coloumOneAtarb REAL)")
+        Dim form As New RecordEditorForm12("calc", "calculator_item_id", String.Empty, "1")
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form reads a view the test database lacks, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("calculator_item_id", GetType(Integer))
+            For Each name In {"circleMobda5", "arzO", "arzY", "arzX", "arzF", "coloumOneAtarb"}
+                rows.Columns.Add(name, GetType(Decimal))
+            Next
+            rows.Rows.Add(1, 120D, 20D, 1D, 10D, DBNull.Value, DBNull.Value)
+            rows.AcceptChanges()
+            form.Grid.DataSource = rows
+            Application.DoEvents()
+            form.GridView.SetRowCellValue(0, "arzY", 1.5D)
+            Assert.Equal(150D, CDec(form.GridView.GetRowCellValue(0, "arzF")))
+            Assert.Equal(165D, CDec(form.GridView.GetRowCellValue(0, "coloumOneAtarb")))
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
