@@ -55,7 +55,12 @@ Partial Public NotInheritable Class RecordEditorForm20
                         ' UpdateCurrentRow returns False when ValidateRow rejects the row. Nothing
                         ' is saved then and the form stays open. No reload is requested because
                         ' the form is going away.
-                        If gridView1.UpdateCurrentRow Then zapisz(False) Else e.Cancel = True
+                        If gridView1.UpdateCurrentRow Then
+                            zapisz(False)
+                            If GridHelper.HasPendingChangesOrDeletions(gridView1, listaDoCheckBox) Then e.Cancel = True
+                        Else
+                            e.Cancel = True
+                        End If
                     Case DialogResult.Cancel : e.Cancel = True
                 End Select
             End If
@@ -86,6 +91,7 @@ Partial Public NotInheritable Class RecordEditorForm20
             If cele.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 MyBase.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144675809), CallerVerifier.GetString2(-1144675345), cele)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010703), CallerVerifier.GetString2(-1144146270), cele)
