@@ -168,9 +168,14 @@ Public Class RecordEditorForm22
                     ' UpdateCurrentRow returns False when row validation fails. In that case
                     ' nothing is saved and the close is cancelled. Reload is False because
                     ' the form is closing anyway.
-                    If DataView.UpdateCurrentRow() Then Save_Click(False) Else e.Cancel = True
+                    If DataView.UpdateCurrentRow() Then
+                        Save_Click(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, DeleteRowIfValidating) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf Answer = System.Windows.Forms.DialogResult.Cancel Then
-                    ' Only Cancel keeps the form open. No closes it and drops the pending edits
+                    ' Cancel keeps the form open. No closes it and drops the pending edits
                     ' and queued deletions.
                     e.Cancel = True
                 End If
