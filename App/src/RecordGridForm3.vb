@@ -86,7 +86,7 @@ Public NotInheritable Class RecordGridForm3
                 GridHelper.RefreshLookUpValue(_lookUpEdit)
                 ' Runs only when the caller's lookup no longer holds a valid value and the grid
                 ' has more rows than at load time.
-                If Not GridHelper.ValidateLookUpEdit(_lookUpEdit, "", False, False) And RecordGridView.DataRowCount > _rowCountOnLoad Then _lookUpEdit.EditValue = DataAccess2.ExecuteScalarInt("Select TOP (1) Convert(nvarchar," & _keyColumn & ") as idnew from " & _tableName)
+                If Not GridHelper.ValidateLookUpEdit(_lookUpEdit, "", False, False) And RecordGridView.DataRowCount > _rowCountOnLoad Then _lookUpEdit.EditValue = DataAccess2.ExecuteScalarInt("Select TOP (1) Convert(nvarchar," & _keyColumn & ") as idnew from " & _tableName & " order by " & _keyColumn & " desc")
             End If
             ' Rebuilds the caller's repository lookup so other grids see the saved currencies.
             If _repositoryLookUp IsNot Nothing Then GridHelper.InitLookUpRepository(_repositoryLookUp)
@@ -109,7 +109,12 @@ Public NotInheritable Class RecordGridForm3
                     ' cancelled.
                     RecordGridView.CloseEditor()
                     ' Passes False so the closing form is not reloaded.
-                    If RecordGridView.UpdateCurrentRow() Then Save_Data(False) Else e.Cancel = True
+                    If RecordGridView.UpdateCurrentRow() Then
+                        Save_Data(False)
+                        If GridHelper.HasPendingChangesOrDeletions(Me.RecordGridView, _modifiedRows) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf dr = vbCancel Then
                     e.Cancel = True
                 End If
@@ -166,6 +171,7 @@ Public NotInheritable Class RecordGridForm3
                 If _columnLists.Fields Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate("تعذر تحميل بنية الجدول"), TranslationModule.Translate("framework error"), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     Me.Close()
+                    Exit Sub
                 End If
 
                 ' Captions are written into the schema lists before ApplyColumnLayout reads them.
