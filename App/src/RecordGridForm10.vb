@@ -72,6 +72,7 @@ Public NotInheritable Class RecordGridForm10
                     If gvArticoli.UpdateCurrentRow Then
                         ' False skips the reload because the form is closing.
                         ActionButtonSave(False)
+                        If GridHelper.HasPendingChangesOrDeletions(gvArticoli, lista_cancellazioni) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -129,6 +130,7 @@ Public NotInheritable Class RecordGridForm10
             If form_aspetto_finestra.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("non esiste aspetto finestra di default: nessuna modifica sarà accettata"), TranslationModule.Translate("Oggetti modificabili"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue("IdArticolo", "ragsociale", form_aspetto_finestra)
@@ -143,7 +145,7 @@ Public NotInheritable Class RecordGridForm10
                 ' Single quotes are doubled so the code stays inside the SQL literal: 12'A becomes
                 ' '12''A'. The clause starts with AND, so it only works appended after an existing
                 ' condition.
-                default_linea_sql = " AND articoli.Id = '" & _filtrocodice.Replace("'", "''") & "'"
+                default_linea_sql = " AND articoli.Visualizza = '" & _filtrocodice.Replace("'", "''") & "'"
             End If
 
             linea_sql = DataAccess.JoinNonEmpty(sqlsore, default_linea_sql, campo_ricerca)
@@ -333,7 +335,9 @@ Public NotInheritable Class RecordGridForm10
 
     Private Sub AperturaContoTel(sender As Object, e As EventArgs) Handles ApriArticolo.Click
         ' IdArticolo holds the o value of the lookup, that is articoli.Id.
-        FormLauncher.OpenGridWindow(Me, CInt(gvArticoli.GetRowCellValue(gvArticoli.FocusedRowHandle, "IdArticolo")), Nothing, String.Empty, Nothing, False, Nothing)
+        Dim _valore As Object = gvArticoli.GetRowCellValue(gvArticoli.FocusedRowHandle, "IdArticolo")
+        If _valore Is Nothing OrElse IsDBNull(_valore) Then Return
+        FormLauncher.OpenGridWindow(Me, CInt(_valore), Nothing, String.Empty, Nothing, False, Nothing)
     End Sub
 
 #Region "Keyboard"
