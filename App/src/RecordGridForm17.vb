@@ -102,6 +102,7 @@ Public NotInheritable Class RecordGridForm17
                     gridView.CloseEditor()
                     If gridView.UpdateCurrentRow Then
                         FillGrid(False)
+                        If GridHelper.HasPendingChangesOrDeletions(gridView, _Visszas) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -143,6 +144,7 @@ Public NotInheritable Class RecordGridForm17
             If _AdatSzuro.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144216597), CallerVerifier.GetString2(-1144342076), _AdatSzuro)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1142506508), CallerVerifier.GetString2(-1142506554), _AdatSzuro)
