@@ -1595,4 +1595,29 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub RecordGridForm10StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the rows listed.
+        Run("CREATE TABLE righe (Id INTEGER, IdArticolo INTEGER, Visualizza TEXT)",
+            "CREATE TRIGGER righe_locked BEFORE UPDATE ON righe BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO righe VALUES (1, 5, 'A')")
+        Dim form As New RecordGridForm10("righe")
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's select text is empty, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("IdArticolo", GetType(Integer))
+            rows.Columns.Add("Visualizza", GetType(String))
+            rows.Rows.Add(1, 5, "A")
+            rows.AcceptChanges()
+            form.griglia.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.bbDelete.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "righe_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
