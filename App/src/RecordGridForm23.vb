@@ -79,6 +79,7 @@ Public NotInheritable Class RecordGridForm23
                     If MainView.UpdateCurrentRow() Then
                         ' Saves without reloading because the form is closing.
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(MainView, deletedRows) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -147,6 +148,7 @@ Public NotInheritable Class RecordGridForm23
             If columnLayout.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
+                Exit Sub
             End If
 
             ' These entries go into columnLayout before ApplyColumnLayout reads it.
