@@ -75,6 +75,7 @@ Public NotInheritable Class RecordGridForm27
                     ' cancelled.
                     If (DataView.UpdateCurrentRow()) Then
                         SaveGridChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(DataView, deletedRecordIds) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
