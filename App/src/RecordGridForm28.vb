@@ -74,6 +74,7 @@ Public NotInheritable Class RecordGridForm28
                     ' cancelled.
                     If RecordGridView.UpdateCurrentRow Then
                         SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(RecordGridView, _deletedKeys) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -169,11 +170,12 @@ Public NotInheritable Class RecordGridForm28
             End If
 
             _columnLists = DataAccess2.GetTableSchema(_tableName)
-            ' Close does not leave this handler, so the steps below still run when the schema
-            ' could not be read.
+            ' When the schema could not be read, the form is closed and the steps below are
+            ' skipped.
             If _columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144429549), CallerVerifier.GetString2(-1144254436), _columnLists)
@@ -380,14 +382,15 @@ Public NotInheritable Class RecordGridForm28
     End Sub
 
     Private Sub ImportItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ImportItem.ItemClick
+        Dim SdrSql As SqlClient.SqlDataReader = Nothing
+        Dim SdrOleDb As OleDb.OleDbDataReader = Nothing
+        Dim updating As Boolean = False
         Try
             Dim view = RecordGridView
 
             view.CloseEditor()
             view.UpdateCurrentRow()
 
-            Dim SdrSql As SqlClient.SqlDataReader
-            Dim SdrOleDb As OleDb.OleDbDataReader
             Dim n As Integer = 0
             Dim QStr As String
 
@@ -399,6 +402,7 @@ Public NotInheritable Class RecordGridForm28
 
                 If SdrSql.HasRows Then
                     view.BeginUpdate()
+                    updating = True
 
                     While SdrSql.Read
                         view.AddNewRow()
@@ -416,6 +420,7 @@ Public NotInheritable Class RecordGridForm28
                         n += 1
                     End While
                     view.EndUpdate()
+                    updating = False
                 End If
                 SdrSql.Close()
 
@@ -427,6 +432,7 @@ Public NotInheritable Class RecordGridForm28
 
                 If SdrOleDb.HasRows Then
                     view.BeginUpdate()
+                    updating = True
 
                     While SdrOleDb.Read
                         view.AddNewRow()
@@ -440,6 +446,7 @@ Public NotInheritable Class RecordGridForm28
                         n += 1
                     End While
                     view.EndUpdate()
+                    updating = False
                 End If
                 SdrOleDb.Close()
 
@@ -451,6 +458,10 @@ Public NotInheritable Class RecordGridForm28
             GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143144897)), n), 5000)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
+        Finally
+            If updating Then RecordGridView.EndUpdate()
+            If SdrSql IsNot Nothing Then SdrSql.Close()
+            If SdrOleDb IsNot Nothing Then SdrOleDb.Close()
         End Try
     End Sub
 End Class
