@@ -81,7 +81,12 @@ Public NotInheritable Class RecordGridForm31
                     GridView.CloseEditor()
                     ' CloseEditor commits the open cell first. If UpdateCurrentRow returns False,
                     ' nothing is saved and the close is cancelled.
-                    If GridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
+                    If GridView.UpdateCurrentRow() Then
+                        SaveChanges(False)
+                        If GridHelper.HasPendingChangesOrDeletions(GridView, deletedKeys) Then e.Cancel = True
+                    Else
+                        e.Cancel = True
+                    End If
                 ElseIf answer = DialogResult.Cancel Then
                     ' Cancel keeps the form open with its edits and deletions still pending.
                     e.Cancel = True
@@ -123,6 +128,7 @@ Public NotInheritable Class RecordGridForm31
             If columnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Close()
+                Exit Sub
             End If
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144232469), CallerVerifier.GetString2(-1144256242), columnLists)
