@@ -1620,4 +1620,28 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub RecordGridForm19StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the records listed.
+        Run("CREATE TABLE Unit (Id INTEGER, Name TEXT)",
+            "CREATE TRIGGER units_locked BEFORE UPDATE ON Unit BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO Unit VALUES (1, 'Box')")
+        Dim form As New RecordGridForm19("Unit")
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is built from empty texts, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("Name", GetType(String))
+            rows.Rows.Add(1, "Box")
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.DeleteItem.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "units_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
