@@ -119,7 +119,8 @@ Partial Public Class RecordEditForm2
                 iskonto = GetAmount(RowHandle)
                 Dim tut2 As String
                 tut2 = InputBox(TranslationModule.Translate(CallerVerifier.GetString2(-1142779716)), TranslationModule.Translate(CallerVerifier.GetString2(-1144889571)), CallerVerifier.GetString2(-1144101506), 300, 300)
-                If AppHelper.ParseRoundedDecimal(tut2, 8) = 0 OrElse iskonto + AppHelper.ParseRoundedDecimal(tut2, 8) <= 0 Then
+                Dim increase As Decimal = AppHelper.ParseRoundedDecimal(tut2, 8)
+                If increase = 0 OrElse iskonto + increase <= 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142779755)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     IsApplied = False
                     Exit Sub
