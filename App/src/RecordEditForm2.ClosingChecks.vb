@@ -127,8 +127,8 @@ Partial Public NotInheritable Class RecordEditForm2
             result = names
 
         Catch ex As Exception
-            If reader IsNot Nothing Then reader.Close() : reader = Nothing
-            If oleReader IsNot Nothing Then oleReader.Close() : oleReader = Nothing
+            If reader IsNot Nothing Then reader.Close()
+            If oleReader IsNot Nothing Then oleReader.Close()
             DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1142735537) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             result = String.Empty
         End Try
@@ -231,8 +231,8 @@ Partial Public NotInheritable Class RecordEditForm2
             result = names
 
         Catch ex As Exception
-            If reader IsNot Nothing Then reader.Close() : reader = Nothing
-            If oleReader IsNot Nothing Then oleReader.Close() : oleReader = Nothing
+            If reader IsNot Nothing Then reader.Close()
+            If oleReader IsNot Nothing Then oleReader.Close()
             DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1142735081) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             result = String.Empty
         End Try
