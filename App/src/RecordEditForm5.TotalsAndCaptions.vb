@@ -230,7 +230,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
     Private Sub ClearInputs()
         ' An exception at any step skips the field resets after it; the dirty flag, grid and
-        ' detail-table clearing still run in the Finally block.
+        ' detail-table clearing still run below.
         Try
             HeaderTextEdit.Text = String.Empty
             StartDateEdit.Text = String.Empty
@@ -282,16 +282,15 @@ Partial Public NotInheritable Class RecordEditForm5
             ClearTextFields()
         Catch
 
-        Finally
-            ' Reset after the field changes above, so the new entry starts unmodified.
-            _isDirty = False
-            Try
-                BindGrid(False)
-                MainGrid.DataSource = Nothing
-                TableLoader.DetailTable.Rows.Clear()
-            Catch
+        End Try
+        ' Reset after the field changes above, so the new entry starts unmodified.
+        _isDirty = False
+        Try
+            BindGrid(False)
+            MainGrid.DataSource = Nothing
+            TableLoader.DetailTable.Rows.Clear()
+        Catch
 
-            End Try
         End Try
     End Sub
 
