@@ -32,7 +32,6 @@ Public Class RecordEditorForm8
     Dim TekFiyat As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
     Dim SatirIds As List(Of Integer) = New List(Of Integer)
     Dim ZorKapat As Boolean = False
-    Dim KayitBasarili As Boolean = False
 #End Region
 
 
@@ -62,9 +61,7 @@ Public Class RecordEditorForm8
                 Dim Soru As Integer = CInt(DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2))
                 If Soru = Windows.Forms.DialogResult.Yes Then
                     DataGridView.CloseEditor()
-                    KayitBasarili = False
-                    If DataGridView.UpdateCurrentRow() Then GuncelleGen(False)
-                    If Not KayitBasarili Then e.Cancel = True
+                    If Not (DataGridView.UpdateCurrentRow() AndAlso GuncelleGen(False)) Then e.Cancel = True
                 ElseIf Soru = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
@@ -282,7 +279,8 @@ Public Class RecordEditorForm8
         If DataGridView.UpdateCurrentRow() Then : GuncelleGen(True) : End If
     End Sub
 
-    Private Sub GuncelleGen(ByVal Onay As Boolean)
+    Private Function GuncelleGen(ByVal Onay As Boolean) As Boolean
+        Dim KayitBasarili As Boolean = False
         Try
             SaveItem.Enabled = False
 
@@ -306,7 +304,8 @@ Public Class RecordEditorForm8
         Finally
             SaveItem.Enabled = True
         End Try
-    End Sub
+        Return KayitBasarili
+    End Function
 
     Private Sub DataGridView_InvalidRowException(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs) Handles DataGridView.InvalidRowException
         e.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.NoAction
