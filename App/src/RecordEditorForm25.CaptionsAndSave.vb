@@ -334,30 +334,26 @@ Partial Public NotInheritable Class RecordEditorForm25
     End Function
 
     Private Sub CollectChanges(ByVal clearScripts As Boolean)
-        Try
-            Dim rowIndex, detailId, deletedIndex As Integer
-            Dim rowCount As Integer = ItemsView.DataRowCount
-            If clearScripts Then _sqlScripts.Clear()
-            For rowIndex = 0 To rowCount - 1
-                _detailRow = ItemsView.GetDataRow(rowIndex)
-                If Not (_detailRow.RowState = DataRowState.Unchanged) Or _applyFilter Then
-                    detailId = AppHelper.ToInt32Safe(ItemsView.GetRowCellValue(rowIndex, ItemsView.Columns.ColumnByFieldName(_detailKeyField)))
-                    If _detailRow.RowState = DataRowState.Added Or _applyFilter Or detailId = 0 Then
-                        GridHelper.GetRowValuesByFields(ItemsView, rowIndex, _detailFields, _rowValues)
-                        _sqlScripts.Add(GridHelper.BuildUpdateScript(ItemsView, _detailTable, _detailKeyField, _detailColumns, _detailFields, _rowValues, _parentKeyFields, _parentKeyValues, False))
-                    ElseIf _detailRow.RowState = DataRowState.Modified And Not _applyFilter And detailId > 0 Then
-                        DataAccess2.FillListFromReader(_originalValues, _parentTable, _detailFields, _detailKeyField, detailId, String.Empty, 10)
-                        GridHelper.GetRowValuesByFields(ItemsView, rowIndex, _detailFields, _rowValues)
-                        _sqlScripts.Add(GridHelper.BuildInsertScript(ItemsView, _detailTable, _detailKeyField, detailId, _detailColumns, _detailFields, _originalValues, _rowValues, False))
-                    End If
+        Dim rowIndex, detailId, deletedIndex As Integer
+        Dim rowCount As Integer = ItemsView.DataRowCount
+        If clearScripts Then _sqlScripts.Clear()
+        For rowIndex = 0 To rowCount - 1
+            _detailRow = ItemsView.GetDataRow(rowIndex)
+            If Not (_detailRow.RowState = DataRowState.Unchanged) Or _applyFilter Then
+                detailId = AppHelper.ToInt32Safe(ItemsView.GetRowCellValue(rowIndex, ItemsView.Columns.ColumnByFieldName(_detailKeyField)))
+                If _detailRow.RowState = DataRowState.Added Or _applyFilter Or detailId = 0 Then
+                    GridHelper.GetRowValuesByFields(ItemsView, rowIndex, _detailFields, _rowValues)
+                    _sqlScripts.Add(GridHelper.BuildUpdateScript(ItemsView, _detailTable, _detailKeyField, _detailColumns, _detailFields, _rowValues, _parentKeyFields, _parentKeyValues, False))
+                ElseIf _detailRow.RowState = DataRowState.Modified And Not _applyFilter And detailId > 0 Then
+                    DataAccess2.FillListFromReader(_originalValues, _parentTable, _detailFields, _detailKeyField, detailId, String.Empty, 10)
+                    GridHelper.GetRowValuesByFields(ItemsView, rowIndex, _detailFields, _rowValues)
+                    _sqlScripts.Add(GridHelper.BuildInsertScript(ItemsView, _detailTable, _detailKeyField, detailId, _detailColumns, _detailFields, _originalValues, _rowValues, False))
                 End If
-            Next
-            For deletedIndex = 0 To _deletedKeys.Count - 1
-                _sqlScripts.Add(CallerVerifier.GetString2(-1144253916) & _detailTable & CallerVerifier.GetString2(-1144252861) & _detailKeyField & CallerVerifier.GetString2(-1144252835) & _deletedKeys(deletedIndex))
-            Next
-        Catch ex As Exception
-            Throw
-        End Try
+            End If
+        Next
+        For deletedIndex = 0 To _deletedKeys.Count - 1
+            _sqlScripts.Add(CallerVerifier.GetString2(-1144253916) & _detailTable & CallerVerifier.GetString2(-1144252861) & _detailKeyField & CallerVerifier.GetString2(-1144252835) & _deletedKeys(deletedIndex))
+        Next
     End Sub
 
     Private Function HasUnsavedChanges() As Boolean
