@@ -347,7 +347,8 @@ Partial Public NotInheritable Class RecordGridForm11
                 Me.GridControl2.BeginUpdate()
                 For i = 0 To Me.GridView2.DataRowCount - 1
                     ' A null label cell matches no label, so that row is unticked.
-                    If (Not IsDBNull(Me.GridView2.GetRowCellValue(i, ColumnaEtiqueta)) AndAlso listaetiquetas.Contains(CStr(Me.GridView2.GetRowCellValue(i, ColumnaEtiqueta)))) Then
+                    Dim etiqueta As Object = Me.GridView2.GetRowCellValue(i, ColumnaEtiqueta)
+                    If (Not IsDBNull(etiqueta) AndAlso listaetiquetas.Contains(CStr(etiqueta))) Then
                         Me.GridView2.SetRowCellValue(i, column2, True)
                     Else
                         Me.GridView2.SetRowCellValue(i, column2, False)
