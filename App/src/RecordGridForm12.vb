@@ -29,7 +29,6 @@ Public NotInheritable Class RecordGridForm12
     Private laScriptToExecute As List(Of String) = New List(Of String)
     Private laint As List(Of Integer) = New List(Of Integer)
     Private llBerubah As Boolean = False
-    Private llTersimpan As Boolean = False
 
     Public Sub New(ByVal asTitle As String, Optional ByVal asKey As String = "Id",
                    Optional ByVal asModuleTitle As String = "", Optional ByVal lsDefaultFilter As String = "-1",
@@ -76,8 +75,7 @@ Public NotInheritable Class RecordGridForm12
                 If lsPesan = DialogResult.Yes Then
                     DataGridView.CloseEditor()
                     If DataGridView.UpdateCurrentRow() Then
-                        SimpanData(False)
-                        If Not llTersimpan Then e.Cancel = True
+                        If Not SimpanData(False) Then e.Cancel = True
                     Else
                         e.Cancel = True
                     End If
@@ -298,21 +296,21 @@ Public NotInheritable Class RecordGridForm12
         End If
     End Sub
 
-    Private Sub SimpanData(ByVal abMuat As Boolean)
+    ''' <summary>Returns True when the scripts ran, so the changes are saved.</summary>
+    Private Function SimpanData(ByVal abMuat As Boolean) As Boolean
         Try
             SaveItem.Enabled = False
-            llTersimpan = False
             laScriptToExecute.Clear()
             laint.Clear()
             laint = BacaBerubahPackNo()
 
             BuatScriptRouteUpdate()
-            If Not BacaBerubah() Then Exit Sub
+            If Not BacaBerubah() Then Exit Function
             BuatScriptScanOutPackRecord()
 
             If DataAccess2.RunScriptsWithProgressAndSql(Me, laScriptToExecute, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True,
                                    String.Empty) Then
-                llTersimpan = True
+                SimpanData = True
 
                 If abMuat Then
                     MuatTampilan()
@@ -322,7 +320,7 @@ Public NotInheritable Class RecordGridForm12
         Finally
             SaveItem.Enabled = True
         End Try
-    End Sub
+    End Function
 
     Private Sub ViewDataPackGrid_InvalidRowException(ByVal sender As Object, ByVal e As InvalidRowExceptionEventArgs) _
         Handles DataGridView.InvalidRowException
