@@ -826,7 +826,8 @@ Public NotInheritable Class RecordEditForm9
 
                 Return True
             Catch ex As Exception
-                ' Any failure inside the transaction rolls back every write. The connection is
+                ' A failure before the commit rolls back every write; one after it leaves the
+                ' stored rows and counts the save as done. The connection is
                 ' closed in Finally on every path.
                 If Not committed Then sql.Rollback()
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -75,7 +75,8 @@ Partial Public NotInheritable Class RecordEditorForm25
     Private Sub ValidateEditor(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.BaseContainerValidateEditorEventArgs) Handles ItemsView.ValidatingEditor
         Try
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = sender
-            ' Rows whose ObjectCode is DBNull skip these checks. Any exception is swallowed,
+            ' Rows whose ObjectCode is DBNull, and values that are not empty, skip these
+            ' checks. Any exception is swallowed,
             ' leaving e.Valid as it was.
             If Not view.GetRowCellValue(view.FocusedRowHandle, "ObjectCode") Is DBNull.Value AndAlso AppHelper.IsNullOrEmptyValue(e.Value) Then
                 If view.FocusedColumn.FieldName = "Quantity" Then
