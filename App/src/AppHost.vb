@@ -563,8 +563,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(coqn))
     End Function
 
-    Friend Shared Function coqp() As Form
-        Return Plain(NameOf(coqp))
+    Friend Shared Function GetHelpForm() As Form
+        Return Plain(NameOf(GetHelpForm))
     End Function
 
     Friend Shared Function coqr() As Form

@@ -403,11 +403,11 @@ Public NotInheritable Class RecordGridForm61
     End Sub
 
     Private Sub HelpBarButton_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles HelpBarButton.ItemClick
-        AppHost.AppHost.coqp().Show(Me)
+        AppHost.AppHost.GetHelpForm().Show(Me)
     End Sub
 
     Private Sub HelpMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpMenuItem.Click
-        AppHost.AppHost.coqp().Show(Me)
+        AppHost.AppHost.GetHelpForm().Show(Me)
     End Sub
 
 End Class
