@@ -687,8 +687,8 @@ Partial Public NotInheritable Class AppHost
         Return Plain(NameOf(covb))
     End Function
 
-    Friend Shared Function covc() As Form
-        Return Plain(NameOf(covc))
+    Friend Shared Function SellerCommissionsForm() As Form
+        Return Plain(NameOf(SellerCommissionsForm))
     End Function
 
     Friend Shared Function cove() As Form

@@ -371,13 +371,13 @@ Partial Public NotInheritable Class AppHost
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-                ' The lookup key used here must keep identifying the AppHost.covc window, or each
+                ' The lookup key used here must keep identifying the AppHost.SellerCommissionsForm window, or each
                 ' click repeats the AddOwnedForm and Show path.
                 If Not FormLauncher.ActivateOwnedForm(Me, "Comisiones vendedor") Then
-                    ' No window is constructed here. The instance exposed by AppHost.covc is owned
+                    ' No window is constructed here. The instance exposed by AppHost.SellerCommissionsForm is owned
                     ' and shown each time the reuse check finds nothing.
-                    AddOwnedForm(AppHost.covc)
-                    AppHost.covc.Show()
+                    AddOwnedForm(AppHost.SellerCommissionsForm)
+                    AppHost.SellerCommissionsForm.Show()
                 End If
             Catch
             End Try
