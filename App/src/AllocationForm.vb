@@ -802,10 +802,10 @@ Public Class AllocationForm
                         oleTransaction.Commit()
 
                         ' Stock is pushed out only after the commit, and only when setting Value19
-                        ' is 1. If abrc is 1, RemoteSync is used; otherwise WooCommerceSync. Only
+                        ' is 1. If StoreSyncTarget is 1, RemoteSync is used; otherwise WooCommerceSync. Only
                         ' this branch pushes stock.
                         If DataAccess.SettingsKey.GetValue("Value19", False) = 1 Then
-                            If DatabaseHelper.abrc = 1 Then
+                            If DatabaseHelper.StoreSyncTarget = 1 Then
                                 RemoteSync.UploadRows(0, invoiceId, True)
                             Else
                                 WooCommerceSync.UpdateQuantityAsync(0, invoiceId, True, 0)

@@ -407,7 +407,7 @@ Public Class BatchImportForm
                             If printFlag <> 0 Then
                                 Dim a As Integer
                                 For a = 0 To Me.createdKeys.Count - 1
-                                    If DatabaseHelper.abrc = 1 Then
+                                    If DatabaseHelper.StoreSyncTarget = 1 Then
                                         RemoteSync.UploadRows(createdKeys(a), 0, False)
                                     Else
                                         WooCommerceSync.UpdateQuantityAsync(createdKeys(a), 0, False, 0)
@@ -656,7 +656,7 @@ Public Class BatchImportForm
                             If printFlag <> 0 Then
                                 Dim a As Integer
                                 For a = 0 To Me.createdKeys.Count - 1
-                                    If DatabaseHelper.abrc = 1 Then
+                                    If DatabaseHelper.StoreSyncTarget = 1 Then
                                         RemoteSync.UploadRows(createdKeys(a), 0, False)
                                     Else
                                         WooCommerceSync.UpdateQuantityAsync(createdKeys(a), 0, False, 0)

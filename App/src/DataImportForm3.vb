@@ -514,7 +514,7 @@ Public NotInheritable Class DataImportForm3
 
                         If DataAccess.SettingsKey.GetValue("iyasb", False) = 1 Then
 
-                            If DatabaseHelper.abrc = 1 Then
+                            If DatabaseHelper.StoreSyncTarget = 1 Then
                                 RemoteSync.UploadRows(_siparisIds, 0, True)
                             Else
                                 WooCommerceSync.UpdateQuantityAsync(_siparisIds, 0, True, 0)

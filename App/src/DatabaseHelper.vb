@@ -39,7 +39,7 @@ Public NotInheritable Class DatabaseHelper
     Public Shared OnlineStoreType As Integer
     Public Shared DocumentFolder As String
     Public Shared DateIn As String
-    Public Shared abrc As Integer
+    Public Shared StoreSyncTarget As Integer
     Public Shared LocalRootPath As String
     Public Shared ModuleId As Integer
     Public Shared BuildingName As String

@@ -14,7 +14,7 @@ Public NotInheritable Class SettingsForm10
                 XtraMessageBox.Show(CallerVerifier.GetString2(-1143155260), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
-            If DatabaseHelper.abrc = 1 Then Call LoadValues()
+            If DatabaseHelper.StoreSyncTarget = 1 Then Call LoadValues()
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143155355)
             Dim dt As DataTable = DatabaseHelper.FillTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1143155423), connectionText)
             GridHelper.BindLookUpTable(Me.SectionLookup, dt, CallerVerifier.GetString2(-1143155395), CallerVerifier.GetString2(-1143155395), String.Empty, False, 12)
@@ -49,7 +49,7 @@ Public NotInheritable Class SettingsForm10
     End Sub
     Private Sub SaveItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         Try
-            If DatabaseHelper.abrc = 1 Then Call SaveValues()
+            If DatabaseHelper.StoreSyncTarget = 1 Then Call SaveValues()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
