@@ -27,7 +27,7 @@ Partial Public NotInheritable Class BatchActionForm
             GridHelper.BindLookUpFromFile(_fourthLookUp, CStr(_fourthLookUp.Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("12467", Converter.CultureInfo), String.Empty, False, 12)
             _fourthLookUp.EditValue = 0
 
-            _fifthTextBox.Text = DatabaseHelper.abrd
+            _fifthTextBox.Text = DatabaseHelper.FileBrowseFolder
             GridHelper.BindLookUpTable(_secondLookUp, RemoteSync.LoadSortedTree("{click}", String.Empty), My.Resources.ResourceManager.GetString("12400", Converter.CultureInfo), "{click}", My.Resources.ResourceManager.GetString("12401", Converter.CultureInfo), False, 12)
             _sixthLookUp.Tag = My.Resources.ResourceManager.GetString("379", Converter.CultureInfo)
             GridHelper.BindLookUpFromFile(_sixthLookUp, CStr(_sixthLookUp.Tag), My.Resources.ResourceManager.GetString("804", Converter.CultureInfo), My.Resources.ResourceManager.GetString("380", Converter.CultureInfo), String.Empty, False, 12)

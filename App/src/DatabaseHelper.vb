@@ -12,7 +12,7 @@ Public NotInheritable Class DatabaseHelper
     Public Shared LineSeparator As String
     Public Shared ProfileType As Byte
     ' Settings the program reads here; nothing in the source sets them.
-    Public Shared abrd As String
+    Public Shared FileBrowseFolder As String
     Public Shared abre As String
     Public Shared ShopType As Integer
     Public Shared SyncTarget As Integer

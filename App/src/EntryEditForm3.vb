@@ -19,7 +19,7 @@ Partial Public NotInheritable Class EntryEditForm3
 
             GridHelper.ShowWarningNotice(String.Empty)
 
-            DatabaseHelper.abrd = DataAccess2.ExecuteScalarString("ReceivableEmp")
+            DatabaseHelper.FileBrowseFolder = DataAccess2.ExecuteScalarString("ReceivableEmp")
             DatabaseHelper.abre = DataAccess2.ExecuteScalarString("ReceivableCat")
 
             WooCommerceSync.LoadMetaKeys(NotesEdit.Text)

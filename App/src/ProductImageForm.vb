@@ -145,7 +145,7 @@ Public NotInheritable Class ProductImageForm
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144235139), CallerVerifier.GetString2(-1143143975), Me.ColumnInfo)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144235068), CallerVerifier.GetString2(-1144235074), Me.ColumnInfo)
             Me.BuildQuery()
-            Me.DataFolder = DatabaseHelper.abrd
+            Me.DataFolder = DatabaseHelper.FileBrowseFolder
             GridHelper.ApplyColumnLayout(Me.DataView, Me.ColumnInfo, Me.FieldList)
             ' OldValues and NewValues are sized from FieldList, which ApplyColumnLayout fills on
             ' the line above, so these must come after it.
@@ -349,7 +349,7 @@ Public NotInheritable Class ProductImageForm
             If Me.DataView.GetRowCellValue(Me.DataView.FocusedRowHandle, Me.DataView.Columns(CallerVerifier.GetString2(-1144235139))) IsNot DBNull.Value Then
                 imagePath = CStr(Me.DataView.GetRowCellValue(Me.DataView.FocusedRowHandle, Me.DataView.Columns(CallerVerifier.GetString2(-1144235139))))
             End If
-            Me.DataView.SetRowCellValue(Me.DataView.FocusedRowHandle, Me.DataView.Columns(CallerVerifier.GetString2(-1144235139)), AppHelper.BrowseForExistingFile(imagePath, False, DatabaseHelper.abrd))
+            Me.DataView.SetRowCellValue(Me.DataView.FocusedRowHandle, Me.DataView.Columns(CallerVerifier.GetString2(-1144235139)), AppHelper.BrowseForExistingFile(imagePath, False, DatabaseHelper.FileBrowseFolder))
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
@@ -396,7 +396,7 @@ Public NotInheritable Class ProductImageForm
         Try
             Dim view As GridView
             Dim files As New List(Of String)
-            files = AppHelper.BrowseForMultipleFiles(CallerVerifier.GetString2(-1143144008), String.Empty, DatabaseHelper.abrd)
+            files = AppHelper.BrowseForMultipleFiles(CallerVerifier.GetString2(-1143144008), String.Empty, DatabaseHelper.FileBrowseFolder)
             If files.Count > 0 Then
                 view = Me.DataView
                 ' The row being edited is committed before new rows are added, so its edits are

@@ -81,7 +81,7 @@ Public NotInheritable Class SettingsForm10
 
     Private Sub BrowseButton_Click(sender As Object, e As System.EventArgs) Handles BrowseButton.Click
         Try
-            Me.PathEdit.Text = AppHelper.BrowseForExistingFile(Me.PathEdit.Text, False, DatabaseHelper.abrd)
+            Me.PathEdit.Text = AppHelper.BrowseForExistingFile(Me.PathEdit.Text, False, DatabaseHelper.FileBrowseFolder)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
