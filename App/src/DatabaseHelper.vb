@@ -13,7 +13,7 @@ Public NotInheritable Class DatabaseHelper
     Public Shared ProfileType As Byte
     ' Settings the program reads here; nothing in the source sets them.
     Public Shared FileBrowseFolder As String
-    Public Shared abre As String
+    Public Shared FilePathPrefix As String
     Public Shared ShopType As Integer
     Public Shared SyncTarget As Integer
     Public Shared PeriodLockMode As Integer

@@ -20,7 +20,7 @@ Partial Public NotInheritable Class EntryEditForm3
             GridHelper.ShowWarningNotice(String.Empty)
 
             DatabaseHelper.FileBrowseFolder = DataAccess2.ExecuteScalarString("ReceivableEmp")
-            DatabaseHelper.abre = DataAccess2.ExecuteScalarString("ReceivableCat")
+            DatabaseHelper.FilePathPrefix = DataAccess2.ExecuteScalarString("ReceivableCat")
 
             WooCommerceSync.LoadMetaKeys(NotesEdit.Text)
 

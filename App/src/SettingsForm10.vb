@@ -40,7 +40,7 @@ Public NotInheritable Class SettingsForm10
             ls.Add(DatabaseHelper.QueryTaggedValue(CallerVerifier.GetString2(-1143156958), Me.PreviewMemo.Text, CallerVerifier.GetString2(-1144140276)))
             ls.Add(DatabaseHelper.QueryTaggedValue(CallerVerifier.GetString2(-1143156980), Me.SummaryMemo.Text, CallerVerifier.GetString2(-1144140276)))
             ls.Add(DatabaseHelper.QueryWithOptionalFlag(CallerVerifier.GetString2(-1143156495), Me.PublishCheck.Checked, CallerVerifier.GetString2(-1144140276)))
-            ls.Add(DatabaseHelper.QueryTaggedValue(CallerVerifier.GetString2(-1143155597), DatabaseHelper.NormalizePath(AppHelper.EscapeQuotes(Me.PathEdit.Text), DatabaseHelper.abre), CallerVerifier.GetString2(-1144140276)))
+            ls.Add(DatabaseHelper.QueryTaggedValue(CallerVerifier.GetString2(-1143155597), DatabaseHelper.NormalizePath(AppHelper.EscapeQuotes(Me.PathEdit.Text), DatabaseHelper.FilePathPrefix), CallerVerifier.GetString2(-1144140276)))
             ls.Add(DatabaseHelper.QueryTaggedValue(CallerVerifier.GetString2(-1144140204), Me.ValueEdit.Text, CallerVerifier.GetString2(-1144140276)))
             If ls.Count > 0 Then DatabaseHelper.RunBatchInTransaction(Me, ls, 30, Nothing, CType(1, Byte), False, String.Empty)
         Catch ex As Exception
@@ -69,7 +69,7 @@ Public NotInheritable Class SettingsForm10
             Me.PreviewMemo.Text = DatabaseHelper.QueryUserValue(CallerVerifier.GetString2(-1143156958), CallerVerifier.GetString2(-1144140276))
             Me.SummaryMemo.Text = DatabaseHelper.QueryUserValue(CallerVerifier.GetString2(-1143156980), CallerVerifier.GetString2(-1144140276))
             Me.PublishCheck.Checked = CBool(DatabaseHelper.QueryUserValue(CallerVerifier.GetString2(-1143156495), CallerVerifier.GetString2(-1144140276)))
-            Me.PathEdit.Text = AppHelper.CombinePathSegments(DatabaseHelper.abre, DatabaseHelper.QueryUserValue(CallerVerifier.GetString2(-1143155597), CallerVerifier.GetString2(-1144140276)).Replace(ChrW(47), ChrW(92)))
+            Me.PathEdit.Text = AppHelper.CombinePathSegments(DatabaseHelper.FilePathPrefix, DatabaseHelper.QueryUserValue(CallerVerifier.GetString2(-1143155597), CallerVerifier.GetString2(-1144140276)).Replace(ChrW(47), ChrW(92)))
             Me.ValueEdit.Text = DatabaseHelper.QueryUserValue(CallerVerifier.GetString2(-1144140204), CallerVerifier.GetString2(-1144140276))
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
