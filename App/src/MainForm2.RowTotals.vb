@@ -138,22 +138,22 @@ Partial Public NotInheritable Class MainForm2
             Dim AraHesap As Decimal = GridHelper.SumGridColumnRounded(ItemsGridView, CallerVerifier.GetString2(-1143014818), String.Empty, String.Empty, True)
 
             ' Reads the columns RecalculateRow writes. For the example row with a zero -1143014818
-            ' sum, 100 - 20 + 0 = 80, and with 14.40 tax bjvt becomes 94.40.
-            ProcessingState.PrimaryRecord.bjvr = Math.Round(ProcessingState.PrimaryRecord.Divisor - ProcessingState.PrimaryRecord.Amount + AraHesap, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
-            ProcessingState.PrimaryRecord.bjvs = GridHelper.SumGridColumnRounded(ItemsGridView, CallerVerifier.GetString2(-1144110079), String.Empty, String.Empty, True)
+            ' sum, 100 - 20 + 0 = 80, and with 14.40 tax GrandTotal becomes 94.40.
+            ProcessingState.PrimaryRecord.NetTotal = Math.Round(ProcessingState.PrimaryRecord.Divisor - ProcessingState.PrimaryRecord.Amount + AraHesap, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
+            ProcessingState.PrimaryRecord.TaxTotal = GridHelper.SumGridColumnRounded(ItemsGridView, CallerVerifier.GetString2(-1144110079), String.Empty, String.Empty, True)
 
-            ProcessingState.PrimaryRecord.bjvt = Math.Round(ProcessingState.PrimaryRecord.bjvr + ProcessingState.PrimaryRecord.bjvs, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
-            NameEdit.EditValue = ProcessingState.PrimaryRecord.bjvt
+            ProcessingState.PrimaryRecord.GrandTotal = Math.Round(ProcessingState.PrimaryRecord.NetTotal + ProcessingState.PrimaryRecord.TaxTotal, FormLauncher.ColorSchemeIndex, MidpointRounding.AwayFromZero)
+            NameEdit.EditValue = ProcessingState.PrimaryRecord.GrandTotal
 
         Catch
         Finally
-            ' Also runs when a sum above threw, in which case bjvt still holds its earlier value.
+            ' Also runs when a sum above threw, in which case GrandTotal still holds its earlier value.
             If asko = False Then
 
-                ' bjve follows bjvt only while asko is False and both PriorityC and bjvd are
+                ' bjve follows GrandTotal only while asko is False and both PriorityC and bjvd are
                 ' positive; otherwise it keeps its own value.
                 If PriorityC > 0 And ProcessingState.PrimaryRecord.bjvd > 0 Then
-                    ProcessingState.PrimaryRecord.bjve = ProcessingState.PrimaryRecord.bjvt
+                    ProcessingState.PrimaryRecord.bjve = ProcessingState.PrimaryRecord.GrandTotal
                 End If
 
             End If

@@ -2108,9 +2108,9 @@ Public NotInheritable Class ProcessingState
         Public bjvd As Decimal
         Public bjve As Decimal
         Public bjvh As Decimal
-        Public bjvr As Decimal
-        Public bjvs As Decimal
-        Public bjvt As Decimal
+        Public NetTotal As Decimal
+        Public TaxTotal As Decimal
+        Public GrandTotal As Decimal
         Public bjvw As Decimal
         Public BranchDoId As Integer
         Public ButtonId As Integer
