@@ -1609,44 +1609,44 @@ Public NotInheritable Class ProcessingState
     End Function
 
     ''' <summary>
-    ''' Copies the first row of p into ao. An empty table, a DBNull value or a type mismatch throws;
-    ''' the catch swallows it and ao keeps only the fields set before that point.
+    ''' Copies the first row of table into record. An empty table, a DBNull value or a type mismatch throws;
+    ''' the catch swallows it and record keeps only the fields set before that point.
     ''' </summary>
-    Public Shared Sub ReadRecord(ByVal p As DataTable, ByRef ao As InvoiceRecord, ByVal codcs As String)
+    Public Shared Sub ReadRecord(ByVal table As DataTable, ByRef record As InvoiceRecord, ByVal fileName As String)
 
         Try
-            ao.AccountId = p.Rows(0)(CallerVerifier.GetString2(-1144118778))
-            ao.CustomerId = p.Rows(0)(CallerVerifier.GetString2(-1144216835))
-            ao.Day = p.Rows(0)(CallerVerifier.GetString2(-1143775879))
-            ao.Reference = p.Rows(0)(CallerVerifier.GetString2(-1144104207))
-            ao.Category = p.Rows(0)(CallerVerifier.GetString2(-1144853197))
-            ao.Kind = p.Rows(0)(CallerVerifier.GetString2(-1144396810))
-            ao.Group = p.Rows(0)(CallerVerifier.GetString2(-1144149713))
-            ao.Name1 = p.Rows(0)(CallerVerifier.GetString2(-1144204765))
-            ao.Name2 = p.Rows(0)(CallerVerifier.GetString2(-1144204718))
-            ao.Name3 = p.Rows(0)(CallerVerifier.GetString2(-1144204688))
-            ao.Classification = p.Rows(0)(CallerVerifier.GetString2(-1144226630))
-            ao.RecordType = p.Rows(0)(CallerVerifier.GetString2(-1144397593))
-            ao.Owner = p.Rows(0)(CallerVerifier.GetString2(-1144355584))
-            ao.Branch = p.Rows(0)(CallerVerifier.GetString2(-1144355564))
-            ao.Rank = p.Rows(0)(CallerVerifier.GetString2(-1144112021))
-            ao.Level = p.Rows(0)(CallerVerifier.GetString2(-1144127272))
-            ao.NetAmount = p.Rows(0)(CallerVerifier.GetString2(-1144109908))
-            ao.DiscountAmount = p.Rows(0)(CallerVerifier.GetString2(-1144109958))
-            ao.IsTaxable = p.Rows(0)(CallerVerifier.GetString2(-1144344265))
-            ao.Subtotal = p.Rows(0)(CallerVerifier.GetString2(-1143775928))
-            ao.Tax = p.Rows(0)(CallerVerifier.GetString2(-1143775905))
-            ao.Total = p.Rows(0)(CallerVerifier.GetString2(-1143775954))
-            ao.Balance = p.Rows(0)(CallerVerifier.GetString2(-1143775951))
-            ao.Fee = p.Rows(0)(CallerVerifier.GetString2(-1144939980))
-            ao.Label = p.Rows(0)(CallerVerifier.GetString2(-1144123118))
+            record.AccountId = table.Rows(0)(CallerVerifier.GetString2(-1144118778))
+            record.CustomerId = table.Rows(0)(CallerVerifier.GetString2(-1144216835))
+            record.Day = table.Rows(0)(CallerVerifier.GetString2(-1143775879))
+            record.Reference = table.Rows(0)(CallerVerifier.GetString2(-1144104207))
+            record.Category = table.Rows(0)(CallerVerifier.GetString2(-1144853197))
+            record.Kind = table.Rows(0)(CallerVerifier.GetString2(-1144396810))
+            record.Group = table.Rows(0)(CallerVerifier.GetString2(-1144149713))
+            record.Name1 = table.Rows(0)(CallerVerifier.GetString2(-1144204765))
+            record.Name2 = table.Rows(0)(CallerVerifier.GetString2(-1144204718))
+            record.Name3 = table.Rows(0)(CallerVerifier.GetString2(-1144204688))
+            record.Classification = table.Rows(0)(CallerVerifier.GetString2(-1144226630))
+            record.RecordType = table.Rows(0)(CallerVerifier.GetString2(-1144397593))
+            record.Owner = table.Rows(0)(CallerVerifier.GetString2(-1144355584))
+            record.Branch = table.Rows(0)(CallerVerifier.GetString2(-1144355564))
+            record.Rank = table.Rows(0)(CallerVerifier.GetString2(-1144112021))
+            record.Level = table.Rows(0)(CallerVerifier.GetString2(-1144127272))
+            record.NetAmount = table.Rows(0)(CallerVerifier.GetString2(-1144109908))
+            record.DiscountAmount = table.Rows(0)(CallerVerifier.GetString2(-1144109958))
+            record.IsTaxable = table.Rows(0)(CallerVerifier.GetString2(-1144344265))
+            record.Subtotal = table.Rows(0)(CallerVerifier.GetString2(-1143775928))
+            record.Tax = table.Rows(0)(CallerVerifier.GetString2(-1143775905))
+            record.Total = table.Rows(0)(CallerVerifier.GetString2(-1143775954))
+            record.Balance = table.Rows(0)(CallerVerifier.GetString2(-1143775951))
+            record.Fee = table.Rows(0)(CallerVerifier.GetString2(-1144939980))
+            record.Label = table.Rows(0)(CallerVerifier.GetString2(-1144123118))
 
-            ' A non-empty codcs overrides the Notes column with the seven characters
+            ' A non-empty fileName overrides the Notes column with the seven characters
             ' ExtractRecordCode takes from it.
-            If codcs.Length = 0 Then
-                ao.Notes = p.Rows(0)(CallerVerifier.GetString2(-1143775988))
+            If fileName.Length = 0 Then
+                record.Notes = table.Rows(0)(CallerVerifier.GetString2(-1143775988))
             Else
-                ao.Notes = ExtractRecordCode(codcs)
+                record.Notes = ExtractRecordCode(fileName)
             End If
 
 
@@ -1656,41 +1656,41 @@ Public NotInheritable Class ProcessingState
         End Try
     End Sub
 
-    Public Shared Sub WriteRecord(ByVal qv As DataTable, ByRef ao As InvoiceRecord)
+    Public Shared Sub WriteRecord(ByVal table As DataTable, ByRef record As InvoiceRecord)
 
         Try
             ' Uses the same columns as ReadRecord, so keep the two lists in step. A failure
             ' between BeginEdit and EndEdit is swallowed and EndEdit is never reached.
-            qv.Rows(0).BeginEdit()
-            qv.Rows(0)(CallerVerifier.GetString2(-1144118778)) = ao.AccountId
-            qv.Rows(0)(CallerVerifier.GetString2(-1144216835)) = ao.CustomerId
-            qv.Rows(0)(CallerVerifier.GetString2(-1143775879)) = ao.Day
-            qv.Rows(0)(CallerVerifier.GetString2(-1144104207)) = ao.Reference
-            qv.Rows(0)(CallerVerifier.GetString2(-1144853197)) = ao.Category
-            qv.Rows(0)(CallerVerifier.GetString2(-1144396810)) = ao.Kind
-            qv.Rows(0)(CallerVerifier.GetString2(-1144149713)) = ao.Group
-            qv.Rows(0)(CallerVerifier.GetString2(-1144204765)) = ao.Name1
-            qv.Rows(0)(CallerVerifier.GetString2(-1144204718)) = ao.Name2
-            qv.Rows(0)(CallerVerifier.GetString2(-1144204688)) = ao.Name3
-            qv.Rows(0)(CallerVerifier.GetString2(-1144226630)) = ao.Classification
-            qv.Rows(0)(CallerVerifier.GetString2(-1144397593)) = ao.RecordType
-            qv.Rows(0)(CallerVerifier.GetString2(-1144355584)) = ao.Owner
-            qv.Rows(0)(CallerVerifier.GetString2(-1144355564)) = ao.Branch
-            qv.Rows(0)(CallerVerifier.GetString2(-1144112021)) = ao.Rank
-            qv.Rows(0)(CallerVerifier.GetString2(-1144127272)) = ao.Level
-            qv.Rows(0)(CallerVerifier.GetString2(-1144109908)) = ao.NetAmount
-            qv.Rows(0)(CallerVerifier.GetString2(-1144109958)) = ao.DiscountAmount
-            qv.Rows(0)(CallerVerifier.GetString2(-1144344265)) = ao.IsTaxable
-            qv.Rows(0)(CallerVerifier.GetString2(-1143775928)) = ao.Subtotal
-            qv.Rows(0)(CallerVerifier.GetString2(-1143775905)) = ao.Tax
-            qv.Rows(0)(CallerVerifier.GetString2(-1143775954)) = ao.Total
-            qv.Rows(0)(CallerVerifier.GetString2(-1143775951)) = ao.Balance
-            qv.Rows(0)(CallerVerifier.GetString2(-1144939980)) = ao.Fee
-            qv.Rows(0)(CallerVerifier.GetString2(-1144123118)) = ao.Label
-            qv.Rows(0)(CallerVerifier.GetString2(-1143775988)) = ao.Notes
+            table.Rows(0).BeginEdit()
+            table.Rows(0)(CallerVerifier.GetString2(-1144118778)) = record.AccountId
+            table.Rows(0)(CallerVerifier.GetString2(-1144216835)) = record.CustomerId
+            table.Rows(0)(CallerVerifier.GetString2(-1143775879)) = record.Day
+            table.Rows(0)(CallerVerifier.GetString2(-1144104207)) = record.Reference
+            table.Rows(0)(CallerVerifier.GetString2(-1144853197)) = record.Category
+            table.Rows(0)(CallerVerifier.GetString2(-1144396810)) = record.Kind
+            table.Rows(0)(CallerVerifier.GetString2(-1144149713)) = record.Group
+            table.Rows(0)(CallerVerifier.GetString2(-1144204765)) = record.Name1
+            table.Rows(0)(CallerVerifier.GetString2(-1144204718)) = record.Name2
+            table.Rows(0)(CallerVerifier.GetString2(-1144204688)) = record.Name3
+            table.Rows(0)(CallerVerifier.GetString2(-1144226630)) = record.Classification
+            table.Rows(0)(CallerVerifier.GetString2(-1144397593)) = record.RecordType
+            table.Rows(0)(CallerVerifier.GetString2(-1144355584)) = record.Owner
+            table.Rows(0)(CallerVerifier.GetString2(-1144355564)) = record.Branch
+            table.Rows(0)(CallerVerifier.GetString2(-1144112021)) = record.Rank
+            table.Rows(0)(CallerVerifier.GetString2(-1144127272)) = record.Level
+            table.Rows(0)(CallerVerifier.GetString2(-1144109908)) = record.NetAmount
+            table.Rows(0)(CallerVerifier.GetString2(-1144109958)) = record.DiscountAmount
+            table.Rows(0)(CallerVerifier.GetString2(-1144344265)) = record.IsTaxable
+            table.Rows(0)(CallerVerifier.GetString2(-1143775928)) = record.Subtotal
+            table.Rows(0)(CallerVerifier.GetString2(-1143775905)) = record.Tax
+            table.Rows(0)(CallerVerifier.GetString2(-1143775954)) = record.Total
+            table.Rows(0)(CallerVerifier.GetString2(-1143775951)) = record.Balance
+            table.Rows(0)(CallerVerifier.GetString2(-1144939980)) = record.Fee
+            table.Rows(0)(CallerVerifier.GetString2(-1144123118)) = record.Label
+            table.Rows(0)(CallerVerifier.GetString2(-1143775988)) = record.Notes
 
 
-            qv.Rows(0).EndEdit()
+            table.Rows(0).EndEdit()
         Catch
 
         End Try
@@ -1766,15 +1766,15 @@ Public NotInheritable Class ProcessingState
 
     End Function
 
-    Public Shared Sub StampRecord(ByRef ao As InvoiceRecord, ByVal w As Decimal)
+    Public Shared Sub StampRecord(ByRef record As InvoiceRecord, ByVal netAmount As Decimal)
 
         Try
 
             ' Date comes from today's short-date text converted back with CDate, so it has no time
             ' part; the time is kept separately as text.
-            ao.[Date] = CDate(AppHelper.GetTodayShortDate())
-            ao.Time = AppHelper.GetTimeOfDayText()
-            ao.NetAmount = w
+            record.[Date] = CDate(AppHelper.GetTodayShortDate())
+            record.Time = AppHelper.GetTimeOfDayText()
+            record.NetAmount = netAmount
 
         Catch
 
