@@ -1189,9 +1189,7 @@ Public NotInheritable Class ProcessingState
             ' After the folder, prefix and ".xml" are removed, one leading character is expected
             ' before the number. In \0000015-000001250, the amount 000001250 sits at positions 9
             ' to 17.
-            Dim ris = s.Substring(9, 9)
-
-            Return ris
+            Return s.Substring(9, 9)
         Catch
             ExtractDocumentNumber = CallerVerifier.GetString2(-1144105114)
         End Try
@@ -1204,9 +1202,7 @@ Public NotInheritable Class ProcessingState
 
             ' With the same layout, positions 1 to 7 hold the seven-digit number, for example
             ' 0000015.
-            Dim ant = s.Substring(1, 7)
-
-            Return ant
+            Return s.Substring(1, 7)
 
         Catch
             Return CallerVerifier.GetString2(-1143282500)
@@ -1273,9 +1269,7 @@ Public NotInheritable Class ProcessingState
 
             ' Reads the single character at position 15 of the stripped text. ExtractTypeChar
             ' reads position 17 of text stripped the same way.
-            Dim ant = s.Substring(15, 1)
-
-            Return ant
+            Return s.Substring(15, 1)
 
         Catch
             Return CallerVerifier.GetString2(-1144099316)
@@ -1290,9 +1284,7 @@ Public NotInheritable Class ProcessingState
 
             ' Nine characters from position 9 of the stripped statement name. A name that is too
             ' short throws and returns the fixed text.
-            Dim ant = s.Substring(9, 9)
-
-            Return ant
+            Return s.Substring(9, 9)
 
         Catch
             Return CallerVerifier.GetString2(-1144105114)
@@ -1306,9 +1298,7 @@ Public NotInheritable Class ProcessingState
             ' Keeps characters 0 to 18, puts k in place of the character at position 19, and keeps
             ' the rest. A k longer than one character lengthens the name. An s shorter than 20
             ' characters throws and gives String.Empty.
-            Dim _ris = s.Substring(0, 19) & k.ToString() & s.Substring(20, s.Length - 20)
-
-            Return _ris
+            Return s.Substring(0, 19) & k.ToString() & s.Substring(20, s.Length - 20)
         Catch
             Return String.Empty
         End Try
@@ -1320,8 +1310,7 @@ Public NotInheritable Class ProcessingState
             fileName = fileName.Replace(MainMenuHelper.LastQuery & CallerVerifier.GetString2(-1144129081), String.Empty).Replace(StatementPrefix, [String].Empty).Replace(".xml", [String].Empty)
 
 
-            Dim utt = fileName.Substring(17, 1)
-            Return utt
+            Return fileName.Substring(17, 1)
 
         Catch
             Return CallerVerifier.GetString2(-1144101506)
