@@ -144,7 +144,7 @@ Public NotInheritable Class DataGridForm35
     Private Sub ApplyEditPermission(f As Boolean)
         Try
             If Not MainMenuHelper.IsConfigured Then Exit Sub
-            AppHelper.ToggleColumnEditable(MainGridView, CallerVerifier.GetString2(-1144102463), f, MainMenuHelper.axve)
+            AppHelper.ToggleColumnEditable(MainGridView, CallerVerifier.GetString2(-1144102463), f, MainMenuHelper.IsColumnEditRestricted)
         Catch
         End Try
     End Sub

@@ -150,7 +150,7 @@ Public Class GridDataForm
         Try
             ' Column editability is left unchanged unless the main menu is configured.
             If Not MainMenuHelper.IsConfigured Then Exit Sub
-            AppHelper.ToggleColumnEditable(Me.GridView, "", showFind, MainMenuHelper.axve)
+            AppHelper.ToggleColumnEditable(Me.GridView, "", showFind, MainMenuHelper.IsColumnEditRestricted)
         Catch
         End Try
     End Sub

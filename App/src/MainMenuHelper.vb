@@ -52,7 +52,7 @@ Public NotInheritable Class MainMenuHelper
     Public Shared SectionTable As New DataTable
     Public Shared IsConfigured As Boolean = False
     ' Flags and texts the program reads here; nothing in the source sets them.
-    Public Shared axve As Boolean
+    Public Shared IsColumnEditRestricted As Boolean
     Public Shared DatabaseProvider As String
     Public Shared UseGridSource As Boolean
     Public Shared DisplayFlag As Boolean

@@ -153,7 +153,7 @@ Public Class RecordGridForm46
     Private Sub TransformView(ByVal editable As Boolean)
         Try
             If Not MainMenuHelper.IsConfigured Then Return
-            AppHelper.ToggleColumnEditable(GridView, "Libelle", editable, MainMenuHelper.axve)
+            AppHelper.ToggleColumnEditable(GridView, "Libelle", editable, MainMenuHelper.IsColumnEditRestricted)
         Catch
         End Try
     End Sub
