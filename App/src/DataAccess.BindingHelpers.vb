@@ -99,9 +99,7 @@ Partial Public NotInheritable Class DataAccess
             adapter.TableMappings.Add("Table", "Sheet1")
             dsRawPlot = New DataSet
             adapter.Fill(dsRawPlot)
-            Dim mytable As DataTable
-            mytable = dsRawPlot.Tables(0)
-            Return mytable
+            Return dsRawPlot.Tables(0)
         Catch ex As Exception
             ' Failure returns Nothing, so callers must check before using the table.
             GridHelper.ShowTimedAlert("File tidak bisa di akses" & ex.Message.ToString, 10000)
