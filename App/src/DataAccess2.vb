@@ -1713,8 +1713,7 @@ Public NotInheritable Class DataAccess2
             End If
             Dim cmd_ As New OleDbCommand(sql, conn_)
             EnsureOpen(cmd_.Connection)
-            Dim reader_ As OleDbDataReader = cmd_.ExecuteReader(CommandBehavior.CloseConnection)
-            Return reader_
+            Return cmd_.ExecuteReader(CommandBehavior.CloseConnection)
         Catch ex As Exception
             XtraMessageBox.Show(CallerVerifier.GetString2(-1144061054) & ex.Message.ToString, CallerVerifier.GetString2(-1144519653))
             Return Nothing
