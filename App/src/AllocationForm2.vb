@@ -267,12 +267,12 @@ Public NotInheritable Class AllocationForm2
                 sinConcepto = True
                 Exit Sub
             Else
-                ' A value of 1 goes through GetSlot33 and any other value through GetSlot08.
+                ' A value of 1 goes through GetSlot33 and any other value through GetRecordEditForm5.
                 ' BtnCancel_Click only gets here for 1 or 2.
                 If Me.cronvinculociones = 1 Then
                     ServiceRegistry.GetSlot33().AddRow(consultas, -1, -1)
                 Else
-                    ServiceRegistry.GetSlot08().AppendRow(consultas, -1, -1)
+                    ServiceRegistry.GetRecordEditForm5().AppendRow(consultas, -1, -1)
                 End If
 
                 Dim focusrow As Integer = gridVista.FocusedRowHandle
@@ -288,13 +288,13 @@ Public NotInheritable Class AllocationForm2
                 ' the written cell stay paired.
                 gridVista.SetRowCellValue(focusrow, IIf(ModeSwitch.EditValue = False, "acPor", "acDin"), stock)
 
-                ' GetSlot08 takes precedence. GetSlot33 is only refreshed when GetSlot08 returns
+                ' GetRecordEditForm5 takes precedence. GetSlot33 is only refreshed when GetRecordEditForm5 returns
                 ' Nothing.
-                If Not ServiceRegistry.GetSlot08() Is Nothing Then
+                If Not ServiceRegistry.GetRecordEditForm5() Is Nothing Then
                     If ModeSwitch.EditValue = False Then
-                        ServiceRegistry.GetSlot08().RecalculateMargin()
+                        ServiceRegistry.GetRecordEditForm5().RecalculateMargin()
                     Else
-                        ServiceRegistry.GetSlot08().RecalculateFromPrice()
+                        ServiceRegistry.GetRecordEditForm5().RecalculateFromPrice()
                     End If
                 ElseIf Not ServiceRegistry.GetSlot33() Is Nothing Then
                     ServiceRegistry.GetSlot33().RecalculateRow(focusrow)

@@ -65,31 +65,31 @@ Partial Public NotInheritable Class AllocationForm3
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
-            Dim keyColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
-            Dim valueColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
-            Dim linkColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
-            ServiceRegistry.GetSlot08().MainGrid.BeginUpdate()
+            Dim keyColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
+            Dim valueColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
+            Dim linkColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+            ServiceRegistry.GetRecordEditForm5().MainGrid.BeginUpdate()
             Dim roundedValue As Decimal
             ' Rows with a null key are skipped, and only rows whose key equals TargetId are
             ' changed.
-            For rowIndex = 0 To ServiceRegistry.GetSlot08().MainGridView.DataRowCount - 1
-                If ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, keyColumn) Is DBNull.Value Then Continue For
-                If ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, keyColumn) = TargetId Then
+            For rowIndex = 0 To ServiceRegistry.GetRecordEditForm5().MainGridView.DataRowCount - 1
+                If ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(rowIndex, keyColumn) Is DBNull.Value Then Continue For
+                If ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(rowIndex, keyColumn) = TargetId Then
                     ' GetRate still returns the old rate here, because ApplyRate runs only in the
                     ' Finally block. Applying the rate before this loop would divide by the new
                     ' rate and leave the values unchanged.
-                    roundedValue = Math.Round(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, valueColumn) / ServiceRegistry.GetSlot08().GetStoredValue(TargetId), FormLauncher.RoundingDigits)
-                    ServiceRegistry.GetSlot08().MainGridView.SetRowCellValue(rowIndex, valueColumn, Math.Round(roundedValue * AppHelper.ParseRoundedDecimal(SpinBox27.EditValue, 8), FormLauncher.RoundingDigits))
+                    roundedValue = Math.Round(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(rowIndex, valueColumn) / ServiceRegistry.GetRecordEditForm5().GetStoredValue(TargetId), FormLauncher.RoundingDigits)
+                    ServiceRegistry.GetRecordEditForm5().MainGridView.SetRowCellValue(rowIndex, valueColumn, Math.Round(roundedValue * AppHelper.ParseRoundedDecimal(SpinBox27.EditValue, 8), FormLauncher.RoundingDigits))
                 End If
             Next
         Catch
         Finally
             ' Runs even when the loop fails. The stored rate then moves to the editor value
             ' although some rows may not have been rebased.
-            ServiceRegistry.GetSlot08().StoreValue(TargetId, AppHelper.ParseRoundedDecimal(SpinBox27.EditValue, 8))
+            ServiceRegistry.GetRecordEditForm5().StoreValue(TargetId, AppHelper.ParseRoundedDecimal(SpinBox27.EditValue, 8))
             ' EndUpdate sits in Finally so the grid is always unlocked and repainted, even after
             ' an exception.
-            ServiceRegistry.GetSlot08().MainGrid.EndUpdate()
+            ServiceRegistry.GetRecordEditForm5().MainGrid.EndUpdate()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -102,30 +102,30 @@ Partial Public NotInheritable Class AllocationForm3
         Dim newValue As Decimal
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            Dim keyColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
-            Dim resultColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
-            Dim valueColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
-            Dim linkColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
-            Dim amountColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144010416))
-            ServiceRegistry.GetSlot08().MainGrid.BeginUpdate()
+            Dim keyColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
+            Dim resultColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
+            Dim valueColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
+            Dim linkColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+            Dim amountColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144010416))
+            ServiceRegistry.GetRecordEditForm5().MainGrid.BeginUpdate()
             ' The loop stops at the first exception, and rows after a failing row keep their old
             ' values.
-            For rowIndex = 0 To ServiceRegistry.GetSlot08().MainGridView.DataRowCount - 1
-                If ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, keyColumn) Is DBNull.Value Then Continue For
-                If ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, keyColumn) = TargetId Then
+            For rowIndex = 0 To ServiceRegistry.GetRecordEditForm5().MainGridView.DataRowCount - 1
+                If ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(rowIndex, keyColumn) Is DBNull.Value Then Continue For
+                If ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(rowIndex, keyColumn) = TargetId Then
                     ' TextBox21 holds the target's total and SpinBox25 the amount. Example: total
                     ' 1000, rate 10, new amount 120; a row with 250 gives 250*120 / (1000/10) =
                     ' 300, before the division by the row's value column.
-                    newValue = Math.Round(Math.Round(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, amountColumn) * AppHelper.ParseRoundedDecimal(SpinBox25.EditValue, 8), FormLauncher.RoundingDigits) / (TextBox21.EditValue / SpinBox27.EditValue), FormLauncher.RoundingDigits)
-                    newValue = Math.Round(newValue / ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowIndex, valueColumn), FormLauncher.RoundingDigits)
-                    ServiceRegistry.GetSlot08().MainGridView.SetRowCellValue(rowIndex, resultColumn, newValue)
-                    ServiceRegistry.GetSlot08().RecalculateRow(rowIndex)
+                    newValue = Math.Round(Math.Round(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(rowIndex, amountColumn) * AppHelper.ParseRoundedDecimal(SpinBox25.EditValue, 8), FormLauncher.RoundingDigits) / (TextBox21.EditValue / SpinBox27.EditValue), FormLauncher.RoundingDigits)
+                    newValue = Math.Round(newValue / ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(rowIndex, valueColumn), FormLauncher.RoundingDigits)
+                    ServiceRegistry.GetRecordEditForm5().MainGridView.SetRowCellValue(rowIndex, resultColumn, newValue)
+                    ServiceRegistry.GetRecordEditForm5().RecalculateRow(rowIndex)
                 End If
             Next
         Catch
 
         Finally
-            ServiceRegistry.GetSlot08().MainGrid.EndUpdate()
+            ServiceRegistry.GetRecordEditForm5().MainGrid.EndUpdate()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
 
@@ -136,15 +136,15 @@ Partial Public NotInheritable Class AllocationForm3
     ''' </summary>
     Public Sub LoadEditors()
         Try
-            TextBox21.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().MainGridView, CallerVerifier.GetString2(-1144010416), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
-            TextBox23.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().MainGridView, CallerVerifier.GetString2(-1144122903), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
-            TextBox15.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().MainGridView, CallerVerifier.GetString2(-1144011206), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
-            TextBox19.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().MainGridView, CallerVerifier.GetString2(-1144110079), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
-            TextBox17.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot08().MainGridView, CallerVerifier.GetString2(-1144113078), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            TextBox21.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetRecordEditForm5().MainGridView, CallerVerifier.GetString2(-1144010416), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            TextBox23.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetRecordEditForm5().MainGridView, CallerVerifier.GetString2(-1144122903), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            TextBox15.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetRecordEditForm5().MainGridView, CallerVerifier.GetString2(-1144011206), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            TextBox19.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetRecordEditForm5().MainGridView, CallerVerifier.GetString2(-1144110079), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
+            TextBox17.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetRecordEditForm5().MainGridView, CallerVerifier.GetString2(-1144113078), CallerVerifier.GetString2(-1144506837), TargetId.ToString(), True)
             ' Set before assigning so the rate change event is swallowed. It is cleared after, in
             ' case the value did not change and no event fired, so the next user edit is not lost.
             IgnoreEditChange = True
-            SpinBox27.EditValue = ServiceRegistry.GetSlot08().GetStoredValue(TargetId)
+            SpinBox27.EditValue = ServiceRegistry.GetRecordEditForm5().GetStoredValue(TargetId)
             IgnoreEditChange = False
             IgnoreAmountChange = True
             ' The amount is the total divided by the current rate, which is the inverse of the
@@ -181,8 +181,8 @@ Partial Public NotInheritable Class AllocationForm3
     ''' </summary>
     Private Function HasPositiveSelection() As Boolean
         Try
-            Dim keyColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
-            If Not ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle, keyColumn) Is DBNull.Value Then If ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle, keyColumn) > 0 Then HasPositiveSelection = True Else HasPositiveSelection = False
+            Dim keyColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
+            If Not ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle, keyColumn) Is DBNull.Value Then If ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle, keyColumn) > 0 Then HasPositiveSelection = True Else HasPositiveSelection = False
         Catch
             HasPositiveSelection = False
         End Try
@@ -196,14 +196,14 @@ Partial Public NotInheritable Class AllocationForm3
             If HasPositiveSelection() Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142796345)), TranslationModule.Translate("1969"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
             End If
-            Dim linkColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
-            Dim valueColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
+            Dim linkColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+            Dim valueColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
             Dim selectedId As Integer = CInt(GridView45.GetRowCellValue(GridView45.FocusedRowHandle, GridView45.Columns("2074")))
             ' The value is read before the link cell is set and written back afterwards, so the
             ' row keeps its prior value, rounded, whatever setting the link does.
-            roundedValue = Math.Round(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle, valueColumn), FormLauncher.RoundingDigits)
-            ServiceRegistry.GetSlot08().MainGridView.SetRowCellValue(ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle, linkColumn, selectedId)
-            ServiceRegistry.GetSlot08().MainGridView.SetRowCellValue(ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle, valueColumn, roundedValue)
+            roundedValue = Math.Round(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle, valueColumn), FormLauncher.RoundingDigits)
+            ServiceRegistry.GetRecordEditForm5().MainGridView.SetRowCellValue(ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle, linkColumn, selectedId)
+            ServiceRegistry.GetRecordEditForm5().MainGridView.SetRowCellValue(ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle, valueColumn, roundedValue)
         Catch
         End Try
     End Sub
@@ -259,8 +259,8 @@ Partial Public NotInheritable Class AllocationForm3
     Private Sub OnValidateAndOpen(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Try
             ' The lookup is opened only after its current value passes validation.
-            If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot08().ProductSearchLookUp, String.Empty, False, False) Then
-                FormLauncher.OpenLookUpSearchGrid(Me, ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue, Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, "2074", Nothing)
+            If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp, String.Empty, False, False) Then
+                FormLauncher.OpenLookUpSearchGrid(Me, ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp.EditValue, Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, "2074", Nothing)
             End If
         Catch
         End Try
@@ -281,14 +281,14 @@ Partial Public NotInheritable Class AllocationForm3
             If HasPositiveSelection() Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142796345)), TranslationModule.Translate("1969"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Exit Sub
             End If
-            Dim factorColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144123361))
-            Dim resultColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
+            Dim factorColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144123361))
+            Dim resultColumn As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
             Dim amount As Decimal = Math.Round(gridView.GetRowCellValue(gridView.FocusedRowHandle, CallerVerifier.GetString2(-1144795576)), FormLauncher.RoundingDigits)
             ' The factor is parsed to 8 decimals, like the rate, rather than to RoundingDigits.
             Dim factor As Decimal = AppHelper.ParseRoundedDecimal(gridView.GetRowCellValue(gridView.FocusedRowHandle, "agjt"), 8)
 
-            ServiceRegistry.GetSlot08().MainGridView.SetRowCellValue(ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle, resultColumn, amount)
-            ServiceRegistry.GetSlot08().MainGridView.SetRowCellValue(ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle, factorColumn, factor)
+            ServiceRegistry.GetRecordEditForm5().MainGridView.SetRowCellValue(ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle, resultColumn, amount)
+            ServiceRegistry.GetRecordEditForm5().MainGridView.SetRowCellValue(ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle, factorColumn, factor)
 
         Catch
         End Try

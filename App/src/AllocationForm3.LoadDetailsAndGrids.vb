@@ -86,7 +86,7 @@ Partial Public NotInheritable Class AllocationForm3
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.GetSlot08().DetailViewCheckItem.Checked = False
+            ServiceRegistry.GetRecordEditForm5().DetailViewCheckItem.Checked = False
         Catch ex As Exception
 
         End Try
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class AllocationForm3
     End Sub
     Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot22(Me)
+            ServiceRegistry.SetAllocationForm3(Me)
             FormLauncher.RestoreFormBounds(Me, 533, 544)
 
             TextBox21.Properties.Mask.EditMask = CallerVerifier.GetString2(-1144186436) & FormLauncher.ColorSchemeIndex.ToString
@@ -123,8 +123,8 @@ Partial Public NotInheritable Class AllocationForm3
 
     Private Sub LoadDetailFields()
         Try
-            If ServiceRegistry.GetSlot08().CodeTextEdit.Text.Length > 0 Then
-                Dim sqlCert As String = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958388), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722407) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958426), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722463) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958493), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722488) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143018658), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722479) & ServiceRegistry.GetSlot08().CodeTextEdit.Text & CallerVerifier.GetString2(-1144100262)
+            If ServiceRegistry.GetRecordEditForm5().CodeTextEdit.Text.Length > 0 Then
+                Dim sqlCert As String = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958388), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722407) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958426), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722463) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143958493), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722488) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143018658), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142722479) & ServiceRegistry.GetRecordEditForm5().CodeTextEdit.Text & CallerVerifier.GetString2(-1144100262)
                 If DataAccess.IsDirty Then
                     Dim rezim As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlCert, True)
                     If rezim.HasRows Then
@@ -176,11 +176,11 @@ Partial Public NotInheritable Class AllocationForm3
 
     Private Function GetRateTypeLabel() As String
         Try
-            If ServiceRegistry.GetSlot08().DocumentMode = 1 Then
+            If ServiceRegistry.GetRecordEditForm5().DocumentMode = 1 Then
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144823392))
-            ElseIf ServiceRegistry.GetSlot08().DocumentMode = 2 Then
+            ElseIf ServiceRegistry.GetRecordEditForm5().DocumentMode = 2 Then
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144823792))
-            ElseIf ServiceRegistry.GetSlot08().DocumentMode = 3 Then
+            ElseIf ServiceRegistry.GetRecordEditForm5().DocumentMode = 3 Then
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144232838))
             Else
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144823392))
@@ -191,8 +191,8 @@ Partial Public NotInheritable Class AllocationForm3
     End Function
     Public Sub LoadItemGrid()
         Try
-            If ServiceRegistry.GetSlot08().DocumentName.Length > 0 Then
-                _currentCode = ServiceRegistry.GetSlot08().DocumentName
+            If ServiceRegistry.GetRecordEditForm5().DocumentName.Length > 0 Then
+                _currentCode = ServiceRegistry.GetRecordEditForm5().DocumentName
             Else
                 _currentCode = CallerVerifier.GetString2(-1144232732)
             End If
@@ -250,18 +250,18 @@ Partial Public NotInheritable Class AllocationForm3
             End If
             itemCodsiruta = CInt(GridView33.GetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1144101327))))
             Dim cotaTVASyntheses As Decimal = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & itemCodsiruta.ToString & CallerVerifier.GetString2(-1144100262))
-            _currentCode = ServiceRegistry.GetSlot08().DocumentName
+            _currentCode = ServiceRegistry.GetRecordEditForm5().DocumentName
 
-            If _currentCode.Length > 0 And FormLauncher.ShowTotals And FormLauncher.LineCount > 0 And ServiceRegistry.GetSlot08().ReadAmountsEnabled Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot08().ProductSearchLookUp, String.Empty, False, False) Then
-                    accountId = CInt(ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue)
+            If _currentCode.Length > 0 And FormLauncher.ShowTotals And FormLauncher.LineCount > 0 And ServiceRegistry.GetRecordEditForm5().ReadAmountsEnabled Then
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp, String.Empty, False, False) Then
+                    accountId = CInt(ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp.EditValue)
                 Else
                     accountId = 0
                 End If
                 If DataAccess.IsDirty Then
-                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetSlot08().StartDateEdit.DateTime, CType(Nothing, SqlCommand), Nothing)
+                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetRecordEditForm5().StartDateEdit.DateTime, CType(Nothing, SqlCommand), Nothing)
                 Else
-                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetSlot08().StartDateEdit.DateTime, CType(Nothing, OleDbCommand), Nothing)
+                    ExportHelper.ReadAmounts(itemCodsiruta, accountId, FormLauncher.LineCount, unitAmount, extraAmount, ServiceRegistry.GetRecordEditForm5().StartDateEdit.DateTime, CType(Nothing, OleDbCommand), Nothing)
                 End If
             Else
                 unitAmount = 0
@@ -273,7 +273,7 @@ Partial Public NotInheritable Class AllocationForm3
                 GridView33.SetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(unitAmount, FormLauncher.RoundingDigits))
                 GridView33.SetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1142790215)), Math.Round(unitAmount + unitAmount * (1 + cotaTVASyntheses) / 100, FormLauncher.RoundingDigits))
                 GridView33.SetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1144123361)), extraAmount)
-                GridView33.SetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1144211503)), ExportHelper.BuildReportSql(itemCodsiruta, accountId, FormLauncher.LineCount, ServiceRegistry.GetSlot08().KeepOriginalPrice, ServiceRegistry.GetSlot08().StartDateEdit.DateTime))
+                GridView33.SetRowCellValue(rowHandle, GridView33.Columns(CallerVerifier.GetString2(-1144211503)), ExportHelper.BuildReportSql(itemCodsiruta, accountId, FormLauncher.LineCount, ServiceRegistry.GetRecordEditForm5().KeepOriginalPrice, ServiceRegistry.GetRecordEditForm5().StartDateEdit.DateTime))
             End If
 
         Catch ex As Exception
@@ -310,9 +310,9 @@ Partial Public NotInheritable Class AllocationForm3
 
     Private Sub UpdateBalance()
         Try
-            Dim rowPartHandler As Integer = ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle
-            If Not ServiceRegistry.GetSlot08().MainGridView.IsGroupRow(rowPartHandler) Then
-                TextBox06.EditValue = TextBox04.EditValue - (-1 * ServiceRegistry.GetSlot08().DocumentSign * ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowPartHandler, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
+            Dim rowPartHandler As Integer = ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle
+            If Not ServiceRegistry.GetRecordEditForm5().MainGridView.IsGroupRow(rowPartHandler) Then
+                TextBox06.EditValue = TextBox04.EditValue - (-1 * ServiceRegistry.GetRecordEditForm5().DocumentSign * ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(rowPartHandler, ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
             End If
         Catch ex As Exception
         End Try
@@ -321,16 +321,16 @@ Partial Public NotInheritable Class AllocationForm3
     Private Sub LoadFocusedRow()
         Try
 
-            Dim rowPartHandler As Integer = ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle
+            Dim rowPartHandler As Integer = ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle
 
             If GridView30.IsGroupRow(rowPartHandler) Then
                 idCursDetineri = 0
                 denCursDetineri = String.Empty
                 _imagePath = String.Empty
             Else
-                Dim idColumn As GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
-                idCursDetineri = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowPartHandler, idColumn))
-                denCursDetineri = CStr(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(rowPartHandler, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144123753))))
+                Dim idColumn As GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+                idCursDetineri = CInt(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(rowPartHandler, idColumn))
+                denCursDetineri = CStr(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(rowPartHandler, ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144123753))))
                 _imagePath = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1142790250) & CStr(idCursDetineri) & CallerVerifier.GetString2(-1144100262))
             End If
 
@@ -340,16 +340,16 @@ Partial Public NotInheritable Class AllocationForm3
 
     Private Function BuildRateFilter() As String
         If DataAccess.IsDirty Then
-            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142722004) & ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193) & CallerVerifier.GetString2(-1142785551)
+            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142722004) & ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193) & CallerVerifier.GetString2(-1142785551)
         Else
-            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142733766) & ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193)
+            Return CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142733766) & ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193)
         End If
     End Function
 
     Public Sub RefreshDetails()
         Try
-            If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot08().ProductSearchLookUp, String.Empty, False, False) Then
-                _owner = ServiceRegistry.GetSlot08().ProductSearchLookUp.Text
+            If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp, String.Empty, False, False) Then
+                _owner = ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp.Text
                 Grid47.DataSource = DataAccess2.FillDataTable(BuildRateFilter(), CallerVerifier.GetString2(-1144099859))
                 GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144789137))
                 GridHelper.HideGridColumn(GridView48, CallerVerifier.GetString2(-1144113049))
@@ -367,7 +367,7 @@ Partial Public NotInheritable Class AllocationForm3
                     Grid38.DataSource = Nothing
                 Else
                     Group37.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142729440)), _owner, denCursDetineri)
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142728969) & ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1143897060) & idCursDetineri.ToString & CallerVerifier.GetString2(-1142728938)
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142790312) & CStr(anCurrentt) & CallerVerifier.GetString2(-1142728969) & ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1143897060) & idCursDetineri.ToString & CallerVerifier.GetString2(-1142728938)
                     Grid38.DataSource = DataAccess2.FillDataTable(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144099859))
                     GridView39.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
                     GridHelper.FormatAlternateNumericColumn(GridView39, CallerVerifier.GetString2(-1144234618))

@@ -43,9 +43,9 @@ Partial Public NotInheritable Class AllocationForm3
             DataAccess.AddDecimalColumn(dt, CallerVerifier.GetString2(-1142728112), True, String.Empty, 0D, -1)
             DataAccess.AddDecimalColumn(dt, CallerVerifier.GetString2(-1144236728), True, String.Empty, 0D, -1)
 
-            Dim gv As GridView = ServiceRegistry.GetSlot08().ItemsGridView
+            Dim gv As GridView = ServiceRegistry.GetRecordEditForm5().ItemsGridView
             Dim savik As Decimal
-            Dim costCol As GridColumn = ServiceRegistry.GetSlot08().ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548))
+            Dim costCol As GridColumn = ServiceRegistry.GetRecordEditForm5().ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548))
             savik = 0D
             Dim fakt As Decimal
             fakt = 0D

@@ -22,11 +22,11 @@ Public NotInheritable Class AssignmentDialog
                 XtraMessageBox.Show(TranslationModule.Translate("No tiene acceso a la opción ") + CStr(6) + " del sistema en " + AppHelper.AppInfo, TranslationModule.Translate(MsgFacturacion), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
-            Dim fila As Integer = ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle
+            Dim fila As Integer = ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle
             ' Group rows and rows without a worker code are refused.
-            If Not AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(fila, Rrh.cod_Trab)) And Not ServiceRegistry.GetSlot09()._gridView2.IsGroupRow(fila) Then
-                Me.NameLabel.Text = CStr(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(fila, Rrh.cod_Dto))
-                Me.ValueLabel.Text = CStr(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(fila, Rrh.cod_CCo))
+            If Not AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(fila, Rrh.cod_Trab)) And Not ServiceRegistry.GetRecordEditForm2()._gridView2.IsGroupRow(fila) Then
+                Me.NameLabel.Text = CStr(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(fila, Rrh.cod_Dto))
+                Me.ValueLabel.Text = CStr(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(fila, Rrh.cod_CCo))
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Seleccione un trabajador en la grilla"), TranslationModule.Translate(MsgFacturacion), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Me.Close()
@@ -34,9 +34,9 @@ Public NotInheritable Class AssignmentDialog
             ' This inner Try prefixes its errors with "Region:", which tells lookup failures apart
             ' from the outer errors.
             Try
-                If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetSlot09().experiencia_laboral, "", False, False) Then
-                    If ServiceRegistry.GetSlot09().experiencia_laboral.EditValue.ToString.Length > 0 Then
-                        csTipoCCo = DataAccess2.ExecuteScalarByte("select tipocco from ccocostos where codcco=" + ServiceRegistry.GetSlot09().experiencia_laboral.EditValue.ToString)
+                If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetRecordEditForm2().experiencia_laboral, "", False, False) Then
+                    If ServiceRegistry.GetRecordEditForm2().experiencia_laboral.EditValue.ToString.Length > 0 Then
+                        csTipoCCo = DataAccess2.ExecuteScalarByte("select tipocco from ccocostos where codcco=" + ServiceRegistry.GetRecordEditForm2().experiencia_laboral.EditValue.ToString)
                         ' The cost-centre type picks which grid column name goes into the lookup
                         ' query: 1 the cost-centre column, 2 the region column, 3 the locality
                         ' column. Any other type leaves csCodTipoCCo as it was.
@@ -80,11 +80,11 @@ Public NotInheritable Class AssignmentDialog
             ' the code.
             Dim rrvResult As DataRowView = CType(Me.LookupEdit.Properties.GetDataSourceRowByKeyValue(Me.LookupEdit.EditValue), DataRowView)
             Dim nombreRegionValue As Object = rrvResult("nombre")
-            Dim fila As Integer = ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle
+            Dim fila As Integer = ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle
             ' The focused row is checked again at click time instead of reusing the one found at
             ' load.
-            If Not AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(fila, Rrh.cod_Trab)) And Not ServiceRegistry.GetSlot09()._gridView2.IsGroupRow(fila) Then
-                ServiceRegistry.GetSlot09()._gridView2.SetRowCellValue(fila, Rrh.cod_CCo, nombreRegionValue)
+            If Not AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(fila, Rrh.cod_Trab)) And Not ServiceRegistry.GetRecordEditForm2()._gridView2.IsGroupRow(fila) Then
+                ServiceRegistry.GetRecordEditForm2()._gridView2.SetRowCellValue(fila, Rrh.cod_CCo, nombreRegionValue)
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Registro actualizado"), 5000)
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Seleccione un trabajador en la grilla"), TranslationModule.Translate(MsgFacturacion), MessageBoxButtons.OK, MessageBoxIcon.Warning)

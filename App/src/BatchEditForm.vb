@@ -94,7 +94,7 @@ Public NotInheritable Class BatchEditForm
             scripts.Add("" + SqlLiteral(selectedValue) + "'  where ayas='" + SqlLiteral(dest) + "'")
             scripts.Add("" + SqlLiteral(selectedValue) + "" + SqlLiteral(dest) + "'")
             DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-            If ServiceRegistry.GetSlot15() IsNot Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+            If ServiceRegistry.GetRecordsForm6() IsNot Nothing Then ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("bbk_Sistem"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -107,7 +107,7 @@ Public NotInheritable Class BatchEditForm
             scripts.Add("" + SqlLiteral(selectedValue) + "'  where ayas='" + SqlLiteral(dest) + "'")
             scripts.Add("" + SqlLiteral(selectedValue) + "" + SqlLiteral(dest) + "'")
             DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-            If ServiceRegistry.GetSlot15() IsNot Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+            If ServiceRegistry.GetRecordsForm6() IsNot Nothing Then ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("bbk_Sistem"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -159,7 +159,7 @@ Public NotInheritable Class BatchEditForm
             Else
                 DataAccess2.ExecuteWithStatus(sql, 100, True, True, True)
             End If
-            If ServiceRegistry.GetSlot18() IsNot Nothing Then ServiceRegistry.GetSlot18().ReloadGridState(Nothing, Nothing)
+            If ServiceRegistry.GetRecordGridForm9() IsNot Nothing Then ServiceRegistry.GetRecordGridForm9().ReloadGridState(Nothing, Nothing)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("bbk_Sistem"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -32,8 +32,8 @@ Partial Public NotInheritable Class BatchExportForm
             End If
 
             ' The refresh is skipped when no list is registered in that slot.
-            If ServiceRegistry.GetSlot15() IsNot Nothing Then
-                ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+            If ServiceRegistry.GetRecordsForm6() IsNot Nothing Then
+                ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
             End If
 
         Catch ex As Exception
@@ -137,8 +137,8 @@ Partial Public NotInheritable Class BatchExportForm
                 DataAccess2.ExecuteWithStatus(_commandText, 100, True, True, True)
             End If
 
-            If ServiceRegistry.GetSlot15() IsNot Nothing Then
-                ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+            If ServiceRegistry.GetRecordsForm6() IsNot Nothing Then
+                ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
             End If
 
         Catch ex As Exception
@@ -176,8 +176,8 @@ Partial Public NotInheritable Class BatchExportForm
 
             DataAccess2.RunScriptsWithProgressAndSql(Me, myQueries, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
 
-            If ServiceRegistry.GetSlot15() IsNot Nothing Then
-                ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+            If ServiceRegistry.GetRecordsForm6() IsNot Nothing Then
+                ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
             End If
 
         Catch ex As Exception

@@ -29,7 +29,7 @@ Partial Public Class BatchExportForm
                 ' The list is handed over whole. The refresh below runs only if this call returns
                 ' without throwing.
                 DataAccess2.RunScriptsWithProgressAndSql(Me, mylist, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+                If Not ServiceRegistry.GetRecordsForm6() Is Nothing Then ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -47,7 +47,7 @@ Partial Public Class BatchExportForm
                 ' This is the same two-statement pattern as QueueSelectedPagesJob, with
                 ' StatusLookup and different fragments in both statements.
                 DataAccess2.RunScriptsWithProgressAndSql(Me, mylist, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+                If Not ServiceRegistry.GetRecordsForm6() Is Nothing Then ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -104,7 +104,7 @@ Partial Public Class BatchExportForm
                 Else
                     DataAccess2.ExecuteWithStatus(_commandText, 100, True, True, True)
                 End If
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+                If Not ServiceRegistry.GetRecordsForm6() Is Nothing Then ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -136,7 +136,7 @@ Partial Public Class BatchExportForm
                     mylist.Add(CallerVerifier.GetString2(-1143634125) & _filterText & CallerVerifier.GetString2(-1143633684) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262))
                 End If
                 DataAccess2.RunScriptsWithProgressAndSql(Me, mylist, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+                If Not ServiceRegistry.GetRecordsForm6() Is Nothing Then ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -164,7 +164,7 @@ Partial Public Class BatchExportForm
                 DataAccess2.RunScriptsWithProgressAndSql(Me, mylist, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
 
 
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+                If Not ServiceRegistry.GetRecordsForm6() Is Nothing Then ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -195,7 +195,7 @@ Partial Public Class BatchExportForm
                     mylist.Add(CallerVerifier.GetString2(-1143633853) & _filterText & CallerVerifier.GetString2(-1143633888) & _sessionTag.ToString & CallerVerifier.GetString2(-1144100262))
                 End If
                 DataAccess2.RunScriptsWithProgressAndSql(Me, mylist, 300, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
-                If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+                If Not ServiceRegistry.GetRecordsForm6() Is Nothing Then ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
@@ -229,7 +229,7 @@ Partial Public Class BatchExportForm
             End If
             ' The detail view is refreshed only when slot 15 is registered. Because this is inside
             ' the Try, a failed statement skips the refresh.
-            If Not ServiceRegistry.GetSlot15() Is Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+            If Not ServiceRegistry.GetRecordsForm6() Is Nothing Then ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
         Catch ex As Exception
             ' Any failure, including one raised by the refresh, is shown as a message and the form
             ' stays open.

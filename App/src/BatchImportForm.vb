@@ -103,7 +103,7 @@ Public Class BatchImportForm
             If XtraMessageBox.Show(String.Format(TranslationModule.Translate("คุณต้องการบันทึก ประเภท <color=blue><b>{0} รายการ</b></color> <br>และ ใบเสนอ <color=blue><b>{1} รายการ</b></color> ใช่ไหม?"), Me.sourceItems.Length, Me.destinationItems.Length), TranslationModule.Translate("ยืนยันการทำรายการ"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 If Me.ProcessBatch() Then
                     XtraMessageBox.Show(TranslationModule.Translate("อย่าลืมยืนยันอนุมัติข้อมูลที่สร้าง เพื่อนำเอกสารที่ทำรายการไปใช้ต่อไป"), TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                    If Not ServiceRegistry.GetSlot12() Is Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
+                    If Not ServiceRegistry.GetMainGridForm() Is Nothing Then ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
                     Me.Refresh()
                 End If
             End If

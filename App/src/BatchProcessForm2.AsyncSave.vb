@@ -223,8 +223,8 @@ Partial Public NotInheritable Class BatchProcessForm2
                     ReportContext.PrintState.PrintRecord(Me, _recordId, _captionToggled, True, True, True, True)
                     LicenseManager.UpdateUsageDate(DateSelector.DateTime)
                     ' The list refresh and caption update run only when slot 14 is registered.
-                    If Not ServiceRegistry.GetSlot14() Is Nothing Then
-                        Call ServiceRegistry.GetSlot14().Export(Nothing, Nothing)
+                    If Not ServiceRegistry.GetRecordGridForm25() Is Nothing Then
+                        Call ServiceRegistry.GetRecordGridForm25().Export(Nothing, Nothing)
                         If Not _ownerForm Is Nothing Then
                             Call UpdateCaptions()
                         End If

@@ -54,7 +54,7 @@ Partial Public NotInheritable Class BatchProcessForm2
         ' 10 never escapes the closed event.
         Try
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.SetSlot10(Nothing)
+            ServiceRegistry.SetBatchProcessForm2(Nothing)
         Catch
         End Try
     End Sub

@@ -142,7 +142,7 @@ Partial Public NotInheritable Class BatchProcessForm2
             _currentSortKey = CallerVerifier.GetString2(-1144101327)
             ' Controls are matched against the record schema, so the schema must be loaded first.
             _editableControls = GridHelper.CollectFormControls(Me, _currentRecord)
-            ServiceRegistry.SetSlot10(Me)
+            ServiceRegistry.SetBatchProcessForm2(Me)
             _detailRecord = DataAccess2.GetTableSchema(_detailTableName)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144824569), CallerVerifier.GetString2(-1144835434), _detailRecord)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010669), CallerVerifier.GetString2(-1144026164), _detailRecord)

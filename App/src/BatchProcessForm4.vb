@@ -90,7 +90,7 @@ Public Class BatchProcessForm4
                 ' stay updated.
                 ReportContext.PrintState.UpdateOrderStatus(Me, CInt(arr(x)), False, True, CheckEdit2.Checked, CheckEdit1.Checked, _rs)
             Next
-            If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
+            If ServiceRegistry.GetMainGridForm() IsNot Nothing Then ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
             Me.Refresh()
             GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143629720)), 5000)
         Catch ex As Exception

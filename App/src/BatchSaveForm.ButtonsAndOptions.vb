@@ -24,13 +24,13 @@ Partial Public NotInheritable Class BatchSaveForm
                             DevExpress.XtraEditors.XtraMessageBox.Show(Translate("Reset kode jurnal berhasil dilakukan"), Translate("Pesan dari system"), Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Warning)
                             ' The registry slot is notified only when it is present. Otherwise the
                             ' notification is skipped without error.
-                            If Not ServiceRegistry.GetSlot12 Is Nothing Then ServiceRegistry.GetSlot12.RestoreFilterState(Nothing, Nothing)
+                            If Not ServiceRegistry.GetMainGridForm Is Nothing Then ServiceRegistry.GetMainGridForm.RestoreFilterState(Nothing, Nothing)
                             Me.Refresh()
                         End If
                     Else
                         If SaveBatch() = True Then
                             DevExpress.XtraEditors.XtraMessageBox.Show(Translate("Reset kode jurnal berhasil dilakukan"), Translate("Pesan dari system"), Windows.Forms.MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                            If Not ServiceRegistry.GetSlot12 Is Nothing Then ServiceRegistry.GetSlot12.RestoreFilterState(Nothing, Nothing)
+                            If Not ServiceRegistry.GetMainGridForm Is Nothing Then ServiceRegistry.GetMainGridForm.RestoreFilterState(Nothing, Nothing)
                             Me.Refresh()
                         End If
                     End If

@@ -26,7 +26,7 @@ Partial Public NotInheritable Class BulkDeleteForm
                 _commandText = CallerVerifier.GetString2(-1143624755) & s & CallerVerifier.GetString2(-1143624788) & AppHelper.NormalizeDecimalPoint(xLgn.EditValue) & CallerVerifier.GetString2(-1143624773) & _filterValue.ToString & CallerVerifier.GetString2(-1144154896) & xTin.EditValue.ToString & CallerVerifier.GetString2(-1144100262)
             End If
             If DataAccess.IsDirty Then DataAccess.ExecuteNonQueryReport(_commandText, DataAccess.Connection, 100, True, True) Else DataAccess2.ExecuteWithStatus(_commandText, 100, True, True, True)
-            If ServiceRegistry.GetSlot16() Is Nothing = False Then ServiceRegistry.GetSlot16().RefreshGridFilters(Nothing, Nothing)
+            If ServiceRegistry.GetRecordGridForm52() Is Nothing = False Then ServiceRegistry.GetRecordGridForm52().RefreshGridFilters(Nothing, Nothing)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class BulkDeleteForm
             Else
                 DataAccess2.ExecuteWithStatus(sql, 100, True, True, True)
             End If
-            If ServiceRegistry.GetSlot16() Is Nothing = False Then ServiceRegistry.GetSlot16().RefreshGridFilters(Nothing, Nothing)
+            If ServiceRegistry.GetRecordGridForm52() Is Nothing = False Then ServiceRegistry.GetRecordGridForm52().RefreshGridFilters(Nothing, Nothing)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -830,7 +830,7 @@ Public NotInheritable Class CallerIdForm
                                                    MessageBoxIcon.Exclamation)
             ElseIf cnt.Name.Contains("cX+") Then
                 FormLauncher.OpenLookUpSearch(Me, Nothing, False, Nothing, 3)
-                ServiceRegistry.GetSlot04().PhoneEdit1.Text = CStr(cnt.Tag)
+                ServiceRegistry.GetEntryEditorForm2().PhoneEdit1.Text = CStr(cnt.Tag)
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Lütfen Nesneleri 'Express Bar Manager' üzerinde Taşıyın."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If

@@ -340,9 +340,9 @@ Public Class CheckableTreeForm
                 Exit Sub
             End If
             get_values()
-            ServiceRegistry.GetSlot09().actif = True
-            ServiceRegistry.GetSlot09().L_new = l_maa
-            ServiceRegistry.GetSlot09().index_form()
+            ServiceRegistry.GetRecordEditForm2().actif = True
+            ServiceRegistry.GetRecordEditForm2().L_new = l_maa
+            ServiceRegistry.GetRecordEditForm2().index_form()
             ' Nodes are removed only if index_form returned without throwing.
             My_Delete()
             my_Select_Count()

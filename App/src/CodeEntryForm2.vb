@@ -121,25 +121,25 @@ Public NotInheritable Class CodeEntryForm2
             Select Case _funcType
                 Case 1
                     If PrimaryEdit.Text.Trim.Length > 0 And RememberCheck.Checked Then
-                        ServiceRegistry.GetSlot04().NameTextEdit.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                        ServiceRegistry.GetEntryEditorForm2().NameTextEdit.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     Else
-                        ServiceRegistry.GetSlot04().NameTextEdit.Text = AppHelper.TruncateWithWarning(SecondaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                        ServiceRegistry.GetEntryEditorForm2().NameTextEdit.Text = AppHelper.TruncateWithWarning(SecondaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     End If
-                    bk = ServiceRegistry.GetSlot04().txStoreCode
-                    repository = ServiceRegistry.GetSlot04().CategoryLookUp
-                    view = ServiceRegistry.GetSlot04().MainGridView
+                    bk = ServiceRegistry.GetEntryEditorForm2().txStoreCode
+                    repository = ServiceRegistry.GetEntryEditorForm2().CategoryLookUp
+                    view = ServiceRegistry.GetEntryEditorForm2().MainGridView
                     If ItemEdit.Text = CallerVerifier.GetString2(-1144265486) Then
-                        ServiceRegistry.GetSlot04().cbMust.Checked = False
+                        ServiceRegistry.GetEntryEditorForm2().cbMust.Checked = False
                     End If
                 Case 2
                     If PrimaryEdit.Text.Trim.Length > 0 And RememberCheck.Checked Then
-                        ServiceRegistry.GetSlot05()._codeTextEdit.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                        ServiceRegistry.GetDataEntryForm2()._codeTextEdit.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     Else
-                        ServiceRegistry.GetSlot05()._codeTextEdit.Text = AppHelper.TruncateWithWarning(SecondaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                        ServiceRegistry.GetDataEntryForm2()._codeTextEdit.Text = AppHelper.TruncateWithWarning(SecondaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     End If
-                    bk = ServiceRegistry.GetSlot05().txStoreCode2
-                    repository = ServiceRegistry.GetSlot05().rilookupStoreName
-                    view = ServiceRegistry.GetSlot05()._mainGridView
+                    bk = ServiceRegistry.GetDataEntryForm2().txStoreCode2
+                    repository = ServiceRegistry.GetDataEntryForm2().rilookupStoreName
+                    view = ServiceRegistry.GetDataEntryForm2()._mainGridView
                 Case 3
                     If PrimaryEdit.Text.Trim.Length > 0 And RememberCheck.Checked Then
                         ServiceRegistry.GetSlot94().tePrefix.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
@@ -426,9 +426,9 @@ Public NotInheritable Class CodeEntryForm2
         Try
             Dim bk As DevExpress.XtraEditors.LookUpEdit = Nothing
             If _funcType = 1 Then
-                bk = ServiceRegistry.GetSlot04().txStoreCode
+                bk = ServiceRegistry.GetEntryEditorForm2().txStoreCode
             ElseIf _funcType = 2 Then
-                bk = ServiceRegistry.GetSlot05().txStoreCode2
+                bk = ServiceRegistry.GetDataEntryForm2().txStoreCode2
             ElseIf _funcType = 3 Then
                 bk = ServiceRegistry.GetSlot94().teStoreCode
             End If
@@ -461,9 +461,9 @@ Public NotInheritable Class CodeEntryForm2
         Try
             Dim bk As DevExpress.XtraEditors.LookUpEdit = Nothing
             If _funcType = 1 Then
-                bk = ServiceRegistry.GetSlot04().cholFiredService
+                bk = ServiceRegistry.GetEntryEditorForm2().cholFiredService
             ElseIf _funcType = 2 Then
-                bk = ServiceRegistry.GetSlot05().BusinnesNameLookUpEdit
+                bk = ServiceRegistry.GetDataEntryForm2().BusinnesNameLookUpEdit
             ElseIf _funcType = 3 Then
                 bk = ServiceRegistry.GetSlot94().deliveryCompanyName
             End If

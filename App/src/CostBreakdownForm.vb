@@ -155,7 +155,7 @@ Public Class CostBreakdownForm
     ''' </summary>
     Private Sub CostBreakdownForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.SetSlot26(Nothing)
+        ServiceRegistry.SetCostBreakdownForm(Nothing)
     End Sub
 
     ''' <summary>
@@ -231,7 +231,7 @@ Public Class CostBreakdownForm
                 XtraMessageBox.Show(TranslationModule.Translate("Message_Only_Admin_FinishSystem"), TranslationModule.Translate("Title_Message_Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
-            ServiceRegistry.SetSlot26(Me)
+            ServiceRegistry.SetCostBreakdownForm(Me)
             FormLauncher.RestoreFormBounds(Me, 955, 750)
 
             ' Setting the dates can raise EditValueChanged, so LoadTotalAmount may run here while

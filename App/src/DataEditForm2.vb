@@ -49,7 +49,7 @@ Public NotInheritable Class DataEditForm2
 
 
         recordId = id
-        Text = TranslationModule.Translate("Ligne Owner : ") & ServiceRegistry.GetSlot06().OwnerLookUp.Text
+        Text = TranslationModule.Translate("Ligne Owner : ") & ServiceRegistry.GetDataEntryForm5().OwnerLookUp.Text
     End Sub
     Sub DataEditForm2_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try

@@ -14,7 +14,7 @@ Partial Public NotInheritable Class DataEntryForm2
             If _lookupSelector IsNot Nothing Then
                 GridHelper.RefreshSearchLookUpValue(_lookupSelector)
             End If
-            ServiceRegistry.SetSlot05(Nothing)
+            ServiceRegistry.SetDataEntryForm2(Nothing)
         Catch ex As Exception
         End Try
     End Sub

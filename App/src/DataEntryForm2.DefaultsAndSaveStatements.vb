@@ -185,7 +185,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 deleteStatements.Add(CallerVerifier.GetString2(-1142054097) & _recordId.ToString & CallerVerifier.GetString2(-1144253922))
                 deleteStatements.Add(CallerVerifier.GetString2(-1142054113) & _recordId.ToString & CallerVerifier.GetString2(-1144100262))
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, deleteStatements, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
-                    If ServiceRegistry.GetSlot18() IsNot Nothing Then ServiceRegistry.GetSlot18().ReloadGridState(Nothing, Nothing)
+                    If ServiceRegistry.GetRecordGridForm9() IsNot Nothing Then ServiceRegistry.GetRecordGridForm9().ReloadGridState(Nothing, Nothing)
                     ' The flags are set before Close, so any close handling already sees the
                     ' record as saved and unchanged. None of this happens if the statements fail.
                     SaveCompleted = True
@@ -309,8 +309,8 @@ Partial Public NotInheritable Class DataEntryForm2
                     ' _isDirty is cleared only on a successful save, so a failed save leaves the
                     ' form marked as changed.
                     _isDirty = False
-                    If ServiceRegistry.GetSlot18() IsNot Nothing Then
-                        ServiceRegistry.GetSlot18().ReloadGridState(Nothing, Nothing)
+                    If ServiceRegistry.GetRecordGridForm9() IsNot Nothing Then
+                        ServiceRegistry.GetRecordGridForm9().ReloadGridState(Nothing, Nothing)
                         ' Captions are refreshed only when the list is registered and a grid view
                         ' is attached.
                         If _gridView IsNot Nothing Then

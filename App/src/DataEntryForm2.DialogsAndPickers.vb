@@ -138,7 +138,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 FormLauncher.OpenListWindow(Me, Nothing, Nothing, String.Empty, True)
                 ' The record id is written into the slot's editor only after OpenListWindow has
                 ' returned.
-                ServiceRegistry.GetSlot09.SearchLookUp.EditValue = _recordId
+                ServiceRegistry.GetRecordEditForm2.SearchLookUp.EditValue = _recordId
             End If
         Catch ex As Exception
         End Try
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class DataEntryForm2
                 FormLauncher.ShowWaitForm(Me)
                 ' The record id is written into the slot's editor only after ShowWaitForm has
                 ' returned.
-                ServiceRegistry.GetSlot11.ProductLookup.EditValue = _recordId
+                ServiceRegistry.GetRecordEditorForm25.ProductLookup.EditValue = _recordId
             End If
         Catch ex As Exception
         End Try

@@ -57,7 +57,7 @@ Partial Public NotInheritable Class DataEntryForm2
             ' collect the controls of this form for the layout
             _keyFieldName = "MANF_NUM"
             _controls = GridHelper.CollectFormControls(Me, ParameterList)
-            ServiceRegistry.SetSlot05(Me)
+            ServiceRegistry.SetDataEntryForm2(Me)
             FormLauncher.RestoreFormBounds(Me, 855, 500)
             FindButton.Enabled = FormLauncher.IsDirty
             ' load the data model of the main grid

@@ -209,8 +209,8 @@ Partial Public NotInheritable Class DataEntryForm5
                 End If
 
                 ' The slot may be empty, in which case no reload happens.
-                If Not ServiceRegistry.GetSlot16 Is Nothing Then
-                    ServiceRegistry.GetSlot16.RefreshGridFilters(Nothing, Nothing)
+                If Not ServiceRegistry.GetRecordGridForm52 Is Nothing Then
+                    ServiceRegistry.GetRecordGridForm52.RefreshGridFilters(Nothing, Nothing)
                 End If
 
                 ' Both flags are set before Close, so they already hold their final values when
@@ -281,8 +281,8 @@ Partial Public NotInheritable Class DataEntryForm5
 
                     ' Cleared once the save succeeds, whether or not publishing ran.
                     _isDirty = False
-                    If Not ServiceRegistry.GetSlot16 Is Nothing Then
-                        Call ServiceRegistry.GetSlot16.RefreshGridFilters(Nothing, Nothing)
+                    If Not ServiceRegistry.GetRecordGridForm52 Is Nothing Then
+                        Call ServiceRegistry.GetRecordGridForm52.RefreshGridFilters(Nothing, Nothing)
                         ' RefreshGridFocus runs only when the slot exists and _gridView is set.
                         If Not _gridView Is Nothing Then
 

@@ -52,7 +52,7 @@ Partial Public NotInheritable Class DataEntryForm5
             If _searchItemRepository IsNot Nothing Then GridHelper.InitSearchLookUpRepository(_searchItemRepository)
 
             ' Exceptions in this cleanup are swallowed, so the form always finishes closing.
-            ServiceRegistry.SetSlot06(Nothing)
+            ServiceRegistry.SetDataEntryForm5(Nothing)
         Catch
         End Try
     End Sub

@@ -75,7 +75,7 @@ Partial Public NotInheritable Class DataEntryForm5
             ' BoundControls must be filled before KeyFields, _columnNames and FieldValues are
             ' sized from its count further down.
             Me.BoundControls = GridHelper.CollectFormControls(Me, Me.RecordData)
-            ServiceRegistry.SetSlot06(Me)
+            ServiceRegistry.SetDataEntryForm5(Me)
             Me.MasterData = DataAccess2.GetTableSchema(Me.MasterKey)
             ' Column layouts are registered on the schema before any grid is filled, so that
             ' ApplyColumnLayout in RefreshGrids can find them.

@@ -59,12 +59,12 @@ Public NotInheritable Class DataGridForm17
     Private Sub DataGridForm17_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         FormLauncher.SaveFormBounds(Me)
         ' Clears the slot that Load fills, so the registry does not keep a closed form.
-        ServiceRegistry.SetSlot01(Nothing)
+        ServiceRegistry.SetDataGridForm17(Nothing)
     End Sub
 
     Private Sub DataGridForm17_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot01(Me)
+            ServiceRegistry.SetDataGridForm17(Me)
             GridHelper.AddDefaultComboItems(CType(Me.SearchEditItem.Edit, RepositoryItemComboBox))
             SearchEditItem.EditValue = TranslationModule.Translate("System Default")
 

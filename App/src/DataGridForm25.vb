@@ -50,7 +50,7 @@ Public Class DataGridForm25
     ''' </summary>
     Private Sub frmMain_FormClosing(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.SetSlot21(Nothing)
+        ServiceRegistry.SetDataGridForm25(Nothing)
     End Sub
 
     Private Sub frmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -65,7 +65,7 @@ Public Class DataGridForm25
 
             ' Registers this form in slot 21. The FormClosed handler sets the slot back to
             ' Nothing.
-            ServiceRegistry.SetSlot21(Me)
+            ServiceRegistry.SetDataGridForm25(Me)
 
             GridHelper.AddDefaultComboItems(BarEditItem1.Edit)
             BarEditItem1.EditValue = TranslationModule.Translate("CARD NO")

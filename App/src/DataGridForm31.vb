@@ -377,7 +377,7 @@ Partial Public NotInheritable Class DataGridForm31
                 End If
 
                 ' Runs only after a successful save.
-                ServiceRegistry.GetSlot08().MarkRefreshPending()
+                ServiceRegistry.GetRecordEditForm5().MarkRefreshPending()
 
             End If
 

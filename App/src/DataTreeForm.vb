@@ -271,11 +271,11 @@ Public NotInheritable Class DataTreeForm
             ' Group 1 goes to one service and any other id to another. The success alert appears
             ' only when that service's own flag is set.
             If service_group_id = 1 Then
-                ServiceRegistry.GetSlot08().SetProfileGroup(CInt(DataAccess.ControlTypeName), isExport)
-                If ServiceRegistry.GetSlot08().IsConnectLocal Then GridHelper.ShowErrorAlert(TranslationModule.Translate("Successfully updated"), 5000)
+                ServiceRegistry.GetRecordEditForm5().SetProfileGroup(CInt(DataAccess.ControlTypeName), isExport)
+                If ServiceRegistry.GetRecordEditForm5().IsConnectLocal Then GridHelper.ShowErrorAlert(TranslationModule.Translate("Successfully updated"), 5000)
             Else
-                ServiceRegistry.GetSlot09().Update_Profile_ContentImage(CInt(DataAccess.ControlTypeName), isExport)
-                If ServiceRegistry.GetSlot09().gb_Result Then GridHelper.ShowErrorAlert(TranslationModule.Translate("Successfully updated"), 5000)
+                ServiceRegistry.GetRecordEditForm2().Update_Profile_ContentImage(CInt(DataAccess.ControlTypeName), isExport)
+                If ServiceRegistry.GetRecordEditForm2().gb_Result Then GridHelper.ShowErrorAlert(TranslationModule.Translate("Successfully updated"), 5000)
             End If
 
         Catch ex As System.Exception

@@ -16,7 +16,7 @@ Imports DevExpress.XtraSplashScreen
 
 ''' <summary>
 ''' Editor for one room stock adjustment voucher. It reads the focused row of the list grid returned
-''' by ServiceRegistry.GetSlot08(), builds a grid of amounts from the database, and writes every
+''' by ServiceRegistry.GetRecordEditForm5(), builds a grid of amounts from the database, and writes every
 ''' edited cell straight back to the database.
 ''' </summary>
 Public NotInheritable Class DataViewerForm
@@ -36,7 +36,7 @@ Public NotInheritable Class DataViewerForm
     Public SessionMode As System.Int32
     Private Sub DataViewerForm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
-            ServiceRegistry.SetSlot30(Nothing) : FormLauncher.SaveFormBounds(Me) : If ServiceRegistry.GetSlot08() IsNot Nothing Then ServiceRegistry.GetSlot08().MarkRefreshPending()
+            ServiceRegistry.SetDataViewerForm(Nothing) : FormLauncher.SaveFormBounds(Me) : If ServiceRegistry.GetRecordEditForm5() IsNot Nothing Then ServiceRegistry.GetRecordEditForm5().MarkRefreshPending()
         Catch
         End Try
     End Sub
@@ -172,8 +172,8 @@ Public NotInheritable Class DataViewerForm
     Private Sub LoadSelection()
         Try
             ' A group row in the list resets the ids, so a following LoadTable returns Nothing.
-            Dim indx As Int32 = ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle
-            If ServiceRegistry.GetSlot08().MainGridView.IsGroupRow(indx) Then
+            Dim indx As Int32 = ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle
+            If ServiceRegistry.GetRecordEditForm5().MainGridView.IsGroupRow(indx) Then
                 'Nếu là các dòng gộp ngành
                 ClearGrid()
                 _currentRecordId = 0
@@ -181,13 +181,13 @@ Public NotInheritable Class DataViewerForm
                 _selectedId = 0
             Else
                 'Nếu là dòng dữ liệu
-                Dim giuID As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("sysro_rsidnb")
-                _currentRecordId = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, giuID))
-                _selectedId = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("sysro_rsidtk")))
-                _selectedTitle = CStr(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("sysro_rssomm")))
+                Dim giuID As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName("sysro_rsidnb")
+                _currentRecordId = CInt(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(indx, giuID))
+                _selectedId = CInt(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName("sysro_rsidtk")))
+                _selectedTitle = CStr(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName("sysro_rssomm")))
                 Me.Text = "Cập nhật điều chỉnh phiếu: " + _selectedTitle
                 'Lấy thông tin số dư đầu
-                TotalItem.Caption = AppHelper.ParseRoundedDecimal(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("DCVAL")), FormLauncher.UnitPrecision).ToString
+                TotalItem.Caption = AppHelper.ParseRoundedDecimal(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName("DCVAL")), FormLauncher.UnitPrecision).ToString
                 ' _rowTotal and _selectedId must both be positive before the key lists are read;
                 ' otherwise the grid is cleared.
                 _rowTotal = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144315160) + CStr(_currentRecordId) + CallerVerifier.GetString2(-1144100262))
@@ -241,7 +241,7 @@ Public NotInheritable Class DataViewerForm
         Try
             ' Mode 0 makes the grid read-only. Mode -1 checks the edit option and opens the edit
             ' window at once. Any other value leaves the edit option unchecked.
-            SessionMode = ServiceRegistry.GetSlot08().EditMode
+            SessionMode = ServiceRegistry.GetRecordEditForm5().EditMode
             If SessionMode = 0 Then
                 ExpandItem.Caption = TranslationModule.Translate("Số record hiện thị: ")
                 MainGridView.OptionsBehavior.ReadOnly = True
@@ -276,25 +276,25 @@ Public NotInheritable Class DataViewerForm
             ' error.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Registered here and cleared in FormClosed.
-            ServiceRegistry.SetSlot30(Me)
+            ServiceRegistry.SetDataViewerForm(Me)
             FormLauncher.RestoreFormBounds(Me, 610, 500)
             MainGridView.OptionsView.ColumnAutoWidth = True
             FindPanelItem_CheckedChanged(Nothing, Nothing)
             DataGrid.ForceInitialize()
             ' This reads the same fields as LoadSelection but does not load keys or bind the grid;
             ' that happens in ReloadData.
-            Dim indx As Int32 = ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle
-            If ServiceRegistry.GetSlot08().MainGridView.IsGroupRow(indx) Then
+            Dim indx As Int32 = ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle
+            If ServiceRegistry.GetRecordEditForm5().MainGridView.IsGroupRow(indx) Then
                 'Nếu là các dòng gộp ngành
                 _currentRecordId = 0
                 _selectedTitle = String.Empty
                 _selectedId = 0
             Else
                 'Nếu là dòng dữ liệu
-                Dim giuID As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetSlot08().MainGridView.Columns.Item("sysro_rsidnb")
-                _currentRecordId = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, giuID))
-                _selectedId = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("sysro_rsidtk")))
-                _selectedTitle = CStr(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("sysro_rssomm")))
+                Dim giuID As DevExpress.XtraGrid.Columns.GridColumn = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.Item("sysro_rsidnb")
+                _currentRecordId = CInt(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(indx, giuID))
+                _selectedId = CInt(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName("sysro_rsidtk")))
+                _selectedTitle = CStr(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(indx, ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName("sysro_rssomm")))
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

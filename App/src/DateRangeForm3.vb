@@ -73,7 +73,7 @@ Public Class DateRangeForm3
 
                 End If
                 ' This is reached only if the update did not throw.
-                ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
+                ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try

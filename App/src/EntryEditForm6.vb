@@ -73,7 +73,7 @@ Public NotInheritable Class EntryEditForm6
             FormLauncher.SaveFormBounds(Me)
             If sourceLookup IsNot Nothing Then GridHelper.RefreshSearchLookUpValue(sourceLookup)
             If sourceRepository IsNot Nothing Then GridHelper.InitSearchLookUpRepository(sourceRepository)
-            ServiceRegistry.SetSlot24(Nothing)
+            ServiceRegistry.SetEntryEditForm6(Nothing)
         Catch ex As Exception
         End Try
     End Sub
@@ -139,7 +139,7 @@ Public NotInheritable Class EntryEditForm6
 
             formControls = GridHelper.CollectFormControls(Me, columnLists)
             ' Registered for the lifetime of the form. FormClosed clears the slot.
-            ServiceRegistry.SetSlot24(Me)
+            ServiceRegistry.SetEntryEditForm6(Me)
             FormLauncher.RestoreFormBounds(Me, 848, 610)
 
             ' Requires ownerForm when fromOwner is True. The 30-pixel offset keeps the new window
@@ -334,7 +334,7 @@ Public NotInheritable Class EntryEditForm6
 
                 ' Both scripts run in one call. The form closes only if it reports success.
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
-                    If ServiceRegistry.GetSlot18() IsNot Nothing Then ServiceRegistry.GetSlot18().ReloadGridState(Nothing, Nothing)
+                    If ServiceRegistry.GetRecordGridForm9() IsNot Nothing Then ServiceRegistry.GetRecordGridForm9().ReloadGridState(Nothing, Nothing)
                     ' Closing right after a delete must not ask to save.
                     skipClosePrompt = True
                     isDirty = False
@@ -358,8 +358,8 @@ Public NotInheritable Class EntryEditForm6
                 isDirty = False
                 ' Runs only after a successful save, with the date of the saved record.
                 LicenseManager.UpdateUsageDate(recordDateEdit.DateTime)
-                If ServiceRegistry.GetSlot25() IsNot Nothing Then
-                    ServiceRegistry.GetSlot25().ReloadGridData(Nothing, Nothing)
+                If ServiceRegistry.GetGridBrowserForm2() IsNot Nothing Then
+                    ServiceRegistry.GetGridBrowserForm2().ReloadGridData(Nothing, Nothing)
                     ' The position is refreshed only when the slot-25 list was reloaded.
                     If sourceView IsNot Nothing Then UpdatePosition()
                 End If

@@ -199,7 +199,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' The log entry uses code 3 and the text of TextEdit23.
             MainMenuHelper.WriteLog(3, TextEdit23.Text)
             ' The other window is refreshed only when it is registered.
-            If ServiceRegistry.GetSlot15() IsNot Nothing Then ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+            If ServiceRegistry.GetRecordsForm6() IsNot Nothing Then ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
 
             ' These flags are set before Close, so the form's closing events see the card as
             ' finished and unmodified.

@@ -42,8 +42,8 @@ Partial Public NotInheritable Class EntryEditorForm2
             If RepositorySearchLookUp1 IsNot Nothing Then
                 GridHelper.InitSearchLookUpRepository(RepositorySearchLookUp1)
             End If
-            ' Undoes the SetSlot04(Me) call made in LoadForm.
-            ServiceRegistry.SetSlot04(Nothing)
+            ' Undoes the SetEntryEditorForm2(Me) call made in LoadForm.
+            ServiceRegistry.SetEntryEditorForm2(Nothing)
         Catch
         End Try
     End Sub
@@ -222,7 +222,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 ' ControlList1 sets the sizes of StringList2, StringList1 and StringList3 further
                 ' down, so it must be built first.
                 ControlList1 = GridHelper.CollectFormControls(Me, Record1)
-                ServiceRegistry.SetSlot04(Me)
+                ServiceRegistry.SetEntryEditorForm2(Me)
                 FormLauncher.RestoreFormBounds(Me, 990, 515)
                 Button4.Enabled = FormLauncher.IsDirty
 

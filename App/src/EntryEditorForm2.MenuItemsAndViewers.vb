@@ -238,8 +238,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                 FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, False, False, True)
                 ' Unlike ShowSearchDialog, this also passes FormLauncher.LineCount into the list's
                 ' query editor.
-                ServiceRegistry.GetSlot08().CategoryLookUp2.EditValue = FormLauncher.LineCount
-                ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue = _currentId
+                ServiceRegistry.GetRecordEditForm5().CategoryLookUp2.EditValue = FormLauncher.LineCount
+                ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp.EditValue = _currentId
             End If
         Catch
         End Try
@@ -447,7 +447,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             If (_currentId > 0) Then
                 FormLauncher.ShowExportDialog(Me)
-                ServiceRegistry.GetSlot10().ItemSearchLookUp.EditValue = _currentId
+                ServiceRegistry.GetBatchProcessForm2().ItemSearchLookUp.EditValue = _currentId
             End If
         Catch
         End Try
@@ -457,7 +457,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             If (_currentId > 0) Then
                 FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, False, False, True)
-                ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue = _currentId
+                ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp.EditValue = _currentId
             End If
         Catch
         End Try

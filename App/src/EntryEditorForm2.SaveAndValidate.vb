@@ -59,8 +59,8 @@ Partial Public NotInheritable Class EntryEditorForm2
             If MainGridView.UpdateCurrentRow() = True And DetailGridView.UpdateCurrentRow() = True Then
                 If TrySave(False) = True Then
                     _isDirty = False
-                    If (ServiceRegistry.GetSlot15() IsNot Nothing) Then
-                        ServiceRegistry.GetSlot15().ReloadData(Nothing, Nothing)
+                    If (ServiceRegistry.GetRecordsForm6() IsNot Nothing) Then
+                        ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
                         If _gridView IsNot Nothing Then
                             UpdateCaptions()
                         End If

@@ -483,8 +483,8 @@ Partial Public NotInheritable Class EntryEditorForm2
             If _currentId > 0 Then
                 Call FormLauncher.OpenReportList(Me, Nothing, Nothing, [String].Empty, True, False, False, False, False)
                 ' This is assigned after OpenReportList returns, to the lookup of whatever
-                ' GetSlot08 returns at that point.
-                ServiceRegistry.GetSlot08().GroupLookUp.EditValue = _currentId
+                ' GetRecordEditForm5 returns at that point.
+                ServiceRegistry.GetRecordEditForm5().GroupLookUp.EditValue = _currentId
             End If
         Catch ex As Exception
         End Try

@@ -60,8 +60,8 @@ Public Class ExportForm10
 
             End If
 
-            If Not ServiceRegistry.GetSlot16() Is Nothing Then
-                ServiceRegistry.GetSlot16().RefreshGridFilters(Nothing, Nothing)
+            If Not ServiceRegistry.GetRecordGridForm52() Is Nothing Then
+                ServiceRegistry.GetRecordGridForm52().RefreshGridFilters(Nothing, Nothing)
             End If
             If Not ServiceRegistry.GetSlot93() Is Nothing Then
                 ServiceRegistry.GetSlot93().refreshBarSubItems_ItemClick(Nothing, Nothing)

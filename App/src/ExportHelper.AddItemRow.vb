@@ -154,13 +154,13 @@ Partial Public NotInheritable Class ExportHelper
                         mDiscount = 0
                     End If
                 Case 2
-                    mSynergatou = ServiceRegistry.GetSlot08()
-                    If ServiceRegistry.GetSlot08().PartnerId = 0 Then
+                    mSynergatou = ServiceRegistry.GetRecordEditForm5()
+                    If ServiceRegistry.GetRecordEditForm5().PartnerId = 0 Then
                         mDiscount = 0
                     End If
                 Case 3
-                    mSynergatou = ServiceRegistry.GetSlot09()
-                    If ServiceRegistry.GetSlot09().PartnerId = 0 Then
+                    mSynergatou = ServiceRegistry.GetRecordEditForm2()
+                    If ServiceRegistry.GetRecordEditForm2().PartnerId = 0 Then
                         mDiscount = 0
                     End If
                 Case Else
@@ -255,14 +255,14 @@ Partial Public NotInheritable Class ExportHelper
                 End If
             ElseIf documentKind = 2 Then
                 Try
-                    mVatPercent = ServiceRegistry.GetSlot08().QuerySourcePrice(CInt(mCategory.ToString))
+                    mVatPercent = ServiceRegistry.GetRecordEditForm5().QuerySourcePrice(CInt(mCategory.ToString))
                     view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144125052)), mVatPercent)
                 Catch ex As Exception
                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143883769) & ex.Message.ToString, 10000)
                 End Try
             ElseIf documentKind = 3 Then
                 Try
-                    mVatPercent = ServiceRegistry.GetSlot09().QueryRowValue(CInt(mCategory.ToString))
+                    mVatPercent = ServiceRegistry.GetRecordEditForm2().QueryRowValue(CInt(mCategory.ToString))
                     view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144125052)), mVatPercent)
                 Catch ex As Exception
                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143883769) & ex.Message.ToString, 10000)

@@ -18,7 +18,7 @@ Public Class FileListForm
     Private Sub FileListForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the registration made in the Load handler once the checks pass, so the slot never
         ' points at a closed form.
-        ServiceRegistry.SetSlot27(Nothing)
+        ServiceRegistry.SetFileListForm(Nothing)
     End Sub
     Public Sub RefreshFileList(sender As Object, e As EventArgs) Handles Me.Load
         Try
@@ -38,7 +38,7 @@ Public Class FileListForm
             End If
             ' Registered only after the permission and state checks, and cleared again in
             ' FormClosed.
-            ServiceRegistry.SetSlot27(Me)
+            ServiceRegistry.SetFileListForm(Me)
             Dim dir As String = UpdateManager.GetDataFolderName()
             PathItem.Caption = TranslationModule.Translate(Base64Decode("UjImQnYvaCZIeXZzfTNLRmlrUBA9")) & UpdateManager.GetInstalledVersionText() & Base64Decode("WnlrJkNqMnI8aTxneDcvaXU8MHI9YjUuCitOVE95NFBqNScsQzJyQ3RYbE5PeXZ5amFWN2t2NW8vcTdGYg==") & TranslationModule.Translate(Base64Decode("enNITz9YOXN6YAIeCWYpNU55ZnctZWR8Lw==")) & dir
             ' Single quotes in the folder name are doubled so it stays inside the SQL string

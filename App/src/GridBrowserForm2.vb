@@ -39,12 +39,12 @@ Public NotInheritable Class GridBrowserForm2
     End Sub
     Private Sub Anlashan_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.SetSlot25(Nothing)
+        ServiceRegistry.SetGridBrowserForm2(Nothing)
     End Sub
     Private Sub Anlashan_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             ' Slot 25 points at this form while it is open and is cleared again in FormClosed.
-            ServiceRegistry.SetSlot25(Me)
+            ServiceRegistry.SetGridBrowserForm2(Me)
 
             If Not MainMenuHelper.IsFeatureAllowed(226, "Tip comanda Link proceduri") Then
                 SplashScreenManager.CloseForm(False)

@@ -230,21 +230,21 @@ Partial Public NotInheritable Class GridDataForm3
         Dim focused As Integer
         Dim colItem As GridColumn
         Try
-            focused = ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle
+            focused = ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle
             If MainGridView.IsGroupRow(focused) = True Then
                 nullirGridSource()
                 IdKita = 0
                 NoKita = String.Empty
                 _selectedId = 0
             Else
-                colItem = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("id_dop")
-                IdKita = CInt(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, colItem))
-                _selectedId = CInt(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("id_dep")))
-                NoKita = CStr(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("no_dop")))
+                colItem = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName("id_dop")
+                IdKita = CInt(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(focused, colItem))
+                _selectedId = CInt(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName("id_dep")))
+                NoKita = CStr(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName("no_dop")))
                 Me.Text = "Depo Customer - " + NoKita
                 ' TotalItem holds the target quantity from the focused header row, and resetColor
                 ' subtracts the entered quantity from it.
-                TotalItem.Caption = AppHelper.ParseRoundedDecimal(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("qtyrecord")), FormLauncher.UnitPrecision).ToString()
+                TotalItem.Caption = AppHelper.ParseRoundedDecimal(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName("qtyrecord")), FormLauncher.UnitPrecision).ToString()
 
                 ' _itemCount, _pageId and _layoutMode are looked up in a chain. A zero in either
                 ' check below clears the grid and leaves the previous lists in place.
@@ -304,7 +304,7 @@ Partial Public NotInheritable Class GridDataForm3
         Try
             ' Access level 0 makes the grid read-only, and -1 opens the follow-up window at once.
             ' Any other level leaves it closed.
-            _sortState = ServiceRegistry.GetSlot09().ActiveState
+            _sortState = ServiceRegistry.GetRecordEditForm2().ActiveState
             If _sortState = 0 Then
                 DetailInfoItem.Caption = CallerVerifier.GetString2(-1143354977)
                 MainGridView.OptionsBehavior.ReadOnly = True
@@ -352,17 +352,17 @@ Partial Public NotInheritable Class GridDataForm3
             Dim focused As Integer
             Dim colItem As GridColumn
 
-            focused = ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle
-            If ServiceRegistry.GetSlot09()._gridView2.IsGroupRow(focused) = True Then
+            focused = ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle
+            If ServiceRegistry.GetRecordEditForm2()._gridView2.IsGroupRow(focused) = True Then
                 IdKita = 0
                 NoKita = String.Empty
                 _selectedId = 0
             Else
 
-                colItem = ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName("id_dop")
-                IdKita = CInt(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, colItem))
-                _selectedId = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(focused, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("id_dep")))
-                NoKita = CStr(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName("no_dop")))
+                colItem = ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName("id_dop")
+                IdKita = CInt(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(focused, colItem))
+                _selectedId = CInt(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(focused, ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName("id_dep")))
+                NoKita = CStr(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(focused, ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName("no_dop")))
             End If
 
 

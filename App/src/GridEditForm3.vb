@@ -178,7 +178,7 @@ Public NotInheritable Class GridEditForm3
             End If
 
             ' Read once at load; later rate changes apply only after reopening the form.
-            pnVatRate = CDec(ServiceRegistry.GetSlot06().SecondLookUp.GetColumnValue(ExportHelper.GetDatabaseProviderName()))
+            pnVatRate = CDec(ServiceRegistry.GetDataEntryForm5().SecondLookUp.GetColumnValue(ExportHelper.GetDatabaseProviderName()))
 
             GridHelper.SetColumnLayoutValue("AbMutation", "Mutatie", pdMain)
             GridHelper.SetColumnLayoutValue("ProductHeader", "Omschrijving", pdMain)

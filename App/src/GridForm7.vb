@@ -405,8 +405,8 @@ Public NotInheritable Class GridForm7
 			If currentReportRef IsNot Nothing Then
 
 				' Every report used here must define parameters named pFromDate and pToDate.
-				currentReportRef.Parameters.Item("pFromDate").Value = ServiceRegistry.GetSlot26().StartDate.EditValue
-				currentReportRef.Parameters.Item("pToDate").Value = ServiceRegistry.GetSlot26().EndDate.EditValue
+				currentReportRef.Parameters.Item("pFromDate").Value = ServiceRegistry.GetCostBreakdownForm().StartDate.EditValue
+				currentReportRef.Parameters.Item("pToDate").Value = ServiceRegistry.GetCostBreakdownForm().EndDate.EditValue
 
 				currentReportRef.DataSource = dsex
 				currentReportRef.DataMember = dsex.Tables(0).TableName

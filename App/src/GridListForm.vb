@@ -37,7 +37,7 @@ Public NotInheritable Class GridListForm
 
     Private Sub GridListForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.SetSlot17(Nothing)
+        ServiceRegistry.SetGridListForm(Nothing)
     End Sub
 
     Private Sub GridListForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
@@ -49,7 +49,7 @@ Public NotInheritable Class GridListForm
                 Me.Close()
             End If
             ' Slot 17 holds this form while it is open; FormClosed sets it back to Nothing.
-            ServiceRegistry.SetSlot17(Me)
+            ServiceRegistry.SetGridListForm(Me)
             GridHelper.AddDefaultComboItems(cb_search.Edit)
             cb_search.EditValue = TranslationModule.Translate("tbl1_slc3")
             ' Binding must come before the width and fixed-column calls below, which work on the

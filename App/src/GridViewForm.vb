@@ -75,15 +75,15 @@ Public Class GridViewForm
 
     Private Sub GridViewForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ' This pairs with SetSlot19(Me) in Load.
-        ServiceRegistry.SetSlot19(Nothing)
+        ' This pairs with SetGridViewForm(Me) in Load.
+        ServiceRegistry.SetGridViewForm(Nothing)
     End Sub
 
     Private Sub GridViewForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             ' The form is registered before the permission check, so a refused form stays
             ' registered until FormClosed clears the slot.
-            ServiceRegistry.SetSlot19(Me)
+            ServiceRegistry.SetGridViewForm(Me)
             If Not MainMenuHelper.IsFeatureAllowed(222, CallerVerifier.GetString2(-1144247508)) Then
                 ' Any open splash or wait form is closed before the modal error is shown.
                 SplashScreenManager.CloseForm(False)

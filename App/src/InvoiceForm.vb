@@ -253,14 +253,14 @@ Public Class InvoiceForm
 
     Private Sub LoadBuyerButton_Click(sender As Object, e As EventArgs) Handles LoadBuyerButton.Click
         Try
-            ' The customer comes from the MainLookUp of GetSlot08(), so a customer must be
+            ' The customer comes from the MainLookUp of GetRecordEditForm5(), so a customer must be
             ' chosen there first.
-            If Not GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot08().MainLookUp, String.Empty, False, False) Then
+            If Not GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetRecordEditForm5().MainLookUp, String.Empty, False, False) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1142572141), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             ' The customer key is escaped before it is appended to the query.
-            Dim buyerJson As String = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1142125292) & AppHelper.EscapeQuotes(CStr(DirectCast(ServiceRegistry.GetSlot08().MainLookUp, DevExpress.XtraEditors.BaseEdit).EditValue)))
+            Dim buyerJson As String = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1142125292) & AppHelper.EscapeQuotes(CStr(DirectCast(ServiceRegistry.GetRecordEditForm5().MainLookUp, DevExpress.XtraEditors.BaseEdit).EditValue)))
             Dim buyer As InvoiceModels.BuyerInfo = JsonConvert.DeserializeObject(Of InvoiceModels.BuyerInfo)(buyerJson)
             '----------------
             Me.BuyerIdentifierTextEdit.Text = buyer.buyerIdentifier

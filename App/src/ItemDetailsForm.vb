@@ -85,7 +85,7 @@ Public NotInheritable Class ItemDetailsForm
     End Sub
 
     Private Sub FillDescriptionButton_Click(sender As Object, e As EventArgs) Handles FillDescriptionButton.Click
-        ItemInfoDescriptionEdit.Text = ServiceRegistry.GetSlot06().TitleBox.Text
+        ItemInfoDescriptionEdit.Text = ServiceRegistry.GetDataEntryForm5().TitleBox.Text
     End Sub
 
     ''' <summary>
@@ -95,7 +95,7 @@ Public NotInheritable Class ItemDetailsForm
         Try
             SchemeEdit.Text = "9"
             CountryOfOriginEdit.Text = "mercedes_czesci"
-            ItemInfoDescriptionEdit.Text = ServiceRegistry.GetSlot06().TitleBox.Text
+            ItemInfoDescriptionEdit.Text = ServiceRegistry.GetDataEntryForm5().TitleBox.Text
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Błąd ustawienia wartości domyślnych: " + ex.Message.ToString, 10000)

@@ -262,8 +262,8 @@ Public NotInheritable Class ItemEditForm
             FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, False, False, True)
             ' The selected id is copied only when it is positive. The registration lookup is
             ' always set to this record.
-            If ServiceRegistry.GetSlot44().IdSelezionato > 0 Then ServiceRegistry.GetSlot08().ProductSearchLookUp.EditValue = ServiceRegistry.GetSlot44().IdSelezionato
-            ServiceRegistry.GetSlot08().CategoryLookUp2.EditValue = _IdPrg
+            If ServiceRegistry.GetSlot44().IdSelezionato > 0 Then ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp.EditValue = ServiceRegistry.GetSlot44().IdSelezionato
+            ServiceRegistry.GetRecordEditForm5().CategoryLookUp2.EditValue = _IdPrg
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try

@@ -19,12 +19,12 @@ Public NotInheritable Class ItemEditForm5 : Inherits DevExpress.XtraEditors.Xtra
             End If
 
             Dim irowHandle As Integer
-            irowHandle = ServiceRegistry.GetSlot08().GridView1.FocusedRowHandle
+            irowHandle = ServiceRegistry.GetRecordEditForm5().GridView1.FocusedRowHandle
             ' Group rows carry no cell values, so only a data row with a non-empty value in the
             ' checked column is accepted.
-            If Not AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetSlot08().GridView1.GetRowCellValue(irowHandle, CallerVerifier.GetString2(-1144315611))) And ServiceRegistry.GetSlot08().GridView1.IsGroupRow(irowHandle) = False Then
-                ErrorLabel.Text = CStr(ServiceRegistry.GetSlot08().GridView1.GetRowCellValue(irowHandle, CallerVerifier.GetString2(-1144123753)))
-                WarningLabel.Text = CStr(ServiceRegistry.GetSlot08().GridView1.GetRowCellValue(irowHandle, "idpeg"))
+            If Not AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetRecordEditForm5().GridView1.GetRowCellValue(irowHandle, CallerVerifier.GetString2(-1144315611))) And ServiceRegistry.GetRecordEditForm5().GridView1.IsGroupRow(irowHandle) = False Then
+                ErrorLabel.Text = CStr(ServiceRegistry.GetRecordEditForm5().GridView1.GetRowCellValue(irowHandle, CallerVerifier.GetString2(-1144123753)))
+                WarningLabel.Text = CStr(ServiceRegistry.GetRecordEditForm5().GridView1.GetRowCellValue(irowHandle, "idpeg"))
             Else
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142723224)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Close()
@@ -33,9 +33,9 @@ Public NotInheritable Class ItemEditForm5 : Inherits DevExpress.XtraEditors.Xtra
 
             Try
                 ' The leave lookup on the grid form must hold a valid, non-empty selection.
-                If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetSlot08().lkupIDKar, String.Empty, False, False) Then
-                    If ServiceRegistry.GetSlot08().lkupIDKar.EditValue.ToString.Length > 0 Then
-                        xPosID = DataAccess2.ExecuteScalarByte(CallerVerifier.GetString2(-1142722902) & ServiceRegistry.GetSlot08().lkupIDKar.EditValue.ToString)
+                If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetRecordEditForm5().lkupIDKar, String.Empty, False, False) Then
+                    If ServiceRegistry.GetRecordEditForm5().lkupIDKar.EditValue.ToString.Length > 0 Then
+                        xPosID = DataAccess2.ExecuteScalarByte(CallerVerifier.GetString2(-1142722902) & ServiceRegistry.GetRecordEditForm5().lkupIDKar.EditValue.ToString)
                         ' The level read for the employee on leave picks the lookup column: 1
                         ' gives "idpeg", 2 gives "idpeg2" and 3 gives "idpeg3".
                         If xPosID = 1 Then
@@ -84,12 +84,12 @@ Public NotInheritable Class ItemEditForm5 : Inherits DevExpress.XtraEditors.Xtra
             Dim ValueField As Object = selectedRowView(CallerVerifier.GetString2(-1144099950))
 
             Dim irowHandle As Integer
-            irowHandle = ServiceRegistry.GetSlot08().GridView1.FocusedRowHandle
+            irowHandle = ServiceRegistry.GetRecordEditForm5().GridView1.FocusedRowHandle
             ' The focused row is read again here rather than kept from Load, so the value goes to
             ' whichever grid row is focused when Simpan is clicked.
-            If Not AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetSlot08().GridView1.GetRowCellValue(irowHandle, CallerVerifier.GetString2(-1144315611))) And ServiceRegistry.GetSlot08().GridView1.IsGroupRow(irowHandle) = False Then
+            If Not AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetRecordEditForm5().GridView1.GetRowCellValue(irowHandle, CallerVerifier.GetString2(-1144315611))) And ServiceRegistry.GetRecordEditForm5().GridView1.IsGroupRow(irowHandle) = False Then
                 ' The form stays open after the value is written.
-                ServiceRegistry.GetSlot08().GridView1.SetRowCellValue(irowHandle, "idpeg", ValueField)
+                ServiceRegistry.GetRecordEditForm5().GridView1.SetRowCellValue(irowHandle, "idpeg", ValueField)
                 GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144010461)), 5000)
             Else
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142723224)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -213,7 +213,7 @@ Public NotInheritable Class ItemEditorForm2
                     CByte(IdSpin.EditValue), ItemGridView)
             Next
             ' The refresh only runs when slot 12 is registered.
-            If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
+            If ServiceRegistry.GetMainGridForm() IsNot Nothing Then ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
             Me.Refresh()
             GridHelper.ShowErrorAlert(TranslationModule.Translate("Ολοκληρώθηκε η διαδικαστία ομαδικής μετονομασίας"), 5000)
 

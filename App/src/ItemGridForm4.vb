@@ -58,9 +58,9 @@ Public Class ItemGridForm4
                 Me.Top = ServiceRegistry.GetSlot31().Location.Y
                 Me.Left = ServiceRegistry.GetSlot31().Location.X + ServiceRegistry.GetSlot31().Size.Width
             End If
-            If ServiceRegistry.GetSlot30() IsNot Nothing Then
-                Me.Top = ServiceRegistry.GetSlot30().Location.Y
-                Me.Left = ServiceRegistry.GetSlot30().Location.X + ServiceRegistry.GetSlot30().Size.Width
+            If ServiceRegistry.GetDataViewerForm() IsNot Nothing Then
+                Me.Top = ServiceRegistry.GetDataViewerForm().Location.Y
+                Me.Left = ServiceRegistry.GetDataViewerForm().Location.X + ServiceRegistry.GetDataViewerForm().Size.Width
             End If
 
             LoadDetailRows()

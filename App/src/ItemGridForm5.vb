@@ -135,7 +135,7 @@ Public Partial NotInheritable Class ItemGridForm5
             End If
             ' The form closes only after the service call returns without an exception. On failure
             ' it stays open with the amounts intact.
-            ServiceRegistry.GetSlot08().ImportTable(dt)
+            ServiceRegistry.GetRecordEditForm5().ImportTable(dt)
             Me.Close()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144028824) & ex.Message.ToString(), 10000)

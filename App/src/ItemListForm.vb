@@ -132,7 +132,7 @@ Public NotInheritable Class ItemListForm
 
                 ' Reached only when the send call returns without throwing, so a failed send never
                 ' triggers this follow-up call.
-                If Not ServiceRegistry.GetSlot12() Is Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
+                If Not ServiceRegistry.GetMainGridForm() Is Nothing Then ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, "Chyba pri odoslaní", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try

@@ -955,10 +955,10 @@ Public NotInheritable Class ItemPickerForm4
             ' still closes.
             If Not ServiceRegistry.GetSlot33() Is Nothing Then
                 ServiceRegistry.GetSlot33().AppendRows(selection)
-            ElseIf Not ServiceRegistry.GetSlot08() Is Nothing Then
-                ServiceRegistry.GetSlot08().ImportTable(selection)
-            ElseIf Not ServiceRegistry.GetSlot09() Is Nothing Then
-                ServiceRegistry.GetSlot09().AppendRows(selection)
+            ElseIf Not ServiceRegistry.GetRecordEditForm5() Is Nothing Then
+                ServiceRegistry.GetRecordEditForm5().ImportTable(selection)
+            ElseIf Not ServiceRegistry.GetRecordEditForm2() Is Nothing Then
+                ServiceRegistry.GetRecordEditForm2().AppendRows(selection)
             End If
 
             Me.Close()

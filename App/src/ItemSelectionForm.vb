@@ -1063,8 +1063,8 @@ Public NotInheritable Class ItemSelectionForm
                 ' refresh.
                 If ServiceRegistry.GetSlot33() IsNot Nothing Then
                     ServiceRegistry.GetSlot33().RecalculateRow(sourceView.FocusedRowHandle)
-                ElseIf ServiceRegistry.GetSlot08() IsNot Nothing Then
-                    ServiceRegistry.GetSlot08().RecalculateRow(sourceView.FocusedRowHandle)
+                ElseIf ServiceRegistry.GetRecordEditForm5() IsNot Nothing Then
+                    ServiceRegistry.GetRecordEditForm5().RecalculateRow(sourceView.FocusedRowHandle)
                 End If
             End If
 

@@ -55,8 +55,8 @@ Partial Public NotInheritable Class MainForm
                     Application.DoEvents()
                 Next
 
-                If Not ServiceRegistry.GetSlot12 Is Nothing Then
-                    ServiceRegistry.GetSlot12.RestoreFilterState(Nothing, Nothing)
+                If Not ServiceRegistry.GetMainGridForm Is Nothing Then
+                    ServiceRegistry.GetMainGridForm.RestoreFilterState(Nothing, Nothing)
                 End If
                 Refresh()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1143715854)), 5000)

@@ -93,7 +93,7 @@ Partial Public NotInheritable Class MainForm
                 Next x
 
                 ' The related view is refreshed only if it is open.
-                If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
+                If ServiceRegistry.GetMainGridForm() IsNot Nothing Then ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
 
                 GetOpenButton().Visible = IIf(_fileNames.Length = 1, True, False)
                 Refresh()

@@ -504,10 +504,10 @@ Public NotInheritable Class MainForm12
 
         ' This runs only when a new grid was created here. A grid that was already open and
         ' brought forward keeps its current styling.
-        ServiceRegistry.GetSlot01().MainView.Columns(CallerVerifier.GetString2(-1144880197)).AppearanceCell.BackColor = Color.LightBlue
+        ServiceRegistry.GetDataGridForm17().MainView.Columns(CallerVerifier.GetString2(-1144880197)).AppearanceCell.BackColor = Color.LightBlue
 
 
-        GridHelper.SetColumnSummaryFormat(ServiceRegistry.GetSlot01().MainView, CallerVerifier.GetString2(-1144880197), String.Empty, 2)
+        GridHelper.SetColumnSummaryFormat(ServiceRegistry.GetDataGridForm17().MainView, CallerVerifier.GetString2(-1144880197), String.Empty, 2)
       End If
 
     Catch ex As Exception
@@ -543,8 +543,8 @@ Public NotInheritable Class MainForm12
         yy.Show()
 
 
-        ServiceRegistry.GetSlot01().MainView.Columns(CallerVerifier.GetString2(-1144880197)).AppearanceCell.BackColor = Color.LightBlue
-        GridHelper.SetColumnSummaryFormat(ServiceRegistry.GetSlot01().MainView, CallerVerifier.GetString2(-1144880197), String.Empty, 2)
+        ServiceRegistry.GetDataGridForm17().MainView.Columns(CallerVerifier.GetString2(-1144880197)).AppearanceCell.BackColor = Color.LightBlue
+        GridHelper.SetColumnSummaryFormat(ServiceRegistry.GetDataGridForm17().MainView, CallerVerifier.GetString2(-1144880197), String.Empty, 2)
       End If
 
     Catch ex As Exception
@@ -582,9 +582,9 @@ Public NotInheritable Class MainForm12
         yy.Show()
 
 
-        ServiceRegistry.GetSlot01().MainView.Columns(CallerVerifier.GetString2(-1144880197)).AppearanceCell.BackColor = Color.LightBlue
+        ServiceRegistry.GetDataGridForm17().MainView.Columns(CallerVerifier.GetString2(-1144880197)).AppearanceCell.BackColor = Color.LightBlue
 
-        GridHelper.SetColumnSummaryFormat(ServiceRegistry.GetSlot01().MainView, CallerVerifier.GetString2(-1144880197), String.Empty, 2)
+        GridHelper.SetColumnSummaryFormat(ServiceRegistry.GetDataGridForm17().MainView, CallerVerifier.GetString2(-1144880197), String.Empty, 2)
       End If
 
     Catch ex As Exception

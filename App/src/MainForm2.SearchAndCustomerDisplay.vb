@@ -124,35 +124,35 @@ Partial Public NotInheritable Class MainForm2
         Try
             If ProcessingState.CurrentForm Is Nothing Then Exit Sub
             If ProcessingState.CurrentForm.Tag = 1 Then
-                ServiceRegistry.GetSlot02.CodeEdit.EditValue = CodeEdit.EditValue
-                ServiceRegistry.GetSlot02.TotalEdit.EditValue = PathEdit.EditValue
-                ServiceRegistry.GetSlot02.InfoEdit.Text = FilterEdit.Text
-                If LogMessage.Length = 0 AndAlso ServiceRegistry.GetSlot02.ItemPicture.Image IsNot Nothing Then
-                    Dim previousImage As System.Drawing.Image = ServiceRegistry.GetSlot02.ItemPicture.Image
-                    ServiceRegistry.GetSlot02.ItemPicture.Image = Nothing
+                ServiceRegistry.GetAboutForm.CodeEdit.EditValue = CodeEdit.EditValue
+                ServiceRegistry.GetAboutForm.TotalEdit.EditValue = PathEdit.EditValue
+                ServiceRegistry.GetAboutForm.InfoEdit.Text = FilterEdit.Text
+                If LogMessage.Length = 0 AndAlso ServiceRegistry.GetAboutForm.ItemPicture.Image IsNot Nothing Then
+                    Dim previousImage As System.Drawing.Image = ServiceRegistry.GetAboutForm.ItemPicture.Image
+                    ServiceRegistry.GetAboutForm.ItemPicture.Image = Nothing
                     previousImage.Dispose()
                 End If
                 Dim picturePath As String
                 If AppHelper.IsNullOrEmptyValue(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611)))) = True Then Exit Sub
-                ServiceRegistry.GetSlot02.ItemNameLabel.Text = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753)))
-                ServiceRegistry.GetSlot02.QuantityEdit.EditValue = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)))
-                ServiceRegistry.GetSlot02.PriceEdit.EditValue = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)))
-                ServiceRegistry.GetSlot02.AmountEdit.EditValue = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144113078)))
+                ServiceRegistry.GetAboutForm.ItemNameLabel.Text = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144123753)))
+                ServiceRegistry.GetAboutForm.QuantityEdit.EditValue = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144126548)))
+                ServiceRegistry.GetAboutForm.PriceEdit.EditValue = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144212110)))
+                ServiceRegistry.GetAboutForm.AmountEdit.EditValue = ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144113078)))
                 picturePath = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1143022168) & ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
                 If LogMessage.Length = 0 Then
                     If File.Exists(picturePath) Then
-                        ServiceRegistry.GetSlot02.ItemPicture.Image = System.Drawing.Image.FromFile(picturePath)
+                        ServiceRegistry.GetAboutForm.ItemPicture.Image = System.Drawing.Image.FromFile(picturePath)
                     Else
-                        ServiceRegistry.GetSlot02.ItemPicture.Image = Nothing
+                        ServiceRegistry.GetAboutForm.ItemPicture.Image = Nothing
                     End If
                 End If
             ElseIf ProcessingState.CurrentForm.Tag = 2 Then
-                ServiceRegistry.GetSlot03.CodeEdit.EditValue = CodeEdit.EditValue
-                ServiceRegistry.GetSlot03.TotalEdit.EditValue = PathEdit.EditValue
-                ServiceRegistry.GetSlot03.InfoEdit.Text = FilterEdit.Text
-                CopyGridData(ItemsGridView, ServiceRegistry.GetSlot03.ItemsView)
+                ServiceRegistry.GetInfoDialog.CodeEdit.EditValue = CodeEdit.EditValue
+                ServiceRegistry.GetInfoDialog.TotalEdit.EditValue = PathEdit.EditValue
+                ServiceRegistry.GetInfoDialog.InfoEdit.Text = FilterEdit.Text
+                CopyGridData(ItemsGridView, ServiceRegistry.GetInfoDialog.ItemsView)
                 Dim column As GridColumn
-                For Each column In ServiceRegistry.GetSlot03.ItemsView.Columns
+                For Each column In ServiceRegistry.GetInfoDialog.ItemsView.Columns
                     If ItemNames.Contains(column.FieldName) Then
                         column.Visible = True
                         column.Width = ItemsGridView.Columns(column.FieldName).Width
@@ -164,7 +164,7 @@ Partial Public NotInheritable Class MainForm2
                         column.Visible = False
                     End If
                 Next
-                ServiceRegistry.GetSlot03.ItemsView.MakeRowVisible(ItemsGridView.FocusedRowHandle)
+                ServiceRegistry.GetInfoDialog.ItemsView.MakeRowVisible(ItemsGridView.FocusedRowHandle)
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143022189) + ex.Message.ToString, 10000)

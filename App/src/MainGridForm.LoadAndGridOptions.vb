@@ -43,7 +43,7 @@ Partial Public NotInheritable Class MainGridForm
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.SetSlot12(Nothing)
+            ServiceRegistry.SetMainGridForm(Nothing)
         Catch
 
         End Try
@@ -56,7 +56,7 @@ Partial Public NotInheritable Class MainGridForm
     Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim start_time As Date = Now
         Try
-            ServiceRegistry.SetSlot12(Me)
+            ServiceRegistry.SetMainGridForm(Me)
             If Not MainMenuHelper.IsFeatureAllowed(223, CallerVerifier.GetString2(-1144247508)) Then
                 ' The wait form is closed first so that the error box is not left behind it.
                 SplashScreenManager.CloseForm(False)

@@ -55,7 +55,7 @@ Public NotInheritable Class PageListForm
 
     Private Sub PageListForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' This clears the registration made at the start of Load.
-        ServiceRegistry.SetSlot28(Nothing)
+        ServiceRegistry.SetPageListForm(Nothing)
         FormLauncher.SaveFormBounds(Me)
         ' Either lookup may be Nothing, and only the ones passed to the constructor are touched.
         If Not ownerLookUp Is Nothing Then
@@ -107,7 +107,7 @@ Public NotInheritable Class PageListForm
 
     Private Sub PageListForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot28(Me)
+            ServiceRegistry.SetPageListForm(Me)
             If MainMenuHelper.IsFeatureAllowed(62, "PageListForm") = False Then
                 DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Non hai il permesso ") & 62 & " per accedere all'applicativo " & AppHelper.AppInfo, TranslationModule.Translate("Accesso negato"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -335,7 +335,7 @@ Public NotInheritable Class PageListForm
     Private Sub GetPagesView_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles GetPagesView.FocusedRowChanged
         Try
             ' Failures are ignored so that moving between rows never raises an error.
-            ServiceRegistry.GetSlot29().LoadFocusedRowId()
+            ServiceRegistry.GetRecordListForm7().LoadFocusedRowId()
         Catch
         End Try
     End Sub
@@ -355,7 +355,7 @@ Public NotInheritable Class PageListForm
             Else
                 ' Unchecking closes the window registered in slot 29, not necessarily the one
                 ' opened above.
-                ServiceRegistry.GetSlot29().Close()
+                ServiceRegistry.GetRecordListForm7().Close()
             End If
 
         Catch

@@ -34,7 +34,7 @@ Public Class PricingForm
 
             ' Errors while closing are swallowed so the form always closes.
             Call FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.GetSlot09().ToolbarCheckItem.Checked = False
+            ServiceRegistry.GetRecordEditForm2().ToolbarCheckItem.Checked = False
 
         Catch ex As Exception
 
@@ -46,7 +46,7 @@ Public Class PricingForm
         Try
             ' Registers this instance before anything that can fail, so the registration holds
             ' even if later setup throws.
-            ServiceRegistry.SetSlot23(Me)
+            ServiceRegistry.SetPricingForm(Me)
 
             Call FormLauncher.RestoreFormBounds(Me, 530, 544)
 
@@ -103,14 +103,14 @@ Public Class PricingForm
 
         Try
 
-            If ServiceRegistry.GetSlot09().AmountMode = 1 Then
+            If ServiceRegistry.GetRecordEditForm2().AmountMode = 1 Then
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144823392))
 
-            ElseIf ServiceRegistry.GetSlot09().AmountMode = 2 Then
+            ElseIf ServiceRegistry.GetRecordEditForm2().AmountMode = 2 Then
 
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144823792))
 
-            ElseIf ServiceRegistry.GetSlot09().AmountMode = 3 Then
+            ElseIf ServiceRegistry.GetRecordEditForm2().AmountMode = 3 Then
 
                 Return TranslationModule.Translate(CallerVerifier.GetString2(-1144232838))
 
@@ -130,8 +130,8 @@ Public Class PricingForm
 
         Try
 
-            If ServiceRegistry.GetSlot09().CategoryLabel.Length > 0 Then
-                FilterText = ServiceRegistry.GetSlot09().CategoryLabel
+            If ServiceRegistry.GetRecordEditForm2().CategoryLabel.Length > 0 Then
+                FilterText = ServiceRegistry.GetRecordEditForm2().CategoryLabel
             Else
                 FilterText = CallerVerifier.GetString2(-1144232732)
             End If
@@ -206,27 +206,27 @@ Public Class PricingForm
             ' This reads SearchFilter again without the fallback used in LoadLookupProducts. An
             ' empty filter therefore means no special price, even though the list was queried with
             ' the fallback text.
-            FilterText = ServiceRegistry.GetSlot09().CategoryLabel
+            FilterText = ServiceRegistry.GetRecordEditForm2().CategoryLabel
 
             ' And does not short-circuit, so all four settings are read even when the filter is
             ' empty. A special price is looked up only when all four conditions hold.
-            If FilterText.Length > 0 And ServiceRegistry.GetSlot09()._publicFlag1 And ServiceRegistry.GetSlot09()._number5 > 0 And ServiceRegistry.GetSlot09().IsActive Then
+            If FilterText.Length > 0 And ServiceRegistry.GetRecordEditForm2()._publicFlag1 And ServiceRegistry.GetRecordEditForm2()._number5 > 0 And ServiceRegistry.GetRecordEditForm2().IsActive Then
 
                 ' An invalid client or category lookup falls back to 0 rather than skipping the
                 ' special price query.
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot09().SearchLookUp, String.Empty, False, False) Then
-                    clientId = CInt(ServiceRegistry.GetSlot09().SearchLookUp.EditValue)
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetRecordEditForm2().SearchLookUp, String.Empty, False, False) Then
+                    clientId = CInt(ServiceRegistry.GetRecordEditForm2().SearchLookUp.EditValue)
                 Else
                     clientId = 0
                 End If
 
-                If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetSlot09().FirstLookUp, String.Empty, False, False) Then
-                    categoryId = CInt(ServiceRegistry.GetSlot09().FirstLookUp.EditValue)
+                If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetRecordEditForm2().FirstLookUp, String.Empty, False, False) Then
+                    categoryId = CInt(ServiceRegistry.GetRecordEditForm2().FirstLookUp.EditValue)
                 Else
                     categoryId = 0
                 End If
 
-                specialPrice = ExportHelper.QueryDecimal(lookupProductId, clientId, categoryId, ServiceRegistry.GetSlot09()._number5)
+                specialPrice = ExportHelper.QueryDecimal(lookupProductId, clientId, categoryId, ServiceRegistry.GetRecordEditForm2()._number5)
 
             Else
                 specialPrice = 0
@@ -243,7 +243,7 @@ Public Class PricingForm
                 ' Example: specialPrice 10 and vatRate 24 give 10 + 10 * 25 / 100 = 12.5 before
                 ' rounding.
                 LookupView.SetRowCellValue(rowHandle, LookupView.Columns(CallerVerifier.GetString2(-1142790215)), Math.Round(specialPrice + specialPrice * (1 + vatRate) / 100, FormLauncher.RoundingDigits))
-                LookupView.SetRowCellValue(rowHandle, LookupView.Columns(CallerVerifier.GetString2(-1144211503)), ExportHelper.BuildStatusSql(lookupProductId, clientId, ServiceRegistry.GetSlot09()._number5))
+                LookupView.SetRowCellValue(rowHandle, LookupView.Columns(CallerVerifier.GetString2(-1144211503)), ExportHelper.BuildStatusSql(lookupProductId, clientId, ServiceRegistry.GetRecordEditForm2()._number5))
 
             End If
 
@@ -282,12 +282,12 @@ Public Class PricingForm
     Private Sub UpdateLineTotal()
 
         Try
-            Dim rowHandle As Integer = ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle
-            If Not ServiceRegistry.GetSlot09()._gridView2.IsGroupRow(rowHandle) Then
+            Dim rowHandle As Integer = ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle
+            If Not ServiceRegistry.GetRecordEditForm2()._gridView2.IsGroupRow(rowHandle) Then
 
                 ' Group rows are skipped. Example: base price 100, QuantityFactor 2 and a cell
                 ' value of 5 give 110.
-                TotalEdit.EditValue = BasePriceEdit.EditValue + ServiceRegistry.GetSlot09().Multiplier * ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(rowHandle, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548)))
+                TotalEdit.EditValue = BasePriceEdit.EditValue + ServiceRegistry.GetRecordEditForm2().Multiplier * ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(rowHandle, ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548)))
 
             End If
 
@@ -302,15 +302,15 @@ Public Class PricingForm
     Private Sub ReadFocusedLine()
 
         Try
-            Dim rowHandle As Integer = ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle
+            Dim rowHandle As Integer = ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle
             If ListView.IsGroupRow(rowHandle) Then
                 ProductId = 0
                 SelectedProductName = String.Empty
                 SelectedImagePath = String.Empty
             Else
-                Dim idColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
-                ProductId = CInt(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(rowHandle, idColumn))
-                SelectedProductName = CStr(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(rowHandle, ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144123753))))
+                Dim idColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+                ProductId = CInt(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(rowHandle, idColumn))
+                SelectedProductName = CStr(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(rowHandle, ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144123753))))
                 SelectedImagePath = DataAccess2.ExecuteScalarString(CallerVerifier.GetString2(-1142790250) & CStr(ProductId) & CallerVerifier.GetString2(-1144100262))
             End If
 
@@ -323,9 +323,9 @@ Public Class PricingForm
         ' Local mode appends an extra fragment to the same query. There is no Try here, so callers
         ' must catch failures.
         If DataAccess.IsLocalMode Then
-            Return CallerVerifier.GetString2(-1142790312) & CStr(DocumentTypeId) & CallerVerifier.GetString2(-1142790354) & ServiceRegistry.GetSlot09().SearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193) & CallerVerifier.GetString2(-1142785551)
+            Return CallerVerifier.GetString2(-1142790312) & CStr(DocumentTypeId) & CallerVerifier.GetString2(-1142790354) & ServiceRegistry.GetRecordEditForm2().SearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193) & CallerVerifier.GetString2(-1142785551)
         Else
-            Return CallerVerifier.GetString2(-1142790312) & CStr(DocumentTypeId) & CallerVerifier.GetString2(-1142785638) & ServiceRegistry.GetSlot09().SearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193)
+            Return CallerVerifier.GetString2(-1142790312) & CStr(DocumentTypeId) & CallerVerifier.GetString2(-1142785638) & ServiceRegistry.GetRecordEditForm2().SearchLookUp.EditValue & CallerVerifier.GetString2(-1144051193)
         End If
 
     End Function
@@ -333,9 +333,9 @@ Public Class PricingForm
     Public Sub ReloadProducts()
 
         Try
-            If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot09().SearchLookUp, String.Empty, False, False) Then
+            If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetRecordEditForm2().SearchLookUp, String.Empty, False, False) Then
 
-                ClientName = ServiceRegistry.GetSlot09().SearchLookUp.Text
+                ClientName = ServiceRegistry.GetRecordEditForm2().SearchLookUp.Text
                 HistoryGrid.DataSource = DataAccess2.FillDataTable(BuildHistoryQuery(), CallerVerifier.GetString2(-1144099859))
 
                 GridHelper.HideGridColumn(HistoryView, CallerVerifier.GetString2(-1144789137))
@@ -363,7 +363,7 @@ Public Class PricingForm
                 Else
                     ProductsGroup.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142797612)), ClientName, SelectedProductName)
 
-                    DataAccess.BaseUrl = CallerVerifier.GetString2(-1142790312) & CStr(DocumentTypeId) & CallerVerifier.GetString2(-1142797709) & ServiceRegistry.GetSlot09().SearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1143895655) & ProductId.ToString & CallerVerifier.GetString2(-1142797169)
+                    DataAccess.BaseUrl = CallerVerifier.GetString2(-1142790312) & CStr(DocumentTypeId) & CallerVerifier.GetString2(-1142797709) & ServiceRegistry.GetRecordEditForm2().SearchLookUp.EditValue.ToString & CallerVerifier.GetString2(-1143895655) & ProductId.ToString & CallerVerifier.GetString2(-1142797169)
                     ProductsGrid.DataSource = DataAccess2.FillDataTable(DataAccess.BaseUrl, CallerVerifier.GetString2(-1144099859))
 
                     ProductsView.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
@@ -442,19 +442,19 @@ Public Class PricingForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
             Dim rowHandle As Integer
-            Dim groupColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
-            Dim priceColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
-            Dim idColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+            Dim groupColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
+            Dim priceColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
+            Dim idColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
 
-            ServiceRegistry.GetSlot09()._grid1.BeginUpdate()
+            ServiceRegistry.GetRecordEditForm2()._grid1.BeginUpdate()
 
             Dim ratio As Decimal
-            For rowHandle = 0 To ServiceRegistry.GetSlot09()._gridView2.DataRowCount - 1
-                If Not ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(rowHandle, groupColumn) Is DBNull.Value Then
-                    If ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(rowHandle, groupColumn) = GroupId Then
+            For rowHandle = 0 To ServiceRegistry.GetRecordEditForm2()._gridView2.DataRowCount - 1
+                If Not ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(rowHandle, groupColumn) Is DBNull.Value Then
+                    If ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(rowHandle, groupColumn) = GroupId Then
 
-                        ratio = Math.Round(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(rowHandle, priceColumn) / ServiceRegistry.GetSlot09().GetAmount(GroupId), FormLauncher.RoundingDigits)
-                        ServiceRegistry.GetSlot09()._gridView2.SetRowCellValue(rowHandle, priceColumn, Math.Round(ratio * AppHelper.ParseRoundedDecimal(DiscountSpin.EditValue, 8), FormLauncher.RoundingDigits))
+                        ratio = Math.Round(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(rowHandle, priceColumn) / ServiceRegistry.GetRecordEditForm2().GetAmount(GroupId), FormLauncher.RoundingDigits)
+                        ServiceRegistry.GetRecordEditForm2()._gridView2.SetRowCellValue(rowHandle, priceColumn, Math.Round(ratio * AppHelper.ParseRoundedDecimal(DiscountSpin.EditValue, 8), FormLauncher.RoundingDigits))
 
                     End If
                 End If
@@ -464,8 +464,8 @@ Public Class PricingForm
         Finally
             ' This runs even when the loop threw partway. The stored coefficient then moves to the
             ' spin value whether or not every row was rewritten.
-            ServiceRegistry.GetSlot09().SetAmount(GroupId, AppHelper.ParseRoundedDecimal(DiscountSpin.EditValue, 8))
-            ServiceRegistry.GetSlot09()._grid1.EndUpdate()
+            ServiceRegistry.GetRecordEditForm2().SetAmount(GroupId, AppHelper.ParseRoundedDecimal(DiscountSpin.EditValue, 8))
+            ServiceRegistry.GetRecordEditForm2()._grid1.EndUpdate()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -477,30 +477,30 @@ Public Class PricingForm
 
             Dim rowHandle As Integer
             Dim unitPrice As Decimal
-            Dim groupColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
-            Dim saleColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
-            Dim priceColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
-            Dim idColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
-            Dim amountColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144010416))
+            Dim groupColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
+            Dim saleColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
+            Dim priceColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
+            Dim idColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+            Dim amountColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144010416))
 
-            ServiceRegistry.GetSlot09()._grid1.BeginUpdate()
+            ServiceRegistry.GetRecordEditForm2()._grid1.BeginUpdate()
 
-            For rowHandle = 0 To ServiceRegistry.GetSlot09()._gridView2.DataRowCount - 1
-                If Not ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(rowHandle, groupColumn) Is DBNull.Value Then
-                    If ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(rowHandle, groupColumn) = GroupId Then
+            For rowHandle = 0 To ServiceRegistry.GetRecordEditForm2()._gridView2.DataRowCount - 1
+                If Not ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(rowHandle, groupColumn) Is DBNull.Value Then
+                    If ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(rowHandle, groupColumn) = GroupId Then
 
                         ' CostEdit.EditValue is the string from FormatCurrency, so this divides by
                         ' a number parsed back from that text. Example: amount 50, markup 1.2,
                         ' cost 200, discount 0.8 gives 60 / 250 = 0.24.
-                        unitPrice = Math.Round(Math.Round(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(rowHandle, amountColumn) * AppHelper.ParseRoundedDecimal(MarkupSpin.EditValue, 8), FormLauncher.RoundingDigits) / (CostEdit.EditValue / DiscountSpin.EditValue), FormLauncher.RoundingDigits)
+                        unitPrice = Math.Round(Math.Round(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(rowHandle, amountColumn) * AppHelper.ParseRoundedDecimal(MarkupSpin.EditValue, 8), FormLauncher.RoundingDigits) / (CostEdit.EditValue / DiscountSpin.EditValue), FormLauncher.RoundingDigits)
                         ' This divides by the line's own price column. With the 0.24 above and a
                         ' price of 2, the sale value written is 0.12.
-                        unitPrice = Math.Round(unitPrice / ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(rowHandle, priceColumn), FormLauncher.RoundingDigits)
+                        unitPrice = Math.Round(unitPrice / ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(rowHandle, priceColumn), FormLauncher.RoundingDigits)
 
-                        ServiceRegistry.GetSlot09()._gridView2.SetRowCellValue(rowHandle, saleColumn, unitPrice)
+                        ServiceRegistry.GetRecordEditForm2()._gridView2.SetRowCellValue(rowHandle, saleColumn, unitPrice)
                         ' Each line is recalculated right after its sale value changes. Unlike
                         ' ApplyDiscount, no group coefficient is stored.
-                        ServiceRegistry.GetSlot09().RecalculateRowAmounts(rowHandle)
+                        ServiceRegistry.GetRecordEditForm2().RecalculateRowAmounts(rowHandle)
 
                     End If
                 End If
@@ -510,7 +510,7 @@ Public Class PricingForm
         Finally
             ' EndUpdate and CloseForm sit in Finally, so the lines grid and the wait form are
             ' released even after an error.
-            ServiceRegistry.GetSlot09()._grid1.EndUpdate()
+            ServiceRegistry.GetRecordEditForm2()._grid1.EndUpdate()
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -523,16 +523,16 @@ Public Class PricingForm
     Public Sub RefreshPriceEdits()
 
         Try
-            CostEdit.EditValue = FormatCurrency(GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot09()._gridView2, CallerVerifier.GetString2(-1144010416), CallerVerifier.GetString2(-1144506837), GroupId.ToString, True), FormLauncher.ColorSchemeIndex)
-            SpecialEdit.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot09()._gridView2, CallerVerifier.GetString2(-1144122903), CallerVerifier.GetString2(-1144506837), GroupId.ToString, True)
-            MinimumEdit.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot09()._gridView2, CallerVerifier.GetString2(-1144011206), CallerVerifier.GetString2(-1144506837), GroupId.ToString, True)
-            WholesaleEdit.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot09()._gridView2, CallerVerifier.GetString2(-1144110079), CallerVerifier.GetString2(-1144506837), GroupId.ToString, True)
-            RetailEdit.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetSlot09()._gridView2, CallerVerifier.GetString2(-1144113078), CallerVerifier.GetString2(-1144506837), GroupId.ToString, True)
+            CostEdit.EditValue = FormatCurrency(GridHelper.SumGridColumnRounded(ServiceRegistry.GetRecordEditForm2()._gridView2, CallerVerifier.GetString2(-1144010416), CallerVerifier.GetString2(-1144506837), GroupId.ToString, True), FormLauncher.ColorSchemeIndex)
+            SpecialEdit.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetRecordEditForm2()._gridView2, CallerVerifier.GetString2(-1144122903), CallerVerifier.GetString2(-1144506837), GroupId.ToString, True)
+            MinimumEdit.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetRecordEditForm2()._gridView2, CallerVerifier.GetString2(-1144011206), CallerVerifier.GetString2(-1144506837), GroupId.ToString, True)
+            WholesaleEdit.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetRecordEditForm2()._gridView2, CallerVerifier.GetString2(-1144110079), CallerVerifier.GetString2(-1144506837), GroupId.ToString, True)
+            RetailEdit.EditValue = GridHelper.SumGridColumnRounded(ServiceRegistry.GetRecordEditForm2()._gridView2, CallerVerifier.GetString2(-1144113078), CallerVerifier.GetString2(-1144506837), GroupId.ToString, True)
 
             ' The skip flags keep these assignments from re-running ApplyDiscount or ApplyMarkup.
             ' The handlers clear the flag when they see it set.
             SkipDiscountChange = True
-            DiscountSpin.EditValue = ServiceRegistry.GetSlot09().GetAmount(GroupId)
+            DiscountSpin.EditValue = ServiceRegistry.GetRecordEditForm2().GetAmount(GroupId)
             SkipDiscountChange = False
 
             SkipMarkupChange = True
@@ -577,9 +577,9 @@ Public Class PricingForm
     Private Function HasGroupAssigned() As Boolean
 
         Try
-            Dim groupColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
-            If Not ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle, groupColumn) Is DBNull.Value Then
-                If ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle, groupColumn) > 0 Then
+            Dim groupColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
+            If Not ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle, groupColumn) Is DBNull.Value Then
+                If ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle, groupColumn) > 0 Then
                     Return True
                 End If
             End If
@@ -602,15 +602,15 @@ Public Class PricingForm
                 Exit Sub
             End If
 
-            Dim idColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
-            Dim priceColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
+            Dim idColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144315611))
+            Dim priceColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))
             Dim lookupProductId As Integer = CInt(LookupView.GetRowCellValue(LookupView.FocusedRowHandle, LookupView.Columns(CallerVerifier.GetString2(-1144101327))))
             ' The price is read before the id is written and then written back rounded. The line
             ' keeps its price while its product is swapped for the focused lookup product.
-            Dim price As Decimal = Math.Round(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle, priceColumn), FormLauncher.RoundingDigits)
+            Dim price As Decimal = Math.Round(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle, priceColumn), FormLauncher.RoundingDigits)
 
-            ServiceRegistry.GetSlot09()._gridView2.SetRowCellValue(ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle, idColumn, lookupProductId)
-            ServiceRegistry.GetSlot09()._gridView2.SetRowCellValue(ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle, priceColumn, price)
+            ServiceRegistry.GetRecordEditForm2()._gridView2.SetRowCellValue(ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle, idColumn, lookupProductId)
+            ServiceRegistry.GetRecordEditForm2()._gridView2.SetRowCellValue(ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle, priceColumn, price)
 
         Catch
         End Try
@@ -673,8 +673,8 @@ Public Class PricingForm
     End Sub
 
     Private Sub HistoryOpenItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles HistoryOpenItem.Click
-        If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot09().SearchLookUp, String.Empty, False, False) Then
-            FormLauncher.OpenLookUpEditGrid(Me, CInt(ServiceRegistry.GetSlot09().SearchLookUp.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, CallerVerifier.GetString2(-1144101327))
+        If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetRecordEditForm2().SearchLookUp, String.Empty, False, False) Then
+            FormLauncher.OpenLookUpEditGrid(Me, CInt(ServiceRegistry.GetRecordEditForm2().SearchLookUp.EditValue), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, CallerVerifier.GetString2(-1144101327))
         End If
     End Sub
 
@@ -698,15 +698,15 @@ Public Class PricingForm
                 Exit Sub
             End If
 
-            Dim rateColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144123361))
-            Dim saleColumn As GridColumn = ServiceRegistry.GetSlot09()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
+            Dim rateColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144123361))
+            Dim saleColumn As GridColumn = ServiceRegistry.GetRecordEditForm2()._gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144212035))
             Dim price, rate As Decimal
 
             price = Math.Round(view.GetRowCellValue(view.FocusedRowHandle, CallerVerifier.GetString2(-1144795576)), FormLauncher.RoundingDigits)
             rate = AppHelper.ParseRoundedDecimal(view.GetRowCellValue(view.FocusedRowHandle, CallerVerifier.GetString2(-1144255698)), 8)
 
-            ServiceRegistry.GetSlot09()._gridView2.SetRowCellValue(ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle, saleColumn, price)
-            ServiceRegistry.GetSlot09()._gridView2.SetRowCellValue(ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle, rateColumn, rate)
+            ServiceRegistry.GetRecordEditForm2()._gridView2.SetRowCellValue(ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle, saleColumn, price)
+            ServiceRegistry.GetRecordEditForm2()._gridView2.SetRowCellValue(ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle, rateColumn, rate)
 
         Catch
         End Try

@@ -65,8 +65,8 @@ Public NotInheritable Class ProcessingState
         Try
             ' The slots and CurrentForm are cleared first, so mode 0 leaves nothing registered.
             CurrentForm = Nothing
-            ServiceRegistry.SetSlot02(Nothing)
-            ServiceRegistry.SetSlot03(Nothing)
+            ServiceRegistry.SetAboutForm(Nothing)
+            ServiceRegistry.SetInfoDialog(Nothing)
 
             If mode = 0 Then Exit Sub
             Dim screens As System.Windows.Forms.Screen() = System.Windows.Forms.Screen.AllScreens
@@ -86,10 +86,10 @@ Public NotInheritable Class ProcessingState
             Select Case mode
                 Case 1
                     CurrentForm = My.Forms.AboutForm
-                    ServiceRegistry.SetSlot02(My.Forms.AboutForm)
+                    ServiceRegistry.SetAboutForm(My.Forms.AboutForm)
                 Case 2
                     CurrentForm = My.Forms.InfoDialog
-                    ServiceRegistry.SetSlot03(My.Forms.InfoDialog)
+                    ServiceRegistry.SetInfoDialog(My.Forms.InfoDialog)
                 ' Any other mode uses AboutForm without registering it in a slot and loads no
                 ' picture.
                 Case Else
@@ -104,13 +104,13 @@ Public NotInheritable Class ProcessingState
             CurrentForm.Size = New Size(schermo.Bounds.Width, schermo.Bounds.Height)
 
             If mode = 1 Then
-                LoadPicture(ServiceRegistry.GetSlot02().GetImagePicture(), imagePath)
+                LoadPicture(ServiceRegistry.GetAboutForm().GetImagePicture(), imagePath)
             ElseIf mode = 2 Then
-                LoadPicture(ServiceRegistry.GetSlot03().GetFirstPicture(), firstImagePath)
-                LoadPicture(ServiceRegistry.GetSlot03().GetSecondPicture(), secondImagePath)
+                LoadPicture(ServiceRegistry.GetInfoDialog().GetFirstPicture(), firstImagePath)
+                LoadPicture(ServiceRegistry.GetInfoDialog().GetSecondPicture(), secondImagePath)
                 If Not String.IsNullOrWhiteSpace(note) Then
-                    ServiceRegistry.GetSlot03().GetNoteEdit().EditValue = note
-                    ServiceRegistry.GetSlot03().GetNoteEdit().Text = note
+                    ServiceRegistry.GetInfoDialog().GetNoteEdit().EditValue = note
+                    ServiceRegistry.GetInfoDialog().GetNoteEdit().Text = note
                 End If
 
 

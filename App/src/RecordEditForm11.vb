@@ -280,7 +280,7 @@ Public NotInheritable Class RecordEditForm11
             If GridHelper.SaveModifiedGridRows(Me, DataView, TableName, AddChange, Table_Viewer, cm, col, Ccid, DelList, Nothing, Nothing, False) Then
                 ' The package is published only when that registry slot is set and the setting
                 ' equals 1.
-                If ServiceRegistry.GetSlot06() IsNot Nothing Then
+                If ServiceRegistry.GetDataEntryForm5() IsNot Nothing Then
                     If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144252680), False) = 1 Then
                         RemoteSync.PublishPackage(Mode, String.Empty)
                     End If

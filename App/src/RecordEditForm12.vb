@@ -27,7 +27,7 @@ Public NotInheritable Class RecordEditForm12
     Public Sub New(ByVal id As Integer)
         InitializeComponent()
         recordId = id
-        Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142374296)) & ServiceRegistry.GetSlot05()._nameTextEdit.Text
+        Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142374296)) & ServiceRegistry.GetDataEntryForm2()._nameTextEdit.Text
     End Sub
 
 

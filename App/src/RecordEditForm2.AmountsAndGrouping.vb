@@ -382,8 +382,8 @@ Partial Public Class RecordEditForm2
     Private Sub LoadDefaults(sender As Object, e As ItemClickEventArgs)
         Try
             FormLauncher.ShowWaitForm(Me)
-            ServiceRegistry.GetSlot11().CategoryLookup.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1142079879))
-            ServiceRegistry.GetSlot11().ProductLookup.EditValue = SearchLookUp.EditValue
+            ServiceRegistry.GetRecordEditorForm25().CategoryLookup.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1142079879))
+            ServiceRegistry.GetRecordEditorForm25().ProductLookup.EditValue = SearchLookUp.EditValue
         Catch
 
         End Try
@@ -394,7 +394,7 @@ Partial Public Class RecordEditForm2
             RefreshGroupSelection(_gridView2.FocusedRowHandle)
 
         Else
-            ServiceRegistry.GetSlot23().Close()
+            ServiceRegistry.GetPricingForm().Close()
         End If
     End Sub
 End Class

@@ -33,7 +33,7 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.SetSlot09(Nothing)
+            ServiceRegistry.SetRecordEditForm2(Nothing)
 
         Catch
         End Try

@@ -290,7 +290,7 @@ Partial Public NotInheritable Class RecordEditForm2
     ''' Runs on every activation, so the slot always points to the most recently activated form.
     ''' </summary>
     Private Sub OpenHelpPage(sender As Object, e As System.EventArgs) Handles Me.Activated
-        ServiceRegistry.SetSlot09(Me)
+        ServiceRegistry.SetRecordEditForm2(Me)
     End Sub
 
     Private Sub ForwardKeyDown(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)

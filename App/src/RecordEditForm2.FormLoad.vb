@@ -64,7 +64,7 @@ Partial Public NotInheritable Class RecordEditForm2
             _bindingControls = GridHelper.CollectFormControls(Me, _currentRecord)
             FormLauncher.ApplyParentColors(SecondTextEdit)
             FormLauncher.ApplyParentColors(FirstTextEdit)
-            ServiceRegistry.SetSlot09(Me)
+            ServiceRegistry.SetRecordEditForm2(Me)
             _detailColumns = DataAccess2.GetTableSchema(_detailTableName)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144250686), _detailColumns)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144315611), CallerVerifier.GetString2(-1144212439), _detailColumns)

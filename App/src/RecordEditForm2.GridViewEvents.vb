@@ -206,9 +206,9 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub UpdateRowAmount(rowHandle As Integer)
         Try
             If IsLoading = True Then Exit Sub
-            If ServiceRegistry.GetSlot23() Is Nothing Then Exit Sub
+            If ServiceRegistry.GetPricingForm() Is Nothing Then Exit Sub
             If _gridView2.IsGroupRow(rowHandle) = False Then
-                ServiceRegistry.GetSlot23().TotalEdit.EditValue = ServiceRegistry.GetSlot23().BasePriceEdit.EditValue + (Multiplier * _gridView2.GetRowCellValue(rowHandle, _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
+                ServiceRegistry.GetPricingForm().TotalEdit.EditValue = ServiceRegistry.GetPricingForm().BasePriceEdit.EditValue + (Multiplier * _gridView2.GetRowCellValue(rowHandle, _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
             End If
         Catch
         End Try
@@ -217,24 +217,24 @@ Partial Public NotInheritable Class RecordEditForm2
     Private Sub RefreshGroupSelection(rowHandle As Integer)
         Try
             If IsLoading = True Then Exit Sub
-            If ServiceRegistry.GetSlot23() Is Nothing Then Exit Sub
+            If ServiceRegistry.GetPricingForm() Is Nothing Then Exit Sub
             If _gridView2.IsGroupRow(rowHandle) = True Then
                 Dim dataRowHandle As Integer = _gridView2.GetDataRowHandleByGroupRowHandle(rowHandle)
                 Dim idColumn As DevExpress.XtraGrid.Columns.GridColumn = _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
                 Dim nameColumn As DevExpress.XtraGrid.Columns.GridColumn = _gridView2.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144745529))
                 If _gridView2.GetRowCellValue(dataRowHandle, idColumn) Is DBNull.Value Then
-                    ServiceRegistry.GetSlot23().PriceGroup.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143014879))
+                    ServiceRegistry.GetPricingForm().PriceGroup.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1143014879))
                     Exit Sub
                 Else
-                    ServiceRegistry.GetSlot23().PendingCount = dataRowHandle
-                    ServiceRegistry.GetSlot23().GroupId = _gridView2.GetRowCellValue(dataRowHandle, idColumn)
-                    ServiceRegistry.GetSlot23().PriceGroup.Text = _gridView2.GetRowCellValue(dataRowHandle, nameColumn)
+                    ServiceRegistry.GetPricingForm().PendingCount = dataRowHandle
+                    ServiceRegistry.GetPricingForm().GroupId = _gridView2.GetRowCellValue(dataRowHandle, idColumn)
+                    ServiceRegistry.GetPricingForm().PriceGroup.Text = _gridView2.GetRowCellValue(dataRowHandle, nameColumn)
                 End If
-                ServiceRegistry.GetSlot23().LoadPriceList()
-                ServiceRegistry.GetSlot23().RefreshPriceEdits()
-                ServiceRegistry.GetSlot23().MainTabControl.SelectedTabPage = ServiceRegistry.GetSlot23().PricingTabPage
+                ServiceRegistry.GetPricingForm().LoadPriceList()
+                ServiceRegistry.GetPricingForm().RefreshPriceEdits()
+                ServiceRegistry.GetPricingForm().MainTabControl.SelectedTabPage = ServiceRegistry.GetPricingForm().PricingTabPage
             Else
-                ServiceRegistry.GetSlot23().ClearSelection()
+                ServiceRegistry.GetPricingForm().ClearSelection()
             End If
         Catch
         End Try

@@ -338,7 +338,7 @@ Partial Public NotInheritable Class RecordEditForm2
                         ExportHelper.LogSessionState(False)
                     End If
                     ' Refreshes the other list only when slot 13 is registered.
-                    If ServiceRegistry.GetSlot13() IsNot Nothing Then ServiceRegistry.GetSlot13().RefreshGrid(Nothing, Nothing)
+                    If ServiceRegistry.GetRecordGridForm41() IsNot Nothing Then ServiceRegistry.GetRecordGridForm41().RefreshGrid(Nothing, Nothing)
                     _flag4 = True
                     ' Cleared before Close so the form no longer counts as having unsaved changes
                     ' while it closes.

@@ -61,8 +61,8 @@ Partial Public NotInheritable Class RecordEditForm2
                     _isModified = False
                     LoadRates()
                     LicenseManager.UpdateUsageDate(DateEditor.DateTime)
-                    If ServiceRegistry.GetSlot13() IsNot Nothing Then
-                        Call ServiceRegistry.GetSlot13().RefreshGrid(Nothing, Nothing)
+                    If ServiceRegistry.GetRecordGridForm41() IsNot Nothing Then
+                        Call ServiceRegistry.GetRecordGridForm41().RefreshGrid(Nothing, Nothing)
                         If _linkedView IsNot Nothing Then UpdateCounters()
                     End If
                     OriginalId = CInt(FirstLookUp.EditValue)

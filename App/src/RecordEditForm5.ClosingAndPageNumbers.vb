@@ -44,7 +44,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 End If
             Catch ex As Exception
             End Try
-            ServiceRegistry.SetSlot08(Nothing)
+            ServiceRegistry.SetRecordEditForm5(Nothing)
         Catch ex As Exception
         End Try
     End Sub

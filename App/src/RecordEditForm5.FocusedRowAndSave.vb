@@ -78,16 +78,16 @@ Partial Public NotInheritable Class RecordEditForm5
         Finally
             SelectRowDetails(e.FocusedRowHandle)
             CalculateTotals()
-            If ServiceRegistry.GetSlot30() IsNot Nothing Then ServiceRegistry.GetSlot30().ReloadData()
+            If ServiceRegistry.GetDataViewerForm() IsNot Nothing Then ServiceRegistry.GetDataViewerForm().ReloadData()
         End Try
     End Sub
 
     Private Sub UpdateTotalForRow(ByVal focusedrowhandlle As Integer)
         Try
             If _isLoading Then Exit Sub
-            If ServiceRegistry.GetSlot22() Is Nothing Then Exit Sub
+            If ServiceRegistry.GetAllocationForm3() Is Nothing Then Exit Sub
             If DetailGridView.IsGroupRow(focusedrowhandlle) = False Then
-                ServiceRegistry.GetSlot22().TextBox06.EditValue = ServiceRegistry.GetSlot22().TextBox04.EditValue - (-1 * DocumentSign * DetailGridView.GetRowCellValue(focusedrowhandlle, DetailGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
+                ServiceRegistry.GetAllocationForm3().TextBox06.EditValue = ServiceRegistry.GetAllocationForm3().TextBox04.EditValue - (-1 * DocumentSign * DetailGridView.GetRowCellValue(focusedrowhandlle, DetailGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144126548))))
             End If
         Catch
         End Try
@@ -96,23 +96,23 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Sub SelectRowDetails(ByVal focusedrowhandlle As Integer)
         Try
             If _isLoading Then Exit Sub
-            If ServiceRegistry.GetSlot22() Is Nothing Then Exit Sub
+            If ServiceRegistry.GetAllocationForm3() Is Nothing Then Exit Sub
             If DetailGridView.IsGroupRow(focusedrowhandlle) Then
                 Dim rowhandle As Integer = DetailGridView.GetDataRowHandleByGroupRowHandle(focusedrowhandlle)
                 Dim columnVrvsaVozila As GridColumn = DetailGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144506837))
                 Dim columnVrsta As GridColumn = DetailGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144745529))
                 If DetailGridView.GetRowCellValue(rowhandle, columnVrvsaVozila) Is DBNull.Value Then
-                    ServiceRegistry.GetSlot22().TextBox11.Text = CallerVerifier.GetString2(-1143014879)
+                    ServiceRegistry.GetAllocationForm3().TextBox11.Text = CallerVerifier.GetString2(-1143014879)
                     Exit Sub
                 End If
-                ServiceRegistry.GetSlot22().Itm = rowhandle
-                ServiceRegistry.GetSlot22().TargetId = CInt(DetailGridView.GetRowCellValue(rowhandle, columnVrvsaVozila))
-                ServiceRegistry.GetSlot22().TextBox11.Text = CStr(DetailGridView.GetRowCellValue(rowhandle, columnVrsta))
-                ServiceRegistry.GetSlot22().LoadEditors()
-                ServiceRegistry.GetSlot22().LoadBatchGrid()
-                ServiceRegistry.GetSlot22().TabControl01.SelectedTabPage = ServiceRegistry.GetSlot22().TabPage03
+                ServiceRegistry.GetAllocationForm3().Itm = rowhandle
+                ServiceRegistry.GetAllocationForm3().TargetId = CInt(DetailGridView.GetRowCellValue(rowhandle, columnVrvsaVozila))
+                ServiceRegistry.GetAllocationForm3().TextBox11.Text = CStr(DetailGridView.GetRowCellValue(rowhandle, columnVrsta))
+                ServiceRegistry.GetAllocationForm3().LoadEditors()
+                ServiceRegistry.GetAllocationForm3().LoadBatchGrid()
+                ServiceRegistry.GetAllocationForm3().TabControl01.SelectedTabPage = ServiceRegistry.GetAllocationForm3().TabPage03
             Else
-                ServiceRegistry.GetSlot22().LoadEntry()
+                ServiceRegistry.GetAllocationForm3().LoadEntry()
             End If
         Catch
         End Try

@@ -87,7 +87,7 @@ Partial Public NotInheritable Class RecordEditForm5
             Controls1 = GridHelper.CollectFormControls(Me, Record01)
             FormLauncher.ApplyParentColors(NameTextEdit)
             FormLauncher.ApplyParentColors(CodeTextEdit)
-            ServiceRegistry.SetSlot08(Me)
+            ServiceRegistry.SetRecordEditForm5(Me)
             MainMenuHelper.GetEditionName()
             ApplyPanelVisibility(Flag30 Or _isReadOnly)
             Record02 = DataAccess2.GetTableSchema(Text11)

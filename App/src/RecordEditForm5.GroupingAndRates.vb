@@ -157,8 +157,8 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Sub CopyEditorValues(sender As Object, e As ItemClickEventArgs)
         Try
             FormLauncher.ShowExportDialog(Me)
-            ServiceRegistry.GetSlot10().CategoryLookUp.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1142081496))
-            ServiceRegistry.GetSlot10().ItemSearchLookUp.EditValue = ProductSearchLookUp.EditValue
+            ServiceRegistry.GetBatchProcessForm2().CategoryLookUp.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1142081496))
+            ServiceRegistry.GetBatchProcessForm2().ItemSearchLookUp.EditValue = ProductSearchLookUp.EditValue
         Catch
         End Try
     End Sub
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class RecordEditForm5
             ' The detail form is filled with the focused row right after it is shown.
             SelectRowDetails(MainGridView.FocusedRowHandle)
         Else
-            CType(ServiceRegistry.GetSlot22(), Form).Close()
+            CType(ServiceRegistry.GetAllocationForm3(), Form).Close()
         End If
     End Sub
 

@@ -88,7 +88,7 @@ Partial Public NotInheritable Class RecordEditForm5
     End Sub
 
     Private Sub ApplyFormLayout(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
-        ServiceRegistry.SetSlot08(Me)
+        ServiceRegistry.SetRecordEditForm5(Me)
     End Sub
 
     Private Sub ReloadData(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

@@ -304,10 +304,10 @@ Partial Public NotInheritable Class RecordEditForm5
                     If DataAccess2.ExecuteScalarInt(_query) > 0 Then
                         Try
                             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-                            If ServiceRegistry.GetSlot30() Is Nothing Then
+                            If ServiceRegistry.GetDataViewerForm() Is Nothing Then
                                 AppHost.AppHost.GetInstance().Show(Me)
                             End If
-                            ServiceRegistry.GetSlot30().ReloadData()
+                            ServiceRegistry.GetDataViewerForm().ReloadData()
                         Finally
                             SplashScreenManager.CloseForm(False)
                         End Try

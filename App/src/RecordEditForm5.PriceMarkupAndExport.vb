@@ -175,7 +175,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     unitPrice = Math.Round(((markup * baseCost + baseCost) / (unitPrice * (1 - inRate / 100))), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
                 End If
                 GridViewOrder.SetRowCellValue(GridViewOrder.FocusedRowHandle, GridViewOrder.Columns(fProduct_Price), unitPrice)
-                ServiceRegistry.GetSlot22().LoadEditors()
+                ServiceRegistry.GetAllocationForm3().LoadEditors()
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(sKeyNoProductSelected), TranslationModule.Translate(sMessageTitle), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     ' times price.
                     newRate = newRate * -100
                     GridViewOrder.SetRowCellValue(GridViewOrder.FocusedRowHandle, GridViewOrder.Columns(Fee_Inrate), newRate)
-                    ServiceRegistry.GetSlot22().LoadEditors()
+                    ServiceRegistry.GetAllocationForm3().LoadEditors()
                 End If
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(sKeyNoProductSelected), TranslationModule.Translate(sMessageTitle), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -64,8 +64,8 @@ Partial Public NotInheritable Class RecordEditForm5
                     LicenseManager.UpdateUsageDate(StartDateEdit.DateTime)
                     LoadTotals()
 
-                    If ServiceRegistry.GetSlot12() IsNot Nothing Then
-                        ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
+                    If ServiceRegistry.GetMainGridForm() IsNot Nothing Then
+                        ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
                         If GridView06 IsNot Nothing Then UpdateRowCaptions()
                     End If
                     If _invoiceCode.Length > 0 Then
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class RecordEditForm5
                         ExportHelper.LogSessionFlag(False)
                         ExportHelper.LogSessionState(False)
                     End If
-                    If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
+                    If ServiceRegistry.GetMainGridForm() IsNot Nothing Then ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
                     Flag05 = True
                     _isDirty = False
                     Close()

@@ -20,7 +20,7 @@ Public Class RecordEditorForm
 
             ' Opens flush against the right edge of that window, tops aligned; at X 100 with width
             ' 300 the dialog sits at X 400.
-            Me.Location = New Point(ServiceRegistry.GetSlot27().Location.X + ServiceRegistry.GetSlot27().Size.Width, ServiceRegistry.GetSlot27().Location.Y)
+            Me.Location = New Point(ServiceRegistry.GetFileListForm().Location.X + ServiceRegistry.GetFileListForm().Size.Width, ServiceRegistry.GetFileListForm().Location.Y)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally

@@ -350,7 +350,7 @@ Public NotInheritable Class RecordEditorForm13
                 ' The data is reloaded only after a successful save, which also clears
                 ' _deletedKeys.
                 If reload Then LoadData()
-                ServiceRegistry.GetSlot08().MarkRefreshPending()
+                ServiceRegistry.GetRecordEditForm5().MarkRefreshPending()
             End If
         Catch
         End Try

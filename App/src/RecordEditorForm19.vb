@@ -284,7 +284,7 @@ Public NotInheritable Class RecordEditorForm19
                     refresh_grid_data()
                 End If
 
-                ServiceRegistry.GetSlot08().MarkRefreshPending()
+                ServiceRegistry.GetRecordEditForm5().MarkRefreshPending()
             End If
 
         Catch ex As Exception

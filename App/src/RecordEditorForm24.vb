@@ -40,7 +40,7 @@ Public NotInheritable Class RecordEditorForm24
         Try
             If title = String.Empty Then
                 ' If building this caption throws, the designer text stays as the title.
-                Me.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142279643)), ServiceRegistry.GetSlot04.GetText4.Text, ServiceRegistry.GetSlot04.GetTextEdit23.Text)
+                Me.Text = String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1142279643)), ServiceRegistry.GetEntryEditorForm2.GetText4.Text, ServiceRegistry.GetEntryEditorForm2.GetTextEdit23.Text)
             Else
                 Me.Text = title
             End If

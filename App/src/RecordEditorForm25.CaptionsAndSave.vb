@@ -172,7 +172,7 @@ Partial Public NotInheritable Class RecordEditorForm25
                 scripts.Add(CallerVerifier.GetString2(-1142070134) & _recordId.ToString() & CallerVerifier.GetString2(-1144100262))
                 scripts.Add(CallerVerifier.GetString2(-1144253916) & _headerTable & CallerVerifier.GetString2(-1144253943) & _recordId.ToString() & CallerVerifier.GetString2(-1144100262))
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
-                    If ServiceRegistry.GetSlot19() IsNot Nothing Then ServiceRegistry.GetSlot19().ReloadGridData(Nothing, Nothing)
+                    If ServiceRegistry.GetGridViewForm() IsNot Nothing Then ServiceRegistry.GetGridViewForm().ReloadGridData(Nothing, Nothing)
                     _deleted = True
                     _isDirty = False
                     MyBase.Close()
@@ -207,8 +207,8 @@ Partial Public NotInheritable Class RecordEditorForm25
                     LicenseManager.UpdateUsageDate(DateEditor.DateTime)
                     _taxAmount = ReportExporter.CalculateTax(_recordId)
                     RecalculateTotal()
-                    If ServiceRegistry.GetSlot19() IsNot Nothing Then
-                        ServiceRegistry.GetSlot19().ReloadGridData(Nothing, Nothing)
+                    If ServiceRegistry.GetGridViewForm() IsNot Nothing Then
+                        ServiceRegistry.GetGridViewForm().ReloadGridData(Nothing, Nothing)
                         If _detailView IsNot Nothing Then UpdateBarCaptions()
                     End If
                     If FormLauncher.ShowDetails Then NewRecordClick(Nothing, Nothing)

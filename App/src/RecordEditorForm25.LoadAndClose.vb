@@ -51,7 +51,7 @@ Partial Public NotInheritable Class RecordEditorForm25
             ' Bounds are stored on every close, including the early closes from OnFormLoad. Errors
             ' are ignored so closing can never fail here.
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.SetSlot10(Nothing)
+            ServiceRegistry.SetBatchProcessForm2(Nothing)
         Catch ex As Exception
         End Try
     End Sub
@@ -200,7 +200,7 @@ Partial Public NotInheritable Class RecordEditorForm25
             End If
             _keyField = CallerVerifier.GetString2(-1144101327)
             _editControls = GridHelper.CollectFormControls(Me, _currentRecord)
-            ServiceRegistry.SetSlot11(Me)
+            ServiceRegistry.SetRecordEditorForm25(Me)
             _detailColumns = DataAccess2.GetTableSchema(detailTableName)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144824569), CallerVerifier.GetString2(-1144835434), _detailColumns)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010669), CallerVerifier.GetString2(-1144026164), _detailColumns)

@@ -172,14 +172,14 @@ Public NotInheritable Class RecordEditorForm7
             Else
                 ' The window is opened first; its event type and fields are set afterwards.
                 FormLauncher.OpenListWindow(Me, Nothing, Nothing, String.Empty, True)
-                ServiceRegistry.GetSlot09().calismaprogOlayTipi1.EditValue = PID
+                ServiceRegistry.GetRecordEditForm2().calismaprogOlayTipi1.EditValue = PID
             End If
 
-            ServiceRegistry.GetSlot09().calismaprogKonu1.Text = irsaliyeRow("ParaBirimi")
-            ServiceRegistry.GetSlot09().calismaprogAciklama1.Text = irsaliyeRow("IrsaliyeID")
-            ServiceRegistry.GetSlot09().calismaprogBitisTarih1.DateTime = AppHelper.ParseIsoDate(irsaliyeRow("ToplamIskontoDeger"))
-            ServiceRegistry.GetSlot09().calismaprogCari1.Text = AppHelper.GetTimeOfDayText()
-            ServiceRegistry.GetSlot09().calismaprogYetkili1.Text = irsaliyeRow("AlanFirmaUnvani")
+            ServiceRegistry.GetRecordEditForm2().calismaprogKonu1.Text = irsaliyeRow("ParaBirimi")
+            ServiceRegistry.GetRecordEditForm2().calismaprogAciklama1.Text = irsaliyeRow("IrsaliyeID")
+            ServiceRegistry.GetRecordEditForm2().calismaprogBitisTarih1.DateTime = AppHelper.ParseIsoDate(irsaliyeRow("ToplamIskontoDeger"))
+            ServiceRegistry.GetRecordEditForm2().calismaprogCari1.Text = AppHelper.GetTimeOfDayText()
+            ServiceRegistry.GetRecordEditForm2().calismaprogYetkili1.Text = irsaliyeRow("AlanFirmaUnvani")
         Catch ex As Exception : GridHelper.ShowTimedAlert("Açarken hata oluştu:" & ex.Message.ToString, 10000)
         End Try
     End Sub

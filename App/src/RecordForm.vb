@@ -79,7 +79,7 @@ Public NotInheritable Class RecordForm
             If Not sourceRepositoryLookUp Is Nothing Then GridHelper.InitSearchLookUpRepository(sourceRepositoryLookUp)
 
             'tolgo la form asgnata al modulo
-            ServiceRegistry.SetSlot20(Nothing)
+            ServiceRegistry.SetRecordForm(Nothing)
 
         Catch ex As Exception
 
@@ -189,7 +189,7 @@ Public NotInheritable Class RecordForm
             formControls = GridHelper.CollectFormControls(Me, tableSchema)
 
             ' salvo la form in una variabile per aprire le altre funzioni con un genitore fisso
-            ServiceRegistry.SetSlot20(Me)
+            ServiceRegistry.SetRecordForm(Me)
 
             ' 810 and 407 are the width and height used when no saved bounds exist.
             FormLauncher.RestoreFormBounds(Me, 810, 407)
@@ -444,7 +444,7 @@ Public NotInheritable Class RecordForm
                 ' closes without a save prompt.
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, deleteScripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
 
-                    If Not ServiceRegistry.GetSlot18() Is Nothing Then ServiceRegistry.GetSlot18().ReloadGridState(Nothing, Nothing)
+                    If Not ServiceRegistry.GetRecordGridForm9() Is Nothing Then ServiceRegistry.GetRecordGridForm9().ReloadGridState(Nothing, Nothing)
 
                     Me.skipClosePrompt = True
 
@@ -489,9 +489,9 @@ Public NotInheritable Class RecordForm
 
             Me.isModified = False
 
-            If Not ServiceRegistry.GetSlot18() Is Nothing Then
+            If Not ServiceRegistry.GetRecordGridForm9() Is Nothing Then
 
-                ServiceRegistry.GetSlot18().ReloadGridState(Nothing, Nothing)
+                ServiceRegistry.GetRecordGridForm9().ReloadGridState(Nothing, Nothing)
 
                 ' Navigation counts are refreshed only when the list in slot 18 is open.
                 If Not sourceView Is Nothing Then

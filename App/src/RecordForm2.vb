@@ -458,7 +458,7 @@ Public NotInheritable Class RecordForm2
                 Dim result As Boolean = Await DataImporter.ProcessAsync(Me.VehicleIdEdit.Text, True, True)
                 If result Then
                     ' After success, the registered slot, if present, is told to reload.
-                    If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
+                    If ServiceRegistry.GetMainGridForm() IsNot Nothing Then ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
                 End If
             Else
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144685139), 10000)

@@ -252,7 +252,7 @@ Public NotInheritable Class RecordGridForm10
                 ' A reload happens only after a successful save. FillDb also clears
                 ' lista_cancellazioni.
                 If aggiorna Then FillDb()
-                ServiceRegistry.GetSlot08().MarkRefreshPending()
+                ServiceRegistry.GetRecordEditForm5().MarkRefreshPending()
             End If
         Catch
 

@@ -233,7 +233,7 @@ Public NotInheritable Class RecordGridForm19
             If GridHelper.SaveModifiedGridRows(Me, DataView, layout_object, sTableName, sFieldID, obj_def_layout, Fields, CheckFieldLoad, DeleteRowData, Nothing, Nothing, False) Then
                 ' Reloading also clears DeleteRowData.
                 If reload_form Then Event_Reload()
-                ServiceRegistry.GetSlot08().MarkRefreshPending()
+                ServiceRegistry.GetRecordEditForm5().MarkRefreshPending()
             End If
         Catch ex As System.Exception
         End Try

@@ -73,12 +73,12 @@ Public NotInheritable Class RecordGridForm25
     Private Sub SaveBounds(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         FormLauncher.SaveFormBounds(Me)
         ' Clears the slot that Load filled, so the registry no longer points to a closed form.
-        ServiceRegistry.SetSlot14(Nothing)
+        ServiceRegistry.SetRecordGridForm25(Nothing)
     End Sub
 
     Private Sub NewForm(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot14(Me)
+            ServiceRegistry.SetRecordGridForm25(Me)
 
             If MainMenuHelper.IsFeatureAllowed(221, CallerVerifier.GetString2(-1144247508)) = False Then
                 SplashScreenManager.CloseForm(False)

@@ -79,7 +79,7 @@ Public NotInheritable Class RecordGridForm33
             FormLauncher.SaveFormBounds(Me)
             If parentSearchLookUp IsNot Nothing Then GridHelper.RefreshSearchLookUpValue(parentSearchLookUp)
             If parentRepositorySearchLookUp IsNot Nothing Then GridHelper.InitSearchLookUpRepository(parentRepositorySearchLookUp)
-            ServiceRegistry.SetSlot07(CType(Nothing, RecordGridForm33))
+            ServiceRegistry.SetRecordGridForm33(CType(Nothing, RecordGridForm33))
         Catch
         End Try
     End Sub
@@ -127,7 +127,7 @@ Public NotInheritable Class RecordGridForm33
             End If
             keyColumn = CallerVerifier.GetString2(-1144101327)
             formControls = GridHelper.CollectFormControls(Me, tableInfo)
-            ServiceRegistry.SetSlot07(Me)
+            ServiceRegistry.SetRecordGridForm33(Me)
             detailTableInfo = DataAccess2.GetTableSchema(detailTableName)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144124964), CallerVerifier.GetString2(-1144246835), detailTableInfo)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144246832), detailTableInfo)
@@ -315,7 +315,7 @@ Public NotInheritable Class RecordGridForm33
                 batch_command.Add(CallerVerifier.GetString2(-1142510299) & recordId.ToString & CallerVerifier.GetString2(-1144100262))
                 batch_command.Add(CallerVerifier.GetString2(-1144253486) & recordId.ToString & CallerVerifier.GetString2(-1144100262))
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, batch_command, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
-                    If ServiceRegistry.GetSlot16() IsNot Nothing Then ServiceRegistry.GetSlot16().RefreshGridFilters(Nothing, Nothing)
+                    If ServiceRegistry.GetRecordGridForm52() IsNot Nothing Then ServiceRegistry.GetRecordGridForm52().RefreshGridFilters(Nothing, Nothing)
                     skipClosingPrompt = True
                     isModified = False
                     Close()
@@ -337,8 +337,8 @@ Public NotInheritable Class RecordGridForm33
     Private Sub SaveButton_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles SaveButton.ItemClick
         If SaveRecord() Then
             isModified = False
-            If ServiceRegistry.GetSlot17() IsNot Nothing Then
-                ServiceRegistry.GetSlot17().setPrintPreview_ItemClick(Nothing, Nothing)
+            If ServiceRegistry.GetGridListForm() IsNot Nothing Then
+                ServiceRegistry.GetGridListForm().setPrintPreview_ItemClick(Nothing, Nothing)
                 If listView IsNot Nothing Then UpdateRecordCounter()
             End If
         End If

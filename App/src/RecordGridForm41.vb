@@ -45,14 +45,14 @@ Public NotInheritable Class RecordGridForm41
   Private Sub Form_Closed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
     FormLauncher.SaveFormBounds(Me)
     ' Clearing the slot stops the registry from handing out this closed form.
-    ServiceRegistry.SetSlot13(Nothing)
+    ServiceRegistry.SetRecordGridForm41(Nothing)
   End Sub
 
   Private Sub Form_Load(sender As Object, e As EventArgs) Handles Me.Load
     Try
       ' The form registers itself in slot 13 before the permission check. Form_Closed clears the
       ' slot again.
-      ServiceRegistry.SetSlot13(Me)
+      ServiceRegistry.SetRecordGridForm41(Me)
       If Not MainMenuHelper.IsFeatureAllowed(224, CallerVerifier.GetString2(-1144247508)) Then
         ' The wait form is closed first so the error box is not left behind it.
         SplashScreenManager.CloseForm(False)

@@ -61,7 +61,7 @@ Partial Public NotInheritable Class RecordGridForm52
     Private Sub subfrmClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
         ' This clears the slot set in Load so it does not keep pointing at a closed form.
-        ServiceRegistry.SetSlot16(Nothing)
+        ServiceRegistry.SetRecordGridForm52(Nothing)
     End Sub
     ''' <summary>
     ''' Khi mở form lần đầu thì lấy dữ liệu đổ vào lưới
@@ -71,7 +71,7 @@ Partial Public NotInheritable Class RecordGridForm52
         Try
             ' The form is registered before the permission check, so the FormClosed handler clears
             ' the slot on every path.
-            ServiceRegistry.SetSlot16(Me)
+            ServiceRegistry.SetRecordGridForm52(Me)
             ' Feature 220 must be allowed. The splash form is closed first so the error box is not
             ' left behind it.
             If Not MainMenuHelper.IsFeatureAllowed(220, CallerVerifier.GetString2(-1144247508)) Then

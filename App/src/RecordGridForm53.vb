@@ -378,20 +378,20 @@ Public NotInheritable Class RecordGridForm53
             If GridHelper.SaveModifiedGridRows(Me, GrigliaGridView, nomeTabella, tabelle, cercaCodice, mycn, itemList, MasterColumnVisibleList, oldRowList, Nothing, Nothing, False) Then
 
                 ' The price and shop steps run only after a successful save and only when
-                ' GetSlot06 returns an instance.
-                If Not ServiceRegistry.GetSlot06() Is Nothing Then
+                ' GetDataEntryForm5 returns an instance.
+                If Not ServiceRegistry.GetDataEntryForm5() Is Nothing Then
 
                     ' A divaprezzi value of 1 takes precedence: the package is published and
                     ' neither the alert nor the visibility update runs.
                     If DataAccess.SettingsKey.GetValue("divaprezzi", False) = 1 Then
                         RemoteSync.PublishPackage(_viewMode, String.Empty)
 
-                    ElseIf Not ServiceRegistry.GetSlot06().PublishCheck.Checked Then
+                    ElseIf Not ServiceRegistry.GetDataEntryForm5().PublishCheck.Checked Then
                         GridHelper.ShowTimedAlert("Prezzi Iva non aggiornati", 10000)
 
                     Else
 
-                        WooCommerceSync.UpdateVisibilityAsync(_viewMode, ServiceRegistry.GetSlot06().ReferenceBox.Text, True, True)
+                        WooCommerceSync.UpdateVisibilityAsync(_viewMode, ServiceRegistry.GetDataEntryForm5().ReferenceBox.Text, True, True)
                     End If
                 End If
 

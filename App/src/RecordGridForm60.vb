@@ -163,9 +163,9 @@ Public Class RecordGridForm60
     ''' </summary>
     Public Sub LoadSelectedId()
         Try
-            If Not ServiceRegistry.GetSlot09() Is Nothing Then
-                If Not ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle, ServiceRegistry.GetSlot09()._gridView2.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
-                    _selectedId = CInt(ServiceRegistry.GetSlot09()._gridView2.GetRowCellValue(ServiceRegistry.GetSlot09()._gridView2.FocusedRowHandle, ServiceRegistry.GetSlot09()._gridView2.Columns(CallerVerifier.GetString2(-1144101327))))
+            If Not ServiceRegistry.GetRecordEditForm2() Is Nothing Then
+                If Not ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle, ServiceRegistry.GetRecordEditForm2()._gridView2.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
+                    _selectedId = CInt(ServiceRegistry.GetRecordEditForm2()._gridView2.GetRowCellValue(ServiceRegistry.GetRecordEditForm2()._gridView2.FocusedRowHandle, ServiceRegistry.GetRecordEditForm2()._gridView2.Columns(CallerVerifier.GetString2(-1144101327))))
                 Else
                     _selectedId = 0
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142515040)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -240,7 +240,7 @@ Public NotInheritable Class RecordGridForm63
         End If
     End Sub
     ''' <summary>
-    ''' The grid is reloaded only when b_NeedUpdate is set and the save succeeds. GetSlot08().MarkRefreshPending()
+    ''' The grid is reloaded only when b_NeedUpdate is set and the save succeeds. GetRecordEditForm5().MarkRefreshPending()
     ''' is also called only on success.
     ''' </summary>
     Private Sub SaveChanges(ByVal b_NeedUpdate As Boolean)
@@ -249,7 +249,7 @@ Public NotInheritable Class RecordGridForm63
                 If b_NeedUpdate Then
                     Call LoadData()
                 End If
-                ServiceRegistry.GetSlot08().MarkRefreshPending()
+                ServiceRegistry.GetRecordEditForm5().MarkRefreshPending()
             End If
         Catch
         End Try
@@ -317,7 +317,7 @@ Public NotInheritable Class RecordGridForm63
     End Sub
     ''' <summary>
     ''' The client filter is reapplied every time the editor opens, so changing ShowSelectedItem
-    ''' takes effect the next time the client editor opens. If GetSlot08() is Nothing or its editor
+    ''' takes effect the next time the client editor opens. If GetRecordEditForm5() is Nothing or its editor
     ''' fails validation, the filter from the previous opening stays in place.
     ''' </summary>
     Private Sub DataGridView_ShownEditor(sender As System.Object, e As EventArgs) Handles DataGridView.ShownEditor
@@ -329,11 +329,11 @@ Public NotInheritable Class RecordGridForm63
                     Dim LookUpEdit As DevExpress.XtraEditors.SearchLookUpEdit = view.ActiveEditor
 
                     Try
-                        If ServiceRegistry.GetSlot08() IsNot Nothing Then
-                            If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetSlot08().__nf80303c5853a063a428b57d6, String.Empty, False, False) Then
+                        If ServiceRegistry.GetRecordEditForm5() IsNot Nothing Then
+                            If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetRecordEditForm5().__nf80303c5853a063a428b57d6, String.Empty, False, False) Then
                                 If ShowSelectedItem.Checked Then
                                     ' For example, an EditValue of 12 gives "[ObjectId] = '12'".
-                                    Dim FilterString = String.Format("[ObjectId] = '{0}'", ServiceRegistry.GetSlot08().__nf80303c5853a063a428b57d6.EditValue)
+                                    Dim FilterString = String.Format("[ObjectId] = '{0}'", ServiceRegistry.GetRecordEditForm5().__nf80303c5853a063a428b57d6.EditValue)
                                     LookUpEdit.Properties.View.ActiveFilterString = FilterString
                                     LookUpEdit.Properties.View.ActiveFilterEnabled = True
                                     LookUpEdit.Properties.View.ApplyFindFilter(FilterString)

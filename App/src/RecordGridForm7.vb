@@ -128,9 +128,9 @@ Public NotInheritable Class RecordGridForm7
     ''' </summary>
     Public Sub PrepareQuery()
         Try
-            If ServiceRegistry.GetSlot08() IsNot Nothing Then
-                If ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))) IsNot DBNull.Value Then
-                    SelectedId = CInt(ServiceRegistry.GetSlot08().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot08().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot08().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))))
+            If ServiceRegistry.GetRecordEditForm5() IsNot Nothing Then
+                If ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle, ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))) IsNot DBNull.Value Then
+                    SelectedId = CInt(ServiceRegistry.GetRecordEditForm5().MainGridView.GetRowCellValue(ServiceRegistry.GetRecordEditForm5().MainGridView.FocusedRowHandle, ServiceRegistry.GetRecordEditForm5().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))))
                 Else
                     SelectedId = 0
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142515040)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

@@ -63,7 +63,7 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
         ' position.
         FormLauncher.SaveFormBounds(Me)
         'gan bien bi dispose ve null
-        ServiceRegistry.SetSlot18(Nothing)
+        ServiceRegistry.SetRecordGridForm9(Nothing)
     End Sub
 
 
@@ -71,7 +71,7 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
         Try
             ' Only one reference is held in slot 18. Opening a second instance replaces it, and
             ' closing any instance clears it.
-            ServiceRegistry.SetSlot18(Me)
+            ServiceRegistry.SetRecordGridForm9(Me)
             'kiem tra xem nguoi dung co quyen xem ko?
             If Not MainMenuHelper.IsFeatureAllowed(219, CallerVerifier.GetString2(-1144247508)) Then
                 ' Any splash screen is closed first so it does not stay over the error box.

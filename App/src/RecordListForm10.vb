@@ -63,8 +63,8 @@ Public NotInheritable Class RecordListForm10
 
     Private Sub XtraFormKir_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.GetSlot20().RefreshCaptions()
-        ServiceRegistry.GetSlot20().RecalcSum()
+        ServiceRegistry.GetRecordForm().RefreshCaptions()
+        ServiceRegistry.GetRecordForm().RecalcSum()
         If LookUpKaryawan IsNot Nothing Then
             GridHelper.RefreshLookUpValue(LookUpKaryawan)
         End If

@@ -43,7 +43,7 @@ Public NotInheritable Class RecordListForm7
 
     Private Sub Form_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         ' Clears the slot 29 registration made in Form_Load.
-        ServiceRegistry.SetSlot29(Nothing)
+        ServiceRegistry.SetRecordListForm7(Nothing)
         FormLauncher.SaveFormBounds(Me)
         If mRefLookUpEdit IsNot Nothing Then GridHelper.RefreshLookUpValue(mRefLookUpEdit)
     End Sub
@@ -92,10 +92,10 @@ Public NotInheritable Class RecordListForm7
 
     Public Sub LoadFocusedRowId()
         Try
-            If ServiceRegistry.GetSlot28() IsNot Nothing Then
+            If ServiceRegistry.GetPageListForm() IsNot Nothing Then
                 ' A DBNull cell is mapped to 0 rather than assigned to the Integer field.
-                If ServiceRegistry.GetSlot28.GetPagesView.GetRowCellValue(ServiceRegistry.GetSlot28.GetPagesView.FocusedRowHandle, ServiceRegistry.GetSlot28.GetPagesView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))) IsNot System.DBNull.Value Then
-                    FocusedRowId = ServiceRegistry.GetSlot28.GetPagesView.GetRowCellValue(ServiceRegistry.GetSlot28.GetPagesView.FocusedRowHandle, ServiceRegistry.GetSlot28.GetPagesView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327)))
+                If ServiceRegistry.GetPageListForm.GetPagesView.GetRowCellValue(ServiceRegistry.GetPageListForm.GetPagesView.FocusedRowHandle, ServiceRegistry.GetPageListForm.GetPagesView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327))) IsNot System.DBNull.Value Then
+                    FocusedRowId = ServiceRegistry.GetPageListForm.GetPagesView.GetRowCellValue(ServiceRegistry.GetPageListForm.GetPagesView.FocusedRowHandle, ServiceRegistry.GetPageListForm.GetPagesView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144101327)))
                 Else
                     FocusedRowId = 0
                 End If
@@ -120,13 +120,13 @@ Public NotInheritable Class RecordListForm7
 
     Private Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot29(Me)
+            ServiceRegistry.SetRecordListForm7(Me)
             FormLauncher.RestoreFormBounds(Me, 450, 450)
-            If ServiceRegistry.GetSlot28() IsNot Nothing Then
+            If ServiceRegistry.GetPageListForm() IsNot Nothing Then
                 ' Places this window beside the parent with the same top edge. Example: a parent
                 ' at X = 100 with width 600 gives Left = 700.
-                Me.Top = ServiceRegistry.GetSlot28().Location.Y
-                Me.Left = ServiceRegistry.GetSlot28().Location.X + ServiceRegistry.GetSlot28.Size.Width
+                Me.Top = ServiceRegistry.GetPageListForm().Location.Y
+                Me.Left = ServiceRegistry.GetPageListForm().Location.X + ServiceRegistry.GetPageListForm.Size.Width
             End If
             mTable = DataAccess2.GetTableSchema(mNomeTabella)
             If mTable.Fields Is Nothing Then

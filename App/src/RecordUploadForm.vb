@@ -144,7 +144,7 @@ Public NotInheritable Class RecordUploadForm
                 Next
                 End Using
 
-                If Not ServiceRegistry.GetSlot12() Is Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
+                If Not ServiceRegistry.GetMainGridForm() Is Nothing Then ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
                 Me.Refresh()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("ENVIO FINALIZADO"), 5000)
             Catch ex As Exception

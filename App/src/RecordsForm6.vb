@@ -82,7 +82,7 @@ Public NotInheritable Class RecordsForm6
     ''' </summary>
     Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.SetSlot15(Nothing)
+        ServiceRegistry.SetRecordsForm6(Nothing)
     End Sub
 
     Private Sub OnLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -93,7 +93,7 @@ Public NotInheritable Class RecordsForm6
 
         Try
 
-            ServiceRegistry.SetSlot15(Me)
+            ServiceRegistry.SetRecordsForm6(Me)
 
             ' Feature 218 controls access to the whole screen.
             If Not MainMenuHelper.IsFeatureAllowed(218, CallerVerifier.GetString2(-1144247508)) Then

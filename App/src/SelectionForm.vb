@@ -26,7 +26,7 @@ Public NotInheritable Class SelectionForm
             If selectionMode = 1 Then
                 PreviousEdit.EditValue = ServiceRegistry.GetSlot33().CountEdit.EditValue
             Else
-                PreviousEdit.EditValue = ServiceRegistry.GetSlot08().QuantityTextEdit3.EditValue
+                PreviousEdit.EditValue = ServiceRegistry.GetRecordEditForm5().QuantityTextEdit3.EditValue
             End If
             LoadSettings()
             LoadPromoButtons()
@@ -215,12 +215,12 @@ Public NotInheritable Class SelectionForm
                 If dr.HasRows = True Then
                     Do While dr.Read
                         ' The target screen is chosen exactly as in Load: mode 1 uses GetSlot33,
-                        ' every other mode uses GetSlot08, so the codes go to the screen whose
+                        ' every other mode uses GetRecordEditForm5, so the codes go to the screen whose
                         ' total was shown.
                         If selectionMode = 1 Then
                             ServiceRegistry.GetSlot33().AddRow(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
                         Else
-                            ServiceRegistry.GetSlot08().AddRowValues(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
+                            ServiceRegistry.GetRecordEditForm5().AddRowValues(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
                         End If
                     Loop
                 End If
@@ -233,7 +233,7 @@ Public NotInheritable Class SelectionForm
                         If selectionMode = 1 Then
                             ServiceRegistry.GetSlot33().AddRow(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
                         Else
-                            ServiceRegistry.GetSlot08().AddRowValues(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
+                            ServiceRegistry.GetRecordEditForm5().AddRowValues(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
                         End If
                     Loop
                 End If

@@ -385,7 +385,7 @@ Public NotInheritable Class SelectionForm5
             End If
             ' The form closes only after ImportRowIds returns. Errors are swallowed and leave the
             ' form open.
-            ServiceRegistry.GetSlot08().ImportRowIds(box)
+            ServiceRegistry.GetRecordEditForm5().ImportRowIds(box)
             Me.Close()
         Catch
         End Try
@@ -432,7 +432,7 @@ Public NotInheritable Class SelectionForm5
             MainGridView.CloseEditor()
             Dim dr As DataRow = MainGridView.GetDataRow(MainGridView.FocusedRowHandle)
             box = dr("RecID")
-            ServiceRegistry.GetSlot08().ImportRowIds(box)
+            ServiceRegistry.GetRecordEditForm5().ImportRowIds(box)
         Catch
         End Try
     End Sub

@@ -139,7 +139,7 @@ Public NotInheritable Class ServiceRegistry
     ''' creating an instance, and then a Set are separate steps, so two callers running that
     ''' sequence at once could each create an instance. Keep that sequence on one thread.
     ''' </summary>
-    Public Shared Function GetSlot01() As DataGridForm17
+    Public Shared Function GetDataGridForm17() As DataGridForm17
         Return ServiceRegistry._dataGridForm17
     End Function
     ''' <summary>
@@ -147,239 +147,239 @@ Public NotInheritable Class ServiceRegistry
     ''' open window should deal with the old one first, or it stays on screen with no reference left
     ''' here. Passing Nothing clears the slot. Passing the instance already stored changes nothing.
     ''' </summary>
-    Public Shared Sub SetSlot01(ByVal value As DataGridForm17)
+    Public Shared Sub SetDataGridForm17(ByVal value As DataGridForm17)
         ServiceRegistry._dataGridForm17 = value
     End Sub
 
 
-    Public Shared Function GetSlot02() As AboutForm
+    Public Shared Function GetAboutForm() As AboutForm
         Return ServiceRegistry._aboutForm
     End Function
-    Public Shared Sub SetSlot02(ByVal value As AboutForm)
+    Public Shared Sub SetAboutForm(ByVal value As AboutForm)
         ServiceRegistry._aboutForm = value
     End Sub
 
 
-    Public Shared Function GetSlot03() As InfoDialog
+    Public Shared Function GetInfoDialog() As InfoDialog
         Return ServiceRegistry._infoDialog
     End Function
-    Public Shared Sub SetSlot03(ByVal value As InfoDialog)
+    Public Shared Sub SetInfoDialog(ByVal value As InfoDialog)
         ServiceRegistry._infoDialog = value
     End Sub
 
 
-    Public Shared Function GetSlot04() As EntryEditorForm2
+    Public Shared Function GetEntryEditorForm2() As EntryEditorForm2
         Return ServiceRegistry._entryEditorForm2
     End Function
-    Public Shared Sub SetSlot04(ByVal value As EntryEditorForm2)
+    Public Shared Sub SetEntryEditorForm2(ByVal value As EntryEditorForm2)
         ServiceRegistry._entryEditorForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot05() As DataEntryForm2
+    Public Shared Function GetDataEntryForm2() As DataEntryForm2
         Return ServiceRegistry._dataEntryForm2
     End Function
-    Public Shared Sub SetSlot05(ByVal value As DataEntryForm2)
+    Public Shared Sub SetDataEntryForm2(ByVal value As DataEntryForm2)
         ServiceRegistry._dataEntryForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot06() As DataEntryForm5
+    Public Shared Function GetDataEntryForm5() As DataEntryForm5
         Return ServiceRegistry._dataEntryForm5
     End Function
-    Public Shared Sub SetSlot06(ByVal value As DataEntryForm5)
+    Public Shared Sub SetDataEntryForm5(ByVal value As DataEntryForm5)
         ServiceRegistry._dataEntryForm5 = value
     End Sub
 
 
-    Public Shared Function GetSlot07() As RecordGridForm33
+    Public Shared Function GetRecordGridForm33() As RecordGridForm33
         Return ServiceRegistry._recordGridForm33
     End Function
-    Public Shared Sub SetSlot07(ByVal value As RecordGridForm33)
+    Public Shared Sub SetRecordGridForm33(ByVal value As RecordGridForm33)
         ServiceRegistry._recordGridForm33 = value
     End Sub
 
 
-    Public Shared Function GetSlot08() As RecordEditForm5
+    Public Shared Function GetRecordEditForm5() As RecordEditForm5
         Return ServiceRegistry._recordEditForm5
     End Function
-    Public Shared Sub SetSlot08(ByVal value As RecordEditForm5)
+    Public Shared Sub SetRecordEditForm5(ByVal value As RecordEditForm5)
         ServiceRegistry._recordEditForm5 = value
     End Sub
 
 
-    Public Shared Function GetSlot09() As RecordEditForm2
+    Public Shared Function GetRecordEditForm2() As RecordEditForm2
         Return ServiceRegistry._recordEditForm2
     End Function
-    Public Shared Sub SetSlot09(ByVal value As RecordEditForm2)
+    Public Shared Sub SetRecordEditForm2(ByVal value As RecordEditForm2)
         ServiceRegistry._recordEditForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot10() As BatchProcessForm2
+    Public Shared Function GetBatchProcessForm2() As BatchProcessForm2
         Return ServiceRegistry._batchProcessForm2
     End Function
-    Public Shared Sub SetSlot10(ByVal value As BatchProcessForm2)
+    Public Shared Sub SetBatchProcessForm2(ByVal value As BatchProcessForm2)
         ServiceRegistry._batchProcessForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot11() As RecordEditorForm25
+    Public Shared Function GetRecordEditorForm25() As RecordEditorForm25
         Return ServiceRegistry._recordEditorForm25
     End Function
-    Public Shared Sub SetSlot11(ByVal value As RecordEditorForm25)
+    Public Shared Sub SetRecordEditorForm25(ByVal value As RecordEditorForm25)
         ServiceRegistry._recordEditorForm25 = value
     End Sub
 
 
-    Public Shared Function GetSlot12() As MainGridForm
+    Public Shared Function GetMainGridForm() As MainGridForm
         Return ServiceRegistry._mainGridForm
     End Function
-    Public Shared Sub SetSlot12(ByVal value As MainGridForm)
+    Public Shared Sub SetMainGridForm(ByVal value As MainGridForm)
         ServiceRegistry._mainGridForm = value
     End Sub
 
 
-    Public Shared Function GetSlot13() As RecordGridForm41
+    Public Shared Function GetRecordGridForm41() As RecordGridForm41
         Return ServiceRegistry._recordGridForm41
     End Function
-    Public Shared Sub SetSlot13(ByVal value As RecordGridForm41)
+    Public Shared Sub SetRecordGridForm41(ByVal value As RecordGridForm41)
         ServiceRegistry._recordGridForm41 = value
     End Sub
 
 
-    Public Shared Function GetSlot14() As RecordGridForm25
+    Public Shared Function GetRecordGridForm25() As RecordGridForm25
         Return ServiceRegistry._recordGridForm25
     End Function
-    Public Shared Sub SetSlot14(ByVal value As RecordGridForm25)
+    Public Shared Sub SetRecordGridForm25(ByVal value As RecordGridForm25)
         ServiceRegistry._recordGridForm25 = value
     End Sub
 
 
-    Public Shared Function GetSlot15() As RecordsForm6
+    Public Shared Function GetRecordsForm6() As RecordsForm6
         Return ServiceRegistry._recordsForm6
     End Function
-    Public Shared Sub SetSlot15(ByVal value As RecordsForm6)
+    Public Shared Sub SetRecordsForm6(ByVal value As RecordsForm6)
         ServiceRegistry._recordsForm6 = value
     End Sub
 
 
-    Public Shared Function GetSlot16() As RecordGridForm52
+    Public Shared Function GetRecordGridForm52() As RecordGridForm52
         Return ServiceRegistry._recordGridForm52
     End Function
-    Public Shared Sub SetSlot16(ByVal value As RecordGridForm52)
+    Public Shared Sub SetRecordGridForm52(ByVal value As RecordGridForm52)
         ServiceRegistry._recordGridForm52 = value
     End Sub
 
 
-    Public Shared Function GetSlot17() As GridListForm
+    Public Shared Function GetGridListForm() As GridListForm
         Return ServiceRegistry._gridListForm
     End Function
-    Public Shared Sub SetSlot17(ByVal value As GridListForm)
+    Public Shared Sub SetGridListForm(ByVal value As GridListForm)
         ServiceRegistry._gridListForm = value
     End Sub
 
 
-    Public Shared Function GetSlot18() As RecordGridForm9
+    Public Shared Function GetRecordGridForm9() As RecordGridForm9
         Return ServiceRegistry._recordGridForm9
     End Function
-    Public Shared Sub SetSlot18(ByVal value As RecordGridForm9)
+    Public Shared Sub SetRecordGridForm9(ByVal value As RecordGridForm9)
         ServiceRegistry._recordGridForm9 = value
     End Sub
 
 
-    Public Shared Function GetSlot19() As GridViewForm
+    Public Shared Function GetGridViewForm() As GridViewForm
         Return ServiceRegistry._gridViewForm
     End Function
-    Public Shared Sub SetSlot19(ByVal value As GridViewForm)
+    Public Shared Sub SetGridViewForm(ByVal value As GridViewForm)
         ServiceRegistry._gridViewForm = value
     End Sub
 
 
-    Public Shared Function GetSlot20() As RecordForm
+    Public Shared Function GetRecordForm() As RecordForm
         Return ServiceRegistry._recordForm
     End Function
-    Public Shared Sub SetSlot20(ByVal value As RecordForm)
+    Public Shared Sub SetRecordForm(ByVal value As RecordForm)
         ServiceRegistry._recordForm = value
     End Sub
 
 
-    Public Shared Function GetSlot21() As DataGridForm25
+    Public Shared Function GetDataGridForm25() As DataGridForm25
         Return ServiceRegistry._dataGridForm25
     End Function
-    Public Shared Sub SetSlot21(ByVal value As DataGridForm25)
+    Public Shared Sub SetDataGridForm25(ByVal value As DataGridForm25)
         ServiceRegistry._dataGridForm25 = value
     End Sub
 
 
-    Public Shared Function GetSlot22() As AllocationForm3
+    Public Shared Function GetAllocationForm3() As AllocationForm3
         Return ServiceRegistry._allocationForm3
     End Function
-    Public Shared Sub SetSlot22(ByVal value As AllocationForm3)
+    Public Shared Sub SetAllocationForm3(ByVal value As AllocationForm3)
         ServiceRegistry._allocationForm3 = value
     End Sub
 
 
-    Public Shared Function GetSlot23() As PricingForm
+    Public Shared Function GetPricingForm() As PricingForm
         Return ServiceRegistry._pricingForm
     End Function
-    Public Shared Sub SetSlot23(ByVal value As PricingForm)
+    Public Shared Sub SetPricingForm(ByVal value As PricingForm)
         ServiceRegistry._pricingForm = value
     End Sub
 
 
-    Public Shared Function GetSlot24() As EntryEditForm6
+    Public Shared Function GetEntryEditForm6() As EntryEditForm6
         Return ServiceRegistry._entryEditForm6
     End Function
-    Public Shared Sub SetSlot24(ByVal value As EntryEditForm6)
+    Public Shared Sub SetEntryEditForm6(ByVal value As EntryEditForm6)
         ServiceRegistry._entryEditForm6 = value
     End Sub
 
 
-    Public Shared Function GetSlot25() As GridBrowserForm2
+    Public Shared Function GetGridBrowserForm2() As GridBrowserForm2
         Return ServiceRegistry._gridBrowserForm2
     End Function
-    Public Shared Sub SetSlot25(ByVal value As GridBrowserForm2)
+    Public Shared Sub SetGridBrowserForm2(ByVal value As GridBrowserForm2)
         ServiceRegistry._gridBrowserForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot26() As CostBreakdownForm
+    Public Shared Function GetCostBreakdownForm() As CostBreakdownForm
         Return ServiceRegistry._costBreakdownForm
     End Function
-    Public Shared Sub SetSlot26(ByVal value As CostBreakdownForm)
+    Public Shared Sub SetCostBreakdownForm(ByVal value As CostBreakdownForm)
         ServiceRegistry._costBreakdownForm = value
     End Sub
 
 
-    Public Shared Function GetSlot27() As FileListForm
+    Public Shared Function GetFileListForm() As FileListForm
         Return ServiceRegistry._fileListForm
     End Function
-    Public Shared Sub SetSlot27(ByVal value As FileListForm)
+    Public Shared Sub SetFileListForm(ByVal value As FileListForm)
         ServiceRegistry._fileListForm = value
     End Sub
 
 
-    Public Shared Function GetSlot28() As PageListForm
+    Public Shared Function GetPageListForm() As PageListForm
         Return ServiceRegistry._pageListForm
     End Function
-    Public Shared Sub SetSlot28(ByVal value As PageListForm)
+    Public Shared Sub SetPageListForm(ByVal value As PageListForm)
         ServiceRegistry._pageListForm = value
     End Sub
 
 
-    Public Shared Function GetSlot29() As RecordListForm7
+    Public Shared Function GetRecordListForm7() As RecordListForm7
         Return ServiceRegistry._recordListForm7
     End Function
-    Public Shared Sub SetSlot29(ByVal value As RecordListForm7)
+    Public Shared Sub SetRecordListForm7(ByVal value As RecordListForm7)
         ServiceRegistry._recordListForm7 = value
     End Sub
 
 
-    Public Shared Function GetSlot30() As DataViewerForm
+    Public Shared Function GetDataViewerForm() As DataViewerForm
         Return ServiceRegistry._dataViewerForm
     End Function
-    Public Shared Sub SetSlot30(ByVal value As DataViewerForm)
+    Public Shared Sub SetDataViewerForm(ByVal value As DataViewerForm)
         ServiceRegistry._dataViewerForm = value
     End Sub
 

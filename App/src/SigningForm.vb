@@ -77,7 +77,7 @@ Public NotInheritable Class SigningForm
         Try
             If StatusLookup.EditValue = 1 Then
                 If Await DataImporter.ProcessAsync(MarkEdit.Text, True, True) Then
-                    If ServiceRegistry.GetSlot12() IsNot Nothing Then ServiceRegistry.GetSlot12().RestoreFilterState(Nothing, Nothing)
+                    If ServiceRegistry.GetMainGridForm() IsNot Nothing Then ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
                 End If
             Else
                 GridHelper.ShowTimedAlert("", 10000)

@@ -127,8 +127,8 @@ Public NotInheritable Class StockAdjustmentForm
 
             ' Slot 33 is used only when slot 08 is absent. With neither, only the grid cell
             ' changes.
-            If Not ServiceRegistry.GetSlot08() Is Nothing Then
-                ServiceRegistry.GetSlot08().CalculateTotals()
+            If Not ServiceRegistry.GetRecordEditForm5() Is Nothing Then
+                ServiceRegistry.GetRecordEditForm5().CalculateTotals()
             Else
                 If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().RecalculateRow(_row)
             End If

@@ -305,11 +305,11 @@ Public NotInheritable Class TreeSelectionForm
             ' refreshCategoriesAdded uses the same arr_id to decide which child nodes to delete
             ' afterwards.
             getMappedCategories()
-            ServiceRegistry.GetSlot08().ReplaceExisting = True
+            ServiceRegistry.GetRecordEditForm5().ReplaceExisting = True
             ' The slot receives this same list instance, so the Clear in the next
             ' getMappedCategories also empties what it holds.
-            ServiceRegistry.GetSlot08().CategoryIds = arr_id
-            ServiceRegistry.GetSlot08().ProcessCategories()
+            ServiceRegistry.GetRecordEditForm5().CategoryIds = arr_id
+            ServiceRegistry.GetRecordEditForm5().ProcessCategories()
             refreshCategoriesAdded()
             updateCounter()
             GridHelper.ShowErrorAlert(TranslationModule.Translate("Zowel nieuwe als oude categorie"), 5000)
@@ -358,7 +358,7 @@ Public NotInheritable Class TreeSelectionForm
                 ' This is assigned once per checked child and overwritten each time, so
                 ' TextEdit1 ends up with the value from the last root that has a checked
                 ' child.
-                ServiceRegistry.GetSlot08().TextEdit1.Text = CStr(rootnode.GetValue(col))
+                ServiceRegistry.GetRecordEditForm5().TextEdit1.Text = CStr(rootnode.GetValue(col))
                 ' Child rows put the query's category_id as the sixth value, which lands in
                 ' the sixth column added, "Category_Name". Ids are collected from there as
                 ' strings.

@@ -15,13 +15,13 @@ Public NotInheritable Class UnitPriceForm
             End If
 
             Dim IlkSatir As Integer
-            IlkSatir = ServiceRegistry.GetSlot08().GridView1.FocusedRowHandle
+            IlkSatir = ServiceRegistry.GetRecordEditForm5().GridView1.FocusedRowHandle
 
-            If AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetSlot08().GridView1.GetRowCellValue(IlkSatir, "ID")) = False And ServiceRegistry.GetSlot08().GridView1.IsGroupRow(IlkSatir) = False Then
-                StarLeftLabel.Text = ServiceRegistry.GetSlot08().GridView1.GetRowCellValue(IlkSatir, "ana2")
+            If AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetRecordEditForm5().GridView1.GetRowCellValue(IlkSatir, "ID")) = False And ServiceRegistry.GetRecordEditForm5().GridView1.IsGroupRow(IlkSatir) = False Then
+                StarLeftLabel.Text = ServiceRegistry.GetRecordEditForm5().GridView1.GetRowCellValue(IlkSatir, "ana2")
                 ' Apostrophes in the ID are doubled before it is put inside the quoted SQL
                 ' argument.
-                DivisorSpin.EditValue = DataAccess2.ExecuteScalarDecimal("SELECT U_stokyeristima('" & DataAccess.BuildQualifiedPath("1", "0") & "','" & Replace(Convert.ToString(ServiceRegistry.GetSlot08().GridView1.GetRowCellValue(IlkSatir, "ID")), "'", "''") & "')")
+                DivisorSpin.EditValue = DataAccess2.ExecuteScalarDecimal("SELECT U_stokyeristima('" & DataAccess.BuildQualifiedPath("1", "0") & "','" & Replace(Convert.ToString(ServiceRegistry.GetRecordEditForm5().GridView1.GetRowCellValue(IlkSatir, "ID")), "'", "''") & "')")
 
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Lütfen 1 Takım Satırı Seçiniz!"), TranslationModule.Translate("UYARI!"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -40,14 +40,14 @@ Public NotInheritable Class UnitPriceForm
     Private Sub ApplyButton_Click(sender As Object, e As EventArgs) Handles ApplyButton.Click
         Try
             Dim IlkSatir As Integer
-            IlkSatir = ServiceRegistry.GetSlot08().GridView1.FocusedRowHandle
+            IlkSatir = ServiceRegistry.GetRecordEditForm5().GridView1.FocusedRowHandle
 
             ' The focused row is read again at click time, so the value goes to the row focused
             ' now, not the one checked on load.
-            If AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetSlot08().GridView1.GetRowCellValue(IlkSatir, "ID")) = False And ServiceRegistry.GetSlot08().GridView1.IsGroupRow(IlkSatir) = False Then
+            If AppHelper.IsNullOrEmptyValue(ServiceRegistry.GetRecordEditForm5().GridView1.GetRowCellValue(IlkSatir, "ID")) = False And ServiceRegistry.GetRecordEditForm5().GridView1.IsGroupRow(IlkSatir) = False Then
                 ' Writes the value computed from the current spin values into the "SpinEdit1"
                 ' column of the focused row.
-                ServiceRegistry.GetSlot08().GridView1.SetRowCellValue(IlkSatir, "SpinEdit1", unitValue)
+                ServiceRegistry.GetRecordEditForm5().GridView1.SetRowCellValue(IlkSatir, "SpinEdit1", unitValue)
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Değer atandı!"), 5000)
                 Me.Close()
             Else
