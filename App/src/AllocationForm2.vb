@@ -267,10 +267,10 @@ Public NotInheritable Class AllocationForm2
                 sinConcepto = True
                 Exit Sub
             Else
-                ' A value of 1 goes through GetSlot33 and any other value through GetRecordEditForm5.
+                ' A value of 1 goes through GetMainForm2 and any other value through GetRecordEditForm5.
                 ' BtnCancel_Click only gets here for 1 or 2.
                 If Me.cronvinculociones = 1 Then
-                    ServiceRegistry.GetSlot33().AddRow(consultas, -1, -1)
+                    ServiceRegistry.GetMainForm2().AddRow(consultas, -1, -1)
                 Else
                     ServiceRegistry.GetRecordEditForm5().AppendRow(consultas, -1, -1)
                 End If
@@ -288,7 +288,7 @@ Public NotInheritable Class AllocationForm2
                 ' the written cell stay paired.
                 gridVista.SetRowCellValue(focusrow, IIf(ModeSwitch.EditValue = False, "acPor", "acDin"), stock)
 
-                ' GetRecordEditForm5 takes precedence. GetSlot33 is only refreshed when GetRecordEditForm5 returns
+                ' GetRecordEditForm5 takes precedence. GetMainForm2 is only refreshed when GetRecordEditForm5 returns
                 ' Nothing.
                 If Not ServiceRegistry.GetRecordEditForm5() Is Nothing Then
                     If ModeSwitch.EditValue = False Then
@@ -296,8 +296,8 @@ Public NotInheritable Class AllocationForm2
                     Else
                         ServiceRegistry.GetRecordEditForm5().RecalculateFromPrice()
                     End If
-                ElseIf Not ServiceRegistry.GetSlot33() Is Nothing Then
-                    ServiceRegistry.GetSlot33().RecalculateRow(focusrow)
+                ElseIf Not ServiceRegistry.GetMainForm2() Is Nothing Then
+                    ServiceRegistry.GetMainForm2().RecalculateRow(focusrow)
                 End If
 
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Be clickeado para continuar."), 5000)

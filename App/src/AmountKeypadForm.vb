@@ -22,10 +22,10 @@ Public NotInheritable Class AmountKeypadForm
 
     Private Sub AmountKeypadForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         Try
-            If ServiceRegistry.GetSlot33().SeparatorChar.ToString.Length > 0 Then
+            If ServiceRegistry.GetMainForm2().SeparatorChar.ToString.Length > 0 Then
                 ' The form has KeyPreview on, so Ctrl plus the configured key reaches here from
                 ' any control; letter keys report upper-case character codes.
-                If (e.Control) And e.KeyCode = Asc(ServiceRegistry.GetSlot33().SeparatorChar) Then
+                If (e.Control) And e.KeyCode = Asc(ServiceRegistry.GetMainForm2().SeparatorChar) Then
                     Call ConfirmButton_Click(Nothing, Nothing)
                 End If
             End If
@@ -109,7 +109,7 @@ Public NotInheritable Class AmountKeypadForm
     Private Sub AmountKeypadForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             FormLauncher.RestoreFormBounds(Me, 500, 500)
-            ConfirmButton.Text = ServiceRegistry.GetSlot33().ApplyButton.Text
+            ConfirmButton.Text = ServiceRegistry.GetMainForm2().ApplyButton.Text
             Text = ConfirmButton.Text
             AmountEdit.EditValue = totalecarrello
             AmountEdit.EditValue = totalecarrello
@@ -150,8 +150,8 @@ Public NotInheritable Class AmountKeypadForm
             Dim resita_ As String = "Resto: " + Math.Round(AppHelper.ParseRoundedDecimal(AmountEdit.EditValue, 8), 2, MidpointRounding.AwayFromZero).ToString + " Incasso: " + Math.Round(nopagato, 2, MidpointRounding.AwayFromZero).ToString
             Dim tuttoit As String = TranslationModule.Translate("campopagtot") + " " + Math.Round(AppHelper.ParseRoundedDecimal(RemainderEdit.EditValue, 8), 2, MidpointRounding.AwayFromZero).ToString
             ' Display errors are swallowed so a failing customer display never interrupts entry.
-            If ServiceRegistry.GetSlot33().UsePoleDisplay Then
-                ServiceRegistry.GetSlot33().WriteTwoLines(resita_, tuttoit)
+            If ServiceRegistry.GetMainForm2().UsePoleDisplay Then
+                ServiceRegistry.GetMainForm2().WriteTwoLines(resita_, tuttoit)
             End If
         Catch
         End Try
@@ -178,10 +178,10 @@ Public NotInheritable Class AmountKeypadForm
             Try
                 ProcessingState.PrimaryRecord.TotalAmount = CDec(AmountEdit.EditValue)
                 ProcessingState.PrimaryRecord.PaidAmount = pagato
-                ServiceRegistry.GetSlot33().PreparePayment()
+                ServiceRegistry.GetMainForm2().PreparePayment()
                 ' The save is told whether the record has a customer by CustomerId being above
                 ' zero.
-                Dim risky As Boolean = Await ServiceRegistry.GetSlot33().SavePaymentAsync(IIf(ProcessingState.PrimaryRecord.CustomerId > 0, True, False))
+                Dim risky As Boolean = Await ServiceRegistry.GetMainForm2().SavePaymentAsync(IIf(ProcessingState.PrimaryRecord.CustomerId > 0, True, False))
                 If Not risky Then
                     DevExpress.XtraEditors.XtraMessageBox.Show("messaggio_non_salvato", "altezzaschedacodice", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     ' The Finally block still runs on this exit, so the form closes even when the
@@ -190,12 +190,12 @@ Public NotInheritable Class AmountKeypadForm
                 End If
                 ProcessingState.PrimaryRecord.IsSaved = True
                 If ProcessingState.PrimaryRecord.CustomerId > 0 Then
-                    If ServiceRegistry.GetSlot33() IsNot Nothing Then ServiceRegistry.GetSlot33().RefreshCustomer(ProcessingState.PrimaryRecord.CustomerKey)
+                    If ServiceRegistry.GetMainForm2() IsNot Nothing Then ServiceRegistry.GetMainForm2().RefreshCustomer(ProcessingState.PrimaryRecord.CustomerKey)
                 End If
             Catch ex As Exception
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("datoinserito") + KeypadEdit.Text, TranslationModule.Translate("altezzaschedacodice"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
-                If ServiceRegistry.GetSlot33() IsNot Nothing Then ServiceRegistry.GetSlot33().Select()
+                If ServiceRegistry.GetMainForm2() IsNot Nothing Then ServiceRegistry.GetMainForm2().Select()
                 Close()
             End Try
         Catch ex As Exception
@@ -226,6 +226,6 @@ Public NotInheritable Class AmountKeypadForm
     End Sub
 
     Private Sub ExtraButton_Click(sender As Object, e As EventArgs) Handles ExtraButton.Click
-        ServiceRegistry.GetSlot33().KeypadButton_Click(Nothing, Nothing)
+        ServiceRegistry.GetMainForm2().KeypadButton_Click(Nothing, Nothing)
     End Sub
 End Class

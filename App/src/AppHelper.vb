@@ -2693,7 +2693,7 @@ Public NotInheritable Class AppHelper
 
     Public Shared Function FormatDateTimeNoShift(value As Date, hourOffset As Byte, sameDay As Boolean) As String
         Try
-            Return FormatShiftedDate(value, CByte(ServiceRegistry.GetSlot33().HourOffset), True) & CallerVerifier.GetString2(-1144118488) & FormatShiftedTime(value, CByte(ServiceRegistry.GetSlot33().HourOffset), True)
+            Return FormatShiftedDate(value, CByte(ServiceRegistry.GetMainForm2().HourOffset), True) & CallerVerifier.GetString2(-1144118488) & FormatShiftedTime(value, CByte(ServiceRegistry.GetMainForm2().HourOffset), True)
         Catch
             Return String.Empty
         End Try
@@ -2701,7 +2701,7 @@ Public NotInheritable Class AppHelper
 
     Public Shared Function FormatDateTimeNextDay(value As Date, hourOffset As Byte, sameDay As Boolean) As String
         Try
-            Return FormatShiftedDate(value, CByte(ServiceRegistry.GetSlot33().HourOffset), False) & CallerVerifier.GetString2(-1144118488) & FormatShiftedTime(value, CByte(ServiceRegistry.GetSlot33().HourOffset), False)
+            Return FormatShiftedDate(value, CByte(ServiceRegistry.GetMainForm2().HourOffset), False) & CallerVerifier.GetString2(-1144118488) & FormatShiftedTime(value, CByte(ServiceRegistry.GetMainForm2().HourOffset), False)
         Catch
             Return String.Empty
         End Try

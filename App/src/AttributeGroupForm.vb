@@ -30,7 +30,7 @@ Public NotInheritable Class AttributeGroupForm
 
     Private Sub AttributeGroupForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' The registration made in Load is cleared, so nothing reaches this form after it closes.
-        ServiceRegistry.SetSlot54(Nothing)
+        ServiceRegistry.SetAttributeGroupForm(Nothing)
         FormLauncher.SaveFormBounds(Me)
         ' The lookup editors given by the caller are handled only when they were passed in.
         If bnk_kontu_rediģēšana IsNot Nothing Then
@@ -123,7 +123,7 @@ Public NotInheritable Class AttributeGroupForm
 
     Private Sub AttributeGroupForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot54(Me)
+            ServiceRegistry.SetAttributeGroupForm(Me)
             FormLauncher.RestoreFormBounds(Me, 525, 530)
 
             Model1 = DataAccess2.GetTableSchema(strConnect)
@@ -247,7 +247,7 @@ Public NotInheritable Class AttributeGroupForm
                 ' reconfigures the linked form's repository.
                 If refresh Then
                     RefreshData()
-                    ServiceRegistry.GetSlot55().ConfigureQuantityRepository()
+                    ServiceRegistry.GetRecordGridForm28().ConfigureQuantityRepository()
                 End If
             End If
         Catch ex As Exception
@@ -328,7 +328,7 @@ Public NotInheritable Class AttributeGroupForm
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("Aizpildiet banku kontu!"), 10000)
                 Exit Sub
             End If
-            Dim tmp_MainView_GridView As DevExpress.XtraGrid.Views.Grid.GridView = ServiceRegistry.GetSlot55().RecordGridView
+            Dim tmp_MainView_GridView As DevExpress.XtraGrid.Views.Grid.GridView = ServiceRegistry.GetRecordGridForm28().RecordGridView
             ' Commit any edit still open in the child grid first, so it is not mixed into the rows
             ' appended below.
             tmp_MainView_GridView.CloseEditor()
@@ -375,7 +375,7 @@ Public NotInheritable Class AttributeGroupForm
     Private Sub MainGridView_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles MainGridView.FocusedRowChanged
         Try
             ' When the focused group changes, the linked form re-queries its records.
-            ServiceRegistry.GetSlot55().RefreshRecordQuery()
+            ServiceRegistry.GetRecordGridForm28().RefreshRecordQuery()
 
         Catch ex As Exception
         End Try
@@ -411,7 +411,7 @@ Public NotInheritable Class AttributeGroupForm
                 End If
             Else
                 ' Unchecking closes the linked form.
-                ServiceRegistry.GetSlot55().Close()
+                ServiceRegistry.GetRecordGridForm28().Close()
             End If
 
         Catch ex As Exception

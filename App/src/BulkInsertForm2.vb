@@ -82,7 +82,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 Next
                 myTrans.Commit()
                 ' Refresh happens only after a successful commit.
-                ServiceRegistry.GetSlot51().ReloadData()
+                ServiceRegistry.GetGridEditorForm18().ReloadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
                 ' Rolls back every update made in earlier passes, not just the failing one.
@@ -115,7 +115,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                     cmd.ExecuteNonQuery()
                 Next
                 myTrans.Commit()
-                ServiceRegistry.GetSlot51().ReloadData()
+                ServiceRegistry.GetGridEditorForm18().ReloadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
                 If myTrans.Connection IsNot Nothing Then myTrans.Rollback()
@@ -175,7 +175,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 ' Only one statement runs here, so the command is never reused and no
                 ' Parameters.Clear is needed.
                 myTrans.Commit()
-                ServiceRegistry.GetSlot51().ReloadData()
+                ServiceRegistry.GetGridEditorForm18().ReloadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
                 If myTrans.Connection IsNot Nothing Then myTrans.Rollback()
@@ -202,7 +202,7 @@ Union " & "Select OldMaKho,Makho+'-'+Tenkho from Kho "
                 cmd.Parameters.AddWithValue("@idthuoc", Convert.ToString(FourthLookup.EditValue))
                 cmd.ExecuteNonQuery()
                 myTrans.Commit()
-                ServiceRegistry.GetSlot51().ReloadData()
+                ServiceRegistry.GetGridEditorForm18().ReloadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("1723"), 5000)
             Catch ex As Exception
                 If myTrans.Connection IsNot Nothing Then myTrans.Rollback()

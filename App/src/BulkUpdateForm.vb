@@ -77,7 +77,7 @@ Public NotInheritable Class BulkUpdateForm
                     sqlcmd.ExecuteNonQuery()
                 Next
                 sqltrans.Commit()
-                Call ServiceRegistry.GetSlot50().LoadData()
+                Call ServiceRegistry.GetDataBrowserForm2().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
                 If sqltrans.Connection IsNot Nothing Then sqltrans.Rollback()
@@ -107,7 +107,7 @@ Public NotInheritable Class BulkUpdateForm
                     oldbcmd.ExecuteNonQuery()
                 Next
                 oldbtrans.Commit()
-                Call ServiceRegistry.GetSlot50().LoadData()
+                Call ServiceRegistry.GetDataBrowserForm2().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
                 If oldbtrans.Connection IsNot Nothing Then oldbtrans.Rollback()
@@ -175,7 +175,7 @@ Public NotInheritable Class BulkUpdateForm
                 sqlcmd.CommandText = DataAccess.ControlTypeName
                 sqlcmd.ExecuteNonQuery()
                 sqltrans.Commit()
-                Call ServiceRegistry.GetSlot50().LoadData()
+                Call ServiceRegistry.GetDataBrowserForm2().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
                 If sqltrans.Connection IsNot Nothing Then sqltrans.Rollback()
@@ -201,7 +201,7 @@ Public NotInheritable Class BulkUpdateForm
                 oldbcmd.CommandText = DataAccess.ControlTypeName
                 oldbcmd.ExecuteNonQuery()
                 oldbtrans.Commit()
-                Call ServiceRegistry.GetSlot50().LoadData()
+                Call ServiceRegistry.GetDataBrowserForm2().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Operazione eseguita"), 5000)
             Catch ex As Exception
                 If oldbtrans.Connection IsNot Nothing Then oldbtrans.Rollback()

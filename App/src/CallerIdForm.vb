@@ -83,7 +83,7 @@ Public NotInheritable Class CallerIdForm
             MainMenuHelper.CallerIdentifier.CloseSerialPort()
             RemoveHandler MainMenuHelper.CallerIdentifier.CallerDataReceived, AddressOf HandleCallerDataReceived
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.SetSlot44(Nothing)
+            ServiceRegistry.SetCallerIdForm(Nothing)
         Catch
         End Try
     End Sub
@@ -110,7 +110,7 @@ Public NotInheritable Class CallerIdForm
             End If
             ' LoadSettings must run before StartSerialPort, which the Finally calls, because it
             ' fills the FormLauncher port fields that StartSerialPort reads.
-            ServiceRegistry.SetSlot44(Me)
+            ServiceRegistry.SetCallerIdForm(Me)
             LoadSettings()
 
         Catch ex As Exception
@@ -647,27 +647,27 @@ Public NotInheritable Class CallerIdForm
                 Dim l = -1
                 Dim t = -1
                 If chckButton.Name.Contains(TranslationModule.Translate("Mesaj")) Then
-                    If ServiceRegistry.GetSlot45() IsNot Nothing Then
-                        l = ServiceRegistry.GetSlot45().Left
-                        t = ServiceRegistry.GetSlot45().Top
+                    If ServiceRegistry.GetItemEditForm() IsNot Nothing Then
+                        l = ServiceRegistry.GetItemEditForm().Left
+                        t = ServiceRegistry.GetItemEditForm().Top
                     End If
 
                     Dim x As ItemEditForm = New ItemEditForm(CInt(chckButton.Tag), plugininput.Text, l, t)
                     Me.AddOwnedForm(x)
                     x.Show()
                 ElseIf chckButton.Name.Contains("dX+") Then
-                    If ServiceRegistry.GetSlot46() IsNot Nothing Then
-                        l = ServiceRegistry.GetSlot46().Left
-                        t = ServiceRegistry.GetSlot46().Top
+                    If ServiceRegistry.GetPageEditorForm() IsNot Nothing Then
+                        l = ServiceRegistry.GetPageEditorForm().Left
+                        t = ServiceRegistry.GetPageEditorForm().Top
                     End If
 
                     Dim x As PageEditorForm = New PageEditorForm(CInt(chckButton.Tag), plugininput.Text, l, t)
                     Me.AddOwnedForm(x)
                     x.Show()
                 ElseIf chckButton.Name.Contains(TranslationModule.Translate("Soru")) Then
-                    If ServiceRegistry.GetSlot47() IsNot Nothing Then
-                        l = ServiceRegistry.GetSlot47().Left
-                        t = ServiceRegistry.GetSlot47().Top
+                    If ServiceRegistry.GetRecordDetailForm2() IsNot Nothing Then
+                        l = ServiceRegistry.GetRecordDetailForm2().Left
+                        t = ServiceRegistry.GetRecordDetailForm2().Top
                     End If
 
                     Dim x As RecordDetailForm2 = New RecordDetailForm2(CInt(chckButton.Tag), plugininput.Text, l, t)
@@ -867,7 +867,7 @@ Public NotInheritable Class CallerIdForm
                 Dim x As RecordEditForm10 = New RecordEditForm10(True, "ID", 0, Nothing, Nothing, String.Empty)
                 Me.AddOwnedForm(x)
                 x.Show()
-                ServiceRegistry.GetSlot49().txtPhone.Text = CStr(cnt.Tag)
+                ServiceRegistry.GetRecordEditForm10().txtPhone.Text = CStr(cnt.Tag)
             Else
                 XtraMessageBox.Show(TranslationModule.Translate("Lütfen Nesneleri 'Express Bar Manager' üzerinde Taşıyın."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If

@@ -20,6 +20,6 @@ Public NotInheritable Class Component40
         Text = NameOf(Component40)
         InputEdit = New DevExpress.XtraEditors.TextEdit()
         SearchTextBox = New DevExpress.XtraEditors.TextEdit()
-        ServiceRegistry.SetSlot40(Me)
+        ServiceRegistry.SetComponent40(Me)
     End Sub
 End Class

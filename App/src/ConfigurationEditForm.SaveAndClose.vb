@@ -292,8 +292,8 @@ Partial Public NotInheritable Class ConfigurationEditForm
             If detailId > 0 Then
                 ProcessingState.PrimaryRecord.DetailId = detailId
             End If
-            ServiceRegistry.GetSlot33.LoadRecordDetails(ProcessingState.PrimaryRecord.RecordId, True, False)
-            ServiceRegistry.GetSlot33.LoadTotals()
+            ServiceRegistry.GetMainForm2.LoadRecordDetails(ProcessingState.PrimaryRecord.RecordId, True, False)
+            ServiceRegistry.GetMainForm2.LoadTotals()
             Me.Close()
         Catch ex As Exception
         End Try

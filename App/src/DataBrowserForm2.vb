@@ -63,7 +63,7 @@ Public NotInheritable Class DataBrowserForm2
         Try
             ' Clears the slot registered in Load so the closed form is no longer reachable through
             ' it.
-            ServiceRegistry.SetSlot50(Nothing)
+            ServiceRegistry.SetDataBrowserForm2(Nothing)
             FormLauncher.SaveFormBounds(Me)
             ' The calling LookUpEdit is refreshed so it shows records added or changed here.
             If Not LooUpEdit Is Nothing Then GridHelper.RefreshLookUpValue(LooUpEdit)
@@ -159,7 +159,7 @@ Public NotInheritable Class DataBrowserForm2
                 Me.Close()
             End If
 
-            ServiceRegistry.SetSlot50(Me)
+            ServiceRegistry.SetDataBrowserForm2(Me)
 
             ' 850 x 600 is the size used when no saved bounds exist. FormClosed saves the bounds
             ' again.

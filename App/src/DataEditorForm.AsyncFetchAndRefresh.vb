@@ -44,7 +44,7 @@ Partial Class DataEditorForm
                 ReportContext.PrintJobRunner.RunPrintJob(Me, ParentId, False, False, True, 0D, 0D, True, True, True, True, String.Empty, String.Empty, 0, Nothing)
                 picStatus.Image = ImageResources.GetBitmap1113()
                 Refresh()
-                If ServiceRegistry.GetSlot33() IsNot Nothing Then ServiceRegistry.GetSlot33().RefreshReport()
+                If ServiceRegistry.GetMainForm2() IsNot Nothing Then ServiceRegistry.GetMainForm2().RefreshReport()
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144346048) & ex.Message.ToString, 10000)

@@ -436,7 +436,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
     Private Sub ShowAndSyncText(sender As Object, e As EventArgs)
         AppHost.AppHost.GetMainForm().Show()
-        ServiceRegistry.GetSlot40().GetSearchTextBox().Text = _sourceTextEdit.Text
+        ServiceRegistry.GetComponent40().GetSearchTextBox().Text = _sourceTextEdit.Text
     End Sub
 
 End Class

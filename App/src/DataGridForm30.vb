@@ -40,7 +40,7 @@ Public Class DataGridForm30
     ''' </summary>
     Private Sub Form_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the registration made in Form_Load.
-        ServiceRegistry.SetSlot56(Nothing)
+        ServiceRegistry.SetDataGridForm30(Nothing)
         FormLauncher.SaveFormBounds(Me)
         '
         If lue IsNot Nothing Then GridHelper.RefreshLookUpValue(lue)
@@ -105,7 +105,7 @@ Public Class DataGridForm30
     Private Sub Form_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             '
-            ServiceRegistry.SetSlot56(Me)
+            ServiceRegistry.SetDataGridForm30(Me)
             FormLauncher.RestoreFormBounds(Me, 625, 530)
             '
             ' caricamento della struttura della singola riga...
@@ -281,7 +281,7 @@ Public Class DataGridForm30
                 ' the form is about to go away.
                 If RicaricaListinoFornitore Then
                     MostraDati()
-                    ServiceRegistry.GetSlot57().PopulateDataGrid()
+                    ServiceRegistry.GetLookupGridForm().PopulateDataGrid()
                 End If
             End If
             '
@@ -370,7 +370,7 @@ Public Class DataGridForm30
                 GridHelper.ShowTimedAlert("", 10000)
                 Exit Sub
             End If
-            Dim gvCollegata As GridView = ServiceRegistry.GetSlot57().GridView1
+            Dim gvCollegata As GridView = ServiceRegistry.GetLookupGridForm().GridView1
             ' Pending edits in the linked grid are committed first so the new rows do not merge
             ' with an unfinished one.
             gvCollegata.CloseEditor()
@@ -410,7 +410,7 @@ Public Class DataGridForm30
         Try
             ' Keeps the linked window in step with the focused row; any failure is ignored so
             ' moving between rows is never blocked.
-            ServiceRegistry.GetSlot57().PopulateDataGrid()
+            ServiceRegistry.GetLookupGridForm().PopulateDataGrid()
             '
         Catch
         End Try
@@ -448,7 +448,7 @@ Public Class DataGridForm30
                 End If
             Else
                 ' Unchecking the button closes the linked window.
-                ServiceRegistry.GetSlot57().Close()
+                ServiceRegistry.GetLookupGridForm().Close()
             End If
             '
         Catch

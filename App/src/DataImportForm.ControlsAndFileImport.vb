@@ -88,8 +88,8 @@ Partial Public NotInheritable Class DataImportForm
             DataAccess.SettingsKey.SetValue("widget_3_path", UserBox.Text, RegistryValueKind.String)
 
             FormLauncher.SaveFormBounds(Me)
-            ' This undoes the SetSlot52(Me) made when the form loads.
-            ServiceRegistry.SetSlot52(Nothing)
+            ' This undoes the SetDataImportForm(Me) made when the form loads.
+            ServiceRegistry.SetDataImportForm(Nothing)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class DataImportForm
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("You don't have Access to") & 205 & " " & AppHelper.AppInfo, TranslationModule.Translate("Security"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
-            ServiceRegistry.SetSlot52(Me)
+            ServiceRegistry.SetDataImportForm(Me)
             ' Unless SentinelValue equals 784512, the connect actions are disabled but the form
             ' stays open. The splash form is closed first so the message box is not left behind
             ' it.

@@ -429,7 +429,7 @@ Public NotInheritable Class DataViewerForm
                 End If
             Else
                 ' Unchecking closes the window held in slot 38.
-                ServiceRegistry.GetSlot38().Close()
+                ServiceRegistry.GetItemGridForm4().Close()
             End If
         Catch
         End Try

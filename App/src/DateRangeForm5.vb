@@ -3,7 +3,7 @@ Public Class DateRangeForm5
         Try
             ' The end date is passed first and the start date second, each converted from its
             ' dd.MM.yyyy text. Any failure is swallowed, so the click then does nothing.
-            ServiceRegistry.GetSlot52().RunImport(AppHelper.SwapDayMonthFormat(EndDateEdit.Text), AppHelper.SwapDayMonthFormat(StartDateEdit.Text))
+            ServiceRegistry.GetDataImportForm().RunImport(AppHelper.SwapDayMonthFormat(EndDateEdit.Text), AppHelper.SwapDayMonthFormat(StartDateEdit.Text))
         Catch
         End Try
     End Sub
@@ -15,7 +15,7 @@ Public Class DateRangeForm5
         Try
             ' Must run before the two date updates, because both queries run against the database
             ' named in this box.
-            ReferenceDateEdit.Text = ServiceRegistry.GetSlot52().PathBox.Text
+            ReferenceDateEdit.Text = ServiceRegistry.GetDataImportForm().PathBox.Text
             UpdateEndDate()
             UpdateStartDate()
             FormLauncher.RestoreFormBounds(Me, 615, 200)

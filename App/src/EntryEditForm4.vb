@@ -81,8 +81,8 @@ Public NotInheritable Class EntryEditForm4
             Dim value As String = TranslationModule.Translate("Core.PO_QTY") & ": " & Math.Round(AmountEdit.EditValue, 2).ToString
             Dim value_price As String = TranslationModule.Translate("Core.PO_PRICE") & ": " & Math.Round(DifferenceEdit.EditValue, 2)
 
-            If ServiceRegistry.GetSlot33().UsePoleDisplay Then
-                ServiceRegistry.GetSlot33().WriteTwoLines(value, value_price)
+            If ServiceRegistry.GetMainForm2().UsePoleDisplay Then
+                ServiceRegistry.GetMainForm2().WriteTwoLines(value, value_price)
             End If
 
         End Try
@@ -159,7 +159,7 @@ Public NotInheritable Class EntryEditForm4
                 _cat_id = CInt(btn.Tag)
                 ProcessingState.SetCheckedExcept(ItemsPanel, False, btn)
                 If _action_type = 1 Then
-                    ServiceRegistry.GetSlot33().ItemGroupButton.Text = btn.Text
+                    ServiceRegistry.GetMainForm2().ItemGroupButton.Text = btn.Text
                 End If
             End If
         Catch
@@ -215,11 +215,11 @@ Public NotInheritable Class EntryEditForm4
                     Case 1
                         ProcessingState.Current.ItemsGroupId = _cat_id
                         ProcessingState.Current.ItemsPrice = db_qty
-                        ServiceRegistry.GetSlot33().RefreshItemInformation()
+                        ServiceRegistry.GetMainForm2().RefreshItemInformation()
                     Case 2
                         ProcessingState.Current.ItemsOtherId = _cat_id
                         ProcessingState.Current.ItemsQty = db_qty
-                        ServiceRegistry.GetSlot33().RefreshItemInformation()
+                        ServiceRegistry.GetMainForm2().RefreshItemInformation()
                 End Select
             End If
 

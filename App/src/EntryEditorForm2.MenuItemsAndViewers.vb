@@ -271,7 +271,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         ' The filter form is shown before its input is filled, so the text goes into the form that
         ' is now displayed.
         AppHost.AppHost.GetFilterForm().Show()
-        ServiceRegistry.GetSlot40().GetInputEdit().Text = PhoneEdit5.Text
+        ServiceRegistry.GetComponent40().GetInputEdit().Text = PhoneEdit5.Text
     End Sub
 
     Private Sub OpenDetailWindow(ByVal sender As Object, ByVal e As ItemClickEventArgs)

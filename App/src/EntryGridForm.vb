@@ -284,7 +284,7 @@ Public NotInheritable Class EntryGridForm
                 If reload Then
                     SearchText()
                     ' The refresh runs only after a successful save with reload.
-                    ServiceRegistry.GetSlot55().RefreshRecordQuery()
+                    ServiceRegistry.GetRecordGridForm28().RefreshRecordQuery()
                 End If
             End If
         Catch

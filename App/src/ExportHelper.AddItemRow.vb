@@ -149,8 +149,8 @@ Partial Public NotInheritable Class ExportHelper
             ' to 3 leave mSynergatou as Nothing.
             Select Case documentKind
                 Case 1
-                    mSynergatou = ServiceRegistry.GetSlot33()
-                    If ServiceRegistry.GetSlot33().PartnerId = 0 Then
+                    mSynergatou = ServiceRegistry.GetMainForm2()
+                    If ServiceRegistry.GetMainForm2().PartnerId = 0 Then
                         mDiscount = 0
                     End If
                 Case 2
@@ -247,10 +247,10 @@ Partial Public NotInheritable Class ExportHelper
             ' the outer handler after the row has already been added.
             If documentKind = 1 Then
                 If MainMenuHelper.IsLoggedIn Then
-                    mVatPercent = ServiceRegistry.GetSlot33().GetVatPercentFromGrid(CInt(mCategory.ToString))
+                    mVatPercent = ServiceRegistry.GetMainForm2().GetVatPercentFromGrid(CInt(mCategory.ToString))
                     view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144125052)), mVatPercent)
                 Else
-                    mVatPercent = ServiceRegistry.GetSlot33().GetVatPercent(CInt(mCategory.ToString))
+                    mVatPercent = ServiceRegistry.GetMainForm2().GetVatPercent(CInt(mCategory.ToString))
                     view.SetRowCellValue(view.FocusedRowHandle, view.Columns(CallerVerifier.GetString2(-1144125052)), mVatPercent)
                 End If
             ElseIf documentKind = 2 Then
@@ -293,8 +293,8 @@ Partial Public NotInheritable Class ExportHelper
                 Try
 
                     mRecalcOff = True
-                    ServiceRegistry.GetSlot33().CanRecalculate = False
-                    ServiceRegistry.GetSlot33().CanRecalculateVat = False
+                    ServiceRegistry.GetMainForm2().CanRecalculate = False
+                    ServiceRegistry.GetMainForm2().CanRecalculateVat = False
 
                 Catch ex As Exception
                     GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143883757) & ex.Message.ToString, 10000)
@@ -373,9 +373,9 @@ Partial Public NotInheritable Class ExportHelper
             If documentKind = 1 Then
                 Try
 
-                    ServiceRegistry.GetSlot33().CanRecalculate = True
-                    ServiceRegistry.GetSlot33().CanRecalculateVat = True
-                    ServiceRegistry.GetSlot33().Recalculate()
+                    ServiceRegistry.GetMainForm2().CanRecalculate = True
+                    ServiceRegistry.GetMainForm2().CanRecalculateVat = True
+                    ServiceRegistry.GetMainForm2().Recalculate()
 
                 Catch ex As Exception
 
@@ -392,9 +392,9 @@ Partial Public NotInheritable Class ExportHelper
 
             If mRecalcOff Then
                 Try
-                    ServiceRegistry.GetSlot33().CanRecalculate = True
-                    ServiceRegistry.GetSlot33().CanRecalculateVat = True
-                    ServiceRegistry.GetSlot33().Recalculate()
+                    ServiceRegistry.GetMainForm2().CanRecalculate = True
+                    ServiceRegistry.GetMainForm2().CanRecalculateVat = True
+                    ServiceRegistry.GetMainForm2().Recalculate()
                 Catch
                 End Try
             End If

@@ -38,7 +38,7 @@ Public NotInheritable Class FileManagerForm
     Private Sub FileManagerForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             Text = TranslationModule.Translate("Kayıt Ekranlarının Hızlı Açılışı")
-            ServiceRegistry.GetSlot33().ExportRevisioned()
+            ServiceRegistry.GetMainForm2().ExportRevisioned()
 
             Call CreateButtons()
             Call UpdateCaption()
@@ -81,7 +81,7 @@ Public NotInheritable Class FileManagerForm
             Dim bldr As DevExpress.XtraEditors.SimpleButton = CType(sender, DevExpress.XtraEditors.SimpleButton)
 
             ' The Tag holds a name joined onto MainMenuHelper.LastQuery.
-            ServiceRegistry.GetSlot33().ImportFile(AppHelper.CombinePathSegments(MainMenuHelper.LastQuery, CStr(bldr.Tag)))
+            ServiceRegistry.GetMainForm2().ImportFile(AppHelper.CombinePathSegments(MainMenuHelper.LastQuery, CStr(bldr.Tag)))
 
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Hata"), MessageBoxButtons.OK, MessageBoxIcon.Error)

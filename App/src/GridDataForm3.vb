@@ -37,7 +37,7 @@ Partial Public NotInheritable Class GridDataForm3
     End Sub
     Private Sub on_Form_Closed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' The registry slot is released so other windows stop reaching this closed form.
-        ServiceRegistry.SetSlot31(Nothing)           'set the object to nothing
+        ServiceRegistry.SetGridDataForm3(Nothing)           'set the object to nothing
         FormLauncher.SaveFormBounds(Me)
     End Sub
     Private Sub GridColumnEditPrice(view As GridView)
@@ -341,7 +341,7 @@ Partial Public NotInheritable Class GridDataForm3
         Try
             ' The form registers itself in slot 31 while open, and the slot is cleared again in
             ' on_Form_Closed.
-            ServiceRegistry.SetSlot31(Me)
+            ServiceRegistry.SetGridDataForm3(Me)
             FormLauncher.RestoreFormBounds(Me, 530, 490)
             MainGridView.OptionsView.ColumnAutoWidth = True
 
@@ -506,7 +506,7 @@ Partial Public NotInheritable Class GridDataForm3
                 End If
             Else
                 ' Unchecking closes the window registered in slot 38.
-                ServiceRegistry.GetSlot38().Close()
+                ServiceRegistry.GetItemGridForm4().Close()
             End If
         Catch ex As Exception
 

@@ -68,7 +68,7 @@ Public NotInheritable Class GridEditorForm18
     Private Sub Frm_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             ' Clears the slot that Load filled with this form.
-            ServiceRegistry.SetSlot51(Nothing)
+            ServiceRegistry.SetGridEditorForm18(Nothing)
             FormLauncher.SaveFormBounds(Me)
 
             ' Refreshes the caller's lookup so codes added or changed here appear there.
@@ -123,7 +123,7 @@ Public NotInheritable Class GridEditorForm18
                 Me.Close()
             End If
 
-            ServiceRegistry.SetSlot51(Me)
+            ServiceRegistry.SetGridEditorForm18(Me)
             FormLauncher.RestoreFormBounds(Me, 850, 600)
 
             v_Info = DataAccess2.GetTableSchema(SQLcmd)

@@ -83,7 +83,7 @@ Partial Public NotInheritable Class GridHelper
     End Sub
 
     Public Shared Sub ShowAlertIfEnabled(Msg As String, delay As Integer)
-        If ServiceRegistry.GetSlot33().IsAutoSend Then
+        If ServiceRegistry.GetMainForm2().IsAutoSend Then
             ShowAlert(AppHost.AppHost.AppHost(), delay, 2, TranslationModule.Translate("Information"), Msg, ImageResources.GetBitmap483())
         End If
     End Sub
@@ -92,7 +92,7 @@ Partial Public NotInheritable Class GridHelper
     End Sub
 
     Public Shared Sub ShowAlertIfOptionEnabled(Msg As String, delay As Integer)
-        If ServiceRegistry.GetSlot33().IsAlertEnabled Then
+        If ServiceRegistry.GetMainForm2().IsAlertEnabled Then
             ShowAlert(AppHost.AppHost.AppHost(), delay, 3, TranslationModule.Translate("Information"), Msg, ImageResources.GetBitmap48())
         End If
     End Sub

@@ -166,7 +166,7 @@ Public NotInheritable Class ImportService
                 Return False
             End If
             If CStr(FormLauncher.CodeChars(8)) = CallerVerifier.GetString2(-1144099316) Then
-                If ServiceRegistry.GetSlot33().RequireApproval And dtbMain.Rows(0)(CallerVerifier.GetString2(-1144396810)) = 0 Then
+                If ServiceRegistry.GetMainForm2().RequireApproval And dtbMain.Rows(0)(CallerVerifier.GetString2(-1144396810)) = 0 Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144742890)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
@@ -960,7 +960,7 @@ Public NotInheritable Class ImportService
 
         Try
             SumRows(dtbProto, dcmW, dcmQ, lCounter, dcmQITitl)
-            UpdateRowValues(ServiceRegistry.GetSlot33().asnk, lMainID, dcmW, dcmQ, lCounter, dcmQITitl, 0)
+            UpdateRowValues(ServiceRegistry.GetMainForm2().asnk, lMainID, dcmW, dcmQ, lCounter, dcmQITitl, 0)
         Catch ex As Exception
 
         End Try
@@ -1071,7 +1071,7 @@ Public NotInheritable Class ImportService
             Dim dcmTotalRemedyF As Decimal = 0.0@
             lIsPalletB = 0
             ReadFileTotals(strPathFile, dcmTotalWeightF, dcmTotalBoxesF, lTotalPallets, dcmTotalRemedyF, lIsPalletB)
-            UpdateRowValues(ServiceRegistry.GetSlot33().asnk, lMainID, dcmTotalWeightF, dcmTotalBoxesF, lTotalPallets, dcmTotalRemedyF, lIsPalletB)
+            UpdateRowValues(ServiceRegistry.GetMainForm2().asnk, lMainID, dcmTotalWeightF, dcmTotalBoxesF, lTotalPallets, dcmTotalRemedyF, lIsPalletB)
         Catch ex As Exception
 
         End Try
@@ -1178,7 +1178,7 @@ Public NotInheritable Class ImportService
         Try
             Dim dtrRow As DataRow
 
-            dtrRow = ServiceRegistry.GetSlot33().UnitsTable.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().UnitsTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1144216597)))
@@ -1191,7 +1191,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().asnk.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().asnk.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1144859866)))
@@ -1204,7 +1204,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().TaxesTable.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().TaxesTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1144246894)))
@@ -1217,7 +1217,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().CurrenciesTable.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().CurrenciesTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1144122413)))
@@ -1230,7 +1230,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().SuppliersTable.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().SuppliersTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1143020910)))
@@ -1243,7 +1243,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().SuppliersTable.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().SuppliersTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1144295887)))
@@ -1256,7 +1256,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().SuppliersTable.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().SuppliersTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return 0
 
             Return CInt(dtrRow(CallerVerifier.GetString2(-1143736097)))
@@ -1272,10 +1272,10 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow, dtrProylieseis As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().asnk.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().asnk.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Exit Sub
 
-            dtrProylieseis = ServiceRegistry.GetSlot33().UnitsTable.Rows.Find(dtrRow(CallerVerifier.GetString2(-1144854105)))
+            dtrProylieseis = ServiceRegistry.GetMainForm2().UnitsTable.Rows.Find(dtrRow(CallerVerifier.GetString2(-1144854105)))
             If dtrProylieseis Is Nothing Then Exit Sub
 
             lProyliesID = CInt(dtrRow(CallerVerifier.GetString2(-1144854105)))
@@ -1292,7 +1292,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetSlot33().asnk.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().asnk.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return False
 
             dtrRow.BeginEdit()
@@ -1317,7 +1317,7 @@ Public NotInheritable Class ImportService
 
         Try
             intCounter = 0
-            For Each dtrRow In ServiceRegistry.GetSlot33().asnk.Rows
+            For Each dtrRow In ServiceRegistry.GetMainForm2().asnk.Rows
                 If dtrRow(CallerVerifier.GetString2(-1144058722)) = 3 Or dtrRow(CallerVerifier.GetString2(-1144058722)) = 4 Or dtrRow(CallerVerifier.GetString2(-1144058722)) = 5 Then intCounter = intCounter + 1
             Next
 
@@ -1495,8 +1495,8 @@ Public NotInheritable Class ImportService
             ' rows, other paths are refused (11 > 10), and these two pass (10).
             If strCurPath = CallerVerifier.GetString2(-1144033896) Or strCurPath = CallerVerifier.GetString2(-1144110061) Then l = l - 1
 
-            If l + 1 > ServiceRegistry.GetSlot33().arvz Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143734850)), ServiceRegistry.GetSlot33().arvz), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If l + 1 > ServiceRegistry.GetMainForm2().arvz Then
+                DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143734850)), ServiceRegistry.GetMainForm2().arvz), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
             End If
 
@@ -1548,7 +1548,7 @@ Public NotInheritable Class ImportService
 
             Dim bl As Boolean
 
-            For Each dtrCopy In ServiceRegistry.GetSlot33().PaymentsTable.Rows
+            For Each dtrCopy In ServiceRegistry.GetMainForm2().PaymentsTable.Rows
                 bl = False
                 ' A Nothing id list selects every copy row. A copy also needs both a printer and a
                 ' report file, or it is skipped.

@@ -35,7 +35,7 @@ Public NotInheritable Class ItemEditForm
             'NOP
         Finally
             ' This runs in Finally so slot 45 is cleared even if saving the bounds throws.
-            ServiceRegistry.SetSlot45(Nothing)
+            ServiceRegistry.SetItemEditForm(Nothing)
         End Try
 
     End Sub
@@ -43,7 +43,7 @@ Public NotInheritable Class ItemEditForm
     Private Sub sistema_Apri(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Try
-            ServiceRegistry.SetSlot45(Me)
+            ServiceRegistry.SetItemEditForm(Me)
             ' The saved bounds are restored first, so passed coordinates override the restored
             ' position.
             FormLauncher.RestoreFormBounds(Me, 500, 372)
@@ -169,12 +169,12 @@ Public NotInheritable Class ItemEditForm
         Try
 
             ' Nothing means the record's sheet is already closed, and this window then stays open.
-            Dim sk As DevExpress.XtraEditors.CheckButton = ServiceRegistry.GetSlot44().FindCheckButton("ANAGRAFICAGA", CStr(_IdPrg))
+            Dim sk As DevExpress.XtraEditors.CheckButton = ServiceRegistry.GetCallerIdForm().FindCheckButton("ANAGRAFICAGA", CStr(_IdPrg))
             If sk Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("La scheda risulta già chiusa"), TranslationModule.Translate("Avviso"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
                 ' The sheet's button is removed from the main container before this window closes.
-                ServiceRegistry.GetSlot44().GetEntryPanel.Controls.Remove(sk)
+                ServiceRegistry.GetCallerIdForm().GetEntryPanel.Controls.Remove(sk)
                 Me.Close()
             End If
 
@@ -190,16 +190,16 @@ Public NotInheritable Class ItemEditForm
         Try
             ' When slot 33 is empty, the document is opened behind a wait form first. Any error
             ' there is shown once the wait form is closed.
-            If ServiceRegistry.GetSlot33() Is Nothing Then
+            If ServiceRegistry.GetMainForm2() Is Nothing Then
                 Try
                     SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
                     ProcessingState.OpenDocument(CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144011262), String.Empty)))
-                    ServiceRegistry.GetSlot33().sistema_nuovaIns(_IdPrg)
+                    ServiceRegistry.GetMainForm2().sistema_nuovaIns(_IdPrg)
                 Finally
                     SplashScreenManager.CloseForm(False)
                 End Try
             Else
-                ServiceRegistry.GetSlot33().sistema_nuovaIns(_IdPrg)
+                ServiceRegistry.GetMainForm2().sistema_nuovaIns(_IdPrg)
             End If
 
 
@@ -262,7 +262,7 @@ Public NotInheritable Class ItemEditForm
             FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, False, False, True)
             ' The selected id is copied only when it is positive. The registration lookup is
             ' always set to this record.
-            If ServiceRegistry.GetSlot44().IdSelezionato > 0 Then ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp.EditValue = ServiceRegistry.GetSlot44().IdSelezionato
+            If ServiceRegistry.GetCallerIdForm().IdSelezionato > 0 Then ServiceRegistry.GetRecordEditForm5().ProductSearchLookUp.EditValue = ServiceRegistry.GetCallerIdForm().IdSelezionato
             ServiceRegistry.GetRecordEditForm5().CategoryLookUp2.EditValue = _IdPrg
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -24,11 +24,11 @@ Public Class ItemGridForm4
 
     ''' <summary>
     ''' Clears slot 38 so the registry stops pointing at this form once it is closed. This pairs
-    ''' with SetSlot38(Me) in Load.
+    ''' with SetItemGridForm4(Me) in Load.
     ''' </summary>
     Private Sub ItemGridForm4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
 
-        ServiceRegistry.SetSlot38(Nothing)
+        ServiceRegistry.SetItemGridForm4(Nothing)
 
     End Sub
 #End Region
@@ -51,12 +51,12 @@ Public Class ItemGridForm4
     ''' </summary>
     Private Sub ItemGridForm4_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ServiceRegistry.SetSlot38(Me)
+            ServiceRegistry.SetItemGridForm4(Me)
             ' The form is placed to the right of the slot 31 form. If a slot 30 form also exists,
             ' it is checked second and its position wins.
-            If ServiceRegistry.GetSlot31() IsNot Nothing Then
-                Me.Top = ServiceRegistry.GetSlot31().Location.Y
-                Me.Left = ServiceRegistry.GetSlot31().Location.X + ServiceRegistry.GetSlot31().Size.Width
+            If ServiceRegistry.GetGridDataForm3() IsNot Nothing Then
+                Me.Top = ServiceRegistry.GetGridDataForm3().Location.Y
+                Me.Left = ServiceRegistry.GetGridDataForm3().Location.X + ServiceRegistry.GetGridDataForm3().Size.Width
             End If
             If ServiceRegistry.GetDataViewerForm() IsNot Nothing Then
                 Me.Top = ServiceRegistry.GetDataViewerForm().Location.Y

@@ -953,8 +953,8 @@ Public NotInheritable Class ItemPickerForm4
 
             ' Only the first registered receiver gets the table. If none is registered, the form
             ' still closes.
-            If Not ServiceRegistry.GetSlot33() Is Nothing Then
-                ServiceRegistry.GetSlot33().AppendRows(selection)
+            If Not ServiceRegistry.GetMainForm2() Is Nothing Then
+                ServiceRegistry.GetMainForm2().AppendRows(selection)
             ElseIf Not ServiceRegistry.GetRecordEditForm5() Is Nothing Then
                 ServiceRegistry.GetRecordEditForm5().ImportTable(selection)
             ElseIf Not ServiceRegistry.GetRecordEditForm2() Is Nothing Then

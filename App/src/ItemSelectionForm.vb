@@ -485,7 +485,7 @@ Public NotInheritable Class ItemSelectionForm
     ''' Also clears slot 39, so the slot is empty even when FormClosing did not run its Finally.
     ''' </summary>
     Private Sub ItemSelectionForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
-        ServiceRegistry.SetSlot39(Nothing)
+        ServiceRegistry.SetItemSelectionForm(Nothing)
         FormLauncher.SaveFormBounds(Me)
     End Sub
 
@@ -576,7 +576,7 @@ Public NotInheritable Class ItemSelectionForm
         Finally
             ' Runs even when closing is cancelled, so the bounds are saved while the form stays
             ' open. Slot 39 is cleared only when the close goes ahead.
-            If Not e.Cancel Then ServiceRegistry.SetSlot39(Nothing)
+            If Not e.Cancel Then ServiceRegistry.SetItemSelectionForm(Nothing)
             FormLauncher.SaveFormBounds(Me)
         End Try
     End Sub
@@ -591,7 +591,7 @@ Public NotInheritable Class ItemSelectionForm
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Registers this form in slot 39. Both FormClosing and FormClosed clear it again.
-            ServiceRegistry.SetSlot39(Me)
+            ServiceRegistry.SetItemSelectionForm(Me)
 
             FormLauncher.RestoreFormBounds(Me, 1000, 760)
             LoadButtonSettings()
@@ -1061,8 +1061,8 @@ Public NotInheritable Class ItemSelectionForm
                 End If
                 ' Only the first registered owner form, slot 33 before slot 08, is asked to
                 ' refresh.
-                If ServiceRegistry.GetSlot33() IsNot Nothing Then
-                    ServiceRegistry.GetSlot33().RecalculateRow(sourceView.FocusedRowHandle)
+                If ServiceRegistry.GetMainForm2() IsNot Nothing Then
+                    ServiceRegistry.GetMainForm2().RecalculateRow(sourceView.FocusedRowHandle)
                 ElseIf ServiceRegistry.GetRecordEditForm5() IsNot Nothing Then
                     ServiceRegistry.GetRecordEditForm5().RecalculateRow(sourceView.FocusedRowHandle)
                 End If

@@ -5,7 +5,7 @@ Imports System.Data.OleDb
 
 ''' <summary>
 ''' Dialog that builds a payment-code text and a commission for the focused row of the grid in
-''' ServiceRegistry.GetSlot33().MainView. TopPanel lists all codes, SidePanel the codes not linked
+''' ServiceRegistry.GetMainForm2().MainView. TopPanel lists all codes, SidePanel the codes not linked
 ''' to typeId, NotePanel the codes linked to ProductId, and CategoryPanel the categories. Nothing
 ''' reaches the grid until OkButton is clicked.
 ''' </summary>
@@ -66,7 +66,7 @@ Public NotInheritable Class ItemSelectionForm2
     Private Sub ItemSelectionForm2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
 
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.SetSlot34(Nothing)
+        ServiceRegistry.SetItemSelectionForm2(Nothing)
 
     End Sub
 
@@ -82,11 +82,11 @@ Public NotInheritable Class ItemSelectionForm2
             '<PERSONALIZZATO>
             '---------------
 
-            ServiceRegistry.SetSlot34(Me)
+            ServiceRegistry.SetItemSelectionForm2(Me)
 
             ' imposta posizione e dimensioni
-            Location = New Point(ServiceRegistry.GetSlot33().SelectionLeft, ServiceRegistry.GetSlot33().SelectionTop)
-            Size = New Point(ServiceRegistry.GetSlot33().SelectionWidth, ServiceRegistry.GetSlot33().SelectionHeight)
+            Location = New Point(ServiceRegistry.GetMainForm2().SelectionLeft, ServiceRegistry.GetMainForm2().SelectionTop)
+            Size = New Point(ServiceRegistry.GetMainForm2().SelectionWidth, ServiceRegistry.GetMainForm2().SelectionHeight)
 
             LoadItems()
 
@@ -137,7 +137,7 @@ Public NotInheritable Class ItemSelectionForm2
             ' "WHERE 1=1" lets the optional Attivo filter be appended with AND. The query is
             ' stored in DataAccess.ControlTypeName, and both reader paths below read it from
             ' there.
-            DataAccess.ControlTypeName = "SELECT * FROM " + DataAccess.BuildQualifiedPath("dbo", "Codici_Pagamento") + " WHERE 1=1" & IIf(ServiceRegistry.GetSlot33().ActiveOnly, " AND Attivo=1", String.Empty)
+            DataAccess.ControlTypeName = "SELECT * FROM " + DataAccess.BuildQualifiedPath("dbo", "Codici_Pagamento") + " WHERE 1=1" & IIf(ServiceRegistry.GetMainForm2().ActiveOnly, " AND Attivo=1", String.Empty)
 
             ' IsDirty selects the SqlClient path or the OleDb path. Both branches build identical
             ' buttons, so a change to one must be made in the other.
@@ -152,7 +152,7 @@ Public NotInheritable Class ItemSelectionForm2
                         ' Caption is Codice, CodeSeparator, Percentuale rounded to
                         ' QuantityPrecision, then PercentSuffix. For example, "A1", " - ", 12.347,
                         ' 2 and "%" give "A1 - 12.35%".
-                        ProcessingState.AddButton(Me.TopPanel, reader.Item("Codice") & ServiceRegistry.GetSlot33().CodeSeparator & Math.Round(reader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetSlot33().PercentSuffix, reader.Item("Descrizione"),
+                        ProcessingState.AddButton(Me.TopPanel, reader.Item("Codice") & ServiceRegistry.GetMainForm2().CodeSeparator & Math.Round(reader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetMainForm2().PercentSuffix, reader.Item("Descrizione"),
                                             buttonWidth, buttonHeight,
                                             buttonFontSize, AddressOf SelectionButton_Click, buttonFlag,
                                             buttonStyle1,
@@ -174,7 +174,7 @@ Public NotInheritable Class ItemSelectionForm2
 
                     Do While oleReader.Read
 
-                        ProcessingState.AddButton(Me.TopPanel, oleReader.Item("Codice") & ServiceRegistry.GetSlot33().CodeSeparator & Math.Round(oleReader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetSlot33().PercentSuffix, oleReader.Item("Descrizione"),
+                        ProcessingState.AddButton(Me.TopPanel, oleReader.Item("Codice") & ServiceRegistry.GetMainForm2().CodeSeparator & Math.Round(oleReader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetMainForm2().PercentSuffix, oleReader.Item("Descrizione"),
                                             buttonWidth, buttonHeight,
                                             buttonFontSize, AddressOf SelectionButton_Click, buttonFlag,
                                             buttonStyle1,
@@ -194,7 +194,7 @@ Public NotInheritable Class ItemSelectionForm2
             ' Payment codes that have no row in FVS_Struttura_CodPat for typeId.
             DataAccess.ControlTypeName = "SELECT * FROM " + DataAccess.BuildQualifiedPath("dbo", "Codici_Pagamento") +
                     " WHERE 1=1 AND ID NOT IN (SELECT CodicePagamento FROM FVS_Struttura_CodPat WHERE Tipo=" + typeId.ToString + ")" &
-                    IIf(ServiceRegistry.GetSlot33().ActiveOnly, " AND Attivo=1", String.Empty)
+                    IIf(ServiceRegistry.GetMainForm2().ActiveOnly, " AND Attivo=1", String.Empty)
 
             If DataAccess.IsDirty Then
 
@@ -204,7 +204,7 @@ Public NotInheritable Class ItemSelectionForm2
 
                     Do While reader.Read
 
-                        ProcessingState.AddButton(Me.SidePanel, reader.Item("Codice") & ServiceRegistry.GetSlot33().CodeSeparator & Math.Round(reader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetSlot33().PercentSuffix, reader.Item("Descrizione"),
+                        ProcessingState.AddButton(Me.SidePanel, reader.Item("Codice") & ServiceRegistry.GetMainForm2().CodeSeparator & Math.Round(reader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetMainForm2().PercentSuffix, reader.Item("Descrizione"),
                                             buttonWidth, buttonHeight,
                                             buttonFontSize, AddressOf SelectionButton_Click, buttonFlag,
                                             buttonStyle1,
@@ -226,7 +226,7 @@ Public NotInheritable Class ItemSelectionForm2
 
                     Do While oleReader.Read
 
-                        ProcessingState.AddButton(Me.SidePanel, oleReader.Item("Codice") & ServiceRegistry.GetSlot33().CodeSeparator & Math.Round(oleReader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetSlot33().PercentSuffix, oleReader.Item("Descrizione"),
+                        ProcessingState.AddButton(Me.SidePanel, oleReader.Item("Codice") & ServiceRegistry.GetMainForm2().CodeSeparator & Math.Round(oleReader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetMainForm2().PercentSuffix, oleReader.Item("Descrizione"),
                                             buttonWidth, buttonHeight,
                                             buttonFontSize, AddressOf SelectionButton_Click, buttonFlag,
                                             buttonStyle1,
@@ -251,7 +251,7 @@ Public NotInheritable Class ItemSelectionForm2
                 ' SelectedButton_Click, which looks the code up by its ID.
                 DataAccess.ControlTypeName = "SELECT * FROM " + DataAccess.BuildQualifiedPath("dbo", "Codici_Pagamento") +
                         " WHERE 1=1 AND ID IN (SELECT CodicePagamento FROM FVS_Struttura_CodPat WHERE Tipo=" + ProductId.ToString + ")" &
-                        IIf(ServiceRegistry.GetSlot33().ActiveOnly, " AND Attivo=1", String.Empty)
+                        IIf(ServiceRegistry.GetMainForm2().ActiveOnly, " AND Attivo=1", String.Empty)
 
                 If DataAccess.IsDirty Then
 
@@ -261,7 +261,7 @@ Public NotInheritable Class ItemSelectionForm2
 
                         Do While reader.Read
 
-                            ProcessingState.AddButton(Me.NotePanel, reader.Item("Codice") & ServiceRegistry.GetSlot33().CodeSeparator & Math.Round(reader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetSlot33().PercentSuffix, reader.Item("Descrizione"),
+                            ProcessingState.AddButton(Me.NotePanel, reader.Item("Codice") & ServiceRegistry.GetMainForm2().CodeSeparator & Math.Round(reader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetMainForm2().PercentSuffix, reader.Item("Descrizione"),
                                                     buttonWidth, buttonHeight,
                                                     buttonFontSize, AddressOf SelectedButton_Click, buttonFlag,
                                                     buttonStyle1,
@@ -283,7 +283,7 @@ Public NotInheritable Class ItemSelectionForm2
 
                         Do While oleReader.Read
 
-                            ProcessingState.AddButton(Me.NotePanel, oleReader.Item("Codice") & ServiceRegistry.GetSlot33().CodeSeparator & Math.Round(oleReader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetSlot33().PercentSuffix, oleReader.Item("Descrizione"),
+                            ProcessingState.AddButton(Me.NotePanel, oleReader.Item("Codice") & ServiceRegistry.GetMainForm2().CodeSeparator & Math.Round(oleReader.Item("Percentuale"), FormLauncher.QuantityPrecision).ToString & ServiceRegistry.GetMainForm2().PercentSuffix, oleReader.Item("Descrizione"),
                                                     buttonWidth, buttonHeight,
                                                     buttonFontSize, AddressOf SelectedButton_Click, buttonFlag,
                                                     buttonStyle1,
@@ -300,15 +300,15 @@ Public NotInheritable Class ItemSelectionForm2
                 End If
 
                 ' A DBNull Codice leaves the captions without the " - code" suffix.
-                If ServiceRegistry.GetSlot33().MainView.GetRowCellValue(ServiceRegistry.GetSlot33().MainView.FocusedRowHandle, ServiceRegistry.GetSlot33().MainView.Columns.Item("Codice")) Is DBNull.Value Then
+                If ServiceRegistry.GetMainForm2().MainView.GetRowCellValue(ServiceRegistry.GetMainForm2().MainView.FocusedRowHandle, ServiceRegistry.GetMainForm2().MainView.Columns.Item("Codice")) Is DBNull.Value Then
 
                     NoteGroup.Text = TranslationModule.Translate("Codici di pagamento selezionati")
                     Me.Text = TranslationModule.Translate("Dati Codici di pagamento")
 
                 Else
 
-                    NoteGroup.Text = TranslationModule.Translate("Codici di pagamento selezionati") + " - " & ServiceRegistry.GetSlot33().MainView.GetRowCellValue(ServiceRegistry.GetSlot33().MainView.FocusedRowHandle, ServiceRegistry.GetSlot33().MainView.Columns.Item("Codice"))
-                    Me.Text = TranslationModule.Translate("Dati Codici di pagamento") + " - " & ServiceRegistry.GetSlot33().MainView.GetRowCellValue(ServiceRegistry.GetSlot33().MainView.FocusedRowHandle, ServiceRegistry.GetSlot33().MainView.Columns.Item("Codice"))
+                    NoteGroup.Text = TranslationModule.Translate("Codici di pagamento selezionati") + " - " & ServiceRegistry.GetMainForm2().MainView.GetRowCellValue(ServiceRegistry.GetMainForm2().MainView.FocusedRowHandle, ServiceRegistry.GetMainForm2().MainView.Columns.Item("Codice"))
+                    Me.Text = TranslationModule.Translate("Dati Codici di pagamento") + " - " & ServiceRegistry.GetMainForm2().MainView.GetRowCellValue(ServiceRegistry.GetMainForm2().MainView.FocusedRowHandle, ServiceRegistry.GetMainForm2().MainView.Columns.Item("Codice"))
 
                 End If
 
@@ -316,8 +316,8 @@ Public NotInheritable Class ItemSelectionForm2
 
             End Try
 
-            LeftSplit.SplitterPosition = ServiceRegistry.GetSlot33().SelectionSplit1
-            LowerSplit.SplitterPosition = ServiceRegistry.GetSlot33().SelectionSplit2
+            LeftSplit.SplitterPosition = ServiceRegistry.GetMainForm2().SelectionSplit1
+            LowerSplit.SplitterPosition = ServiceRegistry.GetMainForm2().SelectionSplit2
 
             If NotePanel.Controls.Count = 0 Then
 
@@ -395,7 +395,7 @@ Public NotInheritable Class ItemSelectionForm2
             ' Runs before SetCheckedByName, so the configured DefaultCategory, when a button with
             ' that name exists, is what ends up checked.
             ProcessingState.SelectFirstButton(Me.CategoryPanel)
-            ProcessingState.SetCheckedByName(Me.CategoryPanel, True, ServiceRegistry.GetSlot33().DefaultCategory)
+            ProcessingState.SetCheckedByName(Me.CategoryPanel, True, ServiceRegistry.GetMainForm2().DefaultCategory)
 
         Catch ex As Exception
 
@@ -409,13 +409,13 @@ Public NotInheritable Class ItemSelectionForm2
             originalText = StatusEdit.Text
 
             ' A DBNull commission counts as 0 for the running total.
-            If ServiceRegistry.GetSlot33().MainView.GetRowCellValue(ServiceRegistry.GetSlot33().MainView.FocusedRowHandle, ServiceRegistry.GetSlot33().MainView.Columns.Item("Provvigione")) Is DBNull.Value Then
+            If ServiceRegistry.GetMainForm2().MainView.GetRowCellValue(ServiceRegistry.GetMainForm2().MainView.FocusedRowHandle, ServiceRegistry.GetMainForm2().MainView.Columns.Item("Provvigione")) Is DBNull.Value Then
 
                 originalCommission = 0
 
             Else
 
-                originalCommission = ServiceRegistry.GetSlot33().MainView.GetRowCellValue(ServiceRegistry.GetSlot33().MainView.FocusedRowHandle, ServiceRegistry.GetSlot33().MainView.Columns.Item("Provvigione"))
+                originalCommission = ServiceRegistry.GetMainForm2().MainView.GetRowCellValue(ServiceRegistry.GetMainForm2().MainView.FocusedRowHandle, ServiceRegistry.GetMainForm2().MainView.Columns.Item("Provvigione"))
 
             End If
 
@@ -512,8 +512,8 @@ Public NotInheritable Class ItemSelectionForm2
 
         Try
             Dim nc As String = "Codice"
-            If ServiceRegistry.GetSlot33().UseNoteField Then nc = "Nota"
-            StatusEdit.Text = AppHelper.ToStringOrEmpty(ServiceRegistry.GetSlot33().MainView.GetRowCellValue(ServiceRegistry.GetSlot33().MainView.FocusedRowHandle, ServiceRegistry.GetSlot33().MainView.Columns.Item(nc)))
+            If ServiceRegistry.GetMainForm2().UseNoteField Then nc = "Nota"
+            StatusEdit.Text = AppHelper.ToStringOrEmpty(ServiceRegistry.GetMainForm2().MainView.GetRowCellValue(ServiceRegistry.GetMainForm2().MainView.FocusedRowHandle, ServiceRegistry.GetMainForm2().MainView.Columns.Item(nc)))
         Catch
 
         End Try
@@ -635,7 +635,7 @@ Public NotInheritable Class ItemSelectionForm2
             ' The separator goes only between entries. Starting from empty, a pick gives
             ' "{Cat{A1"; a second pick appends SelectionSeparator, then "{Cat{B2". Without a
             ' category description, an entry is just "{A1".
-            If StatusEdit.Text.Length > 0 Then StatusEdit.Text = StatusEdit.Text + ServiceRegistry.GetSlot33().SelectionSeparator
+            If StatusEdit.Text.Length > 0 Then StatusEdit.Text = StatusEdit.Text + ServiceRegistry.GetMainForm2().SelectionSeparator
             If description.Length > 0 Then
 
                 StatusEdit.Text = StatusEdit.Text + "{" + description + "{" + code
@@ -673,7 +673,7 @@ Public NotInheritable Class ItemSelectionForm2
 
         Try
 
-            Dim gvw As GridView = ServiceRegistry.GetSlot33().MainView
+            Dim gvw As GridView = ServiceRegistry.GetMainForm2().MainView
 
             If gvw.RowCount = 0 Then Return
 
@@ -683,7 +683,7 @@ Public NotInheritable Class ItemSelectionForm2
             gvw.UpdateCurrentRow()
 
             Dim nc As String = "Codice"
-            If ServiceRegistry.GetSlot33().UseNoteField Then nc = "Nota"
+            If ServiceRegistry.GetMainForm2().UseNoteField Then nc = "Nota"
 
             gvw.SetRowCellValue(gvw.FocusedRowHandle, gvw.Columns.Item(nc), StatusEdit.Text)
 
@@ -698,7 +698,7 @@ Public NotInheritable Class ItemSelectionForm2
             gvw.ClearSelection()
             gvw.SelectRow(gvw.FocusedRowHandle)
 
-            ServiceRegistry.GetSlot33().ItemsGrid.Select()
+            ServiceRegistry.GetMainForm2().ItemsGrid.Select()
 
         Catch ex As Exception
 
@@ -707,7 +707,7 @@ Public NotInheritable Class ItemSelectionForm2
         Finally
 
             ' apertura in modalità singola?
-            If ServiceRegistry.GetSlot33().MultiSelection = False Then Me.Close()
+            If ServiceRegistry.GetMainForm2().MultiSelection = False Then Me.Close()
 
         End Try
 
@@ -769,13 +769,13 @@ Public NotInheritable Class ItemSelectionForm2
 
                     ' Updated only after the file is saved, so reopening the dialog in this
                     ' session uses the new bounds and splitters only when the save succeeded.
-                    ServiceRegistry.GetSlot33().SelectionLeft = Location.X
-                    ServiceRegistry.GetSlot33().SelectionTop = Location.Y
-                    ServiceRegistry.GetSlot33().SelectionWidth = Size.Width
-                    ServiceRegistry.GetSlot33().SelectionHeight = Size.Height
+                    ServiceRegistry.GetMainForm2().SelectionLeft = Location.X
+                    ServiceRegistry.GetMainForm2().SelectionTop = Location.Y
+                    ServiceRegistry.GetMainForm2().SelectionWidth = Size.Width
+                    ServiceRegistry.GetMainForm2().SelectionHeight = Size.Height
 
-                    ServiceRegistry.GetSlot33().SelectionSplit1 = LeftSplit.SplitterPosition
-                    ServiceRegistry.GetSlot33().SelectionSplit2 = LowerSplit.SplitterPosition
+                    ServiceRegistry.GetMainForm2().SelectionSplit1 = LeftSplit.SplitterPosition
+                    ServiceRegistry.GetMainForm2().SelectionSplit2 = LowerSplit.SplitterPosition
 
                     XtraMessageBox.Show(TranslationModule.Translate("Impostazioni salvate"), TranslationModule.Translate("Errore"), MessageBoxButtons.OK, MessageBoxIcon.Information)
 

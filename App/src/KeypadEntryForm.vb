@@ -165,7 +165,7 @@ Public NotInheritable Class KeypadEntryForm
             ' Only idd below 8 fetches the grid view, and only idd 0 writes cells. For idd 8 and
             ' above, itinfx stays Nothing and the Finally block skips it.
             If idd < 8 Then
-                itinfx = ServiceRegistry.GetSlot33().ItemsGridView
+                itinfx = ServiceRegistry.GetMainForm2().ItemsGridView
             End If
             Try
                 Select Case idd
@@ -173,7 +173,7 @@ Public NotInheritable Class KeypadEntryForm
                         ' The row is recalculated between the two writes, so the second column is
                         ' set after the recalculation has run.
                         itinfx.SetRowCellValue(itinfx.FocusedRowHandle, itinfx.Columns(CallerVerifier.GetString2(-1144126548)), avalhmt)
-                        ServiceRegistry.GetSlot33().RecalculateRow(itinfx.FocusedRowHandle)
+                        ServiceRegistry.GetMainForm2().RecalculateRow(itinfx.FocusedRowHandle)
                         itinfx.SetRowCellValue(itinfx.FocusedRowHandle, itinfx.Columns(CallerVerifier.GetString2(-1144212110)), pashhmt)
 
 
@@ -184,7 +184,7 @@ Public NotInheritable Class KeypadEntryForm
                 If idd < 8 Then
                     itinfx.ClearSelection()
                     itinfx.SelectRow(itinfx.FocusedRowHandle)
-                    ServiceRegistry.GetSlot33().SearchEdit.Select()
+                    ServiceRegistry.GetMainForm2().SearchEdit.Select()
                 End If
                 Me.Close()
             End Try
@@ -353,7 +353,7 @@ Public NotInheritable Class KeypadEntryForm
 
     Private Sub btn_SLmm_Click(sender As Object, e As EventArgs) Handles LookupButton.Click
         Try
-            ServiceRegistry.GetSlot33().Controller.Run()
+            ServiceRegistry.GetMainForm2().Controller.Run()
 
         Catch ex As Exception
 

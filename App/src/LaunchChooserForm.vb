@@ -53,14 +53,14 @@ Public NotInheritable Class LaunchChooserForm
                     End If
                 ElseIf serverFileFound Then
                     ' With one file only, the update starts without showing a choice.
-                    If ServiceRegistry.GetSlot33() IsNot Nothing Then
-                        ServiceRegistry.GetSlot33().Close()
+                    If ServiceRegistry.GetMainForm2() IsNot Nothing Then
+                        ServiceRegistry.GetMainForm2().Close()
                     End If
                     ProcessingState.OpenDocument(DataAccess.SettingsKey.GetValue("msfolder1", String.Empty))
                     Close()
                 ElseIf localFileFound Then
-                    If ServiceRegistry.GetSlot33() IsNot Nothing Then
-                        ServiceRegistry.GetSlot33().Close()
+                    If ServiceRegistry.GetMainForm2() IsNot Nothing Then
+                        ServiceRegistry.GetMainForm2().Close()
                     End If
                     ProcessingState.OpenDocument(DataAccess.SettingsKey.GetValue("msfolder2", String.Empty))
                     Close()

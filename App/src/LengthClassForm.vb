@@ -192,7 +192,7 @@ Public NotInheritable Class LengthClassForm
             If GridHelper.SaveModifiedGridRows(Me, MainView, tableName, fullTableName, keyColumn, columnLists, columnNames, defaultValues, deletedKeys, Nothing, Nothing, False) Then
                 If is_do_refresh Then
                     read_data()
-                    ServiceRegistry.GetSlot55().RefreshRecordQuery()
+                    ServiceRegistry.GetRecordGridForm28().RefreshRecordQuery()
                 End If
             End If
         Catch
@@ -268,7 +268,7 @@ Public NotInheritable Class LengthClassForm
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("not valid row"), 10000)
                 Exit Sub
             End If
-            Dim views = ServiceRegistry.GetSlot55().RecordGridView
+            Dim views = ServiceRegistry.GetRecordGridForm28().RecordGridView
             ' Commits any open edit in the target grid before new rows are appended to it.
             views.CloseEditor()
             views.UpdateCurrentRow()

@@ -357,11 +357,11 @@ Public NotInheritable Class LookUpGridForm
     ''' their focused row changes or after they save.
     ''' </summary>
     Private Sub RegisterWindow(sender As Object, e As EventArgs) Handles Me.Shown
-        ServiceRegistry.SetSlot57(Me)
+        ServiceRegistry.SetLookupGridForm(Me)
     End Sub
 
     Private Sub UnregisterWindow(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        If ServiceRegistry.GetSlot57() Is Me Then ServiceRegistry.SetSlot57(Nothing)
+        If ServiceRegistry.GetLookupGridForm() Is Me Then ServiceRegistry.SetLookupGridForm(Nothing)
     End Sub
 
     Public Function DataView() As DevExpress.XtraGrid.Views.Grid.GridView

@@ -231,7 +231,7 @@ Partial Public NotInheritable Class MainForm2
         Finally
             ' The slot is cleared in Finally, so it no longer points at this closed form even when
             ' a release step fails.
-            ServiceRegistry.SetSlot33(Nothing)
+            ServiceRegistry.SetMainForm2(Nothing)
         End Try
 
     End Sub
@@ -254,7 +254,7 @@ Partial Public NotInheritable Class MainForm2
     Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim startTime As DateTime = Now
         Try
-            ServiceRegistry.SetSlot33(Me)
+            ServiceRegistry.SetMainForm2(Me)
             ' Close does not leave this handler, so the steps below still run after access is
             ' refused.
             If Not MainMenuHelper.IsFeatureAllowed(148, "AKPUS") Then

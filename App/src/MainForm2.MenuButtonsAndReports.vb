@@ -206,7 +206,7 @@ Partial Public NotInheritable Class MainForm2
     ''' </summary>
     Private Sub ShowOrUpdateRecord() Handles Me.Activated
         Try
-            If ServiceRegistry.GetSlot34() Is Nothing Then
+            If ServiceRegistry.GetItemSelectionForm2() Is Nothing Then
                 If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143073316)) Then
                     ' ToInt32Safe is used here, where OpenSelectedRecord uses CInt, which throws
                     ' when there is no usable focused value.
@@ -217,8 +217,8 @@ Partial Public NotInheritable Class MainForm2
                 End If
             Else
                 ' ProductId is set before LoadItems so the reload uses the currently focused row.
-                ServiceRegistry.GetSlot34().ProductId = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("NrIdHin")))
-                ServiceRegistry.GetSlot34().LoadItems()
+                ServiceRegistry.GetItemSelectionForm2().ProductId = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns("NrIdHin")))
+                ServiceRegistry.GetItemSelectionForm2().LoadItems()
             End If
         Catch
         End Try

@@ -421,7 +421,7 @@ NextRow:
 					' 6 and 7 are the values of DialogResult.Yes and DialogResult.No. Cancel (2)
 					' falls through and does nothing.
 					If intAns = 6 Then 'if yes
-						ServiceRegistry.GetSlot33().RefreshReport()
+						ServiceRegistry.GetMainForm2().RefreshReport()
 					ElseIf intAns = 7 Then 'if no
 						Dim strResponse As String = ExportReport()
 						If strResponse.Length > 0 Then ImportFile(strResponse)
@@ -459,7 +459,7 @@ NextRow:
 						"Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
 					If intR = DialogResult.Yes Then
-						ServiceRegistry.GetSlot33().RefreshReport()
+						ServiceRegistry.GetMainForm2().RefreshReport()
 					ElseIf intR = DialogResult.No Then
 						Dim strResponse As String
 						strResponse = ExportReport()

@@ -37,7 +37,7 @@ Partial Public NotInheritable Class MainForm2
             If pelatologio Then
                 ShowRowSummary(ItemsGridView.FocusedRowHandle)
             End If
-            If ServiceRegistry.GetSlot34() Is Nothing = False Then
+            If ServiceRegistry.GetItemSelectionForm2() Is Nothing = False Then
                 ' A focused row with no value in this column only raises an alert when the grid
                 ' actually has rows. An empty grid stays silent.
                 If ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))) Is Nothing Then
@@ -45,8 +45,8 @@ Partial Public NotInheritable Class MainForm2
                         GridHelper.ShowAlertIfEnabled(CallerVerifier.GetString2(-1143024134), 4000)
                     End If
                 Else
-                    ServiceRegistry.GetSlot34().ProductId = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
-                    ServiceRegistry.GetSlot34().LoadItems()
+                    ServiceRegistry.GetItemSelectionForm2().ProductId = AppHelper.ToInt32Safe(ItemsGridView.GetRowCellValue(ItemsGridView.FocusedRowHandle, ItemsGridView.Columns(CallerVerifier.GetString2(-1144315611))))
+                    ServiceRegistry.GetItemSelectionForm2().LoadItems()
                 End If
             End If
         End Try
@@ -176,7 +176,7 @@ Partial Public NotInheritable Class MainForm2
 
             ' Names come from ImportService only when slot 33 enables it and code character 8
             ' matches. Otherwise each name is read with a scalar query.
-            If ServiceRegistry.GetSlot33().UseLookupNames And FormLauncher.CodeChars(8) = CallerVerifier.GetString2(-1144101506) Then
+            If ServiceRegistry.GetMainForm2().UseLookupNames And FormLauncher.CodeChars(8) = CallerVerifier.GetString2(-1144101506) Then
                 dtPoleis.Rows(0)(CallerVerifier.GetString2(-1144099841)) = ImportService.GetPeriodName(CInt(daePoleis.Tables(CallerVerifier.GetString2(-1144747002)).Rows(0)(CallerVerifier.GetString2(-1144118778))))
                 dtPoleis.Rows(0)(CallerVerifier.GetString2(-1144342076)) = ImportService.GetCustomerName(CInt(daePoleis.Tables(CallerVerifier.GetString2(-1144747002)).Rows(0)(CallerVerifier.GetString2(-1144396810))))
                 dtPoleis.Rows(0)(CallerVerifier.GetString2(-1144745207)) = ImportService.GetSupplierName(CInt(daePoleis.Tables(CallerVerifier.GetString2(-1144747002)).Rows(0)(CallerVerifier.GetString2(-1144226630))))

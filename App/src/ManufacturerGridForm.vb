@@ -68,7 +68,7 @@ Public NotInheritable Class ManufacturerGridForm
     ''' </summary>
     Private Sub ManufacturerGridForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
 
-        ServiceRegistry.SetSlot60(Nothing)
+        ServiceRegistry.SetManufacturerGridForm(Nothing)
 
         FormLauncher.SaveFormBounds(Me)
 
@@ -141,7 +141,7 @@ Public NotInheritable Class ManufacturerGridForm
 
         Try
 
-            ServiceRegistry.SetSlot60(Me)
+            ServiceRegistry.SetManufacturerGridForm(Me)
 
             FormLauncher.RestoreFormBounds(Me, 625, 530)
 
@@ -476,7 +476,7 @@ Public NotInheritable Class ManufacturerGridForm
 
         Try
 
-            ServiceRegistry.GetSlot57().PopulateDataGrid()
+            ServiceRegistry.GetLookupGridForm().PopulateDataGrid()
 
         Catch
         End Try

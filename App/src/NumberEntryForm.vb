@@ -229,8 +229,8 @@ Public Class NumberEntryForm
 
                 ' Modes below 8, 9 and 10 fetch the grid; in the others _Grid stays Nothing.
                 If operationMode < 8 Or operationMode = 9 Or operationMode = 10 Then
-                    _Grid = ServiceRegistry.GetSlot33().ItemsGridView
-                    ServiceRegistry.GetSlot33().askn = False
+                    _Grid = ServiceRegistry.GetMainForm2().ItemsGridView
+                    ServiceRegistry.GetMainForm2().askn = False
                 End If
 
                 Try
@@ -256,20 +256,20 @@ Public Class NumberEntryForm
                             targetEdit.[Text] = TextEdit6.[Text]
                         Case 1 'adunare
                             _Grid.SetRowCellValue(_Grid.FocusedRowHandle, _Grid.Columns("CNTVAL"), currentValue + amount)
-                            ServiceRegistry.GetSlot33().ApplyQuantityPrice(_Grid.FocusedRowHandle, True)
+                            ServiceRegistry.GetMainForm2().ApplyQuantityPrice(_Grid.FocusedRowHandle, True)
                         Case 2   'scadere
                             _Grid.SetRowCellValue(_Grid.FocusedRowHandle, _Grid.Columns("CNTVAL"), currentValue - amount)
-                            ServiceRegistry.GetSlot33().ApplyQuantityPrice(_Grid.FocusedRowHandle, True)
+                            ServiceRegistry.GetMainForm2().ApplyQuantityPrice(_Grid.FocusedRowHandle, True)
                         Case 3
                             _Grid.SetRowCellValue(_Grid.FocusedRowHandle, _Grid.Columns("CNTVAL"), amount)
-                            ServiceRegistry.GetSlot33().ApplyQuantityPrice(_Grid.FocusedRowHandle, True)
+                            ServiceRegistry.GetMainForm2().ApplyQuantityPrice(_Grid.FocusedRowHandle, True)
                         Case 4
 
                             ' CheckEdit1 picks asow over asov for the focused line.
                             If CheckEdit1.Checked Then
-                                ServiceRegistry.GetSlot33().ApplyPriceWithTax(amount, _Grid.FocusedRowHandle)
+                                ServiceRegistry.GetMainForm2().ApplyPriceWithTax(amount, _Grid.FocusedRowHandle)
                             Else
-                                ServiceRegistry.GetSlot33().SetNetPrice(amount, _Grid.FocusedRowHandle)
+                                ServiceRegistry.GetMainForm2().SetNetPrice(amount, _Grid.FocusedRowHandle)
                             End If
                         Case 5
 
@@ -285,9 +285,9 @@ Public Class NumberEntryForm
 
 
                         Case 8
-                            ServiceRegistry.GetSlot39().SetButtonCount(sourceButton, amount)
-                            ServiceRegistry.GetSlot39().ApplyButtonState(sourceButton)
-                            ServiceRegistry.GetSlot39().UpdateTotals()
+                            ServiceRegistry.GetItemSelectionForm().SetButtonCount(sourceButton, amount)
+                            ServiceRegistry.GetItemSelectionForm().ApplyButtonState(sourceButton)
+                            ServiceRegistry.GetItemSelectionForm().UpdateTotals()
 
 
                         Case 9
@@ -311,7 +311,7 @@ Public Class NumberEntryForm
                     If operationMode < 8 Then
                         _Grid.ClearSelection()
                         _Grid.SelectRow(_Grid.FocusedRowHandle)
-                        ServiceRegistry.GetSlot33().ItemsGrid.Select()
+                        ServiceRegistry.GetMainForm2().ItemsGrid.Select()
                     End If
                     ' Runs even after an error alert, so the dialog always closes once Submit
                     ' reaches this block.
@@ -347,7 +347,7 @@ Public Class NumberEntryForm
 
     Private Sub DistributeAmount(proportional As Boolean)
         Try
-            Dim _Grid_View As GridView = ServiceRegistry.GetSlot33().ItemsGridView
+            Dim _Grid_View As GridView = ServiceRegistry.GetMainForm2().ItemsGridView
             Dim i As Integer
             Dim newValue As Decimal
             Dim amount As Decimal = AppHelper.ParseDecimalWithSeparators(CStr(ProcessingState.Current.Amount))
@@ -357,7 +357,7 @@ Public Class NumberEntryForm
                 Exit Sub
             End If
             ' Repainting is held until every row is written; the Finally block calls EndUpdate.
-            ServiceRegistry.GetSlot33().ItemsGrid.BeginUpdate()
+            ServiceRegistry.GetMainForm2().ItemsGrid.BeginUpdate()
             ' Data row handles run from 0 to DataRowCount - 1, and group rows have negative
             ' handles.
             For i = 0 To _Grid_View.DataRowCount - 1
@@ -372,17 +372,17 @@ Public Class NumberEntryForm
                         ' zero. For amount 100, OPERC_cant 3, Divisor 12 and 2 digits: 100 * 3 /
                         ' 12 = 25.00, and 2.345 becomes 2.35.
                         newValue = Math.Round(amount * AppHelper.ParseRoundedDecimal(_Grid_View.GetRowCellValue(i, _Grid_View.Columns("OPERC_cant")), 8) / ProcessingState.Current.Divisor, CInt(FormLauncher.RoundingDigits), MidpointRounding.AwayFromZero)
-                        ServiceRegistry.GetSlot33().SetNetPrice(newValue, _Grid_View.FocusedRowHandle)
+                        ServiceRegistry.GetMainForm2().SetNetPrice(newValue, _Grid_View.FocusedRowHandle)
                     Else
                         newValue = amount
-                        ServiceRegistry.GetSlot33().ApplyPriceWithTax(newValue, _Grid_View.FocusedRowHandle)
+                        ServiceRegistry.GetMainForm2().ApplyPriceWithTax(newValue, _Grid_View.FocusedRowHandle)
                     End If
                 End If
             Next i
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Eroare procesare:" + ex.Message.ToString, 10000)
         Finally
-            ServiceRegistry.GetSlot33().ItemsGrid.EndUpdate()
+            ServiceRegistry.GetMainForm2().ItemsGrid.EndUpdate()
         End Try
 
     End Sub
@@ -436,7 +436,7 @@ Public Class NumberEntryForm
 
     Private Sub SimpleButton29_Click(sender As Object, e As EventArgs) Handles SimpleButton29.Click
         Try
-            ServiceRegistry.GetSlot33().ScaleDevice.SendRequest()
+            ServiceRegistry.GetMainForm2().ScaleDevice.SendRequest()
         Catch ex As Exception
 
         End Try

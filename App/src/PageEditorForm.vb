@@ -26,14 +26,14 @@ Public NotInheritable Class PageEditorForm
         Catch
         Finally
             ' Done in Finally so slot 46 is cleared even if saving the bounds throws.
-            ServiceRegistry.SetSlot46(Nothing)
+            ServiceRegistry.SetPageEditorForm(Nothing)
         End Try
     End Sub
 
 
     Private Sub PageEditorForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot46(Me)
+            ServiceRegistry.SetPageEditorForm(Me)
             FormLauncher.RestoreFormBounds(Me, 464, 370)
             ' Both positions must be passed to take effect. -1, the default, keeps the restored
             ' bounds. The 20/30 offset cascades this window over the caller, e.g. a caller at

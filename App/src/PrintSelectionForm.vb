@@ -132,12 +132,12 @@ Public NotInheritable Class PrintSelectionForm
     ''' </summary>
     Private Sub PrintSelectionForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.SetSlot53(Nothing)
+        ServiceRegistry.SetPrintSelectionForm(Nothing)
     End Sub
     Private Sub PrintSelectionForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Try
             ' Slot 53 points at this form from load until FormClosed clears it.
-            ServiceRegistry.SetSlot53(Me)
+            ServiceRegistry.SetPrintSelectionForm(Me)
             If CStr(FormLauncher.CodeChars(7)) = CallerVerifier.GetString2(-1144099316) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144747127)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
@@ -152,11 +152,11 @@ Public NotInheritable Class PrintSelectionForm
             ' and closes the form.
             If _mode = 3 Then
                 Me.btnPrint_Click(Nothing, Nothing)
-                ServiceRegistry.GetSlot33().RefreshReport()
+                ServiceRegistry.GetMainForm2().RefreshReport()
                 Me.Close()
             End If
             ' Saving is available only while slot 33 reports pending orders.
-            If ServiceRegistry.GetSlot33().PendingOrderCount = 0 Then
+            If ServiceRegistry.GetMainForm2().PendingOrderCount = 0 Then
                 Me.btnSave.Enabled = False
             End If
 
@@ -293,7 +293,7 @@ Public NotInheritable Class PrintSelectionForm
     Private Sub RefreshDocuments()
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ServiceRegistry.GetSlot33().ExportRevisioned()
+            ServiceRegistry.GetMainForm2().ExportRevisioned()
         Catch exception As Exception
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             GridHelper.ShowTimedAlert(exception.Message.ToString, 10000)
@@ -309,7 +309,7 @@ Public NotInheritable Class PrintSelectionForm
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144746866)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
                 ' Hands the full path to slot 33 and then closes this form.
-                ServiceRegistry.GetSlot33().ImportFile(AppHelper.CombinePathSegments(MainMenuHelper.LastQuery, CStr(button.Tag)))
+                ServiceRegistry.GetMainForm2().ImportFile(AppHelper.CombinePathSegments(MainMenuHelper.LastQuery, CStr(button.Tag)))
                 Me.Close()
             End If
         Catch exception As Exception
@@ -395,7 +395,7 @@ Public NotInheritable Class PrintSelectionForm
     ''' </summary>
     Private Sub CopyColumnCaptions()
         Try
-            Dim sourceView As GridView = ServiceRegistry.GetSlot33().ItemsGridView
+            Dim sourceView As GridView = ServiceRegistry.GetMainForm2().ItemsGridView
             Dim column As GridColumn
             For ix As Integer = 0 To sourceView.Columns.Count - 1
                 column = Me.viewLines.Columns(sourceView.Columns(ix).Name.Replace(CallerVerifier.GetString2(-1144746526), String.Empty))
@@ -583,30 +583,30 @@ Public NotInheritable Class PrintSelectionForm
         Try
 
             GridHelper.HideGridColumn(Me.viewLines, CallerVerifier.GetString2(-1144745651))
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144309511), ServiceRegistry.GetSlot33().ColumnWidth01)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144315611), ServiceRegistry.GetSlot33().ColumnWidth02)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144123753), ServiceRegistry.GetSlot33().ColumnWidth03)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144212466), ServiceRegistry.GetSlot33().ColumnWidth04)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144309511), ServiceRegistry.GetMainForm2().ColumnWidth01)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144315611), ServiceRegistry.GetMainForm2().ColumnWidth02)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144123753), ServiceRegistry.GetMainForm2().ColumnWidth03)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144212466), ServiceRegistry.GetMainForm2().ColumnWidth04)
 
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144126548), ServiceRegistry.GetSlot33().ColumnWidth05)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144212035), ServiceRegistry.GetSlot33().ColumnWidth06)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144212110), ServiceRegistry.GetSlot33().ColumnWidth07)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144125052), ServiceRegistry.GetSlot33().ColumnWidth08)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144123361), ServiceRegistry.GetSlot33().ColumnWidth09)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144126548), ServiceRegistry.GetMainForm2().ColumnWidth05)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144212035), ServiceRegistry.GetMainForm2().ColumnWidth06)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144212110), ServiceRegistry.GetMainForm2().ColumnWidth07)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144125052), ServiceRegistry.GetMainForm2().ColumnWidth08)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144123361), ServiceRegistry.GetMainForm2().ColumnWidth09)
 
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144123118), ServiceRegistry.GetSlot33().ColumnWidth10)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144746504), ServiceRegistry.GetSlot33().ColumnWidth11)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144010416), ServiceRegistry.GetSlot33().ColumnWidth12)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144122903), ServiceRegistry.GetSlot33().ColumnWidth13)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144745496), ServiceRegistry.GetSlot33().ColumnWidth14)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144011206), ServiceRegistry.GetSlot33().ColumnWidth15)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144110079), ServiceRegistry.GetSlot33().ColumnWidth16)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144113078), ServiceRegistry.GetSlot33().ColumnWidth17)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144747068), ServiceRegistry.GetSlot33().ColumnWidth18)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144746541), ServiceRegistry.GetSlot33().ColumnWidth19)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144745687), ServiceRegistry.GetSlot33().ColumnWidth20)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144746598), ServiceRegistry.GetSlot33().ColumnWidth21)
-            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144746651), ServiceRegistry.GetSlot33().ColumnWidth22)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144123118), ServiceRegistry.GetMainForm2().ColumnWidth10)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144746504), ServiceRegistry.GetMainForm2().ColumnWidth11)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144010416), ServiceRegistry.GetMainForm2().ColumnWidth12)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144122903), ServiceRegistry.GetMainForm2().ColumnWidth13)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144745496), ServiceRegistry.GetMainForm2().ColumnWidth14)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144011206), ServiceRegistry.GetMainForm2().ColumnWidth15)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144110079), ServiceRegistry.GetMainForm2().ColumnWidth16)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144113078), ServiceRegistry.GetMainForm2().ColumnWidth17)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144747068), ServiceRegistry.GetMainForm2().ColumnWidth18)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144746541), ServiceRegistry.GetMainForm2().ColumnWidth19)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144745687), ServiceRegistry.GetMainForm2().ColumnWidth20)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144746598), ServiceRegistry.GetMainForm2().ColumnWidth21)
+            GridHelper.SetColumnVisibilityOrWidth(Me.viewLines, CallerVerifier.GetString2(-1144746651), ServiceRegistry.GetMainForm2().ColumnWidth22)
         Catch
         End Try
     End Sub
@@ -821,7 +821,7 @@ Public NotInheritable Class PrintSelectionForm
                 ' With UseLocalNames set and the CodeChars(8) match, names come from
                 ' ImportService. Otherwise each name comes from a scalar query built with
                 ' ToIdLiteral. Both paths fill the same three header fields.
-                If ServiceRegistry.GetSlot33().UseLookupNames And CStr(FormLauncher.CodeChars(8)) = CallerVerifier.GetString2(-1144101506) Then
+                If ServiceRegistry.GetMainForm2().UseLookupNames And CStr(FormLauncher.CodeChars(8)) = CallerVerifier.GetString2(-1144101506) Then
                     header.Rows(0)(CallerVerifier.GetString2(-1144099841)) = ImportService.GetPeriodName(CInt(Me._documentSet.Tables(CallerVerifier.GetString2(-1144747002)).Rows(0)(CallerVerifier.GetString2(-1144118778))))
                     header.Rows(0)(CallerVerifier.GetString2(-1144342076)) = ImportService.GetCustomerName(CInt(Me._documentSet.Tables(CallerVerifier.GetString2(-1144747002)).Rows(0)(CallerVerifier.GetString2(-1144396810))))
                     header.Rows(0)(CallerVerifier.GetString2(-1144745207)) = ImportService.GetSupplierName(CInt(Me._documentSet.Tables(CallerVerifier.GetString2(-1144747002)).Rows(0)(CallerVerifier.GetString2(-1144226630))))
@@ -1107,7 +1107,7 @@ Public NotInheritable Class PrintSelectionForm
 
             ' Approval is required only with the CodeChars(8) match and RequireApproval both set.
             If CStr(FormLauncher.CodeChars(8)) = CallerVerifier.GetString2(-1144099316) Then
-                If ServiceRegistry.GetSlot33().RequireApproval And ProcessingState.ActiveRecord.ApproverId = 0 Then
+                If ServiceRegistry.GetMainForm2().RequireApproval And ProcessingState.ActiveRecord.ApproverId = 0 Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144742890)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
@@ -1457,12 +1457,12 @@ Public NotInheritable Class PrintSelectionForm
 
             ' If orders are pending and nothing has been saved yet, the current order is saved and
             ' printed first. If _savedId is still 0 after that, the new order is not saved.
-            If Me._savedId = 0 And ServiceRegistry.GetSlot33().PendingOrderCount > 0 Then
+            If Me._savedId = 0 And ServiceRegistry.GetMainForm2().PendingOrderCount > 0 Then
                 Me.SaveAndPrintCurrent()
             End If
 
 
-            If Me._savedId = 0 And ServiceRegistry.GetSlot33().PendingOrderCount > 0 Then
+            If Me._savedId = 0 And ServiceRegistry.GetMainForm2().PendingOrderCount > 0 Then
 
                 Return 0
 
@@ -1471,8 +1471,8 @@ Public NotInheritable Class PrintSelectionForm
             If Me.viewLines.UpdateCurrentRow() Then
                 ' The new order takes its id and discount type from slot 33 and DefaultDiscount as
                 ' its amount, replacing the values loaded from the document.
-                ProcessingState.ActiveRecord.OrderId = ServiceRegistry.GetSlot33().CurrentOrderId
-                ProcessingState.ActiveRecord.DiscountTypeId = ServiceRegistry.GetSlot33().CurrentDiscountTypeId
+                ProcessingState.ActiveRecord.OrderId = ServiceRegistry.GetMainForm2().CurrentOrderId
+                ProcessingState.ActiveRecord.DiscountTypeId = ServiceRegistry.GetMainForm2().CurrentDiscountTypeId
                 ProcessingState.ActiveRecord.DiscountAmount = ProcessingState.ActiveRecord.DefaultDiscount
                 Dim res As Integer = Me.SaveOrder(True)
 
@@ -1496,7 +1496,7 @@ Public NotInheritable Class PrintSelectionForm
             Dim res As Integer = Me.SaveCurrentOrder()
             If res > 0 Then
                 ' ChangeCounter is raised only after a successful save.
-                ServiceRegistry.GetSlot33().ChangeCounter += 1
+                ServiceRegistry.GetMainForm2().ChangeCounter += 1
                 Me.PrintOrder(res)
             End If
             Return res
@@ -1544,7 +1544,7 @@ Public NotInheritable Class PrintSelectionForm
             ' A successful new save uses up the document: btnDelete_Click deletes the checked
             ' document's file and removes its button.
             If Me.SaveNewAndPrint() > 0 Then
-                ServiceRegistry.GetSlot33().ChangeCounter += 1
+                ServiceRegistry.GetMainForm2().ChangeCounter += 1
                 Me.btnDelete_Click(Nothing, Nothing)
             End If
         Catch exception As Exception
@@ -1570,9 +1570,9 @@ Public NotInheritable Class PrintSelectionForm
                     ' The picker is shown modeless and owned by this form, so it closes with the
                     ' form. It receives the document path and ApproverId.
                     Dim picker As New CategoryPickerForm(Nothing, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1144686134)), _
-                                           DataAccess.ControlTypeName, ServiceRegistry.GetSlot33().PickerSetting1, ServiceRegistry.GetSlot33().PickerSetting2,
-                                           ServiceRegistry.GetSlot33().PickerSetting3, ServiceRegistry.GetSlot33().PickerSetting4, ServiceRegistry.GetSlot33().PickerSetting5, ServiceRegistry.GetSlot33().PickerSetting6,
-                                           ServiceRegistry.GetSlot33().PickerSetting7, ServiceRegistry.GetSlot33().PickerSetting8, ServiceRegistry.GetSlot33().PickerSetting9, Nothing, _
+                                           DataAccess.ControlTypeName, ServiceRegistry.GetMainForm2().PickerSetting1, ServiceRegistry.GetMainForm2().PickerSetting2,
+                                           ServiceRegistry.GetMainForm2().PickerSetting3, ServiceRegistry.GetMainForm2().PickerSetting4, ServiceRegistry.GetMainForm2().PickerSetting5, ServiceRegistry.GetMainForm2().PickerSetting6,
+                                           ServiceRegistry.GetMainForm2().PickerSetting7, ServiceRegistry.GetMainForm2().PickerSetting8, ServiceRegistry.GetMainForm2().PickerSetting9, Nothing, _
                                            String.Empty, 0, ProcessingState.ActiveRecord.ApproverId, path, CallerVerifier.GetString2(-1144396810))
                     Me.AddOwnedForm(picker)
                     picker.Show()

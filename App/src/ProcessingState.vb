@@ -164,13 +164,13 @@ Public NotInheritable Class ProcessingState
                     My.Forms.SettingsForm.Show()
                 End If
             ElseIf firstExists And secondExists Then
-                If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().Close()
+                If Not ServiceRegistry.GetMainForm2() Is Nothing Then ServiceRegistry.GetMainForm2().Close()
                 My.Forms.LaunchChooserForm.Show(My.Forms.AppHost)
             ElseIf firstExists Then
-                If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().Close()
+                If Not ServiceRegistry.GetMainForm2() Is Nothing Then ServiceRegistry.GetMainForm2().Close()
                 OpenDocument(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144011262), String.Empty))
             ElseIf secondExists Then
-                If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().Close()
+                If Not ServiceRegistry.GetMainForm2() Is Nothing Then ServiceRegistry.GetMainForm2().Close()
                 OpenDocument(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144172690), String.Empty))
             End If
 

@@ -27,12 +27,12 @@ Public NotInheritable Class RecordDetailForm2
         Finally
             ' The slot is cleared in Finally so it is released even when saving the bounds throws.
             ' Load registers it.
-            ServiceRegistry.SetSlot47(Nothing)
+            ServiceRegistry.SetRecordDetailForm2(Nothing)
         End Try
     End Sub
     Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot47(Me)
+            ServiceRegistry.SetRecordDetailForm2(Me)
             Call FormLauncher.RestoreFormBounds(Me, 500, 372)
             ' -1 means no caller position was given, and both coordinates must be supplied. This
             ' runs after RestoreFormBounds, so it overrides the saved position and offsets the
@@ -153,12 +153,12 @@ Public NotInheritable Class RecordDetailForm2
         Try
             ' This looks up this record's shortcut button in the main window. If it is missing, a
             ' warning is shown and the form stays open.
-            Dim xcx As CheckButton = ServiceRegistry.GetSlot44().FindCheckButton("BelgeDuzeltme", Me._SabitID)
+            Dim xcx As CheckButton = ServiceRegistry.GetCallerIdForm().FindCheckButton("BelgeDuzeltme", Me._SabitID)
             If xcx Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("Kayıt bulunamadı."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
-            ServiceRegistry.GetSlot44().GetEntryPanel.Controls.Remove(xcx)
+            ServiceRegistry.GetCallerIdForm().GetEntryPanel.Controls.Remove(xcx)
             Me.Close()
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -90,7 +90,7 @@ Public Class RecordEditForm10
   Private Sub RecordEditForm10_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
     ' Errors are ignored here so that closing the form can never fail.
     Try
-      ServiceRegistry.SetSlot49(Nothing)
+      ServiceRegistry.SetRecordEditForm10(Nothing)
       FormLauncher.SaveFormBounds(Me)
     Catch
     End Try
@@ -102,7 +102,7 @@ Public Class RecordEditForm10
       '  Tuo raaka dataa pohjaksi
       lomake_t = DataAccess2.GetTableSchema(muokkaaja_t)
       ' This form is stored in slot 49 until FormClosed puts Nothing back there.
-      ServiceRegistry.SetSlot49(Me)
+      ServiceRegistry.SetRecordEditForm10(Me)
       '  Jos ei tietoja niin Lopeta
       If lomake_t.Fields Is Nothing Then
         XtraMessageBox.Show(TranslationModule.Translate("Lomakkeen määrityksiä ei löytynyt"), TranslationModule.Translate("Huomio"), System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
@@ -208,7 +208,7 @@ Public Class RecordEditForm10
       GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
     Finally
       btnSave.Enabled = True
-      If ServiceRegistry.GetSlot48() IsNot Nothing Then ServiceRegistry.GetSlot48().CargarDatos()
+      If ServiceRegistry.GetRecordGridForm55() IsNot Nothing Then ServiceRegistry.GetRecordGridForm55().CargarDatos()
       ' After an insert avainarvo holds the new key, so that value is the one looked up.
       GridHelper.FocusRowByValue(gridn, CStr(avainarvo), perusavain)  'Valitse sama rivi uudelleen
     End Try

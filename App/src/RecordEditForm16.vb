@@ -138,8 +138,8 @@ Public NotInheritable Class RecordEditForm16
                     tnx.Commit()
 
                     ' The refresh runs after Commit so the new row is visible.
-                    If ServiceRegistry.GetSlot48() IsNot Nothing Then
-                        ServiceRegistry.GetSlot48().CargarDatos()
+                    If ServiceRegistry.GetRecordGridForm55() IsNot Nothing Then
+                        ServiceRegistry.GetRecordGridForm55().CargarDatos()
                     End If
 
 

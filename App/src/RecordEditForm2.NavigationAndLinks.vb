@@ -160,7 +160,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 Exit Sub
             End If
 
-            If ServiceRegistry.GetSlot35() Is Nothing Then
+            If ServiceRegistry.GetRecordGridForm60() Is Nothing Then
                 If Not AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144101327)))) Then
                     If Not AppHelper.IsNullOrEmptyValue(_gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611)))) Then
 
@@ -252,8 +252,8 @@ Partial Public NotInheritable Class RecordEditForm2
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142129313), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143076837) & _gridView2.GetRowCellValue(_gridView2.FocusedRowHandle, _gridView2.Columns(CallerVerifier.GetString2(-1144315611))) & CallerVerifier.GetString2(-1144100262)
 
                     If DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName) > 0 Then
-                        If ServiceRegistry.GetSlot31() Is Nothing Then AppHost.AppHost.GetRecordForm().Show(Me)
-                        ServiceRegistry.GetSlot31().HandleView()
+                        If ServiceRegistry.GetGridDataForm3() Is Nothing Then AppHost.AppHost.GetRecordForm().Show(Me)
+                        ServiceRegistry.GetGridDataForm3().HandleView()
                     Else
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142770139)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     End If

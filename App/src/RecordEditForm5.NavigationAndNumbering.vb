@@ -199,7 +199,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 XtraMessageBox.Show(TranslationModule.Translate("Lisansınız kapsamı bu işlemi yapmaya müsait değildir."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
-            If ServiceRegistry.GetSlot37() Is Nothing Then
+            If ServiceRegistry.GetRecordGridForm7() Is Nothing Then
                 If Not AppHelper.IsNullOrEmptyValue(CardGridView.GetRowCellValue(CardGridView.FocusedRowHandle, CardGridView.Columns("ID"))) Then
                     If Not AppHelper.IsNullOrEmptyValue(CardGridView.GetRowCellValue(CardGridView.FocusedRowHandle, CardGridView.Columns(CallerVerifier.GetString2(-1144315611)))) Then
                         DataAccess.ControlTypeName = "SELECT COUNT(ID) FROM STKHAR WHERE STKID=" & CardGridView.GetRowCellValue(CardGridView.FocusedRowHandle, CardGridView.Columns(CallerVerifier.GetString2(-1144315611))) & CallerVerifier.GetString2(-1144100262)

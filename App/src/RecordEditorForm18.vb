@@ -101,7 +101,7 @@ Public NotInheritable Class RecordEditorForm18
         Finally
             ' Cleared in Finally so the slot is emptied even if saving bounds or refreshing the
             ' lookup fails.
-            ServiceRegistry.SetSlot42(Nothing)
+            ServiceRegistry.SetRecordGridForm32(Nothing)
         End Try
 
     End Sub
@@ -225,15 +225,15 @@ Public NotInheritable Class RecordEditorForm18
 
             End If
 
-            ServiceRegistry.SetSlot43(Me)
+            ServiceRegistry.SetRecordEditorForm18(Me)
 
             FormLauncher.RestoreFormBounds(Me, 850, 840)
 
             ' Places this form flush against the right edge of the form in slot 41, aligned to its
             ' top.
-            If ServiceRegistry.GetSlot41() IsNot Nothing Then
-                Me.Top = ServiceRegistry.GetSlot41().Location.Y
-                Me.Left = ServiceRegistry.GetSlot41().Location.X + ServiceRegistry.GetSlot41().Size.Width
+            If ServiceRegistry.GetRecordsForm2() IsNot Nothing Then
+                Me.Top = ServiceRegistry.GetRecordsForm2().Location.Y
+                Me.Left = ServiceRegistry.GetRecordsForm2().Location.X + ServiceRegistry.GetRecordsForm2().Size.Width
             End If
 
             myDataSources = DataAccess2.GetTableSchema(sglavni)
@@ -498,7 +498,7 @@ Public NotInheritable Class RecordEditorForm18
                 End If
 
                 ' Called only after a successful save.
-                If ServiceRegistry.GetSlot41() IsNot Nothing Then ServiceRegistry.GetSlot41().ReloadKeepFocus(Nothing, Nothing)
+                If ServiceRegistry.GetRecordsForm2() IsNot Nothing Then ServiceRegistry.GetRecordsForm2().ReloadKeepFocus(Nothing, Nothing)
 
             End If
         Catch ex As Exception

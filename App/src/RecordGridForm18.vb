@@ -250,7 +250,7 @@ Public NotInheritable Class RecordGridForm18
             If GridHelper.SaveModifiedGridRows(Me, Me.MainGridView, Me.tableName, Me.selectQuery, Me.keyFieldName, Me.columnLayout, Me.columnNames, Me.originalValues, Me.deletedKeys, Nothing, Nothing, False) Then
                 If reloadAfterSave Then
                     ReloadData()
-                    ServiceRegistry.GetSlot55().ConfigureQuantityRepository()
+                    ServiceRegistry.GetRecordGridForm28().ConfigureQuantityRepository()
                 End If
             End If
         Catch

@@ -50,7 +50,7 @@ Public NotInheritable Class RecordGridForm28
     End Sub
 
     Private Sub RecordGridForm28_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ServiceRegistry.SetSlot55(Nothing)
+        ServiceRegistry.SetRecordGridForm28(Nothing)
 
         FormLauncher.SaveFormBounds(Me)
 
@@ -115,7 +115,7 @@ Public NotInheritable Class RecordGridForm28
     Private Sub ConfigureColumns(view As GridView)
         Try
             RecordGridView.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
-            If ServiceRegistry.GetSlot54() Is Nothing Then
+            If ServiceRegistry.GetAttributeGroupForm() Is Nothing Then
                 ' With a parent window the rows are already limited to its category, so that
                 ' column is hidden. Otherwise it is shown at a fixed width.
                 RecordGridView.Columns(CallerVerifier.GetString2(-1144429549)).Width = 100
@@ -131,11 +131,11 @@ Public NotInheritable Class RecordGridForm28
 
     Public Sub RefreshRecordQuery()
         Try
-            If ServiceRegistry.GetSlot54() IsNot Nothing Then
+            If ServiceRegistry.GetAttributeGroupForm() IsNot Nothing Then
                 ' Takes the category id from the parent's focused row, and a DBNull cell gives 0.
                 ' With no parent window, _selectedId keeps whatever value it already had.
-                If ServiceRegistry.GetSlot54().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot54().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot54().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144429549))) IsNot DBNull.Value Then
-                    _selectedId = ServiceRegistry.GetSlot54().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot54().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot54().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144429549)))
+                If ServiceRegistry.GetAttributeGroupForm().MainGridView.GetRowCellValue(ServiceRegistry.GetAttributeGroupForm().MainGridView.FocusedRowHandle, ServiceRegistry.GetAttributeGroupForm().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144429549))) IsNot DBNull.Value Then
+                    _selectedId = ServiceRegistry.GetAttributeGroupForm().MainGridView.GetRowCellValue(ServiceRegistry.GetAttributeGroupForm().MainGridView.FocusedRowHandle, ServiceRegistry.GetAttributeGroupForm().MainGridView.Columns.ColumnByFieldName(CallerVerifier.GetString2(-1144429549)))
                 Else
                     _selectedId = 0
                 End If
@@ -158,15 +158,15 @@ Public NotInheritable Class RecordGridForm28
         Try
             ' The open instance is registered in slot 55 while loaded and cleared on close, so
             ' other code can reach it.
-            ServiceRegistry.SetSlot55(Me)
+            ServiceRegistry.SetRecordGridForm28(Me)
 
             ' Restores the bounds saved on close, falling back to 650 by 450.
             FormLauncher.RestoreFormBounds(Me, 650, 450)
 
-            If ServiceRegistry.GetSlot54() IsNot Nothing Then
+            If ServiceRegistry.GetAttributeGroupForm() IsNot Nothing Then
                 ' Places this window directly to the right of the parent window.
-                Top = ServiceRegistry.GetSlot54().Location.Y
-                Left = ServiceRegistry.GetSlot54().Location.X + ServiceRegistry.GetSlot54().Size.Width
+                Top = ServiceRegistry.GetAttributeGroupForm().Location.Y
+                Left = ServiceRegistry.GetAttributeGroupForm().Location.X + ServiceRegistry.GetAttributeGroupForm().Size.Width
             End If
 
             _columnLists = DataAccess2.GetTableSchema(_tableName)
@@ -346,7 +346,7 @@ Public NotInheritable Class RecordGridForm28
             If _selectedId > 0 Then RecordGridView.SetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144429549)), _selectedId)
             ' Only when the second column holds 1 is the third column copied from the parent's
             ' focused row. Any exception is swallowed and the row keeps its defaults.
-            If ServiceRegistry.GetSlot54() IsNot Nothing Then If RecordGridView.GetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144427997))) = 1 Then RecordGridView.SetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetSlot54().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot54().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot54().MainGridView.Columns(CallerVerifier.GetString2(-1144249907))))
+            If ServiceRegistry.GetAttributeGroupForm() IsNot Nothing Then If RecordGridView.GetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144427997))) = 1 Then RecordGridView.SetRowCellValue(RecordGridView.FocusedRowHandle, RecordGridView.Columns(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetAttributeGroupForm().MainGridView.GetRowCellValue(ServiceRegistry.GetAttributeGroupForm().MainGridView.FocusedRowHandle, ServiceRegistry.GetAttributeGroupForm().MainGridView.Columns(CallerVerifier.GetString2(-1144249907))))
         Catch
         End Try
     End Sub

@@ -317,12 +317,12 @@ Public Class RecordGridForm29
             ' Notifies slot 45 in Tabfile mode and slot 46 otherwise. Because this runs in
             ' Finally, it happens even after a failed or aborted save.
             If bl_IS_Tabfile = True Then
-                If Not ServiceRegistry.GetSlot45() Is Nothing Then
-                    ServiceRegistry.GetSlot45().LoadGrid()
+                If Not ServiceRegistry.GetItemEditForm() Is Nothing Then
+                    ServiceRegistry.GetItemEditForm().LoadGrid()
                 End If
             Else
-                If Not ServiceRegistry.GetSlot46() Is Nothing Then
-                    ServiceRegistry.GetSlot46().LoadGrid()
+                If Not ServiceRegistry.GetPageEditorForm() Is Nothing Then
+                    ServiceRegistry.GetPageEditorForm().LoadGrid()
                 End If
             End If
         End Try

@@ -62,7 +62,7 @@ Public Class RecordGridForm32
         Finally
             ' This always runs, so the registry slot set in Load is cleared even when saving the
             ' bounds or refreshing the lookup fails.
-            ServiceRegistry.SetSlot42(CType(Nothing, RecordGridForm32))
+            ServiceRegistry.SetRecordGridForm32(CType(Nothing, RecordGridForm32))
         End Try
     End Sub
     Private Sub RecordGridForm32_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -138,12 +138,12 @@ Public Class RecordGridForm32
         Try
 
             ' Registers this instance; FormClosed clears it again.
-            ServiceRegistry.SetSlot42(Me)
+            ServiceRegistry.SetRecordGridForm32(Me)
             FormLauncher.RestoreFormBounds(Me, 850, 340)
-            If ServiceRegistry.GetSlot41() IsNot Nothing Then
+            If ServiceRegistry.GetRecordsForm2() IsNot Nothing Then
                 ' Places the window against the right edge of the registered parent window.
-                Me.Top = ServiceRegistry.GetSlot41().Location.Y
-                Me.Left = ServiceRegistry.GetSlot41().Location.X + ServiceRegistry.GetSlot41().Size.Width
+                Me.Top = ServiceRegistry.GetRecordsForm2().Location.Y
+                Me.Left = ServiceRegistry.GetRecordsForm2().Location.X + ServiceRegistry.GetRecordsForm2().Size.Width
             End If
 
 
@@ -197,12 +197,12 @@ Public Class RecordGridForm32
 
     Public Sub RefreshFormTitle()
         Try
-            If ServiceRegistry.GetSlot41() IsNot Nothing Then
+            If ServiceRegistry.GetRecordsForm2() IsNot Nothing Then
                 ' The parent's focused row decides whose discounts are shown. A null Id maps to 0
                 ' and a blank title. With no parent registered, ProdpkId keeps its previous value.
-                If ServiceRegistry.GetSlot41().MainView.GetRowCellValue(ServiceRegistry.GetSlot41().MainView.FocusedRowHandle, ServiceRegistry.GetSlot41().MainView.Columns.ColumnByFieldName("Id")) IsNot System.DBNull.Value Then
-                    ProdpkId = CInt(ServiceRegistry.GetSlot41().MainView.GetRowCellValue(ServiceRegistry.GetSlot41().MainView.FocusedRowHandle, ServiceRegistry.GetSlot41().MainView.Columns.ColumnByFieldName("Id")))
-                    Me.Text = TranslationModule.Translate("Diskon Untuk ") & ServiceRegistry.GetSlot41().MainView.GetRowCellValue(ServiceRegistry.GetSlot41().MainView.FocusedRowHandle, ServiceRegistry.GetSlot41().MainView.Columns("ProductCode"))
+                If ServiceRegistry.GetRecordsForm2().MainView.GetRowCellValue(ServiceRegistry.GetRecordsForm2().MainView.FocusedRowHandle, ServiceRegistry.GetRecordsForm2().MainView.Columns.ColumnByFieldName("Id")) IsNot System.DBNull.Value Then
+                    ProdpkId = CInt(ServiceRegistry.GetRecordsForm2().MainView.GetRowCellValue(ServiceRegistry.GetRecordsForm2().MainView.FocusedRowHandle, ServiceRegistry.GetRecordsForm2().MainView.Columns.ColumnByFieldName("Id")))
+                    Me.Text = TranslationModule.Translate("Diskon Untuk ") & ServiceRegistry.GetRecordsForm2().MainView.GetRowCellValue(ServiceRegistry.GetRecordsForm2().MainView.FocusedRowHandle, ServiceRegistry.GetRecordsForm2().MainView.Columns("ProductCode"))
                 Else
                     ProdpkId = 0
                     Me.Text = String.Empty
@@ -335,8 +335,8 @@ Public Class RecordGridForm32
                             XtraMessageBox.Show(TranslationModule.Translate("Belum semua data dari temporary dihapus." & ControlChars.NewLine & "Hapus secara manual"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Information)
 
                         End If
-                        If ServiceRegistry.GetSlot41() IsNot Nothing Then
-                            ServiceRegistry.GetSlot41().ReloadKeepFocus(Nothing, Nothing)
+                        If ServiceRegistry.GetRecordsForm2() IsNot Nothing Then
+                            ServiceRegistry.GetRecordsForm2().ReloadKeepFocus(Nothing, Nothing)
 
                         End If
                     End If

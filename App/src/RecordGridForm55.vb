@@ -82,7 +82,7 @@ Public Class RecordGridForm55
 
         Finally
             ' Runs on every close path, clearing the registration made in Load.
-            ServiceRegistry.SetSlot48(Nothing)
+            ServiceRegistry.SetRecordGridForm55(Nothing)
         End Try
     End Sub
 
@@ -147,7 +147,7 @@ Public Class RecordGridForm55
             mColumnLists = DataAccess2.GetTableSchema(mstrTableName)
 
             ' Registers this form in slot 48 until FormClosed clears it.
-            ServiceRegistry.SetSlot48(Me)
+            ServiceRegistry.SetRecordGridForm55(Me)
 
             If mColumnLists.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate("No se pudo obtener la estructura de la tabla."), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Hand)

@@ -78,7 +78,7 @@ Public Class RecordGridForm60
     ''' rows added here.
     ''' </summary>
     Private Sub RecordGridForm60_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        ServiceRegistry.SetSlot35(Nothing)
+        ServiceRegistry.SetRecordGridForm60(Nothing)
         FormLauncher.SaveFormBounds(Me)
         If _lookUpEdit IsNot Nothing Then
             GridHelper.RefreshLookUpValue(_lookUpEdit)
@@ -273,7 +273,7 @@ Public Class RecordGridForm60
     Private Sub RecordGridForm60_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
 
-            ServiceRegistry.SetSlot35(Me)
+            ServiceRegistry.SetRecordGridForm60(Me)
             FormLauncher.RestoreFormBounds(Me, 690, 450)
             ' The schema must be loaded first, because every layout call below reads _columnLists.
             _columnLists = DataAccess2.GetTableSchema(_tableName)
@@ -631,13 +631,13 @@ Public Class RecordGridForm60
                     Dim editorForm As New RowEditorForm2
                     Me.AddOwnedForm(editorForm)
                     editorForm.Show()
-                    ServiceRegistry.GetSlot36().IsNew = _addOnlyMode
+                    ServiceRegistry.GetRowEditorForm2().IsNew = _addOnlyMode
                 End If
 
             Else
 
                 ' Unchecking the item closes the editor.
-                ServiceRegistry.GetSlot36().Close()
+                ServiceRegistry.GetRowEditorForm2().Close()
 
             End If
         Catch ex As Exception

@@ -65,7 +65,7 @@ Public NotInheritable Class RecordGridForm7
     ''' the linked lookup so it picks up saved changes.
     ''' </summary>
     Private Sub RecordGridForm7_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ServiceRegistry.SetSlot37(Nothing)
+        ServiceRegistry.SetRecordGridForm7(Nothing)
         FormLauncher.SaveFormBounds(Me)
         If LinkedLookUp IsNot Nothing Then GridHelper.RefreshLookUpValue(LinkedLookUp)
     End Sub
@@ -229,7 +229,7 @@ Public NotInheritable Class RecordGridForm7
     ''' </summary>
     Private Sub RecordGridForm7_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ServiceRegistry.SetSlot37(Me)
+            ServiceRegistry.SetRecordGridForm7(Me)
             FormLauncher.RestoreFormBounds(Me, 690, 450)
             ColumnInfo = DataAccess2.GetTableSchema(TableName)
             If ColumnInfo.Fields Is Nothing Then
@@ -533,10 +533,10 @@ Public NotInheritable Class RecordGridForm7
                     AddOwnedForm(rowEditor)
                     rowEditor.Show()
                     ' IsNew on the object in Slot36 is set to the group-mode flag after Show.
-                    ServiceRegistry.GetSlot36().IsNew = IsGroupMode
+                    ServiceRegistry.GetRowEditorForm2().IsNew = IsGroupMode
                 End If
             Else
-                ServiceRegistry.GetSlot36().Close()
+                ServiceRegistry.GetRowEditorForm2().Close()
             End If
         Catch ex As Exception
         End Try

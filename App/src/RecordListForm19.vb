@@ -60,7 +60,7 @@ Public Class RecordListForm19
     Private Sub Form_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' The registry slot is cleared so that other forms stop reaching this closed instance.
         ' Form_Load registers it again.
-        ServiceRegistry.SetSlot59(Nothing)
+        ServiceRegistry.SetRecordListForm19(Nothing)
         Call FormLauncher.SaveFormBounds(Me)
         ' The lookup that opened this list is refreshed so entries added here appear in it.
         If _lookUpEdit IsNot Nothing Then GridHelper.RefreshLookUpValue(_lookUpEdit)
@@ -109,7 +109,7 @@ Public Class RecordListForm19
             MainGridView.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
             ' With a parent form, the parent column is filled from ParentId, so it is hidden.
             ' Otherwise it stays visible for manual choice.
-            If ServiceRegistry.GetSlot58() Is Nothing Then
+            If ServiceRegistry.GetRecordsForm10() Is Nothing Then
                 MainGridView.Columns(CallerVerifier.GetString2(-1144428399)).Width = 100
             Else
                 MainGridView.Columns(CallerVerifier.GetString2(-1144428399)).Visible = False
@@ -127,11 +127,11 @@ Public Class RecordListForm19
     End Sub
     Public Sub BuildQueryAndLoad()
         Try
-            If ServiceRegistry.GetSlot58() IsNot Nothing Then
+            If ServiceRegistry.GetRecordsForm10() IsNot Nothing Then
                 ' The parent id is read from the parent grid's focused row, and DBNull gives 0.
                 ' Without a parent form, ParentId keeps whatever value a caller set.
-                If ServiceRegistry.GetSlot58().DataView.GetRowCellValue(ServiceRegistry.GetSlot58().DataView.FocusedRowHandle, ServiceRegistry.GetSlot58().DataView.Columns(CallerVerifier.GetString2(-1144429920))) IsNot DBNull.Value Then
-                    ParentId = CInt(ServiceRegistry.GetSlot58().DataView.GetRowCellValue(ServiceRegistry.GetSlot58().DataView.FocusedRowHandle, ServiceRegistry.GetSlot58().DataView.Columns(CallerVerifier.GetString2(-1144429920))))
+                If ServiceRegistry.GetRecordsForm10().DataView.GetRowCellValue(ServiceRegistry.GetRecordsForm10().DataView.FocusedRowHandle, ServiceRegistry.GetRecordsForm10().DataView.Columns(CallerVerifier.GetString2(-1144429920))) IsNot DBNull.Value Then
+                    ParentId = CInt(ServiceRegistry.GetRecordsForm10().DataView.GetRowCellValue(ServiceRegistry.GetRecordsForm10().DataView.FocusedRowHandle, ServiceRegistry.GetRecordsForm10().DataView.Columns(CallerVerifier.GetString2(-1144429920))))
                 Else
                     ParentId = 0
                 End If
@@ -154,13 +154,13 @@ Public Class RecordListForm19
     End Sub
     Private Sub Form_Load1(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ServiceRegistry.SetSlot59(Me)
+            ServiceRegistry.SetRecordListForm19(Me)
             Call FormLauncher.RestoreFormBounds(Me, 790, 550)
-            If ServiceRegistry.GetSlot58() IsNot Nothing Then
+            If ServiceRegistry.GetRecordsForm10() IsNot Nothing Then
                 ' The form is placed beside the parent form at the same top, which overrides the
                 ' restored bounds.
-                Top = CType(ServiceRegistry.GetSlot58(), Form).Location.Y
-                Left = CType(ServiceRegistry.GetSlot58(), Form).Location.X + CType(ServiceRegistry.GetSlot58(), Form).Size.Width
+                Top = CType(ServiceRegistry.GetRecordsForm10(), Form).Location.Y
+                Left = CType(ServiceRegistry.GetRecordsForm10(), Form).Location.X + CType(ServiceRegistry.GetRecordsForm10(), Form).Size.Width
             End If
             cnda = DataAccess2.GetTableSchema(tablename)
 
@@ -330,13 +330,13 @@ Public Class RecordListForm19
                 MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144428399)), ParentId)
             End If
 
-            If ServiceRegistry.GetSlot58() IsNot Nothing Then
+            If ServiceRegistry.GetRecordsForm10() IsNot Nothing Then
                 ' Parent text is copied only when the lookup column already holds 1 as the row is
                 ' created. Both text columns take the same parent column from the parent grid's
                 ' focused row. With no parent form registered, nothing is copied.
                 If MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144427997))) = 1 Then
-                    MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetSlot58().DataView.GetRowCellValue(ServiceRegistry.GetSlot58().DataView.FocusedRowHandle, ServiceRegistry.GetSlot58().DataView.Columns(CallerVerifier.GetString2(-1144249907))))
-                    MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1143185990)), ServiceRegistry.GetSlot58().DataView.GetRowCellValue(ServiceRegistry.GetSlot58().DataView.FocusedRowHandle, ServiceRegistry.GetSlot58().DataView.Columns(CallerVerifier.GetString2(-1144249907))))
+                    MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetRecordsForm10().DataView.GetRowCellValue(ServiceRegistry.GetRecordsForm10().DataView.FocusedRowHandle, ServiceRegistry.GetRecordsForm10().DataView.Columns(CallerVerifier.GetString2(-1144249907))))
+                    MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1143185990)), ServiceRegistry.GetRecordsForm10().DataView.GetRowCellValue(ServiceRegistry.GetRecordsForm10().DataView.FocusedRowHandle, ServiceRegistry.GetRecordsForm10().DataView.Columns(CallerVerifier.GetString2(-1144249907))))
                 End If
             End If
         Catch

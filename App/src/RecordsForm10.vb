@@ -48,7 +48,7 @@ Public Class RecordsForm10
 
     Private Sub XtraForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Clearing slot 58 keeps other code from reaching this form once it is closed.
-        ServiceRegistry.SetSlot58(Nothing)
+        ServiceRegistry.SetRecordsForm10(Nothing)
         FormLauncher.SaveFormBounds(Me)
         ' The caller's lookup controls are refreshed so they show rows added or edited here.
         If Not xtraform_grid1_control Is Nothing Then GridHelper.RefreshLookUpValue(xtraform_grid1_control)
@@ -126,7 +126,7 @@ Public Class RecordsForm10
         Try
             ' This form is placed in slot 58 for the rest of the program; FormClosed clears the
             ' slot.
-            ServiceRegistry.SetSlot58(Me)
+            ServiceRegistry.SetRecordsForm10(Me)
 
             FormLauncher.RestoreFormBounds(Me, 725, 590)
 
@@ -390,7 +390,7 @@ Public Class RecordsForm10
                 Return
             End If
 
-            Dim targetView As GridView = ServiceRegistry.GetSlot57().GridView1
+            Dim targetView As GridView = ServiceRegistry.GetLookupGridForm().GridView1
             ' Any edit pending in the target grid is committed before rows are appended after it.
             targetView.CloseEditor()
             targetView.UpdateCurrentRow()
@@ -433,7 +433,7 @@ Public Class RecordsForm10
 
     Private Sub DataView_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles DataView.FocusedRowChanged
         Try
-            ServiceRegistry.GetSlot57().PopulateDataGrid()
+            ServiceRegistry.GetLookupGridForm().PopulateDataGrid()
         Catch ex As Exception
 
         End Try
@@ -452,7 +452,7 @@ Public Class RecordsForm10
                 End If
             Else
                 ' Unchecking closes the form held in slot 59.
-                ServiceRegistry.GetSlot59().Close()
+                ServiceRegistry.GetRecordListForm19().Close()
             End If
         Catch ex As Exception
 

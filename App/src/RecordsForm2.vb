@@ -72,7 +72,7 @@ Public NotInheritable Class RecordsForm2
             End If
         Catch
         Finally
-            ServiceRegistry.SetSlot41(Nothing)
+            ServiceRegistry.SetRecordsForm2(Nothing)
         End Try
 
     End Sub
@@ -160,7 +160,7 @@ Public NotInheritable Class RecordsForm2
                 Me.Close()
             End If
 
-            ServiceRegistry.SetSlot41(Me)
+            ServiceRegistry.SetRecordsForm2(Me)
             'Carica la geometria salvata nel file di configurazione
             FormLauncher.RestoreFormBounds(Me, 780, 600)
 
@@ -379,17 +379,17 @@ Public NotInheritable Class RecordsForm2
                 RicalcolaRiga(e.RowHandle)
             End If
             If GlyphToggleItem.Checked Then
-                If ServiceRegistry.GetSlot42() IsNot Nothing Then
+                If ServiceRegistry.GetRecordGridForm32() IsNot Nothing Then
                     If e.Column.Name = CallerVerifier.GetString2(-1144682236) Then
                         Dim i As Integer
-                        Dim vistaDettaglio As GridView = ServiceRegistry.GetSlot42().GridView
+                        Dim vistaDettaglio As GridView = ServiceRegistry.GetRecordGridForm32().GridView
                         For i = 0 To vistaDettaglio.DataRowCount - 1
                             vistaDettaglio.SetRowCellValue(i, CallerVerifier.GetString2(-1144682745), MainView.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144682745)))
                         Next
                     End If
-                    ServiceRegistry.GetSlot42().GridView.CloseEditor()
-                    If ServiceRegistry.GetSlot42().GridView.UpdateCurrentRow() Then
-                        ServiceRegistry.GetSlot42().SaveChanges(True, False)
+                    ServiceRegistry.GetRecordGridForm32().GridView.CloseEditor()
+                    If ServiceRegistry.GetRecordGridForm32().GridView.UpdateCurrentRow() Then
+                        ServiceRegistry.GetRecordGridForm32().SaveChanges(True, False)
                     End If
                 End If
             End If
@@ -533,7 +533,7 @@ Public NotInheritable Class RecordsForm2
                         dettaglio.Show()
                     End If
                 Else
-                    ServiceRegistry.GetSlot42().Close()
+                    ServiceRegistry.GetRecordGridForm32().Close()
                 End If
             End If
         Catch
@@ -542,7 +542,7 @@ Public NotInheritable Class RecordsForm2
 
     Private Sub MainView_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles MainView.FocusedRowChanged
         Try
-            ServiceRegistry.GetSlot42().RefreshFormTitle()
+            ServiceRegistry.GetRecordGridForm32().RefreshFormTitle()
         Catch
         End Try
     End Sub

@@ -36,7 +36,7 @@ Public Class RowEditorForm2
 #Region "Sự kiện form"
     Private Sub RowEditorForm2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         ' Clears the slot so other forms no longer reach this closed window.
-        ServiceRegistry.SetSlot36(Nothing)
+        ServiceRegistry.SetRowEditorForm2(Nothing)
     End Sub
     Private Sub RowEditorForm2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Try
@@ -51,22 +51,22 @@ Public Class RowEditorForm2
                 GroupControl1.Text = TranslationModule.Translate("Danh sách phiếu đổi trả")
                 BarButtonItem4.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
             End If
-            ServiceRegistry.SetSlot36(Me)
+            ServiceRegistry.SetRowEditorForm2(Me)
             FormLauncher.RestoreFormBounds(Me, 450, 450)
             AddHandler SearchRepositoryEdit.KeyDown, AddressOf Control_KeyDown
             ' Slot 37 is checked after slot 35, so when both are set slot 37 decides position and
             ' SourceId. ShowDetail and the multi-row transfer follow the same order.
-            If Not ServiceRegistry.GetSlot35() Is Nothing Then
-                Me.Top = ServiceRegistry.GetSlot35().Location.Y
+            If Not ServiceRegistry.GetRecordGridForm60() Is Nothing Then
+                Me.Top = ServiceRegistry.GetRecordGridForm60().Location.Y
                 ' Docks the window against the parent's right edge: a parent at X=100 with width
                 ' 800 gives Left=900.
-                Me.Left = ServiceRegistry.GetSlot35().Location.X + ServiceRegistry.GetSlot35().Size.Width
-                SourceId = ServiceRegistry.GetSlot35().StoreId
+                Me.Left = ServiceRegistry.GetRecordGridForm60().Location.X + ServiceRegistry.GetRecordGridForm60().Size.Width
+                SourceId = ServiceRegistry.GetRecordGridForm60().StoreId
             End If
-            If Not ServiceRegistry.GetSlot37() Is Nothing Then
-                Me.Top = ServiceRegistry.GetSlot37().Location.Y
-                Me.Left = ServiceRegistry.GetSlot37().Location.X + ServiceRegistry.GetSlot37().Size.Width
-                SourceId = ServiceRegistry.GetSlot37().StoreId
+            If Not ServiceRegistry.GetRecordGridForm7() Is Nothing Then
+                Me.Top = ServiceRegistry.GetRecordGridForm7().Location.Y
+                Me.Left = ServiceRegistry.GetRecordGridForm7().Location.X + ServiceRegistry.GetRecordGridForm7().Size.Width
+                SourceId = ServiceRegistry.GetRecordGridForm7().StoreId
             End If
 
             ' Runs after SourceId is taken from the parent, because the query text embeds it.
@@ -149,15 +149,15 @@ Public Class RowEditorForm2
             Dim userid As Integer
             ' If neither parent is registered, nt stays Nothing and the calls below throw into the
             ' Catch.
-            If Not ServiceRegistry.GetSlot35() Is Nothing Then
-                nt = ServiceRegistry.GetSlot35().RecordsView
-                kho = ServiceRegistry.GetSlot35().StoreId
-                userid = ServiceRegistry.GetSlot35().UserId
+            If Not ServiceRegistry.GetRecordGridForm60() Is Nothing Then
+                nt = ServiceRegistry.GetRecordGridForm60().RecordsView
+                kho = ServiceRegistry.GetRecordGridForm60().StoreId
+                userid = ServiceRegistry.GetRecordGridForm60().UserId
             End If
-            If Not ServiceRegistry.GetSlot37() Is Nothing Then
-                nt = ServiceRegistry.GetSlot37().RecordsView
-                kho = ServiceRegistry.GetSlot37().StoreId
-                userid = ServiceRegistry.GetSlot37().UserId
+            If Not ServiceRegistry.GetRecordGridForm7() Is Nothing Then
+                nt = ServiceRegistry.GetRecordGridForm7().RecordsView
+                kho = ServiceRegistry.GetRecordGridForm7().StoreId
+                userid = ServiceRegistry.GetRecordGridForm7().UserId
             End If
             ' A ticket already in the parent grid is not copied again, and its source row is not
             ' deleted.
@@ -220,12 +220,12 @@ Public Class RowEditorForm2
         Try
             Dim kho As Integer
             Dim userid As Integer
-            If Not ServiceRegistry.GetSlot35() Is Nothing Then
+            If Not ServiceRegistry.GetRecordGridForm60() Is Nothing Then
                 ' A caption that is not a number makes CInt throw into the outer Catch.
-                DefaultCopies = CInt(ServiceRegistry.GetSlot35().ExpectedCountItem.Caption)
+                DefaultCopies = CInt(ServiceRegistry.GetRecordGridForm60().ExpectedCountItem.Caption)
             End If
-            If Not ServiceRegistry.GetSlot37() Is Nothing Then
-                DefaultCopies = CInt(ServiceRegistry.GetSlot37().TargetCountItem.Caption)
+            If Not ServiceRegistry.GetRecordGridForm7() Is Nothing Then
+                DefaultCopies = CInt(ServiceRegistry.GetRecordGridForm7().TargetCountItem.Caption)
             End If
 
             ' Cancel or non-numeric input fails the Integer conversion and ends in the outer
@@ -240,15 +240,15 @@ Public Class RowEditorForm2
                 XtraMessageBox.Show(TranslationModule.Translate("Số phiếu truyền lớn hơn số phiếu hiện tại. Vui lòng truyền chỉnh lại."), TranslationModule.Translate("Lỗi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
-            If Not ServiceRegistry.GetSlot35() Is Nothing Then
-                nt = ServiceRegistry.GetSlot35().RecordsView
-                kho = ServiceRegistry.GetSlot35().StoreId
-                userid = ServiceRegistry.GetSlot35().UserId
+            If Not ServiceRegistry.GetRecordGridForm60() Is Nothing Then
+                nt = ServiceRegistry.GetRecordGridForm60().RecordsView
+                kho = ServiceRegistry.GetRecordGridForm60().StoreId
+                userid = ServiceRegistry.GetRecordGridForm60().UserId
             End If
-            If Not ServiceRegistry.GetSlot37() Is Nothing Then
-                nt = ServiceRegistry.GetSlot37().RecordsView
-                kho = ServiceRegistry.GetSlot37().StoreId
-                userid = ServiceRegistry.GetSlot37().UserId
+            If Not ServiceRegistry.GetRecordGridForm7() Is Nothing Then
+                nt = ServiceRegistry.GetRecordGridForm7().RecordsView
+                kho = ServiceRegistry.GetRecordGridForm7().StoreId
+                userid = ServiceRegistry.GetRecordGridForm7().UserId
             End If
 
             ' Every exit from the loop below closes this wait form and ends both updates.
@@ -338,11 +338,11 @@ Public Class RowEditorForm2
                 ' Fills list with the row handles under the focused group.
                 GridHelper.CollectLeafRowHandles(GridView1, GridView1.FocusedRowHandle, list, True)
                 GridView1.ClearSelection()
-                If Not ServiceRegistry.GetSlot35() Is Nothing Then
-                    DefaultCopies = CInt(ServiceRegistry.GetSlot35().ExpectedCountItem.Caption)
+                If Not ServiceRegistry.GetRecordGridForm60() Is Nothing Then
+                    DefaultCopies = CInt(ServiceRegistry.GetRecordGridForm60().ExpectedCountItem.Caption)
                 End If
-                If Not ServiceRegistry.GetSlot37() Is Nothing Then
-                    DefaultCopies = CInt(ServiceRegistry.GetSlot37().TargetCountItem.Caption)
+                If Not ServiceRegistry.GetRecordGridForm7() Is Nothing Then
+                    DefaultCopies = CInt(ServiceRegistry.GetRecordGridForm7().TargetCountItem.Caption)
                 End If
 
                 Dim num As Integer = InputBox(TranslationModule.Translate("Số phiếu: "), TranslationModule.Translate("Điều phiếu"), DefaultCopies, 300, 300)

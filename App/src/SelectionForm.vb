@@ -24,7 +24,7 @@ Public NotInheritable Class SelectionForm
             ' PreviousEdit is the base the remaining amount is subtracted from, so it must come
             ' from the same screen the codes are later added to.
             If selectionMode = 1 Then
-                PreviousEdit.EditValue = ServiceRegistry.GetSlot33().CountEdit.EditValue
+                PreviousEdit.EditValue = ServiceRegistry.GetMainForm2().CountEdit.EditValue
             Else
                 PreviousEdit.EditValue = ServiceRegistry.GetRecordEditForm5().QuantityTextEdit3.EditValue
             End If
@@ -214,11 +214,11 @@ Public NotInheritable Class SelectionForm
                 dr = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sql, True)
                 If dr.HasRows = True Then
                     Do While dr.Read
-                        ' The target screen is chosen exactly as in Load: mode 1 uses GetSlot33,
+                        ' The target screen is chosen exactly as in Load: mode 1 uses GetMainForm2,
                         ' every other mode uses GetRecordEditForm5, so the codes go to the screen whose
                         ' total was shown.
                         If selectionMode = 1 Then
-                            ServiceRegistry.GetSlot33().AddRow(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
+                            ServiceRegistry.GetMainForm2().AddRow(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
                         Else
                             ServiceRegistry.GetRecordEditForm5().AddRowValues(CInt(dr("id")), CDec(dr("ssprice")), CDec(dr("sstaxprice")), CDec(dr("ssdiscountvalue")), CStr(dr("sstext")))
                         End If
@@ -231,7 +231,7 @@ Public NotInheritable Class SelectionForm
                 If ora.HasRows = True Then
                     Do While ora.Read
                         If selectionMode = 1 Then
-                            ServiceRegistry.GetSlot33().AddRow(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
+                            ServiceRegistry.GetMainForm2().AddRow(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
                         Else
                             ServiceRegistry.GetRecordEditForm5().AddRowValues(CInt(ora("id")), CDec(ora("ssprice")), CDec(ora("sstaxprice")), CDec(ora("ssdiscountvalue")), CStr(ora("sstext")))
                         End If

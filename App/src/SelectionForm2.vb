@@ -62,7 +62,7 @@ Public Class SelectionForm2
                         Do While reader.Read
                             ' Each row adds one check button. Its Tag must convert to Integer, because
                             ' the click handler and the totalling both read it with CInt.
-                            ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().PriceFormat, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
+                            ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetMainForm2().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetMainForm2().PriceFormat, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetMainForm2().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetMainForm2().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
                         Loop
                     End If
                 Finally
@@ -74,7 +74,7 @@ Public Class SelectionForm2
                 Try
                     If reader.HasRows Then
                         Do While reader.Read
-                            ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetSlot33().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetSlot33().PriceFormat, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetSlot33().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
+                            ProcessingState.AddCheckButton(PageFlow, ServiceRegistry.GetMainForm2().FormatAmount(CStr(reader("caj")), ServiceRegistry.GetMainForm2().PriceFormat, CDec(reader("cai"))), CStr(reader("cbd")), buttonWidth, buttonHeight, buttonFontSize, AddressOf Torsavex_Click, buttonBold, fontName, ServiceRegistry.GetMainForm2().PickLabel(CInt(reader("chm")), checkedColor), ServiceRegistry.GetMainForm2().PickLabel(CInt(reader("chm")), uncheckedColor), CStr(reader("ch13")), 7, Nothing)
                         Loop
                     End If
                 Finally
@@ -119,7 +119,7 @@ Public Class SelectionForm2
                     DataAccess.ControlTypeName = "select sum(id_ArdigerFiyat*1.9) from PanelEkran where PanelId=" & panelId.ToString & " and id_AliParaBirimi=" & CInt(ctrl.Tag) & ""
                     ardiger1 = DataAccess2.ExecuteScalarDecimal(DataAccess.ControlTypeName)
                     ' Runs once per checked currency, with both totals for that currency.
-                    ServiceRegistry.GetSlot33().AddRow(CInt(ctrl.Tag), avali1, ardiger1)
+                    ServiceRegistry.GetMainForm2().AddRow(CInt(ctrl.Tag), avali1, ardiger1)
                 End If
             Next
         Catch ex As Exception

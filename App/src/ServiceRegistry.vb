@@ -384,242 +384,242 @@ Public NotInheritable Class ServiceRegistry
     End Sub
 
 
-    Public Shared Function GetSlot31() As GridDataForm3
+    Public Shared Function GetGridDataForm3() As GridDataForm3
         Return ServiceRegistry._gridDataForm3
     End Function
-    Public Shared Sub SetSlot31(ByVal value As GridDataForm3)
+    Public Shared Sub SetGridDataForm3(ByVal value As GridDataForm3)
         ServiceRegistry._gridDataForm3 = value
     End Sub
 
 
-    Public Shared Function GetSlot32() As RecordListForm3
+    Public Shared Function GetRecordListForm3() As RecordListForm3
         Return ServiceRegistry._recordListForm3
     End Function
-    Public Shared Sub SetSlot32(ByVal value As RecordListForm3)
+    Public Shared Sub SetRecordListForm3(ByVal value As RecordListForm3)
         ServiceRegistry._recordListForm3 = value
     End Sub
 
 
-    Public Shared Function GetSlot33() As MainForm2
+    Public Shared Function GetMainForm2() As MainForm2
         Return ServiceRegistry._mainForm2
     End Function
-    Public Shared Sub SetSlot33(ByVal value As MainForm2)
+    Public Shared Sub SetMainForm2(ByVal value As MainForm2)
         ServiceRegistry._mainForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot34() As ItemSelectionForm2
+    Public Shared Function GetItemSelectionForm2() As ItemSelectionForm2
         Return ServiceRegistry._itemSelectionForm2
     End Function
-    Public Shared Sub SetSlot34(ByVal value As ItemSelectionForm2)
+    Public Shared Sub SetItemSelectionForm2(ByVal value As ItemSelectionForm2)
         ServiceRegistry._itemSelectionForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot35() As RecordGridForm60
+    Public Shared Function GetRecordGridForm60() As RecordGridForm60
         Return ServiceRegistry._recordGridForm60
     End Function
-    Public Shared Sub SetSlot35(ByVal value As RecordGridForm60)
+    Public Shared Sub SetRecordGridForm60(ByVal value As RecordGridForm60)
         ServiceRegistry._recordGridForm60 = value
     End Sub
 
 
-    Public Shared Function GetSlot36() As RowEditorForm2
+    Public Shared Function GetRowEditorForm2() As RowEditorForm2
         Return ServiceRegistry._rowEditorForm2
     End Function
-    Public Shared Sub SetSlot36(ByVal value As RowEditorForm2)
+    Public Shared Sub SetRowEditorForm2(ByVal value As RowEditorForm2)
         ServiceRegistry._rowEditorForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot37() As RecordGridForm7
+    Public Shared Function GetRecordGridForm7() As RecordGridForm7
         Return ServiceRegistry._recordGridForm7
     End Function
-    Public Shared Sub SetSlot37(ByVal value As RecordGridForm7)
+    Public Shared Sub SetRecordGridForm7(ByVal value As RecordGridForm7)
         ServiceRegistry._recordGridForm7 = value
     End Sub
 
 
-    Public Shared Function GetSlot38() As ItemGridForm4
+    Public Shared Function GetItemGridForm4() As ItemGridForm4
         Return ServiceRegistry._itemGridForm4
     End Function
-    Public Shared Sub SetSlot38(ByVal value As ItemGridForm4)
+    Public Shared Sub SetItemGridForm4(ByVal value As ItemGridForm4)
         ServiceRegistry._itemGridForm4 = value
     End Sub
 
 
-    Public Shared Function GetSlot39() As ItemSelectionForm
+    Public Shared Function GetItemSelectionForm() As ItemSelectionForm
         Return ServiceRegistry._itemSelectionForm
     End Function
-    Public Shared Sub SetSlot39(ByVal value As ItemSelectionForm)
+    Public Shared Sub SetItemSelectionForm(ByVal value As ItemSelectionForm)
         ServiceRegistry._itemSelectionForm = value
     End Sub
 
 
-    Public Shared Function GetSlot40() As Component40
+    Public Shared Function GetComponent40() As Component40
         Return ServiceRegistry._component40
     End Function
-    Public Shared Sub SetSlot40(ByVal value As Component40)
+    Public Shared Sub SetComponent40(ByVal value As Component40)
         ServiceRegistry._component40 = value
     End Sub
 
 
-    Public Shared Function GetSlot41() As RecordsForm2
+    Public Shared Function GetRecordsForm2() As RecordsForm2
         Return ServiceRegistry._recordsForm2
     End Function
-    Public Shared Sub SetSlot41(ByVal value As RecordsForm2)
+    Public Shared Sub SetRecordsForm2(ByVal value As RecordsForm2)
         ServiceRegistry._recordsForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot42() As RecordGridForm32
+    Public Shared Function GetRecordGridForm32() As RecordGridForm32
         Return ServiceRegistry._recordGridForm32
     End Function
-    Public Shared Sub SetSlot42(ByVal value As RecordGridForm32)
+    Public Shared Sub SetRecordGridForm32(ByVal value As RecordGridForm32)
         ServiceRegistry._recordGridForm32 = value
     End Sub
 
 
-    Public Shared Function GetSlot43() As RecordEditorForm18
+    Public Shared Function GetRecordEditorForm18() As RecordEditorForm18
         Return ServiceRegistry._recordEditorForm18
     End Function
-    Public Shared Sub SetSlot43(ByVal value As RecordEditorForm18)
+    Public Shared Sub SetRecordEditorForm18(ByVal value As RecordEditorForm18)
         ServiceRegistry._recordEditorForm18 = value
     End Sub
 
 
-    Public Shared Function GetSlot44() As CallerIdForm
+    Public Shared Function GetCallerIdForm() As CallerIdForm
         Return ServiceRegistry._callerIdForm
     End Function
-    Public Shared Sub SetSlot44(ByVal value As CallerIdForm)
+    Public Shared Sub SetCallerIdForm(ByVal value As CallerIdForm)
         ServiceRegistry._callerIdForm = value
     End Sub
 
 
-    Public Shared Function GetSlot45() As ItemEditForm
+    Public Shared Function GetItemEditForm() As ItemEditForm
         Return ServiceRegistry._itemEditForm
     End Function
-    Public Shared Sub SetSlot45(ByVal value As ItemEditForm)
+    Public Shared Sub SetItemEditForm(ByVal value As ItemEditForm)
         ServiceRegistry._itemEditForm = value
     End Sub
 
 
-    Public Shared Function GetSlot46() As PageEditorForm
+    Public Shared Function GetPageEditorForm() As PageEditorForm
         Return ServiceRegistry._pageEditorForm
     End Function
-    Public Shared Sub SetSlot46(ByVal value As PageEditorForm)
+    Public Shared Sub SetPageEditorForm(ByVal value As PageEditorForm)
         ServiceRegistry._pageEditorForm = value
     End Sub
 
 
-    Public Shared Function GetSlot47() As RecordDetailForm2
+    Public Shared Function GetRecordDetailForm2() As RecordDetailForm2
         Return ServiceRegistry._recordDetailForm2
     End Function
-    Public Shared Sub SetSlot47(ByVal value As RecordDetailForm2)
+    Public Shared Sub SetRecordDetailForm2(ByVal value As RecordDetailForm2)
         ServiceRegistry._recordDetailForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot48() As RecordGridForm55
+    Public Shared Function GetRecordGridForm55() As RecordGridForm55
         Return ServiceRegistry._recordGridForm55
     End Function
-    Public Shared Sub SetSlot48(ByVal value As RecordGridForm55)
+    Public Shared Sub SetRecordGridForm55(ByVal value As RecordGridForm55)
         ServiceRegistry._recordGridForm55 = value
     End Sub
 
 
-    Public Shared Function GetSlot49() As RecordEditForm10
+    Public Shared Function GetRecordEditForm10() As RecordEditForm10
         Return ServiceRegistry._recordEditForm10
     End Function
-    Public Shared Sub SetSlot49(ByVal value As RecordEditForm10)
+    Public Shared Sub SetRecordEditForm10(ByVal value As RecordEditForm10)
         ServiceRegistry._recordEditForm10 = value
     End Sub
 
 
-    Public Shared Function GetSlot50() As DataBrowserForm2
+    Public Shared Function GetDataBrowserForm2() As DataBrowserForm2
         Return ServiceRegistry._dataBrowserForm2
     End Function
-    Public Shared Sub SetSlot50(ByVal value As DataBrowserForm2)
+    Public Shared Sub SetDataBrowserForm2(ByVal value As DataBrowserForm2)
         ServiceRegistry._dataBrowserForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot51() As GridEditorForm18
+    Public Shared Function GetGridEditorForm18() As GridEditorForm18
         Return ServiceRegistry._gridEditorForm18
     End Function
-    Public Shared Sub SetSlot51(ByVal value As GridEditorForm18)
+    Public Shared Sub SetGridEditorForm18(ByVal value As GridEditorForm18)
         ServiceRegistry._gridEditorForm18 = value
     End Sub
 
 
-    Public Shared Function GetSlot52() As DataImportForm
+    Public Shared Function GetDataImportForm() As DataImportForm
         Return ServiceRegistry._dataImportForm
     End Function
-    Public Shared Sub SetSlot52(ByVal value As DataImportForm)
+    Public Shared Sub SetDataImportForm(ByVal value As DataImportForm)
         ServiceRegistry._dataImportForm = value
     End Sub
 
 
-    Public Shared Function GetSlot53() As PrintSelectionForm
+    Public Shared Function GetPrintSelectionForm() As PrintSelectionForm
         Return ServiceRegistry._printSelectionForm
     End Function
-    Public Shared Sub SetSlot53(ByVal value As PrintSelectionForm)
+    Public Shared Sub SetPrintSelectionForm(ByVal value As PrintSelectionForm)
         ServiceRegistry._printSelectionForm = value
     End Sub
 
 
-    Public Shared Function GetSlot54() As AttributeGroupForm
+    Public Shared Function GetAttributeGroupForm() As AttributeGroupForm
         Return ServiceRegistry._attributeGroupForm
     End Function
-    Public Shared Sub SetSlot54(ByVal value As AttributeGroupForm)
+    Public Shared Sub SetAttributeGroupForm(ByVal value As AttributeGroupForm)
         ServiceRegistry._attributeGroupForm = value
     End Sub
 
 
-    Public Shared Function GetSlot55() As RecordGridForm28
+    Public Shared Function GetRecordGridForm28() As RecordGridForm28
         Return ServiceRegistry._recordGridForm28
     End Function
-    Public Shared Sub SetSlot55(ByVal value As RecordGridForm28)
+    Public Shared Sub SetRecordGridForm28(ByVal value As RecordGridForm28)
         ServiceRegistry._recordGridForm28 = value
     End Sub
 
 
-    Public Shared Function GetSlot56() As DataGridForm30
+    Public Shared Function GetDataGridForm30() As DataGridForm30
         Return ServiceRegistry._dataGridForm30
     End Function
-    Public Shared Sub SetSlot56(ByVal value As DataGridForm30)
+    Public Shared Sub SetDataGridForm30(ByVal value As DataGridForm30)
         ServiceRegistry._dataGridForm30 = value
     End Sub
 
 
-    Public Shared Function GetSlot57() As LookupGridForm
+    Public Shared Function GetLookupGridForm() As LookupGridForm
         Return ServiceRegistry._lookupGridForm
     End Function
-    Public Shared Sub SetSlot57(ByVal value As LookupGridForm)
+    Public Shared Sub SetLookupGridForm(ByVal value As LookupGridForm)
         ServiceRegistry._lookupGridForm = value
     End Sub
 
 
-    Public Shared Function GetSlot58() As RecordsForm10
+    Public Shared Function GetRecordsForm10() As RecordsForm10
         Return ServiceRegistry._recordsForm10
     End Function
-    Public Shared Sub SetSlot58(ByVal value As RecordsForm10)
+    Public Shared Sub SetRecordsForm10(ByVal value As RecordsForm10)
         ServiceRegistry._recordsForm10 = value
     End Sub
 
 
-    Public Shared Function GetSlot59() As RecordListForm19
+    Public Shared Function GetRecordListForm19() As RecordListForm19
         Return ServiceRegistry._recordListForm19
     End Function
-    Public Shared Sub SetSlot59(ByVal value As RecordListForm19)
+    Public Shared Sub SetRecordListForm19(ByVal value As RecordListForm19)
         ServiceRegistry._recordListForm19 = value
     End Sub
 
 
-    Public Shared Function GetSlot60() As ManufacturerGridForm
+    Public Shared Function GetManufacturerGridForm() As ManufacturerGridForm
         Return ServiceRegistry._manufacturerGridForm
     End Function
-    Public Shared Sub SetSlot60(ByVal value As ManufacturerGridForm)
+    Public Shared Sub SetManufacturerGridForm(ByVal value As ManufacturerGridForm)
         ServiceRegistry._manufacturerGridForm = value
     End Sub
 

@@ -2,7 +2,7 @@ Imports System.IO
 
 ''' <summary>
 ''' Pick-list window that shows the rows produced from sList in a read-only grid and hands the
-''' chosen row's ID to ServiceRegistry.GetSlot33(), which is then refreshed.
+''' chosen row's ID to ServiceRegistry.GetMainForm2(), which is then refreshed.
 ''' </summary>
 Public NotInheritable Class SettingsGridForm
     Dim sList As String
@@ -225,16 +225,16 @@ Public NotInheritable Class SettingsGridForm
                     ' Case 1 reloads the order and case 2 loads the contract's details. Case 2 passes
                     ' the contract ID it has just stored.
                     ProcessingState.PrimaryRecord.idcClientContract = aSel
-                    ServiceRegistry.GetSlot33().LoadRecord(True, False)
+                    ServiceRegistry.GetMainForm2().LoadRecord(True, False)
                 ElseIf Me.iDbgValue = 2 Then
                     ProcessingState.PrimaryRecord.idcContract = aSel
-                    ServiceRegistry.GetSlot33().LoadRecordDetails(ProcessingState.PrimaryRecord.idcContract, True, False)
+                    ServiceRegistry.GetMainForm2().LoadRecordDetails(ProcessingState.PrimaryRecord.idcContract, True, False)
                 ElseIf Me.iDbgValue = 3 Then
                     ProcessingState.PrimaryRecord.idcRabType = aSel
                 ElseIf Me.iDbgValue = 4 Then
                     ' Case 4 stores nothing on PrimaryRecord. It passes the ID with -1 for the
                     ' other two arguments.
-                    ServiceRegistry.GetSlot33().AddRow(aSel, Decimal.MinusOne, Decimal.MinusOne)
+                    ServiceRegistry.GetMainForm2().AddRow(aSel, Decimal.MinusOne, Decimal.MinusOne)
                 ElseIf Me.iDbgValue = 5 Then
                     ProcessingState.PrimaryRecord.idcFirm = aSel
                 ElseIf Me.iDbgValue = 6 Then
@@ -246,24 +246,24 @@ Public NotInheritable Class SettingsGridForm
                 ElseIf Me.iDbgValue = 13 Then
                     ' Case 13 writes the ID into the focused row of the main screen's items grid
                     ' rather than into PrimaryRecord.
-                    ServiceRegistry.GetSlot33().ItemsGridView.SetRowCellValue(ServiceRegistry.GetSlot33().ItemsGridView.FocusedRowHandle, ServiceRegistry.GetSlot33().ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)), aSel)
+                    ServiceRegistry.GetMainForm2().ItemsGridView.SetRowCellValue(ServiceRegistry.GetMainForm2().ItemsGridView.FocusedRowHandle, ServiceRegistry.GetMainForm2().ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)), aSel)
                 ElseIf Me.iDbgValue = 23 Then
                     ProcessingState.PrimaryRecord.idcZp = aSel
                     ' The text is built from two columns of this grid's focused row, joined by a
                     ' separator string.
-                    ServiceRegistry.GetSlot33().txtRabota.Text = Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns(CallerVerifier.GetString2(-1144246832))) & CallerVerifier.GetString2(-1144104199) & Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns(CallerVerifier.GetString2(-1144118336)))
+                    ServiceRegistry.GetMainForm2().txtRabota.Text = Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns(CallerVerifier.GetString2(-1144246832))) & CallerVerifier.GetString2(-1144104199) & Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns(CallerVerifier.GetString2(-1144118336)))
                 End If
             Else
                 If cmdSelect.Tag = CallerVerifier.GetString2(-1144101506) Then
                     ProcessingState.PrimaryRecord.idcClientContract = aSel
-                    ServiceRegistry.GetSlot33().LoadRecord(True, False)
+                    ServiceRegistry.GetMainForm2().LoadRecord(True, False)
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144118448) Then
                     ProcessingState.PrimaryRecord.idcContract = aSel
-                    ServiceRegistry.GetSlot33().LoadRecordDetails(ProcessingState.PrimaryRecord.idcContract, True, False)
+                    ServiceRegistry.GetMainForm2().LoadRecordDetails(ProcessingState.PrimaryRecord.idcContract, True, False)
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144116718) Then
                     ProcessingState.PrimaryRecord.idcRabType = aSel
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144033896) Then
-                    ServiceRegistry.GetSlot33().AddRow(aSel, Decimal.MinusOne, Decimal.MinusOne)
+                    ServiceRegistry.GetMainForm2().AddRow(aSel, Decimal.MinusOne, Decimal.MinusOne)
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144110061) Then
                     ProcessingState.PrimaryRecord.idcFirm = aSel
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144033957) Then
@@ -273,10 +273,10 @@ Public NotInheritable Class SettingsGridForm
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144033397) Then
                     ProcessingState.PrimaryRecord.idcRabota = aSel
                 ElseIf Me.iDbgValue = 13 Then
-                    ServiceRegistry.GetSlot33().ItemsGridView.SetRowCellValue(ServiceRegistry.GetSlot33().ItemsGridView.FocusedRowHandle, ServiceRegistry.GetSlot33().ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)), aSel)
+                    ServiceRegistry.GetMainForm2().ItemsGridView.SetRowCellValue(ServiceRegistry.GetMainForm2().ItemsGridView.FocusedRowHandle, ServiceRegistry.GetMainForm2().ItemsGridView.Columns(CallerVerifier.GetString2(-1144127086)), aSel)
                 ElseIf cmdSelect.Tag = CallerVerifier.GetString2(-1144033922) Then
                     ProcessingState.PrimaryRecord.idcZp = aSel
-                    ServiceRegistry.GetSlot33().txtRabota.Text = Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns(CallerVerifier.GetString2(-1144246832))) & CallerVerifier.GetString2(-1144104199) & Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns(CallerVerifier.GetString2(-1144118336)))
+                    ServiceRegistry.GetMainForm2().txtRabota.Text = Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns(CallerVerifier.GetString2(-1144246832))) & CallerVerifier.GetString2(-1144104199) & Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns(CallerVerifier.GetString2(-1144118336)))
 
                 End If
             End If
@@ -285,7 +285,7 @@ Public NotInheritable Class SettingsGridForm
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' The main screen refreshes even when no branch matched or an exception was shown.
-            ServiceRegistry.GetSlot33().UpdateStatusText2()
+            ServiceRegistry.GetMainForm2().UpdateStatusText2()
         End Try
     End Sub
     Private Sub NewFormItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewFormItem.ItemClick

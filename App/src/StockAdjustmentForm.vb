@@ -130,7 +130,7 @@ Public NotInheritable Class StockAdjustmentForm
             If Not ServiceRegistry.GetRecordEditForm5() Is Nothing Then
                 ServiceRegistry.GetRecordEditForm5().CalculateTotals()
             Else
-                If Not ServiceRegistry.GetSlot33() Is Nothing Then ServiceRegistry.GetSlot33().RecalculateRow(_row)
+                If Not ServiceRegistry.GetMainForm2() Is Nothing Then ServiceRegistry.GetMainForm2().RecalculateRow(_row)
             End If
 
             GridHelper.ShowErrorAlert(TranslationModule.Translate("CHANGES_SAVED"), 5000)

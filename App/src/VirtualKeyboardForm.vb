@@ -369,10 +369,10 @@ Public NotInheritable Class VirtualKeyboardForm
             If Not Me.targetTextEdit Is Nothing Then
                 Me.targetTextEdit.Text = Me.DisplayBox.Text
                 If Me.refreshMode = 1 Then
-                    ServiceRegistry.GetSlot33().ProcessSearchInput()
+                    ServiceRegistry.GetMainForm2().ProcessSearchInput()
                 End If
                 If Me.refreshMode = 2 Then
-                    ServiceRegistry.GetSlot33().ProcessCurrentRow()
+                    ServiceRegistry.GetMainForm2().ProcessCurrentRow()
                 End If
             End If
             If Not Me.targetDateEdit Is Nothing Then

@@ -351,7 +351,7 @@ Public NotInheritable Class WeightClassForm
                     ' provedu obnovení dat
                     Me.LoadData()
                     ' provedu obnovení pohledu mimo
-                    ServiceRegistry.GetSlot55().RefreshRecordQuery()
+                    ServiceRegistry.GetRecordGridForm28().RefreshRecordQuery()
                 End If
             End If
 
@@ -465,7 +465,7 @@ Public NotInheritable Class WeightClassForm
             If Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item(CallerVerifier.GetString2(-1144234482))) IsNot Nothing AndAlso Not Me.MainGridView.GetRowCellValue(Me.MainGridView.FocusedRowHandle, Me.MainGridView.Columns.Item(CallerVerifier.GetString2(-1144234482))) Is System.DBNull.Value Then
 
                 Dim targetView As DevExpress.XtraGrid.Views.Grid.GridView
-                targetView = ServiceRegistry.GetSlot55().RecordGridView
+                targetView = ServiceRegistry.GetRecordGridForm28().RecordGridView
                 Dim index As Integer
                 ' Any open edit in the target view is closed and posted first, so AddNewRow never
                 ' starts while that view still holds an unposted row.

@@ -244,7 +244,7 @@ Public Class FormJobsTests
             "CREATE TABLE Thuoc (ID_Thuoc TEXT, idkho TEXT, NgaySua DATETIME)",
             "INSERT INTO Thuoc VALUES ('c4e8a2d6-1b3f-4c5e-8a7d-9f0b2e4c6a03', '7f1c0b52-4a55-4e1d-9d0e-3a1f6c2b8e01', NULL)")
         ' The list form that opens this one is refreshed after the commit.
-        ServiceRegistry.SetSlot51(New GridEditorForm18())
+        ServiceRegistry.SetGridEditorForm18(New GridEditorForm18())
         Try
             Using form As New BulkInsertForm2()
                 Open(form)
@@ -255,8 +255,8 @@ Public Class FormJobsTests
             End Using
             Assert.Equal("2b9d6e14-8c3f-4f7a-b5e2-6d4a9c1f0e02", DataAccess2.ExecuteScalarString("SELECT idkho FROM Thuoc WHERE ID_Thuoc = 'c4e8a2d6-1b3f-4c5e-8a7d-9f0b2e4c6a03'"))
         Finally
-            ServiceRegistry.GetSlot51().Dispose()
-            ServiceRegistry.SetSlot51(Nothing)
+            ServiceRegistry.GetGridEditorForm18().Dispose()
+            ServiceRegistry.SetGridEditorForm18(Nothing)
         End Try
     End Sub
 
