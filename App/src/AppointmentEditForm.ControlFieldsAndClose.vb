@@ -73,7 +73,7 @@ Partial Class AppointmentEditForm
         Try
             ' The shared service is released only when bedt is False. When bedt is True, this step
             ' is skipped and the bounds are still saved.
-            If Not _suppressMainRefresh Then ServiceRegistry.GetSlot76().rux()
+            If Not _suppressMainRefresh Then ServiceRegistry.GetComponent76().rux()
             ' Runs after the release step, and only if that step did not throw.
             FormLauncher.SaveFormBounds(Me)
         Catch ex As Exception

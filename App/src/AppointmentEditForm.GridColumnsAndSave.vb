@@ -72,18 +72,18 @@ Partial Public NotInheritable Class AppointmentEditForm
             MainGridView.Columns(CallerVerifier.GetString2(-1144211745)).AppearanceCell.BackColor2 = Color.LightCyan
 
 
-            MainGridView.Columns(CallerVerifier.GetString2(-1144211865)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144211935)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144212035)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144212110)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144212218)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144211745)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144010416)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144122903)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144110079)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144113078)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144125052)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144123361)).Visible = ServiceRegistry.GetSlot76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144211865)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144211935)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144212035)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144212110)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144212218)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144211745)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144010416)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144122903)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144110079)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144113078)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144125052)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144123361)).Visible = ServiceRegistry.GetComponent76().ShowPrices
             MainGridView.Columns(CallerVerifier.GetString2(-1144125052)).OptionsColumn.AllowEdit = False
             MainGridView.Columns(CallerVerifier.GetString2(-1144125052)).AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
             _unitPrecisionEdit = GridHelper.CreatePrecisionTextEdit(FormLauncher.UnitPrecision, FormLauncher.UnitPrecision)
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class AppointmentEditForm
                 Dim result As Integer = DataAccess2.ExecuteSqlBatch(Me, BuildHeaderSql(0), True, _scripts, 0, Nothing, String.Empty, Nothing, True)
                 If result > 0 Then
                     GridHelper.ShowWarningNotice(String.Empty)
-                    If Not _suppressMainRefresh Then ServiceRegistry.GetSlot76().RefreshList()
+                    If Not _suppressMainRefresh Then ServiceRegistry.GetComponent76().RefreshList()
                     If closeAfterSave Then Me.Close()
                 End If
             End If

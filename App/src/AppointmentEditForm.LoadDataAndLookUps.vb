@@ -54,7 +54,7 @@ Partial Public NotInheritable Class AppointmentEditForm
             GridHelper.BindLookUpFromFile(TypeLookup, CStr(TypeLookup.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144215076), String.Empty, False, 12)
             ' True takes the visibility flags, note, setting number and default owner and staff
             ' from an XML file. False takes them from the scheduler-side object in
-            ' ServiceRegistry.GetSlot76.
+            ' ServiceRegistry.GetComponent76.
             If _useSettingsFile Then
                 Dim doc As XDocument
                 ' The path comes from the registry with an empty default. An empty or stale path
@@ -133,22 +133,22 @@ Partial Public NotInheritable Class AppointmentEditForm
 
                 End If
             Else
-                ' Each read goes through ServiceRegistry.GetSlot76 anew. These are the defaults
+                ' Each read goes through ServiceRegistry.GetComponent76 anew. These are the defaults
                 ' used when no settings file is in play.
-                Me.NoteLabel.Text = ServiceRegistry.GetSlot76.NoteText
-                _settingNumber = ServiceRegistry.GetSlot76.SettingNumber
-                _showCustomer = ServiceRegistry.GetSlot76.ShowCustomer
-                _showProduct = ServiceRegistry.GetSlot76.ShowProduct
-                _showStatus = ServiceRegistry.GetSlot76.ShowStatus
-                _showCategory = ServiceRegistry.GetSlot76.ShowCategory
-                _showRegion = ServiceRegistry.GetSlot76.ShowRegion
-                _showSupplier = ServiceRegistry.GetSlot76.ShowSupplier
+                Me.NoteLabel.Text = ServiceRegistry.GetComponent76.NoteText
+                _settingNumber = ServiceRegistry.GetComponent76.SettingNumber
+                _showCustomer = ServiceRegistry.GetComponent76.ShowCustomer
+                _showProduct = ServiceRegistry.GetComponent76.ShowProduct
+                _showStatus = ServiceRegistry.GetComponent76.ShowStatus
+                _showCategory = ServiceRegistry.GetComponent76.ShowCategory
+                _showRegion = ServiceRegistry.GetComponent76.ShowRegion
+                _showSupplier = ServiceRegistry.GetComponent76.ShowSupplier
                 ' An id of 0 or below means no preset, so the lookup is left as it is.
-                If ServiceRegistry.GetSlot76.OwnerId > 0 Then
-                    Me.OwnerLookup.EditValue = ServiceRegistry.GetSlot76.OwnerId
+                If ServiceRegistry.GetComponent76.OwnerId > 0 Then
+                    Me.OwnerLookup.EditValue = ServiceRegistry.GetComponent76.OwnerId
                 End If
-                If ServiceRegistry.GetSlot76.StaffId > 0 Then
-                    Me.PeriodLookup.EditValue = ServiceRegistry.GetSlot76.StaffId
+                If ServiceRegistry.GetComponent76.StaffId > 0 Then
+                    Me.PeriodLookup.EditValue = ServiceRegistry.GetComponent76.StaffId
                 End If
             End If
 
@@ -156,11 +156,11 @@ Partial Public NotInheritable Class AppointmentEditForm
             ' assignments are skipped and the ones already made stay. The resource Id must match a
             ' key value in TypeLookup to show as a selection.
             Try
-                Me.EndDateEdit.DateTime = ServiceRegistry.GetSlot76.Scheduler.SelectedInterval.Start
-                Me.EndTimeEdit.Time = ServiceRegistry.GetSlot76.Scheduler.SelectedInterval.Start
-                Me.StartDateEdit.DateTime = ServiceRegistry.GetSlot76.Scheduler.SelectedInterval.End
-                Me.StartTimeEdit.Time = ServiceRegistry.GetSlot76.Scheduler.SelectedInterval.End
-                Me.TypeLookup.EditValue = ServiceRegistry.GetSlot76.Scheduler.SelectedResource.Id
+                Me.EndDateEdit.DateTime = ServiceRegistry.GetComponent76.Scheduler.SelectedInterval.Start
+                Me.EndTimeEdit.Time = ServiceRegistry.GetComponent76.Scheduler.SelectedInterval.Start
+                Me.StartDateEdit.DateTime = ServiceRegistry.GetComponent76.Scheduler.SelectedInterval.End
+                Me.StartTimeEdit.Time = ServiceRegistry.GetComponent76.Scheduler.SelectedInterval.End
+                Me.TypeLookup.EditValue = ServiceRegistry.GetComponent76.Scheduler.SelectedResource.Id
             Catch
             End Try
 

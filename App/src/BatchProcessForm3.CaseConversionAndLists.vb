@@ -36,10 +36,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If fix.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143209718)), changedCount), 5000)
             End If
         Catch ex As Exception
@@ -78,10 +78,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If fix.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -105,10 +105,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If fix.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
 
         Catch ex As Exception
@@ -152,10 +152,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If fix.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, fix, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -33,10 +33,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If X.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -72,10 +72,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If X.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -111,10 +111,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If X.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -170,10 +170,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If X.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -202,10 +202,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If X.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -234,10 +234,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If X.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -289,10 +289,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If X.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -321,10 +321,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If X.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, X, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -82,10 +82,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate("Done Terchek {0} referensi tidak valid"), xjml), 5000)
             End If
         Catch ex As Exception
@@ -140,10 +140,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -200,10 +200,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate("Done {0} referensi berubah"), xjml), 5000)
             End If
         Catch ex As Exception
@@ -243,10 +243,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -310,10 +310,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate("Done {0} referensi berubah"), xjml), 5000)
             End If
         Catch ex As Exception
@@ -386,10 +386,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                 If isi.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, isi, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

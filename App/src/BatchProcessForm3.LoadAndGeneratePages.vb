@@ -185,12 +185,12 @@ Partial Public NotInheritable Class BatchProcessForm3
                 End If
                 ' IsReloading is set only around the refresh and reselect. It is cleared only if
                 ' both calls return without throwing.
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
                 ' Reselection uses the original comma-separated string, not the split array, so
                 ' the caller sees the same ids the form was opened with.
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

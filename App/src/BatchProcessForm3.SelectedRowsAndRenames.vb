@@ -26,10 +26,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
 
             End If
         Catch ex As Exception
@@ -80,10 +80,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -125,10 +125,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -156,10 +156,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -187,10 +187,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     DataAccess2.RunScriptsWithProgressAndSql(Me, ListIP, 30, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -252,10 +252,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     End If
                 Next
 
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(""), renamedCount), 5000)
             End If
         Catch ex As Exception
@@ -319,10 +319,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     End If
                 Next
 
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
                 GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(""), renamedCount), 5000)
             End If
         Catch ex As Exception

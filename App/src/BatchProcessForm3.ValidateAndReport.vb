@@ -30,10 +30,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -64,10 +64,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                     DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot67().isModified = True
-                ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                ServiceRegistry.GetSlot67().isModified = False
+                ServiceRegistry.GetMainForm4().isModified = True
+                ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                ServiceRegistry.GetMainForm4().isModified = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -97,10 +97,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                         DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().isModified = True
-                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                    ServiceRegistry.GetSlot67().isModified = False
+                    ServiceRegistry.GetMainForm4().isModified = True
+                    ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetMainForm4().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -131,10 +131,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                         DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().isModified = True
-                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                    ServiceRegistry.GetSlot67().isModified = False
+                    ServiceRegistry.GetMainForm4().isModified = True
+                    ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetMainForm4().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -165,10 +165,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                         DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().isModified = True
-                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                    ServiceRegistry.GetSlot67().isModified = False
+                    ServiceRegistry.GetMainForm4().isModified = True
+                    ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetMainForm4().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -199,10 +199,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                         DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().isModified = True
-                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                    ServiceRegistry.GetSlot67().isModified = False
+                    ServiceRegistry.GetMainForm4().isModified = True
+                    ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetMainForm4().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -233,10 +233,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                         DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().isModified = True
-                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                    ServiceRegistry.GetSlot67().isModified = False
+                    ServiceRegistry.GetMainForm4().isModified = True
+                    ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetMainForm4().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -267,10 +267,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                         DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().isModified = True
-                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                    ServiceRegistry.GetSlot67().isModified = False
+                    ServiceRegistry.GetMainForm4().isModified = True
+                    ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetMainForm4().isModified = False
                 End If
             End If
         Catch ex As Exception
@@ -301,10 +301,10 @@ Partial Public NotInheritable Class BatchProcessForm3
                         DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
 
-                    ServiceRegistry.GetSlot67().isModified = True
-                    ServiceRegistry.GetSlot67().ReloadData(Nothing, Nothing)
-                    ServiceRegistry.GetSlot67().CheckRowsByList(ContextName)
-                    ServiceRegistry.GetSlot67().isModified = False
+                    ServiceRegistry.GetMainForm4().isModified = True
+                    ServiceRegistry.GetMainForm4().ReloadData(Nothing, Nothing)
+                    ServiceRegistry.GetMainForm4().CheckRowsByList(ContextName)
+                    ServiceRegistry.GetMainForm4().isModified = False
                 End If
             End If
         Catch ex As Exception

@@ -91,14 +91,14 @@ Public NotInheritable Class BatchRunForm
 
                 ' The flag is set before the refresh and the removal of deleted IDs, and cleared
                 ' only after both.
-                ServiceRegistry.GetSlot72().IsUpdating = True
+                ServiceRegistry.GetRecordGridForm54().IsUpdating = True
 
-                ServiceRegistry.GetSlot72().ReloadGrid(Nothing, Nothing)
+                ServiceRegistry.GetRecordGridForm54().ReloadGrid(Nothing, Nothing)
 
                 ' Receives the raw comma string, not the split array.
-                ServiceRegistry.GetSlot72().SelectRowsByKeys(fields_ids_del)
+                ServiceRegistry.GetRecordGridForm54().SelectRowsByKeys(fields_ids_del)
 
-                ServiceRegistry.GetSlot72().IsUpdating = False
+                ServiceRegistry.GetRecordGridForm54().IsUpdating = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -129,13 +129,13 @@ Public NotInheritable Class BatchRunForm
                 End If
 
 
-                ServiceRegistry.GetSlot72().IsUpdating = True
+                ServiceRegistry.GetRecordGridForm54().IsUpdating = True
 
-                ServiceRegistry.GetSlot72().ReloadGrid(Nothing, Nothing)
+                ServiceRegistry.GetRecordGridForm54().ReloadGrid(Nothing, Nothing)
 
-                ServiceRegistry.GetSlot72().SelectRowsByKeys(fields_ids_del)
+                ServiceRegistry.GetRecordGridForm54().SelectRowsByKeys(fields_ids_del)
 
-                ServiceRegistry.GetSlot72().IsUpdating = False
+                ServiceRegistry.GetRecordGridForm54().IsUpdating = False
 
             End If
         Catch ex As Exception
@@ -193,13 +193,13 @@ Public NotInheritable Class BatchRunForm
                     DataAccess2.RunScriptsWithProgressAndSql(Me, err_lst, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot72().IsUpdating = True
+                ServiceRegistry.GetRecordGridForm54().IsUpdating = True
 
-                ServiceRegistry.GetSlot72().ReloadGrid(Nothing, Nothing)
+                ServiceRegistry.GetRecordGridForm54().ReloadGrid(Nothing, Nothing)
 
-                ServiceRegistry.GetSlot72().SelectRowsByKeys(fields_ids_del)
+                ServiceRegistry.GetRecordGridForm54().SelectRowsByKeys(fields_ids_del)
 
-                ServiceRegistry.GetSlot72().IsUpdating = False
+                ServiceRegistry.GetRecordGridForm54().IsUpdating = False
 
             End If
         Catch ex As Exception

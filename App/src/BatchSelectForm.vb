@@ -38,8 +38,8 @@ Public NotInheritable Class BatchSelectForm
     Private Sub ApplyButton_Click(sender As Object, e As EventArgs) Handles ApplyButton.Click
         ' The grid and view belong to the pending-orders screen. This form only writes cell values
         ' into them.
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
+        Dim grid As GridControl = ServiceRegistry.GetMainForm4().MainGrid
+        Dim view As GridView = ServiceRegistry.GetMainForm4().MainGridView
         view.Columns.ColumnByFieldName("")
 
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
@@ -59,7 +59,7 @@ Public NotInheritable Class BatchSelectForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' The paint flag and BeginUpdate are undone in Finally, so the grid is unlocked and
             ' refreshed even when a row throws partway through.
-            ServiceRegistry.GetSlot67().isModified = True
+            ServiceRegistry.GetMainForm4().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
             For im = 0 To view.DataRowCount - 1
@@ -95,8 +95,8 @@ Public NotInheritable Class BatchSelectForm
             ' The order is EndUpdate, then the paint flag, then RefreshGrid, so the refresh runs
             ' with painting allowed again.
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().isModified = False
-            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
+            ServiceRegistry.GetMainForm4().isModified = False
+            ServiceRegistry.GetMainForm4().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -107,7 +107,7 @@ Public NotInheritable Class BatchSelectForm
             GridHelper.BindLookUpFromFile(LookupEdit, CStr(LookupEdit.Tag), "ServicesList", "Default Service", String.Empty, False, 12)
 
             ' The progress maximum for every button comes from this value.
-            rowcount = ServiceRegistry.GetSlot67().MainGridView.DataRowCount
+            rowcount = ServiceRegistry.GetMainForm4().MainGridView.DataRowCount
             ' Both bounds start at zero before the numeric mask is applied. An untouched range
             ' therefore selects only rows whose value is exactly 0.
             MinValueEdit.EditValue = 0D
@@ -123,8 +123,8 @@ Public NotInheritable Class BatchSelectForm
         End Try
     End Sub
     Private Sub RangeApplyButton_Click(sender As Object, e As EventArgs) Handles RangeApplyButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
+        Dim grid As GridControl = ServiceRegistry.GetMainForm4().MainGrid
+        Dim view As GridView = ServiceRegistry.GetMainForm4().MainGridView
         view.Columns.ColumnByFieldName("")
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
         Dim sourceColumn As GridColumn = view.Columns.ColumnByFieldName("")
@@ -137,7 +137,7 @@ Public NotInheritable Class BatchSelectForm
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ServiceRegistry.GetSlot67().isModified = True
+            ServiceRegistry.GetMainForm4().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
             For im = 0 To view.DataRowCount - 1
@@ -157,14 +157,14 @@ Public NotInheritable Class BatchSelectForm
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().isModified = False
-            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
+            ServiceRegistry.GetMainForm4().isModified = False
+            ServiceRegistry.GetMainForm4().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
     Private Sub ValueApplyButton_Click(sender As Object, e As EventArgs) Handles ValueApplyButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
+        Dim grid As GridControl = ServiceRegistry.GetMainForm4().MainGrid
+        Dim view As GridView = ServiceRegistry.GetMainForm4().MainGridView
         view.Columns.ColumnByFieldName("")
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
         Dim sourceColumn As GridColumn = view.Columns.ColumnByFieldName("")
@@ -177,7 +177,7 @@ Public NotInheritable Class BatchSelectForm
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ServiceRegistry.GetSlot67().isModified = True
+            ServiceRegistry.GetMainForm4().isModified = True
             grid.BeginUpdate()
             Me.Enabled = False
             Dim im As Integer
@@ -202,14 +202,14 @@ Public NotInheritable Class BatchSelectForm
         Finally
             Me.Enabled = True
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().isModified = False
-            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
+            ServiceRegistry.GetMainForm4().isModified = False
+            ServiceRegistry.GetMainForm4().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
     Private Sub TableLookupButton_Click(sender As Object, e As EventArgs) Handles TableLookupButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
+        Dim grid As GridControl = ServiceRegistry.GetMainForm4().MainGrid
+        Dim view As GridView = ServiceRegistry.GetMainForm4().MainGridView
         Dim targetColumn As GridColumn
         Dim valueField As String
         Dim keyColumn As GridColumn = view.Columns.ColumnByFieldName("")
@@ -232,7 +232,7 @@ Public NotInheritable Class BatchSelectForm
             ' Rows.Find below needs this key. Setting it throws if the key column holds duplicates
             ' or nulls, and the Catch then reports that error.
             PriceListTable.PrimaryKey = New DataColumn() {PriceListTable.Columns("")}
-            ServiceRegistry.GetSlot67().isModified = True
+            ServiceRegistry.GetMainForm4().isModified = True
             grid.BeginUpdate()
             Me.Enabled = False
             ' SelectAllCheck decides which price-list field supplies each row's threshold.
@@ -264,14 +264,14 @@ Public NotInheritable Class BatchSelectForm
         Finally
             Me.Enabled = True
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().isModified = False
-            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
+            ServiceRegistry.GetMainForm4().isModified = False
+            ServiceRegistry.GetMainForm4().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
     Private Sub FlagFromTableButton_Click(sender As Object, e As EventArgs) Handles FlagFromTableButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
+        Dim grid As GridControl = ServiceRegistry.GetMainForm4().MainGrid
+        Dim view As GridView = ServiceRegistry.GetMainForm4().MainGridView
         Dim flagTable As DataTable
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
         Dim keyColumn As GridColumn = view.Columns.ColumnByFieldName("")
@@ -289,7 +289,7 @@ Public NotInheritable Class BatchSelectForm
             ' Unlike the price list, this table is local and is dropped when the click ends.
             flagTable = DatabaseHelper.FillTable(apsql, "", DatabaseHelper.BuildRecordText(0, String.Empty))
             flagTable.PrimaryKey = New DataColumn() {flagTable.Columns("")}
-            ServiceRegistry.GetSlot67().isModified = True
+            ServiceRegistry.GetMainForm4().isModified = True
             grid.BeginUpdate()
             Me.Enabled = False
             Dim im As Integer
@@ -314,8 +314,8 @@ Public NotInheritable Class BatchSelectForm
         Finally
             Me.Enabled = True
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().isModified = False
-            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
+            ServiceRegistry.GetMainForm4().isModified = False
+            ServiceRegistry.GetMainForm4().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
@@ -354,8 +354,8 @@ Public NotInheritable Class BatchSelectForm
         End Try
     End Sub
     Private Sub ExtraButton_Click(sender As Object, e As EventArgs) Handles ExtraButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
+        Dim grid As GridControl = ServiceRegistry.GetMainForm4().MainGrid
+        Dim view As GridView = ServiceRegistry.GetMainForm4().MainGridView
         view.Columns.ColumnByFieldName("")
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
         Dim sourceColumn As GridColumn = view.Columns.ColumnByFieldName("")
@@ -368,7 +368,7 @@ Public NotInheritable Class BatchSelectForm
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ServiceRegistry.GetSlot67().isModified = True
+            ServiceRegistry.GetMainForm4().isModified = True
             grid.BeginUpdate()
             Me.Enabled = False
             Dim im As Integer
@@ -391,14 +391,14 @@ Public NotInheritable Class BatchSelectForm
         Finally
             Me.Enabled = True
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().isModified = False
-            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
+            ServiceRegistry.GetMainForm4().isModified = False
+            ServiceRegistry.GetMainForm4().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
     Private Sub MatchButton_Click(sender As Object, e As EventArgs) Handles MatchButton.Click
-        Dim grid As GridControl = ServiceRegistry.GetSlot67().MainGrid
-        Dim view As GridView = ServiceRegistry.GetSlot67().MainGridView
+        Dim grid As GridControl = ServiceRegistry.GetMainForm4().MainGrid
+        Dim view As GridView = ServiceRegistry.GetMainForm4().MainGridView
         view.Columns.ColumnByFieldName("")
         Dim targetColumn As GridColumn = view.Columns.ColumnByFieldName("&Columns")
         Dim sourceColumn As GridColumn = view.Columns.ColumnByFieldName("Default Service")
@@ -411,7 +411,7 @@ Public NotInheritable Class BatchSelectForm
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ServiceRegistry.GetSlot67().isModified = True
+            ServiceRegistry.GetMainForm4().isModified = True
             grid.BeginUpdate()
             Dim im As Integer
             For im = 0 To view.DataRowCount - 1
@@ -435,8 +435,8 @@ Public NotInheritable Class BatchSelectForm
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(""), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             grid.EndUpdate()
-            ServiceRegistry.GetSlot67().isModified = False
-            ServiceRegistry.GetSlot67().UpdateCheckedCount(-1, False)
+            ServiceRegistry.GetMainForm4().isModified = False
+            ServiceRegistry.GetMainForm4().UpdateCheckedCount(-1, False)
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub

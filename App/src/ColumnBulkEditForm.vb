@@ -281,7 +281,7 @@ Public NotInheritable Class ColumnBulkEditForm
             End If
 
             ' This runs even when the table has no rows.
-            ServiceRegistry.GetSlot88().tabControl1.SelectedTabPage = ServiceRegistry.GetSlot88().tabPage2
+            ServiceRegistry.GetDataEntryForm6().tabControl1.SelectedTabPage = ServiceRegistry.GetDataEntryForm6().tabPage2
             GridHelper.ShowErrorAlert(TranslationModule.Translate("Task-ul de verificare randamente s-a terminat, verifica erorile..."), 5000)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

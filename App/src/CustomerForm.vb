@@ -61,7 +61,7 @@ Public NotInheritable Class CustomerForm
         Try
             FormLauncher.SaveFormBounds(Me)
             ' Errors are ignored so that closing is never blocked.
-            ServiceRegistry.SetSlot69(Nothing)
+            ServiceRegistry.SetCustomerForm(Nothing)
         Catch ex As Exception
         End Try
     End Sub
@@ -194,7 +194,7 @@ Public NotInheritable Class CustomerForm
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             FormLauncher.RestoreFormBounds(Me, 900S, 650S)
             ' Registers the form in slot 69; FormClosed clears it.
-            ServiceRegistry.SetSlot69(Me)
+            ServiceRegistry.SetCustomerForm(Me)
             ' Control comes back once LoadCustomers reaches its first pending Await, so the lines
             ' below may run while the fetch is still under way.
             Me.LoadCustomers()

@@ -339,8 +339,8 @@ Partial Public NotInheritable Class DataBrowserForm
 
                             ShowRecord(_currentId)
 
-                            If Not ServiceRegistry.GetSlot86() Is Nothing Then
-                                ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
+                            If Not ServiceRegistry.GetRecordsForm9() Is Nothing Then
+                                ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
                                 If Not _gridView Is Nothing Then UpdateCounters()
                             End If
 

@@ -163,8 +163,8 @@ Partial Class DataBrowserForm
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, data, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
                     ' The slot may be empty, so it is checked before the main screen is asked to
                     ' refresh.
-                    If ServiceRegistry.GetSlot86() IsNot Nothing Then
-                        ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
+                    If ServiceRegistry.GetRecordsForm9() IsNot Nothing Then
+                        ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
                     End If
                     _isSaved = True
                     ' Saved and clean state is set before Close, so any check of these flags
@@ -284,8 +284,8 @@ Partial Class DataBrowserForm
                 ' Right after loading, the fields match the stored JSON, so the form counts as
                 ' unchanged.
                 _isDirty = False
-                If ServiceRegistry.GetSlot86() IsNot Nothing Then
-                    ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
+                If ServiceRegistry.GetRecordsForm9() IsNot Nothing Then
+                    ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
                     ' Counters are updated only when both the registry slot and a grid view are
                     ' present.
                     If _gridView IsNot Nothing Then

@@ -289,8 +289,8 @@ Partial Public NotInheritable Class DataBrowserForm
                             StatusMessage = String.Format(CallerVerifier.GetString2(-1144471296), InvoiceId, ResultMessage)
                             GridHelper.ShowWarningNotice(StatusMessage)
                             ShowRecord(_currentId)
-                            If ServiceRegistry.GetSlot86() IsNot Nothing And ImportMode = 1 Then
-                                ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
+                            If ServiceRegistry.GetRecordsForm9() IsNot Nothing And ImportMode = 1 Then
+                                ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
                                 If _gridView IsNot Nothing Then UpdateCounters()
                             End If
                             Flag = True

@@ -55,7 +55,7 @@ Partial Public NotInheritable Class DataBrowserForm
             If _searchLookUpEdit4 IsNot Nothing Then GridHelper.RefreshSearchLookUpValue(_searchLookUpEdit4)
             If _repositorySearchLookUp IsNot Nothing Then GridHelper.InitSearchLookUpRepository(_repositorySearchLookUp)
             ' Releases the slot registered in OnFormLoad.
-            ServiceRegistry.SetSlot82(Nothing)
+            ServiceRegistry.SetDataBrowserForm(Nothing)
         Catch ex As Exception
         End Try
     End Sub
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class DataBrowserForm
             ' first.
             _controlList = GridHelper.CollectFormControls(Me, _reportOptions)
             ' Registers this form. OnFormClosed clears the same slot with Nothing.
-            ServiceRegistry.SetSlot82(Me)
+            ServiceRegistry.SetDataBrowserForm(Me)
             FormLauncher.RestoreFormBounds(Me, 1110S, 620S)
             ' Runs after RestoreFormBounds so the owner offset replaces the restored position, 30
             ' pixels right and down from the owner.

@@ -331,8 +331,8 @@ Partial Public Class DataBrowserForm
                             ' ReportId.
                             ShowRecord(_currentId)
 
-                            If ServiceRegistry.GetSlot86() IsNot Nothing Then
-                                ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
+                            If ServiceRegistry.GetRecordsForm9() IsNot Nothing Then
+                                ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
                                 ' Counters are updated only when the slot is present and a grid
                                 ' view exists.
                                 If (_gridView IsNot Nothing) Then UpdateCounters()

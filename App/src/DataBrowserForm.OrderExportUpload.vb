@@ -156,8 +156,8 @@ Partial Public NotInheritable Class DataBrowserForm
                             ' Refresh the shown record and, when that slot exists, the listing and
                             ' counters, so the new reference is visible.
                             Me.ShowRecord(Me._currentId)
-                            If Not ServiceRegistry.GetSlot86() Is Nothing Then
-                                ServiceRegistry.GetSlot86().SaveLayout(Nothing, Nothing)
+                            If Not ServiceRegistry.GetRecordsForm9() Is Nothing Then
+                                ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
                                 If Not Me._gridView Is Nothing Then
                                     Me.UpdateCounters()
                                 End If

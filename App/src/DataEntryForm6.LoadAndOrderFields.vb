@@ -23,7 +23,7 @@ Partial Public NotInheritable Class DataEntryForm6
             End If
 
             FormLauncher.RestoreFormBounds(Me, 890, 700)
-            ServiceRegistry.SetSlot88(Me)
+            ServiceRegistry.SetDataEntryForm6(Me)
 
             ' The lookup's source text is stored in Tag and read back from Tag when binding.
             ' Anything that rebinds later reads the same Tag, so build Tag before the bind call.

@@ -222,7 +222,7 @@ Partial Public NotInheritable Class DataEntryForm6
     Private Sub HandleFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.SetSlot88(Nothing)
+            ServiceRegistry.SetDataEntryForm6(Nothing)
         Catch ex As Exception
         End Try
     End Sub

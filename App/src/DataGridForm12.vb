@@ -66,7 +66,7 @@ Public NotInheritable Class DataGridForm12
     Private Sub DataGridForm12_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         Try
             ' Clears the slot that Load filled with this form, so it does not keep a closed form.
-            ServiceRegistry.SetSlot87(Nothing)
+            ServiceRegistry.SetDataGridForm12(Nothing)
             FormLauncher.SaveFormBounds(Me)
 
             ' Refreshes the lookup that opened this window so it shows the edited records.
@@ -119,7 +119,7 @@ Public NotInheritable Class DataGridForm12
     ''' <param name="e"></param>
     Private Sub DataGridForm12_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot87(Me)
+            ServiceRegistry.SetDataGridForm12(Me)
             FormLauncher.RestoreFormBounds(Me, 900, 790)
 
             fFormInfo = DataAccess2.GetTableSchema(sDBName)

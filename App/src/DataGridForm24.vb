@@ -47,7 +47,7 @@ Public NotInheritable Class DataGridForm24
     End Sub
     Private Sub Kapat(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.SetSlot83(Nothing)
+        ServiceRegistry.SetDataGridForm24(Nothing)
     End Sub
     Private Sub Genel(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -59,7 +59,7 @@ Public NotInheritable Class DataGridForm24
                 Me.Close()
             End If
             ' Registered after the licence check and cleared again in FormClosed.
-            ServiceRegistry.SetSlot83(Me)
+            ServiceRegistry.SetDataGridForm24(Me)
             GridHelper.AddDefaultComboItems(CType(SearchEditItem.Edit, DevExpress.XtraEditors.Repository.RepositoryItemComboBox))
             SearchEditItem.EditValue = TranslationModule.Translate("")
             DataAccess2.BindGridFromCode(Grid, strSQL)

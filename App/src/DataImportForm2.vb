@@ -50,7 +50,7 @@ Public Class DataImportForm2
                         "values ('" & Replace(FirstLookUp.Text, "'", "''") & "','" & Replace(Convert.ToString(FirstLookUp.EditValue), "'", "''") & "','" & "" & Replace(SecondLookUp.EditValue.ToString, "'", "''")
                 Call DataAccess.ExecuteNonQueryTransactionAt(DataAccess.ControlTypeName, DataAccess.ConnectionString, 0, 30)
                 ' Only reached when the insert returns without an exception.
-                Call ServiceRegistry.GetSlot84().LoadData()
+                Call ServiceRegistry.GetRecordGridForm61().LoadData()
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Leave Application has been Succssessfully Sent to Server"), 5000)
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -7,7 +7,7 @@ Public Class DataSearchForm
 
     Private Sub Part_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
-            ServiceRegistry.SetSlot75(Nothing)
+            ServiceRegistry.SetDataSearchForm(Nothing)
         Catch ex As Exception
 
         End Try
@@ -15,10 +15,10 @@ Public Class DataSearchForm
 
     Private Sub Part_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot75(Me)
-            If ServiceRegistry.GetSlot74() IsNot Nothing Then
-                Me.Top = ServiceRegistry.GetSlot74().Location.Y
-                Me.Left = (ServiceRegistry.GetSlot74().Location.X + ServiceRegistry.GetSlot74().Size.Width)
+            ServiceRegistry.SetDataSearchForm(Me)
+            If ServiceRegistry.GetDocumentEditorForm() IsNot Nothing Then
+                Me.Top = ServiceRegistry.GetDocumentEditorForm().Location.Y
+                Me.Left = (ServiceRegistry.GetDocumentEditorForm().Location.X + ServiceRegistry.GetDocumentEditorForm().Size.Width)
             End If
 
             LookUpEdit1.Tag = "Mã nhóm"
@@ -46,7 +46,7 @@ Public Class DataSearchForm
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Try
             If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit4, "", False, False) And GridHelper.ValidateLookUpEdit(LookUpEdit1, "", False, False) Then
-                strSQL = CallerVerifier.GetString2(-1143165944) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144251394), "") & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot74().notesMemo.Text) & CallerVerifier.GetString2(-1143165451) & "EXEC spd_Van_CapNhatViTriChungTu " & SearchLookUpEdit4.EditValue & "," & LookUpEdit1.EditValue & ""
+                strSQL = CallerVerifier.GetString2(-1143165944) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144251394), "") & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServiceRegistry.GetDocumentEditorForm().notesMemo.Text) & CallerVerifier.GetString2(-1143165451) & "EXEC spd_Van_CapNhatViTriChungTu " & SearchLookUpEdit4.EditValue & "," & LookUpEdit1.EditValue & ""
                 DataAccess2.ExecuteWithStatus(strSQL, 30, True, True, True)
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Chưa nhập đủ mã."), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
@@ -62,7 +62,7 @@ Public Class DataSearchForm
                 If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit4, "", False, False) And GridHelper.ValidateLookUpEdit(LookUpEdit1, "", False, False) Then
                     strSQL = "EXEC spd_Van_LocBoPACK " & SearchLookUpEdit4.EditValue & "," & LookUpEdit1.EditValue & ""
                     Dim abc As String = DataAccess2.ExecuteScalarString(strSQL)
-                    ServiceRegistry.GetSlot74().SetContent(abc)
+                    ServiceRegistry.GetDocumentEditorForm().SetContent(abc)
                 Else
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Chưa nhập đủ mã."), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 End If
@@ -93,7 +93,7 @@ Public Class DataSearchForm
                 If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit1, "", False, False) And GridHelper.ValidateLookUpEdit(LookUpEdit7, "", False, False) Then
                     strSQL = "EXEC spd_Van_LoadPhieuXuatKhoTuDo " & SearchLookUpEdit1.EditValue & "," & LookUpEdit7.EditValue & ""
                     Dim abc As String = DataAccess2.ExecuteScalarString(strSQL)
-                    ServiceRegistry.GetSlot74().SetContent(abc)
+                    ServiceRegistry.GetDocumentEditorForm().SetContent(abc)
                 Else
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Chưa nhập đủ mã."), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 End If
@@ -110,7 +110,7 @@ Public Class DataSearchForm
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
         Try
             If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit1, "", False, False) And GridHelper.ValidateLookUpEdit(LookUpEdit7, "", False, False) Then
-                strSQL = CallerVerifier.GetString2(-1143165678) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144251394), "") & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot74().notesMemo.Text) & CallerVerifier.GetString2(-1143165451) & "EXEC spd_Van_CapNhatViTriChungTu " & SearchLookUpEdit1.EditValue & "," & LookUpEdit7.EditValue & ""
+                strSQL = CallerVerifier.GetString2(-1143165678) & IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144251394), "") & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(ServiceRegistry.GetDocumentEditorForm().notesMemo.Text) & CallerVerifier.GetString2(-1143165451) & "EXEC spd_Van_CapNhatViTriChungTu " & SearchLookUpEdit1.EditValue & "," & LookUpEdit7.EditValue & ""
                 DataAccess2.ExecuteWithStatus(strSQL, 30, True, True, True)
             Else
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Chưa nhập đủ mã."), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)

@@ -62,7 +62,7 @@ Partial Public NotInheritable Class DocumentEditorForm
     ''' </summary>
     Private Overloads Sub OnFormClosed(aa As Object, [as] As FormClosedEventArgs) Handles Me.FormClosed
         Try
-            ServiceRegistry.SetSlot74(Nothing)
+            ServiceRegistry.SetDocumentEditorForm(Nothing)
 
             FormLauncher.SaveFormBounds(Me)
         Catch
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class DocumentEditorForm
             ' Restores the saved window bounds, passing 1024 by 768 along with the form.
             FormLauncher.RestoreFormBounds(Me, 1024, 768)
             ' Registers this form in slot 74 while it is open. OnFormClosed clears it again.
-            ServiceRegistry.SetSlot74(Me)
+            ServiceRegistry.SetDocumentEditorForm(Me)
 
             ' Both rulers are hidden, and the horizontal scrollbar is always shown.
             documentEditor.Options.HorizontalRuler.Visibility = DevExpress.XtraRichEdit.RichEditRulerVisibility.Hidden

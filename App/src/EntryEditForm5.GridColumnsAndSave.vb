@@ -65,18 +65,18 @@ Partial Public NotInheritable Class EntryEditForm5
             LinesGridView.Columns(CallerVerifier.GetString2(-1144211745)).AppearanceCell.BackColor2 = System.Drawing.Color.LightCyan
             ' Twelve columns follow CanViewPrices. A user without it sees none of the quantity,
             ' price or amount columns.
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144211865)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144211935)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144212035)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144212110)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144212218)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144211745)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144010416)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144122903)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144110079)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144113078)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144125052)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
-            LinesGridView.Columns(CallerVerifier.GetString2(-1144123361)).Visible = ServiceRegistry.GetSlot76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144211865)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144211935)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144212035)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144212110)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144212218)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144211745)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144010416)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144122903)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144110079)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144113078)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144125052)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
+            LinesGridView.Columns(CallerVerifier.GetString2(-1144123361)).Visible = ServiceRegistry.GetComponent76().CanViewPrices
             ' This column is read-only and right-aligned. It uses the ColorSchemeIndex editor but
             ' gets no display-decimals call above.
             LinesGridView.Columns(CallerVerifier.GetString2(-1144125052)).OptionsColumn.AllowEdit = False
@@ -251,7 +251,7 @@ Partial Public NotInheritable Class EntryEditForm5
                         ' When _isControlPanel is set, the save skips the RefreshData call on the
                         ' registry service.
                         If Not _isControlPanel Then
-                            ServiceRegistry.GetSlot76().RefreshData()
+                            ServiceRegistry.GetComponent76().RefreshData()
                         End If
                         If closeForm Then Me.Close()
                     End If
@@ -260,7 +260,7 @@ Partial Public NotInheritable Class EntryEditForm5
                     ' follow with no check on the result.
                     DataAccess2.ExecuteWithStatus(BuildSummaryText(), 30, False, True, True)
                     If Not _isControlPanel Then
-                        ServiceRegistry.GetSlot76().RefreshData()
+                        ServiceRegistry.GetComponent76().RefreshData()
                     End If
                     If closeForm Then Me.Close()
                 End If

@@ -20,7 +20,7 @@ Partial Public NotInheritable Class EntryEditForm5
             ' Scheduler entries are refreshed only when the form took its options from the
             ' scheduler. Errors are swallowed so closing never fails.
             If Not _loadFromFile Then
-                ServiceRegistry.GetSlot76().RefreshEntries()
+                ServiceRegistry.GetComponent76().RefreshEntries()
             End If
         Catch
         End Try
@@ -70,20 +70,20 @@ Partial Public NotInheritable Class EntryEditForm5
                     Try : UnitLookup.EditValue = AppHelper.ParseIntOrNull(root.Element(CallerVerifier.GetString2(-1144013860)).Value) : Catch : End Try
                 End If
             Else
-                ClearControl.Text = ServiceRegistry.GetSlot76().PageTitle
-                _pageIndex = ServiceRegistry.GetSlot76().PageIndex
+                ClearControl.Text = ServiceRegistry.GetComponent76().PageTitle
+                _pageIndex = ServiceRegistry.GetComponent76().PageIndex
                 ' The flag names do not match their roles. _isDirty holds the customer option,
                 ' _isLoading the region option, _showStatus the status option, _isExpanded the
                 ' type option, _hasChanges the contact option and _isValid the product option.
-                _isDirty = ServiceRegistry.GetSlot76().ShowCustomer
-                _isLoading = ServiceRegistry.GetSlot76().ShowRegion
-                _showStatus = ServiceRegistry.GetSlot76().ShowStatus
-                _isExpanded = ServiceRegistry.GetSlot76().ShowType
-                _hasChanges = ServiceRegistry.GetSlot76().ShowContact
-                _isValid = ServiceRegistry.GetSlot76().ShowProduct
+                _isDirty = ServiceRegistry.GetComponent76().ShowCustomer
+                _isLoading = ServiceRegistry.GetComponent76().ShowRegion
+                _showStatus = ServiceRegistry.GetComponent76().ShowStatus
+                _isExpanded = ServiceRegistry.GetComponent76().ShowType
+                _hasChanges = ServiceRegistry.GetComponent76().ShowContact
+                _isValid = ServiceRegistry.GetComponent76().ShowProduct
                 ' Only ids above zero are applied, so zero leaves the lookup empty.
-                If ServiceRegistry.GetSlot76().DefaultCurrencyId > 0 Then CurrencyLookup.EditValue = ServiceRegistry.GetSlot76().DefaultCurrencyId
-                If ServiceRegistry.GetSlot76().DefaultUnitId > 0 Then UnitLookup.EditValue = ServiceRegistry.GetSlot76().DefaultUnitId
+                If ServiceRegistry.GetComponent76().DefaultCurrencyId > 0 Then CurrencyLookup.EditValue = ServiceRegistry.GetComponent76().DefaultCurrencyId
+                If ServiceRegistry.GetComponent76().DefaultUnitId > 0 Then UnitLookup.EditValue = ServiceRegistry.GetComponent76().DefaultUnitId
             End If
 
             ReferenceDateEdit.DateTime = Now.Date
@@ -93,12 +93,12 @@ Partial Public NotInheritable Class EntryEditForm5
             ' set in place and only the category is skipped.
             Try
                 If _mode = 0 Then
-                    FirstDateEdit.DateTime = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.Start
-                    FirstTimeEdit.Time = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.Start
+                    FirstDateEdit.DateTime = ServiceRegistry.GetComponent76().Scheduler.SelectedInterval.Start
+                    FirstTimeEdit.Time = ServiceRegistry.GetComponent76().Scheduler.SelectedInterval.Start
                     ' The interval end goes into SecondDateEdit and StartTimeEdit.
-                    SecondDateEdit.DateTime = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.End
-                    StartTimeEdit.Time = ServiceRegistry.GetSlot76().Scheduler.SelectedInterval.End
-                    CategoryLookup.EditValue = ServiceRegistry.GetSlot76().Scheduler.SelectedResource.Id
+                    SecondDateEdit.DateTime = ServiceRegistry.GetComponent76().Scheduler.SelectedInterval.End
+                    StartTimeEdit.Time = ServiceRegistry.GetComponent76().Scheduler.SelectedInterval.End
+                    CategoryLookup.EditValue = ServiceRegistry.GetComponent76().Scheduler.SelectedResource.Id
                 Else
                     ' Outside mode 0, begin and end both start at the current moment, giving a
                     ' zero-length interval.
@@ -171,10 +171,10 @@ Partial Public NotInheritable Class EntryEditForm5
                 ' the category set from the scheduler above. A failure part way through keeps the
                 ' values already copied.
                 If _mode > 0 Then
-                    CustomerLookup.EditValue = ServiceRegistry.GetSlot77().ItemSearchLookUp.EditValue
-                    StatusLookup.EditValue = ServiceRegistry.GetSlot77().CategoryLookUp.EditValue
-                    AssigneeLookup.EditValue = ServiceRegistry.GetSlot77().SupplierSearchLookUp.EditValue
-                    CategoryLookup.EditValue = ServiceRegistry.GetSlot77().StatusLookUp.EditValue
+                    CustomerLookup.EditValue = ServiceRegistry.GetRecordEditorForm15().ItemSearchLookUp.EditValue
+                    StatusLookup.EditValue = ServiceRegistry.GetRecordEditorForm15().CategoryLookUp.EditValue
+                    AssigneeLookup.EditValue = ServiceRegistry.GetRecordEditorForm15().SupplierSearchLookUp.EditValue
+                    CategoryLookup.EditValue = ServiceRegistry.GetRecordEditorForm15().StatusLookUp.EditValue
                 End If
             Catch
             End Try

@@ -32,7 +32,7 @@ Public Class ExportForm8
                 Next
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, list_doc, 30, Nothing, 0, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
                     ' This runs only when the scripts report success.
-                    If ServiceRegistry.GetSlot87() IsNot Nothing Then ServiceRegistry.GetSlot87().OnRefreshClick(Nothing, Nothing)
+                    If ServiceRegistry.GetDataGridForm12() IsNot Nothing Then ServiceRegistry.GetDataGridForm12().OnRefreshClick(Nothing, Nothing)
                     GridHelper.ShowErrorAlert(TranslationModule.Translate("Updating of cost price"), 5000)
                 End If
             Catch ex As Exception

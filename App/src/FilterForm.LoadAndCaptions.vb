@@ -319,7 +319,7 @@ Partial Public NotInheritable Class FilterForm
                 ' success. Otherwise the form stays open with its current state.
                 If (DataAccess2.RunScriptsWithProgressAndSql(Me, queries, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty)) Then
                     ' The list in slot 83 is refreshed only if that slot holds a form.
-                    If (ServiceRegistry.GetSlot83() IsNot Nothing) Then ServiceRegistry.GetSlot83().RefreshFilter(Nothing, Nothing)
+                    If (ServiceRegistry.GetDataGridForm24() IsNot Nothing) Then ServiceRegistry.GetDataGridForm24().RefreshFilter(Nothing, Nothing)
 
                     ' _isDeleted and a cleared _isDirty make FormClosing close without asking.
                     _isDeleted = True

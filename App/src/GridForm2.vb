@@ -60,7 +60,7 @@ Public NotInheritable Class GridForm2
             FormLauncher.SaveFormBounds(Me)
             ' Clears the registration made in Load. Errors are swallowed so a failure here does
             ' not stop the form from closing.
-            ServiceRegistry.SetSlot68(Nothing)
+            ServiceRegistry.SetGridForm2(Nothing)
         Catch ex As Exception
         End Try
     End Sub
@@ -146,7 +146,7 @@ Public NotInheritable Class GridForm2
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             FormLauncher.RestoreFormBounds(Me, 900, 650)
-            ServiceRegistry.SetSlot68(Me)
+            ServiceRegistry.SetGridForm2(Me)
             LoadData()
             Me.DataView.OptionsBehavior.Editable = True
             Me.DataView.OptionsFind.HighlightFindResults = True

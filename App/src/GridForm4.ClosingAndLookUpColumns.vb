@@ -15,7 +15,7 @@ Partial Public NotInheritable Class GridForm4
 
         ' FormClosed fires only after a close that FormClosing did not cancel, so this cleanup
         ' never runs while the form stays open.
-        ServiceRegistry.SetSlot62(Nothing)
+        ServiceRegistry.SetGridForm4(Nothing)
         FormLauncher.SaveFormBounds(Me)
 
         ' Each of these calls is skipped while its field is Nothing.

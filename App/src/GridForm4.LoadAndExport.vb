@@ -139,7 +139,7 @@ Partial Public NotInheritable Class GridForm4
 
    Private Sub HandleFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
       Try
-         ServiceRegistry.SetSlot62(Me)
+         ServiceRegistry.SetGridForm4(Me)
 
          FormLauncher.RestoreFormBounds(Me, 950, 850)
 

@@ -39,7 +39,7 @@ Public NotInheritable Class LengthClassForm
     ''' passed to the constructor are reloaded so they show the rows edited here.
     ''' </summary>
     Private Sub LengthClassForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ServiceRegistry.SetSlot65(Nothing)
+        ServiceRegistry.SetLengthClassForm(Nothing)
         FormLauncher.SaveFormBounds(Me)
         If lookUpTarget IsNot Nothing Then GridHelper.RefreshLookUpValue(lookUpTarget)
         If repositoryLookUpTarget IsNot Nothing Then GridHelper.InitLookUpRepository(repositoryLookUpTarget)
@@ -90,7 +90,7 @@ Public NotInheritable Class LengthClassForm
     ''' </summary>
     Private Sub LengthClassForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot65(Me)
+            ServiceRegistry.SetLengthClassForm(Me)
             FormLauncher.RestoreFormBounds(Me, 505, 430)
 
             columnLists = DataAccess2.GetTableSchema(tableName)
@@ -302,7 +302,7 @@ Public NotInheritable Class LengthClassForm
     ''' </summary>
     Private Sub MainView_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles MainView.FocusedRowChanged
         Try
-            ServiceRegistry.GetSlot66().BuildQuery()
+            ServiceRegistry.GetRecordEditorForm10().BuildQuery()
         Catch
         End Try
     End Sub
@@ -332,7 +332,7 @@ Public NotInheritable Class LengthClassForm
                     detailForm.Show()
                 End If
             Else
-                ServiceRegistry.GetSlot66().Close()
+                ServiceRegistry.GetRecordEditorForm10().Close()
             End If
         Catch
         End Try

@@ -103,11 +103,11 @@ Public NotInheritable Class ListProcessForm
                 End If
                 ' The refresh and re-selection run whenever the user confirms, even when no
                 ' statement was built.
-                ServiceRegistry.GetSlot73().isUpdating = True
-                ServiceRegistry.GetSlot73().BarButtonItem3_Click(Nothing, Nothing)
+                ServiceRegistry.GetRecordGridForm11().isUpdating = True
+                ServiceRegistry.GetRecordGridForm11().BarButtonItem3_Click(Nothing, Nothing)
                 ' The whole third list is passed unsplit.
-                ServiceRegistry.GetSlot73().PonerEtiquetas(fKeterangan)
-                ServiceRegistry.GetSlot73().isUpdating = False
+                ServiceRegistry.GetRecordGridForm11().PonerEtiquetas(fKeterangan)
+                ServiceRegistry.GetRecordGridForm11().isUpdating = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -138,10 +138,10 @@ Public NotInheritable Class ListProcessForm
                 If ListItem.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, ListItem, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot73().isUpdating = True
-                ServiceRegistry.GetSlot73().BarButtonItem3_Click(Nothing, Nothing)
-                ServiceRegistry.GetSlot73().PonerEtiquetas(fKeterangan)
-                ServiceRegistry.GetSlot73().isUpdating = False
+                ServiceRegistry.GetRecordGridForm11().isUpdating = True
+                ServiceRegistry.GetRecordGridForm11().BarButtonItem3_Click(Nothing, Nothing)
+                ServiceRegistry.GetRecordGridForm11().PonerEtiquetas(fKeterangan)
+                ServiceRegistry.GetRecordGridForm11().isUpdating = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -197,10 +197,10 @@ Public NotInheritable Class ListProcessForm
                 If ListItem.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, ListItem, 30, ProgressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot73().isUpdating = True
-                ServiceRegistry.GetSlot73().BarButtonItem3_Click(Nothing, Nothing)
-                ServiceRegistry.GetSlot73().PonerEtiquetas(fKeterangan)
-                ServiceRegistry.GetSlot73().isUpdating = False
+                ServiceRegistry.GetRecordGridForm11().isUpdating = True
+                ServiceRegistry.GetRecordGridForm11().BarButtonItem3_Click(Nothing, Nothing)
+                ServiceRegistry.GetRecordGridForm11().PonerEtiquetas(fKeterangan)
+                ServiceRegistry.GetRecordGridForm11().isUpdating = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -65,8 +65,8 @@ Public Class MainForm11
 
     Private Sub Frm_RaporSablonlari_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ' Clears the SetSlot79(Me) made in Load.
-        ServiceRegistry.SetSlot79(Nothing)
+        ' Clears the SetMainForm11(Me) made in Load.
+        ServiceRegistry.SetMainForm11(Nothing)
     End Sub
 
     ''' <summary>
@@ -80,7 +80,7 @@ Public Class MainForm11
                 XtraMessageBox.Show(TranslationModule.Translate("Yetkisiz Kullanıcı") & 1 & "YetkisizTeslimAlma" & AppHelper.AppInfo, TranslationModule.Translate("Yetkisiz Kullanıcı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Close()
             End If
-            ServiceRegistry.SetSlot79(Me)
+            ServiceRegistry.SetMainForm11(Me)
             GridHelper.AddDefaultComboItems(BarEditItem1.Edit)
             BarEditItem1.EditValue = TranslationModule.Translate("6 Aylık Veri")
             DataAccess2.BindGridFromCode(GridControl1, GridSQL)

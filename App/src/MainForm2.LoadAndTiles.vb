@@ -204,7 +204,7 @@ Partial Public NotInheritable Class MainForm2
         Try
             ' A failed reading is ignored, so one bad update does not break later value-change
             ' events.
-            ScaleDevice.SetControlText(ScaleDevice.GetWeight(), ServiceRegistry.GetSlot89().TextEdit6)
+            ScaleDevice.SetControlText(ScaleDevice.GetWeight(), ServiceRegistry.GetNumberEntryForm().TextEdit6)
         Catch
         End Try
     End Sub

@@ -4,10 +4,10 @@ Partial Public Class MainForm4
 
     Private Sub OnFormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Bounds are saved before the slot is cleared. Any exception is swallowed, so closing
-        ' always completes, but a failed save skips SetSlot67.
+        ' always completes, but a failed save skips SetMainForm4.
         Try
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.SetSlot67(Nothing)
+            ServiceRegistry.SetMainForm4(Nothing)
         Catch
 
         End Try

@@ -16,7 +16,7 @@ Partial Public NotInheritable Class MainForm4
             Call SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
             Call FormLauncher.RestoreFormBounds(Me, 980, 750)
-            Call ServiceRegistry.SetSlot67(Me)
+            Call ServiceRegistry.SetMainForm4(Me)
             Call LoadData()
 
             MainGridView.OptionsBehavior.Editable = True

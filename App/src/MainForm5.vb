@@ -295,7 +295,7 @@ Public NotInheritable Class MainForm5
     ''' </summary>
     Private Sub app_Closed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
-            ServiceRegistry.SetSlot78(Nothing)
+            ServiceRegistry.SetMainForm5(Nothing)
         Catch ex As Exception
 
         End Try
@@ -317,7 +317,7 @@ Public NotInheritable Class MainForm5
                 XtraMessageBox.Show(TranslationModule.Translate("Proje dosyasının bir kısmına müdahale edilmiş durumda!") & vbNewLine & TranslationModule.Translate("Lütfen teknikresimde yapılan müdahaleyi geri alınız!"), TranslationModule.Translate("UYARI"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
-            ServiceRegistry.SetSlot78(Me)
+            ServiceRegistry.SetMainForm5(Me)
 
 
             ' Without an active connection the start button is disabled and only the warning is

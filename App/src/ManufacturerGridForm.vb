@@ -425,7 +425,7 @@ Public NotInheritable Class ManufacturerGridForm
 
             ' This needs the detail editor to be registered. If it is not, the exception is shown
             ' by the Catch below.
-            Dim detailView As GridView = ServiceRegistry.GetSlot61().GetMainView
+            Dim detailView As GridView = ServiceRegistry.GetGridEditorForm15().GetMainView
 
             detailView.CloseEditor()
             detailView.UpdateCurrentRow()
@@ -509,7 +509,7 @@ Public NotInheritable Class ManufacturerGridForm
 
             Else
 
-                ServiceRegistry.GetSlot61().Close()
+                ServiceRegistry.GetGridEditorForm15().Close()
 
             End If
 

@@ -132,7 +132,7 @@ Public Class NumberEntryForm
             ' In Finally, so the bounds are saved and slot 89 is cleared even when saving the flag
             ' throws.
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.SetSlot89(Nothing)
+            ServiceRegistry.SetNumberEntryForm(Nothing)
         End Try
     End Sub
 
@@ -143,7 +143,7 @@ Public Class NumberEntryForm
             FormLauncher.RestoreFormBounds(Me, 480, 565)
             ' Registered here and cleared in FormClosed, so the slot holds this form only while it
             ' is open.
-            ServiceRegistry.SetSlot89(Me)
+            ServiceRegistry.SetNumberEntryForm(Me)
 
             Try
                 SimpleButton29.Visible = False

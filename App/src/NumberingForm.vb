@@ -179,7 +179,7 @@ Public Class NumberingForm
         ElseIf RemoteSync.IsDisabled Then
             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143169676)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            grView = ServiceRegistry.GetSlot68().DataView
+            grView = ServiceRegistry.GetGridForm2().DataView
 
             sOrderNomor = String.Empty
             iRefId = 0

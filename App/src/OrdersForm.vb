@@ -50,7 +50,7 @@ Public NotInheritable Class OrdersForm
             FormLauncher.SaveFormBounds(Me)
             ' Clears the registration made in Load. Errors are swallowed so closing the form is
             ' never blocked.
-            ServiceRegistry.SetSlot70(Nothing)
+            ServiceRegistry.SetOrdersForm(Nothing)
         Catch
         End Try
     End Sub
@@ -199,7 +199,7 @@ Public NotInheritable Class OrdersForm
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             FormLauncher.RestoreFormBounds(Me, 900, 650)
-            ServiceRegistry.SetSlot70(Me)
+            ServiceRegistry.SetOrdersForm(Me)
             Me.OrdersView.OptionsBehavior.Editable = True
             Me.OrdersView.OptionsFind.HighlightFindResults = True
 

@@ -18,8 +18,8 @@ Public Class QuotientForm
             End If
             ' The stored divisor loads only when SelectedId is positive. Setting it fires
             ' EditValueChanged, which recomputes the quotient.
-            If ServiceRegistry.GetSlot89().SelectedId > 0 Then
-                DivisorEdit.EditValue = DataAccess2.ExecuteScalarDecimal("0" + DataAccess.BuildQualifiedPath("mjenjacnicaA", "euroCurrency") + "in" + CStr(ServiceRegistry.GetSlot89().SelectedId))
+            If ServiceRegistry.GetNumberEntryForm().SelectedId > 0 Then
+                DivisorEdit.EditValue = DataAccess2.ExecuteScalarDecimal("0" + DataAccess.BuildQualifiedPath("mjenjacnicaA", "euroCurrency") + "in" + CStr(ServiceRegistry.GetNumberEntryForm().SelectedId))
             End If
 
         Catch ex As Exception
@@ -35,7 +35,7 @@ Public Class QuotientForm
     Private Sub ApplyButton_Click(sender As Object, e As EventArgs) Handles ApplyButton.Click
         Try
             ' This is the last quotient computed by refresh, not one read fresh from the edits.
-            ServiceRegistry.GetSlot89().TextEdit6.EditValue = ekg_ADU
+            ServiceRegistry.GetNumberEntryForm().TextEdit6.EditValue = ekg_ADU
             Me.Close()
 
         Catch ex As Exception

@@ -361,11 +361,11 @@ Public NotInheritable Class RecordEditForm11
             If Mode > 0 Then
                 DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144622751)), Mode)
             End If
-            If ServiceRegistry.GetSlot62() IsNot Nothing Then
+            If ServiceRegistry.GetGridForm4() IsNot Nothing Then
 
                 If DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144427997))) = 1 Then
-                    DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetSlot62()._gridView.GetRowCellValue(ServiceRegistry.GetSlot62()._gridView.FocusedRowHandle, ServiceRegistry.GetSlot62()._gridView.Columns(CallerVerifier.GetString2(-1144249907))))
-                    DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1143185990)), ServiceRegistry.GetSlot62()._gridView.GetRowCellValue(ServiceRegistry.GetSlot62()._gridView.FocusedRowHandle, ServiceRegistry.GetSlot62()._gridView.Columns(CallerVerifier.GetString2(-1144249907))))
+                    DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetGridForm4()._gridView.GetRowCellValue(ServiceRegistry.GetGridForm4()._gridView.FocusedRowHandle, ServiceRegistry.GetGridForm4()._gridView.Columns(CallerVerifier.GetString2(-1144249907))))
+                    DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(CallerVerifier.GetString2(-1143185990)), ServiceRegistry.GetGridForm4()._gridView.GetRowCellValue(ServiceRegistry.GetGridForm4()._gridView.FocusedRowHandle, ServiceRegistry.GetGridForm4()._gridView.Columns(CallerVerifier.GetString2(-1144249907))))
                 End If
             End If
 

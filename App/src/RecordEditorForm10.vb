@@ -52,7 +52,7 @@ Public NotInheritable Class RecordEditorForm10
 
     Private Sub frmTuyChon_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Clears the slot that Load set to this form, so it no longer points at a closed instance.
-        ServiceRegistry.SetSlot66(Nothing)
+        ServiceRegistry.SetRecordEditorForm10(Nothing)
         FormLauncher.SaveFormBounds(Me)
         ' The lookup passed to the constructor is refreshed so it reflects the edits made here.
         If LookU IsNot Nothing Then GridHelper.RefreshLookUpValue(LookU)
@@ -107,7 +107,7 @@ Public NotInheritable Class RecordEditorForm10
 
             ' Id_TB is hidden under the same condition in which BuildQuery takes its value from
             ' slot 65.
-            If ServiceRegistry.GetSlot65() Is Nothing Then
+            If ServiceRegistry.GetLengthClassForm() Is Nothing Then
                 GridView.Columns("Id_TB").Width = 100
             Else
                 GridView.Columns("Id_TB").Visible = False
@@ -122,13 +122,13 @@ Public NotInheritable Class RecordEditorForm10
 
     Public Sub BuildQuery()
         Try
-            If ServiceRegistry.GetSlot65() IsNot Nothing Then
+            If ServiceRegistry.GetLengthClassForm() IsNot Nothing Then
                 ' When slot 65 holds an object, the Id_TB of its focused row picks the records
                 ' shown. A DBNull there sets SelectedId to 0, which drops the WHERE clause and
                 ' lists every row of the table. When slot 65 is empty, SelectedId keeps whatever
                 ' value it already had.
-                If ServiceRegistry.GetSlot65().MainView.GetRowCellValue(ServiceRegistry.GetSlot65().MainView.FocusedRowHandle, ServiceRegistry.GetSlot65().MainView.Columns.ColumnByFieldName("Id_TB")) IsNot DBNull.Value Then
-                    SelectedId = CInt(ServiceRegistry.GetSlot65().MainView.GetRowCellValue(ServiceRegistry.GetSlot65().MainView.FocusedRowHandle, ServiceRegistry.GetSlot65().MainView.Columns("Id_TB")))
+                If ServiceRegistry.GetLengthClassForm().MainView.GetRowCellValue(ServiceRegistry.GetLengthClassForm().MainView.FocusedRowHandle, ServiceRegistry.GetLengthClassForm().MainView.Columns.ColumnByFieldName("Id_TB")) IsNot DBNull.Value Then
+                    SelectedId = CInt(ServiceRegistry.GetLengthClassForm().MainView.GetRowCellValue(ServiceRegistry.GetLengthClassForm().MainView.FocusedRowHandle, ServiceRegistry.GetLengthClassForm().MainView.Columns("Id_TB")))
                 Else
                     SelectedId = 0
                 End If
@@ -150,13 +150,13 @@ Public NotInheritable Class RecordEditorForm10
 
     Private Sub frmHsNhanVien_CT_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
-            ServiceRegistry.SetSlot66(Me)
+            ServiceRegistry.SetRecordEditorForm10(Me)
             FormLauncher.RestoreFormBounds(Me, 650, 450)
-            If ServiceRegistry.GetSlot65() IsNot Nothing Then
+            If ServiceRegistry.GetLengthClassForm() IsNot Nothing Then
                 ' Docks this form to the right edge of slot 65's window. For example, Location
                 ' (100, 50) with width 400 gives Left 500 and Top 50.
-                Me.Top = ServiceRegistry.GetSlot65().Location.Y
-                Me.Left = ServiceRegistry.GetSlot65().Location.X + ServiceRegistry.GetSlot65().Size.Width
+                Me.Top = ServiceRegistry.GetLengthClassForm().Location.Y
+                Me.Left = ServiceRegistry.GetLengthClassForm().Location.X + ServiceRegistry.GetLengthClassForm().Size.Width
             End If
             DataSettingShow = DataAccess2.GetTableSchema(StrTable)
             If DataSettingShow.Fields Is Nothing Then
@@ -338,9 +338,9 @@ Public NotInheritable Class RecordEditorForm10
             If SelectedId > 0 Then
                 GridView.SetRowCellValue(GridView.FocusedRowHandle, GridView.Columns("Id_TB"), SelectedId)
             End If
-            If ServiceRegistry.GetSlot65() IsNot Nothing Then
+            If ServiceRegistry.GetLengthClassForm() IsNot Nothing Then
                 If GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns("Id_CanCuoc")) = 1 Then
-                    GridView.SetRowCellValue(GridView.FocusedRowHandle, GridView.Columns("Id_NhanVienNhan"), ServiceRegistry.GetSlot65().MainView.GetRowCellValue(ServiceRegistry.GetSlot65().MainView.FocusedRowHandle, ServiceRegistry.GetSlot65().MainView.Columns("Id_NV")))
+                    GridView.SetRowCellValue(GridView.FocusedRowHandle, GridView.Columns("Id_NhanVienNhan"), ServiceRegistry.GetLengthClassForm().MainView.GetRowCellValue(ServiceRegistry.GetLengthClassForm().MainView.FocusedRowHandle, ServiceRegistry.GetLengthClassForm().MainView.Columns("Id_NV")))
                 End If
             End If
         Catch

@@ -23,7 +23,7 @@ Partial Public NotInheritable Class RecordEditorForm15
         ApplyItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
         CloseItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
       End If
-      ServiceRegistry.SetSlot77(Me)
+      ServiceRegistry.SetRecordEditorForm15(Me)
 
       Me.Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1143771127)), _recordId)
 
@@ -56,8 +56,8 @@ Partial Public NotInheritable Class RecordEditorForm15
         End If
       Else
         ' Without a layout file, the title, tab index and all six visibility flags come from the
-        ' object returned by ServiceRegistry.GetSlot76.
-        QuantityLabel().Text = ServiceRegistry.GetSlot76().Title : StoredTabIndex = ServiceRegistry.GetSlot76().TabIndexValue : ShowPrimaryGrid = ServiceRegistry.GetSlot76().ShowPrimaryGrid : ShowSecondaryGrid = ServiceRegistry.GetSlot76().ShowSecondaryGrid : ShowThirdPanel = ServiceRegistry.GetSlot76().ShowThirdPanel : ShowFourthPanel = ServiceRegistry.GetSlot76().ShowFourthPanel : ShowFifthGrid = ServiceRegistry.GetSlot76().ShowFifthGrid : ShowSixthGrid = ServiceRegistry.GetSlot76().ShowSixthGrid
+        ' object returned by ServiceRegistry.GetComponent76.
+        QuantityLabel().Text = ServiceRegistry.GetComponent76().Title : StoredTabIndex = ServiceRegistry.GetComponent76().TabIndexValue : ShowPrimaryGrid = ServiceRegistry.GetComponent76().ShowPrimaryGrid : ShowSecondaryGrid = ServiceRegistry.GetComponent76().ShowSecondaryGrid : ShowThirdPanel = ServiceRegistry.GetComponent76().ShowThirdPanel : ShowFourthPanel = ServiceRegistry.GetComponent76().ShowFourthPanel : ShowFifthGrid = ServiceRegistry.GetComponent76().ShowFifthGrid : ShowSixthGrid = ServiceRegistry.GetComponent76().ShowSixthGrid
       End If
 
       ' Each lookup's Tag holds the source string that the binder reads through CStr(Tag), so Tag

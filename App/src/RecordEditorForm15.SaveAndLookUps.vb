@@ -102,11 +102,11 @@ Partial Public NotInheritable Class RecordEditorForm15
                     GridHelper.ShowWarningNotice(String.Empty)
 
                     If UseSettingsFile = False Then
-                        ServiceRegistry.GetSlot76().RicaricaSchedulerCommand()
+                        ServiceRegistry.GetComponent76().RicaricaSchedulerCommand()
                     End If
 
-                    If Not ServiceRegistry.GetSlot85() Is Nothing Then
-                        ServiceRegistry.GetSlot85().OnRefreshClick(Nothing, Nothing)
+                    If Not ServiceRegistry.GetRecordGridForm51() Is Nothing Then
+                        ServiceRegistry.GetRecordGridForm51().OnRefreshClick(Nothing, Nothing)
 
                     End If
                     If unp Then Me.Close()

@@ -20,11 +20,11 @@ Partial Public NotInheritable Class RecordEditorForm15
     Private Sub OnFormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             If UseSettingsFile = False Then
-                ServiceRegistry.GetSlot76().rux()
+                ServiceRegistry.GetComponent76().rux()
             End If
             ' Runs after the rux call, and runs whatever UseSettingsFile holds, provided the rux
             ' call did not throw.
-            ServiceRegistry.SetSlot77(Nothing)
+            ServiceRegistry.SetRecordEditorForm15(Nothing)
         Catch ex As Exception
         End Try
     End Sub

@@ -50,14 +50,14 @@ Public NotInheritable Class RecordEditorForm24
     End Sub
 
     Private Sub Form_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ServiceRegistry.SetSlot80(Nothing)
+        ServiceRegistry.SetRecordEditorForm24(Nothing)
     End Sub
 
     Private Sub pricing_uom_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' The form sits in this slot only while it is open. FormClosed sets the slot back to
             ' Nothing.
-            ServiceRegistry.SetSlot80(Me)
+            ServiceRegistry.SetRecordEditorForm24(Me)
             Me.columnLists = DataAccess2.GetTableSchema(Me.tableName)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144785745), CallerVerifier.GetString2(-1144785729), Me.columnLists)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144785814), CallerVerifier.GetString2(-1144102885), Me.columnLists)

@@ -71,8 +71,8 @@ Public NotInheritable Class RecordForm3
             If (Not Me.sourceRepositoryLookUp Is Nothing) Then
                 GridHelper.InitSearchLookUpRepository(Me.sourceRepositoryLookUp)
             End If
-            ' Pairs with SetSlot81(Me) in Load.
-            ServiceRegistry.SetSlot81(Nothing)
+            ' Pairs with SetRecordForm3(Me) in Load.
+            ServiceRegistry.SetRecordForm3(Nothing)
         Catch
         End Try
     End Sub
@@ -147,7 +147,7 @@ Public NotInheritable Class RecordForm3
             Me.keyField = "PRId"
             ' Only controls matched against the table schema take part in loading and saving.
             Me.dataControls = GridHelper.CollectFormControls(Me, Me.columnLists)
-            ServiceRegistry.SetSlot81(Me)
+            ServiceRegistry.SetRecordForm3(Me)
             FormLauncher.RestoreFormBounds(Me, 850, 610)
             ' ownerForm must be set whenever owned is True, or the next lines throw and the Catch
             ' shows only the message. The window opens 30 pixels right of and below the owner.
@@ -421,9 +421,9 @@ Public NotInheritable Class RecordForm3
                 scripts.Add(CallerVerifier.GetString2(-1144253916) + Me.tableName + CallerVerifier.GetString2(-1144253943) + Me.recordId.ToString + CallerVerifier.GetString2(-1144253922))
                 ' If the script run fails, the form stays open with the record still shown.
                 If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then
-                    If Not ServiceRegistry.GetSlot83() Is Nothing Then
+                    If Not ServiceRegistry.GetDataGridForm24() Is Nothing Then
 
-                        ServiceRegistry.GetSlot83().RefreshFilter(Nothing, Nothing)
+                        ServiceRegistry.GetDataGridForm24().RefreshFilter(Nothing, Nothing)
                     End If
 
                     ' The deleted record must not trigger a save prompt on close.
@@ -456,8 +456,8 @@ Public NotInheritable Class RecordForm3
                 ' saved record.
                 LicenseManager.UpdateUsageDate(Me.dateEdit.DateTime)
 
-                If Not ServiceRegistry.GetSlot83() Is Nothing Then
-                    ServiceRegistry.GetSlot83().RefreshFilter(Nothing, Nothing)
+                If Not ServiceRegistry.GetDataGridForm24() Is Nothing Then
+                    ServiceRegistry.GetDataGridForm24().RefreshFilter(Nothing, Nothing)
 
                     ' The row count is refreshed only when slot 83 exists and a source view was
                     ' passed.

@@ -40,7 +40,7 @@ Partial Public NotInheritable Class RecordGridForm11
     Private Sub Formulario_task_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.SetSlot73(Nothing)
+            ServiceRegistry.SetRecordGridForm11(Nothing)
         Catch
 
         End Try
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class RecordGridForm11
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             FormLauncher.RestoreFormBounds(Me, 980, 750)
 
-            ServiceRegistry.SetSlot73(Me)
+            ServiceRegistry.SetRecordGridForm11(Me)
             PasaDatos()
             ' The view is editable as a whole. Which cells can actually change is decided per
             ' column by AllowEdit below.

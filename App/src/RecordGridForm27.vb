@@ -366,11 +366,11 @@ Public NotInheritable Class RecordGridForm27
                 DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns("KodeBarang"), EditMode)
             End If
 
-            ' When GetSlot62 returns a form and the new row's IsComplete is 1, Qty is copied from
+            ' When GetGridForm4 returns a form and the new row's IsComplete is 1, Qty is copied from
             ' IdKegiatan on that form's focused row.
-            If ServiceRegistry.GetSlot62() IsNot Nothing Then
+            If ServiceRegistry.GetGridForm4() IsNot Nothing Then
                 If DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns("IsComplete")) = 1 Then
-                    DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns("Qty"), ServiceRegistry.GetSlot62().DataView.GetRowCellValue(ServiceRegistry.GetSlot62().DataView.FocusedRowHandle, ServiceRegistry.GetSlot62().DataView.Columns("IdKegiatan")))
+                    DataView.SetRowCellValue(DataView.FocusedRowHandle, DataView.Columns("Qty"), ServiceRegistry.GetGridForm4().DataView.GetRowCellValue(ServiceRegistry.GetGridForm4().DataView.FocusedRowHandle, ServiceRegistry.GetGridForm4().DataView.Columns("IdKegiatan")))
                 End If
             End If
         Catch

@@ -61,7 +61,7 @@ Public NotInheritable Class RecordGridForm40
     ''' the constructor is refreshed so that it lists what was edited here.
     ''' </summary>
     Private Sub FORM_CircolariForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        ServiceRegistry.SetSlot64(Nothing)
+        ServiceRegistry.SetRecordGridForm40(Nothing)
         FormLauncher.SaveFormBounds(Me)
         If Not IsComboBox Is Nothing Then
             GridHelper.RefreshLookUpValue(IsComboBox)
@@ -122,7 +122,7 @@ Public NotInheritable Class RecordGridForm40
     Private Sub SetColumnWidths(ByVal view As GridView)
         Try
             DataGridView.Columns.Item(CallerVerifier.GetString2(-1144101327)).Visible = False
-            If ServiceRegistry.GetSlot63() Is Nothing Then
+            If ServiceRegistry.GetWeightClassForm() Is Nothing Then
                 DataGridView.Columns.Item("Ojcodic").Width = 100
             Else
                 DataGridView.Columns.Item("Ojcodic").Visible = False
@@ -140,9 +140,9 @@ Public NotInheritable Class RecordGridForm40
     ''' </summary>
     Public Sub RunQuery()
         Try
-            If ServiceRegistry.GetSlot63() IsNot Nothing Then
-                If ServiceRegistry.GetSlot63().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot63().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot63().MainGridView.Columns.ColumnByFieldName("Ojcodic")) IsNot DBNull.Value Then
-                    ParentId = CInt(ServiceRegistry.GetSlot63().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot63().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot63().MainGridView.Columns.Item("Ojcodic")))
+            If ServiceRegistry.GetWeightClassForm() IsNot Nothing Then
+                If ServiceRegistry.GetWeightClassForm().MainGridView.GetRowCellValue(ServiceRegistry.GetWeightClassForm().MainGridView.FocusedRowHandle, ServiceRegistry.GetWeightClassForm().MainGridView.Columns.ColumnByFieldName("Ojcodic")) IsNot DBNull.Value Then
+                    ParentId = CInt(ServiceRegistry.GetWeightClassForm().MainGridView.GetRowCellValue(ServiceRegistry.GetWeightClassForm().MainGridView.FocusedRowHandle, ServiceRegistry.GetWeightClassForm().MainGridView.Columns.Item("Ojcodic")))
                 Else
                     ParentId = 0
                 End If
@@ -167,11 +167,11 @@ Public NotInheritable Class RecordGridForm40
     ''' </summary>
     Private Sub RecordGridForm40_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot64(Me)
+            ServiceRegistry.SetRecordGridForm40(Me)
             FormLauncher.RestoreFormBounds(Me, 650, 450)
-            If ServiceRegistry.GetSlot63() IsNot Nothing Then
-                Me.Top = ServiceRegistry.GetSlot63().Location.Y
-                Me.Left = ServiceRegistry.GetSlot63().Location.X + ServiceRegistry.GetSlot63().Size.Width
+            If ServiceRegistry.GetWeightClassForm() IsNot Nothing Then
+                Me.Top = ServiceRegistry.GetWeightClassForm().Location.Y
+                Me.Left = ServiceRegistry.GetWeightClassForm().Location.X + ServiceRegistry.GetWeightClassForm().Size.Width
             End If
             columnLists = DataAccess2.GetTableSchema(tabella_db)
             If columnLists.Fields Is Nothing Then
@@ -344,9 +344,9 @@ Public NotInheritable Class RecordGridForm40
     Private Sub DataGridView_InitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs) Handles DataGridView.InitNewRow
         Try
             If ParentId > 0 Then DataGridView.SetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns.Item("Ojcodic"), ParentId)
-            If ServiceRegistry.GetSlot63() IsNot Nothing Then
+            If ServiceRegistry.GetWeightClassForm() IsNot Nothing Then
                 If DataGridView.GetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns.Item("scorta")) = 1 Then
-                    DataGridView.SetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns.Item(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetSlot63().MainGridView.GetRowCellValue(ServiceRegistry.GetSlot63().MainGridView.FocusedRowHandle, ServiceRegistry.GetSlot63().MainGridView.Columns.Item(CallerVerifier.GetString2(-1144249907))))
+                    DataGridView.SetRowCellValue(DataGridView.FocusedRowHandle, DataGridView.Columns.Item(CallerVerifier.GetString2(-1144117929)), ServiceRegistry.GetWeightClassForm().MainGridView.GetRowCellValue(ServiceRegistry.GetWeightClassForm().MainGridView.FocusedRowHandle, ServiceRegistry.GetWeightClassForm().MainGridView.Columns.Item(CallerVerifier.GetString2(-1144249907))))
                 End If
             End If
         Catch ex As Exception

@@ -58,7 +58,7 @@ Public NotInheritable Class RecordGridForm51
         ' Errors are swallowed so that a failure to save bounds or clear the slot never interrupts
         ' closing.
         Try
-            ServiceRegistry.SetSlot85(Nothing)
+            ServiceRegistry.SetRecordGridForm51(Nothing)
             FormLauncher.SaveFormBounds(Me)
 
         Catch
@@ -70,7 +70,7 @@ Public NotInheritable Class RecordGridForm51
         Try
             GridHelper.AddDefaultComboItems(CType(EditorBarItem.Edit, DevExpress.XtraEditors.Repository.RepositoryItemComboBox))
             ' This slot is cleared again in FormKapat.
-            ServiceRegistry.SetSlot85(Me)
+            ServiceRegistry.SetRecordGridForm51(Me)
 
             EditorBarItem.EditValue = TranslationModule.Translate("Tümü")
             DataAccess2.BindGridFromCode(GridControl, KanalGrupId)

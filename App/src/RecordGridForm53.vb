@@ -498,11 +498,11 @@ Public NotInheritable Class RecordGridForm53
                 GrigliaGridView.SetRowCellValue(GrigliaGridView.FocusedRowHandle, GrigliaGridView.Columns("idriga"), _viewMode)
             End If
 
-            If Not ServiceRegistry.GetSlot62() Is Nothing Then
+            If Not ServiceRegistry.GetGridForm4() Is Nothing Then
                 ' Copies the master values into the new row when the master flag is set
                 If (GrigliaGridView.GetRowCellValue(GrigliaGridView.FocusedRowHandle, GrigliaGridView.Columns("cMaster"))) = 1 Then
-                    GrigliaGridView.SetRowCellValue(GrigliaGridView.FocusedRowHandle, GrigliaGridView.Columns("Descrizione"), ServiceRegistry.GetSlot62()._gridView.GetRowCellValue(ServiceRegistry.GetSlot62()._gridView.FocusedRowHandle, ServiceRegistry.GetSlot62()._gridView.Columns("DescrizioneMaster")))
-                    GrigliaGridView.SetRowCellValue(GrigliaGridView.FocusedRowHandle, GrigliaGridView.Columns("DescrizioneEstesa"), ServiceRegistry.GetSlot62()._gridView.GetRowCellValue(ServiceRegistry.GetSlot62()._gridView.FocusedRowHandle, ServiceRegistry.GetSlot62()._gridView.Columns("DescrizioneMaster")))
+                    GrigliaGridView.SetRowCellValue(GrigliaGridView.FocusedRowHandle, GrigliaGridView.Columns("Descrizione"), ServiceRegistry.GetGridForm4()._gridView.GetRowCellValue(ServiceRegistry.GetGridForm4()._gridView.FocusedRowHandle, ServiceRegistry.GetGridForm4()._gridView.Columns("DescrizioneMaster")))
+                    GrigliaGridView.SetRowCellValue(GrigliaGridView.FocusedRowHandle, GrigliaGridView.Columns("DescrizioneEstesa"), ServiceRegistry.GetGridForm4()._gridView.GetRowCellValue(ServiceRegistry.GetGridForm4()._gridView.FocusedRowHandle, ServiceRegistry.GetGridForm4()._gridView.Columns("DescrizioneMaster")))
                 End If
             End If
 

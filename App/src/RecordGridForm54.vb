@@ -67,7 +67,7 @@ Public Class RecordGridForm54
         Try
             ' Errors while saving the bounds or clearing the slot are ignored.
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.SetSlot72(Nothing)
+            ServiceRegistry.SetRecordGridForm54(Nothing)
         Catch
 
         End Try
@@ -133,7 +133,7 @@ Public Class RecordGridForm54
             FormLauncher.RestoreFormBounds(Me, 980, 750)
 
             ' Holds this form for its lifetime. FormClosed clears the slot again.
-            ServiceRegistry.SetSlot72(Me)
+            ServiceRegistry.SetRecordGridForm54(Me)
 
             ' Must run before the column settings below, which look up columns by field name. A
             ' missing column throws into the Catch, and the remaining settings are then skipped.

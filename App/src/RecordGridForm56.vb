@@ -157,18 +157,18 @@ Public NotInheritable Class RecordGridForm56
             MainGridView.Columns(CallerVerifier.GetString2(-1144212218)).AppearanceCell.BackColor2 = Color.LightCyan
             MainGridView.Columns(CallerVerifier.GetString2(-1144211745)).AppearanceCell.BackColor = Color.DeepSkyBlue
             MainGridView.Columns(CallerVerifier.GetString2(-1144211745)).AppearanceCell.BackColor2 = Color.LightCyan
-            MainGridView.Columns(CallerVerifier.GetString2(-1144211865)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144211935)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144212035)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144212110)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144212218)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144211745)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144010416)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144122903)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144110079)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144113078)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144125052)).Visible = ServiceRegistry.GetSlot76().ShowPrices
-            MainGridView.Columns(CallerVerifier.GetString2(-1144123361)).Visible = ServiceRegistry.GetSlot76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144211865)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144211935)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144212035)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144212110)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144212218)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144211745)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144010416)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144122903)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144110079)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144113078)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144125052)).Visible = ServiceRegistry.GetComponent76().ShowPrices
+            MainGridView.Columns(CallerVerifier.GetString2(-1144123361)).Visible = ServiceRegistry.GetComponent76().ShowPrices
             MainGridView.Columns(CallerVerifier.GetString2(-1144125052)).OptionsColumn.AllowEdit = False
             MainGridView.Columns(CallerVerifier.GetString2(-1144125052)).AppearanceCell.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Far
             UnitEdit = GridHelper.CreatePrecisionTextEdit(FormLauncher.UnitPrecision, FormLauncher.UnitPrecision)
@@ -307,7 +307,7 @@ Public NotInheritable Class RecordGridForm56
         Try
             MainGridView.CloseEditor()
             If MainGridView.UpdateCurrentRow() Then SiparisVer(True)
-            ServiceRegistry.GetSlot77().PrintButtonItem.Caption = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144000099)), MainGridView.DataRowCount)
+            ServiceRegistry.GetRecordEditorForm15().PrintButtonItem.Caption = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144000099)), MainGridView.DataRowCount)
         Catch ex As Exception
 
         End Try

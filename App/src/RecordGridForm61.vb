@@ -37,7 +37,7 @@ Public NotInheritable Class RecordGridForm61
         ' The lookup passed to the constructor is refreshed, so it shows what was changed in this
         ' form.
         If sourceLookUpEdit IsNot Nothing Then GridHelper.RefreshLookUpValue(sourceLookUpEdit)
-        ServiceRegistry.SetSlot84(Nothing)
+        ServiceRegistry.SetRecordGridForm61(Nothing)
     End Sub
 
     Private Sub RecordGridForm61_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -123,8 +123,8 @@ Public NotInheritable Class RecordGridForm61
             If CStr(FormLauncher.CodeChars(3)) = "admin" Then SplashScreenManager.CloseForm(False) : XtraMessageBox.Show(TranslationModule.Translate("Δεν δικαιούστε να εισέρθετε στην παρούσα φόρμα!"), TranslationModule.Translate("Ενημέρωση"), MessageBoxButtons.OK, MessageBoxIcon.Stop) : Me.Close()
             FormLauncher.RestoreFormBounds(Me, 1024, 700)
 
-            ' FormClosed clears this again with SetSlot84(Nothing).
-            ServiceRegistry.SetSlot84(Me)
+            ' FormClosed clears this again with SetRecordGridForm61(Nothing).
+            ServiceRegistry.SetRecordGridForm61(Me)
             columnLists = DataAccess2.GetTableSchema(layoutName)
             ' A schema with no Fields is handled the same way as refused access.
             If columnLists.Fields Is Nothing Then XtraMessageBox.Show(TranslationModule.Translate("Δεν δικαιούστε να εισέρθετε στην παρούσα φόρμα!"), TranslationModule.Translate("Ενημέρωση"), MessageBoxButtons.OK, MessageBoxIcon.Stop) : Me.Close() : Return

@@ -43,12 +43,12 @@ Public NotInheritable Class RecordsForm9
         FormLauncher.RestoreFormBounds(Me, CShort(_x), CShort(_y))
     End Sub
     ''' <summary>
-    ''' Undoes the ServiceRegistry.SetSlot86(Me) call made in Load and saves the window bounds.
+    ''' Undoes the ServiceRegistry.SetRecordsForm9(Me) call made in Load and saves the window bounds.
     ''' Exceptions are ignored, so closing is never blocked.
     ''' </summary>
     Private Sub Form_SplashScreen(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
-            ServiceRegistry.SetSlot86(Nothing)
+            ServiceRegistry.SetRecordsForm9(Nothing)
             FormLauncher.SaveFormBounds(Me)
         Catch
         End Try
@@ -170,7 +170,7 @@ Public NotInheritable Class RecordsForm9
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             GridHelper.AddDefaultComboItems(CType(CategoryEditItem.Edit, RepositoryItemComboBox))
-            ServiceRegistry.SetSlot86(Me)
+            ServiceRegistry.SetRecordsForm9(Me)
             ' Default text for the status-bar combo. Its value is what BarBtnExport_Click passes
             ' to GridHelper.ExportGridView.
             CategoryEditItem.EditValue = TranslationModule.Translate(CallerVerifier.GetString2(-1144151532))

@@ -76,8 +76,8 @@ Public NotInheritable Class SelectionDialog
             DataAccess2.ExecuteNonQueryWithProgress(DataAccess.BaseUrl, String.Empty, 0, 30)
 
             ' The view refresh is skipped when nothing is registered in this slot.
-            If ServiceRegistry.GetSlot87() IsNot Nothing Then
-                ServiceRegistry.GetSlot87().OnRefreshClick(Nothing, Nothing)
+            If ServiceRegistry.GetDataGridForm12() IsNot Nothing Then
+                ServiceRegistry.GetDataGridForm12().OnRefreshClick(Nothing, Nothing)
             End If
 
             GridHelper.ShowErrorAlert(TranslationModule.Translate(CallerVerifier.GetString2(-1144271394)), 5000)

@@ -138,7 +138,7 @@ CallerVerifier.GetString2(-1143174710)
     Private Sub Frm_Clients_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         Try
             Call FormLauncher.SaveFormBounds(Me)
-            Call ServiceRegistry.SetSlot71(Nothing)
+            Call ServiceRegistry.SetSelectionForm4(Nothing)
         Catch
         End Try
     End Sub
@@ -370,7 +370,7 @@ CallerVerifier.GetString2(-1143174710)
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Call FormLauncher.RestoreFormBounds(Me, 900, 650)
-            Call ServiceRegistry.SetSlot71(Me)
+            Call ServiceRegistry.SetSelectionForm4(Me)
             If CStr(FormLauncher.CodeChars(0)) = CallerVerifier.GetString2(-1144099316) Then
                 SummaryGrid.Visible = False
                 ' For this CodeChars value the summary grid is hidden and the linked grid fills

@@ -131,7 +131,7 @@ ORDER BY CASE WHEN ses.OwnerType='CO' THEN 1 ELSE CASE WHEN ses.AccNo='00000001'
         ElseIf RemoteSync.IsDisabled Then
             DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("One of report(s) is in process. Please try again later."), TranslationModule.Translate("Send Delivery Order"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
-            view = ServiceRegistry.GetSlot69().CustomerView
+            view = ServiceRegistry.GetCustomerForm().CustomerView
             rowLabel = String.Empty
             remarkId = 0
             Dim headerId, detailId, detailCount As Integer

@@ -624,234 +624,234 @@ Public NotInheritable Class ServiceRegistry
     End Sub
 
 
-    Public Shared Function GetSlot61() As GridEditorForm15
+    Public Shared Function GetGridEditorForm15() As GridEditorForm15
         Return ServiceRegistry._gridEditorForm15
     End Function
-    Public Shared Sub SetSlot61(ByVal value As GridEditorForm15)
+    Public Shared Sub SetGridEditorForm15(ByVal value As GridEditorForm15)
         ServiceRegistry._gridEditorForm15 = value
     End Sub
 
 
-    Public Shared Function GetSlot62() As GridForm4
+    Public Shared Function GetGridForm4() As GridForm4
         Return ServiceRegistry._gridForm4
     End Function
-    Public Shared Sub SetSlot62(ByVal value As GridForm4)
+    Public Shared Sub SetGridForm4(ByVal value As GridForm4)
         ServiceRegistry._gridForm4 = value
     End Sub
 
 
-    Public Shared Function GetSlot63() As WeightClassForm
+    Public Shared Function GetWeightClassForm() As WeightClassForm
         Return ServiceRegistry._weightClassForm
     End Function
-    Public Shared Sub SetSlot63(ByVal value As WeightClassForm)
+    Public Shared Sub SetWeightClassForm(ByVal value As WeightClassForm)
         ServiceRegistry._weightClassForm = value
     End Sub
 
 
-    Public Shared Function GetSlot64() As RecordGridForm40
+    Public Shared Function GetRecordGridForm40() As RecordGridForm40
         Return ServiceRegistry._recordGridForm40
     End Function
-    Public Shared Sub SetSlot64(ByVal value As RecordGridForm40)
+    Public Shared Sub SetRecordGridForm40(ByVal value As RecordGridForm40)
         ServiceRegistry._recordGridForm40 = value
     End Sub
 
 
-    Public Shared Function GetSlot65() As LengthClassForm
+    Public Shared Function GetLengthClassForm() As LengthClassForm
         Return ServiceRegistry._lengthClassForm
     End Function
-    Public Shared Sub SetSlot65(ByVal value As LengthClassForm)
+    Public Shared Sub SetLengthClassForm(ByVal value As LengthClassForm)
         ServiceRegistry._lengthClassForm = value
     End Sub
 
 
-    Public Shared Function GetSlot66() As RecordEditorForm10
+    Public Shared Function GetRecordEditorForm10() As RecordEditorForm10
         Return ServiceRegistry._recordEditorForm10
     End Function
-    Public Shared Sub SetSlot66(ByVal value As RecordEditorForm10)
+    Public Shared Sub SetRecordEditorForm10(ByVal value As RecordEditorForm10)
         ServiceRegistry._recordEditorForm10 = value
     End Sub
 
 
-    Public Shared Function GetSlot67() As MainForm4
+    Public Shared Function GetMainForm4() As MainForm4
         Return ServiceRegistry._mainForm4
     End Function
-    Public Shared Sub SetSlot67(ByVal value As MainForm4)
+    Public Shared Sub SetMainForm4(ByVal value As MainForm4)
         ServiceRegistry._mainForm4 = value
     End Sub
 
 
-    Public Shared Function GetSlot68() As GridForm2
+    Public Shared Function GetGridForm2() As GridForm2
         Return ServiceRegistry._gridForm2
     End Function
-    Public Shared Sub SetSlot68(ByVal value As GridForm2)
+    Public Shared Sub SetGridForm2(ByVal value As GridForm2)
         ServiceRegistry._gridForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot69() As CustomerForm
+    Public Shared Function GetCustomerForm() As CustomerForm
         Return ServiceRegistry._customerForm
     End Function
-    Public Shared Sub SetSlot69(ByVal value As CustomerForm)
+    Public Shared Sub SetCustomerForm(ByVal value As CustomerForm)
         ServiceRegistry._customerForm = value
     End Sub
 
 
-    Public Shared Function GetSlot70() As OrdersForm
+    Public Shared Function GetOrdersForm() As OrdersForm
         Return ServiceRegistry._ordersForm
     End Function
-    Public Shared Sub SetSlot70(ByVal value As OrdersForm)
+    Public Shared Sub SetOrdersForm(ByVal value As OrdersForm)
         ServiceRegistry._ordersForm = value
     End Sub
 
 
-    Public Shared Function GetSlot71() As SelectionForm4
+    Public Shared Function GetSelectionForm4() As SelectionForm4
         Return ServiceRegistry._selectionForm4
     End Function
-    Public Shared Sub SetSlot71(ByVal value As SelectionForm4)
+    Public Shared Sub SetSelectionForm4(ByVal value As SelectionForm4)
         ServiceRegistry._selectionForm4 = value
     End Sub
 
 
-    Public Shared Function GetSlot72() As RecordGridForm54
+    Public Shared Function GetRecordGridForm54() As RecordGridForm54
         Return ServiceRegistry._recordGridForm54
     End Function
-    Public Shared Sub SetSlot72(ByVal value As RecordGridForm54)
+    Public Shared Sub SetRecordGridForm54(ByVal value As RecordGridForm54)
         ServiceRegistry._recordGridForm54 = value
     End Sub
 
 
-    Public Shared Function GetSlot73() As RecordGridForm11
+    Public Shared Function GetRecordGridForm11() As RecordGridForm11
         Return ServiceRegistry._recordGridForm11
     End Function
-    Public Shared Sub SetSlot73(ByVal value As RecordGridForm11)
+    Public Shared Sub SetRecordGridForm11(ByVal value As RecordGridForm11)
         ServiceRegistry._recordGridForm11 = value
     End Sub
 
 
-    Public Shared Function GetSlot74() As DocumentEditorForm
+    Public Shared Function GetDocumentEditorForm() As DocumentEditorForm
         Return ServiceRegistry._documentEditorForm
     End Function
-    Public Shared Sub SetSlot74(ByVal value As DocumentEditorForm)
+    Public Shared Sub SetDocumentEditorForm(ByVal value As DocumentEditorForm)
         ServiceRegistry._documentEditorForm = value
     End Sub
 
 
-    Public Shared Function GetSlot75() As DataSearchForm
+    Public Shared Function GetDataSearchForm() As DataSearchForm
         Return ServiceRegistry._dataSearchForm
     End Function
-    Public Shared Sub SetSlot75(ByVal value As DataSearchForm)
+    Public Shared Sub SetDataSearchForm(ByVal value As DataSearchForm)
         ServiceRegistry._dataSearchForm = value
     End Sub
 
 
-    Public Shared Function GetSlot76() As Component76
+    Public Shared Function GetComponent76() As Component76
         Return ServiceRegistry._component76
     End Function
-    Public Shared Sub SetSlot76(ByVal value As Component76)
+    Public Shared Sub SetComponent76(ByVal value As Component76)
         ServiceRegistry._component76 = value
     End Sub
 
 
-    Public Shared Function GetSlot77() As RecordEditorForm15
+    Public Shared Function GetRecordEditorForm15() As RecordEditorForm15
         Return ServiceRegistry._recordEditorForm15
     End Function
-    Public Shared Sub SetSlot77(ByVal value As RecordEditorForm15)
+    Public Shared Sub SetRecordEditorForm15(ByVal value As RecordEditorForm15)
         ServiceRegistry._recordEditorForm15 = value
     End Sub
 
 
-    Public Shared Function GetSlot78() As MainForm5
+    Public Shared Function GetMainForm5() As MainForm5
         Return ServiceRegistry._mainForm5
     End Function
-    Public Shared Sub SetSlot78(ByVal value As MainForm5)
+    Public Shared Sub SetMainForm5(ByVal value As MainForm5)
         ServiceRegistry._mainForm5 = value
     End Sub
 
 
-    Public Shared Function GetSlot79() As MainForm11
+    Public Shared Function GetMainForm11() As MainForm11
         Return ServiceRegistry._mainForm11
     End Function
-    Public Shared Sub SetSlot79(ByVal value As MainForm11)
+    Public Shared Sub SetMainForm11(ByVal value As MainForm11)
         ServiceRegistry._mainForm11 = value
     End Sub
 
 
-    Public Shared Function GetSlot80() As RecordEditorForm24
+    Public Shared Function GetRecordEditorForm24() As RecordEditorForm24
         Return ServiceRegistry._recordEditorForm24
     End Function
-    Public Shared Sub SetSlot80(ByVal value As RecordEditorForm24)
+    Public Shared Sub SetRecordEditorForm24(ByVal value As RecordEditorForm24)
         ServiceRegistry._recordEditorForm24 = value
     End Sub
 
 
-    Public Shared Function GetSlot81() As RecordForm3
+    Public Shared Function GetRecordForm3() As RecordForm3
         Return ServiceRegistry._recordForm3
     End Function
-    Public Shared Sub SetSlot81(ByVal value As RecordForm3)
+    Public Shared Sub SetRecordForm3(ByVal value As RecordForm3)
         ServiceRegistry._recordForm3 = value
     End Sub
 
 
-    Public Shared Function GetSlot82() As DataBrowserForm
+    Public Shared Function GetDataBrowserForm() As DataBrowserForm
         Return ServiceRegistry._dataBrowserForm
     End Function
-    Public Shared Sub SetSlot82(ByVal value As DataBrowserForm)
+    Public Shared Sub SetDataBrowserForm(ByVal value As DataBrowserForm)
         ServiceRegistry._dataBrowserForm = value
     End Sub
 
 
-    Public Shared Function GetSlot83() As DataGridForm24
+    Public Shared Function GetDataGridForm24() As DataGridForm24
         Return ServiceRegistry._dataGridForm24
     End Function
-    Public Shared Sub SetSlot83(ByVal value As DataGridForm24)
+    Public Shared Sub SetDataGridForm24(ByVal value As DataGridForm24)
         ServiceRegistry._dataGridForm24 = value
     End Sub
 
 
-    Public Shared Function GetSlot84() As RecordGridForm61
+    Public Shared Function GetRecordGridForm61() As RecordGridForm61
         Return ServiceRegistry._recordGridForm61
     End Function
-    Public Shared Sub SetSlot84(ByVal value As RecordGridForm61)
+    Public Shared Sub SetRecordGridForm61(ByVal value As RecordGridForm61)
         ServiceRegistry._recordGridForm61 = value
     End Sub
 
 
-    Public Shared Function GetSlot85() As RecordGridForm51
+    Public Shared Function GetRecordGridForm51() As RecordGridForm51
         Return ServiceRegistry._recordGridForm51
     End Function
-    Public Shared Sub SetSlot85(ByVal value As RecordGridForm51)
+    Public Shared Sub SetRecordGridForm51(ByVal value As RecordGridForm51)
         ServiceRegistry._recordGridForm51 = value
     End Sub
 
 
-    Public Shared Function GetSlot86() As RecordsForm9
+    Public Shared Function GetRecordsForm9() As RecordsForm9
         Return ServiceRegistry._recordsForm9
     End Function
-    Public Shared Sub SetSlot86(ByVal value As RecordsForm9)
+    Public Shared Sub SetRecordsForm9(ByVal value As RecordsForm9)
         ServiceRegistry._recordsForm9 = value
     End Sub
 
 
-    Public Shared Function GetSlot87() As DataGridForm12
+    Public Shared Function GetDataGridForm12() As DataGridForm12
         Return ServiceRegistry._dataGridForm12
     End Function
-    Public Shared Sub SetSlot87(ByVal value As DataGridForm12)
+    Public Shared Sub SetDataGridForm12(ByVal value As DataGridForm12)
         ServiceRegistry._dataGridForm12 = value
     End Sub
 
 
-    Public Shared Function GetSlot88() As DataEntryForm6
+    Public Shared Function GetDataEntryForm6() As DataEntryForm6
         Return ServiceRegistry._dataEntryForm6
     End Function
-    Public Shared Sub SetSlot88(ByVal value As DataEntryForm6)
+    Public Shared Sub SetDataEntryForm6(ByVal value As DataEntryForm6)
         ServiceRegistry._dataEntryForm6 = value
     End Sub
 
 
-    Public Shared Function GetSlot89() As NumberEntryForm
+    Public Shared Function GetNumberEntryForm() As NumberEntryForm
         Return ServiceRegistry._numberEntryForm
     End Function
-    Public Shared Sub SetSlot89(ByVal value As NumberEntryForm)
+    Public Shared Sub SetNumberEntryForm(ByVal value As NumberEntryForm)
         ServiceRegistry._numberEntryForm = value
     End Sub
 

@@ -270,7 +270,7 @@ Public NotInheritable Class TranslateColumnsForm
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Lütfen değiştirecek satır seçin."), TranslationModule.Translate("Hata"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
             ' This tab switch and the alert run even when the view has no rows.
-            ServiceRegistry.GetSlot88().tabControl1.SelectedTabPage = ServiceRegistry.GetSlot88().tabPage2
+            ServiceRegistry.GetDataEntryForm6().tabControl1.SelectedTabPage = ServiceRegistry.GetDataEntryForm6().tabPage2
             GridHelper.ShowErrorAlert(TranslationModule.Translate("Öğrenilmek istenen alanın neyin tekrarlandığı görmek için tabloya bakınız."), 5000)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

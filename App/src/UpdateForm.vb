@@ -332,7 +332,7 @@ Public Class UpdateForm
                 Me.Close()
             End If
 
-            Dim checkDuplicateForms = ServiceRegistry.GetSlot78()
+            Dim checkDuplicateForms = ServiceRegistry.GetMainForm5()
             If checkDuplicateForms IsNot Nothing Then
                 Me.Close()
                 Return

@@ -337,7 +337,7 @@ Public NotInheritable Class UpdateForm2
 
     Private Sub UpdateForm2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            If ServiceRegistry.GetSlot78() IsNot Nothing Then
+            If ServiceRegistry.GetMainForm5() IsNot Nothing Then
                 Me.Close()
                 Exit Sub
             End If

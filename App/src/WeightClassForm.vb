@@ -88,7 +88,7 @@ Public NotInheritable Class WeightClassForm
     ''' </summary>
     Private Sub WeightClassForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' pomocná proměnná
-        ServiceRegistry.SetSlot63(Nothing)
+        ServiceRegistry.SetWeightClassForm(Nothing)
         FormLauncher.SaveFormBounds(DirectCast(Me, DevExpress.XtraEditors.XtraForm))
 
 
@@ -163,8 +163,8 @@ Public NotInheritable Class WeightClassForm
 
         Try
 
-            ' Paired with SetSlot63(Nothing) in FormClosed.
-            ServiceRegistry.SetSlot63(Me)
+            ' Paired with SetWeightClassForm(Nothing) in FormClosed.
+            ServiceRegistry.SetWeightClassForm(Me)
             ' provedu rozložení okna 
             FormLauncher.RestoreFormBounds(DirectCast(Me, DevExpress.XtraEditors.XtraForm), 525, 530)
 
@@ -518,7 +518,7 @@ Public NotInheritable Class WeightClassForm
         Try
             ' Errors are ignored, so a change of focus never fails when the linked window cannot
             ' be refreshed.
-            ServiceRegistry.GetSlot64().RunQuery()
+            ServiceRegistry.GetRecordGridForm40().RunQuery()
         Catch
         End Try
     End Sub
@@ -551,7 +551,7 @@ Public NotInheritable Class WeightClassForm
                     gridForm.Show()
                 End If
             Else
-                ServiceRegistry.GetSlot64().Close()
+                ServiceRegistry.GetRecordGridForm40().Close()
             End If
         Catch
         End Try
