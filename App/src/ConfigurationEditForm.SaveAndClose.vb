@@ -244,9 +244,9 @@ Partial Public NotInheritable Class ConfigurationEditForm
             End If
             If _isNewRecord = True Then
                 If _closeAfterSave = True Then
-                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetSlot90.ProductSearch)
-                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetSlot90.SupplierSearch)
-                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetSlot90.WarehouseSearch)
+                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetEntryEditorForm3.ProductSearch)
+                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetEntryEditorForm3.SupplierSearch)
+                    GridHelper.RefreshSearchLookUpValue(ServiceRegistry.GetEntryEditorForm3.WarehouseSearch)
                 ElseIf _allowMultiple = True Then
                     CloseWithResult(newId)
                 Else

@@ -95,8 +95,8 @@ Public NotInheritable Class DataEntryForm7
         Try
             BtnSaveAdd.Enabled = False
             If SaveDocument() Then
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
+                If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then
+                    ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
                 LinkDocument(new_doc_id)

@@ -85,7 +85,7 @@ Partial Public NotInheritable Class DataGridForm3
     ''' </summary>
     Private Sub HandleFormClosed(ByVal sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.SetSlot91(Nothing)
+        ServiceRegistry.SetDataGridForm3(Nothing)
     End Sub
 
     Private Sub HandleFormLoad(ByVal sender As Object, e As EventArgs) Handles MyBase.Load
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class DataGridForm3
                 Close()
             End If
             ' Registers this form in slot 91; HandleFormClosed sets the slot back to Nothing.
-            ServiceRegistry.SetSlot91(Me)
+            ServiceRegistry.SetDataGridForm3(Me)
             GridHelper.AddDefaultComboItems(CType(Me.BarEditItem2.Edit, RepositoryItemComboBox))
             Me.BarEditItem2.EditValue = TranslationModule.Translate("Gelir Gider")
 

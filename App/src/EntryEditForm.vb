@@ -209,14 +209,14 @@ Public Class EntryEditForm
             If savepayments() Then
                 PostingService.UpdatePostingStatus(SuppId, 13)
                 ReportContext.PrintState.PrintRecord(Me, VocId, False, True, True, True, True)
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
+                If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then
+                    ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
                     ' The form closes only when slot 91 exists. The slot 90 call below still runs
                     ' after the close.
                     Me.Close()
                 End If
-                If ServiceRegistry.GetSlot90() IsNot Nothing Then
-                    ServiceRegistry.GetSlot90().SetMode(SuppId)
+                If ServiceRegistry.GetEntryEditorForm3() IsNot Nothing Then
+                    ServiceRegistry.GetEntryEditorForm3().SetMode(SuppId)
                 End If
             End If
         Catch ex As Exception

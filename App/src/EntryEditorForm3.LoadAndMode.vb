@@ -12,8 +12,8 @@ Partial Public NotInheritable Class EntryEditorForm3
             ' is only shown, and the close still goes ahead.
             FormLauncher.SaveFormBounds(Me)
 
-            ServiceRegistry.SetSlot90(Nothing)
-            ServiceRegistry.GetSlot91()
+            ServiceRegistry.SetEntryEditorForm3(Nothing)
+            ServiceRegistry.GetDataGridForm3()
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -219,7 +219,7 @@ Partial Public NotInheritable Class EntryEditorForm3
             End If
 
             ' The form registers itself here, and HandleFormClosed clears the same slot.
-            ServiceRegistry.SetSlot90(Me)
+            ServiceRegistry.SetEntryEditorForm3(Me)
             _loadedRecord = DataAccess2.GetTableSchema(_caption)
 
             If _loadedRecord.Fields Is Nothing Then

@@ -305,10 +305,10 @@ Public NotInheritable Class EntryForm
         Try
             NSimpleButton1.Enabled = False
             If Await SaveLineAsync() Then
-                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(LineAgId)
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
+                If ServiceRegistry.GetEntryEditorForm3() IsNot Nothing Then ServiceRegistry.GetEntryEditorForm3().SetMode(LineAgId)
+                If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
                 PostingService.UpdatePostingStatus(LineAgId, 2)
-                ServiceRegistry.GetSlot90().SetMode(LineAgId)
+                ServiceRegistry.GetEntryEditorForm3().SetMode(LineAgId)
                 Me.Close()
             End If
         Catch ex As Exception
@@ -331,7 +331,7 @@ Public NotInheritable Class EntryForm
             End If
 
             If txtTaxisPeriod.EditValue = 3 Then
-                If Not GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().WarehouseSearch, String.Empty, False, False) Then
+                If Not GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch, String.Empty, False, False) Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143415242)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
@@ -486,7 +486,7 @@ Public NotInheritable Class EntryForm
                     lookupText = CallerVerifier.GetString2(-1144224437)
                 End If
 
-                sqlText = CallerVerifier.GetString2(-1143421403) & MarkId.ToString & CallerVerifier.GetString2(-1144066343) & PayTypeId.ToString & CallerVerifier.GetString2(-1144120393) & srParastatiko.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(documentNumber) & CallerVerifier.GetString2(-1144016215) & IIf(newRecordId = 0, CallerVerifier.GetString2(-1144224437), newRecordId.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(ServiceRegistry.GetSlot90().StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot90().NameTextBox.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(sheetCode) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(batchCode) & CallerVerifier.GetString2(-1144016215) & IIf(documentKind = 0, CallerVerifier.GetString2(-1144224437), documentKind.ToString) & CallerVerifier.GetString2(-1144066343) & stepIndex.ToString & CallerVerifier.GetString2(-1143421111) & lookupText & CallerVerifier.GetString2(-1143421116) & IIf(mTel.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(mTel.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
+                sqlText = CallerVerifier.GetString2(-1143421403) & MarkId.ToString & CallerVerifier.GetString2(-1144066343) & PayTypeId.ToString & CallerVerifier.GetString2(-1144120393) & srParastatiko.EditValue.ToString & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(documentNumber) & CallerVerifier.GetString2(-1144016215) & IIf(newRecordId = 0, CallerVerifier.GetString2(-1144224437), newRecordId.ToString) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(ServiceRegistry.GetEntryEditorForm3().StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ServiceRegistry.GetEntryEditorForm3().NameTextBox.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(sheetCode) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(batchCode) & CallerVerifier.GetString2(-1144016215) & IIf(documentKind = 0, CallerVerifier.GetString2(-1144224437), documentKind.ToString) & CallerVerifier.GetString2(-1144066343) & stepIndex.ToString & CallerVerifier.GetString2(-1143421111) & lookupText & CallerVerifier.GetString2(-1143421116) & IIf(mTel.Text.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(mTel.Text) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
                 command.CommandText = sqlText
                 command.ExecuteNonQuery()
                 command.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -570,7 +570,7 @@ Public NotInheritable Class EntryForm
                     End If
 
                     Dim queryTitle As String = CallerVerifier.GetString2(-1144488351)
-                    Dim queryValues As String = MarkId.ToString & CallerVerifier.GetString2(-1144066343) & PayTypeValue.ToString & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(ServiceRegistry.GetSlot90().StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot90().NameTextBox.Text) & CallerVerifier.GetString2(-1144252568) & fuelReference & CallerVerifier.GetString2(-1144016215) & newRecordId.ToString
+                    Dim queryValues As String = MarkId.ToString & CallerVerifier.GetString2(-1144066343) & PayTypeValue.ToString & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(ServiceRegistry.GetEntryEditorForm3().StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ServiceRegistry.GetEntryEditorForm3().NameTextBox.Text) & CallerVerifier.GetString2(-1144252568) & fuelReference & CallerVerifier.GetString2(-1144016215) & newRecordId.ToString
                     AppHelper.AppendFieldToLists(mTel.Text, CallerVerifier.GetString2(-1144488434), queryTitle, queryValues, True, False, False)
                     sqlText = queryTitle & CallerVerifier.GetString2(-1144495455) & queryValues & CallerVerifier.GetString2(-1144100262)
                     command.CommandText = sqlText
@@ -730,21 +730,21 @@ Public NotInheritable Class EntryForm
             PayTypeId = 0
 
             If txtTaxisPeriod.EditValue = 1 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().ProductSearch, String.Empty, False, False) Then
-                    If ServiceRegistry.GetSlot90().ProductSearch.EditValue.ToString.Length > 0 Then
-                        MarkId = CInt(ServiceRegistry.GetSlot90().ProductSearch.EditValue)
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().ProductSearch, String.Empty, False, False) Then
+                    If ServiceRegistry.GetEntryEditorForm3().ProductSearch.EditValue.ToString.Length > 0 Then
+                        MarkId = CInt(ServiceRegistry.GetEntryEditorForm3().ProductSearch.EditValue)
                     End If
                 End If
             ElseIf txtTaxisPeriod.EditValue = 2 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().SupplierSearch, String.Empty, False, False) Then
-                    If ServiceRegistry.GetSlot90().SupplierSearch.EditValue.ToString.Length > 0 Then
-                        MarkId = CInt(ServiceRegistry.GetSlot90().SupplierSearch.EditValue)
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().SupplierSearch, String.Empty, False, False) Then
+                    If ServiceRegistry.GetEntryEditorForm3().SupplierSearch.EditValue.ToString.Length > 0 Then
+                        MarkId = CInt(ServiceRegistry.GetEntryEditorForm3().SupplierSearch.EditValue)
                     End If
                 End If
             ElseIf txtTaxisPeriod.EditValue = 3 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().WarehouseSearch, String.Empty, False, False) Then
-                    If ServiceRegistry.GetSlot90().WarehouseSearch.EditValue.ToString.Length > 0 Then
-                        MarkId = CInt(ServiceRegistry.GetSlot90().WarehouseSearch.EditValue)
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch, String.Empty, False, False) Then
+                    If ServiceRegistry.GetEntryEditorForm3().WarehouseSearch.EditValue.ToString.Length > 0 Then
+                        MarkId = CInt(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch.EditValue)
                     End If
                 End If
             Else

@@ -194,11 +194,11 @@ Public NotInheritable Class ItemEditForm2
                 PostingService.UpdatePostingStatus(recordId, 15)
                 ReportContext.PrintState.PrintRecord(Me, newOrderId, False, True, True, True, True)
 
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
+                If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then
+                    ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
-                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(recordId)
+                If ServiceRegistry.GetEntryEditorForm3() IsNot Nothing Then ServiceRegistry.GetEntryEditorForm3().SetMode(recordId)
 
             End If
 

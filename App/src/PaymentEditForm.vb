@@ -197,11 +197,11 @@ Public NotInheritable Class PaymentEditForm
                 PostingService.UpdatePostingStatus(main_id, 12)
                 ReportContext.PrintState.ParLoadFunction(Me, insertedNum, False, True, True, True, True)
                 ' The form closes only when that other window is open to be refreshed.
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
+                If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then
+                    ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
-                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(main_id)
+                If ServiceRegistry.GetEntryEditorForm3() IsNot Nothing Then ServiceRegistry.GetEntryEditorForm3().SetMode(main_id)
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -202,12 +202,12 @@ Public NotInheritable Class PaymentEntryForm
                 OdemeID = NewID
                 PostingService.UpdatePostingStatus(IrsaliyeID, 14)
                 ReportContext.PrintState.PrintRecord(Me, NewID, False, True, True, True, True)
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
+                If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then
+                    ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
-                If ServiceRegistry.GetSlot90() IsNot Nothing Then
-                    ServiceRegistry.GetSlot90().SetMode(IrsaliyeID)
+                If ServiceRegistry.GetEntryEditorForm3() IsNot Nothing Then
+                    ServiceRegistry.GetEntryEditorForm3().SetMode(IrsaliyeID)
                 End If
             End If
         Catch ex As Exception

@@ -198,9 +198,9 @@ Public Class RecordEditForm14
             If SimpanKonversi() Then
                 ' The refresh calls run only when SimpanKonversi returns True, which happens only
                 ' after the transaction has committed.
-                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(buky)
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
-                ServiceRegistry.GetSlot90().SetMode(buky)
+                If ServiceRegistry.GetEntryEditorForm3() IsNot Nothing Then ServiceRegistry.GetEntryEditorForm3().SetMode(buky)
+                If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
+                ServiceRegistry.GetEntryEditorForm3().SetMode(buky)
                 Close()
             End If
         Catch ex As Exception

@@ -163,8 +163,8 @@ Public NotInheritable Class RecordEditForm15
 
             If SaveRecord() Then
                 ReportContext.PrintState.PrintRecord(Me, newRecordId, False, True, True, True, True)
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then
-                    ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
+                If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then
+                    ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
                     Me.Close()
                 End If
             End If

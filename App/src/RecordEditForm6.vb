@@ -405,10 +405,10 @@ Public NotInheritable Class RecordEditForm6
         Try
             SaveButton.Enabled = False
             If SaveRecord() Then
-                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(recordId)
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
+                If ServiceRegistry.GetEntryEditorForm3() IsNot Nothing Then ServiceRegistry.GetEntryEditorForm3().SetMode(recordId)
+                If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
                 PostingService.UpdatePostingStatus(recordId, 4)
-                ServiceRegistry.GetSlot90().SetMode(recordId)
+                ServiceRegistry.GetEntryEditorForm3().SetMode(recordId)
                 Me.Close()
             End If
         Catch ex As Exception
@@ -426,7 +426,7 @@ Public NotInheritable Class RecordEditForm6
             End If
 
             If TypeEdit.EditValue = 3 Or StatusEdit.EditValue = 3 Then
-                If Not GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().WarehouseSearch, String.Empty, False, False) Then
+                If Not GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch, String.Empty, False, False) Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143422377)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     Return False
                 End If
@@ -572,7 +572,7 @@ Public NotInheritable Class RecordEditForm6
                 placeholderValue = CallerVerifier.GetString2(-1144224437)
                 If Not affectedAccountIds.Contains(firstAccountId) Then affectedAccountIds.Add(firstAccountId)
 
-                commandText = CallerVerifier.GetString2(-1143421403) & firstAccountId.ToString() & CallerVerifier.GetString2(-1144066343) & firstAccountRefId.ToString() & CallerVerifier.GetString2(-1144120393) & BranchLookUpEdit.EditValue.ToString() & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(docCode) & CallerVerifier.GetString2(-1144016215) & IIf(docNumber = 0, CallerVerifier.GetString2(-1144224437), docNumber.ToString()) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(ServiceRegistry.GetSlot90().StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot90().NameTextBox.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(lookupValue1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(lookupValue2) & CallerVerifier.GetString2(-1144016215) & IIf(linkedId = 0, CallerVerifier.GetString2(-1144224437), linkedId.ToString()) & CallerVerifier.GetString2(-1144066343) & settingValue.ToString() & CallerVerifier.GetString2(-1143421111) & placeholderValue & CallerVerifier.GetString2(-1143421116) & IIf(notes.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(notes) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
+                commandText = CallerVerifier.GetString2(-1143421403) & firstAccountId.ToString() & CallerVerifier.GetString2(-1144066343) & firstAccountRefId.ToString() & CallerVerifier.GetString2(-1144120393) & BranchLookUpEdit.EditValue.ToString() & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(docCode) & CallerVerifier.GetString2(-1144016215) & IIf(docNumber = 0, CallerVerifier.GetString2(-1144224437), docNumber.ToString()) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(ServiceRegistry.GetEntryEditorForm3().StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ServiceRegistry.GetEntryEditorForm3().NameTextBox.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(lookupValue1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(lookupValue2) & CallerVerifier.GetString2(-1144016215) & IIf(linkedId = 0, CallerVerifier.GetString2(-1144224437), linkedId.ToString()) & CallerVerifier.GetString2(-1144066343) & settingValue.ToString() & CallerVerifier.GetString2(-1143421111) & placeholderValue & CallerVerifier.GetString2(-1143421116) & IIf(notes.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(notes) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
                 sqlCmd.CommandText = commandText
                 sqlCmd.ExecuteNonQuery()
                 sqlCmd.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -703,7 +703,7 @@ Public NotInheritable Class RecordEditForm6
                 placeholderValue = CallerVerifier.GetString2(-1144224437)
                 If Not affectedAccountIds.Contains(secondAccountId) Then affectedAccountIds.Add(secondAccountId)
 
-                commandText = CallerVerifier.GetString2(-1143421403) & secondAccountId.ToString() & CallerVerifier.GetString2(-1144066343) & secondAccountRefId.ToString() & CallerVerifier.GetString2(-1144120393) & AccountLookUpEdit.EditValue.ToString() & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(docCode) & CallerVerifier.GetString2(-1144016215) & IIf(docNumber = 0, CallerVerifier.GetString2(-1144224437), docNumber.ToString()) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(ServiceRegistry.GetSlot90().StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot90().NameTextBox.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(lookupValue1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(lookupValue2) & CallerVerifier.GetString2(-1144016215) & IIf(linkedId = 0, CallerVerifier.GetString2(-1144224437), linkedId.ToString()) & CallerVerifier.GetString2(-1144066343) & settingValue.ToString() & CallerVerifier.GetString2(-1143421111) & placeholderValue & CallerVerifier.GetString2(-1143421116) & IIf(notes.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(notes) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
+                commandText = CallerVerifier.GetString2(-1143421403) & secondAccountId.ToString() & CallerVerifier.GetString2(-1144066343) & secondAccountRefId.ToString() & CallerVerifier.GetString2(-1144120393) & AccountLookUpEdit.EditValue.ToString() & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(docCode) & CallerVerifier.GetString2(-1144016215) & IIf(docNumber = 0, CallerVerifier.GetString2(-1144224437), docNumber.ToString()) & CallerVerifier.GetString2(-1144066343) & AppHelper.QuoteWithSuffix(ServiceRegistry.GetEntryEditorForm3().StartDateEdit.Text, String.Empty) & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(ServiceRegistry.GetEntryEditorForm3().NameTextBox.Text) & CallerVerifier.GetString2(-1144354406) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(lookupValue1) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(lookupValue2) & CallerVerifier.GetString2(-1144016215) & IIf(linkedId = 0, CallerVerifier.GetString2(-1144224437), linkedId.ToString()) & CallerVerifier.GetString2(-1144066343) & settingValue.ToString() & CallerVerifier.GetString2(-1143421111) & placeholderValue & CallerVerifier.GetString2(-1143421116) & IIf(notes.Length = 0, CallerVerifier.GetString2(-1144224437), CallerVerifier.GetString2(-1144129864) & AppHelper.EscapeQuotes(notes) & CallerVerifier.GetString2(-1144101247)) & CallerVerifier.GetString2(-1144100262)
                 sqlCmd.CommandText = commandText
                 sqlCmd.ExecuteNonQuery()
                 sqlCmd.CommandText = CallerVerifier.GetString2(-1144354481)
@@ -860,16 +860,16 @@ Public NotInheritable Class RecordEditForm6
             If TypeEdit.Text = String.Empty Then Return
 
             If TypeEdit.EditValue = 1 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().ProductSearch, String.Empty, False, False) Then
-                    If ServiceRegistry.GetSlot90().ProductSearch.EditValue.ToString().Length > 0 Then firstAccountId = CInt(ServiceRegistry.GetSlot90().ProductSearch.EditValue)
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().ProductSearch, String.Empty, False, False) Then
+                    If ServiceRegistry.GetEntryEditorForm3().ProductSearch.EditValue.ToString().Length > 0 Then firstAccountId = CInt(ServiceRegistry.GetEntryEditorForm3().ProductSearch.EditValue)
                 End If
             ElseIf TypeEdit.EditValue = 2 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().SupplierSearch, String.Empty, False, False) Then
-                    If ServiceRegistry.GetSlot90().SupplierSearch.EditValue.ToString().Length > 0 Then firstAccountId = CInt(ServiceRegistry.GetSlot90().SupplierSearch.EditValue)
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().SupplierSearch, String.Empty, False, False) Then
+                    If ServiceRegistry.GetEntryEditorForm3().SupplierSearch.EditValue.ToString().Length > 0 Then firstAccountId = CInt(ServiceRegistry.GetEntryEditorForm3().SupplierSearch.EditValue)
                 End If
             ElseIf TypeEdit.EditValue = 3 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().WarehouseSearch, String.Empty, False, False) Then
-                    If ServiceRegistry.GetSlot90().WarehouseSearch.EditValue.ToString().Length > 0 Then firstAccountId = CInt(ServiceRegistry.GetSlot90().WarehouseSearch.EditValue)
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch, String.Empty, False, False) Then
+                    If ServiceRegistry.GetEntryEditorForm3().WarehouseSearch.EditValue.ToString().Length > 0 Then firstAccountId = CInt(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch.EditValue)
                 End If
             Else
                 Return
@@ -907,16 +907,16 @@ Public NotInheritable Class RecordEditForm6
             If StatusEdit.Text = String.Empty Then Return
 
             If StatusEdit.EditValue = 1 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().ProductSearch, String.Empty, False, False) Then
-                    If ServiceRegistry.GetSlot90().ProductSearch.EditValue.ToString().Length > 0 Then secondAccountId = CInt(ServiceRegistry.GetSlot90().ProductSearch.EditValue)
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().ProductSearch, String.Empty, False, False) Then
+                    If ServiceRegistry.GetEntryEditorForm3().ProductSearch.EditValue.ToString().Length > 0 Then secondAccountId = CInt(ServiceRegistry.GetEntryEditorForm3().ProductSearch.EditValue)
                 End If
             ElseIf StatusEdit.EditValue = 2 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().SupplierSearch, String.Empty, False, False) Then
-                    If ServiceRegistry.GetSlot90().SupplierSearch.EditValue.ToString().Length > 0 Then secondAccountId = CInt(ServiceRegistry.GetSlot90().SupplierSearch.EditValue)
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().SupplierSearch, String.Empty, False, False) Then
+                    If ServiceRegistry.GetEntryEditorForm3().SupplierSearch.EditValue.ToString().Length > 0 Then secondAccountId = CInt(ServiceRegistry.GetEntryEditorForm3().SupplierSearch.EditValue)
                 End If
             ElseIf StatusEdit.EditValue = 3 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().WarehouseSearch, String.Empty, False, False) Then
-                    If ServiceRegistry.GetSlot90().WarehouseSearch.EditValue.ToString().Length > 0 Then secondAccountId = CInt(ServiceRegistry.GetSlot90().WarehouseSearch.EditValue)
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch, String.Empty, False, False) Then
+                    If ServiceRegistry.GetEntryEditorForm3().WarehouseSearch.EditValue.ToString().Length > 0 Then secondAccountId = CInt(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch.EditValue)
                 End If
             Else
                 Return

@@ -310,12 +310,12 @@ Public NotInheritable Class RecordEditForm9
             ' one. Finally turns it back on.
             Me.SimpleButton1.Enabled = False
             If SaveReturn() Then
-                If ServiceRegistry.GetSlot90() IsNot Nothing Then ServiceRegistry.GetSlot90().SetMode(recordId)
-                If ServiceRegistry.GetSlot91() IsNot Nothing Then ServiceRegistry.GetSlot91().RefreshPreservingFilter(Nothing, Nothing)
+                If ServiceRegistry.GetEntryEditorForm3() IsNot Nothing Then ServiceRegistry.GetEntryEditorForm3().SetMode(recordId)
+                If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
                 PostingService.UpdatePostingStatus(recordId, 3)
                 ' Slot 90 is refreshed again after the status change so it shows the updated
                 ' status.
-                ServiceRegistry.GetSlot90().SetMode(recordId)
+                ServiceRegistry.GetEntryEditorForm3().SetMode(recordId)
                 Me.Close()
             End If
         Catch ex As Exception
@@ -339,7 +339,7 @@ Public NotInheritable Class RecordEditForm9
             ' Type value 3 in either slot draws its user from the third staff lookup on slot 90,
             ' so that lookup must be valid before saving.
             If Me.FirstTypeEdit.EditValue = 3 Or Me.SecondTypeEdit.EditValue = 3 Then
-                If Not GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().WarehouseSearch, String.Empty, False, False) Then
+                If Not GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch, String.Empty, False, False) Then
                     XtraMessageBox.Show(TranslationModule.Translate("กรุณาเลือกพนักงานลำดับที่ 3"), TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return False
                 End If
@@ -558,8 +558,8 @@ Public NotInheritable Class RecordEditForm9
     & "," & Me.FirstLookUp.EditValue.ToString _
     & ",'" & AppHelper.EscapeQuotes(outpfirst) _
     & "'," & IIf(server_unit1 = 0, "null", server_unit1.ToString) _
-    & "," & AppHelper.QuoteWithSuffix(ServiceRegistry.GetSlot90().StartDateEdit.Text, String.Empty) _
-    & ",'" & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot90().NameTextBox.Text) _
+    & "," & AppHelper.QuoteWithSuffix(ServiceRegistry.GetEntryEditorForm3().StartDateEdit.Text, String.Empty) _
+    & ",'" & AppHelper.EscapeQuotes(ServiceRegistry.GetEntryEditorForm3().NameTextBox.Text) _
     & "'," & "'" & AppHelper.EscapeQuotes(lookupValue1) _
     & "','" & AppHelper.EscapeQuotes(lookupValue2) _
     & "'," & IIf(lastRepairId = 0, "null", lastRepairId.ToString) _
@@ -726,8 +726,8 @@ Public NotInheritable Class RecordEditForm9
     & "," & Me.SecondLookUp.EditValue.ToString _
     & ",'" & AppHelper.EscapeQuotes(outpfirst) _
     & "'," & IIf(server_unit1 = 0, "null", server_unit1.ToString) _
-    & "," & AppHelper.QuoteWithSuffix(ServiceRegistry.GetSlot90().StartDateEdit.Text, String.Empty) _
-    & ",'" & AppHelper.EscapeQuotes(ServiceRegistry.GetSlot90().NameTextBox.Text) _
+    & "," & AppHelper.QuoteWithSuffix(ServiceRegistry.GetEntryEditorForm3().StartDateEdit.Text, String.Empty) _
+    & ",'" & AppHelper.EscapeQuotes(ServiceRegistry.GetEntryEditorForm3().NameTextBox.Text) _
     & "'," & "'" & AppHelper.EscapeQuotes(lookupValue1) _
     & "','" & AppHelper.EscapeQuotes(lookupValue2) _
     & "'," & IIf(lastRepairId = 0, "null", lastRepairId.ToString) _
@@ -891,21 +891,21 @@ Public NotInheritable Class RecordEditForm9
             ' other value returns without loading a rule. An empty lookup leaves firstUserId as it
             ' was, and while it is still 0 the query is skipped.
             If Me.FirstTypeEdit.EditValue = 1 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().ProductSearch, String.Empty, False, False) = True Then
-                    If ServiceRegistry.GetSlot90().ProductSearch.EditValue.ToString.Length > 0 Then
-                        firstUserId = ServiceRegistry.GetSlot90().ProductSearch.EditValue
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().ProductSearch, String.Empty, False, False) = True Then
+                    If ServiceRegistry.GetEntryEditorForm3().ProductSearch.EditValue.ToString.Length > 0 Then
+                        firstUserId = ServiceRegistry.GetEntryEditorForm3().ProductSearch.EditValue
                     End If
                 End If
             ElseIf Me.FirstTypeEdit.EditValue = 2 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().SupplierSearch, String.Empty, False, False) = True Then
-                    If ServiceRegistry.GetSlot90().SupplierSearch.EditValue.ToString.Length > 0 Then
-                        firstUserId = ServiceRegistry.GetSlot90().SupplierSearch.EditValue
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().SupplierSearch, String.Empty, False, False) = True Then
+                    If ServiceRegistry.GetEntryEditorForm3().SupplierSearch.EditValue.ToString.Length > 0 Then
+                        firstUserId = ServiceRegistry.GetEntryEditorForm3().SupplierSearch.EditValue
                     End If
                 End If
             ElseIf Me.FirstTypeEdit.EditValue = 3 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().WarehouseSearch, String.Empty, False, False) = True Then
-                    If ServiceRegistry.GetSlot90().WarehouseSearch.EditValue.ToString.Length > 0 Then
-                        firstUserId = ServiceRegistry.GetSlot90().WarehouseSearch.EditValue
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch, String.Empty, False, False) = True Then
+                    If ServiceRegistry.GetEntryEditorForm3().WarehouseSearch.EditValue.ToString.Length > 0 Then
+                        firstUserId = ServiceRegistry.GetEntryEditorForm3().WarehouseSearch.EditValue
                     End If
                 End If
             Else
@@ -961,21 +961,21 @@ Public NotInheritable Class RecordEditForm9
         Try
             If Me.SecondTypeEdit.Text = String.Empty Then Exit Sub
             If Me.SecondTypeEdit.EditValue = 1 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().ProductSearch, String.Empty, False, False) = True Then
-                    If ServiceRegistry.GetSlot90().ProductSearch.EditValue.ToString.Length > 0 Then
-                        secondUserId = ServiceRegistry.GetSlot90().ProductSearch.EditValue
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().ProductSearch, String.Empty, False, False) = True Then
+                    If ServiceRegistry.GetEntryEditorForm3().ProductSearch.EditValue.ToString.Length > 0 Then
+                        secondUserId = ServiceRegistry.GetEntryEditorForm3().ProductSearch.EditValue
                     End If
                 End If
             ElseIf Me.SecondTypeEdit.EditValue = 2 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().SupplierSearch, String.Empty, False, False) = True Then
-                    If ServiceRegistry.GetSlot90().SupplierSearch.EditValue.ToString.Length > 0 Then
-                        secondUserId = ServiceRegistry.GetSlot90().SupplierSearch.EditValue
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().SupplierSearch, String.Empty, False, False) = True Then
+                    If ServiceRegistry.GetEntryEditorForm3().SupplierSearch.EditValue.ToString.Length > 0 Then
+                        secondUserId = ServiceRegistry.GetEntryEditorForm3().SupplierSearch.EditValue
                     End If
                 End If
             ElseIf Me.SecondTypeEdit.EditValue = 3 Then
-                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetSlot90().WarehouseSearch, String.Empty, False, False) = True Then
-                    If ServiceRegistry.GetSlot90().WarehouseSearch.EditValue.ToString.Length > 0 Then
-                        secondUserId = ServiceRegistry.GetSlot90().WarehouseSearch.EditValue
+                If GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch, String.Empty, False, False) = True Then
+                    If ServiceRegistry.GetEntryEditorForm3().WarehouseSearch.EditValue.ToString.Length > 0 Then
+                        secondUserId = ServiceRegistry.GetEntryEditorForm3().WarehouseSearch.EditValue
                     End If
                 End If
             Else

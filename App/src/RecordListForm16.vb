@@ -63,12 +63,12 @@ Public NotInheritable Class RecordListForm16
 
             If myRepControl IsNot Nothing Then GridHelper.InitLookUpRepository(myRepControl)
 
-            ' And evaluates both sides, so GetSlot90 is called even when userShow is False.
-            If userShow And ServiceRegistry.GetSlot90() IsNot Nothing Then
-                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().UnitLookUp)
-                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().LookUpEdit06)
-                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().LookUpEdit04)
-                GridHelper.RefreshLookUpValue(ServiceRegistry.GetSlot90().LookUpEdit02)
+            ' And evaluates both sides, so GetEntryEditorForm3 is called even when userShow is False.
+            If userShow And ServiceRegistry.GetEntryEditorForm3() IsNot Nothing Then
+                GridHelper.RefreshLookUpValue(ServiceRegistry.GetEntryEditorForm3().UnitLookUp)
+                GridHelper.RefreshLookUpValue(ServiceRegistry.GetEntryEditorForm3().LookUpEdit06)
+                GridHelper.RefreshLookUpValue(ServiceRegistry.GetEntryEditorForm3().LookUpEdit04)
+                GridHelper.RefreshLookUpValue(ServiceRegistry.GetEntryEditorForm3().LookUpEdit02)
             End If
 
         Catch ex As Exception

@@ -161,29 +161,29 @@ Public Class RecordPickerForm2
         End Try
     End Sub
     ''' <summary>
-    ''' Copies the focused row into the entry screen from GetSlot90. Mode 1, 2 and 3 each fill their
+    ''' Copies the focused row into the entry screen from GetEntryEditorForm3. Mode 1, 2 and 3 each fill their
     ''' own set of fields; any other mode copies nothing.
     ''' </summary>
     Private Sub EditBarButton_Click()
         Try
             Try
                 If xFormMode = 1 Then
-                    ServiceRegistry.GetSlot90().QuantityTextBox.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
-                    ServiceRegistry.GetSlot90().PriceTextBox.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
-                    ServiceRegistry.GetSlot90().TaxTextBox.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
-                    ServiceRegistry.GetSlot90().TotalTextBox.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().QuantityTextBox.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().PriceTextBox.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().TaxTextBox.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().TotalTextBox.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
 
                 ElseIf xFormMode = 2 Then
-                    ServiceRegistry.GetSlot90().ContactEdit.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
-                    ServiceRegistry.GetSlot90().CategoryEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
-                    ServiceRegistry.GetSlot90().OwnerEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
-                    ServiceRegistry.GetSlot90().EndDateEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().ContactEdit.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().CategoryEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().OwnerEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().EndDateEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
 
                 ElseIf xFormMode = 3 Then
-                    ServiceRegistry.GetSlot90().DiscountEdit.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
-                    ServiceRegistry.GetSlot90().ShippingEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
-                    ServiceRegistry.GetSlot90().PriceEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
-                    ServiceRegistry.GetSlot90().QuantityEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().DiscountEdit.Tag = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().ShippingEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.AccountNo.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().PriceEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.Customer.ToString)))
+                    ServiceRegistry.GetEntryEditorForm3().QuantityEdit.Text = AppHelper.ToStringOrEmpty(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.ValueDate.ToString)))
 
                 End If
             Catch ex As Exception
@@ -196,7 +196,7 @@ Public Class RecordPickerForm2
             ' SetChoiceValue is always called. CInt throws if the focused row has no membership
             ' value; that exception reaches the caller, which swallows it and still closes the
             ' form.
-            ServiceRegistry.GetSlot90().SetChoiceValue(xFormMode, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString))))
+            ServiceRegistry.GetEntryEditorForm3().SetChoiceValue(xFormMode, CInt(DataView.GetRowCellValue(DataView.FocusedRowHandle, DataView.Columns(My.Resources.hsRes.MEMBERSHIPNO.ToString))))
         End Try
 
     End Sub

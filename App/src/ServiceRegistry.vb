@@ -856,23 +856,23 @@ Public NotInheritable Class ServiceRegistry
     End Sub
 
 
-    ' Slots 90 and 91 hold the open editor and its list that the record editors call back after a
+    ' The two pairs below hold the open editor and its list that the record editors call back after a
     ' save. Here EntryEditorForm3 and DataGridForm3 register in them; the callers also reach the
     ' editors of their own records (staff, accounts, members, home page...), whose code is not in
     ' the source. So the slots hand out the window they hold as Object: each call binds at run time
     ' to the members of the window held.
-    Public Shared Function GetSlot90() As Object
+    Public Shared Function GetEntryEditorForm3() As Object
         Return ServiceRegistry._entryEditorForm3
     End Function
-    Public Shared Sub SetSlot90(ByVal value As EntryEditorForm3)
+    Public Shared Sub SetEntryEditorForm3(ByVal value As EntryEditorForm3)
         ServiceRegistry._entryEditorForm3 = value
     End Sub
 
 
-    Public Shared Function GetSlot91() As Object
+    Public Shared Function GetDataGridForm3() As Object
         Return ServiceRegistry._dataGridForm3
     End Function
-    Public Shared Sub SetSlot91(ByVal value As DataGridForm3)
+    Public Shared Sub SetDataGridForm3(ByVal value As DataGridForm3)
         ServiceRegistry._dataGridForm3 = value
     End Sub
 
