@@ -86,10 +86,10 @@ Partial Public Class BatchActionForm
                 End If
                 ' The reload runs after every confirmed run, even when nothing was queued, so the
                 ' list always reflects SourcePaths again.
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
                 GridHelper.ShowErrorAlert(String.Format(Translate("????? ??????? {0} ??????."), missingCount), 5000)
             End If
         Catch ex As Exception
@@ -149,10 +149,10 @@ Partial Public Class BatchActionForm
                     If scripts.Count > 0 Then
                         DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
-                    ServiceRegistry.GetSlot104().IsReloading = True
-                    ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                    ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                    ServiceRegistry.GetSlot104().IsReloading = False
+                    ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                    ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                    ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                    ServiceRegistry.GetSelectionGridForm2().IsReloading = False
                 End If
             End If
 
@@ -213,10 +213,10 @@ Partial Public Class BatchActionForm
                     DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
 
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
                 GridHelper.ShowErrorAlert(String.Format(Translate("????? ??????? {0} ??????."), changedCount), 5000)
             End If
         Catch ex As Exception
@@ -258,10 +258,10 @@ Partial Public Class BatchActionForm
                     If scripts.Count > 0 Then
                         DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
-                    ServiceRegistry.GetSlot104().IsReloading = True
-                    ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                    ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                    ServiceRegistry.GetSlot104().IsReloading = False
+                    ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                    ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                    ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                    ServiceRegistry.GetSelectionGridForm2().IsReloading = False
                 End If
             End If
 
@@ -333,10 +333,10 @@ Partial Public Class BatchActionForm
                     If scripts.Count > 0 Then
                         DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                     End If
-                    ServiceRegistry.GetSlot104().IsReloading = True
-                    ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                    ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                    ServiceRegistry.GetSlot104().IsReloading = False
+                    ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                    ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                    ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                    ServiceRegistry.GetSelectionGridForm2().IsReloading = False
                     GridHelper.ShowErrorAlert(String.Format(Translate("????? ??????? {0} ??????."), foundCount), 5000)
                 End If
             End If
@@ -411,10 +411,10 @@ Partial Public Class BatchActionForm
                 If scripts.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -447,10 +447,10 @@ Partial Public Class BatchActionForm
                 If scripts.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

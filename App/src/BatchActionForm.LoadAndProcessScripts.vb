@@ -107,10 +107,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If tex.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -157,10 +157,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If tex.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -185,10 +185,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If tex.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -259,10 +259,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If tex.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -290,10 +290,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If tex.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -318,10 +318,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If tex.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, tex, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -21,10 +21,10 @@ Partial Public Class BatchActionForm
           scripts.Add(CallerVerifier.GetString2(-1144012516) + CStr(IIf(DataAccess.IsLocalMode, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072))) + CallerVerifier.GetString2(-1142924197) + Me._selectedFiles(h) + CallerVerifier.GetString2(-1144100262))
         Next
         If scripts.Count > 0 Then DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
-        ServiceRegistry.GetSlot104().IsReloading = True
-        ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-        ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-        ServiceRegistry.GetSlot104().IsReloading = False
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+        ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+        ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = False
       End If
     Catch ex As Exception
       GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
@@ -68,10 +68,10 @@ Partial Public Class BatchActionForm
             scripts.Add(script)
           Next
           If scripts.Count > 0 Then DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
-          ServiceRegistry.GetSlot104().IsReloading = True
-          ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-          ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-          ServiceRegistry.GetSlot104().IsReloading = False
+          ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+          ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+          ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+          ServiceRegistry.GetSelectionGridForm2().IsReloading = False
         End If
       Catch ex As Exception
         GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
@@ -110,10 +110,10 @@ Partial Public Class BatchActionForm
           scripts.Add(CallerVerifier.GetString2(-1142923904) + Me._selectedFiles(h) + CallerVerifier.GetString2(-1144100262))
         Next
         If scripts.Count > 0 Then DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
-        ServiceRegistry.GetSlot104().IsReloading = True
-        ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-        ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-        ServiceRegistry.GetSlot104().IsReloading = False
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+        ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+        ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = False
       End If
     Catch ex As Exception
       GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
@@ -136,10 +136,10 @@ Partial Public Class BatchActionForm
           scripts.Add(CallerVerifier.GetString2(-1142923951) + Me._selectedFiles(h) + CallerVerifier.GetString2(-1144100262))
         Next
         If scripts.Count > 0 Then DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
-        ServiceRegistry.GetSlot104().IsReloading = True
-        ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-        ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-        ServiceRegistry.GetSlot104().IsReloading = False
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+        ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+        ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = False
       End If
     Catch ex As Exception
       GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
@@ -162,10 +162,10 @@ Partial Public Class BatchActionForm
           scripts.Add(CallerVerifier.GetString2(-1142923550) + Me._selectedFiles(h) + CallerVerifier.GetString2(-1144100262))
         Next
         If scripts.Count > 0 Then DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, _progressBar, 1, True, Nothing, String.Empty, Nothing, True, String.Empty)
-        ServiceRegistry.GetSlot104().IsReloading = True
-        ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-        ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-        ServiceRegistry.GetSlot104().IsReloading = False
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+        ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+        ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = False
       End If
     Catch ex As Exception
       GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
@@ -227,10 +227,10 @@ Partial Public Class BatchActionForm
             End If
           End If
         Next
-        ServiceRegistry.GetSlot104().IsReloading = True
-        ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-        ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-        ServiceRegistry.GetSlot104().IsReloading = False
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+        ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+        ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = False
         GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143209718)), i), 5000)
       End If
     Catch ex As Exception
@@ -294,10 +294,10 @@ Partial Public Class BatchActionForm
             End If
           End If
         Next
-        ServiceRegistry.GetSlot104().IsReloading = True
-        ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-        ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-        ServiceRegistry.GetSlot104().IsReloading = False
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+        ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+        ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+        ServiceRegistry.GetSelectionGridForm2().IsReloading = False
         GridHelper.ShowErrorAlert(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143209718)), i), 5000)
       End If
     Catch ex As Exception

@@ -36,10 +36,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If lsData.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, lsData, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -70,10 +70,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If Data.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, Data, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -104,10 +104,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If Data.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, Data, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -138,10 +138,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If Data.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, Data, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -172,10 +172,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If Data.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, Data, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -206,10 +206,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If Data.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, Data, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -240,10 +240,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If Data.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, Data, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -274,10 +274,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If Data.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, Data, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -308,10 +308,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If Data.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, Data, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception
@@ -337,10 +337,10 @@ Partial Public NotInheritable Class BatchActionForm
                 If Data.Count > 0 Then
                     DataAccess2.RunScriptsWithProgressAndSql(Me, Data, 30, _progressBar, 1, False, Nothing, String.Empty, Nothing, True, String.Empty)
                 End If
-                ServiceRegistry.GetSlot104().IsReloading = True
-                ServiceRegistry.GetSlot104().RefreshData(Nothing, Nothing)
-                ServiceRegistry.GetSlot104().SelectRowsByNames(Me.SourcePaths)
-                ServiceRegistry.GetSlot104().IsReloading = False
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = True
+                ServiceRegistry.GetSelectionGridForm2().RefreshData(Nothing, Nothing)
+                ServiceRegistry.GetSelectionGridForm2().SelectRowsByNames(Me.SourcePaths)
+                ServiceRegistry.GetSelectionGridForm2().IsReloading = False
             End If
 
         Catch ex As Exception

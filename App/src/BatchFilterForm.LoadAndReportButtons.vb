@@ -18,7 +18,7 @@ Partial Public NotInheritable Class BatchFilterForm
     End Sub
 
     Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ServiceRegistry.SetSlot107(Nothing)
+        ServiceRegistry.SetBatchFilterForm(Nothing)
     End Sub
 
     ''' <summary>
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class BatchFilterForm
 
             ' Registers this form in slot 107. OnFormClosed resets the slot to Nothing, so the
             ' registration lasts only while the form is open.
-            ServiceRegistry.SetSlot107(Me)
+            ServiceRegistry.SetBatchFilterForm(Me)
 
             DateEdit1.DateTime = Today
             DateEdit2.DateTime = Today
@@ -299,8 +299,8 @@ Partial Public NotInheritable Class BatchFilterForm
                 Me.AddOwnedForm(frm)
                 frm.Show(Me)
                 ' The filter flags on slot 108 are set only after the grid form has been shown.
-                ServiceRegistry.GetSlot108()._isFiltered = True
-                ServiceRegistry.GetSlot108()._filterId = 0
+                ServiceRegistry.GetGridDataForm5()._isFiltered = True
+                ServiceRegistry.GetGridDataForm5()._filterId = 0
 
             End If
         Catch ex As Exception

@@ -220,8 +220,8 @@ Partial Public NotInheritable Class BatchFilterForm
 
                     ' These values are set only after a grid has opened, and they record which of
                     ' the three reports opened it.
-                    ServiceRegistry.GetSlot108()._isFiltered = False
-                    ServiceRegistry.GetSlot108()._filterId = 2
+                    ServiceRegistry.GetGridDataForm5()._isFiltered = False
+                    ServiceRegistry.GetGridDataForm5()._filterId = 2
                 End If
             Else
                 DataAccess.ControlTypeName = String.Format(CallerVerifier.GetString2(-1143546771), DataAccess.FalseText, DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143595758), CallerVerifier.GetString2(-1144100244)), AppHelper.FormatQuotedDate(DateEdit1.Text), AppHelper.FormatQuotedDate(DateEdit2.Text))
@@ -258,8 +258,8 @@ Partial Public NotInheritable Class BatchFilterForm
                     AddOwnedForm(fu)
                     fu.Show(Me)
 
-                    ServiceRegistry.GetSlot108()._isFiltered = False
-                    ServiceRegistry.GetSlot108()._filterId = 3
+                    ServiceRegistry.GetGridDataForm5()._isFiltered = False
+                    ServiceRegistry.GetGridDataForm5()._filterId = 3
                 End If
             Else
 
@@ -293,8 +293,8 @@ Partial Public NotInheritable Class BatchFilterForm
                 AddOwnedForm(fu)
                 fu.Show(Me)
 
-                ServiceRegistry.GetSlot108()._isFiltered = True
-                ServiceRegistry.GetSlot108()._filterId = 1
+                ServiceRegistry.GetGridDataForm5()._isFiltered = True
+                ServiceRegistry.GetGridDataForm5()._filterId = 1
 
             End If
 

@@ -139,7 +139,7 @@ Public Class BulkGenerateForm
             GridHelper.ShowTimedAlert("Error GenerateReport " + ex.Message.ToString, 10000)
 
         Finally
-            If ServiceRegistry.GetSlot97() IsNot Nothing Then ServiceRegistry.GetSlot97().RefreshGridData(Nothing, Nothing)
+            If ServiceRegistry.GetDataGridForm19() IsNot Nothing Then ServiceRegistry.GetDataGridForm19().RefreshGridData(Nothing, Nothing)
             ' CloseForm(False) does not throw when the wait form is already closed, as it is after
             ' RefreshData.
             SplashScreenManager.CloseForm(False)

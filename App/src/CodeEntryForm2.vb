@@ -142,12 +142,12 @@ Public NotInheritable Class CodeEntryForm2
                     view = ServiceRegistry.GetDataEntryForm2()._mainGridView
                 Case 3
                     If PrimaryEdit.Text.Trim.Length > 0 And RememberCheck.Checked Then
-                        ServiceRegistry.GetSlot94().tePrefix.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                        ServiceRegistry.GetConfigurationEditForm().tePrefix.Text = AppHelper.TruncateWithWarning(PrimaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     Else
-                        ServiceRegistry.GetSlot94().tePrefix.Text = AppHelper.TruncateWithWarning(SecondaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                        ServiceRegistry.GetConfigurationEditForm().tePrefix.Text = AppHelper.TruncateWithWarning(SecondaryEdit.Text, 100, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
                     End If
-                    bk = ServiceRegistry.GetSlot94().teStoreCode
-                    desc = ServiceRegistry.GetSlot94().leOwner
+                    bk = ServiceRegistry.GetConfigurationEditForm().teStoreCode
+                    desc = ServiceRegistry.GetConfigurationEditForm().leOwner
             End Select
             If _funcType > 0 Then
                 _result = DataAccess2.ExecuteScalarInt(String.Concat(CallerVerifier.GetString2(-1142861904), AppHelper.EscapeQuotes(KeyEdit.Text), CallerVerifier.GetString2(-1144101247)))
@@ -240,10 +240,10 @@ Public NotInheritable Class CodeEntryForm2
                     view.UpdateCurrentRow()
 
                 Else
-                    If ServiceRegistry.GetSlot94().DeliveryContact.Text.Length = 0 Then ServiceRegistry.GetSlot94().DeliveryContact.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142981220))
-                    ServiceRegistry.GetSlot94().DeliveryContactCode.Text = AppHelper.TruncateWithWarning(ValueEdit.Text, 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
-                    ServiceRegistry.GetSlot94().CompanyCode1.Text = QuantityEdit.Text
-                    ServiceRegistry.GetSlot94().DeliveryAddress.Text = PriceEdit.Text
+                    If ServiceRegistry.GetConfigurationEditForm().DeliveryContact.Text.Length = 0 Then ServiceRegistry.GetConfigurationEditForm().DeliveryContact.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1142981220))
+                    ServiceRegistry.GetConfigurationEditForm().DeliveryContactCode.Text = AppHelper.TruncateWithWarning(ValueEdit.Text, 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)
+                    ServiceRegistry.GetConfigurationEditForm().CompanyCode1.Text = QuantityEdit.Text
+                    ServiceRegistry.GetConfigurationEditForm().DeliveryAddress.Text = PriceEdit.Text
                 End If
             End If
             Me.Close()
@@ -430,7 +430,7 @@ Public NotInheritable Class CodeEntryForm2
             ElseIf _funcType = 2 Then
                 bk = ServiceRegistry.GetDataEntryForm2().txStoreCode2
             ElseIf _funcType = 3 Then
-                bk = ServiceRegistry.GetSlot94().teStoreCode
+                bk = ServiceRegistry.GetConfigurationEditForm().teStoreCode
             End If
             Dim result As Integer = 0
             Dim r As Integer = DataAccess2.ExecuteScalarInt(String.Concat(CallerVerifier.GetString2(-1142861904), AppHelper.EscapeQuotes(KeyEdit.Text), CallerVerifier.GetString2(-1144101247)))
@@ -465,7 +465,7 @@ Public NotInheritable Class CodeEntryForm2
             ElseIf _funcType = 2 Then
                 bk = ServiceRegistry.GetDataEntryForm2().BusinnesNameLookUpEdit
             ElseIf _funcType = 3 Then
-                bk = ServiceRegistry.GetSlot94().deliveryCompanyName
+                bk = ServiceRegistry.GetConfigurationEditForm().deliveryCompanyName
             End If
             Dim txt As String = String.Empty
             Dim count As Integer = ItemGridView.DataRowCount - 1

@@ -64,7 +64,7 @@ Partial Public NotInheritable Class CoinCounterForm
                 ' Assumes all 15 slots were filled on load. An unfilled slot throws here, and the
                 ' counts before it are already written.
                 For index As Integer = 0 To 14
-                    ServiceRegistry.GetSlot99.price_array(index) = CType(_editBoxes(index).EditValue, Decimal)
+                    ServiceRegistry.GetEntryEditorForm.price_array(index) = CType(_editBoxes(index).EditValue, Decimal)
                 Next
             End If
         Catch ex As Exception

@@ -40,7 +40,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
             ' Slot 94 is cleared on every close, but view settings are written only while slot 106
             ' is empty. SaveViewSettings handles its own errors, so they never reach the alert
             ' below.
-            ServiceRegistry.SetSlot94(Nothing) : If ServiceRegistry.GetSlot106() Is Nothing Then SaveViewSettings()
+            ServiceRegistry.SetConfigurationEditForm(Nothing) : If ServiceRegistry.GetDataEntryForm4() Is Nothing Then SaveViewSettings()
         Catch ex As Exception : GridHelper.ShowTimedAlert(ex.Message.ToString, 10000) : End Try
     End Sub
 End Class

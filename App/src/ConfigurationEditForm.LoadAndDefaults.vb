@@ -31,7 +31,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
             CategoryLookUpEdit.EditValue = DBNull.Value
             ' When slot 106 is empty, the saved file supplies the values. LoadFromFile calls
             ' ApplyDefaultValues itself, but only if it gets a non-empty path.
-            If ServiceRegistry.GetSlot106() Is Nothing Then
+            If ServiceRegistry.GetDataEntryForm4() Is Nothing Then
                 LoadFromFile(True)
             Else
                 ApplyDefaultValues()
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
     Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles Me.FormClosed, MyBase.Load
         Try
             ' Registers this form in slot 94 before any other setup.
-            Call ServiceRegistry.SetSlot94(Me)
+            Call ServiceRegistry.SetConfigurationEditForm(Me)
             ' 720 and 690 are passed along with the form for restoring its bounds.
             Call FormLauncher.RestoreFormBounds(Me, 720, 690)
             StatusLabel.Enabled = FormLauncher.IsDirty

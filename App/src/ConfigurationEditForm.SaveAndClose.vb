@@ -279,8 +279,8 @@ Partial Public NotInheritable Class ConfigurationEditForm
             GridHelper.ShowWarningNotice(String.Empty)
             ProcessingState.PrimaryLayout.SelectedId = newRecordId
             ProcessingState.PrimaryLayout.SelectedName = NameTextEdit.Text
-            ServiceRegistry.GetSlot95.LoadOpeningBalance()
-            ServiceRegistry.GetSlot95.ShowSummaryText()
+            ServiceRegistry.GetEntryListForm.LoadOpeningBalance()
+            ServiceRegistry.GetEntryListForm.ShowSummaryText()
             Me.Close()
         Catch ex As Exception
         End Try

@@ -33,7 +33,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 Call AppHelper.SaveMemoRegistryValue(Memo7, CallerVerifier.GetString2(-1143590553))
             End If
             ' Clears the slot 106 registration made during load.
-            Call ServiceRegistry.SetSlot106(Nothing)
+            Call ServiceRegistry.SetDataEntryForm4(Nothing)
 
         Catch ex As Exception
             Call GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143413813) & ex.Message.ToString, 10000)
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class DataEntryForm4
             End If
 
             ' Registers this form in slot 106; HandleFormClosed clears it again with Nothing.
-            Call ServiceRegistry.SetSlot106(Me)
+            Call ServiceRegistry.SetDataEntryForm4(Me)
 
             With ModeLookUp
                 .Tag = CallerVerifier.GetString2(-1143590581)

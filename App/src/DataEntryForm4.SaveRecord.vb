@@ -568,8 +568,8 @@ Partial Public Class DataEntryForm4
                                 Button14.Visible = True
                                 GridHelper.ShowWarningNotice(String.Empty)
 
-                                If ServiceRegistry.GetSlot108() IsNot Nothing Then
-                                    ServiceRegistry.GetSlot108().RefreshData(Nothing, Nothing)
+                                If ServiceRegistry.GetGridDataForm5() IsNot Nothing Then
+                                    ServiceRegistry.GetGridDataForm5().RefreshData(Nothing, Nothing)
                                 End If
                                 StartLoadAsync(_firstRecordId, _intValue04)
                                 If _linkToProject Then SalesReports.ProcessRecordCount(ProjectIdText.EditValue)
@@ -1050,8 +1050,8 @@ Partial Public Class DataEntryForm4
 
                                 Button14.Visible = True
                                 GridHelper.ShowWarningNotice(String.Empty)
-                                If ServiceRegistry.GetSlot108() IsNot Nothing Then
-                                    ServiceRegistry.GetSlot108().RefreshData(Nothing, Nothing)
+                                If ServiceRegistry.GetGridDataForm5() IsNot Nothing Then
+                                    ServiceRegistry.GetGridDataForm5().RefreshData(Nothing, Nothing)
                                 End If
                                 StartLoadAsync(_firstRecordId, _intValue04)
                                 If _linkToProject Then SalesReports.ProcessRecordCount(ProjectIdText.EditValue)

@@ -109,7 +109,7 @@ Public NotInheritable Class DataGridForm19
         Finally
             ' This runs whether or not refreshing the lookups failed. Errors in this handler are
             ' dropped.
-            ServiceRegistry.SetSlot97(Me)
+            ServiceRegistry.SetDataGridForm19(Me)
         End Try
     End Sub
 
@@ -229,7 +229,7 @@ Public NotInheritable Class DataGridForm19
                 closingWithoutPrompt = True
                 Me.Close()
             End If
-            ServiceRegistry.SetSlot97(Me)
+            ServiceRegistry.SetDataGridForm19(Me)
             FormLauncher.RestoreFormBounds(Me, 780, 750)
 
             columnLists = DataAccess2.GetTableSchema(tableName)

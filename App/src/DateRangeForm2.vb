@@ -133,7 +133,7 @@ Public Class DateRangeForm2
                 DataAccess2.ExecuteWithStatus(DataAccess.ControlTypeName, 30, True, True, True)
             End If
             ' Runs after the updates so the refreshed list shows the saved dates.
-            ServiceRegistry.GetSlot108().RefreshBookings(Nothing, Nothing)
+            ServiceRegistry.GetGridDataForm5().RefreshBookings(Nothing, Nothing)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Attenzione"), MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

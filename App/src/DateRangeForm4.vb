@@ -80,7 +80,7 @@ Public NotInheritable Class DateRangeForm4
 
     Private Sub DateRangeForm4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot109(Me)
+            ServiceRegistry.SetDateRangeForm4(Me)
             StartDate.DateTime = Today.Date
             EndDate.DateTime = Today.Date
         Catch ex As Exception
@@ -112,7 +112,7 @@ Public NotInheritable Class DateRangeForm4
     End Sub
 
     Private Sub DateRangeForm4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
-        ServiceRegistry.SetSlot109(Me)
+        ServiceRegistry.SetDateRangeForm4(Me)
     End Sub
 
     Private Sub ValueMemo_EditValueChanged(sender As Object, e As EventArgs) Handles ValueMemo.EditValueChanged

@@ -40,7 +40,7 @@ Partial Public NotInheritable Class DateRangeForm6
     Private Sub ShowMainWindow(aa As Object, as1 As EventArgs)
         Try
             AppHost.GetTextReplaceForm().Show(Me)
-            ServiceRegistry.GetSlot116().FilePathText.Text = SearchText.Text
+            ServiceRegistry.GetTextReplaceForm().FilePathText.Text = SearchText.Text
         Catch
         End Try
     End Sub

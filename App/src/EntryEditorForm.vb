@@ -27,7 +27,7 @@ Public NotInheritable Class EntryEditorForm
     End Sub
 
     Private Sub EntryEditorForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ServiceRegistry.SetSlot99(Nothing)
+        ServiceRegistry.SetEntryEditorForm(Nothing)
     End Sub
 
     Private Sub EntryEditorForm_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -39,7 +39,7 @@ Public NotInheritable Class EntryEditorForm
             End If
 
             ' Cleared again in FormClosed, so it is set only while this form is open.
-            ServiceRegistry.SetSlot99(Me)
+            ServiceRegistry.SetEntryEditorForm(Me)
 
             DateInput.DateTime = CDate(AppHelper.GetTodayShortDate())
             TimeInput.EditValue = AppHelper.GetTimeOfDayText()

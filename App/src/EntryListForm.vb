@@ -54,14 +54,14 @@ Partial Public NotInheritable Class EntryListForm
 
     Private Sub EntryListForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
         Try
-            ServiceRegistry.SetSlot95(Nothing)
+            ServiceRegistry.SetEntryListForm(Nothing)
         Catch
         End Try
     End Sub
 
     Private Sub EntryListForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot95(Me)
+            ServiceRegistry.SetEntryListForm(Me)
             If MainMenuHelper.IsFeatureAllowed(216, CallerVerifier.GetString2(-1144247508)) = False Then
                 DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) & CStr(216) & "เข้าหน้าจอนี้" & AppHelper.AppInfo, TranslationModule.Translate("ตรวจสอบสิทธิ์"), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -63,8 +63,8 @@ Public Class ExportForm10
             If Not ServiceRegistry.GetRecordGridForm52() Is Nothing Then
                 ServiceRegistry.GetRecordGridForm52().RefreshGridFilters(Nothing, Nothing)
             End If
-            If Not ServiceRegistry.GetSlot93() Is Nothing Then
-                ServiceRegistry.GetSlot93().refreshBarSubItems_ItemClick(Nothing, Nothing)
+            If Not ServiceRegistry.GetRecordEditForm8() Is Nothing Then
+                ServiceRegistry.GetRecordEditForm8().refreshBarSubItems_ItemClick(Nothing, Nothing)
             End If
         Catch ex As Exception
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(My.Resources.str3147), MessageBoxButtons.OK, MessageBoxIcon.Error)

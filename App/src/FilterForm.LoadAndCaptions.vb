@@ -23,7 +23,7 @@ Partial Public NotInheritable Class FilterForm
             FormLauncher.SaveFormBounds(Me)
             If (_searchLookUp IsNot Nothing) Then GridHelper.RefreshSearchLookUpValue(_searchLookUp)
             If (_searchRepository IsNot Nothing) Then GridHelper.InitSearchLookUpRepository(_searchRepository)
-            ServiceRegistry.SetSlot110(Nothing)
+            ServiceRegistry.SetFilterForm(Nothing)
         Catch
         End Try
     End Sub
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class FilterForm
             _lastCategory = CallerVerifier.GetString2(-1144101327)
             _editControls = GridHelper.CollectFormControls(Me, _filterState)
             ' Registers this form in slot 110. FormClosed clears the slot again.
-            ServiceRegistry.SetSlot110(Me)
+            ServiceRegistry.SetFilterForm(Me)
             FormLauncher.RestoreFormBounds(Me, 840S, 380S)
 
             ' Places the form 30 pixels right of and below its owner's top-left corner.
@@ -358,9 +358,9 @@ Partial Public NotInheritable Class FilterForm
         Try
             If (SaveRecord()) Then
                 _isDirty = False
-                If (ServiceRegistry.GetSlot111() IsNot Nothing) Then
+                If (ServiceRegistry.GetGridDataForm7() IsNot Nothing) Then
 
-                    ServiceRegistry.GetSlot111().RefreshData(Nothing, Nothing)
+                    ServiceRegistry.GetGridDataForm7().RefreshData(Nothing, Nothing)
 
                     If (_gridView IsNot Nothing) Then
                         UpdateCounts()

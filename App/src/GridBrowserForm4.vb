@@ -48,7 +48,7 @@ Public Class GridBrowserForm4
     ''' </summary>
     Private Sub frm_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.SetSlot101(Nothing)
+        ServiceRegistry.SetGridBrowserForm4(Nothing)
     End Sub
 
     Private Sub frm_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
@@ -64,7 +64,7 @@ Public Class GridBrowserForm4
                 Me.Close()
             End If
 
-            ServiceRegistry.SetSlot101(Me)
+            ServiceRegistry.SetGridBrowserForm4(Me)
             GridHelper.AddDefaultComboItems(CType(Me.SearchEditItem.Edit, RepositoryItemComboBox))
 
             SearchEditItem.EditValue = TranslationModule.Translate("Filter_Selected")

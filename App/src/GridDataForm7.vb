@@ -74,7 +74,7 @@ Partial Public NotInheritable Class GridDataForm7
         FormLauncher.SaveFormBounds(Me)
         ' Clears the slot that Load filled with this form, so it does not keep pointing at a
         ' closed window.
-        ServiceRegistry.SetSlot111(Nothing)
+        ServiceRegistry.SetGridDataForm7(Nothing)
     End Sub
 
     Private Sub fActualizar_Estadistico(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class GridDataForm7
                 Me.Close()
             End If
             ' This form stays registered in slot 111 until FormClosed clears it.
-            ServiceRegistry.SetSlot111(Me)
+            ServiceRegistry.SetGridDataForm7(Me)
 
             GridHelper.AddDefaultComboItems(CType(Me.EditorBarItem.Edit, RepositoryItemComboBox))
             EditorBarItem.EditValue = TranslationModule.Translate("Todos")

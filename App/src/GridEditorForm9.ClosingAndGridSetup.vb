@@ -8,7 +8,7 @@ Partial Public NotInheritable Class GridEditorForm9
     ''' <summary>
     ''' Saves the window bounds first, then touches the lookup editor and repository only when
     ''' _hasChanges is set. Every exception is swallowed so closing never fails. A failure here also
-    ''' skips the SetSlot115 reset at the end.
+    ''' skips the SetGridEditorForm9 reset at the end.
     ''' </summary>
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
@@ -32,7 +32,7 @@ Partial Public NotInheritable Class GridEditorForm9
                 End If
             End If
             ' This runs only when everything above succeeded, because it sits inside the same Try.
-            ServiceRegistry.SetSlot115(Nothing)
+            ServiceRegistry.SetGridEditorForm9(Nothing)
         Catch
 
         End Try

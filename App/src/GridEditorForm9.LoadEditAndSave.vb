@@ -57,7 +57,7 @@ Partial Public NotInheritable Class GridEditorForm9
                 Exit Sub
             End If
 
-            ServiceRegistry.SetSlot115(Me)
+            ServiceRegistry.SetGridEditorForm9(Me)
 
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144374752), CallerVerifier.GetString2(-1144204396), _currentRecord)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144141484), CallerVerifier.GetString2(-1144074188), _currentRecord)

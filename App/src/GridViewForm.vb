@@ -366,7 +366,7 @@ Public Class GridViewForm
                 Dim form1 As New DateRangeForm4(8, CInt(row(CallerVerifier.GetString2(-1144101327))))
                 AddOwnedForm(form1)
                 form1.Show()
-                ServiceRegistry.GetSlot109().EndDate.DateTime = Today.Date
+                ServiceRegistry.GetDateRangeForm4().EndDate.DateTime = Today.Date
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

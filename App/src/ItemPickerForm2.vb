@@ -159,24 +159,24 @@ Public Class ItemPickerForm2
                 ProcessingState.PrimaryLayout.bandbl_KhachHangID = CInt(CheckedBbtt.Tag)
                 ProcessingState.PrimaryLayout.bandbl_KhachHang = CheckedBbtt.Text
 
-                Call ServiceRegistry.GetSlot95().LoadOpeningBalance()
-                Call ServiceRegistry.GetSlot95().ShowSummaryText()
+                Call ServiceRegistry.GetEntryListForm().LoadOpeningBalance()
+                Call ServiceRegistry.GetEntryListForm().ShowSummaryText()
 
             ElseIf mItemCode = 2 Then
 
                 ProcessingState.PrimaryLayout.bandbl_ContainerID = CInt(CheckedBbtt.Tag)
                 ProcessingState.PrimaryLayout.bandbl_Container = CheckedBbtt.Text
 
-                Call ServiceRegistry.GetSlot95().RefreshTotalLabel()
-                Call ServiceRegistry.GetSlot95().ShowSummaryText()
+                Call ServiceRegistry.GetEntryListForm().RefreshTotalLabel()
+                Call ServiceRegistry.GetEntryListForm().ShowSummaryText()
 
             ElseIf mItemCode = 3 Then
 
                 ProcessingState.PrimaryLayout.bandbl_KhoHangID = CInt(CheckedBbtt.Tag)
                 ProcessingState.PrimaryLayout.bandbl_KhoHang = CheckedBbtt.Text
 
-                Call ServiceRegistry.GetSlot95().RefreshNameLabel()
-                Call ServiceRegistry.GetSlot95().ShowSummaryText()
+                Call ServiceRegistry.GetEntryListForm().RefreshNameLabel()
+                Call ServiceRegistry.GetEntryListForm().ShowSummaryText()
 
             End If
 

@@ -195,7 +195,7 @@ Public NotInheritable Class ItemPickerForm4
 
         ' This clears the registration made in Load, so the slot no longer points at a closed
         ' form.
-        ServiceRegistry.SetSlot103(Nothing)
+        ServiceRegistry.SetItemPickerForm4(Nothing)
 
         FormLauncher.SaveFormBounds(Me)
 
@@ -326,7 +326,7 @@ Public NotInheritable Class ItemPickerForm4
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
                 ' This registration is cleared in FormClosed.
-                ServiceRegistry.SetSlot103(Me)
+                ServiceRegistry.SetItemPickerForm4(Me)
 
                 FormLauncher.RestoreFormBounds(Me, 1000, 760)
 

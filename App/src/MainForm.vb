@@ -103,7 +103,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub HandleClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        ServiceRegistry.SetSlot112(Nothing)
+        ServiceRegistry.SetMainForm(Nothing)
         AppHelper.SaveCheckRegistryValue(Me.OptionCheckThree, CallerVerifier.GetString2(-1142739527))
     End Sub
 
@@ -115,7 +115,7 @@ Partial Public NotInheritable Class MainForm
                 Me.Close()
             End If
 
-            ServiceRegistry.SetSlot112(Me)
+            ServiceRegistry.SetMainForm(Me)
             If _selectedIds.Length > 0 Then
                 _fileNames = _selectedIds.ToString.Replace(CallerVerifier.GetString2(-1144074022), String.Empty).Replace(CallerVerifier.GetString2(-1144100262), String.Empty).Split(",")
                 If _fileNames.Length = 1 Then

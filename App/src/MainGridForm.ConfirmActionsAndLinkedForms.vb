@@ -441,7 +441,7 @@ Partial Public NotInheritable Class MainGridForm
                 ' Runs after Show, so the new form's Load has already run when the end date is set
                 ' to today. When an existing window is only reactivated, this line is skipped and
                 ' its date is kept.
-                ServiceRegistry.GetSlot109().EndDate.DateTime = Today.Date
+                ServiceRegistry.GetDateRangeForm4().EndDate.DateTime = Today.Date
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -299,9 +299,9 @@ Public Class NumberEntryForm
 
                         Case 11
 
-                            ServiceRegistry.GetSlot103().SetItemCount(sourceButton, amount)
-                            ServiceRegistry.GetSlot103().ApplyButtonStyle(sourceButton)
-                            ServiceRegistry.GetSlot103().UpdateTotal()
+                            ServiceRegistry.GetItemPickerForm4().SetItemCount(sourceButton, amount)
+                            ServiceRegistry.GetItemPickerForm4().ApplyButtonStyle(sourceButton)
+                            ServiceRegistry.GetItemPickerForm4().UpdateTotal()
 
                     End Select
                 Catch ex As Exception

@@ -35,12 +35,12 @@ Partial Module PaymentGateway2
         Dim Options As New ProgressForm2(CallerVerifier.GetString2(-1144019067))
         My.Forms.AppHost.AddOwnedForm(Options)
         Options.Show()
-        ServiceRegistry.GetSlot114().WarningLabel.Text = CallerVerifier.GetString2(-1144019078)
-        ServiceRegistry.GetSlot114().ProgressBar.Properties.Step = 1
-        ServiceRegistry.GetSlot114().ProgressBar.Properties.PercentView = False
-        ServiceRegistry.GetSlot114().ProgressBar.Properties.Maximum = 100
-        ServiceRegistry.GetSlot114().ProgressBar.Properties.Minimum = 0
-        ServiceRegistry.GetSlot114().ProgressBar.EditValue = 0
+        ServiceRegistry.GetProgressForm2().WarningLabel.Text = CallerVerifier.GetString2(-1144019078)
+        ServiceRegistry.GetProgressForm2().ProgressBar.Properties.Step = 1
+        ServiceRegistry.GetProgressForm2().ProgressBar.Properties.PercentView = False
+        ServiceRegistry.GetProgressForm2().ProgressBar.Properties.Maximum = 100
+        ServiceRegistry.GetProgressForm2().ProgressBar.Properties.Minimum = 0
+        ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 0
 
         Dim Timeout2 As Integer = 0
         Dim UseProxy As Boolean = False
@@ -94,11 +94,11 @@ Partial Module PaymentGateway2
                 Return False
             End If
 
-            ServiceRegistry.GetSlot114().WarningLabel.Text = CallerVerifier.GetString2(-1144018357) & Host & CallerVerifier.GetString2(-1144018388) & ProxyConfig.POS_1155_TerminalId & CallerVerifier.GetString2(-1144100262)
-            ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144018374)
-            ServiceRegistry.GetSlot114().ProgressBar.EditValue = 20
-            ServiceRegistry.GetSlot114().ProgressBar.Update()
-            ServiceRegistry.GetSlot114().Refresh()
+            ServiceRegistry.GetProgressForm2().WarningLabel.Text = CallerVerifier.GetString2(-1144018357) & Host & CallerVerifier.GetString2(-1144018388) & ProxyConfig.POS_1155_TerminalId & CallerVerifier.GetString2(-1144100262)
+            ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144018374)
+            ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 20
+            ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+            ServiceRegistry.GetProgressForm2().Refresh()
 
             ' Result2 provides ProvidersData for every later step. It is used for the request
             ' body, the Viva signature fields, the record text and the final signature check.
@@ -110,10 +110,10 @@ Partial Module PaymentGateway2
                 Return False
             End If
 
-            ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144017937)
-            ServiceRegistry.GetSlot114().ProgressBar.EditValue = 30
-            ServiceRegistry.GetSlot114().ProgressBar.Update()
-            ServiceRegistry.GetSlot114().Refresh()
+            ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144017937)
+            ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 30
+            ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+            ServiceRegistry.GetProgressForm2().Refresh()
 
             ' With this setting at 1, the signature result is written to a file named from the
             ' current time and TotalAmount. The user must then answer Yes to continue; No, Cancel
@@ -231,9 +231,9 @@ Partial Module PaymentGateway2
                 If CurrentPaymentRequest.Timeout > 180 Then
                     ResponseMemo.Text = CallerVerifier.GetString2(-1144017911)
                     StatusLabel.Text = CallerVerifier.GetString2(-1144017484)
-                    ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144017484)
-                    ServiceRegistry.GetSlot114().ProgressBar.EditValue = 90
-                    ServiceRegistry.GetSlot114().ProgressBar.Update()
+                    ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144017484)
+                    ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 90
+                    ServiceRegistry.GetProgressForm2().ProgressBar.Update()
                     Picture.Image = ImageResources.BitmapResource006()
                     Options.Close()
                     UseProxy = False
@@ -258,10 +258,10 @@ Partial Module PaymentGateway2
 
                 Try
                     Try
-                        ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144017810)
-                        ServiceRegistry.GetSlot114().ProgressBar.EditValue = 50
-                        ServiceRegistry.GetSlot114().ProgressBar.Update()
-                        ServiceRegistry.GetSlot114().Refresh()
+                        ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144017810)
+                        ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 50
+                        ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                        ServiceRegistry.GetProgressForm2().Refresh()
 
                         ' Payload is typed Object, so the reply members are reached late-bound
                         ' through CallByName. A throw on 232 or 233 leaves ContentType empty.
@@ -269,10 +269,10 @@ Partial Module PaymentGateway2
                         CallByName(Payload, CallerVerifier.GetString2(-1144017511), CallType.Method)
                         ContentType = Await CallByName(CallByName(Payload, CallerVerifier.GetString2(-1144017514), CallType.Get), CallerVerifier.GetString2(-1144017565), CallType.Get)
 
-                        ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144017627)
-                        ServiceRegistry.GetSlot114().ProgressBar.EditValue = 80
-                        ServiceRegistry.GetSlot114().ProgressBar.Update()
-                        ServiceRegistry.GetSlot114().Refresh()
+                        ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144017627)
+                        ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 80
+                        ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                        ServiceRegistry.GetProgressForm2().Refresh()
 
                         If ResponseMemo IsNot Nothing Then
                             If ContentType <> String.Empty Then
@@ -307,10 +307,10 @@ Partial Module PaymentGateway2
                         ' other combination only appends GetShipmentLabel to the reply.
                         If LastResponse.Status = 3 Then
                             If LastResponse.Result = 1 Then
-                                ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144017223)
-                                ServiceRegistry.GetSlot114().ProgressBar.EditValue = 90
-                                ServiceRegistry.GetSlot114().ProgressBar.Update()
-                                ServiceRegistry.GetSlot114().Refresh()
+                                ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144017223)
+                                ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 90
+                                ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                                ServiceRegistry.GetProgressForm2().Refresh()
                                 UseProxy = True
                                 If StatusLabel IsNot Nothing Then
                                     StatusLabel.Text = CallerVerifier.GetString2(-1144017258)
@@ -355,10 +355,10 @@ Partial Module PaymentGateway2
                                     ' result only shows a message box; UseProxy stays True, so the
                                     ' payment is still returned as approved.
                                     If DataAccess2.ExecuteWithStatus(AppHelper.LastReportPath, 30, False, False, False) > 0 Then
-                                        ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144016696)
-                                        ServiceRegistry.GetSlot114().ProgressBar.EditValue = 95
-                                        ServiceRegistry.GetSlot114().ProgressBar.Update()
-                                        ServiceRegistry.GetSlot114().Refresh()
+                                        ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144016696)
+                                        ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 95
+                                        ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                                        ServiceRegistry.GetProgressForm2().Refresh()
                                         GridHelper.ShowWarningNotice(CallerVerifier.GetString2(-1144016755))
                                     Else
                                         XtraMessageBox.Show(CallerVerifier.GetString2(-1144016770), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -369,10 +369,10 @@ Partial Module PaymentGateway2
                             End If
                         ElseIf LastResponse.Status = 1 Or LastResponse.Status = 2 Then
                             If LastResponse.Result = 5 Then
-                                ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144016399)
-                                ServiceRegistry.GetSlot114().ProgressBar.EditValue = 90
-                                ServiceRegistry.GetSlot114().ProgressBar.Update()
-                                ServiceRegistry.GetSlot114().Refresh()
+                                ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144016399)
+                                ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 90
+                                ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                                ServiceRegistry.GetProgressForm2().Refresh()
                                 UseProxy = False
                                 If StatusLabel IsNot Nothing Then
                                     StatusLabel.Text = CallerVerifier.GetString2(-1144016444)
@@ -391,10 +391,10 @@ Partial Module PaymentGateway2
                                         AppHelper.LastReportPath = CallerVerifier.GetString2(-1144016943) & Timeout2.ToString() & CallerVerifier.GetString2(-1144016459) & AppHelper.EscapeQuotes(CStr(LastResponse.CustomerReference)) & CallerVerifier.GetString2(-1144077529) & AppHelper.EscapeQuotes(Separator) & CallerVerifier.GetString2(-1144064406) & ItemIndex.ToString()
                                     End If
                                     If DataAccess2.ExecuteWithStatus(AppHelper.LastReportPath, 30, False, False, False) > 0 Then
-                                        ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144016696)
-                                        ServiceRegistry.GetSlot114().ProgressBar.EditValue = 95
-                                        ServiceRegistry.GetSlot114().ProgressBar.Update()
-                                        ServiceRegistry.GetSlot114().Refresh()
+                                        ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144016696)
+                                        ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 95
+                                        ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                                        ServiceRegistry.GetProgressForm2().Refresh()
                                         GridHelper.ShowWarningNotice(CallerVerifier.GetString2(-1144016755))
                                     Else
                                         XtraMessageBox.Show(CallerVerifier.GetString2(-1144016770), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -516,10 +516,10 @@ Partial Module PaymentGateway2
 
                 Dim Boundary As String = String.Empty
                 Try
-                    ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144017810)
-                    ServiceRegistry.GetSlot114().ProgressBar.EditValue = 50
-                    ServiceRegistry.GetSlot114().ProgressBar.Update()
-                    ServiceRegistry.GetSlot114().Refresh()
+                    ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144017810)
+                    ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 50
+                    ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                    ServiceRegistry.GetProgressForm2().Refresh()
 
                     ' HttpWebRequest.GetResponse throws a WebException for error statuses. The
                     ' error body then goes to Boundary in the catch below, and UseProxy stays
@@ -561,18 +561,18 @@ Partial Module PaymentGateway2
                                 Delay = Now.Subtract(PollStartedAt)
                             Loop Until IsRetry Or Delay.TotalSeconds > CachedConfig.Viva.POS_Timeout
 
-                            ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144017627)
-                            ServiceRegistry.GetSlot114().ProgressBar.EditValue = 80
-                            ServiceRegistry.GetSlot114().ProgressBar.Update()
-                            ServiceRegistry.GetSlot114().Refresh()
+                            ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144017627)
+                            ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 80
+                            ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                            ServiceRegistry.GetProgressForm2().Refresh()
 
                             Dim Reason As String = JsonConvert.SerializeObject(Progress)
                             Boundary &= Reason
                             If Progress.success Then
-                                ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144017223)
-                                ServiceRegistry.GetSlot114().ProgressBar.EditValue = 90
-                                ServiceRegistry.GetSlot114().ProgressBar.Update()
-                                ServiceRegistry.GetSlot114().Refresh()
+                                ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144017223)
+                                ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 90
+                                ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                                ServiceRegistry.GetProgressForm2().Refresh()
                                 UseProxy = True
                                 If StatusLabel IsNot Nothing Then
                                     StatusLabel.Text = CallerVerifier.GetString2(-1144017258)
@@ -597,10 +597,10 @@ Partial Module PaymentGateway2
                                         AppHelper.LastReportPath = CallerVerifier.GetString2(-1144016943) & Timeout2.ToString() & CallerVerifier.GetString2(-1144017024) & AppHelper.EscapeQuotes(CStr(Progress.aadeTransactionId)) & CallerVerifier.GetString2(-1144077529) & AppHelper.EscapeQuotes(Reason) & CallerVerifier.GetString2(-1144101247) & Message & CallerVerifier.GetString2(-1144077231) & ItemIndex.ToString()
                                     End If
                                     If DataAccess2.ExecuteWithStatus(AppHelper.LastReportPath, 30, False, False, False) > 0 Then
-                                        ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144016696)
-                                        ServiceRegistry.GetSlot114().ProgressBar.EditValue = 95
-                                        ServiceRegistry.GetSlot114().ProgressBar.Update()
-                                        ServiceRegistry.GetSlot114().Refresh()
+                                        ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144016696)
+                                        ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 95
+                                        ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                                        ServiceRegistry.GetProgressForm2().Refresh()
                                         GridHelper.ShowWarningNotice(CallerVerifier.GetString2(-1144016755))
                                     Else
                                         XtraMessageBox.Show(CallerVerifier.GetString2(-1144016770), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -610,10 +610,10 @@ Partial Module PaymentGateway2
                                 ' In this path a failed or aborted session writes no database
                                 ' record. This differs from the HTTP path, where Status 1 or 2
                                 ' with Result 5 is stored.
-                                ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1144016256)
-                                ServiceRegistry.GetSlot114().ProgressBar.EditValue = 90
-                                ServiceRegistry.GetSlot114().ProgressBar.Update()
-                                ServiceRegistry.GetSlot114().Refresh()
+                                ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1144016256)
+                                ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 90
+                                ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                                ServiceRegistry.GetProgressForm2().Refresh()
                                 UseProxy = False
                                 If StatusLabel IsNot Nothing Then
                                     StatusLabel.Text = CallerVerifier.GetString2(-1144016444)

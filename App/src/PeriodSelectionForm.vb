@@ -90,7 +90,7 @@ Public NotInheritable Class PeriodSelectionForm
             End If
 
             ' Reloads the discount list so the saved code shows.
-            ServiceRegistry.GetSlot108().RefreshList(Nothing, Nothing)
+            ServiceRegistry.GetGridDataForm5().RefreshList(Nothing, Nothing)
 
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -258,15 +258,15 @@ Public NotInheritable Class PickerForm
             If target = 1 Then
                 ProcessingState.PrimaryLayout.SelectedId1 = id
                 ProcessingState.PrimaryLayout.SelectedText1 = displayText
-                ServiceRegistry.GetSlot95().LoadOpeningBalance()
+                ServiceRegistry.GetEntryListForm().LoadOpeningBalance()
             ElseIf target = 2 Then
                 ProcessingState.PrimaryLayout.SelectedId2 = id
                 ProcessingState.PrimaryLayout.SelectedText2 = displayText
-                ServiceRegistry.GetSlot95().RefreshTotalLabel()
+                ServiceRegistry.GetEntryListForm().RefreshTotalLabel()
             ElseIf target = 3 Then
                 ProcessingState.PrimaryLayout.SelectedId3 = id
                 ProcessingState.PrimaryLayout.SelectedText3 = displayText
-                ServiceRegistry.GetSlot95().RefreshNameLabel()
+                ServiceRegistry.GetEntryListForm().RefreshNameLabel()
             End If
 
             Close()
@@ -275,7 +275,7 @@ Public NotInheritable Class PickerForm
         Finally
             ' ShowSummaryText runs even when one of these calls throws. In that case the Close above is
             ' skipped, and the calling handler's Finally closes the form instead.
-            ServiceRegistry.GetSlot95().ShowSummaryText()
+            ServiceRegistry.GetEntryListForm().ShowSummaryText()
         End Try
     End Sub
 

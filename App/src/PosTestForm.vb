@@ -908,20 +908,20 @@ Public NotInheritable Class PosTestForm
             fm.Show()
             ' With Step 1 and Maximum 100, the hundred PerformStep calls below move the bar from 0
             ' exactly to full.
-            ServiceRegistry.GetSlot114().ProgressBar.Properties.Step = 1
-            ServiceRegistry.GetSlot114().ProgressBar.Properties.PercentView = False
-            ServiceRegistry.GetSlot114().ProgressBar.Properties.Maximum = 100
-            ServiceRegistry.GetSlot114().ProgressBar.Properties.Minimum = 0
-            ServiceRegistry.GetSlot114().ProgressBar.EditValue = 0
+            ServiceRegistry.GetProgressForm2().ProgressBar.Properties.Step = 1
+            ServiceRegistry.GetProgressForm2().ProgressBar.Properties.PercentView = False
+            ServiceRegistry.GetProgressForm2().ProgressBar.Properties.Maximum = 100
+            ServiceRegistry.GetProgressForm2().ProgressBar.Properties.Minimum = 0
+            ServiceRegistry.GetProgressForm2().ProgressBar.EditValue = 0
             Dim Position As Integer
             ' A hundred passes of 100 ms each keep the UI thread busy for about ten seconds.
             For Position = 1 To 100
-                ServiceRegistry.GetSlot114().TitleLabel.Text = CallerVerifier.GetString2(-1142085154) + Position.ToString
-                ServiceRegistry.GetSlot114().ProgressBar.PerformStep()
+                ServiceRegistry.GetProgressForm2().TitleLabel.Text = CallerVerifier.GetString2(-1142085154) + Position.ToString
+                ServiceRegistry.GetProgressForm2().ProgressBar.PerformStep()
                 ' Sleep blocks the message loop, so Update and Refresh are needed to repaint the
                 ' bar and label on each pass.
-                ServiceRegistry.GetSlot114().ProgressBar.Update()
-                ServiceRegistry.GetSlot114().Refresh()
+                ServiceRegistry.GetProgressForm2().ProgressBar.Update()
+                ServiceRegistry.GetProgressForm2().Refresh()
                 Threading.Thread.Sleep(100)
             Next Position
             fm.Close()

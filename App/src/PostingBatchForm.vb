@@ -148,7 +148,7 @@ Public Class PostingBatchForm
                 Dim sqlx As SqlClient.SqlCommand
                 Dim sqlcex As OleDb.OleDbCommand
                 Dim riga As DataRow
-                Dim object_tot As DevExpress.XtraGrid.Views.Grid.GridView = ServiceRegistry.GetSlot98().DataView
+                Dim object_tot As DevExpress.XtraGrid.Views.Grid.GridView = ServiceRegistry.GetRecordSelectionForm().DataView
                 Dim c As DevExpress.XtraGrid.Columns.GridColumn
                 Dim perc_iva, prezzo, importo As Decimal
                 Dim npartita As Integer
@@ -467,7 +467,7 @@ Public Class PostingBatchForm
                 Dim sqlx As SqlClient.SqlCommand
                 Dim sqlcex As OleDb.OleDbCommand
                 Dim riga As DataRow
-                Dim object_tot As DevExpress.XtraGrid.Views.Grid.GridView = ServiceRegistry.GetSlot98().DataView
+                Dim object_tot As DevExpress.XtraGrid.Views.Grid.GridView = ServiceRegistry.GetRecordSelectionForm().DataView
                 Dim perc_iva, prezzo, importo As Decimal
                 Dim npartita As Integer
                 Dim esiste As Boolean

@@ -30,7 +30,7 @@ Public NotInheritable Class PostingForm
             EndDateEdit.DateTime = Today
             ' The details button shows only when no registry grid is registered in the service
             ' registry.
-            OpenDetailsButton.Visible = ServiceRegistry.GetSlot115() Is Nothing
+            OpenDetailsButton.Visible = ServiceRegistry.GetGridEditorForm9() Is Nothing
 
             ' With a selection, the dates are locked and range posting is disabled, since only
             ' PostAllButton uses the ids.
@@ -93,7 +93,7 @@ Public NotInheritable Class PostingForm
                     ' On success the registry grid is refreshed, if one is registered, and the
                     ' success image is set.
                     If DataAccess2.RunScriptsWithProgressAndSql(Me, dateList, 30, Nothing, 1, False, Nothing, String.Empty, Nothing, True, String.Empty) = True Then
-                        If ServiceRegistry.GetSlot115() IsNot Nothing Then ServiceRegistry.GetSlot115().RefreshGrid(Nothing, Nothing)
+                        If ServiceRegistry.GetGridEditorForm9() IsNot Nothing Then ServiceRegistry.GetGridEditorForm9().RefreshGrid(Nothing, Nothing)
                         StatusImage.Image = ImageResources.GetBitmap1143()
                     End If
                 End If
@@ -965,7 +965,7 @@ Public NotInheritable Class PostingForm
 
                         GridHelper.ShowWarningNotice(String.Empty)
 
-                        If ServiceRegistry.GetSlot115() IsNot Nothing Then ServiceRegistry.GetSlot115().RefreshGrid(Nothing, Nothing)
+                        If ServiceRegistry.GetGridEditorForm9() IsNot Nothing Then ServiceRegistry.GetGridEditorForm9().RefreshGrid(Nothing, Nothing)
                     Else
                         transaction.Rollback()
                     End If

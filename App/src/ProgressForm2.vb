@@ -11,7 +11,7 @@ Public NotInheritable Class ProgressForm2
 
     Private Sub ProgressForm2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot114(Me)
+            ServiceRegistry.SetProgressForm2(Me)
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Errore" + ex.Message.ToString, 10000)
         End Try
@@ -19,6 +19,6 @@ Public NotInheritable Class ProgressForm2
 
     Private Sub ProgressForm2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
         ' Clears the slot so it stops referring to this closed form.
-        ServiceRegistry.SetSlot114(Nothing)
+        ServiceRegistry.SetProgressForm2(Nothing)
     End Sub
 End Class

@@ -118,7 +118,7 @@ Partial Public NotInheritable Class RecordEditForm2
                 Me.AddOwnedForm(dateForm)
                 dateForm.Show()
                 ' The end date is set after Show, defaulting the range to today.
-                ServiceRegistry.GetSlot109.EndDate.DateTime = Today.Date
+                ServiceRegistry.GetDateRangeForm4.EndDate.DateTime = Today.Date
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
@@ -210,8 +210,8 @@ Partial Public NotInheritable Class RecordEditForm2
 #Region "Methods"
     Private Sub LoadRowDetails(rowHandle As Integer)
         Try
-            ' Does nothing while GetSlot103 returns an object.
-            If Not ServiceRegistry.GetSlot103() Is Nothing Then Exit Sub
+            ' Does nothing while GetItemPickerForm4 returns an object.
+            If Not ServiceRegistry.GetItemPickerForm4() Is Nothing Then Exit Sub
             If CStr(FormLauncher.ActiveFilter(0)) = CallerVerifier.GetString2(-1144099316) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143023361)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub

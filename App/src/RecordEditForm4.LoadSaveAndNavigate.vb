@@ -272,7 +272,7 @@ Partial Public NotInheritable Class RecordEditForm4
 
                     ' Each open list is refreshed only if its slot is registered. A missing slot
                     ' is skipped.
-                    If Not ServiceRegistry.GetSlot92() Is Nothing Then ServiceRegistry.GetSlot92().RefreshList(Nothing, Nothing)
+                    If Not ServiceRegistry.GetRecordGridForm26() Is Nothing Then ServiceRegistry.GetRecordGridForm26().RefreshList(Nothing, Nothing)
                     If Not ServiceRegistry.GetDataGridForm3() Is Nothing Then
                         ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
                         Me.Close()

@@ -213,7 +213,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 AddOwnedForm(rangeForm)
                 rangeForm.Show()
                 ' This is set after Show. Today.Date is midnight of the current day.
-                ServiceRegistry.GetSlot109().EndDate.DateTime = Today.Date
+                ServiceRegistry.GetDateRangeForm4().EndDate.DateTime = Today.Date
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

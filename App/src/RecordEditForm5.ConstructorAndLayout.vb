@@ -122,7 +122,7 @@ Partial Public NotInheritable Class RecordEditForm5
         ' Runs after the Kredikarti argument is stored, so a non-Nothing slot 107 forces Flag06 to
         ' True whatever the caller passed. Moving it above that assignment would let the argument
         ' overwrite it.
-        If ServiceRegistry.GetSlot107() IsNot Nothing Then Flag06 = True
+        If ServiceRegistry.GetBatchFilterForm() IsNot Nothing Then Flag06 = True
 
         _selectedId = Inc
         Items12 = DepolarForQuery

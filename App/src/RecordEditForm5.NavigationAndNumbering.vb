@@ -229,7 +229,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
     Private Sub EditRow(id As Integer)
         Try
-            If Not ServiceRegistry.GetSlot103() Is Nothing Then Exit Sub
+            If Not ServiceRegistry.GetItemPickerForm4() Is Nothing Then Exit Sub
             If CStr(FormLauncher.CodeChars(0)) = CallerVerifier.GetString2(-1144099316) Then
                 XtraMessageBox.Show(TranslationModule.Translate("Lisansınız kapsamı bu işlemi yapmaya müsait değildir."), TranslationModule.Translate("Uyarı"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub

@@ -80,7 +80,7 @@ Public NotInheritable Partial Class RecordEditForm8
                 GridHelper.InitLookUpRepository(callerRepositoryItem)
             End If
 
-            ServiceRegistry.SetSlot93(Nothing)
+            ServiceRegistry.SetRecordEditForm8(Nothing)
         End If
     End Sub
 
@@ -148,7 +148,7 @@ Public NotInheritable Partial Class RecordEditForm8
                     Me.Close()
                 End If
                 ' The registry slot is cleared in FormClosed, inside the dataSaved branch.
-                ServiceRegistry.SetSlot93(Me)
+                ServiceRegistry.SetRecordEditForm8(Me)
                 FormLauncher.RestoreFormBounds(Me, 860, 700)
 
                 columnLists = DataAccess2.GetTableSchema(moduleKey)

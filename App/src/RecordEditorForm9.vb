@@ -194,7 +194,7 @@ Public NotInheritable Class RecordEditorForm9
         Finally
             ' Finally makes this call run even when the refresh above throws. Load makes the same
             ' call with Me.
-            ServiceRegistry.SetSlot102(Me)
+            ServiceRegistry.SetRecordEditorForm9(Me)
         End Try
     End Sub
 
@@ -267,7 +267,7 @@ Public NotInheritable Class RecordEditorForm9
                 ' This is the only place accessDenied becomes True.
                 Me.Close()
             End If
-            ServiceRegistry.SetSlot102(Me)
+            ServiceRegistry.SetRecordEditorForm9(Me)
             FormLauncher.RestoreFormBounds(Me, 780, 750)
             columnLists = DataAccess2.GetTableSchema(tableName)
             If columnLists.Fields Is Nothing Then

@@ -255,7 +255,7 @@ Public Class RecordEntryForm
 
             ' The main calendar reloads after either branch, even when the insert failed or was
             ' rolled back, as long as the service slot is registered.
-            If Not IsNothing(ServiceRegistry.GetSlot105()) Then ServiceRegistry.GetSlot105().OnRefreshClicked(Nothing, Nothing)
+            If Not IsNothing(ServiceRegistry.GetRecordGridForm29()) Then ServiceRegistry.GetRecordGridForm29().OnRefreshClicked(Nothing, Nothing)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try

@@ -429,7 +429,7 @@ Public NotInheritable Class RecordGridForm25
                 Dim Variable As New DateRangeForm4(7, CInt(Row(CallerVerifier.GetString2(-1144101327))))
                 Me.AddOwnedForm(Variable)
                 Variable.Show()
-                ServiceRegistry.GetSlot109().EndDate.DateTime = Today.Date
+                ServiceRegistry.GetDateRangeForm4().EndDate.DateTime = Today.Date
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -77,7 +77,7 @@ Public Class RecordGridForm29
         If Not IsNothing(vbParentStatus) Then
             GridHelper.RefreshLookUpValue(vbParentStatus)
         End If
-        ServiceRegistry.SetSlot105(Nothing)
+        ServiceRegistry.SetRecordGridForm29(Nothing)
     End Sub
 
     Private Sub sdTime_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
@@ -174,7 +174,7 @@ Public Class RecordGridForm29
                 Return
             End If
             ' FormClosed clears this slot to Nothing unconditionally.
-            ServiceRegistry.SetSlot105(Me)
+            ServiceRegistry.SetRecordGridForm29(Me)
 
             ' Column layout values must be registered in TABLE_MASTER before ApplyColumnLayout
             ' reads them below.

@@ -747,7 +747,7 @@ Public NotInheritable Class RecordGridForm41
         dateForm.Show()
         ' It reads slot 109 right after Show, relying on the new form having filled that slot by
         ' the time Show returns.
-        ServiceRegistry.GetSlot109().EndDate.DateTime = Today.Date
+        ServiceRegistry.GetDateRangeForm4().EndDate.DateTime = Today.Date
       End If
     Catch ex As Exception
       GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)

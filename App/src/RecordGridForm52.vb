@@ -586,7 +586,7 @@ Partial Public NotInheritable Class RecordGridForm52
                 Dim nd As New DateRangeForm4(5, CInt(datarow("BIND_ID")))
                 Me.AddOwnedForm(nd)
                 nd.Show()
-                ServiceRegistry.GetSlot109().EndDate.DateTime = Today.Date
+                ServiceRegistry.GetDateRangeForm4().EndDate.DateTime = Today.Date
             End If
         Catch oExc As Exception
             GridHelper.ShowTimedAlert(oExc.Message.ToString, 10000)

@@ -423,7 +423,7 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
                 f1.Show()
                 ' This is read after Show. Slot 109 must hold a form with an EndDate editor by
                 ' then, or the alert shows the exception message.
-                ServiceRegistry.GetSlot109().EndDate.DateTime = Today.Date
+                ServiceRegistry.GetDateRangeForm4().EndDate.DateTime = Today.Date
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)

@@ -86,7 +86,7 @@ Public Class RecordSelectionForm
     Private Sub periksa_stok_hrg_Disposed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
 
-        ServiceRegistry.SetSlot98(Nothing)
+        ServiceRegistry.SetRecordSelectionForm(Nothing)
     End Sub
 
     Private Sub periksa_stok_hrg_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -105,7 +105,7 @@ Public Class RecordSelectionForm
             End If
 
 
-            ServiceRegistry.SetSlot98(Me)
+            ServiceRegistry.SetRecordSelectionForm(Me)
 
             FormLauncher.RestoreFormBounds(Me, 1020, 740)
 

@@ -608,7 +608,7 @@ Public NotInheritable Class RecordsForm6
 
                     ' This runs only when a new DateRangeForm4 was created and shown. It does not
                     ' run when an existing one was activated.
-                    ServiceRegistry.GetSlot109().EndDate.DateTime = Today.Date
+                    ServiceRegistry.GetDateRangeForm4().EndDate.DateTime = Today.Date
 
                 End If
 

@@ -156,8 +156,8 @@ Public NotInheritable Class ReportForm3
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143851564) & ex.Message.ToString, 10000)
         Finally
-            If ServiceRegistry.GetSlot97() IsNot Nothing Then
-                ServiceRegistry.GetSlot97().RefreshGridData(Nothing, Nothing)
+            If ServiceRegistry.GetDataGridForm19() IsNot Nothing Then
+                ServiceRegistry.GetDataGridForm19().RefreshGridData(Nothing, Nothing)
             End If
             SplashScreenManager.CloseForm(False)
         End Try

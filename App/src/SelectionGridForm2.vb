@@ -82,7 +82,7 @@ Public NotInheritable Class SelectionGridForm2
         ' The slot is cleared only if both steps get that far.
         Try
             FormLauncher.SaveFormBounds(Me)
-            ServiceRegistry.SetSlot104(Nothing)
+            ServiceRegistry.SetSelectionGridForm2(Nothing)
         Catch
         End Try
     End Sub
@@ -128,7 +128,7 @@ Public NotInheritable Class SelectionGridForm2
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             FormLauncher.RestoreFormBounds(Me, 980, 750)
-            ServiceRegistry.SetSlot104(Me)
+            ServiceRegistry.SetSelectionGridForm2(Me)
             L_Set()
             ' Editable is switched on for the whole view. GridChecked then narrows editing to the
             ' tick column.

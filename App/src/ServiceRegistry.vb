@@ -1,5 +1,5 @@
 ''' <summary>
-''' Holds one shared reference per screen type, each reached through its own numbered Get/Set pair.
+''' Holds one shared reference per screen type, each reached through a Get/Set pair named after the type.
 ''' All state is Shared, so every caller in the process sees the same value, and each value lives
 ''' until the application domain unloads. The class keeps no rules of its own about those values: it
 ''' never creates, shows, closes or disposes anything, and never checks what it is given. Whether a
@@ -8,10 +8,9 @@
 Public NotInheritable Class ServiceRegistry
     ''' <summary>
     ''' Every field starts as Nothing and stays Nothing until its Set method is called, so any Get
-    ''' can return Nothing, both before first use and after a caller clears the slot. The pair
-    ''' numbers below follow the order of these declarations, from Slot01 for the first field to
-    ''' Slot116 for the last. An object stored here stays reachable, and so is not garbage
-    ''' collected, until its slot is overwritten or set to Nothing.
+    ''' can return Nothing, both before first use and after a caller clears the slot. An object
+    ''' stored here stays reachable, and so is not garbage collected, until its slot is overwritten
+    ''' or set to Nothing.
     ''' </summary>
     Private Shared _dataGridForm17 As DataGridForm17
     Private Shared _aboutForm As AboutForm
@@ -877,208 +876,205 @@ Public NotInheritable Class ServiceRegistry
     End Sub
 
 
-    Public Shared Function GetSlot92() As RecordGridForm26
+    Public Shared Function GetRecordGridForm26() As RecordGridForm26
         Return ServiceRegistry._recordGridForm26
     End Function
-    Public Shared Sub SetSlot92(ByVal value As RecordGridForm26)
+    Public Shared Sub SetRecordGridForm26(ByVal value As RecordGridForm26)
         ServiceRegistry._recordGridForm26 = value
     End Sub
 
 
-    Public Shared Function GetSlot93() As RecordEditForm8
+    Public Shared Function GetRecordEditForm8() As RecordEditForm8
         Return ServiceRegistry._recordEditForm8
     End Function
-    Public Shared Sub SetSlot93(ByVal value As RecordEditForm8)
+    Public Shared Sub SetRecordEditForm8(ByVal value As RecordEditForm8)
         ServiceRegistry._recordEditForm8 = value
     End Sub
 
 
-    Public Shared Function GetSlot94() As ConfigurationEditForm
+    Public Shared Function GetConfigurationEditForm() As ConfigurationEditForm
         Return ServiceRegistry._configurationEditForm
     End Function
-    Public Shared Sub SetSlot94(ByVal value As ConfigurationEditForm)
+    Public Shared Sub SetConfigurationEditForm(ByVal value As ConfigurationEditForm)
         ServiceRegistry._configurationEditForm = value
     End Sub
 
 
-    Public Shared Function GetSlot95() As EntryListForm
+    Public Shared Function GetEntryListForm() As EntryListForm
         Return ServiceRegistry._entryListForm
     End Function
-    Public Shared Sub SetSlot95(ByVal value As EntryListForm)
+    Public Shared Sub SetEntryListForm(ByVal value As EntryListForm)
         ServiceRegistry._entryListForm = value
     End Sub
 
 
-    Public Shared Function GetSlot96() As ItemEditForm4
+    Public Shared Function GetItemEditForm4() As ItemEditForm4
         Return ServiceRegistry._itemEditForm4
     End Function
-    Public Shared Sub SetSlot96(ByVal value As ItemEditForm4)
+    Public Shared Sub SetItemEditForm4(ByVal value As ItemEditForm4)
         ServiceRegistry._itemEditForm4 = value
     End Sub
 
 
-    Public Shared Function GetSlot97() As DataGridForm19
+    Public Shared Function GetDataGridForm19() As DataGridForm19
         Return ServiceRegistry._dataGridForm19
     End Function
-    Public Shared Sub SetSlot97(ByVal value As DataGridForm19)
+    Public Shared Sub SetDataGridForm19(ByVal value As DataGridForm19)
         ServiceRegistry._dataGridForm19 = value
     End Sub
 
 
-    Public Shared Function GetSlot98() As RecordSelectionForm
+    Public Shared Function GetRecordSelectionForm() As RecordSelectionForm
         Return ServiceRegistry._recordSelectionForm
     End Function
-    Public Shared Sub SetSlot98(ByVal value As RecordSelectionForm)
+    Public Shared Sub SetRecordSelectionForm(ByVal value As RecordSelectionForm)
         ServiceRegistry._recordSelectionForm = value
     End Sub
 
 
-    Public Shared Function GetSlot99() As EntryEditorForm
+    Public Shared Function GetEntryEditorForm() As EntryEditorForm
         Return ServiceRegistry._entryEditorForm
     End Function
-    Public Shared Sub SetSlot99(ByVal value As EntryEditorForm)
+    Public Shared Sub SetEntryEditorForm(ByVal value As EntryEditorForm)
         ServiceRegistry._entryEditorForm = value
     End Sub
 
 
-    Public Shared Function GetSlot100() As TreeRecordForm
+    Public Shared Function GetTreeRecordForm() As TreeRecordForm
         Return ServiceRegistry._treeRecordForm
     End Function
-    Public Shared Sub SetSlot100(ByVal value As TreeRecordForm)
+    Public Shared Sub SetTreeRecordForm(ByVal value As TreeRecordForm)
         ServiceRegistry._treeRecordForm = value
     End Sub
 
 
-    Public Shared Function GetSlot101() As GridBrowserForm4
+    Public Shared Function GetGridBrowserForm4() As GridBrowserForm4
         Return ServiceRegistry._gridBrowserForm4
     End Function
-    Public Shared Sub SetSlot101(ByVal value As GridBrowserForm4)
+    Public Shared Sub SetGridBrowserForm4(ByVal value As GridBrowserForm4)
         ServiceRegistry._gridBrowserForm4 = value
     End Sub
 
 
-    Public Shared Function GetSlot102() As RecordEditorForm9
+    Public Shared Function GetRecordEditorForm9() As RecordEditorForm9
         Return ServiceRegistry._recordEditorForm9
     End Function
-    Public Shared Sub SetSlot102(ByVal value As RecordEditorForm9)
+    Public Shared Sub SetRecordEditorForm9(ByVal value As RecordEditorForm9)
         ServiceRegistry._recordEditorForm9 = value
     End Sub
 
 
-    Public Shared Function GetSlot103() As ItemPickerForm4
+    Public Shared Function GetItemPickerForm4() As ItemPickerForm4
         Return ServiceRegistry._itemPickerForm4
     End Function
-    Public Shared Sub SetSlot103(ByVal value As ItemPickerForm4)
+    Public Shared Sub SetItemPickerForm4(ByVal value As ItemPickerForm4)
         ServiceRegistry._itemPickerForm4 = value
     End Sub
 
 
-    Public Shared Function GetSlot104() As SelectionGridForm2
+    Public Shared Function GetSelectionGridForm2() As SelectionGridForm2
         Return ServiceRegistry._selectionGridForm2
     End Function
-    Public Shared Sub SetSlot104(ByVal value As SelectionGridForm2)
+    Public Shared Sub SetSelectionGridForm2(ByVal value As SelectionGridForm2)
         ServiceRegistry._selectionGridForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot105() As RecordGridForm29
+    Public Shared Function GetRecordGridForm29() As RecordGridForm29
         Return ServiceRegistry._recordGridForm29
     End Function
-    Public Shared Sub SetSlot105(ByVal value As RecordGridForm29)
+    Public Shared Sub SetRecordGridForm29(ByVal value As RecordGridForm29)
         ServiceRegistry._recordGridForm29 = value
     End Sub
 
 
-    Public Shared Function GetSlot106() As DataEntryForm4
+    Public Shared Function GetDataEntryForm4() As DataEntryForm4
         Return ServiceRegistry._dataEntryForm4
     End Function
-    Public Shared Sub SetSlot106(ByVal value As DataEntryForm4)
+    Public Shared Sub SetDataEntryForm4(ByVal value As DataEntryForm4)
         ServiceRegistry._dataEntryForm4 = value
     End Sub
 
 
-    Public Shared Function GetSlot107() As BatchFilterForm
+    Public Shared Function GetBatchFilterForm() As BatchFilterForm
         Return ServiceRegistry._batchFilterForm
     End Function
-    Public Shared Sub SetSlot107(ByVal value As BatchFilterForm)
+    Public Shared Sub SetBatchFilterForm(ByVal value As BatchFilterForm)
         ServiceRegistry._batchFilterForm = value
     End Sub
 
 
-    Public Shared Function GetSlot108() As GridDataForm5
+    Public Shared Function GetGridDataForm5() As GridDataForm5
         Return ServiceRegistry._gridDataForm5
     End Function
-    Public Shared Sub SetSlot108(ByVal value As GridDataForm5)
+    Public Shared Sub SetGridDataForm5(ByVal value As GridDataForm5)
         ServiceRegistry._gridDataForm5 = value
     End Sub
 
 
-    Public Shared Function GetSlot109() As DateRangeForm4
+    Public Shared Function GetDateRangeForm4() As DateRangeForm4
         Return ServiceRegistry._dateRangeForm4
     End Function
-    Public Shared Sub SetSlot109(ByVal value As DateRangeForm4)
+    Public Shared Sub SetDateRangeForm4(ByVal value As DateRangeForm4)
         ServiceRegistry._dateRangeForm4 = value
     End Sub
 
 
-    Public Shared Function GetSlot110() As FilterForm
+    Public Shared Function GetFilterForm() As FilterForm
         Return ServiceRegistry._filterForm
     End Function
-    Public Shared Sub SetSlot110(ByVal value As FilterForm)
+    Public Shared Sub SetFilterForm(ByVal value As FilterForm)
         ServiceRegistry._filterForm = value
     End Sub
 
 
-    Public Shared Function GetSlot111() As GridDataForm7
+    Public Shared Function GetGridDataForm7() As GridDataForm7
         Return ServiceRegistry._gridDataForm7
     End Function
-    Public Shared Sub SetSlot111(ByVal value As GridDataForm7)
+    Public Shared Sub SetGridDataForm7(ByVal value As GridDataForm7)
         ServiceRegistry._gridDataForm7 = value
     End Sub
 
 
-    Public Shared Function GetSlot112() As MainForm
+    Public Shared Function GetMainForm() As MainForm
         Return ServiceRegistry._mainForm
     End Function
-    Public Shared Sub SetSlot112(ByVal value As MainForm)
+    Public Shared Sub SetMainForm(ByVal value As MainForm)
         ServiceRegistry._mainForm = value
     End Sub
 
 
-    Public Shared Function GetSlot113() As TransactionReportForm
+    Public Shared Function GetTransactionReportForm() As TransactionReportForm
         Return ServiceRegistry._transactionReportForm
     End Function
-    Public Shared Sub SetSlot113(ByVal value As TransactionReportForm)
+    Public Shared Sub SetTransactionReportForm(ByVal value As TransactionReportForm)
         ServiceRegistry._transactionReportForm = value
     End Sub
 
 
-    Public Shared Function GetSlot114() As ProgressForm2
+    Public Shared Function GetProgressForm2() As ProgressForm2
         Return ServiceRegistry._progressForm2
     End Function
-    Public Shared Sub SetSlot114(ByVal value As ProgressForm2)
+    Public Shared Sub SetProgressForm2(ByVal value As ProgressForm2)
         ServiceRegistry._progressForm2 = value
     End Sub
 
 
-    Public Shared Function GetSlot115() As GridEditorForm9
+    Public Shared Function GetGridEditorForm9() As GridEditorForm9
         Return ServiceRegistry._gridEditorForm9
     End Function
-    Public Shared Sub SetSlot115(ByVal value As GridEditorForm9)
+    Public Shared Sub SetGridEditorForm9(ByVal value As GridEditorForm9)
         ServiceRegistry._gridEditorForm9 = value
     End Sub
 
 
     ''' <summary>
-    ''' This is the last pair. A new screen takes a new field above and the next pair number, 117.
-    ''' Only numbers below 10 carry a leading zero, so these names do not sort in numeric order:
-    ''' GetSlot100 sorts before GetSlot11, and GetSlot116 before GetSlot12. Go by the declared type,
-    ''' not the position of a name in a member list.
+    ''' This is the last pair. A new screen takes a new field above and a pair named after its type.
     ''' </summary>
-    Public Shared Function GetSlot116() As TextReplaceForm
+    Public Shared Function GetTextReplaceForm() As TextReplaceForm
         Return ServiceRegistry._textReplaceForm
     End Function
-    Public Shared Sub SetSlot116(ByVal value As TextReplaceForm)
+    Public Shared Sub SetTextReplaceForm(ByVal value As TextReplaceForm)
         ServiceRegistry._textReplaceForm = value
     End Sub
 

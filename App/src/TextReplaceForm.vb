@@ -96,7 +96,7 @@ Public Class TextReplaceForm
 
     Private Sub TextReplaceForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            ServiceRegistry.SetSlot116(Me)
+            ServiceRegistry.SetTextReplaceForm(Me)
 
             FilePathText.Text = CStr(DataAccess.SettingsKey.GetValue("wasp-copy-source", String.Empty))
 
@@ -119,7 +119,7 @@ Public Class TextReplaceForm
             DataAccess.SettingsKey.SetValue("wasp-copy-action", ReplacementsMemo.Text, RegistryValueKind.String)
             ' Stored as a DWord; CBool turns it back into a Boolean on load.
             DataAccess.SettingsKey.SetValue("wasp-convert-read", SaveCopyCheck.Checked, RegistryValueKind.DWord)
-            ServiceRegistry.SetSlot116(Nothing)
+            ServiceRegistry.SetTextReplaceForm(Nothing)
         Catch ex As Exception
         End Try
     End Sub

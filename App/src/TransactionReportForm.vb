@@ -27,7 +27,7 @@ Public NotInheritable Class TransactionReportForm
 
     Private Sub TransactionReportForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' This clears the slot set during load so that nothing keeps pointing at a closed form.
-        ServiceRegistry.SetSlot113(Nothing)
+        ServiceRegistry.SetTransactionReportForm(Nothing)
     End Sub
 
     Private Sub FillDate(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -52,7 +52,7 @@ Public NotInheritable Class TransactionReportForm
 
             ' The slot registered here is cleared in the FormClosed handler. Both must stay
             ' paired.
-            ServiceRegistry.SetSlot113(Me)
+            ServiceRegistry.SetTransactionReportForm(Me)
 
             ' BindLookUpFromFile reads the Tag as its source name, so the Tag must be set first.
             Me.TransactionKindLookUp.Tag = "TransactionType"

@@ -9,7 +9,7 @@ Public NotInheritable Class TreeRecordForm
     End Sub
     Private Sub TreeRecordForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
-        ServiceRegistry.SetSlot100(Nothing)
+        ServiceRegistry.SetTreeRecordForm(Nothing)
     End Sub
     Dim VFocusedNode As DevExpress.XtraTreeList.Nodes.TreeListNode = Nothing
     Dim VAddedNode As DevExpress.XtraTreeList.Nodes.TreeListNode
@@ -27,7 +27,7 @@ Public NotInheritable Class TreeRecordForm
     Private Sub VLoad()
         DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
         Try
-            ServiceRegistry.SetSlot100(Me)
+            ServiceRegistry.SetTreeRecordForm(Me)
             FormLauncher.RestoreFormBounds(Me, 980, 700)
             Dim dtTmp As DataTable = RemoteSync.LoadSortedTree("Select * from tbl_2application where isTree=1", String.Empty)
             Dim maxTmp As Integer = 0

@@ -24,7 +24,7 @@ Public Class StartTests
         ClickMenuItem("ShowFirstForm",
             Sub(window)
                 Dim opened = window.OwnedForms.OfType(Of TextReplaceForm)().Single()
-                Assert.Same(opened, ServiceRegistry.GetSlot116())
+                Assert.Same(opened, ServiceRegistry.GetTextReplaceForm())
                 opened.Close()
             End Sub)
     End Sub
