@@ -26,7 +26,7 @@ Partial Public NotInheritable Class AllocationForm3
     ' The documents list OpenFocusedRowItem reads: no piece creates or fills it (not in the source).
     Friend WithEvents DocumentsGridView As DevExpress.XtraGrid.Views.Grid.GridView
 
-    ' RecordEditForm5 (slot 08), whose detail window this is (slot 22), names these members otherwise:
+    ' RecordEditForm5, whose detail window this is, names these members otherwise:
     ' the balance and total editors UpdateBalance fills, the target's name, tab control and page,
     ' the target key (TargetId) and the loads keyed on it.
     Public SelectedRowHandle As Integer

@@ -2,7 +2,7 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 
 Public NotInheritable Class AttributeGroupForm
-    ' RecordGridForm28, the child window (slot 55), reads this form's grid view as GridView.
+    ' RecordGridForm28, the child window, reads this form's grid view as GridView.
     Friend ReadOnly Property GridView As DevExpress.XtraGrid.Views.Grid.GridView
         Get
             Return MainGridView

@@ -227,7 +227,7 @@ Partial Public Class BatchExportForm
             Else
                 DataAccess2.ExecuteWithStatus(sqlText, 100, True, True, True)
             End If
-            ' The detail view is refreshed only when slot 15 is registered. Because this is inside
+            ' The detail view is refreshed only when the RecordsForm6 slot is registered. Because this is inside
             ' the Try, a failed statement skips the refresh.
             If Not ServiceRegistry.GetRecordsForm6() Is Nothing Then ServiceRegistry.GetRecordsForm6().ReloadData(Nothing, Nothing)
         Catch ex As Exception

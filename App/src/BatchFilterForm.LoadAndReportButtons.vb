@@ -48,7 +48,7 @@ Partial Public NotInheritable Class BatchFilterForm
                 Me.Close()
             End If
 
-            ' Returning here skips registering slot 107 and leaves the date editors and combos
+            ' Returning here skips registering the BatchFilterForm slot and leaves the date editors and combos
             ' unfilled.
             If FormLauncher.LineCount = 0 Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143595187), 10000)
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class BatchFilterForm
                 Exit Sub
             End If
 
-            ' Registers this form in slot 107. OnFormClosed resets the slot to Nothing, so the
+            ' Registers this form in the BatchFilterForm slot. OnFormClosed resets the slot to Nothing, so the
             ' registration lasts only while the form is open.
             ServiceRegistry.SetBatchFilterForm(Me)
 
@@ -282,7 +282,7 @@ Partial Public NotInheritable Class BatchFilterForm
             End If
 
 
-            ' A Nothing first table means no grid is opened and the slot 108 flags are left
+            ' A Nothing first table means no grid is opened and the GridDataForm5 flags are left
             ' unchanged.
             Dim TupleTables = BuildScheduleTables(True, 0)
             Dim co As DataTable = TupleTables.Item1
@@ -298,7 +298,7 @@ Partial Public NotInheritable Class BatchFilterForm
 
                 Me.AddOwnedForm(frm)
                 frm.Show(Me)
-                ' The filter flags on slot 108 are set only after the grid form has been shown.
+                ' The filter flags on the GridDataForm5 slot are set only after the grid form has been shown.
                 ServiceRegistry.GetGridDataForm5()._isFiltered = True
                 ServiceRegistry.GetGridDataForm5()._filterId = 0
 

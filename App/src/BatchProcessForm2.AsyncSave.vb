@@ -222,7 +222,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                     RecalculateTotals()
                     ReportContext.PrintState.PrintRecord(Me, _recordId, _captionToggled, True, True, True, True)
                     LicenseManager.UpdateUsageDate(DateSelector.DateTime)
-                    ' The list refresh and caption update run only when slot 14 is registered.
+                    ' The list refresh and caption update run only when the RecordGridForm25 slot is registered.
                     If Not ServiceRegistry.GetRecordGridForm25() Is Nothing Then
                         Call ServiceRegistry.GetRecordGridForm25().Export(Nothing, Nothing)
                         If Not _ownerForm Is Nothing Then

@@ -50,8 +50,8 @@ Partial Public NotInheritable Class BatchProcessForm2
 
     Private Sub HandleFormClosed(sender As Object,
                    e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' Both steps run inside an empty Catch, so an error while saving bounds or clearing slot
-        ' 10 never escapes the closed event.
+        ' Both steps run inside an empty Catch, so an error while saving bounds or clearing the
+        ' BatchProcessForm2 slot never escapes the closed event.
         Try
             FormLauncher.SaveFormBounds(Me)
             ServiceRegistry.SetBatchProcessForm2(Nothing)

@@ -9,7 +9,7 @@ Imports DevExpress.XtraSplashScreen
 
 ''' <summary>
 ''' Lists the stored entries that match an incoming caller's number as check buttons and logs each
-''' call. The form registers itself in service slot 44 while open.
+''' call. The form registers itself in ServiceRegistry while open.
 ''' </summary>
 Public NotInheritable Class CallerIdForm
     Inherits XtraForm

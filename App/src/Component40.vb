@@ -1,5 +1,5 @@
 ''' <summary>
-''' The search window that ServiceRegistry slot 40 holds. Its code is not in the source: this is the plainest form its callers need.
+''' The search window that ServiceRegistry holds. Its code is not in the source: this is the plainest form its callers need.
 ''' </summary>
 Public NotInheritable Class Component40
     Inherits DevExpress.XtraEditors.XtraForm

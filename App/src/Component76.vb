@@ -1,5 +1,5 @@
 ''' <summary>
-''' The scheduler window that ServiceRegistry slot 76 holds; the entry forms it opens read its
+''' The scheduler window that ServiceRegistry holds; the entry forms it opens read its
 ''' settings and selection. Its code is not in the source: this is the plainest form its callers
 ''' need, so its refresh methods do nothing and its settings keep their defaults.
 ''' </summary>

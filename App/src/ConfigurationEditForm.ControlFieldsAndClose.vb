@@ -37,7 +37,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
             ' record is in the picker's list before it is selected. An id of zero or less leaves
             ' the current selection unchanged.
             If Not _itemLookUp Is Nothing Then GridHelper.RefreshSearchLookUpValue(_itemLookUp) : If _closeOnSelect Then If _recordId > 0 Then _itemLookUp.EditValue = _recordId
-            ' Slot 94 is cleared on every close, but view settings are written only while slot 106
+            ' The ConfigurationEditForm slot is cleared on every close, but view settings are written only while the DataEntryForm4 slot
             ' is empty. SaveViewSettings handles its own errors, so they never reach the alert
             ' below.
             ServiceRegistry.SetConfigurationEditForm(Nothing) : If ServiceRegistry.GetDataEntryForm4() Is Nothing Then SaveViewSettings()

@@ -29,7 +29,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
             IncentiveLookUpEdit.EditValue = DBNull.Value
             OvertimeLookUpEdit.EditValue = DBNull.Value
             CategoryLookUpEdit.EditValue = DBNull.Value
-            ' When slot 106 is empty, the saved file supplies the values. LoadFromFile calls
+            ' When the DataEntryForm4 slot is empty, the saved file supplies the values. LoadFromFile calls
             ' ApplyDefaultValues itself, but only if it gets a non-empty path.
             If ServiceRegistry.GetDataEntryForm4() Is Nothing Then
                 LoadFromFile(True)
@@ -162,7 +162,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
 
     Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles Me.FormClosed, MyBase.Load
         Try
-            ' Registers this form in slot 94 before any other setup.
+            ' Registers this form in the ConfigurationEditForm slot before any other setup.
             Call ServiceRegistry.SetConfigurationEditForm(Me)
             ' 720 and 690 are passed along with the form for restoring its bounds.
             Call FormLauncher.RestoreFormBounds(Me, 720, 690)

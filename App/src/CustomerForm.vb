@@ -193,7 +193,7 @@ Public NotInheritable Class CustomerForm
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             FormLauncher.RestoreFormBounds(Me, 900S, 650S)
-            ' Registers the form in slot 69; FormClosed clears it.
+            ' Registers the form in the CustomerForm slot; FormClosed clears it.
             ServiceRegistry.SetCustomerForm(Me)
             ' Control comes back once LoadCustomers reaches its first pending Await, so the lines
             ' below may run while the fetch is still under way.

@@ -32,7 +32,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 Call AppHelper.SaveMemoRegistryValue(Memo51, CallerVerifier.GetString2(-1143590510))
                 Call AppHelper.SaveMemoRegistryValue(Memo7, CallerVerifier.GetString2(-1143590553))
             End If
-            ' Clears the slot 106 registration made during load.
+            ' Clears the DataEntryForm4 registration made during load.
             Call ServiceRegistry.SetDataEntryForm4(Nothing)
 
         Catch ex As Exception
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 Me.Close()
             End If
 
-            ' Registers this form in slot 106; HandleFormClosed clears it again with Nothing.
+            ' Registers this form in the DataEntryForm4 slot; HandleFormClosed clears it again with Nothing.
             Call ServiceRegistry.SetDataEntryForm4(Me)
 
             With ModeLookUp

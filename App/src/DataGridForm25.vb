@@ -45,7 +45,7 @@ Public Class DataGridForm25
     End Sub
 
     ''' <summary>
-    ''' Runs on FormClosed, not FormClosing. It saves the window bounds and clears slot 21, which
+    ''' Runs on FormClosed, not FormClosing. It saves the window bounds and clears the DataGridForm25 slot, which
     ''' Load filled with this form.
     ''' </summary>
     Private Sub frmMain_FormClosing(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
@@ -63,7 +63,7 @@ Public Class DataGridForm25
                 Me.Close()
             End If
 
-            ' Registers this form in slot 21. The FormClosed handler sets the slot back to
+            ' Registers this form in the DataGridForm25 slot. The FormClosed handler sets the slot back to
             ' Nothing.
             ServiceRegistry.SetDataGridForm25(Me)
 

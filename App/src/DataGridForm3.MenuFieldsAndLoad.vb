@@ -80,7 +80,7 @@ Partial Public NotInheritable Class DataGridForm3
     End Sub
 
     ''' <summary>
-    ''' Clears the slot 91 registration made during Load, so the registry does not keep pointing at
+    ''' Clears the DataGridForm3 registration made during Load, so the registry does not keep pointing at
     ''' a closed form.
     ''' </summary>
     Private Sub HandleFormClosed(ByVal sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class DataGridForm3
                 XtraMessageBox.Show(TranslationModule.Translate("Yetkiniz Olmayan bir Alana Giriş Yapıyorsunuz Yöneticiniz ile görüşünüz. Yetki Kodu = ") & 215 & " - Kullanıcı = " & AppHelper.AppInfo, TranslationModule.Translate("DİKKAT"), MessageBoxButtons.OK, MessageBoxIcon.Stop)
                 Close()
             End If
-            ' Registers this form in slot 91; HandleFormClosed sets the slot back to Nothing.
+            ' Registers this form in the DataGridForm3 slot; HandleFormClosed sets the slot back to Nothing.
             ServiceRegistry.SetDataGridForm3(Me)
             GridHelper.AddDefaultComboItems(CType(Me.BarEditItem2.Edit, RepositoryItemComboBox))
             Me.BarEditItem2.EditValue = TranslationModule.Translate("Gelir Gider")

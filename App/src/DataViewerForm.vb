@@ -428,7 +428,7 @@ Public NotInheritable Class DataViewerForm
                     frm.Show()
                 End If
             Else
-                ' Unchecking closes the window held in slot 38.
+                ' Unchecking closes the window held in the ItemGridForm4 slot.
                 ServiceRegistry.GetItemGridForm4().Close()
             End If
         Catch

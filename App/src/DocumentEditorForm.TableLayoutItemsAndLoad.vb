@@ -57,7 +57,7 @@ Partial Public NotInheritable Class DocumentEditorForm
     Friend WithEvents CloseButton As DevExpress.XtraEditors.SimpleButton
 
     ''' <summary>
-    ''' Any exception while closing is swallowed, so closing the window never fails. Slot 74 is
+    ''' Any exception while closing is swallowed, so closing the window never fails. The DocumentEditorForm slot is
     ''' cleared first, so it stops pointing at this form even if saving the bounds throws.
     ''' </summary>
     Private Overloads Sub OnFormClosed(aa As Object, [as] As FormClosedEventArgs) Handles Me.FormClosed
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class DocumentEditorForm
 
             ' Restores the saved window bounds, passing 1024 by 768 along with the form.
             FormLauncher.RestoreFormBounds(Me, 1024, 768)
-            ' Registers this form in slot 74 while it is open. OnFormClosed clears it again.
+            ' Registers this form in the DocumentEditorForm slot while it is open. OnFormClosed clears it again.
             ServiceRegistry.SetDocumentEditorForm(Me)
 
             ' Both rulers are hidden, and the horizontal scrollbar is always shown.

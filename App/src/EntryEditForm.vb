@@ -211,7 +211,7 @@ Public Class EntryEditForm
                 ReportContext.PrintState.PrintRecord(Me, VocId, False, True, True, True, True)
                 If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then
                     ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
-                    ' The form closes only when slot 91 exists. The slot 90 call below still runs
+                    ' The form closes only when the DataGridForm3 slot exists. The EntryEditorForm3 call below still runs
                     ' after the close.
                     Me.Close()
                 End If

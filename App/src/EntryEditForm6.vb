@@ -360,7 +360,7 @@ Public NotInheritable Class EntryEditForm6
                 LicenseManager.UpdateUsageDate(recordDateEdit.DateTime)
                 If ServiceRegistry.GetGridBrowserForm2() IsNot Nothing Then
                     ServiceRegistry.GetGridBrowserForm2().ReloadGridData(Nothing, Nothing)
-                    ' The position is refreshed only when the slot-25 list was reloaded.
+                    ' The position is refreshed only when the GridBrowserForm2 list was reloaded.
                     If sourceView IsNot Nothing Then UpdatePosition()
                 End If
             End If

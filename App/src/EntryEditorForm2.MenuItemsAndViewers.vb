@@ -233,7 +233,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub SelectAndApplyItems(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         Try
             If (_currentId > 0) Then
-                ' The report list has to be opened before its editors are set, because Slot08's
+                ' The report list has to be opened before its editors are set, because RecordEditForm5's
                 ' editors are read from the registry right after this call.
                 FormLauncher.OpenReportList(Me, Nothing, Nothing, String.Empty, True, False, False, False, True)
                 ' Unlike ShowSearchDialog, this also passes FormLauncher.LineCount into the list's
@@ -440,7 +440,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     ''' <summary>
-    ''' The export dialog is opened before Slot10's record id editor is set, so the id goes into the
+    ''' The export dialog is opened before BatchProcessForm2's record id editor is set, so the id goes into the
     ''' dialog that was just shown.
     ''' </summary>
     Private Sub ShowOptionsDialog(ByVal sender As Object, ByVal e As ItemClickEventArgs)

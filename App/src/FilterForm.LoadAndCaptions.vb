@@ -46,7 +46,7 @@ Partial Public NotInheritable Class FilterForm
                         Exit Sub
                     Else
                         ' Saving goes through the Save button handler, so the list registered in
-                        ' slot 111 is reloaded as well.
+                        ' the GridDataForm7 slot is reloaded as well.
                         OnSaveClick(Nothing, Nothing)
                     End If
                 ElseIf (Result = System.Windows.Forms.DialogResult.Cancel) Then
@@ -95,7 +95,7 @@ Partial Public NotInheritable Class FilterForm
 
             _lastCategory = CallerVerifier.GetString2(-1144101327)
             _editControls = GridHelper.CollectFormControls(Me, _filterState)
-            ' Registers this form in slot 110. FormClosed clears the slot again.
+            ' Registers this form in the FilterForm slot. FormClosed clears the slot again.
             ServiceRegistry.SetFilterForm(Me)
             FormLauncher.RestoreFormBounds(Me, 840S, 380S)
 
@@ -318,7 +318,7 @@ Partial Public NotInheritable Class FilterForm
                 ' The flags are set and the form is closed only when the script run reports
                 ' success. Otherwise the form stays open with its current state.
                 If (DataAccess2.RunScriptsWithProgressAndSql(Me, queries, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty)) Then
-                    ' The list in slot 83 is refreshed only if that slot holds a form.
+                    ' The list in the DataGridForm24 slot is refreshed only if that slot holds a form.
                     If (ServiceRegistry.GetDataGridForm24() IsNot Nothing) Then ServiceRegistry.GetDataGridForm24().RefreshFilter(Nothing, Nothing)
 
                     ' _isDeleted and a cleared _isDirty make FormClosing close without asking.
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class FilterForm
 
     ''' <summary>
     ''' After a successful save the form counts as unmodified. The list reload and counter update
-    ''' happen only when slot 111 holds a form.
+    ''' happen only when the GridDataForm7 slot holds a form.
     ''' </summary>
     Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FifthBarButton.ItemClick
         Try

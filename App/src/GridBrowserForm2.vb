@@ -43,7 +43,7 @@ Public NotInheritable Class GridBrowserForm2
     End Sub
     Private Sub Anlashan_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ' Slot 25 points at this form while it is open and is cleared again in FormClosed.
+            ' The GridBrowserForm2 slot points at this form while it is open and is cleared again in FormClosed.
             ServiceRegistry.SetGridBrowserForm2(Me)
 
             If Not MainMenuHelper.IsFeatureAllowed(226, "Tip comanda Link proceduri") Then

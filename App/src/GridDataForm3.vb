@@ -339,7 +339,7 @@ Partial Public NotInheritable Class GridDataForm3
     End Sub
     Private Sub Form_Load_Real(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ' The form registers itself in slot 31 while open, and the slot is cleared again in
+            ' The form registers itself in the GridDataForm3 slot while open, and the slot is cleared again in
             ' on_Form_Closed.
             ServiceRegistry.SetGridDataForm3(Me)
             FormLauncher.RestoreFormBounds(Me, 530, 490)
@@ -505,7 +505,7 @@ Partial Public NotInheritable Class GridDataForm3
                     f.Show()
                 End If
             Else
-                ' Unchecking closes the window registered in slot 38.
+                ' Unchecking closes the window registered in the ItemGridForm4 slot.
                 ServiceRegistry.GetItemGridForm4().Close()
             End If
         Catch ex As Exception

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The ledger grid that BukuBesar and BatchFilterForm open; ServiceRegistry slot 108 holds it. Its code is not in the source: this is the plainest form its callers need, so its refresh methods do nothing.
+''' The ledger grid that BukuBesar and BatchFilterForm open; ServiceRegistry holds it. Its code is not in the source: this is the plainest form its callers need, so its refresh methods do nothing.
 ''' </summary>
 Public NotInheritable Class GridDataForm5
     Inherits DevExpress.XtraEditors.XtraForm

@@ -84,7 +84,7 @@ Partial Public NotInheritable Class GridDataForm7
                 XtraMessageBox.Show(TranslationModule.Translate("No tienes permisos para: ") & CStr(238) & " " & AppHelper.AppInfo, TranslationModule.Translate("Aviso"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
-            ' This form stays registered in slot 111 until FormClosed clears it.
+            ' This form stays registered in the GridDataForm7 slot until FormClosed clears it.
             ServiceRegistry.SetGridDataForm7(Me)
 
             GridHelper.AddDefaultComboItems(CType(Me.EditorBarItem.Edit, RepositoryItemComboBox))

@@ -1,5 +1,5 @@
 ''' <summary>
-''' A record list opened from the main window; ServiceRegistry slot 61 holds it. Its code is not in the source: this is the plainest form its callers need.
+''' A record list opened from the main window; ServiceRegistry holds it. Its code is not in the source: this is the plainest form its callers need.
 ''' </summary>
 Public NotInheritable Class GridEditorForm15
     Inherits DevExpress.XtraEditors.XtraForm

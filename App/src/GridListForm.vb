@@ -48,7 +48,7 @@ Public NotInheritable Class GridListForm
                 XtraMessageBox.Show(TranslationModule.Translate("msg015#") & 160 & CallerVerifier.GetString2(-1144108132) & AppHelper.AppInfo, TranslationModule.Translate("msgApl"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
             End If
-            ' Slot 17 holds this form while it is open; FormClosed sets it back to Nothing.
+            ' The GridListForm slot holds this form while it is open; FormClosed sets it back to Nothing.
             ServiceRegistry.SetGridListForm(Me)
             GridHelper.AddDefaultComboItems(cb_search.Edit)
             cb_search.EditValue = TranslationModule.Translate("tbl1_slc3")

@@ -34,7 +34,7 @@ Public NotInheritable Class ItemEditForm
         Catch ex As Exception
             'NOP
         Finally
-            ' This runs in Finally so slot 45 is cleared even if saving the bounds throws.
+            ' This runs in Finally so the ItemEditForm slot is cleared even if saving the bounds throws.
             ServiceRegistry.SetItemEditForm(Nothing)
         End Try
 
@@ -188,7 +188,7 @@ Public NotInheritable Class ItemEditForm
     Private Sub sistema_nuovaIns(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectButton.Click
 
         Try
-            ' When slot 33 is empty, the document is opened behind a wait form first. Any error
+            ' When the MainForm2 slot is empty, the document is opened behind a wait form first. Any error
             ' there is shown once the wait form is closed.
             If ServiceRegistry.GetMainForm2() Is Nothing Then
                 Try

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The button editor that EntryListForm opens for a layout button; ServiceRegistry slot 96 holds it. Its code is not in the source: this is the plainest form its callers need.
+''' The button editor that EntryListForm opens for a layout button; ServiceRegistry holds it. Its code is not in the source: this is the plainest form its callers need.
 ''' </summary>
 Public NotInheritable Class ItemEditForm4
     Inherits DevExpress.XtraEditors.XtraForm

@@ -212,7 +212,7 @@ Public NotInheritable Class ItemEditorForm2
                     CStr(IIf(EnableExpiryCheck.Checked, ExpiryText.Text, String.Empty)),
                     CByte(IdSpin.EditValue), ItemGridView)
             Next
-            ' The refresh only runs when slot 12 is registered.
+            ' The refresh only runs when the MainGridForm slot is registered.
             If ServiceRegistry.GetMainGridForm() IsNot Nothing Then ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
             Me.Refresh()
             GridHelper.ShowErrorAlert(TranslationModule.Translate("Ολοκληρώθηκε η διαδικαστία ομαδικής μετονομασίας"), 5000)

@@ -5,7 +5,7 @@ Imports DevExpress.XtraSplashScreen
 
 ''' <summary>
 ''' Lists the items of one goods receipt (RecordId) with their stock quantities. While open, the
-''' form registers itself in ServiceRegistry slot 38 so other forms can reach it.
+''' form registers itself in ServiceRegistry so other forms can reach it.
 ''' </summary>
 Public Class ItemGridForm4
 
@@ -23,7 +23,7 @@ Public Class ItemGridForm4
     End Sub
 
     ''' <summary>
-    ''' Clears slot 38 so the registry stops pointing at this form once it is closed. This pairs
+    ''' Clears the ItemGridForm4 slot so the registry stops pointing at this form once it is closed. This pairs
     ''' with SetItemGridForm4(Me) in Load.
     ''' </summary>
     Private Sub ItemGridForm4_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
@@ -52,7 +52,7 @@ Public Class ItemGridForm4
     Private Sub ItemGridForm4_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             ServiceRegistry.SetItemGridForm4(Me)
-            ' The form is placed to the right of the slot 31 form. If a slot 30 form also exists,
+            ' The form is placed to the right of the GridDataForm3 form. If a DataViewerForm also exists,
             ' it is checked second and its position wins.
             If ServiceRegistry.GetGridDataForm3() IsNot Nothing Then
                 Me.Top = ServiceRegistry.GetGridDataForm3().Location.Y

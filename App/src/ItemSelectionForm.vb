@@ -482,7 +482,7 @@ Public NotInheritable Class ItemSelectionForm
     End Sub
 
     ''' <summary>
-    ''' Also clears slot 39, so the slot is empty even when FormClosing did not run its Finally.
+    ''' Also clears the ItemSelectionForm slot, so the slot is empty even when FormClosing did not run its Finally.
     ''' </summary>
     Private Sub ItemSelectionForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
         ServiceRegistry.SetItemSelectionForm(Nothing)
@@ -575,7 +575,7 @@ Public NotInheritable Class ItemSelectionForm
             XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Runs even when closing is cancelled, so the bounds are saved while the form stays
-            ' open. Slot 39 is cleared only when the close goes ahead.
+            ' open. The ItemSelectionForm slot is cleared only when the close goes ahead.
             If Not e.Cancel Then ServiceRegistry.SetItemSelectionForm(Nothing)
             FormLauncher.SaveFormBounds(Me)
         End Try
@@ -590,7 +590,7 @@ Public NotInheritable Class ItemSelectionForm
     Private Sub ItemSelectionForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
-            ' Registers this form in slot 39. Both FormClosing and FormClosed clear it again.
+            ' Registers this form in the ItemSelectionForm slot. Both FormClosing and FormClosed clear it again.
             ServiceRegistry.SetItemSelectionForm(Me)
 
             FormLauncher.RestoreFormBounds(Me, 1000, 760)
@@ -1059,7 +1059,7 @@ Public NotInheritable Class ItemSelectionForm
                     focusedRow.EndEdit()
                     sourceView.UpdateCurrentRow()
                 End If
-                ' Only the first registered owner form, slot 33 before slot 08, is asked to
+                ' Only the first registered owner form, MainForm2 before RecordEditForm5, is asked to
                 ' refresh.
                 If ServiceRegistry.GetMainForm2() IsNot Nothing Then
                     ServiceRegistry.GetMainForm2().RecalculateRow(sourceView.FocusedRowHandle)

@@ -60,7 +60,7 @@ Public NotInheritable Class ItemSelectionForm2
     End Sub
 
     ''' <summary>
-    ''' Clears slot 34, which Load set to this form, so the registry no longer holds the closed
+    ''' Clears the ItemSelectionForm2 slot, which Load set to this form, so the registry no longer holds the closed
     ''' dialog.
     ''' </summary>
     Private Sub ItemSelectionForm2_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
@@ -71,7 +71,7 @@ Public NotInheritable Class ItemSelectionForm2
     End Sub
 
     ''' <summary>
-    ''' The initial bounds come from the Selection* values in slot 33, which SaveLayout also
+    ''' The initial bounds come from the Selection* values in the MainForm2 slot, which SaveLayout also
     ''' updates; TranslateForm runs in Finally, so captions are translated even when loading fails.
     ''' </summary>
     Private Sub ItemSelectionForm2_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -183,7 +183,7 @@ Public NotInheritable Class LengthClassForm
     End Sub
     ''' <summary>
     ''' SaveItem stays disabled until Finally so the button cannot start a second save during this
-    ''' one. The reload and the slot 55 notification run only when the save reports success and a
+    ''' one. The reload and the RecordGridForm28 notification run only when the save reports success and a
     ''' refresh was asked for.
     ''' </summary>
     Private Sub DoInsertOrUpdate(is_do_refresh As Boolean)
@@ -258,7 +258,7 @@ Public NotInheritable Class LengthClassForm
         End Try
     End Sub
     ''' <summary>
-    ''' Appends one row to slot 55's GridView1 for each string from ReadStringList, and each row
+    ''' Appends one row to RecordGridForm28's GridView1 for each string from ReadStringList, and each row
     ''' carries the focused row's key and name. An empty list adds nothing.
     ''' </summary>
     Private Sub ImportRows()
@@ -298,7 +298,7 @@ Public NotInheritable Class LengthClassForm
         If e.KeyCode = Keys.F7 Then DeleteItem_ItemClick(Nothing, Nothing)
     End Sub
     ''' <summary>
-    ''' Failures are ignored so moving between rows is never blocked by slot 66.
+    ''' Failures are ignored so moving between rows is never blocked by the RecordEditorForm10 slot.
     ''' </summary>
     Private Sub MainView_FocusedRowChanged(sender As Object, e As FocusedRowChangedEventArgs) Handles MainView.FocusedRowChanged
         Try
@@ -320,8 +320,8 @@ Public NotInheritable Class LengthClassForm
     End Sub
     ''' <summary>
     ''' Checking brings the owned detail editor to the front, or creates it if none exists. As an
-    ''' owned form it minimizes and closes with this one. Unchecking closes the form held in slot
-    ''' 66.
+    ''' owned form it minimizes and closes with this one. Unchecking closes the form held in the
+    ''' RecordEditorForm10 slot.
     ''' </summary>
     Public Sub ToggleDetailForm(sender As Object, e As ItemClickEventArgs) Handles DetailFormItem.CheckedChanged
         Try

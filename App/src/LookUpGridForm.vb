@@ -352,7 +352,7 @@ Public NotInheritable Class LookUpGridForm
 #Region " Linked window "
 
     ''' <summary>
-    ''' The open window is the one ServiceRegistry slot 57 holds for the list windows that work on
+    ''' The open window is the one ServiceRegistry holds for the list windows that work on
     ''' it: they read its grid view (DataView, DetailGridView) to add rows, and reload it when
     ''' their focused row changes or after they save.
     ''' </summary>

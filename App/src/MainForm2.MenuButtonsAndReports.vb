@@ -201,7 +201,7 @@ Partial Public NotInheritable Class MainForm2
 
     ''' <summary>
     ''' This runs on every activation of the form, not only the first. If no form is registered in
-    ''' slot 34, an ItemSelectionForm2 is opened unless ActivateOwnedForm returns True. If one is
+    ''' the ItemSelectionForm2 slot, an ItemSelectionForm2 is opened unless ActivateOwnedForm returns True. If one is
     ''' registered, it is refreshed in place with the focused row.
     ''' </summary>
     Private Sub ShowOrUpdateRecord() Handles Me.Activated

@@ -174,7 +174,7 @@ Partial Public NotInheritable Class MainForm2
             dtPoleis.Rows(0).BeginEdit()
             dtPoleis.Rows(0)(CallerVerifier.GetString2(-1144101327)) = CallerVerifier.GetString2(-1144099316)
 
-            ' Names come from ImportService only when slot 33 enables it and code character 8
+            ' Names come from ImportService only when the MainForm2 slot enables it and code character 8
             ' matches. Otherwise each name is read with a scalar query.
             If ServiceRegistry.GetMainForm2().UseLookupNames And FormLauncher.CodeChars(8) = CallerVerifier.GetString2(-1144101506) Then
                 dtPoleis.Rows(0)(CallerVerifier.GetString2(-1144099841)) = ImportService.GetPeriodName(CInt(daePoleis.Tables(CallerVerifier.GetString2(-1144747002)).Rows(0)(CallerVerifier.GetString2(-1144118778))))

@@ -37,7 +37,7 @@ Partial Public NotInheritable Class MainGridForm
     End Sub
 
     ''' <summary>
-    ''' Undoes the slot 12 registration made in HandleFormLoad. Errors are swallowed so that a
+    ''' Undoes the MainGridForm registration made in HandleFormLoad. Errors are swallowed so that a
     ''' failure here never stops the form from closing.
     ''' </summary>
     Private Sub HandleFormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class MainGridForm
     End Sub
 
     ''' <summary>
-    ''' Registers the form in slot 12 before anything else, so the registration is in place even if
+    ''' Registers the form in the MainGridForm slot before anything else, so the registration is in place even if
     ''' a later step throws.
     ''' </summary>
     Private Sub HandleFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load

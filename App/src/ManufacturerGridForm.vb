@@ -63,7 +63,7 @@ Public NotInheritable Class ManufacturerGridForm
     End Sub
 
     ''' <summary>
-    ''' This clears the slot 60 registration that Load set. The lookups of the calling form are then
+    ''' This clears the ManufacturerGridForm registration that Load set. The lookups of the calling form are then
     ''' refreshed, so they reflect rows changed here.
     ''' </summary>
     Private Sub ManufacturerGridForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed

@@ -129,7 +129,7 @@ Public Class NumberEntryForm
 
         Catch ex As Exception
         Finally
-            ' In Finally, so the bounds are saved and slot 89 is cleared even when saving the flag
+            ' In Finally, so the bounds are saved and the NumberEntryForm slot is cleared even when saving the flag
             ' throws.
             FormLauncher.SaveFormBounds(Me)
             ServiceRegistry.SetNumberEntryForm(Nothing)

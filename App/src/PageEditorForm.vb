@@ -25,7 +25,7 @@ Public NotInheritable Class PageEditorForm
             FormLauncher.SaveFormBounds(Me)
         Catch
         Finally
-            ' Done in Finally so slot 46 is cleared even if saving the bounds throws.
+            ' Done in Finally so the PageEditorForm slot is cleared even if saving the bounds throws.
             ServiceRegistry.SetPageEditorForm(Nothing)
         End Try
     End Sub

@@ -353,7 +353,7 @@ Public NotInheritable Class PageListForm
                     frm.Show()
                 End If
             Else
-                ' Unchecking closes the window registered in slot 29, not necessarily the one
+                ' Unchecking closes the window registered in the RecordListForm7 slot, not necessarily the one
                 ' opened above.
                 ServiceRegistry.GetRecordListForm7().Close()
             End If

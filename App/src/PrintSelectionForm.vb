@@ -128,7 +128,7 @@ Public NotInheritable Class PrintSelectionForm
         End Try
     End Sub
     ''' <summary>
-    ''' Clearing slot 53 means it no longer refers to this form once the form is closed.
+    ''' Clearing the PrintSelectionForm slot means it no longer refers to this form once the form is closed.
     ''' </summary>
     Private Sub PrintSelectionForm_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
@@ -136,7 +136,7 @@ Public NotInheritable Class PrintSelectionForm
     End Sub
     Private Sub PrintSelectionForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Try
-            ' Slot 53 points at this form from load until FormClosed clears it.
+            ' The PrintSelectionForm slot points at this form from load until FormClosed clears it.
             ServiceRegistry.SetPrintSelectionForm(Me)
             If CStr(FormLauncher.CodeChars(7)) = CallerVerifier.GetString2(-1144099316) Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144747127)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -148,14 +148,14 @@ Public NotInheritable Class PrintSelectionForm
             ' Checking the last button loads its lines into the grid, which mode 3 printing below
             ' needs.
             Me.SelectLastDocument()
-            ' Mode 3 prints the last document without user input, reloads slot 33's print queue
+            ' Mode 3 prints the last document without user input, reloads MainForm2's print queue
             ' and closes the form.
             If _mode = 3 Then
                 Me.btnPrint_Click(Nothing, Nothing)
                 ServiceRegistry.GetMainForm2().RefreshReport()
                 Me.Close()
             End If
-            ' Saving is available only while slot 33 reports pending orders.
+            ' Saving is available only while the MainForm2 slot reports pending orders.
             If ServiceRegistry.GetMainForm2().PendingOrderCount = 0 Then
                 Me.btnSave.Enabled = False
             End If
@@ -308,7 +308,7 @@ Public NotInheritable Class PrintSelectionForm
             If button Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144746866)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Else
-                ' Hands the full path to slot 33 and then closes this form.
+                ' Hands the full path to the MainForm2 slot and then closes this form.
                 ServiceRegistry.GetMainForm2().ImportFile(AppHelper.CombinePathSegments(MainMenuHelper.LastQuery, CStr(button.Tag)))
                 Me.Close()
             End If
@@ -390,7 +390,7 @@ Public NotInheritable Class PrintSelectionForm
         End Try
     End Sub
     ''' <summary>
-    ''' Copies captions from slot 33's OrdersGridView, matching on column name with a fixed text
+    ''' Copies captions from MainForm2's OrdersGridView, matching on column name with a fixed text
     ''' removed. Source columns without a match here are skipped.
     ''' </summary>
     Private Sub CopyColumnCaptions()
@@ -577,7 +577,7 @@ Public NotInheritable Class PrintSelectionForm
     End Sub
 
     ''' <summary>
-    ''' Widths come from slot 33's ColumnWidth01 to ColumnWidth22, in this fixed column order.
+    ''' Widths come from MainForm2's ColumnWidth01 to ColumnWidth22, in this fixed column order.
     ''' </summary>
     Private Sub ApplyColumnWidths()
         Try
@@ -1469,7 +1469,7 @@ Public NotInheritable Class PrintSelectionForm
             End If
             Me.viewLines.CloseEditor()
             If Me.viewLines.UpdateCurrentRow() Then
-                ' The new order takes its id and discount type from slot 33 and DefaultDiscount as
+                ' The new order takes its id and discount type from the MainForm2 slot and DefaultDiscount as
                 ' its amount, replacing the values loaded from the document.
                 ProcessingState.ActiveRecord.OrderId = ServiceRegistry.GetMainForm2().CurrentOrderId
                 ProcessingState.ActiveRecord.DiscountTypeId = ServiceRegistry.GetMainForm2().CurrentDiscountTypeId

@@ -101,7 +101,7 @@ Public Class RecordEditForm10
       Cursor = Cursors.WaitCursor
       '  Tuo raaka dataa pohjaksi
       lomake_t = DataAccess2.GetTableSchema(muokkaaja_t)
-      ' This form is stored in slot 49 until FormClosed puts Nothing back there.
+      ' This form is stored in the RecordEditForm10 slot until FormClosed puts Nothing back there.
       ServiceRegistry.SetRecordEditForm10(Me)
       '  Jos ei tietoja niin Lopeta
       If lomake_t.Fields Is Nothing Then

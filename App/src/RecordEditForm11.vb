@@ -353,7 +353,7 @@ Public NotInheritable Class RecordEditForm11
 
     ''' <summary>
     ''' With Mode &gt; 0, each new row gets the parent value, so it matches the current filter. If
-    ''' the slot-62 form is open and the checked column equals 1, the value in its focused main-grid
+    ''' the GridForm4 form is open and the checked column equals 1, the value in its focused main-grid
     ''' row is copied into two columns.
     ''' </summary>
     Private Sub DataView_InitNewRow(sender As Object, e As DevExpress.XtraGrid.Views.Grid.InitNewRowEventArgs) Handles DataView.InitNewRow

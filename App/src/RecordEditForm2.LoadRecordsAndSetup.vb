@@ -337,7 +337,7 @@ Partial Public NotInheritable Class RecordEditForm2
                         ExportHelper.LogSessionFlag(False)
                         ExportHelper.LogSessionState(False)
                     End If
-                    ' Refreshes the other list only when slot 13 is registered.
+                    ' Refreshes the other list only when the RecordGridForm41 slot is registered.
                     If ServiceRegistry.GetRecordGridForm41() IsNot Nothing Then ServiceRegistry.GetRecordGridForm41().RefreshGrid(Nothing, Nothing)
                     _flag4 = True
                     ' Cleared before Close so the form no longer counts as having unsaved changes

@@ -119,7 +119,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Text01 = String.Format(CallerVerifier.GetString2(-1142806317), IIf(Flag07, DataAccess.ExportFolderName, CallerVerifier.GetString2(-1144099316)))
         Text02 = String.Format(CallerVerifier.GetString2(-1142806387), IIf(Flag07, CallerVerifier.GetString2(-1142806426), CallerVerifier.GetString2(-1142806404)))
 
-        ' Runs after the Kredikarti argument is stored, so a non-Nothing slot 107 forces Flag06 to
+        ' Runs after the Kredikarti argument is stored, so a non-Nothing BatchFilterForm slot forces Flag06 to
         ' True whatever the caller passed. Moving it above that assignment would let the argument
         ' overwrite it.
         If ServiceRegistry.GetBatchFilterForm() IsNot Nothing Then Flag06 = True

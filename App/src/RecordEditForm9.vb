@@ -313,7 +313,7 @@ Public NotInheritable Class RecordEditForm9
                 If ServiceRegistry.GetEntryEditorForm3() IsNot Nothing Then ServiceRegistry.GetEntryEditorForm3().SetMode(recordId)
                 If ServiceRegistry.GetDataGridForm3() IsNot Nothing Then ServiceRegistry.GetDataGridForm3().RefreshPreservingFilter(Nothing, Nothing)
                 PostingService.UpdatePostingStatus(recordId, 3)
-                ' Slot 90 is refreshed again after the status change so it shows the updated
+                ' The EntryEditorForm3 slot is refreshed again after the status change so it shows the updated
                 ' status.
                 ServiceRegistry.GetEntryEditorForm3().SetMode(recordId)
                 Me.Close()
@@ -336,7 +336,7 @@ Public NotInheritable Class RecordEditForm9
                 XtraMessageBox.Show(TranslationModule.Translate("กรุณาระบุจำนวนเงิน"), TranslationModule.Translate("แจ้งเตือน"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Return False
             End If
-            ' Type value 3 in either slot draws its user from the third staff lookup on slot 90,
+            ' Type value 3 in either slot draws its user from the third staff lookup on the EntryEditorForm3 slot,
             ' so that lookup must be valid before saving.
             If Me.FirstTypeEdit.EditValue = 3 Or Me.SecondTypeEdit.EditValue = 3 Then
                 If Not GridHelper.ValidateSearchLookUpEdit(ServiceRegistry.GetEntryEditorForm3().WarehouseSearch, String.Empty, False, False) Then
@@ -887,7 +887,7 @@ Public NotInheritable Class RecordEditForm9
     Private Sub LoadFirstRule()
         Try
             If Me.FirstTypeEdit.Text = String.Empty Then Exit Sub
-            ' Type value 1, 2 or 3 picks which staff lookup on slot 90 supplies the user id. Any
+            ' Type value 1, 2 or 3 picks which staff lookup on the EntryEditorForm3 slot supplies the user id. Any
             ' other value returns without loading a rule. An empty lookup leaves firstUserId as it
             ' was, and while it is still 0 the query is skipped.
             If Me.FirstTypeEdit.EditValue = 1 Then

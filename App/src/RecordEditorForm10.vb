@@ -106,7 +106,7 @@ Public NotInheritable Class RecordEditorForm10
             GridView.Columns("Status").Visible = False
 
             ' Id_TB is hidden under the same condition in which BuildQuery takes its value from
-            ' slot 65.
+            ' the LengthClassForm slot.
             If ServiceRegistry.GetLengthClassForm() Is Nothing Then
                 GridView.Columns("Id_TB").Width = 100
             Else
@@ -123,9 +123,9 @@ Public NotInheritable Class RecordEditorForm10
     Public Sub BuildQuery()
         Try
             If ServiceRegistry.GetLengthClassForm() IsNot Nothing Then
-                ' When slot 65 holds an object, the Id_TB of its focused row picks the records
+                ' When the LengthClassForm slot holds an object, the Id_TB of its focused row picks the records
                 ' shown. A DBNull there sets SelectedId to 0, which drops the WHERE clause and
-                ' lists every row of the table. When slot 65 is empty, SelectedId keeps whatever
+                ' lists every row of the table. When the LengthClassForm slot is empty, SelectedId keeps whatever
                 ' value it already had.
                 If ServiceRegistry.GetLengthClassForm().MainView.GetRowCellValue(ServiceRegistry.GetLengthClassForm().MainView.FocusedRowHandle, ServiceRegistry.GetLengthClassForm().MainView.Columns.ColumnByFieldName("Id_TB")) IsNot DBNull.Value Then
                     SelectedId = CInt(ServiceRegistry.GetLengthClassForm().MainView.GetRowCellValue(ServiceRegistry.GetLengthClassForm().MainView.FocusedRowHandle, ServiceRegistry.GetLengthClassForm().MainView.Columns("Id_TB")))
@@ -153,7 +153,7 @@ Public NotInheritable Class RecordEditorForm10
             ServiceRegistry.SetRecordEditorForm10(Me)
             FormLauncher.RestoreFormBounds(Me, 650, 450)
             If ServiceRegistry.GetLengthClassForm() IsNot Nothing Then
-                ' Docks this form to the right edge of slot 65's window. For example, Location
+                ' Docks this form to the right edge of LengthClassForm's window. For example, Location
                 ' (100, 50) with width 400 gives Left 500 and Top 50.
                 Me.Top = ServiceRegistry.GetLengthClassForm().Location.Y
                 Me.Left = ServiceRegistry.GetLengthClassForm().Location.X + ServiceRegistry.GetLengthClassForm().Size.Width

@@ -271,7 +271,7 @@ Partial Public NotInheritable Class RecordEditorForm15
 
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144224985)) Then
                 Dim bradRRP As Boolean = True
-                ' bradRRP stays True only when slot 76 returns Nothing.
+                ' bradRRP stays True only when the Component76 slot returns Nothing.
                 If ServiceRegistry.GetComponent76() IsNot Nothing Then bradRRP = False
 
                 Dim frmEdit As New EntryEditForm5(bradRRP, _recordId)

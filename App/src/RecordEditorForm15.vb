@@ -15,7 +15,7 @@ Partial Public NotInheritable Class RecordEditorForm15
 
     ''' <summary>
     ''' Both steps share one Try, so any exception is discarded and never reaches the caller. If the
-    ''' rux call throws, slot 77 is not cleared.
+    ''' rux call throws, the RecordEditorForm15 slot is not cleared.
     ''' </summary>
     Private Sub OnFormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try

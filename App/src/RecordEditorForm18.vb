@@ -229,7 +229,7 @@ Public NotInheritable Class RecordEditorForm18
 
             FormLauncher.RestoreFormBounds(Me, 850, 840)
 
-            ' Places this form flush against the right edge of the form in slot 41, aligned to its
+            ' Places this form flush against the right edge of the form in the RecordsForm2 slot, aligned to its
             ' top.
             If ServiceRegistry.GetRecordsForm2() IsNot Nothing Then
                 Me.Top = ServiceRegistry.GetRecordsForm2().Location.Y

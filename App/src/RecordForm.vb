@@ -493,7 +493,7 @@ Public NotInheritable Class RecordForm
 
                 ServiceRegistry.GetRecordGridForm9().ReloadGridState(Nothing, Nothing)
 
-                ' Navigation counts are refreshed only when the list in slot 18 is open.
+                ' Navigation counts are refreshed only when the list in the RecordGridForm9 slot is open.
                 If Not sourceView Is Nothing Then
                     UpdateNavigationInfo()
                 End If

@@ -459,7 +459,7 @@ Public NotInheritable Class RecordForm3
                 If Not ServiceRegistry.GetDataGridForm24() Is Nothing Then
                     ServiceRegistry.GetDataGridForm24().RefreshFilter(Nothing, Nothing)
 
-                    ' The row count is refreshed only when slot 83 exists and a source view was
+                    ' The row count is refreshed only when the DataGridForm24 slot exists and a source view was
                     ' passed.
                     If Not Me.sourceView Is Nothing Then
                         Me.UpdateNavigationInfo()

@@ -34,7 +34,7 @@ Partial Public NotInheritable Class RecordGridForm11
     End Sub
 
     ''' <summary>
-    ''' Load registered this form in slot 73, so closing clears it. Errors here are swallowed so
+    ''' Load registered this form in the RecordGridForm11 slot, so closing clears it. Errors here are swallowed so
     ''' that closing never fails.
     ''' </summary>
     Private Sub Formulario_task_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed

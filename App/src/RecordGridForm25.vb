@@ -11,7 +11,7 @@ Imports System.Data.SqlClient
 Imports System.Runtime.InteropServices
 
 ''' <summary>
-''' Record list window over the query passed in. Slot 14 of ServiceRegistry points to this form from
+''' Record list window over the query passed in. ServiceRegistry points to this form from
 ''' Load until FormClosed.
 ''' </summary>
 Public NotInheritable Class RecordGridForm25

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The query grid that FormLauncher opens for a source; ServiceRegistry slot 92 holds it. Its code is not in the source: this is the plainest form its callers need, so RefreshList does nothing.
+''' The query grid that FormLauncher opens for a source; ServiceRegistry holds it. Its code is not in the source: this is the plainest form its callers need, so RefreshList does nothing.
 ''' </summary>
 Public NotInheritable Class RecordGridForm26
     Inherits DevExpress.XtraEditors.XtraForm

@@ -156,7 +156,7 @@ Public NotInheritable Class RecordGridForm28
 
     Private Sub RecordGridForm28_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ' The open instance is registered in slot 55 while loaded and cleared on close, so
+            ' The open instance is registered in the RecordGridForm28 slot while loaded and cleared on close, so
             ' other code can reach it.
             ServiceRegistry.SetRecordGridForm28(Me)
 

@@ -166,7 +166,7 @@ Public Class RecordGridForm29
 
             FormLauncher.RestoreFormBounds(Me, 990, 800)
             TABLE_MASTER = DataAccess2.GetTableSchema(vbKodeTable)
-            ' A missing schema closes the form before it registers itself in slot 105.
+            ' A missing schema closes the form before it registers itself in the RecordGridForm29 slot.
             If TABLE_MASTER.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)),
                                                            MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -314,7 +314,7 @@ Public Class RecordGridForm29
         Catch ex As Exception
         Finally
             SaveItem.Enabled = True
-            ' Notifies slot 45 in Tabfile mode and slot 46 otherwise. Because this runs in
+            ' Notifies the ItemEditForm slot in Tabfile mode and the PageEditorForm slot otherwise. Because this runs in
             ' Finally, it happens even after a failed or aborted save.
             If bl_IS_Tabfile = True Then
                 If Not ServiceRegistry.GetItemEditForm() Is Nothing Then

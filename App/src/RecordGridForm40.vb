@@ -57,7 +57,7 @@ Public NotInheritable Class RecordGridForm40
         End If
     End Sub
     ''' <summary>
-    ''' Slot 64 is cleared here, pairing with the Load handler that fills it. The lookup handed to
+    ''' The RecordGridForm40 slot is cleared here, pairing with the Load handler that fills it. The lookup handed to
     ''' the constructor is refreshed so that it lists what was edited here.
     ''' </summary>
     Private Sub FORM_CircolariForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
@@ -116,7 +116,7 @@ Public NotInheritable Class RecordGridForm40
         End Try
     End Sub
     ''' <summary>
-    ''' When the window in slot 63 is open, Ojcodic is hidden, since every loaded row carries that
+    ''' When the window in the WeightClassForm slot is open, Ojcodic is hidden, since every loaded row carries that
     ''' window's value. Widths are in pixels.
     ''' </summary>
     Private Sub SetColumnWidths(ByVal view As GridView)
@@ -134,9 +134,9 @@ Public NotInheritable Class RecordGridForm40
         End Try
     End Sub
     ''' <summary>
-    ''' ParentId comes from the Ojcodic cell of the row focused in the window held in slot 63. A
+    ''' ParentId comes from the Ojcodic cell of the row focused in the window held in the WeightClassForm slot. A
     ''' DBNull there gives 0, and 0 drops the WHERE part, so every row of the table loads. With no
-    ''' window in slot 63, ParentId keeps whatever value it already had.
+    ''' window in the WeightClassForm slot, ParentId keeps whatever value it already had.
     ''' </summary>
     Public Sub RunQuery()
         Try
@@ -161,7 +161,7 @@ Public NotInheritable Class RecordGridForm40
     End Sub
     ''' <summary>
     ''' The order here matters. Restored bounds are set first, then overridden so this window sits
-    ''' just to the right of the window in slot 63. The layout values must be set before
+    ''' just to the right of the window in the WeightClassForm slot. The layout values must be set before
     ''' ApplyColumnLayout, which fills columnNames. Both value lists are then sized to that count.
     ''' The lookups and widths look up columns by name, so they must come after the columns exist.
     ''' </summary>
@@ -339,7 +339,7 @@ Public NotInheritable Class RecordGridForm40
     ''' <summary>
     ''' A new row takes ParentId as its Ojcodic so that it still matches the filter RunQuery
     ''' applied. When scorta is 1, one more cell is copied from the row focused in the window in
-    ''' slot 63.
+    ''' the WeightClassForm slot.
     ''' </summary>
     Private Sub DataGridView_InitNewRow(ByVal sender As Object, ByVal e As InitNewRowEventArgs) Handles DataGridView.InitNewRow
         Try

@@ -50,7 +50,7 @@ Public NotInheritable Class RecordGridForm41
 
   Private Sub Form_Load(sender As Object, e As EventArgs) Handles Me.Load
     Try
-      ' The form registers itself in slot 13 before the permission check. Form_Closed clears the
+      ' The form registers itself in the RecordGridForm41 slot before the permission check. Form_Closed clears the
       ' slot again.
       ServiceRegistry.SetRecordGridForm41(Me)
       If Not MainMenuHelper.IsFeatureAllowed(224, CallerVerifier.GetString2(-1144247508)) Then
@@ -745,7 +745,7 @@ Public NotInheritable Class RecordGridForm41
         Dim dateForm As New DateRangeForm4(2, CInt(row(CallerVerifier.GetString2(-1144101327))))
         AddOwnedForm(dateForm)
         dateForm.Show()
-        ' It reads slot 109 right after Show, relying on the new form having filled that slot by
+        ' It reads the DateRangeForm4 slot right after Show, relying on the new form having filled that slot by
         ' the time Show returns.
         ServiceRegistry.GetDateRangeForm4().EndDate.DateTime = Today.Date
       End If

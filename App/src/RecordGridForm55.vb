@@ -146,7 +146,7 @@ Public Class RecordGridForm55
 
             mColumnLists = DataAccess2.GetTableSchema(mstrTableName)
 
-            ' Registers this form in slot 48 until FormClosed clears it.
+            ' Registers this form in the RecordGridForm55 slot until FormClosed clears it.
             ServiceRegistry.SetRecordGridForm55(Me)
 
             If mColumnLists.Fields Is Nothing Then

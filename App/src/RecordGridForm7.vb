@@ -123,8 +123,8 @@ Public NotInheritable Class RecordGridForm7
     End Sub
 
     ''' <summary>
-    ''' The parent id comes from the focused row of the main grid in Slot08. A null id becomes 0
-    ''' with a warning. When Slot08 is Nothing, SelectedId keeps whatever value it already had.
+    ''' The parent id comes from the focused row of the main grid in the RecordEditForm5 slot. A null id becomes 0
+    ''' with a warning. When the RecordEditForm5 slot is Nothing, SelectedId keeps whatever value it already had.
     ''' </summary>
     Public Sub PrepareQuery()
         Try
@@ -532,7 +532,7 @@ Public NotInheritable Class RecordGridForm7
                     Dim rowEditor As New RowEditorForm2()
                     AddOwnedForm(rowEditor)
                     rowEditor.Show()
-                    ' IsNew on the object in Slot36 is set to the group-mode flag after Show.
+                    ' IsNew on the object in the RowEditorForm2 slot is set to the group-mode flag after Show.
                     ServiceRegistry.GetRowEditorForm2().IsNew = IsGroupMode
                 End If
             Else

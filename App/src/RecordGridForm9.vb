@@ -69,7 +69,7 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
 
     Private Sub RecordGridForm9_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ' Only one reference is held in slot 18. Opening a second instance replaces it, and
+            ' Only one reference is held in the RecordGridForm9 slot. Opening a second instance replaces it, and
             ' closing any instance clears it.
             ServiceRegistry.SetRecordGridForm9(Me)
             'kiem tra xem nguoi dung co quyen xem ko?
@@ -421,7 +421,7 @@ Public NotInheritable Partial Class RecordGridForm9 : Inherits XtraForm
 
                 Me.AddOwnedForm(f1)
                 f1.Show()
-                ' This is read after Show. Slot 109 must hold a form with an EndDate editor by
+                ' This is read after Show. The DateRangeForm4 slot must hold a form with an EndDate editor by
                 ' then, or the alert shows the exception message.
                 ServiceRegistry.GetDateRangeForm4().EndDate.DateTime = Today.Date
             End If

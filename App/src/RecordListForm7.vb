@@ -2,8 +2,8 @@ Imports DevExpress.XtraEditors
 Imports DevExpress.XtraSplashScreen
 
 ''' <summary>
-''' Grid window for the rows linked to the focused row of the window held in slot 28. While open it
-''' registers itself in slot 29.
+''' Grid window for the rows linked to the focused row of the window held in the PageListForm slot. While open it
+''' registers itself in the RecordListForm7 slot.
 ''' </summary>
 Public NotInheritable Class RecordListForm7
     Dim mRefLookUpEdit As DevExpress.XtraEditors.LookUpEdit
@@ -42,7 +42,7 @@ Public NotInheritable Class RecordListForm7
     End Sub
 
     Private Sub Form_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
-        ' Clears the slot 29 registration made in Form_Load.
+        ' Clears the RecordListForm7 registration made in Form_Load.
         ServiceRegistry.SetRecordListForm7(Nothing)
         FormLauncher.SaveFormBounds(Me)
         If mRefLookUpEdit IsNot Nothing Then GridHelper.RefreshLookUpValue(mRefLookUpEdit)
@@ -100,7 +100,7 @@ Public NotInheritable Class RecordListForm7
                     FocusedRowId = 0
                 End If
             End If
-            ' If slot 28 is empty, FocusedRowId keeps its previous value.
+            ' If the PageListForm slot is empty, FocusedRowId keeps its previous value.
             mWhereBase = CallerVerifier.GetString2(-1144673851)
             If FocusedRowId > 0 Then
                 mWhereFiltro = "ID = " & CStr(FocusedRowId) & CallerVerifier.GetString2(-1144100262)

@@ -47,7 +47,7 @@ Public Class RecordsForm10
 
 
     Private Sub XtraForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ' Clearing slot 58 keeps other code from reaching this form once it is closed.
+        ' Clearing the RecordsForm10 slot keeps other code from reaching this form once it is closed.
         ServiceRegistry.SetRecordsForm10(Nothing)
         FormLauncher.SaveFormBounds(Me)
         ' The caller's lookup controls are refreshed so they show rows added or edited here.
@@ -124,7 +124,7 @@ Public Class RecordsForm10
 
     Private Sub XtraForm_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
-            ' This form is placed in slot 58 for the rest of the program; FormClosed clears the
+            ' This form is placed in the RecordsForm10 slot for the rest of the program; FormClosed clears the
             ' slot.
             ServiceRegistry.SetRecordsForm10(Me)
 
@@ -451,7 +451,7 @@ Public Class RecordsForm10
                     xtraForm.Show()
                 End If
             Else
-                ' Unchecking closes the form held in slot 59.
+                ' Unchecking closes the form held in the RecordListForm19 slot.
                 ServiceRegistry.GetRecordListForm19().Close()
             End If
         Catch ex As Exception

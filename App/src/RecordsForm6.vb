@@ -77,7 +77,7 @@ Public NotInheritable Class RecordsForm6
 
 #Region " Form Event Handlers "
     ''' <summary>
-    ''' Saves the form bounds and clears ServiceRegistry slot 15, which OnLoad filled with this
+    ''' Saves the form bounds and clears its ServiceRegistry slot, which OnLoad filled with this
     ''' form.
     ''' </summary>
     Private Sub OnFormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed

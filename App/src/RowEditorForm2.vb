@@ -7,7 +7,7 @@ Imports DevExpress.XtraSplashScreen
 
 ''' <summary>
 ''' Lists return and exchange tickets for SourceId and moves them into DetailGridView of the parent
-''' form registered in slot 35 or 37. While open, it registers itself in slot 36.
+''' form registered in the RecordGridForm60 or RecordGridForm7 slot. While open, it registers itself in the RowEditorForm2 slot.
 ''' </summary>
 Public Class RowEditorForm2
     Inherits DevExpress.XtraEditors.XtraForm
@@ -54,7 +54,7 @@ Public Class RowEditorForm2
             ServiceRegistry.SetRowEditorForm2(Me)
             FormLauncher.RestoreFormBounds(Me, 450, 450)
             AddHandler SearchRepositoryEdit.KeyDown, AddressOf Control_KeyDown
-            ' Slot 37 is checked after slot 35, so when both are set slot 37 decides position and
+            ' The RecordGridForm7 slot is checked after the RecordGridForm60 slot, so when both are set the RecordGridForm7 slot decides position and
             ' SourceId. ShowDetail and the multi-row transfer follow the same order.
             If Not ServiceRegistry.GetRecordGridForm60() Is Nothing Then
                 Me.Top = ServiceRegistry.GetRecordGridForm60().Location.Y

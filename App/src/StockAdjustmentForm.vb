@@ -125,7 +125,7 @@ Public NotInheritable Class StockAdjustmentForm
             ' Toggle off writes UnitOut and on writes UnitBooked.
             gv.SetRowCellValue(_row, IIf(DirectionToggle.EditValue = False, "UnitOut", "UnitBooked"), u)
 
-            ' Slot 33 is used only when slot 08 is absent. With neither, only the grid cell
+            ' The MainForm2 slot is used only when the RecordEditForm5 slot is absent. With neither, only the grid cell
             ' changes.
             If Not ServiceRegistry.GetRecordEditForm5() Is Nothing Then
                 ServiceRegistry.GetRecordEditForm5().CalculateTotals()

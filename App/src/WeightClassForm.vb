@@ -83,7 +83,7 @@ Public NotInheritable Class WeightClassForm
         If showAutoFilter = True Then Me.AutoFilterItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always Else Me.AutoFilterItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
     End Sub
     ''' <summary>
-    ''' Clears slot 63 and stores the window bounds. Then it refreshes whichever lookup editor was
+    ''' Clears the WeightClassForm slot and stores the window bounds. Then it refreshes whichever lookup editor was
     ''' passed to the constructor, so the caller sees the edited classes.
     ''' </summary>
     Private Sub WeightClassForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
@@ -338,7 +338,7 @@ Public NotInheritable Class WeightClassForm
     End Sub
     Private Sub SaveChanges(reload As Boolean)
         ' The button stays disabled while saving so a second click cannot start another save.
-        ' Finally enables it again even if saving throws. Reload and the refresh of the slot 55
+        ' Finally enables it again even if saving throws. Reload and the refresh of the RecordGridForm28
         ' view run only when SaveModifiedGridRows returns True and reload is True.
         Me.SaveItem.Enabled = False
         Try
@@ -542,7 +542,7 @@ Public NotInheritable Class WeightClassForm
         Try
             If Me.OpenFormItem.Checked = True Then
                 ' A new window is created only when ActivateOwnedForm returns False. Adding it as
-                ' an owned form ties it to this window. Unchecking closes the slot 64 window.
+                ' an owned form ties it to this window. Unchecking closes the RecordGridForm40 window.
                 If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143146324)) = False Then
                     ' provedu otevření okna
                     Dim gridForm As RecordGridForm40
