@@ -11,7 +11,7 @@ Public NotInheritable Class SalesPoster
    ''' Shared scratch field for the SQL text being built. Both methods and every call overwrite it
    ''' step by step, so its value only means something right after the line that assigns it.
    ''' </summary>
-   Private Shared attp As String
+   Private Shared sqlText As String
 
    ''' <summary>
    ''' Posts one pair of documents for each sale line. The first document belongs to branch whid and
@@ -51,10 +51,10 @@ Public NotInheritable Class SalesPoster
          ds = SqlClauseBuilder.ConcatColumnValues(dtP, CallerVerifier.GetString2(-1142147308), CallerVerifier.GetString2(-1144066343))
 
          ' --------------------------- load head ------------------------------- '
-         attp = CallerVerifier.GetString2(-1142146843) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144149713), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142146861) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
+         sqlText = CallerVerifier.GetString2(-1142146843) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144149713), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142146861) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
          ' The sale header must exist. Rows(0) on an empty table throws, and the catch at 920
          ' reports it.
-         Dim dtH = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1142146917))
+         Dim dtH = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1142146917))
          Dim rowH = dtH.Rows(0)
          docType = CInt(rowH(CallerVerifier.GetString2(-1144118778)))
          ' This is an implicit conversion from the row value. A DBNull value throws
@@ -76,19 +76,19 @@ Public NotInheritable Class SalesPoster
          Dim offtime = dateXoff.Hour.ToString.PadLeft(2, "0"c) & CallerVerifier.GetString2(-1144069676) & dateXoff.Minute.ToString.PadLeft(2, "0"c)
 
          '--------------------------- load data -------------------------------- '
-         attp = CallerVerifier.GetString2(-1142147008) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144791252), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142147014) & ds & CallerVerifier.GetString2(-1142146752) & CStr(saleId) & CallerVerifier.GetString2(-1144100262)
+         sqlText = CallerVerifier.GetString2(-1142147008) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144791252), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142147014) & ds & CallerVerifier.GetString2(-1142146752) & CStr(saleId) & CallerVerifier.GetString2(-1144100262)
          ' dtB holds the sale's lines for the products in ds. A Nothing result ends the call with
          ' an alert before any connection is opened, so there is nothing to roll back.
-         Dim dtB = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1142146766))
+         Dim dtB = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1142146766))
          If dtB Is Nothing Then
             GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1142146790), 10000)
             Return
          End If
 
-         attp = CallerVerifier.GetString2(-1142146403) & ds & CallerVerifier.GetString2(-1144051193)
+         sqlText = CallerVerifier.GetString2(-1142146403) & ds & CallerVerifier.GetString2(-1144051193)
          ' dtE holds the rows tied to each product in ds. They become the lines of the second
          ' document, selected per product by the filter at 411.
-         Dim dtE = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1142146161))
+         Dim dtE = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1142146161))
          If dtE Is Nothing Then
             GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1142146147), 10000)
             Return
@@ -101,12 +101,12 @@ Public NotInheritable Class SalesPoster
 
          ' A single query returns the three ids, and only its first row is read. If there is no
          ' row, uid, whid and branid stay 0, and the checks below stop the call with an alert.
-         attp = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145796), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145832) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145857), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145912) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145901), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145949)
+         sqlText = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145796), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145832) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145857), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145912) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145901), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145949)
 
          ' True selects the SqlClient reader; otherwise the same query text runs through OleDb.
          ' The same split is repeated for the posting block at 199.
          If DataAccess.IsDirty Then
-            Dim dr As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, attp, False)
+            Dim dr As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, False)
             If dr.HasRows Then
                dr.Read()
                ' CInt on a DBNull column throws, so an empty value ends the call through the catch
@@ -118,7 +118,7 @@ Public NotInheritable Class SalesPoster
             dr.Close()
             dr = Nothing
          Else
-            Dim dr1 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, attp, False)
+            Dim dr1 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sqlText, False)
             If dr1.HasRows Then
                dr1.Read()
                uid = CInt(dr1(CallerVerifier.GetString2(-1142145962)))
@@ -139,10 +139,10 @@ Public NotInheritable Class SalesPoster
          End If
 
          '----------------------------------- load prod prop ---------------------------------'
-         attp = CallerVerifier.GetString2(-1144255011) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144921618), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143073595) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143562035), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143562032) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144293758), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145335) & uid.ToString & CallerVerifier.GetString2(-1144100262)
+         sqlText = CallerVerifier.GetString2(-1144255011) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144921618), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143073595) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143562035), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143562032) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144293758), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145335) & uid.ToString & CallerVerifier.GetString2(-1144100262)
          ' dtPro is keyed on its id column, and typeid and typen are both read from it with uid as
          ' the key.
-         Dim dtPro = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1144214960))
+         Dim dtPro = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1144214960))
          dtPro.PrimaryKey = {dtPro.Columns(CallerVerifier.GetString2(-1144101327))}
          typeid = SqlClauseBuilder.FindIntValueByKey(dtPro, CallerVerifier.GetString2(-1143562035), CStr(uid))
          ' A typeid of 0 stops the call with an alert before any connection is opened.
@@ -191,17 +191,17 @@ Public NotInheritable Class SalesPoster
          End If
 
          ' --------------------------- load vat table ------------------------------------ '
-         attp = CallerVerifier.GetString2(-1142161306)
+         sqlText = CallerVerifier.GetString2(-1142161306)
          ' dtSM is keyed by id, and each sale line's VAT code is looked up in it at 297. A missing
          ' code rolls the whole batch back.
-         Dim dtSM = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1144031639))
+         Dim dtSM = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1144031639))
          dtSM.PrimaryKey = {dtSM.Columns(CallerVerifier.GetString2(-1144101327))}
 
          ' --------------------------- load branches ------------------------------------ '
-         attp = CallerVerifier.GetString2(-1143561795) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143344988), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143561833) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144104207), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142161322) & whid.ToString & CallerVerifier.GetString2(-1144066343) & branid.ToString & CallerVerifier.GetString2(-1144051193)
+         sqlText = CallerVerifier.GetString2(-1143561795) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143344988), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143561833) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144104207), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142161322) & whid.ToString & CallerVerifier.GetString2(-1144066343) & branid.ToString & CallerVerifier.GetString2(-1144051193)
          ' dt holds only the two branch rows, whid and branid, keyed by id. The same table feeds
          ' both documents of every pair.
-         Dim dt As DataTable = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1143561495))
+         Dim dt As DataTable = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1143561495))
          dt.PrimaryKey = {dt.Columns(CallerVerifier.GetString2(-1144101327))}
 
          '--------------------------- start ------------------------------------ '
@@ -218,17 +218,17 @@ Public NotInheritable Class SalesPoster
          ' whid itself. CInt on DBNull throws, and the catch at 920 reports it.
          Dim sellbran As Integer = CInt(row(CallerVerifier.GetString2(-1143344988)))
          If sellbran = 0 Then sellbran = whid
-         attp = CallerVerifier.GetString2(-1144509307) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
-         Dim starbr As String = DataAccess2.ExecuteScalarString(attp)
-         attp = CallerVerifier.GetString2(-1144511328) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
-         Dim har As Boolean = DataAccess2.ExecuteScalarBool(attp)
+         sqlText = CallerVerifier.GetString2(-1144509307) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+         Dim starbr As String = DataAccess2.ExecuteScalarString(sqlText)
+         sqlText = CallerVerifier.GetString2(-1144511328) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+         Dim har As Boolean = DataAccess2.ExecuteScalarBool(sqlText)
          ' When har is False, voctimes starts at 0 and nothing is passed back at 333. Documents in
          ' one call are then numbered 0, 1, 2 and so on, starting again at 0 on the next call.
          If har Then
-            attp = CallerVerifier.GetString2(-1144511385) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+            sqlText = CallerVerifier.GetString2(-1144511385) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
             ' voctimes starts one past the stored value, so a stored 41 gives 42 to the first
             ' document.
-            voctimes = DataAccess2.ExecuteScalarInt(attp)
+            voctimes = DataAccess2.ExecuteScalarInt(sqlText)
             voctimes += 1
          End If
 
@@ -245,15 +245,15 @@ Public NotInheritable Class SalesPoster
          ' column holds 0.
          Dim branbc As Integer = CInt(row(CallerVerifier.GetString2(-1143344988)))
          If branbc = 0 Then branbc = branid
-         attp = CallerVerifier.GetString2(-1144509307) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
-         Dim starbc As String = DataAccess2.ExecuteScalarString(attp)
-         attp = CallerVerifier.GetString2(-1144511328) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
-         Dim abouc As Boolean = DataAccess2.ExecuteScalarBool(attp)
+         sqlText = CallerVerifier.GetString2(-1144509307) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+         Dim starbc As String = DataAccess2.ExecuteScalarString(sqlText)
+         sqlText = CallerVerifier.GetString2(-1144511328) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+         Dim abouc As Boolean = DataAccess2.ExecuteScalarBool(sqlText)
          ' abouc drives the second document's series the same way har drives the first. vono
          ' starts at the stored value plus 1 when abouc is True, and at 0 when it is False.
          If abouc Then
-            attp = CallerVerifier.GetString2(-1144511385) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
-            vono = DataAccess2.ExecuteScalarInt(attp)
+            sqlText = CallerVerifier.GetString2(-1144511385) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+            vono = DataAccess2.ExecuteScalarInt(sqlText)
             vono += 1
          End If
 
@@ -307,10 +307,10 @@ Public NotInheritable Class SalesPoster
                stc.Transaction = trans
 
                Try
-                  attp = CallerVerifier.GetString2(-1142160752)
+                  sqlText = CallerVerifier.GetString2(-1142160752)
                   ' The parameters are created once with their types, then refilled for every
                   ' document; SqlClient binds them by name.
-                  st.CommandText = attp
+                  st.CommandText = sqlText
                   st.Parameters.Add(CallerVerifier.GetString2(-1142975591), SqlDbType.Int)
                   st.Parameters.Add(CallerVerifier.GetString2(-1142975558), SqlDbType.Int)
                   st.Parameters.Add(CallerVerifier.GetString2(-1142975605), SqlDbType.Int)
@@ -336,8 +336,8 @@ Public NotInheritable Class SalesPoster
                   st.Parameters.Add(CallerVerifier.GetString2(-1142160286), SqlDbType.Real)
                   st.Parameters.Add(CallerVerifier.GetString2(-1142160310), SqlDbType.Real)
 
-                  attp = CallerVerifier.GetString2(-1142160301)
-                  stv.CommandText = attp
+                  sqlText = CallerVerifier.GetString2(-1142160301)
+                  stv.CommandText = sqlText
                   ' This is the line command. Its ExecuteScalar result must be positive, or the
                   ' batch is rolled back.
                   stv.Parameters.Add(CallerVerifier.GetString2(-1142975214), SqlDbType.Int)
@@ -483,52 +483,52 @@ Public NotInheritable Class SalesPoster
                                  ' stored 41, the document gets 42 and 42 is passed here. This
                                  ' runs once per sale line, so the last pass leaves the highest
                                  ' value.
-                                 attp = CallerVerifier.GetString2(-1144510890) & (voctimes - 1).ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
-                                 stc.CommandText = attp
+                                 sqlText = CallerVerifier.GetString2(-1144510890) & (voctimes - 1).ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+                                 stc.CommandText = sqlText
                                  stc.ExecuteNonQuery()
                               End If
 
                               ' The follow-up statements are all keyed on stxID, with
                               ' FormLauncher.ColorSchemeIndex spliced into their text. They run
                               ' inside the transaction, after the line rows exist.
-                              attp = CallerVerifier.GetString2(-1142159811) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159405) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159545) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159179) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159302) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                              stc.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1142159811) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159405) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159545) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159179) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159302) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              stc.CommandText = sqlText
                               stc.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1144354088) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144354208) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353827) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158931) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353703) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                              stc.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144354088) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144354208) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353827) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158931) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353703) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              stc.CommandText = sqlText
                               stc.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158621) & stxID.ToString
-                              stc.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158621) & stxID.ToString
+                              stc.CommandText = sqlText
                               stc.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1142158361) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                              stc.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1142158361) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              stc.CommandText = sqlText
                               stc.ExecuteNonQuery()
-                              attp = CallerVerifier.GetString2(-1144509953) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                              stc.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144509953) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              stc.CommandText = sqlText
                               stc.ExecuteNonQuery()
-                              attp = CallerVerifier.GetString2(-1144353112) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                              stc.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144353112) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              stc.CommandText = sqlText
                               stc.ExecuteNonQuery()
 
                               ' The three statements below run only when the second entry of
                               ' FormLauncher.CodeChars equals the given string.
                               If CStr(FormLauncher.CodeChars(1)) = CallerVerifier.GetString2(-1144101506) Then
-                                 attp = CallerVerifier.GetString2(-1144351625) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
-                                 stc.CommandText = attp
+                                 sqlText = CallerVerifier.GetString2(-1144351625) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
+                                 stc.CommandText = sqlText
                                  stc.ExecuteNonQuery()
 
                                  ' Decimal.ToString follows the current culture, so the amount
                                  ' goes through AppHelper.NormalizeDecimalPoint before it is
                                  ' spliced into the SQL text, where it appears twice.
-                                 attp = CallerVerifier.GetString2(-1143047522) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1143047672) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1142157828) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                                 stc.CommandText = attp
+                                 sqlText = CallerVerifier.GetString2(-1143047522) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1143047672) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1142157828) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                                 stc.CommandText = sqlText
                                  stc.ExecuteNonQuery()
 
-                                 attp = CallerVerifier.GetString2(-1144350654) & stxID.ToString & CallerVerifier.GetString2(-1144350345) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                                 stc.CommandText = attp
+                                 sqlText = CallerVerifier.GetString2(-1144350654) & stxID.ToString & CallerVerifier.GetString2(-1144350345) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                                 stc.CommandText = sqlText
                                  stc.ExecuteNonQuery()
                               End If
                            Else
@@ -627,44 +627,44 @@ Public NotInheritable Class SalesPoster
                            ' Runs once per sale line, after all of that line's dtE lines, with
                            ' vono already one past the number just used.
                            If abouc Then
-                              attp = CallerVerifier.GetString2(-1144510890) & (vono - 1).ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
-                              stc.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144510890) & (vono - 1).ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+                              stc.CommandText = sqlText
                               stc.ExecuteNonQuery()
                            End If
 
-                           attp = CallerVerifier.GetString2(-1142159811) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159405) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159545) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159179) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159302) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1142159811) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159405) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159545) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159179) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159302) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1144354088) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144354208) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353827) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158931) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144510646) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144354088) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144354208) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353827) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158931) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144510646) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158621) & movID.ToString
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158621) & movID.ToString
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1142158361) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1142158361) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
-                           attp = CallerVerifier.GetString2(-1144509953) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144509953) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
-                           attp = CallerVerifier.GetString2(-1144353112) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144353112) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
 
                            If CStr(FormLauncher.CodeChars(1)) = CallerVerifier.GetString2(-1144101506) Then
-                              attp = CallerVerifier.GetString2(-1144351625) & movID.ToString & CallerVerifier.GetString2(-1144051193)
-                              stc.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144351625) & movID.ToString & CallerVerifier.GetString2(-1144051193)
+                              stc.CommandText = sqlText
                               stc.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1143047522) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1143047672) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1142157828) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                              stc.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1143047522) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1143047672) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1142157828) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                              stc.CommandText = sqlText
                               stc.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1144350654) & movID.ToString & CallerVerifier.GetString2(-1144350345) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                              stc.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144350654) & movID.ToString & CallerVerifier.GetString2(-1144350345) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                              stc.CommandText = sqlText
                               stc.ExecuteNonQuery()
                            End If
                         Else
@@ -676,23 +676,23 @@ Public NotInheritable Class SalesPoster
                         ' The same two-id statement runs for all six ordered pairs of saleId,
                         ' stxID and movID, so each link is written in both directions. These links
                         ' are written once per sale line, inside the transaction.
-                        attp = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
 
                         ' Adds one message per sale line; these are shown only after Commit.
@@ -762,8 +762,8 @@ Public NotInheritable Class SalesPoster
                   ' header and line insert, and its scalar result is taken as the id of the row
                   ' just written, both for stxID/movID and for the er checks.
                   st1.CommandText = CallerVerifier.GetString2(-1144202308)
-                  attp = CallerVerifier.GetString2(-1142157089)
-                  st1v.CommandText = attp
+                  sqlText = CallerVerifier.GetString2(-1142157089)
+                  st1v.CommandText = sqlText
                   ' OleDb binds parameters by position and ignores their names. The order of these
                   ' Add calls must therefore match the order of the placeholders in the command
                   ' text exactly, and so must the order at 584.
@@ -790,8 +790,8 @@ Public NotInheritable Class SalesPoster
                   st1v.Parameters.Add(CallerVerifier.GetString2(-1142160286), OleDb.OleDbType.Single)
                   st1v.Parameters.Add(CallerVerifier.GetString2(-1142160310), OleDb.OleDbType.Single)
 
-                  attp = CallerVerifier.GetString2(-1143555115)
-                  st1c.CommandText = attp
+                  sqlText = CallerVerifier.GetString2(-1143555115)
+                  st1c.CommandText = sqlText
                   st1c.Parameters.Add(CallerVerifier.GetString2(-1142975214), OleDb.OleDbType.Integer)
                   st1c.Parameters.Add(CallerVerifier.GetString2(-1142974751), OleDb.OleDbType.Integer)
                   st1c.Parameters.Add(CallerVerifier.GetString2(-1142974724), OleDb.OleDbType.VarChar, 200)
@@ -890,58 +890,58 @@ Public NotInheritable Class SalesPoster
                            er = st1.ExecuteScalar
                            If er > 0 Then
                               If har Then
-                                 attp = CallerVerifier.GetString2(-1144510890) & (voctimes - 1).ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
-                                 st1e.CommandText = attp
+                                 sqlText = CallerVerifier.GetString2(-1144510890) & (voctimes - 1).ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+                                 st1e.CommandText = sqlText
                                  st1e.ExecuteNonQuery()
                               End If
 
                               ' These follow-up statements differ from the SqlClient branch in
                               ' both text and count, including the extra one at 723. Compare
                               ' against 338 to 371 when changing either branch.
-                              attp = CallerVerifier.GetString2(-1142156998) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156602) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156702) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156381) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156472) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1142156998) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156602) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156702) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156381) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156472) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1144349287) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348982) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144349090) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348738) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144348928), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144066343) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348912) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144349287) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348982) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144349090) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348738) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144348928), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144066343) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348912) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & stxID.ToString
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & stxID.ToString
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1143554914) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1143554914) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1144299371) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144299371) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1144298779) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144298779) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1144298497) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144298497) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
 
                               If CStr(FormLauncher.CodeChars(1)) = CallerVerifier.GetString2(-1144101506) Then
-                                 attp = CallerVerifier.GetString2(-1144298473) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
-                                 st1e.CommandText = attp
+                                 sqlText = CallerVerifier.GetString2(-1144298473) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
+                                 st1e.CommandText = sqlText
                                  st1e.ExecuteNonQuery()
 
-                                 attp = CallerVerifier.GetString2(-1144297797) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297555) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297268) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                                 st1e.CommandText = attp
+                                 sqlText = CallerVerifier.GetString2(-1144297797) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297555) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297268) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                                 st1e.CommandText = sqlText
                                  st1e.ExecuteNonQuery()
 
-                                 attp = CallerVerifier.GetString2(-1144296986) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                                 st1e.CommandText = attp
+                                 sqlText = CallerVerifier.GetString2(-1144296986) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                                 st1e.CommandText = sqlText
                                  st1e.ExecuteNonQuery()
                               End If
 
-                              attp = CallerVerifier.GetString2(-1144298284) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144298284) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
                            Else
                               GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1142157612) & rw(CallerVerifier.GetString2(-1144123753)) & CallerVerifier.GetString2(-1142157745), 10000)
@@ -1019,55 +1019,55 @@ Public NotInheritable Class SalesPoster
                            Next
 
                            If abouc Then
-                              attp = CallerVerifier.GetString2(-1144510890) & (vono - 1).ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144510890) & (vono - 1).ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
                            End If
 
-                           attp = CallerVerifier.GetString2(-1142156998) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156602) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156702) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156381) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156472) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1142156998) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156602) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156702) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156381) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156472) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1144349287) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348982) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144349090) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348738) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144348928), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144066343) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348912) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144349287) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348982) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144349090) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348738) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144348928), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144066343) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348912) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & movID.ToString
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & movID.ToString
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1143554914) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1143554914) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1144299371) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144299371) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1144298779) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144298779) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1144298497) & movID.ToString & CallerVerifier.GetString2(-1144051193)
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144298497) & movID.ToString & CallerVerifier.GetString2(-1144051193)
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
 
                            If CStr(FormLauncher.CodeChars(1)) = CallerVerifier.GetString2(-1144101506) Then
-                              attp = CallerVerifier.GetString2(-1144298473) & movID.ToString & CallerVerifier.GetString2(-1144051193)
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144298473) & movID.ToString & CallerVerifier.GetString2(-1144051193)
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1144297797) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297555) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297268) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144297797) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297555) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297268) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
 
-                              attp = CallerVerifier.GetString2(-1144296986) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                              st1e.CommandText = attp
+                              sqlText = CallerVerifier.GetString2(-1144296986) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                              st1e.CommandText = sqlText
                               st1e.ExecuteNonQuery()
                            End If
 
-                           attp = CallerVerifier.GetString2(-1144298284) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144298284) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
                         Else
                            GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1142157506) & row(CallerVerifier.GetString2(-1144118778)) & String.Empty, 10000)
@@ -1076,23 +1076,23 @@ Public NotInheritable Class SalesPoster
                         End If
 
                         ' The same six two-way links as at 491.
-                        attp = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
 
                         lstx.Add(lstg)
@@ -1186,8 +1186,8 @@ Public NotInheritable Class SalesPoster
          ds = SqlClauseBuilder.ConcatColumnValues(dtP, CallerVerifier.GetString2(-1142147308), CallerVerifier.GetString2(-1144066343))
 
          ' --------------------------- load head -------------------------------- '
-         attp = CallerVerifier.GetString2(-1142146843) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144149713), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142146861) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
-         Dim dtH As DataTable = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1142146917))
+         sqlText = CallerVerifier.GetString2(-1142146843) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144149713), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142146861) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
+         Dim dtH As DataTable = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1142146917))
          Dim rrw = dtH.Rows(0)
          docType = CInt(rrw(CallerVerifier.GetString2(-1144118778)))
          Dim vatk As Integer = rrw(CallerVerifier.GetString2(-1142146922))
@@ -1197,15 +1197,15 @@ Public NotInheritable Class SalesPoster
          Dim offtime = dateXoff.Hour.ToString.PadLeft(2, "0"c) & CallerVerifier.GetString2(-1144069676) & dateXoff.Minute.ToString.PadLeft(2, "0"c)
 
          '--------------------------- load data -------------------------------- '
-         attp = CallerVerifier.GetString2(-1142147008) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144791252), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142147014) & ds & CallerVerifier.GetString2(-1142146752) & CStr(saleId) & CallerVerifier.GetString2(-1144100262)
-         Dim dtB As DataTable = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1142146766))
+         sqlText = CallerVerifier.GetString2(-1142147008) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144791252), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142147014) & ds & CallerVerifier.GetString2(-1142146752) & CStr(saleId) & CallerVerifier.GetString2(-1144100262)
+         Dim dtB As DataTable = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1142146766))
          If dtB Is Nothing Then
             GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1142146790), 10000)
             Return
          End If
 
-         attp = CallerVerifier.GetString2(-1142146403) & ds & CallerVerifier.GetString2(-1144051193)
-         Dim dtE = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1142146161))
+         sqlText = CallerVerifier.GetString2(-1142146403) & ds & CallerVerifier.GetString2(-1144051193)
+         Dim dtE = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1142146161))
          If dtE Is Nothing Then
             GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1142146147), 10000)
             Return
@@ -1216,10 +1216,10 @@ Public NotInheritable Class SalesPoster
          Dim whid As Integer = 0
          Dim branid As Integer = 0
 
-         attp = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145796), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145832) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145857), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145912) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145901), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145949)
+         sqlText = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145796), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145832) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145857), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145912) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1142145901), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145949)
 
          If DataAccess.IsDirty Then
-            Dim dr As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, attp, False)
+            Dim dr As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sqlText, False)
             If dr.HasRows Then
                dr.Read()
                uid = CInt(dr(CallerVerifier.GetString2(-1142145962)))
@@ -1229,7 +1229,7 @@ Public NotInheritable Class SalesPoster
             dr.Close()
             dr = Nothing
          Else
-            Dim dr1 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, attp, False)
+            Dim dr1 As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sqlText, False)
             If dr1.HasRows Then
                dr1.Read()
                uid = CInt(dr1(CallerVerifier.GetString2(-1142145962)))
@@ -1249,8 +1249,8 @@ Public NotInheritable Class SalesPoster
          End If
 
          '----------------------------------- load prod prop ---------------------------------'
-         attp = CallerVerifier.GetString2(-1144255011) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144921618), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143073595) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143562035), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143562032) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144293758), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145335) & uid.ToString & CallerVerifier.GetString2(-1144100262)
-         Dim dtPro As DataTable = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1144214960))
+         sqlText = CallerVerifier.GetString2(-1144255011) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144921618), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1143073595) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143562035), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143562032) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144293758), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142145335) & uid.ToString & CallerVerifier.GetString2(-1144100262)
+         Dim dtPro As DataTable = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1144214960))
          dtPro.PrimaryKey = {dtPro.Columns(CallerVerifier.GetString2(-1144101327))}
          typeid = SqlClauseBuilder.FindIntValueByKey(dtPro, CallerVerifier.GetString2(-1143562035), CStr(uid))
          If typeid = 0 Then
@@ -1290,13 +1290,13 @@ Public NotInheritable Class SalesPoster
          End If
 
          ' --------------------------- load vat table ------------------------------------ '
-         attp = CallerVerifier.GetString2(-1142161306)
-         Dim dtSM As DataTable = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1144031639))
+         sqlText = CallerVerifier.GetString2(-1142161306)
+         Dim dtSM As DataTable = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1144031639))
          dtSM.PrimaryKey = {dtSM.Columns(CallerVerifier.GetString2(-1144101327))}
 
          ' --------------------------- load branches ------------------------------------ '
-         attp = CallerVerifier.GetString2(-1143561795) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143344988), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143561833) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144104207), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142161322) & whid.ToString & CallerVerifier.GetString2(-1144066343) & branid.ToString & CallerVerifier.GetString2(-1144051193)
-         Dim dt As DataTable = DataAccess2.FillDataTable(attp, CallerVerifier.GetString2(-1143561495))
+         sqlText = CallerVerifier.GetString2(-1143561795) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143344988), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143561833) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144104207), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142161322) & whid.ToString & CallerVerifier.GetString2(-1144066343) & branid.ToString & CallerVerifier.GetString2(-1144051193)
+         Dim dt As DataTable = DataAccess2.FillDataTable(sqlText, CallerVerifier.GetString2(-1143561495))
          dt.PrimaryKey = {dt.Columns(CallerVerifier.GetString2(-1144101327))}
 
          '--------------------------- start ------------------------------------ '
@@ -1309,14 +1309,14 @@ Public NotInheritable Class SalesPoster
 
          Dim sellbran As Integer = CInt(row(CallerVerifier.GetString2(-1143344988)))
          If sellbran = 0 Then sellbran = whid
-         attp = CallerVerifier.GetString2(-1144509307) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
-         Dim starbr As String = DataAccess2.ExecuteScalarString(attp)
-         attp = CallerVerifier.GetString2(-1144511328) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
-         Dim har As Boolean = DataAccess2.ExecuteScalarBool(attp)
+         sqlText = CallerVerifier.GetString2(-1144509307) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+         Dim starbr As String = DataAccess2.ExecuteScalarString(sqlText)
+         sqlText = CallerVerifier.GetString2(-1144511328) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+         Dim har As Boolean = DataAccess2.ExecuteScalarBool(sqlText)
          If har Then
-            attp = CallerVerifier.GetString2(-1144511385) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+            sqlText = CallerVerifier.GetString2(-1144511385) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
             ' Starts at the stored value plus 1, as at 154; it is used once and not advanced.
-            voctimes = DataAccess2.ExecuteScalarInt(attp)
+            voctimes = DataAccess2.ExecuteScalarInt(sqlText)
             voctimes += 1
          End If
 
@@ -1329,14 +1329,14 @@ Public NotInheritable Class SalesPoster
 
          Dim branbc As Integer = CInt(row(CallerVerifier.GetString2(-1143344988)))
          If branbc = 0 Then branbc = branid
-         attp = CallerVerifier.GetString2(-1144509307) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
-         Dim starbc As String = DataAccess2.ExecuteScalarString(attp)
-         attp = CallerVerifier.GetString2(-1144511328) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
-         Dim abouc As Boolean = DataAccess2.ExecuteScalarBool(attp)
+         sqlText = CallerVerifier.GetString2(-1144509307) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+         Dim starbc As String = DataAccess2.ExecuteScalarString(sqlText)
+         sqlText = CallerVerifier.GetString2(-1144511328) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+         Dim abouc As Boolean = DataAccess2.ExecuteScalarBool(sqlText)
          If abouc Then
-            attp = CallerVerifier.GetString2(-1144511385) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+            sqlText = CallerVerifier.GetString2(-1144511385) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
             ' vono is also used once for the single second document and is not advanced.
-            vono = DataAccess2.ExecuteScalarInt(attp)
+            vono = DataAccess2.ExecuteScalarInt(sqlText)
             vono += 1
          End If
 
@@ -1378,8 +1378,8 @@ Public NotInheritable Class SalesPoster
                stc.Transaction = trans
 
                Try
-                  attp = CallerVerifier.GetString2(-1142160752)
-                  st.CommandText = attp
+                  sqlText = CallerVerifier.GetString2(-1142160752)
+                  st.CommandText = sqlText
                   st.Parameters.Add(CallerVerifier.GetString2(-1142975591), SqlDbType.Int)
                   st.Parameters.Add(CallerVerifier.GetString2(-1142975558), SqlDbType.Int)
                   st.Parameters.Add(CallerVerifier.GetString2(-1142975605), SqlDbType.Int)
@@ -1401,8 +1401,8 @@ Public NotInheritable Class SalesPoster
                   st.Parameters.Add(CallerVerifier.GetString2(-1142160286), SqlDbType.Real)
                   st.Parameters.Add(CallerVerifier.GetString2(-1142160310), SqlDbType.Real)
 
-                  attp = CallerVerifier.GetString2(-1142160301)
-                  stv.CommandText = attp
+                  sqlText = CallerVerifier.GetString2(-1142160301)
+                  stv.CommandText = sqlText
                   stv.Parameters.Add(CallerVerifier.GetString2(-1142975214), SqlDbType.Int)
                   stv.Parameters.Add(CallerVerifier.GetString2(-1142974751), SqlDbType.Int)
                   stv.Parameters.Add(CallerVerifier.GetString2(-1142974724), SqlDbType.VarChar, 200)
@@ -1535,44 +1535,44 @@ Public NotInheritable Class SalesPoster
                            ' As at 333, the value passed here is the number the single
                            ' document received; this method never increments voctimes.
                            ' With a stored 41, the document gets 42 and 42 is passed here.
-                           attp = CallerVerifier.GetString2(-1144510890) & voctimes.ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144510890) & voctimes.ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
                         End If
 
-                        attp = CallerVerifier.GetString2(-1142159811) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159405) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159545) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159179) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159302) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1142159811) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159405) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159545) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159179) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159302) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1144354088) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144354208) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353827) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158931) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353703) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144354088) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144354208) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353827) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158931) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353703) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158621) & stxID.ToString
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158621) & stxID.ToString
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1142158361) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1142158361) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1144509953) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144509953) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1144353112) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144353112) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
 
                         If CStr(FormLauncher.CodeChars(1)) = CallerVerifier.GetString2(-1144101506) Then
-                           attp = CallerVerifier.GetString2(-1144351625) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144351625) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1143047522) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1143047672) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1142157828) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1143047522) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1143047672) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1142157828) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1144350654) & stxID.ToString & CallerVerifier.GetString2(-1144350345) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144350654) & stxID.ToString & CallerVerifier.GetString2(-1144350345) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
                         End If
                      Else
@@ -1677,44 +1677,44 @@ Public NotInheritable Class SalesPoster
                         ' Runs once for the batch, after all lines, with the number the second
                         ' document received.
                         If abouc Then
-                           attp = CallerVerifier.GetString2(-1144510890) & vono.ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144510890) & vono.ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
                         End If
 
-                        attp = CallerVerifier.GetString2(-1142159811) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159405) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159545) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159179) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159302) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1142159811) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159405) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159545) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159179) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142159302) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1144354088) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144354208) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353827) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158931) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144510646) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144354088) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144354208) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353827) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158931) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144510646) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158621) & movID.ToString
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142158621) & movID.ToString
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1142158361) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1142158361) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1144509953) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144509953) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
-                        attp = CallerVerifier.GetString2(-1144353112) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        stc.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144353112) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        stc.CommandText = sqlText
                         stc.ExecuteNonQuery()
 
                         If CStr(FormLauncher.CodeChars(1)) = CallerVerifier.GetString2(-1144101506) Then
-                           attp = CallerVerifier.GetString2(-1144351625) & movID.ToString & CallerVerifier.GetString2(-1144051193)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144351625) & movID.ToString & CallerVerifier.GetString2(-1144051193)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1143047522) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1143047672) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1142157828) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1143047522) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1143047672) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1142157828) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1144350654) & movID.ToString & CallerVerifier.GetString2(-1144350345) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           stc.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144350654) & movID.ToString & CallerVerifier.GetString2(-1144350345) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           stc.CommandText = sqlText
                            stc.ExecuteNonQuery()
                         End If
                      Else
@@ -1724,23 +1724,23 @@ Public NotInheritable Class SalesPoster
                      End If
 
                      ' Six two-way links for the one pair of documents, as at 491.
-                     attp = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                     stc.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                     stc.CommandText = sqlText
                      stc.ExecuteNonQuery()
-                     attp = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                     stc.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                     stc.CommandText = sqlText
                      stc.ExecuteNonQuery()
-                     attp = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
-                     stc.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
+                     stc.CommandText = sqlText
                      stc.ExecuteNonQuery()
-                     attp = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                     stc.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                     stc.CommandText = sqlText
                      stc.ExecuteNonQuery()
-                     attp = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
-                     stc.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
+                     stc.CommandText = sqlText
                      stc.ExecuteNonQuery()
-                     attp = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                     stc.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                     stc.CommandText = sqlText
                      stc.ExecuteNonQuery()
 
                      lstx.Add(lstg)
@@ -1793,8 +1793,8 @@ Public NotInheritable Class SalesPoster
 
                Try
                   st1.CommandText = CallerVerifier.GetString2(-1144202308)
-                  attp = CallerVerifier.GetString2(-1142157089)
-                  st1v.CommandText = attp
+                  sqlText = CallerVerifier.GetString2(-1142157089)
+                  st1v.CommandText = sqlText
                   st1v.Parameters.Add(CallerVerifier.GetString2(-1142975591), OleDb.OleDbType.Integer)
                   st1v.Parameters.Add(CallerVerifier.GetString2(-1142975558), OleDb.OleDbType.Integer)
                   st1v.Parameters.Add(CallerVerifier.GetString2(-1142975605), OleDb.OleDbType.Integer)
@@ -1816,8 +1816,8 @@ Public NotInheritable Class SalesPoster
                   st1v.Parameters.Add(CallerVerifier.GetString2(-1142160286), OleDb.OleDbType.Single)
                   st1v.Parameters.Add(CallerVerifier.GetString2(-1142160310), OleDb.OleDbType.Single)
 
-                  attp = CallerVerifier.GetString2(-1143555115)
-                  st1c.CommandText = attp
+                  sqlText = CallerVerifier.GetString2(-1143555115)
+                  st1c.CommandText = sqlText
                   st1c.Parameters.Add(CallerVerifier.GetString2(-1142975214), OleDb.OleDbType.Integer)
                   st1c.Parameters.Add(CallerVerifier.GetString2(-1142974751), OleDb.OleDbType.Integer)
                   st1c.Parameters.Add(CallerVerifier.GetString2(-1142974724), OleDb.OleDbType.VarChar, 200)
@@ -1945,55 +1945,55 @@ Public NotInheritable Class SalesPoster
                      Next
 
                      If har Then
-                        attp = CallerVerifier.GetString2(-1144510890) & voctimes.ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144510890) & voctimes.ToString & CallerVerifier.GetString2(-1144354543) & sellbran.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
                      End If
 
-                     attp = CallerVerifier.GetString2(-1142156998) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156602) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156702) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156381) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156472) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1142156998) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156602) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156702) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156381) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156472) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
 
-                     attp = CallerVerifier.GetString2(-1144349287) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348982) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144349090) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348738) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144348928), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144066343) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348912) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1144349287) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348982) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144349090) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348738) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144348928), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144066343) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348912) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
 
-                     attp = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & stxID.ToString
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & stxID.ToString
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
 
-                     attp = CallerVerifier.GetString2(-1143554914) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143554914) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
 
-                     attp = CallerVerifier.GetString2(-1144299371) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1144299371) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
 
-                     attp = CallerVerifier.GetString2(-1144298779) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1144298779) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
 
-                     attp = CallerVerifier.GetString2(-1144298497) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1144298497) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
 
                      If CStr(FormLauncher.CodeChars(1)) = CallerVerifier.GetString2(-1144101506) Then
-                        attp = CallerVerifier.GetString2(-1144298473) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144298473) & stxID.ToString & CallerVerifier.GetString2(-1144051193)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1144297797) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297555) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297268) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144297797) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297555) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297268) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1144296986) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144296986) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
                      End If
 
-                     attp = CallerVerifier.GetString2(-1144298284) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1144298284) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
 
                      '-----mov------
@@ -2083,55 +2083,55 @@ Public NotInheritable Class SalesPoster
                         Next
 
                         If abouc Then
-                           attp = CallerVerifier.GetString2(-1144510890) & vono.ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144510890) & vono.ToString & CallerVerifier.GetString2(-1144354543) & branbc.ToString & CallerVerifier.GetString2(-1144100262)
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
                         End If
 
-                        attp = CallerVerifier.GetString2(-1142156998) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156602) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156702) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156381) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156472) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1142156998) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156602) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156702) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156381) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1142156472) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1144349287) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348982) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144349090) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348738) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144348928), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144066343) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348912) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144349287) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348982) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144349090) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348738) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144348928), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144066343) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144348912) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & movID.ToString
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144353437) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1144353034) & movID.ToString
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1143554914) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1143554914) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1144299371) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144299371) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1144298779) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144298779) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
 
-                        attp = CallerVerifier.GetString2(-1144298497) & movID.ToString & CallerVerifier.GetString2(-1144051193)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144298497) & movID.ToString & CallerVerifier.GetString2(-1144051193)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
 
                         If CStr(FormLauncher.CodeChars(1)) = CallerVerifier.GetString2(-1144101506) Then
-                           attp = CallerVerifier.GetString2(-1144298473) & movID.ToString & CallerVerifier.GetString2(-1144051193)
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144298473) & movID.ToString & CallerVerifier.GetString2(-1144051193)
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1144297797) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297555) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297268) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144297797) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297555) & AppHelper.NormalizeDecimalPoint(FormLauncher.PendingAmount.ToString) & CallerVerifier.GetString2(-1144297268) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
 
-                           attp = CallerVerifier.GetString2(-1144296986) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                           st1e.CommandText = attp
+                           sqlText = CallerVerifier.GetString2(-1144296986) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                           st1e.CommandText = sqlText
                            st1e.ExecuteNonQuery()
                         End If
 
-                        attp = CallerVerifier.GetString2(-1144298284) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                        st1e.CommandText = attp
+                        sqlText = CallerVerifier.GetString2(-1144298284) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                        st1e.CommandText = sqlText
                         st1e.ExecuteNonQuery()
                      Else
                         GridHelper.ShowDelayedAlert(CallerVerifier.GetString2(-1142157506) & row(CallerVerifier.GetString2(-1144118778)) & String.Empty, 10000)
@@ -2139,23 +2139,23 @@ Public NotInheritable Class SalesPoster
                         Return
                      End If
 
-                     attp = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
-                     attp = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & saleId.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
-                     attp = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
-                     attp = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & stxID.ToString & CallerVerifier.GetString2(-1144066343) & movID.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
-                     attp = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & saleId.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
-                     attp = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
-                     st1e.CommandText = attp
+                     sqlText = CallerVerifier.GetString2(-1143406014) & movID.ToString & CallerVerifier.GetString2(-1144066343) & stxID.ToString & CallerVerifier.GetString2(-1144100262)
+                     st1e.CommandText = sqlText
                      st1e.ExecuteNonQuery()
 
                      lstx.Add(lstg)
