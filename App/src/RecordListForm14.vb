@@ -75,14 +75,13 @@ Public NotInheritable Class RecordListForm14 : Inherits DevExpress.XtraEditors.X
             If Me.closingWithoutPrompt Then Exit Sub
             If GridHelper.HasPendingChangesOrDeletions(Me.RecordGridView, Me.deletedKeys) Then
                 Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate("Vuoi salvare le modifiche apportate?"), TranslationModule.Translate("Salva"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                ' XtraMessageBox returns a DialogResult, so 6 is Yes and 2 is Cancel. On No the
-                ' form closes without saving.
-                If answer = 6 Then
+                ' On No the form closes without saving.
+                If answer = Windows.Forms.DialogResult.Yes Then
                     Me.RecordGridView.CloseEditor()
                     ' CloseEditor commits the cell being typed. UpdateCurrentRow then runs row
                     ' validation, and the save runs only if it passes.
                     If Me.RecordGridView.UpdateCurrentRow Then Call SaveChanges(False) Else e.Cancel = True
-                ElseIf answer = 2 Then
+                ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
             End If
