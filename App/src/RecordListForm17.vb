@@ -87,8 +87,8 @@ Public Class RecordListForm17
             ' Any exception here is swallowed, so the form still closes.
             If GridHelper.HasPendingChangesOrDeletions(Me.RecordGridView, Me.deletedKeys) Then
                 Dim answer = XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                ' DialogResult.Yes is 6 and Cancel is 2. No (7) closes without saving.
-                If answer = 6 Then
+                ' No closes without saving.
+                If answer = Windows.Forms.DialogResult.Yes Then
                     RecordGridView.CloseEditor()
                     If RecordGridView.UpdateCurrentRow Then
                         ' Reload is False because the form is closing anyway.
@@ -96,7 +96,7 @@ Public Class RecordListForm17
                     Else
                         e.Cancel = True
                     End If
-                ElseIf answer = 2 Then
+                ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
             End If
@@ -289,8 +289,7 @@ Public Class RecordListForm17
 
     Private Sub RecordGrid_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles RecordGrid.KeyDown
 
-        ' 46 is Keys.Delete.
-        If e.KeyCode = 46 Then
+        If e.KeyCode = Keys.Delete Then
             Dim answer = XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             If answer <> Windows.Forms.DialogResult.Yes Then Exit Sub
             GridHelper.CollectAndDeleteSelectedRows(RecordGridView, deletedKeys, keyFieldName)
@@ -329,10 +328,10 @@ Public Class RecordListForm17
     End Sub
 
     Private Sub Form_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
-        ' 116, 117 and 118 are Keys.F5, F6 and F7: add, save and delete.
-        If e.KeyCode = 116 Then NewRowItem_ItemClick(Nothing, Nothing)
-        If e.KeyCode = 117 Then SaveItem_ItemClick(Nothing, Nothing)
-        If e.KeyCode = 118 Then DeleteItem_ItemClick(Nothing, Nothing)
+        ' F5, F6 and F7 add, save and delete.
+        If e.KeyCode = Keys.F5 Then NewRowItem_ItemClick(Nothing, Nothing)
+        If e.KeyCode = Keys.F6 Then SaveItem_ItemClick(Nothing, Nothing)
+        If e.KeyCode = Keys.F7 Then DeleteItem_ItemClick(Nothing, Nothing)
     End Sub
 
     Private Sub OpenLinkedFile(ByVal sender As Object, ByVal e As EventArgs)
