@@ -60,9 +60,8 @@ Public Class RecordsForm10
             If GridHelper.HasPendingChangesOrDeletions(DataView, gridFields) = True Then
 
                 Dim result As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                ' 6 is DialogResult.Yes and 2 is DialogResult.Cancel, so Yes saves, Cancel keeps
-                ' the form open and No closes without saving.
-                If result = 6 Then
+                ' Yes saves, Cancel keeps the form open and No closes without saving.
+                If result = Windows.Forms.DialogResult.Yes Then
                     ' CloseEditor posts the value still in the cell editor, and UpdateCurrentRow
                     ' runs row validation; the save happens only when that row passes.
                     DataView.CloseEditor()
@@ -73,7 +72,7 @@ Public Class RecordsForm10
                     Else
                         e.Cancel = True
                     End If
-                ElseIf result = 2 Then
+                ElseIf result = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
             End If
