@@ -222,8 +222,7 @@ Public NotInheritable Class ReportDateRangeForm
             Next
             Dim drv As DataView = qb_TAB.DefaultView       'CREAZIONE VISTA
             drv.Sort = SortFieldCombo.EditValue & IIf(SortDescendingCheck.Checked, "", "")
-            Dim wd_TAB = drv.ToTable.Copy()
-            Return wd_TAB
+            Return drv.ToTable.Copy()
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString)
             Return Nothing
