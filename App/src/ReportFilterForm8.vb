@@ -207,7 +207,7 @@ Public Class ReportFilterForm8
                                     rt2 = 0
                                 End If
                                 If Rt <> 0 Then
-                                    rtio = Math.Round(CDec(rt2 / Rt), 4)
+                                    rtio = Math.Round(rt2 / Rt, 4)
                                 Else
                                     rtio = 0
                                 End If
@@ -238,7 +238,7 @@ Public Class ReportFilterForm8
                                     rt2 = 0
                                 End If
                                 If Rt <> 0 Then
-                                    rtio = Math.Round(CDec(rt2 / Rt), 4)
+                                    rtio = Math.Round(rt2 / Rt, 4)
                                 Else
                                     rtio = 0
                                 End If
@@ -302,7 +302,7 @@ Public Class ReportFilterForm8
                                     rt2 = 0
                                 End If
                                 If Rt <> 0 Then
-                                    rtio = Math.Round(CDec(rt2 / Rt), 4)
+                                    rtio = Math.Round(rt2 / Rt, 4)
                                 Else
                                     rtio = 0
                                 End If
@@ -333,7 +333,7 @@ Public Class ReportFilterForm8
                                     rt2 = 0
                                 End If
                                 If Rt <> 0 Then
-                                    rtio = Math.Round(CDec(rt2 / Rt), 4)
+                                    rtio = Math.Round(rt2 / Rt, 4)
                                 Else
                                     rtio = 0
                                 End If
