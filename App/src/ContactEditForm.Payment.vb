@@ -10,7 +10,7 @@ Partial Public NotInheritable Class ContactEditForm
     Private Sub OnPaymentTypeChanged(sender As Object, e As EventArgs)
         ' The profile's terminal settings are reloaded on every payment type change. Values other
         ' than 1, 6 and 4 only refresh TerminalConfig.
-        Dim posDataString As String = SqlClauseBuilder.FindRowValue(TableLoader.bsem, CallerVerifier.GetString2(-1144019153), ProfileId)
+        Dim posDataString As String = SqlClauseBuilder.FindRowValue(TableLoader.TerminalSettingsTable, CallerVerifier.GetString2(-1144019153), ProfileId)
         TerminalConfig = JsonConvert.DeserializeObject(Of PaymentGateway2.PosSettings2)(posDataString, PaymentGateway2.JsonSettings)
         If LookUpEdit2.EditValue = 1 Then
             RunFirstAsync(TextEdit7, MemoEdit2, SimpleButton7, TerminalConfig.POS_1155_ApiKey)

@@ -9,7 +9,7 @@ Partial Class DataEditorForm
     Private Async Sub RunFetchAsync()
         btnShowTransactions.Enabled = False
         Try
-            Dim settings As String = SqlClauseBuilder.FindRowValue(TableLoader.bsem, CallerVerifier.GetString2(-1144019153), _serviceId)
+            Dim settings As String = SqlClauseBuilder.FindRowValue(TableLoader.TerminalSettingsTable, CallerVerifier.GetString2(-1144019153), _serviceId)
             _receiptInfo = JsonConvert.DeserializeObject(Of PaymentGateway2.PosSettings2)(settings, PaymentGateway2.JsonSettings)
             Dim table As DataTable = Await PaymentGateway2.ExportTableAsync(PaymentGateway2.GetProjectKey(ProjectId), _receiptInfo, OwnboxInMarketingSendMail, PasswordInMarketingSendMail)
             ' If this window is already open it is brought forward instead of opening a second

@@ -43,7 +43,7 @@ Public NotInheritable Class TableLoader
     Public Shared FixedComponentsTable As New DataTable
     Public Shared ServicesTable As New DataTable
     Public Shared PosSettingsTable As New DataTable
-    Public Shared bsem As New DataTable
+    Public Shared TerminalSettingsTable As New DataTable
     Public Shared ClassTable As New DataTable
     Public Shared DetailsTable As New DataTable
     Public Shared ScriptTable As New DataTable
