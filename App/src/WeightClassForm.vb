@@ -89,7 +89,7 @@ Public NotInheritable Class WeightClassForm
     Private Sub WeightClassForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' pomocná proměnná
         ServiceRegistry.SetWeightClassForm(Nothing)
-        FormLauncher.SaveFormBounds(DirectCast(Me, DevExpress.XtraEditors.XtraForm))
+        FormLauncher.SaveFormBounds(Me)
 
 
         ' pokud existuje
@@ -166,7 +166,7 @@ Public NotInheritable Class WeightClassForm
             ' Paired with SetWeightClassForm(Nothing) in FormClosed.
             ServiceRegistry.SetWeightClassForm(Me)
             ' provedu rozložení okna 
-            FormLauncher.RestoreFormBounds(DirectCast(Me, DevExpress.XtraEditors.XtraForm), 525, 530)
+            FormLauncher.RestoreFormBounds(Me, 525, 530)
 
             Me.columnLayout = DataAccess2.GetTableSchema(Me.tableName)
             If Me.columnLayout.Fields Is Nothing Then
