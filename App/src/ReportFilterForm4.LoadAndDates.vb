@@ -206,11 +206,11 @@ Partial Public NotInheritable Class ReportFilterForm4
     Private Function ValidateDates() As Boolean
         Try
             ' Date.MinValue is what the editor reports when no date has been entered.
-            If EndDateEdit.DateTime = CType(Date.MinValue, Date) Then
+            If EndDateEdit.DateTime = Date.MinValue Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143491400)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Return False
             End If
 
-            If StartDateEdit.DateTime = CType(Date.MinValue, Date) Then
+            If StartDateEdit.DateTime = Date.MinValue Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143491565)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation) : Return False
             End If
 
