@@ -85,7 +85,7 @@ Public Class ResultsForm
             Dim freq As TimeSpan = Now.Subtract(dtdt)
             ' Shows the load time in seconds with three decimals, for example 1.23456 s as 1.235.
             ' Being in Finally, it is recorded even after an error or a denied access check.
-            My.Forms.AppHost.lstTime.Caption = Math.Round(CType(freq.TotalSeconds, Double), 3).ToString
+            My.Forms.AppHost.lstTime.Caption = Math.Round(freq.TotalSeconds, 3).ToString
         End Try
     End Sub
 
