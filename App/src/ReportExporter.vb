@@ -350,11 +350,11 @@ Public NotInheritable Class ReportExporter
         Try
             Dim num As Integer = 0
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1141959140) & accountId.ToString & CallerVerifier.GetString2(-1144100262)
-            num += CInt(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName))
+            num += DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1141958700) & accountId.ToString & CallerVerifier.GetString2(-1144100262)
-            num += CInt(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName))
+            num += DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
             DataAccess.ControlTypeName = CallerVerifier.GetString2(-1141958887) & accountId.ToString & CallerVerifier.GetString2(-1144100262)
-            num += CInt(DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName))
+            num += DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
             result = num
         Catch
             result = 0
