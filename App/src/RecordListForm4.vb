@@ -29,8 +29,7 @@ Public NotInheritable Class RecordListForm4
             FindCheckItem.Checked = True
             AutoFilterCheckItem.Checked = True
         Catch ex As Exception
-            Dim loadError As Exception = ex
-            GridHelper.ShowTimedAlert(loadError.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' LoadRecords catches all of its own exceptions, so the alert above only reports
             ' failures from the two check item handlers. Translation runs either way.
