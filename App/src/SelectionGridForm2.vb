@@ -107,8 +107,7 @@ Public NotInheritable Class SelectionGridForm2
 
             DataGrid.DataSource = dt.DefaultView
         Catch ex As Exception
-            Dim wer As System.Exception = ex
-            GridHelper.ShowTimedAlert(wer.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     ''' <summary>
@@ -209,9 +208,8 @@ Public NotInheritable Class SelectionGridForm2
 
             GridHelper.FixColumns(DataGrid, MainGridView, String.Empty)
         Catch ex As Exception
-            Dim wer As System.Exception = ex
             SplashScreenManager.CloseForm(False)
-            XtraMessageBox.Show(wer.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Translation and centring run even when loading failed.
             TranslationModule.TranslateForm(Me, ItemManager, Nothing)
@@ -402,15 +400,13 @@ Public NotInheritable Class SelectionGridForm2
                     End If
                 Next
             Catch ex As Exception
-                Dim wer As System.Exception = ex
-                GridHelper.ShowTimedAlert(wer.Message.ToString, 10000)
+                GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
             Finally
                 DataGrid.EndUpdate()
                 UpdateSelectionCount(-1, False)
             End Try
         Catch ex As Exception
-            Dim wer As System.Exception = ex
-            GridHelper.ShowTimedAlert(wer.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -549,8 +545,7 @@ Public NotInheritable Class SelectionGridForm2
                 recordForm.Show()
             End If
         Catch ex As Exception
-            Dim wer As System.Exception = ex
-            GridHelper.ShowTimedAlert(wer.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub W_Yan2_ItemClick(sender As Object, e As EventArgs) Handles OpenEditMenuItem.Click
@@ -565,8 +560,7 @@ Public NotInheritable Class SelectionGridForm2
                 recordForm.Show()
             End If
         Catch ex As Exception
-            Dim wer As System.Exception = ex
-            GridHelper.ShowTimedAlert(wer.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
     Private Sub W_Yan3_ItemClick(sender As Object, e As EventArgs) Handles OpenViewMenuItem.Click
@@ -581,8 +575,7 @@ Public NotInheritable Class SelectionGridForm2
                 imageForm.Show()
             End If
         Catch ex As Exception
-            Dim wer As System.Exception = ex
-            GridHelper.ShowTimedAlert(wer.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -640,8 +633,7 @@ Public NotInheritable Class SelectionGridForm2
                 Process.Start(MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1143204013))))
             End If
         Catch ex As Exception
-            Dim e2 As System.Exception = ex
-            GridHelper.ShowTimedAlert(e2.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -680,8 +672,7 @@ Public NotInheritable Class SelectionGridForm2
                 RefreshData(Nothing, Nothing)
             End If
         Catch ex As Exception
-            Dim err As System.Exception = ex
-            GridHelper.ShowTimedAlert(err.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -742,9 +733,8 @@ Public NotInheritable Class SelectionGridForm2
                 End If
             Next
         Catch ex As Exception
-            Dim err As System.Exception = ex
             SplashScreenManager.CloseForm(False)
-            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144099484) & err.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144099484) & ex.Message.ToString, 10000)
         Finally
             SplashScreenManager.CloseForm(False)
         End Try
