@@ -6,8 +6,7 @@ Public NotInheritable Class ReportExporter
         Try
             Dim amount As Decimal = CalculateAmount(accountId, String.Empty, String.Empty)
             Dim query As String = CallerVerifier.GetString2(-1141945267) & AppHelper.NormalizeDecimalPoint(CStr(amount)) & CallerVerifier.GetString2(-1141980575) & accountId.ToString
-            Dim sql As String = query
-            DataAccess2.ExecuteNonQueryWithProgress(sql, DataAccess2.ConnectionString, 0, 30)
+            DataAccess2.ExecuteNonQueryWithProgress(query, DataAccess2.ConnectionString, 0, 30)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
