@@ -4,10 +4,10 @@ Partial Public NotInheritable Class DataEntryForm4
     Inherits XtraForm
 
 #Region "Deklarasi"
-    Private bisc As Byte
-    Private bisd As Integer
-    Private bise As Byte
-    Private bisf As String
+    Private primaryRateType As Byte
+    Private primaryDirectionMode As Integer
+    Private primaryDirectionCode As Byte
+    Private primaryDirection As String
     Private bisl As Byte
     Private bism As Integer
     Private bisn As Byte
@@ -143,7 +143,7 @@ Partial Public NotInheritable Class DataEntryForm4
             ' And, not AndAlso, so both validations always run. If EditValue cannot be converted
             ' by CInt, the catch sets the same fallback text as the invalid case.
             If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(LookUp54, String.Empty, False, False) Then
-                label22.Text = GetBrandRate(bisc, CInt(LookUp54.EditValue)).ToString()
+                label22.Text = GetBrandRate(primaryRateType, CInt(LookUp54.EditValue)).ToString()
             Else
                 label22.Text = CallerVerifier.GetString2(-1144099316)
             End If
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub RefreshSecondLabel()
         Try
             If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(LookUp48, String.Empty, False, False) Then
-                label20.Text = GetBrandRate(bisc, CInt(LookUp48.EditValue)).ToString()
+                label20.Text = GetBrandRate(primaryRateType, CInt(LookUp48.EditValue)).ToString()
             Else
                 label20.Text = CallerVerifier.GetString2(-1144099316)
             End If
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub RefreshThirdLabel()
         Try
             If GridHelper.ValidateSearchLookUpEdit(LookUp34, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(ItemSearch(), String.Empty, False, False) Then
-                ItemInfoLabel.Text = GetBrandRate(bisc, CInt(ItemSearch().EditValue)).ToString()
+                ItemInfoLabel.Text = GetBrandRate(primaryRateType, CInt(ItemSearch().EditValue)).ToString()
             Else
                 ItemInfoLabel.Text = CallerVerifier.GetString2(-1144099316)
             End If
@@ -189,25 +189,25 @@ Partial Public NotInheritable Class DataEntryForm4
     End Sub
 
     ''' <summary>
-    ''' bisd 1 gives the same result as bise 2, and bisd 2 the same as bise 1. Any bisd other than
-    ''' 0, 1 or 2 leaves bisf unchanged, so it stays Nothing until one of these branches runs.
+    ''' primaryDirectionMode 1 gives the same result as primaryDirectionCode 2, and primaryDirectionMode 2 the same as primaryDirectionCode 1. Any primaryDirectionMode other than
+    ''' 0, 1 or 2 leaves primaryDirection unchanged, so it stays Nothing until one of these branches runs.
     ''' </summary>
     Private Sub UpdatePrimaryDirection()
         Try
-            If bisd = 0 Then
-                If bise = 1 Then
-                    bisf = CallerVerifier.GetString2(-1144232568)
-                ElseIf bise = 2 Then
-                    bisf = CallerVerifier.GetString2(-1144232649)
-                ElseIf bise = 3 Then
-                    bisf = CallerVerifier.GetString2(-1144232636)
+            If primaryDirectionMode = 0 Then
+                If primaryDirectionCode = 1 Then
+                    primaryDirection = CallerVerifier.GetString2(-1144232568)
+                ElseIf primaryDirectionCode = 2 Then
+                    primaryDirection = CallerVerifier.GetString2(-1144232649)
+                ElseIf primaryDirectionCode = 3 Then
+                    primaryDirection = CallerVerifier.GetString2(-1144232636)
                 Else
-                    bisf = String.Empty
+                    primaryDirection = String.Empty
                 End If
-            ElseIf bisd = 1 Then
-                bisf = CallerVerifier.GetString2(-1144232649)
-            ElseIf bisd = 2 Then
-                bisf = CallerVerifier.GetString2(-1144232568)
+            ElseIf primaryDirectionMode = 1 Then
+                primaryDirection = CallerVerifier.GetString2(-1144232649)
+            ElseIf primaryDirectionMode = 2 Then
+                primaryDirection = CallerVerifier.GetString2(-1144232568)
             End If
         Catch ex As Exception
         End Try
@@ -269,7 +269,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 detailsQuery = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) &
                        CallerVerifier.GetString2(-1144295986) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295984) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296004), CallerVerifier.GetString2(-1144099316)) &
-                       CallerVerifier.GetString2(-1144296059) & IIf(bisf.Length > 0, bisf, CallerVerifier.GetString2(-1144099316)) &
+                       CallerVerifier.GetString2(-1144296059) & IIf(primaryDirection.Length > 0, primaryDirection, CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144296089) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296075), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144296105) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296141), CallerVerifier.GetString2(-1144100244)) &
                        CallerVerifier.GetString2(-1144296174) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295693), CallerVerifier.GetString2(-1144099316)) &
@@ -338,7 +338,7 @@ Partial Public NotInheritable Class DataEntryForm4
                 detailsQuery = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) &
                        CallerVerifier.GetString2(-1144295986) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295984) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296004), CallerVerifier.GetString2(-1144099316)) &
-                       CallerVerifier.GetString2(-1144296059) & IIf(bisf.Length > 0, bisf, CallerVerifier.GetString2(-1144099316)) &
+                       CallerVerifier.GetString2(-1144296059) & IIf(primaryDirection.Length > 0, primaryDirection, CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144296089) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296075), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144296105) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296141), CallerVerifier.GetString2(-1144100244)) &
                        CallerVerifier.GetString2(-1144296174) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295693), CallerVerifier.GetString2(-1144099316)) &
@@ -380,8 +380,8 @@ Partial Public NotInheritable Class DataEntryForm4
 
     Private Sub LoadPrimaryDirectionFromDb(ByVal sender As Object, ByVal e As EventArgs)
         Try
-            ' An invalid selection loads nothing, but Finally still recomputes bisf from the
-            ' current bise.
+            ' An invalid selection loads nothing, but Finally still recomputes primaryDirection from the
+            ' current primaryDirectionCode.
             If GridHelper.ValidateLookUpEdit(Combo57, String.Empty, False, False) Then
                 detailsQuery = CallerVerifier.GetString2(-1144295917) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295491), CallerVerifier.GetString2(-1144099316)) &
                        CallerVerifier.GetString2(-1144295550) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295574), CallerVerifier.GetString2(-1144099316)) &
@@ -394,10 +394,10 @@ Partial Public NotInheritable Class DataEntryForm4
                     Dim drSql As SqlClient.SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, detailsQuery, True)
                     If drSql.HasRows Then
                         drSql.Read()
-                        ' bise must be assigned before Finally calls UpdatePrimaryDirection, which
-                        ' derives bisf from it. CByte throws above 255 or on DBNull, which ends in
+                        ' primaryDirectionCode must be assigned before Finally calls UpdatePrimaryDirection, which
+                        ' derives primaryDirection from it. CByte throws above 255 or on DBNull, which ends in
                         ' the timed alert.
-                        bise = CByte(drSql.Item(CallerVerifier.GetString2(-1144295311)))
+                        primaryDirectionCode = CByte(drSql.Item(CallerVerifier.GetString2(-1144295311)))
                         ' The memo is only overwritten when the stored text is non-empty, so an
                         ' empty value keeps the earlier memo text.
                         If drSql.Item(CallerVerifier.GetString2(-1144295346)).ToString().Length > 0 Then
@@ -405,7 +405,7 @@ Partial Public NotInheritable Class DataEntryForm4
                         End If
                     Else
                         ' The reader is closed before the message box. Return still runs Finally,
-                        ' so bisf is recomputed from the previous bise.
+                        ' so primaryDirection is recomputed from the previous primaryDirectionCode.
                         drSql.Close()
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Return
@@ -416,7 +416,7 @@ Partial Public NotInheritable Class DataEntryForm4
                     Dim drOle As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.OleConnection, detailsQuery, True)
                     If drOle.HasRows Then
                         drOle.Read()
-                        bise = CByte(drOle.Item(CallerVerifier.GetString2(-1144295311)))
+                        primaryDirectionCode = CByte(drOle.Item(CallerVerifier.GetString2(-1144295311)))
                         If drOle.Item(CallerVerifier.GetString2(-1144295346)).ToString().Length > 0 Then
                             Memo51.Text = drOle.Item(CallerVerifier.GetString2(-1144295346))
                         End If
