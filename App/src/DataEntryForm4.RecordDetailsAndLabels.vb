@@ -8,10 +8,10 @@ Partial Public NotInheritable Class DataEntryForm4
     Private primaryDirectionMode As Integer
     Private primaryDirectionCode As Byte
     Private primaryDirection As String
-    Private bisl As Byte
-    Private bism As Integer
-    Private bisn As Byte
-    Private biso As String
+    Private secondaryRateType As Byte
+    Private secondaryDirectionMode As Integer
+    Private secondaryDirectionCode As Byte
+    Private secondaryDirection As String
     Private detailsQuery As String
 #End Region
 
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class DataEntryForm4
     Private Sub RefreshFourthLabel()
         Try
             If GridHelper.ValidateSearchLookUpEdit(SecondTypeLookUp, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(LookUp8, String.Empty, False, False) Then
-                Button37.Text = GetBrandRate(bisl, CInt(LookUp8.EditValue)).ToString()
+                Button37.Text = GetBrandRate(secondaryRateType, CInt(LookUp8.EditValue)).ToString()
             Else
                 Button37.Text = CallerVerifier.GetString2(-1144099316)
             End If
@@ -214,24 +214,24 @@ Partial Public NotInheritable Class DataEntryForm4
     End Sub
 
     ''' <summary>
-    ''' Mirrors UpdatePrimaryDirection, using bism and bisn to set biso.
+    ''' Mirrors UpdatePrimaryDirection, using secondaryDirectionMode and secondaryDirectionCode to set secondaryDirection.
     ''' </summary>
     Private Sub UpdateSecondaryDirection()
         Try
-            If bism = 0 Then
-                If bisn = 1 Then
-                    biso = CallerVerifier.GetString2(-1144232568)
-                ElseIf bisn = 2 Then
-                    biso = CallerVerifier.GetString2(-1144232649)
-                ElseIf bisn = 3 Then
-                    biso = CallerVerifier.GetString2(-1144232636)
+            If secondaryDirectionMode = 0 Then
+                If secondaryDirectionCode = 1 Then
+                    secondaryDirection = CallerVerifier.GetString2(-1144232568)
+                ElseIf secondaryDirectionCode = 2 Then
+                    secondaryDirection = CallerVerifier.GetString2(-1144232649)
+                ElseIf secondaryDirectionCode = 3 Then
+                    secondaryDirection = CallerVerifier.GetString2(-1144232636)
                 Else
-                    biso = String.Empty
+                    secondaryDirection = String.Empty
                 End If
-            ElseIf bism = 1 Then
-                biso = CallerVerifier.GetString2(-1144232649)
-            ElseIf bism = 2 Then
-                biso = CallerVerifier.GetString2(-1144232568)
+            ElseIf secondaryDirectionMode = 1 Then
+                secondaryDirection = CallerVerifier.GetString2(-1144232649)
+            ElseIf secondaryDirectionMode = 2 Then
+                secondaryDirection = CallerVerifier.GetString2(-1144232568)
             End If
         Catch ex As Exception
         End Try
