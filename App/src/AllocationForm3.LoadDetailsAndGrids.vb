@@ -70,7 +70,7 @@ Partial Public NotInheritable Class AllocationForm3
         LoadBatchGrid()
     End Sub
     ' Called after a price of the focused row changed: the target's totals are summed again.
-    Public Sub afgw()
+    Public Sub RefreshTotals()
         LoadEditors()
     End Sub
     ' Called when the focused row is no target group: empties what LoadDetails and LoadHistory fill.
