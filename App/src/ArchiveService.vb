@@ -451,7 +451,7 @@ Public NotInheritable Class ArchiveService
     ''' The step the update window runs on a downloaded update with its address. Its code is not in
     ''' the source, so the downloaded file is left as it is.
     ''' </summary>
-    Public Shared Sub bbp(ByVal downloadedFile As String, ByVal address As String)
+    Public Shared Sub HandleDownloadedUpdate(ByVal downloadedFile As String, ByVal address As String)
     End Sub
 
 End Class

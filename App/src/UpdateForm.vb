@@ -355,7 +355,7 @@ Public Class UpdateForm
         downloadFullPath = "new"
 
         If (FileDownloader.DownloadFile("", downloadFullPath, ProgressBar, LabelProgressCaption, LabelPercent, True, False)) Then
-            ArchiveService.bbp(downloadFullPath, "https://link.example/update")
+            ArchiveService.HandleDownloadedUpdate(downloadFullPath, "https://link.example/update")
         End If
 
     End Sub
