@@ -134,7 +134,7 @@ Partial Public NotInheritable Class BarGridForm
         GridView_notepad_events.OptionsView.ShowAutoFilterRow = barViewFilterBar.Checked
     End Sub
 
-    Private Sub ShowPrintPreview32(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+    Private Sub ShowPrintPreview(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         GridView_notepad_events.ShowPrintPreview()
     End Sub
 
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class BarGridForm
         GridHelper.SetCustomizationVisible(GridView_notepad_events, ctvMultiSelect.Checked)
     End Sub
 
-    Private Sub ShowFilterEditor31(ByVal sender As Object, ByVal e As ItemClickEventArgs)
+    Private Sub ShowFilterEditor(ByVal sender As Object, ByVal e As ItemClickEventArgs)
         ' The editor opens on the second column, or on none when the grid has fewer than two.
         GridHelper.ShowFilterEditorOnSecondColumn(GridView_notepad_events)
     End Sub
