@@ -268,8 +268,8 @@ Partial Public NotInheritable Class DataGridForm3
 
     Private Sub OnGridKeyDown(sender As Object, e As KeyEventArgs)
         Try
-            ' Key code 13 is Enter, which opens the focused record like a double-click.
-            If e.KeyCode = 13 Then OpenSelectedRecord(Nothing, Nothing)
+            ' Enter opens the focused record like a double-click.
+            If e.KeyCode = Keys.Enter Then OpenSelectedRecord(Nothing, Nothing)
         Catch
         End Try
     End Sub
