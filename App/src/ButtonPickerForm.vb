@@ -169,7 +169,7 @@ Public NotInheritable Class ButtonPickerForm
             ' Contains is case-sensitive, and an empty search text matches every caption, so
             ' clearing the box shows all buttons again.
             For Each sb As SimpleButton In ButtonPanel.Controls
-                If sb.Text.ToString.Contains(SearchEdit.Text) Then
+                If sb.Text.Contains(SearchEdit.Text) Then
                     sb.Visible = True
                 Else
                     sb.Visible = False

@@ -280,7 +280,7 @@ Public NotInheritable Class CategoryPickerForm
             For Each btn As DevExpress.XtraEditors.SimpleButton In Me.FlowLayoutPanel1.Controls
 
                 ' Contains is case-sensitive, and an empty search shows every button.
-                If btn.Text.ToString.Contains(Me.txtsearch_pro.Text) Then
+                If btn.Text.Contains(Me.txtsearch_pro.Text) Then
                     btn.Visible = True
 
                 Else

@@ -306,7 +306,7 @@ Public NotInheritable Class CodeEntryForm2
     Private Sub LoadButton_Click(sender As Object, e As EventArgs) Handles LoadButton.Click
         Try
             SaveButton.Enabled = False
-            If CodeEdit.Text.ToString.Length = 0 Then
+            If CodeEdit.Text.Length = 0 Then
                 SplashScreenManager.CloseForm(False)
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1142862055)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub

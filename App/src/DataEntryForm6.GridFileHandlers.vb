@@ -16,10 +16,10 @@ Partial Public NotInheritable Class DataEntryForm6
     Private Sub UpdateControlStates(ByVal sender As Object, ByVal e As EventArgs)
         Try
             LoadSettingsFromXml(False)
-            If textEdit1.Text.ToString.EndsWith(CallerVerifier.GetString2(-1144010948)) Then
+            If textEdit1.Text.EndsWith(CallerVerifier.GetString2(-1144010948)) Then
                 ImportXmlWithSplash(Nothing, Nothing)
             End If
-            If textEdit1.Text.ToString.EndsWith(CallerVerifier.GetString2(-1144130682)) Then
+            If textEdit1.Text.EndsWith(CallerVerifier.GetString2(-1144130682)) Then
                 LoadDelimitedFileClick(Nothing, Nothing)
             End If
             ' Runs last so page visibility follows the checkbox state that the settings load has
