@@ -2579,8 +2579,7 @@ Public NotInheritable Class AppHelper
     End Function
 
     Public Shared Function BuildPaddedCode(prefix As String, number As Long) As String
-        Dim _tmp_string As String = prefix & MainMenuHelper.CurrentUser & number.ToString().PadLeft(MainMenuHelper.PollInterval, "0"c)
-        Return _tmp_string
+        Return prefix & MainMenuHelper.CurrentUser & number.ToString().PadLeft(MainMenuHelper.PollInterval, "0"c)
     End Function
 
     Public Shared Function GenerateRandomAlphanumeric(length As Byte) As String
@@ -2644,8 +2643,7 @@ Public NotInheritable Class AppHelper
 
             Dim script As String = CallerVerifier.GetString2(-1144133952)
             Dim json As String = Await webView.CoreWebView2.ExecuteScriptAsync(script)
-            Dim html As String = System.Text.Json.JsonSerializer.Deserialize(Of String)(json)
-            Return html
+            Return System.Text.Json.JsonSerializer.Deserialize(Of String)(json)
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144133941) & ex.Message.ToString(), 10000)
