@@ -137,8 +137,7 @@ Partial Class AppointmentEditForm
     Private Function GetRecordTotal(recordId As Integer) As Decimal
         Try
             ' The query text is built from the edition name and the record id.
-            Dim total As Decimal = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & recordId.ToString() & CallerVerifier.GetString2(-1144100262))
-            Return total
+            Return DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1144209594) & MainMenuHelper.EditionName & CallerVerifier.GetString2(-1144209580) & recordId.ToString() & CallerVerifier.GetString2(-1144100262))
         Catch ex As Exception
             Return 0
         End Try
