@@ -26,8 +26,7 @@ Partial Public NotInheritable Class BarGridForm
   ''' Shows an overlay over this form and returns its handle so the caller can close it later.
   ''' </summary>
   Private Function CreateOverlayHandle() As IOverlaySplashScreenHandle
-    Dim y As IOverlaySplashScreenHandle = SplashScreenManager.ShowOverlayForm(Me)
-    Return y
+    Return SplashScreenManager.ShowOverlayForm(Me)
   End Function
 
   Private Sub CloseOverlayHandle(handle As IOverlaySplashScreenHandle)
