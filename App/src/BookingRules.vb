@@ -222,8 +222,7 @@ Module BookingRules
     Public Function ParseTrailingNumber(ByVal operluID As String) As Integer
         Dim id As Integer = operluID.LastIndexOf(CallerVerifier.GetString2(-1144066343))
         If id > -1 Then
-            Dim apkid As Integer = operluID.Substring(id + 1, operluID.Length - id - 1)
-            Return apkid
+            Return operluID.Substring(id + 1, operluID.Length - id - 1)
         Else
             Return 0
         End If
