@@ -98,7 +98,7 @@ Public Class BatchExportForm2
             ' The count is the number of comma-separated values, and an empty selection counts as
             ' 0. AreAllSelected compares against this.
             If (ItemsComboBox.EditValue = String.Empty) Then x = 0 Else x = ItemsComboBox.EditValue.ToString.Split(","c).Length
-            selectedCount = (CInt(x))
+            selectedCount = x
             SelectedCountLabel.Text = $"{TranslationModule.Translate("Kilent")} ({x})"
 
 
