@@ -126,21 +126,21 @@ Partial Public NotInheritable Class DataEntryForm8
 
 
                 Dim jsonformattedstring = responseText
-                Dim ccr As InvoiceModels.MarkingResponse = JsonConvert.DeserializeObject(Of InvoiceModels.MarkingResponse)(jsonformattedstring)
+                Dim responseModel As InvoiceModels.MarkingResponse = JsonConvert.DeserializeObject(Of InvoiceModels.MarkingResponse)(jsonformattedstring)
 
-                Dim ccn As System.Text.Json.Nodes.JsonNode = System.Text.Json.JsonSerializer.Deserialize(Of System.Text.Json.Nodes.JsonNode)(jsonformattedstring)
+                Dim replyNode As System.Text.Json.Nodes.JsonNode = System.Text.Json.JsonSerializer.Deserialize(Of System.Text.Json.Nodes.JsonNode)(jsonformattedstring)
                 ' The reply must hold an object under this key, and each property value in it
                 ' describes one carrier. If the key is missing, AsObject throws, and the outer
                 ' handler reports it.
-                Dim ccj As System.Text.Json.Nodes.JsonObject = ccn(CallerVerifier.GetString2(-1144005791)).AsObject
+                Dim carrierNodes As System.Text.Json.Nodes.JsonObject = replyNode(CallerVerifier.GetString2(-1144005791)).AsObject
                 Dim listuuid As New List(Of CarrierInfo)
                 ' Carriers are added in the order their properties appear in the reply. The
                 ' property names themselves are not used.
-                For Each xxx As KeyValuePair(Of String, System.Text.Json.Nodes.JsonNode) In ccj.AsEnumerable
-                    Dim zsla As New CarrierInfo
-                    zsla.slug = CStr(xxx.Value(CallerVerifier.GetString2(-1144005774)))
-                    zsla.uuid = CStr(xxx.Value(CallerVerifier.GetString2(-1144005809)))
-                    listuuid.Add(zsla)
+                For Each xxx As KeyValuePair(Of String, System.Text.Json.Nodes.JsonNode) In carrierNodes.AsEnumerable
+                    Dim carrier As New CarrierInfo
+                    carrier.slug = CStr(xxx.Value(CallerVerifier.GetString2(-1144005774)))
+                    carrier.uuid = CStr(xxx.Value(CallerVerifier.GetString2(-1144005809)))
+                    listuuid.Add(carrier)
 
                 Next
 
