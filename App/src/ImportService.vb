@@ -142,14 +142,14 @@ Public NotInheritable Class ImportService
 
             ' Weighted total of the selected positive quantities, rounded to 2 places. Zero means
             ' nothing usable is selected.
-            Dim jxg As Decimal = ComputeWeightedTotal(dtbMainRows, CallerVerifier.GetString2(-1143738504), CallerVerifier.GetString2(-1144746651))
-            If jxg = 0 Then
+            Dim weightedTotal As Decimal = ComputeWeightedTotal(dtbMainRows, CallerVerifier.GetString2(-1143738504), CallerVerifier.GetString2(-1144746651))
+            If weightedTotal = 0 Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143738537)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
             ' The two header amounts together must not exceed the weighted total. For example, 60
             ' + 50 against a total of 100 is refused.
-            If dtbMain.Rows(0)(CallerVerifier.GetString2(-1144109908)) + dtbMain.Rows(0)(CallerVerifier.GetString2(-1144109958)) > jxg Then
+            If dtbMain.Rows(0)(CallerVerifier.GetString2(-1144109908)) + dtbMain.Rows(0)(CallerVerifier.GetString2(-1144109958)) > weightedTotal Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1143738272)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Return False
             End If
