@@ -336,23 +336,23 @@ Public Partial NotInheritable Class ItemGridForm5
 
             Try
                 Dim o As Integer
-                Dim guvk As GridColumn = MainView.Columns(CallerVerifier.GetString2(-1144234618))
+                Dim amountColumn As GridColumn = MainView.Columns(CallerVerifier.GetString2(-1144234618))
                 _numberOfFindResult = 0
                 _sumOfFindResult = 0
                 For o = 0 To MainView.DataRowCount - 1
                     If rowHandle21 = -1 Then
-                        If MainView.GetRowCellValue(o, guvk) > 0 Then
+                        If MainView.GetRowCellValue(o, amountColumn) > 0 Then
                             _numberOfFindResult += 1
-                            _sumOfFindResult += MainView.GetRowCellValue(o, guvk)
+                            _sumOfFindResult += MainView.GetRowCellValue(o, amountColumn)
                         End If
                     ElseIf (o = rowHandle21) Then
                         If value Then
                             _numberOfFindResult += 1
-                            _sumOfFindResult += MainView.GetRowCellValue(o, guvk)
+                            _sumOfFindResult += MainView.GetRowCellValue(o, amountColumn)
                         End If
-                    ElseIf MainView.GetRowCellValue(o, guvk) > 0 Then
+                    ElseIf MainView.GetRowCellValue(o, amountColumn) > 0 Then
                         _numberOfFindResult += 1
-                        _sumOfFindResult += MainView.GetRowCellValue(o, guvk)
+                        _sumOfFindResult += MainView.GetRowCellValue(o, amountColumn)
                     End If
                 Next
             Catch ex As Exception
