@@ -911,11 +911,11 @@ Public NotInheritable Class ImportForm
 
     Private Sub SearchButton_Click(sender As Object, e As EventArgs) Handles SearchButton.Click
         Try
-            Dim vvg As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(MainGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
-            If vvg Is Nothing Then Exit Sub
+            Dim gridView As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(MainGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            If gridView Is Nothing Then Exit Sub
 
             ' The text in FilterComboBox is passed through to the export.
-            Call GridHelper.ExportGridView(MainGrid, vvg, FilterComboBox.Text, False, True)
+            Call GridHelper.ExportGridView(MainGrid, gridView, FilterComboBox.Text, False, True)
         Catch exception As Exception
 
         End Try
