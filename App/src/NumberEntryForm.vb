@@ -265,7 +265,7 @@ Public Class NumberEntryForm
                             ServiceRegistry.GetMainForm2().ApplyQuantityPrice(_Grid.FocusedRowHandle, True)
                         Case 4
 
-                            ' CheckEdit1 picks asow over asov for the focused line.
+                            ' CheckEdit1 picks ApplyPriceWithTax over SetNetPrice for the focused line.
                             If CheckEdit1.Checked Then
                                 ServiceRegistry.GetMainForm2().ApplyPriceWithTax(amount, _Grid.FocusedRowHandle)
                             Else
