@@ -960,7 +960,7 @@ Public NotInheritable Class ImportService
 
         Try
             SumRows(dtbProto, dcmW, dcmQ, lCounter, dcmQITitl)
-            UpdateRowValues(ServiceRegistry.GetMainForm2().asnk, lMainID, dcmW, dcmQ, lCounter, dcmQITitl, 0)
+            UpdateRowValues(ServiceRegistry.GetMainForm2().CategoriesTable, lMainID, dcmW, dcmQ, lCounter, dcmQITitl, 0)
         Catch ex As Exception
 
         End Try
@@ -1071,7 +1071,7 @@ Public NotInheritable Class ImportService
             Dim dcmTotalRemedyF As Decimal = 0.0@
             lIsPalletB = 0
             ReadFileTotals(strPathFile, dcmTotalWeightF, dcmTotalBoxesF, lTotalPallets, dcmTotalRemedyF, lIsPalletB)
-            UpdateRowValues(ServiceRegistry.GetMainForm2().asnk, lMainID, dcmTotalWeightF, dcmTotalBoxesF, lTotalPallets, dcmTotalRemedyF, lIsPalletB)
+            UpdateRowValues(ServiceRegistry.GetMainForm2().CategoriesTable, lMainID, dcmTotalWeightF, dcmTotalBoxesF, lTotalPallets, dcmTotalRemedyF, lIsPalletB)
         Catch ex As Exception
 
         End Try
@@ -1191,7 +1191,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetMainForm2().asnk.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().CategoriesTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return String.Empty
 
             Return CStr(dtrRow(CallerVerifier.GetString2(-1144859866)))
@@ -1272,7 +1272,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow, dtrProylieseis As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetMainForm2().asnk.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().CategoriesTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Exit Sub
 
             dtrProylieseis = ServiceRegistry.GetMainForm2().UnitsTable.Rows.Find(dtrRow(CallerVerifier.GetString2(-1144854105)))
@@ -1292,7 +1292,7 @@ Public NotInheritable Class ImportService
         Dim dtrRow As DataRow
 
         Try
-            dtrRow = ServiceRegistry.GetMainForm2().asnk.Rows.Find(lMainID)
+            dtrRow = ServiceRegistry.GetMainForm2().CategoriesTable.Rows.Find(lMainID)
             If dtrRow Is Nothing Then Return False
 
             dtrRow.BeginEdit()
@@ -1317,7 +1317,7 @@ Public NotInheritable Class ImportService
 
         Try
             intCounter = 0
-            For Each dtrRow In ServiceRegistry.GetMainForm2().asnk.Rows
+            For Each dtrRow In ServiceRegistry.GetMainForm2().CategoriesTable.Rows
                 If dtrRow(CallerVerifier.GetString2(-1144058722)) = 3 Or dtrRow(CallerVerifier.GetString2(-1144058722)) = 4 Or dtrRow(CallerVerifier.GetString2(-1144058722)) = 5 Then intCounter = intCounter + 1
             Next
 

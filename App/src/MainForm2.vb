@@ -421,16 +421,11 @@ Partial Public NotInheritable Class MainForm2
     Public txtRabota As New DevExpress.XtraEditors.TextEdit
 
     ''' <summary>
-    ''' The names other code gives this form's grid view and its first lookup table.
+    ''' The name other code gives this form's grid view.
     ''' </summary>
     Friend ReadOnly Property MainView As DevExpress.XtraGrid.Views.Grid.GridView
         Get
             Return ItemsGridView
-        End Get
-    End Property
-    Friend ReadOnly Property asnk As DataTable
-        Get
-            Return CategoriesTable
         End Get
     End Property
 
