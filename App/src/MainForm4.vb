@@ -22,7 +22,7 @@ Partial Public NotInheritable Class MainForm4
     ''' All parameters are optional. A caller passing none gets every listed item visible,
     ''' multi-select on and row selection.
     ''' </summary>
-    Sub New(Optional ByVal lx As Integer = 1024, Optional ByVal cws As Integer = 728, Optional ByVal kpyssTy_sj As String = "", Optional ByVal ketsoptions_sj As String = "", Optional ByVal showFilter As Boolean = True, Optional ByVal showprint As Boolean = True, Optional ByVal ShowAutofmr As Boolean = True, Optional ByVal showcopy As Boolean = True, Optional ByVal Searchshow As Boolean = True, Optional ByVal showExport As Boolean = True, Optional ByVal ShowReset As Boolean = True, Optional ByVal showSet As Boolean = True, Optional ByVal ishome As Boolean = True, Optional ByVal sbjDesign_sj As String = "")
+    Sub New(Optional ByVal lx As Integer = 1024, Optional ByVal cws As Integer = 728, Optional ByVal caption As String = "", Optional ByVal ketsoptions_sj As String = "", Optional ByVal showFilter As Boolean = True, Optional ByVal showprint As Boolean = True, Optional ByVal ShowAutofmr As Boolean = True, Optional ByVal showcopy As Boolean = True, Optional ByVal Searchshow As Boolean = True, Optional ByVal showExport As Boolean = True, Optional ByVal ShowReset As Boolean = True, Optional ByVal showSet As Boolean = True, Optional ByVal ishome As Boolean = True, Optional ByVal sbjDesign_sj As String = "")
         InitializeComponent()
         sbjDesigns = sbjDesign_sj
         ' An explicit Nothing from the caller overrides the optional default. It is turned into an
@@ -38,7 +38,7 @@ Partial Public NotInheritable Class MainForm4
             ksgs = CallerVerifier.GetString2(-1143144090) + MainMenuHelper.DatabaseProvider + CallerVerifier.GetString2(-1143141749)
         End If
         ' The caption is only stored here. Nothing in this constructor applies it to the window.
-        _caption = kpyssTy_sj
+        _caption = caption
         ' Each show flag sets the visibility of exactly one bar item, through the same
         ' Boolean-to-visibility mapping. The flag-to-item pairs are fixed here, so reordering the
         ' parameters changes which item each caller hides.
