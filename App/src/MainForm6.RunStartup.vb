@@ -822,15 +822,15 @@ Partial Public NotInheritable Class AppHost
 
                 ' An absent value skips this block. A file lacking the element, or holding a
                 ' non-boolean text, throws and is caught below as a timed alert.
-                Dim o727 As String = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144347090), String.Empty)
+                Dim xmlPath As String = DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144347090), String.Empty)
 
-                If o727.Length > 0 Then
+                If xmlPath.Length > 0 Then
 
-                    If Not IO.File.Exists(o727) Then
-                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143664963) & o727 & CallerVerifier.GetString2(-1143665054), 10000)
+                    If Not IO.File.Exists(xmlPath) Then
+                        GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143664963) & xmlPath & CallerVerifier.GetString2(-1143665054), 10000)
                     Else
-                        Dim o87 As XElement = XDocument.Load(o727).Root
-                        FormLauncher.ShowWarnings = Boolean.Parse(o87.Element(CallerVerifier.GetString2(-1144346716)).Value)
+                        Dim xmlRoot As XElement = XDocument.Load(xmlPath).Root
+                        FormLauncher.ShowWarnings = Boolean.Parse(xmlRoot.Element(CallerVerifier.GetString2(-1144346716)).Value)
 
                         If FormLauncher.ShowWarnings Then
                             OpenDashboardForm(Nothing, Nothing)
