@@ -184,8 +184,7 @@ Public NotInheritable Class ImportService
     ''' </summary>
     Public Shared Function ImportBatch(ByVal dtbMain As DataTable, ByVal dtbMainRows As DataTable, ByVal dtbHeader As DataTable, ByVal dtbDestines As DataTable, ByVal bln As Boolean) As Integer
         Try
-            Dim int As Integer = BuildAndRunBatch(dtbMain, dtbMainRows, dtbHeader, dtbDestines, bln)
-            Return int
+            Return BuildAndRunBatch(dtbMain, dtbMainRows, dtbHeader, dtbDestines, bln)
         Catch ex As Exception
             Return 0
         End Try
@@ -197,8 +196,7 @@ Public NotInheritable Class ImportService
     ''' </summary>
     Public Shared Function ImportBatchSafe(ByVal dtbMain As DataTable, ByVal dtbMainRows As DataTable, ByVal dtbHeader As DataTable, ByVal dtbDestines As DataTable, ByVal bln As Boolean) As Integer
         Try
-            Dim int As Integer = BuildAndRunBatchAlt(dtbMain, dtbMainRows, dtbHeader, dtbDestines, bln)
-            Return int
+            Return BuildAndRunBatchAlt(dtbMain, dtbMainRows, dtbHeader, dtbDestines, bln)
         Catch ex As Exception
             Return 0
         End Try
