@@ -729,8 +729,7 @@ Public NotInheritable Class ItemSelectionForm
             End If
             ' Looks the button up by its control name through the Controls key. This differs from
             ' FindResultButton, which compares a property read by name on each control.
-            Dim button As SimpleButton = CType(resultPanel.Controls(id), SimpleButton)
-            Return button
+            Return CType(resultPanel.Controls(id), SimpleButton)
         Catch
             Return Nothing
         End Try
