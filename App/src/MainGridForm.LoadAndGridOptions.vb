@@ -21,9 +21,7 @@ Partial Public NotInheritable Class MainGridForm
     Friend WithEvents EleventhMenuItem As ToolStripMenuItem
 
     Private Function ShowOverlaySplash() As IOverlaySplashScreenHandle
-        Dim tmpOverlaySplashScreenHandle As IOverlaySplashScreenHandle
-        tmpOverlaySplashScreenHandle = SplashScreenManager.ShowOverlayForm(Me)
-        Return tmpOverlaySplashScreenHandle
+        Return SplashScreenManager.ShowOverlayForm(Me)
     End Function
 
     ''' <summary>
