@@ -1366,14 +1366,13 @@ Public NotInheritable Class ImportService
     End Function
 
     Public Shared Function LoadTable() As DataTable
-        Dim dtb As DataTable, strTableName As String
+        Dim strTableName As String
 
         Try
             ' IsDirty picks the source name per provider. The result table is named -1144746991,
             ' the name the snapshot readers look up.
             If DataAccess.IsDirty Then strTableName = CallerVerifier.GetString2(-1143736279) Else strTableName = CallerVerifier.GetString2(-1143735306)
-            dtb = DataAccess2.FillDataTable(strTableName, CallerVerifier.GetString2(-1144746991))
-            Return dtb
+            Return DataAccess2.FillDataTable(strTableName, CallerVerifier.GetString2(-1144746991))
         Catch ex As Exception
             Return Nothing
         End Try
@@ -1409,7 +1408,7 @@ Public NotInheritable Class ImportService
     ''' characters throws, and the input is returned unchanged.
     ''' </summary>
     Public Shared Function BuildFileName(ByVal strNameFile As String, ByVal dcmNeto As Decimal) As String
-        Dim strNetoNotFileName As String, dcmNetoNot As Decimal, strNet As String, strNetoNotFullName As String
+        Dim strNetoNotFileName As String, dcmNetoNot As Decimal, strNet As String
 
         Try
             dcmNetoNot = Math.Round(dcmNeto, 2, MidpointRounding.AwayFromZero)
@@ -1418,8 +1417,7 @@ Public NotInheritable Class ImportService
             ' and the offsets fall on the full path.
             strNetoNotFileName = strNameFile.Replace(MainMenuHelper.LastQuery & CallerVerifier.GetString2(-1144129081), String.Empty)
             strNetoNotFileName = strNetoNotFileName.Substring(0, 9) & strNet.PadLeft(9, "0"c) & strNetoNotFileName.Substring(18, strNetoNotFileName.Length - 18)
-            strNetoNotFullName = AppHelper.CombinePathSegments(MainMenuHelper.LastQuery, strNetoNotFileName)
-            Return strNetoNotFullName
+            Return AppHelper.CombinePathSegments(MainMenuHelper.LastQuery, strNetoNotFileName)
         Catch ex As Exception
             Return strNameFile
         End Try
