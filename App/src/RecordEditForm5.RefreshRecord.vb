@@ -33,7 +33,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Try
             ' The query text is stored in the shared DataAccess.ControlTypeName. The OleDb branch
             ' reads it from there too, so it must be set before either branch runs.
-            DataAccess.ControlTypeName = CStr(CallerVerifier.GetString2(-1142772276)) & CStr(stokId.ToString) & CStr(CallerVerifier.GetString2(-1144100262))
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142772276) & stokId.ToString & CallerVerifier.GetString2(-1144100262)
             If DataAccess.IsDirty = True Then
                 Dim sqlReader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, DataAccess.ControlTypeName, True)
                 If sqlReader.HasRows Then
@@ -102,7 +102,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Catch ex As Exception
             ' Errors are shown as a 10-second alert and not rethrown, so the caller continues with
             ' whatever fields were already filled.
-            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142772478) & CStr(ex.Message.ToString), 10000)
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142772478) & ex.Message.ToString, 10000)
         End Try
     End Sub
 
@@ -127,17 +127,17 @@ Partial Public NotInheritable Class RecordEditForm5
             Number08 = 0
             If GridHelper.ValidateLookUpEdit(CategoryLookUp2, String.Empty, False, False) = True Then
 
-                _query = CallerVerifier.GetString2(-1144295917) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295491), CallerVerifier.GetString2(-1144099316)) & CStr(CallerVerifier.GetString2(-1144295550)) &
-                               CStr(DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295574), CallerVerifier.GetString2(-1144099316))) & CStr(CallerVerifier.GetString2(-1143015841)) &
-                               CStr(DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015881), CallerVerifier.GetString2(-1144099316))) & CStr(CallerVerifier.GetString2(-1143015929)) &
-                               CStr(DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015446), CallerVerifier.GetString2(-1144099316))) & CStr(CallerVerifier.GetString2(-1143015440)) &
-                               CStr(DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015514), CallerVerifier.GetString2(-1144099316))) & CStr(CallerVerifier.GetString2(-1143430336)) &
-                               CStr(DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295667), CallerVerifier.GetString2(-1144099316))) & CStr(CallerVerifier.GetString2(-1144293607)) &
-                               CStr(DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295174), CallerVerifier.GetString2(-1144099316))) & CStr(CallerVerifier.GetString2(-1144293151)) &
-                               CStr(DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295255), CallerVerifier.GetString2(-1144100244))) & CStr(CallerVerifier.GetString2(-1144832919)) &
-                               CStr(DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144832846), CallerVerifier.GetString2(-1144100244))) & CStr(CallerVerifier.GetString2(-1142772450)) &
-                               CStr(DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144016202), CallerVerifier.GetString2(-1144100244))) & CStr(CallerVerifier.GetString2(-1142771993)) &
-                               CStr(CInt(CategoryLookUp2.EditValue).ToString) & CStr(CallerVerifier.GetString2(-1144100262))
+                _query = CallerVerifier.GetString2(-1144295917) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295491), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295550) &
+                               DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295574), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143015841) &
+                               DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015881), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143015929) &
+                               DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015446), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143015440) &
+                               DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143015514), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143430336) &
+                               DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295667), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144293607) &
+                               DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295174), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144293151) &
+                               DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295255), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144832919) &
+                               DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144832846), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142772450) &
+                               DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144016202), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1142771993) &
+                               CInt(CategoryLookUp2.EditValue).ToString & CallerVerifier.GetString2(-1144100262)
 
                 Dim varsayilanDeger As Integer
                 Dim urunAciklamasi As String 'Ürün Açıklaması
@@ -312,7 +312,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     SyncTargetEnabled(Nothing, Nothing)
                     ' DataAccess.ControlTypeName is a shared query holder, so each scalar query
                     ' here overwrites the previous text.
-                    DataAccess.ControlTypeName = CStr(CallerVerifier.GetString2(-1143059073)) & CStr(CInt(CategoryLookUp2.EditValue).ToString) & CStr(CallerVerifier.GetString2(-1144100262))
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143059073) & CInt(CategoryLookUp2.EditValue).ToString & CallerVerifier.GetString2(-1144100262)
                     Number06 = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
                     ' A scalar result of 0 falls back to the category id itself.
                     If Number06 = 0 Then
@@ -320,7 +320,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     End If
                     PriceTextEdit.Enabled = True
                     NameTextEdit2.Enabled = True
-                    DataAccess.ControlTypeName = CStr(CallerVerifier.GetString2(-1142771731)) & CStr(CInt(CategoryLookUp2.EditValue).ToString) & CStr(CallerVerifier.GetString2(-1144100262))
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142771731) & CInt(CategoryLookUp2.EditValue).ToString & CallerVerifier.GetString2(-1144100262)
                     PriceTextEdit.EditValue = DataAccess2.ExecuteScalarString(DataAccess.ControlTypeName)
                 End If
 
@@ -406,7 +406,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Catch ex As Exception
             If sqlReader IsNot Nothing Then sqlReader.Close()
             If oleReader IsNot Nothing Then oleReader.Close()
-            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144061054) & CStr(ex.Message.ToString), 10000)
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144061054) & ex.Message.ToString, 10000)
         Finally
             ' This runs on every exit, including the Exit Sub after a missing row and any
             ' exception. The switch is visible and checked only when Number08 is nonzero.
