@@ -57,8 +57,7 @@ Partial Module PaymentGateway2
                                 }
                             _kerdosCategories.Add(_kerdosCategory)
                         Next
-                        Dim newJson As String = Newtonsoft.Json.JsonConvert.SerializeObject(_kerdosCategories)
-                        Return newJson
+                        Return Newtonsoft.Json.JsonConvert.SerializeObject(_kerdosCategories)
                     Else
                         Return ""
                     End If
