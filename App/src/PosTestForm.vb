@@ -649,11 +649,9 @@ Public NotInheritable Class PosTestForm
             ' shifts the positions, and Convert.ToInt32 fails on the empty string.
             Dim strArray As String() = strAssignedDeviceName.Split(New Char() {Chr(32)})
             If strArray(1) = CallerVerifier.GetString2(-1144034256) Then
-                Dim intEnd As Integer = Convert.ToInt32(strArray(5))
-                Return intEnd
+                Return Convert.ToInt32(strArray(5))
             Else
-                Dim intEnd As Integer = Convert.ToInt32(strArray(1))
-                Return intEnd
+                Return Convert.ToInt32(strArray(1))
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144034275), 10000)
