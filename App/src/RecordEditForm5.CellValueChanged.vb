@@ -9,7 +9,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
     ''' <summary>
     ''' Dispatches on the name of the changed column. Every SetRowCellValue raises this event again,
-    ''' so each internal write is preceded by Flag20 = True. The guard below then swallows exactly
+    ''' so each internal write is preceded by SuppressNextCellChange = True. The guard below then swallows exactly
     ''' one event per flag. A write that sets the flag but raises no event leaves it set, and the
     ''' next real edit is swallowed. Writes made without the flag, or with Flag24 instead, are
     ''' handled like user edits.
@@ -27,15 +27,15 @@ Partial Public NotInheritable Class RecordEditForm5
             End If
             ' Consumes the flag set by the internal write that raised this nested event, so that
             ' event does nothing here.
-            If Me.Flag20 Then
-                Me.Flag20 = False
+            If Me.SuppressNextCellChange Then
+                Me.SuppressNextCellChange = False
                 Exit Sub
             End If
             prmItem = 0
 
             ' Flag23 is raised before the write so that later line fills take the lookup that uses
             ' Text21. It also keeps the cell that a fill otherwise clears at its end. This write
-            ' has no Flag20, so its own change event is handled.
+            ' has no SuppressNextCellChange, so its own change event is handled.
             If e.Column.Name = CallerVerifier.GetString2(-1143027718) Then
                 Me.Flag23 = True
                 BandedGridView1.SetRowCellValue(BandedGridView1.FocusedRowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144315611)), Me.Number10)
@@ -205,28 +205,28 @@ Partial Public NotInheritable Class RecordEditForm5
                             If Me.Text25.Length = 0 Then
                                 Me.Text25 = MsName
                             End If
-                            Me.Flag20 = True
+                            Me.SuppressNextCellChange = True
                             BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123753)), Me.Text25)
                             If Me.Number13 = 0 Then
                                 Me.Number13 = MsItem
                             End If
-                            Me.Flag20 = True
+                            Me.SuppressNextCellChange = True
                             BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212466)), Me.Number13)
 
-                            Me.Flag20 = True
+                            Me.SuppressNextCellChange = True
                             ' A zero is stored as DBNull so the cell reads as empty. The code
                             ' fallback further down tests this cell for DBNull.
                             BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144127086)), IIf(MsItemSec = 0, DBNull.Value, MsItemSec))
-                            Me.Flag20 = True
+                            Me.SuppressNextCellChange = True
                             ' With a default amount configured, the item weight is not copied. The
                             ' later branches write the default or the price-list amount into this
                             ' cell instead.
                             If Me._defaultAmount = 0 Then
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123361)), MsWeight)
                             End If
-                            Me.Flag20 = True
+                            Me.SuppressNextCellChange = True
                             BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144747068)), IIf(MsItemType = 0, DBNull.Value, MsItemType))
-                            ' Flag24 is used instead of Flag20, so the event from this write is
+                            ' Flag24 is used instead of SuppressNextCellChange, so the event from this write is
                             ' still handled, but the box quantity branch skips recalculation while
                             ' Flag24 is set. The last write of the fill clears Flag24 and writes
                             ' this column again, so recalculation runs once, after all fields are
@@ -245,31 +245,31 @@ Partial Public NotInheritable Class RecordEditForm5
                             ' A zero result fills the line from the item row. A nonzero result is
                             ' a row id whose name, value and code are read instead.
                             If tmpx0 = 0 Then
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123753)), MsName)
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212466)), MsItem)
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 If Me._defaultAmount = 0 Then
                                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123361)), MsWeight)
                                 End If
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144747068)), IIf(MsItemType = 0, DBNull.Value, MsItemType))
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123118)), MsJwt)
                                 Me.Flag24 = True
                                 ' Reads the value from the settings store, with the second
                                 ' argument as the default when the setting is absent.
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144126548)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143026799), CallerVerifier.GetString2(-1144101506)))
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1143018658)), 0.0)
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144229648)), price)
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1143016827)), Me.Text28)
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144397672)), Me.Number25)
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144127086)), IIf(MsItemSec = 0, DBNull.Value, MsItemSec))
                             Else
                                 sql2 = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144295986) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144126548), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1143027144) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144233979), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1142783473) & tmpx0.ToString & CallerVerifier.GetString2(-1144100262)
@@ -306,14 +306,14 @@ Partial Public NotInheritable Class RecordEditForm5
                                 If Me.Text25.Length = 0 Then
                                     Me.Text25 = MsName
                                 End If
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123753)), Me.Text25)
                                 If Me.Number13 = 0 Then
                                     Me.Number13 = MsItem
                                 End If
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212466)), Me.Number13)
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 If Me._defaultAmount = 0 Then
                                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123361)), MsWeight)
                                 End If
@@ -321,17 +321,17 @@ Partial Public NotInheritable Class RecordEditForm5
                                 Me.Flag24 = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144126548)), TmPrice)
 
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144747068)), IIf(MsItemType = 0, DBNull.Value, MsItemType))
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144229648)), price)
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1143016827)), Me.Text28)
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144397672)), Me.Number25)
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144123118), MsJwt)
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144127086)), IIf(MsItemSec = 0, DBNull.Value, MsItemSec))
                             End If
                         End If
@@ -350,33 +350,33 @@ Partial Public NotInheritable Class RecordEditForm5
                         If DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144517303), 1) = 1 Then
                             MsPriceN = ProcessingState.ExcludeVat(MsPriceD, Me.Amount06)
                         End If
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144125052)), Me.Amount04)
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123118)), MsJwt)
 
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1143018658)), 0.0)
 
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144229648)), price)
 
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1143016827)), Me.Text28)
 
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144397672)), Me.Number25)
 
                         ' An item weight of exactly -999 sets the price from MsPriceN, zeroes the
                         ' amount and skips the price-list logic.
                         If MsWeight = -999 Then
-                            Me.Flag20 = True
+                            Me.SuppressNextCellChange = True
                             BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(MsPriceN, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
-                            Me.Flag20 = True
+                            Me.SuppressNextCellChange = True
                             BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
 
                         ElseIf FormLauncher.IsVisibleOnly Then
-                            Me.Flag20 = True
+                            Me.SuppressNextCellChange = True
                             BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(MsPriceN, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                             ' Whatever BuildAmountDescription leaves in newprice4 and fpaKind8 is
                             ' written to the line. If it leaves them untouched, 0 is written, and
@@ -389,10 +389,10 @@ Partial Public NotInheritable Class RecordEditForm5
                                 custmid = CType(Me.ProductSearchLookUp.EditValue, Integer)
                             End If
                             ExportHelper.BuildAmountDescription(Me._defaultAmount, Me.Amount17, MsWeight, MsPriceK, newprice4, fpaKind8, custmid, prmItem, Me.Number20, Me.Number21)
-                            Me.Flag20 = True
+                            Me.SuppressNextCellChange = True
                             BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123361)), newprice4)
                             If FormLauncher.AllowEdit And fpaKind8 <> String.Empty Then
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123118)), fpaKind8)
                             End If
                         Else
@@ -423,39 +423,39 @@ Partial Public NotInheritable Class RecordEditForm5
                                 If Me._reversalMode > 0 And prmItem = Me.Number07 Then
                                     TmpSignn = -1
                                 End If
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(MsPriceN * TmpSignn, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                             ElseIf (Me.DocumentName.Length > 0 Or FormLauncher.IsBusy) And (Me._supplyPrice > 0 Or Me.Amount18 > 0) Then
                                 If Not Me.KeepOriginalPrice Then
-                                    Me.Flag20 = True
+                                    Me.SuppressNextCellChange = True
                                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(Me._supplyPrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                                 Else
-                                    Me.Flag20 = True
+                                    Me.SuppressNextCellChange = True
                                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round(MsPriceN, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                                 End If
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123361)), Me.Amount18)
                                 Dim fpaKind7 As String = ExportHelper.BuildReportSql(prmItem, Me.Number14, FormLauncher.LineCount, Me.KeepOriginalPrice, Me.StartDateEdit.DateTime)
                                 ' An empty result leaves the code already on the line.
                                 If fpaKind7 <> String.Empty Then
-                                    Me.Flag20 = True
+                                    Me.SuppressNextCellChange = True
                                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123118)), fpaKind7)
                                 End If
 
                             Else
                                 ' With KeepOriginalPrice, the price cell keeps whatever it held before.
                                 If Not Me.KeepOriginalPrice Then
-                                    Me.Flag20 = True
+                                    Me.SuppressNextCellChange = True
                                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), 0.0)
                                 End If
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123361)), Me._defaultAmount)
                             End If
                         End If
 
                         ' The percentage is read with 8 decimals. The gross value is net + net ×
                         ' rate / 100, rounded away from zero. For example, net 10.00 at 24 gives
-                        ' 10.00 + 2.40 = 12.40. This write carries no Flag20.
+                        ' 10.00 + 2.40 = 12.40. This write carries no SuppressNextCellChange.
                         Me.Amount03 = AppHelper.ParseRoundedDecimal(BandedGridView1.GetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144125052))), 8)
                         Me.Amount05 = Math.Round(AppHelper.ParseRoundedDecimal(BandedGridView1.GetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) + (AppHelper.ParseRoundedDecimal(BandedGridView1.GetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) * (Me.Amount03 / 100)), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212110)), Me.Amount05)
@@ -466,15 +466,15 @@ Partial Public NotInheritable Class RecordEditForm5
                         ' rate branch below repeats this fallback, and both must stay in step.
                         If Me.Amount03 = 0 And BandedGridView1.GetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144127086))) Is DBNull.Value Then
                             If Me.Number18 > 0 Then
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), Me.Number18)
                             ElseIf Me.Number19 > 0 Then
-                                Me.Flag20 = True
+                                Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), Me.Number19)
                             Else
                                 Dim FpaModIdDefault As Integer? = InvoiceModels.Status.AD_FPA_EKTOS_Id_Default
                                 If FpaModIdDefault.HasValue Then
-                                    Me.Flag20 = True
+                                    Me.SuppressNextCellChange = True
                                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.Status.AD_FPA_EKTOS_Id_Default)
                                 End If
                             End If
@@ -490,32 +490,32 @@ Partial Public NotInheritable Class RecordEditForm5
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144126548)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143026799), CallerVerifier.GetString2(-1144101506)))
                     End If
                 Else
-                    ' With no item, every line field is cleared. The last write carries no Flag20.
-                    Me.Flag20 = True
+                    ' With no item, every line field is cleared. The last write carries no SuppressNextCellChange.
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123753)), DBNull.Value)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212466)), DBNull.Value)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144122903)), 0.0)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144125052)), 0.0)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), 0.0)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144747068)), DBNull.Value)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123118)), String.Empty)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144229648)), 0.0)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1143016827)), DBNull.Value)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144397672)), DBNull.Value)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144127086)), DBNull.Value)
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), DBNull.Value)
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212110)), 0)
                 End If
@@ -523,7 +523,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 ' Without Flag23, this cell is cleared on every fill. With Flag23, the value
                 ' written at the start of the fill stays.
                 If Not Me.Flag23 Then
-                    Me.Flag20 = True
+                    Me.SuppressNextCellChange = True
                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144309511)), DBNull.Value)
                 End If
                 ' The row is committed and editing moves on to this column.
@@ -537,7 +537,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 End If
                 ' With an empty code cell, prmItem is 0 and the query still runs with 0.
                 Dim boxQty As Decimal = DataAccess2.ExecuteScalarDecimal(CallerVerifier.GetString2(-1142783031) & prmItem.ToString & CallerVerifier.GetString2(-1144100262))
-                Me.Flag20 = True
+                Me.SuppressNextCellChange = True
                 ' The result is the box quantity times the value in the column written during the
                 ' fill. For example, 0.5 × 36 gives 18.
                 BandedGridView1.SetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1143018658), boxQty * BandedGridView1.GetRowCellValue(e.RowHandle, CallerVerifier.GetString2(-1144126548)))
@@ -546,10 +546,10 @@ Partial Public NotInheritable Class RecordEditForm5
                     ' Boxes = value ÷ Amount02, for example 36 ÷ 12 gives 3. A zero Amount02
                     ' writes 0 instead of dividing by zero.
                     If Me.Amount02 = 0 Then
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1143016839)), 0.0)
                     Else
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1143016839)), BandedGridView1.GetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144126548))) / Me.Amount02)
                     End If
                 End If
@@ -582,10 +582,10 @@ Partial Public NotInheritable Class RecordEditForm5
 
                     Me.Amount02 = Me.LookupPrice(prmItem)
                     If Me.Amount02 = 0 Then
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144126548)), 0.0)
                     Else
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144126548)), BandedGridView1.GetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1143016839))) * Me.Amount02)
                     End If
                     Me.RecalculateRow(e.RowHandle)
@@ -599,19 +599,19 @@ Partial Public NotInheritable Class RecordEditForm5
                 ' same fallback for the code column applies.
                 Me.Amount03 = AppHelper.ParseRoundedDecimal(BandedGridView1.GetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144125052))), 8)
                 Me.Amount05 = Math.Round(AppHelper.ParseRoundedDecimal(BandedGridView1.GetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) + (AppHelper.ParseRoundedDecimal(BandedGridView1.GetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035))), FormLauncher.RoundingDigits) * (Me.Amount03 / 100)), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-                Me.Flag20 = True
+                Me.SuppressNextCellChange = True
                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212110)), Me.Amount05)
                 If Me.Amount03 = 0 And BandedGridView1.GetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144127086))) Is DBNull.Value Then
                     If Me.Number18 > 0 Then
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), Me.Number18)
                     ElseIf Me.Number19 > 0 Then
-                        Me.Flag20 = True
+                        Me.SuppressNextCellChange = True
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), Me.Number19)
                     Else
                         Dim FpaModIdDefault As Integer? = InvoiceModels.Status.AD_FPA_EKTOS_Id_Default
                         If FpaModIdDefault.HasValue Then
-                            Me.Flag20 = True
+                            Me.SuppressNextCellChange = True
                             BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144345480)), InvoiceModels.Status.AD_FPA_EKTOS_Id_Default)
                         End If
                     End If
@@ -628,7 +628,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 Me.Amount03 = AppHelper.ParseRoundedDecimal(BandedGridView1.GetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144125052))), 8)
                 Me.Amount05 = Math.Round(AppHelper.ParseRoundedDecimal(e.Value, FormLauncher.RoundingDigits) / (1 + (Me.Amount03 / 100)), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
 
-                Me.Flag20 = True
+                Me.SuppressNextCellChange = True
                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144212035)), Me.Amount05)
 
                 Me.RecalculateRow(e.RowHandle)
@@ -640,7 +640,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 Me.RecalculatePercent()
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1142783078) Then
                 ' The rate is reset to 0 before the row is recalculated.
-                Me.Flag20 = True
+                Me.SuppressNextCellChange = True
                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144125052)), 0.0)
                 Me.RecalculateRow(e.RowHandle)
             ElseIf e.Column.Name = CallerVerifier.GetString2(-1143026467) Then

@@ -54,7 +54,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Flag17 As Boolean = False
     Public Number08 As Integer = 0
     Public Flag18 As Boolean = False
-    Public Flag20 As Boolean = False
+    Public SuppressNextCellChange As Boolean = False
     Private _isLoading As Boolean = False
     Public Numbers1 As List(Of Integer) = New List(Of Integer)()
     Public Amounts1 As List(Of Decimal) = New List(Of Decimal)()

@@ -35,7 +35,7 @@ Partial Public NotInheritable Class RecordEditForm5
                     ' Both flags must be False to take this branch. It passes "c.AktifMi=1" as a
                     ' separate filter argument, while the other branch writes it into the query
                     ' with a TagAdi match.
-                    If FormLauncher.ActiveFilterCount > 0 And DataAccess.IsDirty And Not (Flag30 Or Flag20) Then
+                    If FormLauncher.ActiveFilterCount > 0 And DataAccess.IsDirty And Not (Flag30 Or SuppressNextCellChange) Then
                         RepoLookUp2.Tag = " select c.TagDegeri from " & FormLauncher.LocationCode & " c order by c.TagDegeri"
                         GridHelper.BindRepositoryLookUpFromFile(RepoLookUp2, RepoLookUp2.Tag, "KayitSilme", FormLauncher.LocationCode, "c.AktifMi=1", False, 14)
                     Else

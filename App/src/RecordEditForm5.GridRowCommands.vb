@@ -286,20 +286,20 @@ Partial Public NotInheritable Class RecordEditForm5
                             oleReader = Nothing
                         End If
                         If statusValue = -999 Then
-                            Flag20 = True
+                            SuppressNextCellChange = True
                             GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144212035), Math.Round(unitPrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
-                            Flag20 = True
+                            SuppressNextCellChange = True
                             GridView1.SetRowCellValue(i, GridView1.Columns(CallerVerifier.GetString2(-1144123361)), 0.0)
                         ElseIf FormLauncher.IsVisibleOnly Then
-                            Flag20 = True
+                            SuppressNextCellChange = True
                             GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144212035), Math.Round(unitPrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                             Dim amount As Decimal = 0
                             description = String.Empty
                             ExportHelper.BuildAmountDescription(_defaultAmount, Amount17, statusValue, availableAmount, amount, description, Number14, articleId, Number20, Number21)
-                            Flag20 = True
+                            SuppressNextCellChange = True
                             GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144123361), amount)
                             If FormLauncher.AllowEdit And description <> String.Empty Then
-                                Flag20 = True
+                                SuppressNextCellChange = True
                                 GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144123118), description)
                             End If
                         Else
@@ -318,35 +318,35 @@ Partial Public NotInheritable Class RecordEditForm5
                                 If _reversalMode > 0 And articleId = Number07 Then
                                     sign = -1
                                 End If
-                                Flag20 = True
+                                SuppressNextCellChange = True
                                 GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144212035), Math.Round(unitPrice * sign, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
-                                Flag20 = True
+                                SuppressNextCellChange = True
                                 GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144123118), documentNumber)
                             ElseIf (DocumentName.Length > 0 Or FormLauncher.IsBusy) And (_supplyPrice > 0 Or Amount18 > 0) Then
                                 If KeepOriginalPrice = False Then
-                                    Flag20 = True
+                                    SuppressNextCellChange = True
                                     GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144212035), Math.Round(_supplyPrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
                                 Else
-                                    Flag20 = True
+                                    SuppressNextCellChange = True
                                     GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144212035), Math.Round(unitPrice, FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
-                                    Flag20 = True
+                                    SuppressNextCellChange = True
                                     GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144123118), documentNumber)
                                 End If
-                                Flag20 = True
+                                SuppressNextCellChange = True
                                 GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144123361), Amount18)
                                 reportText = ExportHelper.BuildReportSql(articleId, Number14, FormLauncher.LineCount, KeepOriginalPrice, StartDateEdit.DateTime)
                                 If reportText <> String.Empty Then
-                                    Flag20 = True
+                                    SuppressNextCellChange = True
                                     GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144123118), reportText)
                                 End If
                             Else
                                 If KeepOriginalPrice = False Then
-                                    Flag20 = True
+                                    SuppressNextCellChange = True
                                     GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144212035), 0.0)
-                                    Flag20 = True
+                                    SuppressNextCellChange = True
                                     GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144123118), documentNumber)
                                 End If
-                                Flag20 = True
+                                SuppressNextCellChange = True
                                 GridView1.SetRowCellValue(i, CallerVerifier.GetString2(-1144123361), _defaultAmount)
                             End If
                         End If

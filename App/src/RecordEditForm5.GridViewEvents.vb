@@ -16,26 +16,26 @@ Partial Public NotInheritable Class RecordEditForm5
 
             ' DOVIZKODU gets a new sequence number only when the whole record is new.
             If _isNewRecord2 Then
-                Flag20 = True
+                SuppressNextCellChange = True
                 GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns("DOVIZKODU"), NextSequenceNumber())
             End If
-            ' Flag20 is set again before every write, so each SetRowCellValue starts with it True
+            ' SuppressNextCellChange is set again before every write, so each SetRowCellValue starts with it True
             ' whatever the previous write caused.
-            Flag20 = True
+            SuppressNextCellChange = True
             GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(CallerVerifier.GetString2(-1144125052)), 0.0)
-            Flag20 = True
+            SuppressNextCellChange = True
             GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns("TICMIKTAR"), 0.0)
-            Flag20 = True
+            SuppressNextCellChange = True
             GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns("OTVMIKTAR"), 0.0)
-            Flag20 = True
+            SuppressNextCellChange = True
             GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns("TUR"), _defaultAmount)
-            Flag20 = True
+            SuppressNextCellChange = True
             GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns("CDVZ"), Bradezo)
-            Flag20 = True
+            SuppressNextCellChange = True
             GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns("SPKODU"), DBNull.Value)
-            Flag20 = True
+            SuppressNextCellChange = True
             GridView1.SetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns("sipno"), CallerVerifier.GetString2(-1143014879))
-            Flag20 = True
+            SuppressNextCellChange = True
             GridView1.SetRowCellValue(e.RowHandle, GridView1.Columns("dvzkur"), 0.0)
         Catch
 

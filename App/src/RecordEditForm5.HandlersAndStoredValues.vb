@@ -205,7 +205,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 Me.MainGrid.BeginUpdate()
                 ' Handles 0 to DataRowCount - 1 are data rows only, so group rows are not written.
                 For r As Integer = 0 To Me.grid_Kalemler_View.DataRowCount - 1
-                    Flag20 = True
+                    SuppressNextCellChange = True
                     Me.grid_Kalemler_View.SetRowCellValue(r, grid_kolonu, value)
 
                 Next

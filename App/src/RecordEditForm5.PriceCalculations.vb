@@ -77,7 +77,7 @@ Partial Public NotInheritable Class RecordEditForm5
             Amount03 = AppHelper.ParseRoundedDecimal(MainGridView.GetRowCellValue(rowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144125052))), 8)
             ' Base plus rate percent: for example, 10.00 at rate 15 gives 11.50.
             Amount05 = Math.Round(basePrice + (basePrice * (Amount03 / 100)), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero)
-            Flag20 = True
+            SuppressNextCellChange = True
             MainGridView.SetRowCellValue(rowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144212110)), Amount05)
         Catch
 
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class RecordEditForm5
             Else
                 ' Both are zero here. Quantity becomes 1 and the price is taken from the total as
                 ' it stands, without removing tax, discount or extra.
-                Flag20 = True
+                SuppressNextCellChange = True
                 MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144126548)), 1)
                 MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle,
                                               MainGridView.Columns(CallerVerifier.GetString2(-1144212035)),
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class RecordEditForm5
             ElseIf unitPrice <> 0 And quantity <> 0 Then
                 MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144212035)), Math.Round((grossAmount / quantity), FormLauncher.RoundingDigits, MidpointRounding.AwayFromZero))
             Else
-                Flag20 = True
+                SuppressNextCellChange = True
                 MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144126548)), 1.0)
                 MainGridView.SetRowCellValue(MainGridView.FocusedRowHandle,
                                                   MainGridView.Columns(CallerVerifier.GetString2(-1144212035)),
@@ -191,15 +191,15 @@ Partial Public NotInheritable Class RecordEditForm5
             ' cut short before use. The same applies in the other methods that read it.
             taxAmount = Math.Round(netAmount * (AppHelper.ParseRoundedDecimal(MainGridView.GetRowCellValue(rowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144125052))), 8) / 100), FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
             totalAmount = Math.Round(netAmount + taxAmount, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero)
-            ' Flag20 is raised before each write rather than once, so code that clears it between
+            ' SuppressNextCellChange is raised before each write rather than once, so code that clears it between
             ' writes still sees it set for the next write.
-            Flag20 = True
+            SuppressNextCellChange = True
             MainGridView.SetRowCellValue(rowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144010416)), Math.Round(grossAmount, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero))
-            Flag20 = True
+            SuppressNextCellChange = True
             MainGridView.SetRowCellValue(rowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144122903)), Math.Round(discountAmount, FormLauncher.TaxPrecision, MidpointRounding.AwayFromZero))
-            Flag20 = True
+            SuppressNextCellChange = True
             MainGridView.SetRowCellValue(rowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144110079)), taxAmount)
-            Flag20 = True
+            SuppressNextCellChange = True
             MainGridView.SetRowCellValue(rowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144113078)), totalAmount)
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144061054) & ex.Message.ToString, 10000)
