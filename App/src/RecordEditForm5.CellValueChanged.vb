@@ -11,7 +11,7 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' Dispatches on the name of the changed column. Every SetRowCellValue raises this event again,
     ''' so each internal write is preceded by SuppressNextCellChange = True. The guard below then swallows exactly
     ''' one event per flag. A write that sets the flag but raises no event leaves it set, and the
-    ''' next real edit is swallowed. Writes made without the flag, or with Flag24 instead, are
+    ''' next real edit is swallowed. Writes made without the flag, or with _isFillingLine instead, are
     ''' handled like user edits.
     ''' </summary>
     Private Sub HandleCellValueChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles BandedGridView1.CellValueChanged
@@ -226,12 +226,12 @@ Partial Public NotInheritable Class RecordEditForm5
                             End If
                             Me.SuppressNextCellChange = True
                             BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144747068)), IIf(MsItemType = 0, DBNull.Value, MsItemType))
-                            ' Flag24 is used instead of SuppressNextCellChange, so the event from this write is
+                            ' _isFillingLine is used instead of SuppressNextCellChange, so the event from this write is
                             ' still handled, but the box quantity branch skips recalculation while
-                            ' Flag24 is set. The last write of the fill clears Flag24 and writes
+                            ' _isFillingLine is set. The last write of the fill clears _isFillingLine and writes
                             ' this column again, so recalculation runs once, after all fields are
                             ' in place.
-                            Me.Flag24 = True
+                            Me._isFillingLine = True
                             BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144126548)), TmPrice)
                         Else
                             ' Without a product group code, tmpx0 stays 0 and the item's own
@@ -257,7 +257,7 @@ Partial Public NotInheritable Class RecordEditForm5
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144747068)), IIf(MsItemType = 0, DBNull.Value, MsItemType))
                                 Me.SuppressNextCellChange = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123118)), MsJwt)
-                                Me.Flag24 = True
+                                Me._isFillingLine = True
                                 ' Reads the value from the settings store, with the second
                                 ' argument as the default when the setting is absent.
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144126548)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143026799), CallerVerifier.GetString2(-1144101506)))
@@ -318,7 +318,7 @@ Partial Public NotInheritable Class RecordEditForm5
                                     BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144123361)), MsWeight)
                                 End If
 
-                                Me.Flag24 = True
+                                Me._isFillingLine = True
                                 BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144126548)), TmPrice)
 
                                 Me.SuppressNextCellChange = True
@@ -483,10 +483,10 @@ Partial Public NotInheritable Class RecordEditForm5
                         If BandedGridView1.IsNewItemRow(e.RowHandle) Then
                             Me.SelectRowDetails(e.RowHandle)
                         End If
-                        ' Clearing Flag24 before this last write lets its event run the
+                        ' Clearing _isFillingLine before this last write lets its event run the
                         ' recalculation and totals that were skipped while the fields were being
                         ' filled.
-                        Me.Flag24 = False
+                        Me._isFillingLine = False
                         BandedGridView1.SetRowCellValue(e.RowHandle, BandedGridView1.Columns(CallerVerifier.GetString2(-1144126548)), DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143026799), CallerVerifier.GetString2(-1144101506)))
                     End If
                 Else
@@ -554,9 +554,9 @@ Partial Public NotInheritable Class RecordEditForm5
                     End If
                 End If
 
-                ' This is skipped while Flag24 is set, which means for the write made in the
+                ' This is skipped while _isFillingLine is set, which means for the write made in the
                 ' middle of a line fill.
-                If Not Me.Flag24 Then
+                If Not Me._isFillingLine Then
                     Me.RecalculateRow(e.RowHandle)
                     Me.UpdateTotalForRow(e.RowHandle)
 

@@ -63,7 +63,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Public DocumentName As String = String.Empty
     Public DocumentKind As Integer = 0
     Private Amount12 As Decimal = 0D
-    Private Flag24 As Boolean = False
+    Private _isFillingLine As Boolean = False
     Private Flag25 As Boolean = False
     Private Flag26 As Boolean = False
     Private Number14 As Integer = 0
