@@ -125,7 +125,7 @@ Partial Public NotInheritable Class RecordEditForm5
         If ServiceRegistry.GetBatchFilterForm() IsNot Nothing Then Flag06 = True
 
         _selectedId = Inc
-        Items12 = DepolarForQuery
+        CopiedHeaderValues = DepolarForQuery
         Items13 = OzelDegerler
         Text07 = Ekreme
         Flag04 = IrsaliyeAcikMi

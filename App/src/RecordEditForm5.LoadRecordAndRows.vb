@@ -92,9 +92,9 @@ Partial Public NotInheritable Class RecordEditForm5
             End If
             GridHelper.SetLookUpEditValue(CategoryLookUp, CStr(DataAccess.SettingsKey.GetValue("PresupAutoObs", String.Empty)), False)
 
-            ' With copied values, the header comes from Items12. Otherwise the normal load path
+            ' With copied values, the header comes from CopiedHeaderValues. Otherwise the normal load path
             ' fills it.
-            If Items12 IsNot Nothing Then
+            If CopiedHeaderValues IsNot Nothing Then
                 RenderTitleTag(True)
                 ApplySavedValues()
             Else
@@ -119,61 +119,61 @@ Partial Public NotInheritable Class RecordEditForm5
 
     Private Sub ApplySavedValues()
         Try
-            ' An Items12 list shorter than 45 entries throws at the first missing index. Fields
+            ' A CopiedHeaderValues list shorter than 45 entries throws at the first missing index. Fields
             ' set before that point keep their copied values.
-            If Items12(0).Length > 0 Then CategoryLookUp2.EditValue = Convert.ToInt32(Items12(0))
-            If Items12(1).Length > 0 Then ProductSearchLookUp.EditValue = Convert.ToInt32(Items12(1))
-            NameTextEdit.EditValue = Items12(2)
+            If CopiedHeaderValues(0).Length > 0 Then CategoryLookUp2.EditValue = Convert.ToInt32(CopiedHeaderValues(0))
+            If CopiedHeaderValues(1).Length > 0 Then ProductSearchLookUp.EditValue = Convert.ToInt32(CopiedHeaderValues(1))
+            NameTextEdit.EditValue = CopiedHeaderValues(2)
 
             UpdateFilterText()
-            If Items12(3).Length > 0 Then PhoneTextEdit.EditValue = Items12(3)
-            If Items12(4).Length > 0 Then EmailTextEdit3.EditValue = Items12(4)
+            If CopiedHeaderValues(3).Length > 0 Then PhoneTextEdit.EditValue = CopiedHeaderValues(3)
+            If CopiedHeaderValues(4).Length > 0 Then EmailTextEdit3.EditValue = CopiedHeaderValues(4)
 
-            If Items12(5).Length > 0 Then LookupEditor01.EditValue = Convert.ToInt32(Items12(5))
-            If Items12(6).Length > 0 Then RegionLookUp.EditValue = Convert.ToInt32(Items12(6))
-            If Items12(7).Length > 0 Then StatusLookUp.EditValue = Convert.ToInt32(Items12(7))
-            If Items12(8).Length > 0 Then EmailTextEdit.EditValue = Items12(8)
-            If Items12(9).Length > 0 Then TextEditor01.EditValue = Items12(9)
-            If Items12(10).Length > 0 Then MemoEditor01.EditValue = Items12(10)
-            If Items12(11).Length > 0 Then GroupLookUp.EditValue = Convert.ToInt32(Items12(11))
-            If Items12(12).Length > 0 Then CategoryLookUp.EditValue = Convert.ToInt32(Items12(12))
-            If Items12(13).Length > 0 Then RegionLookUp2.EditValue = Convert.ToInt32(Items12(13))
-            If Items12(14).Length > 0 Then NoteTextEdit.EditValue = Items12(14)
+            If CopiedHeaderValues(5).Length > 0 Then LookupEditor01.EditValue = Convert.ToInt32(CopiedHeaderValues(5))
+            If CopiedHeaderValues(6).Length > 0 Then RegionLookUp.EditValue = Convert.ToInt32(CopiedHeaderValues(6))
+            If CopiedHeaderValues(7).Length > 0 Then StatusLookUp.EditValue = Convert.ToInt32(CopiedHeaderValues(7))
+            If CopiedHeaderValues(8).Length > 0 Then EmailTextEdit.EditValue = CopiedHeaderValues(8)
+            If CopiedHeaderValues(9).Length > 0 Then TextEditor01.EditValue = CopiedHeaderValues(9)
+            If CopiedHeaderValues(10).Length > 0 Then MemoEditor01.EditValue = CopiedHeaderValues(10)
+            If CopiedHeaderValues(11).Length > 0 Then GroupLookUp.EditValue = Convert.ToInt32(CopiedHeaderValues(11))
+            If CopiedHeaderValues(12).Length > 0 Then CategoryLookUp.EditValue = Convert.ToInt32(CopiedHeaderValues(12))
+            If CopiedHeaderValues(13).Length > 0 Then RegionLookUp2.EditValue = Convert.ToInt32(CopiedHeaderValues(13))
+            If CopiedHeaderValues(14).Length > 0 Then NoteTextEdit.EditValue = CopiedHeaderValues(14)
 
-            If Items12(15).Length > 0 Then ModelTextEdit.EditValue = Items12(15)
-            If Items12(16).Length > 0 Then ColorTextEdit.EditValue = Items12(16)
-            If Items12(17).Length > 0 Then BarcodeTextEdit.EditValue = Items12(17)
-            If Items12(18).Length > 0 Then SkuTextEdit.EditValue = Items12(18)
-            If Items12(19).Length > 0 Then ReferenceTextEdit.EditValue = Items12(19)
-            If Items12(20).Length > 0 Then RemarksTextEdit.EditValue = Items12(20)
-            If Items12(21).Length > 0 Then CodeTextEdit2.Text = Items12(21)
-            If Items12(22).Length > 0 Then UnitPriceTextEdit.Text = Items12(22)
-            If Items12(23).Length > 0 Then QuantityTextEdit2.Text = Items12(23)
-            If Items12(24).Length > 0 Then DiscountTextEdit.Text = Items12(24)
-            If Items12(25).Length > 0 Then TaxTextEdit.Text = Items12(25)
-            If Items12(26).Length > 0 Then AmountTextEdit.Text = Items12(26)
+            If CopiedHeaderValues(15).Length > 0 Then ModelTextEdit.EditValue = CopiedHeaderValues(15)
+            If CopiedHeaderValues(16).Length > 0 Then ColorTextEdit.EditValue = CopiedHeaderValues(16)
+            If CopiedHeaderValues(17).Length > 0 Then BarcodeTextEdit.EditValue = CopiedHeaderValues(17)
+            If CopiedHeaderValues(18).Length > 0 Then SkuTextEdit.EditValue = CopiedHeaderValues(18)
+            If CopiedHeaderValues(19).Length > 0 Then ReferenceTextEdit.EditValue = CopiedHeaderValues(19)
+            If CopiedHeaderValues(20).Length > 0 Then RemarksTextEdit.EditValue = CopiedHeaderValues(20)
+            If CopiedHeaderValues(21).Length > 0 Then CodeTextEdit2.Text = CopiedHeaderValues(21)
+            If CopiedHeaderValues(22).Length > 0 Then UnitPriceTextEdit.Text = CopiedHeaderValues(22)
+            If CopiedHeaderValues(23).Length > 0 Then QuantityTextEdit2.Text = CopiedHeaderValues(23)
+            If CopiedHeaderValues(24).Length > 0 Then DiscountTextEdit.Text = CopiedHeaderValues(24)
+            If CopiedHeaderValues(25).Length > 0 Then TaxTextEdit.Text = CopiedHeaderValues(25)
+            If CopiedHeaderValues(26).Length > 0 Then AmountTextEdit.Text = CopiedHeaderValues(26)
 
-            If Items12(27).Length > 0 Then EmailTextEdit2.EditValue = Items12(27)
-            If Items12(28).Length > 0 Then ContactTextEdit.EditValue = Items12(28)
-            If Items12(29).Length > 0 Then WidthTextEdit.EditValue = Items12(29)
-            If Items12(30).Length > 0 Then LengthTextEdit.EditValue = Items12(30)
-            If Items12(31).Length > 0 Then DepthTextEdit.EditValue = Items12(31)
-            If Items12(32).Length > 0 Then SizeTextEdit.EditValue = Items12(32)
-            If Items12(33).Length > 0 Then HeightTextEdit.EditValue = Items12(33)
-            If Items12(34).Length > 0 Then WeightTextEdit.EditValue = Items12(34)
-            If Items12(35).Length > 0 Then VolumeTextEdit.EditValue = Items12(35)
-            If Items12(36).Length > 0 Then CommentMemoEdit.EditValue = Items12(36)
-            If Items12(37).Length > 0 Then ObservationTextEdit.EditValue = Items12(37)
-            If Items12(38).Length > 0 Then DueDateEdit.Text = Items12(38)
-            If Items12(39).Length > 0 Then BillingLookUp.EditValue = Convert.ToInt32(Items12(39))
-            If Items12(40).Length > 0 Then ThirdLookUp.EditValue = Convert.ToInt32(Items12(40))
+            If CopiedHeaderValues(27).Length > 0 Then EmailTextEdit2.EditValue = CopiedHeaderValues(27)
+            If CopiedHeaderValues(28).Length > 0 Then ContactTextEdit.EditValue = CopiedHeaderValues(28)
+            If CopiedHeaderValues(29).Length > 0 Then WidthTextEdit.EditValue = CopiedHeaderValues(29)
+            If CopiedHeaderValues(30).Length > 0 Then LengthTextEdit.EditValue = CopiedHeaderValues(30)
+            If CopiedHeaderValues(31).Length > 0 Then DepthTextEdit.EditValue = CopiedHeaderValues(31)
+            If CopiedHeaderValues(32).Length > 0 Then SizeTextEdit.EditValue = CopiedHeaderValues(32)
+            If CopiedHeaderValues(33).Length > 0 Then HeightTextEdit.EditValue = CopiedHeaderValues(33)
+            If CopiedHeaderValues(34).Length > 0 Then WeightTextEdit.EditValue = CopiedHeaderValues(34)
+            If CopiedHeaderValues(35).Length > 0 Then VolumeTextEdit.EditValue = CopiedHeaderValues(35)
+            If CopiedHeaderValues(36).Length > 0 Then CommentMemoEdit.EditValue = CopiedHeaderValues(36)
+            If CopiedHeaderValues(37).Length > 0 Then ObservationTextEdit.EditValue = CopiedHeaderValues(37)
+            If CopiedHeaderValues(38).Length > 0 Then DueDateEdit.Text = CopiedHeaderValues(38)
+            If CopiedHeaderValues(39).Length > 0 Then BillingLookUp.EditValue = Convert.ToInt32(CopiedHeaderValues(39))
+            If CopiedHeaderValues(40).Length > 0 Then ThirdLookUp.EditValue = Convert.ToInt32(CopiedHeaderValues(40))
             ' Index 41 writes the same lookup as index 5 and is applied later, so it wins when
             ' both are non-empty.
-            If Items12(41).Length > 0 Then LookupEditor01.EditValue = Convert.ToInt32(Items12(41))
+            If CopiedHeaderValues(41).Length > 0 Then LookupEditor01.EditValue = Convert.ToInt32(CopiedHeaderValues(41))
 
-            If Items12(42).Length > 0 Then LookUp1.EditValue = Convert.ToInt32(Items12(42))
-            If Items12(43).Length > 0 Then LookUp2.EditValue = Convert.ToInt32(Items12(43))
-            If Items12(44).Length > 0 Then ProfileLookUp.EditValue = Convert.ToInt32(Items12(44))
+            If CopiedHeaderValues(42).Length > 0 Then LookUp1.EditValue = Convert.ToInt32(CopiedHeaderValues(42))
+            If CopiedHeaderValues(43).Length > 0 Then LookUp2.EditValue = Convert.ToInt32(CopiedHeaderValues(43))
+            If CopiedHeaderValues(44).Length > 0 Then ProfileLookUp.EditValue = Convert.ToInt32(CopiedHeaderValues(44))
             ' Article lines are loaded only after the whole header has been copied.
             LoadGridRows()
         Catch
@@ -269,7 +269,7 @@ Partial Public NotInheritable Class RecordEditForm5
             ' cleared so they cannot be applied a second time.
             If Not RecalculateOnLoad Then
                 If Items13 IsNot Nothing Then Items13.Clear()
-                If Items12 IsNot Nothing Then Items12.Clear()
+                If CopiedHeaderValues IsNot Nothing Then CopiedHeaderValues.Clear()
             End If
         End Try
     End Sub

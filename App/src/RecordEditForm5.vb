@@ -491,7 +491,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Dim RepoTextEdit4 As RepositoryItemTextEdit
 
     Dim Text17 As String
-    Dim Items12 As List(Of String)
+    Dim CopiedHeaderValues As List(Of String)
     Public Items13 As List(Of String)
     Dim Text18 As String
     ''' <summary>
