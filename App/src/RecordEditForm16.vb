@@ -63,7 +63,7 @@ Public NotInheritable Class RecordEditForm16
             If (XtraMessageBox.Show(TranslationModule.Translate("Kayıtlı Tanımlı Kategorilerin yerine yenilerini eklemek üzeresiniz onaylıyor musunuz?"), TranslationModule.Translate("Onay Bekleniyor"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes) Then
                 Dim cnc As New OleDbConnection(DataAccess2.ConnectionString)
                 Dim cmd As New OleDbCommand
-                If cnc.State = 0 Then cnc.Open()
+                If cnc.State = ConnectionState.Closed Then cnc.Open()
                 Dim tnx As OleDbTransaction = cnc.BeginTransaction
                 cmd.Connection = cnc
                 cmd.Transaction = tnx
