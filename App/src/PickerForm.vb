@@ -200,10 +200,9 @@ Public NotInheritable Class PickerForm
     Private Sub DataGrid_KeyPress(sender As Object, e As KeyPressEventArgs) _
             Handles DataGrid.KeyPress
         Try
-            ' 13 is Enter and 27 is Escape.
-            If e.KeyChar = ChrW(13) Then
+            If e.KeyChar = ControlChars.Cr Then
                 SelectFocusedRow(Nothing, Nothing)
-            ElseIf e.KeyChar = ChrW(27) Then
+            ElseIf e.KeyChar = ChrW(Keys.Escape) Then
                 Close()
             End If
         Catch
