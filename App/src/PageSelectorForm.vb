@@ -340,7 +340,7 @@ Public NotInheritable Class PageSelectorForm
     Private Sub GridControl_KeyPress(sender As Object, e As KeyPressEventArgs)
         If (e.KeyChar = ControlChars.Cr) Then
             ApplyItem_ItemClick(Nothing, Nothing)
-        ElseIf (e.KeyChar = ChrW(27)) Then
+        ElseIf (e.KeyChar = ChrW(Keys.Escape)) Then
             Me.Close()
         End If
     End Sub
