@@ -652,8 +652,8 @@ Partial Public NotInheritable Class RecordEditForm5
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142988528) & ex.Message.ToString, 10000)
         Finally
             ' Finally also runs after the early Exit Sub for loading and for swallowed internal
-            ' writes. With Flag17 set, this is therefore called for those events as well.
-            If Me.Flag17 Then
+            ' writes. With _usePoleDisplay set, this is therefore called for those events as well.
+            If Me._usePoleDisplay Then
                 Me.WriteRowPoleValues(e.RowHandle)
             End If
         End Try

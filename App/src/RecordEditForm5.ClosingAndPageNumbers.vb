@@ -39,7 +39,7 @@ Partial Public NotInheritable Class RecordEditForm5
             DataAccess.SettingsKey.SetValue(CallerVerifier.GetString2(-1142757092), SecondCheckEdit.Checked, Microsoft.Win32.RegistryValueKind.DWord)
             ' This inner Try lets a failed Dispose still reach the slot reset below.
             Try
-                If Flag17 Then
+                If _usePoleDisplay Then
                     If _poleDisplay IsNot Nothing Then _poleDisplay.Dispose()
                 End If
             Catch ex As Exception

@@ -51,7 +51,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Public Ekremes As Boolean = False
     Private Flag08 As Boolean = False
     Private Amount02 As Decimal = 0D
-    Private Flag17 As Boolean = False
+    Private _usePoleDisplay As Boolean = False
     Public Number08 As Integer = 0
     Public Flag18 As Boolean = False
     Public SuppressNextCellChange As Boolean = False

@@ -175,8 +175,8 @@ Partial Public NotInheritable Class RecordEditForm5
             Text32 = CStr(DataAccess.SettingsKey.GetValue("c18ide", "Sim"))
             Try
                 Text19 = CStr(DataAccess.SettingsKey.GetValue("Ultimo7blPedidosPesquisa", String.Empty))
-                Flag17 = CBool(DataAccess.SettingsKey.GetValue("AtendimentoCarregarListaPedidosRapidamente", False))
-                If Flag17 Then OpenPoleDisplayPort()
+                _usePoleDisplay = CBool(DataAccess.SettingsKey.GetValue("AtendimentoCarregarListaPedidosRapidamente", False))
+                If _usePoleDisplay Then OpenPoleDisplayPort()
             Catch
             End Try
             If FormLauncher.PageSize > 0 And DataAccess.IsDirty And DataAccess.IsAutoStartEnabled Then ExtraBarItem.Visibility = DevExpress.XtraBars.BarItemVisibility.Always

@@ -59,8 +59,8 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Sub RefreshOnCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' CUSTOMER DISPLAY
         Try
-            ' The display is updated only while Flag17 is set.
-            If Flag17 Then WritePoleItemName()
+            ' The display is updated only while _usePoleDisplay is set.
+            If _usePoleDisplay Then WritePoleItemName()
         Catch
         End Try
     End Sub

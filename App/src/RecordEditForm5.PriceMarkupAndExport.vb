@@ -407,25 +407,25 @@ Partial Public NotInheritable Class RecordEditForm5
         Finally
             ' Finally also runs after the early Return for an empty grid, so the display refresh
             ' still happens.
-            If Flag17 Then RefreshPoleDisplay()
+            If _usePoleDisplay Then RefreshPoleDisplay()
         End Try
     End Sub
 
     Private Sub OpenPoleDisplayPort()
         Try
-            ' If Text19 is Nothing, Length throws and the catch turns Flag17 off.
+            ' If Text19 is Nothing, Length throws and the catch turns _usePoleDisplay off.
             If Text19.Length > 0 Then
                 _poleDisplay = New AlnoLin.IO.PoleDisplay(CType(0, AlnoLin.IO.PoleDisplays))
                 _poleDisplay.SerialPort.PortName = Text19
                 _poleDisplay.OpenSerialPort()
             Else
-                Flag17 = False
+                _usePoleDisplay = False
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(sKeyPortNotSet), TranslationModule.Translate(sMessageTitle), MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
         Catch
-            ' Any failure opening the port turns off Flag17, so the close path skips the display
+            ' Any failure opening the port turns off _usePoleDisplay, so the close path skips the display
             ' refresh.
-            Flag17 = False
+            _usePoleDisplay = False
         End Try
     End Sub
 

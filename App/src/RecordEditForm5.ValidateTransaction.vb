@@ -334,7 +334,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Error occured in clearing the form. Please close the form and try again." & ex.Message.ToString, 10000)
         Finally
-            If Flag17 Then WriteToPoleDisplay()
+            If _usePoleDisplay Then WriteToPoleDisplay()
         End Try
     End Sub
 
