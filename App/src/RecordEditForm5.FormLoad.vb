@@ -174,7 +174,7 @@ Partial Public NotInheritable Class RecordEditForm5
             Text31 = CStr(DataAccess.SettingsKey.GetValue("c17ide", "Sim"))
             Text32 = CStr(DataAccess.SettingsKey.GetValue("c18ide", "Sim"))
             Try
-                Text19 = CStr(DataAccess.SettingsKey.GetValue("Ultimo7blPedidosPesquisa", String.Empty))
+                _poleDisplayPortName = CStr(DataAccess.SettingsKey.GetValue("Ultimo7blPedidosPesquisa", String.Empty))
                 _usePoleDisplay = CBool(DataAccess.SettingsKey.GetValue("AtendimentoCarregarListaPedidosRapidamente", False))
                 If _usePoleDisplay Then OpenPoleDisplayPort()
             Catch

@@ -413,10 +413,10 @@ Partial Public NotInheritable Class RecordEditForm5
 
     Private Sub OpenPoleDisplayPort()
         Try
-            ' If Text19 is Nothing, Length throws and the catch turns _usePoleDisplay off.
-            If Text19.Length > 0 Then
+            ' If _poleDisplayPortName is Nothing, Length throws and the catch turns _usePoleDisplay off.
+            If _poleDisplayPortName.Length > 0 Then
                 _poleDisplay = New AlnoLin.IO.PoleDisplay(CType(0, AlnoLin.IO.PoleDisplays))
-                _poleDisplay.SerialPort.PortName = Text19
+                _poleDisplay.SerialPort.PortName = _poleDisplayPortName
                 _poleDisplay.OpenSerialPort()
             Else
                 _usePoleDisplay = False
@@ -447,7 +447,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Sub WriteToPoleDisplay()
         Try
             ' Nothing is written when no port name is set, and write errors are ignored.
-            If Text19.Length > 0 Then
+            If _poleDisplayPortName.Length > 0 Then
                 Me._poleDisplay.Write(1, 1, PadToDisplayWidth(TranslationModule.Translate(sKeyDisplayLine1)))
                 Me._poleDisplay.Write(2, 1, PadToDisplayWidth(TranslationModule.Translate(sKeyDisplayLine2)))
             End If

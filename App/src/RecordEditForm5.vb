@@ -514,7 +514,7 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' Decimal field here starts at 0 until assigned.
     ''' </summary>
     Dim Amount01 As Decimal
-    Dim Text19 As String
+    Dim _poleDisplayPortName As String
     Public Flag19 As Boolean
     ''' <summary>
     ''' This field is Public and starts at 0. Outside code can overwrite it at any moment, and its
