@@ -415,7 +415,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Try
             ' If _poleDisplayPortName is Nothing, Length throws and the catch turns _usePoleDisplay off.
             If _poleDisplayPortName.Length > 0 Then
-                _poleDisplay = New AlnoLin.IO.PoleDisplay(CType(0, AlnoLin.IO.PoleDisplays))
+                _poleDisplay = New AlnoLin.IO.PoleDisplay(AlnoLin.IO.PoleDisplays.VFD_LD220)
                 _poleDisplay.SerialPort.PortName = _poleDisplayPortName
                 _poleDisplay.OpenSerialPort()
             Else
