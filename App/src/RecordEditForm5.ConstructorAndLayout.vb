@@ -10,7 +10,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
     Private Text01 As String = String.Empty
     Private Text02 As String = String.Empty
-    Private Flag01 As Boolean = False
+    Private _skipRecalculation As Boolean = False
     Private RepoMemoEdit1 As RepositoryItemMemoEdit = New RepositoryItemMemoEdit() With {.ScrollBars = ScrollBars.Vertical}
     Private Number02 As Integer = 0
     Private Number03 As Integer = 0

@@ -96,8 +96,8 @@ Partial Public NotInheritable Class RecordEditForm5
             ElseIf e.KeyCode = Keys.F2 And e.Alt Then
                 SendSelectedRowsToReport()
             ElseIf e.KeyCode = Keys.S And e.Alt And e.Shift Then
-                Me.Flag01 = Not Me.Flag01
-                Call GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142768742) & Me.Flag01, 5000)
+                Me._skipRecalculation = Not Me._skipRecalculation
+                Call GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142768742) & Me._skipRecalculation, 5000)
             ElseIf e.KeyCode = Keys.A And e.Alt And e.Shift Then
                 FormLauncher.ActiveFilterCount = 0
                 Call GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1142768831), 5000)

@@ -35,8 +35,8 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Sub RecalculatePercent()
         Try
 
-            ' Every recalculation is skipped while Flag01 is set.
-            If Flag01 = True Then Exit Sub
+            ' Every recalculation is skipped while _skipRecalculation is set.
+            If _skipRecalculation = True Then Exit Sub
             Dim grossAmount As Decimal = 0
             Dim discountAmount As Decimal = 0
             Dim discountPercent As Decimal = 0
@@ -99,7 +99,7 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' </summary>
     Public Sub RecalculateFromPrice()
         Try
-            If Flag01 = True Then Exit Sub
+            If _skipRecalculation = True Then Exit Sub
             Dim grossAmount As Decimal = 0
             Dim netAmount As Decimal = 0
             Dim quantity As Decimal
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' </summary>
     Public Sub RecalculateMargin()
         Try
-            If Flag01 = True Then Exit Sub
+            If _skipRecalculation = True Then Exit Sub
             Dim grossAmount As Decimal = 0
             Dim quantity As Decimal
             Dim unitPrice As Decimal
@@ -176,7 +176,7 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' </summary>
     Public Sub RecalculateRow(rowHandle As Integer)
         Try
-            If Flag01 = True Then Exit Sub
+            If _skipRecalculation = True Then Exit Sub
             Dim grossAmount As Decimal = 0
             Dim discountAmount As Decimal = 0
             Dim netAmount As Decimal = 0
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144061054) & ex.Message.ToString, 10000)
         Finally
-            ' Finally also runs on the Flag01 Exit Sub and after a caught error, so
+            ' Finally also runs on the _skipRecalculation Exit Sub and after a caught error, so
             ' CalculateTotals runs on every call.
             CalculateTotals()
         End Try
