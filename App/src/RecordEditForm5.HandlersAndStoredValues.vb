@@ -336,11 +336,11 @@ Partial Public NotInheritable Class RecordEditForm5
 
     Sub ApplyBulkChange(ByVal clearSequence As Boolean)
         Try
-            ' Zero means no sequence number is selected. Flag22 is left False so callers can see
+            ' Zero means no sequence number is selected. BulkChangeApplied is left False so callers can see
             ' nothing was applied.
             If CurrentRowHandle = 0 Then
                 XtraMessageBox.Show(TranslationModule.Translate("d9nkjsn659745993kdjk85"), TranslationModule.Translate("kdi3u1975342n49fnen6f9971357829"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                Flag22 = False
+                BulkChangeApplied = False
                 Exit Sub
             End If
 
@@ -354,7 +354,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 Dim girilendeger As String = InputBox(TranslationModule.Translate("09nfnsn5956422kdkow"), TranslationModule.Translate("pbbkjskeji8453879757"), "0", 300, 300)
                 If AppHelper.ParseRoundedDecimal(girilendeger, 8) = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate("nbbp9dms673ihsdkseo78458134"), TranslationModule.Translate("kdi3u1975342n49fnen6f9971357829"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Flag22 = False
+                    BulkChangeApplied = False
                     Exit Sub
                 End If
                 Dim sequenceColumn As GridColumn = Me.grid_Kalemler_View.Columns.ColumnByFieldName("TedarikSiraNo_value")
@@ -413,7 +413,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 ' at this point.
                 If gtab Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate("jpıouıhhioö8j4urrjeıohıhllkhf"), TranslationModule.Translate("kdi3u1975342n49fnen6f9971357829"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Flag22 = False
+                    BulkChangeApplied = False
                     Exit Sub
                 End If
 
@@ -424,7 +424,7 @@ Partial Public NotInheritable Class RecordEditForm5
                 multiplierText = InputBox(TranslationModule.Translate("09nfnsn5956422kdkow"), TranslationModule.Translate("pbbkjskeji8453879757"), "0", 300, 300)
                 If AppHelper.ParseRoundedDecimal(multiplierText, 8) = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate("nbbp9dms673ihsdkseo78458134"), TranslationModule.Translate("kdi3u1975342n49fnen6f9971357829"), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    Flag22 = False
+                    BulkChangeApplied = False
                     Exit Sub
                 End If
 
@@ -462,9 +462,9 @@ Partial Public NotInheritable Class RecordEditForm5
             End If
 
             CalculateTotals()
-            Flag22 = True
+            BulkChangeApplied = True
         Catch
-            Flag22 = False
+            BulkChangeApplied = False
         Finally
             ' Runs on every exit, including the early Exit Sub paths, so the detail panel always
             ' reflects the focused row.

@@ -531,7 +531,7 @@ Partial Public NotInheritable Class RecordEditForm5
     ''' </summary>
     Dim Code04 As Byte
     Dim Code05 As Byte
-    Public Flag22 As Boolean
+    Public BulkChangeApplied As Boolean
     Dim Text20 As String
     Dim Text21 As String
     Dim Number10 As Integer
