@@ -53,7 +53,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Try
             ' Either flag closes the window with no save prompt and no dependency check.
             If Flag31 Then Return
-            If Flag05 Then Return
+            If _closeWithoutPrompt Then Return
             If HasPendingChanges() Then
                 ' Button2 is "No", so pressing Enter closes without saving.
                 Dim result As DialogResult = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)

@@ -22,7 +22,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Items02 As List(Of String) = New List(Of String)()
     Private Items03 As List(Of String) = New List(Of String)()
     Private Items04 As List(Of String) = New List(Of String)()
-    Private Flag05 As Boolean = False
+    Private _closeWithoutPrompt As Boolean = False
     Private Text11 As String = CallerVerifier.GetString2(-1144447387)
     Private Text16 As String = CallerVerifier.GetString2(-1144101327)
     Private Items05 As List(Of String) = New List(Of String)()

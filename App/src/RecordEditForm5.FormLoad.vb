@@ -81,7 +81,7 @@ Partial Public NotInheritable Class RecordEditForm5
             Numbers1.Clear() : Amounts1.Clear()
             Record01 = DataAccess2.GetTableSchema(Text06)
             If Record01.Fields Is Nothing Then
-                XtraMessageBox.Show(TranslationModule.Translate("Usuário não possui colunas configuradas para sua visão"), TranslationModule.Translate("Erro"), MessageBoxButtons.OK, MessageBoxIcon.Error) : Flag05 = True : Me.Close()
+                XtraMessageBox.Show(TranslationModule.Translate("Usuário não possui colunas configuradas para sua visão"), TranslationModule.Translate("Erro"), MessageBoxButtons.OK, MessageBoxIcon.Error) : _closeWithoutPrompt = True : Me.Close()
             End If
             Text08 = "2"
             Controls1 = GridHelper.CollectFormControls(Me, Record01)

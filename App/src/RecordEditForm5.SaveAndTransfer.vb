@@ -211,7 +211,7 @@ Partial Public NotInheritable Class RecordEditForm5
                         ExportHelper.LogSessionState(False)
                     End If
                     If ServiceRegistry.GetMainGridForm() IsNot Nothing Then ServiceRegistry.GetMainGridForm().RestoreFilterState(Nothing, Nothing)
-                    Flag05 = True
+                    _closeWithoutPrompt = True
                     _isDirty = False
                     Close()
                 End If
