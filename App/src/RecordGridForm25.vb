@@ -100,7 +100,7 @@ Public NotInheritable Class RecordGridForm25
             ' item even when setting Checked raises no change.
             BtMore.Checked = True
             BtBarDueDate.Checked = True
-            Acheck(Nothing, Nothing)
+            FindPanelCheckedChanged(Nothing, Nothing)
             UpdateGroupPanel(Nothing, Nothing)
             force(Nothing, Nothing)
             Reading(Nothing, Nothing)
@@ -127,7 +127,7 @@ Public NotInheritable Class RecordGridForm25
             TranslationModule.TranslateForm(Me, BarManager1, Nothing)
         End Try
     End Sub
-    Private Sub Acheck(sender As Object, e As ItemClickEventArgs) Handles BtMore.CheckedChanged
+    Private Sub FindPanelCheckedChanged(sender As Object, e As ItemClickEventArgs) Handles BtMore.CheckedChanged
         If BtMore.Checked = True Then
 
             GridView.OptionsFind.AllowFindPanel = True
