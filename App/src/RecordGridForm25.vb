@@ -102,7 +102,7 @@ Public NotInheritable Class RecordGridForm25
             BtBarDueDate.Checked = True
             FindPanelCheckedChanged(Nothing, Nothing)
             UpdateGroupPanel(Nothing, Nothing)
-            force(Nothing, Nothing)
+            AutoFilterRowCheckedChanged(Nothing, Nothing)
             Reading(Nothing, Nothing)
             Updating(Nothing, Nothing)
 
@@ -142,7 +142,7 @@ Public NotInheritable Class RecordGridForm25
     Private Sub UpdateGroupPanel(sender As Object, e As ItemClickEventArgs) Handles BtBarShowCurrent.CheckedChanged
         GridView.OptionsView.ShowGroupPanel = BtBarShowCurrent.Checked
     End Sub
-    Private Sub force(sender As Object, e As ItemClickEventArgs) Handles BtBarDueDate.CheckedChanged
+    Private Sub AutoFilterRowCheckedChanged(sender As Object, e As ItemClickEventArgs) Handles BtBarDueDate.CheckedChanged
         GridView.OptionsView.ShowAutoFilterRow = BtBarDueDate.Checked
     End Sub
     Private Sub PrintPreviewButtonItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtClose.ItemClick
