@@ -172,7 +172,7 @@ Public NotInheritable Class RecordGridForm25
         End If
     End Sub
 
-    Private Sub Reset(sender As Object, e As ItemClickEventArgs) Handles BtRecordAction.ItemClick
+    Private Sub ShowColumnCustomization(sender As Object, e As ItemClickEventArgs) Handles BtRecordAction.ItemClick
         GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
     Private Sub Filter(sender As Object, e As ItemClickEventArgs) Handles BtRecordSearch.ItemClick
