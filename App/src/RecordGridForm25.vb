@@ -46,7 +46,7 @@ Public NotInheritable Class RecordGridForm25
         BtRecordSearch.Visibility = GridHelper.BoolToIndex(actnew)
         BtBarAllowEditing.Visibility = GridHelper.BoolToIndex(acttrash)
         BtBarAlwaysShowHorzBar.Visibility = GridHelper.BoolToIndex(actsearch)
-        ' Load later calls Reading and Updating, which set MultiSelectMode and MultiSelect again
+        ' Load later calls SelectionModeCheckedChanged and Updating, which set MultiSelectMode and MultiSelect again
         ' from the check items, so the check items are set to match.
         BtBarAllowEditing.Checked = actmulti
         BtBarAlwaysShowHorzBar.Checked = actsingle
@@ -103,7 +103,7 @@ Public NotInheritable Class RecordGridForm25
             FindPanelCheckedChanged(Nothing, Nothing)
             UpdateGroupPanel(Nothing, Nothing)
             AutoFilterRowCheckedChanged(Nothing, Nothing)
-            Reading(Nothing, Nothing)
+            SelectionModeCheckedChanged(Nothing, Nothing)
             Updating(Nothing, Nothing)
 
             ' Footer summaries are added before widths and the saved layout are applied.
@@ -188,7 +188,7 @@ Public NotInheritable Class RecordGridForm25
     ''' <summary>
     ''' The caption switches together with the selection mode, so it always names the current mode.
     ''' </summary>
-    Private Sub Reading(sender As Object, e As ItemClickEventArgs) Handles BtBarAlwaysShowHorzBar.CheckedChanged
+    Private Sub SelectionModeCheckedChanged(sender As Object, e As ItemClickEventArgs) Handles BtBarAlwaysShowHorzBar.CheckedChanged
         If BtBarAlwaysShowHorzBar.Checked = True Then
             BtBarAlwaysShowHorzBar.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144292194))
             GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
