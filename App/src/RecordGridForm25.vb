@@ -46,8 +46,9 @@ Public NotInheritable Class RecordGridForm25
         BtRecordSearch.Visibility = GridHelper.BoolToIndex(actnew)
         BtBarAllowEditing.Visibility = GridHelper.BoolToIndex(acttrash)
         BtBarAlwaysShowHorzBar.Visibility = GridHelper.BoolToIndex(actsearch)
-        ' Load later calls SelectionModeCheckedChanged and Updating, which set MultiSelectMode and MultiSelect again
-        ' from the check items, so the check items are set to match.
+        ' Load later calls SelectionModeCheckedChanged and MultiSelectCheckedChanged, which set
+        ' MultiSelectMode and MultiSelect again from the check items, so the check items are set to
+        ' match.
         BtBarAllowEditing.Checked = actmulti
         BtBarAlwaysShowHorzBar.Checked = actsingle
         GridView.OptionsSelection.MultiSelect = actmulti
@@ -104,7 +105,7 @@ Public NotInheritable Class RecordGridForm25
             UpdateGroupPanel(Nothing, Nothing)
             AutoFilterRowCheckedChanged(Nothing, Nothing)
             SelectionModeCheckedChanged(Nothing, Nothing)
-            Updating(Nothing, Nothing)
+            MultiSelectCheckedChanged(Nothing, Nothing)
 
             ' Footer summaries are added before widths and the saved layout are applied.
             GridHelper.AddFooterSummary(GridView, CallerVerifier.GetString2(-1144149300), String.Empty, 2)
@@ -197,7 +198,7 @@ Public NotInheritable Class RecordGridForm25
             GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         End If
     End Sub
-    Private Sub Updating(sender As Object, e As ItemClickEventArgs) Handles BtBarAllowEditing.CheckedChanged
+    Private Sub MultiSelectCheckedChanged(sender As Object, e As ItemClickEventArgs) Handles BtBarAllowEditing.CheckedChanged
         GridView.OptionsSelection.MultiSelect = BtBarAllowEditing.Checked
     End Sub
     ''' <summary>
