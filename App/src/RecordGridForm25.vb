@@ -240,7 +240,7 @@ Public NotInheritable Class RecordGridForm25
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub MultiAssign(sender As Object, e As ItemClickEventArgs) Handles BtBarResetGrid.CheckedChanged
+    Private Sub ColumnAutoWidthCheckedChanged(sender As Object, e As ItemClickEventArgs) Handles BtBarResetGrid.CheckedChanged
         GridView.OptionsView.ColumnAutoWidth = BtBarResetGrid.Checked
     End Sub
     ''' <summary>
