@@ -255,7 +255,7 @@ Public NotInheritable Class RecordGridForm25
         End Try
     End Sub
 
-    Private Sub ReadAvatar(sender As Object, e As ItemClickEventArgs) Handles BtBarGridFooter.CheckedChanged
+    Private Sub FooterCheckedChanged(sender As Object, e As ItemClickEventArgs) Handles BtBarGridFooter.CheckedChanged
         GridView.OptionsView.ShowFooter = BtBarGridFooter.Checked
     End Sub
     Private Sub ShowExport(sender As Object, e As EventArgs) Handles PoMenuReadOnly.Click
