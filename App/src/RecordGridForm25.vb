@@ -351,7 +351,7 @@ Public NotInheritable Class RecordGridForm25
         ' Runs on Shown, after Load has set the find panel options.
         GridHelper.ToggleFindPanel(GridView)
     End Sub
-    Private Sub Newly(sender As Object, e As ItemClickEventArgs) Handles BtBarClose.ItemClick
+    Private Sub OpenGridLayoutForm(sender As Object, e As ItemClickEventArgs) Handles BtBarClose.ItemClick
         ' Owned by this form, so it is minimized and closed together with it.
         Dim Variable As New GridLayoutForm(Me, GridView)
         Me.AddOwnedForm(Variable)
