@@ -357,7 +357,7 @@ Public NotInheritable Class RecordGridForm25
         Me.AddOwnedForm(Variable)
         Variable.Show()
     End Sub
-    Private Sub Selector(sender As Object, e As EventArgs) Handles poMenuAssign.Click
+    Private Sub SelectAllRows(sender As Object, e As EventArgs) Handles poMenuAssign.Click
         GridView.SelectAll()
     End Sub
     Private Sub Coffee(sender As Object, e As EventArgs) Handles poMenuClose.Click
