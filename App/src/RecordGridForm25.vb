@@ -360,7 +360,7 @@ Public NotInheritable Class RecordGridForm25
     Private Sub SelectAllRows(sender As Object, e As EventArgs) Handles poMenuAssign.Click
         GridView.SelectAll()
     End Sub
-    Private Sub Coffee(sender As Object, e As EventArgs) Handles poMenuClose.Click
+    Private Sub ClearRowSelection(sender As Object, e As EventArgs) Handles poMenuClose.Click
         GridView.ClearSelection()
     End Sub
     Private Sub Pip(sender As Object, e As EventArgs) Handles poMenuPropose.Click
