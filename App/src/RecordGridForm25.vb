@@ -363,7 +363,7 @@ Public NotInheritable Class RecordGridForm25
     Private Sub ClearRowSelection(sender As Object, e As EventArgs) Handles poMenuClose.Click
         GridView.ClearSelection()
     End Sub
-    Private Sub Pip(sender As Object, e As EventArgs) Handles poMenuPropose.Click
+    Private Sub OpenLookUpSearch(sender As Object, e As EventArgs) Handles poMenuPropose.Click
         Try
             FormLauncher.OpenLookUpSearchGrid(Me, GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(CallerVerifier.GetString2(-1143849530))), Nothing, String.Empty, Nothing, False, Nothing, GridView, Nothing, CallerVerifier.GetString2(-1143849530), Nothing)
         Catch
