@@ -373,7 +373,7 @@ Public NotInheritable Class RecordGridForm25
     ''' Opens the batch window for the quoted values of the selected rows. With no selection it
     ''' shows a warning instead.
     ''' </summary>
-    Private Sub Expands(sender As Object, e As EventArgs) Handles poMenuRead.Click
+    Private Sub OpenBatchProcessForm(sender As Object, e As EventArgs) Handles poMenuRead.Click
         Try
             Try
                 Dim SqlTotal As String = GridHelper.JoinSelectedValuesQuoted(GridView, CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144066343))
