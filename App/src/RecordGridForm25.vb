@@ -397,7 +397,7 @@ Public NotInheritable Class RecordGridForm25
         Catch
         End Try
     End Sub
-    Private Sub NewCopy(sender As Object, e As EventArgs) Handles poMenuUnread.Click
+    Private Sub ShowChartPreview(sender As Object, e As EventArgs) Handles poMenuUnread.Click
         Try
             Dim Row As DataRow = GridView.GetDataRow(GridView.FocusedRowHandle)
             ' The query is built in the shared DataAccess.ControlTypeName, and every value is
