@@ -415,7 +415,7 @@ Public NotInheritable Class RecordGridForm25
             XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247495)) + CStr(221), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub
-    Private Sub PODistribute(sender As Object, e As EventArgs) Handles PoMenuSend.Click
+    Private Sub OpenDateRangeForm(sender As Object, e As EventArgs) Handles PoMenuSend.Click
         Try
             Dim Row As DataRow = GridView.GetDataRow(GridView.FocusedRowHandle)
             ' A record without a value in the key column cannot be sent, so the window is not
