@@ -258,7 +258,7 @@ Public NotInheritable Class RecordGridForm2
         GridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
 
-    Private Sub cancelChanges(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
+    Private Sub SaveChanges(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         GridView.CloseEditor()
         If GridView.UpdateCurrentRow Then Call kaydet(True)
     End Sub
@@ -308,7 +308,7 @@ Public NotInheritable Class RecordGridForm2
     End Sub
 
     Private Sub toolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveMenuItem.Click
-        cancelChanges(Nothing, Nothing)
+        SaveChanges(Nothing, Nothing)
     End Sub
 
     Private Sub toolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteMenuItem.Click
@@ -343,7 +343,7 @@ Public NotInheritable Class RecordGridForm2
     Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' F5 adds a row, F6 saves and F7 deletes, through the same handlers as the bar buttons.
         If e.KeyCode() = Keys.F5 Then UpdateNewInvItems_ItemClick(Nothing, Nothing)
-        If e.KeyCode() = Keys.F6 Then cancelChanges(Nothing, Nothing)
+        If e.KeyCode() = Keys.F6 Then SaveChanges(Nothing, Nothing)
         If e.KeyCode() = Keys.F7 Then SatirSil(Nothing, Nothing)
     End Sub
 
