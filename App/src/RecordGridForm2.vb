@@ -281,7 +281,7 @@ Public NotInheritable Class RecordGridForm2
     End Sub
 
 
-    Private Sub msgBoxCoffa(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs) Handles GridView.InvalidRowException
+    Private Sub SuppressInvalidRowMessage(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.InvalidRowExceptionEventArgs) Handles GridView.InvalidRowException
         ' NoAction stops the grid from showing its own error dialog for a row that fails
         ' validation.
         e.ExceptionMode = DevExpress.XtraEditors.Controls.ExceptionMode.NoAction
