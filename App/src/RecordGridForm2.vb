@@ -347,7 +347,7 @@ Public NotInheritable Class RecordGridForm2
         If e.KeyCode() = Keys.F7 Then SatirSil(Nothing, Nothing)
     End Sub
 
-    Private Sub htmlowner(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FormatItem.ItemClick
+    Private Sub BrowseForCellFile(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FormatItem.ItemClick
         Try
             Dim value As String = String.Empty
             ' A DBNull cell leaves value empty, so the file browser starts with no path.
@@ -358,7 +358,7 @@ Public NotInheritable Class RecordGridForm2
     End Sub
 
     Private Sub listOwner(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxLengthMenuItem.Click
-        htmlowner(Nothing, Nothing)
+        BrowseForCellFile(Nothing, Nothing)
     End Sub
 
     Private Sub RepositoryItemCheckEdit1_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView.ShownEditor
