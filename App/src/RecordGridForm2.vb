@@ -357,7 +357,7 @@ Public NotInheritable Class RecordGridForm2
         End Try
     End Sub
 
-    Private Sub listOwner(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxLengthMenuItem.Click
+    Private Sub BrowseForCellFileFromMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MaxLengthMenuItem.Click
         BrowseForCellFile(Nothing, Nothing)
     End Sub
 
