@@ -161,7 +161,7 @@ Public NotInheritable Class RecordGridForm27
             sqlQueryOrderBy = "NoFaktur"
 
             sqlQuery = DataAccess.JoinNonEmpty(sqlQueryInitial, sqlQueryWhere, sqlQueryOrderBy)
-            OnShowTransactionHeader()
+            ReloadData()
 
         Catch
         End Try
@@ -223,7 +223,7 @@ Public NotInheritable Class RecordGridForm27
         End Try
     End Sub
 
-    Private Sub OnShowTransactionHeader()
+    Private Sub ReloadData()
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' A reload replaces the data source, so queued deletions are cleared with it. Any
@@ -237,7 +237,7 @@ Public NotInheritable Class RecordGridForm27
         End Try
     End Sub
     Private Sub OnMenuShowTransactionHeader(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
-        OnShowTransactionHeader()
+        ReloadData()
     End Sub
     ''' <summary>
     ''' Only Yes goes on to delete; No and Cancel both return.
@@ -296,7 +296,7 @@ Public NotInheritable Class RecordGridForm27
             SaveItem.Enabled = False
 
             If GridHelper.SaveModifiedGridRows(Me, DataView, Me.tableTransactionHeaderName, Me.sqlQueryInitial, Me.pkName, Me.layoutDataType, Me.existingLayoutColumns, Me.existingChangedRecordIds, Me.deletedRecordIds, Nothing, Nothing, False) Then
-                If isNeedReload Then OnShowTransactionHeader()
+                If isNeedReload Then ReloadData()
             End If
 
         Catch
@@ -412,7 +412,7 @@ Public NotInheritable Class RecordGridForm27
 
             DataAccess2.ExecuteWithStatus(existingview, 30, False, True, True)
             ' The grid reloads after the statement runs so its effect shows.
-            OnShowTransactionHeader()
+            ReloadData()
 
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
