@@ -236,7 +236,7 @@ Public NotInheritable Class RecordGridForm27
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OnMenuShowTransactionHeader(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
+    Private Sub OnMenuReload(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
         ReloadData()
     End Sub
     ''' <summary>
