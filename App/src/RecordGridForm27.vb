@@ -278,7 +278,7 @@ Public NotInheritable Class RecordGridForm27
     ''' This handler saves with a reload. CloseEditor pushes the value being typed into the row
     ''' first; without it, the last edit would be missed.
     ''' </summary>
-    Private Sub OnMenuRefreshDataTable(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
+    Private Sub OnMenuSaveChanges(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         DataView.CloseEditor()
         If (DataView.UpdateCurrentRow) Then
             SaveGridChanges(True)
@@ -336,7 +336,7 @@ Public NotInheritable Class RecordGridForm27
 
 #Region "Old Grid Events"
     Private Sub OnMenuSaveTransactionHeaderMenuItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextSaveMenu.Click
-        OnMenuRefreshDataTable(Nothing, Nothing)
+        OnMenuSaveChanges(Nothing, Nothing)
     End Sub
 
     Private Sub OnMenuDeleteTransactionHeaderMenuItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContextDeleteMenu.Click
@@ -385,7 +385,7 @@ Public NotInheritable Class RecordGridForm27
             OnMenuAddNewRecord(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F6 Then
-            OnMenuRefreshDataTable(Nothing, Nothing)
+            OnMenuSaveChanges(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F7 Then
             OnMenuDeleteSelectedRows(Nothing, Nothing)
