@@ -196,7 +196,7 @@ Public NotInheritable Class RecordGridForm34
         End Try
     End Sub
 
-    Private Sub OnReceiptPrint(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles NewItem.ItemClick
+    Private Sub OnLoadDataClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles NewItem.ItemClick
         LoadData()
     End Sub
 
