@@ -274,7 +274,7 @@ Public NotInheritable Class PriceListForm
         FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(dataRow("ID")), Grid, String.Empty, Nothing, False, Nothing, MainView, Nothing, Nothing)
     End Sub
 
-    Private Sub WhichItemClicked(ByVal sender As Object, ByVal e As EventArgs) Handles SelectAllItem.Click
+    Private Sub SelectAllRows(ByVal sender As Object, ByVal e As EventArgs) Handles SelectAllItem.Click
         MainView.SelectAll()
     End Sub
 
