@@ -278,7 +278,7 @@ Public NotInheritable Class PriceListForm
         MainView.SelectAll()
     End Sub
 
-    Private Sub B1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ClearSelectionItem.Click
+    Private Sub ClearRowSelection(ByVal sender As Object, ByVal e As EventArgs) Handles ClearSelectionItem.Click
         MainView.ClearSelection()
     End Sub
     ''' <summary>
