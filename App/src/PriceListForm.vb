@@ -284,7 +284,7 @@ Public NotInheritable Class PriceListForm
     ''' <summary>
     ''' This handler deletes the selected rows from the view.
     ''' </summary>
-    Private Sub CopyExcelCtrlC(ByVal sender As Object, ByVal e As EventArgs) Handles ExportItem.Click
+    Private Sub DeleteSelectedGridRows(ByVal sender As Object, ByVal e As EventArgs) Handles ExportItem.Click
         GridHelper.DeleteSelectedRows(MainView)
     End Sub
     Private Sub CheckAllItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CheckAllItem.Click
