@@ -57,7 +57,7 @@ Partial Public NotInheritable Class ProductSyncForm
     ''' <summary>
     ''' A failed connection test is reported as a timed alert instead of being raised to the caller.
     ''' </summary>
-    Private Sub HandleClickSafely(sender As Object, e As System.EventArgs) Handles RunButton.Click
+    Private Sub OnTestConnectionClick(sender As Object, e As System.EventArgs) Handles RunButton.Click
         Try
             DatabaseHelper.TestConnection(DatabaseHelper.BuildRecordText(0, String.Empty), True)
         Catch ex As Exception
