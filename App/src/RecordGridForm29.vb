@@ -290,7 +290,7 @@ Public Class RecordGridForm29
     ''' Despite the name, this is the save handler. The editor and current row must be committed
     ''' first, or the last typed value is not saved.
     ''' </summary>
-    Private Sub GridView_AddNew(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
+    Private Sub SaveItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         Me.DataView.CloseEditor()
         If Me.DataView.UpdateCurrentRow Then
             ZwxSaveData(True)
@@ -374,7 +374,7 @@ Public Class RecordGridForm29
     ''' These menu handlers pass Nothing for sender and e, so the target handlers must not use them.
     ''' </summary>
     Private Sub MenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveMenuItem.Click
-        GridView_AddNew(Nothing, Nothing)
+        SaveItem_ItemClick(Nothing, Nothing)
     End Sub
     Private Sub MenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteMenuItem.Click
         ZwxDeleteRecord(Nothing, Nothing)
@@ -521,7 +521,7 @@ Public Class RecordGridForm29
             BarButtonItem3_ItemClick(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F6 Then
-            GridView_AddNew(Nothing, Nothing)
+            SaveItem_ItemClick(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F7 Then
             ZwxDeleteRecord(Nothing, Nothing)
