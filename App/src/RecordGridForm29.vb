@@ -392,7 +392,7 @@ Public Class RecordGridForm29
     Private Sub BarButtonItem3_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AddItem.ItemClick
         DataView.AddNewRow()
     End Sub
-    Private Sub GridView1_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles DataView.ShownEditor
+    Private Sub DataView_ShownEditor(ByVal sender As Object, ByVal e As EventArgs) Handles DataView.ShownEditor
         Try
             ' A column whose Tag is an Integer caps typed length at its absolute value. For
             ' example, Tag -50 gives MaxLength 50. Other tags leave the limit unchanged.
