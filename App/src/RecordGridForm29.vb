@@ -403,7 +403,7 @@ Public Class RecordGridForm29
             Call GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144208062) & ex.Message.ToString, 10000)
         End Try
     End Sub
-    Private Sub ZwxMainMenu_LoseFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles RememberFolderMenuItem.Click
+    Private Sub RememberFolderMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RememberFolderMenuItem.Click
         Try
             Dim vbCaptionFormDirectory As String
             Dim vbDirectoryPath As String = String.Empty
