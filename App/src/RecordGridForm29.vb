@@ -426,7 +426,7 @@ Public Class RecordGridForm29
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
-    Private Sub ZwxMainMenu_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenFileMenuItem.Click
+    Private Sub OpenFileMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles OpenFileMenuItem.Click
         Try
             ' The stored path is opened with its associated program. Failures are ignored
             ' silently.
