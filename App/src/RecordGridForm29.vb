@@ -436,7 +436,7 @@ Public Class RecordGridForm29
         Catch
         End Try
     End Sub
-    Private Sub ZwxMainMenu_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DetailItem.ItemClick
+    Private Sub DetailItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DetailItem.ItemClick
         If bl_IS_Tabfile Then
             ' CInt requires vbCriteria to be numeric text. Each click opens a new owned window,
             ' which closes with this form.
