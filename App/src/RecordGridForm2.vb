@@ -361,7 +361,7 @@ Public NotInheritable Class RecordGridForm2
         BrowseForCellFile(Nothing, Nothing)
     End Sub
 
-    Private Sub RepositoryItemCheckEdit1_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView.ShownEditor
+    Private Sub GridView_ShownEditor(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView.ShownEditor
         Try
             ' Only columns whose Tag is an Integer get a length limit. The limit comes from
             ' passing that Tag to the Math method named by the string and is applied to the editor
