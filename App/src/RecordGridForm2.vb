@@ -329,7 +329,7 @@ Public NotInheritable Class RecordGridForm2
         GridView.ClearSelection()
     End Sub
 
-    Private Sub UpdateNewInvItems_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AddItem.ItemClick
+    Private Sub AddItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AddItem.ItemClick
         GridView.AddNewRow()
     End Sub
 
@@ -342,7 +342,7 @@ Public NotInheritable Class RecordGridForm2
 
     Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' F5 adds a row, F6 saves and F7 deletes, through the same handlers as the bar buttons.
-        If e.KeyCode() = Keys.F5 Then UpdateNewInvItems_ItemClick(Nothing, Nothing)
+        If e.KeyCode() = Keys.F5 Then AddItem_ItemClick(Nothing, Nothing)
         If e.KeyCode() = Keys.F6 Then SaveChanges(Nothing, Nothing)
         If e.KeyCode() = Keys.F7 Then SatirSil(Nothing, Nothing)
     End Sub
