@@ -105,7 +105,7 @@ Partial Public NotInheritable Class RecordGridForm11
     ''' columns. The Finally block always translates, centres, applies the initial labels and closes
     ''' the wait form, even when loading fails.
     ''' </summary>
-    Private Sub BarManager1_Cliked(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub RecordGridForm11_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             FormLauncher.RestoreFormBounds(Me, 980, 750)
