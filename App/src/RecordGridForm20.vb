@@ -226,7 +226,7 @@ Public NotInheritable Class RecordGridForm20
     ''' CloseEditor commits the cell being edited. Saving and reloading happen only if the row then
     ''' passes validation.
     ''' </summary>
-    Private Sub GridView1_CloseEditor(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
+    Private Sub SaveItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
 
         GridView.CloseEditor()
         If GridView.UpdateCurrentRow Then
@@ -291,7 +291,7 @@ Public NotInheritable Class RecordGridForm20
 
 
     Private Sub BarButtonItemAnulovatvybrané_ItemClick(sender As Object, e As EventArgs) Handles EditRowMenuItem.Click
-        GridView1_CloseEditor(Nothing, Nothing)
+        SaveItem_ItemClick(Nothing, Nothing)
     End Sub
 
 
@@ -313,7 +313,7 @@ Public NotInheritable Class RecordGridForm20
     ''' </summary>
     Private Sub Form435_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then BarButtonItem3_ItemClick(Nothing, Nothing)
-        If e.KeyCode = Keys.F6 Then GridView1_CloseEditor(Nothing, Nothing)
+        If e.KeyCode = Keys.F6 Then SaveItem_ItemClick(Nothing, Nothing)
     End Sub
 
     ''' <summary>
