@@ -15,7 +15,7 @@ Public NotInheritable Class RecordEditForm16
 
     Private SqlStr As String
 
-    Private Sub formatri_Shown(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub RecordEditForm16_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' An ID of zero or less loads nothing and leaves the fields empty.
             If DDL_VERSIYON > 0 Then
