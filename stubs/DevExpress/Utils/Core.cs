@@ -1,5 +1,5 @@
 // Stand-in for DevExpress (not served here): the Utils types that every family shares.
-// Part 1 (editors) owns this folder; the other families use these names as they stand.
+// The other families use these names as they stand.
 using System;
 using System.ComponentModel;
 using System.Drawing;

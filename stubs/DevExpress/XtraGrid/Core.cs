@@ -2,7 +2,7 @@
 // DataGridView. Written from the program's callers: the rows come from the DataSource (a DataTable,
 // DataView, DataSet with DataMember, BindingSource or list), row handles are the indexes of its list,
 // edits write back to it, and the view's events run around the DataGridView's own.
-// Part 3 (grid) owns this folder; the editors of part 1 refer to these names as they stand.
+// The editors refer to these names as they stand.
 using System;
 using System.Collections;
 using System.Collections.Generic;

@@ -1,5 +1,5 @@
-// Stand-in for DevExpress.XtraGrid (not served here): the grid's parts that use the editors' types
-// (part 1): invalid-row and editor validation, cell text through ColumnEdit and DisplayFormat, cell appearance.
+// Stand-in for DevExpress.XtraGrid (not served here): the grid's parts that use the editors' types:
+// invalid-row and editor validation, cell text through ColumnEdit and DisplayFormat, cell appearance.
 using System;
 using System.Drawing;
 using System.Windows.Forms;
