@@ -18,7 +18,7 @@ Public NotInheritable Class UpdaterForm
     ''' Returns False when the file opens with FileShare.None, and True when that open fails for any
     ''' reason, including a missing file or denied access. Callers read True as "still in use".
     ''' </summary>
-    Private Function CanOpenExcusively(ByVal path As String) As Boolean
+    Private Function IsFileInUse(ByVal path As String) As Boolean
 
         Try
             Using fs As New System.IO.FileStream(path, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.None)
@@ -64,7 +64,7 @@ Public NotInheritable Class UpdaterForm
                     ' Polls at most five times, one second apart, while ZipLocal cannot be opened
                     ' exclusively. The delete runs after that whether or not the file was
                     ' released.
-                    Do While CanOpenExcusively(ZipLocal) AndAlso i < 5
+                    Do While IsFileInUse(ZipLocal) AndAlso i < 5
                         Threading.Thread.Sleep(1000)
                         i += 1
                     Loop
