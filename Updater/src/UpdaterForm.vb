@@ -300,7 +300,7 @@ Public NotInheritable Class UpdaterForm
         End Try
     End Function
 
-    Private Sub MainForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Shown
+    Private Sub UpdaterForm_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Shown
         Try
 
             LeerArchivoConfiguracion()
@@ -504,7 +504,7 @@ Public NotInheritable Class UpdaterForm
         End Try
     End Function
     ''' <summary>
-    ''' Repeats the target choice made in MainForm_Load so it can be rerun after BrowseButton
+    ''' Repeats the target choice made in UpdaterForm_Shown so it can be rerun after BrowseButton
     ''' changes carpeta_instalacion. btDownload_Click takes only ArchivoEXE, ArchivoZIP and
     ''' carpeta_instalacion from here and rebuilds the paths itself.
     ''' </summary>
