@@ -276,10 +276,8 @@ Public NotInheritable Class UpdaterForm
 
     Function IsNewerVersion(basever As String, local As String) As Boolean
         Try
-            Dim NewVersion As String = local
-            Dim OldVersion As String = basever
-            Dim versions1 As String() = OldVersion.Split("."c)
-            Dim versions2 As String() = NewVersion.Split("."c)
+            Dim versions1 As String() = basever.Split("."c)
+            Dim versions2 As String() = local.Split("."c)
 
             Dim i As Integer
             For i = 0 To versions1.Length - 1
@@ -563,9 +561,7 @@ Public NotInheritable Class UpdaterForm
     ''' </summary>
     Private Function ObtenerVersionArchivo(archivo As String) As Version
         Dim versionCADENA As String = FileVersionInfo.GetVersionInfo(archivo).FileVersion
-        Dim objVersion As Version = Version.Parse(versionCADENA)
-
-        Return objVersion
+        Return Version.Parse(versionCADENA)
 
     End Function
     Private Sub ConocerVersiones()
