@@ -278,7 +278,7 @@ namespace AlnoLin.General.Format
 					}
 					catch
 					{
-						oObject = (int)0;
+						oObject = 0;
 					}
 
 					break;
@@ -494,7 +494,7 @@ namespace AlnoLin.General.Format
 					}
 					catch
 					{
-						oObject = (int)0;
+						oObject = 0;
 					}
 
 					break;
