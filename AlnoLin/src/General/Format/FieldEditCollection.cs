@@ -367,7 +367,7 @@ namespace AlnoLin.General.Format
 		/// </summary>
 		public String[] GetAllKeys()
 		{
-			return (String[])this.BaseGetAllKeys();
+			return this.BaseGetAllKeys();
 		}
 
 
@@ -888,8 +888,8 @@ namespace AlnoLin.General.Format
 							// SqlDateTime.MinValue.Value is 1753-01-01 and MaxValue.Value is
 							// 9999-12-31 23:59:59.997, so the message shows those dates in the
 							// short "d" format.
-							dtMin = (DateTime) oSqlMin.Value;
-							dtMax = (DateTime) oSqlMax.Value;
+							dtMin = oSqlMin.Value;
+							dtMax = oSqlMax.Value;
 						}
 
 						string stMessage = oFieldEdit.DBFieldName;
