@@ -84,7 +84,7 @@ namespace AlnoLin.General.Format {
             // null array throws before anything is added.
             for (int i = 0; i < oaFieldInfos.Length; i++)
             {
-                this.Add((FieldInfo)oaFieldInfos[i]);
+                this.Add(oaFieldInfos[i]);
             }
         }
         #endregion Add 
