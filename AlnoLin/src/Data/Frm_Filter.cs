@@ -1123,8 +1123,8 @@ namespace AlnoLin.Data
                     SelectJoinOperator((bool)roCollJoinOperator[lnIndex]);
                     // SelectFieldName only changes the combo if the stored name is still a column
                     // of the table. Otherwise the first column chosen by StoreFields stays.
-                    SelectFieldName((string)roCollFieldName[lnIndex]);
-                    SelectFilterOperator((string)roCollFilterOperator[lnIndex]);
+                    SelectFieldName(roCollFieldName[lnIndex]);
+                    SelectFilterOperator(roCollFilterOperator[lnIndex]);
                     SelectLikeAutoChar((bool)roCollLikeAutoSchar[lnIndex]);
                     SelectAutoExecute((bool)roCollAutoExecute[lnIndex]);
                     // A null entry means the editor held null when the table was left. The null is
