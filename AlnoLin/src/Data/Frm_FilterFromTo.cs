@@ -1048,10 +1048,10 @@ namespace AlnoLin.Data
                 // StoreFields reloads the combo and the explicit call updates the edit types, both
                 // before the saved state is restored, so the saved field name can be found in the
                 // new item list.
-                roBindTable = (BindTable) value;	// Ορίζει το BindTable.
+                roBindTable = value;	// Ορίζει το BindTable.
 
                 // Αποθήκευση των ονομάτων των πεδίων στο cbo_Fields.
-                StoreFields((BindTable) value);
+                StoreFields(value);
 
                 // Ενημέρωση στο Form της Μορφοποίησης.
                 cbo_Fields_SelectedValueChanged(cbo_Fields, System.EventArgs.Empty);
@@ -1061,7 +1061,7 @@ namespace AlnoLin.Data
                 if (inInArray > -1)
                 {
                     SelectJoinOperator((bool) roCollJoinOperator[inInArray]);
-                    SelectFieldName((string) roCollFieldName[inInArray]);
+                    SelectFieldName(roCollFieldName[inInArray]);
                     // Auto-execute is turned off while the saved limit values are set, so
                     // restoring them cannot start a search. Its saved state is put back
                     // afterwards.
