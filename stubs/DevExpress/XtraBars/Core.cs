@@ -444,7 +444,7 @@ namespace DevExpress.XtraBars
         {
             view.Enabled = Enabled;
             view.Available = Visibility != BarItemVisibility.Never && ((view.Tag as BarItemLink)?.Visible ?? true);
-            var panel = (Control)((ToolStripControlHost)view).Control;
+            var panel = ((ToolStripControlHost)view).Control;
             panel.Controls[0].Text = Caption;
             panel.Controls[0].Visible = Caption.Length > 0 && PaintStyle != BarItemPaintStyle.Standard;
             var editor = (BaseEdit)panel.Controls[1];
