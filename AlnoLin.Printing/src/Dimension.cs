@@ -71,26 +71,26 @@ namespace AlnoLin.Printing
         public static PointF CalcDimension(PointF pDimension, Image pImageFromRes, GraphicsMetricUnit enuCnvFrom, GraphicsMetricUnit enuCnvTo)
         {
             PointF pointf = PointF.Empty;
-            float num = 100f;
-            float num2 = 100f;
+            float imageUnitsPerInchX = 100f;
+            float imageUnitsPerInchY = 100f;
             switch (enuCnvFrom)
             {
                 case GraphicsMetricUnit.PixelsToImage:
                     switch (enuCnvTo)
                     {
                         case GraphicsMetricUnit.Inches:
-                            pointf.X = Convert.ToSingle((pDimension.X / num));
-                            pointf.Y = Convert.ToSingle((pDimension.Y / num2));
+                            pointf.X = Convert.ToSingle((pDimension.X / imageUnitsPerInchX));
+                            pointf.Y = Convert.ToSingle((pDimension.Y / imageUnitsPerInchY));
                             break;
 
                         case GraphicsMetricUnit.Millimeters:
-                            pointf.X = Convert.ToSingle((float)((pDimension.X / num) * 25.4f));
-                            pointf.Y = Convert.ToSingle((float)((pDimension.Y / num2) * 25.4f));
+                            pointf.X = Convert.ToSingle((float)((pDimension.X / imageUnitsPerInchX) * 25.4f));
+                            pointf.Y = Convert.ToSingle((float)((pDimension.Y / imageUnitsPerInchY) * 25.4f));
                             break;
 
                         case GraphicsMetricUnit.ActualPixels:
-                            pointf.X = Convert.ToSingle((float)((pDimension.X / num) * 100f));
-                            pointf.Y = Convert.ToSingle((float)((pDimension.Y / num2) * 100f));
+                            pointf.X = Convert.ToSingle((float)((pDimension.X / imageUnitsPerInchX) * 100f));
+                            pointf.Y = Convert.ToSingle((float)((pDimension.Y / imageUnitsPerInchY) * 100f));
                             break;
 
                         default:
@@ -104,8 +104,8 @@ namespace AlnoLin.Printing
                     switch (enuCnvTo)
                     {
                         case GraphicsMetricUnit.PixelsToImage:
-                            pointf.X = Convert.ToSingle((pDimension.X / 25.4f) * num);
-                            pointf.Y = Convert.ToSingle((pDimension.Y / 25.4f) * num2);
+                            pointf.X = Convert.ToSingle((pDimension.X / 25.4f) * imageUnitsPerInchX);
+                            pointf.Y = Convert.ToSingle((pDimension.Y / 25.4f) * imageUnitsPerInchY);
                             break;
 
                         case GraphicsMetricUnit.Inches:
@@ -129,8 +129,8 @@ namespace AlnoLin.Printing
                     switch (enuCnvTo)
                     {
                         case GraphicsMetricUnit.PixelsToImage:
-                            pointf.X = Convert.ToSingle((pDimension.X) * num);
-                            pointf.Y = Convert.ToSingle((pDimension.Y) * num2);
+                            pointf.X = Convert.ToSingle((pDimension.X) * imageUnitsPerInchX);
+                            pointf.Y = Convert.ToSingle((pDimension.Y) * imageUnitsPerInchY);
                             break;
 
                         case GraphicsMetricUnit.Millimeters:
@@ -154,8 +154,8 @@ namespace AlnoLin.Printing
                     switch (enuCnvTo)
                     {
                         case GraphicsMetricUnit.PixelsToImage:
-                            pointf.X = Convert.ToSingle((float)((pDimension.X / 100f) * num));
-                            pointf.Y = Convert.ToSingle((float)((pDimension.Y / 100f) * num2));
+                            pointf.X = Convert.ToSingle((float)((pDimension.X / 100f) * imageUnitsPerInchX));
+                            pointf.Y = Convert.ToSingle((float)((pDimension.Y / 100f) * imageUnitsPerInchY));
                             break;
 
                         case GraphicsMetricUnit.Inches:
@@ -193,25 +193,25 @@ namespace AlnoLin.Printing
         /// </summary>
         public static int DosNormalTextSize(DosPrintCharSize pmCharSize, string pmTextToCalcSize)
         {
-            float num2 = 10f;
+            float charsPerInch = 10f;
             switch (pmCharSize)
             {
                 case DosPrintCharSize.Condensed:
-                    num2 = 17f;
+                    charsPerInch = 17f;
                     break;
 
                 case DosPrintCharSize.DoubleSize:
-                    num2 = 5f;
+                    charsPerInch = 5f;
                     break;
 
                 default:
-                    num2 = 10f;
+                    charsPerInch = 10f;
                     break;
             }
             // Only the character count matters; glyph widths are ignored.
-            double num = pmTextToCalcSize.Length;
-            double num3 = num / ((double)num2);
-            return (int)Math.Floor((double)(num3 * 10.0));
+            double charCount = pmTextToCalcSize.Length;
+            double widthInInches = charCount / ((double)charsPerInch);
+            return (int)Math.Floor((double)(widthInInches * 10.0));
         }
 
         public static int DosNormalTextSize(float pmFontSize, string pmTextToCalcSize)
@@ -291,23 +291,23 @@ namespace AlnoLin.Printing
         /// </summary>
         public int GetDosColumn(DosPrintCharSize pmCharSize)
         {
-            float num2 = 10f;
+            float charsPerInch = 10f;
             switch (pmCharSize)
             {
                 case DosPrintCharSize.Condensed:
-                    num2 = 17f;
+                    charsPerInch = 17f;
                     break;
 
                 case DosPrintCharSize.DoubleSize:
-                    num2 = 5f;
+                    charsPerInch = 5f;
                     break;
 
                 default:
-                    num2 = 10f;
+                    charsPerInch = 10f;
                     break;
             }
             // Rounding down means a partial column is never counted.
-            return (int)Math.Floor((double)(this.m_HorizontalInches * num2));
+            return (int)Math.Floor((double)(this.m_HorizontalInches * charsPerInch));
         }
 
         public int GetDosLine()
@@ -613,8 +613,8 @@ namespace AlnoLin.Printing
                 do
                 {
                     handler = dimensionChanged;
-                    EventHandler handler3 = (EventHandler)Delegate.Combine(handler, value);
-                    dimensionChanged = System.Threading.Interlocked.CompareExchange(ref this._DimensionChanged, handler3, handler);
+                    EventHandler newHandler = (EventHandler)Delegate.Combine(handler, value);
+                    dimensionChanged = System.Threading.Interlocked.CompareExchange(ref this._DimensionChanged, newHandler, handler);
                 }
                 while (dimensionChanged != handler);
             }
@@ -625,8 +625,8 @@ namespace AlnoLin.Printing
                 do
                 {
                     handler = dimensionChanged;
-                    EventHandler handler3 = (EventHandler)Delegate.Remove(handler, value);
-                    dimensionChanged = System.Threading.Interlocked.CompareExchange(ref this._DimensionChanged, handler3, handler);
+                    EventHandler newHandler = (EventHandler)Delegate.Remove(handler, value);
+                    dimensionChanged = System.Threading.Interlocked.CompareExchange(ref this._DimensionChanged, newHandler, handler);
                 }
                 while (dimensionChanged != handler);
             }
