@@ -263,26 +263,26 @@ namespace AlnoLin.Data
                         {
                             string rcActiveFilterName = this.rcActiveFilterName;
                             this.rcActiveFilterName = "";
-                            for (int num2 = 0; num2 < this.tre_Filters.Nodes[i].Nodes.Count; num2++)
+                            for (int j = 0; j < this.tre_Filters.Nodes[i].Nodes.Count; j++)
                             {
-                                if (this.tre_Filters.Nodes[i].Nodes[num2].Text == rcActiveFilterName)
+                                if (this.tre_Filters.Nodes[i].Nodes[j].Text == rcActiveFilterName)
                                 {
                                     this.rcActiveFilterName = rcActiveFilterName;
-                                    this.tre_Filters.Nodes[i].Nodes[num2].Expand();
-                                    node = this.tre_Filters.Nodes[i].Nodes[num2];
+                                    this.tre_Filters.Nodes[i].Nodes[j].Expand();
+                                    node = this.tre_Filters.Nodes[i].Nodes[j];
                                     // A condition index from before a deletion can now be past the
                                     // end; it is kept only when it is still below the number of
                                     // condition nodes, otherwise it becomes -1 and the filter node
                                     // stays selected.
                                     if (this.riActiveFilterIndex > -1)
                                     {
-                                        int num3 = this.riActiveFilterIndex;
+                                        int riActiveFilterIndex = this.riActiveFilterIndex;
                                         this.riActiveFilterIndex = -1;
-                                        if (num3 < this.tre_Filters.Nodes[i].Nodes[num2].Nodes.Count)
+                                        if (riActiveFilterIndex < this.tre_Filters.Nodes[i].Nodes[j].Nodes.Count)
                                         {
-                                            this.riActiveFilterIndex = num3;
-                                            this.tre_Filters.Nodes[i].Nodes[num2].Nodes[num3].Expand();
-                                            node = this.tre_Filters.Nodes[i].Nodes[num2].Nodes[num3];
+                                            this.riActiveFilterIndex = riActiveFilterIndex;
+                                            this.tre_Filters.Nodes[i].Nodes[j].Nodes[riActiveFilterIndex].Expand();
+                                            node = this.tre_Filters.Nodes[i].Nodes[j].Nodes[riActiveFilterIndex];
                                         }
                                     }
                                     break;
