@@ -181,8 +181,7 @@ namespace AlnoLin.Printing
         public static PointF CalcDimension(Point pDimension, Image pImageFromRes, GraphicsMetricUnit enuCnvFrom, GraphicsMetricUnit enuCnvTo)
         {
             // Widens the integer point so that both overloads share one conversion table.
-            PointF pDimension2 = new PointF(pDimension.X, pDimension.Y);
-            return CalcDimension(pDimension2, pImageFromRes, enuCnvFrom, enuCnvTo);
+            return CalcDimension(new PointF(pDimension.X, pDimension.Y), pImageFromRes, enuCnvFrom, enuCnvTo);
         }
 
         /// <summary>
@@ -216,8 +215,7 @@ namespace AlnoLin.Printing
 
         public static int DosNormalTextSize(float pmFontSize, string pmTextToCalcSize)
         {
-            DosPrintCharSize DosPrintChrSize2 = Dimension.DosPrintChrSize(pmFontSize);
-            return Dimension.DosNormalTextSize(DosPrintChrSize2, pmTextToCalcSize);
+            return Dimension.DosNormalTextSize(Dimension.DosPrintChrSize(pmFontSize), pmTextToCalcSize);
         }
 
         /// <summary>
