@@ -317,7 +317,6 @@ namespace AlnoLin.Printing
 
         public float GetHorizontalMetricUnitValue(GraphicsMetricUnit pm_enuMetricUnit)
         {
-            float num = 0f;
             switch (pm_enuMetricUnit)
             {
                 case GraphicsMetricUnit.Inches:
@@ -335,20 +334,17 @@ namespace AlnoLin.Printing
 
         public string GetHorizontalMetricUnitText(GraphicsMetricUnit pm_enuMetricUnit)
         {
-            string str = "";
             switch (pm_enuMetricUnit)
             {
                 case GraphicsMetricUnit.Inches:
                     {
-                        float horizontalInches = this.HorizontalInches;
                         // Two decimals are shown. Millimetres are stored as whole numbers, so they
                         // always end in .00.
-                        return horizontalInches.ToString("##0.00");
+                        return this.HorizontalInches.ToString("##0.00");
                     }
                 case GraphicsMetricUnit.Millimeters:
                     {
-                        float horizontalMillimeters = this.HorizontalMillimeters;
-                        return horizontalMillimeters.ToString("##0.00");
+                        return this.HorizontalMillimeters.ToString("##0.00");
                     }
                 case GraphicsMetricUnit.PixelsToImage:
                     // Image and actual units are integers, so no decimals are shown.
@@ -359,7 +355,6 @@ namespace AlnoLin.Printing
 
         public float GetVerticalMetricUnitValue(GraphicsMetricUnit pm_enuMetricUnit)
         {
-            float num = 0f;
             switch (pm_enuMetricUnit)
             {
                 case GraphicsMetricUnit.Inches:
@@ -376,18 +371,15 @@ namespace AlnoLin.Printing
 
         public string GetVerticalMetricUnitText(GraphicsMetricUnit pm_enuMetricUnit)
         {
-            string str = "0";
             switch (pm_enuMetricUnit)
             {
                 case GraphicsMetricUnit.Inches:
                     {
-                        float verticalInches = this.VerticalInches;
-                        return verticalInches.ToString("##0.00");
+                        return this.VerticalInches.ToString("##0.00");
                     }
                 case GraphicsMetricUnit.Millimeters:
                     {
-                        float verticalMillimeters = this.VerticalMillimeters;
-                        return verticalMillimeters.ToString("##0.00");
+                        return this.VerticalMillimeters.ToString("##0.00");
                     }
                 case GraphicsMetricUnit.PixelsToImage:
                     return this.VerticalPixelsToImage.ToString("####0");
