@@ -370,8 +370,7 @@ namespace AlnoLin.Printing
             {
                 // Fixed actual size and colour enabled, in vertical orientation. Every read
                 // returns a new instance.
-                PageSetup setup = new PageSetup(0x33b, 0x492, true);
-                return setup;
+                return new PageSetup(0x33b, 0x492, true);
             }
         }
 
