@@ -391,8 +391,7 @@ namespace AlnoLin.Data
             }
             oField.AllowNull = true;
             oField.SetValue(GetFilterValue(iIndex));
-            string cFilterItemValue = oField.ToSqlString(roBindTable.IReadAdapter.ProviderType, boIsLikeOperator);
-			return cFilterItemValue;
+			return oField.ToSqlString(roBindTable.IReadAdapter.ProviderType, boIsLikeOperator);
 		}
 
 		public string GetSqlFilter(int iIndex, bool bWithJoin)
