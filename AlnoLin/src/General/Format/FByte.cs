@@ -257,8 +257,7 @@ namespace AlnoLin.General.Format
         //---------------------------------------------------------------------
         public object GetValue()
         {
-            object oObject = Value;
-            return oObject;
+            return Value;
         }
         //---------------------------------------------------------------------
         public string Format

@@ -419,8 +419,7 @@ namespace AlnoLin.General.Format
     /// </remarks>
     public object GetValue()
     {
-      object objReturn = Value;
-      return objReturn;
+      return Value;
     }
 
     /// <summary>

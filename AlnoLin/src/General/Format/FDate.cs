@@ -276,8 +276,7 @@ namespace AlnoLin.General.Format
 
 		public object GetValue()
 		{
-			object obValue = Value;
-			return obValue;
+			return Value;
 		}
 
 		public string Format

@@ -419,8 +419,7 @@ namespace AlnoLin.General.Format
         {
             // Goes through Value, so it throws StrongTypingException when the field is null
             // instead of returning null.
-            object tmpValue = this.Value;
-            return tmpValue;
+            return this.Value;
         }
 
         /// <summary>

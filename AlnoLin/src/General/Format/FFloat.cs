@@ -415,8 +415,7 @@ namespace AlnoLin.General.Format
         /// </summary>
         public object GetValue()
         {
-            object obResult = this.Value;
-            return obResult;
+            return this.Value;
         }
         /// <summary>
         /// Επιστρέφει/Θέτει την μορφή εμφάνισης των δεκαδικών στο αντίστοιχο πεδίο.

@@ -319,9 +319,8 @@ namespace AlnoLin.General.Format
 
 			public object GetValue()
 			{
-				object	obRetVal = Value;
 
-				return obRetVal;
+				return Value;
 			}
 
 			public string Format

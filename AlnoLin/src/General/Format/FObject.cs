@@ -279,8 +279,7 @@ namespace AlnoLin.General.Format
 
 		public object GetValue()
 		{
-			object obValue = Value;
-			return obValue;
+			return Value;
 		}
 
 		public string Format

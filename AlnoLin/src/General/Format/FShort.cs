@@ -323,8 +323,7 @@ namespace AlnoLin.General.Format
 		
 		public object GetValue()
 		{
-			object obValue = this.Value; 
-			return obValue;
+			return this.Value;
 		}
 	
 		public string Format
