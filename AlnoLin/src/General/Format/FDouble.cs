@@ -70,8 +70,7 @@ public class FDouble : IField
 	/// <returns>Ο τύπος της κλάσης.</returns>
 	public static TypeCode GetFieldTypeCode()
 	{
-		TypeCode enuType = TypeCode.Double;
-		return enuType;
+		return TypeCode.Double;
 	}
 
 	/// <summary>
@@ -523,8 +522,7 @@ public class FDouble : IField
 	/// <returns>Η τιμή του διαχειριζόμενου αριθμού.</returns>
 	public Object GetValue()
 	{
-		Object obValue = this.Value;
-		return obValue;
+		return this.Value;
 	}
 
 	/// <summary>
@@ -742,8 +740,7 @@ public class FDouble : IField
 	public TypeCode GetValueTypeCode()
 	{
 		// This always returns Double, even when the field is null.
-		TypeCode enuValueType = rdoValue.GetTypeCode();
-		return enuValueType;
+		return rdoValue.GetTypeCode();
 	}
 
 	/// <summary>

@@ -77,9 +77,8 @@ namespace AlnoLin.General.Format
 
         public static string ToSqlNullString(ProviderType enuProviderType)
 		{
-			string stSqlNullStr = "IS NULL";
 
-			return stSqlNullStr;
+			return "IS NULL";
 		}
 
         public static string ToSqlFieldName(string stFieldName, ProviderType enuProviderType, bool boForLikeOp)
@@ -618,8 +617,7 @@ namespace AlnoLin.General.Format
 
 		public object GetValue()
 		{
-			object obValue = this.Value;
-			return obValue;
+			return this.Value;
 		}
 
 		public string Format
