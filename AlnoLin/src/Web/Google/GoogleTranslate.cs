@@ -1211,9 +1211,8 @@ namespace AlnoLin.Web.Google
             TranslateCodeFrom = mTransFrom6391Code;
             TranslateCodeTo = mTransTo6391Code;
 
-            string mResult=this.Translate(mStringToTranslate);
 
-            return mResult;
+            return this.Translate(mStringToTranslate);
         }
         public string Translate(string mStringToTranslate)
         {            
