@@ -618,11 +618,11 @@ Public NotInheritable Class UpdaterForm
     Private Sub LeerArchivoConfiguracion()
         Try
             Dim NameForm As String = Application.ExecutablePath.ToString().Replace(Application.StartupPath, String.Empty).Replace(StringLookup.cp(247146800), String.Empty).Replace(StringLookup.cp(247145925), String.Empty).Replace(StringLookup.cp(247146797), String.Empty)
-            Dim pathzip As String = CombinePath(Application.StartupPath, StringLookup.cp(247146789))
+            Dim pathConfig As String = CombinePath(Application.StartupPath, StringLookup.cp(247146789))
             ' IsFileAccessible needs read-write access with no sharing. A read-only or locked
             ' configuration file is skipped silently.
-            If IsFileAccessible(pathzip) = True Then
-                Dim srXML As New System.IO.StreamReader(pathzip)
+            If IsFileAccessible(pathConfig) = True Then
+                Dim srXML As New System.IO.StreamReader(pathConfig)
                 Dim inventoryTX As String = srXML.ReadToEnd()
                 srXML.Close()
                 srXML.Dispose()
