@@ -7,7 +7,7 @@ Public NotInheritable Class UpdaterForm
     Private s_KeyBaseActualizador As String = StringLookup.cp(247144829)
     Private s_IsMachine As Boolean = False
     Private ArchivoEXE As String
-    Private ArchivoZIP As String
+    Private ArchivoDestino As String
     Private ZipLocal As String
     Private EXELocal As String
     Private CarpetaExtraccion As String
@@ -38,7 +38,7 @@ Public NotInheritable Class UpdaterForm
         Try
             Dim i As Integer
 
-            ZipLocal = IO.Path.Combine(carpeta_instalacion, ArchivoZIP)
+            ZipLocal = IO.Path.Combine(carpeta_instalacion, ArchivoDestino)
             If IO.File.Exists(ZipLocal) = False Then
                 MessageBox.Show(StringLookup.cp(247144812) & ZipLocal, StringLookup.cp(247144925), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
@@ -319,7 +319,7 @@ Public NotInheritable Class UpdaterForm
             Dim strVersion As String = String.Format(StringLookup.cp(247144975), My.Application.Info.Version.ToString())
             Me.Text = StringLookup.cp(247145201) & strVersion
             carpeta_instalacion = Application.StartupPath
-            ' These error branches do not stop the method. ArchivoZIP stays Nothing, so
+            ' These error branches do not stop the method. ArchivoDestino stays Nothing, so
             ' Path.Combine below throws ArgumentNullException and the Catch skips the wait and the
             ' update.
             If carpeta_instalacion.Length = 0 Then
@@ -328,7 +328,7 @@ Public NotInheritable Class UpdaterForm
                 MessageBox.Show(StringLookup.cp(247145817), StringLookup.cp(247144925), MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
             Else
                 ' When the file named here exists, the first executable name is chosen, otherwise
-                ' the second. ArchivoZIP is that name plus a suffix. If the resulting file is
+                ' the second. ArchivoDestino is that name plus a suffix. If the resulting file is
                 ' missing, a fixed fallback pair is tried next.
                 ZipLocal = IO.Path.Combine(carpeta_instalacion, StringLookup.cp(247145974))
                 If IO.File.Exists(ZipLocal) Then
@@ -336,17 +336,17 @@ Public NotInheritable Class UpdaterForm
                 Else
                     ArchivoEXE = StringLookup.cp(247145938)
                 End If
-                ArchivoZIP = ArchivoEXE & StringLookup.cp(247145925)
+                ArchivoDestino = ArchivoEXE & StringLookup.cp(247145925)
             End If
 
-            ZipLocal = IO.Path.Combine(carpeta_instalacion, ArchivoZIP)
+            ZipLocal = IO.Path.Combine(carpeta_instalacion, ArchivoDestino)
             TargetPathBox.Text = ZipLocal
             If IO.File.Exists(ZipLocal) = False Then
 
 
                 ArchivoEXE = StringLookup.cp(247145938)
-                ArchivoZIP = StringLookup.cp(247145918)
-                ZipLocal = IO.Path.Combine(carpeta_instalacion, ArchivoZIP)
+                ArchivoDestino = StringLookup.cp(247145918)
+                ZipLocal = IO.Path.Combine(carpeta_instalacion, ArchivoDestino)
                 TargetPathBox.Text = ZipLocal
                 If IO.File.Exists(ZipLocal) = False Then
                     MessageBox.Show(StringLookup.cp(247144812) & ZipLocal, StringLookup.cp(247144925), MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -503,7 +503,7 @@ Public NotInheritable Class UpdaterForm
     End Function
     ''' <summary>
     ''' Repeats the target choice made in UpdaterForm_Shown so it can be rerun after BrowseButton
-    ''' changes carpeta_instalacion. btDownload_Click takes only ArchivoEXE, ArchivoZIP and
+    ''' changes carpeta_instalacion. btDownload_Click takes only ArchivoEXE, ArchivoDestino and
     ''' carpeta_instalacion from here and rebuilds the paths itself.
     ''' </summary>
     Private Sub ActivarBandera()
@@ -514,12 +514,12 @@ Public NotInheritable Class UpdaterForm
             Else
                 ArchivoEXE = StringLookup.cp(247145938)
             End If
-            ArchivoZIP = ArchivoEXE & StringLookup.cp(247145925)
-            ZipLocal = IO.Path.Combine(carpeta_instalacion, ArchivoZIP)
+            ArchivoDestino = ArchivoEXE & StringLookup.cp(247145925)
+            ZipLocal = IO.Path.Combine(carpeta_instalacion, ArchivoDestino)
             If IO.File.Exists(ZipLocal) = False Then
                 ArchivoEXE = StringLookup.cp(247145938)
-                ArchivoZIP = StringLookup.cp(247145918)
-                ZipLocal = IO.Path.Combine(carpeta_instalacion, ArchivoZIP)
+                ArchivoDestino = StringLookup.cp(247145918)
+                ZipLocal = IO.Path.Combine(carpeta_instalacion, ArchivoDestino)
 
             End If
             TargetPathBox.Text = ZipLocal

@@ -18,7 +18,7 @@ Public Class UpdaterFormTests
             File.WriteAllText(newFile, "new")
             Using form As New UpdaterForm()
                 SetField(form, "carpeta_instalacion", folder)
-                SetField(form, "ArchivoZIP", "target.exe")
+                SetField(form, "ArchivoDestino", "target.exe")
                 SetField(form, "ArchivoEXE", "no-such-program")
                 GetType(UpdaterForm).GetMethod("btDownload_Click", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, Type.EmptyTypes, Nothing).Invoke(form, Nothing)
             End Using
@@ -39,7 +39,7 @@ Public Class UpdaterFormTests
             File.WriteAllText(Path.Combine(folder, StringLookup.cp(247144611)), "companion")
             Using form As New UpdaterForm()
                 SetField(form, "carpeta_instalacion", folder)
-                SetField(form, "ArchivoZIP", "target.exe")
+                SetField(form, "ArchivoDestino", "target.exe")
                 SetField(form, "ArchivoEXE", "no-such-program")
                 GetType(UpdaterForm).GetMethod("btDownload_Click", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, Type.EmptyTypes, Nothing).Invoke(form, Nothing)
             End Using
