@@ -9,13 +9,13 @@ Partial Public NotInheritable Class EntryEditForm7
 
     Private acol As String
     Private acoo As Byte
-    Private acop As Integer
-    Private acoq As Byte
-    Private acor As String
+    Private _primaryMode As Integer
+    Private _primaryLevel As Byte
+    Private _primaryColumn As String
     Private acow As Byte
-    Private acox As Integer
-    Private acoy As Byte
-    Private acoz As String
+    Private _secondaryMode As Integer
+    Private _secondaryLevel As Byte
+    Private _secondaryColumn As String
     Private _detailsQuery As String
 
     Private Function BuildInvoiceLine(lineNumber As Integer, row As Data.DataRow, description As String, note As String, Optional quantity As Decimal = 0, Optional grossPrice As Decimal = 0, Optional vatRate As Decimal = 0, Optional isFlagged As Boolean = False) As String
@@ -147,12 +147,12 @@ Partial Public NotInheritable Class EntryEditForm7
         Try
             Try
                 If GridHelper.ValidateSearchLookUpEdit(lookUp, String.Empty, False, False) Then
-                    ' acor is put into the query, so ResolvePrimaryLabel must have run first. If
-                    ' acor is Nothing, Length throws and the timed alert is shown instead.
+                    ' _primaryColumn is put into the query, so ResolvePrimaryLabel must have run first. If
+                    ' _primaryColumn is Nothing, Length throws and the timed alert is shown instead.
                     _detailsQuery = CallerVerifier.GetString2(-1144044582) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295961), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144295986) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144355336), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295984) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296004), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144296059) &
-                        IIf(acor.Length > 0, acor, CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144296089) &
+                        IIf(_primaryColumn.Length > 0, _primaryColumn, CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144296089) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296075), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144296105) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144296141), CallerVerifier.GetString2(-1144100244)) & CallerVerifier.GetString2(-1144296174) &
                         DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144295693), CallerVerifier.GetString2(-1144099316)) & CallerVerifier.GetString2(-1144295714) &
@@ -221,22 +221,22 @@ Partial Public NotInheritable Class EntryEditForm7
 
     Private Sub ResolvePrimaryLabel()
         Try
-            ' When acop is 0, the text depends on acoq, and any value other than 1 to 3 clears it.
-            ' An acop value other than 0, 1 or 2 leaves acor unchanged.
-            If acop = 0 Then
-                If acoq = 1 Then
-                    acor = CallerVerifier.GetString2(-1144232568)
-                ElseIf acoq = 2 Then
-                    acor = CallerVerifier.GetString2(-1144232649)
-                ElseIf acoq = 3 Then
-                    acor = CallerVerifier.GetString2(-1144232636)
+            ' When _primaryMode is 0, the text depends on _primaryLevel, and any value other than 1 to 3 clears it.
+            ' A _primaryMode value other than 0, 1 or 2 leaves _primaryColumn unchanged.
+            If _primaryMode = 0 Then
+                If _primaryLevel = 1 Then
+                    _primaryColumn = CallerVerifier.GetString2(-1144232568)
+                ElseIf _primaryLevel = 2 Then
+                    _primaryColumn = CallerVerifier.GetString2(-1144232649)
+                ElseIf _primaryLevel = 3 Then
+                    _primaryColumn = CallerVerifier.GetString2(-1144232636)
                 Else
-                    acor = String.Empty
+                    _primaryColumn = String.Empty
                 End If
-            ElseIf acop = 1 Then
-                acor = CallerVerifier.GetString2(-1144232649)
-            ElseIf acop = 2 Then
-                acor = CallerVerifier.GetString2(-1144232568)
+            ElseIf _primaryMode = 1 Then
+                _primaryColumn = CallerVerifier.GetString2(-1144232649)
+            ElseIf _primaryMode = 2 Then
+                _primaryColumn = CallerVerifier.GetString2(-1144232568)
             End If
         Catch
         End Try
@@ -244,22 +244,22 @@ Partial Public NotInheritable Class EntryEditForm7
 
     Private Sub ResolveSecondaryLabel()
         Try
-            ' This follows the same mapping as ResolvePrimaryLabel, using acox and acoy to set
-            ' acoz.
-            If acox = 0 Then
-                If acoy = 1 Then
-                    acoz = CallerVerifier.GetString2(-1144232568)
-                ElseIf acoy = 2 Then
-                    acoz = CallerVerifier.GetString2(-1144232649)
-                ElseIf acoy = 3 Then
-                    acoz = CallerVerifier.GetString2(-1144232636)
+            ' This follows the same mapping as ResolvePrimaryLabel, using _secondaryMode and _secondaryLevel to set
+            ' _secondaryColumn.
+            If _secondaryMode = 0 Then
+                If _secondaryLevel = 1 Then
+                    _secondaryColumn = CallerVerifier.GetString2(-1144232568)
+                ElseIf _secondaryLevel = 2 Then
+                    _secondaryColumn = CallerVerifier.GetString2(-1144232649)
+                ElseIf _secondaryLevel = 3 Then
+                    _secondaryColumn = CallerVerifier.GetString2(-1144232636)
                 Else
-                    acoz = String.Empty
+                    _secondaryColumn = String.Empty
                 End If
-            ElseIf acox = 1 Then
-                acoz = CallerVerifier.GetString2(-1144232649)
-            ElseIf acox = 2 Then
-                acoz = CallerVerifier.GetString2(-1144232568)
+            ElseIf _secondaryMode = 1 Then
+                _secondaryColumn = CallerVerifier.GetString2(-1144232649)
+            ElseIf _secondaryMode = 2 Then
+                _secondaryColumn = CallerVerifier.GetString2(-1144232568)
             End If
         Catch
         End Try
@@ -280,14 +280,14 @@ Partial Public NotInheritable Class EntryEditForm7
                         sqlReader.Read()
                         ' CByte throws on a null value or one above 255, and the catch below then
                         ' reports it.
-                        acoq = CByte(sqlReader(CallerVerifier.GetString2(-1144295311)))
+                        _primaryLevel = CByte(sqlReader(CallerVerifier.GetString2(-1144295311)))
                         ' The memo is only overwritten when the customer has text, so a blank
                         ' value leaves the previous customer's memo in place.
                         If sqlReader(CallerVerifier.GetString2(-1144295346)).ToString.Length > 0 Then MemoEdit1.Text = CStr(sqlReader(CallerVerifier.GetString2(-1144295346)))
                     Else
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         ' Exit Sub still runs the Finally block. The labels and items are then
-                        ' recalculated with acoq unchanged from the previous customer.
+                        ' recalculated with _primaryLevel unchanged from the previous customer.
                         Exit Sub
                     End If
                     sqlReader.Close() : sqlReader = Nothing
@@ -295,7 +295,7 @@ Partial Public NotInheritable Class EntryEditForm7
                     Dim oleReader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, _detailsQuery, True)
                     If oleReader.HasRows Then
                         oleReader.Read()
-                        acoq = CByte(oleReader(CallerVerifier.GetString2(-1144295311)))
+                        _primaryLevel = CByte(oleReader(CallerVerifier.GetString2(-1144295311)))
                         If oleReader(CallerVerifier.GetString2(-1144295346)).ToString.Length > 0 Then MemoEdit1.Text = CStr(oleReader(CallerVerifier.GetString2(-1144295346)))
                     Else
                         XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144295343)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -307,7 +307,7 @@ Partial Public NotInheritable Class EntryEditForm7
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144294998) & ex.Message.ToString, 10000)
         Finally
-            ' The order matters here. acor is resolved from the acoq just read before the lookups
+            ' The order matters here. _primaryColumn is resolved from the _primaryLevel just read before the lookups
             ' rebuild their queries with it, and the item recalculations come last.
             ResolvePrimaryLabel()
             OnPrimaryLookupChanged(Nothing, Nothing)
