@@ -8,11 +8,11 @@ Partial Public NotInheritable Class EntryEditForm7
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private acol As String
-    Private acoo As Byte
+    Private _lookupAmountKind As Byte
     Private _primaryMode As Integer
     Private _primaryLevel As Byte
     Private _primaryColumn As String
-    Private acow As Byte
+    Private _priceAmountKind As Byte
     Private _secondaryMode As Integer
     Private _secondaryLevel As Byte
     Private _secondaryColumn As String
@@ -200,13 +200,13 @@ Partial Public NotInheritable Class EntryEditForm7
     End Sub
 
     Private Sub OnPrimaryLookupChanged(sender As Object, e As EventArgs)
-        LoadLookupDetails(SearchLookUpEdit1, TextEdit5, SearchLookUpEdit5, PercentLabel3, acoo)
+        LoadLookupDetails(SearchLookUpEdit1, TextEdit5, SearchLookUpEdit5, PercentLabel3, _lookupAmountKind)
     End Sub
 
     Private Sub UpdatePriceText()
         Try
             If GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit4, String.Empty, False, False) And GridHelper.ValidateSearchLookUpEdit(SearchLookUpEdit3, String.Empty, False, False) Then
-                PercentLabel2.Text = ComputeAmount(acow, CInt(SearchLookUpEdit3.EditValue)).ToString
+                PercentLabel2.Text = ComputeAmount(_priceAmountKind, CInt(SearchLookUpEdit3.EditValue)).ToString
             Else
                 PercentLabel2.Text = CallerVerifier.GetString2(-1144099316)
             End If
@@ -216,7 +216,7 @@ Partial Public NotInheritable Class EntryEditForm7
     End Sub
 
     Private Sub OnSecondaryLookupChanged(sender As Object, e As EventArgs)
-        LoadLookupDetails(SearchLookUpEdit2, TextEdit4, SearchLookUpEdit5, GetLabel1, acoo)
+        LoadLookupDetails(SearchLookUpEdit2, TextEdit4, SearchLookUpEdit5, GetLabel1, _lookupAmountKind)
     End Sub
 
     Private Sub ResolvePrimaryLabel()
