@@ -102,9 +102,8 @@ Partial Public NotInheritable Class GridEditorForm16
                 '
                 Dim myDialogResult As Integer = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)),
                         MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                ' 6 and 2 are DialogResult.Yes and DialogResult.Cancel. No closes the form and
-                ' drops the pending edits.
-                If myDialogResult = 6 Then
+                ' No closes the form and drops the pending edits.
+                If myDialogResult = DialogResult.Yes Then
                     DataView.CloseEditor()
                     ' UpdateCurrentRow returns False when the focused row fails ValidateRow. In
                     ' that case nothing is saved and the form stays open, as it does when the save
@@ -116,7 +115,7 @@ Partial Public NotInheritable Class GridEditorForm16
                     Else
                         e.Cancel = True
                     End If
-                ElseIf myDialogResult = 2 Then
+                ElseIf myDialogResult = DialogResult.Cancel Then
                     e.Cancel = True
                 End If
             End If
