@@ -78,10 +78,10 @@ Public NotInheritable Class GridEditorForm10
             ' Only prompts when the view has edited rows or keys queued in deletedRows.
             If GridHelper.HasPendingChangesOrDeletions(GridView, Me.deletedRows) Then
                 Dim result As Integer = XtraMessageBox.Show(TranslationModule.Translate("<size=10>¿Desea salvar los cambios realizados?</size>"), TranslationModule.Translate("<size=10>Hay cambios pendientes por salvar</size>"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                ' 6 is DialogResult.Yes. Close the open editor and commit the current row first,
+                ' Close the open editor and commit the current row first,
                 ' so that the cell being edited is saved too. No reload happens because the form
                 ' is closing.
-                If result = 6 Then
+                If result = DialogResult.Yes Then
                     Me.GridView.CloseEditor()
                     If (Me.GridView.UpdateCurrentRow()) Then
                         SaveChanges(False)
@@ -89,9 +89,9 @@ Public NotInheritable Class GridEditorForm10
                     Else
                         e.Cancel = True
                     End If
-                ElseIf result = 2 Then
+                ElseIf result = DialogResult.Cancel Then
 
-                    ' 2 is DialogResult.Cancel, and cancelling keeps the form open. Choosing No
+                    ' Cancelling keeps the form open. Choosing No
                     ' falls through, so the form closes and pending edits and deletions are
                     ' discarded.
                     e.Cancel = True
