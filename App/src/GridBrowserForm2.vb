@@ -5,8 +5,8 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraSplashScreen
 
 Public NotInheritable Class GridBrowserForm2
-    Dim adrv As String
-    Dim fidirnes, fidirnes2 As String
+    Dim _queryText As String
+    Dim _columnWidths, _fixedColumns As String
     Public Sub New(aa1 As String, aa2 As String, Optional aa3 As Int32 = 1024, Optional aa4 As Int32 = 728,
                    Optional aa5 As String = "", Optional aa6 As String = "",
                    Optional bb1 As Boolean = True,
@@ -16,10 +16,10 @@ Public NotInheritable Class GridBrowserForm2
                    Optional bb5 As Boolean = True, Optional bb6 As Boolean = True,
                    Optional bb7 As Boolean = True, Optional bb8 As Boolean = True, Optional bb9 As Boolean = True)
         InitializeComponent()
-        adrv = aa1
+        _queryText = aa1
         Text = aa2
-        fidirnes = aa5
-        fidirnes2 = aa6
+        _columnWidths = aa5
+        _fixedColumns = aa6
 
         ViewSubMenu.Visibility = GridHelper.BoolToIndex(bb1)
         FindPanelItem.Visibility = GridHelper.BoolToIndex(bb2)
@@ -56,7 +56,7 @@ Public NotInheritable Class GridBrowserForm2
             ComboEditItem.EditValue = TranslationModule.Translate("coloana cu Id_")
             ' The grid is bound before summaries, widths and layout are applied, because those
             ' steps work on the columns this call creates.
-            DataAccess2.BindGridFromCode(GridControl, adrv)
+            DataAccess2.BindGridFromCode(GridControl, _queryText)
 
             GridView.OptionsBehavior.Editable = False
             GridView.OptionsFind.HighlightFindResults = True
@@ -72,8 +72,8 @@ Public NotInheritable Class GridBrowserForm2
             MultiSelectItem_CheckedChanged(Nothing, Nothing)
             GridHelper.AddFooterSummary(GridView, CallerVerifier.GetString2(-1143534515), String.Empty, 2)
             GridHelper.AddFooterSummary(GridView, CallerVerifier.GetString2(-1143534552), String.Empty, 2)
-            GridHelper.ApplyColumnWidths(GridControl, GridView, Me, fidirnes, False, False)
-            GridHelper.FixColumns(GridControl, GridView, fidirnes2)
+            GridHelper.ApplyColumnWidths(GridControl, GridView, Me, _columnWidths, False, False)
+            GridHelper.FixColumns(GridControl, GridView, _fixedColumns)
             ' This runs after widths and fixed columns are set, so a saved layout is applied on
             ' top of them.
             GridHelper.LoadGridLayoutForForm(Me, GridView)
@@ -164,7 +164,7 @@ Public NotInheritable Class GridBrowserForm2
             Dim crit As CriteriaOperator = GridView.ActiveFilterCriteria
             Dim cuv2 As String = GridView.ActiveFilterString
             Dim pozInit As Integer = GridView.FocusedRowHandle
-            DataAccess2.BindGridFromCode(GridControl, adrv)
+            DataAccess2.BindGridFromCode(GridControl, _queryText)
             GridHelper.LoadGridLayoutForForm(Me, GridView)
             GridView.FindFilterText = cuv
             ' The find filter is cleared and then reapplied so that it runs again over the new
