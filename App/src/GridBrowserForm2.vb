@@ -7,35 +7,35 @@ Imports DevExpress.XtraSplashScreen
 Public NotInheritable Class GridBrowserForm2
     Dim _queryText As String
     Dim _columnWidths, _fixedColumns As String
-    Public Sub New(aa1 As String, aa2 As String, Optional aa3 As Int32 = 1024, Optional aa4 As Int32 = 728,
-                   Optional aa5 As String = "", Optional aa6 As String = "",
-                   Optional bb1 As Boolean = True,
-                   Optional bb2 As Boolean = True,
-                   Optional bb3 As Boolean = True,
-                   Optional bb4 As Boolean = True,
-                   Optional bb5 As Boolean = True, Optional bb6 As Boolean = True,
-                   Optional bb7 As Boolean = True, Optional bb8 As Boolean = True, Optional bb9 As Boolean = True)
+    Public Sub New(query As String, title As String, Optional formWidth As Int32 = 1024, Optional formHeight As Int32 = 728,
+                   Optional columnWidths As String = "", Optional fixedColumns As String = "",
+                   Optional showViewMenu As Boolean = True,
+                   Optional showFindPanel As Boolean = True,
+                   Optional showGroupPanel As Boolean = True,
+                   Optional showAutoFilterRow As Boolean = True,
+                   Optional showFilterEditor As Boolean = True, Optional showMultiSelect As Boolean = True,
+                   Optional showMultiSelectMode As Boolean = True, Optional multiSelect As Boolean = True, Optional rowSelectMode As Boolean = True)
         InitializeComponent()
-        _queryText = aa1
-        Text = aa2
-        _columnWidths = aa5
-        _fixedColumns = aa6
+        _queryText = query
+        Text = title
+        _columnWidths = columnWidths
+        _fixedColumns = fixedColumns
 
-        ViewSubMenu.Visibility = GridHelper.BoolToIndex(bb1)
-        FindPanelItem.Visibility = GridHelper.BoolToIndex(bb2)
-        GroupPanelItem.Visibility = GridHelper.BoolToIndex(bb3)
-        AutoFilterRowItem.Visibility = GridHelper.BoolToIndex(bb4)
-        FilterEditorItem.Visibility = GridHelper.BoolToIndex(bb5)
-        MultiSelectItem.Visibility = GridHelper.BoolToIndex(bb6)
-        MultiSelectModeItem.Visibility = GridHelper.BoolToIndex(bb7)
+        ViewSubMenu.Visibility = GridHelper.BoolToIndex(showViewMenu)
+        FindPanelItem.Visibility = GridHelper.BoolToIndex(showFindPanel)
+        GroupPanelItem.Visibility = GridHelper.BoolToIndex(showGroupPanel)
+        AutoFilterRowItem.Visibility = GridHelper.BoolToIndex(showAutoFilterRow)
+        FilterEditorItem.Visibility = GridHelper.BoolToIndex(showFilterEditor)
+        MultiSelectItem.Visibility = GridHelper.BoolToIndex(showMultiSelect)
+        MultiSelectModeItem.Visibility = GridHelper.BoolToIndex(showMultiSelectMode)
         ' The check handlers called during Load reapply MultiSelect and MultiSelectMode from
-        ' MultiSelectItem and MultiSelectModeItem, so the items take bb8 and bb9 here.
-        GridView.OptionsSelection.MultiSelect = bb8
-        If bb9 Then GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect Else GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
-        MultiSelectItem.Checked = bb8
-        MultiSelectModeItem.Checked = bb9
-        ' CShort throws an OverflowException when aa3 or aa4 is above 32767.
-        FormLauncher.RestoreFormBounds(Me, CShort(aa3), CShort(aa4))
+        ' MultiSelectItem and MultiSelectModeItem, so the items take multiSelect and rowSelectMode here.
+        GridView.OptionsSelection.MultiSelect = multiSelect
+        If rowSelectMode Then GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect Else GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
+        MultiSelectItem.Checked = multiSelect
+        MultiSelectModeItem.Checked = rowSelectMode
+        ' CShort throws an OverflowException when formWidth or formHeight is above 32767.
+        FormLauncher.RestoreFormBounds(Me, CShort(formWidth), CShort(formHeight))
     End Sub
     Private Sub Anlashan_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
