@@ -365,8 +365,7 @@ Partial Module DataImporter
         Try
             ' Every failure returns an empty string, so callers cannot tell an unreadable file
             ' from an empty one.
-            Dim text As String = AppHost.FileSystemHelper.FileSystem.ReadAllText(filePath, System.Text.Encoding.UTF32)
-            Return text
+            Return AppHost.FileSystemHelper.FileSystem.ReadAllText(filePath, System.Text.Encoding.UTF32)
         Catch ex As Exception
             Return String.Empty
         End Try
