@@ -213,8 +213,7 @@ Public NotInheritable Class FileScanForm2
             ' Returns the text between the first and second delimiter. With fewer than two
             ' delimiters, or a Nothing line at end of stream, Substring or Trim throws and the
             ' result is an empty string.
-            Dim value As String = line.Substring(m + 1, n - m - 1)
-            Return value
+            Return line.Substring(m + 1, n - m - 1)
         Catch ex As Exception
             Return String.Empty
         End Try
