@@ -32,8 +32,7 @@ Public NotInheritable Class FileUtilities
             ' otherwise.
             client.Encoding = Encoding.UTF8
             client.DownloadFile(url, targetPath)
-            Dim content As String = File.ReadAllText(targetPath)
-            Return content
+            Return File.ReadAllText(targetPath)
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Get From File " & ex.Message.ToString, 10000)
             Return String.Empty
