@@ -104,7 +104,7 @@ Partial Module DataImporter
             ' Maximum on the last row. For example, 250 source rows take 250 steps.
             progressBar.Properties.Maximum = source.Tables(CallerVerifier.GetString2(-1144103012)).Rows.Count
             progressBar.Properties.Minimum = 0
-            progressBar.EditValue = CInt(0)
+            progressBar.EditValue = 0
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
             For Each dr As DataRow In source.Tables(CallerVerifier.GetString2(-1144103012)).Rows
                 progressBar.PerformStep()
