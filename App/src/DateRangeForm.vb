@@ -489,28 +489,28 @@ Public NotInheritable Class DateRangeForm
     End Sub
     Private Sub BrandsCheckedCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles BrandsCheckedCombo.EditValueChanged
         Try
-            Dim aagv As Short
+            Dim itemCount As Short
             ' Count equals the number of comma-separated items, e.g. "A, B, C" gives 3, and an
             ' empty value gives 0. A count above 32767 overflows CShort; the Catch then leaves the
             ' label unchanged.
             If BrandsCheckedCombo.EditValue = String.Empty Then
-                aagv = 0
+                itemCount = 0
             Else
-                aagv = CShort(BrandsCheckedCombo.EditValue.ToString.Split(","c).Length)
+                itemCount = CShort(BrandsCheckedCombo.EditValue.ToString.Split(","c).Length)
             End If
-            BrandsCountLabel.Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144842721)), aagv)
+            BrandsCountLabel.Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144842721)), itemCount)
         Catch
         End Try
     End Sub
     Private Sub ProductsCheckedCombo_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ProductsCheckedCombo.EditValueChanged
         Try
-            Dim aagv As Short
+            Dim itemCount As Short
             If ProductsCheckedCombo.EditValue = String.Empty Then
-                aagv = 0
+                itemCount = 0
             Else
-                aagv = CShort(ProductsCheckedCombo.EditValue.ToString.Split(","c).Length)
+                itemCount = CShort(ProductsCheckedCombo.EditValue.ToString.Split(","c).Length)
             End If
-            ProductsCountLabel.Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144147769)), aagv)
+            ProductsCountLabel.Text = String.Format(CallerVerifier.GetString2(-1144313525), TranslationModule.Translate(CallerVerifier.GetString2(-1144147769)), itemCount)
         Catch
         End Try
     End Sub
