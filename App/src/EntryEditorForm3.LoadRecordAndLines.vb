@@ -142,16 +142,16 @@ Partial Public NotInheritable Class EntryEditorForm3
                     _currentEdit = _rightControls(yx)
                     _currentEdit.EditValue = 0.0
                 Next
-                Dim xdv As Integer = 0
+                Dim slotIndex As Integer = 0
                 Dim nSum As Decimal = 0
                 BranchEdit.EditValue = 0
                 ' Line rows fill the slots in query order, starting at 0. A row count above the
                 ' number of slot controls throws on the index, and the outer Catch takes it.
                 For Each ARow As DataRow In dtItem.Rows
-                    _currentEdit = _leftControls(xdv)
+                    _currentEdit = _leftControls(slotIndex)
                     _currentEdit.EditValue = ARow.Item(CallerVerifier.GetString2(-1144123753))
                     _currentEdit.Visible = True
-                    _currentEdit = _rightControls(xdv)
+                    _currentEdit = _rightControls(slotIndex)
                     _currentEdit.EditValue = ARow.Item(CallerVerifier.GetString2(-1143415666))
                     _currentEdit.Visible = True
                     ' BranchEdit sums one column of the lines and nSum sums another. AreaEdit is
@@ -159,7 +159,7 @@ Partial Public NotInheritable Class EntryEditorForm3
                     ' and 4 in the second give BranchEdit 8, LineTotalEdit 6 and AreaEdit 14.
                     BranchEdit.EditValue += ARow.Item(CallerVerifier.GetString2(-1143415666))
                     nSum += ARow.Item(CallerVerifier.GetString2(-1144110079))
-                    xdv += 1
+                    slotIndex += 1
                 Next
                 LineTotalEdit.EditValue = nSum
                 AreaEdit.EditValue = BranchEdit.EditValue + LineTotalEdit.EditValue
@@ -224,8 +224,8 @@ Partial Public NotInheritable Class EntryEditorForm3
                     ' Only rows whose code matches one of the three slot tags are written. All
                     ' other rows are skipped without notice.
                     For Each Re2 As DataRow In dtItem.Rows
-                        xdv = FindSlotIndex(CInt(Re2.Item(CallerVerifier.GetString2(-1144315611))))
-                        If xdv > -1 Then FillLineSlot(xdv, Re2)
+                        slotIndex = FindSlotIndex(CInt(Re2.Item(CallerVerifier.GetString2(-1144315611))))
+                        If slotIndex > -1 Then FillLineSlot(slotIndex, Re2)
                     Next
                 Else
                     OptionCheck05.Visible = False
