@@ -29,11 +29,11 @@ Public NotInheritable Class FolderCreateForm
                     ' The record with Cfa_CliEntryId 1 is left out, and folders are made in name
                     ' order.
                     Dim sQuery As String = "SELECT Clm_CliEntryCode, Clm_CliEntryName from Cf_CliEntry where Cfa_CliEntryId<>1 order by Clm_CliEntryName"
-                    Dim azv As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sQuery, True)
+                    Dim reader As SqlDataReader = DataAccess.ExecuteQueryReader(DataAccess.ConnectionString, sQuery, True)
                     Try
-                        If azv.HasRows = True Then
-                            Do While azv.Read = True
-                                group_name = AppHelper.NormalizeKeyName(CharacterMapper.ConvertWithLookahead(CStr(azv.Item("Clm_CliEntryName"))))
+                        If reader.HasRows = True Then
+                            Do While reader.Read = True
+                                group_name = AppHelper.NormalizeKeyName(CharacterMapper.ConvertWithLookahead(CStr(reader.Item("Clm_CliEntryName"))))
                                 main_path = AppHelper.CombinePathSegments(PathEdit.Text, group_name)
                                 ' Existing folders are skipped, so running it again only adds the
                                 ' missing ones.
@@ -43,16 +43,16 @@ Public NotInheritable Class FolderCreateForm
                             Loop
                         End If
                     Finally
-                        azv.Close()
-                        azv = Nothing
+                        reader.Close()
+                        reader = Nothing
                     End Try
                 Else
                     Dim sQuery As String = "SELECT Clm_CliEntryCode, Clm_CliEntryName from Cf_CliEntry where Cfa_CliEntryId<>1 order by Clm_CliEntryName"
-                    Dim azv As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sQuery, True)
+                    Dim reader As OleDb.OleDbDataReader = DataAccess2.ExecuteReaderOnConnection(DataAccess2.ConnectionString, sQuery, True)
                     Try
-                        If azv.HasRows = True Then
-                            Do While azv.Read = True
-                                group_name = AppHelper.NormalizeKeyName(CharacterMapper.ConvertWithLookahead(CStr(azv.Item("Clm_CliEntryName"))))
+                        If reader.HasRows = True Then
+                            Do While reader.Read = True
+                                group_name = AppHelper.NormalizeKeyName(CharacterMapper.ConvertWithLookahead(CStr(reader.Item("Clm_CliEntryName"))))
                                 main_path = AppHelper.CombinePathSegments(PathEdit.Text, group_name)
                                 If Directory.Exists(main_path) = False Then
                                     My.Computer.FileSystem.CreateDirectory(main_path)
@@ -60,8 +60,8 @@ Public NotInheritable Class FolderCreateForm
                             Loop
                         End If
                     Finally
-                        azv.Close()
-                        azv = Nothing
+                        reader.Close()
+                        reader = Nothing
                     End Try
                 End If
                 XtraMessageBox.Show(TranslationModule.Translate("T3BlcmF0aW9uIGNvbXBsZXRlZCBzdWNjZXNzZnVsbHk="), TranslationModule.Translate("K01lTWFuYWdlKw=="), MessageBoxButtons.OK, MessageBoxIcon.Information)
