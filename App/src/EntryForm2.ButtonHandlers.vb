@@ -66,13 +66,13 @@ Partial Public NotInheritable Class EntryForm2
         StartTimeEdit.Time = Now
     End Sub
 
-    Private alae As String
+    Private _modeText As String
     Private Sub UpdateStatusText(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Mode 1 picks one text; any other value, including an empty one, picks the other.
         If ModeLookUp.EditValue = 1 Then
-            Me.alae = CallerVerifier.GetString2(-1144010948)
+            Me._modeText = CallerVerifier.GetString2(-1144010948)
         Else
-            Me.alae = CallerVerifier.GetString2(-1144130682)
+            Me._modeText = CallerVerifier.GetString2(-1144130682)
         End If
     End Sub
 
