@@ -105,7 +105,7 @@ Partial Public NotInheritable Class DataSetLoader
     ''' any error, and shows a message box only when showMessages is True.
     ''' </summary>
     Public Shared Function LoadDataSet(ByVal recordId As Integer, ByVal showMessages As Boolean) As DataSet
-        Dim bjb As DataSet = New DataSet()
+        Dim recordData As DataSet = New DataSet()
 
         Try
             ' Zero and negative ids are rejected before any database work.
@@ -114,73 +114,73 @@ Partial Public NotInheritable Class DataSetLoader
                 Return Nothing
             End If
 
-            bjb = New DataSet()
+            recordData = New DataSet()
             ' SqlDataAdapter.Fill leaves an already open connection open. Every fill below then
             ' reuses the same connection.
             DataAccess.ReopenConnection(DataAccess.Connection)
             ' One adapter serves all six fills. Only CommandText changes between them, so each
             ' query must be complete SQL on its own.
             Dim da As SqlDataAdapter = New SqlDataAdapter(WrapIndexLabel(recordId), DataAccess.Connection)
-            da.Fill(bjb, CallerVerifier.GetString2(-1143977743))
+            da.Fill(recordData, CallerVerifier.GetString2(-1143977743))
             da.SelectCommand.CommandText = BuildSummaryTable(0, recordId)
-            da.Fill(bjb, CallerVerifier.GetString2(-1143382466))
+            da.Fill(recordData, CallerVerifier.GetString2(-1143382466))
             da.SelectCommand.CommandText = BuildSignedLink(recordId)
-            da.Fill(bjb, CallerVerifier.GetString2(-1144816244))
+            da.Fill(recordData, CallerVerifier.GetString2(-1144816244))
             da.SelectCommand.CommandText = BuildSignedFooter(recordId)
-            da.Fill(bjb, CallerVerifier.GetString2(-1144831899))
+            da.Fill(recordData, CallerVerifier.GetString2(-1144831899))
             da.SelectCommand.CommandText = BuildSignedHeader(recordId)
-            da.Fill(bjb, CallerVerifier.GetString2(-1143383328))
+            da.Fill(recordData, CallerVerifier.GetString2(-1143383328))
             da.SelectCommand.CommandText = ReportContext.BuildSettingsSummary()
-            da.Fill(bjb, CallerVerifier.GetString2(-1144106252))
+            da.Fill(recordData, CallerVerifier.GetString2(-1144106252))
             ' The relations can only be built after all fills, because the key columns exist only
             ' once the result sets have been loaded.
-            Dim dc = New DataColumn() {bjb.Tables(CallerVerifier.GetString2(-1143977743)).Columns(CallerVerifier.GetString2(-1144101327))}
-            Dim dc1 = New DataColumn() {bjb.Tables(CallerVerifier.GetString2(-1143382466)).Columns(CallerVerifier.GetString2(-1143969125))}
+            Dim dc = New DataColumn() {recordData.Tables(CallerVerifier.GetString2(-1143977743)).Columns(CallerVerifier.GetString2(-1144101327))}
+            Dim dc1 = New DataColumn() {recordData.Tables(CallerVerifier.GetString2(-1143382466)).Columns(CallerVerifier.GetString2(-1143969125))}
             ' This relation is built with constraints. Adding it puts a unique constraint on the
             ' main record's key column and a foreign key on the line items. It throws if any item
             ' points to a record that is not in the main table.
             Dim dr As DataRelation = New DataRelation(CallerVerifier.GetString2(-1143973168), dc, dc1)
-            bjb.Relations.Add(dr)
-            dc = New DataColumn() {bjb.Tables(CallerVerifier.GetString2(-1143382466)).Columns(CallerVerifier.GetString2(-1143971184))}
-            dc1 = New DataColumn() {bjb.Tables(CallerVerifier.GetString2(-1144816244)).Columns(CallerVerifier.GetString2(-1144101327))}
+            recordData.Relations.Add(dr)
+            dc = New DataColumn() {recordData.Tables(CallerVerifier.GetString2(-1143382466)).Columns(CallerVerifier.GetString2(-1143971184))}
+            dc1 = New DataColumn() {recordData.Tables(CallerVerifier.GetString2(-1144816244)).Columns(CallerVerifier.GetString2(-1144101327))}
             ' The last argument is False, so no constraints are created. Several items may share
             ' one lookup value, and a lookup row with no matching item does not raise an error.
             ' The next two relations follow the same rule.
             dr = New DataRelation(CallerVerifier.GetString2(-1143970631), dc, dc1, False)
-            bjb.Relations.Add(dr)
-            dc = New DataColumn() {bjb.Tables(CallerVerifier.GetString2(-1143382466)).Columns(CallerVerifier.GetString2(-1143970952))}
-            dc1 = New DataColumn() {bjb.Tables(CallerVerifier.GetString2(-1144831899)).Columns(CallerVerifier.GetString2(-1144101327))}
+            recordData.Relations.Add(dr)
+            dc = New DataColumn() {recordData.Tables(CallerVerifier.GetString2(-1143382466)).Columns(CallerVerifier.GetString2(-1143970952))}
+            dc1 = New DataColumn() {recordData.Tables(CallerVerifier.GetString2(-1144831899)).Columns(CallerVerifier.GetString2(-1144101327))}
             dr = New DataRelation(CallerVerifier.GetString2(-1143970664), dc, dc1, False)
-            bjb.Relations.Add(dr)
-            dc = New DataColumn() {bjb.Tables(CallerVerifier.GetString2(-1143382466)).Columns(CallerVerifier.GetString2(-1143970689))}
-            dc1 = New DataColumn() {bjb.Tables(CallerVerifier.GetString2(-1143383328)).Columns(CallerVerifier.GetString2(-1144101327))}
+            recordData.Relations.Add(dr)
+            dc = New DataColumn() {recordData.Tables(CallerVerifier.GetString2(-1143382466)).Columns(CallerVerifier.GetString2(-1143970689))}
+            dc1 = New DataColumn() {recordData.Tables(CallerVerifier.GetString2(-1143383328)).Columns(CallerVerifier.GetString2(-1144101327))}
             dr = New DataRelation(CallerVerifier.GetString2(-1143970791), dc, dc1, False)
-            bjb.Relations.Add(dr)
+            recordData.Relations.Add(dr)
             ' Rows(0) throws when the main query returns no row. That exception is caught below,
             ' so an unknown id yields Nothing.
-            DataAccess.FillNullColumnsWithDefaults(bjb.Tables(CallerVerifier.GetString2(-1143977743)).Rows(0), False)
+            DataAccess.FillNullColumnsWithDefaults(recordData.Tables(CallerVerifier.GetString2(-1143977743)).Rows(0), False)
 
             ' The main record, the items and the three lookup tables get default filling for null
             ' columns. The settings summary table gets none and stays unlinked.
-            For Each r As DataRow In bjb.Tables(CallerVerifier.GetString2(-1143382466)).Rows
+            For Each r As DataRow In recordData.Tables(CallerVerifier.GetString2(-1143382466)).Rows
                 DataAccess.FillNullColumnsWithDefaults(r, False)
             Next
 
-            For Each r As DataRow In bjb.Tables(CallerVerifier.GetString2(-1144816244)).Rows
+            For Each r As DataRow In recordData.Tables(CallerVerifier.GetString2(-1144816244)).Rows
                 DataAccess.FillNullColumnsWithDefaults(r, False)
             Next
 
-            For Each r As DataRow In bjb.Tables(CallerVerifier.GetString2(-1144831899)).Rows
+            For Each r As DataRow In recordData.Tables(CallerVerifier.GetString2(-1144831899)).Rows
                 DataAccess.FillNullColumnsWithDefaults(r, False)
             Next
 
-            For Each r As DataRow In bjb.Tables(CallerVerifier.GetString2(-1143383328)).Rows
+            For Each r As DataRow In recordData.Tables(CallerVerifier.GetString2(-1143383328)).Rows
                 DataAccess.FillNullColumnsWithDefaults(r, False)
             Next
 
             ' ProcessDataSet runs last, so it sees the relations and the default-filled rows.
-            ProcessDataSet(bjb)
-            Return bjb
+            ProcessDataSet(recordData)
+            Return recordData
         Catch ex As Exception
             ' Any failure returns Nothing, whether from a query, a missing column, a constraint
             ' violation or an empty main table. The message text comes straight from the
@@ -188,7 +188,7 @@ Partial Public NotInheritable Class DataSetLoader
             If showMessages Then XtraMessageBox.Show(ex.Message.ToString(), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Return Nothing
         Finally
-            bjb.Dispose()
+            recordData.Dispose()
         End Try
     End Function
 
