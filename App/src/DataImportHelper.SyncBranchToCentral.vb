@@ -803,10 +803,10 @@ Partial Public NotInheritable Class DataImportHelper
                         msgLog += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142152945)), CallerVerifier.GetString2(-1144108132))
                     End If
 
-                    Dim coce As New List(Of String)
-                    coce.Add(CallerVerifier.GetString2(-1142152606) & AppHelper.BuildInClauseFromIntegers(savedSalesIds, CallerVerifier.GetString2(-1144101327)))
+                    Dim statements As New List(Of String)
+                    statements.Add(CallerVerifier.GetString2(-1142152606) & AppHelper.BuildInClauseFromIntegers(savedSalesIds, CallerVerifier.GetString2(-1144101327)))
 
-                    If DataAccess.ExecuteBatchInTransaction(Nothing, coce, 300, sourceConnectionString, Nothing, IsolationLevel.Unspecified) Then
+                    If DataAccess.ExecuteBatchInTransaction(Nothing, statements, 300, sourceConnectionString, Nothing, IsolationLevel.Unspecified) Then
 
                         If Not logGrid Is Nothing Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(CallerVerifier.GetString2(-1142140354)), logGrid, Nothing, String.Empty, True)
                         msgLog += AppHelper.PrefixWithTimestamp(TranslationModule.Translate(CallerVerifier.GetString2(-1142140354)), CallerVerifier.GetString2(-1144108132))
