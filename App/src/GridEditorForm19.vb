@@ -355,7 +355,7 @@ Public NotInheritable Class GridEditorForm19
     Private Sub ClearSelectionRows(sender As Object, e As EventArgs) Handles ClearSelectionMenuItem.Click
         DataView.ClearSelection()
     End Sub
-    Private Sub selrowq(sender As Object, e As ItemClickEventArgs) Handles AddItem.ItemClick
+    Private Sub AddItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AddItem.ItemClick
         DataView.AddNewRow()
     End Sub
     ''' <summary>
@@ -363,7 +363,7 @@ Public NotInheritable Class GridEditorForm19
     ''' </summary>
     Private Sub ShortcutKey(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If (e.KeyCode = Keys.F5) Then
-            selrowq(Nothing, Nothing)
+            AddItem_ItemClick(Nothing, Nothing)
         End If
         If (e.KeyCode = Keys.F6) Then
             addtoDBM(Nothing, Nothing)
