@@ -95,9 +95,9 @@ Public Class GridDataForm
             If accessDenied Then Exit Sub
             If GridHelper.HasPendingChangesOrDeletions(Me.GridView, deletedRows) Then
                 Dim rt As Integer = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(""), TranslationModule.Translate(""), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                ' 6 and 2 are DialogResult.Yes and DialogResult.Cancel. Yes saves, Cancel keeps
+                ' Yes saves, Cancel keeps
                 ' the form open, and No closes it without saving.
-                If rt = 6 Then
+                If rt = Windows.Forms.DialogResult.Yes Then
                     Me.GridView.CloseEditor()
                     ' CloseEditor commits the value in the open cell editor, and UpdateCurrentRow
                     ' posts the row. SaveIt runs only if the row passes validation. It gets False
@@ -109,7 +109,7 @@ Public Class GridDataForm
                     Else
                         e.Cancel = True
                     End If
-                ElseIf rt = 2 Then
+                ElseIf rt = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
             End If
