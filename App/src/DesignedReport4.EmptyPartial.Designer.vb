@@ -1,4 +1,0 @@
-Partial Class DesignedReport4
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
