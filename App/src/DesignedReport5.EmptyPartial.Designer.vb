@@ -1,4 +1,0 @@
-Partial Class DesignedReport5
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
