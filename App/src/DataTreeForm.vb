@@ -251,9 +251,9 @@ Public NotInheritable Class DataTreeForm
     Private Sub Main_Proc(ByVal isExport As Boolean)
         Try
 
-            Dim aa0 As DevExpress.XtraTreeList.Nodes.TreeListNode = VirtualTreeListView1.FocusedNode
+            Dim focusedNode As DevExpress.XtraTreeList.Nodes.TreeListNode = VirtualTreeListView1.FocusedNode
 
-            If aa0 Is Nothing Then
+            If focusedNode Is Nothing Then
                 ' ##### membuat MessageBox berisi informasi
                 XtraMessageBox.Show(TranslationModule.Translate("Data harus di-Select!"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
@@ -261,13 +261,13 @@ Public NotInheritable Class DataTreeForm
 
             ' Only top-level nodes pass this check. On them coa1 holds master_bom_tree.id, which
             ' is read below.
-            If aa0.Level = 1 Then
+            If focusedNode.Level = 1 Then
                 ' ##### membuat MessageBox berisi informasi
                 XtraMessageBox.Show(TranslationModule.Translate("Harus didalam2 Parent"), TranslationModule.Translate("Peringatan"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             ' ControlTypeName is reused here to carry the node id.
-            DataAccess.ControlTypeName = aa0.GetDisplayText(Me.VirtualTreeListView1.Columns("coa1"))
+            DataAccess.ControlTypeName = focusedNode.GetDisplayText(Me.VirtualTreeListView1.Columns("coa1"))
             ' Group 1 goes to one service and any other id to another. The success alert appears
             ' only when that service's own flag is set.
             If service_group_id = 1 Then
