@@ -13,7 +13,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Dim StringList2 As New List(Of String)
     Dim StringList3 As New List(Of String)
     Dim Text5 As String = CallerVerifier.GetString2(-1142096547)
-    Dim Flag3 As Boolean = False
+    Dim _skipClosePrompt As Boolean = False
     Dim Number3 As Integer = 3
     Dim Text7 As String = CallerVerifier.GetString2(-1144389747)
     Dim Text12 As String = CallerVerifier.GetString2(-1144101327)

@@ -203,7 +203,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             ' These flags are set before Close, so the form's closing events see the card as
             ' finished and unmodified.
-            Flag3 = True
+            _skipClosePrompt = True
             _isDirty = False
             Me.Close()
         Catch ex As Exception

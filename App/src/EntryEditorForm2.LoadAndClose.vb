@@ -90,11 +90,11 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Overloads Sub OnFormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
-            ' Flag8 is set when the access check in LoadForm fails and Flag3 when the schema has
+            ' Flag8 is set when the access check in LoadForm fails and _skipClosePrompt when the schema has
             ' no columns. Both close the form before anything could be edited, so the
             ' unsaved-changes prompt is skipped.
             If Flag8 Then Return
-            If Flag3 Then Return
+            If _skipClosePrompt Then Return
             If HasUnsavedChanges() Then
                 ' Button2 is the default, so pressing Enter answers No and closes without saving.
                 ' Yes saves and closes, and Cancel keeps the form open.
@@ -212,9 +212,9 @@ Partial Public NotInheritable Class EntryEditorForm2
                 Record1 = DataAccess2.GetTableSchema(Text1)
                 If Record1.Columns Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                    ' Flag3 stops OnFormClosing from prompting on a form that never loaded its
+                    ' _skipClosePrompt stops OnFormClosing from prompting on a form that never loaded its
                     ' schema.
-                    Flag3 = True
+                    _skipClosePrompt = True
                     Close()
                     Return
                 End If
