@@ -45,7 +45,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Dim RepositoryLookUp4 As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
 
     Dim Flag5 As Boolean = False
-    Dim Flag6 As Boolean = False, Flag7 As Boolean
+    Dim _totalsCalculated As Boolean = False, Flag7 As Boolean
     Dim Flag8 As Boolean = False
     Dim Flag9 As Boolean = False
     Dim Flag10 As Boolean = False

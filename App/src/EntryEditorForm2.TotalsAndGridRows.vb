@@ -197,9 +197,9 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub RecalculateTotals()
         Try
-            ' Flag6 is set in the Finally block, so after one pass, even a failed one, every later
-            ' call returns here until a caller clears Flag6 first.
-            If Flag6 Then Exit Sub
+            ' _totalsCalculated is set in the Finally block, so after one pass, even a failed one, every later
+            ' call returns here until a caller clears _totalsCalculated first.
+            If _totalsCalculated Then Exit Sub
             ' Date02 is passed before Date01 here and in every query below; keep that order when
             ' changing any of these calls.
             Me.Text9Edit.EditValue = SalesReports.GetCombinedTotal(_currentId, AppHelper.FormatQuotedDate(Date02.Text), AppHelper.FormatQuotedDate(Date01.Text))
@@ -228,7 +228,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Finally
             ' Setting the flag even on failure means a failed calculation is not retried on the
             ' next call; only RecalculateOnActivate and LoadTabData clear it.
-            Flag6 = True
+            _totalsCalculated = True
             TotalsPanel.Refresh()
         End Try
     End Sub
@@ -244,8 +244,8 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub RecalculateOnActivate(sender As Object, e As EventArgs)
         If _currentId > 0 Then
             Try
-                ' Flag6 must be cleared first or RecalculateTotals returns without doing anything.
-                Flag6 = False
+                ' _totalsCalculated must be cleared first or RecalculateTotals returns without doing anything.
+                _totalsCalculated = False
                 RecalculateTotals()
             Catch
             End Try
@@ -268,8 +268,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                 SplashScreenManager.Default.SetWaitFormCaption(TranslationModule.Translate(CallerVerifier.GetString2(-1142117170)))
                 Try
                     ' The dates are loaded before the totals because RecalculateTotals reads the
-                    ' date controls' text, and Flag6 is cleared so it does not exit early.
-                    Flag6 = False
+                    ' date controls' text, and _totalsCalculated is cleared so it does not exit early.
+                    _totalsCalculated = False
                     LoadLatestDate()
                     LoadEarliestDate()
                     RecalculateTotals()
