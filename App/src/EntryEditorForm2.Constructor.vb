@@ -51,7 +51,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Dim Flag10 As Boolean = False
     Public Sub New(isNewRecord As Boolean,
                    Optional currentId As Integer = 0,
-                   Optional flag2Value As Boolean = False,
+                   Optional offsetFromOwner As Boolean = False,
                    Optional ownerForm As Form = Nothing,
                    Optional grid As DevExpress.XtraGrid.GridControl = Nothing,
                    Optional text6Value As String = "",
@@ -77,7 +77,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         SearchLookUp1 = searchLookUp
         RepositorySearchLookUp1 = repositorySearchLookUp
         Flag7 = flag7Value
-        Flag2 = flag2Value
+        _offsetFromOwner = offsetFromOwner
         ParentForm = ownerForm
         ' This overwrites the initializer, so Number3 stays 3 only when the caller leaves
         ' number3Value at its default.

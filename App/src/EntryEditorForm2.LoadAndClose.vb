@@ -259,8 +259,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                 StringList12 = DataAccess.CreateBlankStrings(Record3.Columns.Count)
 
 
-                If Flag2 Then
-                    ' With Flag2 set, the form is placed 30 pixels right of and below ParentForm.
+                If _offsetFromOwner Then
+                    ' With _offsetFromOwner set, the form is placed 30 pixels right of and below ParentForm.
                     Left = ParentForm.Left + 30
                     Top = ParentForm.Top + 30
                 End If

@@ -92,7 +92,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     ''' <summary>
     ''' Every Boolean flag field here starts as False until code sets it.
     ''' </summary>
-    Private Flag2 As Boolean
+    Private _offsetFromOwner As Boolean
     ''' <summary>
     ''' Shadows hides the inherited ParentForm property by name. Inside this class, ParentForm means
     ''' this private field, which starts as Nothing and changes only when code here assigns it. Code
