@@ -45,7 +45,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Dim RepositoryLookUp4 As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
 
     Dim Flag5 As Boolean = False
-    Dim _totalsCalculated As Boolean = False, Flag7 As Boolean
+    Dim _totalsCalculated As Boolean = False, _selectRecordOnClose As Boolean
     Dim Flag8 As Boolean = False
     Dim Flag9 As Boolean = False
     Dim Flag10 As Boolean = False
@@ -59,7 +59,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                    Optional gridView As GridView = Nothing,
                    Optional searchLookUp As DevExpress.XtraEditors.SearchLookUpEdit = Nothing,
                    Optional keyFieldName As String = "Id",
-                   Optional flag7Value As Boolean = False,
+                   Optional selectRecordOnClose As Boolean = False,
                    Optional repositorySearchLookUp As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit = Nothing,
                    Optional number3Value As Integer = 3)
 
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         ' create these.
         SearchLookUp1 = searchLookUp
         RepositorySearchLookUp1 = repositorySearchLookUp
-        Flag7 = flag7Value
+        _selectRecordOnClose = selectRecordOnClose
         _offsetFromOwner = offsetFromOwner
         ParentForm = ownerForm
         ' This overwrites the initializer, so Number3 stays 3 only when the caller leaves

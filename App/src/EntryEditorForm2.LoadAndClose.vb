@@ -32,7 +32,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             FormLauncher.SaveFormBounds(Me)
             If SearchLookUp1 IsNot Nothing Then
                 GridHelper.RefreshSearchLookUpValue(SearchLookUp1)
-                If Flag7 Then
+                If _selectRecordOnClose Then
                     ' Ids of zero or below are never selected.
                     If _currentId > 0 Then
                         SearchLookUp1.EditValue = _currentId
