@@ -47,7 +47,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Dim Flag5 As Boolean = False
     Dim _totalsCalculated As Boolean = False, _selectRecordOnClose As Boolean
     Dim Flag8 As Boolean = False
-    Dim Flag9 As Boolean = False
+    Dim _savingRecord As Boolean = False
     Dim Flag10 As Boolean = False
     Public Sub New(isNewRecord As Boolean,
                    Optional currentId As Integer = 0,

@@ -470,7 +470,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub SaveAndRefreshRecord(ByVal sender As Object, ByVal e As EventArgs)
         Try
             Try
-                Flag9 = True
+                _savingRecord = True
                 If _currentId = 0 Then
                     ' CloseEditor commits any cell that is still being edited, so the rows updated
                     ' on the next line include the latest keystrokes.
@@ -486,7 +486,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 End If
             Catch
             Finally
-                Flag9 = False
+                _savingRecord = False
             End Try
 
             ' _currentId is read again here, so this branch also runs right after the first block

@@ -136,7 +136,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 Me.GetMainGrid.DataSource = Nothing
                 Me.GetDetailGrid.DataSource = Nothing
             End If
-            If Flag9 = False Then
+            If _savingRecord = False Then
                 UpdateStatusTag()
                 LoadDetailFields()
             End If
