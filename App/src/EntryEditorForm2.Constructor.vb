@@ -71,7 +71,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         _isNewRecord = isNewRecord
         _currentId = currentId
         ' The key field name defaults to "Id" when the caller gives none.
-        Text19 = keyFieldName
+        _keyFieldName = keyFieldName
         ' Also Nothing unless the caller passes one. Unlike the lookups above, this form does not
         ' create these.
         SearchLookUp1 = searchLookUp

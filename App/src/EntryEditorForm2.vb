@@ -137,7 +137,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Text17 As String
     Private RepositorySearchLookUp1 As RepositoryItemSearchLookUpEdit
 
-    Private Text19 As String
+    Private _keyFieldName As String
     ''' <summary>
     ''' BaseCaption is Public and starts as Nothing. Joining it with &amp; gives the same result as
     ''' joining an empty string, because &amp; treats a Nothing string as empty. Calling a String
