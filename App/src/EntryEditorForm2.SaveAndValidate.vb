@@ -514,26 +514,26 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub SearchFirst(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         If Not ConfirmDiscardChanges() Then Return
         ' -1 means no row was found, and the shown record stays as it is.
-        Number2 = GridHelper.FocusFirstRowAndGetInt(_gridView, _keyFieldName)
-        If Number2 > -1 Then ShowRecord(Number2)
+        _navigationId = GridHelper.FocusFirstRowAndGetInt(_gridView, _keyFieldName)
+        If _navigationId > -1 Then ShowRecord(_navigationId)
     End Sub
 
     Private Sub SearchNext(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         If Not ConfirmDiscardChanges() Then Return
-        Number2 = GridHelper.MoveToPreviousRowValue(_gridView, _keyFieldName)
-        If Number2 > -1 Then ShowRecord(Number2)
+        _navigationId = GridHelper.MoveToPreviousRowValue(_gridView, _keyFieldName)
+        If _navigationId > -1 Then ShowRecord(_navigationId)
     End Sub
 
     Private Sub SearchByText(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         If Not ConfirmDiscardChanges() Then Return
-        Number2 = GridHelper.MoveToNextRowValue(_gridView, _keyFieldName)
-        If Number2 > -1 Then ShowRecord(Number2)
+        _navigationId = GridHelper.MoveToNextRowValue(_gridView, _keyFieldName)
+        If _navigationId > -1 Then ShowRecord(_navigationId)
     End Sub
 
     Private Sub SearchLast(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         If Not ConfirmDiscardChanges() Then Return
-        Number2 = GridHelper.FocusLastRowAndGetInt(_gridView, _keyFieldName)
-        If Number2 > -1 Then ShowRecord(Number2)
+        _navigationId = GridHelper.FocusLastRowAndGetInt(_gridView, _keyFieldName)
+        If _navigationId > -1 Then ShowRecord(_navigationId)
     End Sub
 
 #End Region

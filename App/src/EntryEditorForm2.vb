@@ -86,9 +86,9 @@ Partial Public NotInheritable Class EntryEditorForm2
     Dim _currentId As Integer
 
     ''' <summary>
-    ''' Number2 and Number3 start at 0, like every Integer field.
+    ''' _navigationId and Number3 start at 0, like every Integer field.
     ''' </summary>
-    Dim Number2 As Integer
+    Dim _navigationId As Integer
     ''' <summary>
     ''' Every Boolean flag field here starts as False until code sets it.
     ''' </summary>
