@@ -14,7 +14,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Dim StringList3 As New List(Of String)
     Dim Text5 As String = CallerVerifier.GetString2(-1142096547)
     Dim _skipClosePrompt As Boolean = False
-    Dim Number3 As Integer = 3
+    Dim _defaultRegion As Integer = 3
     Dim Text7 As String = CallerVerifier.GetString2(-1144389747)
     Dim Text12 As String = CallerVerifier.GetString2(-1144101327)
     Dim StringList4 As New List(Of String)
@@ -61,13 +61,13 @@ Partial Public NotInheritable Class EntryEditorForm2
                    Optional keyFieldName As String = "Id",
                    Optional selectRecordOnClose As Boolean = False,
                    Optional repositorySearchLookUp As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit = Nothing,
-                   Optional number3Value As Integer = 3)
+                   Optional defaultRegion As Integer = 3)
 
         ' This call is required by the designer.
         InitializeComponent()
 
         ' Everything InitializeComponent does runs before these assignments, so it sees only the
-        ' field initializers: Number3 is 3 and the references below are Nothing.
+        ' field initializers: _defaultRegion is 3 and the references below are Nothing.
         _isNewRecord = isNewRecord
         _currentId = currentId
         ' The key field name defaults to "Id" when the caller gives none.
@@ -79,9 +79,9 @@ Partial Public NotInheritable Class EntryEditorForm2
         _selectRecordOnClose = selectRecordOnClose
         _offsetFromOwner = offsetFromOwner
         ParentForm = ownerForm
-        ' This overwrites the initializer, so Number3 stays 3 only when the caller leaves
-        ' number3Value at its default.
-        Number3 = number3Value
+        ' This overwrites the initializer, so _defaultRegion stays 3 only when the caller leaves
+        ' defaultRegion at its default.
+        _defaultRegion = defaultRegion
 
 
         ' These are the caller's grid, view and status label, used to show changes there. Each

@@ -104,8 +104,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                 LookUp7.EditValue = 1
                 StatusLookup.EditValue = DataAccess2.GetIntByLookup(CallerVerifier.GetString2(-1144293758))
                 LookUp2.EditValue = 0
-                ' The region comes from Number3, which must already be set before this runs.
-                regionLookUp.EditValue = Number3
+                ' The region comes from _defaultRegion, which must already be set before this runs.
+                regionLookUp.EditValue = _defaultRegion
                 ' The setting lookup falls back to an empty string when the key is missing, and
                 ' that value is passed on as the lookup value.
                 GridHelper.SetLookUpEditValue(ComboBox6, CStr(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144390225), String.Empty)), False)
