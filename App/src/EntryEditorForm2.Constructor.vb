@@ -54,7 +54,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                    Optional offsetFromOwner As Boolean = False,
                    Optional ownerForm As Form = Nothing,
                    Optional grid As DevExpress.XtraGrid.GridControl = Nothing,
-                   Optional text6Value As String = "",
+                   Optional gridText As String = "",
                    Optional toolStripLabel As ToolStripLabel = Nothing,
                    Optional gridView As GridView = Nothing,
                    Optional searchLookUp As DevExpress.XtraEditors.SearchLookUpEdit = Nothing,
@@ -86,9 +86,9 @@ Partial Public NotInheritable Class EntryEditorForm2
 
         ' These are the caller's grid, view and status label, used to show changes there. Each
         ' defaults to Nothing when omitted, so any use must allow for a missing target.
-        Grid3 = grid
-        Text6 = text6Value
-        ToolStripLabel1 = toolStripLabel
+        _grid = grid
+        _gridText = gridText
+        _callerStatusLabel = toolStripLabel
         _gridView = gridView
         ' Add any initialization after the InitializeComponent() call.
 

@@ -352,7 +352,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             Me.GetCommandButton21.Visibility = IIf(_isNewRecord = False, BarItemVisibility.Always, BarItemVisibility.Never)
             Me.GetToolBar7.Visible = Not _isNewRecord
-            If Grid3 Is Nothing And _gridView Is Nothing Then
+            If _grid Is Nothing And _gridView Is Nothing Then
                 SetBarItemsVisible(False)
             Else
                 SetBarItemsVisible(True)

@@ -101,14 +101,14 @@ Partial Public NotInheritable Class EntryEditorForm2
     ''' </summary>
     Private Shadows ParentForm As System.Windows.Forms.Form
     ''' <summary>
-    ''' Grid3 is not declared WithEvents, and neither are _gridView, SearchLookUp1 and the
+    ''' _grid is not declared WithEvents, and neither are _gridView, SearchLookUp1 and the
     ''' repository items further down, so Handles clauses cannot target them. Their events must be
     ''' wired with AddHandler. Before such a field is pointed at another instance, those handlers
     ''' must be removed with RemoveHandler, or the old object keeps calling this form's handlers.
     ''' </summary>
-    Private Grid3 As DevExpress.XtraGrid.GridControl
-    Private Text6 As String
-    Private ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Private _grid As DevExpress.XtraGrid.GridControl
+    Private _gridText As String
+    Private _callerStatusLabel As System.Windows.Forms.ToolStripLabel
     ''' <summary>
     ''' _isDirty starts as False, so a freshly built form reports no unsaved changes until code sets
     ''' it.
