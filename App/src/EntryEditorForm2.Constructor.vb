@@ -7,12 +7,12 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     'Required by the Windows Form Designer
 
-    Dim Text1 As String = CallerVerifier.GetString2(-1144214960)
-    Dim ControlList1 As New List(Of Control)
+    Dim _tableName As String = CallerVerifier.GetString2(-1144214960)
+    Dim _formControls As New List(Of Control)
     Dim StringList1 As New List(Of String)
     Dim StringList2 As New List(Of String)
     Dim StringList3 As New List(Of String)
-    Dim Text5 As String = CallerVerifier.GetString2(-1142096547)
+    Dim _nullableFields As String = CallerVerifier.GetString2(-1142096547)
     Dim _skipClosePrompt As Boolean = False
     Dim _defaultRegion As Integer = 3
     Dim Text7 As String = CallerVerifier.GetString2(-1144389747)

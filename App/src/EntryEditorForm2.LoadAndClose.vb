@@ -209,8 +209,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                 BaseCaption = TranslationModule.Translate(CallerVerifier.GetString2(-1144023130))
                 UpdateControlVisibility()
                 Cursor = Cursors.WaitCursor
-                Record1 = DataAccess2.GetTableSchema(Text1)
-                If Record1.Columns Is Nothing Then
+                _tableColumns = DataAccess2.GetTableSchema(_tableName)
+                If _tableColumns.Columns Is Nothing Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                     ' _skipClosePrompt stops OnFormClosing from prompting on a form that never loaded its
                     ' schema.
@@ -218,10 +218,10 @@ Partial Public NotInheritable Class EntryEditorForm2
                     Close()
                     Return
                 End If
-                Text3 = CallerVerifier.GetString2(-1144101327)
-                ' ControlList1 sets the sizes of StringList2, StringList1 and StringList3 further
+                _keyColumn = CallerVerifier.GetString2(-1144101327)
+                ' _formControls sets the sizes of StringList2, StringList1 and StringList3 further
                 ' down, so it must be built first.
-                ControlList1 = GridHelper.CollectFormControls(Me, Record1)
+                _formControls = GridHelper.CollectFormControls(Me, _tableColumns)
                 ServiceRegistry.SetEntryEditorForm2(Me)
                 FormLauncher.RestoreFormBounds(Me, 990, 515)
                 Button4.Enabled = FormLauncher.IsDirty
@@ -323,12 +323,12 @@ Partial Public NotInheritable Class EntryEditorForm2
                 UpdateVisibility()
                 LoadDefaults()
 
-                StringList2 = DataAccess.CreateBlankStrings(ControlList1.Count)
-                StringList1 = DataAccess.CreateBlankStrings(ControlList1.Count)
-                StringList3 = DataAccess.CreateBlankStrings(ControlList1.Count)
+                StringList2 = DataAccess.CreateBlankStrings(_formControls.Count)
+                StringList1 = DataAccess.CreateBlankStrings(_formControls.Count)
+                StringList3 = DataAccess.CreateBlankStrings(_formControls.Count)
 
-                ' Text4 depends on Record1's columns, so it must follow the schema load.
-                Text4 = SqlClauseBuilder.BuildArrayValueList(Text1, Record1.Columns, True)
+                ' _selectSql depends on the columns of _tableColumns, so it must follow the schema load.
+                _selectSql = SqlClauseBuilder.BuildArrayValueList(_tableName, _tableColumns.Columns, True)
 
                 GetBarCheck01().Checked = CBool(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1144247033), True))
 

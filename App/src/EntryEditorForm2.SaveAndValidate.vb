@@ -176,9 +176,9 @@ Partial Public NotInheritable Class EntryEditorForm2
                 End If
                 '----------------------------------------------------------------------------
                 'genero il comando SQL e lo aggiungo al comando per la collection padre+dett
-                Text2 = CStr(DataAccess2.BuildSaveSql(Me, Text1, Text3, Record1, ControlList1, Nothing, Nothing, Text5, String.Empty))
+                _saveSql = CStr(DataAccess2.BuildSaveSql(Me, _tableName, _keyColumn, _tableColumns, _formControls, Nothing, Nothing, _nullableFields, String.Empty))
                 ' An empty statement stops the save before any batch is run.
-                If Text2 = String.Empty Then
+                If _saveSql = String.Empty Then
                     DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251665)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Return False
                 End If
@@ -197,7 +197,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                                      IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(TextEdit23.Text)) & CallerVerifier.GetString2(-1144251402)))
 
                 'eseguo il salvataggio e riporto l'eventuale ID come valore di riferimento esterno
-                Dim newId As Integer = DataAccess2.ExecuteSqlBatch(Me, Text2, _isNewRecord, StringList8, 0, Nothing, String.Empty, Nothing, True)
+                Dim newId As Integer = DataAccess2.ExecuteSqlBatch(Me, _saveSql, _isNewRecord, StringList8, 0, Nothing, String.Empty, Nothing, True)
                 ' Only a positive return counts as saved. Zero or a negative value keeps the form
                 ' in new-record mode.
                 If newId > 0 Then
@@ -275,8 +275,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                 StringList8.Add(CStr(CallerVerifier.GetString2(-1142119132) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142119145) &
                          IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(TextEdit23.Text)) & CallerVerifier.GetString2(-1144099705) & _currentId.ToString & CallerVerifier.GetString2(-1144100262)))
                 'creo la query
-                Text2 = CStr(DataAccess2.BuildUpdateSql(Me, Text1, Text3, Record1, ControlList1, _currentId, StringList2, StringList3, Text5, False, String.Empty))
-                If DataAccess2.ExecuteSqlBatch(Me, Text2, _isNewRecord, StringList8, _currentId, Nothing, String.Empty, Nothing, True) > 0 Then
+                _saveSql = CStr(DataAccess2.BuildUpdateSql(Me, _tableName, _keyColumn, _tableColumns, _formControls, _currentId, StringList2, StringList3, _nullableFields, False, String.Empty))
+                If DataAccess2.ExecuteSqlBatch(Me, _saveSql, _isNewRecord, StringList8, _currentId, Nothing, String.Empty, Nothing, True) > 0 Then
                     MainMenuHelper.WriteLog(2, TextEdit23.Text)
                     'gestione accessorie
                     InitializeLayout()

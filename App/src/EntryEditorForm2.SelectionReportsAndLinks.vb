@@ -568,7 +568,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) = False Then
 
-                Dim frm As New DocumentEditorForm(Nothing, [String].Empty, 0, False, Nothing, Text1, CallerVerifier.GetString2(-1144207338), CallerVerifier.GetString2(-1144101327), _currentId, [String].Empty)
+                Dim frm As New DocumentEditorForm(Nothing, [String].Empty, 0, False, Nothing, _tableName, CallerVerifier.GetString2(-1144207338), CallerVerifier.GetString2(-1144101327), _currentId, [String].Empty)
 
                 AddOwnedForm(frm)
                 frm.Show()

@@ -57,8 +57,8 @@ Partial Public NotInheritable Class EntryEditorForm2
 
             ResetFilterLists()
 
-            DataAccess2.FillControlsFromReader(StringList3, Text4, Text3, _currentId.ToString, String.Empty, 10S, ControlList1)
-            GridHelper.FillControlValues(0, Me, ControlList1, StringList3)
+            DataAccess2.FillControlsFromReader(StringList3, _selectSql, _keyColumn, _currentId.ToString, String.Empty, 10S, _formControls)
+            GridHelper.FillControlValues(0, Me, _formControls, StringList3)
 
             ToggleCheckCaption(Nothing, Nothing)
 

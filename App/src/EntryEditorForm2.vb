@@ -75,10 +75,10 @@ Partial Public NotInheritable Class EntryEditorForm2
     ''' marked as new reports False.
     ''' </summary>
     Private _isNewRecord As Boolean
-    Private Record1 As ProcessingState.ColumnLists
-    Dim Text2 As String
-    Dim Text3 As String
-    Dim Text4 As String
+    Private _tableColumns As ProcessingState.ColumnLists
+    Dim _saveSql As String
+    Dim _keyColumn As String
+    Dim _selectSql As String
     ''' <summary>
     ''' _currentId starts at 0 before any record is loaded. A real id of 0 cannot be told apart from
     ''' "no record yet" by this field alone.
