@@ -83,8 +83,8 @@ Partial Public NotInheritable Class FilterForm
             Me.Cursor = Cursors.WaitCursor
 
             'fields and default values oluşturuluyor.
-            _filterState = DataAccess2.GetTableSchema(_caption)
-            If (_filterState.Fields Is Nothing) Then
+            _tableColumns = DataAccess2.GetTableSchema(_tableName)
+            If (_tableColumns.Fields Is Nothing) Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' Marks the form as deleted so FormClosing skips the prompt when the schema could
                 ' not be read.
@@ -93,8 +93,8 @@ Partial Public NotInheritable Class FilterForm
                 Exit Sub
             End If
 
-            _lastCategory = CallerVerifier.GetString2(-1144101327)
-            _editControls = GridHelper.CollectFormControls(Me, _filterState)
+            _keyColumn = CallerVerifier.GetString2(-1144101327)
+            _editControls = GridHelper.CollectFormControls(Me, _tableColumns)
             ' Registers this form in the FilterForm slot. FormClosed clears the slot again.
             ServiceRegistry.SetFilterForm(Me)
             FormLauncher.RestoreFormBounds(Me, 840S, 380S)
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class FilterForm
             _filterValues = DataAccess.CreateBlankStrings(_editControls.Count)
 
             ' This field list is what ShowPage passes to FillControlsFromReader.
-            _lastRegion = SqlClauseBuilder.BuildArrayValueList(_caption, _filterState.Fields, True)
+            _selectSql = SqlClauseBuilder.BuildArrayValueList(_tableName, _tableColumns.Fields, True)
 
             If (_isNewRecord) Then
                 Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144844832))
@@ -146,7 +146,7 @@ Partial Public NotInheritable Class FilterForm
             ' TitleEdit is still empty here after ResetFields, so UpdateTitle rebuilds the caption
             ' after the fill.
             Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144844851)) + Me.TitleEdit.Text
-            DataAccess2.FillControlsFromReader(_filterValues, _lastRegion, _lastCategory, CInt(_currentId.ToString), String.Empty, 10S, Nothing)
+            DataAccess2.FillControlsFromReader(_filterValues, _selectSql, _keyColumn, CInt(_currentId.ToString), String.Empty, 10S, Nothing)
             ' The flag is raised only while the loaded values are copied into the controls.
             _isInitializing = True
             GridHelper.FillControlValues(0, Me, _editControls, _filterValues)
@@ -314,7 +314,7 @@ Partial Public NotInheritable Class FilterForm
             If (XtraMessageBox.Show(TranslationModule.Translate("All data will be deleted. Do you confirm this operation?"), TranslationModule.Translate("Delete"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = System.Windows.Forms.DialogResult.Yes) Then
 
                 Dim queries As New List(Of String)
-                queries.Add(CallerVerifier.GetString2(-1144253916) + _caption + CallerVerifier.GetString2(-1144253943) + _currentId.ToString + CallerVerifier.GetString2(-1144100262))
+                queries.Add(CallerVerifier.GetString2(-1144253916) + _tableName + CallerVerifier.GetString2(-1144253943) + _currentId.ToString + CallerVerifier.GetString2(-1144100262))
                 ' The flags are set and the form is closed only when the script run reports
                 ' success. Otherwise the form stays open with its current state.
                 If (DataAccess2.RunScriptsWithProgressAndSql(Me, queries, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty)) Then

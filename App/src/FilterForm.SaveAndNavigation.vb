@@ -38,15 +38,15 @@ Partial Public NotInheritable Class FilterForm
 
                 ' An empty statement from the builder means there is nothing to insert. It is
                 ' reported before the database is touched.
-                _lastSearchText = CStr(DataAccess2.BuildSaveSql(Me, _caption, _lastCategory, _filterState, _editControls, Nothing, Nothing, String.Empty, String.Empty))
-                If _lastSearchText = String.Empty Then
+                _saveSql = CStr(DataAccess2.BuildSaveSql(Me, _tableName, _keyColumn, _tableColumns, _editControls, Nothing, Nothing, String.Empty, String.Empty))
+                If _saveSql = String.Empty Then
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251665)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Return False
                 End If
 
                 ' Only a positive id counts as success. The form then switches to edit mode, so
                 ' the next save goes through the update branch below instead of inserting again.
-                Dim newId As Integer = DataAccess2.ExecuteScalarInTransaction(_lastSearchText, True)
+                Dim newId As Integer = DataAccess2.ExecuteScalarInTransaction(_saveSql, True)
                 If newId > 0 Then
                     _currentId = newId
                     _isNewRecord = False
@@ -73,10 +73,10 @@ Partial Public NotInheritable Class FilterForm
                     XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144251541)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Return False
                 Else
-                    _lastSearchText = CStr(DataAccess2.BuildUpdateSql(Me, _caption, _lastCategory, _filterState, _editControls, _currentId, _filterCodes, _filterValues, String.Empty, False, String.Empty))
+                    _saveSql = CStr(DataAccess2.BuildUpdateSql(Me, _tableName, _keyColumn, _tableColumns, _editControls, _currentId, _filterCodes, _filterValues, String.Empty, False, String.Empty))
                     ' A zero row count only shows a message. The method still returns True in that
                     ' case.
-                    If DataAccess2.ExecuteNonQueryTransacted(_lastSearchText) > 0 Then
+                    If DataAccess2.ExecuteNonQueryTransacted(_saveSql) > 0 Then
                         ReservedHook()
                         UpdateTitle()
                     Else

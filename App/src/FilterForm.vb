@@ -15,18 +15,18 @@ Partial Public NotInheritable Class FilterForm
     ''' This field initializer runs once per instance, after the base constructor and before
     ''' InitializeComponent, so GetString2 is called before any control exists.
     ''' </summary>
-    Private _caption As String = CallerVerifier.GetString2(-1144588418)
+    Private _tableName As String = CallerVerifier.GetString2(-1144588418)
     ''' <summary>
-    ''' This stays Nothing until assigned, so code that reads it must allow for no filter state.
+    ''' This stays Nothing until assigned, so code that reads it must allow for no schema.
     ''' </summary>
-    Private _filterState As ProcessingState.ColumnLists = Nothing
+    Private _tableColumns As ProcessingState.ColumnLists = Nothing
     ''' <summary>
     ''' These start as empty lists rather than Nothing, so they can be added to straight away.
     ''' </summary>
     Private _editControls As New List(Of Control)
-    Private _lastSearchText As String
-    Private _lastCategory As String
-    Private _lastRegion As String
+    Private _saveSql As String
+    Private _keyColumn As String
+    Private _selectSql As String
     Private _currentId As Integer
     Private _filterNames As New List(Of String)
     Private _filterCodes As New List(Of String)
