@@ -146,7 +146,7 @@ Partial Public NotInheritable Class FilterForm
             ' TitleEdit is still empty here after ResetFields, so UpdateTitle rebuilds the caption
             ' after the fill.
             Me.Text = TranslationModule.Translate(CallerVerifier.GetString2(-1144844851)) + Me.TitleEdit.Text
-            DataAccess2.FillControlsFromReader(_filterValues, _selectSql, _keyColumn, CInt(_currentId.ToString), String.Empty, 10S, Nothing)
+            DataAccess2.FillControlsFromReader(_filterValues, _selectSql, _keyColumn, _currentId, String.Empty, 10S, Nothing)
             ' The flag is raised only while the loaded values are copied into the controls.
             _isInitializing = True
             GridHelper.FillControlValues(0, Me, _editControls, _filterValues)
