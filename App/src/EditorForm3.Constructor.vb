@@ -1,9 +1,9 @@
 Partial Public NotInheritable Class EditorForm3
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Dim PendingText As String = CallerVerifier.GetString2(-1144329556)
-    Dim ManagedControls As New System.Collections.Generic.List(Of Control)
-    Dim PendingItems As New System.Collections.Generic.List(Of String)
+    Dim TableName As String = CallerVerifier.GetString2(-1144329556)
+    Dim FormControls As New System.Collections.Generic.List(Of Control)
+    Dim LoadedValues As New System.Collections.Generic.List(Of String)
 
     Public Sub New()
         InitializeComponent()

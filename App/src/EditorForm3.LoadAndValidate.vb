@@ -16,38 +16,38 @@ Partial Public NotInheritable Class EditorForm3
                 Me.Close()
             End If
 
-            CurrentRecord = DataAccess2.GetTableSchema(PendingText)
+            TableColumns = DataAccess2.GetTableSchema(TableName)
             ' PrimaryKeys is later passed to BuildArrayValueList to build the query that loads the
             ' record, so a schema without keys is reported here.
-            If CurrentRecord.PrimaryKeys Is Nothing Then
+            If TableColumns.PrimaryKeys Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
                 Exit Sub
             End If
 
-            PendingTitle = CallerVerifier.GetString2(-1144101327)
+            KeyColumn = CallerVerifier.GetString2(-1144101327)
             ' The lookup tags and bindings are set before CollectFormControls reads the form's
             ' controls.
             ApplyFieldTags()
-            ManagedControls = GridHelper.CollectFormControls(Me, CurrentRecord)
+            FormControls = GridHelper.CollectFormControls(Me, TableColumns)
 
             ' BaseUrl starts from a base string plus the table name, and is replaced with a second
             ' string when the scalar query returns 0.
-            DataAccess.BaseUrl = CallerVerifier.GetString2(-1144325981) & PendingText
+            DataAccess.BaseUrl = CallerVerifier.GetString2(-1144325981) & TableName
             If DataAccess2.ExecuteScalarInt(DataAccess.BaseUrl) = 0 Then DataAccess.BaseUrl = CallerVerifier.GetString2(-1144326012)
 
-            RetryCount = 1
-            PendingCode = SqlClauseBuilder.BuildArrayValueList(PendingText, CurrentRecord.PrimaryKeys, True)
-            ' One blank slot per managed control, so PendingItems must be created after
-            ' ManagedControls and keep the same count.
-            PendingItems = DataAccess.CreateBlankStrings(ManagedControls.Count)
-            DataAccess2.FillControlsFromReader(PendingItems, PendingCode, PendingTitle, RetryCount, String.Empty, 10, Nothing)
+            RecordId = 1
+            SelectSql = SqlClauseBuilder.BuildArrayValueList(TableName, TableColumns.PrimaryKeys, True)
+            ' One blank slot per managed control, so LoadedValues must be created after
+            ' FormControls and keep the same count.
+            LoadedValues = DataAccess.CreateBlankStrings(FormControls.Count)
+            DataAccess2.FillControlsFromReader(LoadedValues, SelectSql, KeyColumn, RecordId, String.Empty, 10, Nothing)
 
             ' IsDirty stays True while loaded values are written into the controls and the
             ' settings are applied, and is reset to False afterwards, so a freshly opened record
             ' starts clean. If any of these steps throws, the catch below leaves IsDirty True.
             IsDirty = True
-            GridHelper.FillControlValues(0, Me, ManagedControls, PendingItems)
+            GridHelper.FillControlValues(0, Me, FormControls, LoadedValues)
             LoadProviderSettings()
             LoadDefaultSettings()
             IsDirty = False

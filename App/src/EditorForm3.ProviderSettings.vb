@@ -170,7 +170,7 @@ Partial Public NotInheritable Class EditorForm3
             InvoiceModels.LoadSettings(FormLauncher.DocumentType)
             SaveDefaultSettings()
             InvoiceModels.LoadStatus(FormLauncher.PostingGroup)
-            scripts.Add(CStr(DataAccess2.BuildUpdateSql(Me, PendingText, PendingTitle, CurrentRecord, ManagedControls, RetryCount, Nothing, Nothing, String.Empty, False, String.Empty)))
+            scripts.Add(CStr(DataAccess2.BuildUpdateSql(Me, TableName, KeyColumn, TableColumns, FormControls, RecordId, Nothing, Nothing, String.Empty, False, String.Empty)))
             ' Only this True branch counts as a successful save. A False result shows the
             ' translated alert, and exceptions fall to the catch below.
             If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 0, False, Nothing, String.Empty, Nothing, True, String.Empty) Then

@@ -154,15 +154,15 @@ Partial Public NotInheritable Class EditorForm3
     ''' This is an instance field, not Shared, so each open EditorForm3 holds its own current
     ''' record.
     ''' </summary>
-    Dim CurrentRecord As ProcessingState.ColumnLists
+    Dim TableColumns As ProcessingState.ColumnLists
     Dim PendingStatus As String
-    Dim PendingTitle As String
-    Dim PendingCode As String
+    Dim KeyColumn As String
+    Dim SelectSql As String
     ''' <summary>
     ''' This is an instance field starting at 0, so each new form counts its own retries and shares
     ''' none with other open instances.
     ''' </summary>
-    Dim RetryCount As Integer
+    Dim RecordId As Integer
     ''' <summary>
     ''' This starts at 0, which is also the index of a first item. Until something sets it, the
     ''' default can't be told apart from a real choice of that first entry.
