@@ -1,8 +1,8 @@
 Partial Public NotInheritable Class EditorForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private ReportCode As String = CallerVerifier.GetString2(-1144329556)
-    Private Options As ProcessingState.ColumnLists = New ProcessingState.ColumnLists
+    Private TableName As String = CallerVerifier.GetString2(-1144329556)
+    Private TableColumns As ProcessingState.ColumnLists = New ProcessingState.ColumnLists
     Private _controls As List(Of Control) = New List(Of Control)
     Private _items As List(Of String) = New List(Of String)
 

@@ -53,29 +53,29 @@ Partial Public NotInheritable Class EditorForm2
                 Me.Close()
             End If
 
-            Options = DataAccess2.GetTableSchema(ReportCode)
-            If Options.Fields Is Nothing Then
+            TableColumns = DataAccess2.GetTableSchema(TableName)
+            If TableColumns.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
                 Return
             End If
             ' This is the same value passed as the third argument to every lookup bind. The
             ' lookups and the record fill therefore read with one setting.
-            ReportFormat = CallerVerifier.GetString2(-1144101327)
+            KeyColumn = CallerVerifier.GetString2(-1144101327)
             ApplyControlTags()
-            _controls = GridHelper.CollectFormControls(Me, Options)
+            _controls = GridHelper.CollectFormControls(Me, TableColumns)
 
-            DataAccess.BaseUrl = CallerVerifier.GetString2(-1144325981) & ReportCode
+            DataAccess.BaseUrl = CallerVerifier.GetString2(-1144325981) & TableName
             ' A zero result from the per-code query replaces BaseUrl with a fixed default. Any
             ' non-zero result keeps the per-code value.
             If DataAccess2.ExecuteScalarInt(DataAccess.BaseUrl) = 0 Then DataAccess.BaseUrl = CallerVerifier.GetString2(-1144326012)
             ' The record loaded into the fields is always Id 1.
             SelectedId = 1
-            _text3 = SqlClauseBuilder.BuildArrayValueList(ReportCode, Options.Fields, True)
+            _selectSql = SqlClauseBuilder.BuildArrayValueList(TableName, TableColumns.Fields, True)
             ' One blank string per collected control, so index i of _items matches _controls(i).
             ' The fill and the write-back both rely on that alignment.
             _items = DataAccess.CreateBlankStrings(_controls.Count)
-            DataAccess2.FillControlsFromReader(_items, _text3, ReportFormat, SelectedId, String.Empty, 10, Nothing)
+            DataAccess2.FillControlsFromReader(_items, _selectSql, KeyColumn, SelectedId, String.Empty, 10, Nothing)
             ' The flag is True only while FillControlValues writes the saved values. An exception
             ' there skips the reset and leaves it True.
             _isLoaded = True

@@ -67,7 +67,7 @@ Partial Public NotInheritable Class EditorForm2
             If ValidateInputs() = False Then Exit Sub
 
             Dim _cmd As New List(Of String)
-            _cmd.Add(DataAccess2.BuildUpdateSql(Me, ReportCode, ReportFormat, Options, _controls, SelectedId, Nothing, Nothing, String.Empty, False, String.Empty))
+            _cmd.Add(DataAccess2.BuildUpdateSql(Me, TableName, KeyColumn, TableColumns, _controls, SelectedId, Nothing, Nothing, String.Empty, False, String.Empty))
             ' ModeIndex holds the edition value the form was opened with, so the edition statement
             ' is added only when the selection differs from it.
             If ModeIndex <> BarEditItem_Eszkoz.EditValue Then
@@ -230,7 +230,7 @@ Partial Public NotInheritable Class EditorForm2
             ' The report, preview and export windows share one key, so only one of them can be
             ' open at a time. They differ only in the seventh constructor argument.
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) Then
-                Dim szert_bt_Letoltes As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, ReportCode, CallerVerifier.GetString2(-1144324341), CallerVerifier.GetString2(-1144101327), SelectedId, String.Empty)
+                Dim szert_bt_Letoltes As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, TableName, CallerVerifier.GetString2(-1144324341), CallerVerifier.GetString2(-1144101327), SelectedId, String.Empty)
                 Me.AddOwnedForm(szert_bt_Letoltes)
                 szert_bt_Letoltes.Show()
             End If
@@ -253,7 +253,7 @@ Partial Public NotInheritable Class EditorForm2
             OkButton2.Enabled = False
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) Then
-                Dim szert_bt_Feltoltes As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, ReportCode, CallerVerifier.GetString2(-1144324325), CallerVerifier.GetString2(-1144101327), SelectedId, String.Empty)
+                Dim szert_bt_Feltoltes As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, TableName, CallerVerifier.GetString2(-1144324325), CallerVerifier.GetString2(-1144101327), SelectedId, String.Empty)
                 Me.AddOwnedForm(szert_bt_Feltoltes)
                 szert_bt_Feltoltes.Show()
             End If
@@ -280,7 +280,7 @@ Partial Public NotInheritable Class EditorForm2
             OkButton2.Enabled = False
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) Then
-                Dim szert_bt_Torles As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, ReportCode, CallerVerifier.GetString2(-1144207338), CallerVerifier.GetString2(-1144101327), SelectedId, String.Empty)
+                Dim szert_bt_Torles As New DocumentEditorForm(Nothing, String.Empty, 0, False, Nothing, TableName, CallerVerifier.GetString2(-1144207338), CallerVerifier.GetString2(-1144101327), SelectedId, String.Empty)
                 Me.AddOwnedForm(szert_bt_Torles)
                 szert_bt_Torles.Show()
             End If

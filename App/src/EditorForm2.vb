@@ -52,14 +52,14 @@ Partial Public NotInheritable Class EditorForm2
     ''' </summary>
     Private _text1 As String
     ''' <summary>
-    ''' Starts as Nothing, like ReportCode. Compare it with = or String.IsNullOrEmpty rather than
+    ''' Starts as Nothing, like TableName. Compare it with = or String.IsNullOrEmpty rather than
     ''' through an instance method.
     ''' </summary>
-    Private ReportFormat As String
+    Private KeyColumn As String
     ''' <summary>
     ''' Starts as Nothing until assigned.
     ''' </summary>
-    Private _text3 As String
+    Private _selectSql As String
     ''' <summary>
     ''' Starts at 0 until assigned, so a read before assignment returns 0, not an error.
     ''' </summary>
