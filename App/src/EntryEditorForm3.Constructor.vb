@@ -62,8 +62,8 @@ Partial Public NotInheritable Class EntryEditorForm3
 
     Dim _closeRequested As Boolean = False
 
-    Private _caption As String = ""
-    Private _actionControls As New List(Of Control)
+    Private _tableName As String = ""
+    Private _formControls As New List(Of Control)
     Private _isDeleted As Boolean = False
     Private _isLoading As Boolean = True
     Private _captionEdited As Boolean = False

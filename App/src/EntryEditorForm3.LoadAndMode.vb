@@ -220,16 +220,16 @@ Partial Public NotInheritable Class EntryEditorForm3
 
             ' The form registers itself here, and HandleFormClosed clears the same slot.
             ServiceRegistry.SetEntryEditorForm3(Me)
-            _loadedRecord = DataAccess2.GetTableSchema(_caption)
+            _tableColumns = DataAccess2.GetTableSchema(_tableName)
 
-            If _loadedRecord.Fields Is Nothing Then
+            If _tableColumns.Fields Is Nothing Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
                 Return
             End If
 
             _currentMode = CallerVerifier.GetString2(-1144101327)
-            _actionControls = GridHelper.CollectFormControls(Me, _loadedRecord)
+            _formControls = GridHelper.CollectFormControls(Me, _tableColumns)
 
             FormLauncher.RestoreFormBounds(Me, 1105, 672)
 

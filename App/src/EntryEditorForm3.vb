@@ -132,7 +132,7 @@ Partial Public NotInheritable Class EntryEditorForm3
 	Private _dataGrid As DevExpress.XtraGrid.GridControl
 	Private _dataView As DevExpress.XtraGrid.Views.Grid.GridView
 	Private _filterExpression As String
-	Private _loadedRecord As ProcessingState.ColumnLists
+	Private _tableColumns As ProcessingState.ColumnLists
 	Private _currentMode As String
 	''' <summary>
 	''' Both Integers start at 0. An unassigned id or row index therefore cannot be told apart from
