@@ -11,8 +11,8 @@ Public Class GridEditForm5
     ''' This is the table whose schema, rows and saves this form works on. It is also queried for
     ''' the picker value on close.
     ''' </summary>
-    Dim CategCode As String = CallerVerifier.GetString2(-1144390896)
-    Dim permission As ProcessingState.ColumnLists = Nothing
+    Dim TableName As String = CallerVerifier.GetString2(-1144390896)
+    Dim TableColumns As ProcessingState.ColumnLists = Nothing
     Dim DBselectCmd As String
     Dim DBinsertCmd As String
     Dim DBdeleteCmd As String
@@ -69,7 +69,7 @@ Public Class GridEditForm5
 
     ''' <summary>
     ''' The linked picker is refreshed only after a successful save. If its value no longer
-    ''' validates and rows were added, it gets a value read back from CategCode. For example, 3 rows
+    ''' validates and rows were added, it gets a value read back from TableName. For example, 3 rows
     ''' at load and 4 now gives 4 &gt; 3.
     ''' </summary>
     Private Sub FormClosing1(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
@@ -78,7 +78,7 @@ Public Class GridEditForm5
             If LookUpEdit1 IsNot Nothing Then
                 GridHelper.RefreshLookUpValue(LookUpEdit1)
                 If GridHelper.ValidateLookUpEdit(LookUpEdit1, "", False, False) = False And MainView.DataRowCount > transactionCount Then
-                    LookUpEdit1.EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144201380) & encrypDataCheck & CallerVerifier.GetString2(-1144201438) & CategCode)
+                    LookUpEdit1.EditValue = DataAccess2.ExecuteScalarInt(CallerVerifier.GetString2(-1144201380) & encrypDataCheck & CallerVerifier.GetString2(-1144201438) & TableName)
                 End If
             End If
             If ReposLookUp1 IsNot Nothing Then
@@ -147,17 +147,17 @@ Public Class GridEditForm5
             End If
             FormLauncher.RestoreFormBounds(Me, 500, 520)
             ' A schema without Fields shows an error and closes the form.
-            permission = DataAccess2.GetTableSchema(CategCode)
-            If permission.Fields Is Nothing Then
+            TableColumns = DataAccess2.GetTableSchema(TableName)
+            If TableColumns.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.Close()
                 Exit Sub
             End If
 
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144030224), CallerVerifier.GetString2(-1144246832), permission)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144115265), CallerVerifier.GetString2(-1144246835), permission)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144030224), CallerVerifier.GetString2(-1144246832), TableColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144115265), CallerVerifier.GetString2(-1144246835), TableColumns)
 
-            DBselectCmd = CallerVerifier.GetString2(-1144880693) & CategCode
+            DBselectCmd = CallerVerifier.GetString2(-1144880693) & TableName
             orderCmd = ""
             DBorderBy = CallerVerifier.GetString2(-1144101327)
             DBsearchCmd = DataAccess.JoinNonEmpty(DBselectCmd, orderCmd, DBorderBy)
@@ -166,7 +166,7 @@ Public Class GridEditForm5
             ' This is the baseline for the added-rows check on close. A later Refresh does not
             ' update it.
             transactionCount = MainView.DataRowCount
-            GridHelper.ApplyColumnLayout(MainView, permission, Flds)
+            GridHelper.ApplyColumnLayout(MainView, TableColumns, Flds)
             ' Created after ApplyColumnLayout so their length matches Flds.Count at this point.
             ' SaveModifiedGridRows receives Flds and FldsExp together.
             FldsExp = DataAccess.CreateBlankStrings(Flds.Count)
@@ -260,7 +260,7 @@ Public Class GridEditForm5
         Try
             ' Disabled so a second click cannot start another save while one runs.
             SaveItem.Enabled = False
-            If GridHelper.SaveModifiedGridRows(Me, MainView, CategCode, DBselectCmd, encrypDataCheck, permission, Flds, FldsExp, NotTransactionRows, Nothing, Nothing, False) Then
+            If GridHelper.SaveModifiedGridRows(Me, MainView, TableName, DBselectCmd, encrypDataCheck, TableColumns, Flds, FldsExp, NotTransactionRows, Nothing, Nothing, False) Then
                 ' Only a successful save sets this, and it is what makes FormClosed refresh the
                 ' linked picker.
                 Edited = True
