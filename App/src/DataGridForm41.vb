@@ -18,7 +18,7 @@ Public NotInheritable Class DataGridForm41
     Private _uniqueField As String
     Private _layoutKey As String = CallerVerifier.GetString2(-1143398282)
     Private TitleMD As String
-    Dim _applicationCode As String = CallerVerifier.GetString2(-1143397883)
+    Dim _selectSql As String = CallerVerifier.GetString2(-1143397883)
 
     Dim _DbTypes As New List(Of String)
 
@@ -155,8 +155,8 @@ Public NotInheritable Class DataGridForm41
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1143382262), CallerVerifier.GetString2(-1143382243), AcrSettings)
             GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1143398230), CallerVerifier.GetString2(-1143398210), AcrSettings)
 
-            ' The query is built from the schema only when _applicationCode is empty.
-            If _applicationCode.Length = 0 Then _applicationCode = SqlClauseBuilder.BuildArrayValueList(GridKodikos, AcrSettings.Fields, True)
+            ' The query is built from the schema only when _selectSql is empty.
+            If _selectSql.Length = 0 Then _selectSql = SqlClauseBuilder.BuildArrayValueList(GridKodikos, AcrSettings.Fields, True)
 
             ' Sets the data source before the steps below that read mainGridView.Columns.
             AtlWriting()
@@ -208,7 +208,7 @@ Public NotInheritable Class DataGridForm41
             ' A reload drops deletions marked but not yet saved, because Bookmarks describe the
             ' old rows.
             Bookmarks.Clear()
-            Me.dataGrid.DataSource = DataAccess2.FillDataTable(_applicationCode, CallerVerifier.GetString2(-1144099859))
+            Me.dataGrid.DataSource = DataAccess2.FillDataTable(_selectSql, CallerVerifier.GetString2(-1144099859))
         Catch
         Finally
             ' The splash always closes. If FillDataTable throws, the previous data source stays in
@@ -275,7 +275,7 @@ Public NotInheritable Class DataGridForm41
         Try
 
             ' Writes modified rows and the deletions held in Bookmarks.
-            GridHelper.SaveModifiedGridRows(Me, Me.mainGridView, GridKodikos, _applicationCode, _uniqueField, AcrSettings, _visibleColumns, _DbTypes, Bookmarks, Nothing, Nothing, False)
+            GridHelper.SaveModifiedGridRows(Me, Me.mainGridView, GridKodikos, _selectSql, _uniqueField, AcrSettings, _visibleColumns, _DbTypes, Bookmarks, Nothing, Nothing, False)
 
         Catch
         End Try
