@@ -285,7 +285,7 @@ Partial Public NotInheritable Class EntryEditForm5
                 ' _columnNames and _cellValues are filled again for each row before its script is
                 ' built.
                 GridHelper.GetRowValuesByFields(LinesGridView, idx, _columnNames, _cellValues)
-                _resultRows.Add(GridHelper.BuildUpdateScript(LinesGridView, CallerVerifier.GetString2(-1144212402), CallerVerifier.GetString2(-1144101327), _currentRecord, _columnNames, _cellValues, _hiddenColumns, _errorMessages, False))
+                _resultRows.Add(GridHelper.BuildUpdateScript(LinesGridView, CallerVerifier.GetString2(-1144212402), CallerVerifier.GetString2(-1144101327), _lineColumns, _columnNames, _cellValues, _hiddenColumns, _errorMessages, False))
             Next
         Catch
         End Try

@@ -199,32 +199,32 @@ Partial Public NotInheritable Class EntryEditForm5
         Try
             AddHandler _searchLookUpEditor.CloseUp, AddressOf CaptureFilterText
 
-            _currentRecord = DataAccess2.GetTableSchema(CallerVerifier.GetString2(-1144212402))
+            _lineColumns = DataAccess2.GetTableSchema(CallerVerifier.GetString2(-1144212402))
             ' Without a field list the column layout below has nothing to apply to.
-            If _currentRecord.Fields Is Nothing Then
+            If _lineColumns.Fields Is Nothing Then
                 XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247062)), TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error) : Me.Close()
                 Exit Sub
             End If
 
-            ' Each call stores one column setting in _currentRecord. All of them must come before
-            ' ApplyColumnLayout, which reads _currentRecord.
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144250686), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144212385), CallerVerifier.GetString2(-1144212439), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144212466), CallerVerifier.GetString2(-1144212449), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144125052), CallerVerifier.GetString2(-1144211970), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144126548), CallerVerifier.GetString2(-1144234618), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144110079), CallerVerifier.GetString2(-1144212019), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123361), CallerVerifier.GetString2(-1144212010), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144212035), CallerVerifier.GetString2(-1144212093), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144212110), CallerVerifier.GetString2(-1144212155), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010416), CallerVerifier.GetString2(-1144099913), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144212218), CallerVerifier.GetString2(-1144211734), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144211745), CallerVerifier.GetString2(-1144211808), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144211865), CallerVerifier.GetString2(-1144211850), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144211935), CallerVerifier.GetString2(-1144211915), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144122903), CallerVerifier.GetString2(-1144211470), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144113078), CallerVerifier.GetString2(-1144031158), _currentRecord)
-            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123118), CallerVerifier.GetString2(-1144211503), _currentRecord)
+            ' Each call stores one column setting in _lineColumns. All of them must come before
+            ' ApplyColumnLayout, which reads _lineColumns.
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144250686), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144212385), CallerVerifier.GetString2(-1144212439), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144212466), CallerVerifier.GetString2(-1144212449), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144125052), CallerVerifier.GetString2(-1144211970), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144126548), CallerVerifier.GetString2(-1144234618), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144110079), CallerVerifier.GetString2(-1144212019), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123361), CallerVerifier.GetString2(-1144212010), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144212035), CallerVerifier.GetString2(-1144212093), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144212110), CallerVerifier.GetString2(-1144212155), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144010416), CallerVerifier.GetString2(-1144099913), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144212218), CallerVerifier.GetString2(-1144211734), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144211745), CallerVerifier.GetString2(-1144211808), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144211865), CallerVerifier.GetString2(-1144211850), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144211935), CallerVerifier.GetString2(-1144211915), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144122903), CallerVerifier.GetString2(-1144211470), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144113078), CallerVerifier.GetString2(-1144031158), _lineColumns)
+            GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123118), CallerVerifier.GetString2(-1144211503), _lineColumns)
 
             ' The list is cleared before adding so that only one hidden column remains.
             _hiddenColumns.Clear()
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class EntryEditForm5
             ' steps look up grid columns by field name.
             LoadReportData()
 
-            GridHelper.ApplyColumnLayout(LinesGridView, _currentRecord, _columnNames)
+            GridHelper.ApplyColumnLayout(LinesGridView, _lineColumns, _columnNames)
 
             ' Both lists get one blank entry per name in _columnNames; for example, 12 names give
             ' two lists of 12 blanks. They must be sized after the layout.

@@ -54,7 +54,7 @@ Partial Public NotInheritable Class EntryEditForm5
     ''' </summary>
     Private _lookUpEditor As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
     Private _searchLookUpEditor As New DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
-    Private _currentRecord As New ProcessingState.ColumnLists
+    Private _lineColumns As New ProcessingState.ColumnLists
     Private _columnNames As New List(Of String)
     Private _hiddenColumns As New List(Of String)
     Private _errorMessages As New List(Of String)
