@@ -11,7 +11,7 @@ Public NotInheritable Class GridEditorForm18
     Private v_GridCaption As List(Of String) = New List(Of String)
 
     Private tableKeyV As String
-    Private tableName As String
+    Private keyField As String
     Private idKeyV As String
     Private idKey As String
 
@@ -34,16 +34,16 @@ Public NotInheritable Class GridEditorForm18
 
 #Region "1. Form"
     ''' <summary>
-    ''' typeName becomes tableName, which names the key field used when focusing and deleting rows.
+    ''' keyFieldName becomes keyField, which names the key field used when focusing and deleting rows.
     ''' AllowAutoFilter shows or hides the search toggle, and AllowIdColumn shows or hides the auto
     ''' filter toggle.
     ''' </summary>
-    Public Sub New(Optional ByVal typeName As String = "Id", Optional ByVal nameForm As String = "", Optional ByVal FilTer As String = "-1", Optional ByVal AllowAutoFilter As Boolean = True, Optional ByVal AllowIdColumn As Boolean = True, Optional ByVal AllowSearchButton As Boolean = True, Optional ByVal PpObj As DevExpress.XtraEditors.LookUpEdit = Nothing)
+    Public Sub New(Optional ByVal keyFieldName As String = "Id", Optional ByVal nameForm As String = "", Optional ByVal FilTer As String = "-1", Optional ByVal AllowAutoFilter As Boolean = True, Optional ByVal AllowIdColumn As Boolean = True, Optional ByVal AllowSearchButton As Boolean = True, Optional ByVal PpObj As DevExpress.XtraEditors.LookUpEdit = Nothing)
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
 
-        tableName = typeName
+        keyField = keyFieldName
 
         ' An empty nameForm keeps the designer caption.
         If nameForm.Length > 0 Then Me.Text = nameForm
@@ -175,7 +175,7 @@ Public NotInheritable Class GridEditorForm18
 
             ' "-1" is the constructor default and means no row to focus.
             If idKey <> "-1" Then
-                GridHelper.FocusRowByValue(DataView, idKey, tableName)
+                GridHelper.FocusRowByValue(DataView, idKey, keyField)
             End If
         Catch ex As Exception
             GridHelper.ShowTimedAlert(ex.Message.ToString(), 10000)
@@ -249,7 +249,7 @@ Public NotInheritable Class GridEditorForm18
 
             ' Rows leave the grid here but are only removed from the table when
             ' SaveModifiedGridRows receives v_GriddeleteNow.
-            GridHelper.CollectAndDeleteSelectedRows(DataView, v_GriddeleteNow, tableName)
+            GridHelper.CollectAndDeleteSelectedRows(DataView, v_GriddeleteNow, keyField)
         Catch
 
         End Try
@@ -288,7 +288,7 @@ Public NotInheritable Class GridEditorForm18
         Try
             ' The reload runs only after a successful save and only when asked for, so a failed
             ' save keeps the user's edits on screen.
-            If GridHelper.SaveModifiedGridRows(Me, DataView, SQLcmd, nameV, tableName, v_Info, v_GridCaption, v_GridfieldName, v_GriddeleteNow, Nothing, Nothing, False) Then
+            If GridHelper.SaveModifiedGridRows(Me, DataView, SQLcmd, nameV, keyField, v_Info, v_GridCaption, v_GridfieldName, v_GriddeleteNow, Nothing, Nothing, False) Then
 
                 If kq_Reload_Form = True Then
                     ReloadData()
@@ -335,7 +335,7 @@ Public NotInheritable Class GridEditorForm18
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate("Bạn có muốn xóa các dòng dữ liệu đã chọn"), TranslationModule.Translate("Thông báo"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then Exit Sub
 
-            GridHelper.CollectAndDeleteSelectedRows(DataView, v_GriddeleteNow, tableName)
+            GridHelper.CollectAndDeleteSelectedRows(DataView, v_GriddeleteNow, keyField)
         End If
     End Sub
 
