@@ -15,8 +15,8 @@ Partial Public NotInheritable Class EntryEditorForm2
     Dim _nullableFields As String = CallerVerifier.GetString2(-1142096547)
     Dim _skipClosePrompt As Boolean = False
     Dim _defaultRegion As Integer = 3
-    Dim Text7 As String = CallerVerifier.GetString2(-1144389747)
-    Dim Text12 As String = CallerVerifier.GetString2(-1144101327)
+    Dim _mainTable As String = CallerVerifier.GetString2(-1144389747)
+    Dim _mainKeyColumn As String = CallerVerifier.GetString2(-1144101327)
     Dim StringList4 As New List(Of String)
     Dim StringList5 As New List(Of String)
     Dim StringList6 As New List(Of String)

@@ -226,34 +226,34 @@ Partial Public NotInheritable Class EntryEditorForm2
                 FormLauncher.RestoreFormBounds(Me, 990, 515)
                 Button4.Enabled = FormLauncher.IsDirty
 
-                Record2 = DataAccess2.GetTableSchema(Text7)
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144246832), Record2)
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117404), CallerVerifier.GetString2(-1144118336), Record2)
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144181384), CallerVerifier.GetString2(-1144234784), Record2)
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117398), CallerVerifier.GetString2(-1144817395), Record2)
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117424), CallerVerifier.GetString2(-1144328533), Record2)
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117386), CallerVerifier.GetString2(-1144672855), Record2)
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117435), CallerVerifier.GetString2(-1144181396), Record2)
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144098548), CallerVerifier.GetString2(-1142105589), Record2)
+                _mainColumns = DataAccess2.GetTableSchema(_mainTable)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144123753), CallerVerifier.GetString2(-1144246832), _mainColumns)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117404), CallerVerifier.GetString2(-1144118336), _mainColumns)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144181384), CallerVerifier.GetString2(-1144234784), _mainColumns)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117398), CallerVerifier.GetString2(-1144817395), _mainColumns)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117424), CallerVerifier.GetString2(-1144328533), _mainColumns)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117386), CallerVerifier.GetString2(-1144672855), _mainColumns)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144117435), CallerVerifier.GetString2(-1144181396), _mainColumns)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144098548), CallerVerifier.GetString2(-1142105589), _mainColumns)
 
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144390225), CallerVerifier.GetString2(-1144907162), Record2)
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144390300), CallerVerifier.GetString2(-1142105118), Record2)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144390225), CallerVerifier.GetString2(-1144907162), _mainColumns)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144390300), CallerVerifier.GetString2(-1142105118), _mainColumns)
 
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144118496), CallerVerifier.GetString2(-1142105149), Record2)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144118496), CallerVerifier.GetString2(-1142105149), _mainColumns)
 
 
                 StringList9.Clear()
                 StringList9.Add(CallerVerifier.GetString2(-1144216835))
-                ' These lists hold one blank entry per Record2 column and must be rebuilt whenever
-                ' Record2 changes.
-                StringList4 = DataAccess.CreateBlankStrings(Record2.Columns.Count)
-                StringList5 = DataAccess.CreateBlankStrings(Record2.Columns.Count)
+                ' These lists hold one blank entry per column of _mainColumns and must be rebuilt whenever
+                ' _mainColumns changes.
+                StringList4 = DataAccess.CreateBlankStrings(_mainColumns.Columns.Count)
+                StringList5 = DataAccess.CreateBlankStrings(_mainColumns.Columns.Count)
 
                 Record3 = DataAccess2.GetTableSchema(Text13)
                 GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144484059), CallerVerifier.GetString2(-1144228702), Record3)
                 StringList15.Clear()
                 StringList15.Add(CallerVerifier.GetString2(-1144216835))
-                ' These lists hold one blank entry per Record3 column, matching the Record2 lists
+                ' These lists hold one blank entry per Record3 column, matching the _mainColumns lists
                 ' above.
                 StringList11 = DataAccess.CreateBlankStrings(Record3.Columns.Count)
                 StringList12 = DataAccess.CreateBlankStrings(Record3.Columns.Count)

@@ -44,7 +44,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         ' This adds one extra statement per entry of StringList6. TrySave clears that list
         ' only after a successful insert of a new record.
         For textIndex = 0 To StringList6.Count - 1
-            StringList8.Add(CallerVerifier.GetString2(-1144253916) & Text13 & CallerVerifier.GetString2(-1144252861) & Text12 & CallerVerifier.GetString2(-1144252835) & StringList6.Item(textIndex))
+            StringList8.Add(CallerVerifier.GetString2(-1144253916) & Text13 & CallerVerifier.GetString2(-1144252861) & _mainKeyColumn & CallerVerifier.GetString2(-1144252835) & StringList6.Item(textIndex))
         Next textIndex
     End Sub
 

@@ -97,11 +97,11 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub LoadPrimaryData()
         Try
             StringList6.Clear()
-            Text8 = CallerVerifier.GetString2(-1142105195)
-            Text10 = CallerVerifier.GetString2(-1144911928) + _currentId.ToString + CallerVerifier.GetString2(-1144100262)
-            Text9 = DataAccess.JoinNonEmpty(Text8, Text10, String.Empty)
+            _mainSelectSql = CallerVerifier.GetString2(-1142105195)
+            _mainWhereClause = CallerVerifier.GetString2(-1144911928) + _currentId.ToString + CallerVerifier.GetString2(-1144100262)
+            _mainQuery = DataAccess.JoinNonEmpty(_mainSelectSql, _mainWhereClause, String.Empty)
 
-            Me.GetMainGrid.DataSource = DataAccess2.FillDataTable(Text9, CallerVerifier.GetString2(-1144099859))
+            Me.GetMainGrid.DataSource = DataAccess2.FillDataTable(_mainQuery, CallerVerifier.GetString2(-1144099859))
         Catch ex As Exception
         End Try
     End Sub
@@ -122,7 +122,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             If _currentId.ToString.Length > 0 Then
                 LoadPrimaryData()
                 LoadSecondaryData()
-                GridHelper.ApplyColumnLayout(Me.MainGridView, Record2, StringList7)
+                GridHelper.ApplyColumnLayout(Me.MainGridView, _mainColumns, StringList7)
                 GridHelper.ApplyColumnLayout(Me.DetailGridView, Record3, StringList14)
 
                 ConfigureLookUps()

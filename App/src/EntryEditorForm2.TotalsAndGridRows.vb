@@ -414,8 +414,8 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub SaveMainGrid(reload As Boolean)
         Try
             ' The five lists and three texts are passed in a fixed order; the delete handlers pass
-            ' the third list and third text (StringList6, Text12) and must stay paired with them.
-            If GridHelper.SaveModifiedGridRows(Me, MainGridView, Text7, Text8, Text12, Record2, StringList7, StringList4, StringList6, StringList9, StringList10, False) Then
+            ' the third list and third text (StringList6, _mainKeyColumn) and must stay paired with them.
+            If GridHelper.SaveModifiedGridRows(Me, MainGridView, _mainTable, _mainSelectSql, _mainKeyColumn, _mainColumns, StringList7, StringList4, StringList6, StringList9, StringList10, False) Then
                 ' The data is reloaded only after a save that reports success; the main grid also
                 ' refreshes the status tag and identifier field.
                 If reload Then
@@ -458,7 +458,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 ' Deletion runs only on Yes; No is the default button.
-                GridHelper.CollectAndDeleteSelectedRows(MainGridView, StringList6, Text12)
+                GridHelper.CollectAndDeleteSelectedRows(MainGridView, StringList6, _mainKeyColumn)
             End If
         Catch
         End Try
@@ -484,7 +484,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' The Delete key asks the same question as the delete button before removing the
             ' selected rows.
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(MainGridView, StringList6, Text12)
+                GridHelper.CollectAndDeleteSelectedRows(MainGridView, StringList6, _mainKeyColumn)
             End If
         End If
     End Sub

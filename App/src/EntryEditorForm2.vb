@@ -125,10 +125,10 @@ Partial Public NotInheritable Class EntryEditorForm2
     ''' DataTable1 is Nothing until assigned, so its Rows or Columns cannot be read before then.
     ''' </summary>
     Private DataTable1 As System.Data.DataTable
-    Private Record2 As ProcessingState.ColumnLists
-    Private Text8 As String
-    Private Text9 As String
-    Dim Text10 As String
+    Private _mainColumns As ProcessingState.ColumnLists
+    Private _mainSelectSql As String
+    Private _mainQuery As String
+    Dim _mainWhereClause As String
     Dim Text11 As String
     Private Record3 As ProcessingState.ColumnLists
     Private Text14 As String
