@@ -33,8 +33,8 @@ Partial Public NotInheritable Class EntryEditorForm2
     Public RepositoryLookUp2 As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
     Public RepositoryLookUp3 As New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
 
-    Dim Text13 As String = CallerVerifier.GetString2(-1143949811)
-    Dim Text18 As String = CallerVerifier.GetString2(-1144101327)
+    Dim _detailTable As String = CallerVerifier.GetString2(-1143949811)
+    Dim _detailKeyColumn As String = CallerVerifier.GetString2(-1144101327)
     Dim StringList11 As New List(Of String)
     Dim StringList12 As New List(Of String)
     Dim StringList13 As New List(Of String)

@@ -249,14 +249,14 @@ Partial Public NotInheritable Class EntryEditorForm2
                 StringList4 = DataAccess.CreateBlankStrings(_mainColumns.Columns.Count)
                 StringList5 = DataAccess.CreateBlankStrings(_mainColumns.Columns.Count)
 
-                Record3 = DataAccess2.GetTableSchema(Text13)
-                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144484059), CallerVerifier.GetString2(-1144228702), Record3)
+                _detailColumns = DataAccess2.GetTableSchema(_detailTable)
+                GridHelper.SetColumnLayoutValue(CallerVerifier.GetString2(-1144484059), CallerVerifier.GetString2(-1144228702), _detailColumns)
                 StringList15.Clear()
                 StringList15.Add(CallerVerifier.GetString2(-1144216835))
-                ' These lists hold one blank entry per Record3 column, matching the _mainColumns lists
+                ' These lists hold one blank entry per column of _detailColumns, matching the _mainColumns lists
                 ' above.
-                StringList11 = DataAccess.CreateBlankStrings(Record3.Columns.Count)
-                StringList12 = DataAccess.CreateBlankStrings(Record3.Columns.Count)
+                StringList11 = DataAccess.CreateBlankStrings(_detailColumns.Columns.Count)
+                StringList12 = DataAccess.CreateBlankStrings(_detailColumns.Columns.Count)
 
 
                 If _offsetFromOwner Then

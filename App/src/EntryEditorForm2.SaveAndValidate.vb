@@ -27,16 +27,16 @@ Partial Public NotInheritable Class EntryEditorForm2
                 If _currentRow.RowState = DataRowState.Added Or _isNewRecord Then
                     'nuovo arrivato
                     GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
-                    StringList8.Add(GridHelper.BuildUpdateScript(DetailGridView, Text13, Text18, Record3, StringList14, StringList11, StringList15, StringList16, False))
+                    StringList8.Add(GridHelper.BuildUpdateScript(DetailGridView, _detailTable, _detailKeyColumn, _detailColumns, StringList14, StringList11, StringList15, StringList16, False))
                 ElseIf _currentRow.RowState = DataRowState.Modified And Not _isNewRecord Then
-                    ' The key comes from the column named by Text18 and goes through CInt. A
+                    ' The key comes from the column named by _detailKeyColumn and goes through CInt. A
                     ' DBNull key throws, and the exception goes to TrySave, which then runs no
                     ' batch.
-                    DataAccess2.FillControlsFromReader(StringList12, Text14, Text18, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(Text18))),
+                    DataAccess2.FillControlsFromReader(StringList12, _detailSelectSql, _detailKeyColumn, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(_detailKeyColumn))),
                             String.Empty, 10, Nothing)
                     GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
-                    StringList8.Add(GridHelper.BuildInsertScript(DetailGridView, Text13, Text18, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(Text18))),
-                                     Record3, StringList14, StringList12, StringList11, False))
+                    StringList8.Add(GridHelper.BuildInsertScript(DetailGridView, _detailTable, _detailKeyColumn, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(_detailKeyColumn))),
+                                     _detailColumns, StringList14, StringList12, StringList11, False))
                 End If
             End If
         Next rowIndex
@@ -44,7 +44,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         ' This adds one extra statement per entry of StringList6. TrySave clears that list
         ' only after a successful insert of a new record.
         For textIndex = 0 To StringList6.Count - 1
-            StringList8.Add(CallerVerifier.GetString2(-1144253916) & Text13 & CallerVerifier.GetString2(-1144252861) & _mainKeyColumn & CallerVerifier.GetString2(-1144252835) & StringList6.Item(textIndex))
+            StringList8.Add(CallerVerifier.GetString2(-1144253916) & _detailTable & CallerVerifier.GetString2(-1144252861) & _mainKeyColumn & CallerVerifier.GetString2(-1144252835) & StringList6.Item(textIndex))
         Next textIndex
     End Sub
 

@@ -108,11 +108,11 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub LoadSecondaryData()
         Try
             StringList13.Clear()
-            Text14 = CallerVerifier.GetString2(-1142104848)
-            Text16 = CallerVerifier.GetString2(-1144911928) + _currentId.ToString + CallerVerifier.GetString2(-1144100262)
-            Text15 = DataAccess.JoinNonEmpty(Text14, Text16, String.Empty)
+            _detailSelectSql = CallerVerifier.GetString2(-1142104848)
+            _detailWhereClause = CallerVerifier.GetString2(-1144911928) + _currentId.ToString + CallerVerifier.GetString2(-1144100262)
+            _detailQuery = DataAccess.JoinNonEmpty(_detailSelectSql, _detailWhereClause, String.Empty)
 
-            Me.GetDetailGrid.DataSource = DataAccess2.FillDataTable(Text15, CallerVerifier.GetString2(-1144099859))
+            Me.GetDetailGrid.DataSource = DataAccess2.FillDataTable(_detailQuery, CallerVerifier.GetString2(-1144099859))
         Catch ex As Exception
         End Try
     End Sub
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 LoadPrimaryData()
                 LoadSecondaryData()
                 GridHelper.ApplyColumnLayout(Me.MainGridView, _mainColumns, StringList7)
-                GridHelper.ApplyColumnLayout(Me.DetailGridView, Record3, StringList14)
+                GridHelper.ApplyColumnLayout(Me.DetailGridView, _detailColumns, StringList14)
 
                 ConfigureLookUps()
                 ConfigureGridColumns()

@@ -441,9 +441,9 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub SaveDetailGrid(reload As Boolean)
         Try
-            ' Mirrors SaveMainGrid with the detail grid's lists; StringList13 and Text18 are the
+            ' Mirrors SaveMainGrid with the detail grid's lists; StringList13 and _detailKeyColumn are the
             ' pair the delete handlers use.
-            If GridHelper.SaveModifiedGridRows(Me, DetailGridView, Text13, Text14, Text18, Record3, StringList14, StringList12, StringList13, StringList15, StringList16, False) Then
+            If GridHelper.SaveModifiedGridRows(Me, DetailGridView, _detailTable, _detailSelectSql, _detailKeyColumn, _detailColumns, StringList14, StringList12, StringList13, StringList15, StringList16, False) Then
                 If reload Then
                     ' The detail grid reloads only its own data, not the status tag or identifier
                     ' field.
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub DeleteDetailGridRows(sender As Object, e As EventArgs)
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(DetailGridView, StringList13, Text18)
+                GridHelper.CollectAndDeleteSelectedRows(DetailGridView, StringList13, _detailKeyColumn)
             End If
         Catch
         End Try
@@ -498,7 +498,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub HandleDetailGridKeys(sender As Object, e As KeyEventArgs) Handles GetDetailGrid.KeyDown
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(DetailGridView, StringList13, Text18)
+                GridHelper.CollectAndDeleteSelectedRows(DetailGridView, StringList13, _detailKeyColumn)
             End If
         End If
     End Sub

@@ -130,10 +130,10 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private _mainQuery As String
     Dim _mainWhereClause As String
     Dim Text11 As String
-    Private Record3 As ProcessingState.ColumnLists
-    Private Text14 As String
-    Private Text15 As String
-    Private Text16 As String
+    Private _detailColumns As ProcessingState.ColumnLists
+    Private _detailSelectSql As String
+    Private _detailQuery As String
+    Private _detailWhereClause As String
     Private Text17 As String
     Private RepositorySearchLookUp1 As RepositoryItemSearchLookUpEdit
 
