@@ -21,7 +21,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Dim StringList5 As New List(Of String)
     Dim StringList6 As New List(Of String)
     Dim StringList7 As New List(Of String)
-    Dim StringList8 As New List(Of String)
+    Dim _batchScripts As New List(Of String)
     Dim StringList9 As New List(Of String)
     Dim StringList10 As New List(Of String)
 

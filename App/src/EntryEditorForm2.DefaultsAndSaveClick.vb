@@ -243,7 +243,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
 
     ''' <summary>
-    ''' Appends statements to StringList8 without clearing it first, so the caller decides what the
+    ''' Appends statements to _batchScripts without clearing it first, so the caller decides what the
     ''' list holds beforehand. Unchanged rows of an existing record are skipped.
     ''' </summary>
     Private Sub BuildStatements()
@@ -258,7 +258,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                     ' StringList7 and StringList4 are refilled for each row before a statement
                     ' is built from them.
                     GridHelper.GetRowValuesByFields(MainGridView, m, StringList7, StringList4)
-                    StringList8.Add(GridHelper.BuildUpdateScript(MainGridView, _mainTable, _mainKeyColumn, _mainColumns, StringList7, StringList4, StringList9, StringList10, False))
+                    _batchScripts.Add(GridHelper.BuildUpdateScript(MainGridView, _mainTable, _mainKeyColumn, _mainColumns, StringList7, StringList4, StringList9, StringList10, False))
                 ElseIf _currentRow.RowState = DataRowState.Modified And _isNewRecord = False Then
                     ' For a modified row, StringList5 is first filled from the reader using
                     ' the key held in column _mainKeyColumn. The statement built next depends on that
@@ -267,14 +267,14 @@ Partial Public NotInheritable Class EntryEditorForm2
                     DataAccess2.FillListFromReader(StringList5, _mainSelectSql, StringList7, _mainKeyColumn, CInt(MainGridView.GetRowCellValue(m, MainGridView.Columns.ColumnByFieldName(_mainKeyColumn))), String.Empty, 10)
                     GridHelper.GetRowValuesByFields(MainGridView, m, StringList7, StringList4)
 
-                    StringList8.Add(GridHelper.BuildInsertScript(MainGridView, _mainTable, _mainKeyColumn, CInt(MainGridView.GetRowCellValue(m, MainGridView.Columns.ColumnByFieldName(_mainKeyColumn))), _mainColumns, StringList7, StringList5, StringList4, False))
+                    _batchScripts.Add(GridHelper.BuildInsertScript(MainGridView, _mainTable, _mainKeyColumn, CInt(MainGridView.GetRowCellValue(m, MainGridView.Columns.ColumnByFieldName(_mainKeyColumn))), _mainColumns, StringList7, StringList5, StringList4, False))
                 End If
             End If
         Next
         ' One statement is added for each key in StringList6, built from _mainTable, _mainKeyColumn and the
         ' key. These always come after the row statements.
         For j = 0 To StringList6.Count - 1
-            StringList8.Add(CallerVerifier.GetString2(-1144253916) & _mainTable & CallerVerifier.GetString2(-1144252861) & _mainKeyColumn & CallerVerifier.GetString2(-1144252835) & StringList6(j))
+            _batchScripts.Add(CallerVerifier.GetString2(-1144253916) & _mainTable & CallerVerifier.GetString2(-1144252861) & _mainKeyColumn & CallerVerifier.GetString2(-1144252835) & StringList6(j))
         Next
     End Sub
 End Class

@@ -27,7 +27,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                 If _currentRow.RowState = DataRowState.Added Or _isNewRecord Then
                     'nuovo arrivato
                     GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
-                    StringList8.Add(GridHelper.BuildUpdateScript(DetailGridView, _detailTable, _detailKeyColumn, _detailColumns, StringList14, StringList11, StringList15, StringList16, False))
+                    _batchScripts.Add(GridHelper.BuildUpdateScript(DetailGridView, _detailTable, _detailKeyColumn, _detailColumns, StringList14, StringList11, StringList15, StringList16, False))
                 ElseIf _currentRow.RowState = DataRowState.Modified And Not _isNewRecord Then
                     ' The key comes from the column named by _detailKeyColumn and goes through CInt. A
                     ' DBNull key throws, and the exception goes to TrySave, which then runs no
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                     DataAccess2.FillControlsFromReader(StringList12, _detailSelectSql, _detailKeyColumn, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(_detailKeyColumn))),
                             String.Empty, 10, Nothing)
                     GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
-                    StringList8.Add(GridHelper.BuildInsertScript(DetailGridView, _detailTable, _detailKeyColumn, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(_detailKeyColumn))),
+                    _batchScripts.Add(GridHelper.BuildInsertScript(DetailGridView, _detailTable, _detailKeyColumn, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(_detailKeyColumn))),
                                      _detailColumns, StringList14, StringList12, StringList11, False))
                 End If
             End If
@@ -44,7 +44,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         ' This adds one extra statement per entry of StringList6. TrySave clears that list
         ' only after a successful insert of a new record.
         For textIndex = 0 To StringList6.Count - 1
-            StringList8.Add(CallerVerifier.GetString2(-1144253916) & _detailTable & CallerVerifier.GetString2(-1144252861) & _mainKeyColumn & CallerVerifier.GetString2(-1144252835) & StringList6.Item(textIndex))
+            _batchScripts.Add(CallerVerifier.GetString2(-1144253916) & _detailTable & CallerVerifier.GetString2(-1144252861) & _mainKeyColumn & CallerVerifier.GetString2(-1144252835) & StringList6.Item(textIndex))
         Next textIndex
     End Sub
 
@@ -185,19 +185,19 @@ Partial Public NotInheritable Class EntryEditorForm2
 
                 'STEP 2 - salvataggio dettaglio, generale. 
                 '-----------------------------------------
-                StringList8.Clear()
+                _batchScripts.Clear()
 
-                ' StringList8 was cleared just above, so statements from an earlier failed attempt
+                ' _batchScripts was cleared just above, so statements from an earlier failed attempt
                 ' are not sent again.
                 If Flag5 = False Then
                     BuildStatements()
                     BuildPendingStatements()
                 End If
-                StringList8.Add(CStr(CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1141980500) &
+                _batchScripts.Add(CStr(CallerVerifier.GetString2(-1144911323) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1141980500) &
                                      IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(TextEdit23.Text)) & CallerVerifier.GetString2(-1144251402)))
 
                 'eseguo il salvataggio e riporto l'eventuale ID come valore di riferimento esterno
-                Dim newId As Integer = DataAccess2.ExecuteSqlBatch(Me, _saveSql, _isNewRecord, StringList8, 0, Nothing, String.Empty, Nothing, True)
+                Dim newId As Integer = DataAccess2.ExecuteSqlBatch(Me, _saveSql, _isNewRecord, _batchScripts, 0, Nothing, String.Empty, Nothing, True)
                 ' Only a positive return counts as saved. Zero or a negative value keeps the form
                 ' in new-record mode.
                 If newId > 0 Then
@@ -265,18 +265,18 @@ Partial Public NotInheritable Class EntryEditorForm2
                     Return False
                 End If
 
-                StringList8.Clear()
+                _batchScripts.Clear()
 
                 '[1c] - salvataggio dettaglio (righe) da griglia
                 BuildStatements()
                 BuildPendingStatements()
 
                 ' This is the same final statement as for a new record, restricted to _currentId.
-                StringList8.Add(CStr(CallerVerifier.GetString2(-1142119132) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142119145) &
+                _batchScripts.Add(CStr(CallerVerifier.GetString2(-1142119132) & IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144012088), CallerVerifier.GetString2(-1144012072)) & CallerVerifier.GetString2(-1142119145) &
                          IIf(DataAccess.IsDirty, CallerVerifier.GetString2(-1144251394), String.Empty) & CallerVerifier.GetString2(-1144101247) & AppHelper.EscapeQuotes(NumberToWords.SpellOutDigits(TextEdit23.Text)) & CallerVerifier.GetString2(-1144099705) & _currentId.ToString & CallerVerifier.GetString2(-1144100262)))
                 'creo la query
                 _saveSql = CStr(DataAccess2.BuildUpdateSql(Me, _tableName, _keyColumn, _tableColumns, _formControls, _currentId, StringList2, StringList3, _nullableFields, False, String.Empty))
-                If DataAccess2.ExecuteSqlBatch(Me, _saveSql, _isNewRecord, StringList8, _currentId, Nothing, String.Empty, Nothing, True) > 0 Then
+                If DataAccess2.ExecuteSqlBatch(Me, _saveSql, _isNewRecord, _batchScripts, _currentId, Nothing, String.Empty, Nothing, True) > 0 Then
                     MainMenuHelper.WriteLog(2, TextEdit23.Text)
                     'gestione accessorie
                     InitializeLayout()
