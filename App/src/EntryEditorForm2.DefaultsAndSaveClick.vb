@@ -255,26 +255,26 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' detail rows get written.
             If _currentRow.RowState <> DataRowState.Unchanged Or _isNewRecord Then
                 If _currentRow.RowState = DataRowState.Added Or _isNewRecord Then
-                    ' StringList7 and StringList4 are refilled for each row before a statement
+                    ' _mainColumnNames and StringList4 are refilled for each row before a statement
                     ' is built from them.
-                    GridHelper.GetRowValuesByFields(MainGridView, m, StringList7, StringList4)
-                    _batchScripts.Add(GridHelper.BuildUpdateScript(MainGridView, _mainTable, _mainKeyColumn, _mainColumns, StringList7, StringList4, StringList9, StringList10, False))
+                    GridHelper.GetRowValuesByFields(MainGridView, m, _mainColumnNames, StringList4)
+                    _batchScripts.Add(GridHelper.BuildUpdateScript(MainGridView, _mainTable, _mainKeyColumn, _mainColumns, _mainColumnNames, StringList4, StringList9, StringList10, False))
                 ElseIf _currentRow.RowState = DataRowState.Modified And _isNewRecord = False Then
                     ' For a modified row, StringList5 is first filled from the reader using
                     ' the key held in column _mainKeyColumn. The statement built next depends on that
                     ' list. The key cell is converted with CInt, and if that throws, the
                     ' exception goes to TrySave, which then runs no batch.
-                    DataAccess2.FillListFromReader(StringList5, _mainSelectSql, StringList7, _mainKeyColumn, CInt(MainGridView.GetRowCellValue(m, MainGridView.Columns.ColumnByFieldName(_mainKeyColumn))), String.Empty, 10)
-                    GridHelper.GetRowValuesByFields(MainGridView, m, StringList7, StringList4)
+                    DataAccess2.FillListFromReader(StringList5, _mainSelectSql, _mainColumnNames, _mainKeyColumn, CInt(MainGridView.GetRowCellValue(m, MainGridView.Columns.ColumnByFieldName(_mainKeyColumn))), String.Empty, 10)
+                    GridHelper.GetRowValuesByFields(MainGridView, m, _mainColumnNames, StringList4)
 
-                    _batchScripts.Add(GridHelper.BuildInsertScript(MainGridView, _mainTable, _mainKeyColumn, CInt(MainGridView.GetRowCellValue(m, MainGridView.Columns.ColumnByFieldName(_mainKeyColumn))), _mainColumns, StringList7, StringList5, StringList4, False))
+                    _batchScripts.Add(GridHelper.BuildInsertScript(MainGridView, _mainTable, _mainKeyColumn, CInt(MainGridView.GetRowCellValue(m, MainGridView.Columns.ColumnByFieldName(_mainKeyColumn))), _mainColumns, _mainColumnNames, StringList5, StringList4, False))
                 End If
             End If
         Next
-        ' One statement is added for each key in StringList6, built from _mainTable, _mainKeyColumn and the
+        ' One statement is added for each key in _mainDeletedKeys, built from _mainTable, _mainKeyColumn and the
         ' key. These always come after the row statements.
-        For j = 0 To StringList6.Count - 1
-            _batchScripts.Add(CallerVerifier.GetString2(-1144253916) & _mainTable & CallerVerifier.GetString2(-1144252861) & _mainKeyColumn & CallerVerifier.GetString2(-1144252835) & StringList6(j))
+        For j = 0 To _mainDeletedKeys.Count - 1
+            _batchScripts.Add(CallerVerifier.GetString2(-1144253916) & _mainTable & CallerVerifier.GetString2(-1144252861) & _mainKeyColumn & CallerVerifier.GetString2(-1144252835) & _mainDeletedKeys(j))
         Next
     End Sub
 End Class

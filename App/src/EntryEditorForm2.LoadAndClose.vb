@@ -68,9 +68,9 @@ Partial Public NotInheritable Class EntryEditorForm2
                     Return True
                 End If
             Next
-            ' A non-empty StringList6 counts as a pending change even when every main-grid row is
+            ' A non-empty _mainDeletedKeys counts as a pending change even when every main-grid row is
             ' Unchanged.
-            If StringList6.Count > 0 Then
+            If _mainDeletedKeys.Count > 0 Then
                 Return True
             End If
             rowCount = CType(DetailGridView, ColumnView).DataRowCount
@@ -80,7 +80,7 @@ Partial Public NotInheritable Class EntryEditorForm2
                     Return True
                 End If
             Next
-            If StringList13.Count > 0 Then
+            If _detailDeletedKeys.Count > 0 Then
                 Return True
             End If
             Return False

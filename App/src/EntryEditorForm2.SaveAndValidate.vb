@@ -26,25 +26,25 @@ Partial Public NotInheritable Class EntryEditorForm2
             If _currentRow.RowState <> System.Data.DataRowState.Unchanged Or _isNewRecord Then
                 If _currentRow.RowState = DataRowState.Added Or _isNewRecord Then
                     'nuovo arrivato
-                    GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
-                    _batchScripts.Add(GridHelper.BuildUpdateScript(DetailGridView, _detailTable, _detailKeyColumn, _detailColumns, StringList14, StringList11, StringList15, StringList16, False))
+                    GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, _detailColumnNames, StringList11)
+                    _batchScripts.Add(GridHelper.BuildUpdateScript(DetailGridView, _detailTable, _detailKeyColumn, _detailColumns, _detailColumnNames, StringList11, StringList15, StringList16, False))
                 ElseIf _currentRow.RowState = DataRowState.Modified And Not _isNewRecord Then
                     ' The key comes from the column named by _detailKeyColumn and goes through CInt. A
                     ' DBNull key throws, and the exception goes to TrySave, which then runs no
                     ' batch.
                     DataAccess2.FillControlsFromReader(StringList12, _detailSelectSql, _detailKeyColumn, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(_detailKeyColumn))),
                             String.Empty, 10, Nothing)
-                    GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, StringList14, StringList11)
+                    GridHelper.GetRowValuesByFields(DetailGridView, rowIndex, _detailColumnNames, StringList11)
                     _batchScripts.Add(GridHelper.BuildInsertScript(DetailGridView, _detailTable, _detailKeyColumn, CInt(DetailGridView.GetRowCellValue(rowIndex, DetailGridView.Columns.ColumnByFieldName(_detailKeyColumn))),
-                                     _detailColumns, StringList14, StringList12, StringList11, False))
+                                     _detailColumns, _detailColumnNames, StringList12, StringList11, False))
                 End If
             End If
         Next rowIndex
         Dim textIndex As Integer
-        ' This adds one extra statement per entry of StringList6. TrySave clears that list
+        ' This adds one extra statement per entry of _mainDeletedKeys. TrySave clears that list
         ' only after a successful insert of a new record.
-        For textIndex = 0 To StringList6.Count - 1
-            _batchScripts.Add(CallerVerifier.GetString2(-1144253916) & _detailTable & CallerVerifier.GetString2(-1144252861) & _mainKeyColumn & CallerVerifier.GetString2(-1144252835) & StringList6.Item(textIndex))
+        For textIndex = 0 To _mainDeletedKeys.Count - 1
+            _batchScripts.Add(CallerVerifier.GetString2(-1144253916) & _detailTable & CallerVerifier.GetString2(-1144252861) & _mainKeyColumn & CallerVerifier.GetString2(-1144252835) & _mainDeletedKeys.Item(textIndex))
         Next textIndex
     End Sub
 
@@ -205,8 +205,8 @@ Partial Public NotInheritable Class EntryEditorForm2
                     'mi salvo la chiave primaria per gestire eventualmente le righe
                     _currentId = newId
                     'cancello le cache locali
-                    StringList6.Clear()
-                    StringList13.Clear()
+                    _mainDeletedKeys.Clear()
+                    _detailDeletedKeys.Clear()
 
                     ' This runs only after _currentId holds the new key, because both counts it
                     ' reads are filtered by _currentId.

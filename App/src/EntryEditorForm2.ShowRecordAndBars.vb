@@ -96,7 +96,7 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub LoadPrimaryData()
         Try
-            StringList6.Clear()
+            _mainDeletedKeys.Clear()
             _mainSelectSql = CallerVerifier.GetString2(-1142105195)
             _mainWhereClause = CallerVerifier.GetString2(-1144911928) + _currentId.ToString + CallerVerifier.GetString2(-1144100262)
             _mainQuery = DataAccess.JoinNonEmpty(_mainSelectSql, _mainWhereClause, String.Empty)
@@ -107,7 +107,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     End Sub
     Private Sub LoadSecondaryData()
         Try
-            StringList13.Clear()
+            _detailDeletedKeys.Clear()
             _detailSelectSql = CallerVerifier.GetString2(-1142104848)
             _detailWhereClause = CallerVerifier.GetString2(-1144911928) + _currentId.ToString + CallerVerifier.GetString2(-1144100262)
             _detailQuery = DataAccess.JoinNonEmpty(_detailSelectSql, _detailWhereClause, String.Empty)
@@ -122,8 +122,8 @@ Partial Public NotInheritable Class EntryEditorForm2
             If _currentId.ToString.Length > 0 Then
                 LoadPrimaryData()
                 LoadSecondaryData()
-                GridHelper.ApplyColumnLayout(Me.MainGridView, _mainColumns, StringList7)
-                GridHelper.ApplyColumnLayout(Me.DetailGridView, _detailColumns, StringList14)
+                GridHelper.ApplyColumnLayout(Me.MainGridView, _mainColumns, _mainColumnNames)
+                GridHelper.ApplyColumnLayout(Me.DetailGridView, _detailColumns, _detailColumnNames)
 
                 ConfigureLookUps()
                 ConfigureGridColumns()

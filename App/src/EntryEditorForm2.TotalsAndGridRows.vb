@@ -414,8 +414,8 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub SaveMainGrid(reload As Boolean)
         Try
             ' The five lists and three texts are passed in a fixed order; the delete handlers pass
-            ' the third list and third text (StringList6, _mainKeyColumn) and must stay paired with them.
-            If GridHelper.SaveModifiedGridRows(Me, MainGridView, _mainTable, _mainSelectSql, _mainKeyColumn, _mainColumns, StringList7, StringList4, StringList6, StringList9, StringList10, False) Then
+            ' the third list and third text (_mainDeletedKeys, _mainKeyColumn) and must stay paired with them.
+            If GridHelper.SaveModifiedGridRows(Me, MainGridView, _mainTable, _mainSelectSql, _mainKeyColumn, _mainColumns, _mainColumnNames, StringList4, _mainDeletedKeys, StringList9, StringList10, False) Then
                 ' The data is reloaded only after a save that reports success; the main grid also
                 ' refreshes the status tag and identifier field.
                 If reload Then
@@ -441,9 +441,9 @@ Partial Public NotInheritable Class EntryEditorForm2
 
     Private Sub SaveDetailGrid(reload As Boolean)
         Try
-            ' Mirrors SaveMainGrid with the detail grid's lists; StringList13 and _detailKeyColumn are the
+            ' Mirrors SaveMainGrid with the detail grid's lists; _detailDeletedKeys and _detailKeyColumn are the
             ' pair the delete handlers use.
-            If GridHelper.SaveModifiedGridRows(Me, DetailGridView, _detailTable, _detailSelectSql, _detailKeyColumn, _detailColumns, StringList14, StringList12, StringList13, StringList15, StringList16, False) Then
+            If GridHelper.SaveModifiedGridRows(Me, DetailGridView, _detailTable, _detailSelectSql, _detailKeyColumn, _detailColumns, _detailColumnNames, StringList12, _detailDeletedKeys, StringList15, StringList16, False) Then
                 If reload Then
                     ' The detail grid reloads only its own data, not the status tag or identifier
                     ' field.
@@ -458,7 +458,7 @@ Partial Public NotInheritable Class EntryEditorForm2
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 ' Deletion runs only on Yes; No is the default button.
-                GridHelper.CollectAndDeleteSelectedRows(MainGridView, StringList6, _mainKeyColumn)
+                GridHelper.CollectAndDeleteSelectedRows(MainGridView, _mainDeletedKeys, _mainKeyColumn)
             End If
         Catch
         End Try
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub DeleteDetailGridRows(sender As Object, e As EventArgs)
         Try
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(DetailGridView, StringList13, _detailKeyColumn)
+                GridHelper.CollectAndDeleteSelectedRows(DetailGridView, _detailDeletedKeys, _detailKeyColumn)
             End If
         Catch
         End Try
@@ -484,7 +484,7 @@ Partial Public NotInheritable Class EntryEditorForm2
             ' The Delete key asks the same question as the delete button before removing the
             ' selected rows.
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(MainGridView, StringList6, _mainKeyColumn)
+                GridHelper.CollectAndDeleteSelectedRows(MainGridView, _mainDeletedKeys, _mainKeyColumn)
             End If
         End If
     End Sub
@@ -498,7 +498,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Private Sub HandleDetailGridKeys(sender As Object, e As KeyEventArgs) Handles GetDetailGrid.KeyDown
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144197535)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                GridHelper.CollectAndDeleteSelectedRows(DetailGridView, StringList13, _detailKeyColumn)
+                GridHelper.CollectAndDeleteSelectedRows(DetailGridView, _detailDeletedKeys, _detailKeyColumn)
             End If
         End If
     End Sub
