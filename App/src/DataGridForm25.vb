@@ -48,7 +48,7 @@ Public Class DataGridForm25
     ''' Runs on FormClosed, not FormClosing. It saves the window bounds and clears the DataGridForm25 slot, which
     ''' Load filled with this form.
     ''' </summary>
-    Private Sub frmMain_FormClosing(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub DataGridForm25_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
         ServiceRegistry.SetDataGridForm25(Nothing)
     End Sub
