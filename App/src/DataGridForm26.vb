@@ -50,7 +50,7 @@ Public Class DataGridForm26
     Private Sub DataGridForm26_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
     End Sub
-    Private Sub _FrmMonth(sender As Object, e As System.EventArgs) Handles Me.Load
+    Private Sub DataGridForm26_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Try
             GridHelper.AddDefaultComboItems(CType(ComboEditItem.Edit, DevExpress.XtraEditors.Repository.RepositoryItemComboBox))
             Me.ComboEditItem.EditValue = TranslationModule.Translate("ActiveView")
@@ -111,7 +111,7 @@ Public Class DataGridForm26
     Private Sub PrintPreviewItems(sender As Object, e As ItemClickEventArgs) Handles PrintPreviewItem.ItemClick
         Me.GridView.ShowPrintPreview()
     End Sub
-    Private Sub PrintPreview_All_Items(sender As Object, e As ItemClickEventArgs) Handles SearchItem.ItemClick
+    Private Sub ExportGrid(sender As Object, e As ItemClickEventArgs) Handles SearchItem.ItemClick
 
         ' Export errors are swallowed without any message.
         Try
@@ -160,7 +160,7 @@ Public Class DataGridForm26
     Private Sub ShowFilterHistory_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RowSelectItem.CheckedChanged
         Me.GridView.OptionsSelection.MultiSelect = Me.RowSelectItem.Checked
     End Sub
-    Private Sub ExcelExportItem_Click(sender As Object, e As ItemClickEventArgs) Handles RefreshItem.ItemClick
+    Private Sub RefreshItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RefreshItem.ItemClick
         ' Refresh always reloads from the report code, which replaces a DataSet supplied to the
         ' constructor. Errors are swallowed, and the splash screen is closed in Finally.
         Try
@@ -185,11 +185,11 @@ Public Class DataGridForm26
         If row Is Nothing Then Return
         FormLauncher.OpenGridWindow(Me, CInt(row("Row_Id")), DataGrid, String.Empty, Nothing, False, GridView)
     End Sub
-    Private Sub gridView1_SubstitutedFilter(sender As Object, e As EventArgs) Handles AutoFilterMenuItem.Click
+    Private Sub OpenFocusedRecord(sender As Object, e As EventArgs) Handles AutoFilterMenuItem.Click
         ' The context menu item opens the same record as a double-click.
         gridView_DoubleClick(Nothing, Nothing)
     End Sub
-    Private Sub PrintPreviewItem_ItemClick(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
+    Private Sub OpenRowUserLookUp(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
         Dim row As DataRow = Me.GridView.GetDataRow(GridView.FocusedRowHandle)
         If row Is Nothing Then Return
         ' This needs a Row_User column on the focused row, and CInt throws on DBNull.
