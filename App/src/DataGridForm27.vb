@@ -83,7 +83,7 @@ Public NotInheritable Class DataGridForm27
             ' states, which the constructor sets from the rowSelect and multiSelect arguments.
             show_MultiSelect_Click(Nothing, Nothing)
             changeSetting(Nothing, Nothing)
-            showType_Click(Nothing, Nothing)
+            showFooterClick(Nothing, Nothing)
             ' An empty layout key means there are no saved widths, so columns are fitted to their
             ' content instead.
             If _sIDMG.Length = 0 Then
@@ -147,15 +147,15 @@ Public NotInheritable Class DataGridForm27
             e.Info.DisplayText = (e.RowHandle + 1).ToString()
         End If
     End Sub
-    Private Sub showAutoFilter_Click(sender As Object, e As ItemClickEventArgs) Handles ApplyOptionsItem.ItemClick
+    Private Sub showCustomizationClick(sender As Object, e As ItemClickEventArgs) Handles ApplyOptionsItem.ItemClick
         GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
     ' Tạo 1 Filter cho Col
-    Private Sub showAutoFiler_Column_Click(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
+    Private Sub showFilterEditorClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' 1 thuộc gridcolumn
         GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
-    Private Sub showbestWidth_click(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
+    Private Sub hideColumnsClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)
     End Sub
     Private Sub showfullFilterClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles ExpandGroupsItem.ItemClick
@@ -191,7 +191,7 @@ Public NotInheritable Class DataGridForm27
     Private Sub showAutoWidth_Click(sender As Object, e As ItemClickEventArgs) Handles AutoWidthItem.CheckedChanged
         MainGridView.OptionsView.ColumnAutoWidth = AutoWidthItem.Checked
     End Sub
-    Private Sub showType_Click(sender As Object, e As ItemClickEventArgs) Handles FooterItem.CheckedChanged
+    Private Sub showFooterClick(sender As Object, e As ItemClickEventArgs) Handles FooterItem.CheckedChanged
         MainGridView.OptionsView.ShowFooter = FooterItem.Checked
     End Sub
 End Class
