@@ -143,8 +143,8 @@ Public Class DataGridForm30
             ' nasconde barre di selezione ecc...
             GridView1.OptionsView.ColumnAutoWidth = True
             '
-            FindBtn_ItemClick(Nothing, Nothing)
-            FilterRowBut_ItemClick(Nothing, Nothing)
+            FindBtn_CheckedChanged(Nothing, Nothing)
+            FilterRowBut_CheckedChanged(Nothing, Nothing)
             ' This needs the attribute_code column, which exists only once MostraDati has bound
             ' the data, so it must run after it.
             MostraEmboss()
@@ -230,7 +230,7 @@ Public Class DataGridForm30
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub FindBtn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindBtn.CheckedChanged
+    Private Sub FindBtn_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindBtn.CheckedChanged
         If FindBtn.Checked Then
 
             GridView1.OptionsFind.AllowFindPanel = True
@@ -249,7 +249,7 @@ Public Class DataGridForm30
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub FilterRowBut_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterRowBut.CheckedChanged
+    Private Sub FilterRowBut_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterRowBut.CheckedChanged
         GridView1.OptionsView.ShowAutoFilterRow = FilterRowBut.Checked
     End Sub
 
