@@ -238,8 +238,8 @@ Partial Public NotInheritable Class DataGridForm31
 
             ' CheckedChanged fires only on a change, so the handlers are called once here to apply
             ' the current Checked state to the view.
-            btnSearch_ItemClick(Nothing, Nothing)
-            btnFilter_ItemClick(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
+            AutoFilterItem_CheckedChanged(Nothing, Nothing)
             ' The DE column exists only after the data is bound, so the lookup editor is attached
             ' afterwards.
             InitTextLookUp()
@@ -328,7 +328,7 @@ Partial Public NotInheritable Class DataGridForm31
     ''' </summary>
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
-    Private Sub btnSearch_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
 
         ' AlwaysVisible is set and reset together with AllowFindPanel, otherwise the panel would
         ' stay shown.
@@ -346,7 +346,7 @@ Partial Public NotInheritable Class DataGridForm31
 
     End Sub
 
-    Private Sub btnFilter_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
+    Private Sub AutoFilterItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
 
         Me.MainView.OptionsView.ShowAutoFilterRow = Me.AutoFilterItem.Checked
     End Sub
