@@ -191,7 +191,7 @@ Public NotInheritable Class DataGridForm32
         CaricaGrid1()
     End Sub
 
-    Private Sub RimuoviFiltro_Click(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
+    Private Sub DeleteItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
         Try
             ' Only Yes goes on; No and Cancel both leave the rows untouched.
             If Not XtraMessageBox.Show(TranslationModule.Translate("Premendo Conferma tutti i filtri di ricerca verranno cancellati, vuoi continuare?"), TranslationModule.Translate("Annulla la ricerca"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
@@ -296,7 +296,7 @@ Public NotInheritable Class DataGridForm32
     End Sub
 
     Private Sub CercaMasterCode_Click(sender As Object, e As EventArgs) Handles ContextDeleteMenu.Click
-        RimuoviFiltro_Click(Nothing, Nothing)
+        DeleteItem_ItemClick(Nothing, Nothing)
     End Sub
 
     Private Sub InserisciLinea_Click(sender As Object, e As EventArgs) Handles ContextAddMenu.Click
@@ -334,7 +334,7 @@ Public NotInheritable Class DataGridForm32
     ''' Form-level shortcuts: F5 adds a row, F6 saves and F7 deletes the selected rows after
     ''' confirmation.
     ''' </summary>
-    Private Sub Grid_KeyPress(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub DataGridForm32_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
 
         If e.KeyCode = Keys.F5 Then
             BarButtonItem4_ItemClick(Nothing, Nothing)
@@ -345,7 +345,7 @@ Public NotInheritable Class DataGridForm32
         End If
 
         If e.KeyCode = Keys.F7 Then
-            RimuoviFiltro_Click(Nothing, Nothing)
+            DeleteItem_ItemClick(Nothing, Nothing)
         End If
     End Sub
 
