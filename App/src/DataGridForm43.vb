@@ -252,7 +252,7 @@ Public Class DataGridForm43
 #End Region
 
 #Region "GridView"
-  Private Sub btn_upd(ByVal sender As Object, ByVal e As CellValueChangedEventArgs) Handles GridView.CellValueChanged
+  Private Sub GridView_CellValueChanged(ByVal sender As Object, ByVal e As CellValueChangedEventArgs) Handles GridView.CellValueChanged
   End Sub
   ''' <summary>
   ''' NoAction stops the grid from showing its own error dialog for an invalid row.
