@@ -125,11 +125,11 @@ Public NotInheritable Class DataGridForm44
         MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterRowCheckItem.Checked
     End Sub
 
-    Private Sub MiVis_Pocty_SetValue(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintPreviewButton.ItemClick
+    Private Sub ShowPrintPreviewClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintPreviewButton.ItemClick
         MainGridView.ShowPrintPreview()
     End Sub
 
-    Private Sub RicVyberSloupec_SetValue(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ApplyFilterButton.ItemClick
+    Private Sub ExportGridClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ApplyFilterButton.ItemClick
         ' ExportGridView shows its own alert on export errors.
         Try
             Dim intView As GridView = TryCast(DataGrid.MainView, GridView)
@@ -147,20 +147,20 @@ Public NotInheritable Class DataGridForm44
         End If
     End Sub
 
-    Private Sub OnbiMiVis_RadkyPr1Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SecondaryCommandButton.ItemClick
+    Private Sub ShowCustomizationClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SecondaryCommandButton.ItemClick
         GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
-    Private Sub OnbiMiGrp_RadekClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorButton.ItemClick
+    Private Sub ShowFilterEditorClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorButton.ItemClick
         ' Index 1 is the second column, so the filter editor opens preset to it.
         GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
 
-    Private Sub OnbiMiVis_ObnovitClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllButton.ItemClick
+    Private Sub HideAllColumnsClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllButton.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)
     End Sub
 
-    Private Sub OnbiMiVis_Obnovit1Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExpandAllButton.ItemClick
+    Private Sub ShowAllColumnsClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExpandAllButton.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
 
@@ -179,7 +179,7 @@ Public NotInheritable Class DataGridForm44
         MainGridView.OptionsSelection.MultiSelect = MultiSelectToggleCheckItem.Checked
     End Sub
 
-    Private Sub OnbiMiVis_RadkyClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshButton.ItemClick
+    Private Sub RefreshGridClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshButton.ItemClick
         Try
             ' The wait form is closed in Finally, even if the query fails. A failed query is
             ' alerted by FillDataTable, and the grid keeps its old rows.
@@ -191,7 +191,7 @@ Public NotInheritable Class DataGridForm44
         End Try
     End Sub
 
-    Private Sub OnbiMiVis_FilterRowClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ColumnAutoWidthCheckItem.CheckedChanged
+    Private Sub ColumnAutoWidthClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ColumnAutoWidthCheckItem.CheckedChanged
         MainGridView.OptionsView.ColumnAutoWidth = ColumnAutoWidthCheckItem.Checked
     End Sub
 
