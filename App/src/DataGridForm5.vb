@@ -50,7 +50,7 @@ Public NotInheritable Class DataGridForm5
         MultiSelectModeItem.Checked = Vis_SeleccionMultiple
     End Sub
 
-    Private Sub fcp_accioneReportInicial(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub DataGridForm5_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' Stores the form bounds that RestoreFormBounds reads back at load.
         FormLauncher.SaveFormBounds(Me)
     End Sub
