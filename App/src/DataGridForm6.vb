@@ -381,7 +381,7 @@ Public NotInheritable Class DataGridForm6
 
     End Sub
 
-    Private Sub ChekitemSelectOne_CheckedChanged(sender As Object, e As EventArgs) Handles contextFindMenuItem.Click
+    Private Sub contextFindMenuItem_Click(sender As Object, e As EventArgs) Handles contextFindMenuItem.Click
 
         dataGridView.AddNewRow()
 
@@ -393,7 +393,7 @@ Public NotInheritable Class DataGridForm6
 
     End Sub
 
-    Private Sub ChekitemSelectNone_CheckedChanged(sender As Object, e As EventArgs) Handles contextClearSelectionMenuItem.Click
+    Private Sub contextClearSelectionMenuItem_Click(sender As Object, e As EventArgs) Handles contextClearSelectionMenuItem.Click
 
         dataGridView.ClearSelection()
 
