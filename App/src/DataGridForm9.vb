@@ -357,7 +357,7 @@ Public NotInheritable Class DataGridForm9
         End If
     End Sub
 
-    Private Sub CopyPasteEditToolStripMenuItem_Edit(sender As Object, e As EventArgs) Handles ContextSaveMenu.Click
+    Private Sub ContextSaveMenu_Click(sender As Object, e As EventArgs) Handles ContextSaveMenu.Click
         btn_Save_Click(Nothing, Nothing)
     End Sub
 
@@ -385,7 +385,7 @@ Public NotInheritable Class DataGridForm9
     ''' F5 adds a row, F6 saves and F7 deletes the selection, each through the same path as its
     ''' button.
     ''' </summary>
-    Private Sub AddButtonItem_Click(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub DataGridForm9_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.F5 Then
             NewRoToolStripMenuItem_Click(Nothing, Nothing)
         End If
@@ -397,7 +397,7 @@ Public NotInheritable Class DataGridForm9
         End If
     End Sub
 
-    Private Sub btn_Edit_Click(sender As Object, e As EventArgs) Handles GridView.DoubleClick
+    Private Sub GridView_DoubleClick(sender As Object, e As EventArgs) Handles GridView.DoubleClick
         ' A new, unsaved row has no key. The DBNull check keeps CInt from failing on it.
         If GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(CallerVerifier.GetString2(-1144101327))) IsNot DBNull.Value Then
             FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(CallerVerifier.GetString2(-1144101327)))), Me.GridControl, String.Empty, Nothing, False, Nothing, GridView, Nothing, Nothing)
@@ -405,7 +405,7 @@ Public NotInheritable Class DataGridForm9
     End Sub
 
     Private Sub DetailsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ContextDetailsMenu.Click
-        btn_Edit_Click(Nothing, Nothing)
+        GridView_DoubleClick(Nothing, Nothing)
     End Sub
 
     Private Sub GridView1_ShownEditor(sender As Object, e As EventArgs) Handles GridView.ShownEditor
