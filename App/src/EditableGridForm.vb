@@ -193,7 +193,7 @@ Public NotInheritable Class EditableGridForm
             ' Called directly so the grid matches the initial checked state of the Find and Auto
             ' Filter buttons.
             Bar_btn_Find_CheckedChanged(Nothing, Nothing)
-            Bar_btn_Filter_ItemClick(Nothing, Nothing)
+            AutoFilterItem_CheckedChanged(Nothing, Nothing)
 
             Call InitGridOptions()
             Call SetGridColumns(GridView)
@@ -259,7 +259,7 @@ Public NotInheritable Class EditableGridForm
         End If
     End Sub
 
-    Private Sub Bar_btn_Filter_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
+    Private Sub AutoFilterItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
         GridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
 
