@@ -187,7 +187,7 @@ Public NotInheritable Class EntryGridForm
             ' Called with Nothing so the find panel and filter row match the toggles' initial
             ' checked state; neither handler reads its arguments.
             BarCheckItem1_CheckedChanged(Nothing, Nothing)   ''設定搜尋列
-            myBarCheckItem2_ItemClick(Nothing, Nothing)   ''設定過濾行
+            AutoFilterItem_CheckedChanged(Nothing, Nothing)   ''設定過濾行
             SetupProductLookUp()
             Menu_VbsbrwInitialize(Me.MainGridView)
 
@@ -257,7 +257,7 @@ Public NotInheritable Class EntryGridForm
     End Sub
 
     ''過濾行開關
-    Private Sub myBarCheckItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
+    Private Sub AutoFilterItem_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
         MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
 
