@@ -4,7 +4,7 @@ Imports System.Data.SqlClient
 Imports System.Data.OleDb
 
 Public NotInheritable Class FolderExportForm
-    Private Sub TxtSrcFolder_ButtonClick(sender As Object, e As EventArgs) Handles BttnBrowseSource.Click
+    Private Sub BttnBrowseSource_Click(sender As Object, e As EventArgs) Handles BttnBrowseSource.Click
         TxtSrcFolder.Text = AppHelper.BrowseForFolderUntilValid(TxtSrcFolder.Text)
     End Sub
 
