@@ -408,7 +408,7 @@ Partial Public NotInheritable Class GridDataForm3
         End Try
 
     End Sub
-    Private Sub hitung_Click(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles MainGridView.CellValueChanged
+    Private Sub MainGridView_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles MainGridView.CellValueChanged
         Try
             ' While Changing is set, value changes made by code are not written to the database.
             If Changing Then
