@@ -58,9 +58,9 @@ Public NotInheritable Class GridDataForm4
             DataView.OptionsFind.HighlightFindResults = True
             ' The handlers ignore sender and e, so calling them here pushes the designer check
             ' states onto the view after binding.
-            biShowFilterRow_Click(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
             biShowGroupPanel_Click(Nothing, Nothing)
-            biShowGridLine_Click(Nothing, Nothing)
+            AutoFilterRowItem_CheckedChanged(Nothing, Nothing)
             biMultiSelect_Click(Nothing, Nothing)
             biMultiview_Click(Nothing, Nothing)
             GridHelper.ApplyColumnWidths(DataGrid, DataView, Me, _filterValue, False, False)
@@ -74,7 +74,7 @@ Public NotInheritable Class GridDataForm4
         End Try
     End Sub
 
-    Private Sub biShowFilterRow_Click(sender As Object, e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         If FindPanelItem.Checked = True Then
             DataView.OptionsFind.AllowFindPanel = True
             DataView.OptionsFind.AlwaysVisible = True
@@ -90,7 +90,7 @@ Public NotInheritable Class GridDataForm4
         DataView.OptionsView.ShowGroupPanel = GroupPanelItem.Checked
     End Sub
 
-    Private Sub biShowGridLine_Click(sender As Object, e As ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
+    Private Sub AutoFilterRowItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
         DataView.OptionsView.ShowAutoFilterRow = AutoFilterRowItem.Checked
     End Sub
 
@@ -110,7 +110,7 @@ Public NotInheritable Class GridDataForm4
         FormLauncher.OpenLookUpSearchGrid(Me, CInt(pr(0)), Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, CallerVerifier.GetString2(-1144101327), Nothing)
     End Sub
 
-    Private Sub bteSearch_EditValueChanged(sender As Object, e As ItemClickEventArgs) Handles ApplyFilterItem.ItemClick
+    Private Sub biExport_Click(sender As Object, e As ItemClickEventArgs) Handles ApplyFilterItem.ItemClick
         Try
             Dim gridView As GridView = TryCast(DataGrid.MainView, GridView)
             If gridView Is Nothing Then
@@ -131,16 +131,16 @@ Public NotInheritable Class GridDataForm4
         End If
     End Sub
 
-    Private Sub biSaveLayoutColumn_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles SettingsItem.ItemClick
+    Private Sub SettingsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SettingsItem.ItemClick
         GridHelper.SetCustomizationVisible(DataView, True)
     End Sub
 
-    Private Sub biAddSummar_Click(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
+    Private Sub FilterEditorItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Columns.Item(1) is the second column; with fewer than two the editor opens on none.
         GridHelper.ShowFilterEditorOnSecondColumn(DataView)
     End Sub
 
-    Private Sub biClose_Click(sender As Object, e As ItemClickEventArgs) Handles DeselectAllItem.ItemClick
+    Private Sub biHideColumns_Click(sender As Object, e As ItemClickEventArgs) Handles DeselectAllItem.ItemClick
         GridHelper.SetColumnsVisibility(DataView, False, False, False)
     End Sub
 
@@ -162,7 +162,7 @@ Public NotInheritable Class GridDataForm4
         DataView.OptionsSelection.MultiSelect = MultiSelectToggle.Checked
     End Sub
 
-    Private Sub biExcel_Click(sender As Object, e As ItemClickEventArgs) Handles ReloadItem.ItemClick
+    Private Sub ReloadItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ReloadItem.ItemClick
         Try
             ' Load errors are swallowed, and the Finally block always closes the wait form.
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
