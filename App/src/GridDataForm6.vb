@@ -96,7 +96,7 @@ Public NotInheritable Class GridDataForm6
             ' The handlers run with Nothing arguments to apply the initial check states, so none
             ' of them may read sender or e.
             ToggleSearchControl(Nothing, Nothing)
-            BiTb_ShowGroup_ItemClick(Nothing, Nothing)
+            ToggleGroupPanel(Nothing, Nothing)
             ToggleColor(Nothing, Nothing)
             ToggleFilter(Nothing, Nothing)
             MultiColumnChoose(Nothing, Nothing)
@@ -137,7 +137,7 @@ Public NotInheritable Class GridDataForm6
         End If
     End Sub
 
-    Private Sub BiTb_ShowGroup_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles GroupPanelCheck.CheckedChanged
+    Private Sub ToggleGroupPanel(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles GroupPanelCheck.CheckedChanged
         MainView.OptionsView.ShowGroupPanel = GroupPanelCheck.Checked
     End Sub
     Private Sub ToggleColor(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles AutoFilterRowCheck.CheckedChanged
@@ -179,11 +179,11 @@ Public NotInheritable Class GridDataForm6
     End Sub
 
 
-    Private Sub CancelDrillGrid_Click(sender As Object, e As ItemClickEventArgs) Handles CollapseButton.ItemClick
+    Private Sub HideAllColumns(sender As Object, e As ItemClickEventArgs) Handles CollapseButton.ItemClick
         GridHelper.SetColumnsVisibility(Me.MainView, False, False, False)
     End Sub
 
-    Private Sub ShowDrillGrid_Click(sender As Object, e As ItemClickEventArgs) Handles ExpandButton.ItemClick
+    Private Sub ShowAllColumns(sender As Object, e As ItemClickEventArgs) Handles ExpandButton.ItemClick
         GridHelper.SetColumnsVisibility(Me.MainView, True, False, False)
     End Sub
 
