@@ -198,7 +198,7 @@ Partial Public NotInheritable Class GridEditForm4
             GridView.OptionsView.ColumnAutoWidth = True
             ' The check handlers are called directly to match the grid options to the items'
             ' initial Checked state. They read Checked, not their arguments.
-            BciFindBarb_ITEMCLICK(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
             bbiLockedITEMCLICK(Nothing, Nothing)
             LookupData()
             DefaultLayoutGrid(GridView)
@@ -260,7 +260,7 @@ Partial Public NotInheritable Class GridEditForm4
         GridView.ShowPrintPreview()
     End Sub
 
-    Private Sub BciFindBarb_ITEMCLICK(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         If FindPanelItem.Checked Then
             GridView.OptionsFind.AllowFindPanel = True
             GridView.OptionsFind.AlwaysVisible = True
