@@ -314,7 +314,7 @@ Public NotInheritable Class GridEditForm6
 
     End Sub
 
-    Private Sub barSetMask_Click(sender As Object, e As EventArgs) Handles obj_ScadenzeView.ShownEditor
+    Private Sub OnDataGridShownEditor(sender As Object, e As EventArgs) Handles obj_ScadenzeView.ShownEditor
 
         Try
 
