@@ -381,7 +381,7 @@ Public NotInheritable Class GridEditorForm11
         GridView.SelectAll()
     End Sub
 
-    Private Sub GridView_HideFindPanel(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
+    Private Sub ClearSelectionData(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
         GridView.ClearSelection()
     End Sub
 
