@@ -450,7 +450,7 @@ Public NotInheritable Class GridEditorForm12
         If e.KeyCode = Keys.F6 Then _BarUpdateOneRow(Nothing, Nothing)
         If e.KeyCode = Keys.F7 Then _BarDelete(Nothing, Nothing)
     End Sub
-    Private Sub _BarFixExtended(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainGridView.DoubleClick
+    Private Sub MainGridView_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MainGridView.DoubleClick
         ' New, unsaved rows have a DBNull Id and open nothing.
         If MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns("Id")) Is System.DBNull.Value Then
         Else
@@ -458,7 +458,7 @@ Public NotInheritable Class GridEditorForm12
         End If
     End Sub
     Private Sub OpenDetailMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenDetailMenuItem.Click
-        _BarFixExtended(Nothing, Nothing)
+        MainGridView_DoubleClick(Nothing, Nothing)
     End Sub
     Private Sub _Find2()
         Try
