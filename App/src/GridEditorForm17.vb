@@ -67,7 +67,7 @@ Public NotInheritable Class GridEditorForm17
     ''' were added since load (DataRowCount above EdtRow), the lookup gets the result of a scalar
     ''' query built from the key field and table name.
     ''' </summary>
-    Private Sub ivnt_disposing(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub GridEditorForm17_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
         If dtskul = True Then
             If LookUp IsNot Nothing Then
@@ -236,7 +236,7 @@ Public NotInheritable Class GridEditorForm17
     ''' CloseEditor and UpdateCurrentRow commit the active cell and run ValidateRow. An invalid row
     ''' stops the save.
     ''' </summary>
-    Private Sub ivnt_editend(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
+    Private Sub SaveItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         Me.DataView.CloseEditor()
         If Me.DataView.UpdateCurrentRow() = True Then ADVS(True)
     End Sub
@@ -257,7 +257,7 @@ Public NotInheritable Class GridEditorForm17
             Me.SaveItem.Enabled = True
         End Try
     End Sub
-    Private Sub ivnt_rowchang(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles DataView.CellValueChanged
+    Private Sub DataView_CellValueChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles DataView.CellValueChanged
     End Sub
     ''' <summary>
     ''' Keeps the grid from showing its own message for a row rejected in ValidateRow.
@@ -268,7 +268,7 @@ Public NotInheritable Class GridEditorForm17
     ''' <summary>
     ''' Both columns are required; a row with either empty is rejected.
     ''' </summary>
-    Private Sub ivnt_rowupdat(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles DataView.ValidateRow
+    Private Sub DataView_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles DataView.ValidateRow
         Try
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
 
@@ -288,10 +288,10 @@ Public NotInheritable Class GridEditorForm17
         End If
     End Sub
 
-    Private Sub ivnt_ovrrid(sender As Object, e As System.EventArgs) Handles SaveMenuItem.Click
-        ivnt_editend(Nothing, Nothing)
+    Private Sub SaveMenuItem_Click(sender As Object, e As System.EventArgs) Handles SaveMenuItem.Click
+        SaveItem_ItemClick(Nothing, Nothing)
     End Sub
-    Private Sub ivnt_iepy(sender As Object, e As System.EventArgs) Handles DeleteMenuItem.Click
+    Private Sub DeleteMenuItem_Click(sender As Object, e As System.EventArgs) Handles DeleteMenuItem.Click
         BarSilme_ItemClick(Nothing, Nothing)
     End Sub
     Private Sub ivnt_add(sender As Object, e As System.EventArgs) Handles AddRowMenuItem.Click
@@ -300,7 +300,7 @@ Public NotInheritable Class GridEditorForm17
     Private Sub ivnt_slct(sender As Object, e As System.EventArgs) Handles SelectAllMenuItem.Click
         Me.DataView.SelectAll()
     End Sub
-    Private Sub ivnt_nsls(sender As Object, e As System.EventArgs) Handles ClearSelectionMenuItem.Click
+    Private Sub ClearSelectionMenuItem_Click(sender As Object, e As System.EventArgs) Handles ClearSelectionMenuItem.Click
         Me.DataView.ClearSelection()
     End Sub
     Private Sub BarEkleButton_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AddItem.ItemClick
@@ -325,12 +325,12 @@ Public NotInheritable Class GridEditorForm17
     ''' <summary>
     ''' F5 adds a row, F6 saves and F7 deletes.
     ''' </summary>
-    Private Sub ivnt_keypress(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub GridEditorForm17_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then
             BarEkleButton_ItemClick(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F6 Then
-            ivnt_editend(Nothing, Nothing)
+            SaveItem_ItemClick(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F7 Then
             BarSilme_ItemClick(Nothing, Nothing)
