@@ -170,7 +170,7 @@ Public Class DataGridForm39
         End Try
     End Sub
 
-    Private Sub sP_Handler1(sender As Object, e As ItemClickEventArgs) Handles ReloadItem.ItemClick 'Yenile Butonu
+    Private Sub ReloadItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ReloadItem.ItemClick 'Yenile Butonu
         Listele()
     End Sub
 
@@ -326,7 +326,7 @@ Public Class DataGridForm39
             ' On success the grid is reloaded, which replaces the data source and clears sil.
             ' Unsaved edits and deletions in the grid are dropped without a prompt.
             If PostingService.ProcessIdsWithProgress(DataAccess.ReadIntList("Pano1"), Nothing) Then
-                sP_Handler1(Nothing, Nothing)
+                ReloadItem_ItemClick(Nothing, Nothing)
                 GridHelper.ShowErrorAlert(TranslationModule.Translate("Pano İçeriği Başarıyla Yapıştırıldı"), 5000)
             Else
                 GridHelper.ShowTimedAlert(TranslationModule.Translate("Değer Atanması Başarısız Oldu"), 10000)
