@@ -140,7 +140,7 @@ Public NotInheritable Class ParameterListForm
             Me.RecordView.OptionsView.ColumnAutoWidth = True
             ' Called directly so the find panel and autofilter row match the items' check state at
             ' start-up.
-            BarCheckItem_Cerca_ItemClick(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
             BarCheckItem_Attiva_CheckedChanged(Nothing, Nothing)
 
             vedi_kewordcampoent()
@@ -185,7 +185,7 @@ Public NotInheritable Class ParameterListForm
     Private Sub BarButtonItem_Stampa_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintPreviewItem.ItemClick, PrintItem.ItemClick
         RecordView.ShowPrintPreview()
     End Sub
-    Private Sub BarCheckItem_Cerca_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         If FindPanelItem.Checked = True Then
             RecordView.OptionsFind.AllowFindPanel = True
             RecordView.OptionsFind.AlwaysVisible = True
