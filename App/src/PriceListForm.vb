@@ -269,7 +269,7 @@ Public NotInheritable Class PriceListForm
         End Try
     End Sub
 
-    Private Sub popUpContainerControl_Opened(ByVal sender As Object, ByVal e As EventArgs) Handles OpenItem.Click
+    Private Sub OpenItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenItem.Click
         Dim dataRow As DataRow = MainView.GetDataRow(MainView.FocusedRowHandle)
         FormLauncher.OpenRepositoryLookUpGrid(Me, CInt(dataRow("ID")), Grid, String.Empty, Nothing, False, Nothing, MainView, Nothing, Nothing)
     End Sub
