@@ -27,7 +27,7 @@ Public NotInheritable Class QueryForm
         AliasEdit.Text = condizione_ricerca
     End Sub
 
-    Private Sub mostra_form(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub QueryForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' Pairs with RestoreFormBounds in form_load, so the window reopens where it was closed.
         FormLauncher.SaveFormBounds(Me)
     End Sub
@@ -241,7 +241,7 @@ Public NotInheritable Class QueryForm
         End Try
     End Sub
 
-    Private Sub crea_gruppi(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles DataView.CustomDrawRowIndicator
+    Private Sub DataView_CustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles DataView.CustomDrawRowIndicator
         Dim view As GridView = DirectCast(sender, GridView)
         ' Negative handles are group or special rows and keep their default text. Data rows show a
         ' 1-based number: handle 0 shows "1". IndicatorWidth 45 in the designer leaves room for
@@ -254,7 +254,7 @@ Public NotInheritable Class QueryForm
     Private Sub RestyleCell(sender As Object, e As RowCellStyleEventArgs) Handles DataView.RowCellStyle
     End Sub
 
-    Private Sub esporta_dati(sender As Object, e As EventArgs) Handles FolderButton.Click
+    Private Sub FolderButton_Click(sender As Object, e As EventArgs) Handles FolderButton.Click
         Try
             Dim destpath As String = AppHelper.GetOrCreateFolder()
             AppHelper.OpenDirectoryPath(destpath)
