@@ -303,8 +303,8 @@ Public NotInheritable Class RecordEditorForm18
             GetDataView.OptionsView.ColumnAutoWidth = True
 
             ' Brings the find panel and auto-filter row in line with the current check states.
-            BarCheckItem3_ItemClick(Nothing, Nothing)
-            BarCheckItem2_ItemClick(Nothing, Nothing)
+            GetFindPanelItem_CheckedChanged(Nothing, Nothing)
+            GetAutoFilterItem_CheckedChanged(Nothing, Nothing)
 
             ' Both helpers index columns by name. The first missing column throws, and the rest of
             ' that helper's setup is skipped.
@@ -403,7 +403,7 @@ Public NotInheritable Class RecordEditorForm18
         Me.GetDataView.ShowPrintPreview()
     End Sub
 
-    Private Sub BarCheckItem3_ItemClick(sender As Object, e As ItemClickEventArgs) Handles GetFindPanelItem.CheckedChanged
+    Private Sub GetFindPanelItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles GetFindPanelItem.CheckedChanged
 
         If GetFindPanelItem.Checked Then
 
@@ -420,7 +420,7 @@ Public NotInheritable Class RecordEditorForm18
 
     End Sub
 
-    Private Sub BarCheckItem2_ItemClick(sender As Object, e As ItemClickEventArgs) Handles GetAutoFilterItem.CheckedChanged
+    Private Sub GetAutoFilterItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles GetAutoFilterItem.CheckedChanged
 
         Me.GetDataView.OptionsView.ShowAutoFilterRow = GetAutoFilterItem.Checked
 
@@ -639,10 +639,10 @@ Public NotInheritable Class RecordEditorForm18
     End Sub
 
     Private Sub ManageArtikliToolStripMenuItem1_Click_1(sender As Object, e As EventArgs) Handles GetNewRowMenuItem.Click
-        ManageArtikliToolStripMenuItem1_Click(Nothing, Nothing)
+        GetDataView_DoubleClick(Nothing, Nothing)
     End Sub
 
-    Private Sub ManageArtikliToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles GetDataView.DoubleClick
+    Private Sub GetDataView_DoubleClick(sender As Object, e As EventArgs) Handles GetDataView.DoubleClick
 
         Try
 
