@@ -337,7 +337,7 @@ Public NotInheritable Class RecordEditorForm19
     Private Sub method_addNewRecord(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AddRowItem.ItemClick
         Me.GridView.AddNewRow()
     End Sub
-    Private Sub gridView_cms_CellValueChanged(sender As Object, e As InitNewRowEventArgs) Handles GridView.InitNewRow
+    Private Sub GridView_InitNewRow(sender As Object, e As InitNewRowEventArgs) Handles GridView.InitNewRow
         Try
             If parentValue.Length > 0 Then
                 ' New rows get the parent value so they pass validation and still match the load
@@ -350,7 +350,7 @@ Public NotInheritable Class RecordEditorForm19
     ''' <summary>
     ''' Code that executes on open of a Cell Editor.
     ''' </summary>
-    Private Sub method_GridRowChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView.ShownEditor
+    Private Sub GridView_ShownEditor(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridView.ShownEditor
         Dim grid_view As DevExpress.XtraGrid.Views.Grid.GridView = DirectCast(sender, DevExpress.XtraGrid.Views.Grid.GridView)
 
         ' Only the search lookup column needs its popup adjusted.
