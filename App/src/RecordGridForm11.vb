@@ -545,7 +545,7 @@ Partial Public NotInheritable Class RecordGridForm11
         End Try
     End Function
 
-    Private Sub BarButtonItem4_ItemClick(sender As Object, e As EventArgs) Handles GridView2.DoubleClick
+    Private Sub GridView2_DoubleClick(sender As Object, e As EventArgs) Handles GridView2.DoubleClick
         Try
             ' If no data row is focused, there is no row to read. The resulting error is swallowed
             ' and nothing opens.
@@ -557,7 +557,7 @@ Partial Public NotInheritable Class RecordGridForm11
     End Sub
 
     Private Sub BarButtonItem20_ItemClick(sender As Object, e As EventArgs) Handles ToolStripMenuItem8.Click
-        BarButtonItem4_ItemClick(Nothing, Nothing)
+        GridView2_DoubleClick(Nothing, Nothing)
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
