@@ -433,7 +433,7 @@ Partial Public NotInheritable Class RecordGridForm15
     End Sub
 
     ''mostrar selección
-    Private Sub gridView1_Selections(sender As Object, e As EventArgs) Handles gridView1.ShownEditor
+    Private Sub gridView1_ShownEditor(sender As Object, e As EventArgs) Handles gridView1.ShownEditor
         Try
             ''verifica q sea un campo de no exceda la referencia de busqueda 
             Dim gvW As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
