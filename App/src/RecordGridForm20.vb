@@ -290,7 +290,7 @@ Public NotInheritable Class RecordGridForm20
     End Sub
 
 
-    Private Sub BarButtonItemAnulovatvybrané_ItemClick(sender As Object, e As EventArgs) Handles EditRowMenuItem.Click
+    Private Sub EditRowMenuItem_Click(sender As Object, e As EventArgs) Handles EditRowMenuItem.Click
         SaveItem_ItemClick(Nothing, Nothing)
     End Sub
 
@@ -320,7 +320,7 @@ Public NotInheritable Class RecordGridForm20
     ''' Opens the detail form for the focused row. A row whose key cell is DBNull is skipped, and a
     ''' non-null key must convert with CInt. The detail form is owned, so it closes with this form.
     ''' </summary>
-    Private Sub KlientVýrazy_Text(sender As Object, e As EventArgs) Handles GridView.DoubleClick
+    Private Sub GridView_DoubleClick(sender As Object, e As EventArgs) Handles GridView.DoubleClick
         If GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value OrElse GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns(CallerVerifier.GetString2(-1144101327))) Is Nothing Then
         Else
 
@@ -336,7 +336,7 @@ Public NotInheritable Class RecordGridForm20
     ''' This menu item opens the detail form for the focused row, the same as a double-click.
     ''' </summary>
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As EventArgs) Handles AddRowMenuItem.Click
-        KlientVýrazy_Text(Nothing, Nothing)
+        GridView_DoubleClick(Nothing, Nothing)
     End Sub
 
     ''' <summary>
