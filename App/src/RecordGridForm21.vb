@@ -106,7 +106,7 @@ Public NotInheritable Class RecordGridForm21
             AutoFilterRowItem_CheckedChanged(Nothing, Nothing)
             ' MultiSelectModeItem and MultiSelectItem start checked in the designer, so these two
             ' calls replace the selection settings made from _search and _end in the constructor.
-            Column_order_Toggle(Nothing, Nothing)
+            MultiSelectModeItem_CheckedChanged(Nothing, Nothing)
             barCheckMultiSelect_CheckedChanged(Nothing, Nothing)
 
             ' -- Lock all columns, then enable editing for the check column
@@ -205,7 +205,7 @@ Public NotInheritable Class RecordGridForm21
         GridHelper.SetColumnsVisibility(DataGridView, True, False, False)
     End Sub
 
-    Private Sub Column_order_Toggle(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles MultiSelectModeItem.CheckedChanged
+    Private Sub MultiSelectModeItem_CheckedChanged(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles MultiSelectModeItem.CheckedChanged
         If MultiSelectModeItem.Checked Then
             MultiSelectModeItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144292194))
             DataGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
