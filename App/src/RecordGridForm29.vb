@@ -474,7 +474,7 @@ Public Class RecordGridForm29
     ''' Unchecking clears both columns to default editors, which also removes the memo editor set in
     ''' ClSetupWidth.
     ''' </summary>
-    Private Sub BarButtonItem4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RichEditItem.CheckedChanged
+    Private Sub RichEditItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RichEditItem.CheckedChanged
         Try
             If RichEditItem.Checked Then
                 DataView.Columns(CallerVerifier.GetString2(-1144237197)).ColumnEdit = RepositoryItemMemoEdit1
