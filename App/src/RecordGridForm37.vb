@@ -199,8 +199,8 @@ Public NotInheritable Class RecordGridForm37
 
                 ' Calls the toggle handlers directly so the find panel and auto filter row match
                 ' the initial check state of their bar items.
-                iFind_ItemClick(Nothing, Nothing)
-                iGuide_ItemClick(Nothing, Nothing)
+                FindPanelItem_CheckedChanged(Nothing, Nothing)
+                AutoFilterRowItem_CheckedChanged(Nothing, Nothing)
 
                 ' These need the grid columns, which exist only after LoadGrid has set the
                 ' DataSource.
@@ -265,7 +265,7 @@ Public NotInheritable Class RecordGridForm37
     ''' <summary>
     ''' Also called from FormLoad with Nothing arguments, so it must not use sender or e.
     ''' </summary>
-    Private Sub iFind_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         If FindPanelItem.Checked Then
             DataGridView.OptionsFind.AllowFindPanel = True
             DataGridView.OptionsFind.AlwaysVisible = True
@@ -277,7 +277,7 @@ Public NotInheritable Class RecordGridForm37
         End If
     End Sub
 
-    Private Sub iGuide_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
+    Private Sub AutoFilterRowItem_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
         DataGridView.OptionsView.ShowAutoFilterRow = AutoFilterRowItem.Checked
     End Sub
 
