@@ -154,8 +154,8 @@ Public Class RecordGridForm42
             MainGridView.OptionsView.ColumnAutoWidth = True
             ' The CheckedChanged handlers are called directly so the grid matches the items'
             ' initial checked state. Neither handler reads sender or e.
-            btnDevexVersFilt_ItemClick(Nothing, Nothing)
-            btnDevexOcultCelda_ItemClick(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
+            AutoFilterItem_CheckedChanged(Nothing, Nothing)
             ' Editors and widths look columns up by name, so this must come after the grid is
             ' loaded and laid out. A missing column throws inside their Try blocks and is ignored.
             InicializaEditores()
@@ -198,7 +198,7 @@ Public Class RecordGridForm42
     Private Sub btnDevexImprimir_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintItem.ItemClick, PreviewItem.ItemClick
         MainGridView.ShowPrintPreview()
     End Sub
-    Private Sub btnDevexVersFilt_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         If FindPanelItem.Checked = True Then
             MainGridView.OptionsFind.AllowFindPanel = True
             MainGridView.OptionsFind.AlwaysVisible = True
@@ -209,7 +209,7 @@ Public Class RecordGridForm42
             MainGridView.HideFindPanel()
         End If
     End Sub
-    Private Sub btnDevexOcultCelda_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
+    Private Sub AutoFilterItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
         MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
     Private Sub btnDevexGrabar_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
