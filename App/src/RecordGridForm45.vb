@@ -289,8 +289,8 @@ Public Class RecordGridForm45
 
             ' Called directly because CheckedChanged has not fired yet. This applies the bar
             ' items' initial state to the grid.
-            XtraBars_BarButtonShowFilter_ItemClick(Nothing, Nothing)
-            XtraBars_BarButtonFilter_ItemClick(Nothing, Nothing)
+            FindPanelCheckItem_CheckedChanged(Nothing, Nothing)
+            AutoFilterCheckItem_CheckedChanged(Nothing, Nothing)
             SetupLookup()
             Gridview1_Default(DataGridView)
 
@@ -349,7 +349,7 @@ Public Class RecordGridForm45
         DataGridView.ShowPrintPreview()
     End Sub
 
-    Private Sub XtraBars_BarButtonShowFilter_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelCheckItem.CheckedChanged
+    Private Sub FindPanelCheckItem_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelCheckItem.CheckedChanged
         If FindPanelCheckItem.Checked Then
             ' AllowFindPanel is toggled together with AlwaysVisible, so unchecking hides the panel
             ' and keeps the grid from reopening it on its own.
@@ -363,7 +363,7 @@ Public Class RecordGridForm45
         End If
     End Sub
 
-    Private Sub XtraBars_BarButtonFilter_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterCheckItem.CheckedChanged
+    Private Sub AutoFilterCheckItem_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterCheckItem.CheckedChanged
 
         DataGridView.OptionsView.ShowAutoFilterRow = AutoFilterCheckItem.Checked
 
@@ -504,7 +504,7 @@ Public Class RecordGridForm45
         End Try
     End Sub
 
-    Private Sub BarButtonGroup_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GroupPanelCheckItem.CheckedChanged
+    Private Sub GroupPanelCheckItem_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles GroupPanelCheckItem.CheckedChanged
         '
         DataGridView.OptionsView.ShowGroupPanel = GroupPanelCheckItem.Checked
         '
