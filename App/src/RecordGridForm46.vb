@@ -209,8 +209,8 @@ Public Class RecordGridForm46
             GridView.OptionsView.ColumnAutoWidth = True
             ' Called with Nothing to apply the items' current Checked state; nothing here sets
             ' Checked, so both start off.
-            FindPanel_ItemClick(Nothing, Nothing)
-            AutoFilter_ItemClick(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
+            AutoFilterItem_CheckedChanged(Nothing, Nothing)
 
             ' Needs the PARCODX column, which exists only after RefreshGrid has bound the data.
             SetIsMandatoryForColumn()
@@ -276,7 +276,7 @@ Public Class RecordGridForm46
 #End Region
 
 #Region "Afficher la barre de recherche"
-    Private Sub FindPanel_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         If FindPanelItem.Checked Then
             GridView.OptionsFind.AllowFindPanel = True
             GridView.OptionsFind.AlwaysVisible = True
@@ -290,7 +290,7 @@ Public Class RecordGridForm46
 #End Region
 
 #Region "Afficher les filtres"
-    Private Sub AutoFilter_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
+    Private Sub AutoFilterItem_CheckedChanged(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
         GridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
 #End Region
@@ -390,7 +390,7 @@ Public Class RecordGridForm46
     End Sub
 
 #Region "Pièce Joint"
-    Private Sub Affichage_Clic(ByVal sender As Object, ByVal e As EventArgs) Handles GridView.DoubleClick
+    Private Sub GridView_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles GridView.DoubleClick
         ' Rows whose Num_Lign is DBNull open nothing.
         If Not GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns("Num_Lign")) Is DBNull.Value Then FormLauncher.OpenLookUpSearchGrid(Me, CInt(GridView.GetRowCellValue(GridView.FocusedRowHandle, GridView.Columns("Num_Lign"))), DataGrid, String.Empty, Nothing, False, Nothing, GridView, Nothing, "Num_Lign", Nothing)
     End Sub
@@ -398,7 +398,7 @@ Public Class RecordGridForm46
 
 #Region "SelectAffichage"
     Private Sub SelectAffichage_Clic(ByVal sender As Object, ByVal e As EventArgs) Handles ContextDetailMenuItem.Click
-        Affichage_Clic(Nothing, Nothing)
+        GridView_DoubleClick(Nothing, Nothing)
     End Sub
 #End Region
 
