@@ -177,11 +177,11 @@ Public NotInheritable Class RecordGridForm51
         GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
 
-    Private Sub BarButtonItem5_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles CopySelectedItem.ItemClick
+    Private Sub CopySelectedItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CopySelectedItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, False, False, False)
     End Sub
 
-    Private Sub BarButtonItem6_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles OpenLinkItem.ItemClick
+    Private Sub OpenLinkItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles OpenLinkItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, True, False, False)
     End Sub
 
