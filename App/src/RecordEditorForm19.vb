@@ -414,7 +414,7 @@ Public NotInheritable Class RecordEditorForm19
     End Sub
 #End Region
 
-    Private Sub barItem_openRecord(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles OpenRecordItem.ItemClick
+    Private Sub barItem_report(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles OpenRecordItem.ItemClick
         ' This bar item opens the report, not the single record.
         method_tbl_sys_student_mastery_send_email(Nothing, Nothing)
     End Sub
