@@ -227,7 +227,7 @@ Public NotInheritable Class RecordGridForm56
             fixedColumns.Clear()
             fixedColumns.Add(CallerVerifier.GetString2(-1144211546))
             fixedValues.Add(parentId)
-            barSutunlariOtomatikBoyutlandir_ItemClick(Nothing, Nothing)
+            AutoWidthItem_CheckedChanged(Nothing, Nothing)
             selectSql = CallerVerifier.GetString2(-1144675561) & tableName
             whereSql = CallerVerifier.GetString2(-1144675287) & parentId.ToString() & CallerVerifier.GetString2(-1144100262)
             orderSql = CallerVerifier.GetString2(-1144101327)
@@ -570,10 +570,10 @@ Public NotInheritable Class RecordGridForm56
     End Sub
 
     Private Sub ContextLookupMenu_Click(sender As Object, e As EventArgs) Handles ContextLookupMenu.Click
-        RepositoryItemSearchLookUpEditSorgu_Popup(Nothing, Nothing)
+        MainGridView_DoubleClick(Nothing, Nothing)
     End Sub
 
-    Private Sub RepositoryItemSearchLookUpEditSorgu_Popup(sender As Object, e As EventArgs) Handles MainGridView.DoubleClick
+    Private Sub MainGridView_DoubleClick(sender As Object, e As EventArgs) Handles MainGridView.DoubleClick
         If MainGridView.GetRowCellValue(MainGridView.FocusedRowHandle, MainGridView.Columns(CallerVerifier.GetString2(-1144212385))) Is DBNull.Value Then
             FormLauncher.OpenRepositoryLookUp(Me, repositorySearchLookUp, Nothing)
         Else
@@ -581,7 +581,7 @@ Public NotInheritable Class RecordGridForm56
         End If
     End Sub
 
-    Private Sub barSutunlariOtomatikBoyutlandir_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AutoWidthItem.CheckedChanged
+    Private Sub AutoWidthItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AutoWidthItem.CheckedChanged
         Try
             MainGridView.OptionsView.ColumnAutoWidth = AutoWidthItem.Checked
         Catch ex As Exception
