@@ -93,9 +93,9 @@ Public NotInheritable Class RecordListForm15
             ' MultiSelectItem and MultiSelectModeItem.
             FindPanelItem_CheckedChanged(Nothing, Nothing)
             btnShowGroupPanel_CheckedChanged(Nothing, Nothing)
-            barAutomaticFilter_Click(Nothing, Nothing)
-            barMultiSelect_ItemClick(Nothing, Nothing)
-            barMultiSelection_ItemClick(Nothing, Nothing)
+            AutoFilterRowItem_CheckedChanged(Nothing, Nothing)
+            MultiSelectModeItem_CheckedChanged(Nothing, Nothing)
+            MultiSelectItem_CheckedChanged(Nothing, Nothing)
             GridHelper.ApplyColumnWidths(DataGrid, MainGridView, Me, WhereSql, False, False)
             GridHelper.FixColumns(DataGrid, MainGridView, WinSkin)
             ' The key is matched as a string against KeyColumn.
@@ -131,7 +131,7 @@ Public NotInheritable Class RecordListForm15
         MainGridView.OptionsView.ShowGroupPanel = GroupPanelItem.Checked
     End Sub
 
-    Private Sub barAutomaticFilter_Click(sender As Object, e As ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
+    Private Sub AutoFilterRowItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
         MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterRowItem.Checked
     End Sub
 
@@ -184,7 +184,7 @@ Public NotInheritable Class RecordListForm15
         GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
 
-    Private Sub barMultiSelect_ItemClick(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeItem.CheckedChanged
+    Private Sub MultiSelectModeItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeItem.CheckedChanged
         If MultiSelectModeItem.Checked = True Then
             MultiSelectModeItem.Caption = TranslationModule.Translate("مرشح")
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -194,7 +194,7 @@ Public NotInheritable Class RecordListForm15
         End If
     End Sub
 
-    Private Sub barMultiSelection_ItemClick(sender As Object, e As ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
+    Private Sub MultiSelectItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
         MainGridView.OptionsSelection.MultiSelect = MultiSelectItem.Checked
     End Sub
 
@@ -211,7 +211,7 @@ Public NotInheritable Class RecordListForm15
         End Try
     End Sub
 
-    Private Sub btnAutoColumnWidth_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AutoWidthItem.CheckedChanged
+    Private Sub AutoWidthItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AutoWidthItem.CheckedChanged
         MainGridView.OptionsView.ColumnAutoWidth = AutoWidthItem.Checked
     End Sub
 
