@@ -384,7 +384,7 @@ Public NotInheritable Class RecordListForm20
         BarButtonItem1_ItemClick(Nothing, Nothing)
     End Sub
 
-    Private Sub BarButtonItem2_ItemClick_1(sender As Object, e As EventArgs) Handles NewToolStripMenuItem.Click
+    Private Sub NewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NewToolStripMenuItem.Click
         Me.GridView1.AddNewRow()
     End Sub
 
