@@ -149,8 +149,8 @@ Public NotInheritable Class RecordListForm7
             Me.GridView.OptionsView.ColumnAutoWidth = True
             ' Called with Nothing to apply the initial checked state of FindItem and
             ' AutoFilterItem to the view.
-            BarSezioneCerca_Click(Nothing, Nothing)
-            iApriTastAddOn_ItemClick(Nothing, Nothing)
+            FindItem_CheckedChanged(Nothing, Nothing)
+            AutoFilterItem_CheckedChanged(Nothing, Nothing)
             mVista_ExtraColumns()
             mVista_NascondiColonne(GridView)
             ' The view needs its rows before FocusRowByValue can locate the referenced key.
@@ -185,7 +185,7 @@ Public NotInheritable Class RecordListForm7
 
 #Region "Menu Path Items"
 
-    Private Sub BarNuovoRecord_Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
+    Private Sub RefreshItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
         Form_LoadDati()
     End Sub
 
@@ -209,7 +209,7 @@ Public NotInheritable Class RecordListForm7
     End Sub
 
     ''' <summary> Pulsante Path: Apri la Sezione Cerca. </summary>
-    Private Sub BarSezioneCerca_Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindItem.CheckedChanged
+    Private Sub FindItem_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindItem.CheckedChanged
         If FindItem.Checked = True Then
             '+++ Apre la Sezione Cerca
             Me.GridView.OptionsFind.AllowFindPanel = True
@@ -223,10 +223,10 @@ Public NotInheritable Class RecordListForm7
         End If
     End Sub
     ''' <summary> Pulsante Path: Apri la Sezione Filtri. </summary>
-    Private Sub iApriTastAddOn_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
+    Private Sub AutoFilterItem_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
         Me.GridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
-    Private Sub BarEseguiPulUltimoUtil_Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
+    Private Sub SaveItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         GridView.CloseEditor()
         If GridView.UpdateCurrentRow() = True Then SalvaDati(True)
     End Sub
@@ -279,7 +279,7 @@ Public NotInheritable Class RecordListForm7
         End If
     End Sub
     Private Sub BarSegnaTuttoTrattato_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveMenuItem.Click
-        Me.BarEseguiPulUltimoUtil_Click(Nothing, Nothing)
+        Me.SaveItem_ItemClick(Nothing, Nothing)
     End Sub
 
     Private Sub mnCancella_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteMenuItem.Click
@@ -319,7 +319,7 @@ Public NotInheritable Class RecordListForm7
     Private Sub mMain_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles MyBase.KeyDown
         ' F5 adds a row, F6 saves, and F7 asks before deleting the selected rows.
         If e.KeyCode = Keys.F5 Then BarAggiungi_Click(Nothing, Nothing)
-        If e.KeyCode = Keys.F6 Then BarEseguiPulUltimoUtil_Click(Nothing, Nothing)
+        If e.KeyCode = Keys.F6 Then SaveItem_ItemClick(Nothing, Nothing)
         If e.KeyCode = Keys.F7 Then BarEliminaRecordSelezionato_Click(Nothing, Nothing)
     End Sub
 End Class
