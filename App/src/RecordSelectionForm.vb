@@ -83,7 +83,7 @@ Public Class RecordSelectionForm
         End Try
     End Sub
 
-    Private Sub periksa_stok_hrg_Disposed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub RecordSelectionForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         FormLauncher.SaveFormBounds(Me)
 
         ServiceRegistry.SetRecordSelectionForm(Nothing)
