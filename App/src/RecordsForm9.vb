@@ -46,7 +46,7 @@ Public NotInheritable Class RecordsForm9
     ''' Undoes the ServiceRegistry.SetRecordsForm9(Me) call made in Load and saves the window bounds.
     ''' Exceptions are ignored, so closing is never blocked.
     ''' </summary>
-    Private Sub Form_SplashScreen(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Form_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
             ServiceRegistry.SetRecordsForm9(Nothing)
             FormLauncher.SaveFormBounds(Me)
@@ -294,7 +294,7 @@ Public NotInheritable Class RecordsForm9
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub brmColumnSetting_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ColumnAutoWidthItem.CheckedChanged
+    Private Sub ColumnAutoWidthItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ColumnAutoWidthItem.CheckedChanged
         RecordView.OptionsView.ColumnAutoWidth = ColumnAutoWidthItem.Checked
     End Sub
     ''' <summary>
@@ -302,7 +302,7 @@ Public NotInheritable Class RecordsForm9
     ''' and filter rows, which ends the call here. The Enter key and a context menu item also call
     ''' this.
     ''' </summary>
-    Private Sub Form_CellValueRowEditStuff(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecordView.DoubleClick
+    Private Sub RecordView_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecordView.DoubleClick
         Dim dataRow0 As DataRow = RecordView.GetDataRow(RecordView.FocusedRowHandle)
         If dataRow0 Is Nothing Then Exit Sub
         FormLauncher.OpenGridDetail(Me, CInt(dataRow0(CallerVerifier.GetString2(-1144101327))), RecordGrid, String.Empty, Nothing, False, Nothing, RecordView, Nothing, Nothing)
@@ -314,7 +314,7 @@ Public NotInheritable Class RecordsForm9
     ''' Opens the detail for the focused row's second hidden key. A DBNull key shows a warning
     ''' instead.
     ''' </summary>
-    Private Sub Form_CellValueRowEdit(sender As Object, e As EventArgs) Handles DetailsMenuItem.Click
+    Private Sub DetailsMenuItem_Click(sender As Object, e As EventArgs) Handles DetailsMenuItem.Click
         Try
             Dim dataRow As DataRow = RecordView.GetDataRow(RecordView.FocusedRowHandle)
             If dataRow(CallerVerifier.GetString2(-1144279418)) Is DBNull.Value Then
@@ -328,7 +328,7 @@ Public NotInheritable Class RecordsForm9
     Private Sub Form_KeyDown(ByVal sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles RecordView.KeyDown
         Try
             If e.KeyCode = Keys.Enter Then
-                Form_CellValueRowEditStuff(Nothing, Nothing)
+                RecordView_DoubleClick(Nothing, Nothing)
             End If
         Catch
         End Try
@@ -342,7 +342,7 @@ Public NotInheritable Class RecordsForm9
         Me.AddOwnedForm(f)
         f.Show()
     End Sub
-    Private Sub Form_CustomDrawEvenRow(sender As Object, e As EventArgs) Handles OpenRecordMenuItem.Click
+    Private Sub OpenRecordMenuItem_Click(sender As Object, e As EventArgs) Handles OpenRecordMenuItem.Click
         Try
             Dim dr As DataRow = RecordView.GetDataRow(RecordView.FocusedRowHandle)
             If dr(CallerVerifier.GetString2(-1144456678)) Is DBNull.Value Then
@@ -354,7 +354,7 @@ Public NotInheritable Class RecordsForm9
         End Try
     End Sub
     Private Sub BtSalvaImposLayoutToolStrip_Click(sender As Object, e As EventArgs) Handles OpenSelectedRecordMenuItem.Click
-        Form_CellValueRowEditStuff(Nothing, Nothing)
+        RecordView_DoubleClick(Nothing, Nothing)
     End Sub
     ''' <summary>
     ''' Builds one delete script per selected row, keyed on the hidden key column. A row with any of
