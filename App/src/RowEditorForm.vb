@@ -286,7 +286,7 @@ Public Class RowEditorForm
     Private Sub SetActive_Click(sender As System.Object, e As System.EventArgs) Handles FillCellMenuItem.Click
         SetActive_ItemClick(Nothing, Nothing)
     End Sub
-    Private Sub ActiveEditor_Click(sender As System.Object, e As System.EventArgs) Handles GridView.ShownEditor
+    Private Sub GridView_ShownEditor(sender As System.Object, e As System.EventArgs) Handles GridView.ShownEditor
         Try
             ' The column Tag holds the maximum text length. It is applied only to text editors and
             ' only when the Tag is an Integer.
