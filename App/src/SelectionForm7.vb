@@ -519,7 +519,7 @@ Partial Public NotInheritable Class SelectionForm7
     ''' Appends the ticked numbers to the field instead of replacing it, adding a separator first
     ''' only when the field already has text and at least one number is appended.
     ''' </summary>
-    Private Sub FormularioSelCol_Closed(sender As Object, e As System.EventArgs) Handles AppendMenuItem.Click
+    Private Sub AppendMenuItem_Click(sender As Object, e As System.EventArgs) Handles AppendMenuItem.Click
         ' Commits a tick still open in the cell editor; without it the last click would not be
         ' read.
         Me.GridView.CloseEditor()
@@ -535,7 +535,7 @@ Partial Public NotInheritable Class SelectionForm7
 #End Region
 
     Private Sub btnAlQuitar_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AppendItem.ItemClick
-        Me.FormularioSelCol_Closed(Nothing, Nothing)
+        Me.AppendMenuItem_Click(Nothing, Nothing)
     End Sub
 
     Private Sub btnSelTodos_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles CheckAllItem.ItemClick
