@@ -255,11 +255,11 @@ Public NotInheritable Class SelectionGridForm
         bKaydet_ItemClick(Nothing, Nothing)
     End Sub
 
-    Private Sub bSelectAll_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles SelectAllMenuItem.Click
+    Private Sub bSelectAll_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SelectAllMenuItem.Click
         GridView.SelectAll()
     End Sub
 
-    Private Sub bClearFilter_CheckedChanged(sender As Object, e As EventArgs) Handles ClearSelectionMenuItem.Click
+    Private Sub bClearSelection_Click(sender As Object, e As EventArgs) Handles ClearSelectionMenuItem.Click
         GridView.ClearSelection()
     End Sub
 End Class
