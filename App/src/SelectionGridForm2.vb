@@ -63,8 +63,8 @@ Public NotInheritable Class SelectionGridForm2
         FilterEditorItem.Visibility = CType(GridHelper.BoolToIndex(showFilterEditor), BarItemVisibility)
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelect), BarItemVisibility)
         MultiSelectModeItem.Visibility = CType(GridHelper.BoolToIndex(showMultiSelectMode), BarItemVisibility)
-        ' Load reapplies these two from MultiSelectItem (_MultiSelect_ItemClick) and
-        ' MultiSelectModeItem (W_B_DevamEtme_ItemClick), so the items are set from them first.
+        ' Load reapplies these two from MultiSelectItem (MultiSelectItem_CheckedChanged) and
+        ' MultiSelectModeItem (MultiSelectModeItem_CheckedChanged), so the items are set from them first.
         MultiSelectItem.Checked = multiSelect
         MultiSelectModeItem.Checked = rowSelectMode
         MainGridView.OptionsSelection.MultiSelect = multiSelect
@@ -136,12 +136,12 @@ Public NotInheritable Class SelectionGridForm2
             FindPanelItem.Checked = True
             ' These calls push the current checked state of each bar item onto the view, so the
             ' items and the grid agree at start.
-            W_Secenek_ItemClick(Nothing, Nothing)
-            W_bbi4_ItemClick(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
+            GroupPanelItem_CheckedChanged(Nothing, Nothing)
             AutoFilterRowItem.Checked = True
-            W_bbi5_ItemClick(Nothing, Nothing)
-            W_B_DevamEtme_ItemClick(Nothing, Nothing)
-            _MultiSelect_ItemClick(Nothing, Nothing)
+            AutoFilterRowItem_CheckedChanged(Nothing, Nothing)
+            MultiSelectModeItem_CheckedChanged(Nothing, Nothing)
+            MultiSelectItem_CheckedChanged(Nothing, Nothing)
 
             GridChecked()
             MainGridView.Columns(CallerVerifier.GetString2(-1144258481)).OptionsColumn.AllowEdit = True
@@ -223,7 +223,7 @@ Public NotInheritable Class SelectionGridForm2
         End Try
     End Sub
 
-    Private Sub W_Secenek_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         If FindPanelItem.Checked Then
             MainGridView.OptionsFind.AllowFindPanel = True
             MainGridView.OptionsFind.AlwaysVisible = True
@@ -234,11 +234,11 @@ Public NotInheritable Class SelectionGridForm2
             MainGridView.HideFindPanel()
         End If
     End Sub
-    Private Sub W_bbi4_ItemClick(sender As Object, e As ItemClickEventArgs) Handles GroupPanelItem.CheckedChanged
+    Private Sub GroupPanelItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles GroupPanelItem.CheckedChanged
         MainGridView.OptionsView.ShowGroupPanel = GroupPanelItem.Checked
     End Sub
 
-    Private Sub W_bbi5_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
+    Private Sub AutoFilterRowItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
         MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterRowItem.Checked
     End Sub
     Private Sub W_B_SearchOld_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplySelectionItem.ItemClick
@@ -254,7 +254,7 @@ Public NotInheritable Class SelectionGridForm2
         GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
 
-    Private Sub W_B_DevamEtme_ItemClick(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeItem.CheckedChanged
+    Private Sub MultiSelectModeItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeItem.CheckedChanged
         If MultiSelectModeItem.Checked Then
             MultiSelectModeItem.Caption = TranslationModule.Translate(CallerVerifier.GetString2(-1144292194))
             MainGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -266,7 +266,7 @@ Public NotInheritable Class SelectionGridForm2
 
     End Sub
 
-    Private Sub _MultiSelect_ItemClick(sender As Object, e As ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
+    Private Sub MultiSelectItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
         MainGridView.OptionsSelection.MultiSelect = MultiSelectItem.Checked
     End Sub
     ''' <summary>
@@ -285,7 +285,7 @@ Public NotInheritable Class SelectionGridForm2
         End Try
     End Sub
 
-    Private Sub W_B_cbSutunIslemleri_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ColumnAutoWidthItem.CheckedChanged
+    Private Sub ColumnAutoWidthItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles ColumnAutoWidthItem.CheckedChanged
         MainGridView.OptionsView.ColumnAutoWidth = ColumnAutoWidthItem.Checked
     End Sub
 
@@ -330,7 +330,7 @@ Public NotInheritable Class SelectionGridForm2
     ''' Runs on CellValueChanging, before the new tick is stored. That is why the pending value is
     ''' passed in.
     ''' </summary>
-    Private Sub W_GridView_CellValueChanged(sender As Object, e As CellValueChangedEventArgs) Handles MainGridView.CellValueChanging
+    Private Sub W_GridView_CellValueChanging(sender As Object, e As CellValueChangedEventArgs) Handles MainGridView.CellValueChanging
 
         If e.Column.FieldName = CallerVerifier.GetString2(-1144258481) Then
             UpdateSelectionCount(e.RowHandle, CBool(e.Value))
@@ -700,7 +700,7 @@ Public NotInheritable Class SelectionGridForm2
     ''' <summary>
     ''' The preview editor sits on StatusPanel, so hiding the bar hides the preview.
     ''' </summary>
-    Private Sub W_CA_VarsayilanGrup_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ToggleImageItem.CheckedChanged
+    Private Sub ToggleImageItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles ToggleImageItem.CheckedChanged
         If ToggleImageItem.Checked Then
             StatusPanel.Visible = True
         Else
