@@ -207,7 +207,7 @@ Public NotInheritable Class SettingsForm7
     End Sub
 #End Region
 #Region "khai bao ham xoa, sua, luu, moi, thoat"
-    Private Sub myForm_AddClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
+    Private Sub myForm_SaveClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         Try
             ' Disabled so a second click cannot start another save while one is running. The
             ' Finally block turns it back on after every exit, including the early Return when
