@@ -166,8 +166,8 @@ ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
             ' grid width (50:120:200:90) rather than fixed pixels.
             MainGridView.OptionsView.ColumnAutoWidth = True
             '
-            FindPanelItem_ItemClick(Nothing, Nothing)
-            AutoFilterItem_ItemClick(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
+            AutoFilterItem_CheckedChanged(Nothing, Nothing)
             CustomColumnWidth(Me.MainGridView)
             '
             MainGrid.ForceInitialize()
@@ -255,7 +255,7 @@ TranslationModule.Translate("Usuwanie"), MessageBoxButtons.YesNoCancel, MessageB
     '-------------------------------------------------------------------------------------
     '   showFindPanel
 
-    Private Sub FindPanelItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         '
         If FindPanelItem.Checked Then
             ' AlwaysVisible stops the user from closing the panel while the item is checked.
@@ -272,7 +272,7 @@ TranslationModule.Translate("Usuwanie"), MessageBoxButtons.YesNoCancel, MessageB
         '
     End Sub
     '-------------------------------------------------------------------------------------
-    Private Sub AutoFilterItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
+    Private Sub AutoFilterItem_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
         '
         MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
 
