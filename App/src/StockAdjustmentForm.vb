@@ -152,7 +152,7 @@ Public NotInheritable Class StockAdjustmentForm
         End Try
     End Sub
 
-    Private Sub DirectionToggle_Toggled(sender As Object, e As EventArgs) Handles DirectionToggle.EditValueChanged
+    Private Sub DirectionToggle_EditValueChanged(sender As Object, e As EventArgs) Handles DirectionToggle.EditValueChanged
 
         Try
             If DirectionToggle.EditValue = False Then
