@@ -65,10 +65,10 @@ Public NotInheritable Class ReportOptionsForm4
         End Try
     End Sub
 
-    Private Sub XtraCheckEditFilter_CheckedChanged_GroupNewProducts(ByVal sender As Object, ByVal e As System.EventArgs) Handles SortCheck.EditValueChanged
+    Private Sub SortCheck_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SortCheck.EditValueChanged
         AppHelper.UpdateCheckLabel(SortCheck)
     End Sub
-    Private Sub XtraCheckEditFilter_CheckedChanged_GroupBrandName(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupByCheck.EditValueChanged
+    Private Sub GroupByCheck_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupByCheck.EditValueChanged
         AppHelper.UpdateCheckLabel(GroupByCheck)
     End Sub
     Private Sub _ClickGridRep(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintButton.Click
