@@ -447,8 +447,6 @@ Public NotInheritable Class ApiClient
         End If
 
         Dim bytes = Convert.FromBase64String(text)
-        Dim s = System.Text.Encoding.UTF8.GetString(bytes)
-
-        Return s
+        Return System.Text.Encoding.UTF8.GetString(bytes)
     End Function
 End Class
