@@ -614,9 +614,7 @@ Partial Module DataImporter
 
         Dim compressedBytes = originalStream.ToArray()
 
-        Dim content = New Net.Http.ByteArrayContent(compressedBytes)
-
-        Return content
+        Return New Net.Http.ByteArrayContent(compressedBytes)
 
     End Function
 
