@@ -180,9 +180,7 @@ Public Class ItemPickerForm
         Try
             DataAccess.ControlTypeName = "Select distinct Keszlet.Akod as Cikk from Keszlet with (nolock) where Keszlet.Akod in (" & kikullString & ")"
 
-            Dim retString As String = DataAccess.ReadJoinedString(DataAccess.ControlTypeName)
-
-            Return retString
+            Return DataAccess.ReadJoinedString(DataAccess.ControlTypeName)
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Hiba történt a folyamat során. " & ex.Message.ToString, 10000)
 
@@ -194,9 +192,7 @@ Public Class ItemPickerForm
         Try
             DataAccess.ControlTypeName = "select Cikkek.Akod from Cikkek with (nolock) where Cikkek.Akod in (" & kikullString & ")"
 
-            Dim retString As String = DataAccess.ReadJoinedString(DataAccess.ControlTypeName)
-
-            Return retString
+            Return DataAccess.ReadJoinedString(DataAccess.ControlTypeName)
         Catch ex As Exception
             GridHelper.ShowTimedAlert("Hiba történt a folyamat során. " & ex.Message.ToString, 10000)
 
