@@ -1474,10 +1474,7 @@ Public NotInheritable Class PrintSelectionForm
                 ProcessingState.ActiveRecord.OrderId = ServiceRegistry.GetMainForm2().CurrentOrderId
                 ProcessingState.ActiveRecord.DiscountTypeId = ServiceRegistry.GetMainForm2().CurrentDiscountTypeId
                 ProcessingState.ActiveRecord.DiscountAmount = ProcessingState.ActiveRecord.DefaultDiscount
-                Dim res As Integer = Me.SaveOrder(True)
-
-
-                Return res
+                Return Me.SaveOrder(True)
             Else
 
                 Return 0
