@@ -237,8 +237,7 @@ Partial Public NotInheritable Class RecordGridForm15
             End If
 
         Catch ex As Exception
-            Dim newMex As Exception = ex
-            GridHelper.ShowTimedAlert(newMex.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         Finally
             ' Runs even after an error or an early Close, so captions are always translated.
             TranslationModule.TranslateForm(Me, Me.barManager, Nothing)
@@ -454,8 +453,7 @@ Partial Public NotInheritable Class RecordGridForm15
             End If
 
         Catch ex As Exception
-            Dim newMex As Exception = ex
-            GridHelper.ShowTimedAlert(newMex.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
 
         ''restriccion de caracteres en lo maximos permitidos
@@ -473,8 +471,7 @@ Partial Public NotInheritable Class RecordGridForm15
                 End If
             End If
         Catch ex As Exception
-            Dim newMex As Exception = ex
-            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144208062) & newMex.Message.ToString, 10000)
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144208062) & ex.Message.ToString, 10000)
         End Try
 
 
