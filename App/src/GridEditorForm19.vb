@@ -186,8 +186,7 @@ Public NotInheritable Class GridEditorForm19
                 End If
 
             Catch ex As Exception
-                Dim err = ex
-                GridHelper.ShowTimedAlert(err.Message.ToString, 10000)
+                GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
             End Try
         Finally
             ' The form is translated in Finally, so the captions change even when loading fails.
