@@ -101,10 +101,9 @@ Partial Public NotInheritable Class DataAccess
             affectedRows = command.ExecuteNonQuery()
             transaction.Commit()
         Catch ex As SqlException When transaction IsNot Nothing
-            Dim sqlError As SqlException = ex
             transaction.Rollback()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
-            DevExpress.XtraEditors.XtraMessageBox.Show(sqlError.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             connection.Close()
@@ -128,10 +127,9 @@ Partial Public NotInheritable Class DataAccess
             affectedRows = command.ExecuteNonQuery()
             transaction.Commit()
         Catch ex As SqlException When transaction IsNot Nothing
-            Dim sqlError As SqlException = ex
             transaction.Rollback()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
-            DevExpress.XtraEditors.XtraMessageBox.Show(sqlError.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             connection.Close()
@@ -186,14 +184,13 @@ Partial Public NotInheritable Class DataAccess
 
             End If
         Catch ex As SqlException When transaction IsNot Nothing
-            Dim sqlError As SqlException = ex
             transaction.Rollback()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             If showMessage Then
-                DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144519850) & sqlError.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144519850) & ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
             If showNotice Then
-                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144519850) & sqlError.Message.ToString, 10000)
+                GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144519850) & ex.Message.ToString, 10000)
             End If
         Catch ex As Exception When transaction IsNot Nothing
             transaction.Rollback()
@@ -279,10 +276,9 @@ Partial Public NotInheritable Class DataAccess
             DevExpress.XtraEditors.XtraMessageBox.Show(CallerVerifier.GetString2(-1144514927) & affectedRows & CallerVerifier.GetString2(-1144514960), CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Information)
             Return affectedRows
         Catch ex As SqlException When transaction IsNot Nothing
-            Dim sqlError As SqlException = ex
             transaction.Rollback()
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
-            DevExpress.XtraEditors.XtraMessageBox.Show(sqlError.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate(CallerVerifier.GetString2(-1144101147)), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
             connection.Close()
