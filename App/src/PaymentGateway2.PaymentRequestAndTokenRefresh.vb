@@ -244,8 +244,7 @@ Partial Module PaymentGateway2
             End If
 
         Catch ex As Exception
-            Dim loginError = ex
-            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144028824) & loginError.Message.ToString(), 10000)
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144028824) & ex.Message.ToString(), 10000)
         End Try
 
     End Function
@@ -387,12 +386,10 @@ Partial Module PaymentGateway2
                 Return result
 
             Catch ex As Exception
-                Dim tableError = ex
-
-                dataError = tableError
+                dataError = ex
 
                 result.SetSuccess(False)
-                result.SetMessage(tableError.Message.ToString())
+                result.SetMessage(ex.Message.ToString())
 
             End Try
 
@@ -406,12 +403,10 @@ Partial Module PaymentGateway2
 
             Return result
         Catch ex As Exception
-            Dim requestFailure = ex
-
             result.SetSuccess(False)
-            result.SetMessage(requestFailure.Message.ToString())
+            result.SetMessage(ex.Message.ToString())
 
-            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144009426) & requestFailure.Message.ToString(), 10000)
+            GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144009426) & ex.Message.ToString(), 10000)
 
             Return result
         End Try
