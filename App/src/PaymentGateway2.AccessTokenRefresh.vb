@@ -70,7 +70,6 @@ Partial Module PaymentGateway2
                             If outputMemo IsNot Nothing Then outputMemo.Text = response.StatusCode.ToString()
                         End Try
 
-                        Dim lastError As Exception = Nothing
                         Dim responseText As String = String.Empty
 
                         ' Parse failures are caught here and return Nothing without an alert, so the caller
@@ -83,7 +82,6 @@ Partial Module PaymentGateway2
                             Dim tokenResult As TokenResponse = JsonConvert.DeserializeObject(Of TokenResponse)(responseText, JsonSettings)
                             Return tokenResult.access
                         Catch ex As Exception
-                            lastError = ex
                             Return Nothing
                         End Try
                     End Using

@@ -86,7 +86,6 @@ Partial Module PaymentGateway2
                         If txeToken Is Nothing = False Then txeToken.Text = response.StatusCode.ToString()
                     End Try
 
-                    Dim errorResponse As Exception = Nothing
                     jsonResponse = String.Empty
 
 
@@ -100,7 +99,6 @@ Partial Module PaymentGateway2
                         LastPaymentResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.PaymentResponse)(jsonResponse, PaymentGateway2.JsonSettings)
                         Result = LastPaymentResponse
                     Catch ex As Exception
-                        errorResponse = ex
                         Result = Nothing
                     End Try
                 End Using
@@ -219,7 +217,6 @@ Partial Module PaymentGateway2
                     response.EnsureSuccessStatusCode()
 
                     Dim jsonResponse As String
-                    Dim errorResponse As Exception = Nothing
                     jsonResponse = String.Empty
 
                     Try
@@ -234,7 +231,6 @@ Partial Module PaymentGateway2
                         End If
                     Catch ex As Exception
                         GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & ex.Message.ToString, 10000)
-                        errorResponse = ex
                         Result = Nothing
                     End Try
                 End Using

@@ -128,7 +128,6 @@ Partial Module PaymentGateway2
                         If outputEdit IsNot Nothing Then outputEdit.Text = response.StatusCode.ToString()
                     End Try
 
-                    Dim readError As Exception = Nothing
                     Dim responseText As String = String.Empty
                     Try
                         responseText = Await response.Content.ReadAsStringAsync()
@@ -137,7 +136,6 @@ Partial Module PaymentGateway2
                         LastPaymentResponse = JsonConvert.DeserializeObject(Of PaymentResponse)(responseText, JsonSettings)
                         Return LastPaymentResponse
                     Catch readEx As Exception
-                        readError = readEx
                         Return Nothing
                     End Try
                 End Using

@@ -24,7 +24,6 @@ Partial Module PaymentGateway2
                 Await SetActiveAsync(True)
             End If
 
-            Dim FetchError As Exception = Nothing
             Dim ResponseBody As String = String.Empty
             Dim Transactions As New List(Of TransactionResult)
             Dim NextUrl As String = String.Empty
@@ -151,7 +150,6 @@ Partial Module PaymentGateway2
 
             Catch PageError As Exception
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & PageError.Message.ToString(), 10000)
-                FetchError = PageError
                 Return Nothing
             End Try
 
@@ -236,7 +234,6 @@ Partial Module PaymentGateway2
             If CachedConfig.Nexi Is Nothing Then LoadConfig()
             Await RefreshCustomerTokenAsync(True)
 
-            Dim FetchError As Exception = Nothing
             Dim ResponseBody As String = String.Empty
             Dim Transactions As New List(Of TransactionResult)
             Dim NextUrl As String = String.Empty

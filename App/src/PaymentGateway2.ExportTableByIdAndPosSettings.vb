@@ -25,7 +25,6 @@ Partial Module PaymentGateway2
                     Await SetActiveAsync(True)
             End Select
 
-            Dim ll_error As Exception = Nothing
             Dim ResponseBody As String = String.Empty
             Dim Items As New List(Of ResultItem)
             Dim Caption As String = String.Empty
@@ -126,7 +125,6 @@ LabGetData:
 
             Catch ex As System.Exception
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) + ex.Message.ToString, 10000)
-                ll_error = ex
                 Return Nothing
             End Try
         Catch ex As System.Exception
@@ -207,7 +205,6 @@ LabGetData:
                 SplashScreenManager.ShowForm(AppHost.AppHost.AppHost(), GetType(WaitForm), True, True, False)
                 If CachedConfig.EPay Is Nothing Then LoadConfig()
                 Await SetActiveAsync(True)
-                Dim StartError As Exception = Nothing
                 Dim ls_errorText As String = String.Empty
                 Dim Items As New List(Of TransactionResult)
                 Dim RequestUrl As String = String.Empty

@@ -128,7 +128,6 @@ Partial Friend Module PaymentGateway2
             If CachedConfig.Mellon Is Nothing Then LoadConfig()
             Await SetEnabledAsync(True)
 
-            Dim UnusedError As Exception = Nothing
             Dim JsonBody As String = String.Empty
             Dim Transactions As New List(Of TransactionResult)
             Dim RequestUrl As String = String.Empty

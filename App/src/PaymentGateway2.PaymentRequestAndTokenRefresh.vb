@@ -179,7 +179,6 @@ Partial Module PaymentGateway2
                         End If
                     End Try
 
-                    Dim readError As Exception = Nothing
 
                     Dim responseText = String.Empty
 
@@ -197,7 +196,6 @@ Partial Module PaymentGateway2
                         ' returns Nothing.
                         Return token.access
                     Catch ex As Exception
-                        readError = ex
                         Return Nothing
                     End Try
                 End Using

@@ -37,7 +37,6 @@ Partial Module PaymentGateway2
                 If ResultMemo IsNot Nothing Then ResultMemo.Text = suasuersp.StatusCode.ToString()
             End Try
 
-            Dim lastError As Exception = Nothing
             Dim reponse As String = String.Empty
             Try
                 reponse = Await suasuersp.Content.ReadAsStringAsync()
@@ -46,7 +45,6 @@ Partial Module PaymentGateway2
                 Dim RefreshResult As TokenResponse = JsonConvert.DeserializeObject(Of TokenResponse)(reponse, JsonSettings)
                 Return RefreshResult.access
             Catch ex As Exception
-                lastError = ex
                 Return Nothing
             End Try
         Catch ex As Exception
@@ -78,7 +76,6 @@ Partial Module PaymentGateway2
                 If ResultMemo IsNot Nothing Then ResultMemo.Text = suasuersp.StatusCode.ToString()
             End Try
 
-            Dim lastError As Exception = Nothing
             Dim reponse As String = String.Empty
             Try
                 reponse = Await suasuersp.Content.ReadAsStringAsync()
@@ -90,7 +87,6 @@ Partial Module PaymentGateway2
                 Return LastPaymentResponse
             Catch ex As Exception
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) & ex.Message.ToString(), 10000)
-                lastError = ex
                 Return Nothing
             End Try
         Catch ex As Exception
@@ -247,7 +243,6 @@ Partial Module PaymentGateway2
             ' alert.
             suasuersp.EnsureSuccessStatusCode()
 
-            Dim lastError As Exception = Nothing
             Dim reponse As String = String.Empty
             Try
                 reponse = Await suasuersp.Content.ReadAsStringAsync()
@@ -262,7 +257,6 @@ Partial Module PaymentGateway2
                 Return Nothing
             Catch ex As Exception
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & ex.Message.ToString(), 10000)
-                lastError = ex
                 Return Nothing
             End Try
         Catch ex As Exception

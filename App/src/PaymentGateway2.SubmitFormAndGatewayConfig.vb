@@ -68,7 +68,6 @@ Partial Module PaymentGateway2
                 If CodeMemo IsNot Nothing Then CodeMemo.Text = AccessToken
 
                 Dim ContentText As String = String.Empty
-                Dim FirstRequestError As Exception = Nothing
 
                 Try
                     Dim RestResponse As RestSharp.RestResponse = Await RestClient.ExecutePostAsync(RestRequest)
@@ -135,7 +134,6 @@ Partial Module PaymentGateway2
 
                 Catch FirstError As Exception
                     GridHelper.ShowTimedAlert("POS processing error." & vbCrLf & FirstError.Message.ToString, 10000)
-                    FirstRequestError = FirstError
                     If StatusLabel IsNot Nothing Then StatusLabel.Text = "Refresh" : Picture.Image = ImageResources.GetBitmap1162() : Form.Refresh()
                     Return False
 
@@ -204,7 +202,6 @@ Partial Module PaymentGateway2
             If CachedConfig.Mellon Is Nothing Then LoadConfig()
             Await SetEnabledAsync(True)
 
-            Dim _startupError As Exception = Nothing
             Dim _responseBody As String = String.Empty
             Dim _accumulatedResults As New List(Of ResultItem)
 

@@ -18,7 +18,6 @@ Partial Module PaymentGateway2
             ' The configuration is loaded only when its Nexi section is still missing.
             If CachedConfig.Nexi Is Nothing Then LoadConfig()
             Await RefreshCustomerTokenAsync(True)
-            Dim lastError As Exception = Nothing
             Dim json As String = String.Empty
             Dim results As New List(Of ResultItem)
             Dim url As String = String.Empty
@@ -103,7 +102,6 @@ Partial Module PaymentGateway2
             ' A non-success status throws here and is reported by the outer Catch, not by the
             ' read-error alert below.
             response.EnsureSuccessStatusCode()
-            Dim lastError As Exception = Nothing
             Dim json As String = String.Empty
             Try
                 json = Await response.Content.ReadAsStringAsync()
@@ -118,7 +116,6 @@ Partial Module PaymentGateway2
                 Return Nothing
             Catch readError As Exception
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100024) & readError.Message.ToString(), 10000)
-                lastError = readError
                 Return Nothing
             End Try
         Catch ex As Exception
