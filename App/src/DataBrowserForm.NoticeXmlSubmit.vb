@@ -272,7 +272,6 @@ Partial Public Class DataBrowserForm
                 Dim apiUrl As String = InvoiceModels.Status.URL_DCL & CallerVerifier.GetString2(-1144458894)
 
                 Dim Response As HttpResponseMessage = Nothing
-                Dim LastError As Exception = Nothing
                 Dim ResponseBody As String = String.Empty
 
                 Dim RequestBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(XmlText)
@@ -287,7 +286,6 @@ Partial Public Class DataBrowserForm
                             ResponseBody = Await Response.Content.ReadAsStringAsync()
                         End If
                     Catch CaughtError As Exception
-                        LastError = CaughtError
                         If OutText_Server_Risposta IsNot Nothing Then OutText_Server_Risposta.Text &= CaughtError.Message.ToString
                     End Try
                 End Using
