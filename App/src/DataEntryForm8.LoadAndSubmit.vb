@@ -216,7 +216,6 @@ Partial Public NotInheritable Class DataEntryForm8
                     Dim content As New StringContent(requestJson, Nothing, CallerVerifier.GetString2(-1144069704))
                     requestMessage.Content = content
                     Dim responseBody As String = String.Empty
-                    Dim pendingError As Exception = Nothing
                     Try
                         ' A failed status does not stop the flow. Its code is written to MemoEdit2, then
                         ' the body read next replaces it.
@@ -242,7 +241,6 @@ Partial Public NotInheritable Class DataEntryForm8
                         End Using
                     Catch sendError As Exception
                         GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144016612) + sendError.Message.ToString, 10000)
-                        pendingError = sendError
                         Me.MemoEdit2.Text = sendError.Message.ToString
                     End Try
                 End Using
