@@ -199,7 +199,6 @@ Public NotInheritable Class PosTestForm
             ' The body goes in as a preformatted string. RestSharp does not serialize it again.
             request.AddStringBody(body, RestSharp.DataFormat.Json)
             Dim myResponse As String = String.Empty
-            Dim myException As Exception = Nothing
             Try
                 ' RestSharp returns the response instead of throwing on an error status, so
                 ' Content may hold an error body or be Nothing when it reaches the deserializer.
@@ -221,7 +220,6 @@ Public NotInheritable Class PosTestForm
                 FormLauncher.ShowTextWindow(summary, False, 890, 700, String.Empty)
             Catch ex As Exception
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144016612) + ex.Message.ToString, 10000)
-                myException = ex
             End Try
         Catch ex As Exception
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144100640) + ex.Message.ToString, 10000)
@@ -497,12 +495,10 @@ Public NotInheritable Class PosTestForm
                         Catch ex As Exception
                             OutputMemo.Text = response.StatusCode.ToString()
                         End Try
-                        Dim myException As Exception = Nothing
                         Dim myResponse As String = String.Empty
                         Try
                             myResponse = Await response.Content.ReadAsStringAsync()
                         Catch ex As Exception
-                            myException = ex
                         End Try
                         OutputMemo.Text = myResponse
                         Dim result As InvoiceModels.ApiResponse2 = Newtonsoft.Json.JsonConvert.DeserializeObject(Of InvoiceModels.ApiResponse2)(myResponse)
