@@ -1556,8 +1556,7 @@ Public NotInheritable Class AppHelper
             Dim diff1 As IEnumerable(Of String) = first.Except(second)
             Dim diff2 As IEnumerable(Of String) = second.Except(first)
 
-            Dim ResultList As List(Of String) = diff1.Concat(diff2).ToList()
-            Return ResultList
+            Return diff1.Concat(diff2).ToList()
         Catch
             Return Nothing
         End Try
