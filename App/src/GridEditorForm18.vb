@@ -378,7 +378,7 @@ Public NotInheritable Class GridEditorForm18
         If e.KeyCode = Keys.F7 Then Call BarButtonItem_Delete_ItemClick(Nothing, Nothing)
 
     End Sub
-    Private Sub GridView1_Shown_1(sender As Object, e As EventArgs) Handles DataView.ShownEditor
+    Private Sub DataView_ShownEditor(sender As Object, e As EventArgs) Handles DataView.ShownEditor
         Try
             If TypeOf (DataView.FocusedColumn.Tag) Is Integer Then
                 If TypeOf (DataView.ActiveEditor) Is DevExpress.XtraEditors.TextEdit Then
