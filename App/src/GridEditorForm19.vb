@@ -382,7 +382,7 @@ Public NotInheritable Class GridEditorForm19
     Private Sub addNewAlanM(sender As Object, e As ItemClickEventArgs) Handles LookupItem.ItemClick
         NewAlanIDekle(Nothing, Nothing)
     End Sub
-    Private Sub repItem_EditorShowing(sender As Object, e As EventArgs) Handles DataView.ShownEditor
+    Private Sub DataView_ShownEditor(sender As Object, e As EventArgs) Handles DataView.ShownEditor
 
         Try
             ' Only columns whose Tag holds an Integer and whose editor is a plain TextEdit get a
