@@ -252,7 +252,7 @@ Public Class GridEditorForm20
         Me.DataView.OptionsView.ShowAutoFilterRow = AutoFilterCheckItem.Checked
     End Sub
 
-    Private Sub Axali_Chanaweris_dameteba(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
+    Private Sub SaveItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         DataView.CloseEditor()
         If DataView.UpdateCurrentRow = True Then
             ' True reloads the grid after a successful save. The closing path passes False.
@@ -316,7 +316,7 @@ Public Class GridEditorForm20
     End Sub
 
     Private Sub ToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles ContextSaveItem.Click
-        Axali_Chanaweris_dameteba(Nothing, Nothing)
+        SaveItem_ItemClick(Nothing, Nothing)
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles ContextDeleteItem.Click
@@ -349,7 +349,7 @@ Public Class GridEditorForm20
             BarButtonItem6_ItemClick(Nothing, Nothing)
         End If
         If (e.KeyCode = Keys.F6) Then
-            Axali_Chanaweris_dameteba(Nothing, Nothing)
+            SaveItem_ItemClick(Nothing, Nothing)
         End If
         If (e.KeyCode = Keys.F7) Then
             BarButtonItem1_ItemClick(Nothing, Nothing)
