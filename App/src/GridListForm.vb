@@ -200,7 +200,7 @@ Public NotInheritable Class GridListForm
         FormLauncher.OpenGridSearch(Me, CInt(row("MenuId")), GridControl1, String.Empty, Nothing, False, Nothing, GridView1, Nothing, Nothing)
     End Sub
 
-    Private Sub FooterView_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarCheckItem5.CheckedChanged
+    Private Sub BarCheckItem5_CheckedChanged(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarCheckItem5.CheckedChanged
         GridView1.OptionsView.ShowFooter = BarCheckItem5.Checked
     End Sub
 
