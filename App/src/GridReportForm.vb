@@ -74,14 +74,14 @@ Public NotInheritable Class GridReportForm
 
             ' CheckedChanged fires only on a change, so each handler is called directly to push
             ' the items' starting states into the view. None of them read sender or e.
-            BtnSearchPan_ItemClick(Nothing, Nothing)
-            BtnCariSec_ItemClick(Nothing, Nothing)
+            ShowFindPanelItem_CheckedChanged(Nothing, Nothing)
+            ShowGroupPanelItem_CheckedChanged(Nothing, Nothing)
             ' ShowFindPanelItem and ShowAutoFilterItem start unchecked, so these calls hide the
             ' find panel and the auto filter row even though the view turns them on.
-            TazeleToolStripButton_ItemClick(Nothing, Nothing)
-            BtnCheckbox_ItemClick(Nothing, Nothing)
-            BarCheckItem1_ItemClick(Nothing, Nothing)
-            BtnFooterring_ItemClick(Nothing, Nothing)
+            ShowAutoFilterItem_CheckedChanged(Nothing, Nothing)
+            RowSelectionItem_CheckedChanged(Nothing, Nothing)
+            MultiSelectItem_CheckedChanged(Nothing, Nothing)
+            ShowFooterItem_CheckedChanged(Nothing, Nothing)
 
             ' An empty tplAdi means best-fit widths. A Nothing tplName throws here and ends in the
             ' alert below.
@@ -96,7 +96,7 @@ Public NotInheritable Class GridReportForm
         End Try
     End Sub
 
-    Private Sub BtnSearchPan_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowFindPanelItem.CheckedChanged
+    Private Sub ShowFindPanelItem_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowFindPanelItem.CheckedChanged
         If ShowFindPanelItem.Checked Then
             ReportGridView.OptionsFind.AllowFindPanel = True
             ReportGridView.OptionsFind.AlwaysVisible = True
@@ -108,11 +108,11 @@ Public NotInheritable Class GridReportForm
         End If
     End Sub
 
-    Private Sub BtnCariSec_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowGroupPanelItem.CheckedChanged
+    Private Sub ShowGroupPanelItem_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowGroupPanelItem.CheckedChanged
         ReportGridView.OptionsView.ShowGroupPanel = ShowGroupPanelItem.Checked
     End Sub
 
-    Private Sub TazeleToolStripButton_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowAutoFilterItem.CheckedChanged
+    Private Sub ShowAutoFilterItem_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowAutoFilterItem.CheckedChanged
         ReportGridView.OptionsView.ShowAutoFilterRow = ShowAutoFilterItem.Checked
     End Sub
 
@@ -152,7 +152,7 @@ Public NotInheritable Class GridReportForm
         GridHelper.ShowFilterEditorOnSecondColumn(ReportGridView)
     End Sub
 
-    Private Sub BTnFillter_ItemclickEventargs(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ResetLayoutItem.ItemClick
+    Private Sub ResetLayoutItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ResetLayoutItem.ItemClick
         GridHelper.SetColumnsVisibility(ReportGridView, False, False, False)
     End Sub
 
@@ -161,7 +161,7 @@ Public NotInheritable Class GridReportForm
     End Sub
 
 
-    Private Sub BtnCheckbox_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RowSelectionItem.CheckedChanged
+    Private Sub RowSelectionItem_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles RowSelectionItem.CheckedChanged
         If RowSelectionItem.Checked Then
             RowSelectionItem.Caption = TranslationModule.Translate("Çoklu Seçim modu")
             ReportGridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -171,7 +171,7 @@ Public NotInheritable Class GridReportForm
         End If
     End Sub
 
-    Private Sub BarCheckItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
+    Private Sub MultiSelectItem_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
         ReportGridView.OptionsSelection.MultiSelect = MultiSelectItem.Checked
     End Sub
 
@@ -192,7 +192,7 @@ Public NotInheritable Class GridReportForm
         ReportGridView.OptionsView.ColumnAutoWidth = AutoColumnWidthItem.Checked
     End Sub
 
-    Private Sub BtnFooterring_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowFooterItem.CheckedChanged
+    Private Sub ShowFooterItem_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowFooterItem.CheckedChanged
         ReportGridView.OptionsView.ShowFooter = ShowFooterItem.Checked
     End Sub
 
