@@ -76,13 +76,13 @@ Public NotInheritable Class GridReportForm2
             ShowFilterBarCheckItem.Checked = True
             ' The handlers are called directly to push the current check states onto the grid.
             ' They ignore sender and e, so passing Nothing is fine.
-            ShowFilterBarCheckItem_ItemClick(Nothing, Nothing)
-            ShowGroupPanelBarCheckItem_ItemClick(Nothing, Nothing)
-            ShowAutoFilterRowBarCheckItem_ItemClick(Nothing, Nothing)
+            ShowFilterBarCheckItem_CheckedChanged(Nothing, Nothing)
+            ShowGroupPanelBarCheckItem_CheckedChanged(Nothing, Nothing)
+            ShowAutoFilterRowBarCheckItem_CheckedChanged(Nothing, Nothing)
             ' This runs after the constructor, so the check items decide the final selection mode
             ' and multi-select setting.
-            MultiSelectModeBarCheckItem_ItemClick(Nothing, Nothing)
-            AllowMultiSelectBarCheckItem_ItemClick(Nothing, Nothing)
+            MultiSelectModeBarCheckItem_CheckedChanged(Nothing, Nothing)
+            AllowMultiSelectBarCheckItem_CheckedChanged(Nothing, Nothing)
             GridHelper.ApplyColumnWidths(GridControl1, GridView1, Me, _formName, False, False)
             GridHelper.FixColumns(GridControl1, GridView1, _parentName)
         Catch ex As Exception
@@ -94,7 +94,7 @@ Public NotInheritable Class GridReportForm2
     End Sub
 
     '=========== MANAGE GRID DATA ===========
-    Private Sub ShowFilterBarCheckItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ShowFilterBarCheckItem.CheckedChanged
+    Private Sub ShowFilterBarCheckItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles ShowFilterBarCheckItem.CheckedChanged
         If ShowFilterBarCheckItem.Checked Then
             GridView1.OptionsFind.AllowFindPanel = True
             GridView1.OptionsFind.AlwaysVisible = True
@@ -105,10 +105,10 @@ Public NotInheritable Class GridReportForm2
             GridView1.HideFindPanel()
         End If
     End Sub
-    Private Sub ShowGroupPanelBarCheckItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ShowGroupPanelBarCheckItem.CheckedChanged
+    Private Sub ShowGroupPanelBarCheckItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles ShowGroupPanelBarCheckItem.CheckedChanged
         GridView1.OptionsView.ShowGroupPanel = ShowGroupPanelBarCheckItem.Checked
     End Sub
-    Private Sub ShowAutoFilterRowBarCheckItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ShowAutoFilterRowBarCheckItem.CheckedChanged
+    Private Sub ShowAutoFilterRowBarCheckItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles ShowAutoFilterRowBarCheckItem.CheckedChanged
         GridView1.OptionsView.ShowAutoFilterRow = ShowAutoFilterRowBarCheckItem.Checked
     End Sub
 
@@ -156,7 +156,7 @@ Public NotInheritable Class GridReportForm2
         GridHelper.SetColumnsVisibility(GridView1, True, False, False)
     End Sub
 
-    Private Sub MultiSelectModeBarCheckItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeBarCheckItem.CheckedChanged
+    Private Sub MultiSelectModeBarCheckItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeBarCheckItem.CheckedChanged
         If MultiSelectModeBarCheckItem.Checked Then
             MultiSelectModeBarCheckItem.Caption = TranslationModule.Translate("Multi Select")
             GridView1.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -166,7 +166,7 @@ Public NotInheritable Class GridReportForm2
         End If
     End Sub
 
-    Private Sub AllowMultiSelectBarCheckItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AllowMultiSelectBarCheckItem.CheckedChanged
+    Private Sub AllowMultiSelectBarCheckItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AllowMultiSelectBarCheckItem.CheckedChanged
         GridView1.OptionsSelection.MultiSelect = AllowMultiSelectBarCheckItem.Checked
     End Sub
 
@@ -185,7 +185,7 @@ Public NotInheritable Class GridReportForm2
         End Try
     End Sub
 
-    Private Sub ColumnAutoWidthBarCheckItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ColumnAutoWidthBarCheckItem.CheckedChanged
+    Private Sub ColumnAutoWidthBarCheckItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles ColumnAutoWidthBarCheckItem.CheckedChanged
         GridView1.OptionsView.ColumnAutoWidth = ColumnAutoWidthBarCheckItem.Checked
     End Sub
 
@@ -201,7 +201,7 @@ Public NotInheritable Class GridReportForm2
         FormLauncher.OpenGridWindow(Me, CInt(dr(0)), GridControl1, String.Empty, Nothing, False, GridView1)
     End Sub
 
-    Private Sub ShowFooterBarCheckItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ShowFooterBarCheckItem.CheckedChanged
+    Private Sub ShowFooterBarCheckItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles ShowFooterBarCheckItem.CheckedChanged
         GridView1.OptionsView.ShowFooter = ShowFooterBarCheckItem.Checked
     End Sub
 
