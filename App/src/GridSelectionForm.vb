@@ -106,10 +106,10 @@ Public NotInheritable Class GridSelectionForm
             GridView1.OptionsFind.HighlightFindResults = True
 
             Me.MenuText.Checked = True
-            Call Me.MyMainMenu_t1(Nothing, Nothing)
-            Call Me.Popupcmb_Click(Nothing, Nothing)
+            Call Me.MenuText_CheckedChanged(Nothing, Nothing)
+            Call Me.MenuGroupPanel_CheckedChanged(Nothing, Nothing)
             Me.MenuPic.Checked = True
-            Call Me.Popupcmb_Click1(Nothing, Nothing)
+            Call Me.MenuPic_CheckedChanged(Nothing, Nothing)
 
             ' ItemCheckAll and MenuSubtotal start checked in the designer, so no CheckedChanged
             ' fires at load. Calling the handlers applies them; the constructor sets both items from
@@ -189,7 +189,7 @@ Public NotInheritable Class GridSelectionForm
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub MyMainMenu_t1(sender As Object, e As ItemClickEventArgs) Handles MenuText.CheckedChanged
+    Private Sub MenuText_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MenuText.CheckedChanged
         If Me.MenuText.Checked Then
             GridView1.OptionsFind.AllowFindPanel = True
             GridView1.OptionsFind.AlwaysVisible = True
@@ -200,10 +200,10 @@ Public NotInheritable Class GridSelectionForm
             GridView1.HideFindPanel()
         End If
     End Sub
-    Private Sub Popupcmb_Click(sender As Object, e As ItemClickEventArgs) Handles MenuGroupPanel.CheckedChanged
+    Private Sub MenuGroupPanel_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MenuGroupPanel.CheckedChanged
         GridView1.OptionsView.ShowGroupPanel = MenuGroupPanel.Checked
     End Sub
-    Private Sub Popupcmb_Click1(sender As Object, e As ItemClickEventArgs) Handles MenuPic.CheckedChanged
+    Private Sub MenuPic_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MenuPic.CheckedChanged
         GridView1.OptionsView.ShowAutoFilterRow = MenuPic.Checked
     End Sub
     Private Sub MyCustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles GridView1.CustomDrawRowIndicator
@@ -503,7 +503,7 @@ Public NotInheritable Class GridSelectionForm
     Private Sub FlowDown_Click(sender As Object, e As ItemClickEventArgs) Handles CmbMore.ItemClick
         SELECT_UP2(Nothing, Nothing)
     End Sub
-    Private Sub CmbMore_Click(sender As Object, e As ItemClickEventArgs) Handles SelectAllButton.ItemClick
+    Private Sub SelectAllButton_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SelectAllButton.ItemClick
         ALLSELECT(True)
     End Sub
     Private Sub SelectReset_Click(sender As Object, e As ItemClickEventArgs) Handles MenuParma.ItemClick
