@@ -87,11 +87,11 @@ Public NotInheritable Class GridViewerForm5
             ' Each handler reads its item's current Checked state, so these calls make the grid
             ' match the bar items. In order, they handle FindPanelItem, GroupPanelItem,
             ' AutoFilterItem, MultiSelectItem and RowSelectItem.
-            barBtnAutoFilter_Click(Nothing, Nothing)
-            barBtnGroupPanel_Click(Nothing, Nothing)
-            barBtnAutoFilterRow_Click(Nothing, Nothing)
-            barbtnMultiRow_Click(Nothing, Nothing)
-            barBtnLockColumn_Click(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
+            GroupPanelItem_CheckedChanged(Nothing, Nothing)
+            AutoFilterItem_CheckedChanged(Nothing, Nothing)
+            MultiSelectItem_CheckedChanged(Nothing, Nothing)
+            RowSelectItem_CheckedChanged(Nothing, Nothing)
 
             GridHelper.AddFooterSummary(MainGridView, CallerVerifier.GetString2(-1144682288), String.Empty, 2)
             GridHelper.AddFooterSummary(MainGridView, CallerVerifier.GetString2(-1144682355), String.Empty, 2)
@@ -120,7 +120,7 @@ Public NotInheritable Class GridViewerForm5
         End Try
     End Sub
 
-    Private Sub barBtnAutoFilter_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         If FindPanelItem.Checked = True Then
             ' AlwaysVisible is set alongside AllowFindPanel because the panel cannot be hidden
             ' while AlwaysVisible is True, and the designer starts it as True.
@@ -133,16 +133,16 @@ Public NotInheritable Class GridViewerForm5
             MainGridView.HideFindPanel()
         End If
     End Sub
-    Private Sub barBtnGroupPanel_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles GroupPanelItem.CheckedChanged
+    Private Sub GroupPanelItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles GroupPanelItem.CheckedChanged
         MainGridView.OptionsView.ShowGroupPanel = GroupPanelItem.Checked
     End Sub
-    Private Sub barBtnAutoFilterRow_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
+    Private Sub AutoFilterItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
         MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
-    Private Sub barbtnexcel_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintPreviewItem.ItemClick
+    Private Sub PrintPreviewItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintPreviewItem.ItemClick
         MainGridView.ShowPrintPreview()
     End Sub
-    Private Sub barBtnComboBoxx_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportItem.ItemClick
+    Private Sub ExportItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportItem.ItemClick
         Try
             Dim view As GridView = TryCast(DataGrid.MainView, GridView)
             If view Is Nothing Then
@@ -172,14 +172,14 @@ Public NotInheritable Class GridViewerForm5
         ' The editor opens on the second column, or on none when the grid has fewer than two.
         GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
-    Private Sub barbtnGrupPanel_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick
+    Private Sub CollapseAllItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)
     End Sub
     Private Sub ExpandAllItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExpandAllItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
 
-    Private Sub barbtnMultiRow_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
+    Private Sub MultiSelectItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
 
         If MultiSelectItem.Checked = True Then
             MultiSelectItem.Caption = TranslationModule.Translate("Otomatik Filtre")
@@ -190,7 +190,7 @@ Public NotInheritable Class GridViewerForm5
         End If
 
     End Sub
-    Private Sub barBtnLockColumn_Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RowSelectItem.CheckedChanged
+    Private Sub RowSelectItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RowSelectItem.CheckedChanged
         MainGridView.OptionsSelection.MultiSelect = RowSelectItem.Checked
     End Sub
     Private Sub RefreshItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
@@ -204,7 +204,7 @@ Public NotInheritable Class GridViewerForm5
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub barBtnGridBands_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ColumnAutoWidthItem.CheckedChanged
+    Private Sub ColumnAutoWidthItem_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ColumnAutoWidthItem.CheckedChanged
         MainGridView.OptionsView.ColumnAutoWidth = ColumnAutoWidthItem.Checked
     End Sub
 
