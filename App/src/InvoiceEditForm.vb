@@ -564,7 +564,7 @@ Partial Public NotInheritable Class InvoiceEditForm
         TestEndis(Nothing, Nothing)
     End Sub
 #End Region
-    Private Sub StampaToolStripMenuItem_Click(sender As Object, e As ItemClickEventArgs) Handles RecalcItem.ItemClick
+    Private Sub RecalcItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RecalcItem.ItemClick
 
         Try
             Dim ObjectsJson As String
@@ -644,7 +644,7 @@ Partial Public NotInheritable Class InvoiceEditForm
     End Function
 
     Private Sub RecalcMenuItem_Click(sender As Object, e As EventArgs) Handles RecalcMenuItem.Click
-        StampaToolStripMenuItem_Click(Nothing, Nothing)
+        RecalcItem_ItemClick(Nothing, Nothing)
     End Sub
 
     Private Sub CloseMenuItem_Click(sender As Object, e As EventArgs) Handles CloseMenuItem.Click
