@@ -174,7 +174,7 @@ Public NotInheritable Class ItemGridForm3
 
     End Sub
 
-    Private Sub Audit_Triger_find_in_Grid_information(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem3.ItemClick
+    Private Sub BarButtonItem3_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem3.ItemClick
         Try
             ' This local shadows the GridView1 field. The method exits without exporting when
             ' MainView is not a GridView.
