@@ -188,7 +188,7 @@ Public Partial NotInheritable Class ItemGridForm5
             ' Checked is set and then the handler is called directly, so the grid options match
             ' the items even if setting Checked raised no event.
             FindPanelItem.Checked = True
-            findDataGird_view_Click(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
             _group1_CheckedChanged(Nothing, Nothing)
             AutoFilterRowItem.Checked = True
             _autoFilter_CheckedChanged(Nothing, Nothing)
@@ -237,7 +237,7 @@ Public Partial NotInheritable Class ItemGridForm5
 
 #Region "datagridview"
     '''<summary>show/hide the find panel</summary>
-    Private Sub findDataGird_view_Click(sender As Object, ByVal e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(sender As Object, ByVal e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         If FindPanelItem.Checked Then
             MainView.OptionsFind.AllowFindPanel = True
             MainView.OptionsFind.AlwaysVisible = True
@@ -265,11 +265,11 @@ Public Partial NotInheritable Class ItemGridForm5
         GridHelper.ShowFilterEditorOnSecondColumn(MainView)
     End Sub
 
-    Private Sub FilterOFF_dataGridView1(sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
+    Private Sub CollapseGroupsItem_ItemClick(sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(MainView, False, False, False)
     End Sub
 
-    Private Sub Refresh_dataGridView1(sender As Object, ByVal e As ItemClickEventArgs) Handles ExpandGroupsItem.ItemClick
+    Private Sub ExpandGroupsItem_ItemClick(sender As Object, ByVal e As ItemClickEventArgs) Handles ExpandGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(MainView, True, False, False)
     End Sub
 
@@ -297,11 +297,11 @@ Public Partial NotInheritable Class ItemGridForm5
         End Try
     End Sub
 
-    Private Sub BarC_opy_Click(sender As Object, ByVal e As ItemClickEventArgs) Handles ColumnAutoWidthItem.CheckedChanged
+    Private Sub ColumnAutoWidthItem_CheckedChanged(sender As Object, ByVal e As ItemClickEventArgs) Handles ColumnAutoWidthItem.CheckedChanged
         MainView.OptionsView.ColumnAutoWidth = ColumnAutoWidthItem.Checked
     End Sub
 
-    Private Sub findBarData_click(ByVal sender As [Object], ByVal e As EventArgs) Handles MainView.DoubleClick
+    Private Sub MainView_DoubleClick(ByVal sender As [Object], ByVal e As EventArgs) Handles MainView.DoubleClick
         ' Returns Nothing when no data row is focused, for example on a group row or in an empty
         ' grid.
         Dim dtrss As DataRow = MainView.GetDataRow(MainView.FocusedRowHandle)
@@ -511,7 +511,7 @@ Public Partial NotInheritable Class ItemGridForm5
     ''' Opens the focused record in the same way as a double-click.
     ''' </summary>
     Private Sub OpenRecord_Click(sender As Object, ByVal e As EventArgs) Handles AutoFilterMenuItem.Click
-        findBarData_click(Nothing, Nothing)
+        MainView_DoubleClick(Nothing, Nothing)
     End Sub
 #End Region
 End Class
