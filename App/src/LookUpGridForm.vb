@@ -298,11 +298,11 @@ Public NotInheritable Class LookUpGridForm
 
 #Region " Ckicked Popup Menu "
 
-    Private Sub buka_ItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles HapusRecyleToolStripMenuItem.Click
+    Private Sub HapusRecyleToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HapusRecyleToolStripMenuItem.Click
         Save_bar_ItemClick_main_By_one(Nothing, Nothing)
     End Sub
 
-    Private Sub pilih_semua_ItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
+    Private Sub ToolStripMenuItem7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
         SimpanButtonItem_disini_ItemClick(Nothing, Nothing)
     End Sub
 
@@ -310,7 +310,7 @@ Public NotInheritable Class LookUpGridForm
         Me.GridView1.AddNewRow()
     End Sub
 
-    Private Sub _save_menu_ItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CroscekToolStripMenuItem.Click
+    Private Sub CroscekToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CroscekToolStripMenuItem.Click
         Me.GridView1.SelectAll()
     End Sub
 
@@ -341,7 +341,7 @@ Public NotInheritable Class LookUpGridForm
     ''' <summary>
     ''' F5 adds a row, F6 saves, F7 deletes the selected rows.
     ''' </summary>
-    Private Sub simpan_bar(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub LookUpGridForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then tambah_menu_ItemClick(Nothing, Nothing)
         If e.KeyCode = Keys.F6 Then Save_bar_ItemClick_main_By_one(Nothing, Nothing)
         If e.KeyCode = Keys.F7 Then SimpanButtonItem_disini_ItemClick(Nothing, Nothing)
