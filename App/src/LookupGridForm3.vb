@@ -180,8 +180,8 @@ Partial Public Class LookupGridForm3
             GridView.OptionsView.ColumnAutoWidth = True
             ' The handlers are called directly so the grid matches the starting checked state of
             ' the two bar items.
-            BarFind_ItemClick(Nothing, Nothing)
-            BarFindAuto_ItemClick(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
+            AutoFilterItem_CheckedChanged(Nothing, Nothing)
 
             ' RepositoryGrid and GridPropertyChanging look columns up by name. They must run after
             ' LoadFirstCategory has set the data source. A missing column throws, and the error is
@@ -236,7 +236,7 @@ Partial Public Class LookupGridForm3
     Private Sub BarButtonPrint_ItemClick(sender As Object, e As ItemClickEventArgs) Handles PrintPreviewItem.ItemClick, PrintItem.ItemClick
         GridView.ShowPrintPreview()
     End Sub
-    Private Sub BarFind_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         If FindPanelItem.Checked Then
             GridView.OptionsFind.AllowFindPanel = True
             GridView.OptionsFind.AlwaysVisible = True
@@ -250,7 +250,7 @@ Partial Public Class LookupGridForm3
     Private Sub BarAdd_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AddItem.ItemClick
         GridView.AddNewRow()
     End Sub
-    Private Sub BarFindAuto_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
+    Private Sub AutoFilterItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
         GridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
     Private Sub BarEditItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SaveItem.ItemClick
