@@ -92,9 +92,9 @@ Public Class MainForm11
             btn_BarGrupPanel.Checked = True
             BarCheckItem2_CheckedChanged(Nothing, Nothing)
             GroupPanel_ItemClick(Nothing, Nothing)
-            MultiCheckBox_ItemClick(Nothing, Nothing)
+            BarButtonItem11_CheckedChanged(Nothing, Nothing)
             BtnCheckBoxTekli_ItemClick(Nothing, Nothing)
-            MultiChecBoxTekli_ItemClick(Nothing, Nothing)
+            BarCheckItem3_CheckedChanged(Nothing, Nothing)
 
             ' LoadGridLayoutForForm runs last, so the layout it restores is laid over the widths
             ' and fixed columns set just before.
@@ -129,7 +129,7 @@ Public Class MainForm11
         GridEkranView1.OptionsView.ShowGroupPanel = btnKolonAutoSize.Checked
     End Sub
 
-    Private Sub MultiCheckBox_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem11.CheckedChanged
+    Private Sub BarButtonItem11_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem11.CheckedChanged
         GridEkranView1.OptionsView.ShowAutoFilterRow = BarButtonItem11.Checked
     End Sub
 
@@ -137,7 +137,7 @@ Public Class MainForm11
         GridEkranView1.ShowPrintPreview()
     End Sub
 
-    Private Sub BarEditItem1_EditValueChanged(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem5.ItemClick
+    Private Sub BarButtonItem5_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem5.ItemClick
         Try
             Dim view As GridView = TryCast(GridControl1.MainView, GridView)
 
@@ -188,7 +188,7 @@ Public Class MainForm11
         End If
     End Sub
 
-    Private Sub MultiChecBoxTekli_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarCheckItem3.CheckedChanged
+    Private Sub BarCheckItem3_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles BarCheckItem3.CheckedChanged
         GridEkranView1.OptionsSelection.MultiSelect = BarCheckItem3.Checked
     End Sub
 
@@ -208,7 +208,7 @@ Public Class MainForm11
         End Try
     End Sub
 
-    Private Sub BarCheckItem1_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarCheckItemSutunAuto.CheckedChanged
+    Private Sub BarCheckItemSutunAuto_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles BarCheckItemSutunAuto.CheckedChanged
         GridEkranView1.OptionsView.ColumnAutoWidth = BarCheckItemSutunAuto.Checked
     End Sub
 
