@@ -626,7 +626,7 @@ Public NotInheritable Class MainForm5
         GridGuncelleClick()
     End Sub
 
-    Private Sub TextEdit1_Validating_1(sender As Object, e As EventArgs) Handles TextEdit1.Validated
+    Private Sub TextEdit1_Validated(sender As Object, e As EventArgs) Handles TextEdit1.Validated
         GridGuncelleClick()
     End Sub
 
