@@ -44,7 +44,7 @@ Public Class MainForm7
             BarCheckItem_Search_Panel.Checked = True
             ' The handlers are called directly so the view matches the items even when setting
             ' Checked raised no CheckedChanged. They ignore sender and e, so Nothing is accepted.
-            BarCheckItem_Search_Panel_ItemClick(Nothing, Nothing)
+            BarCheckItem_Search_Panel_CheckedChanged(Nothing, Nothing)
             BarCheckItem_Group_Panel_CheckedChanged(Nothing, Nothing)
             BarCheckItem4.Checked = True
             BarCheckItem4_CheckedChanged(Nothing, Nothing)
@@ -74,7 +74,7 @@ Public Class MainForm7
     ''' The method name says ItemClick, but it handles CheckedChanged. AlwaysVisible is switched
     ''' together with AllowFindPanel because the designer sets it True, which keeps the panel shown.
     ''' </summary>
-    Private Sub BarCheckItem_Search_Panel_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarCheckItem_Search_Panel.CheckedChanged
+    Private Sub BarCheckItem_Search_Panel_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarCheckItem_Search_Panel.CheckedChanged
         If BarCheckItem_Search_Panel.Checked Then
             Me.SchedulerGridView1.OptionsFind.AllowFindPanel = True
             Me.SchedulerGridView1.OptionsFind.AlwaysVisible = True
