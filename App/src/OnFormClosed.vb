@@ -490,7 +490,7 @@ Private Sub CutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles
 End Sub
 
 
-Private Sub Nombre_CustomInsert(sender As Object, e As InitNewRowEventArgs) Handles CxcGridView1.InitNewRow
+Private Sub CxcGridView1_InitNewRow(sender As Object, e As InitNewRowEventArgs) Handles CxcGridView1.InitNewRow
 End Sub
 
 ''' <summary>
