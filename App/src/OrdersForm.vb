@@ -210,11 +210,11 @@ Public NotInheritable Class OrdersForm
             Me.BarCheckItem7_CheckedChanged(Nothing, Nothing)
 
             Me.AutoFilterRowItem.Checked = True
-            Me.BarButtonItem11_ItemClick(Nothing, Nothing)
+            Me.AutoFilterRowItem_CheckedChanged(Nothing, Nothing)
             ' These two calls overwrite the MultiSelectMode and MultiSelect values set in the
             ' constructor with the states of SelectionModeItem and MultiSelectItem.
             Me.BarCheckItem5_CheckedChanged2(Nothing, Nothing)
-            Me.BarCheckItem6_SelectItemByCriteria(Nothing, Nothing)
+            Me.MultiSelectItem_CheckedChanged(Nothing, Nothing)
         Catch ex As Exception
             SplashScreenManager.CloseForm(False)
             DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -257,11 +257,11 @@ Public NotInheritable Class OrdersForm
     ''' <summary>
     ''' Muestra o Oculta la Barra del Autofiltro
     ''' </summary>
-    Private Sub BarButtonItem11_ItemClick(sender As Object, e As ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
+    Private Sub AutoFilterRowItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
         Me.OrdersView.OptionsView.ShowAutoFilterRow = Me.AutoFilterRowItem.Checked
     End Sub
 
-    Private Sub BarButtonItem3_Clearallcriteria(sender As Object, e As ItemClickEventArgs) Handles DisableEditingItem.ItemClick
+    Private Sub DisableEditingItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles DisableEditingItem.ItemClick
 
         GridHelper.SetCustomizationVisible(Me.OrdersView, True)
     End Sub
@@ -271,11 +271,11 @@ Public NotInheritable Class OrdersForm
         GridHelper.ShowFilterEditorOnSecondColumn(Me.OrdersView)
     End Sub
 
-    Private Sub BarCheckItem4_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
+    Private Sub CollapseGroupsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(OrdersView, False, False, False)
     End Sub
 
-    Private Sub BarCheckItem5_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles ExpandGroupsItem.ItemClick
+    Private Sub ExpandGroupsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ExpandGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(OrdersView, True, False, False)
     End Sub
 
@@ -292,7 +292,7 @@ Public NotInheritable Class OrdersForm
 
     End Sub
 
-    Private Sub BarCheckItem6_SelectItemByCriteria(sender As Object, e As ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
+    Private Sub MultiSelectItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
         Me.OrdersView.OptionsSelection.MultiSelect = Me.MultiSelectItem.Checked
     End Sub
 
@@ -571,7 +571,7 @@ Public NotInheritable Class OrdersForm
 
     End Sub
 
-    Private Sub BarCheckItem9_Chequear(sender As Object, e As EventArgs) Handles MultiSelectMenuItem.Click
+    Private Sub MultiSelectMenuItem_Click(sender As Object, e As EventArgs) Handles MultiSelectMenuItem.Click
         GridView1_DoubleClick(Nothing, Nothing)
     End Sub
 
