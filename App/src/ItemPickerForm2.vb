@@ -217,7 +217,7 @@ Public Class ItemPickerForm2
             For Each b1 As SimpleButton In FlowLayoutPanel1.Controls
                 ' Contains is case-sensitive, and empty text matches every button, so clearing the
                 ' box shows them all again.
-                If b1.Text.ToString.Contains(TextEdit1.Text) Then
+                If b1.Text.Contains(TextEdit1.Text) Then
                     b1.Visible = True
                 Else
                     b1.Visible = False

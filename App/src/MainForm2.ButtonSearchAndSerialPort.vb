@@ -95,7 +95,7 @@ Partial Public Class MainForm2
                     ' The "All" button is never hidden by the filter.
                     If ButonShow.Text <> TranslationModule.Translate("All") Then
                         ' The match is case-sensitive. Empty filter text matches every button.
-                        If ButonShow.Text.ToString.Contains(ButtonFilter.Text) Then
+                        If ButonShow.Text.Contains(ButtonFilter.Text) Then
                             ButonShow.Visible = True
                             SkipCount = SkipCount + 1
                         Else

@@ -334,7 +334,7 @@ Partial Public NotInheritable Class RecordEditForm5
             ' The name is built as "E" + yyyyMMddHHmm + time text without tabs + separator + code
             ' + name + separator + product text.
             fileName &= Format(Me.StartDateEdit.DateTime, "yyyyMMddHHmm")
-            fileName = fileName & Me.StartTimeEdit.Text.ToString.Replace(vbTab, String.Empty) & sFileNameSeparator
+            fileName = fileName & Me.StartTimeEdit.Text.Replace(vbTab, String.Empty) & sFileNameSeparator
             ' With no matching lookup row this throws, and the catch returns an empty file name.
             Dim row As DataRowView = DirectCast(Me.CategoryLookUp2.Properties.GetDataSourceRowByKeyValue(Me.CategoryLookUp2.EditValue), DataRowView)
             ' PadRight only pads and never truncates. For example, "AB" becomes "AB" followed by
@@ -342,7 +342,7 @@ Partial Public NotInheritable Class RecordEditForm5
             fileName &= row.Item(fCodeField).ToString.PadRight(12, "_"c)
             ' For example, name "42" becomes "000042".
             fileName = fileName & Me.NameTextEdit2.Text.PadLeft(6, "0"c) & sFileNameSeparator
-            fileName &= AppHelper.RemoveFormattingChars(Me.ProductSearchLookUp.Text.ToString.Replace(" "c, "_"c), sFileNameSeparator)
+            fileName &= AppHelper.RemoveFormattingChars(Me.ProductSearchLookUp.Text.Replace(" "c, "_"c), sFileNameSeparator)
             fileName = AppHelper.CombinePathSegments(String.Empty, fileName)
             Return fileName
         Catch
