@@ -211,7 +211,7 @@ Partial Public NotInheritable Class MainGridForm
         End If
     End Sub
 
-    Private Sub ToggleGridLines(sender As Object, e As ItemClickEventArgs) Handles FooterCheck.CheckedChanged
+    Private Sub ToggleCustomizationForm(sender As Object, e As ItemClickEventArgs) Handles FooterCheck.CheckedChanged
         GridHelper.SetCustomizationVisible(MainGridView, FooterCheck.Checked)
     End Sub
 

@@ -123,7 +123,7 @@ Partial Public NotInheritable Class MainGridForm
     ''' Runs on every Shown event and toggles the find panel rather than setting it, so a second
     ''' Shown reverses the first.
     ''' </summary>
-    Private Sub ShowGridSummary(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+    Private Sub HandleFormShown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
         GridHelper.ToggleFindPanel(MainGridView) : End Sub
 
     Private Sub OpenReportForm(sender As Object, e As ItemClickEventArgs)
