@@ -258,14 +258,14 @@ Public NotInheritable Class ParameterListForm
     ''' <summary>
     ''' SaveRowMenuItem runs the save path.
     ''' </summary>
-    Private Sub SelezionaTuttoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveRowMenuItem.Click
+    Private Sub SaveRowMenuItem_Click(sender As Object, e As EventArgs) Handles SaveRowMenuItem.Click
         Me.BarButtonItem_Salva_Chiudi_ItemClick(Nothing, Nothing)
     End Sub
 
     ''' <summary>
     ''' PrintMenuItem runs the delete path.
     ''' </summary>
-    Private Sub DeselezionaTuttoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
+    Private Sub PrintMenuItem_Click(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
         Me.BarButtonItem_Elimina_ItemClick(Nothing, Nothing)
     End Sub
 
