@@ -180,7 +180,7 @@ Public NotInheritable Class PosSettingsForm
         End If
     End Sub
 
-    Private Sub btnGestisciCartaEndpoint_Click(sender As Object, e As EventArgs) Handles ShowPasswordButton.Click
+    Private Sub ShowPasswordButton_Click(sender As Object, e As EventArgs) Handles ShowPasswordButton.Click
 
         AppHelper.TogglePasswordMask(PasswordEdit)
     End Sub
