@@ -91,7 +91,7 @@ Public NotInheritable Class RecordDetailForm2
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
-    Private Sub CmdRefresh_Click(sender As Object, e As EventArgs) Handles HistoryButton.Click
+    Private Sub HistoryButton_Click(sender As Object, e As EventArgs) Handles HistoryButton.Click
         If Me._SabitID > 0 Then
             FormLauncher.OpenLookUpEditGrid(Me, Me._SabitID, Nothing, String.Empty, Nothing, False, Nothing, Nothing, Nothing, "ID")
         Else
@@ -149,7 +149,7 @@ Public NotInheritable Class RecordDetailForm2
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub CmdYeni_Click(sender As Object, e As EventArgs) Handles DismissButton.Click
+    Private Sub DismissButton_Click(sender As Object, e As EventArgs) Handles DismissButton.Click
         Try
             ' This looks up this record's shortcut button in the main window. If it is missing, a
             ' warning is shown and the form stays open.
