@@ -289,7 +289,7 @@ Partial Public NotInheritable Class RecordEditForm2
     ''' <summary>
     ''' Runs on every activation, so the slot always points to the most recently activated form.
     ''' </summary>
-    Private Sub OpenHelpPage(sender As Object, e As System.EventArgs) Handles Me.Activated
+    Private Sub RegisterWindow(sender As Object, e As System.EventArgs) Handles Me.Activated
         ServiceRegistry.SetRecordEditForm2(Me)
     End Sub
 
