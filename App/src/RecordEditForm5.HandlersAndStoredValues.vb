@@ -87,7 +87,7 @@ Partial Public NotInheritable Class RecordEditForm5
 
     End Sub
 
-    Private Sub ApplyFormLayout(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub RegisterWindow(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ServiceRegistry.SetRecordEditForm5(Me)
     End Sub
 
