@@ -402,7 +402,7 @@ Public NotInheritable Class RecordEditorForm19
     End Sub
 #End Region
 #Region "tbl_sys_student_mastery"
-    Private Sub method_tbl_sys_student_mastery_send_email(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportMenuItem.Click
+    Private Sub ReportMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportMenuItem.Click
         Try
             ' The column values from the grid rows are joined into one string and placed inside
             ' the report query text.
@@ -416,7 +416,7 @@ Public NotInheritable Class RecordEditorForm19
 
     Private Sub barItem_report(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles OpenRecordItem.ItemClick
         ' This bar item opens the report, not the single record.
-        method_tbl_sys_student_mastery_send_email(Nothing, Nothing)
+        ReportMenuItem_Click(Nothing, Nothing)
     End Sub
 
 
