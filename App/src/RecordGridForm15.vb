@@ -399,7 +399,7 @@ Partial Public NotInheritable Class RecordGridForm15
         gridView1.SelectAll()
     End Sub
 
-    Private Sub BorrarToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Actualizar.Click
+    Private Sub Actualizar_Click(sender As Object, e As EventArgs) Handles Actualizar.Click
         gridView1.ClearSelection()
 
     End Sub
@@ -416,7 +416,7 @@ Partial Public NotInheritable Class RecordGridForm15
         If e.KeyCode = Keys.F6 Then actText(Nothing, Nothing)
     End Sub
 
-    Private Sub CrearAct(sender As Object, e As EventArgs) Handles gridView1.DoubleClick
+    Private Sub gridView1_DoubleClick(sender As Object, e As EventArgs) Handles gridView1.DoubleClick
         ' Rows without an ID yet are skipped; CInt would throw on DBNull.
         If Not gridView1.GetRowCellValue(gridView1.FocusedRowHandle, gridView1.Columns(CallerVerifier.GetString2(-1144101327))) Is Nothing AndAlso Not gridView1.GetRowCellValue(gridView1.FocusedRowHandle, gridView1.Columns(CallerVerifier.GetString2(-1144101327))) Is DBNull.Value Then
 
@@ -428,7 +428,7 @@ Partial Public NotInheritable Class RecordGridForm15
     End Sub
 
     Private Sub PegarToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PegarToolStripMenuItem1.Click
-        CrearAct(Nothing, Nothing)
+        gridView1_DoubleClick(Nothing, Nothing)
     End Sub
 
     ''mostrar selección
