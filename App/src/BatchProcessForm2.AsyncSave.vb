@@ -224,7 +224,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                     LicenseManager.UpdateUsageDate(DateSelector.DateTime)
                     ' The list refresh and caption update run only when the RecordGridForm25 slot is registered.
                     If Not ServiceRegistry.GetRecordGridForm25() Is Nothing Then
-                        Call ServiceRegistry.GetRecordGridForm25().Export(Nothing, Nothing)
+                        Call ServiceRegistry.GetRecordGridForm25().ReloadData(Nothing, Nothing)
                         If Not _ownerForm Is Nothing Then
                             Call UpdateCaptions()
                         End If

@@ -65,7 +65,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                     ' The statements have already run by this point, so a failure from here on
                     ' goes to the Catch and leaves the form open.
                     SalesReports.ProcessRecordCount(CInt(CategoryLookUp.EditValue))
-                    If ServiceRegistry.GetRecordGridForm25() IsNot Nothing Then ServiceRegistry.GetRecordGridForm25().Export(Nothing, Nothing)
+                    If ServiceRegistry.GetRecordGridForm25() IsNot Nothing Then ServiceRegistry.GetRecordGridForm25().ReloadData(Nothing, Nothing)
                     ' Clearing _isModified before Close makes ConfirmDiscardChanges report nothing
                     ' to save.
                     _closeOnNoRecord = True

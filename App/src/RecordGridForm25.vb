@@ -180,10 +180,10 @@ Public NotInheritable Class RecordGridForm25
         ' Opens the filter editor on the second column of the view.
         GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
-    Private Sub EditFooter(sender As Object, e As ItemClickEventArgs) Handles BtBarImportGrid.ItemClick
+    Private Sub HideAllColumns(sender As Object, e As ItemClickEventArgs) Handles BtBarImportGrid.ItemClick
         GridHelper.SetColumnsVisibility(GridView, False, False, False)
     End Sub
-    Private Sub EditingFooter(sender As Object, e As ItemClickEventArgs) Handles BtBarExportGrid.ItemClick
+    Private Sub ShowAllColumns(sender As Object, e As ItemClickEventArgs) Handles BtBarExportGrid.ItemClick
         GridHelper.SetColumnsVisibility(GridView, True, False, False)
     End Sub
     ''' <summary>
@@ -205,7 +205,7 @@ Public NotInheritable Class RecordGridForm25
     ''' Reloads the data while keeping the user's find text, filters and focused row. EndALL calls
     ''' it after closing records.
     ''' </summary>
-    Public Sub Export(sender As Object, e As ItemClickEventArgs) Handles BtHelp.ItemClick
+    Public Sub ReloadData(sender As Object, e As ItemClickEventArgs) Handles BtHelp.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -323,7 +323,7 @@ Public NotInheritable Class RecordGridForm25
                     MainMenuHelper.WriteLog(9, String.Empty)
                     SalesReports.ProcessIdsWithProgress(selectedRowsHnd, Nothing)
                     ' Reloads so the closed records show their new state, with the filters kept.
-                    Export(Nothing, Nothing)
+                    ReloadData(Nothing, Nothing)
                 End If
             End If
         Catch ex As Exception
