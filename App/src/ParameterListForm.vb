@@ -265,7 +265,7 @@ Public NotInheritable Class ParameterListForm
     ''' <summary>
     ''' PrintMenuItem runs the delete path.
     ''' </summary>
-    Private Sub PrintMenuItem_Click(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
+    Private Sub DeleteSelectedRows(sender As Object, e As EventArgs) Handles PrintMenuItem.Click
         Me.BarButtonItem_Elimina_ItemClick(Nothing, Nothing)
     End Sub
 

@@ -399,7 +399,7 @@ Partial Public NotInheritable Class RecordGridForm15
         gridView1.SelectAll()
     End Sub
 
-    Private Sub Actualizar_Click(sender As Object, e As EventArgs) Handles Actualizar.Click
+    Private Sub ClearRowSelection(sender As Object, e As EventArgs) Handles Actualizar.Click
         gridView1.ClearSelection()
 
     End Sub
