@@ -113,7 +113,7 @@ Public NotInheritable Class DataChartForm
 
     End Sub
 
-    Private Sub ExPort(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintButton.ItemClick
+    Private Sub PrintButton_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintButton.ItemClick
         ReportChart.ShowPrintPreview()
     End Sub
 
