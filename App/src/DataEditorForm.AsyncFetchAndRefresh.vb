@@ -53,7 +53,7 @@ Partial Class DataEditorForm
         End Try
     End Function
 
-    Private Async Sub RunLoadFormAsync(sender As Object, e As EventArgs) Handles btnSubmit.Click
+    Private Async Sub RunSubmitAsync(sender As Object, e As EventArgs) Handles btnSubmit.Click
         ' A rate that differs from the default is sent only after the user accepts resetting it to
         ' the default; No or Cancel stops the submit.
         If txtRate.EditValue <> txtDefaultRate.EditValue Then
