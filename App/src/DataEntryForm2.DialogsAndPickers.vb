@@ -284,7 +284,7 @@ Partial Public NotInheritable Class DataEntryForm2
         _isDirty = True
     End Sub
 
-    Private Sub ProcessCurrentRecord(sender As Object, e As EventArgs) Handles StatusCheckEdit.CheckedChanged
+    Private Sub StatusCheckEdit_CheckedChanged(sender As Object, e As EventArgs) Handles StatusCheckEdit.CheckedChanged
         AppHelper.UpdateCheckLabel(StatusCheckEdit)
     End Sub
 
