@@ -200,7 +200,7 @@ Public NotInheritable Class DataGridForm13
         Finally : SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub BInsert_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
+    Private Sub RefreshItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
         Call Binsert_View()
     End Sub
 
