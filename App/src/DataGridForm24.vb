@@ -131,11 +131,11 @@ Public NotInheritable Class DataGridForm24
     Private Sub ApplyFilterEditor(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
-    Private Sub gridSearchTextClear(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick
+    Private Sub HideAllColumns(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, False, False, False)
     End Sub
 
-    Private Sub gridSearchText(sender As Object, e As ItemClickEventArgs) Handles ExpandAllItem.ItemClick
+    Private Sub ShowAllColumns(sender As Object, e As ItemClickEventArgs) Handles ExpandAllItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, True, False, False)
     End Sub
     Private Sub ShowHideMultiSelect(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeItem.CheckedChanged
