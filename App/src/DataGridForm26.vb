@@ -32,12 +32,12 @@ Public Class DataGridForm26
         FilterEditorItem.Visibility = CType(GridHelper.BoolToIndex(ShowAdjustableFilterItem), BarItemVisibility)
         RowSelectItem.Visibility = CType(GridHelper.BoolToIndex(ShowShowFilterBarOptions), BarItemVisibility)
         MultiSelectItem.Visibility = CType(GridHelper.BoolToIndex(ShowMultiSelect), BarItemVisibility)
-        ' Load calls ShowFilterHistory_CheckedChanged, which resets MultiSelect from
+        ' Load calls ToggleMultiSelect, which resets MultiSelect from
         ' RowSelectItem.Checked, so the item is set from this value first.
         Me.RowSelectItem.Checked = MultiSelectDo
         Me.GridView.OptionsSelection.MultiSelect = MultiSelectDo
         ' Load also resets this mode from MultiSelectItem.Checked through
-        ' ShowFilterAutoSuggest_CheckedChanged, so that item is set first too.
+        ' ToggleMultiSelectMode, so that item is set first too.
         Me.MultiSelectItem.Checked = MultiSelect
         If MultiSelect = True Then Me.GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect Else Me.GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.CellSelect
         ' ShowGroupByBox sets the footer check item, and Load then copies it to ShowFooter.
@@ -72,8 +72,8 @@ Public Class DataGridForm26
             Mybar_EditValueCheckedChanged(Nothing, Nothing)
             ShowGroup_CheckCheckedChanged(Nothing, Nothing)
             ShowFilterRowAuto_CheckedChanged(Nothing, Nothing)
-            Me.ShowFilterAutoSuggest_CheckedChanged(Nothing, Nothing)
-            Me.ShowFilterHistory_CheckedChanged(Nothing, Nothing)
+            Me.ToggleMultiSelectMode(Nothing, Nothing)
+            Me.ToggleMultiSelect(Nothing, Nothing)
             Me.BarCheckItem3_chkitemCheckedChanged(Nothing, Nothing)
             ' An empty LayoutId means best-fit widths, otherwise the stored layout is used. A
             ' LayoutId of Nothing throws here and ends up in the Catch.
@@ -130,22 +130,22 @@ Public Class DataGridForm26
             e.Info.DisplayText = (e.RowHandle + 1).ToString()
         End If
     End Sub
-    Private Sub ClearGridColumnsItem(sender As Object, e As ItemClickEventArgs) Handles ApplyOptionItem.ItemClick
+    Private Sub ShowCustomization(sender As Object, e As ItemClickEventArgs) Handles ApplyOptionItem.ItemClick
         GridHelper.SetCustomizationVisible(GridView, True)
     End Sub
-    Private Sub RefeshColumns(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
+    Private Sub ShowFilterEditor(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
 
         ' This opens the editor on the second column, or on none when the grid has fewer than two.
         GridHelper.ShowFilterEditorOnSecondColumn(GridView)
 
     End Sub
-    Private Sub RestoreGridColumnsItem(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick
+    Private Sub HideAllColumns(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, False, False, False)
     End Sub
-    Private Sub RestoreHideFilterBar(sender As Object, e As ItemClickEventArgs) Handles ExpandAllItem.ItemClick
+    Private Sub ShowAllColumns(sender As Object, e As ItemClickEventArgs) Handles ExpandAllItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, True, False, False)
     End Sub
-    Private Sub ShowFilterAutoSuggest_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
+    Private Sub ToggleMultiSelectMode(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
         If Me.MultiSelectItem.Checked = True Then
             Me.MultiSelectItem.Caption = TranslationModule.Translate("Multi-Select")
             Me.GridView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -157,7 +157,7 @@ Public Class DataGridForm26
         End If
     End Sub
 
-    Private Sub ShowFilterHistory_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RowSelectItem.CheckedChanged
+    Private Sub ToggleMultiSelect(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RowSelectItem.CheckedChanged
         Me.GridView.OptionsSelection.MultiSelect = Me.RowSelectItem.Checked
     End Sub
     Private Sub RefreshItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RefreshItem.ItemClick
@@ -171,7 +171,7 @@ Public Class DataGridForm26
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub ShowGridFilterBar_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoWidthItem.CheckedChanged
+    Private Sub ToggleColumnAutoWidth(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoWidthItem.CheckedChanged
         Me.GridView.OptionsView.ColumnAutoWidth = AutoWidthItem.Checked
     End Sub
 
