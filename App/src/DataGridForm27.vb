@@ -127,7 +127,7 @@ Public NotInheritable Class DataGridForm27
     Private Sub showPrintPreviewClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles PrintPreviewItem.ItemClick
         MainGridView.ShowPrintPreview()
     End Sub
-    Private Sub showPrintDesignerClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles ExportItem.ItemClick
+    Private Sub exportGridClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles ExportItem.ItemClick
         ' If the main view is not a GridView, nothing is exported, and export errors are silently
         ' ignored.
         Try
@@ -158,7 +158,7 @@ Public NotInheritable Class DataGridForm27
     Private Sub hideColumnsClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)
     End Sub
-    Private Sub showfullFilterClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles ExpandGroupsItem.ItemClick
+    Private Sub showColumnsClick(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles ExpandGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
     ' thay đổi multiselect
