@@ -295,7 +295,7 @@ Public NotInheritable Class DataGridForm32
         BarButtonItem1_ItemClick(Nothing, Nothing)
     End Sub
 
-    Private Sub CercaMasterCode_Click(sender As Object, e As EventArgs) Handles ContextDeleteMenu.Click
+    Private Sub ContextDeleteMenu_Click(sender As Object, e As EventArgs) Handles ContextDeleteMenu.Click
         DeleteItem_ItemClick(Nothing, Nothing)
     End Sub
 
