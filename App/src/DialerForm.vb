@@ -153,7 +153,7 @@ Public NotInheritable Class DialerForm
     ''' <summary>
     ''' Dials the stored number and leaves the window open.
     ''' </summary>
-    Private Sub CloseTheCallerId(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
+    Private Sub btnStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStart.Click
         Try
             MainMenuHelper.CallerIdentifier.CallTelephone(sCaller_, String.Empty)
         Catch ex As Exception
@@ -164,7 +164,7 @@ Public NotInheritable Class DialerForm
     ''' <summary>
     ''' If the hang-up throws, the window stays open and the error is shown instead.
     ''' </summary>
-    Private Sub OpenConnectCallerId(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click
+    Private Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStop.Click
         Try
             MainMenuHelper.CallerIdentifier.CloseTelephoneLine()
             Me.Close()
