@@ -62,7 +62,7 @@ Public NotInheritable Class ExportForm
         End Try
     End Sub
 
-    Private Sub listele(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles CloseItem.ItemClick
+    Private Sub CloseItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles CloseItem.ItemClick
         Me.Close()
     End Sub
 
