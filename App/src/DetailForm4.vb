@@ -120,7 +120,7 @@ Public NotInheritable Class DetailForm4
         MailSender.PromptAndSend(kargoSonuc.Text, MemoEdit1.Text)
     End Sub
 
-    Private Sub seriNoyuSec(sender As Object, e As EventArgs) Handles LabelControl1111.Click
+    Private Sub LabelControl1111_Click(sender As Object, e As EventArgs) Handles LabelControl1111.Click
         FileUtilities.OpenDocument(0, TextEdit4.Text, False)
     End Sub
     Private Sub uygulamaKontrol(sender As Object, e As EventArgs) Handles faturaGondermeBasarili.Click
