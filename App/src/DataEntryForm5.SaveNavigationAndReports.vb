@@ -129,11 +129,11 @@ Partial Public NotInheritable Class DataEntryForm5
             If Me._isDirty Then
                 Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 ' 6 is DialogResult.Yes and 2 is Cancel.
-                If answer = 6 Then '--Yes
+                If answer = Windows.Forms.DialogResult.Yes Then '--Yes
                     SaveCurrentRecord(Nothing, Nothing)
                     ' A failed save leaves the edits in place rather than blanking them.
                     If Me._isDirty Then Exit Sub
-                ElseIf answer = 2 Then
+                ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     Exit Sub
                 Else
                     'DoNothing
@@ -241,13 +241,13 @@ Partial Public NotInheritable Class DataEntryForm5
             If Me._isDirty = False Then Return True
             Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
             ' 6, 7 and 2 are the DialogResult values for Yes, No and Cancel.
-            If answer = 6 Then '--Yes
+            If answer = Windows.Forms.DialogResult.Yes Then '--Yes
                 If Not (ValidateInputs()) Then Return False
                 SaveCurrentRecord(Nothing, Nothing)
                 Return True
-            ElseIf answer = 7 Then    '--No
+            ElseIf answer = Windows.Forms.DialogResult.No Then    '--No
                 Return True
-            ElseIf answer = 2 Then '--Cancel
+            ElseIf answer = Windows.Forms.DialogResult.Cancel Then '--Cancel
                 Return False
             End If
         Catch

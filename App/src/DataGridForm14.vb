@@ -113,7 +113,7 @@ Public NotInheritable Class DataGridForm14
                     Else
                         e.Cancel = True
                     End If
-                ElseIf result = 2 Then
+                ElseIf result = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
             End If

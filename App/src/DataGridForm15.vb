@@ -81,14 +81,14 @@ Public Class DataGridForm15
                 Dim result As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 ' DialogResult.Yes is 6 and Cancel is 2. No (7) matches neither, so the form
                 ' closes and unsaved edits and queued deletions are dropped.
-                If result = 6 Then 'Yes ise kaydet 
+                If result = Windows.Forms.DialogResult.Yes Then 'Yes ise kaydet 
                     ' CloseEditor must run first so a value still in an open cell editor is posted
                     ' before UpdateCurrentRow validates the row. SaveChanges(False) skips the
                     ' reload because the form is closing.
                     DataView.CloseEditor()
                     If DataView.UpdateCurrentRow Then SaveChanges(False) Else e.Cancel = True
                     If GridHelper.HasPendingChangesOrDeletions(DataView, deletedIds) Then e.Cancel = True
-                ElseIf result = 2 Then 'Cancel ise kapatmayı iptal et
+                ElseIf result = Windows.Forms.DialogResult.Cancel Then 'Cancel ise kapatmayı iptal et
                     e.Cancel = True
                 End If
             End If

@@ -106,7 +106,7 @@ Public NotInheritable Class InventoryGridForm
                 answer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 ' 6 and 2 are DialogResult.Yes and DialogResult.Cancel. No falls through, so the
                 ' form closes and pending edits and deletions are dropped.
-                If answer = 6 Then
+                If answer = Windows.Forms.DialogResult.Yes Then
                     MainGridView.CloseEditor()
                     ' CloseEditor commits the cell being edited and UpdateCurrentRow validates the
                     ' row. Saving happens only if both succeed, and it does not reload because the
@@ -117,7 +117,7 @@ Public NotInheritable Class InventoryGridForm
                     Else
                         e.Cancel = True
                     End If
-                ElseIf answer = 2 Then
+                ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
             End If

@@ -420,9 +420,9 @@ NextRow:
 					Dim intAns As Integer = MessageBox.Show(String.Format("Proses save data akan menyimpan sebanyak {0} baris pada tabel dgtid. Lanjutkan?", ItemsGridView.DataRowCount), "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 					' 6 and 7 are the values of DialogResult.Yes and DialogResult.No. Cancel (2)
 					' falls through and does nothing.
-					If intAns = 6 Then 'if yes
+					If intAns = Windows.Forms.DialogResult.Yes Then 'if yes
 						ServiceRegistry.GetMainForm2().RefreshReport()
-					ElseIf intAns = 7 Then 'if no
+					ElseIf intAns = Windows.Forms.DialogResult.No Then 'if no
 						Dim strResponse As String = ExportReport()
 						If strResponse.Length > 0 Then ImportFile(strResponse)
 					End If

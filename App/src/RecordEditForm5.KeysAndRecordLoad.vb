@@ -143,13 +143,13 @@ Partial Public NotInheritable Class RecordEditForm5
             NinthBarButton2().Enabled = False
             If HasPendingChanges() Then
                 Dim answer As Integer = CInt(XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144832530)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2))
-                If answer = 6 Then
+                If answer = Windows.Forms.DialogResult.Yes Then
                     If Not Await SaveRecordAsync() Then Exit Sub
                     OnSaveItemClickAsync(Nothing, Nothing)
                     If FormLauncher.StatusFlag = 3 Then OpenLinkedRecord2(Nothing, Nothing)
-                ElseIf answer = 7 Then
+                ElseIf answer = Windows.Forms.DialogResult.No Then
                     Exit Sub
-                ElseIf answer = 2 Then
+                ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     Exit Sub
                 End If
             Else

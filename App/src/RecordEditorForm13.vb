@@ -79,12 +79,12 @@ Public NotInheritable Class RecordEditorForm13
 
                 ' 6 is DialogResult.Yes and 2 is DialogResult.Cancel. No closes without saving,
                 ' and Cancel keeps the form open.
-                If answer = 6 Then
+                If answer = Windows.Forms.DialogResult.Yes Then
                     GridView.CloseEditor()
                     ' CloseEditor commits the cell being edited first. Passing False skips the
                     ' reload because the form is closing.
                     If GridView.UpdateCurrentRow() Then SaveChanges(False) Else e.Cancel = True
-                ElseIf answer = 2 Then
+                ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
 

@@ -77,7 +77,7 @@ Public NotInheritable Class RecordGridForm16
                 Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate("6c31cb4e-7a6a-47bc-8c13-75ac93b6f4aa"), TranslationModule.Translate("1d234235-bad3-447f-a798-715124d52574"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
                 ' 6 and 2 are the DialogResult values for Yes and Cancel. No falls through, and
                 ' the form closes without saving.
-                If answer = 6 Then
+                If answer = Windows.Forms.DialogResult.Yes Then
                     Me.DataView.CloseEditor()
                     If Me.DataView.UpdateCurrentRow Then
                         ' Passes False because the form is closing, so reloading the grid would be
@@ -87,7 +87,7 @@ Public NotInheritable Class RecordGridForm16
                     Else
                         e.Cancel = True
                     End If
-                ElseIf answer = 2 Then
+                ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
             End If

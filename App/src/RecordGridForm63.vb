@@ -66,7 +66,7 @@ Public NotInheritable Class RecordGridForm63
         Try
             If GridHelper.HasPendingChangesOrDeletions(DataGridView, deletedKeys) Then
                 Dim answer As Integer = DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate("Сохранить изменения?"), TranslationModule.Translate("Сохранить изменения?"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                If answer = 6 Then
+                If answer = Windows.Forms.DialogResult.Yes Then
                     ' CloseEditor and UpdateCurrentRow commit the cell being edited. If the row
                     ' fails validation, the save is skipped and the form stays open.
                     DataGridView.CloseEditor()
@@ -76,7 +76,7 @@ Public NotInheritable Class RecordGridForm63
                     Else
                         e.Cancel = True
                     End If
-                ElseIf answer = 2 Then
+                ElseIf answer = Windows.Forms.DialogResult.Cancel Then
                     e.Cancel = True
                 End If
             End If
