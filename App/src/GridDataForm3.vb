@@ -314,7 +314,7 @@ Partial Public NotInheritable Class GridDataForm3
                 ' If the window is already open, ActivateOwnedForm only brings it forward. This
                 ' means a second call here or through CheckedChanged does not create another
                 ' instance.
-                closingsDO(Nothing, Nothing)
+                DetailItem_CheckedChanged(Nothing, Nothing)
             Else
                 DetailInfoItem.Caption = CallerVerifier.GetString2(-1143354937)
                 DetailItem.Checked = False
@@ -484,7 +484,7 @@ Partial Public NotInheritable Class GridDataForm3
         MainGridView.ClearSelection()
     End Sub
 
-    Private Sub elemHeaderClick(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles MainGridView.CustomDrawRowIndicator
+    Private Sub MainGridView_CustomDrawRowIndicator(sender As Object, e As RowIndicatorCustomDrawEventArgs) Handles MainGridView.CustomDrawRowIndicator
         ' Only data rows with a handle of 0 or more get a label from addedrowgrid. Headers and
         ' other indicator cells keep their default text.
         If e.Info.IsRowIndicator And e.RowHandle >= 0 Then
@@ -495,7 +495,7 @@ Partial Public NotInheritable Class GridDataForm3
     Private Sub Printing(sender As Object, e As ItemClickEventArgs) Handles RefreshItem.ItemClick     'cetaks
         MainGridView.ShowPrintPreview()
     End Sub
-    Private Sub closingsDO(sender As Object, e As ItemClickEventArgs) Handles DetailItem.CheckedChanged
+    Private Sub DetailItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles DetailItem.CheckedChanged
         Try
             If DetailItem.Checked = True Then
                 ' At most one ItemGridForm4 owned by this form is opened.
