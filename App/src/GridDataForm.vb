@@ -273,7 +273,7 @@ Public Class GridDataForm
         Me.GridView.OptionsView.ShowAutoFilterRow = Me.AutoFilterItem.Checked
     End Sub
 
-    Private Sub EditRecord(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
+    Private Sub SaveItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         Me.GridView.CloseEditor()
         ' The row must post successfully before saving. True reloads the grid afterwards.
         If Me.GridView.UpdateCurrentRow() Then Call SaveIt(True)
@@ -322,7 +322,7 @@ Public Class GridDataForm
     End Sub
 
     Private Sub saveFromMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveMenuItem.Click
-        EditRecord(Nothing, Nothing)
+        SaveItem_ItemClick(Nothing, Nothing)
     End Sub
 
     Private Sub deleteFromMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteMenuItem.Click
@@ -343,7 +343,7 @@ Public Class GridDataForm
 
     Private Sub armBasicInfo_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         ' F6 saves and F7 deletes, through the same paths as the bar items.
-        If (e.KeyCode = Keys.F6) Then Me.EditRecord(Nothing, Nothing)
+        If (e.KeyCode = Keys.F6) Then Me.SaveItem_ItemClick(Nothing, Nothing)
         If (e.KeyCode = Keys.F7) Then Me.bbtn_delete_ItemClick(Nothing, Nothing)
     End Sub
 
