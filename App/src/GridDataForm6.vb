@@ -97,8 +97,8 @@ Public NotInheritable Class GridDataForm6
             ' of them may read sender or e.
             ToggleSearchControl(Nothing, Nothing)
             ToggleGroupPanel(Nothing, Nothing)
-            ToggleColor(Nothing, Nothing)
-            ToggleFilter(Nothing, Nothing)
+            ToggleAutoFilterRow(Nothing, Nothing)
+            ToggleMultiSelectMode(Nothing, Nothing)
             MultiColumnChoose(Nothing, Nothing)
             ToggleFooter(Nothing, Nothing)
             ' GridName defaults to an empty string; a Nothing value would throw here.
@@ -140,7 +140,7 @@ Public NotInheritable Class GridDataForm6
     Private Sub ToggleGroupPanel(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles GroupPanelCheck.CheckedChanged
         MainView.OptionsView.ShowGroupPanel = GroupPanelCheck.Checked
     End Sub
-    Private Sub ToggleColor(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles AutoFilterRowCheck.CheckedChanged
+    Private Sub ToggleAutoFilterRow(ByVal sender As System.Object, ByVal e As ItemClickEventArgs) Handles AutoFilterRowCheck.CheckedChanged
         MainView.OptionsView.ShowAutoFilterRow = AutoFilterRowCheck.Checked
 
     End Sub
@@ -187,7 +187,7 @@ Public NotInheritable Class GridDataForm6
         GridHelper.SetColumnsVisibility(Me.MainView, True, False, False)
     End Sub
 
-    Private Sub ToggleFilter(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeCheck.CheckedChanged
+    Private Sub ToggleMultiSelectMode(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeCheck.CheckedChanged
         ' The check state chooses row or cell selection, and the caption is changed to match that
         ' state.
         If MultiSelectModeCheck.Checked Then
