@@ -199,7 +199,7 @@ Partial Public NotInheritable Class GridEditForm4
             ' The check handlers are called directly to match the grid options to the items'
             ' initial Checked state. They read Checked, not their arguments.
             FindPanelItem_CheckedChanged(Nothing, Nothing)
-            bbiLockedITEMCLICK(Nothing, Nothing)
+            AutoFilterItem_CheckedChanged(Nothing, Nothing)
             LookupData()
             DefaultLayoutGrid(GridView)
             ' Forces the grid to build its rows now, so FocusRowByValue can find the row before
@@ -271,7 +271,7 @@ Partial Public NotInheritable Class GridEditForm4
             GridView.HideFindPanel()
         End If
     End Sub
-    Private Sub bbiLockedITEMCLICK(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
+    Private Sub AutoFilterItem_CheckedChanged(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
         GridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
 
@@ -379,7 +379,7 @@ Partial Public NotInheritable Class GridEditForm4
 
     End Sub
 
-    Private Sub ClearToolStripMenuItem1Click(sender As Object, e As EventArgs) Handles SaveMenuItem.Click
+    Private Sub SaveMenuItem_Click(sender As Object, e As EventArgs) Handles SaveMenuItem.Click
         BbiSaveChangedClick(Nothing, Nothing)
     End Sub
 
