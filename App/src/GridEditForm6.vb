@@ -154,7 +154,7 @@ Public NotInheritable Class GridEditForm6
             ' has not fired yet.
             Me.BarShowFindPanel_CheckedChanged(Nothing, Nothing)
 
-            Me.BarShowSqlEditor_CheckedChanged(Nothing, Nothing)
+            Me.barShowGridSimboli_CheckedChanged(Nothing, Nothing)
 
             Me.ConfigureColumns(obj_ScadenzeView)
 
@@ -221,7 +221,7 @@ Public NotInheritable Class GridEditForm6
         End If
     End Sub
 
-    Private Sub BarShowSqlEditor_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles barShowGridSimboli.CheckedChanged
+    Private Sub barShowGridSimboli_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles barShowGridSimboli.CheckedChanged
         obj_ScadenzeView.OptionsView.ShowAutoFilterRow = barShowGridSimboli.Checked
     End Sub
 
