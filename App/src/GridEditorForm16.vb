@@ -370,7 +370,7 @@ Partial Public NotInheritable Class GridEditorForm16
         DataView.AddNewRow()
     End Sub
 
-    Private Sub CreateNewData(sender As Object, e As EventArgs) Handles DataView.ShownEditor
+    Private Sub DataView_ShownEditor(sender As Object, e As EventArgs) Handles DataView.ShownEditor
         Try
             '
             If TypeOf DataView.FocusedColumn.Tag Is Integer AndAlso TypeOf DataView.ActiveEditor Is DevExpress.XtraEditors.TextEdit Then
