@@ -281,7 +281,7 @@ Public NotInheritable Class GridEditorForm17
     ''' <summary>
     ''' The Delete key uses the same confirmation and queueing as the delete button.
     ''' </summary>
-    Private Sub BarSutunSilme(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles DataGrid.KeyDown
+    Private Sub DataGrid_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles DataGrid.KeyDown
         If e.KeyCode = Keys.Delete Then
             If XtraMessageBox.Show(TranslationModule.Translate("Seçili kayıt silinecek.Emin misiniz?"), TranslationModule.Translate("UYARI"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) <> DialogResult.Yes Then Return
             GridHelper.CollectAndDeleteSelectedRows(Me.DataView, delrows, adkodfld)
