@@ -209,7 +209,7 @@ Public NotInheritable Class GridEditorForm19
         End Try
     End Sub
 
-    Private Sub addtoCartM(sender As Object, e As ItemClickEventArgs) Handles RefreshItem.ItemClick
+    Private Sub RefreshItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RefreshItem.ItemClick
         Try
 
 
