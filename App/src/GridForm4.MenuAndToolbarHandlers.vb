@@ -107,7 +107,7 @@ Partial Public NotInheritable Class GridForm4
     End Sub
     Private Sub HandleBItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SortButton.ItemClick
 
-        ApplyValueTransform(Nothing, Nothing)
+        BrowseForFilePath(Nothing, Nothing)
 
     End Sub
 

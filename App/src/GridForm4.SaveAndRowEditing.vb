@@ -140,7 +140,7 @@ Partial Public NotInheritable Class GridForm4
     ''' <summary>
     ''' This forwards to CommitEdits, the same action as F6.
     ''' </summary>
-    Private Sub DeselectAll(sender As Object, e As EventArgs) Handles OpenMenuItem.Click
+    Private Sub CommitEditsFromMenu(sender As Object, e As EventArgs) Handles OpenMenuItem.Click
         CommitEdits(Nothing, Nothing)
     End Sub
 
@@ -219,7 +219,7 @@ Partial Public NotInheritable Class GridForm4
 
         If e.KeyCode = Keys.F2 Then
 
-            ApplyValueTransform(Nothing, Nothing)
+            BrowseForFilePath(Nothing, Nothing)
 
         End If
 
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class GridForm4
         End If
     End Sub
 
-    Private Sub ApplyValueTransform(sender As Object, e As EventArgs) Handles UndoMenuItem.Click
+    Private Sub BrowseForFilePath(sender As Object, e As EventArgs) Handles UndoMenuItem.Click
         Try
             ' The picker starts from the cell's current path when there is one, otherwise from an
             ' empty string.
@@ -260,7 +260,7 @@ Partial Public NotInheritable Class GridForm4
     End Sub
 
     Private Sub OpenFileFromMenu(sender As Object, e As ItemClickEventArgs)
-        ApplyValueTransform(Nothing, Nothing)
+        BrowseForFilePath(Nothing, Nothing)
     End Sub
 
     Private Sub OpenFileInShell(sender As Object, e As EventArgs)
