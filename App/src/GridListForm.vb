@@ -62,7 +62,7 @@ Public NotInheritable Class GridListForm
             ' These handlers are called directly so the grid matches each item's current Checked
             ' value; none of them read their arguments.
             bd_optBarCheckRbbnSearchCond_CheckedChanged(Nothing, Nothing)
-            grdSearchCondBar_CheckedChanged(Nothing, Nothing)
+            BarCheckItem4_CheckedChanged(Nothing, Nothing)
             optBarCheckRptColum_CheckedChanged(Nothing, Nothing)
             optBarCheckMultiSelectRowChecked(Nothing, Nothing)
             optBarCheckMultiSelectRowCheckedChanged(Nothing, Nothing)
@@ -88,7 +88,7 @@ Public NotInheritable Class GridListForm
         End If
     End Sub
 
-    Private Sub grdSearchCondBar_CheckedChanged(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarCheckItem4.CheckedChanged
+    Private Sub BarCheckItem4_CheckedChanged(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarCheckItem4.CheckedChanged
         GridView1.OptionsView.ShowGroupPanel = BarCheckItem4.Checked
     End Sub
 
@@ -100,7 +100,7 @@ Public NotInheritable Class GridListForm
         GridView1.ShowPrintPreview()
     End Sub
 
-    Private Sub cmdFilEdt_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles btn_tambah.ItemClick
+    Private Sub btn_tambah_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles btn_tambah.ItemClick
         Try
             Dim objAvie4 As GridView = TryCast(GridControl1.MainView, GridView)
             If objAvie4 Is Nothing Then Return
@@ -124,16 +124,16 @@ Public NotInheritable Class GridListForm
         GridHelper.SetCustomizationVisible(GridView1, True)
     End Sub
 
-    Private Sub SearchControl_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
+    Private Sub BarButtonItem4_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
         ' Opens the editor on the second column (index 1), or on none when there are fewer than two.
         GridHelper.ShowFilterEditorOnSecondColumn(GridView1)
     End Sub
 
-    Private Sub setRefresh_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonPrint.ItemClick
+    Private Sub BarButtonPrint_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonPrint.ItemClick
         GridHelper.SetColumnsVisibility(GridView1, False, False, False)
     End Sub
 
-    Private Sub setResetGrouping_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonPrintPreview.ItemClick
+    Private Sub BarButtonPrintPreview_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonPrintPreview.ItemClick
         GridHelper.SetColumnsVisibility(GridView1, True, False, False)
     End Sub
 
@@ -155,7 +155,7 @@ Public NotInheritable Class GridListForm
     ''' This reload keeps the user's view. The find text, filters and focused row are read first
     ''' because rebinding and reloading the layout replace them, and they are put back afterwards.
     ''' </summary>
-    Public Sub setPrintPreview_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarSubItem1_Copy.ItemClick
+    Public Sub BarSubItem1_Copy_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarSubItem1_Copy.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim filterText As String = GridView1.FindFilterText
@@ -224,7 +224,7 @@ Public NotInheritable Class GridListForm
                 scripts.Add(CallerVerifier.GetString2(-1144253486) & row("MenuId") & CallerVerifier.GetString2(-1144100262))
                 ' The list reloads only when the scripts report success, and it reloads through
                 ' the refresh above so filters and focus survive.
-                If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then setPrintPreview_ItemClick(Nothing, Nothing)
+                If DataAccess2.RunScriptsWithProgressAndSql(Me, scripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then BarSubItem1_Copy_ItemClick(Nothing, Nothing)
             End If
         Catch ex As Exception
         End Try

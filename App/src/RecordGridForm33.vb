@@ -338,7 +338,7 @@ Public NotInheritable Class RecordGridForm33
         If SaveRecord() Then
             isModified = False
             If ServiceRegistry.GetGridListForm() IsNot Nothing Then
-                ServiceRegistry.GetGridListForm().setPrintPreview_ItemClick(Nothing, Nothing)
+                ServiceRegistry.GetGridListForm().BarSubItem1_Copy_ItemClick(Nothing, Nothing)
                 If listView IsNot Nothing Then UpdateRecordCounter()
             End If
         End If
