@@ -116,11 +116,11 @@ Public NotInheritable Class GridReportForm
         ReportGridView.OptionsView.ShowAutoFilterRow = ShowAutoFilterItem.Checked
     End Sub
 
-    Private Sub ExceltoolBarButton_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintPreviewItem.ItemClick
+    Private Sub PrintPreviewItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintPreviewItem.ItemClick
         ReportGridView.ShowPrintPreview()
     End Sub
 
-    Private Sub CmbFiltre_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportItem.ItemClick
+    Private Sub ExportItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportItem.ItemClick
         ' Export errors are swallowed without any message.
         Try
             Dim grupView As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(ReportGrid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
@@ -142,7 +142,7 @@ Public NotInheritable Class GridReportForm
     End Sub
 
 
-    Private Sub FindToolStripButton_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ApplyLayoutItem.ItemClick
+    Private Sub ApplyLayoutItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ApplyLayoutItem.ItemClick
         GridHelper.SetCustomizationVisible(ReportGridView, True)
     End Sub
 
@@ -156,7 +156,7 @@ Public NotInheritable Class GridReportForm
         GridHelper.SetColumnsVisibility(ReportGridView, False, False, False)
     End Sub
 
-    Private Sub BtnFilterEkia(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SetLayoutItem.ItemClick
+    Private Sub SetLayoutItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SetLayoutItem.ItemClick
         GridHelper.SetColumnsVisibility(ReportGridView, True, False, False)
     End Sub
 
