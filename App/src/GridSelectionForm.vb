@@ -442,10 +442,10 @@ Public NotInheritable Class GridSelectionForm
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub MenuCopy_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem8.Click
+    Private Sub ToolStripMenuItem8_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem8.Click
         SELECT_ROWS(True)
     End Sub
-    Private Sub MenuParma_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem7.Click
+    Private Sub ToolStripMenuItem7_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem7.Click
         SELECT_ROWS(False)
     End Sub
     ''' <summary>
