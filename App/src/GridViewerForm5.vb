@@ -164,7 +164,7 @@ Public NotInheritable Class GridViewerForm5
             e.Info.DisplayText = (e.RowHandle + 1).ToString()
         End If
     End Sub
-    Private Sub barFilterRowClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ViewActionItem.ItemClick
+    Private Sub ViewActionItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ViewActionItem.ItemClick
         GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
