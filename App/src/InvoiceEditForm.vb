@@ -534,7 +534,7 @@ Partial Public NotInheritable Class InvoiceEditForm
     End Sub
 
 #Region "Reporting"
-    Private Sub TestEndis(sender As Object, e As EventArgs) Handles OpenDetailMenuItem.Click
+    Private Sub OpenDetailMenuItem_Click(sender As Object, e As EventArgs) Handles OpenDetailMenuItem.Click
         Try
 
             Dim rowData = GridView.GetDataRow(GridView.FocusedRowHandle)
@@ -560,8 +560,8 @@ Partial Public NotInheritable Class InvoiceEditForm
         End Try
     End Sub
 
-    Private Sub TestEndis_ItemClick(sender As Object, e As ItemClickEventArgs) Handles OpenDetailItem.ItemClick
-        TestEndis(Nothing, Nothing)
+    Private Sub OpenDetailItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles OpenDetailItem.ItemClick
+        OpenDetailMenuItem_Click(Nothing, Nothing)
     End Sub
 #End Region
     Private Sub RecalcItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RecalcItem.ItemClick
