@@ -78,7 +78,7 @@ Public Partial NotInheritable Class ItemGridForm5
 #End Region
 
 #Region "datasource"
-    Private Sub BarbutonExcel_Click(sender As Object, ByVal e As EventArgs) Handles SelectMenuItem.Click
+    Private Sub SelectMenuItem_Click(sender As Object, ByVal e As EventArgs) Handles SelectMenuItem.Click
         Try
             ' Disabled while sending so a second click cannot start another send.
             SelectMenuItem.Enabled = False
@@ -452,11 +452,11 @@ Public Partial NotInheritable Class ItemGridForm5
         End Try
     End Sub
 
-    Private Sub _reward_UnselectForAll_Click(sender As Object, ByVal e As EventArgs) Handles ShowAllMenuItem.Click
+    Private Sub ShowAllMenuItem_Click(sender As Object, ByVal e As EventArgs) Handles ShowAllMenuItem.Click
         _dgdv21_DoS23(True)
     End Sub
 
-    Private Sub _reward_SelectForAll_Click(sender As Object, ByVal e As EventArgs) Handles MultiSelectMenuItem.Click
+    Private Sub MultiSelectMenuItem_Click(sender As Object, ByVal e As EventArgs) Handles MultiSelectMenuItem.Click
         _dgdv21_DoS23(False)
     End Sub
 #End Region
@@ -488,7 +488,7 @@ Public Partial NotInheritable Class ItemGridForm5
     ''' Runs the same send as the context menu item.
     ''' </summary>
     Private Sub Exportmenu_Click(sender As Object, ByVal e As ItemClickEventArgs) Handles RefreshItem.ItemClick
-        BarbutonExcel_Click(Nothing, Nothing)
+        SelectMenuItem_Click(Nothing, Nothing)
     End Sub
 
     Private Sub Menu_SelectXONGALL_Click(sender As Object, ByVal e As ItemClickEventArgs) Handles SelectRowsItem.ItemClick
