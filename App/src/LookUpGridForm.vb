@@ -209,11 +209,11 @@ Public NotInheritable Class LookUpGridForm
         Catch : Finally : SplashScreenManager.CloseForm(False) : End Try
     End Sub
 
-    Private Sub btn_tambah_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         PopulateDataGrid()
     End Sub
 
-    Private Sub SimpanButtonItem_disini_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ket.ItemClick
+    Private Sub ket_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ket.ItemClick
         Try
             ' Only Yes deletes. No and Cancel both leave the rows alone.
             If XtraMessageBox.Show(TranslationModule.Translate("Menghapus semua data yang telah dicentang ?"), TranslationModule.Translate("Hati - Hati"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then GridHelper.CollectAndDeleteSelectedRows(Me.GridView1, Me.gridView1_cantNull, Me.primarykey)
@@ -303,7 +303,7 @@ Public NotInheritable Class LookUpGridForm
     End Sub
 
     Private Sub ToolStripMenuItem7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
-        SimpanButtonItem_disini_ItemClick(Nothing, Nothing)
+        ket_ItemClick(Nothing, Nothing)
     End Sub
 
     Private Sub tambah_record_ItemClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TambahRecordToolStripMenuItem.Click
@@ -344,7 +344,7 @@ Public NotInheritable Class LookUpGridForm
     Private Sub LookUpGridForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then tambah_menu_ItemClick(Nothing, Nothing)
         If e.KeyCode = Keys.F6 Then Save_bar_ItemClick_main_By_one(Nothing, Nothing)
-        If e.KeyCode = Keys.F7 Then SimpanButtonItem_disini_ItemClick(Nothing, Nothing)
+        If e.KeyCode = Keys.F7 Then ket_ItemClick(Nothing, Nothing)
     End Sub
 
 #End Region
