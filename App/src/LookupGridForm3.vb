@@ -221,7 +221,7 @@ Partial Public Class LookupGridForm3
     Private Sub BarRefresh_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RefreshItem.ItemClick
         LoadFirstCategory()
     End Sub
-    Private Sub BarCheckRecord_ItemClick(sender As Object, e As ItemClickEventArgs) Handles DeleteItem.ItemClick
+    Private Sub DeleteItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles DeleteItem.ItemClick
         Try
             If XtraMessageBox.Show(TranslationModule.Translate("Record(s) that were Check will deleted from all related data base!. " & Chr(13) & Chr(10) & _
                                  Chr(13) & Chr(10) & "Yes to Continue." & _
@@ -322,7 +322,7 @@ Partial Public Class LookupGridForm3
         BarEditItem_ItemClick(Nothing, Nothing)
     End Sub
     Private Sub DeleteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click
-        BarCheckRecord_ItemClick(Nothing, Nothing)
+        DeleteItem_ItemClick(Nothing, Nothing)
     End Sub
     Private Sub SelectToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectAllMenuItem.Click
         GridView.SelectAll()
@@ -367,6 +367,6 @@ Partial Public Class LookupGridForm3
     Private Sub LookupGridForm3_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F5 Then BarAdd_ItemClick(Nothing, Nothing)
         If e.KeyCode = Keys.F6 Then BarEditItem_ItemClick(Nothing, Nothing)
-        If e.KeyCode = Keys.F7 Then BarCheckRecord_ItemClick(Nothing, Nothing)
+        If e.KeyCode = Keys.F7 Then DeleteItem_ItemClick(Nothing, Nothing)
     End Sub
 End Class
