@@ -161,7 +161,7 @@ Public Class MainForm11
         If e.Info.IsRowIndicator And e.RowHandle >= 0 Then e.Info.DisplayText = (e.RowHandle + 1).ToString()
     End Sub
 
-    Private Sub OtoGenislik_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem13.ItemClick
+    Private Sub BarButtonItem13_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem13.ItemClick
         GridHelper.SetCustomizationVisible(GridEkranView1, True)
     End Sub
 
@@ -212,7 +212,7 @@ Public Class MainForm11
         GridEkranView1.OptionsView.ColumnAutoWidth = BarCheckItemSutunAuto.Checked
     End Sub
 
-    Private Sub FocusedRowChanged(sender As Object, e As EventArgs) Handles GridEkranView1.DoubleClick
+    Private Sub GridEkranView1_DoubleClick(sender As Object, e As EventArgs) Handles GridEkranView1.DoubleClick
         ' GetDataRow gives Nothing when no data row is focused, such as on a group row, and then
         ' nothing opens. The bound data must have a "Form No" column.
         Dim dr As DataRow = GridEkranView1.GetDataRow(GridEkranView1.FocusedRowHandle)
@@ -225,7 +225,7 @@ Public Class MainForm11
     End Sub
 
     Private Sub TasarimciyiAc_Click(sender As Object, e As EventArgs) Handles TasarimciyiAc.Click
-        FocusedRowChanged(Nothing, Nothing)
+        GridEkranView1_DoubleClick(Nothing, Nothing)
     End Sub
 
     Private Sub Sil(sender As Object, e As EventArgs) Handles AddtoFavoritesToolStripMenuItem.Click
@@ -258,7 +258,7 @@ Public Class MainForm11
     Private Sub GridEkranView1_KeyDown(sender As Object, e As KeyEventArgs) Handles GridEkranView1.KeyDown
         Try
             ' Enter opens the focused row, the same as a double-click.
-            If e.KeyCode = Keys.Enter Then FocusedRowChanged(Nothing, Nothing)
+            If e.KeyCode = Keys.Enter Then GridEkranView1_DoubleClick(Nothing, Nothing)
         Catch
 
         End Try
@@ -269,7 +269,7 @@ Public Class MainForm11
     End Sub
 
     Private Sub btnYeniKopya_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnYeniKopya.ItemClick
-        FocusedRowChanged(Nothing, Nothing)
+        GridEkranView1_DoubleClick(Nothing, Nothing)
     End Sub
 
     Private Sub btnDuzenle_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnDuzenle.ItemClick
