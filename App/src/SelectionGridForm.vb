@@ -239,7 +239,7 @@ Public NotInheritable Class SelectionGridForm
         End If
     End Sub
 
-    Private Sub bSaveData_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AddRowItem.ItemClick
+    Private Sub AddRowItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AddRowItem.ItemClick
         GridView.AddNewRow()
     End Sub
 
