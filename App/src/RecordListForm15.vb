@@ -142,11 +142,11 @@ Public NotInheritable Class RecordListForm15
     ''' <summary>
     ''' A double-click edits the focused row, the same as EditItem.
     ''' </summary>
-    Private Sub InsertDataGrid(sender As Object, e As EventArgs) Handles DataGrid.DoubleClick
+    Private Sub DataGrid_DoubleClick(sender As Object, e As EventArgs) Handles DataGrid.DoubleClick
         btnEditSlectedRow_ItemClick(Nothing, Nothing)
     End Sub
 
-    Private Sub barFilterListEditor_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplyItem.ItemClick
+    Private Sub ApplyItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplyItem.ItemClick
         Try
             Dim View As GridView = TryCast(DataGrid.MainView, GridView)
             If View Is Nothing Then Return
@@ -167,7 +167,7 @@ Public NotInheritable Class RecordListForm15
         End If
     End Sub
 
-    Private Sub barFindResults_ItemClick(sender As Object, e As ItemClickEventArgs) Handles QuickFilterItem.ItemClick
+    Private Sub QuickFilterItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles QuickFilterItem.ItemClick
         GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
@@ -176,11 +176,11 @@ Public NotInheritable Class RecordListForm15
         GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
 
-    Private Sub btnClearAll_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick
+    Private Sub CollapseAllItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)
     End Sub
 
-    Private Sub btnDeleteAll_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ExpandAllItem.ItemClick
+    Private Sub ExpandAllItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ExpandAllItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
 
