@@ -226,7 +226,7 @@ Public NotInheritable Class RecordsForm6
     ''' Exports the main view and passes the search box's current value. It returns without action
     ''' if the main view is not a GridView.
     ''' </summary>
-    Private Sub ScrollGridToRow(sender As Object, e As ItemClickEventArgs) Handles DeleteItem.ItemClick
+    Private Sub OnExportGrid(sender As Object, e As ItemClickEventArgs) Handles DeleteItem.ItemClick
 
         Try
             Dim view As DevExpress.XtraGrid.Views.Grid.GridView = TryCast(Grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
