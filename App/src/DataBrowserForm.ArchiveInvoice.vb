@@ -340,7 +340,7 @@ Partial Public NotInheritable Class DataBrowserForm
                             ShowRecord(_currentId)
 
                             If Not ServiceRegistry.GetRecordsForm9() Is Nothing Then
-                                ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
+                                ServiceRegistry.GetRecordsForm9().ReloadData(Nothing, Nothing)
                                 If Not _gridView Is Nothing Then UpdateCounters()
                             End If
 

@@ -164,7 +164,7 @@ Partial Class DataBrowserForm
                     ' The slot may be empty, so it is checked before the main screen is asked to
                     ' refresh.
                     If ServiceRegistry.GetRecordsForm9() IsNot Nothing Then
-                        ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
+                        ServiceRegistry.GetRecordsForm9().ReloadData(Nothing, Nothing)
                     End If
                     _isSaved = True
                     ' Saved and clean state is set before Close, so any check of these flags
@@ -285,7 +285,7 @@ Partial Class DataBrowserForm
                 ' unchanged.
                 _isDirty = False
                 If ServiceRegistry.GetRecordsForm9() IsNot Nothing Then
-                    ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
+                    ServiceRegistry.GetRecordsForm9().ReloadData(Nothing, Nothing)
                     ' Counters are updated only when both the registry slot and a grid view are
                     ' present.
                     If _gridView IsNot Nothing Then

@@ -290,7 +290,7 @@ Partial Public NotInheritable Class DataBrowserForm
                             GridHelper.ShowWarningNotice(StatusMessage)
                             ShowRecord(_currentId)
                             If ServiceRegistry.GetRecordsForm9() IsNot Nothing And ImportMode = 1 Then
-                                ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
+                                ServiceRegistry.GetRecordsForm9().ReloadData(Nothing, Nothing)
                                 If _gridView IsNot Nothing Then UpdateCounters()
                             End If
                             Flag = True

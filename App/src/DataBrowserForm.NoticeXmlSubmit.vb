@@ -330,7 +330,7 @@ Partial Public Class DataBrowserForm
                             ShowRecord(_currentId)
 
                             If ServiceRegistry.GetRecordsForm9() IsNot Nothing Then
-                                ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
+                                ServiceRegistry.GetRecordsForm9().ReloadData(Nothing, Nothing)
                                 ' Counters are updated only when the slot is present and a grid
                                 ' view exists.
                                 If (_gridView IsNot Nothing) Then UpdateCounters()

@@ -157,7 +157,7 @@ Partial Public NotInheritable Class DataBrowserForm
                             ' counters, so the new reference is visible.
                             Me.ShowRecord(Me._currentId)
                             If Not ServiceRegistry.GetRecordsForm9() Is Nothing Then
-                                ServiceRegistry.GetRecordsForm9().SaveLayout(Nothing, Nothing)
+                                ServiceRegistry.GetRecordsForm9().ReloadData(Nothing, Nothing)
                                 If Not Me._gridView Is Nothing Then
                                     Me.UpdateCounters()
                                 End If

@@ -230,18 +230,18 @@ Public NotInheritable Class RecordsForm9
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
-    Private Sub brmAddGroupPanel_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
+    Private Sub DeleteItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
         GridHelper.SetCustomizationVisible(RecordView, True)
     End Sub
-    Private Sub brmSorting_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
+    Private Sub FilterEditorItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         ' Columns(1) is the second column of the collection. With fewer than two columns the editor
         ' opens on none.
         GridHelper.ShowFilterEditorOnSecondColumn(RecordView)
     End Sub
-    Private Sub brmExportPivot_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearFimItem.ItemClick
+    Private Sub ClearFimItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearFimItem.ItemClick
         GridHelper.SetColumnsVisibility(RecordView, False, False, False)
     End Sub
-    Private Sub brmExportPivotC_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExpandAllItem.ItemClick
+    Private Sub ExpandAllItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExpandAllItem.ItemClick
         GridHelper.SetColumnsVisibility(RecordView, True, False, False)
     End Sub
     Private Sub brmToggleSelection_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles MultiSelectModeItem.CheckedChanged
@@ -261,7 +261,7 @@ Public NotInheritable Class RecordsForm9
     ''' text, filter and focused row. The delete and clear handlers call it to refresh. It also
     ''' calls Form_SplashScreeProtocollo and SetGridColumns after the saved layout.
     ''' </summary>
-    Public Sub SaveLayout(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveLayoutItem.ItemClick
+    Public Sub ReloadData(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveLayoutItem.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim findTxt As String = RecordView.FindFilterText
@@ -337,7 +337,7 @@ Public NotInheritable Class RecordsForm9
     ''' The new form is owned by this one, so it closes and minimizes with it. It is shown
     ''' non-modal.
     ''' </summary>
-    Private Sub brmGenerateTelegramm_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles OpenWindowItem.ItemClick
+    Private Sub OpenWindowItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles OpenWindowItem.ItemClick
         Dim f As New GridLayoutForm(Me, RecordView)
         Me.AddOwnedForm(f)
         f.Show()
@@ -353,7 +353,7 @@ Public NotInheritable Class RecordsForm9
         Catch
         End Try
     End Sub
-    Private Sub BtSalvaImposLayoutToolStrip_Click(sender As Object, e As EventArgs) Handles OpenSelectedRecordMenuItem.Click
+    Private Sub OpenSelectedRecordMenuItem_Click(sender As Object, e As EventArgs) Handles OpenSelectedRecordMenuItem.Click
         RecordView_DoubleClick(Nothing, Nothing)
     End Sub
     ''' <summary>
@@ -361,7 +361,7 @@ Public NotInheritable Class RecordsForm9
     ''' the four checked columns filled needs its own Yes. No or Cancel skips only that row, and the
     ''' loop goes on. Nothing runs until the final confirmation, whose default button is No.
     ''' </summary>
-    Private Sub ToolStripMenuItemreset_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click
+    Private Sub DeleteMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click
         Try
             Dim dr As DataRow
             Dim deleteScripts As New List(Of String)
@@ -381,7 +381,7 @@ Public NotInheritable Class RecordsForm9
             Next
             If deleteScripts.Count > 0 AndAlso XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1143201958)), deleteScripts.Count), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 ' The grid is reloaded only when the scripts report success.
-                If DataAccess2.RunScriptsWithProgressAndSql(Me, deleteScripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then SaveLayout(Nothing, Nothing)
+                If DataAccess2.RunScriptsWithProgressAndSql(Me, deleteScripts, 30, Nothing, 2, False, Nothing, String.Empty, Nothing, True, String.Empty) Then ReloadData(Nothing, Nothing)
             End If
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString)
@@ -421,7 +421,7 @@ Public NotInheritable Class RecordsForm9
             Else
                 DataAccess2.ExecuteNonQueryWithProgress(DataAccess.ControlTypeName, String.Empty, 0, 30)
             End If
-            SaveLayout(Nothing, Nothing)
+            ReloadData(Nothing, Nothing)
         Catch ex As Exception
             XtraMessageBox.Show(ex.Message.ToString)
         End Try
