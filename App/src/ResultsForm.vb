@@ -70,7 +70,7 @@ Public Class ResultsForm
             BarCheckItem2_CheckedChanged(Nothing, Nothing)
             bciShowGroupPanel_CheckedChanged(Nothing, Nothing)
             bchAutoFilterRow_CheckedChanged(Nothing, Nothing)
-            bchHorizontalView_CheckedChanged(Nothing, Nothing)
+            MultiSelectItem_CheckedChanged(Nothing, Nothing)
             bciSelectStatus_CheckedChanged(Nothing, Nothing)
             ' Column widths, column fixes and the saved layout are applied after binding and after
             ' the toggles above.
@@ -112,7 +112,7 @@ Public Class ResultsForm
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As ItemClickEventArgs) Handles PrintPreviewItem.ItemClick
         ListView.ShowPrintPreview()
     End Sub
-    Private Sub btnAddFilter_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FindByTextItem.ItemClick
+    Private Sub FindByTextItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FindByTextItem.ItemClick
         Try
             Dim gv0 As GridView = TryCast(Grid.MainView, GridView)
             If gv0 Is Nothing Then Return
@@ -142,13 +142,13 @@ Public Class ResultsForm
         ' Columns(1) is the second column; a single-column result set uses the first column.
         ListView.ShowFilterEditor(If(ListView.Columns.Count > 1, ListView.Columns(1), ListView.Columns(0)))
     End Sub
-    Private Sub btnClearFilter_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseItem.ItemClick
+    Private Sub CollapseItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseItem.ItemClick
         GridHelper.SetColumnsVisibility(ListView, False, False, False)
     End Sub
-    Private Sub btnAddAllFilter_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ExpandItem.ItemClick
+    Private Sub ExpandItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ExpandItem.ItemClick
         GridHelper.SetColumnsVisibility(ListView, True, False, False)
     End Sub
-    Private Sub bchHorizontalView_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
+    Private Sub MultiSelectItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
         If MultiSelectItem.Checked Then
             MultiSelectItem.Caption = TranslationModule.Translate("PCode Bontás")
             ListView.OptionsSelection.MultiSelectMode = GridMultiSelectMode.RowSelect
@@ -178,7 +178,7 @@ Public Class ResultsForm
         End Try
     End Sub
 
-    Private Sub bchAutoFilterRow_CheckedChanged_1(sender As Object, e As ItemClickEventArgs) Handles AutoWidthItem.CheckedChanged
+    Private Sub AutoWidthItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AutoWidthItem.CheckedChanged
         ListView.OptionsView.ColumnAutoWidth = AutoWidthItem.Checked
 
     End Sub
