@@ -258,7 +258,7 @@ Public NotInheritable Class RecordGridForm37
     ''' <summary>
     ''' Both print buttons open the same preview.
     ''' </summary>
-    Private Sub iSearchReset_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintPreviewItem.ItemClick, PrintItem.ItemClick
+    Private Sub PrintPreviewItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintPreviewItem.ItemClick, PrintItem.ItemClick
         DataGridView.ShowPrintPreview()
     End Sub
 
@@ -284,7 +284,7 @@ Public NotInheritable Class RecordGridForm37
     ''' <summary>
     ''' Commits the open cell editor first so its value is part of the save.
     ''' </summary>
-    Private Sub iAddNewRow_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
+    Private Sub SaveItem_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         DataGridView.CloseEditor()
         If DataGridView.UpdateCurrentRow Then DataSaving(True)
     End Sub
@@ -336,8 +336,8 @@ Public NotInheritable Class RecordGridForm37
     End Sub
 
 #Region "MenuStrip"
-    Private Sub ToolStripMenuItemHapus1_Click(sender As Object, e As EventArgs) Handles SaveMenuItem.Click
-        iAddNewRow_ItemClick(Nothing, Nothing)
+    Private Sub SaveMenuItem_Click(sender As Object, e As EventArgs) Handles SaveMenuItem.Click
+        SaveItem_ItemClick(Nothing, Nothing)
     End Sub
 
     Private Sub ToolStripMenuItemHapus2_Click(sender As Object, e As EventArgs) Handles DeleteMenuItem.Click
@@ -348,11 +348,11 @@ Public NotInheritable Class RecordGridForm37
         DataGridView.AddNewRow()
     End Sub
 
-    Private Sub ToolStripMenuItmCopy_Click(sender As Object, e As EventArgs) Handles SelectAllMenuItem.Click
+    Private Sub SelectAllMenuItem_Click(sender As Object, e As EventArgs) Handles SelectAllMenuItem.Click
         DataGridView.SelectAll()
     End Sub
 
-    Private Sub ToolStripMenuItmPaste_Click(sender As Object, e As EventArgs) Handles ClearSelectionMenuItem.Click
+    Private Sub ClearSelectionMenuItem_Click(sender As Object, e As EventArgs) Handles ClearSelectionMenuItem.Click
         DataGridView.ClearSelection()
     End Sub
 
@@ -361,7 +361,7 @@ Public NotInheritable Class RecordGridForm37
     Private Sub GridView_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.F6 Then
-            iAddNewRow_ItemClick(Nothing, Nothing)
+            SaveItem_ItemClick(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F7 Then
             iDelete_ItemClick(Nothing, Nothing)
