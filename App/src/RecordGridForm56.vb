@@ -241,7 +241,7 @@ Public NotInheritable Class RecordGridForm56
             GridHelper.AddFooterSummary(MainGridView, CallerVerifier.GetString2(-1144122903), String.Empty, 2)
             GridHelper.AddFooterSummary(MainGridView, CallerVerifier.GetString2(-1144110079), String.Empty, 2)
             GridHelper.AddFooterSummary(MainGridView, CallerVerifier.GetString2(-1144113078), String.Empty, 2)
-            barOtomatikDuzenleme_CheckedChanged(Nothing, Nothing)
+            FindPanelItem_CheckedChanged(Nothing, Nothing)
             barOtomatikFiltreSatiri_CheckedChanged(Nothing, Nothing)
             SearchLookUpEdit_Load()
             GridView_Ozellikler(MainGridView)
@@ -287,7 +287,7 @@ Public NotInheritable Class RecordGridForm56
         MainGridView.ShowPrintPreview() 'gridi yazdırmak için bunu kullanıyoruz
     End Sub
 
-    Private Sub barOtomatikDuzenleme_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
+    Private Sub FindPanelItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles FindPanelItem.CheckedChanged
         If FindPanelItem.Checked Then
             MainGridView.OptionsFind.AllowFindPanel = True ' filtre metni yazılacak alanı ekrana gosterir
             MainGridView.OptionsFind.AlwaysVisible = True
@@ -504,11 +504,11 @@ Public NotInheritable Class RecordGridForm56
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem1_Sec_Click(sender As Object, e As EventArgs) Handles ContextSaveMenu.Click
+    Private Sub ContextSaveMenu_Click(sender As Object, e As EventArgs) Handles ContextSaveMenu.Click
         barSiparisVer_ItemClick(Nothing, Nothing)
     End Sub
 
-    Private Sub ToolStripMenuItem3_Sec_Click(sender As Object, e As EventArgs) Handles ContextDeleteMenu.Click
+    Private Sub ContextDeleteMenu_Click(sender As Object, e As EventArgs) Handles ContextDeleteMenu.Click
         ButonSil_Click(Nothing, Nothing)
     End Sub
 
