@@ -278,7 +278,7 @@ Public NotInheritable Class RecordListForm7
             End If
         End If
     End Sub
-    Private Sub BarSegnaTuttoTrattato_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveMenuItem.Click
+    Private Sub SaveMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveMenuItem.Click
         Me.SaveItem_ItemClick(Nothing, Nothing)
     End Sub
 
@@ -290,7 +290,7 @@ Public NotInheritable Class RecordListForm7
         Me.GridView.AddNewRow()
     End Sub
 
-    Private Sub BarDeselezionaTutto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllMenuItem.Click
+    Private Sub SelectAllMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectAllMenuItem.Click
         Me.GridView.SelectAll()
     End Sub
     Private Sub BarDeselezionaTutto1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearSelectionMenuItem.Click
