@@ -309,7 +309,7 @@ Public NotInheritable Class RecordListForm11
 
     End Sub
 
-    Private Sub BarButtonItemGetirmeSave_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RefreshItem.ItemClick
+    Private Sub RefreshItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles RefreshItem.ItemClick
 
         getirOtoGrid()
 
