@@ -266,7 +266,7 @@ Public NotInheritable Class SelectionForm3
         Me.GridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
 
-    Private Sub PopupMenuShowGroup(sender As Object, e As ItemClickEventArgs) Handles RowIndicatorItem.ItemClick
+    Private Sub PopupShowCustomization(sender As Object, e As ItemClickEventArgs) Handles RowIndicatorItem.ItemClick
         GridHelper.SetCustomizationVisible(Me.GridView, True)
     End Sub
 
@@ -274,11 +274,11 @@ Public NotInheritable Class SelectionForm3
         GridHelper.ShowFilterEditorOnSecondColumn(Me.GridView)
     End Sub
 
-    Private Sub PopupClosePopup(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeItem.ItemClick
+    Private Sub PopupHideColumns(sender As Object, e As ItemClickEventArgs) Handles MultiSelectModeItem.ItemClick
         GridHelper.SetColumnsVisibility(Me.GridView, False, False, False)
     End Sub
 
-    Private Sub PopupOpenPopup(sender As Object, e As ItemClickEventArgs) Handles EnableFiltersItem.ItemClick
+    Private Sub PopupShowColumns(sender As Object, e As ItemClickEventArgs) Handles EnableFiltersItem.ItemClick
         GridHelper.SetColumnsVisibility(Me.GridView, True, False, False)
     End Sub
     ''' <summary>
