@@ -230,7 +230,7 @@ Partial Public NotInheritable Class SelectionForm7
     ''' <summary>
     ''' Errors are swallowed; the wait form is closed either way.
     ''' </summary>
-    Private Sub btnSalvar_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportItem.ItemClick
+    Private Sub ExportItem_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportItem.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
@@ -534,7 +534,7 @@ Partial Public NotInheritable Class SelectionForm7
 
 #End Region
 
-    Private Sub btnAlQuitar_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AppendItem.ItemClick
+    Private Sub AppendItem_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles AppendItem.ItemClick
         Me.AppendMenuItem_Click(Nothing, Nothing)
     End Sub
 
