@@ -241,16 +241,16 @@ Public NotInheritable Class SelectionGridForm2
     Private Sub AutoFilterRowItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
         MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterRowItem.Checked
     End Sub
-    Private Sub W_B_SearchOld_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplySelectionItem.ItemClick
+    Private Sub ApplySelectionItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplySelectionItem.ItemClick
         GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
     Private Sub W_cstm_SutunIslemleri_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
-    Private Sub W_B_Grouping_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ClearHighlightItem.ItemClick
+    Private Sub ClearHighlightItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ClearHighlightItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)
     End Sub
-    Private Sub W_B_SecimListesi_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplyHighlightItem.ItemClick
+    Private Sub ApplyHighlightItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplyHighlightItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
 
@@ -447,7 +447,7 @@ Public NotInheritable Class SelectionGridForm2
     Private Sub UnmarkRowsMenuItem_Click(sender As Object, e As EventArgs) Handles UnmarkRowsMenuItem.Click
         _Sec(False)
     End Sub
-    Private Sub W_B_TumunuGetir_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SelectRowsBarItem.ItemClick
+    Private Sub SelectRowsBarItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SelectRowsBarItem.ItemClick
         _Hepsi(True)
     End Sub
     Private Sub W_B_Temizle_ItemClick(sender As Object, e As ItemClickEventArgs) Handles DeselectRowsBarItem.ItemClick
