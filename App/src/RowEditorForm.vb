@@ -167,7 +167,7 @@ Public Class RowEditorForm
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub Filter_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ReloadItem.ItemClick
+    Private Sub ReloadItem_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ReloadItem.ItemClick
         Filter()
     End Sub
     Private Sub btnDeleteSelectedRow_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
@@ -199,7 +199,7 @@ Public Class RowEditorForm
     Private Sub ShowAutoFilterRow_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
         GridView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
-    Private Sub Edit_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveRowItem.ItemClick
+    Private Sub SaveRowItem_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveRowItem.ItemClick
         GridView.CloseEditor()
         If GridView.UpdateCurrentRow() Then
             MsgUpdateDGSaveOrExit(True)
@@ -244,8 +244,8 @@ Public Class RowEditorForm
             End If
         End If
     End Sub
-    Private Sub MenuEdit_Click(sender As System.Object, e As System.EventArgs) Handles SaveRowMenuItem.Click
-        Edit_ItemClick(Nothing, Nothing)
+    Private Sub SaveRowMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SaveRowMenuItem.Click
+        SaveRowItem_ItemClick(Nothing, Nothing)
     End Sub
     Private Sub MenuDelete_Click(sender As System.Object, e As System.EventArgs) Handles DeleteMenuItem.Click
         btnDeleteSelectedRow_ItemClick(Nothing, Nothing)
@@ -268,7 +268,7 @@ Public Class RowEditorForm
             btnMsAddNewRow_ItemClick(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F6 Then
-            Edit_ItemClick(Nothing, Nothing)
+            SaveRowItem_ItemClick(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F7 Then
             btnDeleteSelectedRow_ItemClick(Nothing, Nothing)
