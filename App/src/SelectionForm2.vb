@@ -148,7 +148,7 @@ Public Class SelectionForm2
         End Try
     End Sub
 
-    Private Sub TumCariTahsilatKayitlariSil(ByVal sender As Object, ByVal e As EventArgs) Handles SelectAllButton.Click
+    Private Sub SelectAllButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SelectAllButton.Click
         ProcessingState.SetAllChecked(PageFlow, True)
         TorsavexCerceveTxt()
     End Sub
