@@ -142,8 +142,8 @@ Public NotInheritable Class RecordsForm8
             requirelist = DataAccess.CreateBlankStrings(columnNames.Count)
             DataView.OptionsView.ColumnAutoWidth = True
             ' Called with Nothing to apply the bar items' initial checked state to the view.
-            ReportButtonsCheck(Nothing, Nothing)
-            AutoFit(Nothing, Nothing)
+            ToggleFindPanel(Nothing, Nothing)
+            ToggleAutoFilterRow(Nothing, Nothing)
             GridSetup(DataView)
             ' Initialize the grid so its rows exist before a row is focused.
             DataGrid.ForceInitialize()
@@ -193,7 +193,7 @@ Public NotInheritable Class RecordsForm8
         DataView.ShowPrintPreview()
     End Sub
 
-    Private Sub ReportButtonsCheck(sender As Object, e As ItemClickEventArgs) Handles chooseNumeratorButton.CheckedChanged
+    Private Sub ToggleFindPanel(sender As Object, e As ItemClickEventArgs) Handles chooseNumeratorButton.CheckedChanged
         If chooseNumeratorButton.Checked Then
             DataView.OptionsFind.AllowFindPanel = True
             DataView.OptionsFind.AlwaysVisible = True
@@ -205,7 +205,7 @@ Public NotInheritable Class RecordsForm8
         End If
     End Sub
 
-    Private Sub AutoFit(sender As Object, e As ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
+    Private Sub ToggleAutoFilterRow(sender As Object, e As ItemClickEventArgs) Handles AutoFilterItem.CheckedChanged
         DataView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
 
