@@ -460,11 +460,11 @@ Public NotInheritable Class RecordListForm20
         End Try
     End Sub
 
-    Private Sub navigateToSchThreshold(ByVal sender As Object, ByVal e As EventArgs) Handles ReportToolStripMenuItem.Click
+    Private Sub ReportToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ReportToolStripMenuItem.Click
         BarButtonItem1_ItemClick_2(Nothing, Nothing)
     End Sub
 
-    Private Sub addAll(ByVal sender As Object, ByVal e As EventArgs) Handles ResetAmountToolStripMenuItem.Click
+    Private Sub ResetAmountToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ResetAmountToolStripMenuItem.Click
         AddAllow()
     End Sub
 
