@@ -369,7 +369,7 @@ Public Class RecordGridForm45
 
     End Sub
 
-    Private Sub XtraBars_BarButtonClearAllMulti_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveButton.ItemClick
+    Private Sub XtraBars_BarButtonSave_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveButton.ItemClick
         '
         DataGridView.CloseEditor()
 
@@ -438,7 +438,7 @@ Public Class RecordGridForm45
     End Sub
 
     Private Sub Menu3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveMenuItem.Click
-        XtraBars_BarButtonClearAllMulti_ItemClick(Nothing, Nothing)
+        XtraBars_BarButtonSave_ItemClick(Nothing, Nothing)
 
     End Sub
 
@@ -473,7 +473,7 @@ Public Class RecordGridForm45
             BarButtonNew_ItemClick(Nothing, Nothing)
         End If
         If e.KeyCode = Keys.F6 Then
-            XtraBars_BarButtonClearAllMulti_ItemClick(Nothing, Nothing)
+            XtraBars_BarButtonSave_ItemClick(Nothing, Nothing)
         End If
 
         If e.KeyCode = Keys.F7 Then
