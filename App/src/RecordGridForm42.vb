@@ -292,7 +292,7 @@ Public Class RecordGridForm42
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub Incremento(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles MainGridView.ValidateRow
+    Private Sub MainGridView_ValidateRow(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs) Handles MainGridView.ValidateRow
         Try
             Dim vista As GridView = CType(sender, GridView)
             ' Both columns are required. When there is a parent, Calorie gets its value from
