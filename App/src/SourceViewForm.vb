@@ -36,7 +36,7 @@ Partial Public NotInheritable Class SourceViewForm
     End Sub
 
 
-    Private Sub View(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub SourceViewForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         TranslationModule.TranslateForm(Me, Nothing, Nothing)
     End Sub
 
