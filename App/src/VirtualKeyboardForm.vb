@@ -488,7 +488,7 @@ Public NotInheritable Class VirtualKeyboardForm
     ''' KeyPreview lets the form see Escape first. Escape closes without confirming; with updateLive
     ''' the target already holds the mirrored text and is not set back to the initial text.
     ''' </summary>
-    Private Sub QwertyKeyboard(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub VirtualKeyboardForm_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = System.Windows.Forms.Keys.Escape Then
             Me.Close()
         End If
