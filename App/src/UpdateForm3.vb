@@ -33,11 +33,11 @@ Public Class UpdateForm3
         End Try
     End Sub
 
-    Private Sub lblConfigPathCancel_Click(sender As Object, e As EventArgs) Handles DefaultPathButton.Click
+    Private Sub DefaultPathButton_Click(sender As Object, e As EventArgs) Handles DefaultPathButton.Click
         PathEdit.Text = AppHelper.BrowseForSaveFile("path", String.Empty)
     End Sub
 
-    Private Sub lblConfigPathOK_Click(sender As Object, e As EventArgs) Handles OpenFolderButton.Click
+    Private Sub OpenFolderButton_Click(sender As Object, e As EventArgs) Handles OpenFolderButton.Click
         If PathEdit.Text.Length > 0 Then Process.Start(IO.Path.GetDirectoryName(PathEdit.Text))
     End Sub
 
@@ -270,7 +270,7 @@ Public Class UpdateForm3
 
     End Sub
 
-    Private Sub btnConfigUpdateRefresh_Click(sender As Object, e As EventArgs) Handles SyncButton.Click
+    Private Sub SyncButton_Click(sender As Object, e As EventArgs) Handles SyncButton.Click
         SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
         Dim pathAplikasi As String = "updater"
         Dim config As String = "Data Source=.\SQLEXPRESS;AttachDbFilename=C:\TimeLess\Apps\" & pathAplikasi & "\db_update.mdf;Integrated Security=True;Connect Timeout=30;User Instance=True"
