@@ -19,7 +19,7 @@ Public Class ReportFilterForm3
                 Me.Close()
             End If
 
-            CaricaGrigliaPrint(Nothing, Nothing)
+            ResetButton_Click(Nothing, Nothing)
 
             If MainMenuHelper.SentinelValue = 784512 And CStr(FormLauncher.CodeChars(5)) = "Admin" Then
                 FilePathEdit.Text = AppHelper.CombinePathSegments(MainMenuHelper.UserName, "report_Divisioni.repx")
@@ -216,7 +216,7 @@ Public Class ReportFilterForm3
         FilePathEdit.Text = AppHelper.BrowseForFilteredFile("", FilePathEdit.Text, False, "Report (*.repx)|*.repx", String.Empty)
     End Sub
 
-    Private Sub CaricaGrigliaPrint(sender As Object, e As EventArgs) Handles ResetButton.Click
+    Private Sub ResetButton_Click(sender As Object, e As EventArgs) Handles ResetButton.Click
         FromDateEdit.EditValue = DataAccess2.ExecuteScalarObject("select min(updated_at) from mge_tbdivisioni")
         ToDateEdit.EditValue = DataAccess2.ExecuteScalarObject("select max(updated_at) from mge_tbdivisioni")
         FirstFilterCombo.EditValue = "Art.vasa"
