@@ -149,7 +149,7 @@ Public NotInheritable Class RecordListForm20
             Me.GridView1.Columns("Amount").ColumnEdit = _txtRepositoryItemTextEdit1
 
             GridHelper.FormatNumericColumnDecimals(Me.GridView1, "Amount", 2)
-            ' Amount cannot be typed into. Reset Amount (AddAllow) changes it by setting 0.0 on
+            ' Amount cannot be typed into. Reset Amount (ResetAmount) changes it by setting 0.0 on
             ' the selected rows.
             Me.GridView1.Columns("Amount").OptionsColumn.AllowEdit = False
         Catch
@@ -429,7 +429,7 @@ Public NotInheritable Class RecordListForm20
         ShowEditorByDoubleClick_DoubleClick(Nothing, Nothing)
     End Sub
 
-    Private Sub AddAllow()
+    Private Sub ResetAmount()
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim _Column = Me.GridView1.Columns.ColumnByFieldName("Amount")
@@ -465,14 +465,14 @@ Public NotInheritable Class RecordListForm20
     End Sub
 
     Private Sub ResetAmountToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ResetAmountToolStripMenuItem.Click
-        AddAllow()
+        ResetAmount()
     End Sub
 
     ''' <summary>
     ''' Sets the Boolean column columnName to colFlag on every selected row. Both the check and
     ''' uncheck menu items use it. Changes stay in the grid until saved.
     ''' </summary>
-    Private Sub removeAll(ByVal columnName As String, ByVal colFlag As Boolean)
+    Private Sub SetSelectedRowsFlag(ByVal columnName As String, ByVal colFlag As Boolean)
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             Dim _Column = Me.GridView1.Columns.ColumnByFieldName(columnName)
@@ -491,19 +491,19 @@ Public NotInheritable Class RecordListForm20
     End Sub
 
     Private Sub addAllOnlyCurrentDetail(ByVal sender As Object, ByVal e As EventArgs) Handles CheckDetailToolStripMenuItem.Click
-        removeAll("DisplayOnlyOneSummary", True)
+        SetSelectedRowsFlag("DisplayOnlyOneSummary", True)
     End Sub
 
     Private Sub removeAllOnlyCurrentDetail(ByVal sender As Object, ByVal e As EventArgs) Handles UncheckDetailToolStripMenuItem.Click
-        removeAll("DisplayOnlyOneSummary", False)
+        SetSelectedRowsFlag("DisplayOnlyOneSummary", False)
     End Sub
 
     Private Sub addAllOnlyCurrentBalance(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBalanceToolStripMenuItem.Click
-        removeAll("DisplayCurrentBalance", True)
+        SetSelectedRowsFlag("DisplayCurrentBalance", True)
     End Sub
 
     Private Sub removeAllOnlyCurrentBalance(ByVal sender As Object, ByVal e As EventArgs) Handles UncheckBalanceToolStripMenuItem.Click
-        removeAll("DisplayCurrentBalance", False)
+        SetSelectedRowsFlag("DisplayCurrentBalance", False)
     End Sub
 
     Private Sub SetCustomMaxLength(ByVal sender As Object, ByVal e As EventArgs) Handles GridView1.ShownEditor
