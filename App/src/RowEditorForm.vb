@@ -124,7 +124,7 @@ Public Class RowEditorForm
             CurrencySifreWriteTable = String.Empty
             CurrencySifreReadColumn = "Id"
             m_SelectQuery = DataAccess.JoinNonEmpty(CurrencySifreReadTable, CurrencySifreWriteTable, CurrencySifreReadColumn)
-            Filter()
+            ReloadGrid()
             ' Row count right after the first load. FormClosed compares against it to tell whether
             ' rows were added.
             CurrencySifreFocusedId = GridView.DataRowCount
@@ -151,7 +151,7 @@ Public Class RowEditorForm
             TranslationModule.TranslateForm(Me, BarManager, Nothing)
         End Try
     End Sub
-    Private Sub Filter()
+    Private Sub ReloadGrid()
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' A reload repopulates the grid from the database, so deletions not yet saved are
@@ -168,7 +168,7 @@ Public Class RowEditorForm
         End Try
     End Sub
     Private Sub ReloadItem_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ReloadItem.ItemClick
-        Filter()
+        ReloadGrid()
     End Sub
     Private Sub btnDeleteSelectedRow_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
         Try
@@ -213,7 +213,7 @@ Public Class RowEditorForm
                 m_bIsUpdated = True
                 ' The grid is reloaded only after an explicit save, not when saving on close.
                 If EventState Then
-                    Filter()
+                    ReloadGrid()
                 End If
             End If
         Catch ex As Exception
