@@ -55,7 +55,7 @@ Public Class RowEditorForm2
             FormLauncher.RestoreFormBounds(Me, 450, 450)
             AddHandler SearchRepositoryEdit.KeyDown, AddressOf Control_KeyDown
             ' The RecordGridForm7 slot is checked after the RecordGridForm60 slot, so when both are set the RecordGridForm7 slot decides position and
-            ' SourceId. ShowDetail and the multi-row transfer follow the same order.
+            ' SourceId. TransferRow and the multi-row transfer follow the same order.
             If Not ServiceRegistry.GetRecordGridForm60() Is Nothing Then
                 Me.Top = ServiceRegistry.GetRecordGridForm60().Location.Y
                 ' Docks the window against the parent's right edge: a parent at X=100 with width
@@ -92,7 +92,7 @@ Public Class RowEditorForm2
             Try
                 Dim rowhandle As Integer = GridHelper.FindRowIndexByValue(GridView1, TryCast(sender, TextEdit).Text, CallerVerifier.GetString2(-1144309479))
                 If rowhandle <> -1 Then
-                    ShowDetail(rowhandle, True)
+                    TransferRow(rowhandle, True)
                 Else
                     XtraMessageBox.Show(String.Format(TranslationModule.Translate(CallerVerifier.GetString2(-1144309024)), TryCast(sender, TextEdit).Text), TranslationModule.Translate("Lỗi"), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
@@ -106,13 +106,13 @@ Public Class RowEditorForm2
 #End Region
     Sub LoadData()
         Try
-            ' The translated label is built into the query. ShowDetail compares against the same
+            ' The translated label is built into the query. TransferRow compares against the same
             ' translated text, so the two must stay in step.
             created = CallerVerifier.GetString2(-1144309127) & TranslationModule.Translate("Hàng nguyên hộp") & CallerVerifier.GetString2(-1144308787) & SourceId & CallerVerifier.GetString2(-1144308587) & TranslationModule.Translate(CallerVerifier.GetString2(-1144023861)) & CallerVerifier.GetString2(-1144308286) & SourceId & CallerVerifier.GetString2(-1144308113)
             GridControl.DataSource = DataAccess2.FillDataTable(created, "tb")
 
             ' This hidden column supplies the value copied into one of two target columns in
-            ' ShowDetail.
+            ' TransferRow.
             GridView1.Columns(CallerVerifier.GetString2(-1144101327)).Visible = False
             GridView1.Columns(CallerVerifier.GetString2(-1144309387)).Width = 60
             GridView1.Columns(CallerVerifier.GetString2(-1144309479)).Width = 70
@@ -131,13 +131,13 @@ Public Class RowEditorForm2
         End Try
     End Sub
     Private Sub GridView1_DoubleClick(ByVal sender As Object, ByVal e As EventArgs) Handles GridView1.DoubleClick
-        BarButtonItem_AddNewItem(Nothing, Nothing)
+        MoveRowItem_ItemClick(Nothing, Nothing)
     End Sub
     ''' <summary>
     ''' Copies one ticket into the parent's detail grid. isdelete=False leaves the source row in
     ''' place so a caller holding a list of row handles keeps them valid.
     ''' </summary>
-    Private Sub ShowDetail(ByVal rowhandle As Integer, ByVal isdelete As Boolean)
+    Private Sub TransferRow(ByVal rowhandle As Integer, ByVal isdelete As Boolean)
         Try
             ' Group rows carry no ticket, so they are refused.
             If GridView1.IsGroupRow(rowhandle) = True Then
@@ -191,8 +191,8 @@ Public Class RowEditorForm2
             GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144307847) & ex.Message.ToString, 10000)
         End Try
     End Sub
-    Private Sub BarButtonItem_AddNewItem(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles MoveRowItem.ItemClick
-        ShowDetail(GridView1.FocusedRowHandle, True)
+    Private Sub MoveRowItem_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles MoveRowItem.ItemClick
+        TransferRow(GridView1.FocusedRowHandle, True)
     End Sub
     Private Sub RefreshItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
         LoadData()
@@ -364,11 +364,11 @@ Public Class RowEditorForm2
                 moving.Reverse()
                 ' Passes True and works from the highest handle down, so each deletion leaves the
                 ' handles still to be moved in place and a refused ticket stays here. j also
-                ' advances for a ticket that ShowDetail refused.
+                ' advances for a ticket that TransferRow refused.
                 For i = 1 To num
 
                     'Thuc hien tryn phieu 
-                    ShowDetail(moving(j), True)
+                    TransferRow(moving(j), True)
                     j = j + 1
                 Next
 
@@ -383,7 +383,7 @@ Public Class RowEditorForm2
         End Try
     End Sub
     Private Sub MoveMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MoveMenuItem.Click
-        ShowDetail(GridView1.FocusedRowHandle, True)
+        TransferRow(GridView1.FocusedRowHandle, True)
     End Sub
     ''' <summary>
     ''' Runs the group transfer, the same as the context menu item.
