@@ -453,14 +453,14 @@ Public NotInheritable Class ProductImportForm
             GridHelper.AddTimestampedLogRow(TranslationModule.Translate(""), ProductGridView, Nothing, String.Empty, False)
 
             ' A run filtered by PickFolderButton.Tag uses the bar-item runner. A full run uses the
-            ' SQL runner. After the scripts succeed, RunSyncAsync and ClearGridAsync run in that
+            ' SQL runner. After the scripts succeed, RunSyncAsync and SetCategorySlugsToIdsAsync run in that
             ' order; if either returns False, only its log line is skipped.
             If FilteredByCategory Then
                 If DataAccess2.RunScriptsWithBarItem(Me, ImportedCsv, 300, ProgressBar, 1, True, Nothing, String.Empty, Nothing, True) Then
                     GridHelper.AddTimestampedLogRow("", ProductGridView, Nothing, String.Empty, False)
                     If Await WooCommerceSync.RunSyncAsync() Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(""), ProductGridView, Nothing, String.Empty, False)
                     GridHelper.AddTimestampedLogRow("", ProductGridView, Nothing, String.Empty, False)
-                    If Await WooCommerceSync.ClearGridAsync() Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(""), ProductGridView, Nothing, String.Empty, False)
+                    If Await WooCommerceSync.SetCategorySlugsToIdsAsync() Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(""), ProductGridView, Nothing, String.Empty, False)
                     GridHelper.AddTimestampedLogRow("", ProductGridView, Nothing, String.Empty, False)
                     ExportHelper.ShowCapacityWarning()
                 End If
@@ -469,7 +469,7 @@ Public NotInheritable Class ProductImportForm
                     GridHelper.AddTimestampedLogRow("", ProductGridView, Nothing, String.Empty, False)
                     If Await WooCommerceSync.RunSyncAsync() Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(""), ProductGridView, Nothing, String.Empty, False)
                     GridHelper.AddTimestampedLogRow("", ProductGridView, Nothing, String.Empty, False)
-                    If Await WooCommerceSync.ClearGridAsync() Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(""), ProductGridView, Nothing, String.Empty, False)
+                    If Await WooCommerceSync.SetCategorySlugsToIdsAsync() Then GridHelper.AddTimestampedLogRow(TranslationModule.Translate(""), ProductGridView, Nothing, String.Empty, False)
                     GridHelper.AddTimestampedLogRow("", ProductGridView, Nothing, String.Empty, False)
                     ExportHelper.ShowCapacityWarning()
                 End If

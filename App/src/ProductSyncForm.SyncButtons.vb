@@ -4,32 +4,32 @@ Partial Public NotInheritable Class ProductSyncForm
     Private Sub RunBasicSync(sender As Object, e As EventArgs) Handles UndoButton.Click
         DetailTabs.SelectedTabPage = SummaryTab
         UndoButton.Enabled = False
-        WooCommerceSync.ClearGridAsync()
+        WooCommerceSync.SetCategorySlugsToIdsAsync()
         UndoButton.Enabled = True
     End Sub
     Private Sub RunSyncWithOverwrite(sender As Object, e As EventArgs) Handles AppendLogButton.Click
         DetailTabs.SelectedTabPage = SummaryTab
         AppendLogButton.Enabled = False
         ' The two overwrite handlers differ only in this flag.
-        WooCommerceSync.SetGridStateAsync(ResultGridView, True)
+        WooCommerceSync.DeleteUnmatchedProductsAsync(ResultGridView, True)
         AppendLogButton.Enabled = True
     End Sub
     Private Sub RunSyncWithoutOverwrite(sender As Object, e As EventArgs) Handles FilterButton.Click
         DetailTabs.SelectedTabPage = SummaryTab
         FilterButton.Enabled = False
-        WooCommerceSync.SetGridStateAsync(ResultGridView, False)
+        WooCommerceSync.DeleteUnmatchedProductsAsync(ResultGridView, False)
         FilterButton.Enabled = True
     End Sub
     Private Sub RunTermSyncWithOverwrite(sender As Object, e As EventArgs) Handles ValidateButton.Click
         DetailTabs.SelectedTabPage = SummaryTab
         ValidateButton.Enabled = False
-        WooCommerceSync.SetGridSelectionAsync(ResultGridView, True)
+        WooCommerceSync.DeleteUnmatchedCategoriesAsync(ResultGridView, True)
         ValidateButton.Enabled = True
     End Sub
     Private Sub RunTermSyncWithoutOverwrite(sender As Object, e As EventArgs) Handles ConfigButton.Click
         DetailTabs.SelectedTabPage = SummaryTab
         ConfigButton.Enabled = False
-        WooCommerceSync.SetGridSelectionAsync(ResultGridView, False)
+        WooCommerceSync.DeleteUnmatchedCategoriesAsync(ResultGridView, False)
         ConfigButton.Enabled = True
     End Sub
     ''' <summary>

@@ -76,7 +76,7 @@ Partial Public NotInheritable Class WooCommerceSync
         End Try
     End Function
 
-    Public Shared Async Function SetGridStateAsync(Grid As GridView, SkipLookup As Boolean) As Task(Of Boolean)
+    Public Shared Async Function DeleteUnmatchedProductsAsync(Grid As GridView, SkipLookup As Boolean) As Task(Of Boolean)
         Try
             If RemoteSync.IsDisabled Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143788014), 10000)

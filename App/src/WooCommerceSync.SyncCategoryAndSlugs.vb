@@ -69,7 +69,7 @@ Partial Public NotInheritable Class WooCommerceSync
         End Try
     End Function
 
-    Public Shared Async Function ClearGridAsync() As Task(Of Boolean)
+    Public Shared Async Function SetCategorySlugsToIdsAsync() As Task(Of Boolean)
         Try
             If RemoteSync.IsDisabled Then
                 GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1143788014), 10000)

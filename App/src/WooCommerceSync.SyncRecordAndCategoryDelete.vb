@@ -16,7 +16,7 @@ Imports DevExpress.Utils
 
 Partial Public NotInheritable Class WooCommerceSync
     ' The grosir (wholesale) product tab's title, logged and added as a column by
-    ' SetGridSelectionAsync. Its text is not in the source, so it holds its own name.
+    ' DeleteUnmatchedCategoriesAsync. Its text is not in the source, so it holds its own name.
     Private Const JudulTabGrosirProduk As String = "JudulTabGrosirProduk"
 
     ''' <summary>
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class WooCommerceSync
     ''' category whose slug is in the local kategori_produk table is kept and logged as skipped.
     ''' With _skipTableBuild True, every unprotected category is deleted.
     ''' </summary>
-    Public Shared Async Function SetGridSelectionAsync(ByVal _gridView As GridView, ByVal _skipTableBuild As Boolean) As Task(Of Boolean)
+    Public Shared Async Function DeleteUnmatchedCategoriesAsync(ByVal _gridView As GridView, ByVal _skipTableBuild As Boolean) As Task(Of Boolean)
         Try
 
             If RemoteSync.IsDisabled Then
