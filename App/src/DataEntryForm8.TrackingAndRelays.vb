@@ -31,16 +31,16 @@ Partial Public NotInheritable Class DataEntryForm8
                         Return
                     End Try
 
-                    Dim content As Exception = Nothing
+                    Dim readError As Exception = Nothing
                     Dim responseContent As String = String.Empty
                     Try
                         responseContent = Await response.Content.ReadAsStringAsync()
                     Catch ex As Exception
-                        content = ex
+                        readError = ex
                     End Try
 
-                    If content IsNot Nothing Then
-                        GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) & content.ToString(), 5000)
+                    If readError IsNot Nothing Then
+                        GridHelper.ShowErrorAlert(CallerVerifier.GetString2(-1144005634) & readError.ToString(), 5000)
                     Else
                         If responseContent <> String.Empty Then
 
