@@ -472,7 +472,7 @@ Public NotInheritable Class RecordGridForm21
         Return result
     End Function
 
-    Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles ShowSelectedMenuItem.Click
+    Private Sub ShowSelectedMenuItem_Click(sender As Object, e As EventArgs) Handles ShowSelectedMenuItem.Click
         ' Posts a tick still open in the cell editor to the row before the ticked rows are read,
         ' otherwise the last click would be missed.
         DataGridView.CloseEditor()
@@ -506,7 +506,7 @@ Public NotInheritable Class RecordGridForm21
     Private Sub ShowSelectedItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ShowSelectedItem.ItemClick
         ' Same action as the context menu item. It builds the confirmation from the ticked rows,
         ' not from the selected ones.
-        btnDelete_Click(Nothing, Nothing)
+        ShowSelectedMenuItem_Click(Nothing, Nothing)
 
     End Sub
 
