@@ -160,7 +160,7 @@ Public NotInheritable Class DataGridForm13
             filterGridControl = DataAccess.JoinNonEmpty(p1, p2, p3)
             ' Data must be bound before ApplyColumnLayout, which works on the grid columns the
             ' data source creates.
-            Call Binsert_View()
+            Call ReloadGrid()
             GridHelper.ApplyColumnLayout(GridView, DT, ЗапросПоляТаблицы)
             ' These lists are sized from ЗапросПоляТаблицы, so they must come after
             ' ApplyColumnLayout fills it.
@@ -189,7 +189,7 @@ Public NotInheritable Class DataGridForm13
     ''' <summary>
     ''' Обновить значения в таблице
     ''' </summary>
-    Private Sub Binsert_View()
+    Private Sub ReloadGrid()
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             ' Pending deletions refer to the rows being replaced, so they are dropped. Any unsaved
@@ -201,7 +201,7 @@ Public NotInheritable Class DataGridForm13
         End Try
     End Sub
     Private Sub RefreshItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
-        Call Binsert_View()
+        Call ReloadGrid()
     End Sub
 
     ''' <summary>
@@ -262,7 +262,7 @@ Public NotInheritable Class DataGridForm13
             SaveItem.Enabled = False
             If GridHelper.SaveModifiedGridRows(Me, GridView, NameForm, p1, giv, DT, ЗапросПоляТаблицы, ZapolnitUstanovit, DeleteRowList, DtStrok, ЗапросДобавитьЗапись, False) = True Then
                 ' Reloads only after a successful save, and only when the caller asked for it.
-                If ReInsertTable = True Then Call Binsert_View()
+                If ReInsertTable = True Then Call ReloadGrid()
             End If
         Catch
         Finally
