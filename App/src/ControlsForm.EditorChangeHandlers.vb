@@ -6,7 +6,7 @@ Partial Public NotInheritable Class ControlsForm
     Friend WithEvents AvailablePalletsEdit As DevExpress.XtraEditors.CheckedComboBoxEdit
     Friend WithEvents SecondAttachmentEdit As DevExpress.XtraEditors.TextEdit
 
-    Private Sub UpdateRecipientCount(sender As Object, e As EventArgs) Handles AvailablePalletsEdit.EditValueChanged
+    Private Sub UpdatePalletCount(sender As Object, e As EventArgs) Handles AvailablePalletsEdit.EditValueChanged
         Try
             Dim bulunan As Int16
             If AvailablePalletsEdit.EditValue = String.Empty Then
