@@ -333,7 +333,7 @@ Public NotInheritable Class RecordGridForm10
         End If
     End Sub
 
-    Private Sub AperturaContoTel(sender As Object, e As EventArgs) Handles ApriArticolo.Click
+    Private Sub ApriArticolo_Click(sender As Object, e As EventArgs) Handles ApriArticolo.Click
         ' IdArticolo holds the o value of the lookup, that is articoli.Id.
         Dim _valore As Object = gvArticoli.GetRowCellValue(gvArticoli.FocusedRowHandle, "IdArticolo")
         If _valore Is Nothing OrElse IsDBNull(_valore) Then Return
