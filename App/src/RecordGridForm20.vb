@@ -290,7 +290,7 @@ Public NotInheritable Class RecordGridForm20
     End Sub
 
 
-    Private Sub EditRowMenuItem_Click(sender As Object, e As EventArgs) Handles EditRowMenuItem.Click
+    Private Sub SaveMenuClick(sender As Object, e As EventArgs) Handles EditRowMenuItem.Click
         SaveItem_ItemClick(Nothing, Nothing)
     End Sub
 
