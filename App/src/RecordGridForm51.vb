@@ -177,11 +177,11 @@ Public NotInheritable Class RecordGridForm51
         GridHelper.ShowFilterEditorOnSecondColumn(GridView)
     End Sub
 
-    Private Sub CopySelectedItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CopySelectedItem.ItemClick
+    Private Sub HideAllColumns(sender As Object, e As ItemClickEventArgs) Handles CopySelectedItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, False, False, False)
     End Sub
 
-    Private Sub OpenLinkItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles OpenLinkItem.ItemClick
+    Private Sub ShowAllColumns(sender As Object, e As ItemClickEventArgs) Handles OpenLinkItem.ItemClick
         GridHelper.SetColumnsVisibility(GridView, True, False, False)
     End Sub
 
