@@ -381,7 +381,7 @@ Public NotInheritable Class DataGridForm6
 
     End Sub
 
-    Private Sub contextFindMenuItem_Click(sender As Object, e As EventArgs) Handles contextFindMenuItem.Click
+    Private Sub AddRowMenuClick(sender As Object, e As EventArgs) Handles contextFindMenuItem.Click
 
         dataGridView.AddNewRow()
 
