@@ -77,7 +77,6 @@ namespace AlnoLin.General.Format
 
         public static string ToSqlNullString(ProviderType enuProviderType)
 		{
-
 			return "IS NULL";
 		}
 

@@ -1211,7 +1211,6 @@ namespace AlnoLin.Web.Google
             TranslateCodeFrom = mTransFrom6391Code;
             TranslateCodeTo = mTransTo6391Code;
 
-
             return this.Translate(mStringToTranslate);
         }
         public string Translate(string mStringToTranslate)
