@@ -86,7 +86,7 @@ Partial Public NotInheritable Class EntryEditorForm2
     Dim _currentId As Integer
 
     ''' <summary>
-    ''' _navigationId and _defaultRegion start at 0, like every Integer field.
+    ''' _navigationId starts at 0, like every Integer field; _defaultRegion starts at 3.
     ''' </summary>
     Dim _navigationId As Integer
     ''' <summary>
