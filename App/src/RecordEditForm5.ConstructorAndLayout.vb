@@ -53,7 +53,7 @@ Partial Public NotInheritable Class RecordEditForm5
     Private Amount02 As Decimal = 0D
     Private _usePoleDisplay As Boolean = False
     Public Number08 As Integer = 0
-    Public ImportSucceeded As Boolean = False
+    Public UploadSucceeded As Boolean = False
     Public SuppressNextCellChange As Boolean = False
     Private _isLoading As Boolean = False
     Public Numbers1 As List(Of Integer) = New List(Of Integer)()

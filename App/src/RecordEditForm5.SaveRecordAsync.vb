@@ -214,8 +214,8 @@ Partial Public NotInheritable Class RecordEditForm5
                         If Number08 = 1 Then
                             OpenDocumentForm(Nothing, Nothing)
                         ElseIf (Number08 = 2 Or Number08 = 3) AndAlso (Not IsFlagged Or IsFlagged And HasOverride) Then
-                            ImportSucceeded = Await DataImporter.RunFormWithOptionsAsync(Me, False, _selectedId, False, True, Nothing, Nothing, True, FirstTextEdit, 2, Nothing, False, False, 0)
-                            If Not ImportSucceeded Then XtraMessageBox.Show(FirstTextEdit.Text, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
+                            UploadSucceeded = Await DataImporter.RunFormWithOptionsAsync(Me, False, _selectedId, False, True, Nothing, Nothing, True, FirstTextEdit, 2, Nothing, False, False, 0)
+                            If Not UploadSucceeded Then XtraMessageBox.Show(FirstTextEdit.Text, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                         End If
                     End If
                     Return True
@@ -295,8 +295,8 @@ Partial Public NotInheritable Class RecordEditForm5
                     ' On update the import depends only on Number08 = 3 or text in SecondTextEdit,
                     ' not on any payment outcome.
                     If AutoSaveSwitch.Checked AndAlso (Number08 = 3 Or SecondTextEdit.Text.Length > 0) Then
-                        ImportSucceeded = Await DataImporter.RunFormWithOptionsAsync(Me, False, _selectedId, False, True, Nothing, Nothing, True, FirstTextEdit, 2, Nothing, False, False, 0)
-                        If Not ImportSucceeded Then XtraMessageBox.Show(FirstTextEdit.Text, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
+                        UploadSucceeded = Await DataImporter.RunFormWithOptionsAsync(Me, False, _selectedId, False, True, Nothing, Nothing, True, FirstTextEdit, 2, Nothing, False, False, 0)
+                        If Not UploadSucceeded Then XtraMessageBox.Show(FirstTextEdit.Text, CallerVerifier.GetString2(-1144101147), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     End If
                     Flag29 = False
                     BindGrid(False)
