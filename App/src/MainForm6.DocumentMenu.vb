@@ -3,7 +3,7 @@ Imports DevExpress.XtraBars
 Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OpenReportDocument2(sender As Object, e As ItemClickEventArgs) Handles Button479.ItemClick
+    Private Sub OpenRecordGridForm14(sender As Object, e As ItemClickEventArgs) Handles Button479.ItemClick
         ' Every Open*Document handler repeats this shape: show the wait form, try to reuse an open
         ' window, else create, own and show one, and always close the wait form.
         Try
@@ -33,7 +33,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenArchiveDocument(sender As Object, e As ItemClickEventArgs) Handles Button480.ItemClick
+    Private Sub OpenRecordEditorForm22(sender As Object, e As ItemClickEventArgs) Handles Button480.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenLedgerDocument(sender As Object, e As ItemClickEventArgs) Handles Button481.ItemClick
+    Private Sub OpenGridLookupForm2(sender As Object, e As ItemClickEventArgs) Handles Button481.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenStockDocument(sender As Object, e As ItemClickEventArgs) Handles Button482.ItemClick
+    Private Sub OpenRecordGridForm46(sender As Object, e As ItemClickEventArgs) Handles Button482.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenAuditDocument(sender As Object, e As ItemClickEventArgs) Handles Button483.ItemClick
+    Private Sub OpenDataGridForm6(sender As Object, e As ItemClickEventArgs) Handles Button483.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -95,7 +95,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenBudgetDocument(sender As Object, e As ItemClickEventArgs) Handles Button484.ItemClick
+    Private Sub OpenDataGridForm12(sender As Object, e As ItemClickEventArgs) Handles Button484.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class AppHost
             AppHost.cowc.Show(Me)
         End If
     End Sub
-    Private Sub OpenContractDocument(sender As Object, e As ItemClickEventArgs) Handles Button487.ItemClick
+    Private Sub OpenGridPickerForm(sender As Object, e As ItemClickEventArgs) Handles Button487.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -152,7 +152,7 @@ Partial Public NotInheritable Class AppHost
     Private Sub HandleNoOpClick(sender As Object, e As ItemClickEventArgs) Handles Button488.ItemClick
     End Sub
 
-    Private Sub OpenImportDocument(sender As Object, e As ItemClickEventArgs) Handles Button489.ItemClick
+    Private Sub OpenDateRangeReportForm5(sender As Object, e As ItemClickEventArgs) Handles Button489.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -171,10 +171,10 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
     Private Sub HandleImportShortcutClick(sender As Object, e As ItemClickEventArgs) Handles Button490.ItemClick
-        ' OpenImportDocument never reads sender or e, so Nothing for both is accepted.
-        OpenImportDocument(Nothing, Nothing)
+        ' OpenDateRangeReportForm5 never reads sender or e, so Nothing for both is accepted.
+        OpenDateRangeReportForm5(Nothing, Nothing)
     End Sub
-    Private Sub OpenExportDocument(sender As Object, e As ItemClickEventArgs) Handles Button491.ItemClick
+    Private Sub OpenRecordListForm17(sender As Object, e As ItemClickEventArgs) Handles Button491.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -202,7 +202,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenPrintDocument(sender As Object, e As ItemClickEventArgs) Handles Button493.ItemClick
+    Private Sub OpenReportFilterForm9(sender As Object, e As ItemClickEventArgs) Handles Button493.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class AppHost
         Catch
         End Try
     End Sub
-    Private Sub OpenMailDocument(sender As Object, e As ItemClickEventArgs) Handles Button496.ItemClick
+    Private Sub OpenReportFilterForm4(sender As Object, e As ItemClickEventArgs) Handles Button496.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -244,7 +244,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenBackupDocument(sender As Object, e As ItemClickEventArgs) Handles Button497.ItemClick
+    Private Sub OpenDateRangeForm6(sender As Object, e As ItemClickEventArgs) Handles Button497.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -259,7 +259,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenRestoreDocument(sender As Object, e As ItemClickEventArgs) Handles Button498.ItemClick
+    Private Sub OpenReportBuilderForm(sender As Object, e As ItemClickEventArgs) Handles Button498.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -274,7 +274,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenPayrollDocument(sender As Object, e As ItemClickEventArgs) Handles Button499.ItemClick
+    Private Sub OpenCodeGridForm(sender As Object, e As ItemClickEventArgs) Handles Button499.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -291,7 +291,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenTaxDocument(sender As Object, e As ItemClickEventArgs) Handles Button500.ItemClick
+    Private Sub OpenRecordListForm(sender As Object, e As ItemClickEventArgs) Handles Button500.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -306,7 +306,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenClosingDocument(sender As Object, e As ItemClickEventArgs) Handles Button501.ItemClick
+    Private Sub OpenGridDataForm2(sender As Object, e As ItemClickEventArgs) Handles Button501.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -322,7 +322,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenForecastDocument(sender As Object, e As ItemClickEventArgs) Handles Button502.ItemClick
+    Private Sub OpenRecordListForm16(sender As Object, e As ItemClickEventArgs) Handles Button502.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -337,7 +337,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenReconcileDocument(sender As Object, e As ItemClickEventArgs) Handles Button503.ItemClick
+    Private Sub OpenRecordGridForm62(sender As Object, e As ItemClickEventArgs) Handles Button503.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class AppHost
             DevExpress.XtraSplashScreen.SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenShippingDocument(sender As Object, e As ItemClickEventArgs) Handles Button504.ItemClick
+    Private Sub OpenParameterListForm(sender As Object, e As ItemClickEventArgs) Handles Button504.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -476,7 +476,7 @@ Partial Public NotInheritable Class AppHost
     Private Sub HandleReturnMenuClick(sender As Object, e As ItemClickEventArgs) Handles Button4.ItemClick
         OpenReturnDocument(Nothing, Nothing)
     End Sub
-    Private Sub OpenInventoryDocument(sender As Object, e As ItemClickEventArgs) Handles Button5.ItemClick
+    Private Sub OpenBrowseGridForm(sender As Object, e As ItemClickEventArgs) Handles Button5.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -492,7 +492,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenPurchaseDocument(sender As Object, e As ItemClickEventArgs) Handles Button6.ItemClick
+    Private Sub OpenGridBrowserForm(sender As Object, e As ItemClickEventArgs) Handles Button6.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -508,7 +508,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenSalesDocument(sender As Object, e As ItemClickEventArgs) Handles Button7.ItemClick
+    Private Sub OpenDataGridForm39(sender As Object, e As ItemClickEventArgs) Handles Button7.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -540,7 +540,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenQuoteDocument(sender As Object, e As ItemClickEventArgs) Handles Button113.ItemClick
+    Private Sub OpenItemGridForm2(sender As Object, e As ItemClickEventArgs) Handles Button113.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -568,7 +568,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenNoteForm3(sender As Object, e As ItemClickEventArgs) Handles Button132.ItemClick
+    Private Sub OpenReportOptionsForm9(sender As Object, e As ItemClickEventArgs) Handles Button132.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -585,7 +585,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenViewerForm2(sender As Object, e As ItemClickEventArgs) Handles Button143.ItemClick
+    Private Sub OpenReportOptionsForm3(sender As Object, e As ItemClickEventArgs) Handles Button143.ItemClick
         Try
             Try
                 DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)

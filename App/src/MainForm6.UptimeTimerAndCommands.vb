@@ -68,11 +68,11 @@ Partial Public NotInheritable Class AppHost
     ''' read those arguments.
     ''' </summary>
     Private Sub RunPrimaryCommand(sender As Object, e As ItemClickEventArgs) Handles Button518.ItemClick
-        OpenReportDocument2(Nothing, Nothing)
+        OpenRecordGridForm14(Nothing, Nothing)
     End Sub
 
     Private Sub RunSecondaryCommand(sender As Object, e As ItemClickEventArgs) Handles Button519.ItemClick
-        OpenArchiveDocument(Nothing, Nothing)
+        OpenRecordEditorForm22(Nothing, Nothing)
     End Sub
 
     Private Sub OpenCounterForm(sender As Object, e As ItemClickEventArgs) Handles Button520.ItemClick
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
     Private Sub RunTertiaryCommand(sender As Object, e As ItemClickEventArgs) Handles Button522.ItemClick
-        OpenQuoteDocument(Nothing, Nothing)
+        OpenItemGridForm2(Nothing, Nothing)
     End Sub
 
     Private Sub ShowMainWindow(sender As Object, e As ItemClickEventArgs) Handles Button523.ItemClick

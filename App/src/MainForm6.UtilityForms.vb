@@ -402,8 +402,8 @@ Partial Public NotInheritable Class AppHost
 
 
     Private Sub OpenInventoryDocumentItem(sender As Object, e As ItemClickEventArgs) Handles Button51.ItemClick
-        ' Passes Nothing for both arguments, so OpenInventoryDocument must not read sender or e.
-        OpenInventoryDocument(Nothing, Nothing)
+        ' Passes Nothing for both arguments, so OpenBrowseGridForm must not read sender or e.
+        OpenBrowseGridForm(Nothing, Nothing)
     End Sub
 
     Private Sub OpenCatalog4Alt(sender As Object, e As ItemClickEventArgs) Handles Button52.ItemClick
@@ -578,7 +578,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
     Private Sub OpenPurchaseDocumentItem(sender As Object, e As ItemClickEventArgs) Handles ToolbarItem33.ItemClick
-        ' Passes Nothing for both arguments, so OpenPurchaseDocument must not read sender or e.
-        OpenPurchaseDocument(Nothing, Nothing)
+        ' Passes Nothing for both arguments, so OpenGridBrowserForm must not read sender or e.
+        OpenGridBrowserForm(Nothing, Nothing)
     End Sub
 End Class
