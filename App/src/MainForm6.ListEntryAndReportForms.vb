@@ -1,7 +1,7 @@
 Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private Sub OpenListForm3(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarItem34.ItemClick
+    Private Sub OpenGridEditorForm9(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarItem34.ItemClick
 
 
         Try
@@ -27,7 +27,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenEntryForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles MenuButton14.ItemClick
+    Private Sub OpenConfigurationForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles MenuButton14.ItemClick
 
 
         Try
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenTextForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NavItem1.ItemClick
+    Private Sub OpenPostingForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NavItem1.ItemClick
         ' No wait screen is shown here, and any error is ignored.
         Try
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144886091)) Then
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
 
-    Private Sub OpenReportForm4(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NavItem2.ItemClick
+    Private Sub OpenDateRangeFilterForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NavItem2.ItemClick
 
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
