@@ -8,7 +8,7 @@ Partial Class AppHost
     ''' the constructor (here AFF_TDP_PLAT against ACHATS_DEV), so changing one does not change the
     ''' other.
     ''' </summary>
-    Private Sub OpenReportEditor(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button547.ItemClick
+    Private Sub OpenGridEditorForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button547.ItemClick
         Try
             ' Arguments are fade in, fade out, and False so that a wait form already open does not
             ' raise an exception.
@@ -29,7 +29,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenColumnMap(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button548.ItemClick
+    Private Sub OpenDataGridForm16(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button548.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_BL_PLAT") Then
@@ -42,7 +42,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenImportWizard(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button549.ItemClick
+    Private Sub OpenGridDataForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button549.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_CDE_PLAT") Then
@@ -55,7 +55,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenExport(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button550.ItemClick
+    Private Sub OpenDataGridForm35(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button550.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_FLE_PLAT") Then
@@ -68,7 +68,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenSettings(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button551.ItemClick
+    Private Sub OpenRecordListForm18(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button551.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_RMS_PLAT") Then
@@ -81,7 +81,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLookup(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button552.ItemClick
+    Private Sub OpenGridEditorForm3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button552.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_AV_PLAT") Then
@@ -94,7 +94,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenFilter(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button553.ItemClick
+    Private Sub OpenDataGridForm7(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button553.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_AVP_PLAT") Then
@@ -132,7 +132,7 @@ Partial Class AppHost
         FormLauncher.OpenReportDetail(Me, String.Empty, "Commandes", String.Empty)
     End Sub
 
-    Private Sub OpenChartForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button560.ItemClick
+    Private Sub OpenRecordEditorForm9(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button560.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_CRM_TDP") Then
@@ -145,7 +145,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenStartPage(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button561.ItemClick
+    Private Sub OpenBulkGenerateForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button561.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_DSH_GR") Then
@@ -158,7 +158,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenPrintPreview2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button562.ItemClick
+    Private Sub OpenRecordGridForm49(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button562.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "AFF_FIC") Then
@@ -294,7 +294,7 @@ Partial Class AppHost
         FormLauncher.OpenFullReportViewer(Me, String.Empty, "Clients", String.Empty)
     End Sub
 
-    Private Sub OpenAboutForm3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button573.ItemClick
+    Private Sub OpenValueImportForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button573.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "LOG_CELL") Then
@@ -307,7 +307,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenGridForm3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button574.ItemClick
+    Private Sub OpenSelectionGridForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button574.ItemClick
 
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -321,7 +321,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenDashboardForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button575.ItemClick
+    Private Sub OpenRecordGridForm11(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button575.ItemClick
 
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
@@ -410,7 +410,7 @@ Partial Class AppHost
         Me.OpenSettingsForm(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenAuditLog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button583.ItemClick
+    Private Sub OpenGridEditorForm16(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button583.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_CRM_PAIE") Then
@@ -436,7 +436,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenBackup(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button587.ItemClick
+    Private Sub OpenDataGridForm33(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button587.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_OPER") Then
@@ -449,7 +449,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenRestore(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button588.ItemClick
+    Private Sub OpenEditableGridForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button588.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_TECH") Then
@@ -462,7 +462,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenConnection(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button589.ItemClick
+    Private Sub OpenGridEditorForm6(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button589.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_COM") Then
@@ -475,7 +475,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenMapping(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button590.ItemClick
+    Private Sub OpenGridEditorForm8(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button590.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_ADMIN") Then
@@ -488,7 +488,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenSchema(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button591.ItemClick
+    Private Sub OpenRecordEditorForm3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button591.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_ENTR") Then
@@ -501,7 +501,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenScript(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button592.ItemClick
+    Private Sub OpenRecordGridForm37UserClient(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button592.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, "USER_CLI") Then
@@ -514,7 +514,7 @@ Partial Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenHelp(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button593.ItemClick
+    Private Sub OpenCleanupForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button593.ItemClick
         Try
             ' Unlike the other owned-form launchers, no wait form is shown here. Errors are
             ' swallowed by the empty Catch with no message.
