@@ -395,19 +395,19 @@ Partial Class AppHost
     End Sub
 
     ''' <summary>
-    ''' Nothing is passed for sender and e. OpenNvFormWithSplash, OpenPrintPreview and
-    ''' OpenSettingsForm must therefore not read either argument.
+    ''' Nothing is passed for sender and e. OpenNvFormWithSplash, OpenInvoiceEditForm and
+    ''' OpenGridEditForm4 must therefore not read either argument.
     ''' </summary>
     Private Sub RelayToLzHandler(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button580.ItemClick
         Me.OpenNvFormWithSplash(Nothing, Nothing)
     End Sub
 
     Private Sub RelayToBuHandler(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button581.ItemClick
-        Me.OpenPrintPreview(Nothing, Nothing)
+        Me.OpenInvoiceEditForm(Nothing, Nothing)
     End Sub
 
     Private Sub RelayToBvHandler(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button582.ItemClick
-        Me.OpenSettingsForm(Nothing, Nothing)
+        Me.OpenGridEditForm4(Nothing, Nothing)
     End Sub
 
     Private Sub OpenGridEditorForm16(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button583.ItemClick

@@ -124,7 +124,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenThirdEditor(sender As Object, e As ItemClickEventArgs) Handles Button06.ItemClick
+    Private Sub OpenRecordGridForm31(sender As Object, e As ItemClickEventArgs) Handles Button06.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144199492)) Then
@@ -149,7 +149,7 @@ Partial Public NotInheritable Class AppHost
     Private Sub ShowStatusLookup(sender As Object, e As ItemClickEventArgs) Handles Button10.ItemClick
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144856388)), CallerVerifier.GetString2(-1144609939), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144118350)), Nothing, 350, 600, String.Empty, Nothing, 40)
     End Sub
-    Private Sub OpenFourthEditor(sender As Object, e As ItemClickEventArgs) Handles Button112.ItemClick
+    Private Sub OpenRecordGridForm17(sender As Object, e As ItemClickEventArgs) Handles Button112.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144213632)) Then
@@ -215,7 +215,7 @@ Partial Public NotInheritable Class AppHost
     Private Sub ShowOptionsDialog(sender As Object, e As ItemClickEventArgs) Handles Button19.ItemClick
         FormLauncher.OpenReportViewer2(Me, String.Empty, CallerVerifier.GetString2(-1144045123), String.Empty)
     End Sub
-    Private Sub OpenNewDocumentForm(sender As Object, e As ItemClickEventArgs) Handles Button21.ItemClick
+    Private Sub OpenEditorForm2(sender As Object, e As ItemClickEventArgs) Handles Button21.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144329556)) Then
@@ -247,7 +247,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenInvoiceForm(sender As Object, e As ItemClickEventArgs) Handles Button25.ItemClick
+    Private Sub OpenDataGridForm32(sender As Object, e As ItemClickEventArgs) Handles Button25.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144198909)) Then
@@ -260,7 +260,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenShipmentForm(sender As Object, e As ItemClickEventArgs) Handles Button26.ItemClick
+    Private Sub OpenLookupGridForm2(sender As Object, e As ItemClickEventArgs) Handles Button26.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144197682)) Then
@@ -276,7 +276,7 @@ Partial Public NotInheritable Class AppHost
     ''' <summary>
     ''' Creates a PriceUpdateForm under the key checked below.
     ''' </summary>
-    Private Sub OpenAboutForm(sender As Object, e As ItemClickEventArgs) Handles Button28.ItemClick
+    Private Sub OpenPriceUpdateForm(sender As Object, e As ItemClickEventArgs) Handles Button28.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143662725)) Then
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class AppHost
     Private Sub ShowOcfDialog(sender As Object, e As ItemClickEventArgs) Handles Button34.ItemClick
         FormLauncher.ShowListPreview(Me, String.Empty, CallerVerifier.GetString2(-1143661735), String.Empty)
     End Sub
-    Private Sub OpenPrintPreview(sender As Object, e As ItemClickEventArgs) Handles Button198.ItemClick
+    Private Sub OpenInvoiceEditForm(sender As Object, e As ItemClickEventArgs) Handles Button198.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144859187)) Then
@@ -348,7 +348,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenSettingsForm(sender As Object, e As ItemClickEventArgs) Handles Button199.ItemClick
+    Private Sub OpenGridEditForm4(sender As Object, e As ItemClickEventArgs) Handles Button199.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144869619)) Then
@@ -361,7 +361,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenProfileForm(sender As Object, e As ItemClickEventArgs) Handles Button200.ItemClick
+    Private Sub OpenReportOptionsForm7(sender As Object, e As ItemClickEventArgs) Handles Button200.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661342)) Then
@@ -413,7 +413,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenExportForm(sender As Object, e As ItemClickEventArgs) Handles Button204.ItemClick
+    Private Sub OpenReportParametersForm6(sender As Object, e As ItemClickEventArgs) Handles Button204.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661411)) Then
@@ -426,7 +426,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenImportForm(sender As Object, e As ItemClickEventArgs) Handles Button205.ItemClick
+    Private Sub OpenReportParametersForm8(sender As Object, e As ItemClickEventArgs) Handles Button205.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143661454)) Then
