@@ -18,7 +18,7 @@ Partial Public NotInheritable Class AppHost
     ''' under the given key. A new form is created only when that call returns False. This pattern
     ''' repeats in most handlers below.
     ''' </summary>
-    Private Sub OpenGridForm2(sender As Object, e As ItemClickEventArgs) Handles Button01.ItemClick
+    Private Sub OpenSettingsForm5(sender As Object, e As ItemClickEventArgs) Handles Button01.ItemClick
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144882334)) Then
             ' The form is built with its arguments fixed here. Changing any of them changes only
             ' windows opened after the change, not one already brought forward under the key.
@@ -30,7 +30,7 @@ Partial Public NotInheritable Class AppHost
         End If
     End Sub
 
-    Private Sub OpenBasicForm(sender As Object, e As ItemClickEventArgs) Handles Button02.ItemClick
+    Private Sub OpenLookUpValueForm(sender As Object, e As ItemClickEventArgs) Handles Button02.ItemClick
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143157676)) Then
             Dim form = New LookUpValueForm()
             AddOwnedForm(form)
@@ -69,7 +69,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenLargeWorkForm(sender As Object, e As ItemClickEventArgs) Handles Button05.ItemClick
+    Private Sub OpenRecordGridForm54(sender As Object, e As ItemClickEventArgs) Handles Button05.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143128424)) Then
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenDetailForm2(sender As Object, e As ItemClickEventArgs) Handles Button07.ItemClick
+    Private Sub OpenRecordEditorForm17(sender As Object, e As ItemClickEventArgs) Handles Button07.ItemClick
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143168393)) Then
             Dim form = New RecordEditorForm17(CallerVerifier.GetString2(-1144101327), String.Empty, CallerVerifier.GetString2(-1144004860), True, True, True, Nothing)
             AddOwnedForm(form)
@@ -93,7 +93,7 @@ Partial Public NotInheritable Class AppHost
         End If
     End Sub
 
-    Private Sub OpenListForm2(sender As Object, e As ItemClickEventArgs) Handles Button082.ItemClick
+    Private Sub OpenRecordEditorForm11(sender As Object, e As ItemClickEventArgs) Handles Button082.ItemClick
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143153847)) Then
             Dim form = New RecordEditorForm11(CallerVerifier.GetString2(-1144101327), String.Empty, CallerVerifier.GetString2(-1144004860), True, True, True, Nothing)
             AddOwnedForm(form)
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class AppHost
         End If
     End Sub
 
-    Private Sub OpenSimpleEditor(sender As Object, e As ItemClickEventArgs) Handles Button09.ItemClick
+    Private Sub OpenEntryEditForm3(sender As Object, e As ItemClickEventArgs) Handles Button09.ItemClick
         If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143168637)) Then
             Dim form = New EntryEditForm3()
             AddOwnedForm(form)
@@ -113,13 +113,13 @@ Partial Public NotInheritable Class AppHost
     ''' This is the only launcher with no ActivateOwnedForm check, so every click creates and shows
     ''' another DataTransferForm2.
     ''' </summary>
-    Private Sub OpenPlainForm(sender As Object, e As ItemClickEventArgs) Handles Button11.ItemClick
+    Private Sub OpenDataTransferForm2(sender As Object, e As ItemClickEventArgs) Handles Button11.ItemClick
         Dim form = New DataTransferForm2()
         AddOwnedForm(form)
         form.Show()
     End Sub
 
-    Private Sub OpenQueryForm(sender As Object, e As ItemClickEventArgs) Handles Button12.ItemClick
+    Private Sub OpenDocumentEditorForm(sender As Object, e As ItemClickEventArgs) Handles Button12.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144207347)) Then
@@ -151,7 +151,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenInvoiceForm2(sender As Object, e As ItemClickEventArgs) Handles Button15.ItemClick
+    Private Sub OpenEntryGridForm2(sender As Object, e As ItemClickEventArgs) Handles Button15.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144201322)) Then
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenOrderForm2(sender As Object, e As ItemClickEventArgs) Handles Button162.ItemClick
+    Private Sub OpenRecordGridForm50(sender As Object, e As ItemClickEventArgs) Handles Button162.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144224250)) Then
@@ -181,7 +181,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenCustomerForm(sender As Object, e As ItemClickEventArgs) Handles Button18.ItemClick
+    Private Sub OpenInventoryGridForm(sender As Object, e As ItemClickEventArgs) Handles Button18.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144224060)) Then
@@ -243,7 +243,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenContactForm3(sender As Object, e As ItemClickEventArgs) Handles Button24.ItemClick
+    Private Sub OpenGridEditForm6(sender As Object, e As ItemClickEventArgs) Handles Button24.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144675763)) Then
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
 
-    Private Sub OpenBareForm(sender As Object, e As ItemClickEventArgs) Handles Button262.ItemClick
+    Private Sub OpenReportFilterForm7(sender As Object, e As ItemClickEventArgs) Handles Button262.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1145002347)) Then
@@ -314,7 +314,7 @@ Partial Public NotInheritable Class AppHost
         FormLauncher.OpenReportList(Me, String.Empty, CallerVerifier.GetString2(-1143678453), String.Empty)
     End Sub
 
-    Private Sub OpenAccountForm2(sender As Object, e As ItemClickEventArgs) Handles Button32.ItemClick
+    Private Sub OpenReportFilterForm14(sender As Object, e As ItemClickEventArgs) Handles Button32.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144918956)) Then
@@ -328,7 +328,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenStatusForm(sender As Object, e As ItemClickEventArgs) Handles Button342.ItemClick
+    Private Sub OpenReportOptionsForm2(sender As Object, e As ItemClickEventArgs) Handles Button342.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144922006)) Then
@@ -342,7 +342,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenTaskForm2(sender As Object, e As ItemClickEventArgs) Handles Button35.ItemClick
+    Private Sub OpenRecordGridForm8(sender As Object, e As ItemClickEventArgs) Handles Button35.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144221636)) Then
@@ -356,7 +356,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenNoteForm2(sender As Object, e As ItemClickEventArgs) Handles Button106.ItemClick
+    Private Sub OpenRecordListForm13(sender As Object, e As ItemClickEventArgs) Handles Button106.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144221453)) Then
@@ -384,7 +384,7 @@ Partial Public NotInheritable Class AppHost
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1144218450)), CallerVerifier.GetString2(-1144221333), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144223720)), Nothing, 350, 600, String.Empty, Nothing, 70)
     End Sub
 
-    Private Sub OpenAgreementForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem13.ItemClick
+    Private Sub OpenRecordsForm4(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem13.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144221120)) Then
@@ -406,7 +406,7 @@ Partial Public NotInheritable Class AppHost
         FormLauncher.OpenDocumentPreview(Me, String.Empty, CallerVerifier.GetString2(-1143619012), String.Empty)
     End Sub
 
-    Private Sub OpenRecordForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem16.ItemClick
+    Private Sub OpenRecordGridForm6(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem16.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143618581)) Then
@@ -420,7 +420,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenUserForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem17.ItemClick
+    Private Sub OpenRecordGridForm59(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem17.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143618567)) Then
@@ -438,7 +438,7 @@ Partial Public NotInheritable Class AppHost
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143618623)), CallerVerifier.GetString2(-1144256192), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143618678)), Nothing, 350, 600, String.Empty, Nothing, 85)
     End Sub
 
-    Private Sub OpenMappingForm2(sender As Object, e As ItemClickEventArgs) Handles Button115.ItemClick
+    Private Sub OpenDataGridForm37(sender As Object, e As ItemClickEventArgs) Handles Button115.ItemClick
         Try
             DevExpress.XtraSplashScreen.SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143618719)) Then
