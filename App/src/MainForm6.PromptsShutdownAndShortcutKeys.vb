@@ -67,7 +67,7 @@ Partial Public NotInheritable Class AppHost
         FormLauncher.OpenReportTemplateAlt(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143692581)), DataAccess.ControlTypeName)
     End Sub
 
-    Private Sub OpenPageEditorForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button175.ItemClick
+    Private Sub OpenRecordGridForm37(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button175.ItemClick
         Try
             ' The wait form is shown before the lookup, and Finally closes it on every path: when
             ' an existing window is activated, when a new one opens, or when an exception is
@@ -96,7 +96,7 @@ Partial Public NotInheritable Class AppHost
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143609724)), CallerVerifier.GetString2(-1144892748), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1143609767)), Nothing, 350, 600, String.Empty, Nothing, 79)
     End Sub
 
-    Private Sub OpenAmjForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button178.ItemClick
+    Private Sub OpenRecordGridForm23(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button178.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144893131)) Then
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAgvForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button1922.ItemClick
+    Private Sub OpenReportFilterForm6(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button1922.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143609516)) Then
@@ -232,7 +232,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAghForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button1932.ItemClick
+    Private Sub OpenReportFilterForm5(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button1932.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143609540)) Then
@@ -257,7 +257,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAkForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button195.ItemClick
+    Private Sub OpenRecordEditorForm8(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button195.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144377385)) Then
@@ -271,7 +271,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenAfnForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button196.ItemClick
+    Private Sub OpenRecordGridForm12(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button196.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144357474)) Then
