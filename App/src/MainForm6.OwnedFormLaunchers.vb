@@ -568,7 +568,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
     Private Sub ForwardSecondHandler(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem28.ItemClick
-        OpenJournalForm(Nothing, Nothing)
+        OpenGridEditForm4Full(Nothing, Nothing)
     End Sub
 
     Private Sub ForwardThirdHandler(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem29.ItemClick

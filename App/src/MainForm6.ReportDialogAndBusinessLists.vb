@@ -17,7 +17,7 @@ Imports DevExpress.XtraRichEdit
 Partial Public NotInheritable Class AppHost
     Inherits XtraForm
 
-    Private Sub OpenReportDialog(sender As Object, e As ItemClickEventArgs) Handles Button333.ItemClick
+    Private Sub OpenRecordGridForm44(sender As Object, e As ItemClickEventArgs) Handles Button333.ItemClick
         Try
             ' The last argument (False) stops ShowForm from throwing when a wait form is already
             ' shown. Overlapping clicks therefore reuse the same wait form instead of raising an
@@ -141,7 +141,7 @@ Partial Public NotInheritable Class AppHost
         FormLauncher.OpenFilteredReport(Me, String.Empty, TranslationModule.Translate(CallerVerifier.GetString2(-1143619474)), DataAccess.BaseUrl)
     End Sub
 
-    Private Sub OpenProfileForm3(sender As Object, e As ItemClickEventArgs) Handles Button345.ItemClick
+    Private Sub OpenRecordSelectionForm(sender As Object, e As ItemClickEventArgs) Handles Button345.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144930188)) Then
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenTransactionForm(sender As Object, e As ItemClickEventArgs) Handles Button348.ItemClick
+    Private Sub OpenRecordGridForm58(sender As Object, e As ItemClickEventArgs) Handles Button348.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144908805)) Then
@@ -203,7 +203,7 @@ Partial Public NotInheritable Class AppHost
         DataAccess2.OpenLookUpChildForm(Me, TranslationModule.Translate(CallerVerifier.GetString2(-1143619568)), CallerVerifier.GetString2(-1144854856), CallerVerifier.GetString2(-1144101327), TranslationModule.Translate(CallerVerifier.GetString2(-1144074188)), Nothing, 350, 600, String.Empty, Nothing, 49)
     End Sub
 
-    Private Sub OpenCategoryForm(sender As Object, e As ItemClickEventArgs) Handles Button351.ItemClick
+    Private Sub OpenDateRangeReportForm6(sender As Object, e As ItemClickEventArgs) Handles Button351.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144793530)) Then
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenGridForm(sender As Object, e As ItemClickEventArgs) Handles Button3522.ItemClick
+    Private Sub OpenRecordGridForm21(sender As Object, e As ItemClickEventArgs) Handles Button3522.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144318385)) Then
@@ -243,12 +243,12 @@ Partial Public NotInheritable Class AppHost
     ''' There is no ActivateOwnedForm check and no owner here. Every click creates and shows another
     ''' independent CallerIdForm.
     ''' </summary>
-    Private Sub OpenDashboardForm(sender As Object, e As ItemClickEventArgs) Handles Button354.ItemClick
+    Private Sub OpenCallerIdForm(sender As Object, e As ItemClickEventArgs) Handles Button354.ItemClick
         Dim cmdr As New CallerIdForm
         cmdr.Show()
     End Sub
 
-    Private Sub OpenStatementForm(sender As Object, e As ItemClickEventArgs) Handles Button355.ItemClick
+    Private Sub OpenRecordGridForm55(sender As Object, e As ItemClickEventArgs) Handles Button355.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143495400)) Then
@@ -267,7 +267,7 @@ Partial Public NotInheritable Class AppHost
         AppHost.AppHost.CotsForm().Show(Me)
     End Sub
 
-    Private Sub OpenExportForm3(sender As Object, e As ItemClickEventArgs) Handles Button357.ItemClick
+    Private Sub OpenRecordGridForm45(sender As Object, e As ItemClickEventArgs) Handles Button357.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144348254)) Then
@@ -290,7 +290,7 @@ Partial Public NotInheritable Class AppHost
         FormLauncher.ShowListDesigner(Me, String.Empty, CallerVerifier.GetString2(-1143661735), String.Empty)
     End Sub
 
-    Private Sub OpenAboutForm2(sender As Object, e As ItemClickEventArgs) Handles Button360.ItemClick
+    Private Sub OpenReportFilterForm12(sender As Object, e As ItemClickEventArgs) Handles Button360.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144916110)) Then
@@ -355,7 +355,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenPaymentForm(sender As Object, e As ItemClickEventArgs) Handles Button364.ItemClick
+    Private Sub OpenReportFilterForm20(sender As Object, e As ItemClickEventArgs) Handles Button364.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144953313)) Then
@@ -371,7 +371,7 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
 
-    Private Sub OpenOrderForm(sender As Object, e As ItemClickEventArgs) Handles Button365.ItemClick
+    Private Sub OpenReportParametersForm9(sender As Object, e As ItemClickEventArgs) Handles Button365.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1145022319)) Then
@@ -386,7 +386,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenReceiptForm(sender As Object, e As ItemClickEventArgs) Handles Button366.ItemClick
+    Private Sub OpenReportFilterForm2(sender As Object, e As ItemClickEventArgs) Handles Button366.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143619232)) Then
@@ -401,7 +401,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenStockForm(sender As Object, e As ItemClickEventArgs) Handles Button367.ItemClick
+    Private Sub OpenReportFilterForm17(sender As Object, e As ItemClickEventArgs) Handles Button367.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143619251)) Then
@@ -416,7 +416,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenVendorForm(sender As Object, e As ItemClickEventArgs) Handles Button368.ItemClick
+    Private Sub OpenReportFilterForm22(sender As Object, e As ItemClickEventArgs) Handles Button368.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143619243)) Then
@@ -445,7 +445,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenJournalForm(sender As Object, e As ItemClickEventArgs) Handles Button370.ItemClick
+    Private Sub OpenGridEditForm4Full(sender As Object, e As ItemClickEventArgs) Handles Button370.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144869619)) Then
@@ -460,7 +460,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenPrintForm(sender As Object, e As ItemClickEventArgs) Handles Button371.ItemClick
+    Private Sub OpenDataBrowserForm2(sender As Object, e As ItemClickEventArgs) Handles Button371.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143684323)) Then
@@ -474,7 +474,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenSalesForm(sender As Object, e As ItemClickEventArgs) Handles Button372.ItemClick
+    Private Sub OpenGridEditorForm18(sender As Object, e As ItemClickEventArgs) Handles Button372.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143497510)) Then
@@ -510,7 +510,7 @@ Partial Public NotInheritable Class AppHost
         OpenReportList(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenAccountForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem03.ItemClick
+    Private Sub OpenRecordGridForm22(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem03.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144854981)) Then
@@ -526,12 +526,12 @@ Partial Public NotInheritable Class AppHost
     End Sub
 
     Private Sub OpenAccountFormShortcut(sender As Object, e As ItemClickEventArgs) Handles Button100.ItemClick
-        ' This delegates to OpenAccountForm. The target ignores both arguments, so Nothing is
+        ' This delegates to OpenRecordGridForm22. The target ignores both arguments, so Nothing is
         ' passed.
-        OpenAccountForm(Nothing, Nothing)
+        OpenRecordGridForm22(Nothing, Nothing)
     End Sub
 
-    Private Sub OpenSettingsForm3(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem05.ItemClick
+    Private Sub OpenControlsForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem05.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143705510)) Then
@@ -546,7 +546,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenMemberForm(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem06.ItemClick
+    Private Sub OpenRecordEditForm8(sender As Object, e As ItemClickEventArgs) Handles GetButtonItem06.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
             If Not FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144671749)) Then

@@ -833,7 +833,7 @@ Partial Public NotInheritable Class AppHost
                         FormLauncher.ShowWarnings = Boolean.Parse(xmlRoot.Element(CallerVerifier.GetString2(-1144346716)).Value)
 
                         If FormLauncher.ShowWarnings Then
-                            OpenDashboardForm(Nothing, Nothing)
+                            OpenCallerIdForm(Nothing, Nothing)
                         End If
 
                     End If
