@@ -395,11 +395,11 @@ Partial Class AppHost
     End Sub
 
     ''' <summary>
-    ''' Nothing is passed for sender and e. OpenNvFormWithSplash, OpenInvoiceEditForm and
+    ''' Nothing is passed for sender and e. OpenRecordsForm10, OpenInvoiceEditForm and
     ''' OpenGridEditForm4 must therefore not read either argument.
     ''' </summary>
     Private Sub RelayToLzHandler(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button580.ItemClick
-        Me.OpenNvFormWithSplash(Nothing, Nothing)
+        Me.OpenRecordsForm10(Nothing, Nothing)
     End Sub
 
     Private Sub RelayToBuHandler(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button581.ItemClick
