@@ -11,7 +11,7 @@ Partial Public NotInheritable Class AppHost
     ''' it owned by this window and shows it. Any exception is dropped, and Finally closes the wait
     ''' screen.
     ''' </summary>
-    Private Sub OpenEditorForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button297.ItemClick
+    Private Sub OpenRecordGridForm16(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button297.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             ' ActivateOwnedForm returns False when no open form matched, and only then is a new
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class AppHost
 
 
     End Sub
-    Private Sub OpenViewerForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button298.ItemClick
+    Private Sub OpenInvoiceListForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button298.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144895138)) = False Then
@@ -49,7 +49,7 @@ Partial Public NotInheritable Class AppHost
 
 
     End Sub
-    Private Sub OpenListForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button299.ItemClick
+    Private Sub OpenRowEditorForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button299.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144895237)) = False Then
@@ -62,7 +62,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenDetailForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button300.ItemClick
+    Private Sub OpenRecordBrowserForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button300.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144895429)) = False Then
@@ -75,7 +75,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenSearchForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3022.ItemClick
+    Private Sub OpenRecordsForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3022.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144894357)) = False Then
@@ -165,7 +165,7 @@ Partial Public NotInheritable Class AppHost
         FormLauncher.ShowReportPreview(Me, String.Empty, CallerVerifier.GetString2(-1143604896), String.Empty)
     End Sub
 
-    Private Sub OpenWizardForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button306.ItemClick
+    Private Sub OpenDateRangeReportForm3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button306.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143604943)) = False Then
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub OpenOptionsForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button307.ItemClick
+    Private Sub OpenDateRangeReportForm9(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button307.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143604975)) = False Then
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class AppHost
     Private Sub ShowAboutDialog(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button308.ItemClick
         FormLauncher.OpenStartForm(Me)
     End Sub
-    Private Sub OpenReportForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button309.ItemClick
+    Private Sub OpenGridEditForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button309.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144863467)) = False Then
@@ -209,7 +209,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenChartForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button310.ItemClick
+    Private Sub OpenRecordListForm5(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button310.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144661227)) = False Then
@@ -247,7 +247,7 @@ Partial Public NotInheritable Class AppHost
     Private Sub ShowSeventhWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button317.ItemClick
         AppHost.AppHost.GetSeventhWindow().Show(Me)
     End Sub
-    Private Sub OpenTemplateForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button318.ItemClick
+    Private Sub OpenDataGridEditForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button318.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1143604494)) = False Then
@@ -273,7 +273,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenMappingForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button320.ItemClick
+    Private Sub OpenGridForm3(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button320.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144860124)) = False Then
@@ -286,7 +286,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenLogForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button321.ItemClick
+    Private Sub OpenGridEditForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button321.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144194185)) = False Then
@@ -299,7 +299,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenBackupForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3222.ItemClick
+    Private Sub OpenRecordGridForm24(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3222.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144680459)) = False Then
@@ -312,7 +312,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenExportForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3232.ItemClick
+    Private Sub OpenRecordPickerForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button3232.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144863223)) = False Then
@@ -339,7 +339,7 @@ Partial Public NotInheritable Class AppHost
             System.Diagnostics.Process.Start(CallerVerifier.GetString2(-1144167143))
         End If
     End Sub
-    Private Sub OpenSupportForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button327.ItemClick
+    Private Sub OpenGridEditorForm20(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button327.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144913774)) = False Then
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenNoteForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button328.ItemClick
+    Private Sub OpenPageSetupForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button328.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
 
@@ -366,7 +366,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenProfileForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button329.ItemClick
+    Private Sub OpenRecordEditorForm16(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button329.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144881255)) = False Then
@@ -379,7 +379,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenHistoryForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button330.ItemClick
+    Private Sub OpenRecordListForm20(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button330.ItemClick
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
@@ -393,7 +393,7 @@ Partial Public NotInheritable Class AppHost
             SplashScreenManager.CloseForm(False)
         End Try
     End Sub
-    Private Sub OpenSummaryForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button331.ItemClick
+    Private Sub OpenDataGridForm9(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button331.ItemClick
 
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True)
@@ -451,7 +451,7 @@ Partial Public NotInheritable Class AppHost
         End Try
 
     End Sub
-    Private Sub OpenApplicationForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button85.ItemClick
+    Private Sub OpenMainForm5(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button85.ItemClick
         ' This handler has no wait screen and no Try, so an exception from creating or showing the
         ' form leaves it.
         If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144190055)) = False Then
@@ -471,7 +471,7 @@ Partial Public NotInheritable Class AppHost
     Private Sub ShowNinthWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button86.ItemClick
         AppHost.AppHost.GetNinthWindow().Show(Me)
     End Sub
-    Private Sub OpenTaskForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button87.ItemClick
+    Private Sub OpenFileCopyForm2(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button87.ItemClick
         ' Same as the handler above, with no wait screen and no Try.
         If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144494600)) = False Then
             Dim ff As New FileCopyForm2(False)
@@ -495,7 +495,7 @@ Partial Public NotInheritable Class AppHost
     Private Sub ShowCowgWindow(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button90.ItemClick
         AppHost.AppHost.GetTwelfthWindow().Show(Me)
     End Sub
-    Private Sub OpenContactForm(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button91.ItemClick
+    Private Sub OpenGridEditorForm14(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button91.ItemClick
         ' Same as the handlers above, with no wait screen and no Try.
         If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144680123)) = False Then
             Dim ff As New GridEditorForm14(CallerVerifier.GetString2(-1143603963), CallerVerifier.GetString2(-1144101327), String.Empty, CallerVerifier.GetString2(-1144004860), True, True, True, Nothing)
