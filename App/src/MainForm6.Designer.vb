@@ -416,7 +416,7 @@ Partial NotInheritable Class AppHost
 		Me.GetSubItem02 = New DevExpress.XtraBars.BarSubItem(Me.MainBarManager, "GetSubItem02")
 		Me.GetButtonItem03 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "OpenRecordGridForm22")
 		Me.SubItem35 = New DevExpress.XtraBars.BarSubItem(Me.MainBarManager, "SubItem35")
-		Me.Button100 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "OpenAccountFormShortcut")
+		Me.Button100 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "OpenRecordGridForm22Shortcut")
 		Me.GetButtonItem05 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "OpenControlsForm")
 		Me.GetSubItem04 = New DevExpress.XtraBars.BarSubItem(Me.MainBarManager, "GetSubItem04")
 		Me.GetButtonItem06 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "OpenRecordEditForm8")

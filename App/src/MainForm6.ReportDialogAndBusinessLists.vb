@@ -525,7 +525,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub OpenAccountFormShortcut(sender As Object, e As ItemClickEventArgs) Handles Button100.ItemClick
+    Private Sub OpenRecordGridForm22Shortcut(sender As Object, e As ItemClickEventArgs) Handles Button100.ItemClick
         ' This delegates to OpenRecordGridForm22. The target ignores both arguments, so Nothing is
         ' passed.
         OpenRecordGridForm22(Nothing, Nothing)
