@@ -816,7 +816,7 @@ Partial NotInheritable Class AppHost
 		Me.Button488 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "HandleNoOpClick")
 		Me.Button489 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "OpenDateRangeReportForm5")
 		Me.SubItem128 = New DevExpress.XtraBars.BarSubItem(Me.MainBarManager, "OpenReportFilterForm9 … RunGridDialog")
-		Me.Button490 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "HandleImportShortcutClick")
+		Me.Button490 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "OpenDateRangeReportForm5Shortcut")
 		Me.Button491 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "OpenRecordListForm17")
 		Me.Button492 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "ShowCovrWindow")
 		Me.Button493 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "OpenReportFilterForm9")

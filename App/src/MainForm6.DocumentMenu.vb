@@ -170,7 +170,7 @@ Partial Public NotInheritable Class AppHost
         End Try
     End Sub
 
-    Private Sub HandleImportShortcutClick(sender As Object, e As ItemClickEventArgs) Handles Button490.ItemClick
+    Private Sub OpenDateRangeReportForm5Shortcut(sender As Object, e As ItemClickEventArgs) Handles Button490.ItemClick
         ' OpenDateRangeReportForm5 never reads sender or e, so Nothing for both is accepted.
         OpenDateRangeReportForm5(Nothing, Nothing)
     End Sub
