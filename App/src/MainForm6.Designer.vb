@@ -950,7 +950,7 @@ Partial NotInheritable Class AppHost
 		Me.RibbonMenu35 = New DevExpress.XtraBars.BarSubItem(Me.MainBarManager, "RibbonMenu35")
 		Me.Button614 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "InvokeLookUp")
 		Me.Button615 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "RunWithProgress")
-		Me.Button616 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "ShowFirstForm")
+		Me.Button616 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "OpenTextReplaceForm")
 		Me.Button617 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "ShowSecondForm")
 		Me.Button618 = New DevExpress.XtraBars.BarButtonItem(Me.MainBarManager, "ShowThirdForm")
 		Me.ServiceTimer = New System.Windows.Forms.Timer(Me.Components)

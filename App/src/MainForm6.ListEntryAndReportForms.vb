@@ -125,7 +125,7 @@ Partial Public NotInheritable Class AppHost
 
     End Sub
 
-    Private Sub ShowFirstForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button616.ItemClick
+    Private Sub OpenTextReplaceForm(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles Button616.ItemClick
         Try
             ' Show(Me) makes this form the owner.
             AppHost.AppHost.GetTextReplaceForm().Show(Me)

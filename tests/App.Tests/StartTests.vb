@@ -21,7 +21,7 @@ Public Class StartTests
     ' that form, not a plain window: TextReplaceForm, owned by the window, in the slot its Load fills.
     <Fact>
     Public Sub MenuItemOpensTheFormItsAccessorNames()
-        ClickMenuItem("ShowFirstForm",
+        ClickMenuItem("OpenTextReplaceForm",
             Sub(window)
                 Dim opened = window.OwnedForms.OfType(Of TextReplaceForm)().Single()
                 Assert.Same(opened, ServiceRegistry.GetTextReplaceForm())
