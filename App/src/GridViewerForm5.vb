@@ -172,7 +172,7 @@ Public NotInheritable Class GridViewerForm5
         ' The editor opens on the second column, or on none when the grid has fewer than two.
         GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
-    Private Sub CollapseAllItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick
+    Private Sub HideAllColumns(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)
     End Sub
     Private Sub ExpandAllItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExpandAllItem.ItemClick
