@@ -265,11 +265,11 @@ Public Partial NotInheritable Class ItemGridForm5
         GridHelper.ShowFilterEditorOnSecondColumn(MainView)
     End Sub
 
-    Private Sub CollapseGroupsItem_ItemClick(sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
+    Private Sub HideAllColumns(sender As Object, ByVal e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(MainView, False, False, False)
     End Sub
 
-    Private Sub ExpandGroupsItem_ItemClick(sender As Object, ByVal e As ItemClickEventArgs) Handles ExpandGroupsItem.ItemClick
+    Private Sub ShowAllColumns(sender As Object, ByVal e As ItemClickEventArgs) Handles ExpandGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(MainView, True, False, False)
     End Sub
 
