@@ -261,7 +261,7 @@ Public NotInheritable Class OrdersForm
         Me.OrdersView.OptionsView.ShowAutoFilterRow = Me.AutoFilterRowItem.Checked
     End Sub
 
-    Private Sub DisableEditingItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles DisableEditingItem.ItemClick
+    Private Sub ShowCustomization(sender As Object, e As ItemClickEventArgs) Handles DisableEditingItem.ItemClick
 
         GridHelper.SetCustomizationVisible(Me.OrdersView, True)
     End Sub
@@ -271,11 +271,11 @@ Public NotInheritable Class OrdersForm
         GridHelper.ShowFilterEditorOnSecondColumn(Me.OrdersView)
     End Sub
 
-    Private Sub CollapseGroupsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
+    Private Sub HideAllColumns(sender As Object, e As ItemClickEventArgs) Handles CollapseGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(OrdersView, False, False, False)
     End Sub
 
-    Private Sub ExpandGroupsItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ExpandGroupsItem.ItemClick
+    Private Sub ShowAllColumns(sender As Object, e As ItemClickEventArgs) Handles ExpandGroupsItem.ItemClick
         GridHelper.SetColumnsVisibility(OrdersView, True, False, False)
     End Sub
 
@@ -571,7 +571,7 @@ Public NotInheritable Class OrdersForm
 
     End Sub
 
-    Private Sub MultiSelectMenuItem_Click(sender As Object, e As EventArgs) Handles MultiSelectMenuItem.Click
+    Private Sub OpenFocusedOrder(sender As Object, e As EventArgs) Handles MultiSelectMenuItem.Click
         GridView1_DoubleClick(Nothing, Nothing)
     End Sub
 
