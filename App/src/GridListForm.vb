@@ -100,7 +100,7 @@ Public NotInheritable Class GridListForm
         GridView1.ShowPrintPreview()
     End Sub
 
-    Private Sub btn_tambah_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles btn_tambah.ItemClick
+    Private Sub ExportGrid(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles btn_tambah.ItemClick
         Try
             Dim objAvie4 As GridView = TryCast(GridControl1.MainView, GridView)
             If objAvie4 Is Nothing Then Return
@@ -129,11 +129,11 @@ Public NotInheritable Class GridListForm
         GridHelper.ShowFilterEditorOnSecondColumn(GridView1)
     End Sub
 
-    Private Sub BarButtonPrint_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonPrint.ItemClick
+    Private Sub HideAllColumns(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonPrint.ItemClick
         GridHelper.SetColumnsVisibility(GridView1, False, False, False)
     End Sub
 
-    Private Sub BarButtonPrintPreview_ItemClick(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonPrintPreview.ItemClick
+    Private Sub ShowAllColumns(ByVal eventSndr As Object, ByVal e As ItemClickEventArgs) Handles BarButtonPrintPreview.ItemClick
         GridHelper.SetColumnsVisibility(GridView1, True, False, False)
     End Sub
 
