@@ -142,7 +142,7 @@ Public NotInheritable Class GridReportForm
     End Sub
 
 
-    Private Sub ApplyLayoutItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ApplyLayoutItem.ItemClick
+    Private Sub ShowCustomization(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ApplyLayoutItem.ItemClick
         GridHelper.SetCustomizationVisible(ReportGridView, True)
     End Sub
 
@@ -152,11 +152,11 @@ Public NotInheritable Class GridReportForm
         GridHelper.ShowFilterEditorOnSecondColumn(ReportGridView)
     End Sub
 
-    Private Sub ResetLayoutItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ResetLayoutItem.ItemClick
+    Private Sub HideAllColumns(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ResetLayoutItem.ItemClick
         GridHelper.SetColumnsVisibility(ReportGridView, False, False, False)
     End Sub
 
-    Private Sub SetLayoutItem_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SetLayoutItem.ItemClick
+    Private Sub ShowAllColumns(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SetLayoutItem.ItemClick
         GridHelper.SetColumnsVisibility(ReportGridView, True, False, False)
     End Sub
 
