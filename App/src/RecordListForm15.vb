@@ -146,7 +146,7 @@ Public NotInheritable Class RecordListForm15
         btnEditSlectedRow_ItemClick(Nothing, Nothing)
     End Sub
 
-    Private Sub ApplyItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplyItem.ItemClick
+    Private Sub ExportGrid(sender As Object, e As ItemClickEventArgs) Handles ApplyItem.ItemClick
         Try
             Dim View As GridView = TryCast(DataGrid.MainView, GridView)
             If View Is Nothing Then Return
@@ -167,7 +167,7 @@ Public NotInheritable Class RecordListForm15
         End If
     End Sub
 
-    Private Sub QuickFilterItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles QuickFilterItem.ItemClick
+    Private Sub ShowCustomization(sender As Object, e As ItemClickEventArgs) Handles QuickFilterItem.ItemClick
         GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
@@ -176,11 +176,11 @@ Public NotInheritable Class RecordListForm15
         GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
 
-    Private Sub CollapseAllItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick
+    Private Sub HideAllColumns(sender As Object, e As ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)
     End Sub
 
-    Private Sub ExpandAllItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ExpandAllItem.ItemClick
+    Private Sub ShowAllColumns(sender As Object, e As ItemClickEventArgs) Handles ExpandAllItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
 
