@@ -230,7 +230,7 @@ Public NotInheritable Class RecordsForm9
             GridHelper.ShowTimedAlert(ex.Message.ToString, 10000)
         End Try
     End Sub
-    Private Sub DeleteItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
+    Private Sub ShowCustomization(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
         GridHelper.SetCustomizationVisible(RecordView, True)
     End Sub
     Private Sub FilterEditorItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FilterEditorItem.ItemClick
@@ -238,10 +238,10 @@ Public NotInheritable Class RecordsForm9
         ' opens on none.
         GridHelper.ShowFilterEditorOnSecondColumn(RecordView)
     End Sub
-    Private Sub ClearFimItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearFimItem.ItemClick
+    Private Sub HideAllColumns(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearFimItem.ItemClick
         GridHelper.SetColumnsVisibility(RecordView, False, False, False)
     End Sub
-    Private Sub ExpandAllItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExpandAllItem.ItemClick
+    Private Sub ShowAllColumns(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExpandAllItem.ItemClick
         GridHelper.SetColumnsVisibility(RecordView, True, False, False)
     End Sub
     Private Sub brmToggleSelection_CheckedChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles MultiSelectModeItem.CheckedChanged
