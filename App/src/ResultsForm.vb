@@ -112,7 +112,7 @@ Public Class ResultsForm
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As ItemClickEventArgs) Handles PrintPreviewItem.ItemClick
         ListView.ShowPrintPreview()
     End Sub
-    Private Sub FindByTextItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FindByTextItem.ItemClick
+    Private Sub ExportGrid(sender As Object, e As ItemClickEventArgs) Handles FindByTextItem.ItemClick
         Try
             Dim gv0 As GridView = TryCast(Grid.MainView, GridView)
             If gv0 Is Nothing Then Return
@@ -142,10 +142,10 @@ Public Class ResultsForm
         ' Columns(1) is the second column; a single-column result set uses the first column.
         ListView.ShowFilterEditor(If(ListView.Columns.Count > 1, ListView.Columns(1), ListView.Columns(0)))
     End Sub
-    Private Sub CollapseItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles CollapseItem.ItemClick
+    Private Sub HideAllColumns(sender As Object, e As ItemClickEventArgs) Handles CollapseItem.ItemClick
         GridHelper.SetColumnsVisibility(ListView, False, False, False)
     End Sub
-    Private Sub ExpandItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ExpandItem.ItemClick
+    Private Sub ShowAllColumns(sender As Object, e As ItemClickEventArgs) Handles ExpandItem.ItemClick
         GridHelper.SetColumnsVisibility(ListView, True, False, False)
     End Sub
     Private Sub MultiSelectItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles MultiSelectItem.CheckedChanged
