@@ -241,16 +241,16 @@ Public NotInheritable Class SelectionGridForm2
     Private Sub AutoFilterRowItem_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles AutoFilterRowItem.CheckedChanged
         MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterRowItem.Checked
     End Sub
-    Private Sub ApplySelectionItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplySelectionItem.ItemClick
+    Private Sub ShowCustomization(sender As Object, e As ItemClickEventArgs) Handles ApplySelectionItem.ItemClick
         GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
     Private Sub W_cstm_SutunIslemleri_ItemClick(sender As Object, e As ItemClickEventArgs) Handles FilterEditorItem.ItemClick
         GridHelper.ShowFilterEditorOnSecondColumn(MainGridView)
     End Sub
-    Private Sub ClearHighlightItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ClearHighlightItem.ItemClick
+    Private Sub HideAllColumns(sender As Object, e As ItemClickEventArgs) Handles ClearHighlightItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)
     End Sub
-    Private Sub ApplyHighlightItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ApplyHighlightItem.ItemClick
+    Private Sub ShowAllColumns(sender As Object, e As ItemClickEventArgs) Handles ApplyHighlightItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
 
