@@ -159,7 +159,7 @@ Public NotInheritable Class SelectionForm5
         MainGridView.OptionsView.ShowAutoFilterRow = AutoFilterRowItem.Checked
     End Sub
 
-    Private Sub EnableAppearanceButton_ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles EnableAppearanceButton.ItemClick
+    Private Sub ShowCustomization(ByVal sender As Object, ByVal e As ItemClickEventArgs) Handles EnableAppearanceButton.ItemClick
         GridHelper.SetCustomizationVisible(MainGridView, True)
     End Sub
 
