@@ -230,7 +230,7 @@ Partial Public NotInheritable Class SelectionForm7
     ''' <summary>
     ''' Errors are swallowed; the wait form is closed either way.
     ''' </summary>
-    Private Sub ExportItem_ItemClick(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportItem.ItemClick
+    Private Sub ReloadGrid(sender As System.Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExportItem.ItemClick
         Try
             SplashScreenManager.ShowForm(Me, GetType(WaitForm), True, True, False)
 
