@@ -428,13 +428,13 @@ Public NotInheritable Class RecordGridForm21
     End Sub
 
     ' -- Check selected rows 
-    Private Sub FilterEditorMenuItem_Click(sender As Object, e As EventArgs) Handles FilterEditorMenuItem.Click
+    Private Sub TickSelectedRows(sender As Object, e As EventArgs) Handles FilterEditorMenuItem.Click
 
         CheckRow(True)
     End Sub
 
     ' -- Uncheck selected rows 
-    Private Sub CollapseMenuItem_Click(sender As Object, e As EventArgs) Handles CollapseMenuItem.Click
+    Private Sub UntickSelectedRows(sender As Object, e As EventArgs) Handles CollapseMenuItem.Click
         CheckRow(False)
     End Sub
 
@@ -503,7 +503,7 @@ Public NotInheritable Class RecordGridForm21
 #End Region
 
 #Region "Bar Manager Buttons"
-    Private Sub ShowSelectedItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles ShowSelectedItem.ItemClick
+    Private Sub DeleteTickedRows(sender As Object, e As ItemClickEventArgs) Handles ShowSelectedItem.ItemClick
         ' Same action as the context menu item. It builds the confirmation from the ticked rows,
         ' not from the selected ones.
         ShowSelectedMenuItem_Click(Nothing, Nothing)
