@@ -298,7 +298,7 @@ Public NotInheritable Class LookUpGridForm
 
 #Region " Ckicked Popup Menu "
 
-    Private Sub HapusRecyleToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HapusRecyleToolStripMenuItem.Click
+    Private Sub SaveRowFromMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles HapusRecyleToolStripMenuItem.Click
         Save_bar_ItemClick_main_By_one(Nothing, Nothing)
     End Sub
 
@@ -310,7 +310,7 @@ Public NotInheritable Class LookUpGridForm
         Me.GridView1.AddNewRow()
     End Sub
 
-    Private Sub CroscekToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CroscekToolStripMenuItem.Click
+    Private Sub SelectAllRows(ByVal sender As Object, ByVal e As System.EventArgs) Handles CroscekToolStripMenuItem.Click
         Me.GridView1.SelectAll()
     End Sub
 
