@@ -156,7 +156,7 @@ Public NotInheritable Class RecordListForm3
     Private Sub grdMain_DoubleClick(sender As Object, e As EventArgs) Handles grdMain.DoubleClick
         btnEdit_ItemClick(Nothing, Nothing)
     End Sub
-    Private Sub btnSetting_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnSetting.ItemClick
+    Private Sub ExportGrid(sender As Object, e As ItemClickEventArgs) Handles btnSetting.ItemClick
         Try
             Dim fvView As GridView
             fvView = TryCast(grdMain.MainView, GridView)
