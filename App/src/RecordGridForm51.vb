@@ -143,7 +143,7 @@ Public NotInheritable Class RecordGridForm51
         GridView.ShowPrintPreview()
     End Sub
 
-    Private Sub SearchButtonItem_ItemClick(sender As Object, e As ItemClickEventArgs) Handles SearchButtonItem.ItemClick
+    Private Sub ExportGrid(sender As Object, e As ItemClickEventArgs) Handles SearchButtonItem.ItemClick
         Try
             Dim bview As DevExpress.XtraGrid.Views.Grid.GridView
             bview = TryCast(GridControl.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
