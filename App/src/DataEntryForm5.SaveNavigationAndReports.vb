@@ -128,7 +128,6 @@ Partial Public NotInheritable Class DataEntryForm5
         Try
             If Me._isDirty Then
                 Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                ' 6 is DialogResult.Yes and 2 is Cancel.
                 If answer = Windows.Forms.DialogResult.Yes Then '--Yes
                     SaveCurrentRecord(Nothing, Nothing)
                     ' A failed save leaves the edits in place rather than blanking them.

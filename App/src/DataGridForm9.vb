@@ -86,7 +86,7 @@ Public NotInheritable Class DataGridForm9
     End Sub
 
     ''' <summary>
-    ''' Closing is cancelled only by Cancel (DialogResult 2). Yes (6) saves without reloading, since
+    ''' Closing is cancelled only by Cancel. Yes saves without reloading, since
     ''' the form is going away. No lets the close go on and drops the pending edits. Any exception
     ''' is swallowed, so a failed save never blocks closing.
     ''' </summary>
@@ -98,14 +98,14 @@ Public NotInheritable Class DataGridForm9
 
             If GridHelper.HasPendingChangesOrDeletions(GridView, Cnt_Searched_AutoSave_Row) Then
                 Select Case XtraMessageBox.Show(TranslationModule.Translate("تم تعديل بيانات الجدول ؟ "), TranslationModule.Translate("حفظ تعديل وخروج"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                    Case 6
+                    Case Windows.Forms.DialogResult.Yes
                         GridView.CloseEditor()
                         If GridView.UpdateCurrentRow Then
                             BarCheckItem_default_proxy(False)
                         Else
                             e.Cancel = True
                         End If
-                    Case 2
+                    Case Windows.Forms.DialogResult.Cancel
                         e.Cancel = True
                 End Select
             End If

@@ -418,8 +418,7 @@ NextRow:
 
 				If ItemsGridView.DataRowCount > 0 Then
 					Dim intAns As Integer = MessageBox.Show(String.Format("Proses save data akan menyimpan sebanyak {0} baris pada tabel dgtid. Lanjutkan?", ItemsGridView.DataRowCount), "Info", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-					' 6 and 7 are the values of DialogResult.Yes and DialogResult.No. Cancel (2)
-					' falls through and does nothing.
+					' Cancel falls through and does nothing.
 					If intAns = Windows.Forms.DialogResult.Yes Then 'if yes
 						ServiceRegistry.GetMainForm2().RefreshReport()
 					ElseIf intAns = Windows.Forms.DialogResult.No Then 'if no

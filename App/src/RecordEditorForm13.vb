@@ -77,7 +77,7 @@ Public NotInheritable Class RecordEditorForm13
                 Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
 
-                ' 6 is DialogResult.Yes and 2 is DialogResult.Cancel. No closes without saving,
+                ' No closes without saving,
                 ' and Cancel keeps the form open.
                 If answer = Windows.Forms.DialogResult.Yes Then
                     GridView.CloseEditor()

@@ -59,7 +59,7 @@ Public NotInheritable Class RecordGridForm63
         End Try
     End Sub
     ''' <summary>
-    ''' 6 is DialogResult.Yes and 2 is DialogResult.Cancel. No closes without saving, and Cancel
+    ''' No closes without saving, and Cancel
     ''' keeps the form open. The check covers both edited rows and keys queued in deletedKeys.
     ''' </summary>
     Private Sub RecordGridForm63_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
