@@ -36,7 +36,7 @@ Partial Public NotInheritable Class ProductSyncForm
     ''' The setting stored under the given name, read from the program's settings key; no piece
     ''' held it.
     ''' </summary>
-    Private Function vr(ByVal name As String) As Object
+    Private Function ReadSetting(ByVal name As String) As Object
         Return DataAccess.SettingsKey.GetValue(name, String.Empty)
     End Function
 
@@ -45,8 +45,8 @@ Partial Public NotInheritable Class ProductSyncForm
     ''' returning it to the caller.
     ''' </summary>
     Private Async Sub RunSyncAsync(sender As Object, e As EventArgs)
-        Dim rs0 As Boolean = vr("/UnL")
-        Dim RestClient As New WooCommerceNET.RestAPI(vr("/synthuri0"), vr("/woockapi").ToString, vr("/wooscrapi0"))
+        Dim rs0 As Boolean = ReadSetting("/UnL")
+        Dim RestClient As New WooCommerceNET.RestAPI(ReadSetting("/synthuri0"), ReadSetting("/woockapi").ToString, ReadSetting("/wooscrapi0"))
         Dim ApiObject As New WooCommerceNET.WooCommerce.v3.WCObject(RestClient)
         ' The requests run one after another, each awaited before the next starts.
         Dim Attributes = Await ApiObject.ProductAttribute.GetAll()
