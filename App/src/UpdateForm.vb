@@ -390,7 +390,7 @@ Public Class UpdateForm
         Try
             Using client As New FtpClient With {
 .Host = "203.0.113.10",
-.Credentials = New NetworkCredential("ftp_user", "YOUR_FTP_PASSWORD")
+.Credentials = New NetworkCredential("ftp_user", CStr(DataAccess.SettingsKey.GetValue("UpdateFtpPassword", String.Empty)))
 }
                 client.Connect()
                 client.UploadFile("new.7z", "")
@@ -408,7 +408,7 @@ Public Class UpdateForm
 
             Using client As New FtpClient With {
     .Host = "203.0.113.10",
-    .Credentials = New NetworkCredential("ftp_user", "YOUR_FTP_PASSWORD")
+    .Credentials = New NetworkCredential("ftp_user", CStr(DataAccess.SettingsKey.GetValue("UpdateFtpPassword", String.Empty)))
 }
                 client.Connect()
                 If client.FileExists("") Then
