@@ -36,9 +36,9 @@ Partial Public NotInheritable Class BatchFilterForm
             Loop
 
             Dim joins As String = CallerVerifier.GetString2(-1143540213)
-            If ItemCombo1.EditValue <> String.Empty Then joins += CallerVerifier.GetString2(-1143539730) & ItemCombo1.EditValue & CallerVerifier.GetString2(-1144051193)
-            If ItemCombo3.EditValue <> String.Empty Then joins += CallerVerifier.GetString2(-1143539764) & ItemCombo3.EditValue & CallerVerifier.GetString2(-1144051193)
-            If ItemCombo2.EditValue <> String.Empty Then joins += CallerVerifier.GetString2(-1143539807) & ItemCombo2.EditValue & CallerVerifier.GetString2(-1144051193)
+            If ItemCombo1.EditValue <> String.Empty Then joins += CallerVerifier.GetString2(-1143539730) & AppHelper.EscapeQuotes(ItemCombo1.EditValue) & CallerVerifier.GetString2(-1144051193)
+            If ItemCombo3.EditValue <> String.Empty Then joins += CallerVerifier.GetString2(-1143539764) & AppHelper.EscapeQuotes(ItemCombo3.EditValue) & CallerVerifier.GetString2(-1144051193)
+            If ItemCombo2.EditValue <> String.Empty Then joins += CallerVerifier.GetString2(-1143539807) & AppHelper.EscapeQuotes(ItemCombo2.EditValue) & CallerVerifier.GetString2(-1144051193)
             Dim sqlq As String = CallerVerifier.GetString2(-1143539813) &
                 DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143539496), CallerVerifier.GetString2(-1144100244)) &
                 CallerVerifier.GetString2(-1143074738) &
