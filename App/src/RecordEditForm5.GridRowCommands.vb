@@ -187,7 +187,7 @@ Partial Public NotInheritable Class RecordEditForm5
         Try
             Dim view As GridView = CType(sender, GridView)
             If view.FocusedColumn.FieldName = CallerVerifier.GetString2(-1144309511) Then
-                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143892491) & e.Value.ToString & CallerVerifier.GetString2(-1144101318)
+                DataAccess.ControlTypeName = CallerVerifier.GetString2(-1143892491) & AppHelper.EscapeQuotes(e.Value.ToString) & CallerVerifier.GetString2(-1144101318)
                 Number10 = DataAccess2.ExecuteScalarInt(DataAccess.ControlTypeName)
                 If Number10 > 0 Then
                     Text21 = CStr(e.Value)
