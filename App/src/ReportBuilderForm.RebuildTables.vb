@@ -29,8 +29,8 @@ Partial Public NotInheritable Class ReportBuilderForm
                                 CallerVerifier.GetString2(-1143715445) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143033071), CallerVerifier.GetString2(-1144099316)) & _
                                 CallerVerifier.GetString2(-1143715518) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143032625), CallerVerifier.GetString2(-1144099316)) & _
                                 CallerVerifier.GetString2(-1143715560) & AppHelper.FormatQuotedDate(EndDate.Text) & CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(StartDate.Text) & CallerVerifier.GetString2(-1144100262) & _
-                                IIf(PageSelector.EditValue.ToString().Length > 0, CallerVerifier.GetString2(-1144919876) & PageSelector.EditValue.ToString() & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) & _
-                                IIf(IsTagListUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & GroupSelector.EditValue & CallerVerifier.GetString2(-1144051193))
+                                IIf(PageSelector.EditValue.ToString().Length > 0, CallerVerifier.GetString2(-1144919876) & AppHelper.EscapeQuotes(PageSelector.EditValue.ToString()) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) & _
+                                IIf(IsTagListUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & AppHelper.EscapeQuotes(GroupSelector.EditValue.ToString()) & CallerVerifier.GetString2(-1144051193))
 
                     CheckedPartTable = DataAccess2.FillDataTable(QueryText, CallerVerifier.GetString2(-1144031639))
                     If Not CheckedPartTable Is Nothing Then
@@ -56,9 +56,9 @@ Partial Public NotInheritable Class ReportBuilderForm
                                 CallerVerifier.GetString2(-1143714446) & FormLauncher.ColorSchemeIndex & CallerVerifier.GetString2(-1143714515) & _
                                 DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1144051798), CallerVerifier.GetString2(-1144099316)) & _
                                 CallerVerifier.GetString2(-1143714553) & AppHelper.FormatQuotedDate(EndDate.Text) & CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(StartDate.Text) & CallerVerifier.GetString2(-1144100262) & _
-                                IIf(PageSelector.EditValue.ToString().Length > 0, CallerVerifier.GetString2(-1144919876) & PageSelector.EditValue.ToString() & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) & _
+                                IIf(PageSelector.EditValue.ToString().Length > 0, CallerVerifier.GetString2(-1144919876) & AppHelper.EscapeQuotes(PageSelector.EditValue.ToString()) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) & _
                                 CallerVerifier.GetString2(-1143713814) & _
-                                IIf(IsTagListUnchanged(), String.Empty, CallerVerifier.GetString2(-1143713832) & GroupSelector.EditValue & CallerVerifier.GetString2(-1144051193)) & _
+                                IIf(IsTagListUnchanged(), String.Empty, CallerVerifier.GetString2(-1143713832) & AppHelper.EscapeQuotes(GroupSelector.EditValue.ToString()) & CallerVerifier.GetString2(-1144051193)) & _
                                 CallerVerifier.GetString2(-1143713867)
 
                     PartDetailTable = DataAccess2.FillDataTable(QueryText, CallerVerifier.GetString2(-1144031639))
@@ -93,9 +93,9 @@ Partial Public NotInheritable Class ReportBuilderForm
                 If PageSelector.EditValue.ToString().Length > 0 Then
                     QueryText = CallerVerifier.GetString2(-1143730069) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143713438), CallerVerifier.GetString2(-1144100244)) & _
                                 CallerVerifier.GetString2(-1143713419) & AppHelper.FormatQuotedDate(EndDate.Text) & CallerVerifier.GetString2(-1144790694) & AppHelper.FormatQuotedDate(StartDate.Text) & CallerVerifier.GetString2(-1144100262) & _
-                                IIf(PageSelector.EditValue.ToString().Length > 0, CallerVerifier.GetString2(-1144919876) & PageSelector.EditValue.ToString() & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) & _
+                                IIf(PageSelector.EditValue.ToString().Length > 0, CallerVerifier.GetString2(-1144919876) & AppHelper.EscapeQuotes(PageSelector.EditValue.ToString()) & CallerVerifier.GetString2(-1144155616), CallerVerifier.GetString2(-1144919957)) & _
                                 CallerVerifier.GetString2(-1143713814) & _
-                                IIf(IsTagListUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & GroupSelector.EditValue & CallerVerifier.GetString2(-1144051193)) & _
+                                IIf(IsTagListUnchanged(), String.Empty, CallerVerifier.GetString2(-1143715326) & AppHelper.EscapeQuotes(GroupSelector.EditValue.ToString()) & CallerVerifier.GetString2(-1144051193)) & _
                                 CallerVerifier.GetString2(-1143729729) & DataAccess.BuildQualifiedPath(CallerVerifier.GetString2(-1143713438), CallerVerifier.GetString2(-1144100244)) & _
                                 CallerVerifier.GetString2(-1143712307) & CallerVerifier.GetString2(-1143712338)
 
