@@ -77,7 +77,7 @@ Partial Public NotInheritable Class DataEntryForm2
                     XtraMessageBox.Show(TranslationModule.Translate("La formato original del serial del cheque parece eqdMask"), TranslationModule.Translate("Error"), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Return TextEdit4.EditValue
                 Else
-                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142051991) & text.ToString & CallerVerifier.GetString2(-1144195459) & CStr(mask.Length) & CallerVerifier.GetString2(-1142052044)
+                    DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142051991) & AppHelper.EscapeQuotes(text.ToString) & CallerVerifier.GetString2(-1144195459) & CStr(mask.Length) & CallerVerifier.GetString2(-1142052044)
                 End If
             Else
                 DataAccess.ControlTypeName = CallerVerifier.GetString2(-1142051616) & CStr(mask.Length) & CallerVerifier.GetString2(-1142052044)
