@@ -215,7 +215,7 @@ Partial Public Class BatchActionForm
             Else
               i += 1
               My.Computer.FileSystem.RenameFile(filePath, newFileName)
-              sql = CStr(CallerVerifier.GetString2(-1142923597) + newPath + CallerVerifier.GetString2(-1143209505) & row.Item(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144100262))
+              sql = CStr(CallerVerifier.GetString2(-1142923597) + AppHelper.EscapeQuotes(newPath) + CallerVerifier.GetString2(-1143209505) & row.Item(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144100262))
               Dim errorText As String = String.Empty
               Dim affectedRows As Integer = 0
               DataAccess2.ExecuteNonQueryWithProgress(sql, errorText, affectedRows, 30)
@@ -282,7 +282,7 @@ Partial Public Class BatchActionForm
             Else
               i += 1
               My.Computer.FileSystem.RenameFile(filePath, newFileName)
-              sql = CStr(CallerVerifier.GetString2(-1142923699) + newPath + CallerVerifier.GetString2(-1143208723) & row.Item(CallerVerifier.GetString2(-1144208395)) & CallerVerifier.GetString2(-1144100262))
+              sql = CStr(CallerVerifier.GetString2(-1142923699) + AppHelper.EscapeQuotes(newPath) + CallerVerifier.GetString2(-1143208723) & row.Item(CallerVerifier.GetString2(-1144208395)) & CallerVerifier.GetString2(-1144100262))
               Dim errorText As String = String.Empty
               Dim affectedRows As Integer = 0
               DataAccess2.ExecuteNonQueryWithProgress(sql, errorText, affectedRows, 30)
