@@ -32,6 +32,9 @@ Public Class DataLookupForm
             If FilterCombo.Text.Length = 0 Then
                 Exit Sub
             End If
+            If TableLookup.Properties.GetDataSourceRowByDisplayValue(TableLookup.Text) Is Nothing Then
+                Exit Sub
+            End If
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144460141)) = False Then
                 Dim id As String = DataAccess.ReadConnectionFromRegistry(FilterCombo.Text, 10, String.Empty)
                 DataAccess.ControlTypeName = If(CallerVerifier.GetString2(-1144044582) + TableLookup.Text + CallerVerifier.GetString2(-1144460191) + TableLookup.Text, String.Empty)
