@@ -1644,4 +1644,35 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DataLookupFormLoadsNoTableTheTableLookupDoesNotOffer()
+        Dim savedSql = DataAccess.ControlTypeName
+        Dim tables As New DataTable
+        tables.Columns.Add("Name", GetType(String))
+        tables.Rows.Add("Customers")
+        Dim form As New DataLookupForm()
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            AnsweringMessageBoxes(Sub() form.FilterCombo.Text = "Shop")
+            form.TableLookup.Properties.DataSource = tables
+            form.TableLookup.Properties.ValueMember = "Name"
+            form.TableLookup.Properties.DisplayMember = "Name"
+            ' A name typed into the lookup that it does not list reaches no query.
+            form.TableLookup.Text = "Orders"
+            DataAccess.ControlTypeName = String.Empty
+            AnsweringMessageBoxes(Sub() form.LoadButton.PerformClick())
+            Assert.DoesNotContain("Orders", DataAccess.ControlTypeName)
+            ' A table it lists still does.
+            form.TableLookup.Text = "Customers"
+            AnsweringMessageBoxes(Sub() form.LoadButton.PerformClick())
+            Assert.Contains("Customers", DataAccess.ControlTypeName)
+        Finally
+            DataAccess.ControlTypeName = savedSql
+            For Each owned In form.OwnedForms
+                AnsweringMessageBoxes(Sub() owned.Dispose())
+            Next
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
