@@ -84,7 +84,7 @@ Public Class DataLookupForm
             End If
             Dim id As String = DataAccess.ReadConnectionFromRegistry(FilterCombo.Text, 10, String.Empty)
             Dim ww As String = TableLookup.Text.Replace(CallerVerifier.GetString2(-1144185877), String.Empty).Replace(CallerVerifier.GetString2(-1144186110), String.Empty)
-            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144459625) + ww + CallerVerifier.GetString2(-1144101247)
+            DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144459625) + AppHelper.EscapeQuotes(ww) + CallerVerifier.GetString2(-1144101247)
 
             Dim ert As System.Data.DataTable = DataAccess.FillDataTableFromConnString(DataAccess.ControlTypeName, CallerVerifier.GetString2(-1144166345), id)
             If FormLauncher.ActivateOwnedForm(Me, CallerVerifier.GetString2(-1144460120)) = False Then
