@@ -95,13 +95,13 @@ Public NotInheritable Class ExportOptionsForm
 
     Private Function BuildFilter() As String
         If CustomFilterCheck.Checked Then
-            Dim filter As String = "AND  [line_item_id] IN (" + AppHelper.EscapeQuotes(CStr(FromCodeEdit.EditValue)) + ") AND  insert_parentid IN (" + AppHelper.EscapeQuotes(CStr(ToCodeEdit.EditValue)) + ")"
+            Dim filter As String = "AND  [line_item_id] IN ('" + AppHelper.EscapeQuotes(CStr(FromCodeEdit.EditValue)) + "') AND  insert_parentid IN ('" + AppHelper.EscapeQuotes(CStr(ToCodeEdit.EditValue)) + "')"
             If Not AreAllFieldsSelected() Then filter += "AND  setup_id IN (" & FieldsComboBox.EditValue & ")"
             Return "AND " + DataAccess.BuildQualifiedPath("[ΗΜΕΡΟΜΗΝΙΑ]", ", ") + " " + filter
         ElseIf DataAccess.IsLocalMode Then
-            Return "" & IIf(AreAllFieldsSelected(), String.Empty, "AND  asiaf.setup_id IN (" & FieldsComboBox.EditValue & ")") & " " & "AND  asiaf.[line_item_id] IN (" & FromCodeEdit.EditValue.ToString.Replace("'", "''") & ") AND  asiaf.insert_parentid IN (" & ToCodeEdit.EditValue.ToString.Replace("'", "''") & ") " & GetPeriodFilter(PeriodComboBox)
+            Return "" & IIf(AreAllFieldsSelected(), String.Empty, "AND  asiaf.setup_id IN (" & FieldsComboBox.EditValue & ")") & " " & "AND  asiaf.[line_item_id] IN ('" & FromCodeEdit.EditValue.ToString.Replace("'", "''") & "') AND  asiaf.insert_parentid IN ('" & ToCodeEdit.EditValue.ToString.Replace("'", "''") & "') " & GetPeriodFilter(PeriodComboBox)
         Else
-            Return "" & IIf(AreAllFieldsSelected(), String.Empty, "AND  asiaf.setup_id IN (" & FieldsComboBox.EditValue & ")") & GetPeriodFilter(PeriodComboBox) & IIf(SelectAllCheck.Checked, " and fpa3.asias_value = 0", String.Empty) & "AND (d.insert_d_char_a = 'Πελάτης')" & " AND  fpa1.[parent_id] IN (" & FromCodeEdit.EditValue.ToString.Replace("'", "''") & ") AND  fpa2.insert_parentid IN (" & ToCodeEdit.EditValue.ToString.Replace("'", "''") & ")"
+            Return "" & IIf(AreAllFieldsSelected(), String.Empty, "AND  asiaf.setup_id IN (" & FieldsComboBox.EditValue & ")") & GetPeriodFilter(PeriodComboBox) & IIf(SelectAllCheck.Checked, " and fpa3.asias_value = 0", String.Empty) & "AND (d.insert_d_char_a = 'Πελάτης')" & " AND  fpa1.[parent_id] IN ('" & FromCodeEdit.EditValue.ToString.Replace("'", "''") & "') AND  fpa2.insert_parentid IN ('" & ToCodeEdit.EditValue.ToString.Replace("'", "''") & "')"
         End If
     End Function
 
