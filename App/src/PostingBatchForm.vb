@@ -215,9 +215,11 @@ Public Class PostingBatchForm
                                     xcon = "Nd"
                                 End If
                                 strsql = "INSERT doc (adddata,magsor,conto,idopef,data,npartita,tipad,imptot,impeva,imppag,modpag,appagato,magentra,idagent,note) VALUES (" &
-                                    _idcont.ToString & "," & _idcliente.ToString & "," & CategoryLookup.EditValue & ",'" & npartita_desc & "'," & npartita.ToString & "" & AppHelper.SwapDayMonthFormat(DateEntry.Text) & "" & TimeEntry.Text & "'," & "" & AppHelper.EscapeQuotes(tipad_desc) & "" & AppHelper.EscapeQuotes(utente) & "'," & IIf(conto = 0, "Nd", conto.ToString) & "," & CodeEdit.EditValue & "," & xcon & "'"
+                                    _idcont.ToString & "," & _idcliente.ToString & "," & CategoryLookup.EditValue & ",@npartita_desc," & npartita.ToString & "" & AppHelper.SwapDayMonthFormat(DateEntry.Text) & "" & TimeEntry.Text & "'," & "" & AppHelper.EscapeQuotes(tipad_desc) & "" & AppHelper.EscapeQuotes(utente) & "'," & IIf(conto = 0, "Nd", conto.ToString) & "," & CodeEdit.EditValue & "," & xcon & "'"
+                                .Parameters.AddWithValue("@npartita_desc", npartita_desc)
                                 .CommandText = strsql
                                 .ExecuteScalar()
+                                .Parameters.Clear()
                                 .CommandText = "SELECT @@IDENTITY"
                                 _iddoc = .ExecuteScalar
 
@@ -357,9 +359,11 @@ Public Class PostingBatchForm
                                     xcon = "Nd"
                                 End If
                                 strsql = "INSERT doc (adddata,magsor,conto,idopef,data,npartita,tipad,imptot,impeva,imppag,modpag,appagato,magentra,idagent,note) VALUES (" & _idcont.ToString & "," & _idcliente.ToString & "," & CategoryLookup.EditValue &
-                                    ",'" & npartita_desc & "'," & npartita.ToString & "" & AppHelper.SwapDayMonthFormat(DateEntry.Text) & "" & TimeEntry.Text & "" & AppHelper.EscapeQuotes(tipad_desc) & "" & AppHelper.EscapeQuotes(utente) & "'," & IIf(conto = 0, "Nd", conto.ToString) & "," & CodeEdit.EditValue & "," & xcon & "'"
+                                    ",?," & npartita.ToString & "" & AppHelper.SwapDayMonthFormat(DateEntry.Text) & "" & TimeEntry.Text & "" & AppHelper.EscapeQuotes(tipad_desc) & "" & AppHelper.EscapeQuotes(utente) & "'," & IIf(conto = 0, "Nd", conto.ToString) & "," & CodeEdit.EditValue & "," & xcon & "'"
+                                .Parameters.AddWithValue("@npartita_desc", npartita_desc)
                                 .CommandText = strsql
                                 .ExecuteScalar()
+                                .Parameters.Clear()
                                 .CommandText = "SELECT @@IDENTITY"
                                 _iddoc = .ExecuteScalar
 
@@ -529,9 +533,11 @@ Public Class PostingBatchForm
                                 xcon = "Nd"
                             End If
 
-                            strsql = "INSERT doc (adddata,magsor,conto,idopef,data,npartita,tipad,imptot,impeva,imppag,modpag,appagato,magentra,idagent,note) VALUES (" & _idcont.ToString & "," & _idcliente.ToString & "," & CategoryLookup.EditValue & ",'" & npartita_desc & "'," & npartita.ToString & "" & AppHelper.SwapDayMonthFormat(DateEntry.Text) & "" & TimeEntry.Text & "'," & "" & AppHelper.EscapeQuotes(tipad_desc) & "" & AppHelper.EscapeQuotes(utente) & "'," & IIf(conto = 0, "Nd", conto.ToString) & "," & CodeEdit.EditValue & "," & xcon & "'"
+                            strsql = "INSERT doc (adddata,magsor,conto,idopef,data,npartita,tipad,imptot,impeva,imppag,modpag,appagato,magentra,idagent,note) VALUES (" & _idcont.ToString & "," & _idcliente.ToString & "," & CategoryLookup.EditValue & ",@npartita_desc," & npartita.ToString & "" & AppHelper.SwapDayMonthFormat(DateEntry.Text) & "" & TimeEntry.Text & "'," & "" & AppHelper.EscapeQuotes(tipad_desc) & "" & AppHelper.EscapeQuotes(utente) & "'," & IIf(conto = 0, "Nd", conto.ToString) & "," & CodeEdit.EditValue & "," & xcon & "'"
+                            .Parameters.AddWithValue("@npartita_desc", npartita_desc)
                             .CommandText = strsql
                             .ExecuteScalar()
+                            .Parameters.Clear()
                             .CommandText = "SELECT @@IDENTITY"
                             _iddoc = .ExecuteScalar
 
@@ -662,9 +668,11 @@ Public Class PostingBatchForm
                                 xcon = "Nd"
                             End If
 
-                            strsql = "INSERT doc (adddata,magsor,conto,idopef,data,npartita,tipad,imptot,impeva,imppag,modpag,appagato,magentra,idagent,note) VALUES (" & _idcont.ToString & "," & _idcliente.ToString & "," & CategoryLookup.EditValue & ",'" & npartita_desc & "'," & npartita.ToString & "" & AppHelper.SwapDayMonthFormat(DateEntry.Text) & "" & TimeEntry.Text & "" & AppHelper.EscapeQuotes(tipad_desc) & "" & AppHelper.EscapeQuotes(utente) & "'," & IIf(conto = 0, "Nd", conto.ToString) & "," & CodeEdit.EditValue & "," & xcon & "'"
+                            strsql = "INSERT doc (adddata,magsor,conto,idopef,data,npartita,tipad,imptot,impeva,imppag,modpag,appagato,magentra,idagent,note) VALUES (" & _idcont.ToString & "," & _idcliente.ToString & "," & CategoryLookup.EditValue & ",?," & npartita.ToString & "" & AppHelper.SwapDayMonthFormat(DateEntry.Text) & "" & TimeEntry.Text & "" & AppHelper.EscapeQuotes(tipad_desc) & "" & AppHelper.EscapeQuotes(utente) & "'," & IIf(conto = 0, "Nd", conto.ToString) & "," & CodeEdit.EditValue & "," & xcon & "'"
+                            .Parameters.AddWithValue("@npartita_desc", npartita_desc)
                             .CommandText = strsql
                             .ExecuteScalar()
+                            .Parameters.Clear()
                             .CommandText = "SELECT @@IDENTITY"
                             _iddoc = .ExecuteScalar
 
