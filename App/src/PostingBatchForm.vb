@@ -116,7 +116,7 @@ Public Class PostingBatchForm
                     Return False
                 End If
 
-                _idcliente = DataAccess2.ExecuteScalarInt("SELECT id_anag_clifo from clifo where NomeAzie='" & ItemLookup.EditValue.ToString & "'")
+                _idcliente = DataAccess2.ExecuteScalarInt("SELECT id_anag_clifo from clifo where NomeAzie='" & AppHelper.EscapeQuotes(ItemLookup.EditValue.ToString) & "'")
 
                 If _idcliente = 0 Then
                     XtraMessageBox.Show(TranslationModule.Translate("Selezionato fornitore inesistente"), TranslationModule.Translate("Attenzione"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
