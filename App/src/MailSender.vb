@@ -78,11 +78,11 @@ Public NotInheritable Class MailSender
                     If useProxy Then
                         FromMail = "catalogo@mailer.example"
                         Username = "catalogo@mailer.example"
-                        Password = "<PROXY_SMTP_PASSWORD>"
+                        Password = CStr(DataAccess.SettingsKey.GetValue("ProxySmtpPassword", String.Empty))
                     Else
                         FromMail = "info@mailer.example"
                         Username = "info@mailer.example"
-                        Password = "<SMTP_PASSWORD>"
+                        Password = CStr(DataAccess.SettingsKey.GetValue("SmtpPassword", String.Empty))
                     End If
                 Else
                     Dim lines As String = "SELECT * FROM MAILACCOUNT WHERE MID = " & aid.ToString & " limit 1"
@@ -255,7 +255,7 @@ Public NotInheritable Class MailSender
             FromName = "Example Mailer"
             Host = "smtp.mailer.example"
             Username = "info@mailer.example"
-            Password = "<SMTP_PASSWORD>"
+            Password = CStr(DataAccess.SettingsKey.GetValue("SmtpPassword", String.Empty))
 
 
             'Creating the message that will be sent

@@ -552,7 +552,7 @@ Public NotInheritable Class bg
                 .Protocol = Protocol.Ftp
                 .HostName = "ftp.backup.example"
                 .UserName = "backup-user"
-                .Password = "FTP_PASSWORD_PLACEHOLDER"
+                .Password = CStr(DataAccess.SettingsKey.GetValue("BackupFtpPassword", String.Empty))
                 .PortNumber = CInt("21")
             End With
 
