@@ -49,7 +49,7 @@ Public NotInheritable Class ConnectionSettingsForm
                 DataAccess.SettingsKey.SetValue("Server_ip", ServerCombo.Text, Microsoft.Win32.RegistryValueKind.String)
                 DataAccess.SettingsKey.SetValue("Server_bd", ServerBox.Text, Microsoft.Win32.RegistryValueKind.String)
                 DataAccess.SettingsKey.SetValue("Server_user", DatabaseBox.Text, Microsoft.Win32.RegistryValueKind.String)
-                DataAccess.SettingsKey.SetValue("Server_pass", PasswordBox.Text, Microsoft.Win32.RegistryValueKind.String)
+                DataAccess.SettingsKey.SetValue("Server_pass", LicenseManager.EncryptText(PasswordBox.Text, LicenseManager.CipherKey), Microsoft.Win32.RegistryValueKind.String)
                 DataAccess.SettingsKey.SetValue("autologin", IntegratedSecurityCheck.Checked, Microsoft.Win32.RegistryValueKind.DWord)
                 DataAccess.SettingsKey.SetValue("AdminPass", PortSpin.Text, Microsoft.Win32.RegistryValueKind.String)
             Else
@@ -79,7 +79,7 @@ Public NotInheritable Class ConnectionSettingsForm
                 ServerCombo.Text = CStr(DataAccess.SettingsKey.GetValue("Server_ip", String.Empty))
                 ServerBox.Text = CStr(DataAccess.SettingsKey.GetValue("Server_bd", String.Empty))
                 DatabaseBox.Text = CStr(DataAccess.SettingsKey.GetValue("Server_user", String.Empty))
-                PasswordBox.Text = CStr(DataAccess.SettingsKey.GetValue("Server_pass", String.Empty))
+                PasswordBox.Text = DataAccess.DecryptIfNeeded(CStr(DataAccess.SettingsKey.GetValue("Server_pass", String.Empty)))
                 IntegratedSecurityCheck.Checked = CBool(DataAccess.SettingsKey.GetValue("autologin", False))
                 PortSpin.Text = CStr(DataAccess.SettingsKey.GetValue("AdminPass", 10))
             Else
@@ -193,7 +193,7 @@ Public NotInheritable Class ConnectionSettingsForm
             lines = CStr(DataAccess.SettingsKey.GetValue("Server_user", String.Empty))
             list3 = lines.Split(";"c).ToList
 
-            lines = CStr(DataAccess.SettingsKey.GetValue("Server_pass", String.Empty))
+            lines = DataAccess.DecryptIfNeeded(CStr(DataAccess.SettingsKey.GetValue("Server_pass", String.Empty)))
             list4 = lines.Split(";"c).ToList
 
             For i As Integer = 0 To list1.Count - 1
