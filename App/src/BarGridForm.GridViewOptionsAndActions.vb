@@ -257,7 +257,7 @@ Partial Public NotInheritable Class BarGridForm
         OpenRecordDetail(Nothing, Nothing)
     End Sub
 
-    Private Sub DeleteSelectedRecords(sender As Object, e As EventArgs)
+    Private Async Sub DeleteSelectedRecords(sender As Object, e As EventArgs)
         Try
             ' Deletion requires feature 215. Without it, the user sees the feature number and
             ' their user name, and nothing is changed.
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class BarGridForm
                 ' shown, which also skips the reload.
                 For sd = 0 To GridView_notepad_events.SelectedRowsCount - 1
                     Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.GetSelectedRows()(sd))
-                    PostingService.PostAsync(CInt(row(CallerVerifier.GetString2(-1144101327))), False, True)
+                    Await PostingService.PostAsync(CInt(row(CallerVerifier.GetString2(-1144101327))), False, True)
                 Next sd
                 ' The reload runs once after all rows are posted and keeps the user's find text
                 ' and filters.
