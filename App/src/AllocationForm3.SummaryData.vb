@@ -73,8 +73,8 @@ Partial Public NotInheritable Class AllocationForm3
                     dr(CallerVerifier.GetString2(-1142728075)) = sk * AppHelper.ParseRoundedDecimal(gv.GetRowCellValue(i, costCol), 8)
                     dr(CallerVerifier.GetString2(-1142728112)) = dr(CallerVerifier.GetString2(-1142728044)) - dr(CallerVerifier.GetString2(-1142728075))
                     ' Margin is the difference over cost in percent, rounded away from zero to two
-                    ' places: actual 120, cost 100 gives 20.00.
-                    dr(CallerVerifier.GetString2(-1144236728)) = Math.Round((dr(CallerVerifier.GetString2(-1142728044)) - dr(CallerVerifier.GetString2(-1142728075))) * 100 / dr(CallerVerifier.GetString2(-1142728075)), 2, MidpointRounding.AwayFromZero)
+                    ' places: actual 120, cost 100 gives 20.00. A zero cost gives a margin of 0.
+                    dr(CallerVerifier.GetString2(-1144236728)) = If(dr(CallerVerifier.GetString2(-1142728075)) = 0D, 0D, Math.Round((dr(CallerVerifier.GetString2(-1142728044)) - dr(CallerVerifier.GetString2(-1142728075))) * 100 / dr(CallerVerifier.GetString2(-1142728075)), 2, MidpointRounding.AwayFromZero))
                     dt.Rows.Add(dr)
                 End If
             Next
@@ -100,8 +100,8 @@ Partial Public NotInheritable Class AllocationForm3
             TextBox66.EditValue = savik
             TextBox67.EditValue = fakt - savik
             ' FormatPercent multiplies by 100: difference 20 over cost 100 shows "20.0%", one
-            ' decimal against the rows' two.
-            TextBox69.EditValue = FormatPercent(TextBox67.EditValue / savik, 1)
+            ' decimal against the rows' two. A zero cost total shows 0.
+            TextBox69.EditValue = FormatPercent(If(savik = 0D, 0D, TextBox67.EditValue / savik), 1)
 
         Catch ex As Exception
             ' Any failure stops the load and shows the message for 10 seconds; the grid keeps its
