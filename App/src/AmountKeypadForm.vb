@@ -24,8 +24,9 @@ Public NotInheritable Class AmountKeypadForm
         Try
             If ServiceRegistry.GetMainForm2().SeparatorChar.ToString.Length > 0 Then
                 ' The form has KeyPreview on, so Ctrl plus the configured key reaches here from
-                ' any control; letter keys report upper-case character codes.
-                If (e.Control) And e.KeyCode = Asc(ServiceRegistry.GetMainForm2().SeparatorChar) Then
+                ' any control; letter keys report upper-case character codes. It does nothing while
+                ' the confirm button is disabled, as a click would.
+                If (e.Control) And e.KeyCode = Asc(ServiceRegistry.GetMainForm2().SeparatorChar) And ConfirmButton.Enabled Then
                     Call ConfirmButton_Click(Nothing, Nothing)
                 End If
             End If

@@ -1675,4 +1675,25 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub AmountKeypadFormShortcutDoesNothingWhileTheConfirmButtonIsDisabled()
+        Dim saved = ServiceRegistry.GetMainForm2()
+        Try
+            Using main As New MainForm2(String.Empty), form As New AmountKeypadForm(10D)
+                main.SeparatorChar = "P"c
+                ServiceRegistry.SetMainForm2(main)
+                AnsweringMessageBoxes(Sub() Open(form))
+                form.KeypadEdit.Text = String.Empty
+                ' The first press of the shortcut disabled the button while its save is awaited.
+                form.ConfirmButton.Enabled = False
+                Dim keyDown = GetType(AmountKeypadForm).GetMethod("AmountKeypadForm_KeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim boxes = AnsweringMessageBoxes(Sub() keyDown.Invoke(form, {form, New KeyEventArgs(Keys.Control Or Keys.P)}))
+                Assert.Equal(0, boxes)
+                Assert.False(form.ConfirmButton.Enabled)
+            End Using
+        Finally
+            ServiceRegistry.SetMainForm2(saved)
+        End Try
+    End Sub
 End Class
