@@ -37,9 +37,9 @@ Public NotInheritable Class AssignmentDialog
                 If GridHelper.ValidateLookUpEdit(ServiceRegistry.GetRecordEditForm2().experiencia_laboral, "", False, False) Then
                     If ServiceRegistry.GetRecordEditForm2().experiencia_laboral.EditValue.ToString.Length > 0 Then
                         csTipoCCo = DataAccess2.ExecuteScalarByte("select tipocco from ccocostos where codcco=" + ServiceRegistry.GetRecordEditForm2().experiencia_laboral.EditValue.ToString)
-                        ' The cost-centre type picks which grid column name goes into the lookup
-                        ' query: 1 the cost-centre column, 2 the region column, 3 the locality
-                        ' column. Any other type leaves csCodTipoCCo as it was.
+                        ' The cost-centre type picks a grid column name: 1 the cost-centre column,
+                        ' 2 the region column, 3 the locality column. Any other type leaves
+                        ' csCodTipoCCo as it was. The lookup lists the rows of the same type.
                         If csTipoCCo = 1 Then
                             csCodTipoCCo = Rrh.cod_CCo
                         ElseIf csTipoCCo = 2 Then
@@ -49,7 +49,7 @@ Public NotInheritable Class AssignmentDialog
                         End If
                         ' Tag keeps the query text, and the binding call below reads it back from
                         ' the control.
-                        Me.LookupEdit.Tag = "select codigo,nombre from vstabasdtrreg where tipocco=" + csCodTipoCCo + ""
+                        Me.LookupEdit.Tag = "select codigo,nombre from vstabasdtrreg where tipocco=" + CStr(csTipoCCo) + ""
                         GridHelper.BindLookUpFromFile(LookupEdit, CStr(Me.LookupEdit.Tag), "codigo", "nombre", "", False, CByte(12))
                     Else
                         XtraMessageBox.Show(TranslationModule.Translate("Seleccione el centro de costos"), TranslationModule.Translate(MsgFacturacion), MessageBoxButtons.OK, MessageBoxIcon.Warning)

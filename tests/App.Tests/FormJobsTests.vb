@@ -1696,4 +1696,46 @@ Public Class FormJobsTests
             ServiceRegistry.SetMainForm2(saved)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub AssignmentDialogLooksUpTheCentresOfTheSelectedCentresType()
+        Run("CREATE TABLE ccocostos (codcco INTEGER, tipocco INTEGER)",
+            "INSERT INTO ccocostos VALUES (5, 2)",
+            "CREATE TABLE vstabasdtrreg (codigo INTEGER, nombre TEXT, tipocco INTEGER)",
+            "INSERT INTO vstabasdtrreg VALUES (1, 'North', 2)",
+            "INSERT INTO vstabasdtrreg VALUES (2, 'Main office', 1)")
+        Dim saved = ServiceRegistry.GetRecordEditForm2()
+        Try
+            Using editor As New RecordEditForm2(False), dialog As New AssignmentDialog()
+                ServiceRegistry.SetRecordEditForm2(editor)
+                ' A worker row in the grid, and cost centre 5 (a region) chosen.
+                Dim workers As New DataTable
+                workers.Columns.Add(Rrh.cod_Trab, GetType(String))
+                workers.Columns.Add(Rrh.cod_Dto, GetType(String))
+                workers.Columns.Add(Rrh.cod_CCo, GetType(String))
+                workers.Rows.Add("W1", "D1", "C1")
+                editor._grid1.DataSource = workers
+                Dim centres As New DataTable
+                centres.Columns.Add("codcco", GetType(Integer))
+                centres.Rows.Add(5)
+                editor.experiencia_laboral.Properties.DataSource = centres
+                editor.experiencia_laboral.Properties.ValueMember = "codcco"
+                editor.experiencia_laboral.EditValue = 5
+                AnsweringMessageBoxes(Sub() Open(dialog))
+                ' The query the lookup keeps lists the region rows.
+                Dim names As New List(Of String)
+                Using connection As New OleDbConnection(DataAccess2.ConnectionString)
+                    connection.Open()
+                    Using command As New OleDbCommand(CStr(dialog.LookupEdit.Tag), connection), reader = command.ExecuteReader()
+                        While reader.Read()
+                            names.Add(reader.GetString(1))
+                        End While
+                    End Using
+                End Using
+                Assert.Equal({"North"}, names.ToArray())
+            End Using
+        Finally
+            ServiceRegistry.SetRecordEditForm2(saved)
+        End Try
+    End Sub
 End Class
