@@ -113,9 +113,9 @@ Public NotInheritable Class BulkInsertForm
                                     GeneratedCodeEdit.Text = PrefixEdit.Text & i.ToString().PadLeft(CInt(DigitsEdit.EditValue), "0"c)
                                     Dim strATXX As String = GeneratedCodeEdit.Text
                                     Dim trnsC As String = CStr(rowSour(CallerVerifier.GetString2(-1144314427)) & CallerVerifier.GetString2(-1144120496) & rowDest(CallerVerifier.GetString2(-1144314427)))
-                                    pxTablePLOT = CStr(CallerVerifier.GetString2(-1142900395) & trnsC & CallerVerifier.GetString2(-1144252568) & strATXX & CallerVerifier.GetString2(-1144354406) &
+                                    pxTablePLOT = CStr(CallerVerifier.GetString2(-1142900395) & trnsC & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(strATXX) & CallerVerifier.GetString2(-1144354406) &
                                         AppHelper.QuoteWithSuffix(Format(Now, CallerVerifier.GetString2(-1144116678)), String.Empty) &
-                                        CallerVerifier.GetString2(-1142898832) & trnsC & CallerVerifier.GetString2(-1144252568) & strATXX & CallerVerifier.GetString2(-1142898852) &
+                                        CallerVerifier.GetString2(-1142898832) & trnsC & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(strATXX) & CallerVerifier.GetString2(-1142898852) &
                                         SourceLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343) &
                                         rowSour(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144066343) & rowDest(CallerVerifier.GetString2(-1144101327)) &
                                         CallerVerifier.GetString2(-1142913827) & CallerVerifier.GetString2(-1142914008) & CallerVerifier.GetString2(-1142913626) & CallerVerifier.GetString2(-1142913696) &
@@ -126,7 +126,7 @@ Public NotInheritable Class BulkInsertForm
 
                                         cmd_SQL.CommandText = CallerVerifier.GetString2(-1144203384)
                                         Dim ScoTU As Integer = CInt(cmd_SQL.ExecuteScalar())
-                                        pxTablePLOT = CallerVerifier.GetString2(-1142913723) + ScoTU.ToString() + CallerVerifier.GetString2(-1144185606) + strATXX + CallerVerifier.GetString2(-1142913764)
+                                        pxTablePLOT = CallerVerifier.GetString2(-1142913723) + ScoTU.ToString() + CallerVerifier.GetString2(-1144185606) + AppHelper.EscapeQuotes(strATXX) + CallerVerifier.GetString2(-1142913764)
                                         cmd_SQL.CommandText = pxTablePLOT
                                         cmd_SQL.ExecuteNonQuery()
 
@@ -155,9 +155,9 @@ Public NotInheritable Class BulkInsertForm
                                 GeneratedCodeEdit.Text = PrefixEdit.Text & i.ToString().PadLeft(CInt(DigitsEdit.EditValue), "0"c)
                                 Dim strATXX As String = GeneratedCodeEdit.Text
                                 Dim trnsC As String = CStr(row(CallerVerifier.GetString2(-1144314427)))
-                                pxTablePLOT = CStr(CallerVerifier.GetString2(-1142913345) & trnsC & CallerVerifier.GetString2(-1144252568) & strATXX & CallerVerifier.GetString2(-1144354406) &
+                                pxTablePLOT = CStr(CallerVerifier.GetString2(-1142913345) & trnsC & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(strATXX) & CallerVerifier.GetString2(-1144354406) &
                                     AppHelper.QuoteWithSuffix(Format(Now, CallerVerifier.GetString2(-1144116678)), String.Empty) &
-                                    CallerVerifier.GetString2(-1142898832) & trnsC & CallerVerifier.GetString2(-1144252568) & strATXX & CallerVerifier.GetString2(-1142912251) &
+                                    CallerVerifier.GetString2(-1142898832) & trnsC & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(strATXX) & CallerVerifier.GetString2(-1142912251) &
                                     SourceLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343) &
                                     row(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1142910759) &
                                     CallerVerifier.GetString2(-1142914008) & CallerVerifier.GetString2(-1142913626) & CallerVerifier.GetString2(-1142913696) &
@@ -168,7 +168,7 @@ Public NotInheritable Class BulkInsertForm
 
                                     cmd_SQL.CommandText = CallerVerifier.GetString2(-1144203384)
                                     Dim ScoTU As Integer = CInt(cmd_SQL.ExecuteScalar())
-                                    pxTablePLOT = CallerVerifier.GetString2(-1142913723) + ScoTU.ToString() + CallerVerifier.GetString2(-1144185606) + strATXX + CallerVerifier.GetString2(-1142913764)
+                                    pxTablePLOT = CallerVerifier.GetString2(-1142913723) + ScoTU.ToString() + CallerVerifier.GetString2(-1144185606) + AppHelper.EscapeQuotes(strATXX) + CallerVerifier.GetString2(-1142913764)
                                     cmd_SQL.CommandText = pxTablePLOT
                                     cmd_SQL.ExecuteNonQuery()
 
@@ -218,9 +218,9 @@ Public NotInheritable Class BulkInsertForm
                                     GeneratedCodeEdit.Text = PrefixEdit.Text & i.ToString().PadLeft(CInt(DigitsEdit.EditValue), "0"c)
                                     Dim strATXX As String = GeneratedCodeEdit.Text
                                     Dim trnsC As String = CStr(row(CallerVerifier.GetString2(-1144314427)) & CallerVerifier.GetString2(-1144120496) & rowDest(CallerVerifier.GetString2(-1144314427)))
-                                    pxTablePLOT = CStr(CallerVerifier.GetString2(-1142910930) & trnsC & CallerVerifier.GetString2(-1144252568) & strATXX & CallerVerifier.GetString2(-1142909260) &
+                                    pxTablePLOT = CStr(CallerVerifier.GetString2(-1142910930) & trnsC & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(strATXX) & CallerVerifier.GetString2(-1142909260) &
                                         AppHelper.SwapDayMonthFormat(Format(Today.Date, CallerVerifier.GetString2(-1144116678))) &
-                                        CallerVerifier.GetString2(-1142909311) & trnsC & CallerVerifier.GetString2(-1144252568) & strATXX & CallerVerifier.GetString2(-1142912251) &
+                                        CallerVerifier.GetString2(-1142909311) & trnsC & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(strATXX) & CallerVerifier.GetString2(-1142912251) &
                                         SourceLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343) &
                                         row(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1144066343) & rowDest(CallerVerifier.GetString2(-1144101327)) &
                                         CallerVerifier.GetString2(-1142913827) & CallerVerifier.GetString2(-1142914008) & CallerVerifier.GetString2(-1142913626) & CallerVerifier.GetString2(-1142913696) &
@@ -232,7 +232,7 @@ Public NotInheritable Class BulkInsertForm
                                         cmo.CommandText = CallerVerifier.GetString2(-1144202308)
 
                                         Dim ScoTU As Integer = CInt(cmo.ExecuteScalar())
-                                        pxTablePLOT = CallerVerifier.GetString2(-1142913723) + ScoTU.ToString() + CallerVerifier.GetString2(-1144185606) + strATXX + CallerVerifier.GetString2(-1142913764)
+                                        pxTablePLOT = CallerVerifier.GetString2(-1142913723) + ScoTU.ToString() + CallerVerifier.GetString2(-1144185606) + AppHelper.EscapeQuotes(strATXX) + CallerVerifier.GetString2(-1142913764)
                                         cmo.CommandText = pxTablePLOT
                                         cmo.ExecuteNonQuery()
 
@@ -259,9 +259,9 @@ Public NotInheritable Class BulkInsertForm
                                 GeneratedCodeEdit.Text = PrefixEdit.Text & i.ToString().PadLeft(CInt(DigitsEdit.EditValue), "0"c)
                                 Dim strATXX As String = GeneratedCodeEdit.Text
                                 Dim trnsC As String = CStr(row(CallerVerifier.GetString2(-1144314427)))
-                                pxTablePLOT = CStr(CallerVerifier.GetString2(-1142910930) & trnsC & CallerVerifier.GetString2(-1144252568) & strATXX & CallerVerifier.GetString2(-1142909260) &
+                                pxTablePLOT = CStr(CallerVerifier.GetString2(-1142910930) & trnsC & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(strATXX) & CallerVerifier.GetString2(-1142909260) &
                                     AppHelper.SwapDayMonthFormat(Format(Today.Date, CallerVerifier.GetString2(-1144116678))) &
-                                    CallerVerifier.GetString2(-1142909311) & trnsC & CallerVerifier.GetString2(-1144252568) & strATXX & CallerVerifier.GetString2(-1142912251) &
+                                    CallerVerifier.GetString2(-1142909311) & trnsC & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(strATXX) & CallerVerifier.GetString2(-1142912251) &
                                     SourceLookUp.EditValue.ToString() & CallerVerifier.GetString2(-1144066343) &
                                     row(CallerVerifier.GetString2(-1144101327)) & CallerVerifier.GetString2(-1142910759) &
                                     CallerVerifier.GetString2(-1142914008) & CallerVerifier.GetString2(-1142913626) & CallerVerifier.GetString2(-1142913696) &
@@ -272,7 +272,7 @@ Public NotInheritable Class BulkInsertForm
 
                                     cmo.CommandText = CallerVerifier.GetString2(-1144202308)
                                     Dim ScoTU As Integer = CInt(cmo.ExecuteScalar())
-                                    pxTablePLOT = CallerVerifier.GetString2(-1142913723) + ScoTU.ToString() + CallerVerifier.GetString2(-1144185606) + strATXX + CallerVerifier.GetString2(-1142913764)
+                                    pxTablePLOT = CallerVerifier.GetString2(-1142913723) + ScoTU.ToString() + CallerVerifier.GetString2(-1144185606) + AppHelper.EscapeQuotes(strATXX) + CallerVerifier.GetString2(-1142913764)
                                     cmo.CommandText = pxTablePLOT
                                     cmo.ExecuteNonQuery()
 
