@@ -486,8 +486,8 @@ Partial Public NotInheritable Class MainForm2
                 CallerVerifier.GetString2(-1143023197) & ProcessingState.PrimaryRecord.DocumentNumber &
                 CallerVerifier.GetString2(-1143023184) & ProcessingState.PrimaryRecord.DocumentYear &
                 CallerVerifier.GetString2(-1143023228) & ProcessingState.PrimaryRecord.Series &
-                CallerVerifier.GetString2(-1143023249) & ProcessingState.PrimaryRecord.Reference &
-                CallerVerifier.GetString2(-1143023241) & ProcessingState.PrimaryRecord.Notes &
+                CallerVerifier.GetString2(-1143023249) & AppHelper.EscapeQuotes(If(ProcessingState.PrimaryRecord.Reference, String.Empty)) &
+                CallerVerifier.GetString2(-1143023241) & AppHelper.EscapeQuotes(If(ProcessingState.PrimaryRecord.Notes, String.Empty)) &
                 CallerVerifier.GetString2(-1143023265) & ProcessingState.PrimaryRecord.DateFromText &
                 CallerVerifier.GetString2(-1143023321) & ProcessingState.PrimaryRecord.DateToText &
                 CallerVerifier.GetString2(-1143023358) & ProcessingState.PrimaryRecord.ItemCount &
@@ -500,7 +500,7 @@ Partial Public NotInheritable Class MainForm2
                 CallerVerifier.GetString2(-1143023007) & AppHelper.NormalizeDecimalPoint(CStr(ProcessingState.PrimaryRecord.TaxAmount)) &
                 CallerVerifier.GetString2(-1143023029) & AppHelper.NormalizeDecimalPoint(CStr(ProcessingState.PrimaryRecord.NetAmount)) &
                 CallerVerifier.GetString2(-1143023023) & AppHelper.NormalizeDecimalPoint(CStr(ProcessingState.PrimaryRecord.TotalAmount)) &
-                CallerVerifier.GetString2(-1143023065) & ProcessingState.PrimaryRecord.Description &
+                CallerVerifier.GetString2(-1143023065) & AppHelper.EscapeQuotes(If(ProcessingState.PrimaryRecord.Description, String.Empty)) &
                 CallerVerifier.GetString2(-1143022646)
 
         Catch ex As Exception
