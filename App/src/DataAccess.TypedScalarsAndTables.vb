@@ -49,8 +49,7 @@ Partial Public NotInheritable Class DataAccess
       If Value Is System.DBNull.Value Then
         ExecuteScalarInt = 0
       Else
-        ' The result goes through Int16 as well, so values outside -32768..32767 overflow.
-        ExecuteScalarInt = Convert.ToInt16(Value)
+        ExecuteScalarInt = Convert.ToInt32(Value)
       End If
       com.Connection.Close()
 
