@@ -31,6 +31,7 @@ Public NotInheritable Class CryptoForm
             End If
             If IO.File.Exists(FileTextBox.Text) = False Then
                 DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("File {0} not found"), FileTextBox.Text), TranslationModule.Translate(Text), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Error)
+                Exit Sub
             End If
 
 
