@@ -413,7 +413,7 @@ Public NotInheritable Class CustomerForm
             Dim col2 As GridColumn = Me.CustomerView.Columns("wyslane")
             Me.CustomerGrid.BeginUpdate()
             For k As Integer = 0 To Me.CustomerView.DataRowCount - 1
-                If Me.CustomerView.GetRowCellValue(k, col2) > 0 Then
+                If CBool(Me.CustomerView.GetRowCellValue(k, col2)) Then
                     Me.CustomerView.SetRowCellValue(k, col1, True)
                 Else
                     Me.CustomerView.SetRowCellValue(k, col1, False)

@@ -237,6 +237,31 @@ Public Class FormJobsTests
     End Sub
 
     <Fact>
+    Public Sub CustomerFormSelectSentTicksTheCustomersMarkedSent()
+        Dim savedMode = DatabaseHelper.ConnectionMode
+        DatabaseHelper.ConnectionMode = 0
+        Try
+            Using form As New CustomerForm()
+                ' Without a connection in mode 2 the form reads no shop and says so.
+                AnsweringMessageBoxes(Sub() Open(form))
+                ' The rows as its load lays them out: the sent flag and the tick, both Boolean.
+                Dim rows As New DataTable
+                rows.Columns.Add("id", GetType(String))
+                rows.Columns.Add("wyslane", GetType(Boolean))
+                rows.Columns.Add("GridColumn1", GetType(Boolean))
+                rows.Rows.Add("21", True, False)
+                rows.Rows.Add("22", False, True)
+                form.CustomerGrid.DataSource = rows.DefaultView
+                Application.DoEvents()
+                form.ContextOpenItem.PerformClick()
+                Assert.Equal({True, False}, {CBool(form.CustomerView.GetRowCellValue(0, "GridColumn1")), CBool(form.CustomerView.GetRowCellValue(1, "GridColumn1"))})
+            End Using
+        Finally
+            DatabaseHelper.ConnectionMode = savedMode
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub BulkInsertForm2ConfirmMovesTheItemsOfTheOldWarehouseToTheChosenOne()
         Run("CREATE TABLE Kho (ID_Kho TEXT, Makho TEXT, Tenkho TEXT, Inactive INTEGER, OldMaKho TEXT)",
             "INSERT INTO Kho VALUES ('7f1c0b52-4a55-4e1d-9d0e-3a1f6c2b8e01', 'K1', 'Old store', 0, 'A1')",
