@@ -255,7 +255,7 @@ Continuare:
                                 PaymentGateway2.LastResponse = JsonConvert.DeserializeObject(Of PaymentGateway2.TransactionResult2)(_responseBody, PaymentGateway2.JsonSettings)
                                 If PaymentGateway2.LastResponse Is Nothing Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1142074028), 10000) : GoTo DupaCar
                                 ' Divided by 100 as in the other branch, so 1250 shows as 12.5.
-                                templateMail.Text = PaymentGateway2.LastResponse.id : templateTel.Text = PaymentGateway2.LastResponse.Transaction.id : templateAddr.EditValue = _posTerminal.GetTip() / 100 : templateRemarkMemo.Text = PaymentGateway2.FormatTransactionResult(PaymentGateway2.LastResponse)
+                                templateMail.Text = PaymentGateway2.LastResponse.id : templateTel.Text = PaymentGateway2.LastResponse.Transaction.id : templateAddr.EditValue = PaymentGateway2.LastResponse.Transaction.Amount / 100 : templateRemarkMemo.Text = PaymentGateway2.FormatTransactionResult(PaymentGateway2.LastResponse)
                             End If
                         End If
                     ElseIf _stage >= 3 And _stage <= 6 Then
