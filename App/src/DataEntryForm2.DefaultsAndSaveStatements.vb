@@ -286,9 +286,9 @@ Partial Public NotInheritable Class DataEntryForm2
             ' Deleted keys are added only after every row statement, so both lists run their
             ' inserts and updates before any delete, and each key is joined into the text as it
             ' stands.
-            Dim seekArguments As Integer = MainDeletedKeys.Count - 1
+            Dim seekArguments As Integer = DeletedKeys.Count - 1
             For j = 0 To seekArguments
-                SaveParameters.Add(CallerVerifier.GetString2(-1144253916) & ChildTableName & CallerVerifier.GetString2(-1144252861) & MainKeyFieldName & CallerVerifier.GetString2(-1144252835) & MainDeletedKeys(j))
+                SaveParameters.Add(CallerVerifier.GetString2(-1144253916) & ChildTableName & CallerVerifier.GetString2(-1144252861) & ChildKeyFieldName & CallerVerifier.GetString2(-1144252835) & DeletedKeys(j))
             Next
         Catch ex As Exception
             ' SaveRecord catches this and returns False, so an incomplete batch is not sent.

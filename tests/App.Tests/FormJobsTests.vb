@@ -1763,4 +1763,18 @@ Public Class FormJobsTests
             ServiceRegistry.SetRecordEditForm2(saved)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DataEntryForm2SaveDeletesTheDetailRowsDeletedInTheSecondGrid()
+        Using form As New DataEntryForm2(False)
+            ' Detail row 7 deleted in the second grid; no master row deleted.
+            Dim field = Function(name As String) GetType(DataEntryForm2).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            CType(field("DeletedKeys").GetValue(form), List(Of String)).Add("7")
+            GetType(DataEntryForm2).GetMethod("BuildChildStatements", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, Nothing)
+            ' One delete statement, on the detail table (a hidden name: its number), for key 7.
+            Dim statement = Assert.Single(CType(field("SaveParameters").GetValue(form), List(Of String)))
+            Assert.Contains("-1142040745", statement)
+            Assert.EndsWith("7", statement)
+        End Using
+    End Sub
 End Class
