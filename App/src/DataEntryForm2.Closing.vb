@@ -35,7 +35,7 @@ Partial Public NotInheritable Class DataEntryForm2
                     Return True
                 End If
             Next
-            If _masterDeletedKeys.Count > 0 Then Return True
+            If MainDeletedKeys.Count > 0 Then Return True
             For i As Integer = 0 To _historyGridView.DataRowCount - 1
                 _currentRow = _historyGridView.GetDataRow(i)
                 If Not (_currentRow.RowState = DataRowState.Unchanged) Then

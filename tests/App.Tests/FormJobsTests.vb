@@ -1777,4 +1777,15 @@ Public Class FormJobsTests
             Assert.EndsWith("7", statement)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DataEntryForm2CountsADetailRowDeletionAsAPendingChange()
+        Using form As New DataEntryForm2(False)
+            ' Only detail row 7 deleted in the second grid: nothing typed, no master row touched.
+            Dim keys = GetType(DataEntryForm2).GetField("DeletedKeys", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            CType(keys.GetValue(form), List(Of String)).Add("7")
+            Dim pending = GetType(DataEntryForm2).GetMethod("HasPendingChanges", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Assert.True(CBool(pending.Invoke(form, Nothing)))
+        End Using
+    End Sub
 End Class
