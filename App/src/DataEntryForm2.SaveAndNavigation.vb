@@ -13,7 +13,7 @@ Partial Public NotInheritable Class DataEntryForm2
 
 #Region "VARIABILI"
 
-    Private _insertedKeys As List(Of String)
+    Private _insertedKeys As New List(Of String)
 
 #End Region
 
