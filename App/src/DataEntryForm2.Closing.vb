@@ -66,9 +66,10 @@ Partial Public NotInheritable Class DataEntryForm2
                         e.Cancel = True
                         Return
                     End If
-                    ' The save runs before the close goes ahead. Choosing No falls through and
-                    ' closes without saving.
+                    ' The save runs before the close goes ahead, and a failed save keeps the
+                    ' form open. Choosing No falls through and closes without saving.
                     CommitAndSave(Nothing, Nothing)
+                    If HasPendingChanges() Then e.Cancel = True
                 ElseIf result = System.Windows.Forms.DialogResult.Cancel Then
                     ' Cancel keeps the window open with its edits intact.
                     e.Cancel = True

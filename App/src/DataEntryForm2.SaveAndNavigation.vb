@@ -399,11 +399,11 @@ Partial Public NotInheritable Class DataEntryForm2
             Dim result As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
             If result = DialogResult.Yes Then
-                ' Invalid input blocks both the save and the move, so the user stays on the
+                ' Invalid input or a failed save blocks the move, so the user stays on the
                 ' record.
                 If Not ValidateInput() Then Return False
                 CommitAndSave(Nothing, Nothing)
-                Return True
+                Return Not HasPendingChanges()
             ElseIf result = DialogResult.No Then
                 Return True
             ElseIf result = DialogResult.Cancel Then

@@ -1788,4 +1788,31 @@ Public Class FormJobsTests
             Assert.True(CBool(pending.Invoke(form, Nothing)))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DataEntryForm2StaysOpenWhenTheSaveOnClosingFails()
+        ' The form's field layout and its two grids' tables (hidden names: their numbers).
+        Run("CREATE TABLE ""-1144242247"" (Id INTEGER)", "CREATE TABLE ""-1144405830"" (Id INTEGER)", "CREATE TABLE ""-1142040745"" (Id INTEGER)")
+        Dim form As New DataEntryForm2(False, 5)
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            Assert.False(form.IsDisposed)
+            form.OpeningDateEdit.EditValue = Date.Today
+            form._descriptionTextEdit.Text = "Cheque book"
+            form.TextEdit4.Text = "12"
+            For Each lookUp In {form.LookUpBox, form._secondLookUp}
+                lookUp.Properties.DataSource = New Integer() {1}
+                lookUp.EditValue = 1
+            Next
+            ' Detail row 7 deleted; the record's update is made of hidden strings, which no
+            ' database can run, so the save fails.
+            Dim keys = GetType(DataEntryForm2).GetField("DeletedKeys", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            CType(keys.GetValue(form), List(Of String)).Add("7")
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
 End Class
