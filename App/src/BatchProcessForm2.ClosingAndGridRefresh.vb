@@ -121,7 +121,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                     ' The stored list is semicolon separated but an IN clause needs commas, so
                     ' "3;7;9" becomes "3,7,9".
                     Dim cities As String = DataAccess.SettingsKey.GetValue("dist_ven_id", String.Empty).ToString().Replace(";"c, ","c)
-                    _lookupEditor.Tag = " ven_id_text in (" + cities + ")" & drv("p_id_no") & " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
+                    _lookupEditor.Tag = " ven_id_text in (" + cities + ") and p_id_no = " & drv("p_id_no") & " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
                 Else
                     _lookupEditor.Tag = " p_id_no = " & drv("p_id_no") & " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
                 End If
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class BatchProcessForm2
                     _lookupEditor.Tag = " ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
                 ElseIf DataAccess.SettingsKey.GetValue("ck_dist", False) = 1 And DataAccess.SettingsKey.GetValue("dist_ven_id", String.Empty).ToString.Length > 0 Then
                     Dim cities As String = DataAccess.SettingsKey.GetValue("dist_ven_id", String.Empty).ToString().Replace(";"c, ","c)
-                    _lookupEditor.Tag = " ven_id_text in (" + cities + " and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
+                    _lookupEditor.Tag = " ven_id_text in (" + cities + ") and ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
                 Else
                     _lookupEditor.Tag = " ven_id_text not in(" & DataAccess.FormatLabelText("solbetor_pr_inv_mas", "ven_id_text", False) & ")"
                 End If
