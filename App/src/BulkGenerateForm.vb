@@ -184,7 +184,7 @@ Public Class BulkGenerateForm
                 For Each row_km As DataRow In dsSkladKM.Rows
                     ProgressBar.PerformStep()
                     ProgressBar.Update()
-                    mySql = "Set @Sk_KM=(" + row_km("Value").ToString + ");Set @Sklad=(" + row("Value").ToString + ");Set @Sklad=(" + AppHelper.NormalizeDecimalPoint(MaskEdit.Text) + ")"
+                    mySql = "Set @Sk_KM=(" + row_km("Value").ToString + ");Set @Sklad=(" + row("Value").ToString + ");Set @Dni=(" + AppHelper.NormalizeDecimalPoint(MaskEdit.Text) + ")"
                     Dim mysum As Integer
                     ' mysum is reset before each call, so a failing pair adds 0 instead of the
                     ' previous pair's count, and the loop goes on.
