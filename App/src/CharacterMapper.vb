@@ -108,10 +108,9 @@ Public NotInheritable Class CharacterMapper
                 Case CallerVerifier.GetString2(-1144187278)
                     result &= CallerVerifier.GetString2(-1144186844)
                 Case CallerVerifier.GetString2(-1144187095)
-                    ' Unlike the blocks above, every path that has a following character consumes
-                    ' it, including Case Else. The character after this one is therefore never
-                    ' emitted by its own rule. Only at the very end of the input is this character
-                    ' mapped alone.
+                    ' A following character that matches one of the four cases below forms a pair
+                    ' and is consumed. Any other is left for the next iteration, to be converted by
+                    ' its own rule, and this character is mapped alone, as at the end of the input.
                     If i + 1 <= input.Length - 1 Then
                         Dim nextChar As String = chars(i + 1).ToString()
                         Select Case nextChar
@@ -127,17 +126,16 @@ Public NotInheritable Class CharacterMapper
                             Case CallerVerifier.GetString2(-1144186970)
                                 result &= CallerVerifier.GetString2(-1144143443)
                                 i += 1
-                            ' The increment consumes the following character even though it
-                            ' matched none of the cases above.
+                            ' With no increment, the second character stays unconsumed and is
+                            ' converted by its own rule next.
                             Case Else
                                 result &= CallerVerifier.GetString2(-1144189164)
-                                i += 1
                         End Select
                     Else
                         result &= CallerVerifier.GetString2(-1144189164)
                     End If
-                ' Same consume-always pattern as the block above, with the same four
-                ' second-character cases.
+                ' Same pattern as the block above, with the same four second-character
+                ' cases.
                 Case CallerVerifier.GetString2(-1144187319)
                     If i + 1 <= input.Length - 1 Then
                         Dim nextChar As String = chars(i + 1).ToString()
@@ -156,7 +154,6 @@ Public NotInheritable Class CharacterMapper
                                 i += 1
                             Case Else
                                 result &= CallerVerifier.GetString2(-1144186820)
-                                i += 1
                         End Select
                     Else
                         result &= CallerVerifier.GetString2(-1144186820)
