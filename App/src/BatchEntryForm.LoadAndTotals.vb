@@ -18,7 +18,7 @@ Partial Public NotInheritable Class BatchEntryForm
     Private _lookupId As Integer
 
     '############################################################################### LOAD MODULO ##########################################################################
-    Private Sub InitializeForm(sender As Object, e As EventArgs) Handles Me.FormClosed, MyBase.Load
+    Private Sub InitializeForm(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' If feature 161 is not allowed, Me.Close() does not leave this method, so the loading
             ' steps below still run after the message.

@@ -1815,4 +1815,12 @@ Public Class FormJobsTests
             form.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub BatchEntryFormClosingDoesNotRunItsLoadAgain()
+        ' With an empty database the load warns once and stops.
+        Dim form As New BatchEntryForm()
+        Assert.Equal(1, AnsweringMessageBoxes(Sub() Open(form)))
+        Assert.Equal(0, AnsweringMessageBoxes(Sub() form.Close()))
+    End Sub
 End Class
