@@ -4,7 +4,7 @@ Partial Public NotInheritable Class BatchProcessForm
     Private _filePaths() As String
     Private _savedIdsText As String
 
-    Private Sub FormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed, MyBase.Load
+    Private Sub FormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any exception skips every later step; the Finally block still translates the form and
         ' toggles visibility.
         Try
