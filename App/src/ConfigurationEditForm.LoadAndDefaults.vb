@@ -160,7 +160,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
         End Try
     End Sub
 
-    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles Me.FormClosed, MyBase.Load
+    Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Registers this form in the ConfigurationEditForm slot before any other setup.
             Call ServiceRegistry.SetConfigurationEditForm(Me)
