@@ -26,10 +26,10 @@ Partial Public NotInheritable Class AppointmentEditForm
     Private _previousValues As List(Of String)
 
     ''' <summary>
-    ''' Runs on Load and again on FormClosed. InitializeData also attaches it to the customer
-    ''' editor's CloseUp, so every step here can run more than once per form.
+    ''' Runs on Load. InitializeData also attaches it to the customer editor's CloseUp, so every
+    ''' step here can run more than once per form.
     ''' </summary>
-    Private Sub RefreshEditors(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed, MyBase.Load
+    Private Sub RefreshEditors(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Feature 93 gates the whole form. Me.Close() does not leave this Sub, so the binding
             ' steps below still run after the message.

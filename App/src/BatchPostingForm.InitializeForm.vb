@@ -4,7 +4,7 @@ Partial Public NotInheritable Class BatchPostingForm
 #Region "Private fields"
 #End Region
 
-    Private Sub InitializeForm(sender As Object, e As EventArgs) Handles Me.FormClosed, MyBase.Load
+    Private Sub InitializeForm(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.EndDate.Text = AppHelper.GetTodayShortDate
             ' Tag holds the list source and must be set before the bind call that reads it back.
