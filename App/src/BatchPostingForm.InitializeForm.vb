@@ -40,8 +40,8 @@ Partial Public NotInheritable Class BatchPostingForm
             Me.HeaderLabel.Text = CallerVerifier.GetString2(-1144105114)
 
             ' A stored 0 means no saved level, so the choice is left empty as DBNull rather than
-            ' set to 0.
-            Me.LevelChoice.EditValue = IIf(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169596), DBNull.Value) = 0, DBNull.Value, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169596), DBNull.Value))
+            ' set to 0; so does a level never saved.
+            Me.LevelChoice.EditValue = AppHelper.ZeroToDbNull(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169596), DBNull.Value))
 
             Me.ThemeChoice.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), "", False) & CallerVerifier.GetString2(-1144341662)
             GridHelper.BindLookUpFromFile(Me.ThemeChoice, CStr(Me.ThemeChoice.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), "", False, 12)

@@ -41,9 +41,8 @@ Partial Public NotInheritable Class BatchProcessForm
                 TimeZoneChoice.EditValue = 0
             End If
             ServerNameEdit.Text = CallerVerifier.GetString2(-1144105114)
-            ' A stored 0 clears the choice to DBNull. IIf evaluates both branches, so the setting
-            ' is read twice.
-            LanguageChoice.EditValue = IIf(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169596), System.DBNull.Value) = 0, System.DBNull.Value, DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169596), System.DBNull.Value))
+            ' A stored 0, or no stored value, clears the choice to DBNull.
+            LanguageChoice.EditValue = AppHelper.ZeroToDbNull(DataAccess.SettingsKey.GetValue(CallerVerifier.GetString2(-1143169596), System.DBNull.Value))
             PrimaryChoice.Tag = CallerVerifier.GetString2(-1144511900) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144341627), String.Empty, False) & CallerVerifier.GetString2(-1144341662)
             GridHelper.BindLookUpFromFile(PrimaryChoice, CStr(PrimaryChoice.Tag), CallerVerifier.GetString2(-1144101327), CallerVerifier.GetString2(-1144223305), String.Empty, False, 12)
             SecondaryChoice.Tag = CallerVerifier.GetString2(-1144873387) & DataAccess.FormatLabelText(CallerVerifier.GetString2(-1144213632), String.Empty, False) & CallerVerifier.GetString2(-1144873010)

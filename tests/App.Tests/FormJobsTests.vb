@@ -1823,4 +1823,13 @@ Public Class FormJobsTests
         Assert.Equal(1, AnsweringMessageBoxes(Sub() Open(form)))
         Assert.Equal(0, AnsweringMessageBoxes(Sub() form.Close()))
     End Sub
+
+    <Fact>
+    Public Sub BatchPostingFormSetsUpItsListsWhenNoLevelIsStoredYet()
+        Using form As New BatchPostingForm(String.Empty, New DataSet())
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The theme list, set up after the level, got its source.
+            Assert.NotNull(form.ThemeChoice.Tag)
+        End Using
+    End Sub
 End Class
