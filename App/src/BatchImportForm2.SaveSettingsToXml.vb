@@ -6,10 +6,10 @@ Partial Public NotInheritable Class BatchImportForm2
     Inherits XtraForm
 
     ''' <summary>
-    ''' Runs on the form's Load event, so the save dialog opens as soon as the form loads. Any
-    ''' exception that escapes the per-field blocks is reported below in a message box.
+    ''' Saves the settings on request, to the file chosen in the save dialog. Any exception that
+    ''' escapes the per-field blocks is reported below in a message box.
     ''' </summary>
-    Private Sub SaveSettingsToXml() Handles MyBase.Load
+    Private Sub SaveSettingsToXml()
         Try
             ' _filePath is passed as the dialog's starting path. Nothing in this method assigns
             ' it, so the next save starts from the same place.
