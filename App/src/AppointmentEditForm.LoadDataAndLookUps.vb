@@ -252,6 +252,9 @@ Partial Public NotInheritable Class AppointmentEditForm
     ''' </summary>
     Private Sub InitializeData()
         Try
+            ' RefreshEditors runs this again on each close-up, so the handler is detached before
+            ' it is attached, and one close-up reloads once.
+            RemoveHandler Me._customerEditor.CloseUp, AddressOf RefreshEditors
             AddHandler Me._customerEditor.CloseUp, AddressOf RefreshEditors
             _columnLists = DataAccess2.GetTableSchema(CallerVerifier.GetString2(-1144212402))
             ' Me.Close() does not end this Sub, so the steps below still run when the schema has

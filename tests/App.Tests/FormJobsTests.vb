@@ -1832,4 +1832,25 @@ Public Class FormJobsTests
             Assert.NotNull(form.ThemeChoice.Tag)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub AppointmentEditFormReloadsOnceForEachCloseUpOfTheCustomerEditor()
+        Run("CREATE TABLE ""-1144212402"" (Id INTEGER, Name TEXT)")
+        Dim saved = ServiceRegistry.GetComponent76()
+        Try
+            Using scheduler As New Component76(), form As New AppointmentEditForm()
+                ServiceRegistry.SetComponent76(scheduler)
+                AnsweringMessageBoxes(Sub() Open(form))
+                ' The grid's customer editor closing its list, as after a pick; each reload
+                ' warns once here.
+                Dim editor = GetType(AppointmentEditForm).GetField("_customerEditor", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form)
+                Dim closeUp = GetType(DevExpress.XtraEditors.Repository.RepositoryItemPopupBase).GetMethod("RaiseCloseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim args = New DevExpress.XtraEditors.Controls.CloseUpEventArgs(Nothing, True)
+                Assert.Equal(1, AnsweringMessageBoxes(Sub() closeUp.Invoke(editor, {editor, args})))
+                Assert.Equal(1, AnsweringMessageBoxes(Sub() closeUp.Invoke(editor, {editor, args})))
+            End Using
+        Finally
+            ServiceRegistry.SetComponent76(saved)
+        End Try
+    End Sub
 End Class
