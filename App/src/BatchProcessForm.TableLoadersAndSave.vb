@@ -265,7 +265,7 @@ Partial Public NotInheritable Class BatchProcessForm
                     Return foreignSourceKey
                 Else
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & IndexID & CallerVerifier.GetString2(-1144066716) & AppHelper.EscapeQuotes(group_id) & CallerVerifier.GetString2(-1144066343) & AppHelper.EscapeQuotes(CurrencyName) & CallerVerifier.GetString2(-1144461203) &
-                            AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(CurrencyID, maxLength, Nothing, boss, Nothing, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), gde)) &
+                            AppHelper.TruncateWithWarning(CurrencyID, maxLength, Nothing, boss, Nothing, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), gde) &
                             CallerVerifier.GetString2(-1144016215) & AppHelper.EscapeQuotes(keyStup) & CallerVerifier.GetString2(-1144100262)
                     mng.CommandText = DataAccess.ControlTypeName
                     mng.ExecuteScalar()
@@ -291,7 +291,7 @@ Partial Public NotInheritable Class BatchProcessForm
                     Return foreignSourceKey
                 Else
                     DataAccess.ControlTypeName = CallerVerifier.GetString2(-1144506856) & IndexID & CallerVerifier.GetString2(-1144066716) & AppHelper.EscapeQuotes(group_id) & CallerVerifier.GetString2(-1144066343) & AppHelper.EscapeQuotes(CurrencyName) & CallerVerifier.GetString2(-1144461203) &
-                            AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(CurrencyID, maxLength, Nothing, boss, Nothing, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), gde)) &
+                            AppHelper.TruncateWithWarning(CurrencyID, maxLength, Nothing, boss, Nothing, TranslationModule.Translate(CallerVerifier.GetString2(-1144504622)), gde) &
                             CallerVerifier.GetString2(-1144016215) & AppHelper.EscapeQuotes(keyStup) & CallerVerifier.GetString2(-1144100262)
                     mng.CommandText = DataAccess.ControlTypeName
                     mng.ExecuteScalar()

@@ -84,7 +84,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
                     newId = sqlCommand.ExecuteScalar
                     If newId > 0 Then
                         columns = CallerVerifier.GetString2(-1142994092)
-                        values = newId & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(SubNameTextEdit.Text) & CallerVerifier.GetString2(-1144274019) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(SubDescriptionTextEdit.Text, 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144101247)
+                        values = newId & CallerVerifier.GetString2(-1144274041) & AppHelper.EscapeQuotes(SubNameTextEdit.Text) & CallerVerifier.GetString2(-1144274019) & AppHelper.TruncateWithWarning(SubDescriptionTextEdit.Text, 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty) & CallerVerifier.GetString2(-1144101247)
                         AppHelper.AppendFieldToLists(SubCodeTextEdit.Text, CallerVerifier.GetString2(-1142993681), columns, values, True, False, False)
                         AppHelper.AppendFieldIfNotEmpty(DetailLookUpEdit.EditValue, CallerVerifier.GetString2(-1142993665), columns, values)
                         AppHelper.AppendFieldIfNotEmpty(SixthLookUpEdit.EditValue, CallerVerifier.GetString2(-1142996265), columns, values)
@@ -182,7 +182,7 @@ Partial Public NotInheritable Class ConfigurationEditForm
                     newId = oleCommand.ExecuteScalar
                     If newId > 0 Then
                         columns = CallerVerifier.GetString2(-1142994092)
-                        values = newId & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(SubNameTextEdit.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.EscapeQuotes(AppHelper.TruncateWithWarning(SubDescriptionTextEdit.Text, 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty)) & CallerVerifier.GetString2(-1144101247)
+                        values = newId & CallerVerifier.GetString2(-1144185606) & AppHelper.EscapeQuotes(SubNameTextEdit.Text) & CallerVerifier.GetString2(-1144252568) & AppHelper.TruncateWithWarning(SubDescriptionTextEdit.Text, 50, Nothing, String.Empty, Nothing, String.Empty, String.Empty) & CallerVerifier.GetString2(-1144101247)
                         AppHelper.AppendFieldToLists(SubCodeTextEdit.Text, CallerVerifier.GetString2(-1142993681), columns, values, False, False, False)
                         AppHelper.AppendFieldIfNotEmpty(DetailLookUpEdit.EditValue, CallerVerifier.GetString2(-1142993665), columns, values)
                         AppHelper.AppendFieldIfNotEmpty(SixthLookUpEdit.EditValue, CallerVerifier.GetString2(-1142996265), columns, values)
