@@ -268,10 +268,12 @@ Partial Public NotInheritable Class BarGridForm
             ' The default button is the second one (No), so pressing Enter does not confirm. No
             ' and Cancel both leave the records untouched.
             If XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144253709)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-                ' Every selected row is posted by its key column. Errors stop the loop and are
-                ' shown, which also skips the reload.
-                For sd = 0 To GridView_notepad_events.SelectedRowsCount - 1
-                    Dim row As DataRow = GridView_notepad_events.GetDataRow(GridView_notepad_events.GetSelectedRows()(sd))
+                ' Every selected row is posted by its key column. The rows are taken before the
+                ' first post, as the form takes clicks while a post is awaited. Errors stop the
+                ' loop and are shown, which also skips the reload.
+                Dim selectedRows As DataRow() = GridView_notepad_events.GetSelectedRows().Select(Function(handle) GridView_notepad_events.GetDataRow(handle)).ToArray()
+                For sd = 0 To selectedRows.Length - 1
+                    Dim row As DataRow = selectedRows(sd)
                     Await PostingService.PostAsync(CInt(row(CallerVerifier.GetString2(-1144101327))), False, True)
                 Next sd
                 ' The reload runs once after all rows are posted and keeps the user's find text
