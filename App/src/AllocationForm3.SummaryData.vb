@@ -74,7 +74,7 @@ Partial Public NotInheritable Class AllocationForm3
                     dr(CallerVerifier.GetString2(-1142728112)) = dr(CallerVerifier.GetString2(-1142728044)) - dr(CallerVerifier.GetString2(-1142728075))
                     ' Margin is the difference over cost in percent, rounded away from zero to two
                     ' places: actual 120, cost 100 gives 20.00. A zero cost gives a margin of 0.
-                    dr(CallerVerifier.GetString2(-1144236728)) = If(dr(CallerVerifier.GetString2(-1142728075)) = 0D, 0D, Math.Round((dr(CallerVerifier.GetString2(-1142728044)) - dr(CallerVerifier.GetString2(-1142728075))) * 100 / dr(CallerVerifier.GetString2(-1142728075)), 2, MidpointRounding.AwayFromZero))
+                    dr(CallerVerifier.GetString2(-1144236728)) = Math.Round(DataAccess.CalculatePercentChange(dr(CallerVerifier.GetString2(-1142728044)), dr(CallerVerifier.GetString2(-1142728075))), 2, MidpointRounding.AwayFromZero)
                     dt.Rows.Add(dr)
                 End If
             Next
