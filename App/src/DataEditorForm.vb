@@ -85,7 +85,6 @@ Partial Public NotInheritable Class DataEditorForm
     Private _elapsedTime As TimeSpan
     Dim _responseCode As String = String.Empty
     Dim _responseBody As String = String.Empty
-    Private _posTerminal As New PaymentGateway2.PaymentRequest2
     Private _posTransaction As New PaymentGateway2.CardPaymentDetails
     Private ItemId As Integer
     Dim ParentId, ViewMode, _stage, _serviceId, RecordStatus As Integer

@@ -3,8 +3,6 @@ Imports DevExpress.XtraEditors
 Partial Public NotInheritable Class DataEntryForm2
     Inherits DevExpress.XtraEditors.XtraForm
 
-    Private _masterDeletedKeys As List(Of String)
-
     Private Sub HandleFormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
             ' The bounds are stored before anything else in this handler.
