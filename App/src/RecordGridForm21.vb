@@ -503,7 +503,7 @@ Public NotInheritable Class RecordGridForm21
 #End Region
 
 #Region "Bar Manager Buttons"
-    Private Sub DeleteTickedRows(sender As Object, e As ItemClickEventArgs) Handles ShowSelectedItem.ItemClick
+    Private Sub ShowTickedRows(sender As Object, e As ItemClickEventArgs) Handles ShowSelectedItem.ItemClick
         ' Same action as the context menu item. It builds the confirmation from the ticked rows,
         ' not from the selected ones.
         ShowSelectedMenuItem_Click(Nothing, Nothing)
