@@ -239,7 +239,6 @@ Partial Public NotInheritable Class DataEntryForm5
         Try
             If Me._isDirty = False Then Return True
             Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-            ' 6, 7 and 2 are the DialogResult values for Yes, No and Cancel.
             If answer = Windows.Forms.DialogResult.Yes Then '--Yes
                 If Not (ValidateInputs()) Then Return False
                 SaveCurrentRecord(Nothing, Nothing)

@@ -79,8 +79,8 @@ Public Class DataGridForm15
             If GridHelper.HasPendingChangesOrDeletions(DataView, deletedIds) Then
                 ' Button2 is No, so pressing Enter here closes the form without saving.
                 Dim result As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                ' No matches neither answer, so the form
-                ' closes and unsaved edits and queued deletions are dropped.
+                ' No matches neither answer, so the form closes and unsaved edits and queued
+                ' deletions are dropped.
                 If result = Windows.Forms.DialogResult.Yes Then 'Yes ise kaydet 
                     ' CloseEditor must run first so a value still in an open cell editor is posted
                     ' before UpdateCurrentRow validates the row. SaveChanges(False) skips the

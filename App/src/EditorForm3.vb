@@ -151,16 +151,16 @@ Partial Public NotInheritable Class EditorForm3
     Friend WithEvents FooterNoteEdit As DevExpress.XtraEditors.TextEdit
 
     ''' <summary>
-    ''' This is an instance field, not Shared, so each open EditorForm3 holds its own current
-    ''' record.
+    ''' The schema of TableName. This is an instance field, not Shared, so each open EditorForm3
+    ''' holds its own.
     ''' </summary>
     Dim TableColumns As ProcessingState.ColumnLists
     Dim PendingStatus As String
     Dim KeyColumn As String
     Dim SelectSql As String
     ''' <summary>
-    ''' This is an instance field starting at 0, so each new form counts its own retries and shares
-    ''' none with other open instances.
+    ''' The id of the record this form loads and saves (Load sets it to 1). This is an instance
+    ''' field, so open forms share none.
     ''' </summary>
     Dim RecordId As Integer
     ''' <summary>

@@ -104,8 +104,7 @@ Public NotInheritable Class InventoryGridForm
 
             If GridHelper.HasPendingChangesOrDeletions(MainGridView, deletedKeys) Then
                 answer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                ' 6 and 2 are DialogResult.Yes and DialogResult.Cancel. No falls through, so the
-                ' form closes and pending edits and deletions are dropped.
+                ' No falls through, so the form closes and pending edits and deletions are dropped.
                 If answer = Windows.Forms.DialogResult.Yes Then
                     MainGridView.CloseEditor()
                     ' CloseEditor commits the cell being edited and UpdateCurrentRow validates the

@@ -71,8 +71,8 @@ Public Class MainForm7
 #End Region
 
     ''' <summary>
-    ''' The method name says ItemClick, but it handles CheckedChanged. AlwaysVisible is switched
-    ''' together with AllowFindPanel because the designer sets it True, which keeps the panel shown.
+    ''' AlwaysVisible is switched together with AllowFindPanel because the designer sets it True,
+    ''' which keeps the panel shown.
     ''' </summary>
     Private Sub BarCheckItem_Search_Panel_CheckedChanged(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarCheckItem_Search_Panel.CheckedChanged
         If BarCheckItem_Search_Panel.Checked Then

@@ -77,8 +77,7 @@ Public NotInheritable Class RecordEditorForm13
                 Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144247326)), TranslationModule.Translate(CallerVerifier.GetString2(-1144247433)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
 
 
-                ' No closes without saving,
-                ' and Cancel keeps the form open.
+                ' No closes without saving, and Cancel keeps the form open.
                 If answer = Windows.Forms.DialogResult.Yes Then
                     GridView.CloseEditor()
                     ' CloseEditor commits the cell being edited first. Passing False skips the

@@ -75,8 +75,7 @@ Public NotInheritable Class RecordGridForm16
             If m_SkipCloseCheck Then Exit Sub
             If GridHelper.HasPendingChangesOrDeletions(Me.DataView, Me.m_DeletedKeys) Then
                 Dim answer As Integer = XtraMessageBox.Show(TranslationModule.Translate("6c31cb4e-7a6a-47bc-8c13-75ac93b6f4aa"), TranslationModule.Translate("1d234235-bad3-447f-a798-715124d52574"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-                ' 6 and 2 are the DialogResult values for Yes and Cancel. No falls through, and
-                ' the form closes without saving.
+                ' No falls through, and the form closes without saving.
                 If answer = Windows.Forms.DialogResult.Yes Then
                     Me.DataView.CloseEditor()
                     If Me.DataView.UpdateCurrentRow Then

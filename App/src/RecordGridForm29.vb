@@ -287,8 +287,7 @@ Public Class RecordGridForm29
         DataView.OptionsView.ShowAutoFilterRow = AutoFilterItem.Checked
     End Sub
     ''' <summary>
-    ''' Despite the name, this is the save handler. The editor and current row must be committed
-    ''' first, or the last typed value is not saved.
+    ''' The editor and current row must be committed first, or the last typed value is not saved.
     ''' </summary>
     Private Sub SaveItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveItem.ItemClick
         Me.DataView.CloseEditor()

@@ -257,8 +257,8 @@ Public NotInheritable Class RecordsForm9
         RecordView.OptionsSelection.MultiSelect = MultiSelectItem.Checked
     End Sub
     ''' <summary>
-    ''' Despite its name, this reloads the grid from sqlStringa and then puts back the user's find
-    ''' text, filter and focused row. The delete and clear handlers call it to refresh. It also
+    ''' Reloads the grid from sqlStringa and then puts back the user's find text, filter and
+    ''' focused row. The delete and clear handlers call it to refresh. It also
     ''' calls Form_SplashScreeProtocollo and SetGridColumns after the saved layout.
     ''' </summary>
     Public Sub ReloadData(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveLayoutItem.ItemClick
