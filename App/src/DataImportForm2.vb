@@ -48,10 +48,14 @@ Public Class DataImportForm2
                 DataAccess.ControlTypeName = "Declare @Sub sysname select @Sub=DB_NAME()" & vbCrLf & _
                         "insert into  [HR_PAYER_LEAVE_APPLIC]  ([LeaveSubSystem],[LeaveCode], [LeaveListID], [LeaveReasonCode], [SortBY]) " & _
                         "values ('" & Replace(FirstLookUp.Text, "'", "''") & "','" & Replace(Convert.ToString(FirstLookUp.EditValue), "'", "''") & "','" & "" & Replace(SecondLookUp.EditValue.ToString, "'", "''")
-                Call DataAccess.ExecuteNonQueryTransactionAt(DataAccess.ControlTypeName, DataAccess.ConnectionString, 0, 30)
-                ' Only reached when the insert returns without an exception.
-                Call ServiceRegistry.GetRecordGridForm61().LoadData()
-                GridHelper.ShowErrorAlert(TranslationModule.Translate("Leave Application has been Succssessfully Sent to Server"), 5000)
+                Dim affectedRows As Integer = 0
+                Call DataAccess.ExecuteNonQueryTransactionAt(DataAccess.ControlTypeName, DataAccess.ConnectionString, affectedRows, 30)
+                ' A rejected insert is reported by ExecuteNonQueryTransactionAt itself and leaves
+                ' affectedRows at 0, so the list and the sent notice follow a saved row only.
+                If affectedRows > 0 Then
+                    Call ServiceRegistry.GetRecordGridForm61().LoadData()
+                    GridHelper.ShowErrorAlert(TranslationModule.Translate("Leave Application has been Succssessfully Sent to Server"), 5000)
+                End If
             Catch ex As Exception
                 XtraMessageBox.Show(ex.Message.ToString, TranslationModule.Translate("Warning"), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Finally
