@@ -1337,9 +1337,8 @@ Public NotInheritable Class RemoteSync
     End Function
 
     ''' <summary>
-    ''' Downloads from the fixed FTP account into localPath. Returns True whenever the session
-    ''' opened, even when the transfer check failed. That failure only shows an alert when
-    ''' showErrors is set.
+    ''' Downloads from the fixed FTP account into localPath. Returns False when the session
+    ''' fails or the transfer check fails; either failure shows an alert when showErrors is set.
     ''' </summary>
     Public Shared Function DownloadFiles(remotePath As String, localPath As String, showProgress As Boolean, showErrors As Boolean) As Boolean
         Try
@@ -1367,6 +1366,7 @@ Public NotInheritable Class RemoteSync
                     downloadResult.Check()
                 Catch
                     If showErrors Then GridHelper.ShowTimedAlert(CallerVerifier.GetString2(-1144135878) & remotePath & CallerVerifier.GetString2(-1144331748), 10000)
+                    Return False
                 End Try
 
                 For Each transfer As TransferEventArgs In downloadResult.Transfers
