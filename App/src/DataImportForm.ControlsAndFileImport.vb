@@ -195,7 +195,7 @@ Partial Public NotInheritable Class DataImportForm
 
                             startIndex = line.IndexOf("%")
                             endIndex = line.LastIndexOf("%")
-                            If startIndex > -1 And endIndex > -1 Then
+                            If startIndex > -1 And endIndex > startIndex Then
                                 CurrentTable.TargetName = line.Substring(startIndex + 1, endIndex - startIndex - 1).Trim()
                             End If
 

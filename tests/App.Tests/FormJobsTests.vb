@@ -1853,4 +1853,18 @@ Public Class FormJobsTests
             ServiceRegistry.SetComponent76(saved)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DataImportFormReadsAMappingLineWithOnePercentSignAndKeepsTheDefaultTarget()
+        ' A table line whose comment holds a single percent sign names no target column.
+        Dim mappingFile = _path & ".map"
+        File.WriteAllText(mappingFile, "Items // Code // 50% share" & vbCrLf)
+        Using form As New DataImportForm()
+            Dim read = GetType(DataImportForm).GetMethod("ImportFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Assert.True(CBool(read.Invoke(form, {mappingFile})))
+            Dim tables = CType(GetType(DataImportForm).GetField("SourceTables", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), IList)
+            Dim mapping = tables(0)
+            Assert.Equal("insert_manual", mapping.GetType().GetField("TargetName").GetValue(mapping))
+        End Using
+    End Sub
 End Class
