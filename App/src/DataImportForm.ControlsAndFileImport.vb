@@ -167,7 +167,7 @@ Partial Public NotInheritable Class DataImportForm
                             If markerIndex = 0 Then
                                 line = String.Empty
                             Else
-                                line = line.Substring(0, markerIndex - 1).Trim
+                                line = line.Substring(0, markerIndex).Trim
                             End If
                         End If
 
@@ -177,8 +177,8 @@ Partial Public NotInheritable Class DataImportForm
                         ' A line holding "//" defines one table. Other non-blank lines count only
                         ' when they start with "@".
                         If markerIndex > -1 And ixlast > -1 Then
-                            CurrentTable.JobId = AppHelper.EnsureWrapped(line.Substring(0, markerIndex - 1).Trim)
-                            CurrentTable.Comment = line.Substring(markerIndex + 1, ixlast - markerIndex - 1).Trim
+                            CurrentTable.JobId = AppHelper.EnsureWrapped(line.Substring(0, markerIndex).Trim)
+                            CurrentTable.Comment = line.Substring(markerIndex + 2, ixlast - markerIndex - 2).Trim
                             CurrentTable.TargetName = "insert_manual"
                             ' The marker "!@#$" anywhere on the line makes the table inactive.
                             If line.Contains("!@#$") Then

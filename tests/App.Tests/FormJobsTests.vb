@@ -1855,16 +1855,20 @@ Public Class FormJobsTests
     End Sub
 
     <Fact>
-    Public Sub DataImportFormReadsAMappingLineWithOnePercentSignAndKeepsTheDefaultTarget()
-        ' A table line whose comment holds a single percent sign names no target column.
+    Public Sub DataImportFormReadsTheTableLinesOfItsMappingFile()
+        ' Table name, the key columns between the two "//" and the target between the percent
+        ' signs, with a note after the pipe; then a line whose single percent sign names no target.
         Dim mappingFile = _path & ".map"
-        File.WriteAllText(mappingFile, "Items // Code // 50% share" & vbCrLf)
+        File.WriteAllText(mappingFile, "Items//Code,Name//%Id%|note" & vbCrLf & "Prices // Code // 50% share" & vbCrLf)
         Using form As New DataImportForm()
             Dim read = GetType(DataImportForm).GetMethod("ImportFile", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             Assert.True(CBool(read.Invoke(form, {mappingFile})))
             Dim tables = CType(GetType(DataImportForm).GetField("SourceTables", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(form), IList)
-            Dim mapping = tables(0)
-            Assert.Equal("insert_manual", mapping.GetType().GetField("TargetName").GetValue(mapping))
+            Dim field = Function(mapping As Object, name As String) mapping.GetType().GetField(name).GetValue(mapping)
+            Assert.Equal(AppHelper.EnsureWrapped("Items"), field(tables(0), "JobId"))
+            Assert.Equal("Code,Name", field(tables(0), "Comment"))
+            Assert.Equal("Id", field(tables(0), "TargetName"))
+            Assert.Equal("insert_manual", field(tables(1), "TargetName"))
         End Using
     End Sub
 End Class
