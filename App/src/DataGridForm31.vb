@@ -117,10 +117,11 @@ Partial Public NotInheritable Class DataGridForm31
 
 
                         ' UpdateCurrentRow returns False when ValidateRow rejects the focused row,
-                        ' and SaveChanges does not run in that case.
+                        ' and SaveChanges does not run in that case; the form then stays open.
                         If MainView.UpdateCurrentRow() Then
                             SaveChanges(False)
                         Else
+                            e.Cancel = True
                             Exit Sub
                         End If
 

@@ -1871,4 +1871,35 @@ Public Class FormJobsTests
             Assert.Equal("insert_manual", field(tables(1), "TargetName"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub DataGridForm31StaysOpenWhenTheRowInEditIsRejectedAsItCloses()
+        Run("CREATE TABLE entries (Id INTEGER, DE INTEGER)")
+        Dim form As New DataGridForm31("entries")
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is blank in its code, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("DE", GetType(Integer))
+            rows.Rows.Add(1, 4)
+            rows.Rows.Add(2, 5)
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            ' One entry changed, then the first row's DE cell cleared and still in edit.
+            rows.Rows(1)("DE") = 6
+            form.MainView.FocusedRowHandle = 0
+            Dim edited = CType(form.MainView.GetRow(0), DataRowView)
+            edited.BeginEdit()
+            edited("DE") = DBNull.Value
+            ' Yes to "save the changes?": the row in edit fails validation, so nothing is saved.
+            AnsweringYes(Sub() form.Close())
+            Application.DoEvents()
+            Assert.False(form.IsDisposed)
+            Assert.Equal(6, form.MainView.GetRowCellValue(1, "DE"))
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
