@@ -117,9 +117,11 @@ Partial Public NotInheritable Class DataGridForm31
 
 
                         ' UpdateCurrentRow returns False when ValidateRow rejects the focused row,
-                        ' and SaveChanges does not run in that case; the form then stays open.
+                        ' and SaveChanges does not run in that case. If the row is rejected or the
+                        ' save fails, the form stays open.
                         If MainView.UpdateCurrentRow() Then
                             SaveChanges(False)
+                            If GridHelper.HasPendingChangesOrDeletions(MainView, deletedKeys) Then e.Cancel = True
                         Else
                             e.Cancel = True
                             Exit Sub

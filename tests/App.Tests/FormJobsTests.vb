@@ -1902,4 +1902,28 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DataGridForm31StaysOpenWhenTheSaveOnClosingFails()
+        ' The database refuses any change of the entries listed.
+        Run("CREATE TABLE entries (Id INTEGER, DE INTEGER)",
+            "CREATE TRIGGER entries_locked BEFORE UPDATE ON entries BEGIN SELECT RAISE(ABORT, 'locked'); END",
+            "INSERT INTO entries VALUES (1, 4)")
+        Dim form As New DataGridForm31("entries")
+        Try
+            AnsweringMessageBoxes(Sub() Open(form))
+            ' The form's query is blank in its code, so the test gives the grid its rows.
+            Dim rows As New DataTable
+            rows.Columns.Add("Id", GetType(Integer))
+            rows.Columns.Add("DE", GetType(Integer))
+            rows.Rows.Add(1, 4)
+            rows.AcceptChanges()
+            form.DataGrid.DataSource = rows
+            Application.DoEvents()
+            AnsweringYes(Sub() BarButton(form, form.LoadItem.Caption).PerformClick())
+            AssertClosingWaitsForTheSave(form, "entries_locked")
+        Finally
+            AnsweringMessageBoxes(Sub() form.Dispose())
+        End Try
+    End Sub
 End Class
