@@ -169,9 +169,11 @@ Partial Public NotInheritable Class DataEntryForm6
         If header(0) = &HEF AndAlso header(1) = &HBB AndAlso header(2) = &HBF Then
             detected = Encoding.UTF8
         ElseIf header(0) = &HFE AndAlso header(1) = &HFF Then
+            detected = Encoding.BigEndianUnicode
+        ElseIf header(0) = &HFF AndAlso header(1) = &HFE Then
             detected = Encoding.Unicode
         ElseIf header(0) = 0 AndAlso header(1) = 0 AndAlso header(2) = &HFE AndAlso header(3) = &HFF Then
-            detected = Encoding.UTF32
+            detected = New UTF32Encoding(True, True)
         ElseIf header(0) = &H2B AndAlso header(1) = &H2F AndAlso header(2) = &H76 Then
             detected = Encoding.UTF7
         End If

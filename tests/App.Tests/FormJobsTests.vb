@@ -1926,4 +1926,14 @@ Public Class FormJobsTests
             AnsweringMessageBoxes(Sub() form.Dispose())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub DataEntryForm6ReadsUnicodeFilesInTheByteOrderTheirMarkGives()
+        Dim file_ = _path & ".txt"
+        For Each order In {Text.Encoding.BigEndianUnicode, Text.Encoding.Unicode, New Text.UTF32Encoding(True, True)}
+            Dim mark = order.GetPreamble()
+            File.WriteAllBytes(file_, mark.Concat(order.GetBytes("Name;Price")).ToArray())
+            Assert.Equal("Name;Price", DataEntryForm6.DetectFileEncoding(file_).GetString(File.ReadAllBytes(file_).Skip(mark.Length).ToArray()))
+        Next
+    End Sub
 End Class
