@@ -31,6 +31,8 @@ Partial Public Class DataEntryForm6
             If IO.Directory.Exists(Me.TextEdit1.Text) = False Then
                 If DevExpress.XtraEditors.XtraMessageBox.Show(String.Format(TranslationModule.Translate("پوشه ای با این مشخصه ({0}) موجود نیست.ایا میخواهید ساخته شود؟"), Me.TextEdit1.Text), TranslationModule.Translate("حدف فایل های اضافی"), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                     IO.Directory.CreateDirectory(Me.TextEdit1.Text)
+                Else
+                    Exit Sub
                 End If
             End If
 
