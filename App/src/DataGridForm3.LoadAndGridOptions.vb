@@ -237,7 +237,7 @@ Partial Public NotInheritable Class DataGridForm3
     End Sub
 
 
-    Private Sub DeleteSelectedRows(sender As Object, e As EventArgs)
+    Private Async Sub DeleteSelectedRows(sender As Object, e As EventArgs)
         Try
 
             ' Feature number 215 is also shown in the denial message, so both must change
@@ -251,13 +251,15 @@ Partial Public NotInheritable Class DataGridForm3
             If DevExpress.XtraEditors.XtraMessageBox.Show(TranslationModule.Translate(CallerVerifier.GetString2(-1144253709)), TranslationModule.Translate(CallerVerifier.GetString2(-1144075163)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
                 Dim rowIndex As Integer
                 Dim drv As DataRow
-                ' Each selected row is posted using the id column, in selection order.
-                For rowIndex = 0 To GridView1.SelectedRowsCount - 1
-                    drv = GridView1.GetDataRow(GridView1.GetSelectedRows(rowIndex))
-                    PostingService.PostAsync(CInt(drv.Item(CallerVerifier.GetString2(-1144101327))), False, True)
+                ' Each selected row is posted using the id column, in selection order. The rows are
+                ' taken before the first post, as the form takes clicks while a post is awaited.
+                Dim selectedRows As DataRow() = GridView1.GetSelectedRows().Select(Function(handle) GridView1.GetDataRow(handle)).ToArray()
+                For rowIndex = 0 To selectedRows.Length - 1
+                    drv = selectedRows(rowIndex)
+                    Await PostingService.PostAsync(CInt(drv.Item(CallerVerifier.GetString2(-1144101327))), False, True)
                 Next
 
-                ' One refresh after the loop keeps the user's filters and focus.
+                ' One refresh after all rows are posted keeps the user's filters and focus.
                 RefreshPreservingFilter(Nothing, Nothing)
 
             End If
