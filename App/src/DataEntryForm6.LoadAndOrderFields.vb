@@ -11,7 +11,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Partial Public NotInheritable Class DataEntryForm6
     Inherits XtraForm
 
-    Private orderEdits As List(Of TextEdit)
+    Private orderEdits As New List(Of TextEdit)
 
     Private Sub OnFormLoad(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
@@ -74,9 +74,7 @@ Partial Public NotInheritable Class DataEntryForm6
             dateEdit1.Text = AppHelper.GetTodayShortDate()
 
             ' The order of this list is the order Number all uses. The first entry gets 1 and the
-            ' last of the 59 gets 59, so inserting a field shifts every later number. The list
-            ' must already exist before Load runs, or the first Add throws and the remaining setup
-            ' is skipped.
+            ' last of the 59 gets 59, so inserting a field shifts every later number.
             orderEdits.Add(textEdit5)
             orderEdits.Add(textEdit4)
             orderEdits.Add(textEdit8)

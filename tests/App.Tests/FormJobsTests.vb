@@ -1936,4 +1936,15 @@ Public Class FormJobsTests
             Assert.Equal("Name;Price", DataEntryForm6.DetectFileEncoding(file_).GetString(File.ReadAllBytes(file_).Skip(mark.Length).ToArray()))
         Next
     End Sub
+
+    <Fact>
+    Public Sub DataEntryForm6NumberAllNumbersItsOrderFieldsAfterItOpens()
+        Using form As New DataEntryForm6()
+            AnsweringMessageBoxes(Sub() Open(form))
+            Dim numberAll = GetType(DataEntryForm6).GetMethod("OnNumberAllClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            numberAll.Invoke(form, {Nothing, EventArgs.Empty})
+            ' The last of the 59 order fields.
+            Assert.Equal(59, CInt(form.OrderEdit32.EditValue))
+        End Using
+    End Sub
 End Class
