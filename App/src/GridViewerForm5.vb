@@ -175,7 +175,7 @@ Public NotInheritable Class GridViewerForm5
     Private Sub HideAllColumns(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseAllItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, False, False, False)
     End Sub
-    Private Sub ExpandAllItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExpandAllItem.ItemClick
+    Private Sub ShowAllColumns(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExpandAllItem.ItemClick
         GridHelper.SetColumnsVisibility(MainGridView, True, False, False)
     End Sub
 
