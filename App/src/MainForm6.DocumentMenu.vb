@@ -4,8 +4,9 @@ Partial Public NotInheritable Class AppHost
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub OpenRecordGridForm14(sender As Object, e As ItemClickEventArgs) Handles Button479.ItemClick
-        ' Every handler in this file that opens a form repeats this shape: show the wait form, try
-        ' to reuse an open window, else create, own and show one, and always close the wait form.
+        ' Every Open* handler in this file that opens its form itself, and ShowCovcWindow, repeats
+        ' this shape: show the wait form, try to reuse an open window, else create, own and show
+        ' one, and always close the wait form.
         Try
             ' The inner Catch ends any exception from the lookup, construction or Show inside this
             ' handler. The outer Finally then still closes the wait form.

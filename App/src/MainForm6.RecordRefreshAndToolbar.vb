@@ -167,7 +167,7 @@ Partial Public NotInheritable Class AppHost
         AppHost.AppHost.GetConfigDialog().ShowDialog(Me)
     End Sub
     ''' <summary>
-    ''' The form-opening handlers in this file all follow this pattern. A wait form is shown, an existing owned
+    ''' The Open* handlers in this file, OpenDefaultView aside, all follow this pattern. A wait form is shown, an existing owned
     ''' form found by key is brought forward, and otherwise a new one is created, owned and shown.
     ''' The last ShowForm argument, False, keeps a call from throwing when a wait form is already
     ''' up. CloseForm(False) in Finally removes the wait form even when construction throws, and the
