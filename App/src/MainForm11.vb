@@ -170,11 +170,11 @@ Public Class MainForm11
         GridHelper.ShowFilterEditorOnSecondColumn(GridEkranView1)
     End Sub
 
-    Private Sub BarButtonItem10_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BtnTasarimGoster.ItemClick
+    Private Sub HideAllColumns(sender As Object, e As ItemClickEventArgs) Handles BtnTasarimGoster.ItemClick
         GridHelper.SetColumnsVisibility(GridEkranView1, False, False, False)
     End Sub
 
-    Private Sub BarButtonItem11_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+    Private Sub ShowAllColumns(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem1.ItemClick
         GridHelper.SetColumnsVisibility(GridEkranView1, True, False, False)
     End Sub
 
